@@ -1,0 +1,7 @@
+Imports MySql.Data.MySqlClient
+''' <summary>
+''' Declares no members, so it carries no data or behaviour here.
+''' </summary>
+Public Class clientType
+
+End Class

@@ -1,0 +1,57 @@
+Partial Class AddMasterOcean
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents lblBillNo As Label
+    Friend WithEvents Label4 As Label
+    Friend WithEvents Label3 As Label
+    Friend WithEvents txtBillLading As TextBox
+    Friend WithEvents txtBookNo As TextBox
+    Friend WithEvents dtpETA As DateTimePicker
+    Friend WithEvents dtpSailingDate As DateTimePicker
+    Friend WithEvents Label17 As Label
+    Friend WithEvents Label16 As Label
+    Friend WithEvents Label15 As Label
+    Friend WithEvents lblLine As Label
+    Friend WithEvents btnAdd As Stimulsoft.Controls.StiButton
+    Friend WithEvents cboPortOfLoading As Stimulsoft.Controls.StiComboBox
+    Friend WithEvents cboPortOfDischarge As Stimulsoft.Controls.StiComboBox
+    Friend WithEvents txtVoyage As TextBox
+    Friend WithEvents lblVoyageNo As Label
+    Friend WithEvents Label5 As Label
+    Friend WithEvents cboShippingLine As Stimulsoft.Controls.StiComboBox
+    Friend WithEvents Label14 As Label
+    Friend WithEvents btnExit As Stimulsoft.Controls.StiButton
+    Friend WithEvents cboLoadingForwarder As Stimulsoft.Controls.StiComboBox
+    Friend WithEvents Label7 As Label
+    Friend WithEvents cboDestForwarder As Stimulsoft.Controls.StiComboBox
+    Friend WithEvents Label21 As Label
+    Friend WithEvents Label19 As Label
+    Friend WithEvents nudNoOfUnits As NumericUpDown
+    Friend WithEvents cboVessel As Stimulsoft.Controls.StiComboBox
+    Friend WithEvents lblVessel As Label
+    Friend WithEvents txtContainerNo As TextBox
+    Friend WithEvents cboLoadTerminal As Stimulsoft.Controls.StiComboBox
+    Friend WithEvents UiGroupBox1 As Janus.Windows.EditControls.UIGroupBox
+    Friend WithEvents UiGroupBox2 As Janus.Windows.EditControls.UIGroupBox
+    Friend WithEvents Label24 As Label
+    Friend WithEvents cboDestShipsAgent As Stimulsoft.Controls.StiComboBox
+    Friend WithEvents Label26 As Label
+    Friend WithEvents btnDelete As Stimulsoft.Controls.StiButton
+    Friend WithEvents pnlEntities As Panel
+    Friend WithEvents lvResults As ListView
+    Friend WithEvents ColumnHeader1 As ColumnHeader
+    Friend WithEvents ColumnHeader2 As ColumnHeader
+    Friend WithEvents ColumnHeader3 As ColumnHeader
+    Friend WithEvents ColumnHeader4 As ColumnHeader
+    Friend WithEvents pnlMain As Panel
+    Friend WithEvents tmrSearcher As System.Windows.Forms.Timer
+    Friend WithEvents Worker As System.Windows.Forms.Timer
+    Friend WithEvents lblSaveResults As Label
+    Friend WithEvents lblId As Label
+    Friend WithEvents PortBindingSource As BindingSource
+    Friend WithEvents GrpBxRouting As GroupBox
+    Friend WithEvents GroupBox2 As GroupBox
+    Friend WithEvents txtSealNumber As TextBox
+    Friend WithEvents Label30 As Label
+    Friend WithEvents cboContainerType As Stimulsoft.Controls.StiComboBox
+End Class

@@ -1,0 +1,482 @@
+Imports System.ComponentModel
+Imports System.Drawing.Printing
+Imports LansaVex
+Imports ComponentFactory.Krypton.Toolkit
+Imports ObjectListView
+Imports System.Data.SqlClient
+Imports Stimulsoft.Report
+Imports System.Drawing.Imaging
+Imports ComponentFactory.Krypton.Ribbon
+
+Partial Public Class AddPackage
+    Inherits System.Windows.Forms.Form
+
+    Private Sub fill_ListviewClientAllPKGs()
+
+        Try
+            Dim num As Integer = 0
+            Dim pk As New package(0, Nothing, New client(clID))
+            lvResults.Items.Clear()
+            TotNoPkgs = 0
+            totPkgWt = 0
+            Dim list As ArrayList = pk.selectpackagebyClientAllPkGs()
+            For Each e As package In list
+                ' Sub-item positions follow the order of these Add calls and are read back by
+                ' index below and in lvResults_Click, so inserting a column shifts every index.
+                Dim sub_item As New ListViewItem(e.SerialNumber)
+                With sub_item.SubItems
+                    .Add(e.packagetype.ToString)
+                    .Add(e.description)
+                    .Add(e.packagestatus)
+                    .Add(e.packageid)
+                    .Add(e.placeofdelivery)
+                    .Add(e.placeofreceipt)
+                    .Add(e.weight)
+                    .Add(e.NoOfPkgs)
+                    .Add(e.itemcategory)
+                    .Add(e.norrarix.billoflading)
+                    .Add(e.Shelf.ShelfCode)
+                    .Add(e.supplier.name)
+                    .Add(e.DateReceived)
+                    .Add(e.MyWarehouse.name)
+                    .Add(e.norrarix.norrarixid)
+                    .Add(e.client.name)
+                    .Add(e.NoOfLocations)
+                    TotNoPkgs = TotNoPkgs + e.NoOfPkgs
+                    ' A weight that CDec cannot convert throws here. The empty Catch then ends the
+                    ' fill with the list only partly loaded and the totals never shown.
+                    totPkgWt = totPkgWt + CDec(e.weight)
+                End With
+                sub_item.Tag = e
+                lvResults.Items.Add(sub_item)
+                num = num + 1
+            Next
+            If num = 1 Then
+                lblResults.Text = 1 & " Record Found"
+            Else
+                lblResults.Text = num & " Records Found"
+            End If
+            tsNoOfPackages.Text = num
+            noofpkgs = num
+            stlblTotalNoPkgs.Text = TotNoPkgs
+            lblTotalPkgWt.Text = totPkgWt
+            ' Starts the timer whose tick blanks the result labels and stops it, so the messages
+            ' stay for one interval.
+            Worker.Start()
+            ' A single result is loaded straight into the editor, using the same field mapping as
+            ' lvResults_Click.
+            If lvResults.Items.Count = 1 Then
+                Dim display As ListViewItem
+                display = lvResults.Items(0)
+                With lvResults.Items(0)
+                    ohBl = .SubItems(10).Text
+                    cboPackageType.Text = .SubItems(1).Text
+                    txtDescription.Text = .SubItems(2).Text
+                    cboPackageStatus.Text = .SubItems(3).Text
+                    packageID = CInt(.SubItems(4).Text)
+                    packageID = CInt(.SubItems(4).Text)
+                    cboPlaceofDelivery.Text = .SubItems(5).Text
+                    txtRemarks.Text = .SubItems(6).Text
+                    txtWeight.Text = .SubItems(7).Text
+                    nudNoOfPkgs.Value = CDec(.SubItems(8).Text)
+                    cboCategories.Text = .SubItems(9).Text
+                    txtSerialNo.Text = .SubItems(0).Text
+                    cboShelf.Text = .SubItems(11).Text
+                    cboSupplier.Text = .SubItems(12).Text
+                    dtpDateReceived.Value = CDate(.SubItems(13).Text)
+                    cboWarehouse.Text = .SubItems(14).Text
+                    NorraRixId = CInt(.SubItems(15).Text)
+                    txtConsignee.Text = .SubItems(16).Text
+                    txtNoOfLocations.Text = .SubItems(17).Text
+                End With
+                btnDeletePackage.Enabled = True
+                btnAddPackage.Text = "&Edit"
+                btnExit.Text = "&Cancel"
+                btnItemAdd.Text = "&Items..."
+                btnAddPackage.Enabled = True
+                pnlItemBtns.Enabled = True
+                btnItemAdd.Enabled = True
+                btnItemDelete.Enabled = False
+                btnAddPackage.Enabled = True
+                ' packageID must be set before these two calls, since both load items for it.
+                packageitems(packageID)
+                getDataPKGID()
+            End If
+        Catch ex As Exception
+        End Try
+    End Sub
+    Private Sub deleteInfo()
+        Dim pkg As New package
+        pkg.packageid = packageID
+        Dim num = pkg.deletepackage()
+        If num = 0 Then
+            lblSaveResults.Text = "Delete Unsuccessful"
+        Else
+            lblSaveResults.Text = "Delete Successful"
+        End If
+        txtSearcher.Enabled = True
+        lvResults.Enabled = True
+        btnLoadAll.Enabled = True
+        cleaner()
+        pnlMain.Enabled = False
+        btnAddPackage.Text = "&Add Package"
+        btnExit.Text = "E&xit"
+        btnDeletePackage.Enabled = False
+        lvResults.Items.Clear()
+    End Sub
+    Private Sub cleaner()
+        cboWarehouse.Text = ""
+        txtRemarks.Text = ""
+        txtRemarks.Text = ""
+        cboWarehouse.Text = ""
+        txtDescription.Text = ""
+        txtWeight.Text = ""
+        ' Resets the package count to 1, not 0.
+        nudNoOfPkgs.Value = 1
+    End Sub
+    Private Sub btnAdd_Click(sender As System.Object, e As System.EventArgs) Handles btnAddPackage.Click
+        Try
+            Dim pkg As New package
+            ' The button caption is the form's mode: "&Add Package" leads to "&Save" and saveInfo,
+            ' and "&Edit" leads to "&Update" and updateInfo. The cases match the exact caption,
+            ' ampersand included, so any caption set elsewhere must match these strings.
+            Select Case btnAddPackage.Text
+                Case "&Add Package"
+                    pnlMain.Enabled = True
+                    btnAddPackage.Text = "&Save"
+                    txtDescription.Focus()
+                    btnExit.Text = "&Cancel"
+                    lvResults.Enabled = False
+                    btnLoadAll.Enabled = False
+                    txtSearcher.Enabled = False
+                    ' A new package starts with the serial number from selectWarehouseReceipt.
+                    txtSerialNo.Text = pkg.selectWarehouseReceipt
+                Case "&Edit"
+                    pnlMain.Enabled = True
+                    btnAddPackage.Text = "&Update"
+                    txtDescription.Focus()
+                    btnExit.Text = "&Cancel"
+                    lvResults.Enabled = False
+                    btnLoadAll.Enabled = False
+                    txtSearcher.Enabled = False
+                    cboPackageStatus.Visible = True
+                Case "&Update"
+                    updateInfo()
+                Case "&Save"
+                    saveInfo()
+            End Select
+        Catch ex As Exception
+        End Try
+    End Sub
+    ''' <summary>
+    ''' Stopping here makes the timer one-shot: each Worker.Start clears the status labels once.
+    ''' </summary>
+    Private Sub tmrWk_Tick(sender As System.Object, e As System.EventArgs) Handles Worker.Tick
+        lblResults.Text = ""
+        lblNoItems.Text = ""
+        lblSaveResults.Text = ""
+        Worker.Stop()
+    End Sub
+    Private Sub btnExit_Click(sender As System.Object, e As System.EventArgs) Handles btnExit.Click
+        ' The caption tells Exit from Cancel. In Cancel mode the form resets to its list state
+        ' instead of closing.
+        Select Case btnExit.Text = "E&xit"
+            Case True
+                Me.Close()
+            Case False
+                cleaner()
+                pnlMain.Enabled = False
+                btnAddPackage.Text = "&Add Package"
+                btnExit.Text = "E&xit"
+                txtSearcher.Enabled = True
+                lvResults.Enabled = True
+                btnLoadAll.Enabled = True
+                btnDeletePackage.Enabled = False
+                btnItemAdd.Enabled = False
+                btnVehicleDetails.Enabled = False
+                lvItems.Items.Clear()
+        End Select
+    End Sub
+    Private Sub btnClear_Click(sender As System.Object, e As System.EventArgs)
+        txtSearcher.Text = ""
+        lvResults.Items.Clear()
+        txtSearcher.Focus()
+    End Sub
+    Private Sub lvResults_Click(sender As System.Object, e As System.EventArgs) Handles lvResults.Click
+        Try
+            Dim i As ListViewItem
+            ' This throws when the click lands with nothing selected. The empty Catch swallows it
+            ' and the editor keeps the previous package.
+            i = lvResults.SelectedItems(0)
+            lblBL.Text = i.SubItems(10).Text
+            ohBl = i.SubItems(10).Text
+            cboPackageType.Text = i.SubItems(1).Text
+            txtDescription.Text = i.SubItems(2).Text
+            cboPackageStatus.Text = i.SubItems(3).Text
+            packageID = CInt(i.SubItems(4).Text)
+            cboPlaceofDelivery.Text = i.SubItems(5).Text
+            txtRemarks.Text = i.SubItems(6).Text
+            txtWeight.Text = i.SubItems(7).Text
+            nudNoOfPkgs.Value = CDec(i.SubItems(8).Text)
+            cboCategories.Text = i.SubItems(9).Text
+            txtSerialNo.Text = i.SubItems(0).Text
+            cboShelf.Text = i.SubItems(11).Text
+            cboSupplier.Text = i.SubItems(12).Text
+            dtpDateReceived.Value = CDate(i.SubItems(13).Text)
+            cboWarehouse.Text = i.SubItems(14).Text
+            NorraRixId = CInt(i.SubItems(15).Text)
+            txtConsignee.Text = i.SubItems(16).Text
+            txtNoOfLocations.Text = i.SubItems(17).Text
+            txtPackagesLeft.Text = i.SubItems(18).Text
+            txtValue.Text = i.SubItems(20).Text
+            btnDeletePackage.Enabled = True
+            btnAddPackage.Text = "&Edit"
+            btnExit.Text = "&Cancel"
+            btnItemAdd.Text = "&Items..."
+            btnAddPackage.Enabled = True
+            pnlItemBtns.Enabled = True
+            btnItemAdd.Enabled = True
+            btnItemDelete.Enabled = False
+            btnAddPackage.Enabled = True
+            packageitems(packageID)
+            getDataPKGID()
+        Catch ex As Exception
+        End Try
+    End Sub
+    Private Sub packageitems(ByVal pkgid As Integer)
+        Dim noOfitems As Integer = 0
+        Dim noOfRows As Integer
+        Try
+            Dim i As New item
+            lvItems.Items.Clear()
+            Dim list As ArrayList = i.selectitembypkgid(pkgid)
+            For Each e As item In list
+                Dim sub_item As New ListViewItem(e.name)
+                With sub_item.SubItems
+                    .Add(e.Description)
+                    .Add(e.Quantity)
+                    .Add(e.itemcategory)
+                    .Add(e.Itemid)
+                    noOfitems += e.Quantity
+                End With
+                lvItems.Items.Add(sub_item)
+                noOfRows += 1
+            Next
+            If noOfRows = 1 Then
+                lblNoItems.Text = 1 & " Item"
+            ElseIf noOfRows = 0 Then
+                lblNoItems.Text = "No Items Entered"
+            Else
+                ' The label shows the summed quantities when they exceed the row count, else the
+                ' row count. Three rows with quantities 2, 1 and 4 show "7 Items". Three rows of
+                ' quantity 0 show "3 Items". A single row always shows "1 Item".
+                If noOfitems > noOfRows Then
+                    lblNoItems.Text = noOfitems & " Items"
+                Else
+                    lblNoItems.Text = noOfRows & " Items"
+                End If
+            End If
+            If lvItems.Items.Count = 1 Then
+                With lvItems.Items(0)
+                    lblVehicleCat.Text = .SubItems(3).Text
+                    ItemID = CInt(.SubItems(4).Text)
+                    ' Matching is by lowercase substring, so any category containing "car", such
+                    ' as "cargo", also enables vehicle details. Only a package with exactly one
+                    ' item can enable the button.
+                    If lblVehicleCat.Text.ToLower.Contains("veh") Or lblVehicleCat.Text.ToLower.Contains("car") Or lblVehicleCat.Text.ToLower.Contains("automobile") Then
+                        btnVehicleDetails.Enabled = True
+                    Else
+                        btnVehicleDetails.Enabled = False
+                    End If
+                End With
+            Else
+                btnVehicleDetails.Enabled = False
+            End If
+        Catch ex As Exception
+        End Try
+    End Sub
+    Private Sub btnDelete_Click(sender As System.Object, e As System.EventArgs) Handles btnDeletePackage.Click
+        Dim r = MsgBox("Are you sure you want to delete the selected record?", MsgBoxStyle.YesNo + MsgBoxStyle.Question, "Deletion Confirmation")
+        If r = MsgBoxResult.Yes Then
+            deleteInfo()
+            fill_Listview2(ohBl)
+            ' When the list held one package, the weight box goes back to the shipment total
+            ' totHseWt; with several it is left blank.
+            If noofpkgs > 1 Then
+                txtWeight.Text = ""
+            Else
+                txtWeight.Text = totHseWt
+            End If
+            btnItemAdd.Enabled = False
+            Worker.Start()
+        End If
+    End Sub
+    Private Sub lvResults_DoubleClick(sender As System.Object, e As System.EventArgs) Handles lvResults.DoubleClick
+        Try
+            pnlMain.Enabled = True
+            ' Double-click goes straight to "&Update", skipping the "&Edit" step.
+            btnAddPackage.Text = "&Update"
+            txtDescription.Focus()
+            btnExit.Text = "&Cancel"
+            lvResults.Enabled = False
+            btnLoadAll.Enabled = False
+            txtSearcher.Enabled = False
+        Catch ex As Exception
+        End Try
+    End Sub
+    Private Sub btnLoadAll_Click_1(sender As System.Object, e As System.EventArgs)
+        fill_Listview(txtSearcher.Text)
+    End Sub
+    Private Sub btnClear_Click_1(sender As System.Object, e As System.EventArgs)
+        txtSearcher.Clear()
+    End Sub
+    Private Sub clear()
+        Dim c As Control
+        Dim a As New TextBox
+        Dim cm As New ComboBox
+        For Each c In pnlMain.Controls
+            ' Only exact TextBox types are cleared; combo boxes and TextBox subclasses keep their
+            ' text.
+            If c.GetType Is a.GetType Then
+                c.Text = ""
+            End If
+        Next
+    End Sub
+    Private Sub txtSearcher_KeyUp(sender As System.Object, e As System.Windows.Forms.KeyEventArgs) Handles txtSearcher.KeyUp
+        ' This runs on every key release, so the message appears each time a key is released while
+        ' the box is blank.
+        If txtSearcher.Text.Trim = "" Then
+            MsgBox("Enter search item", MsgBoxStyle.Information, "Search")
+            Exit Sub
+        Else
+            fill_Listview(txtSearcher.Text.Trim)
+        End If
+    End Sub
+    Private Sub btnLoadAll_Click(sender As System.Object, e As System.EventArgs) Handles btnLoadAll.Click
+        Try
+            fill_Listview2(ohBl)
+        Catch ex As Exception
+        End Try
+    End Sub
+    Private Sub AddPackage_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        cb.loadclients(cboHseBL)
+        cb.loadwarehouses1(cboWarehouse)
+        cb.loadagents(cboSupplier)
+        loadPackages()
+        loadCategories()
+        ' A package id set before load opens the form on that package; otherwise the list for ohBl
+        ' is shown.
+        If packageID > 0 Then
+            fill_ListviewByPackageID()
+        Else
+            fill_Listview2(ohBl)
+        End If
+        lblHseWt.Text = totHseWt
+        ' With several packages the weight starts at 0; with one it takes the whole house weight
+        ' totHseWt.
+        If noofpkgs > 1 Then
+            txtWeight.Text = 0
+        Else
+            txtWeight.Text = totHseWt
+        End If
+        cboCategories.Text = "NORMAL"
+        lblCurr.Text = c.selectcurrency.currencyname
+        If bol IsNot String.Empty Then
+            txtBL.Text = bol
+        End If
+    End Sub
+#Region "Items"
+    Private Sub getDataPKGID()
+        Dim itm As New item
+        Dim pkg As New package(packageID)
+        itm.package = pkg
+        Dim dtbl As New DataTable
+        If itm.CreateItemAdapter(dtbl, "Select") = False Then
+        Else
+            BindingSource1.DataSource = dtbl
+            dgvItems.DataSource = BindingSource1
+        End If
+        ' The key columns are read-only, so a grid edit cannot move an item to another package or
+        ' change its id.
+        dgvItems.Columns("PackageId").ReadOnly = True
+        dgvItems.Columns("ItemId").ReadOnly = True
+    End Sub
+    Private Sub dgvItems_DefaultValuesNeeded(sender As Object, e As System.Windows.Forms.DataGridViewRowEventArgs) Handles dgvItems.DefaultValuesNeeded
+        ' New grid rows take the package currently shown, so items typed in attach to it.
+        e.Row.Cells("PackageID").Value = packageID
+    End Sub
+    Private Sub ToolStripButton3_Click(sender As System.Object, e As System.EventArgs)
+        getDataPKGID()
+    End Sub
+    Private Sub dgvItems_DataError(sender As System.Object, e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles dgvItems.DataError
+        Try
+            'Do Nothing
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+
+    End Sub
+    Private Sub saveItemInfo()
+        ' This runs only when the current row has unsaved edits; a clean row is ignored.
+        If dgvItems.IsCurrentRowDirty Then
+            Try
+                Dim itm As New item
+                Dim pkg As New package(packageID)
+                ' Empty category and name cells arrive as DBNull and are stored as empty strings.
+                If dgvItems.CurrentRow.Cells("ItemCategory").Value Is DBNull.Value Then
+                    itm.itemcategory = ""
+                Else
+                    itm.itemcategory = dgvItems.CurrentRow.Cells("ItemCategory").Value
+                End If
+                itm.Quantity = dgvItems.CurrentRow.Cells("Quantity").Value
+                If dgvItems.CurrentRow.Cells("ItemName").Value Is DBNull.Value Then
+                    itm.name = ""
+                Else
+                    itm.name = dgvItems.CurrentRow.Cells("ItemName").Value
+                End If
+                itm.Description = dgvItems.CurrentRow.Cells("ItemDescription").Value
+                itm.weight = dgvItems.CurrentRow.Cells("Weight").Value
+                itm.package = pkg
+                ' An empty ItemId becomes 0, marking a row with no stored id yet. Stored rows pass
+                ' their own id, and both go through the same "Insert" call.
+                If dgvItems.CurrentRow.Cells("ItemId").Value Is DBNull.Value Then
+                    itm.Itemid = 0
+                Else
+                    itm.Itemid = dgvItems.CurrentRow.Cells("ItemId").Value
+                End If
+                If itm.CreateItemAdapter(Nothing, "Insert") = True Then
+                    MsgBox("Inserted!")
+                    ' Reloads the grid from the store after a successful save.
+                    getDataPKGID()
+                End If
+            Catch ex As Exception
+            End Try
+
+        End If
+
+    End Sub
+    Private Sub dgvItems_CellDoubleClick(sender As System.Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvItems.CellDoubleClick
+        saveItemInfo()
+    End Sub
+    Private Sub BindingNavigatorDeleteItem_Click(sender As System.Object, e As System.EventArgs) Handles BindingNavigatorDeleteItem.Click
+        Try
+
+            Dim itm As New item
+            Dim pkg As New package
+            itm.Itemid = dgvItems.CurrentRow.Cells("ItemID").Value
+            itm.package = pkg
+            If itm.CreateItemAdapter(Nothing, "Delete") = True Then
+                MsgBox("Deleted!")
+            End If
+        Catch ex As Exception
+        End Try
+    End Sub
+    Private Sub SaveToolStripButton_Click(sender As System.Object, e As System.EventArgs) Handles SaveToolStripButton.Click
+        saveItemInfo()
+    End Sub
+#End Region
+    Private Sub loadPackages()
+        cb.loadpackagetypes(cboPackageType)
+    End Sub
+
+End Class

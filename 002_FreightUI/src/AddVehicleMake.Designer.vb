@@ -1,0 +1,230 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class AddVehicleMake
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Me.Label1 = New System.Windows.Forms.Label()
+        Me.ColumnHeader2 = New System.Windows.Forms.ColumnHeader()
+        Me.lblResults = New System.Windows.Forms.Label()
+        Me.lblSaveResults = New System.Windows.Forms.Label()
+        Me.worker = New System.Windows.Forms.Timer(Me.components)
+        Me.txtvehiclename = New MaskedTextBox.MaskedTextBox()
+        Me.lvResults = New System.Windows.Forms.ListView()
+        Me.pnlMain = New System.Windows.Forms.Panel()
+        Me.lblId = New System.Windows.Forms.Label()
+        Me.btnExit = New System.Windows.Forms.Button()
+        Me.btnDelete = New System.Windows.Forms.Button()
+        Me.btnAdd = New System.Windows.Forms.Button()
+        Me.tmrSearcher = New System.Windows.Forms.Timer(Me.components)
+        Me.ErrorProvider1 = New System.Windows.Forms.ErrorProvider(Me.components)
+        Me.KryptonPanel1 = New ComponentFactory.Krypton.Toolkit.KryptonPanel()
+        Me.lnkLoadAll = New System.Windows.Forms.LinkLabel()
+        Me.pnlMain.SuspendLayout()
+        CType(Me.ErrorProvider1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.KryptonPanel1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.KryptonPanel1.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'Label1
+        '
+        Me.Label1.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label1.Location = New System.Drawing.Point(3, 23)
+        Me.Label1.Name = "Label1"
+        Me.Label1.Size = New System.Drawing.Size(69, 19)
+        Me.Label1.TabIndex = 5
+        Me.Label1.Text = "Car make:"
+        '
+        'ColumnHeader2
+        '
+        Me.ColumnHeader2.Text = "Car make"
+        Me.ColumnHeader2.Width = 153
+        '
+        'lblResults
+        '
+        Me.lblResults.AutoSize = True
+        Me.lblResults.ForeColor = System.Drawing.Color.Red
+        Me.lblResults.Location = New System.Drawing.Point(87, 9)
+        Me.lblResults.Name = "lblResults"
+        Me.lblResults.Size = New System.Drawing.Size(0, 13)
+        Me.lblResults.TabIndex = 53
+        '
+        'lblSaveResults
+        '
+        Me.lblSaveResults.BackColor = System.Drawing.Color.Transparent
+        Me.lblSaveResults.Font = New System.Drawing.Font("Verdana", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblSaveResults.ForeColor = System.Drawing.Color.Red
+        Me.lblSaveResults.Location = New System.Drawing.Point(258, 9)
+        Me.lblSaveResults.Name = "lblSaveResults"
+        Me.lblSaveResults.Size = New System.Drawing.Size(185, 23)
+        Me.lblSaveResults.TabIndex = 49
+        '
+        'worker
+        '
+        Me.worker.Interval = 2000
+        '
+        'txtvehiclename
+        '
+        Me.txtvehiclename.Location = New System.Drawing.Point(78, 22)
+        Me.txtvehiclename.Masked = MaskedTextBox.Mask.None
+        Me.txtvehiclename.MaxLength = 50
+        Me.txtvehiclename.Name = "txtvehiclename"
+        Me.txtvehiclename.Size = New System.Drawing.Size(212, 20)
+        Me.txtvehiclename.TabIndex = 0
+        '
+        'lvResults
+        '
+        Me.lvResults.Columns.AddRange(New System.Windows.Forms.ColumnHeader() {Me.ColumnHeader2})
+        Me.lvResults.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lvResults.FullRowSelect = True
+        Me.lvResults.GridLines = True
+        Me.lvResults.Location = New System.Drawing.Point(12, 43)
+        Me.lvResults.Name = "lvResults"
+        Me.lvResults.Size = New System.Drawing.Size(165, 171)
+        Me.lvResults.TabIndex = 0
+        Me.lvResults.UseCompatibleStateImageBehavior = False
+        Me.lvResults.View = System.Windows.Forms.View.Details
+        '
+        'pnlMain
+        '
+        Me.pnlMain.BackColor = System.Drawing.Color.Transparent
+        Me.pnlMain.Controls.Add(Me.txtvehiclename)
+        Me.pnlMain.Controls.Add(Me.Label1)
+        Me.pnlMain.Enabled = False
+        Me.pnlMain.Location = New System.Drawing.Point(183, 59)
+        Me.pnlMain.Name = "pnlMain"
+        Me.pnlMain.Size = New System.Drawing.Size(301, 64)
+        Me.pnlMain.TabIndex = 1
+        '
+        'lblId
+        '
+        Me.lblId.Font = New System.Drawing.Font("Verdana", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblId.Location = New System.Drawing.Point(186, 159)
+        Me.lblId.Name = "lblId"
+        Me.lblId.Size = New System.Drawing.Size(31, 19)
+        Me.lblId.TabIndex = 56
+        Me.lblId.Text = "0"
+        Me.lblId.Visible = False
+        '
+        'btnExit
+        '
+        Me.btnExit.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(177, Byte))
+        Me.btnExit.Location = New System.Drawing.Point(399, 138)
+        Me.btnExit.Name = "btnExit"
+        Me.btnExit.Size = New System.Drawing.Size(80, 28)
+        Me.btnExit.TabIndex = 4
+        Me.btnExit.Text = "E&xit"
+        Me.btnExit.UseVisualStyleBackColor = True
+        '
+        'btnDelete
+        '
+        Me.btnDelete.Enabled = False
+        Me.btnDelete.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(177, Byte))
+        Me.btnDelete.Location = New System.Drawing.Point(319, 138)
+        Me.btnDelete.Name = "btnDelete"
+        Me.btnDelete.Size = New System.Drawing.Size(74, 28)
+        Me.btnDelete.TabIndex = 3
+        Me.btnDelete.Text = "&Delete"
+        Me.btnDelete.UseVisualStyleBackColor = True
+        '
+        'btnAdd
+        '
+        Me.btnAdd.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(177, Byte))
+        Me.btnAdd.Location = New System.Drawing.Point(239, 138)
+        Me.btnAdd.Name = "btnAdd"
+        Me.btnAdd.Size = New System.Drawing.Size(74, 28)
+        Me.btnAdd.TabIndex = 2
+        Me.btnAdd.Text = "&Add"
+        Me.btnAdd.UseVisualStyleBackColor = True
+        '
+        'tmrSearcher
+        '
+        Me.tmrSearcher.Interval = 2000
+        '
+        'ErrorProvider1
+        '
+        Me.ErrorProvider1.ContainerControl = Me
+        '
+        'KryptonPanel1
+        '
+        Me.KryptonPanel1.Controls.Add(Me.lblSaveResults)
+        Me.KryptonPanel1.Controls.Add(Me.lblResults)
+        Me.KryptonPanel1.Dock = System.Windows.Forms.DockStyle.Top
+        Me.KryptonPanel1.Location = New System.Drawing.Point(0, 0)
+        Me.KryptonPanel1.Name = "KryptonPanel1"
+        Me.KryptonPanel1.PanelBackStyle = ComponentFactory.Krypton.Toolkit.PaletteBackStyle.PanelCustom2
+        Me.KryptonPanel1.Size = New System.Drawing.Size(484, 35)
+        Me.KryptonPanel1.TabIndex = 75
+        '
+        'lnkLoadAll
+        '
+        Me.lnkLoadAll.AutoSize = True
+        Me.lnkLoadAll.Location = New System.Drawing.Point(183, 201)
+        Me.lnkLoadAll.Name = "lnkLoadAll"
+        Me.lnkLoadAll.Size = New System.Drawing.Size(45, 13)
+        Me.lnkLoadAll.TabIndex = 125
+        Me.lnkLoadAll.TabStop = True
+        Me.lnkLoadAll.Text = "Load All"
+        '
+        'AddVehicleMake
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.BackColor = System.Drawing.Color.White
+        Me.ClientSize = New System.Drawing.Size(484, 228)
+        Me.Controls.Add(Me.lnkLoadAll)
+        Me.Controls.Add(Me.KryptonPanel1)
+        Me.Controls.Add(Me.lvResults)
+        Me.Controls.Add(Me.pnlMain)
+        Me.Controls.Add(Me.lblId)
+        Me.Controls.Add(Me.btnExit)
+        Me.Controls.Add(Me.btnDelete)
+        Me.Controls.Add(Me.btnAdd)
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedToolWindow
+        Me.Name = "AddVehicleMake"
+        Me.ShowInTaskbar = False
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.Text = "Add vehicle make"
+        Me.pnlMain.ResumeLayout(False)
+        Me.pnlMain.PerformLayout()
+        CType(Me.ErrorProvider1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.KryptonPanel1, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.KryptonPanel1.ResumeLayout(False)
+        Me.KryptonPanel1.PerformLayout()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents ColumnHeader2 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents lblResults As System.Windows.Forms.Label
+    Friend WithEvents lblSaveResults As System.Windows.Forms.Label
+    Friend WithEvents worker As System.Windows.Forms.Timer
+    Friend WithEvents txtvehiclename As MaskedTextBox.MaskedTextBox
+    Friend WithEvents lvResults As System.Windows.Forms.ListView
+    Friend WithEvents pnlMain As System.Windows.Forms.Panel
+    Friend WithEvents lblId As System.Windows.Forms.Label
+    Friend WithEvents btnExit As System.Windows.Forms.Button
+    Friend WithEvents btnDelete As System.Windows.Forms.Button
+    Friend WithEvents btnAdd As System.Windows.Forms.Button
+    Friend WithEvents tmrSearcher As System.Windows.Forms.Timer
+    Friend WithEvents ErrorProvider1 As System.Windows.Forms.ErrorProvider
+    Friend WithEvents KryptonPanel1 As ComponentFactory.Krypton.Toolkit.KryptonPanel
+    Friend WithEvents lnkLoadAll As System.Windows.Forms.LinkLabel
+End Class

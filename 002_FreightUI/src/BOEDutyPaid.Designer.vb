@@ -1,0 +1,137 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class BOEDutyPaid
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(BOEDutyPaid))
+        Me.lvIDF = New System.Windows.Forms.ListView()
+        Me.ColumnHeader3 = CType(New System.Windows.Forms.ColumnHeader(), System.Windows.Forms.ColumnHeader)
+        Me.ColumnHeader2 = CType(New System.Windows.Forms.ColumnHeader(), System.Windows.Forms.ColumnHeader)
+        Me.ColumnHeader1 = CType(New System.Windows.Forms.ColumnHeader(), System.Windows.Forms.ColumnHeader)
+        Me.ColumnHeader7 = CType(New System.Windows.Forms.ColumnHeader(), System.Windows.Forms.ColumnHeader)
+        Me.ColumnHeader5 = CType(New System.Windows.Forms.ColumnHeader(), System.Windows.Forms.ColumnHeader)
+        Me.ColumnHeader4 = CType(New System.Windows.Forms.ColumnHeader(), System.Windows.Forms.ColumnHeader)
+        Me.ColumnHeader6 = CType(New System.Windows.Forms.ColumnHeader(), System.Windows.Forms.ColumnHeader)
+        Me.ToolStrip1 = New System.Windows.Forms.ToolStrip()
+        Me.tsCompliance = New System.Windows.Forms.ToolStripButton()
+        Me.ToolStrip1.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'lvIDF
+        '
+        Me.lvIDF.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+            Or System.Windows.Forms.AnchorStyles.Left) _
+            Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.lvIDF.Columns.AddRange(New System.Windows.Forms.ColumnHeader() {Me.ColumnHeader3, Me.ColumnHeader2, Me.ColumnHeader1, Me.ColumnHeader7, Me.ColumnHeader5, Me.ColumnHeader4, Me.ColumnHeader6})
+        Me.lvIDF.FullRowSelect = True
+        Me.lvIDF.GridLines = True
+        Me.lvIDF.LabelEdit = True
+        Me.lvIDF.Location = New System.Drawing.Point(1, 27)
+        Me.lvIDF.Name = "lvIDF"
+        Me.lvIDF.Size = New System.Drawing.Size(867, 284)
+        Me.lvIDF.TabIndex = 4
+        Me.lvIDF.UseCompatibleStateImageBehavior = False
+        Me.lvIDF.View = System.Windows.Forms.View.Details
+        '
+        'ColumnHeader3
+        '
+        Me.ColumnHeader3.Text = "Container Number"
+        Me.ColumnHeader3.Width = 127
+        '
+        'ColumnHeader2
+        '
+        Me.ColumnHeader2.Text = "BOE No."
+        Me.ColumnHeader2.Width = 101
+        '
+        'ColumnHeader1
+        '
+        Me.ColumnHeader1.Text = "Date Endorsed"
+        Me.ColumnHeader1.Width = 97
+        '
+        'ColumnHeader7
+        '
+        Me.ColumnHeader7.Text = "Date Duty Paid"
+        Me.ColumnHeader7.Width = 110
+        '
+        'ColumnHeader5
+        '
+        Me.ColumnHeader5.Text = "House BL"
+        Me.ColumnHeader5.Width = 114
+        '
+        'ColumnHeader4
+        '
+        Me.ColumnHeader4.Text = "Description"
+        Me.ColumnHeader4.Width = 234
+        '
+        'ColumnHeader6
+        '
+        Me.ColumnHeader6.Text = "No. of Days"
+        Me.ColumnHeader6.Width = 77
+        '
+        'ToolStrip1
+        '
+        Me.ToolStrip1.Font = New System.Drawing.Font("Segoe UI", 9.0!)
+        Me.ToolStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.tsCompliance})
+        Me.ToolStrip1.Location = New System.Drawing.Point(0, 0)
+        Me.ToolStrip1.Name = "ToolStrip1"
+        Me.ToolStrip1.Size = New System.Drawing.Size(868, 25)
+        Me.ToolStrip1.TabIndex = 5
+        Me.ToolStrip1.Text = "ToolStrip1"
+        '
+        'tsCompliance
+        '
+        Me.tsCompliance.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
+        Me.tsCompliance.Enabled = False
+        Me.tsCompliance.Image = CType(resources.GetObject("tsCompliance.Image"), System.Drawing.Image)
+        Me.tsCompliance.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.tsCompliance.Name = "tsCompliance"
+        Me.tsCompliance.Size = New System.Drawing.Size(75, 22)
+        Me.tsCompliance.Text = "Compliance"
+        '
+        'BOEDutyPaid
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(868, 310)
+        Me.Controls.Add(Me.ToolStrip1)
+        Me.Controls.Add(Me.lvIDF)
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedToolWindow
+        Me.Name = "BOEDutyPaid"
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.Text = "Duty Paid"
+        Me.ToolStrip1.ResumeLayout(False)
+        Me.ToolStrip1.PerformLayout()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+    Friend WithEvents lvIDF As System.Windows.Forms.ListView
+    Friend WithEvents ColumnHeader5 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader2 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader1 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader3 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader4 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader6 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader7 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ToolStrip1 As System.Windows.Forms.ToolStrip
+    Friend WithEvents tsCompliance As System.Windows.Forms.ToolStripButton
+End Class

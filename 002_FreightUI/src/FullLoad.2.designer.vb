@@ -1,0 +1,54 @@
+Partial Class FullLoad
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents txtDischargeTerminalCode As System.Windows.Forms.TextBox
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents GrpBxRouting As System.Windows.Forms.GroupBox
+    Friend WithEvents txtDischargePortCode As System.Windows.Forms.TextBox
+    Friend WithEvents btnShippineline As System.Windows.Forms.Button
+    Friend WithEvents btnVessel As System.Windows.Forms.Button
+    Friend WithEvents btnLoadingPort As System.Windows.Forms.Button
+    Friend WithEvents btnAddTerminal As System.Windows.Forms.Button
+    Friend WithEvents cboDischargeTerminal As Stimulsoft.Controls.StiComboBox
+    Friend WithEvents cboShippingLine As Stimulsoft.Controls.StiComboBox
+    Friend WithEvents lblLine As System.Windows.Forms.Label
+    Friend WithEvents lblVessel As System.Windows.Forms.Label
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents Label20 As System.Windows.Forms.Label
+    Friend WithEvents cboPortOfLoading As Stimulsoft.Controls.StiComboBox
+    Friend WithEvents cboVessel As Stimulsoft.Controls.StiComboBox
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents cboPortOfDischarge As Stimulsoft.Controls.StiComboBox
+    Friend WithEvents lblId As System.Windows.Forms.Label
+    Friend WithEvents pnlSearch As ComponentFactory.Krypton.Toolkit.KryptonPanel
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents txtSearchContainerNo As System.Windows.Forms.TextBox
+    Friend WithEvents txtSearch As System.Windows.Forms.TextBox
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents KryptonLabel2 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel1 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents btnRefresh As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents cboDate As ComponentFactory.Krypton.Toolkit.KryptonComboBox
+    Friend WithEvents dtpFrom As System.Windows.Forms.DateTimePicker
+    Friend WithEvents rbSailingDate As ComponentFactory.Krypton.Toolkit.KryptonRadioButton
+    Friend WithEvents dtpTo As System.Windows.Forms.DateTimePicker
+    Friend WithEvents rbETA As ComponentFactory.Krypton.Toolkit.KryptonRadioButton
+    Friend WithEvents KryptonLabel3 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents btnSearch1 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents Worker As System.Windows.Forms.Timer
+    Friend WithEvents tmrSearcher As System.Windows.Forms.Timer
+    Friend WithEvents KryptonPanel2 As ComponentFactory.Krypton.Toolkit.KryptonPanel
+    Friend WithEvents lblResults As System.Windows.Forms.Label
+    Friend WithEvents Label32 As System.Windows.Forms.Label
+    Friend WithEvents Label31 As System.Windows.Forms.Label
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents lnkAddContainers As System.Windows.Forms.LinkLabel
+    Friend WithEvents ImageList1 As System.Windows.Forms.ImageList
+    Friend WithEvents btnExit As Stimulsoft.Controls.StiButton
+    Friend WithEvents btnAdd As Stimulsoft.Controls.StiButton
+    Friend WithEvents btnDelete As Stimulsoft.Controls.StiButton
+    Friend WithEvents txtVolume As MaskedTextBox.MaskedTextBox
+    Friend WithEvents ContainertypeBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents ErrorProvider1 As System.Windows.Forms.ErrorProvider
+End Class

@@ -1,0 +1,67 @@
+Partial Class FullLoad
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents txtDescription As System.Windows.Forms.TextBox
+    Friend WithEvents txtNotes As System.Windows.Forms.TextBox
+    Friend WithEvents Label35 As System.Windows.Forms.Label
+    Friend WithEvents lvHouse As System.Windows.Forms.ListView
+    Friend WithEvents ColumnHeader5 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader6 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader7 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader8 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents lvPackage As System.Windows.Forms.ListView
+    Friend WithEvents ColumnHeader9 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader10 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader11 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader12 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents Label36 As System.Windows.Forms.Label
+    Friend WithEvents cboCategories As Stimulsoft.Controls.StiComboBox
+    Friend WithEvents btnItems As Stimulsoft.Controls.StiButton
+    Friend WithEvents chkbxImport As System.Windows.Forms.CheckBox
+    Friend WithEvents lvItems As System.Windows.Forms.ListView
+    Friend WithEvents ColumnHeader13 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader14 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader15 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader16 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents btnAddPackages As System.Windows.Forms.Button
+    Friend WithEvents Label37 As System.Windows.Forms.Label
+    Friend WithEvents Label38 As System.Windows.Forms.Label
+    Friend WithEvents txtWeight As MaskedTextBox.MaskedTextBox
+    Friend WithEvents cboTransitPort As Stimulsoft.Controls.StiComboBox
+    Friend WithEvents Label27 As System.Windows.Forms.Label
+    Friend WithEvents dtpRotationDate As System.Windows.Forms.DateTimePicker
+    Friend WithEvents Label39 As System.Windows.Forms.Label
+    Friend WithEvents rbEntryDate As ComponentFactory.Krypton.Toolkit.KryptonRadioButton
+    Friend WithEvents dtpDateReceived As ComponentFactory.Krypton.Toolkit.KryptonDateTimePicker
+    Friend WithEvents KryptonLabel4 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents btnAddPkg As System.Windows.Forms.Button
+    Friend WithEvents lblJobNumber As System.Windows.Forms.Label
+    Friend WithEvents Label47 As System.Windows.Forms.Label
+    Friend WithEvents Label48 As System.Windows.Forms.Label
+    Friend WithEvents txtJobNo As System.Windows.Forms.TextBox
+    Friend WithEvents txtBoxFileNo As System.Windows.Forms.TextBox
+    Friend WithEvents Label40 As System.Windows.Forms.Label
+    Friend WithEvents KryptonPanel1 As ComponentFactory.Krypton.Toolkit.KryptonPanel
+    Friend WithEvents lblSaveResults As System.Windows.Forms.Label
+    Friend WithEvents pnlInvisibles As System.Windows.Forms.Panel
+    Friend WithEvents cboLoadTerminal As Stimulsoft.Controls.StiComboBox
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents txtTransitPortCode As System.Windows.Forms.TextBox
+    Friend WithEvents cboPortofTransit As Stimulsoft.Controls.StiComboBox
+    Friend WithEvents Label24 As System.Windows.Forms.Label
+    Friend WithEvents cboDestShipsAgent As Stimulsoft.Controls.StiComboBox
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents pnlChageMaster As ComponentFactory.Krypton.Toolkit.KryptonPanel
+    Friend WithEvents btnHouseAdd As Stimulsoft.Controls.StiButton
+    Friend WithEvents GroupBox4 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
+    Friend WithEvents txtDeclarationNo As System.Windows.Forms.TextBox
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents chkbxETA As System.Windows.Forms.CheckBox
+    Friend WithEvents lnkTerminalContainers As System.Windows.Forms.LinkLabel
+    Friend WithEvents lnkPackageItems As System.Windows.Forms.LinkLabel
+    Friend WithEvents lnkMorePkgs As System.Windows.Forms.LinkLabel
+    Friend WithEvents txtJobDescription As System.Windows.Forms.TextBox
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+
+End Class

@@ -1,0 +1,58 @@
+Imports System.Runtime.Serialization.Formatters.Binary
+Imports System.IO
+
+Module Main
+
+    Dim winfolder As String = Environment.SystemDirectory
+    Dim FMatter As BinaryFormatter = Nothing
+    Dim FStream As FileStream = Nothing
+    Public ObjClass As ClsMailSettings = Nothing
+
+    Public Get_SMPTServer As String = ""
+    Public Get_PortIN As String = ""
+    Public Get_PortOUT As String = ""
+    Public Get_DisplayName As String = ""
+    Public Get_EMail As String = ""
+    Public Get_UserID As String = ""
+    Public Get_Password As String = ""
+    Public Get_SSLMode As Boolean = True
+
+
+    Public Sub SetSerialize()
+      
+        Try
+            Dim tstrg As String = Environment.SystemDirectory
+            FStream = New FileStream(AppDir & "\2084\akm76.dll", FileMode.Create, FileAccess.Write)
+            FMatter = New BinaryFormatter
+            FMatter.Serialize(FStream, ObjClass)
+            FStream.Close()
+            FStream.Dispose()
+        Catch ex As System.Exception
+        End Try
+
+    End Sub
+
+    Public Sub SetDeserialize()
+
+        Try
+
+            Try
+
+                FStream = New FileStream(AppDir & "\2084\akm76.dll", FileMode.Open, FileAccess.Read)
+                FMatter = New BinaryFormatter
+                ObjClass = FMatter.Deserialize(FStream)
+                FStream.Close()
+                FStream.Dispose()
+            Catch ex As System.Exception
+
+            End Try
+
+        Finally
+
+        End Try
+    End Sub
+
+End Module
+
+Public Class entry
+End Class

@@ -1,0 +1,50 @@
+Partial Class MainForm1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents krbtnDocsReceived As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+    Friend WithEvents krtabContainerManagement As ComponentFactory.Krypton.Ribbon.KryptonRibbonTab
+    Friend WithEvents krbtnYards As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+    Friend WithEvents krbtnDestination As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+    Friend WithEvents KryptonRibbonGroupTriple11 As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupTriple
+    Friend WithEvents krbtnAccounts As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+    Friend WithEvents krGrpTransportActivity As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroup
+    Friend WithEvents KryptonRibbonGroupLines32 As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupLines
+    Friend WithEvents krGrpContainerInvoice As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroup
+    Friend WithEvents KryptonRibbonGroupLines33 As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupLines
+    Friend WithEvents krbtnTransInvoice As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+    Friend WithEvents krntmTransInvList As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+    Friend WithEvents KryptonRibbonGroupLines34 As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupLines
+    Friend WithEvents krbtnTransportSale As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+    Friend WithEvents KryptonRibbonGroupLines35 As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupLines
+    Friend WithEvents krbtnInvoicePayment As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+    Friend WithEvents krbtnTransPaylist As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+    Friend WithEvents krbtnAdminFee As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+    Friend WithEvents krGrpTransportExpenses As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroup
+    Friend WithEvents KryptonRibbonGroupLines36 As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupLines
+    Friend WithEvents krbtnETransportExpenses As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+    Friend WithEvents krbtnTransportExpenses As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+    Friend WithEvents KryptonRibbonGroupTriple13 As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupTriple
+    Friend WithEvents krbtnTransportActivity1 As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+    Friend WithEvents KryptonRibbonGroupTriple14 As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupTriple
+    Friend WithEvents krbtnSaleList1 As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+    Friend WithEvents krbtnChangeCompanyName As ComponentFactory.Krypton.Toolkit.KryptonContextMenuItem
+    Friend WithEvents krbtnAdminPayList As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+    Friend WithEvents krbtnAdminOrigin As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+    Friend WithEvents krbtnAdminLocal As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+    Friend WithEvents krGrpFixedAssets As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroup
+    Friend WithEvents KryptonRibbonGroupLines37 As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupLines
+    Friend WithEvents krbtnAssetEntry As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+    Friend WithEvents krbtnAssetList As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+    Friend WithEvents krbtnClearingDebtors As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+    Friend WithEvents krbtnClearingOpenInvoices As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+    Friend WithEvents krbtnFreightExpenses As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+    Friend WithEvents KryptonRibbonGroup3 As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroup
+    Friend WithEvents KryptonRibbonGroupLines38 As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupLines
+    Friend WithEvents krbtnBookingList As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+    Friend WithEvents krbtnYardContainers As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+    Friend WithEvents KryptonRibbonGroupButton6 As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+    Friend WithEvents krbtnContainerAlerts As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+    Friend WithEvents krbtnFreightExpensesReport As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+    Friend WithEvents krbtnInvoicesByPeriod As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+    Friend WithEvents krbtnShipmentBooking As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+End Class

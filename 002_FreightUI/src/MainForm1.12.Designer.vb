@@ -1,0 +1,50 @@
+Partial Class MainForm1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents KryptonRibbonGroupButton7 As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+    Friend WithEvents grpDocsReport As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroup
+    Friend WithEvents grpFinancial As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroup
+    Friend WithEvents KryptonRibbonGroupLines39 As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupLines
+    Friend WithEvents krbtnFreightTrialBalance As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+    Friend WithEvents KryptonRibbonGroupButton10 As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+    Friend WithEvents krbtnMoveToShipyard As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+    Friend WithEvents krbtnExportPermit As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+    Friend WithEvents krbtnShipYard As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+    Friend WithEvents krbtnCashBankAcs As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+    Friend WithEvents krLinePaymentsDue As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+    Friend WithEvents krbtnDebitNote As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+    Friend WithEvents krbtnDebitNoteList As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+    Friend WithEvents krBtnFreightInventory As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+    Friend WithEvents krbtnTempJobs As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+    Friend WithEvents KryptonRibbonGroup10 As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroup
+    Friend WithEvents KryptonRibbonGroup13 As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroup
+    Friend WithEvents KryptonRibbonGroup18 As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroup
+    Friend WithEvents tmrBlinking As Timer
+    Friend WithEvents KryptonRibbonGroup19 As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroup
+    Friend WithEvents KryptonRibbonGroupLines40 As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupLines
+    Friend WithEvents krbtnACTransactions As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+    Friend WithEvents kbtnTrialBalance1 As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+    Friend WithEvents btnAdminInvoice As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+    Friend WithEvents krbtnAdminFeeInvList As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+    Friend WithEvents krbtnTransferAdminFreightFees As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+    Friend WithEvents krbtnOpenInvoicesByClient As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+    Friend WithEvents KryptonRibbonGroup22 As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroup
+    Friend WithEvents krbtnOtherIncomeRpt As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+    Friend WithEvents krbtnFixedAssets As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+    Friend WithEvents krbtnSSTotal As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+    Friend WithEvents brbtnContributionsRpt As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+    Friend WithEvents krbtnJobTasks As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+    Friend WithEvents KryptonRibbonGroupTriple17 As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupTriple
+    Friend WithEvents krBthIssueRpt As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+    Friend WithEvents krbtnTotalContainers As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+    Friend WithEvents krbtnContainersReleased As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+    Friend WithEvents krbtnWarehousePackages As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+    Friend WithEvents krbtnResetDatabase As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+    Friend WithEvents krTabWarehousing As ComponentFactory.Krypton.Ribbon.KryptonRibbonTab
+    Friend WithEvents KryptonRibbonGroup21 As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroup
+    Friend WithEvents KryptonRibbonGroupTriple7 As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupTriple
+    Friend WithEvents krbtnWarehousePackage As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+    Friend WithEvents KryptonRibbonGroupSeparator5 As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupSeparator
+    Friend WithEvents KryptonRibbonGroupTriple18 As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupTriple
+    Friend WithEvents krbtnSelectOutgoingPackages As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+End Class

@@ -1,0 +1,52 @@
+Partial Class MainForm1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents krbtnCurrentJobProgress As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+    Friend WithEvents KryptonRibbonGroupLines9 As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupLines
+    Friend WithEvents KryptonRibbonGroupButton14 As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+    Friend WithEvents krTabTransport As ComponentFactory.Krypton.Ribbon.KryptonRibbonTab
+    Friend WithEvents KryptonRibbonGroup1 As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroup
+    Friend WithEvents KryptonRibbonGroupTriple20 As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupTriple
+    Friend WithEvents KryptonRibbonGroupButton15 As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+    Friend WithEvents KryptonRibbonGroupSeparator11 As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupSeparator
+    Friend WithEvents KryptonRibbonGroupTriple21 As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupTriple
+    Friend WithEvents krbtnItemsExpiring As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+    Friend WithEvents KryptonRibbonGroupSeparator12 As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupSeparator
+    Friend WithEvents KryptonRibbonGroupTriple22 As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupTriple
+    Friend WithEvents KryptonRibbonGroupButton16 As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+    Friend WithEvents KryptonRibbonGroup4 As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroup
+    Friend WithEvents KryptonRibbonGroupTriple23 As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupTriple
+    Friend WithEvents krbtnTransportLogBook As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+    Friend WithEvents KryptonRibbonGroup5 As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroup
+    Friend WithEvents KryptonRibbonGroupTriple24 As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupTriple
+    Friend WithEvents krbtnTransportPage As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+    Friend WithEvents KryptonRibbonGroup6 As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroup
+    Friend WithEvents KryptonRibbonGroupLines19 As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupLines
+    Friend WithEvents krbtnVehicleDetailRpt As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+    Friend WithEvents krbtnMarketingReport As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+    Friend WithEvents krbtnGrpFixedAssetEntry As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupLines
+    Friend WithEvents krbtnHRAsset As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+    Friend WithEvents krbtnHRAssetList As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+    Friend WithEvents krbtnEmailSettings As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+    Friend WithEvents krConsoShipmentReport As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+    Friend WithEvents krbtnClientJobPending As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+    Friend WithEvents KryptonRibbonGroupSeparator13 As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupSeparator
+    Friend WithEvents KryptonRibbonGroupSeparator14 As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupSeparator
+    Friend WithEvents KryptonRibbonGroupTriple25 As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupTriple
+    Friend WithEvents krbtnContainerActivities As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+    Friend WithEvents KryptonRibbonGroupSeparator15 As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupSeparator
+    Friend WithEvents KryptonRibbonGroupLines31 As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupLines
+    Friend WithEvents KryptonRibbonGroupButton17 As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+    Friend WithEvents KryptonRibbonGroupButton18 As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+    Friend WithEvents krbtnChequePayments As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+    Friend WithEvents krbtnOutGoingCheques As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+    Friend WithEvents krbtnHrDepartment As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+    Friend WithEvents krbtnSetLeaveDays As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+    Friend WithEvents krbtnEmailAudit As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+    Friend WithEvents krGroupDocManagement As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroup
+    Friend WithEvents KryptonRibbonGroupTriple26 As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupTriple
+    Friend WithEvents krbtnDocumentManagement As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+    Friend WithEvents krbtnDriverAllowances As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+    Friend WithEvents KryptonRibbonGroupSeparator16 As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupSeparator
+    Friend WithEvents KryptonRibbonGroupTriple27 As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupTriple
+End Class

@@ -1,0 +1,50 @@
+Partial Class MainForm1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents krbtnExportBL As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+    Friend WithEvents krbtnCashRequests As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+    Friend WithEvents KryptonRibbonGroupLines41 As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupLines
+    Friend WithEvents KrbtnQuickEntry As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+    Friend WithEvents krGrpStevedore As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroup
+    Friend WithEvents KryptonRibbonGroupTriple28 As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupTriple
+    Friend WithEvents krbtnStevedore As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+    Friend WithEvents KryptonRibbonGroupSeparator17 As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupSeparator
+    Friend WithEvents KryptonRibbonGroupTriple29 As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupTriple
+    Friend WithEvents KryptonRibbonGroupButton20 As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+    Friend WithEvents krbtnMergeCharges As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+    Friend WithEvents krbtnBLEntry As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+    Friend WithEvents KryptonRibbonGroupSeparator18 As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupSeparator
+    Friend WithEvents KryptonRibbonGroupTriple30 As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupTriple
+    Friend WithEvents krbtnTransportedContainers As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+    Friend WithEvents krbtnTrackBLDates As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+    Friend WithEvents krbtnTagBLDept As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+    Friend WithEvents krbtnContainersAtTerminal As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+    Friend WithEvents krbtnDemurrageInfo As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+    Friend WithEvents krbtnDutyReports As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+    Friend WithEvents krbtnDepartmentBLs As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+    Friend WithEvents krbtnSaturdayJobs As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+    Friend WithEvents krbtnThirdPartyTransport As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+    Friend WithEvents krGrpDashBoard As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupTriple
+    Friend WithEvents krMgtbtnDashBoard As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+    Friend WithEvents krMgtConsoReport As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+    Friend WithEvents krMgtbtnAirshipmentReport As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+    Friend WithEvents KryptonRibbonGroupSeparator19 As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupSeparator
+    Friend WithEvents krGrpDocumentation As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupTriple
+    Friend WithEvents krMgtbtnDocumentation As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+    Friend WithEvents krGrpDocumentationRpt As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupLines
+    Friend WithEvents krbtnDocumentationRpt As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+    Friend WithEvents KryptonRibbonGroupSeparator20 As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupSeparator
+    Friend WithEvents KryptonRibbonGroupLines16 As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupLines
+    Friend WithEvents krbtnSalaryAdvance As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+    Friend WithEvents KryptonRibbonGroupSeparator21 As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupSeparator
+    Friend WithEvents KryptonRibbonGroupTriple32 As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupTriple
+    Friend WithEvents krbtnPayrollOptions As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+    Friend WithEvents KryptonRibbonGroupSeparator22 As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupSeparator
+    Friend WithEvents krbtnSalariesProccessedEmail As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupTriple
+    Friend WithEvents krbtnProcessedSalaries As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+    Friend WithEvents krbtnYearlyReports As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+    Friend WithEvents krGrpHRPayrollReport As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupLines
+    Friend WithEvents krbtnHRProccessedRpt As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+    Friend WithEvents krbtnHRPaySlip As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+    Friend WithEvents krbtnDailyUpdates As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+End Class

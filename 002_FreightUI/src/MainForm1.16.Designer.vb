@@ -1,0 +1,53 @@
+Partial Class MainForm1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents krbtnEmployeeReports As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+    Friend WithEvents krbtnIDFReport As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+    Friend WithEvents KryptonRibbonGroupSeparator23 As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupSeparator
+    Friend WithEvents KryptonRibbonGroupTriple33 As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupTriple
+    Friend WithEvents KryptonRibbonGroupSeparator24 As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupSeparator
+    Friend WithEvents KryptonRibbonGroupLines42 As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupLines
+    Friend WithEvents krbtnTruckTripReport As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+    Friend WithEvents krbtnTruckInterchangeTrips As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+    Friend WithEvents KryptonRibbonGroupButton19 As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+    Friend WithEvents krbtnMgtMarketingRpt As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+    Friend WithEvents krtabStore As ComponentFactory.Krypton.Ribbon.KryptonRibbonTab
+    Friend WithEvents krgrpPurchases As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroup
+    Friend WithEvents KryptonRibbonGroupTriple34 As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupTriple
+    Friend WithEvents krbtnEnterPurchaseOrder As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+    Friend WithEvents KryptonRibbonGroupSeparator25 As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupSeparator
+    Friend WithEvents KryptonRibbonGroupTriple37 As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupTriple
+    Friend WithEvents krbtnManagePurchaseOrders As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+    Friend WithEvents krgrpReceivePurchases As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroup
+    Friend WithEvents KryptonRibbonGroupTriple35 As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupTriple
+    Friend WithEvents krbtnReceivePurchaseOrders As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+    Friend WithEvents KryptonRibbonGroupSeparator26 As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupSeparator
+    Friend WithEvents KryptonRibbonGroupTriple36 As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupTriple
+    Friend WithEvents krbtnIssueItems As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+    Friend WithEvents krgrpStoreStock As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroup
+    Friend WithEvents KryptonRibbonGroupLines44 As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupLines
+    Friend WithEvents krbtnOpeningBalances As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+    Friend WithEvents krbtnInventory As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+    Friend WithEvents krgrpStoreAdmin As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroup
+    Friend WithEvents KryptonRibbonGroupLines43 As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupLines
+    Friend WithEvents krbtnProductItems As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+    Friend WithEvents krbtnSuppliers As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+    Friend WithEvents KryptonRibbonGroupSeparator27 As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupSeparator
+    Friend WithEvents KryptonRibbonGroupTriple38 As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupTriple
+    Friend WithEvents krbtnItemsIssued As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+    Friend WithEvents krgrpStoreReports As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroup
+    Friend WithEvents KryptonRibbonGroupLines45 As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupLines
+    Friend WithEvents krbtnRuningTotals As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+    Friend WithEvents krbtnStockIssues As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+    Friend WithEvents KryptonRibbonGroup23 As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroup
+    Friend WithEvents KryptonRibbonGroupLines46 As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupLines
+    Friend WithEvents krbtnRequest As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+    Friend WithEvents krbtnListRequests As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+    Friend WithEvents krbtnPurchases As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+    Friend WithEvents krGrpAccountsPayable As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroup
+    Friend WithEvents krbtnTruckTrip As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+    Friend WithEvents krbtnExWhse As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+    Friend WithEvents krbtnDelayedTmnalRel As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+    Friend WithEvents KryptonRibbonGroupButton21 As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+    Friend WithEvents KryptonRibbonGroupSeparator28 As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupSeparator
+End Class

@@ -1,0 +1,49 @@
+Partial Class MainForm1
+  Inherits System.Windows.Forms.Form
+
+  Friend WithEvents krbtnDemurrageWaiver As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+  Friend WithEvents krbtnUndertakingLetter As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+  Friend WithEvents krTabFinancialReports As ComponentFactory.Krypton.Ribbon.KryptonRibbonTab
+  Friend WithEvents krGrpExpenses As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroup
+  Friend WithEvents KryptonRibbonGroupLines21 As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupLines
+  Friend WithEvents krbtnDailySummaryFloats As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+  Friend WithEvents krbtnDailySummary As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+  Friend WithEvents krbtnExpBreakdown As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+  Friend WithEvents krbtnPettyCashBk As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+  Friend WithEvents krbtnDayBooks As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+  Friend WithEvents krbtnCompExpRpt As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+  Friend WithEvents krGrpBLAccountingReports As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroup
+  Friend WithEvents KryptonRibbonGroupLines22 As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupLines
+  Friend WithEvents krbtnExpensesDisbursements As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+  Friend WithEvents krbtnCustomerStatement As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+  Friend WithEvents krbtnHouseIncomeExpenses As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+  Friend WithEvents krbtnContainerDisSum As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+  Friend WithEvents krGrpFinancialReports As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroup
+  Friend WithEvents GrpFinancialMgtReports As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupLines
+  Friend WithEvents krbtnBalanceSheet As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+  Friend WithEvents krbtnIncomeStatement As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+  Friend WithEvents KryptonRibbonGroupLines24 As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupLines
+  Friend WithEvents krbtnEmpBasic As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+  Friend WithEvents krbtnLoanBalance As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+  Friend WithEvents krbtnEmployeeLoanAccount As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+  Friend WithEvents krbtnDebtors As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+  Friend WithEvents krbtnActivate As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+  Friend WithEvents krbtnTracking As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+  Friend WithEvents krbtnBankStatement As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+  Friend WithEvents krbtnRefunds As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+  Friend WithEvents krAppBtnPassword As ComponentFactory.Krypton.Toolkit.KryptonContextMenuItem
+  Friend WithEvents krAppBtnLogoff As ComponentFactory.Krypton.Toolkit.KryptonContextMenuItem
+  Friend WithEvents krAppBtnExit As ComponentFactory.Krypton.Toolkit.KryptonContextMenuItem
+  Friend WithEvents krBtnDiscount1 As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+  Friend WithEvents krpBtnBLDisbursementList As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+  Friend WithEvents KryptonRibbonGroup12 As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroup
+  Friend WithEvents KryptonRibbonGroupTriple1 As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupTriple
+  Friend WithEvents krbtnIncomeTaxRates As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+  Friend WithEvents krTabFreight As ComponentFactory.Krypton.Ribbon.KryptonRibbonTab
+  Friend WithEvents KryptonRibbonGroup20 As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroup
+  Friend WithEvents KryptonRibbonGroupTriple2 As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupTriple
+  Friend WithEvents krBtnFreightDoc As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+  Friend WithEvents krgrpFreightAccountingInvoice As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroup
+  Friend WithEvents krgrpFreightAccountingReceipts As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroup
+  Friend WithEvents KryptonRibbonGroupLines13 As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupLines
+End Class

@@ -1,0 +1,49 @@
+Partial Class StartPage
+	Inherits System.Windows.Forms.Form
+
+	Friend WithEvents Panel1 As System.Windows.Forms.Panel
+	Friend WithEvents Label3 As System.Windows.Forms.Label
+	Friend WithEvents dtState As System.Windows.Forms.Label
+	Friend WithEvents imgTitle As System.Windows.Forms.ImageList
+	Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
+	Friend WithEvents KryptonPanel1 As ComponentFactory.Krypton.Toolkit.KryptonPanel
+	Friend WithEvents KryptonLabel1 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+	Friend WithEvents lvConsolidations As System.Windows.Forms.ListView
+	Friend WithEvents ColumnHeader1 As System.Windows.Forms.ColumnHeader
+	Friend WithEvents ColumnHeader2 As System.Windows.Forms.ColumnHeader
+	Friend WithEvents ColumnHeader3 As System.Windows.Forms.ColumnHeader
+	Friend WithEvents ColumnHeader4 As System.Windows.Forms.ColumnHeader
+	Friend WithEvents lblNo As ComponentFactory.Krypton.Toolkit.KryptonLabel
+	Friend WithEvents ColumnHeader5 As System.Windows.Forms.ColumnHeader
+	Friend WithEvents ColumnHeader6 As System.Windows.Forms.ColumnHeader
+	Friend WithEvents Panel2 As System.Windows.Forms.Panel
+	Friend WithEvents picDBase As System.Windows.Forms.PictureBox
+	Friend WithEvents pageHeader As ComponentFactory.Krypton.Toolkit.KryptonHeader
+	Friend WithEvents KryptonPanel2 As ComponentFactory.Krypton.Toolkit.KryptonPanel
+	Friend WithEvents ContextMenuStrip2 As System.Windows.Forms.ContextMenuStrip
+	Friend WithEvents EditInResourceCentreToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+	Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents lnkRefresh As System.Windows.Forms.LinkLabel
+    Friend WithEvents ToolTip2 As System.Windows.Forms.ToolTip
+    Friend WithEvents btnTransferred As System.Windows.Forms.Button
+    Friend WithEvents cmnuDischarge As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ColumnHeader7 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents btnDischarge As System.Windows.Forms.Button
+    Friend WithEvents tsmnuMasterDoc As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents btnTrackOnline As System.Windows.Forms.Button
+    Friend WithEvents lblpending As ComponentFactory.Krypton.Toolkit.KryptonLinkLabel
+    Friend WithEvents KryptonPanel3 As ComponentFactory.Krypton.Toolkit.KryptonPanel
+    Friend WithEvents tmrreminderCheck As System.Windows.Forms.Timer
+    Friend WithEvents btnExpected As ComponentFactory.Krypton.Toolkit.KryptonButton
+	Friend WithEvents lblDatabase As System.Windows.Forms.Label
+	Friend WithEvents Label22 As System.Windows.Forms.Label
+	Friend WithEvents lnkPendingIssues As ComponentFactory.Krypton.Toolkit.KryptonLinkLabel
+	Friend WithEvents krpageAccounting As ComponentFactory.Krypton.Navigator.KryptonPage
+	Friend WithEvents cmuPackages As System.Windows.Forms.ContextMenuStrip
+	Friend WithEvents UpdatePackageToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+	Friend WithEvents cmuOutgoingItems As System.Windows.Forms.ContextMenuStrip
+	Friend WithEvents cmuDispatchPackage As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents pnlClearingCommands As System.Windows.Forms.Panel
+    Friend WithEvents KryptonPanel7 As ComponentFactory.Krypton.Toolkit.KryptonPanel
+    Friend WithEvents cmuMemo As System.Windows.Forms.ContextMenuStrip
+End Class

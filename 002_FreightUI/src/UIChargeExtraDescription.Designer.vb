@@ -1,0 +1,234 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class UIChargeExtraDescription
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Me.lvResults = New System.Windows.Forms.ListView()
+        Me.ColumnHeader2 = CType(New System.Windows.Forms.ColumnHeader(), System.Windows.Forms.ColumnHeader)
+        Me.pnlMain = New System.Windows.Forms.Panel()
+        Me.txtChargeExtraDescription = New MaskedTextBox.MaskedTextBox()
+        Me.Label1 = New System.Windows.Forms.Label()
+        Me.lblId = New System.Windows.Forms.Label()
+        Me.btnExit = New System.Windows.Forms.Button()
+        Me.btnDelete = New System.Windows.Forms.Button()
+        Me.btnAdd = New System.Windows.Forms.Button()
+        Me.worker = New System.Windows.Forms.Timer(Me.components)
+        Me.lblResults = New System.Windows.Forms.Label()
+        Me.lblSaveResults = New System.Windows.Forms.Label()
+        Me.tmrSearcher = New System.Windows.Forms.Timer(Me.components)
+        Me.ErrorProvider1 = New System.Windows.Forms.ErrorProvider(Me.components)
+        Me.KryptonPanel1 = New ComponentFactory.Krypton.Toolkit.KryptonPanel()
+        Me.lnkLoadAll = New System.Windows.Forms.LinkLabel()
+        Me.pnlMain.SuspendLayout()
+        CType(Me.ErrorProvider1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.KryptonPanel1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.KryptonPanel1.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'lvResults
+        '
+        Me.lvResults.Columns.AddRange(New System.Windows.Forms.ColumnHeader() {Me.ColumnHeader2})
+        Me.lvResults.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lvResults.FullRowSelect = True
+        Me.lvResults.GridLines = True
+        Me.lvResults.Location = New System.Drawing.Point(5, 41)
+        Me.lvResults.Name = "lvResults"
+        Me.lvResults.Size = New System.Drawing.Size(197, 171)
+        Me.lvResults.Sorting = System.Windows.Forms.SortOrder.Ascending
+        Me.lvResults.TabIndex = 64
+        Me.lvResults.UseCompatibleStateImageBehavior = False
+        Me.lvResults.View = System.Windows.Forms.View.Details
+        '
+        'ColumnHeader2
+        '
+        Me.ColumnHeader2.Text = "Extra Description"
+        Me.ColumnHeader2.Width = 187
+        '
+        'pnlMain
+        '
+        Me.pnlMain.BackColor = System.Drawing.Color.Transparent
+        Me.pnlMain.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.pnlMain.Controls.Add(Me.txtChargeExtraDescription)
+        Me.pnlMain.Controls.Add(Me.Label1)
+        Me.pnlMain.Enabled = False
+        Me.pnlMain.Location = New System.Drawing.Point(208, 44)
+        Me.pnlMain.Name = "pnlMain"
+        Me.pnlMain.Size = New System.Drawing.Size(323, 64)
+        Me.pnlMain.TabIndex = 65
+        '
+        'txtChargeExtraDescription
+        '
+        Me.txtChargeExtraDescription.Location = New System.Drawing.Point(112, 22)
+        Me.txtChargeExtraDescription.Masked = MaskedTextBox.Mask.NONE
+        Me.txtChargeExtraDescription.MaxLength = 30
+        Me.txtChargeExtraDescription.Name = "txtChargeExtraDescription"
+        Me.txtChargeExtraDescription.Size = New System.Drawing.Size(196, 20)
+        Me.txtChargeExtraDescription.TabIndex = 23
+        '
+        'Label1
+        '
+        Me.Label1.AutoSize = True
+        Me.Label1.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label1.Location = New System.Drawing.Point(3, 22)
+        Me.Label1.Name = "Label1"
+        Me.Label1.Size = New System.Drawing.Size(112, 16)
+        Me.Label1.TabIndex = 5
+        Me.Label1.Text = "Extra Description:"
+        '
+        'lblId
+        '
+        Me.lblId.Font = New System.Drawing.Font("Verdana", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblId.Location = New System.Drawing.Point(211, 144)
+        Me.lblId.Name = "lblId"
+        Me.lblId.Size = New System.Drawing.Size(31, 19)
+        Me.lblId.TabIndex = 63
+        Me.lblId.Text = "id"
+        Me.lblId.Visible = False
+        '
+        'btnExit
+        '
+        Me.btnExit.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(177, Byte))
+        Me.btnExit.Location = New System.Drawing.Point(424, 123)
+        Me.btnExit.Name = "btnExit"
+        Me.btnExit.Size = New System.Drawing.Size(80, 28)
+        Me.btnExit.TabIndex = 67
+        Me.btnExit.Text = "E&xit"
+        Me.btnExit.UseVisualStyleBackColor = True
+        '
+        'btnDelete
+        '
+        Me.btnDelete.Enabled = False
+        Me.btnDelete.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(177, Byte))
+        Me.btnDelete.Location = New System.Drawing.Point(344, 123)
+        Me.btnDelete.Name = "btnDelete"
+        Me.btnDelete.Size = New System.Drawing.Size(74, 28)
+        Me.btnDelete.TabIndex = 68
+        Me.btnDelete.Text = "&Delete"
+        Me.btnDelete.UseVisualStyleBackColor = True
+        '
+        'btnAdd
+        '
+        Me.btnAdd.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(177, Byte))
+        Me.btnAdd.Location = New System.Drawing.Point(264, 123)
+        Me.btnAdd.Name = "btnAdd"
+        Me.btnAdd.Size = New System.Drawing.Size(74, 28)
+        Me.btnAdd.TabIndex = 66
+        Me.btnAdd.Text = "&Add"
+        Me.btnAdd.UseVisualStyleBackColor = True
+        '
+        'worker
+        '
+        Me.worker.Interval = 2000
+        '
+        'lblResults
+        '
+        Me.lblResults.BackColor = System.Drawing.Color.Transparent
+        Me.lblResults.Location = New System.Drawing.Point(9, 7)
+        Me.lblResults.Name = "lblResults"
+        Me.lblResults.Size = New System.Drawing.Size(199, 23)
+        Me.lblResults.TabIndex = 53
+        '
+        'lblSaveResults
+        '
+        Me.lblSaveResults.BackColor = System.Drawing.Color.Transparent
+        Me.lblSaveResults.Font = New System.Drawing.Font("Verdana", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblSaveResults.ForeColor = System.Drawing.Color.Red
+        Me.lblSaveResults.Location = New System.Drawing.Point(264, 6)
+        Me.lblSaveResults.Name = "lblSaveResults"
+        Me.lblSaveResults.Size = New System.Drawing.Size(229, 23)
+        Me.lblSaveResults.TabIndex = 49
+        '
+        'tmrSearcher
+        '
+        Me.tmrSearcher.Interval = 2000
+        '
+        'ErrorProvider1
+        '
+        Me.ErrorProvider1.ContainerControl = Me
+        '
+        'KryptonPanel1
+        '
+        Me.KryptonPanel1.Controls.Add(Me.lblResults)
+        Me.KryptonPanel1.Controls.Add(Me.lblSaveResults)
+        Me.KryptonPanel1.Dock = System.Windows.Forms.DockStyle.Top
+        Me.KryptonPanel1.Location = New System.Drawing.Point(0, 0)
+        Me.KryptonPanel1.Name = "KryptonPanel1"
+        Me.KryptonPanel1.PanelBackStyle = ComponentFactory.Krypton.Toolkit.PaletteBackStyle.GroupPanelClient
+        Me.KryptonPanel1.Size = New System.Drawing.Size(535, 35)
+        Me.KryptonPanel1.TabIndex = 75
+        '
+        'lnkLoadAll
+        '
+        Me.lnkLoadAll.AutoSize = True
+        Me.lnkLoadAll.Location = New System.Drawing.Point(208, 199)
+        Me.lnkLoadAll.Name = "lnkLoadAll"
+        Me.lnkLoadAll.Size = New System.Drawing.Size(45, 13)
+        Me.lnkLoadAll.TabIndex = 79
+        Me.lnkLoadAll.TabStop = True
+        Me.lnkLoadAll.Text = "Load All"
+        '
+        'UIChargeExtraDescription
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.BackColor = System.Drawing.Color.White
+        Me.ClientSize = New System.Drawing.Size(535, 220)
+        Me.Controls.Add(Me.lnkLoadAll)
+        Me.Controls.Add(Me.KryptonPanel1)
+        Me.Controls.Add(Me.lvResults)
+        Me.Controls.Add(Me.pnlMain)
+        Me.Controls.Add(Me.lblId)
+        Me.Controls.Add(Me.btnExit)
+        Me.Controls.Add(Me.btnDelete)
+        Me.Controls.Add(Me.btnAdd)
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedToolWindow
+        Me.MaximizeBox = False
+        Me.MinimizeBox = False
+        Me.Name = "UIChargeExtraDescription"
+        Me.ShowIcon = False
+        Me.ShowInTaskbar = False
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.Text = "Charge Extra Description"
+        Me.pnlMain.ResumeLayout(False)
+        Me.pnlMain.PerformLayout()
+        CType(Me.ErrorProvider1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.KryptonPanel1, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.KryptonPanel1.ResumeLayout(False)
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+    Friend WithEvents lvResults As System.Windows.Forms.ListView
+    Friend WithEvents ColumnHeader2 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents pnlMain As System.Windows.Forms.Panel
+    Friend WithEvents txtChargeExtraDescription As MaskedTextBox.MaskedTextBox
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents lblId As System.Windows.Forms.Label
+    Friend WithEvents btnExit As System.Windows.Forms.Button
+    Friend WithEvents btnDelete As System.Windows.Forms.Button
+    Friend WithEvents btnAdd As System.Windows.Forms.Button
+    Friend WithEvents worker As System.Windows.Forms.Timer
+    Friend WithEvents lblResults As System.Windows.Forms.Label
+    Friend WithEvents lblSaveResults As System.Windows.Forms.Label
+    Friend WithEvents tmrSearcher As System.Windows.Forms.Timer
+    Friend WithEvents ErrorProvider1 As System.Windows.Forms.ErrorProvider
+    Friend WithEvents KryptonPanel1 As ComponentFactory.Krypton.Toolkit.KryptonPanel
+    Friend WithEvents lnkLoadAll As System.Windows.Forms.LinkLabel
+End Class

@@ -1,0 +1,270 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class UIDeliveryNote
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Dim ReportDataSource1 As Microsoft.Reporting.WinForms.ReportDataSource = New Microsoft.Reporting.WinForms.ReportDataSource()
+        Dim ReportDataSource2 As Microsoft.Reporting.WinForms.ReportDataSource = New Microsoft.Reporting.WinForms.ReportDataSource()
+        Dim ReportDataSource3 As Microsoft.Reporting.WinForms.ReportDataSource = New Microsoft.Reporting.WinForms.ReportDataSource()
+        Dim ReportDataSource4 As Microsoft.Reporting.WinForms.ReportDataSource = New Microsoft.Reporting.WinForms.ReportDataSource()
+        Me.dtDeliveryNoteBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.dsFreight = New FreightUI.dsFreight()
+        Me.dtCompanyDetailsBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.dtDeclarationCompanyBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.dtUserBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.dsPettyCash = New FreightUI.dsPettyCash()
+        Me.KryptonPanel1 = New ComponentFactory.Krypton.Toolkit.KryptonPanel()
+        Me.Label2 = New System.Windows.Forms.Label()
+        Me.GroupBox2 = New System.Windows.Forms.GroupBox()
+        Me.cboCompany = New Stimulsoft.Controls.StiComboBox()
+        Me.GroupBox1 = New System.Windows.Forms.GroupBox()
+        Me.cboHseBL = New Stimulsoft.Controls.StiComboBox()
+        Me.Label1 = New System.Windows.Forms.Label()
+        Me.Label4 = New System.Windows.Forms.Label()
+        Me.btnRefresh = New System.Windows.Forms.Button()
+        Me.txtContainer = New System.Windows.Forms.TextBox()
+        Me.ReportViewer1 = New Microsoft.Reporting.WinForms.ReportViewer()
+        Me.MySqlDataAdapter1 = New MySql.Data.MySqlClient.MySqlDataAdapter()
+        CType(Me.dtDeliveryNoteBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.dsFreight, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.dtCompanyDetailsBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.dtDeclarationCompanyBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.dtUserBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.dsPettyCash, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.KryptonPanel1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.KryptonPanel1.SuspendLayout()
+        Me.GroupBox2.SuspendLayout()
+        Me.GroupBox1.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'dtDeliveryNoteBindingSource
+        '
+        Me.dtDeliveryNoteBindingSource.DataMember = "dtDeliveryNote"
+        Me.dtDeliveryNoteBindingSource.DataSource = Me.dsFreight
+        '
+        'dsFreight
+        '
+        Me.dsFreight.DataSetName = "dsFreight"
+        Me.dsFreight.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        '
+        'dtCompanyDetailsBindingSource
+        '
+        Me.dtCompanyDetailsBindingSource.DataMember = "dtCompanyDetails"
+        Me.dtCompanyDetailsBindingSource.DataSource = Me.dsFreight
+        '
+        'dtDeclarationCompanyBindingSource
+        '
+        Me.dtDeclarationCompanyBindingSource.DataMember = "dtDeclarationCompany"
+        Me.dtDeclarationCompanyBindingSource.DataSource = Me.dsFreight
+        '
+        'dtUserBindingSource
+        '
+        Me.dtUserBindingSource.DataMember = "dtUser"
+        Me.dtUserBindingSource.DataSource = Me.dsPettyCash
+        '
+        'dsPettyCash
+        '
+        Me.dsPettyCash.DataSetName = "dsPettyCash"
+        Me.dsPettyCash.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        '
+        'KryptonPanel1
+        '
+        Me.KryptonPanel1.Controls.Add(Me.Label2)
+        Me.KryptonPanel1.Controls.Add(Me.GroupBox2)
+        Me.KryptonPanel1.Controls.Add(Me.GroupBox1)
+        Me.KryptonPanel1.Dock = System.Windows.Forms.DockStyle.Top
+        Me.KryptonPanel1.Location = New System.Drawing.Point(0, 0)
+        Me.KryptonPanel1.Name = "KryptonPanel1"
+        Me.KryptonPanel1.PaletteMode = ComponentFactory.Krypton.Toolkit.PaletteMode.Office2007Blue
+        Me.KryptonPanel1.PanelBackStyle = ComponentFactory.Krypton.Toolkit.PaletteBackStyle.GridHeaderColumnSheet
+        Me.KryptonPanel1.Size = New System.Drawing.Size(911, 106)
+        Me.KryptonPanel1.TabIndex = 6
+        '
+        'Label2
+        '
+        Me.Label2.AutoSize = True
+        Me.Label2.BackColor = System.Drawing.Color.Transparent
+        Me.Label2.ForeColor = System.Drawing.Color.Red
+        Me.Label2.Location = New System.Drawing.Point(12, 75)
+        Me.Label2.Name = "Label2"
+        Me.Label2.Size = New System.Drawing.Size(315, 13)
+        Me.Label2.TabIndex = 8
+        Me.Label2.Text = "Please ensure the consignee has settled all outstanding balances"
+        '
+        'GroupBox2
+        '
+        Me.GroupBox2.BackColor = System.Drawing.Color.Transparent
+        Me.GroupBox2.Controls.Add(Me.cboCompany)
+        Me.GroupBox2.Location = New System.Drawing.Point(7, 12)
+        Me.GroupBox2.Name = "GroupBox2"
+        Me.GroupBox2.Size = New System.Drawing.Size(416, 52)
+        Me.GroupBox2.TabIndex = 6
+        Me.GroupBox2.TabStop = False
+        Me.GroupBox2.Text = "Select DECLARATION Company"
+        '
+        'cboCompany
+        '
+        Me.cboCompany.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.cboCompany.FormattingEnabled = True
+        Me.cboCompany.Items.AddRange(New Object() {"Today", "Yesterday", "This month", "Last month", "This month to date", "This year", "This year to date", "Last year", "Last year to date"})
+        Me.cboCompany.Location = New System.Drawing.Point(6, 21)
+        Me.cboCompany.Name = "cboCompany"
+        Me.cboCompany.Size = New System.Drawing.Size(404, 21)
+        Me.cboCompany.TabIndex = 7
+        '
+        'GroupBox1
+        '
+        Me.GroupBox1.BackColor = System.Drawing.Color.Transparent
+        Me.GroupBox1.Controls.Add(Me.cboHseBL)
+        Me.GroupBox1.Controls.Add(Me.Label1)
+        Me.GroupBox1.Controls.Add(Me.Label4)
+        Me.GroupBox1.Controls.Add(Me.btnRefresh)
+        Me.GroupBox1.Controls.Add(Me.txtContainer)
+        Me.GroupBox1.Location = New System.Drawing.Point(429, 12)
+        Me.GroupBox1.Name = "GroupBox1"
+        Me.GroupBox1.Size = New System.Drawing.Size(470, 85)
+        Me.GroupBox1.TabIndex = 5
+        Me.GroupBox1.TabStop = False
+        Me.GroupBox1.Text = "Enter container number"
+        '
+        'cboHseBL
+        '
+        Me.cboHseBL.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.cboHseBL.FormattingEnabled = True
+        Me.cboHseBL.Location = New System.Drawing.Point(126, 54)
+        Me.cboHseBL.Name = "cboHseBL"
+        Me.cboHseBL.Size = New System.Drawing.Size(326, 21)
+        Me.cboHseBL.Sorted = True
+        Me.cboHseBL.TabIndex = 5
+        '
+        'Label1
+        '
+        Me.Label1.AutoSize = True
+        Me.Label1.BackColor = System.Drawing.Color.Transparent
+        Me.Label1.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label1.Location = New System.Drawing.Point(5, 56)
+        Me.Label1.Name = "Label1"
+        Me.Label1.Size = New System.Drawing.Size(116, 15)
+        Me.Label1.TabIndex = 1
+        Me.Label1.Text = "Choose Consignee:"
+        '
+        'Label4
+        '
+        Me.Label4.AutoSize = True
+        Me.Label4.BackColor = System.Drawing.Color.Transparent
+        Me.Label4.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label4.Location = New System.Drawing.Point(56, 19)
+        Me.Label4.Name = "Label4"
+        Me.Label4.Size = New System.Drawing.Size(65, 15)
+        Me.Label4.TabIndex = 1
+        Me.Label4.Text = "BL/AWB #:"
+        '
+        'btnRefresh
+        '
+        Me.btnRefresh.Enabled = False
+        Me.btnRefresh.Location = New System.Drawing.Point(373, 16)
+        Me.btnRefresh.Name = "btnRefresh"
+        Me.btnRefresh.Size = New System.Drawing.Size(79, 30)
+        Me.btnRefresh.TabIndex = 3
+        Me.btnRefresh.Text = "O&K"
+        Me.btnRefresh.UseVisualStyleBackColor = True
+        '
+        'txtContainer
+        '
+        Me.txtContainer.Location = New System.Drawing.Point(126, 19)
+        Me.txtContainer.Name = "txtContainer"
+        Me.txtContainer.Size = New System.Drawing.Size(206, 20)
+        Me.txtContainer.TabIndex = 4
+        '
+        'ReportViewer1
+        '
+        Me.ReportViewer1.Dock = System.Windows.Forms.DockStyle.Fill
+        ReportDataSource1.Name = "dsFreight_dtDeliveryNote"
+        ReportDataSource1.Value = Me.dtDeliveryNoteBindingSource
+        ReportDataSource2.Name = "dsFreight_dtCompanyDetails"
+        ReportDataSource2.Value = Me.dtCompanyDetailsBindingSource
+        ReportDataSource3.Name = "dsFreight_dtDeclarationCompany"
+        ReportDataSource3.Value = Me.dtDeclarationCompanyBindingSource
+        ReportDataSource4.Name = "dsPettyCash_dtUser"
+        ReportDataSource4.Value = Me.dtUserBindingSource
+        Me.ReportViewer1.LocalReport.DataSources.Add(ReportDataSource1)
+        Me.ReportViewer1.LocalReport.DataSources.Add(ReportDataSource2)
+        Me.ReportViewer1.LocalReport.DataSources.Add(ReportDataSource3)
+        Me.ReportViewer1.LocalReport.DataSources.Add(ReportDataSource4)
+        Me.ReportViewer1.LocalReport.ReportEmbeddedResource = "FreightUI.rptDeliveryNote.rdlc"
+        Me.ReportViewer1.Location = New System.Drawing.Point(0, 106)
+        Me.ReportViewer1.Name = "ReportViewer1"
+        Me.ReportViewer1.ServerReport.BearerToken = Nothing
+        Me.ReportViewer1.Size = New System.Drawing.Size(911, 621)
+        Me.ReportViewer1.TabIndex = 7
+        '
+        'MySqlDataAdapter1
+        '
+        Me.MySqlDataAdapter1.DeleteCommand = Nothing
+        Me.MySqlDataAdapter1.InsertCommand = Nothing
+        Me.MySqlDataAdapter1.SelectCommand = Nothing
+        Me.MySqlDataAdapter1.UpdateCommand = Nothing
+        '
+        'UIDeliveryNote
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(911, 727)
+        Me.Controls.Add(Me.ReportViewer1)
+        Me.Controls.Add(Me.KryptonPanel1)
+        Me.Name = "UIDeliveryNote"
+        Me.Text = "Internal Delivery Note"
+        CType(Me.dtDeliveryNoteBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.dsFreight, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.dtCompanyDetailsBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.dtDeclarationCompanyBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.dtUserBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.dsPettyCash, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.KryptonPanel1, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.KryptonPanel1.ResumeLayout(False)
+        Me.KryptonPanel1.PerformLayout()
+        Me.GroupBox2.ResumeLayout(False)
+        Me.GroupBox1.ResumeLayout(False)
+        Me.GroupBox1.PerformLayout()
+        Me.ResumeLayout(False)
+
+    End Sub
+    Friend WithEvents KryptonPanel1 As ComponentFactory.Krypton.Toolkit.KryptonPanel
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents btnRefresh As System.Windows.Forms.Button
+    Friend WithEvents txtContainer As System.Windows.Forms.TextBox
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents cboCompany As Stimulsoft.Controls.StiComboBox
+    Friend WithEvents ReportViewer1 As Microsoft.Reporting.WinForms.ReportViewer
+    Private WithEvents MySqlDataAdapter1 As MySql.Data.MySqlClient.MySqlDataAdapter
+    Friend WithEvents dtDeliveryNoteBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents dsFreight As FreightUI.dsFreight
+    Friend WithEvents dtCompanyDetailsBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents dtDeclarationCompanyBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents cboHseBL As Stimulsoft.Controls.StiComboBox
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents dtUserBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents dsPettyCash As FreightUI.dsPettyCash
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+End Class

@@ -1,0 +1,66 @@
+Partial Class UIExportContainerDetails
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents lvBookedContainers As BrightIdeasSoftware.ObjectListView
+    Friend WithEvents krNavContainer As ComponentFactory.Krypton.Navigator.KryptonNavigator
+    Friend WithEvents krpageBookings As ComponentFactory.Krypton.Navigator.KryptonPage
+    Friend WithEvents krPageOutSideContainers As ComponentFactory.Krypton.Navigator.KryptonPage
+    Friend WithEvents krPageTerminalContainers As ComponentFactory.Krypton.Navigator.KryptonPage
+    Friend WithEvents krPageShipside As ComponentFactory.Krypton.Navigator.KryptonPage
+    Friend WithEvents krbtnShipped As ComponentFactory.Krypton.Navigator.KryptonPage
+    Friend WithEvents lnkBLInfo As ComponentFactory.Krypton.Toolkit.KryptonLinkLabel
+    Friend WithEvents lnkConsigneeInfo As ComponentFactory.Krypton.Toolkit.KryptonLinkLabel
+
+    Friend WithEvents lnkInfo As ComponentFactory.Krypton.Toolkit.KryptonLinkLabel
+    Friend WithEvents chkbxShowAll As ComponentFactory.Krypton.Toolkit.KryptonCheckBox
+    Friend WithEvents btnCritical As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents txtBL As ComponentFactory.Krypton.Toolkit.KryptonTextBox
+    Friend WithEvents KryptonLabel40 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents lvPending As BrightIdeasSoftware.ObjectListView
+    Friend WithEvents OlvColumn2 As BrightIdeasSoftware.OLVColumn
+    Friend WithEvents OlvColumn9 As BrightIdeasSoftware.OLVColumn
+    Friend WithEvents OlvColumn1 As BrightIdeasSoftware.OLVColumn
+    Friend WithEvents OlvColumn3 As BrightIdeasSoftware.OLVColumn
+    Friend WithEvents OlvColumn4 As BrightIdeasSoftware.OLVColumn
+    Friend WithEvents OlvColumn5 As BrightIdeasSoftware.OLVColumn
+    Friend WithEvents OlvColumn6 As BrightIdeasSoftware.OLVColumn
+    Friend WithEvents OlvColumn7 As BrightIdeasSoftware.OLVColumn
+    Friend WithEvents lnkRefresh As System.Windows.Forms.LinkLabel
+    Friend WithEvents pnlExaminationRelease As ComponentFactory.Krypton.Toolkit.KryptonPanel
+    Friend WithEvents lnkClient As System.Windows.Forms.LinkLabel
+    Friend WithEvents lvFHS As BrightIdeasSoftware.ObjectListView
+    Friend WithEvents OlvColumn8 As BrightIdeasSoftware.OLVColumn
+    Friend WithEvents btnFHSCancel As Stimulsoft.Controls.StiButton
+    Friend WithEvents btnFHSAdd As Stimulsoft.Controls.StiButton
+    Friend WithEvents btnFHSDelete As Stimulsoft.Controls.StiButton
+    Friend WithEvents pnlRelMain As System.Windows.Forms.Panel
+    Friend WithEvents chkbxQuotationSent As ComponentFactory.Krypton.Toolkit.KryptonCheckBox
+    Friend WithEvents KryptonLabel1 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents cboPendingStatus As Stimulsoft.Controls.StiComboBox
+    Friend WithEvents txtPendingRemarks As ComponentFactory.Krypton.Toolkit.KryptonTextBox
+    Friend WithEvents KryptonLabel34 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents lblRelExamSaveInfo As System.Windows.Forms.Label
+    Friend WithEvents btnVehicles As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents chkbxTransportToTerminal As ComponentFactory.Krypton.Toolkit.KryptonCheckBox
+    Friend WithEvents worker As System.Windows.Forms.Timer
+    Friend WithEvents OlvColumn10 As BrightIdeasSoftware.OLVColumn
+    Friend WithEvents KryptonPanel1 As ComponentFactory.Krypton.Toolkit.KryptonPanel
+    Friend WithEvents lvTerminalStatus As BrightIdeasSoftware.ObjectListView
+    Friend WithEvents OlvColumn20 As BrightIdeasSoftware.OLVColumn
+    Friend WithEvents btnTerminalUpdate As Stimulsoft.Controls.StiButton
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents KryptonButton1 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents KryptonLabel2 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents cboTerminalContainerStatus As Stimulsoft.Controls.StiComboBox
+    Friend WithEvents txtTerminalContainerRemarks As ComponentFactory.Krypton.Toolkit.KryptonTextBox
+    Friend WithEvents KryptonLabel3 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents lvTerminal As BrightIdeasSoftware.ObjectListView
+    Friend WithEvents OlvColumn11 As BrightIdeasSoftware.OLVColumn
+    Friend WithEvents OlvColumn12 As BrightIdeasSoftware.OLVColumn
+    Friend WithEvents OlvColumn13 As BrightIdeasSoftware.OLVColumn
+    Friend WithEvents OlvColumn14 As BrightIdeasSoftware.OLVColumn
+    Friend WithEvents OlvColumn15 As BrightIdeasSoftware.OLVColumn
+    Friend WithEvents OlvColumn16 As BrightIdeasSoftware.OLVColumn
+    Friend WithEvents OlvColumn17 As BrightIdeasSoftware.OLVColumn
+End Class

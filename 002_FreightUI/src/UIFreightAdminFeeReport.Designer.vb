@@ -1,0 +1,282 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class UIFreightAdminFeeReport
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Dim ReportDataSource1 As Microsoft.Reporting.WinForms.ReportDataSource = New Microsoft.Reporting.WinForms.ReportDataSource()
+        Dim ReportDataSource2 As Microsoft.Reporting.WinForms.ReportDataSource = New Microsoft.Reporting.WinForms.ReportDataSource()
+        Dim ReportDataSource3 As Microsoft.Reporting.WinForms.ReportDataSource = New Microsoft.Reporting.WinForms.ReportDataSource()
+        Dim ReportDataSource4 As Microsoft.Reporting.WinForms.ReportDataSource = New Microsoft.Reporting.WinForms.ReportDataSource()
+        Dim ReportDataSource5 As Microsoft.Reporting.WinForms.ReportDataSource = New Microsoft.Reporting.WinForms.ReportDataSource()
+        Me.dsFreightBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.dsInvoiceBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.DtFreightPayments1BindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.DsFreight = New FreightUI.dsFreight()
+        Me.DtDatesBindingSource1 = New System.Windows.Forms.BindingSource(Me.components)
+        Me.DsInvoice = New FreightUI.dsInvoice()
+        Me.DtFreightPaymentsBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.DtCompanyDetailsBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.DtDatesBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.KryptonPanel1 = New ComponentFactory.Krypton.Toolkit.KryptonPanel()
+        Me.Label6 = New System.Windows.Forms.Label()
+        Me.cboDate = New Stimulsoft.Controls.StiComboBox()
+        Me.btnRefresh = New ComponentFactory.Krypton.Toolkit.KryptonButton()
+        Me.KryptonLabel3 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
+        Me.KryptonLabel2 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
+        Me.dtpto = New System.Windows.Forms.DateTimePicker()
+        Me.dtpfrom = New System.Windows.Forms.DateTimePicker()
+        Me.MySqlDataAdapter1 = New MySql.Data.MySqlClient.MySqlDataAdapter()
+        Me.ReportViewer1 = New Microsoft.Reporting.WinForms.ReportViewer()
+        Me.DtFreightBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.DtCurrencyBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        CType(Me.dsFreightBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.dsInvoiceBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.DtFreightPayments1BindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.DsFreight, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.DtDatesBindingSource1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.DsInvoice, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.DtFreightPaymentsBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.DtCompanyDetailsBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.DtDatesBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.KryptonPanel1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.KryptonPanel1.SuspendLayout()
+        CType(Me.DtFreightBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.DtCurrencyBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'dsFreightBindingSource
+        '
+        Me.dsFreightBindingSource.DataMember = "dtFreight"
+        Me.dsFreightBindingSource.DataSource = GetType(FreightUI.dsFreight)
+        '
+        'dsInvoiceBindingSource
+        '
+        Me.dsInvoiceBindingSource.DataMember = "dtDates"
+        Me.dsInvoiceBindingSource.DataSource = GetType(FreightUI.dsInvoice)
+        '
+        'DtFreightPayments1BindingSource
+        '
+        Me.DtFreightPayments1BindingSource.DataMember = "dtFreightPayments1"
+        Me.DtFreightPayments1BindingSource.DataSource = Me.DsFreight
+        '
+        'DsFreight
+        '
+        Me.DsFreight.DataSetName = "dsFreight"
+        Me.DsFreight.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        '
+        'DtDatesBindingSource1
+        '
+        Me.DtDatesBindingSource1.DataMember = "dtDates"
+        Me.DtDatesBindingSource1.DataSource = Me.DsInvoice
+        '
+        'DsInvoice
+        '
+        Me.DsInvoice.DataSetName = "dsInvoice"
+        Me.DsInvoice.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        '
+        'DtFreightPaymentsBindingSource
+        '
+        Me.DtFreightPaymentsBindingSource.DataMember = "dtFreightPayments"
+        Me.DtFreightPaymentsBindingSource.DataSource = Me.DsFreight
+        '
+        'DtCompanyDetailsBindingSource
+        '
+        Me.DtCompanyDetailsBindingSource.DataMember = "dtCompanyDetails"
+        Me.DtCompanyDetailsBindingSource.DataSource = Me.DsFreight
+        '
+        'DtDatesBindingSource
+        '
+        Me.DtDatesBindingSource.DataMember = "dtDates"
+        Me.DtDatesBindingSource.DataSource = Me.DsInvoice
+        '
+        'KryptonPanel1
+        '
+        Me.KryptonPanel1.Controls.Add(Me.Label6)
+        Me.KryptonPanel1.Controls.Add(Me.cboDate)
+        Me.KryptonPanel1.Controls.Add(Me.btnRefresh)
+        Me.KryptonPanel1.Controls.Add(Me.KryptonLabel3)
+        Me.KryptonPanel1.Controls.Add(Me.KryptonLabel2)
+        Me.KryptonPanel1.Controls.Add(Me.dtpto)
+        Me.KryptonPanel1.Controls.Add(Me.dtpfrom)
+        Me.KryptonPanel1.Dock = System.Windows.Forms.DockStyle.Top
+        Me.KryptonPanel1.Location = New System.Drawing.Point(0, 0)
+        Me.KryptonPanel1.Name = "KryptonPanel1"
+        Me.KryptonPanel1.PanelBackStyle = ComponentFactory.Krypton.Toolkit.PaletteBackStyle.GridBackgroundSheet
+        Me.KryptonPanel1.Size = New System.Drawing.Size(828, 63)
+        Me.KryptonPanel1.TabIndex = 7
+        '
+        'Label6
+        '
+        Me.Label6.AutoSize = True
+        Me.Label6.BackColor = System.Drawing.Color.Transparent
+        Me.Label6.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label6.Location = New System.Drawing.Point(7, 29)
+        Me.Label6.Name = "Label6"
+        Me.Label6.Size = New System.Drawing.Size(43, 15)
+        Me.Label6.TabIndex = 9
+        Me.Label6.Text = "Dates:"
+        '
+        'cboDate
+        '
+        Me.cboDate.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.cboDate.FormattingEnabled = True
+        Me.cboDate.Items.AddRange(New Object() {"Today", "Yesterday", "This month", "Last month", "This month to date", "This year", "This year to date", "Last year", "Last year to date"})
+        Me.cboDate.Location = New System.Drawing.Point(56, 28)
+        Me.cboDate.Name = "cboDate"
+        Me.cboDate.Size = New System.Drawing.Size(259, 21)
+        Me.cboDate.TabIndex = 8
+        '
+        'btnRefresh
+        '
+        Me.btnRefresh.Location = New System.Drawing.Point(671, 22)
+        Me.btnRefresh.Name = "btnRefresh"
+        Me.btnRefresh.Size = New System.Drawing.Size(96, 27)
+        Me.btnRefresh.TabIndex = 4
+        Me.btnRefresh.Values.Text = "&Refresh"
+        '
+        'KryptonLabel3
+        '
+        Me.KryptonLabel3.Location = New System.Drawing.Point(518, 10)
+        Me.KryptonLabel3.Name = "KryptonLabel3"
+        Me.KryptonLabel3.Size = New System.Drawing.Size(57, 19)
+        Me.KryptonLabel3.TabIndex = 3
+        Me.KryptonLabel3.Values.Text = "End Date"
+        '
+        'KryptonLabel2
+        '
+        Me.KryptonLabel2.Location = New System.Drawing.Point(357, 10)
+        Me.KryptonLabel2.Name = "KryptonLabel2"
+        Me.KryptonLabel2.Size = New System.Drawing.Size(62, 19)
+        Me.KryptonLabel2.TabIndex = 3
+        Me.KryptonLabel2.Values.Text = "Start Date"
+        '
+        'dtpto
+        '
+        Me.dtpto.CustomFormat = "ddd, dd MMM yyyy"
+        Me.dtpto.Format = System.Windows.Forms.DateTimePickerFormat.Custom
+        Me.dtpto.Location = New System.Drawing.Point(518, 29)
+        Me.dtpto.Name = "dtpto"
+        Me.dtpto.Size = New System.Drawing.Size(124, 20)
+        Me.dtpto.TabIndex = 2
+        '
+        'dtpfrom
+        '
+        Me.dtpfrom.CustomFormat = "ddd, dd MMM yyyy"
+        Me.dtpfrom.Format = System.Windows.Forms.DateTimePickerFormat.Custom
+        Me.dtpfrom.Location = New System.Drawing.Point(358, 29)
+        Me.dtpfrom.Name = "dtpfrom"
+        Me.dtpfrom.Size = New System.Drawing.Size(127, 20)
+        Me.dtpfrom.TabIndex = 2
+        '
+        'MySqlDataAdapter1
+        '
+        Me.MySqlDataAdapter1.DeleteCommand = Nothing
+        Me.MySqlDataAdapter1.InsertCommand = Nothing
+        Me.MySqlDataAdapter1.SelectCommand = Nothing
+        Me.MySqlDataAdapter1.UpdateCommand = Nothing
+        '
+        'ReportViewer1
+        '
+        Me.ReportViewer1.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+            Or System.Windows.Forms.AnchorStyles.Left) _
+            Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        ReportDataSource1.Name = "dsFreightReport"
+        ReportDataSource1.Value = Me.DtFreightPayments1BindingSource
+        ReportDataSource2.Name = "dsDates"
+        ReportDataSource2.Value = Me.DtDatesBindingSource1
+        ReportDataSource3.Name = "dsFreightReceipSummary"
+        ReportDataSource3.Value = Me.DtFreightPaymentsBindingSource
+        ReportDataSource4.Name = "dsCompany"
+        ReportDataSource4.Value = Me.DtCompanyDetailsBindingSource
+        ReportDataSource5.Name = "dsFreight_dtCurrency"
+        ReportDataSource5.Value = Me.DtCurrencyBindingSource
+        Me.ReportViewer1.LocalReport.DataSources.Add(ReportDataSource1)
+        Me.ReportViewer1.LocalReport.DataSources.Add(ReportDataSource2)
+        Me.ReportViewer1.LocalReport.DataSources.Add(ReportDataSource3)
+        Me.ReportViewer1.LocalReport.DataSources.Add(ReportDataSource4)
+        Me.ReportViewer1.LocalReport.DataSources.Add(ReportDataSource5)
+        Me.ReportViewer1.LocalReport.ReportEmbeddedResource = "FreightUI.rptFreightAdminFeeReport.rdlc"
+        Me.ReportViewer1.Location = New System.Drawing.Point(0, 63)
+        Me.ReportViewer1.Name = "ReportViewer1"
+        Me.ReportViewer1.Size = New System.Drawing.Size(828, 328)
+        Me.ReportViewer1.TabIndex = 8
+        '
+        'DtFreightBindingSource
+        '
+        Me.DtFreightBindingSource.DataMember = "dtFreight"
+        Me.DtFreightBindingSource.DataSource = Me.DsFreight
+        '
+        'DtCurrencyBindingSource
+        '
+        Me.DtCurrencyBindingSource.DataMember = "dtCurrency"
+        Me.DtCurrencyBindingSource.DataSource = Me.DsFreight
+        '
+        'UIFreightAdminFeeReport
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(828, 390)
+        Me.Controls.Add(Me.ReportViewer1)
+        Me.Controls.Add(Me.KryptonPanel1)
+        Me.Name = "UIFreightAdminFeeReport"
+        Me.Text = "Freight Admin Fee Report"
+        CType(Me.dsFreightBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.dsInvoiceBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DtFreightPayments1BindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DsFreight, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DtDatesBindingSource1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DsInvoice, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DtFreightPaymentsBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DtCompanyDetailsBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DtDatesBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.KryptonPanel1, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.KryptonPanel1.ResumeLayout(False)
+        Me.KryptonPanel1.PerformLayout()
+        CType(Me.DtFreightBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DtCurrencyBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+
+    End Sub
+
+    Friend WithEvents KryptonPanel1 As ComponentFactory.Krypton.Toolkit.KryptonPanel
+    Friend WithEvents Label6 As Label
+    Friend WithEvents cboDate As Stimulsoft.Controls.StiComboBox
+    Friend WithEvents btnRefresh As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents KryptonLabel3 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel2 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents dtpto As DateTimePicker
+    Friend WithEvents dtpfrom As DateTimePicker
+    Private WithEvents MySqlDataAdapter1 As MySql.Data.MySqlClient.MySqlDataAdapter
+    Friend WithEvents ReportViewer1 As Microsoft.Reporting.WinForms.ReportViewer
+    Friend WithEvents dsFreightBindingSource As BindingSource
+    Friend WithEvents DtFreightBindingSource As BindingSource
+    Friend WithEvents DsFreight As FreightUI.dsFreight
+    Friend WithEvents DtDatesBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents DsInvoice As FreightUI.dsInvoice
+    Friend WithEvents dsInvoiceBindingSource As BindingSource
+    Friend WithEvents DtDatesBindingSource1 As BindingSource
+    Friend WithEvents DtFreightPaymentsBindingSource As BindingSource
+    Friend WithEvents DtFreightPayments1BindingSource As BindingSource
+    Friend WithEvents DtCompanyDetailsBindingSource As BindingSource
+    Friend WithEvents DtCurrencyBindingSource As BindingSource
+End Class

@@ -1,0 +1,462 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class UIGCNetSummary
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Dim ReportDataSource1 As Microsoft.Reporting.WinForms.ReportDataSource = New Microsoft.Reporting.WinForms.ReportDataSource()
+        Dim ReportDataSource2 As Microsoft.Reporting.WinForms.ReportDataSource = New Microsoft.Reporting.WinForms.ReportDataSource()
+        Dim ReportDataSource3 As Microsoft.Reporting.WinForms.ReportDataSource = New Microsoft.Reporting.WinForms.ReportDataSource()
+        Dim ReportDataSource4 As Microsoft.Reporting.WinForms.ReportDataSource = New Microsoft.Reporting.WinForms.ReportDataSource()
+        Dim ReportDataSource5 As Microsoft.Reporting.WinForms.ReportDataSource = New Microsoft.Reporting.WinForms.ReportDataSource()
+        Dim ReportDataSource6 As Microsoft.Reporting.WinForms.ReportDataSource = New Microsoft.Reporting.WinForms.ReportDataSource()
+        Dim ReportDataSource7 As Microsoft.Reporting.WinForms.ReportDataSource = New Microsoft.Reporting.WinForms.ReportDataSource()
+        Dim ReportDataSource8 As Microsoft.Reporting.WinForms.ReportDataSource = New Microsoft.Reporting.WinForms.ReportDataSource()
+        Dim ReportDataSource9 As Microsoft.Reporting.WinForms.ReportDataSource = New Microsoft.Reporting.WinForms.ReportDataSource()
+        Dim ReportDataSource10 As Microsoft.Reporting.WinForms.ReportDataSource = New Microsoft.Reporting.WinForms.ReportDataSource()
+        Dim ReportDataSource11 As Microsoft.Reporting.WinForms.ReportDataSource = New Microsoft.Reporting.WinForms.ReportDataSource()
+        Dim ReportDataSource12 As Microsoft.Reporting.WinForms.ReportDataSource = New Microsoft.Reporting.WinForms.ReportDataSource()
+        Dim ReportDataSource13 As Microsoft.Reporting.WinForms.ReportDataSource = New Microsoft.Reporting.WinForms.ReportDataSource()
+        Dim ReportDataSource14 As Microsoft.Reporting.WinForms.ReportDataSource = New Microsoft.Reporting.WinForms.ReportDataSource()
+        Me.dtDatesBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.dsInvoice = New FreightUI.dsInvoice()
+        Me.dtCompanyDetailsBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.dsFreight = New FreightUI.dsFreight()
+        Me.DtGCNetBindingSource1 = New System.Windows.Forms.BindingSource(Me.components)
+        Me.dsManagement = New FreightUI.dsManagement()
+        Me.DtTitleBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.DsReports = New FreightUI.dsReports()
+        Me.DtGCNetQtrBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.DtGCNet1BindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.dtClearedByClientBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.KryptonPanel2 = New ComponentFactory.Krypton.Toolkit.KryptonPanel()
+        Me.Panel1 = New System.Windows.Forms.Panel()
+        Me.rbImport = New System.Windows.Forms.RadioButton()
+        Me.rbDateReceived = New System.Windows.Forms.RadioButton()
+        Me.rbDateCleared = New System.Windows.Forms.RadioButton()
+        Me.btnReport = New System.Windows.Forms.Button()
+        Me.Label1 = New System.Windows.Forms.Label()
+        Me.Label2 = New System.Windows.Forms.Label()
+        Me.Label3 = New System.Windows.Forms.Label()
+        Me.cboClientDate = New System.Windows.Forms.ComboBox()
+        Me.dtpCToDate = New System.Windows.Forms.DateTimePicker()
+        Me.dtpCFromDate = New System.Windows.Forms.DateTimePicker()
+        Me.MySqlDataAdapter1 = New MySql.Data.MySqlClient.MySqlDataAdapter()
+        Me.ReportViewer3 = New Microsoft.Reporting.WinForms.ReportViewer()
+        Me.KryptonNavigator1 = New ComponentFactory.Krypton.Navigator.KryptonNavigator()
+        Me.KryptonPage1 = New ComponentFactory.Krypton.Navigator.KryptonPage()
+        Me.KryptonPage2 = New ComponentFactory.Krypton.Navigator.KryptonPage()
+        Me.ReportViewer1 = New Microsoft.Reporting.WinForms.ReportViewer()
+        Me.dtGCNetBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        CType(Me.dtDatesBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.dsInvoice, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.dtCompanyDetailsBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.dsFreight, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.DtGCNetBindingSource1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.dsManagement, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.DtTitleBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.DsReports, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.DtGCNetQtrBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.DtGCNet1BindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.dtClearedByClientBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.KryptonPanel2, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.KryptonPanel2.SuspendLayout()
+        Me.Panel1.SuspendLayout()
+        CType(Me.KryptonNavigator1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.KryptonNavigator1.SuspendLayout()
+        CType(Me.KryptonPage1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.KryptonPage1.SuspendLayout()
+        CType(Me.KryptonPage2, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.KryptonPage2.SuspendLayout()
+        CType(Me.dtGCNetBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'dtDatesBindingSource
+        '
+        Me.dtDatesBindingSource.DataMember = "dtDates"
+        Me.dtDatesBindingSource.DataSource = Me.dsInvoice
+        '
+        'dsInvoice
+        '
+        Me.dsInvoice.DataSetName = "dsInvoice"
+        Me.dsInvoice.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        '
+        'dtCompanyDetailsBindingSource
+        '
+        Me.dtCompanyDetailsBindingSource.DataMember = "dtCompanyDetails"
+        Me.dtCompanyDetailsBindingSource.DataSource = Me.dsFreight
+        '
+        'dsFreight
+        '
+        Me.dsFreight.DataSetName = "dsFreight"
+        Me.dsFreight.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        '
+        'DtGCNetBindingSource1
+        '
+        Me.DtGCNetBindingSource1.DataMember = "dtGCNet"
+        Me.DtGCNetBindingSource1.DataSource = Me.dsManagement
+        '
+        'dsManagement
+        '
+        Me.dsManagement.DataSetName = "dsManagement"
+        Me.dsManagement.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        '
+        'DtTitleBindingSource
+        '
+        Me.DtTitleBindingSource.DataMember = "dtTitle"
+        Me.DtTitleBindingSource.DataSource = Me.DsReports
+        '
+        'DsReports
+        '
+        Me.DsReports.DataSetName = "dsReports"
+        Me.DsReports.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        '
+        'DtGCNetQtrBindingSource
+        '
+        Me.DtGCNetQtrBindingSource.DataMember = "dtGCNetQtr"
+        Me.DtGCNetQtrBindingSource.DataSource = Me.dsManagement
+        '
+        'DtGCNet1BindingSource
+        '
+        Me.DtGCNet1BindingSource.DataMember = "dtGCNet1"
+        Me.DtGCNet1BindingSource.DataSource = Me.dsManagement
+        '
+        'dtClearedByClientBindingSource
+        '
+        Me.dtClearedByClientBindingSource.DataMember = "dtClearedByClient"
+        Me.dtClearedByClientBindingSource.DataSource = Me.dsManagement
+        '
+        'KryptonPanel2
+        '
+        Me.KryptonPanel2.Controls.Add(Me.Panel1)
+        Me.KryptonPanel2.Controls.Add(Me.rbDateReceived)
+        Me.KryptonPanel2.Controls.Add(Me.rbDateCleared)
+        Me.KryptonPanel2.Controls.Add(Me.btnReport)
+        Me.KryptonPanel2.Controls.Add(Me.Label1)
+        Me.KryptonPanel2.Controls.Add(Me.Label2)
+        Me.KryptonPanel2.Controls.Add(Me.Label3)
+        Me.KryptonPanel2.Controls.Add(Me.cboClientDate)
+        Me.KryptonPanel2.Controls.Add(Me.dtpCToDate)
+        Me.KryptonPanel2.Controls.Add(Me.dtpCFromDate)
+        Me.KryptonPanel2.Dock = System.Windows.Forms.DockStyle.Top
+        Me.KryptonPanel2.Location = New System.Drawing.Point(0, 0)
+        Me.KryptonPanel2.Name = "KryptonPanel2"
+        Me.KryptonPanel2.PanelBackStyle = ComponentFactory.Krypton.Toolkit.PaletteBackStyle.GridBackgroundSheet
+        Me.KryptonPanel2.Size = New System.Drawing.Size(1010, 34)
+        Me.KryptonPanel2.TabIndex = 8
+        '
+        'Panel1
+        '
+        Me.Panel1.BackColor = System.Drawing.Color.Transparent
+        Me.Panel1.Controls.Add(Me.rbImport)
+        Me.Panel1.Location = New System.Drawing.Point(863, 32)
+        Me.Panel1.Name = "Panel1"
+        Me.Panel1.Size = New System.Drawing.Size(91, 21)
+        Me.Panel1.TabIndex = 85
+        Me.Panel1.Visible = False
+        '
+        'rbImport
+        '
+        Me.rbImport.AutoSize = True
+        Me.rbImport.BackColor = System.Drawing.Color.Transparent
+        Me.rbImport.Checked = True
+        Me.rbImport.Location = New System.Drawing.Point(15, 3)
+        Me.rbImport.Name = "rbImport"
+        Me.rbImport.Size = New System.Drawing.Size(54, 17)
+        Me.rbImport.TabIndex = 81
+        Me.rbImport.TabStop = True
+        Me.rbImport.Text = "Import"
+        Me.rbImport.UseVisualStyleBackColor = False
+        '
+        'rbDateReceived
+        '
+        Me.rbDateReceived.AutoSize = True
+        Me.rbDateReceived.BackColor = System.Drawing.Color.Transparent
+        Me.rbDateReceived.Location = New System.Drawing.Point(438, 9)
+        Me.rbDateReceived.Name = "rbDateReceived"
+        Me.rbDateReceived.Size = New System.Drawing.Size(112, 17)
+        Me.rbDateReceived.TabIndex = 84
+        Me.rbDateReceived.TabStop = True
+        Me.rbDateReceived.Text = "By Date Received"
+        Me.rbDateReceived.UseVisualStyleBackColor = False
+        Me.rbDateReceived.Visible = False
+        '
+        'rbDateCleared
+        '
+        Me.rbDateCleared.AutoSize = True
+        Me.rbDateCleared.BackColor = System.Drawing.Color.Transparent
+        Me.rbDateCleared.Checked = True
+        Me.rbDateCleared.Location = New System.Drawing.Point(330, 9)
+        Me.rbDateCleared.Name = "rbDateCleared"
+        Me.rbDateCleared.Size = New System.Drawing.Size(102, 17)
+        Me.rbDateCleared.TabIndex = 83
+        Me.rbDateCleared.TabStop = True
+        Me.rbDateCleared.Text = "By Date Cleared"
+        Me.rbDateCleared.UseVisualStyleBackColor = False
+        Me.rbDateCleared.Visible = False
+        '
+        'btnReport
+        '
+        Me.btnReport.Location = New System.Drawing.Point(927, 9)
+        Me.btnReport.Name = "btnReport"
+        Me.btnReport.Size = New System.Drawing.Size(71, 23)
+        Me.btnReport.TabIndex = 80
+        Me.btnReport.Text = "Report"
+        Me.btnReport.UseVisualStyleBackColor = True
+        '
+        'Label1
+        '
+        Me.Label1.AutoSize = True
+        Me.Label1.BackColor = System.Drawing.Color.Transparent
+        Me.Label1.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label1.Location = New System.Drawing.Point(559, 9)
+        Me.Label1.Name = "Label1"
+        Me.Label1.Size = New System.Drawing.Size(42, 16)
+        Me.Label1.TabIndex = 77
+        Me.Label1.Text = "From:"
+        '
+        'Label2
+        '
+        Me.Label2.AutoSize = True
+        Me.Label2.BackColor = System.Drawing.Color.Transparent
+        Me.Label2.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label2.Location = New System.Drawing.Point(756, 9)
+        Me.Label2.Name = "Label2"
+        Me.Label2.Size = New System.Drawing.Size(28, 16)
+        Me.Label2.TabIndex = 76
+        Me.Label2.Text = "To:"
+        '
+        'Label3
+        '
+        Me.Label3.AutoSize = True
+        Me.Label3.BackColor = System.Drawing.Color.Transparent
+        Me.Label3.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label3.Location = New System.Drawing.Point(3, 9)
+        Me.Label3.Name = "Label3"
+        Me.Label3.Size = New System.Drawing.Size(126, 15)
+        Me.Label3.TabIndex = 75
+        Me.Label3.Text = "Period Under Review:"
+        '
+        'cboClientDate
+        '
+        Me.cboClientDate.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.cboClientDate.FormattingEnabled = True
+        Me.cboClientDate.Items.AddRange(New Object() {"First Quarter", "Second Quarter", "Third Quarter", "Fourth Quarter", "This year to date", "Today", "Yesterday", "This month", "Last month", "This month to date", "Next month", "Next two months", "This year", "Last year"})
+        Me.cboClientDate.Location = New System.Drawing.Point(142, 9)
+        Me.cboClientDate.Name = "cboClientDate"
+        Me.cboClientDate.Size = New System.Drawing.Size(169, 21)
+        Me.cboClientDate.TabIndex = 71
+        '
+        'dtpCToDate
+        '
+        Me.dtpCToDate.CustomFormat = "ddd, dd MMM yyyy"
+        Me.dtpCToDate.Format = System.Windows.Forms.DateTimePickerFormat.Custom
+        Me.dtpCToDate.Location = New System.Drawing.Point(790, 9)
+        Me.dtpCToDate.Name = "dtpCToDate"
+        Me.dtpCToDate.Size = New System.Drawing.Size(129, 20)
+        Me.dtpCToDate.TabIndex = 70
+        '
+        'dtpCFromDate
+        '
+        Me.dtpCFromDate.CustomFormat = "ddd, dd MMM yyyy"
+        Me.dtpCFromDate.Format = System.Windows.Forms.DateTimePickerFormat.Custom
+        Me.dtpCFromDate.Location = New System.Drawing.Point(607, 9)
+        Me.dtpCFromDate.Name = "dtpCFromDate"
+        Me.dtpCFromDate.Size = New System.Drawing.Size(129, 20)
+        Me.dtpCFromDate.TabIndex = 69
+        '
+        'MySqlDataAdapter1
+        '
+        Me.MySqlDataAdapter1.DeleteCommand = Nothing
+        Me.MySqlDataAdapter1.InsertCommand = Nothing
+        Me.MySqlDataAdapter1.SelectCommand = Nothing
+        Me.MySqlDataAdapter1.UpdateCommand = Nothing
+        '
+        'ReportViewer3
+        '
+        Me.ReportViewer3.Dock = System.Windows.Forms.DockStyle.Fill
+        ReportDataSource1.Name = "dtDates"
+        ReportDataSource1.Value = Me.dtDatesBindingSource
+        ReportDataSource2.Name = "dtCompany"
+        ReportDataSource2.Value = Me.dtCompanyDetailsBindingSource
+        ReportDataSource3.Name = "dtgcnet"
+        ReportDataSource3.Value = Me.DtGCNetBindingSource1
+        ReportDataSource4.Name = "dtTitle"
+        ReportDataSource4.Value = Me.DtTitleBindingSource
+        ReportDataSource5.Name = "dtgcnetQTR"
+        ReportDataSource5.Value = Me.DtGCNetQtrBindingSource
+        ReportDataSource6.Name = "dtYear"
+        ReportDataSource6.Value = Me.DtGCNet1BindingSource
+        Me.ReportViewer3.LocalReport.DataSources.Add(ReportDataSource1)
+        Me.ReportViewer3.LocalReport.DataSources.Add(ReportDataSource2)
+        Me.ReportViewer3.LocalReport.DataSources.Add(ReportDataSource3)
+        Me.ReportViewer3.LocalReport.DataSources.Add(ReportDataSource4)
+        Me.ReportViewer3.LocalReport.DataSources.Add(ReportDataSource5)
+        Me.ReportViewer3.LocalReport.DataSources.Add(ReportDataSource6)
+        Me.ReportViewer3.LocalReport.ReportEmbeddedResource = "FreightUI.rptgcnet.rdlc"
+        Me.ReportViewer3.Location = New System.Drawing.Point(0, 0)
+        Me.ReportViewer3.Name = "ReportViewer3"
+        Me.ReportViewer3.Size = New System.Drawing.Size(1008, 290)
+        Me.ReportViewer3.TabIndex = 9
+        '
+        'KryptonNavigator1
+        '
+        Me.KryptonNavigator1.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.KryptonNavigator1.Location = New System.Drawing.Point(0, 34)
+        Me.KryptonNavigator1.Name = "KryptonNavigator1"
+        Me.KryptonNavigator1.Pages.AddRange(New ComponentFactory.Krypton.Navigator.KryptonPage() {Me.KryptonPage1, Me.KryptonPage2})
+        Me.KryptonNavigator1.SelectedIndex = 0
+        Me.KryptonNavigator1.Size = New System.Drawing.Size(1010, 317)
+        Me.KryptonNavigator1.TabIndex = 10
+        Me.KryptonNavigator1.Text = "KryptonNavigator1"
+        '
+        'KryptonPage1
+        '
+        Me.KryptonPage1.AutoHiddenSlideSize = New System.Drawing.Size(200, 200)
+        Me.KryptonPage1.Controls.Add(Me.ReportViewer3)
+        Me.KryptonPage1.Flags = 65534
+        Me.KryptonPage1.LastVisibleSet = True
+        Me.KryptonPage1.MinimumSize = New System.Drawing.Size(50, 50)
+        Me.KryptonPage1.Name = "KryptonPage1"
+        Me.KryptonPage1.Size = New System.Drawing.Size(1008, 290)
+        Me.KryptonPage1.Text = "CONTAINER SUMMARY"
+        Me.KryptonPage1.ToolTipTitle = "Page ToolTip"
+        Me.KryptonPage1.UniqueName = "9506807959574D24CD991EC8C21E73F5"
+        '
+        'KryptonPage2
+        '
+        Me.KryptonPage2.AutoHiddenSlideSize = New System.Drawing.Size(200, 200)
+        Me.KryptonPage2.Controls.Add(Me.ReportViewer1)
+        Me.KryptonPage2.Flags = 65534
+        Me.KryptonPage2.LastVisibleSet = True
+        Me.KryptonPage2.MinimumSize = New System.Drawing.Size(50, 50)
+        Me.KryptonPage2.Name = "KryptonPage2"
+        Me.KryptonPage2.Size = New System.Drawing.Size(1008, 290)
+        Me.KryptonPage2.Text = "CLIENT SUMMARY"
+        Me.KryptonPage2.ToolTipTitle = "Page ToolTip"
+        Me.KryptonPage2.UniqueName = "CFCAB2E7CFD64386728014CF4AC017B0"
+        Me.KryptonPage2.Visible = False
+        '
+        'ReportViewer1
+        '
+        Me.ReportViewer1.Dock = System.Windows.Forms.DockStyle.Fill
+        ReportDataSource7.Name = "dsContainerClient"
+        ReportDataSource7.Value = Me.dtClearedByClientBindingSource
+        ReportDataSource8.Name = "dtDates"
+        ReportDataSource8.Value = Me.dtDatesBindingSource
+        ReportDataSource9.Name = "dtCompany"
+        ReportDataSource9.Value = Me.dtCompanyDetailsBindingSource
+        ReportDataSource10.Name = "dsContainerClients5"
+        ReportDataSource10.Value = Nothing
+        ReportDataSource11.Name = "dtTotalCleared"
+        ReportDataSource11.Value = Nothing
+        ReportDataSource12.Name = "dtTitle"
+        ReportDataSource12.Value = Me.DtTitleBindingSource
+        ReportDataSource13.Name = "dsContainerClient30"
+        ReportDataSource13.Value = Nothing
+        ReportDataSource14.Name = "dtVesselClient"
+        ReportDataSource14.Value = Nothing
+        Me.ReportViewer1.LocalReport.DataSources.Add(ReportDataSource7)
+        Me.ReportViewer1.LocalReport.DataSources.Add(ReportDataSource8)
+        Me.ReportViewer1.LocalReport.DataSources.Add(ReportDataSource9)
+        Me.ReportViewer1.LocalReport.DataSources.Add(ReportDataSource10)
+        Me.ReportViewer1.LocalReport.DataSources.Add(ReportDataSource11)
+        Me.ReportViewer1.LocalReport.DataSources.Add(ReportDataSource12)
+        Me.ReportViewer1.LocalReport.DataSources.Add(ReportDataSource13)
+        Me.ReportViewer1.LocalReport.DataSources.Add(ReportDataSource14)
+        Me.ReportViewer1.LocalReport.ReportEmbeddedResource = "FreightUI.rptImportClientSummary.rdlc"
+        Me.ReportViewer1.Location = New System.Drawing.Point(0, 0)
+        Me.ReportViewer1.Name = "ReportViewer1"
+        Me.ReportViewer1.Size = New System.Drawing.Size(1008, 290)
+        Me.ReportViewer1.TabIndex = 10
+        '
+        'dtGCNetBindingSource
+        '
+        Me.dtGCNetBindingSource.DataMember = "dtGCNet"
+        Me.dtGCNetBindingSource.DataSource = Me.dsManagement
+        '
+        'UIGCNetSummary
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(1010, 351)
+        Me.Controls.Add(Me.KryptonNavigator1)
+        Me.Controls.Add(Me.KryptonPanel2)
+        Me.Name = "UIGCNetSummary"
+        Me.Text = "DOCUMENTATION PRODUCTIVITY SUMMARY"
+        CType(Me.dtDatesBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.dsInvoice, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.dtCompanyDetailsBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.dsFreight, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DtGCNetBindingSource1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.dsManagement, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DtTitleBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DsReports, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DtGCNetQtrBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DtGCNet1BindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.dtClearedByClientBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.KryptonPanel2, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.KryptonPanel2.ResumeLayout(False)
+        Me.KryptonPanel2.PerformLayout()
+        Me.Panel1.ResumeLayout(False)
+        Me.Panel1.PerformLayout()
+        CType(Me.KryptonNavigator1, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.KryptonNavigator1.ResumeLayout(False)
+        CType(Me.KryptonPage1, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.KryptonPage1.ResumeLayout(False)
+        CType(Me.KryptonPage2, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.KryptonPage2.ResumeLayout(False)
+        CType(Me.dtGCNetBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+
+    End Sub
+    Friend WithEvents KryptonPanel2 As ComponentFactory.Krypton.Toolkit.KryptonPanel
+    Friend WithEvents rbDateReceived As System.Windows.Forms.RadioButton
+    Friend WithEvents rbDateCleared As System.Windows.Forms.RadioButton
+    Friend WithEvents rbImport As System.Windows.Forms.RadioButton
+    Friend WithEvents btnReport As System.Windows.Forms.Button
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents cboClientDate As System.Windows.Forms.ComboBox
+    Friend WithEvents dtpCToDate As System.Windows.Forms.DateTimePicker
+    Friend WithEvents dtpCFromDate As System.Windows.Forms.DateTimePicker
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Private WithEvents MySqlDataAdapter1 As MySql.Data.MySqlClient.MySqlDataAdapter
+    Friend WithEvents ReportViewer3 As Microsoft.Reporting.WinForms.ReportViewer
+    Friend WithEvents dtClearedByClientBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents dsManagement As dsManagement
+    Friend WithEvents dtDatesBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents dsInvoice As dsInvoice
+    Friend WithEvents dtCompanyDetailsBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents dsFreight As dsFreight
+    Friend WithEvents DtTitleBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents DsReports As dsReports
+    Friend WithEvents KryptonNavigator1 As ComponentFactory.Krypton.Navigator.KryptonNavigator
+    Friend WithEvents KryptonPage1 As ComponentFactory.Krypton.Navigator.KryptonPage
+    Friend WithEvents KryptonPage2 As ComponentFactory.Krypton.Navigator.KryptonPage
+    Friend WithEvents ReportViewer1 As Microsoft.Reporting.WinForms.ReportViewer
+    Friend WithEvents dtGCNetBindingSource As BindingSource
+    Friend WithEvents DtGCNetBindingSource1 As BindingSource
+    Friend WithEvents DtGCNetQtrBindingSource As BindingSource
+    Friend WithEvents DtGCNet1BindingSource As BindingSource
+End Class

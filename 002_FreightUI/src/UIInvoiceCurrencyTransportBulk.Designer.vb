@@ -1,0 +1,360 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class UIInvoiceCurrencyTransportBulk
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Dim ReportDataSource1 As Microsoft.Reporting.WinForms.ReportDataSource = New Microsoft.Reporting.WinForms.ReportDataSource()
+        Dim ReportDataSource2 As Microsoft.Reporting.WinForms.ReportDataSource = New Microsoft.Reporting.WinForms.ReportDataSource()
+        Dim ReportDataSource3 As Microsoft.Reporting.WinForms.ReportDataSource = New Microsoft.Reporting.WinForms.ReportDataSource()
+        Dim ReportDataSource4 As Microsoft.Reporting.WinForms.ReportDataSource = New Microsoft.Reporting.WinForms.ReportDataSource()
+        Dim ReportDataSource5 As Microsoft.Reporting.WinForms.ReportDataSource = New Microsoft.Reporting.WinForms.ReportDataSource()
+        Dim ReportDataSource6 As Microsoft.Reporting.WinForms.ReportDataSource = New Microsoft.Reporting.WinForms.ReportDataSource()
+        Dim ReportDataSource7 As Microsoft.Reporting.WinForms.ReportDataSource = New Microsoft.Reporting.WinForms.ReportDataSource()
+        Dim ReportDataSource8 As Microsoft.Reporting.WinForms.ReportDataSource = New Microsoft.Reporting.WinForms.ReportDataSource()
+        Dim ReportDataSource9 As Microsoft.Reporting.WinForms.ReportDataSource = New Microsoft.Reporting.WinForms.ReportDataSource()
+        Dim ReportDataSource10 As Microsoft.Reporting.WinForms.ReportDataSource = New Microsoft.Reporting.WinForms.ReportDataSource()
+        Dim ReportDataSource11 As Microsoft.Reporting.WinForms.ReportDataSource = New Microsoft.Reporting.WinForms.ReportDataSource()
+        Dim ReportDataSource12 As Microsoft.Reporting.WinForms.ReportDataSource = New Microsoft.Reporting.WinForms.ReportDataSource()
+        Dim ReportDataSource13 As Microsoft.Reporting.WinForms.ReportDataSource = New Microsoft.Reporting.WinForms.ReportDataSource()
+        Dim ReportDataSource14 As Microsoft.Reporting.WinForms.ReportDataSource = New Microsoft.Reporting.WinForms.ReportDataSource()
+        Dim ReportDataSource15 As Microsoft.Reporting.WinForms.ReportDataSource = New Microsoft.Reporting.WinForms.ReportDataSource()
+        Me.dtInvoiceDetailsCurrencyBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.dsInvoiceDetail = New FreightUI.dsInvoiceDetail()
+        Me.dtCompanyDetailsBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.dsFreight = New FreightUI.dsFreight()
+        Me.dtInvoiceCurrencyBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.dsInvoice = New FreightUI.dsInvoice()
+        Me.dtcreditsBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.dtDiscountBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.DAccounting = New FreightUI.DAccounting()
+        Me.dtCurRateBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.DtTaxes1BindingSource1 = New System.Windows.Forms.BindingSource(Me.components)
+        Me.DtContainersBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.DsReports = New FreightUI.dsReports()
+        Me.DtCurRateBindingSource1 = New System.Windows.Forms.BindingSource(Me.components)
+        Me.DtBankNameBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.DtCurrencyBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.DtPackageItemsBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.DtLeviesBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.DtTaxes1BindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.MySqlDataAdapter1 = New MySql.Data.MySqlClient.MySqlDataAdapter()
+        Me.ReportViewer1 = New Microsoft.Reporting.WinForms.ReportViewer()
+        Me.dsReportsBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.dsInvoiceDetailBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.DAccountingBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.dsFreightBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.dtBulkInvoiceDestinationBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.dtInvoiceBreakdownBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.DtBulkInvoiceDestinationBindingSource1 = New System.Windows.Forms.BindingSource(Me.components)
+        Me.DtInvoiceBreakdownBindingSource1 = New System.Windows.Forms.BindingSource(Me.components)
+        CType(Me.dtInvoiceDetailsCurrencyBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.dsInvoiceDetail, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.dtCompanyDetailsBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.dsFreight, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.dtInvoiceCurrencyBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.dsInvoice, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.dtcreditsBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.dtDiscountBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.DAccounting, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.dtCurRateBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.DtTaxes1BindingSource1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.DtContainersBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.DsReports, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.DtCurRateBindingSource1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.DtBankNameBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.DtCurrencyBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.DtPackageItemsBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.DtLeviesBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.DtTaxes1BindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.dsReportsBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.dsInvoiceDetailBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.DAccountingBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.dsFreightBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.dtBulkInvoiceDestinationBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.dtInvoiceBreakdownBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.DtBulkInvoiceDestinationBindingSource1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.DtInvoiceBreakdownBindingSource1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'dtInvoiceDetailsCurrencyBindingSource
+        '
+        Me.dtInvoiceDetailsCurrencyBindingSource.DataMember = "dtInvoiceDetailsCurrency"
+        Me.dtInvoiceDetailsCurrencyBindingSource.DataSource = Me.dsInvoiceDetail
+        '
+        'dsInvoiceDetail
+        '
+        Me.dsInvoiceDetail.DataSetName = "dsInvoiceDetail"
+        Me.dsInvoiceDetail.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        '
+        'dtCompanyDetailsBindingSource
+        '
+        Me.dtCompanyDetailsBindingSource.DataMember = "dtCompanyDetails"
+        Me.dtCompanyDetailsBindingSource.DataSource = Me.dsFreight
+        '
+        'dsFreight
+        '
+        Me.dsFreight.DataSetName = "dsFreight"
+        Me.dsFreight.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        '
+        'dtInvoiceCurrencyBindingSource
+        '
+        Me.dtInvoiceCurrencyBindingSource.DataMember = "dtInvoiceCurrency"
+        Me.dtInvoiceCurrencyBindingSource.DataSource = Me.dsInvoice
+        '
+        'dsInvoice
+        '
+        Me.dsInvoice.DataSetName = "dsInvoice"
+        Me.dsInvoice.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        '
+        'dtcreditsBindingSource
+        '
+        Me.dtcreditsBindingSource.DataMember = "dtcredits"
+        Me.dtcreditsBindingSource.DataSource = Me.dsInvoice
+        '
+        'dtDiscountBindingSource
+        '
+        Me.dtDiscountBindingSource.DataMember = "dtDiscount"
+        Me.dtDiscountBindingSource.DataSource = Me.DAccounting
+        '
+        'DAccounting
+        '
+        Me.DAccounting.DataSetName = "DAccounting"
+        Me.DAccounting.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        '
+        'dtCurRateBindingSource
+        '
+        Me.dtCurRateBindingSource.DataMember = "dtCurRate"
+        Me.dtCurRateBindingSource.DataSource = Me.dsInvoiceDetail
+        '
+        'DtTaxes1BindingSource1
+        '
+        Me.DtTaxes1BindingSource1.DataMember = "dtTaxes1"
+        Me.DtTaxes1BindingSource1.DataSource = Me.dsInvoice
+        '
+        'DtContainersBindingSource
+        '
+        Me.DtContainersBindingSource.DataMember = "dtContainers"
+        Me.DtContainersBindingSource.DataSource = Me.DsReports
+        '
+        'DsReports
+        '
+        Me.DsReports.DataSetName = "dsReports"
+        Me.DsReports.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        '
+        'DtCurRateBindingSource1
+        '
+        Me.DtCurRateBindingSource1.DataMember = "dtCurRate"
+        Me.DtCurRateBindingSource1.DataSource = Me.dsInvoiceDetail
+        '
+        'DtBankNameBindingSource
+        '
+        Me.DtBankNameBindingSource.DataMember = "dtBankName"
+        Me.DtBankNameBindingSource.DataSource = Me.DAccounting
+        '
+        'DtCurrencyBindingSource
+        '
+        Me.DtCurrencyBindingSource.DataMember = "dtCurrency"
+        Me.DtCurrencyBindingSource.DataSource = Me.dsFreight
+        '
+        'DtPackageItemsBindingSource
+        '
+        Me.DtPackageItemsBindingSource.DataMember = "dtPackageItems"
+        Me.DtPackageItemsBindingSource.DataSource = Me.dsFreight
+        '
+        'DtLeviesBindingSource
+        '
+        Me.DtLeviesBindingSource.DataMember = "dtLevies"
+        Me.DtLeviesBindingSource.DataSource = Me.dsInvoice
+        '
+        'DtTaxes1BindingSource
+        '
+        Me.DtTaxes1BindingSource.DataMember = "dtTaxes1"
+        Me.DtTaxes1BindingSource.DataSource = GetType(FreightUI.dsInvoice)
+        '
+        'MySqlDataAdapter1
+        '
+        Me.MySqlDataAdapter1.DeleteCommand = Nothing
+        Me.MySqlDataAdapter1.InsertCommand = Nothing
+        Me.MySqlDataAdapter1.SelectCommand = Nothing
+        Me.MySqlDataAdapter1.UpdateCommand = Nothing
+        '
+        'ReportViewer1
+        '
+        Me.ReportViewer1.Dock = System.Windows.Forms.DockStyle.Fill
+        ReportDataSource1.Name = "dsInvoiceDetail_dtInvoiceDetailsCurrency"
+        ReportDataSource1.Value = Me.dtInvoiceDetailsCurrencyBindingSource
+        ReportDataSource2.Name = "dsFreight_dtCompanyDetails"
+        ReportDataSource2.Value = Me.dtCompanyDetailsBindingSource
+        ReportDataSource3.Name = "dsInvoice_dtInvoiceCurrency"
+        ReportDataSource3.Value = Me.dtInvoiceCurrencyBindingSource
+        ReportDataSource4.Name = "dsInvoice_dtcredits"
+        ReportDataSource4.Value = Me.dtcreditsBindingSource
+        ReportDataSource5.Name = "DAccounting_dtDiscount"
+        ReportDataSource5.Value = Me.dtDiscountBindingSource
+        ReportDataSource6.Name = "dsInvoiceDetail_dtCurRate"
+        ReportDataSource6.Value = Me.dtCurRateBindingSource
+        ReportDataSource7.Name = "dsTaxes"
+        ReportDataSource7.Value = Me.DtTaxes1BindingSource
+        ReportDataSource8.Name = "dsContainers"
+        ReportDataSource8.Value = Me.dsReportsBindingSource
+        ReportDataSource9.Name = "dsInvoicedetail_dtcurate"
+        ReportDataSource9.Value = Me.dsInvoiceDetailBindingSource
+        ReportDataSource10.Name = "DAccounting_dtBankName"
+        ReportDataSource10.Value = Me.DAccountingBindingSource
+        ReportDataSource11.Name = "dsFreight_dtCurrency"
+        ReportDataSource11.Value = Me.dsFreightBindingSource
+        ReportDataSource12.Name = "dsFreight_dtPackageItems"
+        ReportDataSource12.Value = Me.dsFreightBindingSource
+        ReportDataSource13.Name = "dsLevies"
+        ReportDataSource13.Value = Me.DtLeviesBindingSource
+        ReportDataSource14.Name = "dsTransportDest"
+        ReportDataSource14.Value = Me.DtBulkInvoiceDestinationBindingSource1
+        ReportDataSource15.Name = "dtInvoiceBreakdown"
+        ReportDataSource15.Value = Me.DtInvoiceBreakdownBindingSource1
+        Me.ReportViewer1.LocalReport.DataSources.Add(ReportDataSource1)
+        Me.ReportViewer1.LocalReport.DataSources.Add(ReportDataSource2)
+        Me.ReportViewer1.LocalReport.DataSources.Add(ReportDataSource3)
+        Me.ReportViewer1.LocalReport.DataSources.Add(ReportDataSource4)
+        Me.ReportViewer1.LocalReport.DataSources.Add(ReportDataSource5)
+        Me.ReportViewer1.LocalReport.DataSources.Add(ReportDataSource6)
+        Me.ReportViewer1.LocalReport.DataSources.Add(ReportDataSource7)
+        Me.ReportViewer1.LocalReport.DataSources.Add(ReportDataSource8)
+        Me.ReportViewer1.LocalReport.DataSources.Add(ReportDataSource9)
+        Me.ReportViewer1.LocalReport.DataSources.Add(ReportDataSource10)
+        Me.ReportViewer1.LocalReport.DataSources.Add(ReportDataSource11)
+        Me.ReportViewer1.LocalReport.DataSources.Add(ReportDataSource12)
+        Me.ReportViewer1.LocalReport.DataSources.Add(ReportDataSource13)
+        Me.ReportViewer1.LocalReport.DataSources.Add(ReportDataSource14)
+        Me.ReportViewer1.LocalReport.DataSources.Add(ReportDataSource15)
+        Me.ReportViewer1.LocalReport.ReportEmbeddedResource = "FreightUI.rptInvoiceCurrencyTransportBulk.rdlc"
+        Me.ReportViewer1.Location = New System.Drawing.Point(0, 0)
+        Me.ReportViewer1.Name = "ReportViewer1"
+        Me.ReportViewer1.Size = New System.Drawing.Size(796, 456)
+        Me.ReportViewer1.TabIndex = 0
+        '
+        'dsReportsBindingSource
+        '
+        Me.dsReportsBindingSource.DataMember = "dsReports"
+        '
+        'dsInvoiceDetailBindingSource
+        '
+        Me.dsInvoiceDetailBindingSource.DataMember = "dsInvoiceDetail"
+        '
+        'DAccountingBindingSource
+        '
+        Me.DAccountingBindingSource.DataMember = "DAccounting"
+        '
+        'dsFreightBindingSource
+        '
+        Me.dsFreightBindingSource.DataMember = "dsFreight"
+        '
+        'dtBulkInvoiceDestinationBindingSource
+        '
+        Me.dtBulkInvoiceDestinationBindingSource.DataMember = "dtBulkInvoiceDestination"
+        Me.dtBulkInvoiceDestinationBindingSource.DataSource = Me.dsInvoiceDetail
+        '
+        'dtInvoiceBreakdownBindingSource
+        '
+        Me.dtInvoiceBreakdownBindingSource.DataMember = "dtInvoiceBreakdown"
+        Me.dtInvoiceBreakdownBindingSource.DataSource = Me.dsInvoiceDetail
+        '
+        'DtBulkInvoiceDestinationBindingSource1
+        '
+        Me.DtBulkInvoiceDestinationBindingSource1.DataMember = "dtBulkInvoiceDestination"
+        Me.DtBulkInvoiceDestinationBindingSource1.DataSource = Me.dsInvoiceDetail
+        '
+        'DtInvoiceBreakdownBindingSource1
+        '
+        Me.DtInvoiceBreakdownBindingSource1.DataMember = "dtInvoiceBreakdown"
+        Me.DtInvoiceBreakdownBindingSource1.DataSource = Me.dsInvoiceDetail
+        '
+        'UIInvoiceCurrencyTransportBulk
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(796, 456)
+        Me.Controls.Add(Me.ReportViewer1)
+        Me.Name = "UIInvoiceCurrencyTransportBulk"
+        Me.Text = "Invoice Multi-Currency"
+        CType(Me.dtInvoiceDetailsCurrencyBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.dsInvoiceDetail, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.dtCompanyDetailsBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.dsFreight, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.dtInvoiceCurrencyBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.dsInvoice, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.dtcreditsBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.dtDiscountBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DAccounting, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.dtCurRateBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DtTaxes1BindingSource1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DtContainersBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DsReports, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DtCurRateBindingSource1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DtBankNameBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DtCurrencyBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DtPackageItemsBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DtLeviesBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DtTaxes1BindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.dsReportsBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.dsInvoiceDetailBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DAccountingBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.dsFreightBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.dtBulkInvoiceDestinationBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.dtInvoiceBreakdownBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DtBulkInvoiceDestinationBindingSource1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DtInvoiceBreakdownBindingSource1, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+
+    End Sub
+
+    Private WithEvents MySqlDataAdapter1 As MySql.Data.MySqlClient.MySqlDataAdapter
+    Friend WithEvents ReportViewer1 As Microsoft.Reporting.WinForms.ReportViewer
+
+    Friend WithEvents dtInvoiceDetailsCurrencyBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents dsInvoiceDetail As FreightUI.dsInvoiceDetail
+    Friend WithEvents dtCompanyDetailsBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents dsFreight As FreightUI.dsFreight
+    Friend WithEvents dtInvoiceCurrencyBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents dsInvoice As FreightUI.dsInvoice
+    Friend WithEvents dtcreditsBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents dtDiscountBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents DAccounting As FreightUI.DAccounting
+    Friend WithEvents dtCurRateBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents DtTaxes1BindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents DtContainersBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents DsReports As FreightUI.dsReports
+    Friend WithEvents DtCurRateBindingSource1 As System.Windows.Forms.BindingSource
+    Friend WithEvents DtTaxes1BindingSource1 As System.Windows.Forms.BindingSource
+    Friend WithEvents DtBankNameBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents DtCurrencyBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents DtPackageItemsBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents DtLeviesBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents dsReportsBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents dsInvoiceDetailBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents DAccountingBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents dsFreightBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents dtBulkInvoiceDestinationBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents dtInvoiceBreakdownBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents DtBulkInvoiceDestinationBindingSource1 As System.Windows.Forms.BindingSource
+    Friend WithEvents DtInvoiceBreakdownBindingSource1 As System.Windows.Forms.BindingSource
+End Class

@@ -1,0 +1,105 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class UIInvoicePaymentCurrency
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Dim ReportDataSource1 As Microsoft.Reporting.WinForms.ReportDataSource = New Microsoft.Reporting.WinForms.ReportDataSource()
+        Dim ReportDataSource2 As Microsoft.Reporting.WinForms.ReportDataSource = New Microsoft.Reporting.WinForms.ReportDataSource()
+        Me.dtClientPaymentCurrencyBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.dsInvoice = New FreightUI.dsInvoice()
+        Me.dtCompanyDetailsBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.dsFreight = New FreightUI.dsFreight()
+        Me.ReportViewer1 = New Microsoft.Reporting.WinForms.ReportViewer()
+        Me.MySqlDataAdapter1 = New MySql.Data.MySqlClient.MySqlDataAdapter()
+        CType(Me.dtClientPaymentCurrencyBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.dsInvoice, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.dtCompanyDetailsBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.dsFreight, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'dtClientPaymentCurrencyBindingSource
+        '
+        Me.dtClientPaymentCurrencyBindingSource.DataMember = "dtClientPaymentCurrency"
+        Me.dtClientPaymentCurrencyBindingSource.DataSource = Me.dsInvoice
+        '
+        'dsInvoice
+        '
+        Me.dsInvoice.DataSetName = "dsInvoice"
+        Me.dsInvoice.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        '
+        'dtCompanyDetailsBindingSource
+        '
+        Me.dtCompanyDetailsBindingSource.DataMember = "dtCompanyDetails"
+        Me.dtCompanyDetailsBindingSource.DataSource = Me.dsFreight
+        '
+        'dsFreight
+        '
+        Me.dsFreight.DataSetName = "dsFreight"
+        Me.dsFreight.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        '
+        'ReportViewer1
+        '
+        Me.ReportViewer1.AutoScroll = True
+        Me.ReportViewer1.Dock = System.Windows.Forms.DockStyle.Fill
+        ReportDataSource1.Name = "dsInvoice_dtClientPaymentCurrency"
+        ReportDataSource1.Value = Me.dtClientPaymentCurrencyBindingSource
+        ReportDataSource2.Name = "dsFreight_dtCompanyDetails"
+        ReportDataSource2.Value = Me.dtCompanyDetailsBindingSource
+        Me.ReportViewer1.LocalReport.DataSources.Add(ReportDataSource1)
+        Me.ReportViewer1.LocalReport.DataSources.Add(ReportDataSource2)
+        Me.ReportViewer1.LocalReport.ReportEmbeddedResource = "FreightUI.rptInvoicePaymentCurrency.rdlc"
+        Me.ReportViewer1.Location = New System.Drawing.Point(0, 0)
+        Me.ReportViewer1.Name = "ReportViewer1"
+        Me.ReportViewer1.Size = New System.Drawing.Size(876, 495)
+        Me.ReportViewer1.TabIndex = 0
+        '
+        'MySqlDataAdapter1
+        '
+        Me.MySqlDataAdapter1.DeleteCommand = Nothing
+        Me.MySqlDataAdapter1.InsertCommand = Nothing
+        Me.MySqlDataAdapter1.SelectCommand = Nothing
+        Me.MySqlDataAdapter1.UpdateCommand = Nothing
+        '
+        'UIInvoicePaymentCurrency
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(876, 495)
+        Me.Controls.Add(Me.ReportViewer1)
+        Me.Name = "UIInvoicePaymentCurrency"
+        Me.Text = "Invoice Payment Currency"
+        CType(Me.dtClientPaymentCurrencyBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.dsInvoice, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.dtCompanyDetailsBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.dsFreight, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+
+    End Sub
+
+    Friend WithEvents ReportViewer1 As Microsoft.Reporting.WinForms.ReportViewer
+    Friend WithEvents dtClientPaymentCurrencyBindingSource As BindingSource
+    Friend WithEvents dsInvoice As dsInvoice
+    Friend WithEvents dtCompanyDetailsBindingSource As BindingSource
+    Friend WithEvents dsFreight As dsFreight
+    Private WithEvents MySqlDataAdapter1 As MySql.Data.MySqlClient.MySqlDataAdapter
+End Class

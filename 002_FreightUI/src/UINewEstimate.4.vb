@@ -1,0 +1,411 @@
+Imports ComponentFactory.Krypton.Toolkit
+Imports System.Deployment
+Imports LansaVex
+Partial Public Class UINewEstimate
+    Inherits System.Windows.Forms.Form
+
+    ''' <summary>
+    ''' Applies the editor fields to the list. If the chosen charge is already listed, that row is
+    ''' updated; otherwise the row first selected (oldChargeID) is overwritten with the new charge.
+    ''' If neither matches, the built item is dropped and only the totals are recalculated.
+    ''' </summary>
+    Private Sub updatedetail()
+        'this sub updates record when edit button is pressed
+        If chkbxIncl.Checked = True Then
+            inc_calc_Levy(txtAmount.Text)
+            inc_calc_tax(CDec(txtAmount.Text) + totLevy)
+        Else
+            calc_Levy(txtAmount.Text)
+            calc_tax(CDec(txtAmount.Text) + totLevy)
+        End If
+
+        ' This subitem layout is shared with addestimatedetails, lvResults_Click and
+        ' btnFinalOK_Click: 0 description, 1 amount, 2 levy, 3 tax, 4 total, 5 client, 6 house, 7
+        ' charge id, 8 charge type, 9 tax table id, 10 estimate detail id, 11 details.
+        Dim FindListView As New ListViewItem(cboChargeDescription.Text)
+        With FindListView.SubItems
+            .Add(txtAmount.Text)
+            .Add(totLevy)
+            .Add(tottax)
+            ' Levy is worked out first because tax is charged on amount plus levy. For example,
+            ' 100 with a 2% levy and 16% tax gives 2 + 16.32, for a total of 118.32.
+            .Add(CStr(CDbl(CDec(txtAmount.Text) + tottax) + totLevy))
+            .Add(ClientID)
+            .Add(hseID)
+            .Add(lblChargeId.Text)
+            .Add(chargetype)
+            .Add(taxTableID)
+            .Add(0)
+            .Add(txtDetails.Text)
+        End With
+
+        'check if the item already exists in the listview and if it does 
+        'check if it is what is being edited
+        If ItemExist(FindListView) Then
+            'if it is the same item update it
+            FindListView.SubItems(1).Text = CStr(CDec(txtAmount.Text))
+            'recalculate tax
+            If chkbxIncl.Checked = True Then
+                inc_calc_Levy(FindListView.SubItems(1).Text)
+                inc_calc_tax(CDec(FindListView.SubItems(1).Text) + totLevy)
+            Else
+                calc_Levy(FindListView.SubItems(1).Text)
+                calc_tax(CDec(FindListView.SubItems(1).Text) + totLevy)
+            End If
+
+            FindListView.SubItems(4).Text = CStr(CDbl(CDec(FindListView.SubItems(1).Text) + tottax) + totLevy)
+            FindListView.SubItems(2).Text = CStr(totLevy)
+            FindListView.SubItems(3).Text = CStr(tottax)
+            FindListView.SubItems(7).Text = lblChargeId.Text
+            FindListView.SubItems(9).Text = taxTableID
+            FindListView.SubItems(10).Text = lblestimatedetailID.Text
+            FindListView.SubItems(11).Text = txtDetails.Text
+
+
+        ElseIf CurrentItem(FindListView) Then
+            'if it is not the same item check charge id of new item against other items
+            'if its not the same like any current item replace it with new items
+            If chkbxIncl.Checked = True Then
+                ' calc_Inclusive_Amt resets levy and tax, so it must run first. calc_Levy must
+                ' then run before calc_tax, whose base includes totLevy.
+                calc_Inclusive_Amt(txtAmount.Text)
+                calc_Levy(TotalInclusiveAmount)
+                calc_tax(TotalInclusiveAmount + totLevy)
+            Else
+                calc_Levy(txtAmount.Text)
+                calc_tax(CDec(txtAmount.Text) + totLevy)
+            End If
+            If chkbxIncl.Checked = False Then
+                expAmount = txtAmount.Text
+            Else
+                ' The net amount is kept to 3 places for the tax working but shown and saved to 2.
+                expAmount = Math.Round(TotalInclusiveAmount, 2)
+            End If
+            FindListView.SubItems(0).Text = cboChargeDescription.Text
+            FindListView.SubItems(1).Text = CStr(expAmount)
+            FindListView.SubItems(2).Text = CStr(totLevy)
+            FindListView.SubItems(3).Text = CStr(tottax)
+            FindListView.SubItems(4).Text = CStr(CDbl(expAmount + tottax) + totLevy)
+            FindListView.SubItems(7).Text = lblChargeId.Text
+            FindListView.SubItems(9).Text = taxTableID
+            FindListView.SubItems(10).Text = lblestimatedetailID.Text
+            FindListView.SubItems(11).Text = txtDetails.Text
+        End If
+        calc_total_amounttax()
+    End Sub
+    ''' <summary>
+    ''' Turns a tax-inclusive amount back into its net amount, using the entries of the tax table
+    ''' taxTableID. The result is left in TotalInclusiveAmount.
+    ''' </summary>
+    Private Sub calc_Inclusive_Amt(ByVal amt As Decimal)
+        Try
+            ' Assigning Nothing to these numeric fields sets them to zero. Any failure below,
+            ' including no charge being selected, is swallowed and leaves TotalInclusiveAmount at
+            ' 0.
+            tottax = Nothing
+            totLevy = Nothing
+            TotalInclusiveAmount = Nothing
+            Dim charge As Decimal = 0 'holds the percentage of non levy tax rates
+            Dim levy As Decimal = 0 'holds the percentage of levy tax rates
+            Dim aTaxTableEntry As New taxTableEntry(0, "", Nothing, 0, Nothing, Nothing, False)
+            aTaxTableEntry.taxTable = New taxtable(taxTableID, "", Nothing)
+            Dim FindarayTaxTableEntry As ArrayList = aTaxTableEntry.selecttaxTableEntry
+            ' The divisor below is (1 + tax)(1 + levy), since tax is charged on amount plus levy.
+            ' With tax 0.16 and levy 0.02, 118.32 / 1.1832 = 100.000.
+            For Each anitem As taxTableEntry In FindarayTaxTableEntry
+                'calculate the tax for the tax item
+                Dim acharge As charge = New charge(CType(Me.cboChargeDescription.SelectedItem, charge).chargeid, "", "", 0, 0, Nothing, 0, New taxtable(taxTableID, "", Nothing), Nothing, Nothing, Nothing, "", "", Nothing, 0, Nothing, "", False, Nothing)
+                ' When the tax table id is 0, every entry's rate is zeroed, so the divisor is 1
+                ' and the amount passes through unchanged.
+                If acharge.taxTable.taxTableID = 0 Then
+                    anitem.taxValue = 0
+                End If
+                If anitem.Levy = True Then
+                    'this is a levy and is hence to be added together and charged
+                    levy += anitem.taxValue
+                End If
+                If anitem.Levy = False Then
+                    charge += anitem.taxValue
+                End If
+            Next
+            'calculate the total inclusive amount
+            TotalInclusiveAmount = Math.Round(amt / (1 + charge + levy * charge + levy), 3)
+
+        Catch ex As Exception
+        End Try
+    End Sub
+    ''' <summary>
+    ''' Finds the row first selected for editing by its original charge id. Through ByRef, lstT
+    ''' becomes that row, so later writes change it in place.
+    ''' </summary>
+    Private Function CurrentItem(ByRef lstT As ListViewItem) As Boolean
+        For Each lvtt As ListViewItem In lvResults.Items
+            If CDbl(lvtt.SubItems(7).Text) = oldChargeID Then
+                lstT = lvtt
+                Return True
+            End If
+        Next
+        Return False
+    End Function
+    ''' <summary>
+    ''' Adds the editor's charge as a new row. If that charge is already listed and the user agrees,
+    ''' the typed amount is added onto the existing row instead.
+    ''' </summary>
+    Private Sub addestimatedetails()
+        'add new item
+        If chkbxIncl.Checked = True Then
+            calc_Inclusive_Amt(txtAmount.Text)
+            calc_Levy(TotalInclusiveAmount)
+            calc_tax(TotalInclusiveAmount + totLevy)
+        Else
+            calc_Levy(txtAmount.Text)
+            calc_tax(CDec(txtAmount.Text) + totLevy)
+        End If
+
+        If chkbxIncl.Checked = False Then
+            expAmount = txtAmount.Text
+        Else
+            expAmount = Math.Round(TotalInclusiveAmount, 2)
+        End If
+
+        ' Same subitem layout as in updatedetail. Subitem 10 stays 0 until the row is saved as an
+        ' estimate detail.
+        Dim FindListView As New ListViewItem(cboChargeDescription.Text)
+        With FindListView.SubItems
+            .Add(expAmount)
+            .Add(totLevy)
+            .Add(tottax)
+            .Add(CStr(CDbl(expAmount + tottax) + totLevy))
+            .Add(ClientID)
+            .Add(hseID)
+            .Add(lblChargeId.Text)
+            .Add(chargetype)
+            .Add(taxTableID)
+            .Add(0)
+            .Add(txtDetails.Text)
+        End With
+
+        If ItemExist(FindListView) Then
+            'if it is the same item then dont bother just update totals
+
+            If MessageBox.Show(FindListView.SubItems(0).Text & " Aready Exist" & vbCrLf & "Do you wish to add to it", "Item Exist", MessageBoxButtons.YesNo) = System.Windows.Forms.DialogResult.Yes Then
+                ' The typed amount is added to the row's current amount, and levy and tax are
+                ' worked out again on the sum. Answering No leaves the row as it was.
+                FindListView.SubItems(1).Text = CDec(txtAmount.Text) + CDec(FindListView.SubItems(1).Text)
+
+                'recalculate tax
+                If chkbxIncl.Checked = True Then
+                    inc_calc_Levy(FindListView.SubItems(1).Text)
+                    inc_calc_tax(CDec(FindListView.SubItems(1).Text) + totLevy)
+                Else
+                    calc_Levy(FindListView.SubItems(1).Text)
+                    calc_tax(CDec(FindListView.SubItems(1).Text) + totLevy)
+                End If
+
+                FindListView.SubItems(2).Text = CStr(totLevy)
+                FindListView.SubItems(4).Text = CStr(CDbl(CDec(FindListView.SubItems(1).Text) + tottax) + totLevy)
+                FindListView.SubItems(3).Text = CStr(tottax)
+                FindListView.SubItems(7).Text = lblChargeId.Text
+                FindListView.SubItems(11).Text = txtDetails.Text
+            End If
+        Else
+            'if it doesn't exist then add it to the list
+            lvResults.Items.Add(FindListView)
+        End If
+
+        calc_total_amounttax()
+    End Sub
+    ''' <summary>
+    ''' Closes the form, with deleteexist set, when estimate details already exist for this client
+    ''' and house.
+    ''' </summary>
+    Private Sub estimate()
+        Dim myEstimateDetail As New estimatedetail(0, 0, 0, 0, Nothing, Nothing, 1, "", 0, Nothing)
+        Dim myarraym As ArrayList = myEstimateDetail.selectestimatedetail(ClientID, hseID, 1)
+        If myarraym.Count() > 0 Then
+            MsgBox("An estimate exists for this house", MsgBoxStyle.Critical, "Estimate Exists")
+            deleteexist = True
+            Me.Close()
+        End If
+
+    End Sub
+    ''' <summary>
+    ''' Matches rows by the exact text of the charge id. Through ByRef, lstT becomes the matching
+    ''' row, so the caller edits the listed row and not the new item.
+    ''' </summary>
+    Private Function ItemExist(ByRef lstT As ListViewItem) As Boolean
+
+        ' this function checks wether the same item exists in the listview(incoive list)
+        For Each lv As ListViewItem In lvResults.Items
+            If lv.SubItems(7).Text = lblChargeId.Text Then
+                lstT = lv
+                Return True
+            End If
+        Next
+
+        Return False
+    End Function
+    Private Sub cboChargeDescription_SelectionChangeCommitted(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboChargeDescription.SelectionChangeCommitted
+        Dim mycharge As New charge(CType(cboChargeDescription.SelectedItem, charge).chargeid, "", CType(cboChargeDescription.SelectedItem, charge).type, 0, 0, Nothing, 0, Nothing, Nothing, Nothing, Nothing, "", "", Nothing, 0, Nothing, "", False, Nothing)
+        lblChargeId.Text = mycharge.chargeid
+        chargetype = mycharge.type
+    End Sub
+    Private Sub btnDelete_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnDelete.Click
+        Try
+
+            ' The button's caption holds the mode: "&Cancel" leaves the editor, and "&Delete"
+            ' removes the selected row.
+            If btnDelete.Text = "&Cancel" Then
+                pnlCharges.Enabled = False
+                lvResults.Enabled = True
+                btnAdd.Text = "&Add"
+            ElseIf btnDelete.Text = "&Delete" Then
+                ' Only an edited row has a stored estimate detail to delete. A failure while
+                ' deleting it is swallowed.
+                If edit = True Then
+                    If MsgBox("Are you sure you want to delete the selected record", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Deletion Confirmation") = vbYes Then
+
+                        Try
+                            Dim myestdetail As New estimatedetail(lblestimatedetailID.Text, 0, 0, 0, Nothing, Nothing, 1, "", 0, Nothing)
+                            If myestdetail.deleteestimatedetail() = 1 Then
+                                MsgBox("Deleted", MsgBoxStyle.Information, "")
+                            End If
+                        Catch ex As Exception
+                        End Try
+
+                    End If
+                End If
+                ' With no row selected this throws, and the outer Catch ends the handler silently.
+                lvResults.SelectedItems(0).Remove()
+
+                calc_total_amounttax()
+                btnAdd.Text = "&Add"
+                pnlCharges.Enabled = False
+                btnDelete.Text = "&Cancel"
+            End If
+        Catch ex As Exception
+
+        End Try
+    End Sub
+    Private Sub lvResults_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles lvResults.Click
+        btnDelete.Text = "&Delete"
+        btnAdd.Text = "&Edit"
+        With lvResults.SelectedItems(0)
+            cboChargeDescription.Text = .SubItems(0).Text
+            txtAmount.Text = .SubItems(1).Text
+            lblestimatedetailID.Text = .SubItems(10).Text
+            lblChargeId.Text = .SubItems(7).Text
+            ' Remembered so CurrentItem can still find this row if the user picks another charge
+            ' before pressing Edit.
+            oldChargeID = .SubItems(7).Text
+            hseID = .SubItems(6).Text
+            txtDetails.Text = .SubItems(11).Text
+
+        End With
+    End Sub
+    Private Sub btnFinalOK_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnFinalOK.Click
+        ' Any exception ends the handler silently. Rows already written stay written and the form
+        ' stays open.
+        Try
+            ' The caption decides between saving and updating. Both write the estimate header with
+            ' editestimate for EstimateID.
+            If btnFinalOK.Text = "&Save Estimate" Then
+
+
+                If txtTotalInvoiceAmount.Text = "" Then
+                    MsgBox("Please enter invoice details", MsgBoxStyle.OkOnly, "Details Needed")
+                Else
+                    Dim myestimatedetail As New estimatedetail(0, 0, 0, 0, Nothing, Nothing, 1, "", 0, Nothing)
+                    Dim myestimate As New estimate(0, 0, Nothing, Nothing, Nothing, #12:00:00 AM#, "", 0, 0, 0, 0, Nothing, #12:00:00 AM#, "", #12:00:00 AM#, #12:00:00 AM#, False, "", "", False)
+                    With myestimate
+                        .estimatedate = dtpInvoiceDate.Value
+                        .estimateamount = CDec(txtTotalInvoiceAmount.Text)
+                        .notes = txtNotes.Text
+                        .estimateid = EstimateID
+                        .totaltax = txtInvoiceTax.Text
+                        .TotalLevy = CDec(txtLevy.Text)
+                        .ValidityDate = dtpValidityDate.Value
+                        .EstimateNumber = txtInvoiceNumber.Text
+
+                        .editestimate()
+                    End With
+                    ' One estimatedetail object is reused for every row, with its fields
+                    ' overwritten on each pass. estimatedetailid stays 0 here, and each row goes
+                    ' through addestimatedetail.
+                    For inc As Short = 0 To lvResults.Items.Count - 1
+                        With myestimatedetail
+                            .estimate = myestimate
+                            .chargeamount = lvResults.Items(inc).SubItems(1).Text
+                            .ChargeLevy = lvResults.Items(inc).SubItems(2).Text
+                            .chargetax = lvResults.Items(inc).SubItems(3).Text
+                            .mycharge = New charge(lvResults.Items(inc).SubItems(7).Text, lvResults.Items(inc).SubItems(0).Text, lvResults.Items(inc).SubItems(8).Text, 0, 0, Nothing, 0, New taxtable(lvResults.Items(inc).SubItems(9).Text, "", Nothing), Nothing, Nothing, Nothing, "", "", Nothing, 0, Nothing, "", False, Nothing)
+                            .ChargeDescription = lvResults.Items(inc).SubItems(11).Text
+                            .addestimatedetail()
+                        End With
+
+                    Next inc
+
+                    If lvPortCallDischarge.Visible = True Then
+                        PortCallEstimate()
+                    End If
+                    Me.Close()
+                End If
+            ElseIf btnFinalOK.Text = "&Update Estimate" Then
+                Dim myestimatedetail As New estimatedetail(0, 0, 0, 0, Nothing, Nothing, 1, "", 0, Nothing)
+                Dim myestimate As New estimate(0, 0, Nothing, Nothing, Nothing, #12:00:00 AM#, "", 0, 0, 0, 0, Nothing, #12:00:00 AM#, "", #12:00:00 AM#, #12:00:00 AM#, False, "", "", False)
+                With myestimate
+                    .estimatedate = dtpInvoiceDate.Value
+                    .estimateamount = CDec(txtTotalInvoiceAmount.Text)
+                    .notes = txtNotes.Text
+                    .estimateid = EstimateID
+                    .totaltax = CDec(txtInvoiceTax.Text)
+                    .TotalLevy = CDec(txtLevy.Text)
+                    .ValidityDate = dtpValidityDate.Value
+                    .EstimateNumber = txtInvoiceNumber.Text
+
+                    .editestimate()
+                End With
+                ' Each row is written back with editestimatedetail, using the stored detail id in
+                ' subitem 10.
+                For inc As Short = 0 To lvResults.Items.Count - 1
+                    With myestimatedetail
+                        .estimate = myestimate
+                        .chargeamount = lvResults.Items(inc).SubItems(1).Text
+                        .ChargeLevy = lvResults.Items(inc).SubItems(2).Text
+                        .chargetax = lvResults.Items(inc).SubItems(3).Text
+                        .mycharge = New charge(lvResults.Items(inc).SubItems(7).Text, lvResults.Items(inc).SubItems(0).Text, lvResults.Items(inc).SubItems(8).Text, 0, 0, Nothing, 0, New taxtable(lvResults.Items(inc).SubItems(9).Text, "", Nothing), Nothing, Nothing, Nothing, "", "", Nothing, 0, Nothing, "", False, Nothing)
+                        .estimatedetailid = lvResults.Items(inc).SubItems(10).Text
+                        .ChargeDescription = lvResults.Items(inc).SubItems(11).Text
+                        .editestimatedetail()
+                    End With
+
+                Next inc
+
+
+                If lvPortCallDischarge.Visible = True Then
+                    PortCallEstimate()
+                End If
+
+                Me.Close()
+            End If
+        Catch ex As Exception
+        End Try
+    End Sub
+    Private Sub lvResults_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles lvResults.KeyUp
+        If e.KeyCode = Keys.Delete Then
+            ' This goes through the button handler, so the button's current caption decides what
+            ' the Delete key does.
+            btnDelete_Click(sender, e)
+        End If
+        ' The arrow keys change the selection, so the editor is reloaded to follow it.
+        If e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down Then
+            lvResults_Click(sender, e)
+        End If
+    End Sub
+    Private Sub txtAmount_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtAmount.KeyUp
+        ' Enter in the amount box acts like pressing Add or Edit.
+        If e.KeyCode = Keys.Enter Then
+            btnAdd_Click(sender, e)
+        End If
+    End Sub
+End Class

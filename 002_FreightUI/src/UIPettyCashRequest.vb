@@ -1,0 +1,87 @@
+Imports BrightIdeasSoftware
+Imports LansaVex
+
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Public Class UIPettyCashRequest
+    Inherits System.Windows.Forms.Form
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    ''' <summary>
+    ''' This is an ObjectListView: its rows come from model objects through the OLVColumn
+    ''' definitions below. The plain ListView fields are instead filled item by item.
+    ''' </summary>
+    Friend WithEvents lvAccountsCur As BrightIdeasSoftware.ObjectListView
+    Friend WithEvents OlvColumn1 As BrightIdeasSoftware.OLVColumn
+    Friend WithEvents OlvColumn15 As BrightIdeasSoftware.OLVColumn
+    Friend WithEvents OlvColumn16 As BrightIdeasSoftware.OLVColumn
+    Friend WithEvents OlvColumn2 As BrightIdeasSoftware.OLVColumn
+    Friend WithEvents OlvColumn3 As BrightIdeasSoftware.OLVColumn
+    Friend WithEvents OlvColumn5 As BrightIdeasSoftware.OLVColumn
+    Friend WithEvents OlvColumn6 As BrightIdeasSoftware.OLVColumn
+    Friend WithEvents OlvColumn7 As BrightIdeasSoftware.OLVColumn
+    Friend WithEvents OlvColumn4 As BrightIdeasSoftware.OLVColumn
+    Friend WithEvents pnlTransferFrom As System.Windows.Forms.Panel
+    Friend WithEvents cboCashTransfer As Stimulsoft.Controls.StiComboBox
+    Friend WithEvents pnlCashInHand As System.Windows.Forms.Panel
+    Friend WithEvents Label26 As System.Windows.Forms.Label
+    Friend WithEvents lblCashInHand As System.Windows.Forms.Label
+    Friend WithEvents pnlCheque As System.Windows.Forms.Panel
+    Friend WithEvents txtChequeNo As MaskedTextBox.MaskedTextBox
+    Friend WithEvents cboCashBank As Stimulsoft.Controls.StiComboBox
+    Friend WithEvents Label27 As System.Windows.Forms.Label
+    Friend WithEvents lblCashTransfer As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents OlvColumn8 As BrightIdeasSoftware.OLVColumn
+    Friend WithEvents btnRefreshList As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents OlvColumn9 As BrightIdeasSoftware.OLVColumn
+    Friend WithEvents OlvColumn10 As BrightIdeasSoftware.OLVColumn
+    Friend WithEvents cboHouseBL As Stimulsoft.Controls.StiComboBox
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents pnlDatePaid As System.Windows.Forms.Panel
+
+    Private oldamount As Decimal
+
+    Private omid As Integer
+
+    Private expenseid As Integer
+    Private billid As Integer
+    Private vendorid As Integer
+    ''' <summary>
+    ''' A Char holds exactly one UTF-16 character. Converting a longer string with CChar keeps only
+    ''' its first character, so two codes that share a first letter would become the same value
+    ''' here.
+    ''' </summary>
+    Private vendortype As Char
+    ''' <summary>
+    ''' In VB.NET one As clause types every name before it, so all four of these are Short, not just
+    ''' chrgID. A Short holds -32768 to 32767, so narrowing an Integer value such as 40000 into any
+    ''' of them raises an OverflowException.
+    ''' </summary>
+    Private accId As Short
+    Private accItemId As Short
+
+    ' Accounts variables 
+    ''' <summary>
+    ''' All four are Date. Until assigned, each holds Date.MinValue rather than Nothing, so a
+    ''' comparison against an unset field still runs and compares against that minimum.
+    ''' </summary>
+    Private da, da1, da2, todayDate As Date
+
+    ''' <summary>
+    ''' This is a reference field, so it is Nothing until assigned, and member access before then
+    ''' throws a NullReferenceException.
+    ''' </summary>
+    Private recpnt As employee
+
+    Private destID As Integer
+    Private vendorName As String
+
+    Private bankid As Short
+    Private chequeNo As String
+    Private origID As String
+
+    Private CurrencyId As Integer
+
+
+End Class

@@ -1,0 +1,6 @@
+''' <summary>
+''' This form holds no code. It shows only its empty designer layout.
+''' </summary>
+Public Class UIReadyForBilling
+
+End Class

@@ -1,0 +1,794 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class UITransferAdminCommisionFee
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(UITransferAdminCommisionFee))
+        Me.lblAmountDue = New System.Windows.Forms.Label()
+        Me.GroupBox1 = New System.Windows.Forms.GroupBox()
+        Me.pnlMain = New System.Windows.Forms.Panel()
+        Me.GroupBox2 = New System.Windows.Forms.GroupBox()
+        Me.pnlLocalConvert = New System.Windows.Forms.Panel()
+        Me.lblLocalCurrency = New System.Windows.Forms.Label()
+        Me.lblConvertedAmtDue = New System.Windows.Forms.Label()
+        Me.lblFreightCurrency = New System.Windows.Forms.Label()
+        Me.pnlCheque = New System.Windows.Forms.Panel()
+        Me.lblCurr1 = New System.Windows.Forms.Label()
+        Me.Label6 = New System.Windows.Forms.Label()
+        Me.lblChequeAmount = New System.Windows.Forms.Label()
+        Me.pnlCashInHand = New System.Windows.Forms.Panel()
+        Me.lblCurr2 = New System.Windows.Forms.Label()
+        Me.Label26 = New System.Windows.Forms.Label()
+        Me.lblCashInHand = New System.Windows.Forms.Label()
+        Me.pnlLocalBank = New System.Windows.Forms.Panel()
+        Me.cboCashBank = New Stimulsoft.Controls.StiComboBox()
+        Me.txtChequeNo = New MaskedTextBox.MaskedTextBox()
+        Me.pnlExchangeRate = New System.Windows.Forms.Panel()
+        Me.lnkChangeExchange = New System.Windows.Forms.LinkLabel()
+        Me.lvExchangeRate = New System.Windows.Forms.ListView()
+        Me.ColumnHeader2 = CType(New System.Windows.Forms.ColumnHeader(), System.Windows.Forms.ColumnHeader)
+        Me.ColumnHeader3 = CType(New System.Windows.Forms.ColumnHeader(), System.Windows.Forms.ColumnHeader)
+        Me.lblCurrency = New System.Windows.Forms.Label()
+        Me.cboCashTransfer = New Stimulsoft.Controls.StiComboBox()
+        Me.lblCashTransfer = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
+        Me.pnlAmountDue = New System.Windows.Forms.Panel()
+        Me.lblOldAmountdue = New System.Windows.Forms.Label()
+        Me.Label2 = New System.Windows.Forms.Label()
+        Me.lblClientNo = New System.Windows.Forms.Label()
+        Me.Label17 = New System.Windows.Forms.Label()
+        Me.dtpDatePaid = New System.Windows.Forms.DateTimePicker()
+        Me.Label10 = New System.Windows.Forms.Label()
+        Me.Panel2 = New System.Windows.Forms.Panel()
+        Me.Label19 = New System.Windows.Forms.Label()
+        Me.lblInvoiceAmount = New System.Windows.Forms.Label()
+        Me.pnlAmountpaid = New System.Windows.Forms.Panel()
+        Me.Label4 = New System.Windows.Forms.Label()
+        Me.lblAmountPaid = New System.Windows.Forms.Label()
+        Me.txtAmountPaid = New MaskedTextBox.MaskedTextBox()
+        Me.btnAdd = New Stimulsoft.Controls.StiButton()
+        Me.lblAmtPaid = New System.Windows.Forms.Label()
+        Me.ImageList1 = New System.Windows.Forms.ImageList(Me.components)
+        Me.ErrorProvider1 = New System.Windows.Forms.ErrorProvider(Me.components)
+        Me.Panel1 = New System.Windows.Forms.Panel()
+        Me.Label1 = New System.Windows.Forms.Label()
+        Me.Label3 = New System.Windows.Forms.Label()
+        Me.Label5 = New System.Windows.Forms.Label()
+        Me.Panel3 = New System.Windows.Forms.Panel()
+        Me.Label7 = New System.Windows.Forms.Label()
+        Me.Label8 = New System.Windows.Forms.Label()
+        Me.Label9 = New System.Windows.Forms.Label()
+        Me.Panel4 = New System.Windows.Forms.Panel()
+        Me.StiComboBox1 = New Stimulsoft.Controls.StiComboBox()
+        Me.MaskedTextBox1 = New MaskedTextBox.MaskedTextBox()
+        Me.StiComboBox2 = New Stimulsoft.Controls.StiComboBox()
+        Me.KryptonLabel1 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
+        Me.lblMessage = New System.Windows.Forms.Label()
+        Me.GroupBox1.SuspendLayout()
+        Me.pnlMain.SuspendLayout()
+        Me.GroupBox2.SuspendLayout()
+        Me.pnlLocalConvert.SuspendLayout()
+        Me.pnlCheque.SuspendLayout()
+        Me.pnlCashInHand.SuspendLayout()
+        Me.pnlLocalBank.SuspendLayout()
+        Me.pnlExchangeRate.SuspendLayout()
+        Me.pnlAmountDue.SuspendLayout()
+        Me.Panel2.SuspendLayout()
+        Me.pnlAmountpaid.SuspendLayout()
+        CType(Me.ErrorProvider1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.Panel1.SuspendLayout()
+        Me.Panel3.SuspendLayout()
+        Me.Panel4.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'lblAmountDue
+        '
+        Me.lblAmountDue.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.lblAmountDue.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.lblAmountDue.Font = New System.Drawing.Font("Verdana", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblAmountDue.ForeColor = System.Drawing.Color.Red
+        Me.lblAmountDue.Location = New System.Drawing.Point(59, 22)
+        Me.lblAmountDue.Name = "lblAmountDue"
+        Me.lblAmountDue.Size = New System.Drawing.Size(91, 23)
+        Me.lblAmountDue.TabIndex = 84
+        Me.lblAmountDue.Text = "0"
+        '
+        'GroupBox1
+        '
+        Me.GroupBox1.Controls.Add(Me.pnlMain)
+        Me.GroupBox1.Location = New System.Drawing.Point(2, 4)
+        Me.GroupBox1.Name = "GroupBox1"
+        Me.GroupBox1.Size = New System.Drawing.Size(448, 521)
+        Me.GroupBox1.TabIndex = 85
+        Me.GroupBox1.TabStop = False
+        Me.GroupBox1.Text = "..."
+        '
+        'pnlMain
+        '
+        Me.pnlMain.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.pnlMain.Controls.Add(Me.lblMessage)
+        Me.pnlMain.Controls.Add(Me.Panel1)
+        Me.pnlMain.Controls.Add(Me.Panel3)
+        Me.pnlMain.Controls.Add(Me.Panel4)
+        Me.pnlMain.Controls.Add(Me.StiComboBox2)
+        Me.pnlMain.Controls.Add(Me.KryptonLabel1)
+        Me.pnlMain.Controls.Add(Me.GroupBox2)
+        Me.pnlMain.Controls.Add(Me.pnlCheque)
+        Me.pnlMain.Controls.Add(Me.pnlCashInHand)
+        Me.pnlMain.Controls.Add(Me.pnlLocalBank)
+        Me.pnlMain.Controls.Add(Me.pnlExchangeRate)
+        Me.pnlMain.Controls.Add(Me.lblCurrency)
+        Me.pnlMain.Controls.Add(Me.cboCashTransfer)
+        Me.pnlMain.Controls.Add(Me.lblCashTransfer)
+        Me.pnlMain.Controls.Add(Me.pnlAmountDue)
+        Me.pnlMain.Controls.Add(Me.lblClientNo)
+        Me.pnlMain.Controls.Add(Me.Label17)
+        Me.pnlMain.Controls.Add(Me.dtpDatePaid)
+        Me.pnlMain.Controls.Add(Me.Label10)
+        Me.pnlMain.Controls.Add(Me.Panel2)
+        Me.pnlMain.Controls.Add(Me.pnlAmountpaid)
+        Me.pnlMain.Controls.Add(Me.txtAmountPaid)
+        Me.pnlMain.Controls.Add(Me.btnAdd)
+        Me.pnlMain.Controls.Add(Me.lblAmtPaid)
+        Me.pnlMain.Enabled = False
+        Me.pnlMain.Location = New System.Drawing.Point(6, 14)
+        Me.pnlMain.Name = "pnlMain"
+        Me.pnlMain.Size = New System.Drawing.Size(436, 501)
+        Me.pnlMain.TabIndex = 11
+        '
+        'GroupBox2
+        '
+        Me.GroupBox2.Controls.Add(Me.pnlLocalConvert)
+        Me.GroupBox2.Controls.Add(Me.lblAmountDue)
+        Me.GroupBox2.Controls.Add(Me.lblFreightCurrency)
+        Me.GroupBox2.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.GroupBox2.Location = New System.Drawing.Point(274, 398)
+        Me.GroupBox2.Name = "GroupBox2"
+        Me.GroupBox2.Size = New System.Drawing.Size(156, 98)
+        Me.GroupBox2.TabIndex = 99
+        Me.GroupBox2.TabStop = False
+        Me.GroupBox2.Text = "Freight Due"
+        '
+        'pnlLocalConvert
+        '
+        Me.pnlLocalConvert.Controls.Add(Me.lblLocalCurrency)
+        Me.pnlLocalConvert.Controls.Add(Me.lblConvertedAmtDue)
+        Me.pnlLocalConvert.Location = New System.Drawing.Point(9, 60)
+        Me.pnlLocalConvert.Name = "pnlLocalConvert"
+        Me.pnlLocalConvert.Size = New System.Drawing.Size(145, 30)
+        Me.pnlLocalConvert.TabIndex = 99
+        Me.pnlLocalConvert.Visible = False
+        '
+        'lblLocalCurrency
+        '
+        Me.lblLocalCurrency.AutoSize = True
+        Me.lblLocalCurrency.Location = New System.Drawing.Point(16, 7)
+        Me.lblLocalCurrency.Name = "lblLocalCurrency"
+        Me.lblLocalCurrency.Size = New System.Drawing.Size(11, 16)
+        Me.lblLocalCurrency.TabIndex = 104
+        Me.lblLocalCurrency.Text = "."
+        '
+        'lblConvertedAmtDue
+        '
+        Me.lblConvertedAmtDue.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.lblConvertedAmtDue.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.lblConvertedAmtDue.Font = New System.Drawing.Font("Verdana", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblConvertedAmtDue.ForeColor = System.Drawing.Color.Red
+        Me.lblConvertedAmtDue.Location = New System.Drawing.Point(50, 4)
+        Me.lblConvertedAmtDue.Name = "lblConvertedAmtDue"
+        Me.lblConvertedAmtDue.Size = New System.Drawing.Size(91, 23)
+        Me.lblConvertedAmtDue.TabIndex = 102
+        Me.lblConvertedAmtDue.Text = "0"
+        '
+        'lblFreightCurrency
+        '
+        Me.lblFreightCurrency.AutoSize = True
+        Me.lblFreightCurrency.Location = New System.Drawing.Point(25, 25)
+        Me.lblFreightCurrency.Name = "lblFreightCurrency"
+        Me.lblFreightCurrency.Size = New System.Drawing.Size(11, 16)
+        Me.lblFreightCurrency.TabIndex = 103
+        Me.lblFreightCurrency.Text = "."
+        '
+        'pnlCheque
+        '
+        Me.pnlCheque.Controls.Add(Me.lblCurr1)
+        Me.pnlCheque.Controls.Add(Me.Label6)
+        Me.pnlCheque.Controls.Add(Me.lblChequeAmount)
+        Me.pnlCheque.Location = New System.Drawing.Point(123, 139)
+        Me.pnlCheque.Name = "pnlCheque"
+        Me.pnlCheque.Size = New System.Drawing.Size(179, 29)
+        Me.pnlCheque.TabIndex = 95
+        Me.pnlCheque.Visible = False
+        '
+        'lblCurr1
+        '
+        Me.lblCurr1.AutoSize = True
+        Me.lblCurr1.Location = New System.Drawing.Point(16, 9)
+        Me.lblCurr1.Name = "lblCurr1"
+        Me.lblCurr1.Size = New System.Drawing.Size(10, 13)
+        Me.lblCurr1.TabIndex = 101
+        Me.lblCurr1.Text = "."
+        '
+        'Label6
+        '
+        Me.Label6.AutoSize = True
+        Me.Label6.Location = New System.Drawing.Point(38, 8)
+        Me.Label6.Name = "Label6"
+        Me.Label6.Size = New System.Drawing.Size(29, 13)
+        Me.Label6.TabIndex = 3
+        Me.Label6.Text = "A/C:"
+        '
+        'lblChequeAmount
+        '
+        Me.lblChequeAmount.AutoSize = True
+        Me.lblChequeAmount.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblChequeAmount.ForeColor = System.Drawing.Color.Red
+        Me.lblChequeAmount.Location = New System.Drawing.Point(77, 6)
+        Me.lblChequeAmount.Name = "lblChequeAmount"
+        Me.lblChequeAmount.Size = New System.Drawing.Size(15, 15)
+        Me.lblChequeAmount.TabIndex = 2
+        Me.lblChequeAmount.Text = "0"
+        '
+        'pnlCashInHand
+        '
+        Me.pnlCashInHand.Controls.Add(Me.lblCurr2)
+        Me.pnlCashInHand.Controls.Add(Me.Label26)
+        Me.pnlCashInHand.Controls.Add(Me.lblCashInHand)
+        Me.pnlCashInHand.Location = New System.Drawing.Point(101, 142)
+        Me.pnlCashInHand.Name = "pnlCashInHand"
+        Me.pnlCashInHand.Size = New System.Drawing.Size(202, 26)
+        Me.pnlCashInHand.TabIndex = 94
+        Me.pnlCashInHand.Visible = False
+        '
+        'lblCurr2
+        '
+        Me.lblCurr2.AutoSize = True
+        Me.lblCurr2.Location = New System.Drawing.Point(30, 6)
+        Me.lblCurr2.Name = "lblCurr2"
+        Me.lblCurr2.Size = New System.Drawing.Size(10, 13)
+        Me.lblCurr2.TabIndex = 102
+        Me.lblCurr2.Text = "."
+        '
+        'Label26
+        '
+        Me.Label26.AutoSize = True
+        Me.Label26.Location = New System.Drawing.Point(48, 7)
+        Me.Label26.Name = "Label26"
+        Me.Label26.Size = New System.Drawing.Size(39, 13)
+        Me.Label26.TabIndex = 1
+        Me.Label26.Text = "CASH:"
+        '
+        'lblCashInHand
+        '
+        Me.lblCashInHand.AutoSize = True
+        Me.lblCashInHand.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblCashInHand.ForeColor = System.Drawing.Color.Red
+        Me.lblCashInHand.Location = New System.Drawing.Point(96, 5)
+        Me.lblCashInHand.Name = "lblCashInHand"
+        Me.lblCashInHand.Size = New System.Drawing.Size(15, 15)
+        Me.lblCashInHand.TabIndex = 0
+        Me.lblCashInHand.Text = "0"
+        '
+        'pnlLocalBank
+        '
+        Me.pnlLocalBank.Controls.Add(Me.cboCashBank)
+        Me.pnlLocalBank.Controls.Add(Me.txtChequeNo)
+        Me.pnlLocalBank.Location = New System.Drawing.Point(99, 107)
+        Me.pnlLocalBank.Name = "pnlLocalBank"
+        Me.pnlLocalBank.Size = New System.Drawing.Size(332, 26)
+        Me.pnlLocalBank.TabIndex = 99
+        Me.pnlLocalBank.Visible = False
+        '
+        'cboCashBank
+        '
+        Me.cboCashBank.DisplayMember = "Cash"
+        Me.cboCashBank.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.cboCashBank.FormattingEnabled = True
+        Me.cboCashBank.Location = New System.Drawing.Point(3, 3)
+        Me.cboCashBank.Name = "cboCashBank"
+        Me.cboCashBank.Size = New System.Drawing.Size(195, 21)
+        Me.cboCashBank.TabIndex = 86
+        '
+        'txtChequeNo
+        '
+        Me.txtChequeNo.Location = New System.Drawing.Point(218, 3)
+        Me.txtChequeNo.Masked = MaskedTextBox.Mask.None
+        Me.txtChequeNo.Name = "txtChequeNo"
+        Me.txtChequeNo.Size = New System.Drawing.Size(111, 20)
+        Me.txtChequeNo.TabIndex = 71
+        '
+        'pnlExchangeRate
+        '
+        Me.pnlExchangeRate.BackColor = System.Drawing.Color.DarkKhaki
+        Me.pnlExchangeRate.Controls.Add(Me.lnkChangeExchange)
+        Me.pnlExchangeRate.Controls.Add(Me.lvExchangeRate)
+        Me.pnlExchangeRate.Location = New System.Drawing.Point(6, 298)
+        Me.pnlExchangeRate.Name = "pnlExchangeRate"
+        Me.pnlExchangeRate.Size = New System.Drawing.Size(366, 86)
+        Me.pnlExchangeRate.TabIndex = 101
+        Me.pnlExchangeRate.Visible = False
+        '
+        'lnkChangeExchange
+        '
+        Me.lnkChangeExchange.ActiveLinkColor = System.Drawing.Color.Maroon
+        Me.lnkChangeExchange.AutoSize = True
+        Me.lnkChangeExchange.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lnkChangeExchange.LinkBehavior = System.Windows.Forms.LinkBehavior.NeverUnderline
+        Me.lnkChangeExchange.LinkColor = System.Drawing.Color.Blue
+        Me.lnkChangeExchange.Location = New System.Drawing.Point(271, 60)
+        Me.lnkChangeExchange.Name = "lnkChangeExchange"
+        Me.lnkChangeExchange.Size = New System.Drawing.Size(91, 17)
+        Me.lnkChangeExchange.TabIndex = 88
+        Me.lnkChangeExchange.TabStop = True
+        Me.lnkChangeExchange.Text = "Change Rate"
+        '
+        'lvExchangeRate
+        '
+        Me.lvExchangeRate.Columns.AddRange(New System.Windows.Forms.ColumnHeader() {Me.ColumnHeader2, Me.ColumnHeader3})
+        Me.lvExchangeRate.Location = New System.Drawing.Point(3, 3)
+        Me.lvExchangeRate.Name = "lvExchangeRate"
+        Me.lvExchangeRate.Size = New System.Drawing.Size(262, 79)
+        Me.lvExchangeRate.TabIndex = 0
+        Me.lvExchangeRate.UseCompatibleStateImageBehavior = False
+        Me.lvExchangeRate.View = System.Windows.Forms.View.Details
+        '
+        'ColumnHeader2
+        '
+        Me.ColumnHeader2.Text = "Currency"
+        Me.ColumnHeader2.Width = 143
+        '
+        'ColumnHeader3
+        '
+        Me.ColumnHeader3.Text = "Exchange Rate"
+        Me.ColumnHeader3.Width = 95
+        '
+        'lblCurrency
+        '
+        Me.lblCurrency.AutoSize = True
+        Me.lblCurrency.Location = New System.Drawing.Point(96, 424)
+        Me.lblCurrency.Name = "lblCurrency"
+        Me.lblCurrency.Size = New System.Drawing.Size(10, 13)
+        Me.lblCurrency.TabIndex = 100
+        Me.lblCurrency.Text = "."
+        '
+        'cboCashTransfer
+        '
+        Me.cboCashTransfer.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.cboCashTransfer.FormattingEnabled = True
+        Me.cboCashTransfer.Location = New System.Drawing.Point(116, 75)
+        Me.cboCashTransfer.Name = "cboCashTransfer"
+        Me.cboCashTransfer.Size = New System.Drawing.Size(312, 21)
+        Me.cboCashTransfer.Sorted = True
+        Me.cboCashTransfer.TabIndex = 97
+        '
+        'lblCashTransfer
+        '
+        Me.lblCashTransfer.Location = New System.Drawing.Point(3, 75)
+        Me.lblCashTransfer.Name = "lblCashTransfer"
+        Me.lblCashTransfer.Size = New System.Drawing.Size(106, 19)
+        Me.lblCashTransfer.TabIndex = 96
+        Me.lblCashTransfer.Values.Text = "Transfer From (Cr):"
+        '
+        'pnlAmountDue
+        '
+        Me.pnlAmountDue.Controls.Add(Me.lblOldAmountdue)
+        Me.pnlAmountDue.Controls.Add(Me.Label2)
+        Me.pnlAmountDue.Location = New System.Drawing.Point(15, 35)
+        Me.pnlAmountDue.Name = "pnlAmountDue"
+        Me.pnlAmountDue.Size = New System.Drawing.Size(202, 26)
+        Me.pnlAmountDue.TabIndex = 76
+        '
+        'lblOldAmountdue
+        '
+        Me.lblOldAmountdue.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.lblOldAmountdue.Font = New System.Drawing.Font("Verdana", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblOldAmountdue.ForeColor = System.Drawing.Color.Red
+        Me.lblOldAmountdue.Location = New System.Drawing.Point(104, 6)
+        Me.lblOldAmountdue.Name = "lblOldAmountdue"
+        Me.lblOldAmountdue.Size = New System.Drawing.Size(91, 16)
+        Me.lblOldAmountdue.TabIndex = 73
+        Me.lblOldAmountdue.Text = "0"
+        '
+        'Label2
+        '
+        Me.Label2.AutoSize = True
+        Me.Label2.Location = New System.Drawing.Point(29, 6)
+        Me.Label2.Name = "Label2"
+        Me.Label2.Size = New System.Drawing.Size(69, 13)
+        Me.Label2.TabIndex = 35
+        Me.Label2.Text = "Amount Due:"
+        '
+        'lblClientNo
+        '
+        Me.lblClientNo.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblClientNo.ForeColor = System.Drawing.Color.Red
+        Me.lblClientNo.Location = New System.Drawing.Point(120, 5)
+        Me.lblClientNo.Name = "lblClientNo"
+        Me.lblClientNo.Size = New System.Drawing.Size(80, 14)
+        Me.lblClientNo.TabIndex = 73
+        '
+        'Label17
+        '
+        Me.Label17.AutoSize = True
+        Me.Label17.Location = New System.Drawing.Point(35, 4)
+        Me.Label17.Name = "Label17"
+        Me.Label17.Size = New System.Drawing.Size(83, 13)
+        Me.Label17.TabIndex = 73
+        Me.Label17.Text = "Client's Number:"
+        '
+        'dtpDatePaid
+        '
+        Me.dtpDatePaid.CustomFormat = "ddd, dd MMM yyyy"
+        Me.dtpDatePaid.Format = System.Windows.Forms.DateTimePickerFormat.Custom
+        Me.dtpDatePaid.Location = New System.Drawing.Point(90, 393)
+        Me.dtpDatePaid.Name = "dtpDatePaid"
+        Me.dtpDatePaid.Size = New System.Drawing.Size(130, 20)
+        Me.dtpDatePaid.TabIndex = 79
+        '
+        'Label10
+        '
+        Me.Label10.AutoSize = True
+        Me.Label10.Location = New System.Drawing.Point(31, 396)
+        Me.Label10.Name = "Label10"
+        Me.Label10.Size = New System.Drawing.Size(57, 13)
+        Me.Label10.TabIndex = 78
+        Me.Label10.Text = "Date Paid:"
+        '
+        'Panel2
+        '
+        Me.Panel2.Controls.Add(Me.Label19)
+        Me.Panel2.Controls.Add(Me.lblInvoiceAmount)
+        Me.Panel2.Location = New System.Drawing.Point(223, 0)
+        Me.Panel2.Name = "Panel2"
+        Me.Panel2.Size = New System.Drawing.Size(146, 28)
+        Me.Panel2.TabIndex = 74
+        Me.Panel2.Visible = False
+        '
+        'Label19
+        '
+        Me.Label19.AutoSize = True
+        Me.Label19.Location = New System.Drawing.Point(3, 6)
+        Me.Label19.Name = "Label19"
+        Me.Label19.Size = New System.Drawing.Size(84, 13)
+        Me.Label19.TabIndex = 73
+        Me.Label19.Text = "Invoice Amount:"
+        '
+        'lblInvoiceAmount
+        '
+        Me.lblInvoiceAmount.AutoSize = True
+        Me.lblInvoiceAmount.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblInvoiceAmount.ForeColor = System.Drawing.Color.Blue
+        Me.lblInvoiceAmount.Location = New System.Drawing.Point(91, 6)
+        Me.lblInvoiceAmount.Name = "lblInvoiceAmount"
+        Me.lblInvoiceAmount.Size = New System.Drawing.Size(14, 15)
+        Me.lblInvoiceAmount.TabIndex = 73
+        Me.lblInvoiceAmount.Text = "0"
+        '
+        'pnlAmountpaid
+        '
+        Me.pnlAmountpaid.Controls.Add(Me.Label4)
+        Me.pnlAmountpaid.Controls.Add(Me.lblAmountPaid)
+        Me.pnlAmountpaid.Location = New System.Drawing.Point(224, 36)
+        Me.pnlAmountpaid.Name = "pnlAmountpaid"
+        Me.pnlAmountpaid.Size = New System.Drawing.Size(142, 28)
+        Me.pnlAmountpaid.TabIndex = 74
+        Me.pnlAmountpaid.Visible = False
+        '
+        'Label4
+        '
+        Me.Label4.AutoSize = True
+        Me.Label4.Location = New System.Drawing.Point(3, 6)
+        Me.Label4.Name = "Label4"
+        Me.Label4.Size = New System.Drawing.Size(70, 13)
+        Me.Label4.TabIndex = 73
+        Me.Label4.Text = "Amount Paid:"
+        '
+        'lblAmountPaid
+        '
+        Me.lblAmountPaid.AutoSize = True
+        Me.lblAmountPaid.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblAmountPaid.ForeColor = System.Drawing.Color.Blue
+        Me.lblAmountPaid.Location = New System.Drawing.Point(79, 6)
+        Me.lblAmountPaid.Name = "lblAmountPaid"
+        Me.lblAmountPaid.Size = New System.Drawing.Size(14, 15)
+        Me.lblAmountPaid.TabIndex = 73
+        Me.lblAmountPaid.Text = "0"
+        '
+        'txtAmountPaid
+        '
+        Me.txtAmountPaid.Font = New System.Drawing.Font("Arial", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtAmountPaid.ForeColor = System.Drawing.Color.Red
+        Me.txtAmountPaid.Location = New System.Drawing.Point(140, 424)
+        Me.txtAmountPaid.Masked = MaskedTextBox.Mask.Decimal
+        Me.txtAmountPaid.Name = "txtAmountPaid"
+        Me.txtAmountPaid.Size = New System.Drawing.Size(129, 26)
+        Me.txtAmountPaid.TabIndex = 38
+        '
+        'btnAdd
+        '
+        Me.btnAdd.BackColor = System.Drawing.Color.Transparent
+        Me.btnAdd.Enabled = False
+        Me.btnAdd.Image = Nothing
+        Me.btnAdd.ImageIndex = 1
+        Me.btnAdd.Location = New System.Drawing.Point(140, 462)
+        Me.btnAdd.Name = "btnAdd"
+        Me.btnAdd.Size = New System.Drawing.Size(128, 31)
+        Me.btnAdd.TabIndex = 68
+        Me.btnAdd.Text = "&Save Payment"
+        Me.btnAdd.UseVisualStyleBackColor = True
+        '
+        'lblAmtPaid
+        '
+        Me.lblAmtPaid.AutoSize = True
+        Me.lblAmtPaid.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblAmtPaid.Location = New System.Drawing.Point(5, 424)
+        Me.lblAmtPaid.Name = "lblAmtPaid"
+        Me.lblAmtPaid.Size = New System.Drawing.Size(77, 14)
+        Me.lblAmtPaid.TabIndex = 35
+        Me.lblAmtPaid.Text = "Amount Paid"
+        '
+        'ImageList1
+        '
+        Me.ImageList1.ImageStream = CType(resources.GetObject("ImageList1.ImageStream"), System.Windows.Forms.ImageListStreamer)
+        Me.ImageList1.TransparentColor = System.Drawing.Color.Transparent
+        Me.ImageList1.Images.SetKeyName(0, "File.ico")
+        Me.ImageList1.Images.SetKeyName(1, "Yes.ico")
+        '
+        'ErrorProvider1
+        '
+        Me.ErrorProvider1.ContainerControl = Me
+        '
+        'Panel1
+        '
+        Me.Panel1.Controls.Add(Me.Label1)
+        Me.Panel1.Controls.Add(Me.Label3)
+        Me.Panel1.Controls.Add(Me.Label5)
+        Me.Panel1.Location = New System.Drawing.Point(123, 252)
+        Me.Panel1.Name = "Panel1"
+        Me.Panel1.Size = New System.Drawing.Size(179, 29)
+        Me.Panel1.TabIndex = 103
+        Me.Panel1.Visible = False
+        '
+        'Label1
+        '
+        Me.Label1.AutoSize = True
+        Me.Label1.Location = New System.Drawing.Point(16, 9)
+        Me.Label1.Name = "Label1"
+        Me.Label1.Size = New System.Drawing.Size(10, 13)
+        Me.Label1.TabIndex = 101
+        Me.Label1.Text = "."
+        '
+        'Label3
+        '
+        Me.Label3.AutoSize = True
+        Me.Label3.Location = New System.Drawing.Point(38, 8)
+        Me.Label3.Name = "Label3"
+        Me.Label3.Size = New System.Drawing.Size(29, 13)
+        Me.Label3.TabIndex = 3
+        Me.Label3.Text = "A/C:"
+        '
+        'Label5
+        '
+        Me.Label5.AutoSize = True
+        Me.Label5.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label5.ForeColor = System.Drawing.Color.Red
+        Me.Label5.Location = New System.Drawing.Point(77, 6)
+        Me.Label5.Name = "Label5"
+        Me.Label5.Size = New System.Drawing.Size(15, 15)
+        Me.Label5.TabIndex = 2
+        Me.Label5.Text = "0"
+        '
+        'Panel3
+        '
+        Me.Panel3.Controls.Add(Me.Label7)
+        Me.Panel3.Controls.Add(Me.Label8)
+        Me.Panel3.Controls.Add(Me.Label9)
+        Me.Panel3.Location = New System.Drawing.Point(101, 255)
+        Me.Panel3.Name = "Panel3"
+        Me.Panel3.Size = New System.Drawing.Size(202, 26)
+        Me.Panel3.TabIndex = 102
+        Me.Panel3.Visible = False
+        '
+        'Label7
+        '
+        Me.Label7.AutoSize = True
+        Me.Label7.Location = New System.Drawing.Point(30, 6)
+        Me.Label7.Name = "Label7"
+        Me.Label7.Size = New System.Drawing.Size(10, 13)
+        Me.Label7.TabIndex = 102
+        Me.Label7.Text = "."
+        '
+        'Label8
+        '
+        Me.Label8.AutoSize = True
+        Me.Label8.Location = New System.Drawing.Point(48, 7)
+        Me.Label8.Name = "Label8"
+        Me.Label8.Size = New System.Drawing.Size(39, 13)
+        Me.Label8.TabIndex = 1
+        Me.Label8.Text = "CASH:"
+        '
+        'Label9
+        '
+        Me.Label9.AutoSize = True
+        Me.Label9.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label9.ForeColor = System.Drawing.Color.Red
+        Me.Label9.Location = New System.Drawing.Point(96, 5)
+        Me.Label9.Name = "Label9"
+        Me.Label9.Size = New System.Drawing.Size(15, 15)
+        Me.Label9.TabIndex = 0
+        Me.Label9.Text = "0"
+        '
+        'Panel4
+        '
+        Me.Panel4.Controls.Add(Me.StiComboBox1)
+        Me.Panel4.Controls.Add(Me.MaskedTextBox1)
+        Me.Panel4.Location = New System.Drawing.Point(99, 220)
+        Me.Panel4.Name = "Panel4"
+        Me.Panel4.Size = New System.Drawing.Size(332, 26)
+        Me.Panel4.TabIndex = 106
+        Me.Panel4.Visible = False
+        '
+        'StiComboBox1
+        '
+        Me.StiComboBox1.DisplayMember = "Cash"
+        Me.StiComboBox1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.StiComboBox1.FormattingEnabled = True
+        Me.StiComboBox1.Location = New System.Drawing.Point(3, 3)
+        Me.StiComboBox1.Name = "StiComboBox1"
+        Me.StiComboBox1.Size = New System.Drawing.Size(195, 21)
+        Me.StiComboBox1.TabIndex = 86
+        '
+        'MaskedTextBox1
+        '
+        Me.MaskedTextBox1.Location = New System.Drawing.Point(218, 3)
+        Me.MaskedTextBox1.Masked = MaskedTextBox.Mask.None
+        Me.MaskedTextBox1.Name = "MaskedTextBox1"
+        Me.MaskedTextBox1.Size = New System.Drawing.Size(111, 20)
+        Me.MaskedTextBox1.TabIndex = 71
+        '
+        'StiComboBox2
+        '
+        Me.StiComboBox2.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.StiComboBox2.FormattingEnabled = True
+        Me.StiComboBox2.Location = New System.Drawing.Point(99, 188)
+        Me.StiComboBox2.Name = "StiComboBox2"
+        Me.StiComboBox2.Size = New System.Drawing.Size(329, 21)
+        Me.StiComboBox2.Sorted = True
+        Me.StiComboBox2.TabIndex = 105
+        '
+        'KryptonLabel1
+        '
+        Me.KryptonLabel1.Location = New System.Drawing.Point(3, 188)
+        Me.KryptonLabel1.Name = "KryptonLabel1"
+        Me.KryptonLabel1.Size = New System.Drawing.Size(93, 19)
+        Me.KryptonLabel1.TabIndex = 104
+        Me.KryptonLabel1.Values.Text = "Transfer To (Dr):"
+        '
+        'lblMessage
+        '
+        Me.lblMessage.Location = New System.Drawing.Point(6, 445)
+        Me.lblMessage.Name = "lblMessage"
+        Me.lblMessage.Size = New System.Drawing.Size(128, 47)
+        Me.lblMessage.TabIndex = 107
+        Me.lblMessage.Text = ".."
+        '
+        'UITransferAdminCommisionFee
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.BackColor = System.Drawing.Color.White
+        Me.ClientSize = New System.Drawing.Size(460, 537)
+        Me.Controls.Add(Me.GroupBox1)
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedToolWindow
+        Me.Name = "UITransferAdminCommisionFee"
+        Me.ShowIcon = False
+        Me.ShowInTaskbar = False
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.Text = "Admin Fee / Freight Commission Invoice Payment"
+        Me.GroupBox1.ResumeLayout(False)
+        Me.pnlMain.ResumeLayout(False)
+        Me.pnlMain.PerformLayout()
+        Me.GroupBox2.ResumeLayout(False)
+        Me.GroupBox2.PerformLayout()
+        Me.pnlLocalConvert.ResumeLayout(False)
+        Me.pnlLocalConvert.PerformLayout()
+        Me.pnlCheque.ResumeLayout(False)
+        Me.pnlCheque.PerformLayout()
+        Me.pnlCashInHand.ResumeLayout(False)
+        Me.pnlCashInHand.PerformLayout()
+        Me.pnlLocalBank.ResumeLayout(False)
+        Me.pnlLocalBank.PerformLayout()
+        Me.pnlExchangeRate.ResumeLayout(False)
+        Me.pnlExchangeRate.PerformLayout()
+        Me.pnlAmountDue.ResumeLayout(False)
+        Me.pnlAmountDue.PerformLayout()
+        Me.Panel2.ResumeLayout(False)
+        Me.Panel2.PerformLayout()
+        Me.pnlAmountpaid.ResumeLayout(False)
+        Me.pnlAmountpaid.PerformLayout()
+        CType(Me.ErrorProvider1, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.Panel1.ResumeLayout(False)
+        Me.Panel1.PerformLayout()
+        Me.Panel3.ResumeLayout(False)
+        Me.Panel3.PerformLayout()
+        Me.Panel4.ResumeLayout(False)
+        Me.Panel4.PerformLayout()
+        Me.ResumeLayout(False)
+
+    End Sub
+    Friend WithEvents lblAmountDue As System.Windows.Forms.Label
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents pnlMain As System.Windows.Forms.Panel
+    Friend WithEvents pnlAmountDue As System.Windows.Forms.Panel
+    Friend WithEvents lblOldAmountdue As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents lblClientNo As System.Windows.Forms.Label
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents dtpDatePaid As System.Windows.Forms.DateTimePicker
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents lblInvoiceAmount As System.Windows.Forms.Label
+    Friend WithEvents pnlAmountpaid As System.Windows.Forms.Panel
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents lblAmountPaid As System.Windows.Forms.Label
+    Friend WithEvents txtAmountPaid As MaskedTextBox.MaskedTextBox
+    Friend WithEvents btnAdd As Stimulsoft.Controls.StiButton
+    Friend WithEvents lblAmtPaid As System.Windows.Forms.Label
+    Friend WithEvents ImageList1 As System.Windows.Forms.ImageList
+    Friend WithEvents ErrorProvider1 As System.Windows.Forms.ErrorProvider
+    Friend WithEvents pnlCashInHand As System.Windows.Forms.Panel
+    Friend WithEvents Label26 As System.Windows.Forms.Label
+    Friend WithEvents lblCashInHand As System.Windows.Forms.Label
+    Friend WithEvents cboCashTransfer As Stimulsoft.Controls.StiComboBox
+    Friend WithEvents lblCashTransfer As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents pnlCheque As System.Windows.Forms.Panel
+    Friend WithEvents txtChequeNo As MaskedTextBox.MaskedTextBox
+    Friend WithEvents cboCashBank As Stimulsoft.Controls.StiComboBox
+    Friend WithEvents lblCurrency As System.Windows.Forms.Label
+    Friend WithEvents pnlExchangeRate As System.Windows.Forms.Panel
+    Friend WithEvents lnkChangeExchange As System.Windows.Forms.LinkLabel
+    Friend WithEvents lvExchangeRate As System.Windows.Forms.ListView
+    Friend WithEvents ColumnHeader2 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader3 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents lblChequeAmount As System.Windows.Forms.Label
+    Friend WithEvents pnlLocalBank As System.Windows.Forms.Panel
+    Friend WithEvents lblCurr1 As System.Windows.Forms.Label
+    Friend WithEvents lblCurr2 As System.Windows.Forms.Label
+    Friend WithEvents lblConvertedAmtDue As System.Windows.Forms.Label
+    Friend WithEvents lblLocalCurrency As System.Windows.Forms.Label
+    Friend WithEvents lblFreightCurrency As System.Windows.Forms.Label
+    Friend WithEvents pnlLocalConvert As System.Windows.Forms.Panel
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents Panel3 As System.Windows.Forms.Panel
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents Panel4 As System.Windows.Forms.Panel
+    Friend WithEvents StiComboBox1 As Stimulsoft.Controls.StiComboBox
+    Friend WithEvents MaskedTextBox1 As MaskedTextBox.MaskedTextBox
+    Friend WithEvents StiComboBox2 As Stimulsoft.Controls.StiComboBox
+    Friend WithEvents KryptonLabel1 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents lblMessage As System.Windows.Forms.Label
+End Class

@@ -1,0 +1,549 @@
+Partial Public Class dsFreight
+    Inherits Global.System.Data.DataSet
+    
+    Partial Public Class dtFreightCurrencyRateDataTable
+        Inherits Global.System.Data.TypedTableBase(Of dtFreightCurrencyRateRow)
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property freightcurrencyColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnfreightcurrency
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property currencysymbolColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columncurrencysymbol
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
+         Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As dtFreightCurrencyRateRow
+            Get
+                Return CType(Me.Rows(index),dtFreightCurrencyRateRow)
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Overloads Sub AdddtFreightCurrencyRateRow(ByVal row As dtFreightCurrencyRateRow)
+            Me.Rows.Add(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Overloads Function AdddtFreightCurrencyRateRow(ByVal exchangeRate As Decimal, ByVal freightcurrency As String, ByVal currencysymbol As String) As dtFreightCurrencyRateRow
+            Dim rowdtFreightCurrencyRateRow As dtFreightCurrencyRateRow = CType(Me.NewRow,dtFreightCurrencyRateRow)
+            Dim columnValuesArray() As Object = New Object() {exchangeRate, freightcurrency, currencysymbol}
+            rowdtFreightCurrencyRateRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowdtFreightCurrencyRateRow)
+            Return rowdtFreightCurrencyRateRow
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As dtFreightCurrencyRateDataTable = CType(MyBase.Clone,dtFreightCurrencyRateDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New dtFreightCurrencyRateDataTable()
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Friend Sub InitVars()
+            Me.columnexchangeRate = MyBase.Columns("exchangeRate")
+            Me.columnfreightcurrency = MyBase.Columns("freightcurrency")
+            Me.columncurrencysymbol = MyBase.Columns("currencysymbol")
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Private Sub InitClass()
+            Me.columnexchangeRate = New Global.System.Data.DataColumn("exchangeRate", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnexchangeRate)
+            Me.columnfreightcurrency = New Global.System.Data.DataColumn("freightcurrency", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnfreightcurrency)
+            Me.columncurrencysymbol = New Global.System.Data.DataColumn("currencysymbol", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columncurrencysymbol)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function NewdtFreightCurrencyRateRow() As dtFreightCurrencyRateRow
+            Return CType(Me.NewRow,dtFreightCurrencyRateRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New dtFreightCurrencyRateRow(builder)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(dtFreightCurrencyRateRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            If (Not (Me.dtFreightCurrencyRateRowChangedEvent) Is Nothing) Then
+                RaiseEvent dtFreightCurrencyRateRowChanged(Me, New dtFreightCurrencyRateRowChangeEvent(CType(e.Row,dtFreightCurrencyRateRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            If (Not (Me.dtFreightCurrencyRateRowChangingEvent) Is Nothing) Then
+                RaiseEvent dtFreightCurrencyRateRowChanging(Me, New dtFreightCurrencyRateRowChangeEvent(CType(e.Row,dtFreightCurrencyRateRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            If (Not (Me.dtFreightCurrencyRateRowDeletedEvent) Is Nothing) Then
+                RaiseEvent dtFreightCurrencyRateRowDeleted(Me, New dtFreightCurrencyRateRowChangeEvent(CType(e.Row,dtFreightCurrencyRateRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            If (Not (Me.dtFreightCurrencyRateRowDeletingEvent) Is Nothing) Then
+                RaiseEvent dtFreightCurrencyRateRowDeleting(Me, New dtFreightCurrencyRateRowChangeEvent(CType(e.Row,dtFreightCurrencyRateRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub RemovedtFreightCurrencyRateRow(ByVal row As dtFreightCurrencyRateRow)
+            Me.Rows.Remove(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Shared Function GetTypedTableSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
+            Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType()
+            Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
+            Dim ds As dsFreight = New dsFreight()
+            Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any1.Namespace = "http://www.w3.org/2001/XMLSchema"
+            any1.MinOccurs = New Decimal(0)
+            any1.MaxOccurs = Decimal.MaxValue
+            any1.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any1)
+            Dim any2 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any2.Namespace = "urn:schemas-microsoft-com:xml-diffgram-v1"
+            any2.MinOccurs = New Decimal(1)
+            any2.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any2)
+            Dim attribute1 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+            attribute1.Name = "namespace"
+            attribute1.FixedValue = ds.Namespace
+            type.Attributes.Add(attribute1)
+            Dim attribute2 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+            attribute2.Name = "tableTypeName"
+            attribute2.FixedValue = "dtFreightCurrencyRateDataTable"
+            type.Attributes.Add(attribute2)
+            type.Particle = sequence
+            Dim dsSchema As Global.System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable
+            If xs.Contains(dsSchema.TargetNamespace) Then
+                Dim s1 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                Dim s2 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                Try 
+                    Dim schema As Global.System.Xml.Schema.XmlSchema = Nothing
+                    dsSchema.Write(s1)
+                    Dim schemas As Global.System.Collections.IEnumerator = xs.Schemas(dsSchema.TargetNamespace).GetEnumerator
+                    Do While schemas.MoveNext
+                        schema = CType(schemas.Current,Global.System.Xml.Schema.XmlSchema)
+                        s2.SetLength(0)
+                        schema.Write(s2)
+                        If (s1.Length = s2.Length) Then
+                            s1.Position = 0
+                            s2.Position = 0
+                            
+                            Do While ((s1.Position <> s1.Length)  _
+                                        AndAlso (s1.ReadByte = s2.ReadByte))
+                                
+                                
+                            Loop
+                            If (s1.Position = s1.Length) Then
+                                Return type
+                            End If
+                        End If
+                        
+                    Loop
+                Finally
+                    If (Not (s1) Is Nothing) Then
+                        s1.Close
+                    End If
+                    If (Not (s2) Is Nothing) Then
+                        s2.Close
+                    End If
+                End Try
+            End If
+            xs.Add(dsSchema)
+            Return type
+        End Function
+    End Class
+    
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    <Global.System.Serializable(),  _
+     Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
+    Partial Public Class dtBLJobSummaryInitialDataTable
+        Inherits Global.System.Data.TypedTableBase(Of dtBLJobSummaryInitialRow)
+        
+        Private columnETA As Global.System.Data.DataColumn
+        
+        Private columnNoOfUnits As Global.System.Data.DataColumn
+        
+        Private columnBillOfLading As Global.System.Data.DataColumn
+        
+        Private columnloadingPort As Global.System.Data.DataColumn
+        
+        Private columnGrossWeight As Global.System.Data.DataColumn
+        
+        Private columnshipper As Global.System.Data.DataColumn
+        
+        Private columnvesselName As Global.System.Data.DataColumn
+        
+        Private columnContainerNumber As Global.System.Data.DataColumn
+        
+        Private columncontainertypename As Global.System.Data.DataColumn
+        
+        Private columncontainertype As Global.System.Data.DataColumn
+        
+        Private columncepsrotation As Global.System.Data.DataColumn
+        
+        Private columnmasteruser As Global.System.Data.DataColumn
+        
+        Private columnPackageType As Global.System.Data.DataColumn
+        
+        Private columncategory As Global.System.Data.DataColumn
+        
+        Private columnbillofentrynumber As Global.System.Data.DataColumn
+        
+        Private columndateendorsed As Global.System.Data.DataColumn
+        
+        Private columndatedutypaid As Global.System.Data.DataColumn
+        
+        Private columnidfnumber As Global.System.Data.DataColumn
+        
+        Private columnidfdate As Global.System.Data.DataColumn
+        
+        Private columnidfdatesubmitted As Global.System.Data.DataColumn
+        
+        Private columnidfinvoicenumber As Global.System.Data.DataColumn
+        
+        Private columnfcvrnumber As Global.System.Data.DataColumn
+        
+        Private columnfcvrdateissued As Global.System.Data.DataColumn
+        
+        Private columnfcvrdatereceived As Global.System.Data.DataColumn
+        
+        Private columncompliancedate As Global.System.Data.DataColumn
+        
+        Private columncomplianceofficer As Global.System.Data.DataColumn
+        
+        Private columnexaminationofficer As Global.System.Data.DataColumn
+        
+        Private columnscan As Global.System.Data.DataColumn
+        
+        Private columndeliveryallowed As Global.System.Data.DataColumn
+        
+        Private columnnodeliveryreason As Global.System.Data.DataColumn
+        
+        Private columnreleasedate As Global.System.Data.DataColumn
+        
+        Private columndelivered As Global.System.Data.DataColumn
+        
+        Private columndatedelivered As Global.System.Data.DataColumn
+        
+        Private columnClientname As Global.System.Data.DataColumn
+        
+        Private columnClientaddress As Global.System.Data.DataColumn
+        
+        Private columnClientcity As Global.System.Data.DataColumn
+        
+        Private columnClientcountry As Global.System.Data.DataColumn
+        
+        Private columnClientphone As Global.System.Data.DataColumn
+        
+        Private columnDescription As Global.System.Data.DataColumn
+        
+        Private columnNoOfPkgs As Global.System.Data.DataColumn
+        
+        Private columnhousebilloflading As Global.System.Data.DataColumn
+        
+        Private columndischargePort As Global.System.Data.DataColumn
+        
+        Private columnDirection As Global.System.Data.DataColumn
+        
+        Private columnDeclarationNumber As Global.System.Data.DataColumn
+        
+        Private columnQuantity As Global.System.Data.DataColumn
+        
+        Private columnmasterStamp As Global.System.Data.DataColumn
+        
+        Private columnShippingLinename As Global.System.Data.DataColumn
+        
+        Private columnNotes As Global.System.Data.DataColumn
+        
+        Private columnhousestatus As Global.System.Data.DataColumn
+        
+        Private columnTrackingStatus As Global.System.Data.DataColumn
+        
+        Private columnVoyage As Global.System.Data.DataColumn
+        
+        Private columnDutyAmount As Global.System.Data.DataColumn
+        
+        Private columnBoxFileNo As Global.System.Data.DataColumn
+        
+        Private columnShippingLineCharges As Global.System.Data.DataColumn
+        
+        Private columnTerminalCharges As Global.System.Data.DataColumn
+        
+        Private columnContainerMix As Global.System.Data.DataColumn
+        
+        Private columnDateDocReceived As Global.System.Data.DataColumn
+        
+        Private columnDutyAdviceDate As Global.System.Data.DataColumn
+        
+        Private columncomEmployeename As Global.System.Data.DataColumn
+        
+        Private columncomEmployeeLastname As Global.System.Data.DataColumn
+        
+        Private columnComplianceBOEStatus As Global.System.Data.DataColumn
+        
+        Private columnDateDOIssued As Global.System.Data.DataColumn
+        
+        Private columnShippinglineReleaseDate As Global.System.Data.DataColumn
+        
+        Private columnJobType As Global.System.Data.DataColumn
+        
+        Private columnIncompleteIDF As Global.System.Data.DataColumn
+        
+        Private columnDocumentName As Global.System.Data.DataColumn
+        
+        Private columnDateFinalDocumentsReceived As Global.System.Data.DataColumn
+        
+        Private columnDateBLSentForIDF As Global.System.Data.DataColumn
+        
+        Private columnBLRemarks As Global.System.Data.DataColumn
+        
+        Private columnBLStatus As Global.System.Data.DataColumn
+        
+        Private columnF40FT As Global.System.Data.DataColumn
+        
+        Private columnT20FT As Global.System.Data.DataColumn
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "dtBLJobSummaryInitial"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+            MyBase.New(info, context)
+            Me.InitVars
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property ETAColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnETA
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property NoOfUnitsColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNoOfUnits
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property BillOfLadingColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnBillOfLading
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property loadingPortColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnloadingPort
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property GrossWeightColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnGrossWeight
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property shipperColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnshipper
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property vesselNameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnvesselName
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property ContainerNumberColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnContainerNumber
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property containertypenameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columncontainertypename
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property containertypeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columncontainertype
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property cepsrotationColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columncepsrotation
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property masteruserColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnmasteruser
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property PackageTypeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPackageType
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property categoryColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columncategory
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property billofentrynumberColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnbillofentrynumber
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property dateendorsedColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columndateendorsed
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property datedutypaidColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columndatedutypaid
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property idfnumberColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnidfnumber
+            End Get
+        End Property
+        
+    End Class
+    
+End Class

@@ -1,0 +1,427 @@
+Option Strict Off
+Option Explicit On
+
+Partial Public Class dsFreight
+    Inherits Global.System.Data.DataSet
+    
+    Partial Public Class dtBLJobSummaryBOEDataTable
+        Inherits Global.System.Data.TypedTableBase(Of dtBLJobSummaryBOERow)
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Overloads Function AdddtBLJobSummaryBOERow( _
+                    ByVal ETA As Date,  _
+                    ByVal NoOfUnits As String,  _
+                    ByVal BillOfLading As String,  _
+                    ByVal loadingPort As String,  _
+                    ByVal GrossWeight As String,  _
+                    ByVal shipper As String,  _
+                    ByVal vesselName As String,  _
+                    ByVal ContainerNumber As String,  _
+                    ByVal containertypename As String,  _
+                    ByVal containertype As String,  _
+                    ByVal cepsrotation As String,  _
+                    ByVal masteruser As String,  _
+                    ByVal PackageType As String,  _
+                    ByVal category As String,  _
+                    ByVal billofentrynumber As String,  _
+                    ByVal dateendorsed As Date,  _
+                    ByVal datedutypaid As Date,  _
+                    ByVal idfnumber As String,  _
+                    ByVal idfdate As Date,  _
+                    ByVal idfdatesubmitted As Date,  _
+                    ByVal idfinvoicenumber As String,  _
+                    ByVal fcvrnumber As String,  _
+                    ByVal fcvrdateissued As Date,  _
+                    ByVal fcvrdatereceived As Date,  _
+                    ByVal compliancedate As Date,  _
+                    ByVal complianceofficer As String,  _
+                    ByVal examinationofficer As String,  _
+                    ByVal scan As String,  _
+                    ByVal deliveryallowed As String,  _
+                    ByVal nodeliveryreason As String,  _
+                    ByVal releasedate As Date,  _
+                    ByVal delivered As String,  _
+                    ByVal datedelivered As Date,  _
+                    ByVal Clientname As String,  _
+                    ByVal Clientaddress As String,  _
+                    ByVal Clientcity As String,  _
+                    ByVal Clientcountry As String,  _
+                    ByVal Clientphone As String,  _
+                    ByVal Description As String,  _
+                    ByVal NoOfPkgs As String,  _
+                    ByVal housebilloflading As String,  _
+                    ByVal dischargePort As String,  _
+                    ByVal Direction As String,  _
+                    ByVal DeclarationNumber As String,  _
+                    ByVal Quantity As Integer,  _
+                    ByVal masterStamp As Date,  _
+                    ByVal ShippingLinename As String,  _
+                    ByVal Notes As String,  _
+                    ByVal housestatus As String,  _
+                    ByVal TrackingStatus As String,  _
+                    ByVal Voyage As String,  _
+                    ByVal DutyAmount As Decimal,  _
+                    ByVal BoxFileNo As String,  _
+                    ByVal ShippingLineCharges As Decimal,  _
+                    ByVal TerminalCharges As Decimal,  _
+                    ByVal ContainerMix As String,  _
+                    ByVal DateDocReceived As Date,  _
+                    ByVal DutyAdviceDate As Date,  _
+                    ByVal comEmployeename As String,  _
+                    ByVal comEmployeeLastname As String,  _
+                    ByVal ComplianceBOEStatus As String,  _
+                    ByVal DateDOIssued As Date,  _
+                    ByVal ShippinglineReleaseDate As Date,  _
+                    ByVal JobType As String) As dtBLJobSummaryBOERow
+            Dim rowdtBLJobSummaryBOERow As dtBLJobSummaryBOERow = CType(Me.NewRow,dtBLJobSummaryBOERow)
+            Dim columnValuesArray() As Object = New Object() {ETA, NoOfUnits, BillOfLading, loadingPort, GrossWeight, shipper, vesselName, ContainerNumber, containertypename, containertype, cepsrotation, masteruser, PackageType, category, billofentrynumber, dateendorsed, datedutypaid, idfnumber, idfdate, idfdatesubmitted, idfinvoicenumber, fcvrnumber, fcvrdateissued, fcvrdatereceived, compliancedate, complianceofficer, examinationofficer, scan, deliveryallowed, nodeliveryreason, releasedate, delivered, datedelivered, Clientname, Clientaddress, Clientcity, Clientcountry, Clientphone, Description, NoOfPkgs, housebilloflading, dischargePort, Direction, DeclarationNumber, Quantity, masterStamp, ShippingLinename, Notes, housestatus, TrackingStatus, Voyage, DutyAmount, BoxFileNo, ShippingLineCharges, TerminalCharges, ContainerMix, DateDocReceived, DutyAdviceDate, comEmployeename, comEmployeeLastname, ComplianceBOEStatus, DateDOIssued, ShippinglineReleaseDate, JobType}
+            rowdtBLJobSummaryBOERow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowdtBLJobSummaryBOERow)
+            Return rowdtBLJobSummaryBOERow
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As dtBLJobSummaryBOEDataTable = CType(MyBase.Clone,dtBLJobSummaryBOEDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New dtBLJobSummaryBOEDataTable()
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Friend Sub InitVars()
+            Me.columnETA = MyBase.Columns("ETA")
+            Me.columnNoOfUnits = MyBase.Columns("NoOfUnits")
+            Me.columnBillOfLading = MyBase.Columns("BillOfLading")
+            Me.columnloadingPort = MyBase.Columns("loadingPort")
+            Me.columnGrossWeight = MyBase.Columns("GrossWeight")
+            Me.columnshipper = MyBase.Columns("shipper")
+            Me.columnvesselName = MyBase.Columns("vesselName")
+            Me.columnContainerNumber = MyBase.Columns("ContainerNumber")
+            Me.columncontainertypename = MyBase.Columns("containertypename")
+            Me.columncontainertype = MyBase.Columns("containertype")
+            Me.columncepsrotation = MyBase.Columns("cepsrotation")
+            Me.columnmasteruser = MyBase.Columns("masteruser")
+            Me.columnPackageType = MyBase.Columns("PackageType")
+            Me.columncategory = MyBase.Columns("category")
+            Me.columnbillofentrynumber = MyBase.Columns("billofentrynumber")
+            Me.columndateendorsed = MyBase.Columns("dateendorsed")
+            Me.columndatedutypaid = MyBase.Columns("datedutypaid")
+            Me.columnidfnumber = MyBase.Columns("idfnumber")
+            Me.columnidfdate = MyBase.Columns("idfdate")
+            Me.columnidfdatesubmitted = MyBase.Columns("idfdatesubmitted")
+            Me.columnidfinvoicenumber = MyBase.Columns("idfinvoicenumber")
+            Me.columnfcvrnumber = MyBase.Columns("fcvrnumber")
+            Me.columnfcvrdateissued = MyBase.Columns("fcvrdateissued")
+            Me.columnfcvrdatereceived = MyBase.Columns("fcvrdatereceived")
+            Me.columncompliancedate = MyBase.Columns("compliancedate")
+            Me.columncomplianceofficer = MyBase.Columns("complianceofficer")
+            Me.columnexaminationofficer = MyBase.Columns("examinationofficer")
+            Me.columnscan = MyBase.Columns("scan")
+            Me.columndeliveryallowed = MyBase.Columns("deliveryallowed")
+            Me.columnnodeliveryreason = MyBase.Columns("nodeliveryreason")
+            Me.columnreleasedate = MyBase.Columns("releasedate")
+            Me.columndelivered = MyBase.Columns("delivered")
+            Me.columndatedelivered = MyBase.Columns("datedelivered")
+            Me.columnClientname = MyBase.Columns("Clientname")
+            Me.columnClientaddress = MyBase.Columns("Clientaddress")
+            Me.columnClientcity = MyBase.Columns("Clientcity")
+            Me.columnClientcountry = MyBase.Columns("Clientcountry")
+            Me.columnClientphone = MyBase.Columns("Clientphone")
+            Me.columnDescription = MyBase.Columns("Description")
+            Me.columnNoOfPkgs = MyBase.Columns("NoOfPkgs")
+            Me.columnhousebilloflading = MyBase.Columns("housebilloflading")
+            Me.columndischargePort = MyBase.Columns("dischargePort")
+            Me.columnDirection = MyBase.Columns("Direction")
+            Me.columnDeclarationNumber = MyBase.Columns("DeclarationNumber")
+            Me.columnQuantity = MyBase.Columns("Quantity")
+            Me.columnmasterStamp = MyBase.Columns("masterStamp")
+            Me.columnShippingLinename = MyBase.Columns("ShippingLinename")
+            Me.columnNotes = MyBase.Columns("Notes")
+            Me.columnhousestatus = MyBase.Columns("housestatus")
+            Me.columnTrackingStatus = MyBase.Columns("TrackingStatus")
+            Me.columnVoyage = MyBase.Columns("Voyage")
+            Me.columnDutyAmount = MyBase.Columns("DutyAmount")
+            Me.columnBoxFileNo = MyBase.Columns("BoxFileNo")
+            Me.columnShippingLineCharges = MyBase.Columns("ShippingLineCharges")
+            Me.columnTerminalCharges = MyBase.Columns("TerminalCharges")
+            Me.columnContainerMix = MyBase.Columns("ContainerMix")
+            Me.columnDateDocReceived = MyBase.Columns("DateDocReceived")
+            Me.columnDutyAdviceDate = MyBase.Columns("DutyAdviceDate")
+            Me.columncomEmployeename = MyBase.Columns("comEmployeename")
+            Me.columncomEmployeeLastname = MyBase.Columns("comEmployeeLastname")
+            Me.columnComplianceBOEStatus = MyBase.Columns("ComplianceBOEStatus")
+            Me.columnDateDOIssued = MyBase.Columns("DateDOIssued")
+            Me.columnShippinglineReleaseDate = MyBase.Columns("ShippinglineReleaseDate")
+            Me.columnJobType = MyBase.Columns("JobType")
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Private Sub InitClass()
+            Me.columnETA = New Global.System.Data.DataColumn("ETA", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnETA)
+            Me.columnNoOfUnits = New Global.System.Data.DataColumn("NoOfUnits", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNoOfUnits)
+            Me.columnBillOfLading = New Global.System.Data.DataColumn("BillOfLading", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnBillOfLading)
+            Me.columnloadingPort = New Global.System.Data.DataColumn("loadingPort", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnloadingPort)
+            Me.columnGrossWeight = New Global.System.Data.DataColumn("GrossWeight", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnGrossWeight)
+            Me.columnshipper = New Global.System.Data.DataColumn("shipper", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnshipper)
+            Me.columnvesselName = New Global.System.Data.DataColumn("vesselName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnvesselName)
+            Me.columnContainerNumber = New Global.System.Data.DataColumn("ContainerNumber", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnContainerNumber)
+            Me.columncontainertypename = New Global.System.Data.DataColumn("containertypename", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columncontainertypename)
+            Me.columncontainertype = New Global.System.Data.DataColumn("containertype", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columncontainertype)
+            Me.columncepsrotation = New Global.System.Data.DataColumn("cepsrotation", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columncepsrotation)
+            Me.columnmasteruser = New Global.System.Data.DataColumn("masteruser", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnmasteruser)
+            Me.columnPackageType = New Global.System.Data.DataColumn("PackageType", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPackageType)
+            Me.columncategory = New Global.System.Data.DataColumn("category", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columncategory)
+            Me.columnbillofentrynumber = New Global.System.Data.DataColumn("billofentrynumber", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnbillofentrynumber)
+            Me.columndateendorsed = New Global.System.Data.DataColumn("dateendorsed", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columndateendorsed)
+            Me.columndatedutypaid = New Global.System.Data.DataColumn("datedutypaid", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columndatedutypaid)
+            Me.columnidfnumber = New Global.System.Data.DataColumn("idfnumber", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnidfnumber)
+            Me.columnidfdate = New Global.System.Data.DataColumn("idfdate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnidfdate)
+            Me.columnidfdatesubmitted = New Global.System.Data.DataColumn("idfdatesubmitted", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnidfdatesubmitted)
+            Me.columnidfinvoicenumber = New Global.System.Data.DataColumn("idfinvoicenumber", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnidfinvoicenumber)
+            Me.columnfcvrnumber = New Global.System.Data.DataColumn("fcvrnumber", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnfcvrnumber)
+            Me.columnfcvrdateissued = New Global.System.Data.DataColumn("fcvrdateissued", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnfcvrdateissued)
+            Me.columnfcvrdatereceived = New Global.System.Data.DataColumn("fcvrdatereceived", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnfcvrdatereceived)
+            Me.columncompliancedate = New Global.System.Data.DataColumn("compliancedate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columncompliancedate)
+            Me.columncomplianceofficer = New Global.System.Data.DataColumn("complianceofficer", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columncomplianceofficer)
+            Me.columnexaminationofficer = New Global.System.Data.DataColumn("examinationofficer", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnexaminationofficer)
+            Me.columnscan = New Global.System.Data.DataColumn("scan", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnscan)
+            Me.columndeliveryallowed = New Global.System.Data.DataColumn("deliveryallowed", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columndeliveryallowed)
+            Me.columnnodeliveryreason = New Global.System.Data.DataColumn("nodeliveryreason", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnnodeliveryreason)
+            Me.columnreleasedate = New Global.System.Data.DataColumn("releasedate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnreleasedate)
+            Me.columndelivered = New Global.System.Data.DataColumn("delivered", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columndelivered)
+            Me.columndatedelivered = New Global.System.Data.DataColumn("datedelivered", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columndatedelivered)
+            Me.columnClientname = New Global.System.Data.DataColumn("Clientname", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnClientname)
+            Me.columnClientaddress = New Global.System.Data.DataColumn("Clientaddress", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnClientaddress)
+            Me.columnClientcity = New Global.System.Data.DataColumn("Clientcity", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnClientcity)
+            Me.columnClientcountry = New Global.System.Data.DataColumn("Clientcountry", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnClientcountry)
+            Me.columnClientphone = New Global.System.Data.DataColumn("Clientphone", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnClientphone)
+            Me.columnDescription = New Global.System.Data.DataColumn("Description", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDescription)
+            Me.columnNoOfPkgs = New Global.System.Data.DataColumn("NoOfPkgs", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNoOfPkgs)
+            Me.columnhousebilloflading = New Global.System.Data.DataColumn("housebilloflading", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnhousebilloflading)
+            Me.columndischargePort = New Global.System.Data.DataColumn("dischargePort", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columndischargePort)
+            Me.columnDirection = New Global.System.Data.DataColumn("Direction", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDirection)
+            Me.columnDeclarationNumber = New Global.System.Data.DataColumn("DeclarationNumber", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDeclarationNumber)
+            Me.columnQuantity = New Global.System.Data.DataColumn("Quantity", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnQuantity)
+            Me.columnmasterStamp = New Global.System.Data.DataColumn("masterStamp", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnmasterStamp)
+            Me.columnShippingLinename = New Global.System.Data.DataColumn("ShippingLinename", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnShippingLinename)
+            Me.columnNotes = New Global.System.Data.DataColumn("Notes", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNotes)
+            Me.columnhousestatus = New Global.System.Data.DataColumn("housestatus", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnhousestatus)
+            Me.columnTrackingStatus = New Global.System.Data.DataColumn("TrackingStatus", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTrackingStatus)
+            Me.columnVoyage = New Global.System.Data.DataColumn("Voyage", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnVoyage)
+            Me.columnDutyAmount = New Global.System.Data.DataColumn("DutyAmount", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDutyAmount)
+            Me.columnBoxFileNo = New Global.System.Data.DataColumn("BoxFileNo", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnBoxFileNo)
+            Me.columnShippingLineCharges = New Global.System.Data.DataColumn("ShippingLineCharges", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnShippingLineCharges)
+            Me.columnTerminalCharges = New Global.System.Data.DataColumn("TerminalCharges", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTerminalCharges)
+            Me.columnContainerMix = New Global.System.Data.DataColumn("ContainerMix", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnContainerMix)
+            Me.columnDateDocReceived = New Global.System.Data.DataColumn("DateDocReceived", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDateDocReceived)
+            Me.columnDutyAdviceDate = New Global.System.Data.DataColumn("DutyAdviceDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDutyAdviceDate)
+            Me.columncomEmployeename = New Global.System.Data.DataColumn("comEmployeename", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columncomEmployeename)
+            Me.columncomEmployeeLastname = New Global.System.Data.DataColumn("comEmployeeLastname", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columncomEmployeeLastname)
+            Me.columnComplianceBOEStatus = New Global.System.Data.DataColumn("ComplianceBOEStatus", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnComplianceBOEStatus)
+            Me.columnDateDOIssued = New Global.System.Data.DataColumn("DateDOIssued", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDateDOIssued)
+            Me.columnShippinglineReleaseDate = New Global.System.Data.DataColumn("ShippinglineReleaseDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnShippinglineReleaseDate)
+            Me.columnJobType = New Global.System.Data.DataColumn("JobType", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnJobType)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function NewdtBLJobSummaryBOERow() As dtBLJobSummaryBOERow
+            Return CType(Me.NewRow,dtBLJobSummaryBOERow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New dtBLJobSummaryBOERow(builder)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(dtBLJobSummaryBOERow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            If (Not (Me.dtBLJobSummaryBOERowChangedEvent) Is Nothing) Then
+                RaiseEvent dtBLJobSummaryBOERowChanged(Me, New dtBLJobSummaryBOERowChangeEvent(CType(e.Row,dtBLJobSummaryBOERow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            If (Not (Me.dtBLJobSummaryBOERowChangingEvent) Is Nothing) Then
+                RaiseEvent dtBLJobSummaryBOERowChanging(Me, New dtBLJobSummaryBOERowChangeEvent(CType(e.Row,dtBLJobSummaryBOERow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            If (Not (Me.dtBLJobSummaryBOERowDeletedEvent) Is Nothing) Then
+                RaiseEvent dtBLJobSummaryBOERowDeleted(Me, New dtBLJobSummaryBOERowChangeEvent(CType(e.Row,dtBLJobSummaryBOERow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            If (Not (Me.dtBLJobSummaryBOERowDeletingEvent) Is Nothing) Then
+                RaiseEvent dtBLJobSummaryBOERowDeleting(Me, New dtBLJobSummaryBOERowChangeEvent(CType(e.Row,dtBLJobSummaryBOERow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub RemovedtBLJobSummaryBOERow(ByVal row As dtBLJobSummaryBOERow)
+            Me.Rows.Remove(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Shared Function GetTypedTableSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
+            Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType()
+            Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
+            Dim ds As dsFreight = New dsFreight()
+            Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any1.Namespace = "http://www.w3.org/2001/XMLSchema"
+            any1.MinOccurs = New Decimal(0)
+            any1.MaxOccurs = Decimal.MaxValue
+            any1.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any1)
+            Dim any2 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any2.Namespace = "urn:schemas-microsoft-com:xml-diffgram-v1"
+            any2.MinOccurs = New Decimal(1)
+            any2.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any2)
+            Dim attribute1 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+            attribute1.Name = "namespace"
+            attribute1.FixedValue = ds.Namespace
+            type.Attributes.Add(attribute1)
+            Dim attribute2 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+            attribute2.Name = "tableTypeName"
+            attribute2.FixedValue = "dtBLJobSummaryBOEDataTable"
+            type.Attributes.Add(attribute2)
+            type.Particle = sequence
+            Dim dsSchema As Global.System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable
+            If xs.Contains(dsSchema.TargetNamespace) Then
+                Dim s1 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                Dim s2 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                Try 
+                    Dim schema As Global.System.Xml.Schema.XmlSchema = Nothing
+                    dsSchema.Write(s1)
+                    Dim schemas As Global.System.Collections.IEnumerator = xs.Schemas(dsSchema.TargetNamespace).GetEnumerator
+                    Do While schemas.MoveNext
+                        schema = CType(schemas.Current,Global.System.Xml.Schema.XmlSchema)
+                        s2.SetLength(0)
+                        schema.Write(s2)
+                        If (s1.Length = s2.Length) Then
+                            s1.Position = 0
+                            s2.Position = 0
+                            
+                            Do While ((s1.Position <> s1.Length)  _
+                                        AndAlso (s1.ReadByte = s2.ReadByte))
+                                
+                                
+                            Loop
+                            If (s1.Position = s1.Length) Then
+                                Return type
+                            End If
+                        End If
+                        
+                    Loop
+                Finally
+                    If (Not (s1) Is Nothing) Then
+                        s1.Close
+                    End If
+                    If (Not (s2) Is Nothing) Then
+                        s2.Close
+                    End If
+                End Try
+            End If
+            xs.Add(dsSchema)
+            Return type
+        End Function
+    End Class
+    
+End Class

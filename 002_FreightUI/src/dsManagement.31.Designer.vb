@@ -1,0 +1,451 @@
+Option Strict Off
+Option Explicit On
+
+Partial Public Class dsManagement
+    Inherits Global.System.Data.DataSet
+    
+    Partial Public Class dtDeptByQuarterTotalDataTable
+        Inherits Global.System.Data.TypedTableBase(Of dtDeptByQuarterTotalRow)
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Overloads Function AdddtDeptByQuarterTotalRow( _
+                    ByVal ClientName As String,  _
+                    ByVal F40FT As Integer,  _
+                    ByVal T20FT As Integer,  _
+                    ByVal TUEs As Integer,  _
+                    ByVal QuarterName As String,  _
+                    ByVal CARS As Integer,  _
+                    ByVal LCL As Integer,  _
+                    ByVal Vessel As String,  _
+                    ByVal AirFreight As Integer,  _
+                    ByVal PickUp As Integer,  _
+                    ByVal OldTUEs As Integer,  _
+                    ByVal OldF40FT As Integer,  _
+                    ByVal OldT20FT As Integer,  _
+                    ByVal OldCARS As Integer,  _
+                    ByVal OldLCL As Integer) As dtDeptByQuarterTotalRow
+            Dim rowdtDeptByQuarterTotalRow As dtDeptByQuarterTotalRow = CType(Me.NewRow,dtDeptByQuarterTotalRow)
+            Dim columnValuesArray() As Object = New Object() {ClientName, F40FT, T20FT, TUEs, QuarterName, CARS, LCL, Vessel, AirFreight, PickUp, OldTUEs, OldF40FT, OldT20FT, OldCARS, OldLCL}
+            rowdtDeptByQuarterTotalRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowdtDeptByQuarterTotalRow)
+            Return rowdtDeptByQuarterTotalRow
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As dtDeptByQuarterTotalDataTable = CType(MyBase.Clone,dtDeptByQuarterTotalDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New dtDeptByQuarterTotalDataTable()
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Friend Sub InitVars()
+            Me.columnClientName = MyBase.Columns("ClientName")
+            Me.columnF40FT = MyBase.Columns("F40FT")
+            Me.columnT20FT = MyBase.Columns("T20FT")
+            Me.columnTUEs = MyBase.Columns("TUEs")
+            Me.columnQuarterName = MyBase.Columns("QuarterName")
+            Me.columnCARS = MyBase.Columns("CARS")
+            Me.columnLCL = MyBase.Columns("LCL")
+            Me.columnVessel = MyBase.Columns("Vessel")
+            Me.columnAirFreight = MyBase.Columns("AirFreight")
+            Me.columnPickUp = MyBase.Columns("PickUp")
+            Me.columnOldTUEs = MyBase.Columns("OldTUEs")
+            Me.columnOldF40FT = MyBase.Columns("OldF40FT")
+            Me.columnOldT20FT = MyBase.Columns("OldT20FT")
+            Me.columnOldCARS = MyBase.Columns("OldCARS")
+            Me.columnOldLCL = MyBase.Columns("OldLCL")
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Private Sub InitClass()
+            Me.columnClientName = New Global.System.Data.DataColumn("ClientName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnClientName)
+            Me.columnF40FT = New Global.System.Data.DataColumn("F40FT", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnF40FT)
+            Me.columnT20FT = New Global.System.Data.DataColumn("T20FT", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnT20FT)
+            Me.columnTUEs = New Global.System.Data.DataColumn("TUEs", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTUEs)
+            Me.columnQuarterName = New Global.System.Data.DataColumn("QuarterName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnQuarterName)
+            Me.columnCARS = New Global.System.Data.DataColumn("CARS", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCARS)
+            Me.columnLCL = New Global.System.Data.DataColumn("LCL", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLCL)
+            Me.columnVessel = New Global.System.Data.DataColumn("Vessel", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnVessel)
+            Me.columnAirFreight = New Global.System.Data.DataColumn("AirFreight", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAirFreight)
+            Me.columnPickUp = New Global.System.Data.DataColumn("PickUp", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPickUp)
+            Me.columnOldTUEs = New Global.System.Data.DataColumn("OldTUEs", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnOldTUEs)
+            Me.columnOldF40FT = New Global.System.Data.DataColumn("OldF40FT", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnOldF40FT)
+            Me.columnOldT20FT = New Global.System.Data.DataColumn("OldT20FT", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnOldT20FT)
+            Me.columnOldCARS = New Global.System.Data.DataColumn("OldCARS", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnOldCARS)
+            Me.columnOldLCL = New Global.System.Data.DataColumn("OldLCL", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnOldLCL)
+            Me.columnQuarterName.Caption = "YearCleared"
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function NewdtDeptByQuarterTotalRow() As dtDeptByQuarterTotalRow
+            Return CType(Me.NewRow,dtDeptByQuarterTotalRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New dtDeptByQuarterTotalRow(builder)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(dtDeptByQuarterTotalRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            If (Not (Me.dtDeptByQuarterTotalRowChangedEvent) Is Nothing) Then
+                RaiseEvent dtDeptByQuarterTotalRowChanged(Me, New dtDeptByQuarterTotalRowChangeEvent(CType(e.Row,dtDeptByQuarterTotalRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            If (Not (Me.dtDeptByQuarterTotalRowChangingEvent) Is Nothing) Then
+                RaiseEvent dtDeptByQuarterTotalRowChanging(Me, New dtDeptByQuarterTotalRowChangeEvent(CType(e.Row,dtDeptByQuarterTotalRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            If (Not (Me.dtDeptByQuarterTotalRowDeletedEvent) Is Nothing) Then
+                RaiseEvent dtDeptByQuarterTotalRowDeleted(Me, New dtDeptByQuarterTotalRowChangeEvent(CType(e.Row,dtDeptByQuarterTotalRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            If (Not (Me.dtDeptByQuarterTotalRowDeletingEvent) Is Nothing) Then
+                RaiseEvent dtDeptByQuarterTotalRowDeleting(Me, New dtDeptByQuarterTotalRowChangeEvent(CType(e.Row,dtDeptByQuarterTotalRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub RemovedtDeptByQuarterTotalRow(ByVal row As dtDeptByQuarterTotalRow)
+            Me.Rows.Remove(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Shared Function GetTypedTableSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
+            Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType()
+            Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
+            Dim ds As dsManagement = New dsManagement()
+            Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any1.Namespace = "http://www.w3.org/2001/XMLSchema"
+            any1.MinOccurs = New Decimal(0)
+            any1.MaxOccurs = Decimal.MaxValue
+            any1.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any1)
+            Dim any2 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any2.Namespace = "urn:schemas-microsoft-com:xml-diffgram-v1"
+            any2.MinOccurs = New Decimal(1)
+            any2.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any2)
+            Dim attribute1 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+            attribute1.Name = "namespace"
+            attribute1.FixedValue = ds.Namespace
+            type.Attributes.Add(attribute1)
+            Dim attribute2 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+            attribute2.Name = "tableTypeName"
+            attribute2.FixedValue = "dtDeptByQuarterTotalDataTable"
+            type.Attributes.Add(attribute2)
+            type.Particle = sequence
+            Dim dsSchema As Global.System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable
+            If xs.Contains(dsSchema.TargetNamespace) Then
+                Dim s1 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                Dim s2 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                Try 
+                    Dim schema As Global.System.Xml.Schema.XmlSchema = Nothing
+                    dsSchema.Write(s1)
+                    Dim schemas As Global.System.Collections.IEnumerator = xs.Schemas(dsSchema.TargetNamespace).GetEnumerator
+                    Do While schemas.MoveNext
+                        schema = CType(schemas.Current,Global.System.Xml.Schema.XmlSchema)
+                        s2.SetLength(0)
+                        schema.Write(s2)
+                        If (s1.Length = s2.Length) Then
+                            s1.Position = 0
+                            s2.Position = 0
+                            
+                            Do While ((s1.Position <> s1.Length)  _
+                                        AndAlso (s1.ReadByte = s2.ReadByte))
+                                
+                                
+                            Loop
+                            If (s1.Position = s1.Length) Then
+                                Return type
+                            End If
+                        End If
+                        
+                    Loop
+                Finally
+                    If (Not (s1) Is Nothing) Then
+                        s1.Close
+                    End If
+                    If (Not (s2) Is Nothing) Then
+                        s2.Close
+                    End If
+                End Try
+            End If
+            xs.Add(dsSchema)
+            Return type
+        End Function
+    End Class
+    
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    <Global.System.Serializable(),  _
+     Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
+    Partial Public Class dtDeptByMonthTotalDataTable
+        Inherits Global.System.Data.TypedTableBase(Of dtDeptByMonthTotalRow)
+        
+        Private columnClientName As Global.System.Data.DataColumn
+        
+        Private columnF40FT As Global.System.Data.DataColumn
+        
+        Private columnT20FT As Global.System.Data.DataColumn
+        
+        Private columnTUEs As Global.System.Data.DataColumn
+        
+        Private columnMonthCleared As Global.System.Data.DataColumn
+        
+        Private columnCARS As Global.System.Data.DataColumn
+        
+        Private columnLCL As Global.System.Data.DataColumn
+        
+        Private columnVessel As Global.System.Data.DataColumn
+        
+        Private columnAirFreight As Global.System.Data.DataColumn
+        
+        Private columnPickUp As Global.System.Data.DataColumn
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "dtDeptByMonthTotal"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+            MyBase.New(info, context)
+            Me.InitVars
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property ClientNameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnClientName
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property F40FTColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnF40FT
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property T20FTColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnT20FT
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property TUEsColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTUEs
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property MonthClearedColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMonthCleared
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property CARSColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCARS
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property LCLColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLCL
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property VesselColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnVessel
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property AirFreightColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAirFreight
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property PickUpColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPickUp
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
+         Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As dtDeptByMonthTotalRow
+            Get
+                Return CType(Me.Rows(index),dtDeptByMonthTotalRow)
+            End Get
+        End Property
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Event dtDeptByMonthTotalRowChanging As dtDeptByMonthTotalRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Event dtDeptByMonthTotalRowChanged As dtDeptByMonthTotalRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Event dtDeptByMonthTotalRowDeleting As dtDeptByMonthTotalRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Event dtDeptByMonthTotalRowDeleted As dtDeptByMonthTotalRowChangeEventHandler
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Overloads Sub AdddtDeptByMonthTotalRow(ByVal row As dtDeptByMonthTotalRow)
+            Me.Rows.Add(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Overloads Function AdddtDeptByMonthTotalRow(ByVal ClientName As String, ByVal F40FT As Integer, ByVal T20FT As Integer, ByVal TUEs As Integer, ByVal MonthCleared As String, ByVal CARS As Integer, ByVal LCL As Integer, ByVal Vessel As String, ByVal AirFreight As Integer, ByVal PickUp As Integer) As dtDeptByMonthTotalRow
+            Dim rowdtDeptByMonthTotalRow As dtDeptByMonthTotalRow = CType(Me.NewRow,dtDeptByMonthTotalRow)
+            Dim columnValuesArray() As Object = New Object() {ClientName, F40FT, T20FT, TUEs, MonthCleared, CARS, LCL, Vessel, AirFreight, PickUp}
+            rowdtDeptByMonthTotalRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowdtDeptByMonthTotalRow)
+            Return rowdtDeptByMonthTotalRow
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As dtDeptByMonthTotalDataTable = CType(MyBase.Clone,dtDeptByMonthTotalDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New dtDeptByMonthTotalDataTable()
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Friend Sub InitVars()
+            Me.columnClientName = MyBase.Columns("ClientName")
+            Me.columnF40FT = MyBase.Columns("F40FT")
+            Me.columnT20FT = MyBase.Columns("T20FT")
+            Me.columnTUEs = MyBase.Columns("TUEs")
+            Me.columnMonthCleared = MyBase.Columns("MonthCleared")
+            Me.columnCARS = MyBase.Columns("CARS")
+            Me.columnLCL = MyBase.Columns("LCL")
+            Me.columnVessel = MyBase.Columns("Vessel")
+            Me.columnAirFreight = MyBase.Columns("AirFreight")
+            Me.columnPickUp = MyBase.Columns("PickUp")
+        End Sub
+        
+    End Class
+    
+End Class

@@ -1,0 +1,61 @@
+Imports MySql.Data.MySqlClient
+Partial Class frmClientInvoice
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents lnkNewBLDetail As ComponentFactory.Krypton.Toolkit.KryptonLinkLabel
+    Friend WithEvents pnlHouseBL As ComponentFactory.Krypton.Toolkit.KryptonPanel
+    Friend WithEvents KryptonLabel3 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents lblDateEntered As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel5 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents lblHseBLNo As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents chkbxWHT1 As ComponentFactory.Krypton.Toolkit.KryptonCheckBox
+    Friend WithEvents KryptonLinkLabel1 As ComponentFactory.Krypton.Toolkit.KryptonLinkLabel
+    Friend WithEvents lnkDelivered1 As ComponentFactory.Krypton.Toolkit.KryptonLinkLabel
+    Friend WithEvents txtAmount As MaskedTextBox.MaskedTextBox
+    Friend WithEvents cboHseBL As Stimulsoft.Controls.StiComboBox
+    Friend WithEvents cboChargeDescription As Stimulsoft.Controls.StiComboBox
+    Friend WithEvents btnAdd As Stimulsoft.Controls.StiButton
+    Friend WithEvents btnDelete As Stimulsoft.Controls.StiButton
+    Friend WithEvents btnExit As Stimulsoft.Controls.StiButton
+    Friend WithEvents btnFinalOK As Stimulsoft.Controls.StiButton
+    Friend WithEvents cboDate As Stimulsoft.Controls.StiComboBox
+    Friend WithEvents pnlCharges1 As ComponentFactory.Krypton.Toolkit.KryptonPanel
+    Friend WithEvents lblWHT1 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents btnNewCustomers As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents btnNewBL As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents lblTransport As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel7 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents cboTaxTable As Stimulsoft.Controls.StiComboBox
+    Friend WithEvents chkbxIncl As ComponentFactory.Krypton.Toolkit.KryptonCheckBox
+    Friend WithEvents pnlCarNumber As System.Windows.Forms.Panel
+    Friend WithEvents KryptonLabel1 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents cboCarNumber As Stimulsoft.Controls.StiComboBox
+    Friend WithEvents txtDetails As System.Windows.Forms.TextBox
+    Friend WithEvents KryptonLabel4 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents lblDeposits As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents lnkAddDeposit As ComponentFactory.Krypton.Toolkit.KryptonLinkLabel
+    Private WithEvents MySqlDataAdapter1 As MySqlDataAdapter
+    Friend WithEvents ReportViewer1 As Microsoft.Reporting.WinForms.ReportViewer
+    Friend WithEvents dtInvoiceBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents dsFreight As FreightUI.dsFreight
+    Friend WithEvents dtCompanyDetailsBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents dtInvoiceDetailsBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents dsFreightBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents dsInvoiceBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents dtcreditsBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents dsInvoice As FreightUI.dsInvoice
+    Friend WithEvents dtDiscountBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents DAccounting As FreightUI.DAccounting
+    Friend WithEvents dtPackageDescriptionBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents dtTransitPortBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents dtWaterMarkBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents DAccountingBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents dsReportsBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents DtContainersBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents DsReports As FreightUI.dsReports
+    Friend WithEvents lvClearingBilling As BrightIdeasSoftware.ObjectListView
+    Friend WithEvents OlvColumn59 As BrightIdeasSoftware.OLVColumn
+    Friend WithEvents OlvColumn60 As BrightIdeasSoftware.OLVColumn
+    Friend WithEvents OlvColumn64 As BrightIdeasSoftware.OLVColumn
+    Friend WithEvents OlvColumn4 As BrightIdeasSoftware.OLVColumn
+End Class

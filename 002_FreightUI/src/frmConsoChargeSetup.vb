@@ -1,0 +1,6 @@
+''' <summary>
+''' Controls and layout come wholly from the designer partial class.
+''' </summary>
+Public Class frmConsoChargeSetup
+
+End Class

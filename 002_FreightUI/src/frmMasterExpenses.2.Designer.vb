@@ -1,0 +1,65 @@
+Partial Class frmMasterExpenses
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents lblInvoiceID As System.Windows.Forms.Label
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents lblTaxable As System.Windows.Forms.Label
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents lblChargeId As System.Windows.Forms.Label
+    Friend WithEvents lblId As System.Windows.Forms.Label
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents lblOceanhseId As System.Windows.Forms.Label
+    Friend WithEvents lblMasterId As System.Windows.Forms.Label
+    Friend WithEvents UiGroupBox1 As Janus.Windows.EditControls.UIGroupBox
+    Friend WithEvents lvResults As System.Windows.Forms.ListView
+    Friend WithEvents ColumnHeader1 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader2 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents btnAdd As Stimulsoft.Controls.StiButton
+    Friend WithEvents pnlCharges As ComponentFactory.Krypton.Toolkit.KryptonPanel
+
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents cboChargeDescription As Stimulsoft.Controls.StiComboBox
+    Friend WithEvents txtAmount As MaskedTextBox.MaskedTextBox
+    Friend WithEvents lblCurr1 As System.Windows.Forms.Label
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents btnDelete As Stimulsoft.Controls.StiButton
+    Friend WithEvents btnFinalOK As Stimulsoft.Controls.StiButton
+    Friend WithEvents btnExit As Stimulsoft.Controls.StiButton
+    Friend WithEvents txtTotalInvoiceAmount As System.Windows.Forms.TextBox
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents txtInvoiceNumber As System.Windows.Forms.TextBox
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents txtNotes As System.Windows.Forms.TextBox
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents dtpInvoiceDate As System.Windows.Forms.DateTimePicker
+    Friend WithEvents pnlMain As System.Windows.Forms.Panel
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents ErrorProvider1 As System.Windows.Forms.ErrorProvider
+    Friend WithEvents lvMaster As System.Windows.Forms.ListView
+    Friend WithEvents ColumnHeader20 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader21 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader23 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader28 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader24 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader27 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
+    Friend WithEvents KryptonLabel2 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel1 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents btnRefresh As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents cboDate As ComponentFactory.Krypton.Toolkit.KryptonComboBox
+    Friend WithEvents dtpFrom As DateTimePicker
+    Friend WithEvents dtpTo As DateTimePicker
+    Friend WithEvents KryptonLabel3 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents GroupBox1 As GroupBox
+    Friend WithEvents rbShippingLine As RadioButton
+    Friend WithEvents cboVendor As Stimulsoft.Controls.StiComboBox
+    Friend WithEvents rbAgent As RadioButton
+    Friend WithEvents Label4 As Label
+    Friend WithEvents ImageList1 As ImageList
+    Friend WithEvents KryptonHeader1 As ComponentFactory.Krypton.Toolkit.KryptonHeader
+    Friend WithEvents btnCharges As Button
+End Class
