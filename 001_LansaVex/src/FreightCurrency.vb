@@ -21,7 +21,7 @@ Public Class freightcurrency
     ''' Stored as passed by the constructor, but always read back in upper case, so "usd" and "USD"
     ''' compare equal through this property.
     ''' </summary>
-    Public Property uc As String
+    Public Property freightcurrency As String
         Get
             Return _freightcurrency.ToUpper()
         End Get
@@ -131,7 +131,7 @@ Public Class freightcurrency
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "addfreightcurrency"
-                    .Parameters.AddWithValue("pfreightcurrency", uc)
+                    .Parameters.AddWithValue("pfreightcurrency", freightcurrency)
                     .Parameters.AddWithValue("pexchangerate", exchangerate)
                     ' freightcurrencyuser must be set before calling, because its userid is read
                     ' here.
@@ -372,7 +372,7 @@ Public Class freightcurrency
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "editfreightcurrency"
                     .Parameters.AddWithValue("pfreightcurrencyid", freightcurrencyid)
-                    .Parameters.AddWithValue("pfreightcurrency", uc)
+                    .Parameters.AddWithValue("pfreightcurrency", freightcurrency)
                     .Parameters.AddWithValue("pexchangerate", exchangerate)
                     ' freightcurrencyuser must be set, and the procedure receives this user id.
                     .Parameters.AddWithValue("puserid", Me.freightcurrencyuser.userid)

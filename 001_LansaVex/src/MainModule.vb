@@ -4,7 +4,6 @@ Imports System.Data.Common
 Imports System.Data.SqlClient
 Imports System.Threading
 Imports System.Windows.Forms
-Imports System.Text.Encoding
 Imports MySql.Data.MySqlClient
 Imports System.Xml
 Imports System.Diagnostics
@@ -18,7 +17,6 @@ Imports System.Runtime.InteropServices
 
 Imports System.Data.OleDb
 Imports System.Web.Mail
-Imports System.Web.UI.Page
 Imports System.Web
 Imports MailKit.Net.Imap
 Imports MimeKit
@@ -912,7 +910,7 @@ Public Module MainModule
                 ' MsgBoxStyle.YesNo (4) plus OkCancel (1) adds up to 5, which is RetryCancel.
                 ' The dialog therefore shows Retry and Cancel, and the answer is tested
                 ' against Retry below. Any other answer goes on to the remote prompt.
-                Dim res = Await Task.Run(Function()
+                Dim res = Await System.Threading.Tasks.Task.Run(Function()
                                              Return MsgBox("Connect to Local Database?" & vbCrLf & "Click RETRY to Retry Local Database, CANCEL to connect to remote database", MsgBoxStyle.Question + MsgBoxStyle.YesNo + MsgBoxStyle.OkCancel, "Please check the Network Connection")
                                          End Function)
                 ' Retry switches to the local settings and tries once more. If that fails, the
@@ -925,7 +923,7 @@ Public Module MainModule
                     End If
                 Else
 
-                    res = Await Task.Run(Function()
+                    res = Await System.Threading.Tasks.Task.Run(Function()
                                              Return MsgBox("Local Connection Not Available" & vbCrLf & "Connect to Remote Database ? " & vbCrLf & "Click YES to Connect to Remote or NO to Exit", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Connect to Remote Database")
                                          End Function)
                     If res = MsgBoxResult.Yes Then
@@ -967,7 +965,7 @@ Public Module MainModule
             xmlLocNod = myXPathNav.Select("Datasource")
             ' Each MoveNext runs on a thread-pool thread. The steps still run one at a time
             ' because each is awaited.
-            While Await Task.Run(Function() xmlLocNod.MoveNext())
+            While Await System.Threading.Tasks.Task.Run(Function() xmlLocNod.MoveNext())
                 loc = xmlLocNod.Current.Name & " : " & xmlLocNod.Current.Value
             End While
 
@@ -1011,7 +1009,7 @@ Public Module MainModule
                     ' At this point _cn already holds the newly opened local connection. If
                     ' the user answers No, the flags below go back to Remote and False is
                     ' returned, but _cn is still that local connection.
-                    Dim res = Await Task.Run(Function()
+                    Dim res = Await System.Threading.Tasks.Task.Run(Function()
                                                  Return MsgBox("Local Connection Available" & vbCrLf &
                                                                "Do you want to connect to it", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Local database")
                                              End Function)

@@ -1275,4 +1275,112 @@ Public Class account
         End Try
         Return Nothing
     End Function
+
+    ''' <summary>
+    ''' Runs one of the account list procedures below with the name/value pairs given and returns
+    ''' its rows as accountItem objects whose parent account carries id, name, type and balance, as
+    ''' selectBankAccountAccounts does. Nothing on failure.
+    ''' </summary>
+    Private Function SelectAccountItemList(ByVal procedure As String, ByVal ParamArray nameValues() As Object) As ArrayList
+        Dim dbcmd As New MySqlCommand
+        Dim rdr As MySqlDataReader
+        Try
+            If connect() Then
+                With dbcmd
+                    .Connection = _cn
+                    .CommandType = CommandType.StoredProcedure
+                    .CommandText = procedure
+                    For i As Integer = 0 To nameValues.Length - 2 Step 2
+                        .Parameters.AddWithValue(CStr(nameValues(i)), nameValues(i + 1))
+                    Next
+                    rdr = .ExecuteReader()
+                    Dim slist As New ArrayList
+                    While rdr.Read()
+                        slist.Add(New accountItem(rdr.Item("accountItemId"), rdr.Item("accountItemName"), rdr.Item("accountItemType"),
+                                                  rdr.Item("accountItemBalance"), New account(rdr.Item("accountid"), rdr.Item("accountName"), rdr.Item("AccountType"),
+                                                                                              rdr.Item("accountBalance"))))
+                    End While
+                    rdr.Close()
+                    Return slist
+                End With
+            End If
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        Finally
+            dbcmd.Connection.Close()
+            dbcmd.Dispose()
+        End Try
+        Return Nothing
+    End Function
+
+    ' Account lists for the combos; each returns accountItem objects (see SelectAccountItemList).
+    Public Function selectIncomeAccounts(curId As Integer) As ArrayList
+        Return SelectAccountItemList("SelectIncomeAccountsByCurrencyId", "pCurrencyId", curId)
+    End Function
+    Public Function selectAssetAccounts() As ArrayList
+        Return SelectAccountItemList("selectAssetAccounts")
+    End Function
+    Public Function selectExpensesAccounts() As ArrayList
+        Return SelectExpensesAccount()
+    End Function
+    Public Function selectAssetIncomeAccounts() As ArrayList
+        Return SelectAccountItemList("selectAssetIncomeAccounts")
+    End Function
+    Public Function SelectReconciliationAccount() As ArrayList
+        Return SelectAccountItemList("SelectReconciliationAccount")
+    End Function
+    Public Function SelectWithholdingAccountsByCurrencyId(curId As Integer) As ArrayList
+        Return SelectAccountItemList("SelectWithholdingAccountsByCurrencyId", "pCurrencyId", curId)
+    End Function
+    Public Function SelectDiscountAccountByCurrencyId(curId As Integer) As ArrayList
+        Return SelectAccountItemList("SelectDiscountAccountByCurrencyId", "pCurrencyId", curId)
+    End Function
+    Public Function SelectPettyCashAccountsByCurrencyId(curId As Integer) As ArrayList
+        Return SelectAccountItemList("SelectPettyCashAccountsByCurrencyId", "pCurrencyId", curId)
+    End Function
+    Public Function SelectCashAccountsByCurrencyId(curId As Integer) As ArrayList
+        Return SelectAccountItemList("SelectCashAccountsByCurrencyId", "pCurrencyId", curId)
+    End Function
+    Public Function SelectCustomerDepositAccount(curId As Integer) As ArrayList
+        Return SelectAccountItemList("SelectCustomerDepositAccount", "pCurrencyId", curId)
+    End Function
+    Public Function SelectTransferToAccount(curId As Integer) As ArrayList
+        Return SelectAccountItemList("SelectTransferToAccount", "pCurrencyId", curId)
+    End Function
+    Public Function SelectTransferToAccountNoLiability(curId As Integer) As ArrayList
+        Return SelectAccountItemList("SelectTransferToAccountNoLiability", "pCurrencyId", curId)
+    End Function
+    Public Function SelectFreightTransferToAccount() As ArrayList
+        Return SelectAccountItemList("SelectFreightTransferToAccount")
+    End Function
+    Public Function SelectContainerDepositAccount(curId As Integer) As ArrayList
+        Return SelectAccountItemList("SelectContainerDepositAccount", "pCurrencyId", curId)
+    End Function
+    Public Function SelectFreightTransferFromAccount() As ArrayList
+        Return SelectAccountItemList("SelectFreightTransferFromAccount")
+    End Function
+    Public Function CurrentAssetsAndEquityAccount(curId As Integer) As ArrayList
+        Return SelectAccountItemList("CurrentAssetsAndEquityAccount", "pCurrencyId", curId)
+    End Function
+    ''' <summary>
+    ''' The tax liability accounts of every currency, or of one currency when curId is given.
+    ''' </summary>
+    Public Function SelectLiabilitiesTaxAccounts() As ArrayList
+        Return SelectAccountItemList("SelectLiabilitiesTaxAccounts")
+    End Function
+    Public Function SelectLiabilitiesTaxAccounts(curId As Integer) As ArrayList
+        Return SelectAccountItemList("SelectLiabilitiesTaxAccountsByCurrencyId", "pCurrencyId", curId)
+    End Function
+    Public Function SelectCurrentAssetsAccount(curId As Integer) As ArrayList
+        Return SelectAccountItemList("SelectCurrentAssetsAccount", "pCurrencyId", curId)
+    End Function
+    Public Function SelectTransactionAccount(curId As Integer) As ArrayList
+        Return SelectAccountItemList("SelectTransactionAccount", "pCurrencyId", curId)
+    End Function
+    Public Function SelectFreightTransactionAccount() As ArrayList
+        Return SelectAccountItemList("SelectFreightTransactionAccount")
+    End Function
+    Public Function selectItemaccounts() As ArrayList
+        Return SelectAccountItemList("selectItemaccounts")
+    End Function
 End Class

@@ -118,7 +118,7 @@ Public Class companyRefund
                    Optional ByVal pdatepaid As Date = Nothing, Optional ByVal puser As User = Nothing,
                    Optional ByVal ppaymentmode As String = "",
                    Optional ByVal pcheque As chequenumber = Nothing, Optional ByVal pvendortype As Char = Nothing,
-                   Optional ByVal pvendor = Nothing, Optional ByVal pcashSave As String = "", Optional ByVal pDepositid As Integer = 0)
+                   Optional ByVal pvendor As Object = Nothing, Optional ByVal pcashSave As String = "", Optional ByVal pDepositid As Integer = 0)
         _refundpaymentid = prefundpaymentid
         _datepaid = pdatepaid
         _user = puser

@@ -2,7 +2,7 @@ Imports MySql.Data.MySqlClient
 Imports System.Globalization
 ''' <summary>
 ''' One container type row: id, name, code and a third text value stored in column containertype and
-''' exposed as uf. Each instance carries its own database calls, which act on the current field
+''' exposed as containertype. Each instance carries its own database calls, which act on the current field
 ''' values.
 ''' </summary>
 <Serializable()> _
@@ -21,8 +21,8 @@ Public Class containertype
     Private _containertypecode As String
     Private _containertype As String
     ''' <summary>
-    ''' Display text that joins the name and the uf value with one space. For name "Pallet" and uf
-    ''' "EUR" it gives "Pallet EUR". A row read with a null uf holds a single space, so it shows
+    ''' Display text that joins the name and the containertype value with one space. For name "Pallet" and containertype
+    ''' "EUR" it gives "Pallet EUR". A row read with a null containertype holds a single space, so it shows
     ''' "Pallet" followed by two spaces.
     ''' </summary>
     Public ReadOnly Property container As String
@@ -48,7 +48,7 @@ Public Class containertype
         End Set
     End Property
 
-    Public Property uf() As String
+    Public Property containertype() As String
         Get
             Return _containertype
         End Get
@@ -84,10 +84,10 @@ Public Class containertype
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "addcontainertype"
                     .Parameters.AddWithValue("pcontainertypename", containertypename)
-                    ' The uf and code values are upper-cased before sending, while the name is
+                    ' The containertype and code values are upper-cased before sending, while the name is
                     ' sent as typed. ToUpper on a value set to Nothing throws, and that exception
                     ' lands in the Catch below.
-                    .Parameters.AddWithValue("pcontainertype", uf.ToUpper)
+                    .Parameters.AddWithValue("pcontainertype", containertype.ToUpper)
                     .Parameters.AddWithValue("pcontainertypecode", containertypecode.ToUpper)
                     .ExecuteNonQuery()
                     Return True
@@ -142,7 +142,7 @@ Public Class containertype
                     Dim arrList As New ArrayList
                     Dim dr As MySqlDataReader = .ExecuteReader
                     While dr.Read
-                        ' Null code or uf columns become a single space. Id and name must be
+                        ' Null code or containertype columns become a single space. Id and name must be
                         ' non-null, otherwise the conversion throws and the method returns
                         ' Nothing.
                         containertype = New containertype(CInt(dr("containertypeid")), CStr(dr("containertypename")), CStr(IIf(dr("containertypecode") Is DBNull.Value, " ", dr("containertypecode"))), CStr(IIf(dr("containertype") Is DBNull.Value, " ", dr("containertype"))))
@@ -345,7 +345,7 @@ Public Class containertype
                     .CommandText = "editcontainertype"
                     .Parameters.AddWithValue("pcontainertypeid", containertypeid)
                     .Parameters.AddWithValue("pcontainertypename", containertypename)
-                    .Parameters.AddWithValue("pcontainertype", uf.ToUpper)
+                    .Parameters.AddWithValue("pcontainertype", containertype.ToUpper)
                     .Parameters.AddWithValue("pcontainertypecode", containertypecode.ToUpper)
                     .ExecuteNonQuery()
                     Return True

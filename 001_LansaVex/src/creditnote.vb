@@ -1964,7 +1964,7 @@ Public Class creditnote
                         Dim oceanMaster As New OceanMaster(,, , ,
                                                            mydata.Item("billoflading"), , , , , , , , , , , "Expected", , , mydata.Item("containernumber"), , , , , , , , , , ,
                                                            , , , , , , , , , ,
-                                                           , , , , , , , , , 7)
+                                                           , , , , , , , , 7)
 
                         ' A supplementary value of 0 labels the row "Invoice", and any other value
                         ' labels it "Supplementary". That label becomes the invoice type. The
@@ -2094,7 +2094,7 @@ Public Class creditnote
                             "Expected",, ,
                             mydata.Item("containernumber"),,,,,,,,,,,
                             ,,,,,,,,,,
-                            ,,,,,,,,,7)
+                            ,,,,,,,,7)
 
                         ' Labelled the same way as in selectInvoiceList: a supplementary value of
                         ' 0 gives "Invoice", and anything else gives "Supplementary".

@@ -668,7 +668,7 @@ Public Class employee
                                               New dept(dr.Item("deptid"),
                                                          dr.Item("deptname"),
                                                          New employee(dr.Item("DeptHeadID"))),
-                                              New location(name:=IIf(dr.Item("locationname") Is System.DBNull.Value, "", dr.Item("locationname"))),
+                                              New location(pname:=IIf(dr.Item("locationname") Is System.DBNull.Value, "", dr.Item("locationname"))),
                                               dr.Item("TIN"),
                                               IIf(dr.Item("employeeLastname") Is System.DBNull.Value, "", dr.Item("employeeLastname")),
                                               IIf(dr.Item("employeeMiddleName") Is System.DBNull.Value, "", dr.Item("employeeMiddleName")),
@@ -725,7 +725,7 @@ Public Class employee
                                               dr.Item("employeephone"),
                                               dr.Item("employeetitle"),
                                               New dept(, dr.Item("deptname")),
-                                              New location(name:=IIf(dr.Item("locationname") Is System.DBNull.Value, "", dr.Item("locationname"))),
+                                              New location(pname:=IIf(dr.Item("locationname") Is System.DBNull.Value, "", dr.Item("locationname"))),
                                               dr.Item("TIN"),
                                               IIf(dr.Item("employeeLastname") Is System.DBNull.Value, "", dr.Item("employeeLastname")),
                                               IIf(dr.Item("employeeMiddleName") Is System.DBNull.Value, "", dr.Item("employeeMiddleName")),
@@ -785,7 +785,7 @@ Public Class employee
                                               dr.Item("employeephone"),
                                               dr.Item("employeetitle"),
                                               New dept(, dr.Item("deptname")), ' Do not populate deptheademial
-                                              New location(name:=IIf(dr.Item("locationname") Is System.DBNull.Value, "", dr.Item("locationname"))),
+                                              New location(pname:=IIf(dr.Item("locationname") Is System.DBNull.Value, "", dr.Item("locationname"))),
                                               dr.Item("TIN"),
                                               IIf(dr.Item("employeeLastname") Is System.DBNull.Value, "", dr.Item("employeeLastname")),
                                               IIf(dr.Item("employeeMiddleName") Is System.DBNull.Value, "", dr.Item("employeeMiddleName")),
@@ -942,7 +942,7 @@ Public Class employee
                                               dr.Item("employeephone"),
                                               dr.Item("employeetitle"),
                                               New dept(, dr.Item("deptname")), ' Do not populate deptheademial
-                                              New location(name:=IIf(dr.Item("locationname") Is System.DBNull.Value, "", dr.Item("locationname"))),
+                                              New location(pname:=IIf(dr.Item("locationname") Is System.DBNull.Value, "", dr.Item("locationname"))),
                                               dr.Item("TIN"),
                                               IIf(dr.Item("employeeLastname") Is System.DBNull.Value, "", dr.Item("employeeLastname")),
                                               IIf(dr.Item("employeeMiddleName") Is System.DBNull.Value, "", dr.Item("employeeMiddleName")),
@@ -1004,7 +1004,7 @@ Public Class employee
                                               dr.Item("employeephone"),
                                               dr.Item("employeetitle"),
                                               New dept(, dr.Item("deptname"), Nothing), ' Do not populate deptheademial
-                                              New location(name:=IIf(dr.Item("locationname") Is System.DBNull.Value, "", dr.Item("locationname"))),
+                                              New location(pname:=IIf(dr.Item("locationname") Is System.DBNull.Value, "", dr.Item("locationname"))),
                                               dr.Item("TIN"),
                                               IIf(dr.Item("employeeLastname") Is System.DBNull.Value, "", dr.Item("employeeLastname")),
                                               IIf(dr.Item("employeeMiddleName") Is System.DBNull.Value, "", dr.Item("employeeMiddleName")),
@@ -1022,16 +1022,16 @@ Public Class employee
                                               New paygrade(dr.Item("paygradeid"),
                                                            dr.Item("PayGrade")),
                                               New payrollsalary(New employee(),
-                                                                salary:=0,
-                                                                    ssfno:=IIf(dr.Item("ssfno") Is System.DBNull.Value, "", dr.Item("ssfno")),
-                                                                    accountno:=IIf(dr.Item("accountno") Is System.DBNull.Value, "", dr.Item("accountno")),
-                                                                    empbank:=New empbank(
-                                                                    _empbankid:=IIf(dr.Item("empbankid") Is System.DBNull.Value, 0, dr.Item("empbankid")),
-                                                                    _empbankname:=dr.Item("empbankname")),
-                                                                    empbranch:=New empbankbranch(
-                                                                    _empbankbranchid:=IIf(dr.Item("empbankbranchid") Is System.DBNull.Value, 0, dr.Item("empbankbranchid")),
-                                                                    _empbankbranchname:=dr.Item("branchname"),
-                                                                    branchdetail:="")),
+                                                                pbasicsalary:=0,
+                                                                    pssfno:=IIf(dr.Item("ssfno") Is System.DBNull.Value, "", dr.Item("ssfno")),
+                                                                    paccountno:=IIf(dr.Item("accountno") Is System.DBNull.Value, "", dr.Item("accountno")),
+                                                                    pempmbank:=New empbank(
+                                                                    pempbankid:=IIf(dr.Item("empbankid") Is System.DBNull.Value, 0, dr.Item("empbankid")),
+                                                                    pname:=dr.Item("empbankname")),
+                                                                    pempBankBranch:=New empbankbranch(
+                                                                    pbranchid:=IIf(dr.Item("empbankbranchid") Is System.DBNull.Value, 0, dr.Item("empbankbranchid")),
+                                                                    pname:=dr.Item("branchname"),
+                                                                    pBranchCode:="")),
                                                                 dr.Item("TerminationDate"),
                                                                 New terminationreason(dr.Item("TerminationReasonID"), dr.Item("terminationreason")),
                                                                 New positionclassification(dr.Item("ClassificationID"), dr.Item("positionclassificationName")),
@@ -1349,7 +1349,7 @@ Public Class employee
                                               New dept(dr.Item("deptid"),
                                                        dr.Item("deptname"),
                                                        New employee(dr.Item("DeptHeadID"))), ' Do not populate deptheademial
-                                              New location(name:=IIf(dr.Item("locationname") Is System.DBNull.Value, "", dr.Item("locationname"))),
+                                              New location(pname:=IIf(dr.Item("locationname") Is System.DBNull.Value, "", dr.Item("locationname"))),
                                               dr.Item("TIN"),
                                               IIf(dr.Item("employeeLastname") Is System.DBNull.Value, "", dr.Item("employeeLastname")),
                                               IIf(dr.Item("employeeMiddleName") Is System.DBNull.Value, "", dr.Item("employeeMiddleName")),
@@ -1367,16 +1367,16 @@ Public Class employee
                                               New paygrade(dr.Item("paygradeid"),
                                                            dr.Item("PayGrade")),
                         New payrollsalary(New employee(),
-                                                                salary:=0,
-                                                                    ssfno:=IIf(dr.Item("ssfno") Is System.DBNull.Value, "", dr.Item("ssfno")),
-                                                                    accountno:=IIf(dr.Item("accountno") Is System.DBNull.Value, "", dr.Item("accountno")),
-                                                                    empbank:=New empbank(
-                                                                    _empbankid:=IIf(dr.Item("empbankid") Is System.DBNull.Value, 0, dr.Item("empbankid")),
-                                                                    _empbankname:=dr.Item("empbankname")),
-                                                                    empbranch:=New empbankbranch(
-                                                                    _empbankbranchid:=IIf(dr.Item("empbankbranchid") Is System.DBNull.Value, 0, dr.Item("empbankbranchid")),
-                                                                    _empbankbranchname:=dr.Item("branchname"),
-                                                                    branchdetail:="")),
+                                                                pbasicsalary:=0,
+                                                                    pssfno:=IIf(dr.Item("ssfno") Is System.DBNull.Value, "", dr.Item("ssfno")),
+                                                                    paccountno:=IIf(dr.Item("accountno") Is System.DBNull.Value, "", dr.Item("accountno")),
+                                                                    pempmbank:=New empbank(
+                                                                    pempbankid:=IIf(dr.Item("empbankid") Is System.DBNull.Value, 0, dr.Item("empbankid")),
+                                                                    pname:=dr.Item("empbankname")),
+                                                                    pempBankBranch:=New empbankbranch(
+                                                                    pbranchid:=IIf(dr.Item("empbankbranchid") Is System.DBNull.Value, 0, dr.Item("empbankbranchid")),
+                                                                    pname:=dr.Item("branchname"),
+                                                                    pBranchCode:="")),
                                                                 dr.Item("TerminationDate"),
                                                                 New terminationreason(dr.Item("TerminationReasonID"), dr.Item("terminationreason")),
                                                                 New positionclassification(dr.Item("ClassificationID"), dr.Item("positionclassificationName")),
@@ -1534,7 +1534,7 @@ Public Class employee
                                               New dept(dr.Item("deptid"),
                                                          dr.Item("deptname"),
                                                          New employee(dr.Item("DeptHeadID"))),
-                                              New location(name:=IIf(dr.Item("locationname") Is System.DBNull.Value, "", dr.Item("locationname"))),
+                                              New location(pname:=IIf(dr.Item("locationname") Is System.DBNull.Value, "", dr.Item("locationname"))),
                                               dr.Item("TIN"),
                                               IIf(dr.Item("employeeLastname") Is System.DBNull.Value, "", dr.Item("employeeLastname")),
                                               IIf(dr.Item("employeeMiddleName") Is System.DBNull.Value, "", dr.Item("employeeMiddleName")),
@@ -1552,16 +1552,16 @@ Public Class employee
                                               New paygrade(dr.Item("paygradeid"),
                                                            dr.Item("PayGrade")),
                                               New payrollsalary(New employee(),
-                                                                salary:=0,
-                                                                    ssfno:=IIf(dr.Item("ssfno") Is System.DBNull.Value, "", dr.Item("ssfno")),
-                                                                    accountno:=IIf(dr.Item("accountno") Is System.DBNull.Value, "", dr.Item("accountno")),
-                                                                    empbank:=New empbank(
-                                                                    _empbankid:=IIf(dr.Item("empbankid") Is System.DBNull.Value, 0, dr.Item("empbankid")),
-                                                                    _empbankname:=dr.Item("empbankname")),
-                                                                    empbranch:=New empbankbranch(
-                                                                    _empbankbranchid:=IIf(dr.Item("empbankbranchid") Is System.DBNull.Value, 0, dr.Item("empbankbranchid")),
-                                                                    _empbankbranchname:=dr.Item("branchname"),
-                                                                    branchdetail:="")),
+                                                                pbasicsalary:=0,
+                                                                    pssfno:=IIf(dr.Item("ssfno") Is System.DBNull.Value, "", dr.Item("ssfno")),
+                                                                    paccountno:=IIf(dr.Item("accountno") Is System.DBNull.Value, "", dr.Item("accountno")),
+                                                                    pempmbank:=New empbank(
+                                                                    pempbankid:=IIf(dr.Item("empbankid") Is System.DBNull.Value, 0, dr.Item("empbankid")),
+                                                                    pname:=dr.Item("empbankname")),
+                                                                    pempBankBranch:=New empbankbranch(
+                                                                    pbranchid:=IIf(dr.Item("empbankbranchid") Is System.DBNull.Value, 0, dr.Item("empbankbranchid")),
+                                                                    pname:=dr.Item("branchname"),
+                                                                    pBranchCode:="")),
                                                                 dr.Item("TerminationDate"),
                                                                 New terminationreason(dr.Item("TerminationReasonID"), dr.Item("terminationreason")),
                                                                 New positionclassification(dr.Item("ClassificationID"), dr.Item("positionclassificationName")),
@@ -1618,13 +1618,13 @@ Public Class employee
                                               dr.Item("employeephone"),
                                               , New dept(0, dr.Item("deptname")), ,
                                               , IIf(dr.Item("employeeLastname") Is System.DBNull.Value, "", dr.Item("employeeLastname")),
-                                              IIf(dr.Item("employeeMiddleName") Is System.DBNull.Value, "", dr.Item("employeeMiddleName")), , , , , , , , , , , , , ,
+                                              IIf(dr.Item("employeeMiddleName") Is System.DBNull.Value, "", dr.Item("employeeMiddleName")), , , , , , , , , , , , ,
                         New payrollsalary(, dr.Item("BasicSalary"),
                                                                               , ,
                                                                               , ,
                                                                               True, True, True, 0, "", ""),
                         Nothing, , , , "ON DUTY",
-                        New payroll_loan(LoanBalance:=dr.Item("LoanBalance"), MonthlyDeduct:=dr.Item("MonthlyDeduct")))
+                        New payroll_loan(pbalance:=dr.Item("LoanBalance"), pMonthlyDeduction:=dr.Item("MonthlyDeduct")))
 
                         lst.Add(a)
                     End While
@@ -1666,7 +1666,7 @@ Public Class employee
                                               dr.Item("employeephone"),
                                               dr.Item("employeetitle"),
                                               New dept(, dr.Item("deptname")),
-                                              New location(name:=IIf(dr.Item("locationname") Is System.DBNull.Value, "", dr.Item("locationname"))),
+                                              New location(pname:=IIf(dr.Item("locationname") Is System.DBNull.Value, "", dr.Item("locationname"))),
                                               dr.Item("TIN"),
                                               IIf(dr.Item("employeeLastname") Is System.DBNull.Value, "", dr.Item("employeeLastname")),
                                               IIf(dr.Item("employeeMiddleName") Is System.DBNull.Value, "", dr.Item("employeeMiddleName")),

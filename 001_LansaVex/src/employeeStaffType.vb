@@ -23,7 +23,7 @@ Public Class employeeStaffType
     ''' Kept uppercase on both set and get. Setting Nothing throws, so the constructor defaults to
     ''' "".
     ''' </summary>
-    Property ty() As String
+    Property employeeStaffType() As String
         Get
             Return _employeeStaffType.ToUpper
 
@@ -35,7 +35,7 @@ Public Class employeeStaffType
     Sub New(Optional pemployeeStaffTypeid As Integer = 0, Optional pemployeeStaffType As String = "")
 
         Me.employeeStaffTypeid = pemployeeStaffTypeid
-        Me.ty = pemployeeStaffType
+        Me.employeeStaffType = pemployeeStaffType
 
     End Sub
     Public Function addemployeeStaffType() As Boolean
@@ -46,7 +46,7 @@ Public Class employeeStaffType
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "addemployeeStaffType"
-                    .Parameters.AddWithValue("pemployeeStaffType", ty)
+                    .Parameters.AddWithValue("pemployeeStaffType", employeeStaffType)
 
                     .ExecuteNonQuery()
                     Return True
@@ -157,7 +157,7 @@ Public Class employeeStaffType
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "editemployeeStaffType"
                     .Parameters.AddWithValue("pemployeeStaffTypeid", employeeStaffTypeid)
-                    .Parameters.AddWithValue("pemployeeStaffType", ty)
+                    .Parameters.AddWithValue("pemployeeStaffType", employeeStaffType)
 
                     .ExecuteNonQuery()
                     Return True

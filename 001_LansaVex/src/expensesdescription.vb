@@ -2,7 +2,7 @@ Imports MySql.Data.MySqlClient
 Imports System.Globalization
 ''' <summary>
 ''' Petty-cash expense category. custAcc is a one-character flag, 'n' by default. The
-''' description text is held in property ue.
+''' description text is held in property expensesdescription.
 ''' </summary>
 <Serializable()> _
 Public Class expensesdescription
@@ -24,7 +24,7 @@ Public Class expensesdescription
             _expensesdescriptionid = value
         End Set
     End Property
-    Public Property ue As String
+    Public Property expensesdescription As String
         Get
             Return _expensesdescription
         End Get
@@ -57,8 +57,8 @@ Public Class expensesdescription
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "addexpensesdescription"
-                    ' Only the parameter is title-cased. ue keeps the casing the caller set.
-                    .Parameters.AddWithValue("pdescription", Me.pdescription.ToTitleCase(Me.ue))
+                    ' Only the parameter is title-cased. expensesdescription keeps the casing the caller set.
+                    .Parameters.AddWithValue("pdescription", Me.pdescription.ToTitleCase(Me.expensesdescription))
                     .Parameters.AddWithValue("pCustAcc", Me.custAcc)
                     .ExecuteNonQuery()
                     Return True
@@ -142,7 +142,7 @@ Public Class expensesdescription
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "editexpensesdescription"
                     .Parameters.AddWithValue("pexpensesdescriptionid", expensesdescriptionid)
-                    .Parameters.AddWithValue("pdescription", Me.pdescription.ToTitleCase(Me.ue))
+                    .Parameters.AddWithValue("pdescription", Me.pdescription.ToTitleCase(Me.expensesdescription))
                     .Parameters.AddWithValue("pcustAcc", Me.custAcc)
                     .ExecuteNonQuery()
                     Return True

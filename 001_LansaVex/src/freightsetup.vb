@@ -61,7 +61,7 @@ Imports MySql.Data.MySqlClient
     ''' </summary>
     Public ReadOnly Property currencyCombo As String
         Get
-            Return freightCurrency.uc
+            Return freightCurrency.freightcurrency
         End Get
     End Property
 

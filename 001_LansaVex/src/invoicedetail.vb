@@ -1043,7 +1043,7 @@ Public Class invoicedetail
                     While reader.Read
                         ' A null supplementary column marks a regular "Invoice" and any value
                         ' marks "Supplementary". The warehouse list does not set this.
-                        cl = New invoicedetail(,,,
+                        cl = New invoicedetail(,,,,
                                                 New clientinvoice(reader("invoiceid"), reader("invoiceamount"),
                                                                   New norrarix(reader("norrarixid"), , ,
                                                                                  New OceanMaster(,,,, reader("billoflading"),,,,,,,,,,,,,, reader("containernumber")),
@@ -1088,7 +1088,7 @@ Public Class invoicedetail
 
                     Dim pclientquery As New ArrayList
                     While reader.Read
-                        cl = New invoicedetail(,,,
+                        cl = New invoicedetail(,,,,
                                                 New clientinvoice(reader("invoiceid"), reader("invoiceamount"),
                                                                   New norrarix(reader("norrarixid"), , ,
                                                                                  New OceanMaster(,,,, reader("billoflading"),,,,,,,,,,,,,, reader("containernumber")),
@@ -1133,7 +1133,7 @@ Public Class invoicedetail
 
                     Dim pclientquery As New ArrayList
                     While reader.Read
-                        cl = New invoicedetail(,,,
+                        cl = New invoicedetail(,,,,
                                                 New clientinvoice(reader("invoiceid"), reader("invoiceamount"),,,, reader("invoicenumber"),
                                                                   reader("invoicedate"),
                        reader("notes"),

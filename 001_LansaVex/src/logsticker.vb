@@ -78,7 +78,7 @@ Public Class logsticker
                     ' Each word adds one condition per searched column. Example: "red box"
                     ' builds select * from stickers where ((stickerName like @p0) or
                     ' (stickerName like @p1)), with @p0 = "%red%" and @p1 = "%box%".
-                    For Each data In dataspleted
+                    For Each data As String In dataspleted
                         sqlr = sqlr & OR_
                         ANDY = ""
                         ' dataplus lists the searched columns. Adding a column here adds one

@@ -663,7 +663,7 @@ Imports System.Globalization
                         ' default.
                         If CStr(vendortype) = "a" Then
                             ' In this branch a NULL amount becomes 0.0.
-                            Dim invoice0 As New masterexpenses(CInt(dr("masterexpenseid")), CDec(IIf(dr("masterinvoiceamount") Is DBNull.Value, 0.0, dr("masterinvoiceamount"))), New OceanMaster(CInt(dr("masterid")), , , , CStr(dr("billoflading")), , , , , , , , , , , , , , , CStr(dr("containernumber"))), , CStr(dr("masterinvoicenumber")), _
+                            Dim invoice0 As New masterexpenses(CInt(dr("masterexpenseid")), CDec(IIf(dr("masterinvoiceamount") Is DBNull.Value, 0.0, dr("masterinvoiceamount"))), New OceanMaster(CInt(dr("masterid")), , , , CStr(dr("billoflading")), , , , , , , , , , , , , , CStr(dr("containernumber"))), , CStr(dr("masterinvoicenumber")), _
                                                                CDate(dr("masterinvoicedate")), , CChar(dr("vendortype")), New shippingagent(, CStr(dr("shippingagentname"))))
                             ' The agent and line branches add to the same list, so one result can
                             ' mix both vendor types only when vendortype itself varies.
@@ -671,7 +671,7 @@ Imports System.Globalization
                         Else
                             ' In this branch the amount goes straight through CDec, so a NULL
                             ' amount throws and the whole list is lost.
-                            Dim invoice0 As New masterexpenses(CInt(dr("masterexpenseid")), CDec(dr("masterinvoiceamount")), New OceanMaster(CInt(dr("masterid")), , , , CStr(dr("billoflading")), , , , , , , , , , , , , , , CStr(dr("containernumber"))), , CStr(dr("masterinvoicenumber")), _
+                            Dim invoice0 As New masterexpenses(CInt(dr("masterexpenseid")), CDec(dr("masterinvoiceamount")), New OceanMaster(CInt(dr("masterid")), , , , CStr(dr("billoflading")), , , , , , , , , , , , , , CStr(dr("containernumber"))), , CStr(dr("masterinvoicenumber")), _
                                                                CDate(dr("masterinvoicedate")), , CChar(dr("vendortype")), New shippingline(, CStr(dr("shippinglinename"))))
                             invoicess.Add(invoice0)
                         End If
@@ -710,7 +710,7 @@ Imports System.Globalization
                         ' shippingline and a shippingagent for every row, and the one matching
                         ' vendortype is kept. The house bill of lading is attached through a new
                         ' norrarix.
-                        Dim invoice0 As New masterexpenses(CInt(dr("masterexpenseid")), CDec(IIf(dr("masterchargeamount") Is DBNull.Value, 0.0, dr("masterchargeamount"))), New OceanMaster(CInt(dr("masterid")), , , , CStr(dr("billoflading")), , , , , , , , , , , , , , , CStr(dr("containernumber"))), , CStr(dr("masterinvoicenumber")), _
+                        Dim invoice0 As New masterexpenses(CInt(dr("masterexpenseid")), CDec(IIf(dr("masterchargeamount") Is DBNull.Value, 0.0, dr("masterchargeamount"))), New OceanMaster(CInt(dr("masterid")), , , , CStr(dr("billoflading")), , , , , , , , , , , , , , CStr(dr("containernumber"))), , CStr(dr("masterinvoicenumber")), _
                                                            CDate(dr("masterinvoicedate")), , CChar(dr("vendortype")), IIf(dr("vendortype") = "s", New shippingline(CInt(dr("vendorid"))), New shippingagent(CInt(dr("vendorid")))), , , , CDec(IIf(dr("amountreimbursed") Is DBNull.Value, 0, dr("amountreimbursed"))), New norrarix(, , , , CStr(dr("HouseBillOfLading"))))
                         invoicess.Add(invoice0)
 
@@ -750,11 +750,11 @@ Imports System.Globalization
                     Do While dr.Read
                         If CStr(vendortype) = "a" Then
                             ' Both branches here map a NULL amount to 0 before CDec.
-                            Dim invoice0 As New masterexpenses(CInt(dr("masterexpenseid")), CDec(IIf(dr("masterinvoiceamount") Is DBNull.Value, 0, dr("masterinvoiceamount"))), New OceanMaster(CInt(dr("masterid")), , , , CStr(dr("billoflading")), , , , , , , , , , , , , , , , , CStr(dr("containernumber"))), , CStr(dr("masterinvoicenumber")), _
+                            Dim invoice0 As New masterexpenses(CInt(dr("masterexpenseid")), CDec(IIf(dr("masterinvoiceamount") Is DBNull.Value, 0, dr("masterinvoiceamount"))), New OceanMaster(CInt(dr("masterid")), , , , CStr(dr("billoflading")), , , , , , , , , , , , , , CStr(dr("containernumber"))), , CStr(dr("masterinvoicenumber")), _
                                                                CDate(dr("masterinvoicedate")), , CChar(dr("vendortype")), New shippingagent(, CStr(dr("shippingagentname"))))
                             invoicess.Add(invoice0)
                         Else
-                            Dim invoice0 As New masterexpenses(CInt(dr("masterexpenseid")), CDec(IIf(dr("masterinvoiceamount") Is DBNull.Value, 0, dr("masterinvoiceamount"))), New OceanMaster(CInt(dr("masterid")), , , , CStr(dr("billoflading")), , , , , , , , , , , , , , , , , CStr(dr("containernumber"))), , CStr(dr("masterinvoicenumber")), _
+                            Dim invoice0 As New masterexpenses(CInt(dr("masterexpenseid")), CDec(IIf(dr("masterinvoiceamount") Is DBNull.Value, 0, dr("masterinvoiceamount"))), New OceanMaster(CInt(dr("masterid")), , , , CStr(dr("billoflading")), , , , , , , , , , , , , , CStr(dr("containernumber"))), , CStr(dr("masterinvoicenumber")), _
                                                                CDate(dr("masterinvoicedate")), , CChar(dr("vendortype")), New shippingline(, CStr(dr("shippinglinename"))))
                             invoicess.Add(invoice0)
                         End If
@@ -794,7 +794,7 @@ Imports System.Globalization
 
                         ' A NULL invoice amount or amount reimbursed becomes 0 here. Other NULL
                         ' columns, such as the invoice number or date, still throw.
-                        Dim invoice0 As New masterexpenses(CInt(dr("masterexpenseid")), CDec(IIf(dr("masterinvoiceamount") Is DBNull.Value, 0.0, dr("masterinvoiceamount"))), New OceanMaster(CInt(dr("masterid")), , , , CStr(dr("billoflading")), , , , , , , , , , , , , , , CStr(dr("containernumber"))), , CStr(dr("masterinvoicenumber")), _
+                        Dim invoice0 As New masterexpenses(CInt(dr("masterexpenseid")), CDec(IIf(dr("masterinvoiceamount") Is DBNull.Value, 0.0, dr("masterinvoiceamount"))), New OceanMaster(CInt(dr("masterid")), , , , CStr(dr("billoflading")), , , , , , , , , , , , , , CStr(dr("containernumber"))), , CStr(dr("masterinvoicenumber")), _
                                                            CDate(dr("masterinvoicedate")), , CChar(dr("vendortype")), IIf(dr("vendortype") = "s", New shippingline(CInt(dr("vendorid"))), New shippingagent(CInt(dr("vendorid")))), , , , CDec(IIf(dr("amountreimbursed") Is DBNull.Value, 0, dr("amountreimbursed"))))
                         invoicess.Add(invoice0)
 

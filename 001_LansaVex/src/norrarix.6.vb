@@ -4,14 +4,6 @@ Partial Public Class norrarix
     ''' norrarix. The items are only partly filled: fields the procedure does not return are set
     ''' to empty strings, zeros or Nothing.
     ''' </summary>
-    Public Property norrarixid As Integer
-    Public Property consignee As client
-    Public Property notify As String
-    Public Property JobDescription As String
-    Public Property weight As Decimal
-    Public Property volume As Decimal
-    Public Property notes As String
-    Public Property trackingstatus As String
     Public Function selectClientBillMBL(masterBL As String) As ArrayList
         Dim cmd As New MySql.Data.MySqlClient.MySqlCommand
         Try

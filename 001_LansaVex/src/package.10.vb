@@ -143,4 +143,42 @@ Partial Public Class package
         Return Nothing
     End Function
 
+    ''' <summary>
+    ''' Lists export packages booked but not yet at the terminal, in the same row shape as
+    ''' selectExportShipsideContainers.
+    ''' </summary>
+    Public Function selectExportPendingContainers() As ArrayList
+        Dim rd As MySqlDataReader
+        Dim cmd As New MySqlCommand
+        Try
+            If connect() Then
+                With cmd
+                    .Connection = _cn
+                    .CommandType = CommandType.StoredProcedure
+                    .CommandText = "selectExportPendingContainers"
+
+                    rd = .ExecuteReader
+                End With
+                Dim list As New ArrayList
+                While rd.Read
+                    Dim cust As New package(CInt(rd("packageid")), New norrarix(CInt(rd("norrarixid")), New client(CInt(rd("clientid")), CStr(rd("clientname")), CStr(rd("clientaddress")), CStr(rd("clientcity")), "", CStr(rd("clientemail")), CStr(rd("clientphone")), "", "", "", 0, 1, "", Nothing, "", 0, False, "", "", Nothing, 0),
+                                            "",
+                                            New OceanMaster(CInt(rd("OceanMasterId")), CDate(rd("ETA")), CStr(rd("Voyage")), CInt(rd("NoOfUnits")), CStr(rd("BillOfLading")), CStr(rd("BookingNumber")), CDate(rd("SailingDate")), New port(CInt(rd("loadingportid")), CStr(rd("loadingport")), "", "", ""), New port(CInt(rd("PortOfDischargeId")), CStr(rd("dischargeport")), "", "", ""), New shippingline(0, CStr(rd("ShippinglineName")), "", "", "", "", "", "", "", "", Nothing, 12, 0), Nothing, CDec(rd("GrossWeight")), CDec(rd("volume")), Nothing, Nothing, IIf(rd("Status") Is DBNull.Value, " ", rd("Status")), New terminal(0, CStr(rd("loadingterminalName")), Nothing, ""), New vessel(0, CStr(rd("vesselName")), Nothing, "", "", "", "", ""), CStr(rd("ContainerNumber")), Nothing, Nothing, CStr(rd("Direction")), CStr(rd("sealnumber")), Nothing, CStr(rd("cepsrotation")), Nothing, Nothing, Nothing, CStr(rd("jobNumber")), CStr(rd("JobType")), CStr(rd("BoxFileNo")), Nothing, "", CStr(rd("ContainerMix")), Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, New shipmentcontainer(CInt(rd("ContainerID")), Nothing, CStr(rd("ContainerNumber")), "", Nothing, CStr(rd("ContainerType")), "", CStr(rd("ContainerStatus")), Nothing, Nothing, New LogBook(CInt(rd("LogID")), Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, "", "", Nothing, True, "", Nothing, "", Nothing, Nothing, Nothing, Nothing, Nothing, "", 1, Nothing), Nothing, Nothing, Nothing, New yardContainer(0, Nothing, Nothing, Nothing, Nothing, Nothing, CDate(rd("ExpectedDateOut")), Nothing, New yard(CInt(rd("YardID")), CStr(rd("YardName")), Nothing, "", Nothing), Nothing, "", Nothing, Nothing)), "", 7), CStr(rd("HouseBillOfLading")), Nothing, Nothing, "", CStr(rd("TrackingStatus")), Nothing, Nothing, Nothing, Nothing, "", Nothing, Nothing, Nothing, Nothing, Nothing, True, Nothing, "", Nothing, 1, Nothing, Nothing, Nothing, CInt(rd("ApprovedPermits")), "", "", "", CBool(rd("Critical")), Nothing, CDate(rd("logDate")), Nothing, "PREPAID", Nothing, Nothing, Nothing, "", "", "", Nothing, "", "", "", "", "", Nothing), Nothing, CStr(rd("description")), IIf(rd("packagetype") Is DBNull.Value, "", rd("packagetype")), "", IIf(rd("NoOfPkgs") Is DBNull.Value, 0, rd("NoOfPkgs")), "", "", Nothing, "", Nothing, "", Nothing, Nothing, Nothing, Nothing, Nothing, 0, "", Nothing, Nothing, Nothing, Nothing, Date.MinValue, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, "", Nothing)
+
+
+                    list.Add(cust)
+
+                End While
+                rd.Close()
+                Return list
+            End If
+        Catch ex As Exception
+
+        Finally
+            cmd.Connection.Close()
+            cmd.Dispose()
+        End Try
+        Return Nothing
+    End Function
+
 End Class

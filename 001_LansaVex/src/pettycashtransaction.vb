@@ -895,7 +895,7 @@ Imports System.Globalization
                     While myreader.Read()
                         ' CChar keeps only the first character of the oceanmaster column. A NULL
                         ' in any column read here throws, and the method then returns Nothing.
-                        Dim newexpense As New otherexpense(CInt(myreader("pettycashtransid")), New expensesdescription(CInt(myreader("expensedescriptionid")), name:="", costtype:="n"c), CDec(myreader("expenseamount")), CChar(myreader("oceanmaster")), New User(userid:=CInt(myreader("expenseuserid"))), CDate(myreader("expensedate")), CStr(myreader("recipient")))
+                        Dim newexpense As New otherexpense(CInt(myreader("pettycashtransid")), New expensesdescription(CInt(myreader("expensedescriptionid")), pdescription:="", pcustAcc:="n"c), CDec(myreader("expenseamount")), CChar(myreader("oceanmaster")), New User(puserid:=CInt(myreader("expenseuserid"))), CDate(myreader("expensedate")), CStr(myreader("recipient")))
                         myarray.Add(newexpense)
                     End While
                     myreader.Close()
@@ -934,8 +934,8 @@ Imports System.Globalization
                         ' is always "Pending" here and is not read from the row. NULL
                         ' oceanmasterid or pettycashcustomerid becomes id 0. A NULL in any other
                         ' column makes CStr, CInt or CDate throw, and the whole list is lost.
-                        Dim newExpense As New pettycashtransaction(CInt(myreader("pettycashtransid")), New charge(CInt(myreader("chargeid")), CStr(myreader("chargeName")), CStr(myreader("chargeType")), account:=New account(accountName:=CStr(myreader("accountName")))), CDec(myreader("expenseAmount")), New OceanMaster(CInt(IIf(myreader("oceanmasterid") Is System.DBNull.Value, 0, myreader("oceanmasterid"))), billoflading:=CStr(myreader("houseBillofLading"))),
-                                                                   New User(CInt(myreader("expenseuserid")), CStr(myreader("username"))), CStr(myreader("transtype")), CStr(myreader("account")), CDate(myreader("expensedate")), New employee(CInt(myreader("employeeid")), CStr(myreader("recipientname")), lname:=CStr(myreader("RecipientLastName")), mname:=CStr(myreader("RecipientMiddleName"))), New client(clientid:=CInt(IIf(myreader("pettycashcustomerid") Is System.DBNull.Value, 0, myreader("pettycashcustomerid")))), Nothing, "", "", CStr(myreader("Description")), "Pending", Nothing, CStr(myreader("FlagInfo")), Nothing, CStr(myreader("VourcherNo")), Nothing, "", 0, New accountItem(0, CStr(myreader("CrAccountItemName")), CStr(myreader("CrAccountType")), , New account(accountName:=CStr(myreader("CrAccountName")), accountType:=CStr(myreader("CrAccountType"))), ""), New expensedriver(Carnumber:=CStr(myreader("Carnumber")), Driver:=CStr(myreader("Driver"))))
+                        Dim newExpense As New pettycashtransaction(CInt(myreader("pettycashtransid")), New charge(CInt(myreader("chargeid")), CStr(myreader("chargeName")), CStr(myreader("chargeType")), pAccount:=New account(paccountName:=CStr(myreader("accountName")))), CDec(myreader("expenseAmount")), New OceanMaster(CInt(IIf(myreader("oceanmasterid") Is System.DBNull.Value, 0, myreader("oceanmasterid"))), pbilloflading:=CStr(myreader("houseBillofLading"))),
+                                                                   New User(CInt(myreader("expenseuserid")), CStr(myreader("username"))), CStr(myreader("transtype")), CStr(myreader("account")), CDate(myreader("expensedate")), New employee(CInt(myreader("employeeid")), CStr(myreader("recipientname")), pLastName:=CStr(myreader("RecipientLastName")), pMiddleName:=CStr(myreader("RecipientMiddleName"))), New client(pclientid:=CInt(IIf(myreader("pettycashcustomerid") Is System.DBNull.Value, 0, myreader("pettycashcustomerid")))), Nothing, "", "", CStr(myreader("Description")), "Pending", Nothing, CStr(myreader("FlagInfo")), Nothing, CStr(myreader("VourcherNo")), Nothing, "", 0, New accountItem(0, CStr(myreader("CrAccountItemName")), CStr(myreader("CrAccountType")), , New account(paccountName:=CStr(myreader("CrAccountName")), paccountType:=CStr(myreader("CrAccountType"))), ""), New expensedriver(pCarNumber:=CStr(myreader("Carnumber")), pDriver:=CStr(myreader("Driver"))))
                         myarray.Add(newExpense)
                     End While
                     myreader.Close()
@@ -968,7 +968,7 @@ Imports System.Globalization
                         ' Vendor, Container or CrAccount. Passing them to methods that dereference
                         ' those members throws. Currency holds only the id and symbol.
                         Dim newExpense As New pettycashtransaction(CInt(myreader("pettycashtransid")), New charge(CInt(myreader("chargeid")), CStr(myreader("chargeName"))), CDec(myreader("expenseAmount")), Nothing,
-                                                                   New User(CInt(myreader("expenseuserid")), CStr(myreader("username"))), CStr(myreader("transtype")), "", CDate(myreader("expensedate")), New employee(CInt(myreader("employeeid")), CStr(myreader("recipientname")), lname:=CStr(myreader("RecipientLastName")), mname:=CStr(myreader("RecipientMiddleName"))), Nothing, Nothing, "", "", "", "Pending", Nothing, "", Nothing, "", New freightcurrency(CInt(myreader("CurrencyId")), , , CStr(myreader("CurrencySymbol"))))
+                                                                   New User(CInt(myreader("expenseuserid")), CStr(myreader("username"))), CStr(myreader("transtype")), "", CDate(myreader("expensedate")), New employee(CInt(myreader("employeeid")), CStr(myreader("recipientname")), pLastName:=CStr(myreader("RecipientLastName")), pMiddleName:=CStr(myreader("RecipientMiddleName"))), Nothing, Nothing, "", "", "", "Pending", Nothing, "", Nothing, "", New freightcurrency(CInt(myreader("CurrencyId")), , , CStr(myreader("CurrencySymbol"))))
                         myarray.Add(newExpense)
                     End While
                     myreader.Close()
@@ -1003,11 +1003,11 @@ Imports System.Globalization
                         ' hbilloflading as bookingType. ExpenseDriver is left Nothing, and
                         ' Currency is left Nothing even though this instance's Currency filters
                         ' the query.
-                        Dim newExpense As New pettycashtransaction(CInt(myreader("pettycashRequestid")), New charge(CInt(myreader("chargeid")), CStr(myreader("chargeName")), CStr(myreader("chargeType")), account:=New account(CInt(myreader("accountID")), CStr(myreader("AccountName"))), accountItem:=New accountItem(CInt(myreader("accountItemID")))),
-                                                                   CDec(myreader("expenseAmount")), New OceanMaster(CInt(IIf(myreader("oceanmasterid") Is System.DBNull.Value, 0, myreader("oceanmasterid"))), billoflading:=CStr(myreader("BillofLading")), bookingType:=CStr(myreader("hbilloflading"))),
-                                                                   New User(CInt(myreader("expenseuserid")), CStr(myreader("username"))), CStr(myreader("transtype")), CStr(myreader("account")), CDate(myreader("expensedate")), New employee(CInt(myreader("employeeid")), CStr(myreader("recipientname")), lname:=CStr(myreader("recipientLname")), mname:=CStr(myreader("recipientMname"))), New client(clientid:=CInt(IIf(myreader("pettycashcustomerid") Is System.DBNull.Value, 0, myreader("pettycashcustomerid")))),
-                                                                   New client(clientid:=CInt(myreader("TransCustID"))), CStr(myreader("TransBLNo")), CStr(myreader("Carnumber")), CStr(myreader("Description")), CStr(myreader("RequestStatus")), New shippingagent(CInt(myreader("DriverID"))), CStr(myreader("FlagInfo")), New shipmentcontainer(CInt(myreader("ContainerID")), , CStr(myreader("ContainerNumber"))), CStr(myreader("VoucherNo")), Nothing, CStr(myreader("Interchange")), CInt(myreader("TransNo")), New accountItem(CInt(myreader("PaymentAccountItemId")), CStr(myreader("PaymentAccountItemName")), , , New account(CInt(myreader("PaymentAccountId")), CStr(myreader("PaymentAccountName")))), Nothing,
-                                                                   New norrarix(CInt(myreader("NorrarixId")), customer:=New client(clientname:=CStr(myreader("BLClientName")), clientnumber:=CStr(myreader("BLClientNumber"))), billOfLading:=CStr(myreader("hbilloflading")), referenceNo:=CStr(myreader("ReferenceNumber"))))
+                        Dim newExpense As New pettycashtransaction(CInt(myreader("pettycashRequestid")), New charge(CInt(myreader("chargeid")), CStr(myreader("chargeName")), CStr(myreader("chargeType")), pAccount:=New account(CInt(myreader("accountID")), CStr(myreader("AccountName"))), paccountItem:=New accountItem(CInt(myreader("accountItemID")))),
+                                                                   CDec(myreader("expenseAmount")), New OceanMaster(CInt(IIf(myreader("oceanmasterid") Is System.DBNull.Value, 0, myreader("oceanmasterid"))), pbilloflading:=CStr(myreader("BillofLading")), pbookingnumber:=CStr(myreader("hbilloflading"))),
+                                                                   New User(CInt(myreader("expenseuserid")), CStr(myreader("username"))), CStr(myreader("transtype")), CStr(myreader("account")), CDate(myreader("expensedate")), New employee(CInt(myreader("employeeid")), CStr(myreader("recipientname")), pLastName:=CStr(myreader("recipientLname")), pMiddleName:=CStr(myreader("recipientMname"))), New client(pclientid:=CInt(IIf(myreader("pettycashcustomerid") Is System.DBNull.Value, 0, myreader("pettycashcustomerid")))),
+                                                                   New client(pclientid:=CInt(myreader("TransCustID"))), CStr(myreader("TransBLNo")), CStr(myreader("Carnumber")), CStr(myreader("Description")), CStr(myreader("RequestStatus")), New shippingagent(CInt(myreader("DriverID"))), CStr(myreader("FlagInfo")), New shipmentcontainer(CInt(myreader("ContainerID")), , CStr(myreader("ContainerNumber"))), CStr(myreader("VoucherNo")), Nothing, CStr(myreader("Interchange")), CInt(myreader("TransNo")), New accountItem(CInt(myreader("PaymentAccountItemId")), CStr(myreader("PaymentAccountItemName")), , , New account(CInt(myreader("PaymentAccountId")), CStr(myreader("PaymentAccountName")))), Nothing,
+                                                                   New norrarix(CInt(myreader("NorrarixId")), pconsignee:=New client(pname:=CStr(myreader("BLClientName")), pclientnumber:=CStr(myreader("BLClientNumber"))), pbilloflading:=CStr(myreader("hbilloflading")), pClientBLReference:=CStr(myreader("ReferenceNumber"))))
                         myarray.Add(newExpense)
                     End While
                     myreader.Close()
@@ -1041,11 +1041,11 @@ Imports System.Globalization
                         ' therefore cannot be deleted with deletepettycashtransactionByTransNo
                         ' without first setting TransNo. Recipient gets no last or middle name,
                         ' and norrarix gets no reference number.
-                        Dim newExpense As New pettycashtransaction(CInt(myreader("pettycashRequestid")), New charge(CInt(myreader("chargeid")), CStr(myreader("chargeName")), CStr(myreader("chargeType")), account:=New account(CInt(myreader("accountID")), CStr(myreader("AccountName"))), accountItem:=New accountItem(CInt(myreader("accountItemID")))),
-                                                                   CDec(myreader("expenseAmount")), New OceanMaster(CInt(IIf(myreader("oceanmasterid") Is System.DBNull.Value, 0, myreader("oceanmasterid"))), billoflading:=CStr(myreader("BillofLading"))),
-                                                                   New User(CInt(myreader("expenseuserid")), CStr(myreader("username"))), CStr(myreader("transtype")), CStr(myreader("account")), CDate(myreader("expensedate")), New employee(CInt(myreader("employeeid")), CStr(myreader("recipientname"))), New client(clientid:=CInt(IIf(myreader("pettycashcustomerid") Is System.DBNull.Value, 0, myreader("pettycashcustomerid")))),
-                                                                   New client(clientid:=CInt(myreader("TransCustID"))), CStr(myreader("TransBLNo")), CStr(myreader("Carnumber")), CStr(myreader("Description")), CStr(myreader("RequestStatus")), New shippingagent(CInt(myreader("DriverID"))), CStr(myreader("FlagInfo")), New shipmentcontainer(CInt(myreader("ContainerID")), , CStr(myreader("ContainerNumber"))), CStr(myreader("VoucherNo")), Nothing, CStr(myreader("Interchange")), 0, New accountItem(CInt(myreader("PaymentAccountItemId")), CStr(myreader("PaymentAccountItemName")), , , New account(CInt(myreader("PaymentAccountId")), CStr(myreader("PaymentAccountName")))), Nothing,
-                                                                   New norrarix(CInt(myreader("NorrarixId")), customer:=New client(clientname:=CStr(myreader("BLClientName")), clientnumber:=CStr(myreader("BLClientNumber"))), billOfLading:=CStr(myreader("hbilloflading"))))
+                        Dim newExpense As New pettycashtransaction(CInt(myreader("pettycashRequestid")), New charge(CInt(myreader("chargeid")), CStr(myreader("chargeName")), CStr(myreader("chargeType")), pAccount:=New account(CInt(myreader("accountID")), CStr(myreader("AccountName"))), paccountItem:=New accountItem(CInt(myreader("accountItemID")))),
+                                                                   CDec(myreader("expenseAmount")), New OceanMaster(CInt(IIf(myreader("oceanmasterid") Is System.DBNull.Value, 0, myreader("oceanmasterid"))), pbilloflading:=CStr(myreader("BillofLading"))),
+                                                                   New User(CInt(myreader("expenseuserid")), CStr(myreader("username"))), CStr(myreader("transtype")), CStr(myreader("account")), CDate(myreader("expensedate")), New employee(CInt(myreader("employeeid")), CStr(myreader("recipientname"))), New client(pclientid:=CInt(IIf(myreader("pettycashcustomerid") Is System.DBNull.Value, 0, myreader("pettycashcustomerid")))),
+                                                                   New client(pclientid:=CInt(myreader("TransCustID"))), CStr(myreader("TransBLNo")), CStr(myreader("Carnumber")), CStr(myreader("Description")), CStr(myreader("RequestStatus")), New shippingagent(CInt(myreader("DriverID"))), CStr(myreader("FlagInfo")), New shipmentcontainer(CInt(myreader("ContainerID")), , CStr(myreader("ContainerNumber"))), CStr(myreader("VoucherNo")), Nothing, CStr(myreader("Interchange")), 0, New accountItem(CInt(myreader("PaymentAccountItemId")), CStr(myreader("PaymentAccountItemName")), , , New account(CInt(myreader("PaymentAccountId")), CStr(myreader("PaymentAccountName")))), Nothing,
+                                                                   New norrarix(CInt(myreader("NorrarixId")), pconsignee:=New client(pname:=CStr(myreader("BLClientName")), pclientnumber:=CStr(myreader("BLClientNumber"))), pbilloflading:=CStr(myreader("hbilloflading"))))
                         myarray.Add(newExpense)
                     End While
                     myreader.Close()
@@ -1071,10 +1071,10 @@ Imports System.Globalization
                     myreader = .ExecuteReader()
                     Dim myarray As New ArrayList
                     While myreader.Read()
-                        Dim newExpense As New pettycashtransaction(CInt(myreader("pettycashRequestid")), New charge(CInt(myreader("chargeid")), CStr(myreader("chargeName")), CStr(myreader("chargeType")), account:=New account(CInt(myreader("accountID")), CStr(myreader("AccountName"))), accountItem:=New accountItem(CInt(myreader("accountItemID")))),
-                                                                   CDec(myreader("expenseAmount")), New OceanMaster(CInt(IIf(myreader("oceanmasterid") Is System.DBNull.Value, 0, myreader("oceanmasterid"))), billoflading:=CStr(myreader("BillofLading"))),
-                                                                   New User(CInt(myreader("expenseuserid")), CStr(myreader("username"))), CStr(myreader("transtype")), CStr(myreader("account")), CDate(myreader("expensedate")), New employee(CInt(myreader("employeeid")), CStr(myreader("recipientname"))), New client(clientid:=CInt(IIf(myreader("pettycashcustomerid") Is System.DBNull.Value, 0, myreader("pettycashcustomerid")))),
-                                                                   New client(clientid:=CInt(myreader("TransCustID"))), CStr(myreader("TransBLNo")), CStr(myreader("Carnumber")), CStr(myreader("Description")), CStr(myreader("RequestStatus")), New shippingagent(CInt(myreader("DriverID"))), CStr(myreader("FlagInfo")), New shipmentcontainer(CInt(myreader("ContainerID")), , CStr(myreader("ContainerNumber"))), CStr(myreader("VoucherNo")), Nothing, CStr(myreader("Interchange")), 0, Nothing, Nothing, Nothing)
+                        Dim newExpense As New pettycashtransaction(CInt(myreader("pettycashRequestid")), New charge(CInt(myreader("chargeid")), CStr(myreader("chargeName")), CStr(myreader("chargeType")), pAccount:=New account(CInt(myreader("accountID")), CStr(myreader("AccountName"))), paccountItem:=New accountItem(CInt(myreader("accountItemID")))),
+                                                                   CDec(myreader("expenseAmount")), New OceanMaster(CInt(IIf(myreader("oceanmasterid") Is System.DBNull.Value, 0, myreader("oceanmasterid"))), pbilloflading:=CStr(myreader("BillofLading"))),
+                                                                   New User(CInt(myreader("expenseuserid")), CStr(myreader("username"))), CStr(myreader("transtype")), CStr(myreader("account")), CDate(myreader("expensedate")), New employee(CInt(myreader("employeeid")), CStr(myreader("recipientname"))), New client(pclientid:=CInt(IIf(myreader("pettycashcustomerid") Is System.DBNull.Value, 0, myreader("pettycashcustomerid")))),
+                                                                   New client(pclientid:=CInt(myreader("TransCustID"))), CStr(myreader("TransBLNo")), CStr(myreader("Carnumber")), CStr(myreader("Description")), CStr(myreader("RequestStatus")), New shippingagent(CInt(myreader("DriverID"))), CStr(myreader("FlagInfo")), New shipmentcontainer(CInt(myreader("ContainerID")), , CStr(myreader("ContainerNumber"))), CStr(myreader("VoucherNo")), Nothing, CStr(myreader("Interchange")), 0, Nothing, Nothing, Nothing)
                         myarray.Add(newExpense)
                     End While
                     myreader.Close()
@@ -1234,9 +1234,9 @@ Imports System.Globalization
                         result = New pettycashtransaction(
                             CInt(myreader("pettycashtransid")),
                             Nothing, 0D,
-                            New OceanMaster(billoflading:=CStr(myreader("billoflading")), containernumber:=CStr(myreader("containernumber"))),
+                            New OceanMaster(pbilloflading:=CStr(myreader("billoflading")), pcontainernumber:=CStr(myreader("containernumber"))),
                             Nothing, "", "", Nothing, Nothing,
-                            New client(clientname:=CStr(myreader("clientname")), clientnumber:=CStr(myreader("clientnumber"))))
+                            New client(pname:=CStr(myreader("clientname")), pclientnumber:=CStr(myreader("clientnumber"))))
                     End While
                     myreader.Close()
                     selectpettycashcustomer = result
@@ -1270,9 +1270,9 @@ Imports System.Globalization
                         result = New pettycashtransaction(
                             CInt(myreader("Expensetransid")),
                             Nothing, 0D,
-                            New OceanMaster(billoflading:=CStr(myreader("billoflading")), containernumber:=CStr(myreader("containernumber"))),
+                            New OceanMaster(pbilloflading:=CStr(myreader("billoflading")), pcontainernumber:=CStr(myreader("containernumber"))),
                             Nothing, "", "", Nothing, Nothing,
-                            New client(clientname:=CStr(myreader("clientname")), clientnumber:=CStr(myreader("clientnumber"))))
+                            New client(pname:=CStr(myreader("clientname")), pclientnumber:=CStr(myreader("clientnumber"))))
                     End While
                     myreader.Close()
                     selectExpensecustomer = result
@@ -1307,7 +1307,7 @@ Imports System.Globalization
                         ' Positional: the two Nothing values before CStr(...BillOfLading) are
                         ' customer and TransCustomer, which are left unset.
                         result = New pettycashtransaction(0,
-                            Nothing, 0D, New OceanMaster(billoflading:=CStr(myreader("billoflading")), containernumber:=CStr(myreader("containernumber"))),
+                            Nothing, 0D, New OceanMaster(pbilloflading:=CStr(myreader("billoflading")), pcontainernumber:=CStr(myreader("containernumber"))),
                             Nothing, "", "", Nothing, Nothing, Nothing, Nothing, CStr(myreader("BillOfLading")), CStr(myreader("CarNumber")))
                     End While
                     myreader.Close()
@@ -1341,9 +1341,9 @@ Imports System.Globalization
                     While myreader.Read()
                         result = New pettycashtransaction(
                             CInt(myreader("pettycashRequestID")), Nothing, 0D,
-                            New OceanMaster(billoflading:=CStr(myreader("billoflading")), containernumber:=CStr(myreader("containernumber"))),
+                            New OceanMaster(pbilloflading:=CStr(myreader("billoflading")), pcontainernumber:=CStr(myreader("containernumber"))),
                             Nothing, "", "", Nothing, Nothing,
-                            New client(clientname:=CStr(myreader("clientname")), clientnumber:=CStr(myreader("clientnumber"))))
+                            New client(pname:=CStr(myreader("clientname")), pclientnumber:=CStr(myreader("clientnumber"))))
                     End While
                     myreader.Close()
                     selectpettycashRequestcustomer = result

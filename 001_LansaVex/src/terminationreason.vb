@@ -26,7 +26,7 @@ Public Class terminationreason
         End Set
     End Property
 
-    Public Property tz As String
+    Public Property terminationreason As String
         Get
             Return _terminationreason
         End Get
@@ -54,7 +54,7 @@ Public Class terminationreason
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "addterminationreason"
-                    .Parameters.AddWithValue("pterminationreason", tz)
+                    .Parameters.AddWithValue("pterminationreason", terminationreason)
                     .ExecuteNonQuery()
                 End With
 
@@ -164,7 +164,7 @@ Public Class terminationreason
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "editterminationreason"
                     .Parameters.AddWithValue("pterminationreasonid", terminationreasonid)
-                    .Parameters.AddWithValue("pterminationreason", tz)
+                    .Parameters.AddWithValue("pterminationreason", terminationreason)
                     .ExecuteNonQuery()
                 End With
 

@@ -255,8 +255,8 @@ Public Class waybill
                             ' "Expected" rather than read from the row.
                             Dim _waybill As New waybill(dr.Item("waybillid"),
                                                         New OceanMaster(dr.Item("oceanmasterid"),
-                                                                        billoflading:=dr.Item("billoflading"),
-                                                                        voyageStatus:="Expected"),
+                                                                        pbilloflading:=dr.Item("billoflading"),
+                                                                        pstatus:="Expected"),
                                                         New client(dr.Item("clientid"), dr.Item("clientname")),
                                                         dr.Item("vehiclereg"),
                                                         "",
@@ -265,7 +265,7 @@ Public Class waybill
                                                         dr.Item("remarks"),
                                                         dr.Item("waybilldate"),
                                                         dr.Item("waybillnumber"),
-                                                        New norrarix(dr.Item("norrarixID"), housebilloflading:=dr.Item("housebilloflading")),
+                                                        New norrarix(dr.Item("norrarixID"), pbilloflading:=dr.Item("housebilloflading")),
                                                         New employee(dr.Item("employeeid"), dr.Item("employeename")),
                                                         pOrigin:=New destination(0, dr.Item("Origin"), 0, 0),
                                                         pDestination:=New destination(0, dr.Item("Destination"), 0, 0))
@@ -386,8 +386,8 @@ Public Class waybill
                     While dr.Read
                         Dim _waybill As New waybill(dr.Item("waybillid"),
                                                     New OceanMaster(dr.Item("oceanmasterid"),
-                                                                    billoflading:=dr.Item("billoflading"),
-                                                                    voyageStatus:="Expected"),
+                                                                    pbilloflading:=dr.Item("billoflading"),
+                                                                    pstatus:="Expected"),
                                                     New client(dr.Item("clientid"), dr.Item("clientname")),
                                                     dr.Item("vehiclereg"),
                                                     "",
@@ -396,7 +396,7 @@ Public Class waybill
                                                     dr.Item("remarks"),
                                                     dr.Item("waybilldate"),
                                                     dr.Item("waybillnumber"),
-                                                    New norrarix(dr.Item("norrarixID"), housebilloflading:=dr.Item("housebilloflading")),
+                                                    New norrarix(dr.Item("norrarixID"), pbilloflading:=dr.Item("housebilloflading")),
                                                     New employee(dr.Item("employeeid"), dr.Item("employeename")),
                                                     pOrigin:=New destination(0, dr.Item("Origin"), 0, 0),
                                                     pDestination:=New destination(0, dr.Item("Destination"), 0, 0))
@@ -542,12 +542,12 @@ Public Class waybill
                         ' 0 and carries only its count and type.
                         Dim _waybill As New waybill(dr.Item("waybillid"),
                                                     New OceanMaster(dr.Item("oceanmasterid"),
-                                                                    billoflading:=dr.Item("billoflading"),
-                                                                    Sailingdate:=dr.Item("sailingdate"),
-                                                                    Containernumber:=dr.Item("Containernumber"),
-                                                                    containerType:=New containertype(typeName:=dr.Item("containertypename")),
-                                                                    routeName:=dr.Item("Cepsrotation"),
-                                                                    voyageStatus:="Expected"),
+                                                                    pbilloflading:=dr.Item("billoflading"),
+                                                                    psailingdate:=dr.Item("sailingdate"),
+                                                                    pcontainernumber:=dr.Item("Containernumber"),
+                                                                    pcontainertype:=New containertype(pcontainertypename:=dr.Item("containertypename")),
+                                                                    pCEPSRotation:=dr.Item("Cepsrotation"),
+                                                                    pstatus:="Expected"),
                                                     New client(dr.Item("clientid"), dr.Item("clientname")),
                                                     dr.Item("vehiclereg"),
                                                     "",
@@ -556,11 +556,11 @@ Public Class waybill
                                                     dr.Item("remarks"),
                                                     dr.Item("waybilldate"),
                                                     dr.Item("waybillnumber"),
-                                                    New norrarix(dr.Item("norrarixid"), housebilloflading:=dr.Item("housebilloflading")),
+                                                    New norrarix(dr.Item("norrarixid"), pbilloflading:=dr.Item("housebilloflading")),
                                                     New employee(dr.Item("employeeid"), dr.Item("employeename")),
                                                     pOrigin:=New destination(0, dr.Item("Origin"), 0, 0),
                                                     pDestination:=New destination(0, dr.Item("Destination"), 0, 0),
-                                                    pPackage:=New package(0, Noofpkgs:=dr.Item("NoOfPkgs"), packagetype:=dr.Item("packagetype")))
+                                                    pPackage:=New package(0, pNoOfPkgs:=dr.Item("NoOfPkgs"), ppackagetype:=dr.Item("packagetype")))
 
 
                         waybilllist.Add(_waybill)
@@ -613,10 +613,10 @@ Public Class waybill
                         ' 0, and the destination comes back as OutDestination text while Origin
                         ' and Destination stay Nothing.
                         Dim _waybill As New waybill(dr.Item("waybillid"),
-                                                    New OceanMaster(jobNumber:=dr.Item("JobNumber"),
-                                                                voyageStatus:="Expected"),
+                                                    New OceanMaster(pJobNumber:=dr.Item("JobNumber"),
+                                                                pstatus:="Expected"),
                                                     New client(dr.Item("clientid"), dr.Item("clientname"),
-                                                                dr.Item("clientAddress"), Phone:=dr.Item("clientphone")),
+                                                                dr.Item("clientAddress"), pphone:=dr.Item("clientphone")),
                                                     "",
                                                     dr.Item("License"),
                                                     "",
@@ -624,8 +624,8 @@ Public Class waybill
                                                     dr.Item("remarks"),
                                                     dr.Item("waybilldate"),
                                                     dr.Item("waybillnumber"),
-                                                    New norrarix(housebilloflading:=dr.Item("housebilloflading")),
-                                                    New employee(dr.Item("employeeid"), dr.Item("loadedByName"), lastName:=dr.Item("loadedByLastName"), middleName:=dr.Item("loadedByMiddleName")),
+                                                    New norrarix(pbilloflading:=dr.Item("housebilloflading")),
+                                                    New employee(dr.Item("employeeid"), dr.Item("loadedByName"), pLastName:=dr.Item("loadedByLastName"), pMiddleName:=dr.Item("loadedByMiddleName")),
                                                     pOutDestination:=dr.Item("Destination"))
 
 
@@ -674,13 +674,13 @@ Public Class waybill
                         ' containersize comes from the ContainerType column and typeName from
                         ' containertypename; the two are separate columns.
                         Dim _waybill As New waybill(dr.Item("waybillid"),
-                                                    New OceanMaster(dr.Item("oceanmasterid"), noOfUnits:=dr.Item("NoOfUnits"),
-                                                                    billoflading:=dr.Item("billoflading"),
-                                                                    Sailingdate:=dr.Item("sailingdate"),
-                                                                    Containernumber:=dr.Item("Containernumber"),
-                                                                    containerType:=New containertype(typeName:=dr.Item("containertypename"), containersize:=dr.Item("ContainerType")),
-                                                                    routeName:=dr.Item("Cepsrotation"),
-                                                                    voyageStatus:="Expected"),
+                                                    New OceanMaster(dr.Item("oceanmasterid"), pnoofunits:=dr.Item("NoOfUnits"),
+                                                                    pbilloflading:=dr.Item("billoflading"),
+                                                                    psailingdate:=dr.Item("sailingdate"),
+                                                                    pcontainernumber:=dr.Item("Containernumber"),
+                                                                    pcontainertype:=New containertype(pcontainertypename:=dr.Item("containertypename"), pcontainertype:=dr.Item("ContainerType")),
+                                                                    pCEPSRotation:=dr.Item("Cepsrotation"),
+                                                                    pstatus:="Expected"),
                                                     New client(dr.Item("clientid"), dr.Item("clientname")),
                                                     dr.Item("vehiclereg"),
                                                     "",
@@ -689,12 +689,12 @@ Public Class waybill
                                                     dr.Item("remarks"),
                                                     dr.Item("waybilldate"),
                                                     dr.Item("waybillnumber"),
-                                                    New norrarix(dr.Item("norrarixid"), housebilloflading:=dr.Item("housebilloflading")),
+                                                    New norrarix(dr.Item("norrarixid"), pbilloflading:=dr.Item("housebilloflading")),
                                                     New employee(dr.Item("employeeid"), dr.Item("employeename")),
                                                     pOrigin:=New destination(0, dr.Item("Origin"), 0, 0),
                                                     pDestination:=New destination(0, dr.Item("Destination"), 0, 0),
-                                                    pPackage:=New package(0, Description:=dr.Item("Description"),
-                                                        Noofpkgs:=dr.Item("NoOfPkgs"), packagetype:=dr.Item("packagetype")))
+                                                    pPackage:=New package(0, pdescription:=dr.Item("Description"),
+                                                        pNoOfPkgs:=dr.Item("NoOfPkgs"), ppackagetype:=dr.Item("packagetype")))
 
 
                         waybilllist.Add(_waybill)
@@ -742,13 +742,13 @@ Public Class waybill
                     Dim waybilllist As New ArrayList
                     While dr.Read
                         Dim _waybill As New waybill(dr.Item("waybillid"),
-                                                    New OceanMaster(dr.Item("oceanmasterid"), noOfUnits:=dr.Item("NoOfUnits"),
-                                                                    billoflading:=dr.Item("billoflading"),
-                                                                    Sailingdate:=dr.Item("sailingdate"),
-                                                                    Containernumber:=dr.Item("Containernumber"),
-                                                                    containerType:=New containertype(typeName:=dr.Item("containertypename"), containersize:=dr.Item("ContainerType")),
-                                                                    routeName:=dr.Item("Cepsrotation"),
-                                                                    voyageStatus:="Expected"),
+                                                    New OceanMaster(dr.Item("oceanmasterid"), pnoofunits:=dr.Item("NoOfUnits"),
+                                                                    pbilloflading:=dr.Item("billoflading"),
+                                                                    psailingdate:=dr.Item("sailingdate"),
+                                                                    pcontainernumber:=dr.Item("Containernumber"),
+                                                                    pcontainertype:=New containertype(pcontainertypename:=dr.Item("containertypename"), pcontainertype:=dr.Item("ContainerType")),
+                                                                    pCEPSRotation:=dr.Item("Cepsrotation"),
+                                                                    pstatus:="Expected"),
                                                     New client(dr.Item("clientid"), dr.Item("clientname")),
                                                     dr.Item("vehiclereg"),
                                                     "",
@@ -757,12 +757,12 @@ Public Class waybill
                                                     dr.Item("remarks"),
                                                     dr.Item("waybilldate"),
                                                     dr.Item("waybillnumber"),
-                                                    New norrarix(dr.Item("norrarixid"), housebilloflading:=dr.Item("housebilloflading")),
+                                                    New norrarix(dr.Item("norrarixid"), pbilloflading:=dr.Item("housebilloflading")),
                                                     New employee(dr.Item("employeeid"), dr.Item("employeename")),
                                                     pOrigin:=New destination(0, dr.Item("Origin"), 0, 0),
                                                     pDestination:=New destination(0, dr.Item("Destination"), 0, 0),
-                                                    pPackage:=New package(0, Description:=dr.Item("Description"),
-                                                        Noofpkgs:=dr.Item("NoOfPkgs"), packagetype:=dr.Item("packagetype")))
+                                                    pPackage:=New package(0, pdescription:=dr.Item("Description"),
+                                                        pNoOfPkgs:=dr.Item("NoOfPkgs"), ppackagetype:=dr.Item("packagetype")))
 
 
                         waybilllist.Add(_waybill)
@@ -809,13 +809,13 @@ Public Class waybill
                     Dim waybilllist As New ArrayList
                     While dr.Read
                         Dim _waybill As New waybill(dr.Item("waybillid"),
-                                                    New OceanMaster(dr.Item("oceanmasterid"), noOfUnits:=dr.Item("NoOfUnits"),
-                                                                    billoflading:=dr.Item("billoflading"),
-                                                                    Sailingdate:=dr.Item("sailingdate"),
-                                                                    Containernumber:=dr.Item("Containernumber"),
-                                                                    containerType:=New containertype(typeName:=dr.Item("containertypename"), containersize:=dr.Item("ContainerType")),
-                                                                    routeName:=dr.Item("Cepsrotation"),
-                                                                    voyageStatus:="Expected"),
+                                                    New OceanMaster(dr.Item("oceanmasterid"), pnoofunits:=dr.Item("NoOfUnits"),
+                                                                    pbilloflading:=dr.Item("billoflading"),
+                                                                    psailingdate:=dr.Item("sailingdate"),
+                                                                    pcontainernumber:=dr.Item("Containernumber"),
+                                                                    pcontainertype:=New containertype(pcontainertypename:=dr.Item("containertypename"), pcontainertype:=dr.Item("ContainerType")),
+                                                                    pCEPSRotation:=dr.Item("Cepsrotation"),
+                                                                    pstatus:="Expected"),
                                                     New client(dr.Item("clientid"), dr.Item("clientname")),
                                                     dr.Item("vehiclereg"),
                                                     "",
@@ -824,12 +824,12 @@ Public Class waybill
                                                     dr.Item("remarks"),
                                                     dr.Item("waybilldate"),
                                                     dr.Item("waybillnumber"),
-                                                    New norrarix(dr.Item("norrarixid"), housebilloflading:=dr.Item("housebilloflading")),
+                                                    New norrarix(dr.Item("norrarixid"), pbilloflading:=dr.Item("housebilloflading")),
                                                     New employee(dr.Item("employeeid"), dr.Item("employeename")),
                                                     pOrigin:=New destination(0, dr.Item("Origin"), 0, 0),
                                                     pDestination:=New destination(0, dr.Item("Destination"), 0, 0),
-                                                    pPackage:=New package(0, Description:=dr.Item("Description"),
-                                                        Noofpkgs:=dr.Item("NoOfPkgs"), packagetype:=dr.Item("packagetype")))
+                                                    pPackage:=New package(0, pdescription:=dr.Item("Description"),
+                                                        pNoOfPkgs:=dr.Item("NoOfPkgs"), ppackagetype:=dr.Item("packagetype")))
 
 
                         waybilllist.Add(_waybill)
@@ -877,13 +877,13 @@ Public Class waybill
                     Dim waybilllist As New ArrayList
                     While dr.Read
                         Dim _waybill As New waybill(dr.Item("waybillid"),
-                                                    New OceanMaster(dr.Item("oceanmasterid"), noOfUnits:=dr.Item("NoOfUnits"),
-                                                                    billoflading:=dr.Item("billoflading"),
-                                                                    Sailingdate:=dr.Item("sailingdate"),
-                                                                    Containernumber:=dr.Item("Containernumber"),
-                                                                    containerType:=New containertype(typeName:=dr.Item("containertypename"), containersize:=dr.Item("ContainerType")),
-                                                                    routeName:=dr.Item("Cepsrotation"),
-                                                                     voyageStatus:="Expected"),
+                                                    New OceanMaster(dr.Item("oceanmasterid"), pnoofunits:=dr.Item("NoOfUnits"),
+                                                                    pbilloflading:=dr.Item("billoflading"),
+                                                                    psailingdate:=dr.Item("sailingdate"),
+                                                                    pcontainernumber:=dr.Item("Containernumber"),
+                                                                    pcontainertype:=New containertype(pcontainertypename:=dr.Item("containertypename"), pcontainertype:=dr.Item("ContainerType")),
+                                                                    pCEPSRotation:=dr.Item("Cepsrotation"),
+                                                                     pstatus:="Expected"),
                                                     New client(dr.Item("clientid"), dr.Item("clientname")),
                                                     dr.Item("vehiclereg"),
                                                     "",
@@ -892,12 +892,12 @@ Public Class waybill
                                                     dr.Item("remarks"),
                                                     dr.Item("waybilldate"),
                                                     dr.Item("waybillnumber"),
-                                                    New norrarix(dr.Item("norrarixid"), housebilloflading:=dr.Item("housebilloflading")),
+                                                    New norrarix(dr.Item("norrarixid"), pbilloflading:=dr.Item("housebilloflading")),
                                                     New employee(dr.Item("employeeid"), dr.Item("employeename")),
                                                     pOrigin:=New destination(0, dr.Item("Origin"), 0, 0),
                                                     pDestination:=New destination(0, dr.Item("Destination"), 0, 0),
-                                                    pPackage:=New package(0, Description:=dr.Item("Description"),
-                                                        Noofpkgs:=dr.Item("NoOfPkgs"), packagetype:=dr.Item("packagetype")))
+                                                    pPackage:=New package(0, pdescription:=dr.Item("Description"),
+                                                        pNoOfPkgs:=dr.Item("NoOfPkgs"), ppackagetype:=dr.Item("packagetype")))
 
 
                         waybilllist.Add(_waybill)

@@ -45,7 +45,6 @@ Partial Public Class AcceptPayment
 
 
     End Sub
-    Dim auser As User = New User(myuserid)
     Private Sub loadAccountReceivables()
         cb.loadAccountsReceivable(Me.cboCreditAccount, Me.CurrencyId)
     End Sub

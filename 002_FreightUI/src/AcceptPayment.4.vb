@@ -172,7 +172,7 @@ Partial Public Class AcceptPayment
             If InvoiceId <> 0 Or CDec(lblAmountDue.Text) <> 0 Then
 
 
-                Dim myinvoice As New clientinvoice With {.invoiceID = InvoiceId}
+                Dim myinvoice As New clientinvoice With {.clientinvoiceid = InvoiceId}
 
                 Dim mypayment As New clientpaymentmade
 

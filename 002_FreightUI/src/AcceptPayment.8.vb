@@ -77,7 +77,7 @@ Partial Public Class AcceptPayment
     Private Async Function GetLvInvoiceObjects() As Task(Of String)
         ' This lets the click event finish before the selection is read. The rest resumes on the
         ' UI thread, which the control updates below need.
-        Await Task.Delay(10)
+        Await System.Threading.Tasks.Task.Delay(10)
         ' If several invoices are selected, the labels end up showing the last one.
         For Each item As clientinvoice In lvInvoiceList.SelectedObjects
             With item
@@ -166,7 +166,7 @@ Partial Public Class AcceptPayment
             End With
         Next
         ' The result is always "OK"; any exception reaches the click handler instead.
-        GetLvInvoiceObjects = "OK"
+        Return "OK"
     End Function
     Private Async Sub lvInvoiceList_Click(sender As Object, e As EventArgs) Handles lvInvoiceList.Click
         Try

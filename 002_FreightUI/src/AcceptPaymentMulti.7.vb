@@ -10,7 +10,7 @@ Partial Public Class AcceptPaymentMulti
 
         ' Yields once so the caller's Await hands control back to the message loop before this
         ' work runs.
-        Await Task.Delay(10)
+        Await System.Threading.Tasks.Task.Delay(10)
         For Each invoEec As clientinvoice In lvInvoiceList.SelectedObjects
             Dim invoice As clientinvoice = invoEec
             If chkbxSelectInvoices.Checked = False Then

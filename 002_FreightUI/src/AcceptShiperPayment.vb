@@ -59,8 +59,6 @@ Partial Public Class AcceptShiperPayment
     ''' Nothing rather than an empty string, so a String read before assignment is Nothing.
     ''' </summary>
     Private chequeFlag As Boolean
-    Private CurSymbol As String
-    Private curName As String
 
     Private shipperID As Integer
 End Class

@@ -537,7 +537,7 @@ Public Class AddBill
     ''' runs back on the UI thread, so the controls can be touched directly.
     ''' </summary>
     Private Async Function GetLvInvoiceObjects() As Task(Of String)
-        Await Task.Delay(10)
+        Await System.Threading.Tasks.Task.Delay(10)
         ' With several rows selected, each pass overwrites the fields, so the last selected bill
         ' wins. With none selected nothing changes, but "OK" is still returned.
         For Each lvi As bill In lvBills.SelectedObjects
@@ -578,7 +578,7 @@ Public Class AddBill
 
     End Function
     Private Async Function GetLvNewBLObjects() As Task(Of String)
-        Await Task.Delay(10)
+        Await System.Threading.Tasks.Task.Delay(10)
         Try
             For Each lvi As bill In lvBills.SelectedObjects
                 Dim myc As bill = lvi

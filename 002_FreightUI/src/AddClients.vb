@@ -213,7 +213,7 @@ Public Class AddClients
         Try
 
             Dim count As Integer = 0
-            Dim pc As client = New client(New User(myuserid))
+            Dim pc As client = New client(pUser:=New User(myuserid))
 
             Dim results As ArrayList
 
@@ -248,7 +248,7 @@ Public Class AddClients
         Try
 
             Dim count As Integer = 0
-            Dim pc As client = New client(New User(myuserid))
+            Dim pc As client = New client(pUser:=New User(myuserid))
 
             Dim results As ArrayList
 
@@ -283,7 +283,7 @@ Public Class AddClients
         Try
 
             Dim count As Integer = 0
-            Dim pc As New client(New User(myuserid))
+            Dim pc As New client(pUser:=New User(myuserid))
 
             Dim results As ArrayList
 
@@ -316,7 +316,7 @@ Public Class AddClients
         Try
 
             Dim count As Integer = 0
-            Dim pc As New client(New User(myuserid))
+            Dim pc As New client(pUser:=New User(myuserid))
 
             Dim results As ArrayList
 
@@ -815,7 +815,7 @@ Public Class AddClients
     Private Async Function GetLvObjects() As Task(Of String)
         ' Awaiting returns control from the Click handler first, so SelectedObjects is read after
         ' the click has been handled.
-        Await Task.Delay(10)
+        Await System.Threading.Tasks.Task.Delay(10)
         ' If several rows are selected, each one overwrites the fields, and the last record's
         ' values remain.
         For Each dl As client In lvClientList.SelectedObjects

@@ -243,7 +243,7 @@ Public Class AddItems
     Private Sub worker_Tick(sender As Object, e As EventArgs) Handles worker.Tick
         lblSaveResults.Text = "" : worker.Stop()
     End Sub
-    Private Sub cboCategories_DropDownClosed(sender As Object, e As EventArgs)
+    Private Sub cboCategories_DropDownClosed(sender As Object, e As EventArgs) Handles cboCategories.DropDownClosed
 
         ' Vehicle categories lock the quantity field.
         If cboCategories.Text.ToLower.Contains("veh") Then

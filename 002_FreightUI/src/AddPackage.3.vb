@@ -478,5 +478,344 @@ Partial Public Class AddPackage
     Private Sub loadPackages()
         cb.loadpackagetypes(cboPackageType)
     End Sub
+#Region "Package lists"
+    ''' <summary>
+    ''' Set to 1 once a package is saved on this form.
+    ''' </summary>
+    Dim contain_item As Integer = 0
 
+    ''' <summary>
+    ''' Lists the packages of the house bill of lading typed in the search box.
+    ''' </summary>
+    Private Sub fill_Listview(ByVal search As String)
+        Dim pk As New package(0)
+        fillPackages(pk.selectpackagebyHouseBL(search))
+    End Sub
+
+    ''' <summary>
+    ''' Lists the packages of house bill of lading bl (ohBl after a save, update or delete).
+    ''' </summary>
+    Private Sub fill_Listview2(ByVal bl As String)
+        If bl = "" Then Exit Sub
+        Dim pk As New package(0)
+        fillPackages(pk.selectpackagebyHouseBL(bl))
+    End Sub
+
+    Private Sub fill_ListviewByPackageID()
+        Dim pk As New package(packageID)
+        fillPackages(pk.selectpackagebyPackageID())
+    End Sub
+
+    ''' <summary>
+    ''' Fills lvResults in the column order that lvResults_Click reads (0 serial number ... 17
+    ''' locations, 18 packages left, 19 items in package, 20 value) and the totals below it. A
+    ''' single package is loaded straight into the editor.
+    ''' </summary>
+    Private Sub fillPackages(ByVal list As ArrayList)
+        Try
+            lvResults.Items.Clear()
+            TotNoPkgs = 0
+            totPkgWt = 0
+            If list Is Nothing Then list = New ArrayList
+            For Each e As package In list
+                Dim sub_item As New ListViewItem(e.SerialNumber)
+                With sub_item.SubItems
+                    .Add(e.packagetype.ToString)
+                    .Add(e.description)
+                    .Add(e.packagestatus)
+                    .Add(e.packageid)
+                    .Add(e.placeofdelivery)
+                    .Add(e.placeofreceipt)
+                    .Add(e.weight)
+                    .Add(e.NoOfPkgs)
+                    .Add(e.itemcategory)
+                    .Add(e.norrarix.billoflading)
+                    .Add(e.Shelf.ShelfCode)
+                    .Add(e.supplier.name)
+                    .Add(e.DateReceived)
+                    .Add(e.MyWarehouse.name)
+                    .Add(e.norrarix.norrarixid)
+                    .Add(e.client.name)
+                    .Add(e.NoOfLocations)
+                    .Add(e.NoOfPackagesLeft)
+                    .Add(e.NoOfItemsInPkg)
+                    .Add(e.PackageValue)
+                End With
+                TotNoPkgs = TotNoPkgs + e.NoOfPkgs
+                totPkgWt = totPkgWt + CDec(e.weight)
+                sub_item.Tag = e
+                lvResults.Items.Add(sub_item)
+            Next
+            noofpkgs = lvResults.Items.Count
+            If noofpkgs = 1 Then
+                lblResults.Text = 1 & " Record Found"
+            Else
+                lblResults.Text = noofpkgs & " Records Found"
+            End If
+            tsNoOfPackages.Text = noofpkgs
+            stlblTotalNoPkgs.Text = TotNoPkgs
+            lblTotalPkgWt.Text = totPkgWt
+            Worker.Start()
+            If lvResults.Items.Count = 1 Then
+                lvResults.Items(0).Selected = True
+                lvResults_Click(lvResults, EventArgs.Empty)
+            End If
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Private Sub loadCategories()
+        cb.loadpackageCategories(cboCategories)
+    End Sub
+
+    ''' <summary>
+    ''' Makes the Code128 barcode of the package serial number and stores it with package
+    ''' packageID. Errors are swallowed, so a failed barcode does not undo the save.
+    ''' </summary>
+    Private Sub Barcode()
+        Try
+            settings = New Spire.Barcode.BarcodeSettings()
+            settings.Data2D = txtSerialNo.Text
+            settings.Data = txtSerialNo.Text
+            settings.Type = [Enum].Parse(GetType(Spire.Barcode.BarCodeType), "Code128")
+            settings.XYRatio = 3
+            settings.ShowText = False
+            settings.BarHeight = 4
+            Dim generator As New Spire.Barcode.BarCodeGenerator(settings)
+            Dim Image1 As Drawing.Image = generator.GenerateImage()
+            Dim Imagems1 As New System.IO.MemoryStream
+            Image1.Save(Imagems1, System.Drawing.Imaging.ImageFormat.Jpeg)
+            FileSize = CUInt(Imagems1.Length)
+            arrImage = Imagems1.ToArray
+            Dim pkg As New package(packageID)
+            pkg.Barcode = arrImage
+            pkg.AddBarcode()
+        Catch ex As Exception
+        End Try
+    End Sub
+#End Region
+
+#Region "Events"
+    Private Sub AddPackage_Activated(sender As Object, e As EventArgs) Handles Me.Activated
+        ' Types, categories, warehouses or clients added in the dialogs opened from here show up on
+        ' return; the typed text is kept.
+        Dim pt As String = cboPackageType.Text, cat As String = cboCategories.Text
+        loadPackages()
+        loadCategories()
+        cboPackageType.Text = pt
+        cboCategories.Text = cat
+    End Sub
+
+    Private Sub AddPackage_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+        Worker.Stop()
+    End Sub
+
+    Private Sub btnItemAdd_Click(sender As Object, e As EventArgs) Handles btnItemAdd.Click, AddItemsToolStripMenuItem.Click, btnBulkItems.Click
+        If packageID = 0 Then Exit Sub
+        Dim itm As New AddItems(packageID, NorraRixId)
+        itm.ShowDialog()
+        packageitems(packageID)
+        getDataPKGID()
+    End Sub
+
+    Private Sub btnItemDelete_Click(sender As Object, e As EventArgs) Handles btnItemDelete.Click
+        If lvItems.SelectedItems.Count = 0 Then Exit Sub
+        If MsgBox("Are you sure you want to delete the selected item?", MsgBoxStyle.YesNo + MsgBoxStyle.Question, "Deletion Confirmation") = MsgBoxResult.Yes Then
+            Dim itm As New item
+            itm.Itemid = CInt(lvItems.SelectedItems(0).SubItems(4).Text)
+            If itm.deleteitem = 0 Then
+                lblSaveResults.Text = "Delete Unsuccessful"
+            Else
+                lblSaveResults.Text = "Delete Successful"
+            End If
+            Worker.Start()
+            btnItemDelete.Enabled = False
+            packageitems(packageID)
+            getDataPKGID()
+        End If
+    End Sub
+
+    Private Sub lvItems_Click(sender As Object, e As EventArgs) Handles lvItems.Click
+        If lvItems.SelectedItems.Count = 0 Then Exit Sub
+        With lvItems.SelectedItems(0)
+            ItemID = CInt(.SubItems(4).Text)
+            lblVehicleCat.Text = .SubItems(3).Text
+        End With
+        btnItemDelete.Enabled = True
+        ' Same category test as packageitems.
+        btnVehicleDetails.Enabled = lblVehicleCat.Text.ToLower.Contains("veh") Or lblVehicleCat.Text.ToLower.Contains("car") Or lblVehicleCat.Text.ToLower.Contains("automobile")
+    End Sub
+
+    Private Sub btnVehicleDetails_Click(sender As Object, e As EventArgs) Handles btnVehicleDetails.Click
+        Dim addNorraRixV As New AddNorraRixVehicles(ItemID, packageID, NorraRixId)
+        addNorraRixV.ShowDialog()
+    End Sub
+
+    Private Sub PackageItemsCollectedToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles PackageItemsCollectedToolStripMenuItem.Click
+        Dim frm As New frmPackagesCollected
+        frm.txtHouseNumber.Text = ohBl
+        frm.ShowDialog()
+    End Sub
+
+    Private Sub btnAddPkg_Click(sender As Object, e As EventArgs) Handles btnAddPkg.Click
+        AddPackageType.ShowDialog()
+        loadPackages()
+    End Sub
+
+    Private Sub btnCategory_Click(sender As Object, e As EventArgs) Handles btnCategory.Click
+        AddPackageCategory.ShowDialog()
+        loadCategories()
+    End Sub
+
+    Private Sub cboPackageType_Click(sender As Object, e As EventArgs) Handles cboPackageType.Click
+        If cboPackageType.Items.Count = 0 Then loadPackages()
+    End Sub
+
+    Private Sub btnMultiPackages_Click(sender As Object, e As EventArgs) Handles btnMultiPackages.Click
+        Dim multi As New UILoadExcelWarePackages(clientid, NorraRixId)
+        multi.ShowDialog()
+        fill_Listview2(ohBl)
+    End Sub
+
+    ''' <summary>
+    ''' The bill of lading typed in the new bill of lading panel becomes the house the packages
+    ''' go to, and its packages are listed.
+    ''' </summary>
+    Private Sub btnBLOK_Click(sender As Object, e As EventArgs) Handles btnBLOK.Click
+        If txtBL.Text.Trim = "" Then
+            MsgBox("Please enter House Bill of Lading Number", MsgBoxStyle.Information, "House BL")
+            Exit Sub
+        End If
+        Try
+            bol = txtBL.Text.Trim.ToUpper
+            ohBl = bol
+            lblBL.Text = bol
+            Dim h As New norrarix(0)
+            NorraRixId = h.selecthouseid(bol)
+            fill_Listview2(ohBl)
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Private Sub txtBL_KeyUp(sender As Object, e As KeyEventArgs) Handles txtBL.KeyUp
+        If e.KeyCode = Keys.Enter Then btnBLOK.PerformClick()
+    End Sub
+
+    ''' <summary>
+    ''' The client picked in the new bill of lading panel owns the packages entered.
+    ''' </summary>
+    Private Sub cboHseBL_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cboHseBL.SelectedIndexChanged, cboHseBL.SelectionChangeCommitted
+        Try
+            Dim cl As client = TryCast(cboHseBL.SelectedItem, client)
+            If cl Is Nothing Then Exit Sub
+            clientid = cl.clientid
+            clID = cl.clientid
+            mypkgclient = cl.name
+            txtConsignee.Text = cl.name
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Private Sub lnkDelivered1_LinkClicked(sender As Object, e As EventArgs) Handles lnkDelivered1.LinkClicked
+        Dim nct As New AddClients
+        nct.ShowDialog()
+        cb.loadclients(cboHseBL)
+    End Sub
+
+    Private Sub cboShelf_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cboShelf.SelectedIndexChanged, cboShelf.SelectionChangeCommitted
+        Dim sh As warehouseshelf = TryCast(cboShelf.SelectedItem, warehouseshelf)
+        If sh IsNot Nothing Then ShelfID = sh.WarehouseshelfID
+    End Sub
+
+    Private Sub cboSupplier_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cboSupplier.SelectedIndexChanged
+        Dim sa As shippingagent = TryCast(cboSupplier.SelectedItem, shippingagent)
+        If sa IsNot Nothing Then SupplierID = sa.shippingagentid
+    End Sub
+
+    ''' <summary>
+    ''' The shelves offered are those of the warehouse picked.
+    ''' </summary>
+    Private Sub cboWarehouse_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cboWarehouse.SelectedIndexChanged
+        Dim wh As warehouse = TryCast(cboWarehouse.SelectedItem, warehouse)
+        If wh Is Nothing Then Exit Sub
+        warehseID = wh.warehouseid
+        cb.loadWarehouseShelves(cboShelf, warehseID)
+    End Sub
+
+    Private Sub lnkNewWarehouse_LinkClicked(sender As Object, e As EventArgs) Handles lnkNewWarehouse.LinkClicked
+        addwarehouse.ShowDialog()
+        cb.loadwarehouses1(cboWarehouse)
+    End Sub
+
+    Private Sub lnkShelfCode_LinkClicked(sender As Object, e As EventArgs) Handles lnkShelfCode.LinkClicked
+        UIWarehouseShelf.ShowDialog()
+        cb.loadWarehouseShelves(cboShelf, warehseID)
+    End Sub
+
+    ''' <summary>
+    ''' Checked lists every package of the client; unchecked goes back to the packages of the
+    ''' current bill of lading.
+    ''' </summary>
+    Private Sub chkbxAllPackages_CheckedChanged(sender As Object, e As EventArgs) Handles chkbxAllPackages.CheckedChanged
+        If chkbxAllPackages.Checked Then
+            If clID = 0 Then clID = clientid
+            fill_ListviewClientAllPKGs()
+        Else
+            fill_Listview2(ohBl)
+        End If
+    End Sub
+
+    Private Sub dtpDateReceived_ValueChanged(sender As Object, e As EventArgs) Handles dtpDateReceived.ValueChanged
+        If dtpDateReceived.Value.Date > Now.Date Then
+            MsgBox("Date received cannot be in the future", MsgBoxStyle.Information, "Date Received")
+            dtpDateReceived.Value = Now
+        End If
+    End Sub
+
+    Private Sub lnkClientPackageReceipt_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles lnkClientPackageReceipt.LinkClicked
+        If packageID = 0 Then Exit Sub
+        Dim rpt As New UIWarehouseReceipt(packageID)
+        rpt.ShowDialog()
+    End Sub
+
+    Private Sub lnkWarehouseReceipt_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles lnkWarehouseReceipt.LinkClicked
+        If packageID = 0 Then Exit Sub
+        Dim tag As New UIWarehouseReceiptTag(packageID)
+        tag.ShowDialog()
+    End Sub
+
+    Private Sub lnkInvoice_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles lnkInvoice.LinkClicked
+        Dim inv As New UIWarehouseInvoice
+        inv.ShowDialog()
+    End Sub
+
+    Private Sub lnkOutgoingpkgs_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles lnkOutgoingpkgs.LinkClicked
+        Dim outgoing As New UIOutGoingPackageTag(clientid)
+        outgoing.ShowDialog()
+    End Sub
+
+    Private Sub lvResults_KeyUp(sender As Object, e As KeyEventArgs) Handles lvResults.KeyUp
+        If e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down Then
+            lvResults_Click(sender, e)
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Packages left can be no more than the number of packages.
+    ''' </summary>
+    Private Sub txtPackagesLeft_KeyUp(sender As Object, e As KeyEventArgs) Handles txtPackagesLeft.KeyUp
+        Try
+            If txtPackagesLeft.Text <> "" AndAlso CDec(txtPackagesLeft.Text) > nudNoOfPkgs.Value Then
+                MsgBox("Packages left cannot be more than the number of packages", MsgBoxStyle.Information, "Packages Left")
+                txtPackagesLeft.Text = nudNoOfPkgs.Value
+            End If
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Private Sub txtSearcher_TextChanged(sender As Object, e As EventArgs) Handles txtSearcher.TextChanged
+        ' An emptied search box goes back to the packages of the current bill of lading.
+        If txtSearcher.Text.Trim = "" Then fill_Listview2(ohBl)
+    End Sub
+#End Region
 End Class

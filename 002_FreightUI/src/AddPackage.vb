@@ -30,8 +30,6 @@ Partial Public Class AddPackage
     ''' </summary>
     Dim mypkgclient As String
     Dim clientid As Integer
-    Dim totHseWt As Decimal
-    Dim hseID As Integer
     ''' <summary>
     ''' Public lets code outside this form read or replace the barcode settings object. It is
     ''' Nothing until assigned.

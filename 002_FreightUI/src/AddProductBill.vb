@@ -27,7 +27,7 @@ Public Class AddProductBill
     Dim checkBankID As Integer = 0
     Dim oldQty As Integer
     Dim CurrencyId As Integer
-    Private cb As New Lansavex.loadsticombos
+    Private cb As New loadsticombos
 
     Public Sub New()
 
@@ -116,11 +116,11 @@ Public Class AddProductBill
         cb.loadTransferFromAccount(cboCashTransfer, CurrencyId)
     End Sub
     Private Sub loadchargedescription()
-        Dim cb As New Lansavex.loadsticombos
+        Dim cb As New loadsticombos
         cb.loadBillCharges(cboChargeDescription)
     End Sub
     Private Sub loadagents()
-        Dim cb As New Lansavex.loadsticombos
+        Dim cb As New loadsticombos
         cb.loadVendors(cboVendor)
     End Sub
     Private Sub saveInfo()
@@ -485,7 +485,7 @@ Public Class AddProductBill
         End If
     End Sub
 
-    Private Sub lvResults_DoubleClick(sender As Object, e As EventArgs)
+    Private Sub lvResults_DoubleClick(sender As Object, e As EventArgs) Handles lvResults.DoubleClick
         pnlMain.Enabled = True
         btnAdd.Text = "&Update"
         txtAmount.Focus()

@@ -168,7 +168,7 @@ Public Class AddSuppliers
         End If
     End Sub
 
-    Private Sub lvResults_DoubleClick(sender As Object, e As EventArgs)
+    Private Sub lvResults_DoubleClick(sender As Object, e As EventArgs) Handles lvResults.DoubleClick
         pnlMain.Enabled = True
         btnAdd.Text = "&Update"
         txtname.Focus()
@@ -212,7 +212,7 @@ Public Class AddSuppliers
         End Try
     End Sub
 
-    Private Sub lvResults_KeyUp(sender As Object, e As KeyEventArgs)
+    Private Sub lvResults_KeyUp(sender As Object, e As KeyEventArgs) Handles lvResults.KeyUp
         If e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down Then
             lvResults_Click(sender, e)
         End If
@@ -346,7 +346,7 @@ Public Class AddSuppliers
         lvResults_Click(sender, e)
     End Sub
 
-    Private Async Function LoadSuppliers() As Task
+    Private Async Function LoadSuppliers() As System.Threading.Tasks.Task
         Dim sp As New LansaVex.supplier
 
         Dim aRes As ArrayList

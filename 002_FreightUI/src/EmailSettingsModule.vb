@@ -178,7 +178,7 @@ Module EmailSettingsModule
 
             ' Create the attachment part
             Dim attachmentPart As MimeKit.MimePart = New MimeKit.MimePart("application", "pdf") With {
-                .Content = New MimeKit.MimeContent(New IO.MemoryStream(reportBytes), MimeKit.ContentEncoding.[Default]), ' Attach byte array
+                .Content = New MimeKit.MimeContent(New System.IO.MemoryStream(reportBytes), MimeKit.ContentEncoding.[Default]), ' Attach byte array
                 .ContentDisposition = New MimeKit.ContentDisposition(MimeKit.ContentDisposition.Attachment), ' Mark it as an attachment
                 .ContentTransferEncoding = MimeKit.ContentEncoding.Base64, ' Base64 Encoding
                 .FileName = "ArrivalNotice.pdf" ' Name the file as ArrivalNotice.pdf

@@ -419,7 +419,7 @@ Public Class ExWarehousingEntry
 
     Private Async Function GetLvNewBLObjects() As Task(Of String)
         ' The await resumes on the UI thread, so the controls below can be set directly.
-        Await Task.Delay(10)
+        Await System.Threading.Tasks.Task.Delay(10)
 
         Dim newPackage As package
 

@@ -126,18 +126,18 @@ Partial Public Class FullLoad
         End Try
     End Sub
 
-    Private Async Function LoadCombosAsync() As Task
+    Private Async Function LoadCombosAsync() As System.Threading.Tasks.Task
         Try
             Dim cb As New loadsticombos()
 
-            Dim agentsTask = Task.Run(Async Function()
+            Dim agentsTask = System.Threading.Tasks.Task.Run(Async Function()
                                           ' Me.cb is the form's field, not the local cb declared
                                           ' above.
                                           Await Me.cb.loadagentsList(cboDestForwarder)
                                           Await Me.cb.loadagentsList(cboLoadingForwarder)
                                           Await Me.cb.loadagentsList(cboDestShipsAgent)
                                       End Function)
-            Dim containerTypesTask = Task.Run(Async Function()
+            Dim containerTypesTask = System.Threading.Tasks.Task.Run(Async Function()
                                                   Await Me.cb.loadcontainertypes1(cboContainerType)
                                               End Function)
 
@@ -146,9 +146,9 @@ Partial Public Class FullLoad
         End Try
     End Function
 
-    Private Async Function LoadShippingLineAsync() As Task
+    Private Async Function LoadShippingLineAsync() As System.Threading.Tasks.Task
         Try
-            Await Task.Run(Sub()
+            Await System.Threading.Tasks.Task.Run(Sub()
                                ' AIR WAYBILL loads airlines, WAYBILL loads truckers, and every
                                ' other job type loads shipping lines.
                                If JType = "AIR WAYBILL" Then

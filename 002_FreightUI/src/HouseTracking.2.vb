@@ -3,6 +3,248 @@ Imports LansaVex
 Partial Public Class HouseTracking
     Inherits Form
 
+    ''' <summary>
+    ''' Opens the tracking of house ohid (bill of lading bol) under master omid, on the stage that
+    ''' tab names: FCVR, BOE, DUTY (duty is paid on the BOE tab), COM or EXAM. Any other value
+    ''' opens the IDF tab.
+    ''' </summary>
+    Public Sub New(ByVal bol As String, ByVal hid As Integer, ByVal mid As Integer, ByVal tab As String)
+
+        ' This call is required by the designer.
+        InitializeComponent()
+
+        ' Add any initialization after the InitializeComponent() call.
+        hseBL = bol
+        ohid = hid
+        omid = mid
+        mytab = tab
+        ld = New loadsticombos
+        txtBL.Text = bol
+        lblMasterID.Text = mid
+        loadItems()
+        loadmasterstatus()
+        ' Tab order: IDF, FCVR, BOE, Compliance, Release/Exam, Release.
+        Select Case mytab
+            Case "FCVR"
+                UiTab1.SelectedIndex = 1
+            Case "BOE", "DUTY"
+                UiTab1.SelectedIndex = 2
+            Case "COM"
+                UiTab1.SelectedIndex = 3
+            Case "EXAM"
+                UiTab1.SelectedIndex = 4
+            Case Else
+                UiTab1.SelectedIndex = 0
+        End Select
+    End Sub
+
+    ''' <summary>
+    ''' Lists the packages of bill of lading hseBL as the house cargo. itemcat and itemid keep the
+    ''' category and id of the last package listed.
+    ''' </summary>
+    Private Sub loadItems()
+        Try
+            Dim pkg As New package(0)
+            Dim list As ArrayList = pkg.selectpackagebyHouseBL(hseBL)
+            lvHouseCargo.Items.Clear()
+            If list Is Nothing Then Exit Sub
+            For Each p As package In list
+                Dim i As New ListViewItem(p.itemcategory)
+                i.SubItems.Add(p.description)
+                lvHouseCargo.Items.Add(i)
+                itemcat = p.itemcategory
+                itemid = p.packageid
+            Next
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+#Region "IDF"
+    Private Sub btnAdd_Click(sender As Object, e As EventArgs) Handles btnAdd.Click
+        ' The caption is the state, as on the other tabs: Add leads to Save, Edit leads to Update.
+        Select Case btnAdd.Text
+            Case "&Add"
+                pnlMain.Enabled = True
+                btnAdd.Text = "&Save"
+                btnCancel.Text = "&Cancel"
+                lvHouseCargo.Enabled = False
+            Case "&Edit"
+                pnlMain.Enabled = True
+                btnAdd.Text = "&Update"
+                btnCancel.Text = "&Cancel"
+                lvHouseCargo.Enabled = False
+            Case "&Update"
+                idfupdateinfo()
+                fillidf()
+            Case "&Save"
+                If txtIDF.Text = "" Then
+                    MsgBox("Please enter IDF Number", MsgBoxStyle.OkOnly, "IDF")
+                    Exit Sub
+                End If
+                idfsaveinfo()
+                fillidf()
+                lvHouseCargo.Enabled = True
+        End Select
+    End Sub
+
+    Private Sub fillidf()
+        Try
+            Dim mytrackingidf As New trackingidf()
+            lvIDF.Items.Clear()
+
+            Dim mytable As ArrayList = mytrackingidf.selecttrackingidf(ohid)
+            If mytable IsNot Nothing Then
+                For Each x As trackingidf In mytable
+                    Dim i As New ListViewItem(x.idfnumber)
+                    With i.SubItems
+                        .Add(x.idfdate)
+                        ' selecttrackingidf gives 01/01/2001 for an IDF not yet submitted.
+                        .Add(IIf(x.idfdatesubmitted = New Date(2001, 1, 1), "Not Submitted", x.idfdatesubmitted))
+                    End With
+                    i.Tag = x
+                    lvIDF.Items.Add(i)
+                Next
+            End If
+
+            ' As with the FCVR, the form is filled only when exactly one IDF exists.
+            If lvIDF.Items.Count = 1 Then
+                showidf(CType(lvIDF.Items(0).Tag, trackingidf))
+            End If
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+    Private Sub showidf(ByVal x As trackingidf)
+        txtIDF.Text = x.idfnumber
+        txtInvoiceNo.Text = x.invoicenumber
+        dtpIDFReceived.Value = x.idfdate
+        If x.idfdatesubmitted = New Date(2001, 1, 1) Or x.idfdatesubmitted = Nothing Then
+            chkbxSubmitted.Checked = False
+        Else
+            chkbxSubmitted.Checked = True
+            dtpIDFSubmitted.Value = x.idfdatesubmitted
+        End If
+        pnlMain.Enabled = False
+        btnAdd.Text = "&Edit"
+        btnCancel.Text = "&Cancel"
+        btnDelete.Enabled = True
+    End Sub
+
+    ''' <summary>
+    ''' Builds the IDF from the panel. The house is loaded by its bill of lading, since adding an
+    ''' IDF sends the consignee's email.
+    ''' </summary>
+    Private Function idfFromForm() As trackingidf
+        Dim ohi As New norrarix(ohid)
+        Dim found As norrarix = ohi.selectHouseByHseLading(hseBL)
+        If found IsNot Nothing Then ohi = found
+        ohi.norrarixid = ohid
+        Dim mytrackingidf As New trackingidf(txtIDF.Text.ToUpper, txtInvoiceNo.Text.ToUpper, ohi, dtpIDFReceived.Value.Date)
+        With mytrackingidf
+            If chkbxSubmitted.Checked Then
+                .idfdatesubmitted = dtpIDFSubmitted.Value.Date
+            Else
+                .idfdatesubmitted = Nothing
+            End If
+            .InvoiceSubmitted = False
+            .DateUpdated = Now
+            .mynorrarix = ohi
+        End With
+        Return mytrackingidf
+    End Function
+
+    Private Sub idfsaveinfo()
+        Try
+            If idfFromForm.addtrackingidf(myuserid) Then
+                lblSaveResults.Text = "Save successful"
+            Else
+                lblSaveResults.Text = "Not saved"
+            End If
+            Worker.Start()
+            idfcleaner()
+            pnlMain.Enabled = False
+            btnAdd.Text = "&Add"
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+    Private Sub idfupdateinfo()
+        Try
+            If idfFromForm.edittrackingidf(myuserid) Then
+                lblSaveResults.Text = "Update successful"
+            Else
+                lblSaveResults.Text = "Not updated"
+            End If
+            Worker.Start()
+            btnAdd.Text = "&Edit"
+            pnlMain.Enabled = False
+            lvHouseCargo.Enabled = True
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+    Private Sub idfcleaner()
+        txtIDF.Text = ""
+        txtInvoiceNo.Text = ""
+        chkbxSubmitted.Checked = False
+        dtpIDFReceived.Value = Now.Date
+        dtpIDFSubmitted.Value = Now.Date
+    End Sub
+
+    Private Sub btnCancel_Click(sender As Object, e As EventArgs) Handles btnCancel.Click
+        idfcleaner()
+        pnlMain.Enabled = False
+        btnAdd.Text = "&Add"
+        lvHouseCargo.Enabled = True
+    End Sub
+
+    Private Sub btnDelete_Click(sender As Object, e As EventArgs) Handles btnDelete.Click
+        If MsgBox("Delete the IDF of this shipment?", MsgBoxStyle.YesNo + MsgBoxStyle.Question, "IDF") = MsgBoxResult.Yes Then
+            Dim mytrackingidf As New trackingidf()
+            mytrackingidf.mynorrarix = New norrarix(ohid)
+            If mytrackingidf.deletetrackingidf = 1 Then
+                lblSaveResults.Text = "Delete successful"
+            Else
+                lblSaveResults.Text = "Not deleted"
+            End If
+            Worker.Start()
+            idfcleaner()
+            btnAdd.Text = "&Add"
+            btnDelete.Enabled = False
+            fillidf()
+        End If
+    End Sub
+
+    Private Sub dtpIDFSubmitted_CloseUp(sender As Object, e As EventArgs) Handles dtpIDFSubmitted.CloseUp
+        Try
+            ' Same checks as the FCVR dates: not before the IDF was received, not in the future, a
+            ' later date ticks Submitted and a same-day date asks first.
+            If dtpIDFReceived.Value.Date > dtpIDFSubmitted.Value.Date Then
+                MsgBox("Date submitted cannot be earlier than received", MsgBoxStyle.Information, "IDF Dates")
+                dtpIDFSubmitted.Value = dtpIDFReceived.Value
+            ElseIf dtpIDFSubmitted.Value.Date > Now.Date Then
+                MsgBox("Date in future", MsgBoxStyle.Information, "IDF Date")
+                dtpIDFSubmitted.Value = Now.Date
+            ElseIf dtpIDFSubmitted.Value.Date > dtpIDFReceived.Value.Date Then
+                chkbxSubmitted.Checked = True
+            ElseIf dtpIDFSubmitted.Value.Date = dtpIDFReceived.Value.Date Then
+                chkbxSubmitted.Checked = (MsgBox("Submitted same day?", MsgBoxStyle.YesNo, "IDF") = MsgBoxResult.Yes)
+            End If
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+    Private Sub lvIDF_Click(sender As Object, e As EventArgs) Handles lvIDF.Click
+        If lvIDF.SelectedItems.Count = 0 Then Exit Sub
+        showidf(CType(lvIDF.SelectedItems(0).Tag, trackingidf))
+    End Sub
+#End Region
+
 #Region "FCVR"
     Private Sub btnFCVRAdd_Click(sender As Object, e As EventArgs) Handles btnFCVRAdd.Click
         ' The button caption is the screen's state: Add leads to Save, and Edit leads to Update.

@@ -278,7 +278,7 @@ Partial Public Class HouseTracking
         End Try
     End Sub
 
-    Private Sub chkbxShipRelease_CheckedChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub chkbxShipRelease_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles chkbxShipRelease.CheckedChanged
         If chkbxShipRelease.Checked = True Then
             shipRelease = True
             dtpShipRelDate.Enabled = True
@@ -325,7 +325,7 @@ Partial Public Class HouseTracking
         End If
     End Sub
 
-    Private Sub chkbxExamStart_CheckedChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub chkbxExamStart_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles chkbxExamStart.CheckedChanged
         If chkbxExamStart.Checked = True Then
             dtpExamStartDate.Enabled = True
             examStartDate = True
@@ -335,7 +335,7 @@ Partial Public Class HouseTracking
         End If
     End Sub
 
-    Private Sub chkbxEndDate_CheckedChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub chkbxEndDate_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles chkbxEndDate.CheckedChanged
         If chkbxEndDate.Checked = True Then
             dtpExamEndDate.Enabled = True
             examEndDate = True

@@ -294,7 +294,7 @@ Partial Public Class HouseTracking
         End If
     End Sub
 
-    Private Sub btnSearch_Click(sender As Object, e As EventArgs)
+    Private Sub btnSearch_Click(sender As Object, e As EventArgs) Handles btnSearch.Click
         Try
             Dim hse As New norrarix(0, Nothing, "", Nothing, "", CDec(0), CDec(0), "", "", Nothing, Nothing, False, False, "", Nothing, Nothing, Nothing, Nothing, Nothing, True, Nothing, "", Nothing, 1, 0, 0, 0, 0, "", "", "", False, Nothing, Nothing, Nothing, "PREPAID", Nothing, Nothing, Nothing, "", "", "", Nothing, "", "", "", "", "", Nothing)
             hseBL = txtBL.Text
@@ -308,7 +308,7 @@ Partial Public Class HouseTracking
         ' ohid keep their previous values, while hseBL already holds the new text.
         loadItems()
     End Sub
-    Private Sub chkbxAllEmployees_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub chkbxAllEmployees_CheckedChanged(sender As Object, e As EventArgs) Handles chkbxAllEmployees.CheckedChanged
         ' Checked shows every employee. Unchecked shows only those already linked to house ohid.
         If chkbxAllEmployees.Checked Then
             ld.loademployees(cboTeammemberPnl)
@@ -326,7 +326,7 @@ Partial Public Class HouseTracking
 
         End Try
     End Sub
-    Private Sub StiComboBox1_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub StiComboBox1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cboTeammemberPnl.SelectedIndexChanged
         Try
             ' DirectCast throws if the selection is not an employee, and the Catch leaves employID
             ' unchanged.
@@ -341,7 +341,7 @@ Partial Public Class HouseTracking
         End Try
     End Sub
 
-    Private Sub btnSelectBL_Click(sender As Object, e As EventArgs)
+    Private Sub btnSelectBL_Click(sender As Object, e As EventArgs) Handles btnSelectBL.Click
         Try
             UICurrentShipment.ShowDialog()
 

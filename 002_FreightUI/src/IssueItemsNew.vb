@@ -571,7 +571,7 @@ Public Class IssueItemsNew
         ' Await Task.Delay(10) hands control back to the message loop before the selection is
         ' read. The rest of the method resumes on the UI thread, because the await continues on
         ' the captured Windows Forms context.
-        Await Task.Delay(10)
+        Await System.Threading.Tasks.Task.Delay(10)
 
         Try
             ' MultiSelect is off, so this loop sees at most one item. If nothing is selected,

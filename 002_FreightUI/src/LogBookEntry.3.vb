@@ -327,7 +327,7 @@ Partial Public Class LogBookEntry
         End If
     End Sub
 
-    Private Sub worker_Tick(sender As Object, e As EventArgs)
+    Private Sub worker_Tick(sender As Object, e As EventArgs) Handles worker.Tick
         lblsaveresults.Text = "" : lblresults.Text = "" : worker.Stop()
     End Sub
 
@@ -340,7 +340,7 @@ Partial Public Class LogBookEntry
     End Sub
 
 
-    Private Sub CboDestination_SelectionChangeCommitted(sender As Object, e As EventArgs)
+    Private Sub CboDestination_SelectionChangeCommitted(sender As Object, e As EventArgs) Handles Cbodestination.SelectionChangeCommitted
 
     End Sub
 

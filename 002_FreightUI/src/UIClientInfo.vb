@@ -91,7 +91,7 @@ Public Class UIClientInfo
         End If
     End Sub
 
-    Private Async Function LoadTransactionsAsync() As Task
+    Private Async Function LoadTransactionsAsync() As Threading.Tasks.Task
 
         Dim beneficiary As New clientpaymentmade(0, 0D, 0D, 0D, Date.MinValue, Nothing, "", Nothing, Nothing, 0D, "", "", 0D, "", Nothing, "", Nothing, New client(ClientId, "", "", "", "", "", "", "", "", "", 0D, 1, "", New User(ModMain.myuserid, "", "", "", "", Nothing, "", True, True, True, True, True, True, False, False, False, False, False, False, False, False, False, False, False, False, False, False, False, False, False, False, True, True, False, True, True, False, False, False, False, False, False, False, False, False, False, False, False), "", 0D, False, "", "", Date.MinValue, 0D), "")
         Dim olditemsb As ArrayList
@@ -183,7 +183,7 @@ Public Class UIClientInfo
 
     End Sub
 
-    Private Async Function LvTransactions_ClickAsync(sender As Object, e As EventArgs) As Task Handles lvTransactions.Click
+    Private Async Function LvTransactions_ClickAsync(sender As Object, e As EventArgs) As Threading.Tasks.Task Handles lvTransactions.Click
         Await GetLvTransactionObjects
     End Function
 End Class

@@ -553,4 +553,124 @@ Partial Public Class UIEmployeeNew
         End If
     End Sub
 
+#Region "Save and update"
+
+    Dim earrlst As ArrayList
+
+    ''' <summary>
+    ''' Builds the employee shown on the form. Location, department and staff type come from their
+    ''' combos; classification, pay grade and termination reason from the ids their combos set.
+    ''' </summary>
+    Private Function employeeFromForm() As employee
+        Dim emp As New employee(empID)
+        With emp
+            .Location = If(TryCast(cboLocation.SelectedItem, location), New location(0, "", False, False))
+            .Dept = If(TryCast(cboDepartment.SelectedItem, dept), New dept(0, "", Nothing))
+            .StaffType = If(TryCast(cboStaffType.SelectedItem, employeeStaffType), New employeeStaffType(0, ""))
+            .PositionClassification = New positionclassification(PositionClassificationID, "")
+            .Paygrade = New paygrade(paygradeID, "", 0)
+            .Terminationreason = New terminationreason(TerminationreasonID, "")
+            .Name = txtname.Text
+            .LastName = txtLastname.Text
+            .Middlename = txtMiddleName.Text
+            .MaidenName = txtMaidenName.Text
+            .address = txtAddress.Text
+            .city = txtCity.Text
+            .phone = txtPhone.Text
+            .Phone1 = txtPhone2.Text
+            .email = txtEmail.Text
+            .Title = cboTitle.Text
+            .Gender = IIf(rbMale.Checked, "MALE", "FEMALE")
+            .MaritalStatus = cboMaritalStatus.Text
+            .DOB = dtpDOB.Value
+            .DOE = dtpDOE.Value
+            .Picture = arrImage
+            .Signature = SigPic
+            .StaffNo = txtStaffNo.Text
+            .Status = cboStaffStatus.Text
+            .NextOfKin = txtNextOfKin.Text
+            .NextOfKinPhone = txtNextOfKinPhone.Text
+            .Certificate = txtCertificates.Text
+            .TIN = txtEmployeeTIN.Text
+            .SSNO = txtEmployeeSSNo.Text
+            .IDNo = txtIDNo.Text
+            .IDTYpe = txtIDType.Text
+            .Hometown = txtHometown.Text
+            .ResidentialAddress = txtResidentialAddress.Text
+            .DigitalAddress = txtDigitalAddress.Text
+            .NonResident = chkbxNonResident.Checked
+            .SecondaryJob = chkbxSecondaryJob.Checked
+            .DateOf1stAppoint = dtpDate1stAppoint.Value
+            .PositionOn1stAppointment = cboPositionOn1stAppoint.Text
+            .DateOfCurrentAppointment = dtpDateOfCurrentAppoint.Value
+            .TerminationDate = dtpTerminationDate.Value
+            .higherlst = Gethigherlst()
+            .examslst = GetExamlst()
+        End With
+        Return emp
+    End Function
+
+    ''' <summary>
+    ''' Refuses a record without name, address, city, phone, title, department or staff type.
+    ''' </summary>
+    Private Function employeeFormComplete() As Boolean
+        myerrors()
+        If txtname.Text = "" Or txtAddress.Text = "" Or txtCity.Text = "" Or txtPhone.Text = "" Or cboTitle.Text = "" Or cboDepartment.Text = "" Or cboStaffType.Text = "" Then
+            lblSaveResults.Text = "Value required"
+            worker.Start()
+            Return False
+        End If
+        Return True
+    End Function
+
+    Private Sub saveInfo()
+        Try
+            If Not employeeFormComplete() Then Exit Sub
+            empID = employeeFromForm().addemployeeNew
+            If empID > 0 Then
+                lblSaveResults.Text = "Save Successful"
+                fillEmployees()
+                cleaner()
+            Else
+                lblSaveResults.Text = "Save Unsuccessfull"
+                worker.Start()
+                Exit Sub
+            End If
+            worker.Start()
+            pnlMain.Enabled = False
+            btnAdd.Text = "&New Employee Details"
+            btnExit.Text = "E&xit"
+            txtSearcher.Enabled = True
+            btnLoadAll.Enabled = True
+            btnDelete.Enabled = False
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub updateInfo()
+        Try
+            If Not employeeFormComplete() Then Exit Sub
+            If employeeFromForm().editemployeeNew Then
+                lblSaveResults.Text = "Update Successful"
+                fillEmployees()
+                cleaner()
+            Else
+                lblSaveResults.Text = "Update Unsuccessfull"
+                worker.Start()
+                Exit Sub
+            End If
+            worker.Start()
+            pnlMain.Enabled = False
+            btnAdd.Text = "&New Employee Details"
+            btnExit.Text = "E&xit"
+            txtSearcher.Enabled = True
+            btnLoadAll.Enabled = True
+            btnDelete.Enabled = False
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+#End Region
 End Class

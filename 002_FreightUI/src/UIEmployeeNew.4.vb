@@ -276,7 +276,7 @@ Partial Public Class UIEmployeeNew
         cb.loadPositions(cboPositionOn1stAppoint)
     End Sub
 
-    Private Sub dgvProffesion_RowEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub dgvProffesion_RowEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvProffesion.RowEnter
         Try
             With Me.dgvProffesion
                 If e.RowIndex > 0 Then
@@ -385,7 +385,7 @@ Partial Public Class UIEmployeeNew
         olvPositions.SetObjects(positions)
     End Sub
 
-    Private Sub btnSaveHistory_Click(sender As Object, e As EventArgs)
+    Private Sub btnSaveHistory_Click(sender As Object, e As EventArgs) Handles btnSaveHistory.Click
         If empID = 0 Then
             Return
         End If
@@ -456,11 +456,11 @@ Partial Public Class UIEmployeeNew
         End If
     End Function
 
-    Private Sub cboTrackEmploymentType_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub cboTrackEmploymentType_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cboTrackEmploymentType.SelectedIndexChanged
         trackEmployTypeId = CType(cboTrackEmploymentType.SelectedItem, employeeStaffType).employeeStaffTypeid
     End Sub
 
-    Private Sub cboTrackClassification_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub cboTrackClassification_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cboTrackClassification.SelectedIndexChanged
         trackClassId = CType(cboTrackClassification.SelectedItem, positionclassification).positionclassificationid
     End Sub
 
@@ -482,7 +482,7 @@ Partial Public Class UIEmployeeNew
         End If
     End Sub
 
-    Private Sub DeleteWorkHistoryToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub DeleteWorkHistoryToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles DeleteWorkHistoryToolStripMenuItem.Click
         Dim response As DialogResult = MessageBox.Show("Are you sure you want to delete this work history record?", "Confirm Delete", MessageBoxButtons.YesNo, MessageBoxIcon.Warning)
         If response = DialogResult.Yes Then
             Dim empPositionTracking As New EmployeePositionTracking(0, 0, Nothing, "", Nothing, Nothing, Nothing, "")
@@ -498,7 +498,7 @@ Partial Public Class UIEmployeeNew
         End If
     End Sub
 
-    Private Sub lnkNewWorkHistory_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs)
+    Private Sub lnkNewWorkHistory_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles lnkNewWorkHistory.LinkClicked
         ' Clearing the id makes the next save insert rather than update.
         WorkHistoryId = Nothing
         loadhistorycombos()
@@ -508,7 +508,7 @@ Partial Public Class UIEmployeeNew
         trackClassId = Nothing
     End Sub
 
-    Private Sub lnkRefreshWorkHistory_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs)
+    Private Sub lnkRefreshWorkHistory_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles lnkRefreshWorkHistory.LinkClicked
         LoadPositions(empID)
     End Sub
 End Class

@@ -14,7 +14,7 @@ Partial Public Class UIEmployeeNew
         loadcombos()
         ' The await resumes on the UI thread through the Windows Forms context, so the controls
         ' below can be set directly.
-        Await Task.Delay(10)
+        Await Threading.Tasks.Task.Delay(10)
         For Each emp As employee In lvAllEmployees.SelectedObjects
             With emp
                 If .NonResident = True Then chkbxNonResident.Checked = True Else chkbxNonResident.Checked = False
@@ -167,7 +167,7 @@ Partial Public Class UIEmployeeNew
     End Sub
     Private Async Function GetLvHistoryObjects() As Task(Of String)
         loadhistorycombos()
-        Await Task.Delay(10)
+        Await Threading.Tasks.Task.Delay(10)
         For Each emp As EmployeePositionTracking In olvPositions.SelectedObjects
             With emp
                 ' Records which history entry and employee the position editor now holds.

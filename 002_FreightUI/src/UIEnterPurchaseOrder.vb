@@ -670,7 +670,7 @@ Public Class UIEnterPurchaseOrder
     Private Async Function GetLvOrderObjects() As Task(Of String)
         ' The await hands control back to the message loop before the selection is read. The rest
         ' of the method runs on the UI thread.
-        Await Task.Delay(10)
+        Await Threading.Tasks.Task.Delay(10)
         ' cleaner sets OrderID to 0 first. If several orders are selected, the last one's values
         ' remain. With none selected, OrderID stays 0 before the details load.
         cleaner()

@@ -57,7 +57,7 @@ Public Class UIEstimateList
         End Try
     End Sub
 
-    Private Sub worker_Tick(sender As Object, e As EventArgs)
+    Private Sub worker_Tick(sender As Object, e As EventArgs) Handles worker.Tick
         worker.Stop()
 
     End Sub
@@ -471,7 +471,7 @@ Public Class UIEstimateList
     ''' click has been handled. The action buttons are enabled even if no row ends up selected.
     ''' </summary>
     Private Async Function GetLvEstimateObjects() As Task(Of String)
-        Await Task.Delay(10)
+        Await Threading.Tasks.Task.Delay(10)
         tsDeleteEstimate.Enabled = True
         tsEditEstimate.Enabled = True
         tsPrintEstimate.Enabled = True

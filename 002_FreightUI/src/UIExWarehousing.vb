@@ -491,7 +491,7 @@ Public Class UIExWarehousing
     Private Sub lnkPackages_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkPackages.LinkClicked
         Try
             Dim clientid As New client(CType(Me.cboHseBL.SelectedItem, client).clientid)
-            Dim addpkg As New AddPackage(norrarixbl, NorrarixID, clientid)
+            Dim addpkg As New AddPackage(norrarixbl, NorrarixID, clientid, totPkgWt)
             addpkg.ShowDialog()
         Catch ex As Exception
         End Try
@@ -859,7 +859,7 @@ Public Class UIExWarehousing
     Private Async Function GetLvPackageObjects() As Task(Of String)
         ' Awaiting the delay yields to the message loop first, so the selection is read after the
         ' click has been handled.
-        Await Task.Delay(10)
+        Await Threading.Tasks.Task.Delay(10)
         ' With several packages selected, the last one wins. With none selected, pkgid, NoOfPkgs
         ' and the remarks keep their previous values.
         For Each lvitem1 As package In lvWarehousePkgs.SelectedObjects
@@ -885,7 +885,7 @@ Public Class UIExWarehousing
 
     End Sub
     Private Async Function GetLvNorrarixObjects() As Task(Of String)
-        Await Task.Delay(10)
+        Await Threading.Tasks.Task.Delay(10)
         ' The last selected bill of lading sets NorrarixID and norrarixbl. Both the package
         ' list and the Packages link use these values.
         For Each lvitem1 As package In lvClearingBilling.SelectedObjects

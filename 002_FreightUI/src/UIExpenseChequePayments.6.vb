@@ -23,7 +23,7 @@ Partial Public Class UIExpenseChequePayments
 
             ' Yields once so the method finishes asynchronously; under the Windows Forms context
             ' the rest resumes on the UI thread, so the control updates below stay there.
-            Await Task.Delay(10)
+            Await Threading.Tasks.Task.Delay(10)
 
             ' Each selected expense overwrites the same fields, so with several selected the last
             ' one processed is what the screen shows.

@@ -6,7 +6,7 @@ Partial Public Class UIExpenseChequePaymentsMultiExpenses
         Try
             ' The continuation resumes on the UI thread's synchronization context, so the controls
             ' below are still accessed from that thread.
-            Await Task.Delay(10)
+            Await Threading.Tasks.Task.Delay(10)
             ' Every selected expense overwrites the same fields in turn, so the form ends up
             ' showing the last one processed.
             For Each company As companyexpenses In lvAccountsCur.SelectedObjects

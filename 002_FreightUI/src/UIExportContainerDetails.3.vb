@@ -99,7 +99,7 @@ Partial Public Class UIExportContainerDetails
     End Sub
     Private Sub loadShipmentPermits()
 
-        Dim objPermits = New exportpermit(ImportShipment:=New norrarix(NorrarixID, New client(0, clientname)))
+        Dim objPermits = New exportpermit(pShipment:=New norrarix(NorrarixID, New client(0, clientname)))
         arrMDA = objPermits.SelectImportPermitByHouseID
 
         lvPermits.SetObjects(arrMDA)

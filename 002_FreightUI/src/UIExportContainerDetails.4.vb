@@ -248,7 +248,7 @@ Partial Public Class UIExportContainerDetails
 
    End Sub
 
-   Private Sub lnkShipmentContDetails_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+   Private Sub lnkShipmentContDetails_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkShipmentContDetails.LinkClicked
        Dim ContainerList As New UITransportContainers(MasterBLID, OceanMasterBL, ClientID, 0)
        ContainerList.ShowDialog()
    End Sub
@@ -305,7 +305,7 @@ Partial Public Class UIExportContainerDetails
 
    End Sub
 
-   Private Sub cboTerminal_SelectionChangeCommitted(ByVal sender As System.Object, ByVal e As System.EventArgs)
+   Private Sub cboTerminal_SelectionChangeCommitted(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboTerminal.SelectionChangeCommitted
        Try
            shipYardID = CType(cboTerminal.SelectedItem, yard).yardid
        Catch ex As Exception
@@ -515,11 +515,11 @@ Partial Public Class UIExportContainerDetails
            SelectContainerPaymentsMade()
        End If
    End Sub
-   Private Sub DeletePaymentToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+   Private Sub DeletePaymentToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DeletePaymentToolStripMenuItem.Click
        DeletePayment()
    End Sub
 
-   Private Sub btnContainers_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+   Private Sub btnContainers_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnContainers.Click
        Try
            ' Passes LogID, where the link handler above passes 0.
            Dim cExpFrm As New UITransportContainers(MasterBLID, OceanMasterBL, ClientID, LogID)

@@ -35,7 +35,7 @@ Partial Public Class UIExportContainerDetails
         btnDeleteBooking.Enabled = True
     End Sub
 
-    Private Sub DeleteShipmentToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub DeleteShipmentToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles DeleteShipmentToolStripMenuItem.Click
         If MsgBox("Are you sure you want to delete this log", 36) = vbYes Then
             Dim slog As New LogBook(LogID, Nothing, Nothing, Date.MinValue, Nothing, Date.MinValue, Nothing, Nothing, Nothing, "", "", Nothing, True, "", 0D, "", False, Nothing, 0D, 0D, 0D, "", 1, Nothing)
             ' The pending list is reloaded only when DeleteLog reports success.
@@ -45,7 +45,7 @@ Partial Public Class UIExportContainerDetails
         End If
     End Sub
 
-    Private Sub DeleteContainerToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub DeleteContainerToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles DeleteContainerToolStripMenuItem.Click
         If MsgBox("Are you sure you want to delete this Container", 36) = vbYes Then
             deleteInfoContainer()
         End If
@@ -77,7 +77,7 @@ Partial Public Class UIExportContainerDetails
         If lvShipside.CheckedItems.Count > 1 Then btnShpsideUpdate.Enabled = True
     End Sub
 
-    Private Sub EditShipmentDetailsToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub EditShipmentDetailsToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles EditShipmentDetailsToolStripMenuItem.Click
         Try
             Dim sle As New LogBookEntry(BookedRef)
             sle.ShowDialog()
@@ -86,7 +86,7 @@ Partial Public Class UIExportContainerDetails
         End Try
     End Sub
 
-    Private Sub btnBookings_Click(sender As Object, e As EventArgs)
+    Private Sub btnBookings_Click(sender As Object, e As EventArgs) Handles btnBookings.Click
         UIBookingList.ShowDialog()
     End Sub
 
@@ -118,7 +118,7 @@ Partial Public Class UIExportContainerDetails
     Private Sub txtBL_TextChanged(sender As Object, e As EventArgs) Handles txtBL.TextChanged
     End Sub
 
-    Private Sub chkbxCheckAllAtTerminal_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub chkbxCheckAllAtTerminal_CheckedChanged(sender As Object, e As EventArgs) Handles chkbxCheckAllAtTerminal.CheckedChanged
         If chkbxCheckAllAtTerminal.Checked = True Then
             lvTerminal.CheckAll()
         Else
@@ -126,7 +126,7 @@ Partial Public Class UIExportContainerDetails
         End If
     End Sub
 
-    Private Sub chkbxCheckAllAtShipside_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub chkbxCheckAllAtShipside_CheckedChanged(sender As Object, e As EventArgs) Handles chkbxCheckAllAtShipside.CheckedChanged
         If chkbxCheckAllAtShipside.Checked = True Then
             lvShipside.CheckAll()
         Else
@@ -146,7 +146,7 @@ Partial Public Class UIExportContainerDetails
 
     Private Async Function GetLvPaymentsObjects() As Task(Of String)
         ' Awaiting the delay yields to the UI thread, and the code after it resumes there.
-        Await Task.Delay(10)
+        Await Threading.Tasks.Task.Delay(10)
 
         Dim clnt As exportpaymentmade
         Try
@@ -182,7 +182,7 @@ Partial Public Class UIExportContainerDetails
     End Sub
 
     Private Async Function GetLvPendingPendingObjects() As Task(Of String)
-        Await Task.Delay(10)
+        Await Threading.Tasks.Task.Delay(10)
         Dim clnt As package
         ' As with payments, the last selected row wins, and an empty selection leaves every field
         ' unchanged.

@@ -11,7 +11,7 @@ Partial Public Class UIExportContainerDetails
     Private Async Function GetLvTerminalObjects() As Task(Of String)
         ' Awaiting the delay returns control to the message loop before the selection is read; the
         ' rest resumes on the UI thread.
-        Await Task.Delay(10)
+        Await Threading.Tasks.Task.Delay(10)
         Try
             ' With several rows selected the last one's values win; with none selected, every
             ' field keeps its previous value.
@@ -48,7 +48,7 @@ Partial Public Class UIExportContainerDetails
     End Function
 
     Private Async Function GetLvShipsideObjects() As Task(Of String)
-        Await Task.Delay(10)
+        Await Threading.Tasks.Task.Delay(10)
         Try
             For Each obj As package In lvShipside.SelectedObjects
                 Dim target As package = obj
@@ -71,7 +71,7 @@ Partial Public Class UIExportContainerDetails
     End Function
     Private Async Function GetLvBookingObjects() As Task(Of String)
         Try
-            Await Task.Delay(10)
+            Await Threading.Tasks.Task.Delay(10)
             For Each obj As LansaVex.LogBook In lvBookedContainers.SelectedObjects
                 Dim target As LogBook = obj
                 MasterBLID = obj.Oceanmaster.oceanmasterid
@@ -91,7 +91,7 @@ Partial Public Class UIExportContainerDetails
     End Function
 
     Private Async Function GetPendingShipping() As Task(Of String)
-        Await Task.Delay(10)
+        Await Threading.Tasks.Task.Delay(10)
         Try
             For Each obj As LansaVex.trackingcontainerexport In lvFHS.SelectedObjects
                 Dim target As LansaVex.trackingcontainerexport = obj
@@ -121,7 +121,7 @@ Partial Public Class UIExportContainerDetails
         Await GetLvPendingPendingObjects()
     End Sub
     Private Async Function GetLvPermitObjects() As Task(Of String)
-        Await Task.Delay(10)
+        Await Threading.Tasks.Task.Delay(10)
         Try
             For Each obj As LansaVex.exportpermit In lvPermits.SelectedObjects
                 Dim target As LansaVex.exportpermit = obj

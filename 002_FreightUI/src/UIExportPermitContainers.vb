@@ -655,14 +655,14 @@ Public Class UIExportPermitContainers
     ''' Checking a yard container enables the move-to-permit arrow and disables the other one, so
     ''' only one direction is active at a time.
     ''' </summary>
-    Private Sub lvYardContainers_ItemChecked(ByVal sender As Object, ByVal e As ListViewItemCheckedEventArgs) Handles lvYardContainers.ItemChecked
+    Private Sub lvYardContainers_ItemChecked(ByVal sender As Object, ByVal e As ItemCheckedEventArgs) Handles lvYardContainers.ItemChecked
         If Me.lvYardContainers.CheckedItems.Count > 0 Then
             Me.btnAddPermitContainer.Enabled = True
             Me.btnRemoveContainer.Enabled = False
         End If
     End Sub
 
-    Private Sub lvBookedContainers_ItemChecked(ByVal sender As Object, ByVal e As ListViewItemCheckedEventArgs) Handles lvBookedContainers.ItemChecked
+    Private Sub lvBookedContainers_ItemChecked(ByVal sender As Object, ByVal e As ItemCheckedEventArgs) Handles lvBookedContainers.ItemChecked
         If Me.lvBookedContainers.CheckedItems.Count > 0 Then
             Me.btnRemoveContainer.Enabled = True
             Me.btnAddPermitContainer.Enabled = False

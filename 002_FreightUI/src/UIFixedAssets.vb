@@ -309,7 +309,7 @@ Public Class UIFixedAssets
     ''' holding the last one.
     ''' </summary>
     Private Async Function GetLvProjectObjects() As Task(Of String)
-        Await Task.Delay(10)
+        Await Threading.Tasks.Task.Delay(10)
         Dim asset As fixedasset
         For Each asset In Me.lvFixedAssets.SelectedObjects
             Me.fAS = asset

@@ -140,7 +140,7 @@ Public Class UIFreightDocumentsReceived
             With cmd
                 If mycon.connect Then
 
-                    .Connection = mycon._cn()
+                    .Connection = mycon._cn
                     .CommandText = "selectDocReceivedByDate"
                     .CommandType = CommandType.StoredProcedure
                     .Parameters.AddWithValue("pdatefrom", dtpfrom.Value.Date)
@@ -170,7 +170,7 @@ Public Class UIFreightDocumentsReceived
             With cmd
                 If mycon.connect Then
 
-                    .Connection = mycon._cn()
+                    .Connection = mycon._cn
                     .CommandText = "selectFreightReceiptsReportSummary"
                     .CommandType = CommandType.StoredProcedure
                     .Parameters.AddWithValue("pdatefrom", dtpfrom.Value.Date)
@@ -196,7 +196,7 @@ Public Class UIFreightDocumentsReceived
             With cmd
                 If mycon.connect Then
 
-                    .Connection = mycon._cn()
+                    .Connection = mycon._cn
                     .CommandText = "select * from companydetails"
                     .CommandType = CommandType.Text
                     MySqlDataAdapter1.SelectCommand = cmd

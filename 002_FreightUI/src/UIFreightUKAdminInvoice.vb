@@ -1,4 +1,5 @@
 Imports MySql.Data.MySqlClient
+Imports MySql.Data
 Imports LansaVex
 
 ''' <summary>

@@ -600,7 +600,7 @@ Public Class UIInterchangeWaybill
         Try
             ' Yields to the message loop before SelectedObjects is read. If several rows are
             ' selected, the last one's values remain.
-            Await Task.Delay(10)
+            Await Threading.Tasks.Task.Delay(10)
 
             For Each q As interchangewaybill In lvInsideTruckContainers.SelectedObjects
                 With q

@@ -6,7 +6,7 @@ Partial Public Class UIInvoiceList
     Inherits System.Windows.Forms.Form
 
     Private Async Function GetLvObjects() As Task(Of String)
-        Await Task.Delay(10)
+        Await Threading.Tasks.Task.Delay(10)
 
         ' With no selection the stored fields keep the previous invoice's values; with several
         ' selected, each pass overwrites them, so the last selected wins.
@@ -57,7 +57,7 @@ Partial Public Class UIInvoiceList
     End Sub
 
 
-    Private Async Function fill_ListByStr(pStr As String) As Task
+    Private Async Function fill_ListByStr(pStr As String) As System.Threading.Tasks.Task
         Dim counter As Integer = 0
         Dim tot As Decimal = 0
         Dim objinvoice As New clientinvoice()

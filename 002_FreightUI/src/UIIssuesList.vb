@@ -228,7 +228,7 @@ Public Class UIIssuesList
         ' The short await yields before SelectedObjects is read. The continuation resumes on the
         ' UI thread, so setting Text here is allowed. With several rows selected, the last one's
         ' details are shown.
-        Await Task.Delay(10)
+        Await Threading.Tasks.Task.Delay(10)
         For Each selIss As Issue In lvIssueHistory.SelectedObjects
             With selIss
                 txtHistoryDetails.Text = .Details

@@ -206,7 +206,7 @@ Public Class UILeaveCarriedForward
     ''' </summary>
     Private Async Function GetCarriedDaysObjects() As Task(Of String)
         Dim helperdept As New dept
-        Await Task.Delay(10)
+        Await Threading.Tasks.Task.Delay(10)
 
         For Each Carrieddy As LeaveDaysCarriedForward In lvResults.SelectedObjects
 

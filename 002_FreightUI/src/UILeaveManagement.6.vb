@@ -9,7 +9,7 @@ Partial Public Class UILeaveManagement
         Dim mydept As New dept(0, "", Nothing)
 
         ' The await resumes on the UI thread, so the form's controls can be set after it.
-        Await Task.Delay(10)
+        Await Threading.Tasks.Task.Delay(10)
         Dim p As employeeLeave
         Dim temppunch As employeeLeave
         ' With several rows selected, the fields and buttons end up reflecting the last one. With
@@ -34,7 +34,7 @@ Partial Public Class UILeaveManagement
     Private Async Function GetPendingObjects() As Task(Of String)
         Dim mydept As New dept(0, "", Nothing)
 
-        Await Task.Delay(1)
+        Await Threading.Tasks.Task.Delay(1)
         Dim p As employeeLeave
         Dim temppunch As employeeLeave
         For Each p In lvPending1.SelectedObjects

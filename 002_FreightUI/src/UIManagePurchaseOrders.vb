@@ -705,7 +705,7 @@ Public Class UIManagePurchaseOrders
     ''' </summary>
     Private Async Function GetLvOrderObjects() As Task(Of String)
         Dim r As String
-        Await Task.Delay(10)
+        Await Threading.Tasks.Task.Delay(10)
 
         ' MultiSelect is False, so this loop sees at most one order. With nothing selected,
         ' OrderID and the status keep the values of the last order picked.

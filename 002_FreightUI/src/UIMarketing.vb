@@ -500,7 +500,7 @@ Public Class UIMarketing
         Try
             ' The await resumes on the UI thread, so the rest of this method may set controls
             ' directly.
-            Await Task.Delay(10)
+            Await Threading.Tasks.Task.Delay(10)
             ' MultiSelect is off, so this loop runs at most once. With nothing selected, every
             ' field keeps the previous campaign's values. An exception part way, such as a
             ' campaign with no user, employee or department, leaves the controls partly filled and

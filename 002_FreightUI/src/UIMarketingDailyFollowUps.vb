@@ -26,7 +26,7 @@ Public Class UIMarketingDailyFollowUps
     End Sub
 
     Private Sub btnUpdate_Click(sender As Object, e As EventArgs) Handles btnUpdate.Click
-        Dim fw As New LansaVex.MarketingFollowUp(followId, txtProgressStatus.Text, New LansaVex.client(ClientID, "", "", "", "", "", "", "", "", "", 0D, 1, "", Nothing, "", 0D, False, "", "", DateTime.MinValue, 0D), New LansaVex.User(myuserid, "", "", "", "", Nothing, "", True, True, True, True, True, True, False, False, False, False, False, False, False, False, False, False, False, False, False, False, False, False, False, False, False, False, False, False, False, False, True, True, False, True, True, False, False, False, False, False, False, False, False, False, False, False, False), dtpDate.Value)
+        Dim fw As New LansaVex.MarketingFollowUp(followId, txtProgressStatus.Text, New LansaVex.client(ClientID, "", "", "", "", "", "", "", "", "", 0D, 1, "", Nothing, "", 0D, False, "", "", DateTime.MinValue, 0D), New LansaVex.User(myuserid, "", "", "", "", Nothing, "", True, True, True, True, True, True, False, False, False, False, False, False, False, False, False, False, False, False, False, False, False, False, False, False, True, True, False, True, True, False, False, False, False, False, False, False, False, False, False, False, False), dtpDate.Value)
         fw.InsertFollowUp()
     End Sub
 

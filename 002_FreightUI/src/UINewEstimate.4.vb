@@ -408,4 +408,194 @@ Partial Public Class UINewEstimate
             btnAdd_Click(sender, e)
         End If
     End Sub
+#Region " Form, customers and house picks "
+
+    Private Sub UINewEstimate_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+        auser = New User(myuserid)
+        loadcharges()
+        ' An estimate opened from the list (second constructor) shows its saved lines.
+        If edit Then
+            loadestimatedetails()
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' estimate() closes the form when the house already has an estimate; the estimate made for
+    ''' it in the meantime is removed.
+    ''' </summary>
+    Private Sub UINewEstimate_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        Try
+            If deleteexist And EstimateID <> 0 Then
+                Dim myestimate As New estimate(EstimateID, Nothing, Nothing, Nothing, Nothing, Nothing, "", Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, "", Nothing, Nothing, False, "", "", False)
+                myestimate.deleteestimate()
+            End If
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+    Private Sub btnCharges_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCharges.Click
+        Try
+            Dim frmCharges As New UIAddcharges
+            frmCharges.ShowDialog()
+            loadcharges()
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+    Private Sub btnContainerNo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnContainerNo.Click
+        If txtContainerNumber.Text = "" Then Exit Sub
+        selectBillLadingContainer()
+    End Sub
+
+    Private Sub btnEstimateJobs_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEstimateJobs.Click
+        Dim hse As New norrarix
+        fillCustomers(hse.selectEstimateInvoiceCustomers())
+    End Sub
+
+    Private Sub btnNewCustomers_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNewCustomers.Click
+        Dim hse As New norrarix
+        fillCustomers(hse.selectInvoiceCustomers())
+    End Sub
+
+    ''' <summary>
+    ''' One row per house: customer name and house bill of lading, with the house in the Tag.
+    ''' </summary>
+    Private Sub fillCustomers(ByVal houses As ArrayList)
+        lvCustomers.Items.Clear()
+        If houses Is Nothing Then Exit Sub
+        For Each hse As norrarix In houses
+            Dim lst As New ListViewItem(hse.consignee.name)
+            lst.SubItems.Add(hse.billoflading)
+            lst.Tag = hse
+            lvCustomers.Items.Add(lst)
+        Next
+    End Sub
+
+    Private Sub lvCustomers_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles lvCustomers.Click
+        If lvCustomers.SelectedItems.Count = 0 Or EstimateID <> 0 Then Exit Sub
+        pickHouse(CType(lvCustomers.SelectedItems(0).Tag, norrarix))
+    End Sub
+
+    ''' <summary>
+    ''' Double-clicking a customer creates the estimate for that house; one estimate per form.
+    ''' </summary>
+    Private Sub lvCustomers_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles lvCustomers.DoubleClick
+        If lvCustomers.SelectedItems.Count = 0 Or EstimateID <> 0 Then Exit Sub
+        pickHouse(CType(lvCustomers.SelectedItems(0).Tag, norrarix))
+        selectClient()
+    End Sub
+
+    Private Sub cboHseBL_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboHseBL.SelectedIndexChanged
+        Try
+            lblContainerNo.Text = CType(cboHseBL.SelectedItem, norrarix).oceanmaster.containernumber
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+    Private Sub cboHseBL_SelectionChangeCommitted(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboHseBL.SelectionChangeCommitted
+        If cboHseBL.SelectedItem Is Nothing Or EstimateID <> 0 Then Exit Sub
+        pickHouse(CType(cboHseBL.SelectedItem, norrarix))
+        selectClient()
+    End Sub
+
+    Private Sub pickHouse(ByVal hse As norrarix)
+        hseID = hse.norrarixid
+        ClientID = hse.consignee.clientid
+        clName = hse.consignee.name
+        HBL = hse.billoflading
+        lblhousebillofLading.Text = HBL
+    End Sub
+
+    ''' <summary>
+    ''' Creates the estimate for the picked house, as the key search on the house combo does.
+    ''' </summary>
+    Private Sub selectClient()
+        Try
+            Cursor.Current = Cursors.WaitCursor
+            estimate()
+            Dim atest As New estimate
+            atest.client = New client(ClientID, clName)
+            atest.norrarix = New norrarix(hseID)
+            atest.user = auser
+            atest = atest.addestimate
+            If Not atest Is Nothing Then
+                EstimateID = atest.estimateid
+                txtInvoiceNumber.Text = atest.estimateid
+                Text = "Client Billing - [ " & clName & " ]"
+                cboHseBL.Enabled = False
+                loadclientcredits()
+                btnAdd.Enabled = True
+                btnExit.Text = "&Cancel Estimate"
+            End If
+            Cursor.Current = Cursors.Default
+        Catch ex As Exception
+            Cursor.Current = Cursors.Default
+        End Try
+    End Sub
+
+    Private Sub cboDate_SelectionChangeCommitted(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboDate.SelectionChangeCommitted
+        Dim today As Date = Now.Date
+        Select Case cboDate.Text
+            Case "Today"
+                dtpFrom.Value = today
+                dtpTo.Value = today
+            Case "Yesterday"
+                dtpFrom.Value = today.AddDays(-1)
+                dtpTo.Value = today.AddDays(-1)
+            Case "This month"
+                dtpFrom.Value = New Date(today.Year, today.Month, 1)
+                dtpTo.Value = New Date(today.Year, today.Month, Date.DaysInMonth(today.Year, today.Month))
+            Case "Last month"
+                Dim lastMonth As Date = New Date(today.Year, today.Month, 1).AddMonths(-1)
+                dtpFrom.Value = lastMonth
+                dtpTo.Value = lastMonth.AddMonths(1).AddDays(-1)
+            Case "This month to date"
+                dtpFrom.Value = New Date(today.Year, today.Month, 1)
+                dtpTo.Value = today
+        End Select
+        selectBillLadingbyETAPeriod()
+    End Sub
+
+#End Region
+
+#Region " Charge combo "
+
+    Private Sub cboChargeDescription_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboChargeDescription.Click
+        If cboChargeDescription.Items.Count = 0 Then
+            loadcharges()
+        End If
+    End Sub
+
+    Private Sub cboChargeDescription_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles cboChargeDescription.KeyUp
+        If e.KeyCode = Keys.Enter And cboChargeDescription.Text.Length > 0 Then
+            txtAmount.Focus()
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Takes the account, tax table and taxable flag of the picked charge, which the tax and levy
+    ''' sums use. A charge that is not taxable uses tax table 1.
+    ''' </summary>
+    Private Sub cboChargeDescription_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboChargeDescription.SelectedIndexChanged
+        Try
+            Dim cha As charge = CType(cboChargeDescription.SelectedItem, charge)
+            lblChargeId.Text = cha.chargeid
+            chargetype = cha.type
+            accId = cha.Account.accountId
+            accItemId = cha.accountItem.AccountItemId
+            taxable = cha.taxable
+            If Math.Abs(taxable) = 1 Then
+                taxTableID = cha.taxTable.taxTableID
+            Else
+                taxTableID = 1
+            End If
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+#End Region
 End Class

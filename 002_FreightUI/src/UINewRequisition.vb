@@ -466,7 +466,7 @@ Public Class UINewRequisition
         End If
     End Sub
 
-    Private Sub btnAddSupplier_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnAddSupplier_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAddSupplier.Click
         AddSuppliers.ShowDialog()
         ld.loadSuppliersBySupplier(cboRequestedBy)
     End Sub

@@ -460,7 +460,7 @@ Public Class UINorrarixTeamMembers
 
         End If
     End Sub
-    Private Sub cboRole_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cboRole_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboRole.LostFocus
         If cboRole.Text = "" Then
             ErrorProvider1.SetError(cboRole, "Please select role")
         Else

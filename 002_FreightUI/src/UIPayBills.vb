@@ -11,7 +11,7 @@ Public Class UIPayBills
     Dim auser As New LansaVex.User(myuserid, "", "", "", "", Nothing, "", True, True, True, True, True, True,
                          False, False, False, False, False, False, False, False, False, False, False, False,
                          False, False, False, False, False, False, True, True, False, True, True, False,
-                         False, False, False, False, False, False, False, False, False, False, False, False)
+                         False, False, False, False, False, False, False, False, False, False, False)
 
 
     Dim chequeFlag As Boolean
@@ -102,7 +102,7 @@ Public Class UIPayBills
                New LansaVex.User(myuserid, "", "", "", "", Nothing, "", True, True, True, True, True, True,
                        False, False, False, False, False, False, False, False, False, False, False, False,
                        False, False, False, False, False, False, True, True, False, True, True, False,
-                       False, False, False, False, False, False, False, False, False, False, False, False), "", 0, False, "", "", Nothing, 0)
+                       False, False, False, False, False, False, False, False, False, False, False), "", 0, False, "", "", Nothing, 0)
         mycurrency = mycurrency.selectcurrency()
         currencyId = mycurrency.currencyid
         ' Setting the text may raise cboCurrency_SelectedIndexChanged. That replaces currencyId
@@ -560,7 +560,7 @@ Public Class UIPayBills
                     New User(myuserid, "", "", "", "", Nothing, "", True, True, True, True, True, True,
                            False, False, False, False, False, False, False, False, False, False, False, False,
                            False, False, False, False, False, False, True, True, False, True, True, False,
-                           False, False, False, False, False, False, False, False, False, False, False, False), "", dtpDatePaid.Value.Date, "", Nothing, 0, Nothing, 0, 0, Nothing, Nothing,
+                           False, False, False, False, False, False, False, False, False, False, False), "", dtpDatePaid.Value.Date, "", Nothing, 0, Nothing, 0, 0, Nothing, Nothing,
                     CDec(txtWHTAmount.Text))
             ' The debit fields are only set by cboAccountsPayable's handler, and the WHT credit
             ' fields only by cboWitholdingTaxAccount's. Until each combo's selection changes, its
@@ -576,7 +576,7 @@ Public Class UIPayBills
                  New User(myuserid, "", "", "", "", Nothing, "", True, True, True, True, True, True,
                  False, False, False, False, False, False, False, False, False, False, False, False,
                  False, False, False, False, False, False, True, True, False, True, True, False,
-                 False, False, False, False, False, False, False, False, False, False, False, False), "", Nothing, "", Nothing, 0, Nothing, 0, 0, Nothing, Nothing, 0)
+                 False, False, False, False, False, False, False, False, False, False, False), "", Nothing, "", Nothing, 0, Nothing, 0, 0, Nothing, Nothing, 0)
         ' The reversal is keyed only on billid, from the last bill clicked.
         myBill.ReverseWHT()
         fillListview()
@@ -604,7 +604,7 @@ Public Class UIPayBills
 
 #Region "ONCLICK GRID POPULATE THE OTHER FIELDS ON FORM"
     Private Async Function GetLvBillObject() As Task(Of String)
-        Await Task.Delay(10)
+        Await Threading.Tasks.Task.Delay(10)
 
         ' If several bills are selected, the last one wins. If none is selected, the fields and
         ' billid keep their previous values, but pnlMain is still enabled below.

@@ -234,7 +234,7 @@ Public Class UIPayFreightPrincipal
         End Try
     End Sub
 
-    Private Sub cboCashTransfer_Click(sender As Object, e As EventArgs)
+    Private Sub cboCashTransfer_Click(sender As Object, e As EventArgs) Handles cboCashTransfer.Click
         loadCashTransferFrom()
     End Sub
 

@@ -55,7 +55,7 @@ Public Class UIPaymentList
     End Sub
 
 
-    Private Sub txtSearch_KeyUp(sender As Object, e As KeyEventArgs)
+    Private Sub txtSearch_KeyUp(sender As Object, e As KeyEventArgs) Handles txtSearch.KeyUp
         Try
             Dim item As ListViewItem = lvInvoiceList.FindItemWithText(txtSearch.Text, True, 0)
             item.Selected = True
@@ -284,7 +284,7 @@ Public Class UIPaymentList
     Private Async Function GetLvInvoiceObjects() As Task(Of String)
         ' Awaiting hands control back before SelectedObjects is read, so the loop runs after the
         ' Click handler has returned.
-        Await Task.Delay(10)
+        Await Threading.Tasks.Task.Delay(10)
         ' MultiSelect is False, so this runs at most once. With no selection the fields and button
         ' states keep whatever the previous click left.
         For Each obj As clientpaymentmade In lvInvoiceList.SelectedObjects

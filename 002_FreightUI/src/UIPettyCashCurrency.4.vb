@@ -389,7 +389,7 @@ Partial Public Class UIPettyCashCurrency
         ' myomid keeps the 0 set on expense selection.
         Try
 
-            Dim mster As New OceanMaster(0, Nothing, "", Nothing, "", "", Nothing, Nothing, Nothing, Nothing, Nothing, 0, 0, Nothing, Nothing, "Expected", Nothing, Nothing, "", Nothing, Nothing, "", "", Nothing, "", Nothing, Nothing, Nothing, "", "", "", Nothing, "", "", Nothing, Nothing, Nothing, False, Nothing, Nothing, False, Nothing, Nothing, Nothing, False, Nothing, "", Computedarrivaldate.expected)
+            Dim mster As New OceanMaster(0, Nothing, "", Nothing, "", "", Nothing, Nothing, Nothing, Nothing, Nothing, 0, 0, Nothing, Nothing, "Expected", Nothing, Nothing, "", Nothing, Nothing, "", "", Nothing, "", Nothing, Nothing, Nothing, "", "", "", Nothing, "", "", Nothing, Nothing, Nothing, False, Nothing, Nothing, False, Nothing, Nothing, Nothing, False, Nothing, "", 7)
 
             mster = mster.selectmasteridbyHBL(ohid)
             If Not mster Is Nothing Then

@@ -266,7 +266,7 @@ Public Class UIRequests
             Dim vencoding As String = Nothing
             Dim filenameExtension As String = Nothing
 
-            Dim rptview As New ReportViewer
+            Dim rptview As New Microsoft.Reporting.WinForms.ReportViewer
             ' Each data source name must match a dataset name inside rptPurchaseOrderCopy.rdlc, or
             ' that report section gets no data.
             Dim RDSCompany As New ReportDataSource("dsFreight_dtCompanyDetails", companydetails())

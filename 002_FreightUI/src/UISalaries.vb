@@ -88,7 +88,7 @@ Public Class UISalaries
             Dim encoding As String = Nothing
             Dim extension As String = Nothing
 
-            Dim reportV As New ReportViewer
+            Dim reportV As New Microsoft.Reporting.WinForms.ReportViewer
             ' Each Name must match a dataset name in RptPaySlipAll.rdlc, the same names the
             ' designer gives ReportViewer1.
             Dim rdsCompany As New ReportDataSource("dsPayRollStuff_dtCompany", companydetails)
@@ -170,7 +170,7 @@ Public Class UISalaries
             Dim encoding As String = Nothing
             Dim extension As String = Nothing
 
-            Dim reportV As New ReportViewer
+            Dim reportV As New Microsoft.Reporting.WinForms.ReportViewer
             Dim rdsCompany As New ReportDataSource("dsPayRollStuff_dtCompany", companydetails)
             Dim rdsSalaries As New ReportDataSource("dsPayRollStuff_dtAllProcessedSalaries", fillDT(pdate, empID))
             Dim rdsSSFPercent As New ReportDataSource("dtSSFPercent", SSFPercent)

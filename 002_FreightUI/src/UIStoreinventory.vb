@@ -263,7 +263,7 @@ Public Class UIStoreinventory
             Dim myencoding As String = Nothing
             Dim myextension As String = Nothing
 
-            Dim MyReportViewer As New ReportViewer
+            Dim MyReportViewer As New Microsoft.Reporting.WinForms.ReportViewer
             ' Each name must match a dataset name in rptPurchaseOrderCopy.rdlc, or rendering
             ' fails. Each helper opens its own connection and returns Nothing when the query
             ' throws.

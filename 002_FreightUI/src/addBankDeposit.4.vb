@@ -543,7 +543,7 @@ Partial Public Class addBankDeposit
     ''' one wins; with none, the bank fields keep their earlier values. The result is always "OK".
     ''' </summary>
     Private Async Function GetLvObjects() As Task(Of String)
-        Await Task.Delay(10)
+        Await System.Threading.Tasks.Task.Delay(10)
         Dim obj As String
         For Each bnk As bank In lvBankList.SelectedObjects
             With bnk

@@ -9,7 +9,7 @@ Partial Public Class dsFreight
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Function AdddtInvoiceRow( _
+        Public Overloads Function AdddtInvoiceRow( _
                     ByVal invoicenumber As String,  _
                     ByVal billoflading As String,  _
                     ByVal housebilloflading As String,  _

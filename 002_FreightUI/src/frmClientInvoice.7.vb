@@ -586,7 +586,7 @@ Partial Public Class frmClientInvoice
     Private Async Function LoadClientsAsync() As Task(Of Task)
         Try
             Dim loader As New loadsticombos
-            Dim clientList As ArrayList = Await Task.Run(Function() loader.selectClients())
+            Dim clientList As ArrayList = Await System.Threading.Tasks.Task.Run(Function() loader.selectClients())
 
             If Me.cboClient.InvokeRequired Then
                 Me.cboClient.Invoke(Sub()

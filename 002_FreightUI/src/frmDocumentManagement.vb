@@ -355,7 +355,7 @@ Public Class frmDocumentManagement
         End Try
     End Sub
 
-    Private Async Function FillHouseListAsync() As Task
+    Private Async Function FillHouseListAsync() As System.Threading.Tasks.Task
         Dim housedoc As New housedocument
         Try
             lvHouseDocs.Items.Clear()
@@ -437,7 +437,7 @@ Public Class frmDocumentManagement
     End Sub
 
     Private Async Function GetLvPendingShipmentObjects() As Task(Of String)
-        Await Task.Delay(10)
+        Await System.Threading.Tasks.Task.Delay(10)
 
         ' If several rows are selected, the values of the last one remain.
         For Each pkg As package In lvPending.SelectedObjects
@@ -455,7 +455,7 @@ Public Class frmDocumentManagement
     End Function
 
     Private Async Function GetLvPendingShipmentObject() As Task(Of String)
-        Await Task.Delay(10)
+        Await System.Threading.Tasks.Task.Delay(10)
 
         For Each pkg As package In lvPending.Objects
             With pkg

@@ -65,7 +65,6 @@ Partial Public Class frmMasterExpenses
 
     Dim recpnt As employee
 
-    Dim curSymbol As String
 
     ''' <summary>
     ''' Decimal keeps base-10 fractions exact, so rate times quantity does not pick up binary

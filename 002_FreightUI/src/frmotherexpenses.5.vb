@@ -296,7 +296,7 @@ Partial Public Class frmotherexpenses
     ''' </summary>
     Private Async Function GetLvPettycashObject() As Task(Of String)
         Try
-            Await Task.Delay(10)
+            Await System.Threading.Tasks.Task.Delay(10)
             ' Every selected record overwrites the same fields, so the last one selected is what
             ' the form shows; an error skips only that record.
             For Each pet As pettycashtransaction In lvAccountsCur.SelectedObjects

@@ -30,7 +30,7 @@ Partial Public Class loadsticombos
     End Function
 
 
-    Async Function loadcontainertypes1(ByVal cbo As StiComboBox) As Task
+    Async Function loadcontainertypes1(ByVal cbo As StiComboBox) As Threading.Tasks.Task
         Try
             Dim locationObj As New containertype
             Dim locationList As List(Of containertype)
@@ -43,7 +43,7 @@ Partial Public Class loadsticombos
 
     End Function
 
-    Async Function loadTaxTablesAsync(ByVal cbo As StiComboBox, ByVal curId As Integer) As Task
+    Async Function loadTaxTablesAsync(ByVal cbo As StiComboBox, ByVal curId As Integer) As Threading.Tasks.Task
         Try
             Dim TaxTableObj As New taxtable
             Dim TaxTableList As ArrayList

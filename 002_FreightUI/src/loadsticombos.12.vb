@@ -23,7 +23,7 @@ Partial Public Class loadsticombos
         End Try
     End Sub
 
-    Public Async Function loadbanksByCurrencyAsync(cbo As StiComboBox, curId As Integer) As Task
+    Public Async Function loadbanksByCurrencyAsync(cbo As StiComboBox, curId As Integer) As Threading.Tasks.Task
         Try
             ' Cleared before loading, so a failed load leaves the combo empty rather than showing
             ' old banks.
@@ -42,7 +42,7 @@ Partial Public Class loadsticombos
         End Try
     End Function
 
-    Public Async Function loadagentsList(ByVal cbo As StiComboBox) As Task
+    Public Async Function loadagentsList(ByVal cbo As StiComboBox) As Threading.Tasks.Task
         Try
             Dim agent As New shippingagent(0, "", "", "", "", "", "", "", "")
             Dim agentList As List(Of shippingagent) = Await agent.selectshippingagentListAsync()

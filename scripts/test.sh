@@ -1,0 +1,19 @@
+#!/usr/bin/env bash
+# Builds everything and runs the tests on a clean checkout (installs what is missing, starts MariaDB,
+# loads db/ into the test database). Prints a closing line "N passed, N failed".
+set -uo pipefail
+top=$(cd "$(dirname "$0")/.." && pwd)
+bash "$top/scripts/setup.sh" || exit 1
+bash "$top/db/load.sh" freightTest >/dev/null || exit 1
+dotnet build "$top/001_LansaVex/src/LansaVex.vbproj" -nologo -v q || exit 1
+# FreightUI does not compile yet: its error count is printed; the build is not required yet.
+dotnet build "$top/002_FreightUI/src/FreightUI.vbproj" -nologo -v q > /tmp/freightui-build.log 2>&1
+echo "FreightUI build errors: $(grep -o 'error BC[0-9]*:.*' /tmp/freightui-build.log | sort -u | wc -l)"
+out=$(mktemp)
+MONO_IOMAP=all FREIGHT_TEST_DB=freightTest xvfb-run -a -s "-screen 0 1280x1024x24" \
+  dotnet test "$top/tests/Tests.vbproj" -nologo 2>&1 | tee "$out"
+passed=$(grep -oE 'Passed: +[0-9]+' "$out" | grep -oE '[0-9]+' | tail -1)
+failed=$(grep -oE 'Failed: +[0-9]+' "$out" | grep -oE '[0-9]+' | tail -1)
+passed=${passed:-0}; failed=${failed:-0}
+echo "$passed passed, $failed failed"
+[ "$failed" = 0 ] && [ "$passed" -gt 0 ]
