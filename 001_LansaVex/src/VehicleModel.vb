@@ -14,7 +14,7 @@ Public Class vehiclemodel
             _vehiclemodelid = Value
         End Set
     End Property
-    Public Property ug As String
+    Public Property vehiclemodel As String
         Get
             Return _vehiclemodel
         End Get
@@ -53,7 +53,7 @@ Public Class vehiclemodel
                     .CommandText = "addvehiclemodel"
 
                     ' The text is sent as typed here, while editvehiclemodel uppercases it.
-                    .Parameters.AddWithValue("pvehiclemodel", ug)
+                    .Parameters.AddWithValue("pvehiclemodel", vehiclemodel)
                     .Parameters.AddWithValue("pvehiclemakeid", Me.myvehiclename.vehiclenameid)
 
                     .ExecuteNonQuery()
@@ -207,7 +207,7 @@ Public Class vehiclemodel
                 Dim collection As New ArrayList
                 Dim my As vehiclemodel
                 While (reader.Read)
-                    ' Maketypeid goes to vehiclemodelid, maketype to ug, and MakeID to a
+                    ' Maketypeid goes to vehiclemodelid, maketype to vehiclemodel, and MakeID to a
                     ' vehiclename with an empty name.
                     my = New vehiclemodel(reader("Maketypeid"), reader("maketype"), New vehiclename(reader("MakeID"), ""))
 
@@ -273,9 +273,9 @@ Public Class vehiclemodel
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "editvehiclemodel"
                     .Parameters.AddWithValue("pvehiclemodelid", vehiclemodelid)
-                    ' The model is stored uppercased. A ug of Nothing throws inside the Try and
+                    ' The model is stored uppercased. A vehiclemodel of Nothing throws inside the Try and
                     ' returns False.
-                    .Parameters.AddWithValue("pvehiclemodel", ug.ToUpper)
+                    .Parameters.AddWithValue("pvehiclemodel", vehiclemodel.ToUpper)
                     .Parameters.AddWithValue("pvehiclemakeid", Me.myvehiclename.vehiclenameid)
                     .ExecuteNonQuery()
                 End With

@@ -15,10 +15,10 @@ Public Class vehiclename
         End Set
     End Property
     ''' <summary>
-    ''' Both read and write uppercase the text. A name of "abc" set through uh or the constructor
+    ''' Both read and write uppercase the text. A name of "abc" set through vehiclename or the constructor
     ''' reads back as "ABC". If the name is Nothing, reading throws.
     ''' </summary>
-    Public Property uh As String
+    Public Property vehiclename As String
         Get
             Return _vehiclename.ToUpper()
         End Get
@@ -28,7 +28,7 @@ Public Class vehiclename
     End Property
     ''' <summary>
     ''' The constructor bypasses the setter, so the stored text keeps its case until it is read
-    ''' through uh.
+    ''' through vehiclename.
     ''' </summary>
     Public Sub New(Optional ByVal pvehiclenameid As Integer = 0, Optional ByVal pvehiclename As String = "")
         _vehiclenameid = pvehiclenameid
@@ -46,7 +46,7 @@ Public Class vehiclename
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "addvehiclemake"
-                    .Parameters.AddWithValue("pvehiclemake", uh)
+                    .Parameters.AddWithValue("pvehiclemake", vehiclename)
                     .ExecuteNonQuery()
                 End With
                 Return True
@@ -156,7 +156,7 @@ Public Class vehiclename
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "editvehiclemake"
                     .Parameters.AddWithValue("pvehiclenameid", vehiclenameid)
-                    .Parameters.AddWithValue("pvehiclename", ti.ToTitleCase(uh))
+                    .Parameters.AddWithValue("pvehiclename", ti.ToTitleCase(vehiclename))
                     .ExecuteNonQuery()
                 End With
                 Return True

@@ -12,9 +12,9 @@ Imports System.Globalization
     End Property
     Private _orderType As String
     ''' <summary>
-    ''' ud holds the order type name. Add and edit send it upper-cased.
+    ''' orderType holds the order type name. Add and edit send it upper-cased.
     ''' </summary>
-    Property ud() As String
+    Property orderType() As String
         Get
             Return _orderType
         End Get
@@ -40,7 +40,7 @@ Imports System.Globalization
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "addorderType"
-                    .Parameters.AddWithValue("porderTypename", ud.ToUpper)
+                    .Parameters.AddWithValue("porderTypename", orderType.ToUpper)
 
                     .ExecuteNonQuery()
                     Return True
@@ -141,7 +141,7 @@ Imports System.Globalization
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "editorderType"
                     .Parameters.AddWithValue("porderTypeid", orderTypeid)
-                    .Parameters.AddWithValue("porderTypename", ud.ToUpper)
+                    .Parameters.AddWithValue("porderTypename", orderType.ToUpper)
                     .ExecuteNonQuery()
                     Return True
                 End With

@@ -181,4 +181,66 @@ Partial Public Class package
         Return Nothing
     End Function
 
+    ''' <summary>
+    ''' Records the shortages of this port call package on estimate estimateid (0 takes them off
+    ''' the estimate again).
+    ''' </summary>
+    Public Function editPortCallEstimate(ByVal estimateid As Integer) As Boolean
+        Dim mySQLCommand As New MySqlCommand
+        Try
+            If connect() Then
+                With mySQLCommand
+                    .Connection = _cn
+                    .CommandType = CommandType.StoredProcedure
+                    .CommandText = "editPortCallEstimate"
+                    .Parameters.AddWithValue("ppackageid", Me.packageid)
+                    .Parameters.AddWithValue("pestimateid", estimateid)
+                    .Parameters.AddWithValue("pShortages", Me.Shortages)
+                    .ExecuteNonQuery()
+                    Return True
+                End With
+            End If
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        Finally
+            mySQLCommand.Connection.Close()
+            mySQLCommand.Dispose()
+        End Try
+        Return False
+    End Function
+
+    ''' <summary>
+    ''' The transport bookings whose containers are still outside: client and phone, bill of
+    ''' lading, container mix, discharge terminal and tracking status per row.
+    ''' </summary>
+    Public Function selectOutsideBookedContainers() As ArrayList
+        Dim rd As MySqlDataReader
+        Dim cmd As New MySqlCommand
+        Dim list As New ArrayList
+        Try
+            If connect() Then
+                With cmd
+                    .Connection = _cn
+                    .CommandType = CommandType.StoredProcedure
+                    .CommandText = "selectOutsideBookedContainers"
+                    rd = .ExecuteReader
+                End With
+                While rd.Read
+                    Dim hse As New norrarix(CInt(rd("norrarixid")))
+                    hse.oceanmaster = New OceanMaster(CInt(rd("oceanmasterid")), pbilloflading:=CStr(rd("billoflading")), pdischargeterminal:=New terminal(0, CStr(rd("terminalname"))), pContainerMix:=CStr(rd("ContainerMix")))
+                    hse.trackingstatus = IIf(rd("trackingstatus") Is DBNull.Value, "", rd("trackingstatus"))
+                    Dim pkg As New package(CInt(rd("packageid")), hse, New client(CInt(rd("clientid")), CStr(rd("clientname"))))
+                    pkg.client.phone = CStr(rd("clientphone"))
+                    list.Add(pkg)
+                End While
+                rd.Close()
+            End If
+        Catch ex As Exception
+        Finally
+            cmd.Connection.Close()
+            cmd.Dispose()
+        End Try
+        Return list
+    End Function
+
 End Class

@@ -22,7 +22,7 @@ Imports MySql.Data.MySqlClient
     ''' Reads are always upper case, even for a value given to the constructor, which stores it as
     ''' passed.
     ''' </summary>
-    Public Property ui() As String
+    Public Property vehicletype() As String
         Get
             Return _vehicletype.ToUpper
         End Get
@@ -49,9 +49,9 @@ Imports MySql.Data.MySqlClient
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "addvehicletype"
-                    ' ui is already upper case, and ToTitleCase leaves words that are all capitals
+                    ' vehicletype is already upper case, and ToTitleCase leaves words that are all capitals
                     ' unchanged, so "PICK UP" is sent as "PICK UP".
-                    .Parameters.AddWithValue("pvehicletype", textInfo.ToTitleCase(ui))
+                    .Parameters.AddWithValue("pvehicletype", textInfo.ToTitleCase(vehicletype))
                     .ExecuteNonQuery()
                 End With
                 Return True
@@ -185,7 +185,7 @@ Imports MySql.Data.MySqlClient
                     While _dr.Read
 
                         ' incomeTypeID becomes vehicletypeid, and incomeType is read back in upper
-                        ' case through ui.
+                        ' case through vehicletype.
                         _selectvehicletype = New vehicletype(_dr.Item("incomeTypeID"), _dr.Item("incomeType"))
 
                         _selectvehicletypes.Add(_selectvehicletype)
@@ -212,7 +212,7 @@ Imports MySql.Data.MySqlClient
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "editvehicletype"
                     .Parameters.AddWithValue("pvehicletypeid", vehicletypeid)
-                    .Parameters.AddWithValue("pvehicletype", ui)
+                    .Parameters.AddWithValue("pvehicletype", vehicletype)
                     .ExecuteNonQuery()
                 End With
                 Return True

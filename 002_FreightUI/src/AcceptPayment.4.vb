@@ -95,7 +95,7 @@ Partial Public Class AcceptPayment
         mypaymentmade.userdetail = auser
         mypaymentmade.datepaid = dtpDatePaid.Value.Date
         mypaymentmade.cheque = New chequenumber
-        mypaymentmade.cheque.chequenumber = txtChequeNo.Text
+        mypaymentmade.cheque.Number = txtChequeNo.Text
         mypaymentmade.Notes = txtPayNotes.Text
 
         mypaymentmade.amountdue = TotalDue
@@ -137,7 +137,7 @@ Partial Public Class AcceptPayment
                 mypayment.house = hse
                 mypayment.myclient = mclient
                 mypayment.cheque = New chequenumber
-                mypayment.cheque.chequenumber = txtChequeNo.Text
+                mypayment.cheque.Number = txtChequeNo.Text
 
                 Dim myvar1 = mypayment.addclientcreditpayment(bankID, DrAccountID, DrAccountItemID, DraccType, accountItemName,
                                                               CrAccountID, CrAccountItemID, CraccType, CrAccountName, CurrencyId)
@@ -190,7 +190,7 @@ Partial Public Class AcceptPayment
                 mypayment.datepaid = dtpDatePaid.Value.Date
                 mypayment.depositpayment = depositpayment
                 mypayment.cheque = New chequenumber
-                mypayment.cheque.chequenumber = txtChequeNo.Text
+                mypayment.cheque.Number = txtChequeNo.Text
 
 
                 mypayment.Notes = txtPayNotes.Text

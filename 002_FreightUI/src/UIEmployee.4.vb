@@ -1,3 +1,4 @@
+Imports LansaVex
 Partial Public Class UIEmployee
     Inherits System.Windows.Forms.Form
 

@@ -400,4 +400,251 @@ Partial Public Class frmotherexpenses
         Await GetLvPettycashObject()
     End Sub
 
+#Region "Save, update and list (as in frmotherexpensesMulti, with the currency and the petty cash account)"
+    ''' <summary>
+    ''' Validates the form and records a new petty cash payment in the chosen currency, credited to
+    ''' the petty cash account picked. It then saves any container details, pays the bill if
+    ''' chosen, and resets the form. Each failed check exits before anything is written.
+    ''' </summary>
+    Private Sub saveInfo()
+        Dim carnumber As String = ""
+        Try
+            If pnlCarNumbers.Visible = True Then
+                If cboDriver.Text = "" Or cboDestination.Text = "" Or CboCarNumber.Text = "" Then
+                    MsgBox("Please enter transport details")
+                    Exit Sub
+                End If
+            End If
+
+            If customerAcc = "Transport Allowance" Or customerAcc = "Transport Bonus" Or customerAcc = "Transport Commission" Or customerAcc = "Driver Allowance" Or customerAcc = "Driver Bonus" Then
+                If txtInterchange.TextLength < 3 Then
+                    MsgBox("Please enter the Interchange Number")
+                    Exit Sub
+                End If
+                If txtContainerNumber.TextLength = 0 And lvContainers.Items.Count = 0 Then
+                    MsgBox("Please enter Container Number")
+                    Exit Sub
+                End If
+            End If
+            If CDec(lblCurrentBalance.Text) = 0 Or CDec(txtAmount.Text) > CDec(lblCurrentBalance.Text) Then
+                MsgBox("No petty cash or not enough", vbInformation, "Petty Cash")
+                Exit Sub
+            End If
+            If txtAmount.Text = "" Or cboExpDescription.Text = "" Then
+                MessageBox.Show("Please enter value", "Value Required")
+                Exit Sub
+            ElseIf pnlCustomerAccount.Visible = True And txtHouseBL.Text = "" Then
+                lblResultsText.Text = "Please enter House B/L"
+                Exit Sub
+            ElseIf pnlYard.Visible = True Then
+                If txtBLYard.Text = "" Then
+                    MsgBox("Please enter or select BL", vbInformation, "BL")
+                    Exit Sub
+                End If
+                If cboContainer.Text = "" Then
+                    MsgBox("Please Select Container", vbInformation, "Container")
+                    Exit Sub
+                End If
+                If cboYard.Text = "" Then
+                    MsgBox("Please select Yard", vbInformation, "Yard")
+                    Exit Sub
+                End If
+            End If
+            myerrors()
+            Dim drvemp As employee
+            Dim exp As pettycashtransaction = expenseFromForm()
+            exp.pettycashtransid = 0
+            If (txtHouseBL.Text.Length = 0) Then vendorid = 0
+            If pnlYard.Visible = True Then
+                exp.myoceanmaster = New OceanMaster(omid)
+                exp.customer = New client(clientid)
+                cntNumber = cboContainer.Text
+            End If
+            If pnlCarNumbers.Visible = True Then
+                If cboDriver.Text = "" Or CboCarNumber.Text = "" Then
+                    myerrors()
+                    Exit Sub
+                End If
+                Dim cvab As New logcompanyvehicle
+                Try
+                    driverID = CType(cboDriver.SelectedItem, employee).employeeid
+                Catch ex As Exception
+                    driverID = 0
+                End Try
+                drvemp = New employee(driverID, cboDriver.Text)
+                carnumber = CboCarNumber.Text.ToUpper
+                cvab.VehicleReg = carnumber
+                cvab.description = "Truck"
+                cvab.employeeUser = drvemp
+                cvab.InternalVehicle = chkbxCompanytruck.Checked
+                cvab.addcarnumber(cboDriver.Text)
+                cvab.add_destination(cboDestination.Text)
+                exp.TransCustomer = New client(transCustID)
+                exp.BillofLading = IIf(txtBLNo.Text = "", "NOT ENTERED", txtBLNo.Text.ToUpper)
+            Else
+                exp.TransCustomer = New client(0)
+                drvemp = New employee(0)
+            End If
+            ' addexpense returns the new id; only a value above 0 counts as saved.
+            transid = exp.addexpense(ohid, carnumber, drvemp, destID, vendorid, vendortype, yardID, cntNumber, DrAccountID, DrAccountItemID, origID, txtInterchange.Text, 0, 1)
+            If transid > 0 Then
+                lblSaveResults.Text = "Save Successful"
+                pnlTransferFrom.Visible = False
+                If lvContainers.CheckedItems.Count > 0 Then
+                    saveContainers()
+                ElseIf txtContainerNumber.TextLength > 8 Then
+                    saveContainerNumber()
+                End If
+                If rbPayBill.Checked = True Then
+                    paybill()
+                End If
+            Else
+                lblSaveResults.Text = "Save Unsuccessful"
+            End If
+
+            worker.Start()
+            cleaner()
+            pnlMain.Enabled = False
+            btnAdd.Text = "&Add"
+            btnExit.Text = "E&xit"
+            txtHouseBL.Text = ""
+            pnlCarNumbers.Visible = False
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' The expense as the form shows it: charge, recipient, shipment and customer (none without a
+    ''' house B/L), amount, date, user, voucher, description, currency and petty cash account.
+    ''' </summary>
+    Private Function expenseFromForm() As pettycashtransaction
+        Dim exp As New pettycashtransaction
+        exp.myexpensedescription = New charge(CType(cboExpDescription.SelectedItem, charge).chargeid)
+        exp.recipient = New employee(CType(cboRecipient.SelectedItem, employee).employeeid)
+        If txtHouseBL.Text.Length = 0 Then
+            exp.myoceanmaster = New OceanMaster(0)
+            exp.customer = New client(0)
+        Else
+            exp.myoceanmaster = New OceanMaster(omid)
+            exp.customer = New client(clientid)
+        End If
+        exp.account = "cr"
+        exp.transtype = "Payment"
+        exp.expenseamount = txtAmount.Text
+        exp.expensedate = dtpDate.Value.Date
+        exp.expenseuser = auser
+        exp.PVNumber = txtVoucherNo.Text
+        exp.BillofLading = txtBLNo.Text
+        exp.PettyCashDescription = txtPettycashDescription.Text
+        exp.Currency = New freightcurrency(CurrencyId, "", CDec(IIf(txtBillCurRate.Text = "", 1, txtBillCurRate.Text)))
+        exp.CrAccount = TryCast(cboPettyCashAccounts.SelectedItem, accountItem)
+        Return exp
+    End Function
+
+    ''' <summary>
+    ''' Edits expense transid. Only the amount and description checks of saveInfo are repeated.
+    ''' </summary>
+    Private Sub updateInfo()
+        Dim carnumber As String = ""
+        Dim drvemp As employee = Nothing
+        Try
+            myerrors()
+            If txtAmount.Text = "" Or cboExpDescription.Text = "" Then
+                MessageBox.Show("Please enter value", "Value Required")
+                Exit Sub
+            ElseIf pnlCustomerAccount.Visible = True And txtHouseBL.Text = "" Then
+                lblResultsText.Text = "Pls enter B/L"
+                Exit Sub
+            End If
+            Dim exp As pettycashtransaction = expenseFromForm()
+            exp.pettycashtransid = transid
+            exp.oldamount = oldamount
+            If pnlCarNumbers.Visible = True Then
+                If cboDriver.Text = "" Or CboCarNumber.Text = "" Or cboDestination.Text = "" Or cboOrigin.Text = "" Then
+                    myerrors()
+                    Exit Sub
+                ElseIf lvContainers.CheckedItems.Count = 0 Then
+                    If MsgBox("No Container Selected. Do you want to select a container?", vbQuestion + vbYesNo, "Container Expense") = vbYes Then Exit Sub
+                End If
+                Dim cvab As New logcompanyvehicle
+                Try
+                    driverID = CType(cboDriver.SelectedItem, employee).employeeid
+                Catch ex As Exception
+                    driverID = 0
+                End Try
+                drvemp = New employee(driverID, cboDriver.Text)
+                carnumber = CboCarNumber.Text.ToUpper
+                cvab.VehicleReg = carnumber
+                cvab.description = "Truck"
+                cvab.InternalVehicle = True
+                cvab.addcarnumber(cboDriver.Text)
+                cvab.add_destination(cboDestination.Text)
+            Else
+                drvemp = New employee(0)
+            End If
+
+            If (exp.editexpense(drvemp, carnumber, destID, transCustID, DrAccountID, DrAccountItemID, origID, txtInterchange.Text)) Then
+                lblSaveResults.Text = "Update Successful"
+            Else
+                lblSaveResults.Text = "Update Unsuccessful"
+            End If
+            fill_Listview()
+            worker.Start()
+            cleaner()
+            pnlMain.Enabled = False
+            btnAdd.Text = "&Add"
+            btnExit.Text = "E&xit"
+            btnDelete.Enabled = False
+            txtHouseBL.Text = ""
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Lists the expenses of the day in dtpDate and their total.
+    ''' </summary>
+    Private Sub fill_Listview()
+        Try
+            Dim pct As New pettycashtransaction
+            Dim allexpenses As ArrayList = pct.selectexpenseList(dtpDate.Value.Date, dtpDate.Value.Date)
+            If allexpenses Is Nothing Then allexpenses = New ArrayList
+            totalexpenses = 0
+            For Each pettyc As pettycashtransaction In allexpenses
+                totalexpenses = totalexpenses + pettyc.expenseamount
+            Next
+            lvAccountsCur.SetObjects(allexpenses)
+            lblTotalExpenses.Text = totalexpenses
+            If allexpenses.Count = 1 Then
+                lblResults.Text = 1 & " Record Found"
+            Else
+                lblResults.Text = allexpenses.Count & " Records Found"
+            End If
+            worker.Start()
+            btnPayVoucher.Enabled = False
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Private Sub loadcurrencies()
+        cb.loadfreightcurrencies(cboCurrency)
+    End Sub
+
+    ''' <summary>
+    ''' Shows the cash in hand from the account item that selectcashbalance returns.
+    ''' </summary>
+    Private Sub cashBalance()
+        Dim chkbalance As New accountItem()
+        chkbalance = chkbalance.selectcashbalance(1)
+        lblCashInHand.Text = chkbalance.AccountItemBalance
+    End Sub
+
+    ''' <summary>
+    ''' The expense list of this form is lvAccountsCur.
+    ''' </summary>
+    Private Sub lvResults_Click(ByVal sender As Object, ByVal e As EventArgs)
+        lvAccountsCur_Click(sender, e)
+    End Sub
+#End Region
 End Class

@@ -23,12 +23,10 @@ Namespace AForge.Video
 
     Public Interface IVideoSource
         Event NewFrame As NewFrameEventHandler
-        ReadOnly Property Source As String
         ReadOnly Property IsRunning As Boolean
         Sub Start()
         Sub SignalToStop()
         Sub WaitForStop()
-        Sub [Stop]()
     End Interface
 
 End Namespace
@@ -68,27 +66,18 @@ Namespace AForge.Video.DirectShow
 
     Public Class VideoCapabilities
         Public ReadOnly Property FrameSize As Size
-        Public ReadOnly Property AverageFrameRate As Integer
     End Class
 
     ''' <summary>A capture device: reports no capabilities and produces no frames.</summary>
     Public Class VideoCaptureDevice
         Implements AForge.Video.IVideoSource
 
-        Private ReadOnly _source As String
         Private _running As Boolean
 
         Public Event NewFrame As AForge.Video.NewFrameEventHandler Implements AForge.Video.IVideoSource.NewFrame
 
         Public Sub New(deviceMoniker As String)
-            _source = deviceMoniker
         End Sub
-
-        Public ReadOnly Property Source As String Implements AForge.Video.IVideoSource.Source
-            Get
-                Return _source
-            End Get
-        End Property
 
         Public ReadOnly Property IsRunning As Boolean Implements AForge.Video.IVideoSource.IsRunning
             Get
@@ -109,10 +98,6 @@ Namespace AForge.Video.DirectShow
         End Sub
 
         Public Sub WaitForStop() Implements AForge.Video.IVideoSource.WaitForStop
-            _running = False
-        End Sub
-
-        Public Sub [Stop]() Implements AForge.Video.IVideoSource.Stop
             _running = False
         End Sub
     End Class
@@ -167,10 +152,6 @@ Namespace AForge.Controls
 
         Public Sub WaitForStop()
             If _videoSource IsNot Nothing Then _videoSource.WaitForStop()
-        End Sub
-
-        Public Sub [Stop]()
-            If _videoSource IsNot Nothing Then _videoSource.Stop()
         End Sub
 
         ''' <summary>A copy of the last frame shown, or Nothing when there has been none.</summary>

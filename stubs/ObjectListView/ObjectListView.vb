@@ -51,10 +51,6 @@ Namespace BrightIdeasSoftware
         Private Shared Function ReadMember(ByVal target As Object, ByVal name As String) As Object
             Dim flags As BindingFlags = BindingFlags.Public Or BindingFlags.Instance Or BindingFlags.IgnoreCase
             Dim t As Type = target.GetType()
-            If TypeOf target Is Data.DataRowView Then
-                Dim drv As Data.DataRowView = CType(target, Data.DataRowView)
-                If drv.Row.Table.Columns.Contains(name) Then Return drv(name)
-            End If
             Try
                 Dim p As PropertyInfo = t.GetProperty(name, flags, Nothing, Nothing, Type.EmptyTypes, Nothing)
                 If p IsNot Nothing Then Return p.GetValue(target, Nothing)

@@ -3,32 +3,9 @@
 ' characters, with the data as text under them when ShowText is set.
 Namespace Spire.Barcode
 
+    ''' <summary>Only the symbology the program names.</summary>
     Public Enum BarCodeType
-        Codabar
-        Code11
-        Code25
-        Interleaved25
-        Code39
-        Code39Extended
-        Code93
-        Code93Extended
         Code128
-        EAN8
-        EAN13
-        EAN128
-        EAN14
-        SCC14
-        SSCC18
-        ITF14
-        ITF6
-        UPCA
-        UPCE
-        PostNet
-        Planet
-        MSI
-        DataMatrix
-        QRCode
-        Pdf417
     End Enum
 
     Public Class BarcodeSettings
