@@ -265,7 +265,7 @@ Public Class otherincome
                     .Parameters.AddWithValue("pClientName", payclient.name)
                     .Parameters.AddWithValue("pClientID", payclient.clientid)
                     .Parameters.AddWithValue("pincomeTypeID", incomeType.vehicletypeid)
-                    .Parameters.AddWithValue("pincomeType", incomeType.ui)
+                    .Parameters.AddWithValue("pincomeType", incomeType.vehicletype)
                     .Parameters.AddWithValue("potherincomedescription", otherincomedescription)
                     .Parameters.AddWithValue("pchequeNumber", cheque.Number)
                     .Parameters.AddWithValue("pbankID", bankid)

@@ -14,10 +14,6 @@ Imports ComponentFactory.Krypton.Navigator
 Partial Public Class MainForm1
     Inherits System.Windows.Forms.Form
 
-    Private WithEvents taskbarNotifier2 As TaskBarNotifier
-
-    Private WithEvents taskbarNotifier3 As TaskBarNotifier
-
     Dim companyuse As Integer = 0
     Dim softVersion As Integer = 0
     Dim sw As New SoftwareUse

@@ -715,7 +715,7 @@ Partial Public Class MainForm1
     End Sub
 
     Private Sub krbtnActivate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles krbtnActivate.Click
-        activate.ShowDialog()
+        My.Forms.activate.ShowDialog()
     End Sub
 
     Private Sub krbtnCompany_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles krbtnCompany.Click

@@ -230,7 +230,7 @@ Module ModMain
             Using client As Object = New SmtpClient
                 ' This callback is process-wide. It stays set after the call and applies to later
                 ' TLS connections that go through ServicePointManager.
-                Net.ServicePointManager.ServerCertificateValidationCallback = AddressOf ValidateCertificate
+                System.Net.ServicePointManager.ServerCertificateValidationCallback = AddressOf ValidateCertificate
                 client.Connect("mail.freightmail.example", 465, True)
                 client.Authenticate("info@freightmail.example", "YOUR_SMTP_PASSWORD")
                 client.Send(message)

@@ -190,7 +190,6 @@ Partial Class StartPage
     ''' type's events.
     ''' </summary>
     Dim WithEvents taskbarNotifier1 As TaskBarNotifierOne
-    Dim WithEvents taskbarNotifier3 As TaskBarNotifier
     Dim WithEvents taskbarNotifier4 As TaskBarNotifier
 
     ''' <summary>

@@ -346,4 +346,68 @@ Partial Public Class UIAddEstimateCurrencyOnly
         End Try
     End Sub
 
+#Region " Opening an estimate "
+
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
+    ''' <summary>
+    ''' Opens estimate estid of house hseid from the estimate list, with its saved lines in the
+    ''' list; the Save then writes them back in place of the stored ones.
+    ''' </summary>
+    Public Sub New(ByVal hseid As Integer, ByVal hseBL As String, ByVal estid As Integer, ByVal pclient As String, ByVal estdate As Date, ByVal estNumber As String, ByVal clid As Integer, ByVal notes As String)
+        InitializeComponent()
+        _hseID = hseid
+        HBL = hseBL
+        estimateID = estid
+        clName = pclient
+        _clID = clid
+        lblhousebilloflading.Text = hseBL
+        txtEstimateNumber.Text = estNumber
+        dtpEstimateDate.Value = estdate
+        txtNotes.Text = notes
+        Me.Text = "Client Billing - [ " & pclient & " ]"
+        flagSelect = True
+        cboHseBL.Enabled = False
+        btnAdd.Enabled = True
+        btnFinalOK.Enabled = True
+        loadEstimateDetails()
+    End Sub
+
+    ''' <summary>
+    ''' Fills lvResults in the column order addestimatedetails uses, and takes the currency of the
+    ''' saved lines.
+    ''' </summary>
+    Private Sub loadEstimateDetails()
+        Try
+            Dim det As New estimatedetail
+            For Each d As estimatedetail In det.selectestimatedetailCurrency(estimateID)
+                Dim lvt As New ListViewItem(d.mycharge.chargename)
+                With lvt.SubItems
+                    .Add(d.mycharge.chargeRate)
+                    .Add(d.Qty)
+                    .Add(d.chargeamount)
+                    .Add(d.ChargeLevy)
+                    .Add(d.chargetax)
+                    .Add(d.totalCharge)
+                    .Add(_clID)
+                    .Add(_hseID)
+                    .Add(d.mycharge.chargeid)
+                    .Add(d.mycharge.type)
+                    .Add(d.mycharge.taxTable.taxTableID)
+                    .Add(d.estimatedetailid)
+                    .Add(d.ChargeDescription)
+                End With
+                lvResults.Items.Add(lvt)
+                curID = d.mycharge.RateCurrency.freightcurrencyid
+                CurrencyRate = d.mycharge.RateCurrency.exchangerate
+            Next
+            calc_total_amounttax()
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+#End Region
 End Class

@@ -39,7 +39,7 @@ Partial Class UIInvoicePaymentCurrency
         '
         'dtClientPaymentCurrencyBindingSource
         '
-        Me.dtClientPaymentCurrencyBindingSource.DataMember = "dtClientPaymentCurrency"
+        Me.dtClientPaymentCurrencyBindingSource.DataMember = "dtClientPayment"
         Me.dtClientPaymentCurrencyBindingSource.DataSource = Me.dsInvoice
         '
         'dsInvoice

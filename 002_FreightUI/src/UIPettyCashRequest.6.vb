@@ -10,7 +10,7 @@ Partial Public Class UIPettyCashRequest
         Try
             ' The rest resumes on the UI thread after a short yield, so it can set controls
             ' directly.
-            Await Task.Delay(10)
+            Await Threading.Tasks.Task.Delay(10)
             ' Each selected request overwrites the form, so with several selected the last one
             ' shows; with none, the form is still locked below.
             For Each transaction As pettycashtransaction In lvAccountsCur.SelectedObjects

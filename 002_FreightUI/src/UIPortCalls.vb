@@ -387,7 +387,7 @@ Public Class UIPortCalls
         Try
 
             ' The short delay yields to the message loop before SelectedObjects is read.
-            Await Task.Delay(10)
+            Await Threading.Tasks.Task.Delay(10)
             ' Each selected call overwrites the same fields, so with several selected the last one
             ' wins.
             For Each call_ As portcall In lvStevedore.SelectedObjects

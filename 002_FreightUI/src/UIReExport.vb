@@ -835,7 +835,7 @@ Public Class UIReExport
     ''' </summary>
     Private Async Function GetLvPackageObjects() As Task(Of String)
 
-        Await Task.Delay(10)
+        Await Threading.Tasks.Task.Delay(10)
         For Each plist As package In Me.lvWarehousePkgs.SelectedObjects
             With plist
                 pkgid = .packageid

@@ -848,7 +848,7 @@ Public Class UIReceivePurchaseOrders
         ' Awaiting the delay hands control back to the message loop before SelectedObjects is
         ' read. The rest of the method resumes on the UI thread, so the controls below can be used
         ' directly.
-        Await Task.Delay(10)
+        Await Threading.Tasks.Task.Delay(10)
 
         Dim aporderEN, aporder As purchaseorder
         ' MultiSelect is False, so this runs at most once. With no row selected it is skipped:

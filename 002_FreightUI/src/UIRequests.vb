@@ -641,7 +641,7 @@ Public Class UIRequests
     Private Async Function GetLvOrderObjects() As Task(Of String)
         ' The await hands control back to the message loop, so the rest runs after the click or
         ' key event has returned.
-        Await Task.Delay(10)
+        Await Threading.Tasks.Task.Delay(10)
         ' MultiSelect is off, so this loop runs at most once. With nothing selected, RequestID and
         ' billStatus keep their previous values and the details reload for that request.
         For Each amnt As itemrequest In lvRequisitions.SelectedObjects

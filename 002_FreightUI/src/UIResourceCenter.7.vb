@@ -79,7 +79,7 @@ Partial Public Class UIResourceCenter
     Private Async Function GetLvBLObjects() As Task(Of String)
         ' Everything after this await runs as a continuation on the UI thread, after the caller
         ' has already received the pending task.
-        Await Task.Delay(10)
+        Await Threading.Tasks.Task.Delay(10)
         Try
             ' With several rows selected, the labels end up showing the last one. With none
             ' selected, nothing changes and "OK" is still returned.

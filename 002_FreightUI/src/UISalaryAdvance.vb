@@ -657,7 +657,7 @@ Public Class UISalaryAdvance
         Try
 
             'await the lengthy operation
-            Await Task.Delay(10)
+            Await Threading.Tasks.Task.Delay(10)
 
             ' With several rows selected, the last one wins. With none selected, the panel is
             ' still enabled using whatever values the fields already hold.

@@ -112,7 +112,7 @@ Partial Public Class UIShipmentConsoMonitoring
     Private Async Function GetLvFreeHandPendingObjects() As Task(Of String)
         Try
             ' The await resumes on the UI thread, so the controls below may be set directly.
-            Await Task.Delay(10)
+            Await Threading.Tasks.Task.Delay(10)
             ' With several rows selected, the last one's values win, and with none selected every
             ' field keeps its old value.
             For Each o As package In lvFreeHandPending.SelectedObjects
@@ -142,7 +142,7 @@ Partial Public Class UIShipmentConsoMonitoring
     End Function
     Private Async Function GetLvGroupagePendingObjects() As Task(Of String)
         Try
-            Await Task.Delay(10)
+            Await Threading.Tasks.Task.Delay(10)
             For Each o As package In lvGroupage.SelectedObjects
                 With o
                     NorrarixID_FHS = o.norrarix.norrarixid
@@ -164,7 +164,7 @@ Partial Public Class UIShipmentConsoMonitoring
 
     End Function
     Private Async Function GetLvConsoLeadPendingObjects() As Task(Of String)
-        Await Task.Delay(10)
+        Await Threading.Tasks.Task.Delay(10)
         Try
             For Each o As package In lvConsoLead.SelectedObjects
                 With o
@@ -193,7 +193,7 @@ Partial Public Class UIShipmentConsoMonitoring
         Return "OK"
     End Function
     Private Async Function GetFreeHShipping() As Task(Of String)
-        Await Task.Delay(10)
+        Await Threading.Tasks.Task.Delay(10)
         ' This function has no handler of its own, so an exception here reaches whoever awaits it.
         For Each o As trackingconsolidation In lvFHS.SelectedObjects
             With o

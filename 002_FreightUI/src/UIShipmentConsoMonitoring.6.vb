@@ -10,7 +10,7 @@ Partial Public Class UIShipmentConsoMonitoring
     Private Async Function GetLvPickUpShipmentObjects() As Task(Of String)
         ' Awaiting the delay lets the click handler return to the message loop first. The rest
         ' resumes on the UI thread, so controls can be set directly.
-        Await Task.Delay(10)
+        Await Threading.Tasks.Task.Delay(10)
         Try
             ' Each selected package overwrites the same fields, so with several selected the last
             ' one wins. With none selected, the fields keep their values and fillPickup still
@@ -44,7 +44,7 @@ Partial Public Class UIShipmentConsoMonitoring
         End Try
     End Function
     Private Async Function GetLvPickupObjects() As Task(Of String)
-        Await Task.Delay(10)
+        Await Threading.Tasks.Task.Delay(10)
         ' As above, the last selected tracking record decides every field shown.
         For Each p As trackingconsolidation In lvPickup.SelectedObjects
             Dim uPickup As trackingconsolidation = p
@@ -88,7 +88,7 @@ Partial Public Class UIShipmentConsoMonitoring
     End Sub
 
     Private Async Function MoveLvPendingShipmentObjects() As Task(Of String)
-        Await Task.Delay(10)
+        Await Threading.Tasks.Task.Delay(10)
         Try
             ' One house object is reused; only its id changes for each selected package before the
             ' move.

@@ -307,7 +307,7 @@ Partial Public Class UIShipmentMonitoring
     Private Async Function GetLvComplianceObjects() As Task(Of String)
         ' The await lets the calling event finish first. On the Windows Forms thread the rest
         ' resumes on the same thread, so controls can be set directly.
-        Await Task.Delay(10)
+        Await Threading.Tasks.Task.Delay(10)
 
         ' With several rows selected, the fields end up holding the last package's values, but
         ' fillcompliance runs once per package.
@@ -347,7 +347,7 @@ Partial Public Class UIShipmentMonitoring
     End Function
 
     Private Async Function GetLvNewBLObjects() As Task(Of String)
-        Await Task.Delay(10)
+        Await Threading.Tasks.Task.Delay(10)
 
         Try
             For Each onepackage As package In lvNewBL.SelectedObjects

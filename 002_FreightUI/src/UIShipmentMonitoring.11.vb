@@ -12,7 +12,7 @@ Partial Public Class UIShipmentMonitoring
     End Sub
 
     Private Async Function GetLvPendingShipmentObjects() As Task(Of String)
-        Await Task.Delay(10)
+        Await Threading.Tasks.Task.Delay(10)
 
 
         ' Every selected row overwrites the same fields, so the last one wins. With nothing
@@ -42,7 +42,7 @@ Partial Public Class UIShipmentMonitoring
 
     Private Async Function MoveLvPendingShipmentObjects() As Task(Of String)
         Try
-            Await Task.Delay(10)
+            Await Threading.Tasks.Task.Delay(10)
             ' One norrarix instance is reused for every row. Only its id changes before each
             ' MoveHouse call.
             Dim norrarix As New norrarix(0, Nothing, "", Nothing, "", 0, 0, "", "", Nothing, Nothing, False, False, "", Nothing, Nothing, Nothing, Nothing, Nothing, True, Nothing, "", Nothing, 1, 0, 0, 0, 0, "", "", "", False, Nothing, Nothing, Nothing, "PREPAID", Nothing, Nothing, Nothing, "", "", "", Nothing, "", "", "", "", "", Nothing)
@@ -76,7 +76,7 @@ Partial Public Class UIShipmentMonitoring
 
     End Sub
     Private Async Function GetLvPermitObjects() As Task(Of String)
-        Await Task.Delay(10)
+        Await Threading.Tasks.Task.Delay(10)
         Try
             For Each r As exportpermit In lvPermits.SelectedObjects
                 With r

@@ -8,7 +8,7 @@ Partial Public Class UIShipmentMonitoring
         ' assigned before it keep their new values.
         Try
             ' When called from a form event, the code after this resumes on the UI thread.
-            Await Task.Delay(10)
+            Await Threading.Tasks.Task.Delay(10)
             Dim oItem As package
             ' Each pass overwrites the same shared fields and controls, so with several rows
             ' selected the last one wins. With none selected nothing changes and "OK" is still
@@ -56,7 +56,7 @@ Partial Public Class UIShipmentMonitoring
     End Function
     Private Async Function GetCCVRPetitionLVObjects() As Task(Of String)
         Try
-            Await Task.Delay(10)
+            Await Threading.Tasks.Task.Delay(10)
             Dim oItem As package
             For Each oItem In lvCCVRPetitionItems.SelectedObjects
                 Dim item As package = oItem
@@ -85,7 +85,7 @@ Partial Public Class UIShipmentMonitoring
             ' One instance serves every move. Only norrarixid changes per item, so MoveHouse
             ' works from that id.
             Dim oh As New norrarix(0, Nothing, "", Nothing, "", 0D, 0D, "", "", Nothing, Date.MinValue, False, False, "", Nothing, Nothing, Nothing, Nothing, Nothing, True, Nothing, "", Nothing, 1, 0, 0, 0, 0, "", "", "", False, Date.MinValue, Date.MinValue, Nothing, "PREPAID", Nothing, Nothing, Date.MinValue, "", "", "", Nothing, "", "", "", "", "", Nothing)
-            Await Task.Delay(10)
+            Await Threading.Tasks.Task.Delay(10)
             ' Only checked rows move. If one MoveHouse throws, earlier moves stand and the list is
             ' not reloaded.
             For Each oItem As package In lvCCVRPending.CheckedObjects
@@ -106,7 +106,7 @@ Partial Public Class UIShipmentMonitoring
     Private Async Function MoveCCVRPetitionsLVObjects() As Task(Of String)
         Try
             Dim oh As New norrarix(0, Nothing, "", Nothing, "", 0D, 0D, "", "", Nothing, Date.MinValue, False, False, "", Nothing, Nothing, Nothing, Nothing, Nothing, True, Nothing, "", Nothing, 1, 0, 0, 0, 0, "", "", "", False, Date.MinValue, Date.MinValue, Nothing, "PREPAID", Nothing, Nothing, Date.MinValue, "", "", "", Nothing, "", "", "", "", "", Nothing)
-            Await Task.Delay(10)
+            Await Threading.Tasks.Task.Delay(10)
             For Each oItem As package In lvCCVRPetitionItems.CheckedObjects
                 With oItem
                     Dim item As package = oItem

@@ -16,7 +16,7 @@ Partial Public Class UIShipmentMonitoring
 
     Private Async Function GetLVBOEObjects() As Task(Of String)
         ' Allow UI to update while processing
-        Await Task.Delay(10)
+        Await Threading.Tasks.Task.Delay(10)
 
         ' Each selected row overwrites the same shared fields, so with several rows selected the
         ' last one wins. With none selected, the previous values stay and LoadPostEntries still
@@ -65,7 +65,7 @@ Partial Public Class UIShipmentMonitoring
 
     Private Async Function MoveLVBOEObjects() As Task(Of String)
         ' Allow UI to update while processing
-        Await Task.Delay(10)
+        Await Threading.Tasks.Task.Delay(10)
 
         ' One norrarix instance is reused for every checked row. Only its ID changes between
         ' MoveHouse calls.
@@ -121,7 +121,7 @@ Partial Public Class UIShipmentMonitoring
         Call LoadDeptEmployees()
 
         ' Allow UI to update while processing
-        Await Task.Delay(10)
+        Await Threading.Tasks.Task.Delay(10)
 
         For Each objpackage As package In lvExaminationPending.SelectedObjects
             With objpackage

@@ -17,7 +17,7 @@ Partial Public Class UIShipmentMonitoring
         Try
             ' Yields once. The rest resumes on the form's UI context, so the control updates below
             ' stay on the UI thread.
-            Await Task.Delay(1)
+            Await Threading.Tasks.Task.Delay(1)
 
 
             ' With several rows selected, each pass overwrites the same fields, so the last
@@ -107,7 +107,7 @@ Partial Public Class UIShipmentMonitoring
 
 
     Private Async Function GetLvDeliveryObjects() As Task(Of String)
-        Await Task.Delay(10)
+        Await Threading.Tasks.Task.Delay(10)
 
         ' As with the pending list, the last selected release row sets the controls.
         For Each pk As LansaVex.trackingrelease In lvRelease1.SelectedObjects
@@ -184,7 +184,7 @@ Partial Public Class UIShipmentMonitoring
 
     Private Async Function GetLvShippingLineObjects() As Task(Of String)
 
-        Await Task.Delay(10)
+        Await Threading.Tasks.Task.Delay(10)
         ' The last selected row decides the values that fillShippingLine works from.
         For Each pk As LansaVex.package In lvShippingLine.SelectedObjects
             With pk

@@ -37,7 +37,7 @@ Partial Public Class UIShipmentMonitoring
     Private Async Function MoveLvComplianceObjects() As Task(Of String)
         ' Resumes on the UI thread in Windows Forms, so the list view reads and the reload below
         ' still run there.
-        Await Task.Delay(10)
+        Await Threading.Tasks.Task.Delay(10)
         ' One object serves every checked row; each pass sets only its norrarixid before the
         ' move.
         Dim _norrarix As New norrarix
@@ -56,7 +56,7 @@ Partial Public Class UIShipmentMonitoring
         Return "OK"
     End Function
     Private Async Function MoveLvShippinglineObjects() As Task(Of String)
-        Await Task.Delay(10)
+        Await Threading.Tasks.Task.Delay(10)
         Dim _norrarix As New norrarix
         For Each _package As package In lvShippingLine.CheckedObjects
             With _package
@@ -68,7 +68,7 @@ Partial Public Class UIShipmentMonitoring
         Return "OK"
     End Function
     Private Async Function MoveLvExaminationObjects() As Task(Of String)
-        Await Task.Delay(10)
+        Await Threading.Tasks.Task.Delay(10)
         Dim _norrarix As New norrarix
         For Each _package As package In lvExaminationPending.CheckedObjects
             With _package
@@ -80,7 +80,7 @@ Partial Public Class UIShipmentMonitoring
         Return "OK"
     End Function
     Private Async Function MoveLvDeliveryObjects() As Task(Of String)
-        Await Task.Delay(10)
+        Await Threading.Tasks.Task.Delay(10)
         Dim _norrarix As New norrarix
         For Each _package As package In lvDeliveryPending.CheckedObjects
             With _package

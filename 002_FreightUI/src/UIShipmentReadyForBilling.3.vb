@@ -356,7 +356,7 @@ Partial Public Class UIShipmentReadyForBilling
         Try
 
             ' Awaiting hands control back to the message loop before SelectedObjects is read.
-            Await Task.Delay(10)
+            Await Threading.Tasks.Task.Delay(10)
             For Each thing As package In lvClearingBilling.SelectedObjects
                 Dim work As package = thing
                 NorrarixID_Bill = thing.norrarix.norrarixid
@@ -378,7 +378,7 @@ Partial Public Class UIShipmentReadyForBilling
         Try
 
             ' With several rows selected, the last one read sets the fields.
-            Await Task.Delay(10)
+            Await Threading.Tasks.Task.Delay(10)
             For Each thing As package In lvClearingBillingFilesReceived.SelectedObjects
                 Dim work As package = thing
                 NorrarixID_Bill = thing.norrarix.norrarixid

@@ -17,7 +17,7 @@ Partial Public Class UIShipmentReadyForBilling
         ReleasecleanerBilled()
         Try
             ' The Await keeps this Async function from running fully synchronously.
-            Await Task.Delay(10)
+            Await Threading.Tasks.Task.Delay(10)
             For Each packages As package In lvClearingBillingBilled.SelectedObjects
                 With packages
                     NorrarixID_Bill = .norrarix.norrarixid
@@ -36,7 +36,7 @@ Partial Public Class UIShipmentReadyForBilling
     Private Async Function GetLvClearingShipmentDispatchedObjects() As Task(Of String)
         ReleasecleanerDispatched()
         Try
-            Await Task.Delay(10)
+            Await Threading.Tasks.Task.Delay(10)
             For Each packages As package In lvClearingBillingDispatched.SelectedObjects
                 With packages
                     NorrarixID_Bill = .norrarix.norrarixid
@@ -55,7 +55,7 @@ Partial Public Class UIShipmentReadyForBilling
     Private Async Function GetLvPaymentShipmentObjects() As Task(Of String)
         Paymentcleaner()
         Try
-            Await Task.Delay(10)
+            Await Threading.Tasks.Task.Delay(10)
             For Each packages As package In lvPaymentShipmentList.SelectedObjects
                 With packages
                     NorrarixID_Bill = .norrarix.norrarixid
@@ -75,7 +75,7 @@ Partial Public Class UIShipmentReadyForBilling
     Private Async Function MoveLvClearingShipmentObjects() As Task(Of String)
         Try
 
-            Await Task.Delay(10)
+            Await Threading.Tasks.Task.Delay(10)
             ' Each checked shipment gets its own tracking record, but status, remarks and user
             ' come from the same form controls for all of them.
             For Each packages As package In lvClearingBilling.CheckedObjects
@@ -121,7 +121,7 @@ Partial Public Class UIShipmentReadyForBilling
     End Function
     Private Async Function MoveLvClearingShipmentFilesReceivedObjects() As Task(Of String)
         Try
-            Await Task.Delay(10)
+            Await Threading.Tasks.Task.Delay(10)
             For Each packages As package In lvClearingBillingFilesReceived.CheckedObjects
                 With packages
                     Dim tracking As New trackingBLBill(New norrarix(.norrarix.norrarixid))

@@ -19,7 +19,7 @@ Partial Public Class UIShipmentReadyForBilling
         Try
             ' The await lets the caller continue; in Windows Forms the rest resumes on the UI
             ' thread, so touching controls here works.
-            Await Task.Delay(10)
+            Await Threading.Tasks.Task.Delay(10)
             For Each pck As package In lvClearingBillingBilled.CheckedObjects()
 
                 With pck
@@ -57,7 +57,7 @@ Partial Public Class UIShipmentReadyForBilling
     End Function
     Private Async Function MoveLvClearingShipmentDispatchedObjects() As Task(Of String)
         Try
-            Await Task.Delay(10)
+            Await Threading.Tasks.Task.Delay(10)
             For Each pck As package In lvClearingBillingDispatched.CheckedObjects()
 
                 With pck
@@ -97,7 +97,7 @@ Partial Public Class UIShipmentReadyForBilling
     ''' </summary>
     Private Async Function MoveLvPaymentShipmentObjects() As Task(Of String)
         Try
-            Await Task.Delay(10)
+            Await Threading.Tasks.Task.Delay(10)
 
             For Each pck As package In lvPaymentShipmentList.CheckedObjects()
 
@@ -145,7 +145,7 @@ Partial Public Class UIShipmentReadyForBilling
     End Function
     Private Async Function GetLvPendingFreightObjects() As Task(Of String)
         Try
-            Await Task.Delay(10)
+            Await Threading.Tasks.Task.Delay(10)
 
             ' This reads selected rows, not checked ones. With several rows selected, the last one
             ' sets the ID.
@@ -163,7 +163,7 @@ Partial Public Class UIShipmentReadyForBilling
     End Function
     Private Async Function GetLvPickUpFreightObjects() As Task(Of String)
         Try
-            Await Task.Delay(10)
+            Await Threading.Tasks.Task.Delay(10)
 
             For Each pck As package In lvPickUpFreight.SelectedObjects()
 

@@ -9,7 +9,7 @@ Partial Public Class UIShipmentReadyForBilling
 
             ' This hands control back to the caller first. When called from the UI thread, the
             ' loop resumes there, which the control access needs.
-            Await Task.Delay(10)
+            Await Threading.Tasks.Task.Delay(10)
 
             For Each ob As package In lvFreehandList.CheckedObjects
 
@@ -54,7 +54,7 @@ Partial Public Class UIShipmentReadyForBilling
 
         Try
 
-            Await Task.Delay(10)
+            Await Threading.Tasks.Task.Delay(10)
 
             For Each ob As package In lvPickUpFreight.CheckedObjects
 
@@ -98,7 +98,7 @@ Partial Public Class UIShipmentReadyForBilling
 
     Private Async Function GetLvClearingObjects() As Task(Of String)
 
-        Await Task.Delay(10)
+        Await Threading.Tasks.Task.Delay(10)
 
         For Each tbill As trackingBLBill In lvClearingBilling.SelectedObjects
 
@@ -125,7 +125,7 @@ Partial Public Class UIShipmentReadyForBilling
 
     Private Async Function GetLvClearingFilesReceivedObjects() As Task(Of String)
 
-        Await Task.Delay(10)
+        Await Threading.Tasks.Task.Delay(10)
 
         For Each tbill As trackingBLBill In lvClearingBillingFilesReceived.SelectedObjects
 
@@ -141,7 +141,7 @@ Partial Public Class UIShipmentReadyForBilling
 
     Private Async Function GetLvPaymentObjects() As Task(Of String)
 
-        Await Task.Delay(10)
+        Await Threading.Tasks.Task.Delay(10)
 
         For Each tbill As trackingBLBill In lvPayment.SelectedObjects
 

@@ -143,7 +143,7 @@ Partial Public Class UIShipmentReadyForBilling
     Private Async Function MoveLvDeliveryObjects() As Task(Of String)
         ' Execution continues after this delay on the UI context, so the selection loop still runs
         ' on the form's thread.
-        Await Task.Delay(10)
+        Await Threading.Tasks.Task.Delay(10)
 
         ' One object is reused for every selected row; only norrarixid changes between calls to
         ' MoveHouse.

@@ -403,7 +403,7 @@ Public Class UIStoreinventory
     End Sub
 
     Private Async Function GetLvOrderObjects() As Task(Of String)
-        Await Task.Delay(10)
+        Await Threading.Tasks.Task.Delay(10)
         Dim aparcel As inventory
         For Each aparcel In lvInventory.SelectedObjects
             Dim bparcel = aparcel

@@ -13,7 +13,7 @@ Partial Public Class UITransportMonitoring
     Inherits System.Windows.Forms.Form
 
     Private Async Function GetLvDeliveryObjects() As Task(Of String)
-        Await Task.Delay(10)
+        Await Threading.Tasks.Task.Delay(10)
 
         Dim tracking As trackingtransportdelivery
         Dim obj As trackingtransportdelivery

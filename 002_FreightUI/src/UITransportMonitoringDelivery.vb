@@ -317,7 +317,7 @@ Partial Public Class UITransportMonitoring
         Try
 
 
-            Await Task.Delay(1)
+            Await Threading.Tasks.Task.Delay(1)
             ' With several rows selected, each field is overwritten per row, so the last selected
             ' shipment wins. fillRelease and loadShipmentPkgs then run on those values.
             For Each pkcc As package In lvDeliveryPending.SelectedObjects

@@ -64,7 +64,7 @@ Public Class UIVendorCenter
 
     Private Async Function GetVendorLvObjects() As Task(Of String)
         Try
-            Await Task.Delay(10)
+            Await Threading.Tasks.Task.Delay(10)
             ' With several rows selected, the last vendor sets the labels, vendorName and
             ' transactions.
             For Each pkg As bill In lvVendorList.SelectedObjects

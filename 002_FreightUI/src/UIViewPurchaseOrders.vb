@@ -64,7 +64,7 @@ Public Class UIViewPurchaseOrders
     Dim billStatus As String
     Private Async Function GetLvOrderObjects() As Task(Of String)
         ' The short delay hands control back to the message loop before SelectedObjects is read.
-        Await Task.Delay(10)
+        Await Threading.Tasks.Task.Delay(10)
         ' MultiSelect is off on lvPurchaseOrders, so this runs at most once. With nothing
         ' selected, OrderID, billStatus and Supplierid keep their last values and that order's
         ' details load again.

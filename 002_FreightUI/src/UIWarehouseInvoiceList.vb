@@ -230,7 +230,7 @@ Public Class UIWarehouseInvoiceList
     ''' </summary>
     Private Async Function GetLvInvoiceDataSync() As Task(Of String)
         Try
-            Await Task.Delay(10)
+            Await Threading.Tasks.Task.Delay(10)
 
             ' With several rows selected, the last one's values win. With none selected, the loop
             ' does nothing, so the fields and buttons keep the earlier selection.

@@ -370,7 +370,7 @@ Public Class UIWarehouseWaybill
     End Sub
     Private Async Function GetLvWaybillPackagesDataSync() As Task(Of String)
         Try
-            Await Task.Delay(10)
+            Await Threading.Tasks.Task.Delay(10)
             ' With several waybills selected, the last one wins for wybillID and the fields.
             For Each wayb As waybill In lvWaybill.SelectedObjects
                 With wayb

@@ -400,4 +400,166 @@ Partial Public Class loadsticombos
     End Sub
 
 
+#Region "Fixed assets"
+    ''' <summary>
+    ''' Fills cbo with account items: the text is AccountCombo and the value the account id, as in
+    ''' loadTransactionAccount.
+    ''' </summary>
+    Private Sub fillAccountItems(ByVal cbo As Stimulsoft.Controls.StiComboBox, ByVal acc As ArrayList)
+        Try
+            cbo.Items.Clear()
+            For Each ai As accountItem In acc
+                cbo.Items.Add(ai)
+            Next
+            cbo.DisplayMember = "AccountCombo"
+            cbo.ValueMember = "accountid"
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+    Public Sub loadFixedAccount(ByVal cbo As Stimulsoft.Controls.StiComboBox, ByVal curId As Integer)
+        fillAccountItems(cbo, New account().SelectFixedAssetAccount())
+    End Sub
+
+    Public Sub loadFixedAssetDepreciationAccount(ByVal cbo As Stimulsoft.Controls.StiComboBox, ByVal curId As Integer)
+        fillAccountItems(cbo, New account().SelectFixedAssetDepreciationAccount())
+    End Sub
+
+    Public Sub loadIncomeExpensesAccount(ByVal cbo As Stimulsoft.Controls.StiComboBox, ByVal curId As Integer)
+        fillAccountItems(cbo, New account().SelectIncomeExpensesAccount(curId))
+    End Sub
+
+    Public Sub loadEquityCurrentAssetsAccount(ByVal cbo As Stimulsoft.Controls.StiComboBox, ByVal curId As Integer)
+        fillAccountItems(cbo, New account().SelectEquityCurrentAssetsAccount())
+    End Sub
+
+    Public Sub loadIncomeAccount(ByVal cbo As Stimulsoft.Controls.StiComboBox)
+        fillAccountItems(cbo, New account().SelectIncomeAccount())
+    End Sub
+
+    Public Sub loadExpensesAccount(ByVal cbo As Stimulsoft.Controls.StiComboBox)
+        fillAccountItems(cbo, New account().SelectExpensesAccount())
+    End Sub
+
+    Public Sub LoadFixedAssetCharges(ByVal cbo As Stimulsoft.Controls.StiComboBox)
+        Try
+            cbo.Items.Clear()
+            For Each c As charge In New charge().selectFixedAssetCharges()
+                cbo.Items.Add(c)
+            Next
+            cbo.DisplayMember = "chargecombo"
+            cbo.ValueMember = "ChargeId"
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+    Public Sub loadFixedAssetTypes(ByVal cbo As Stimulsoft.Controls.StiComboBox)
+        Try
+            cbo.Items.Clear()
+            For Each t As assettype In New assettype().selectassettype()
+                cbo.Items.Add(t)
+            Next
+            cbo.DisplayMember = "Name"
+            cbo.ValueMember = "assettypeid"
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' The branches are the company locations.
+    ''' </summary>
+    Public Sub loadBranches(ByVal cbo As Stimulsoft.Controls.StiComboBox)
+        loadlocations(cbo)
+    End Sub
+
+    Public Sub loadVendors(ByVal cbo As Stimulsoft.Controls.StiComboBox)
+        Try
+            cbo.Items.Clear()
+            For Each v As shippingagent In New shippingagent().selectVendor()
+                cbo.Items.Add(v)
+            Next
+            cbo.DisplayMember = "name"
+            cbo.ValueMember = "shippingagentid"
+        Catch ex As Exception
+
+        End Try
+    End Sub
+#End Region
+
+#Region "Shipping, banks, payroll and payment accounts"
+    ''' <summary>
+    ''' Fills cbo with the objects of list, shown by display and valued by value.
+    ''' </summary>
+    Private Sub fillCombo(ByVal cbo As Stimulsoft.Controls.StiComboBox, ByVal list As ArrayList, ByVal display As String, ByVal value As String)
+        Try
+            cbo.Items.Clear()
+            For Each o As Object In list
+                cbo.Items.Add(o)
+            Next
+            cbo.DisplayMember = display
+            cbo.ValueMember = value
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+    Public Sub loadagents(ByVal cbo As Stimulsoft.Controls.StiComboBox)
+        fillCombo(cbo, New shippingagent().selectshippingagent(), "name", "shippingagentid")
+    End Sub
+
+    Public Sub myshippinglines(ByVal cbo As Stimulsoft.Controls.StiComboBox, ByVal userid As Integer)
+        fillCombo(cbo, New shippingline().selectshippingline(userid), "name", "shippinglineid")
+    End Sub
+
+    Public Sub LoadAirlines(ByVal cbo As Stimulsoft.Controls.StiComboBox, ByVal userid As Integer)
+        fillCombo(cbo, New shippingline().selectAirline(userid), "name", "shippinglineid")
+    End Sub
+
+    Public Sub LoadTruckCompanies(ByVal cbo As Stimulsoft.Controls.StiComboBox, ByVal userid As Integer)
+        fillCombo(cbo, New shippingline().selectTruckCompanies(userid), "name", "shippinglineid")
+    End Sub
+
+    Public Sub loadports(ByVal cbo As Stimulsoft.Controls.StiComboBox)
+        fillCombo(cbo, New port().selectport(), "name", "portid")
+    End Sub
+
+    ''' <summary>
+    ''' The vessels of shipping line shiplineid.
+    ''' </summary>
+    Public Sub loadvessels(ByVal cbo As Stimulsoft.Controls.StiComboBox, ByVal shiplineid As Integer)
+        fillCombo(cbo, New vessel().selectvessel(shiplineid), "name", "vesselid")
+    End Sub
+
+    Public Sub loadbanks(ByVal cbo As Stimulsoft.Controls.StiComboBox)
+        fillCombo(cbo, New bank().selectbank(), "name", "bankid")
+    End Sub
+
+    Public Sub loadPayGrade(ByVal cbo As Stimulsoft.Controls.StiComboBox)
+        fillCombo(cbo, New paygrade().selectpaygrade(), "PayGrade", "paygradeid")
+    End Sub
+
+    Public Sub loadTerminationReason(ByVal cbo As Stimulsoft.Controls.StiComboBox)
+        fillCombo(cbo, New terminationreason().selectterminationreasons(), "terminationreason", "terminationreasonid")
+    End Sub
+
+    ''' <summary>
+    ''' Money is transferred or paid from the current asset accounts (cash and banks) of the
+    ''' currency, the list loadCurrentAssets gives.
+    ''' </summary>
+    Public Sub loadTransferFromAccount(ByVal cbo As Stimulsoft.Controls.StiComboBox, ByVal curId As Integer)
+        loadCurrentAssets(cbo, curId)
+    End Sub
+
+    Public Sub loadPayFromAccount(ByVal cbo As Stimulsoft.Controls.StiComboBox, ByVal curId As Integer)
+        loadCurrentAssets(cbo, curId)
+    End Sub
+
+    Public Sub loadAccountsPayable(ByVal cbo As Stimulsoft.Controls.StiComboBox, ByVal curId As Integer)
+        fillAccountItems(cbo, New account().SelectAccountsPayableAccount())
+    End Sub
+#End Region
+
 End Class
