@@ -6,9 +6,7 @@ top=$(cd "$(dirname "$0")/.." && pwd)
 bash "$top/scripts/setup.sh" || exit 1
 bash "$top/db/load.sh" freightTest >/dev/null || exit 1
 dotnet build "$top/001_LansaVex/src/LansaVex.vbproj" -nologo -v q || exit 1
-# FreightUI does not compile yet: its error count is printed; the build is not required yet.
-dotnet build "$top/002_FreightUI/src/FreightUI.vbproj" -nologo -v q > /tmp/freightui-build.log 2>&1
-echo "FreightUI build errors: $(grep -o 'error BC[0-9]*:.*' /tmp/freightui-build.log | sort -u | wc -l)"
+dotnet build "$top/002_FreightUI/src/FreightUI.vbproj" -nologo -v q || exit 1
 out=$(mktemp)
 MONO_IOMAP=all FREIGHT_TEST_DB=freightTest xvfb-run -a -s "-screen 0 1280x1024x24" \
   dotnet test "$top/tests/Tests.vbproj" -nologo 2>&1 | tee "$out"

@@ -5,7 +5,7 @@ Public Class chargeExtraDescription
     'Attributes
     Public Property chargeExtraDescriptionID As Integer
     Private _chargeExtraDescription As String
-    Public Property tx() As String
+    Public Property chargeExtraDescription() As String
         Set(value As String)
             Me._chargeExtraDescription = value
         End Set
@@ -33,7 +33,7 @@ Public Class chargeExtraDescription
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "addChargeExtraDescription"
                     ' Parameter names are matched by name to the stored procedure's parameters.
-                    .Parameters.AddWithValue("pchargeExtraDescription", tx)
+                    .Parameters.AddWithValue("pchargeExtraDescription", chargeExtraDescription)
                     .ExecuteNonQuery()
                 End With
                 ' True only when the command ran; False on an error or when connect() fails.
@@ -156,7 +156,7 @@ Public Class chargeExtraDescription
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "editChargeExtraDescription"
                     .Parameters.AddWithValue("pchargeExtraDescriptionID", chargeExtraDescriptionID)
-                    .Parameters.AddWithValue("pchargeExtraDescription", tx)
+                    .Parameters.AddWithValue("pchargeExtraDescription", chargeExtraDescription)
                     .ExecuteNonQuery()
                 End With
                 Return True

@@ -72,7 +72,7 @@ Public Class dailyreport
     ''' <summary>
     ''' This property holds the report text, which is sent as pdailyreport.
     ''' </summary>
-    Public Property ua() As String
+    Public Property dailyreport() As String
         Get
             Return _dailyreport
         End Get
@@ -117,7 +117,7 @@ Public Class dailyreport
                     .CommandText = "adddailyreport"
                     .Parameters.AddWithValue("pamountgiven", amountgiven)
                     .Parameters.AddWithValue("puserid", user.userid)
-                    .Parameters.AddWithValue("pdailyreport", ua)
+                    .Parameters.AddWithValue("pdailyreport", dailyreport)
                     .Parameters.AddWithValue("preportdate", reportdate)
                     .Parameters.AddWithValue("pamountspent", amountspent)
                     .Parameters.AddWithValue("preportrefund", reportrefund)
@@ -234,7 +234,7 @@ Public Class dailyreport
                     .Parameters.AddWithValue("pdailyreportid", dailyreportid)
                     .Parameters.AddWithValue("pamountgiven", amountgiven)
                     .Parameters.AddWithValue("puserid", user.userid)
-                    .Parameters.AddWithValue("pdailyreport", ua)
+                    .Parameters.AddWithValue("pdailyreport", dailyreport)
                     .Parameters.AddWithValue("preportdate", reportdate)
                     .Parameters.AddWithValue("preportrefund", reportrefund)
                     .Parameters.AddWithValue("pamountspent", amountspent)

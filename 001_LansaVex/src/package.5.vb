@@ -10,7 +10,7 @@ Partial Public Class package
     ''' must therefore test for Nothing before looping. The ArrayList is untyped, so every element
     ''' has to be cast back to package.
     ''' </summary>
-    Public Function selectClientPackagesCCVR() As ArrayList
+    Public Function selectClientPackagesCCVR(Optional ByVal procedure As String = "selectCCVRItems", Optional ByVal parameters() As MySqlParameter = Nothing) As ArrayList
         Dim myReader As MySqlDataReader
         ' Created before the Try so the Finally block can reach it on every exit path.
         Dim cmd As New MySqlCommand
@@ -30,14 +30,15 @@ Partial Public Class package
                     ' command on _cn needs it reopened first.
                     .Connection = _cn
                     ' With StoredProcedure, CommandText must be the bare procedure name. No
-                    ' parameters are added, so the procedure alone decides which rows come back.
+                    ' parameters are added unless the caller passes some for its procedure.
                     .CommandType = CommandType.StoredProcedure
                     ' Every column name read in the loop must exist in this procedure's result
                     ' set. The reader's name indexer throws IndexOutOfRangeException for an
                     ' unknown name, and the empty Catch turns that into a Nothing result with no
                     ' visible error. Renaming or dropping a column in the procedure must be
                     ' matched here.
-                    .CommandText = "selectCCVRItems"
+                    .CommandText = procedure
+                    If parameters IsNot Nothing Then .Parameters.AddRange(parameters)
 
                     ' _cn stays occupied by this reader until it is closed. No other command may
                     ' run on _cn while the loop is reading.

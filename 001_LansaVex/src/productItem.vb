@@ -174,7 +174,7 @@ Public Class productItem
             ' below, only selectAllcharges, selectAllChargesByChargeType and
             ' selectAllChargesByCategory fill it. For example, "Bolt", a description of "Zinc" and
             ' code "bx-12" give "Bolt | Zinc | BX-12".
-            Return chargename & " | " & ExtraChargeDescription.tx & " | " & ProductCode
+            Return chargename & " | " & ExtraChargeDescription.chargeExtraDescription & " | " & ProductCode
         End Get
     End Property
 

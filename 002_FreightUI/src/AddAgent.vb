@@ -177,6 +177,7 @@ Public Class AddAgent
         txtEmail.Text = c.email
         txtIataCode.Text = c.iatacode
         lblId.Text = c.shippingagentid.ToString
+        ' As in AddPort, only the Admin and Accounts groups may delete.
         btnDelete.Enabled = UserGroup = "Admin" Or UserGroup = "Accounts"
         btnAdd.Text = "&Edit"
         btnExit.Text = "&Cancel"

@@ -217,6 +217,7 @@ Public Class AddBank
         txtBankCountry.Text = c.BankCountry
         chkShowOnInvoice.Checked = c.ShowOnInvoice
         lblId.Text = c.bankid.ToString
+        ' As in AddPort, only the Admin and Accounts groups may delete.
         btnDelete.Enabled = UserGroup = "Admin" Or UserGroup = "Accounts"
         btnAdd.Text = "&Edit"
         btnExit.Text = "&Cancel"

@@ -246,6 +246,7 @@ Public Class AddCompanyVehicle
         selectEmployee(c.employeeUser.employeeid)
         chkInternalVehicle.Checked = c.InternalVehicle
         lblId.Text = c.vehicleid.ToString
+        ' As in AddPort, only the Admin and Accounts groups may delete.
         btnDelete.Enabled = UserGroup = "Admin" Or UserGroup = "Accounts"
         btnAdd.Text = "&Edit"
         btnExit.Text = "&Cancel"

@@ -122,7 +122,8 @@ Public Class AddPackageType
             txtname.Text = .Text
             lblId.Text = .SubItems(1).Text
         End With
-        btnDelete.Enabled = True
+        ' As in AddPort, only the Admin and Accounts groups may delete.
+        btnDelete.Enabled = UserGroup = "Admin" Or UserGroup = "Accounts"
         btnAdd.Text = "&Edit"
         btnExit.Text = "&Cancel"
     End Sub

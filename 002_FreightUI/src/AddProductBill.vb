@@ -562,7 +562,7 @@ Public Class AddProductBill
     Private Sub btnCharges_Click(sender As Object, e As EventArgs) Handles btnCharges.Click
         ' The dialog is modal, so the charge list is reloaded only after it closes, which picks up
         ' new entries.
-        UIProductCharges.ShowDialog()
+        UIAddcharges.ShowDialog()
         loadchargedescription()
     End Sub
 
@@ -693,7 +693,7 @@ Public Class AddProductBill
     End Sub
 
     Private Sub btnAddVendor_Click(sender As Object, e As EventArgs) Handles btnAddVendor.Click
-        AddVendor.ShowDialog()
+        AddAgent.ShowDialog()
         loadagents()
     End Sub
 

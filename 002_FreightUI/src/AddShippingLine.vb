@@ -193,6 +193,7 @@ Public Class AddShippingLine
         txtPostCode.Text = c.postcode
         txtCarrierCode.Text = c.carriercode
         lblId.Text = c.shippinglineid.ToString
+        ' As in AddPort, only the Admin and Accounts groups may delete.
         btnDelete.Enabled = UserGroup = "Admin" Or UserGroup = "Accounts"
         btnAdd.Text = "&Edit"
         btnExit.Text = "&Cancel"

@@ -159,7 +159,8 @@ Public Class AddTax
         txtname.Text = c.taxname
         txtRate.Text = c.taxrate.ToString
         lblId.Text = c.taxid.ToString
-        btnDelete.Enabled = True
+        ' As in AddPort, only the Admin and Accounts groups may delete.
+        btnDelete.Enabled = UserGroup = "Admin" Or UserGroup = "Accounts"
         btnAdd.Text = "&Edit"
         btnExit.Text = "&Cancel"
     End Sub

@@ -1,7 +1,8 @@
 Imports LansaVex
 ''' <summary>
-''' Lists, adds, edits and deletes the terminals of ports. Terminal name and port are required; a
-''' new terminal gets the port the calling form passes. A saved name is left in NewBillofLading.
+''' Lists, adds, edits and deletes the terminals of ports; the search finds terminals by port name or
+''' country. Terminal name and port are required; a new terminal gets the port the calling form
+''' passes. A saved name is left in NewBillofLading.
 ''' </summary>
 Public Class AddTerminal
     Private portName As String = ""
@@ -68,7 +69,7 @@ Public Class AddTerminal
                 worker.Start()
                 Exit Sub
             End If
-            fill_Listview(c.name)
+            fill_Listview(c.port.name)
             reset()
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -83,7 +84,7 @@ Public Class AddTerminal
             Else
                 lblSaveResults.Text = "Update Unsuccessful"
             End If
-            fill_Listview(c.name)
+            fill_Listview(c.port.name)
             reset()
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -189,6 +190,7 @@ Public Class AddTerminal
         txtCode.Text = c.terminalCode
         selectPort(c.port.name)
         lblId.Text = c.terminalid.ToString
+        ' As in AddPort, only the Admin and Accounts groups may delete.
         btnDelete.Enabled = UserGroup = "Admin" Or UserGroup = "Accounts"
         btnAdd.Text = "&Edit"
         btnExit.Text = "&Cancel"

@@ -203,6 +203,7 @@ Public Class AddUser
             clbRights.SetItemChecked(i, CBool(CallByName(c, rights(i), CallType.Get)))
         Next
         lblId.Text = c.userid.ToString
+        ' As in AddPort, only the Admin and Accounts groups may delete.
         btnDelete.Enabled = UserGroup = "Admin" Or UserGroup = "Accounts"
         btnAdd.Text = "&Edit"
         btnExit.Text = "&Cancel"

@@ -229,6 +229,7 @@ Public Class AddVessel
         txtOwner.Text = c.Owner
         txtISPSLevel.Text = c.ISPSLevel
         lblId.Text = c.vesselid.ToString
+        ' As in AddPort, only the Admin and Accounts groups may delete.
         btnDelete.Enabled = UserGroup = "Admin" Or UserGroup = "Accounts"
         btnAdd.Text = "&Edit"
         btnExit.Text = "&Cancel"

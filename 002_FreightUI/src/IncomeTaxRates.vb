@@ -36,7 +36,6 @@ Public Class IncomeTaxRates
 
             If (c.addincometaxrate) Then
                 lblSaveResults.Text = "Save Successful"
-                NewBillofLading = NewBillofLading
             Else
                 lblSaveResults.Text = "Save Unsuccessful"
                 worker.Start()
@@ -156,7 +155,8 @@ Public Class IncomeTaxRates
         txtSalaryUpto.Text = c.salaryupto.ToString
         txtPercent.Text = c.incomepercent.ToString
         lblId.Text = c.incometaxid.ToString
-        btnDelete.Enabled = True
+        ' As in AddPort, only the Admin and Accounts groups may delete.
+        btnDelete.Enabled = UserGroup = "Admin" Or UserGroup = "Accounts"
         btnAdd.Text = "&Edit"
         btnExit.Text = "&Cancel"
     End Sub

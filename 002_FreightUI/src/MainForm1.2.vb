@@ -123,9 +123,9 @@ Partial Public Class MainForm1
                 ' The wait cursor is reset only on this path, not when the Catch runs.
                 Cursor.Current = Cursors.Default
             Catch ex As Exception
-                ' Only this null-reference message opens the form. Any other exception is
+                ' Only a null reference (no child window open yet) opens the form. Any other exception is
                 ' swallowed and the form stays hidden.
-                If ex.Message = "Object reference not set to an instance of an object." Then
+                If TypeOf ex Is NullReferenceException Then
                     formname.MdiParent = Me
                     formname.Show()
                 End If

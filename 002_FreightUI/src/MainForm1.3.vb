@@ -451,7 +451,7 @@ Partial Public Class MainForm1
 
     Private Sub mnuSupport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Try
-            Dim support As New frmSupport
+            Dim support As New LoginAdmin("Client")
             ' Any exception while opening the support form is discarded.
             support.ShowDialog()
         Catch ex As Exception

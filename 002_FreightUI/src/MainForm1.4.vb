@@ -26,7 +26,7 @@ Partial Public Class MainForm1
     End Sub
 
     Private Sub mnuEmployeeDeductions_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Dim deductions As New UIAddEmployeeDeductions
+        Dim deductions As New UIEmployeeDeductionClaims
         deductions.ShowDialog()
     End Sub
 
@@ -139,7 +139,7 @@ Partial Public Class MainForm1
     End Sub
 
     Private Sub mnuBankPayments_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        showForm(New UIBankPayments)
+        showForm(New UIBankLetters)
     End Sub
 
     Private Sub mnuBankBranch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
@@ -436,7 +436,7 @@ Partial Public Class MainForm1
     End Sub
 
     Private Sub mnuPackageItems_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        UIPackageItems.ShowDialog()
+        UIWarehousePackageItems.ShowDialog()
     End Sub
 
     Private Sub mnuCompanyExpenses_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles krbtnExpenses.Click
@@ -616,7 +616,7 @@ Partial Public Class MainForm1
     End Sub
 
     Private Sub mnuSocialSecurityRates_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        UISSFPercent.ShowDialog()
+        UIPayrollSocialSecurityTiers.ShowDialog()
     End Sub
 
     Private Sub mnuChargeTaxes_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
@@ -632,7 +632,7 @@ Partial Public Class MainForm1
     End Sub
 
     Private Sub mnuBLTerms_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        showForm(New UIBLTerms)
+        showForm(New UITerms)
     End Sub
 
     Private Sub mnuCustBLSummary_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles krbtnCustBLSummary.Click

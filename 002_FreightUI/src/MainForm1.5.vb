@@ -260,7 +260,7 @@ Partial Public Class MainForm1
 
 
     Private Sub krbtnCompanyVehicles_Click(sender As Object, e As EventArgs)
-        UICompanycar.ShowDialog()
+        AddCompanyVehicle.ShowDialog()
     End Sub
 
     Private Sub krbtnExpiryItems_Click(sender As Object, e As EventArgs)
@@ -274,7 +274,7 @@ Partial Public Class MainForm1
     End Sub
 
     Private Sub KryptonRibbonGroupButton9_Click(sender As Object, e As EventArgs)
-        UIReminders.ShowDialog()
+        UIMyReminders.ShowDialog()
     End Sub
 
     Private Sub krbtnAccounts_Click(sender As Object, e As EventArgs) Handles krbtnAccounts.Click

@@ -218,9 +218,9 @@ Partial Public Class StartPage
                     formname.Show()
                 End If
             Catch ex As Exception
-                ' A null-reference error, recognised only by its English message text, gets one
+                ' A null-reference error (no child window open yet) gets one
                 ' more attempt to attach and show the form. Any other error is dropped.
-                If ex.Message = "Object reference not set to an instance of an object." Then
+                If TypeOf ex Is NullReferenceException Then
                     formname.MdiParent = MainForm1
                     formname.Show()
                 End If

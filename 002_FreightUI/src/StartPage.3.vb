@@ -440,7 +440,7 @@ Partial Public Class StartPage
 
     Private Sub lnkTrackCargo_LinkClicked(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Try
-            HouseTracking.Show(MainForm1)
+            Call New HouseTracking(BoL, 0, vmasterid, "").Show(MainForm1)
         Catch ex As Exception
 
         End Try
@@ -486,7 +486,7 @@ Partial Public Class StartPage
         Try
             ' Opens tracking for the last clicked consolidation, with 0 in the second argument and
             ' the master id from vmasterid.
-            Dim frm As New HouseTracking(BoL, 0, vmasterid)
+            Dim frm As New HouseTracking(BoL, 0, vmasterid, "")
             frm.ShowDialog()
         Catch ex As Exception
 

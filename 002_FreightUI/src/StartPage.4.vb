@@ -491,13 +491,13 @@ Partial Public Class StartPage
                 If DatabaseInUse <> "Remote" Then
 
                     ''This is the menu option for import consolidations
-                    Await Task.Run(Sub() loadconsolidations())
+                    Await System.Threading.Tasks.Task.Run(Sub() loadconsolidations())
 
                 End If
             End If
 
             If DatabaseInUse <> "Remote" Then
-                Await Task.Run(Sub() AccountingNotification())
+                Await System.Threading.Tasks.Task.Run(Sub() AccountingNotification())
 
             End If
 

@@ -133,9 +133,9 @@ Partial Public Class StartPage
         If DatabaseInUse <> "Remote" And remoteDialog = False Then
             krpageAnnouncements.StateCommon.Tab.Content.ShortText.Color1 = Color.Red
             krpageAnnouncements.StateCommon.Tab.Content.ShortText.Color1 = Color.Black
-            Await Task.Delay(1000)
+            Await System.Threading.Tasks.Task.Delay(1000)
             krpageAnnouncements.StateCommon.Tab.Content.ShortText.Color1 = Color.White
-            Await Task.Delay(1000)
+            Await System.Threading.Tasks.Task.Delay(1000)
             krpageAnnouncements.StateCommon.Tab.Content.ShortText.Color1 = Color.Red
         End If
 

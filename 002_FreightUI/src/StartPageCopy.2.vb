@@ -147,7 +147,7 @@ Partial Public Class StartPageCopy
         Catch ex As Exception
             ' Only a null-reference error retries the attach and show; any other exception is
             ' swallowed and the form stays hidden.
-            If ex.Message = "Object reference not set to an instance of an object." Then
+            If TypeOf ex Is NullReferenceException Then
                 formname.MdiParent = MainForm1
                 formname.Show()
             End If

@@ -219,7 +219,7 @@ Partial Public Class StartPageCopy
 
     Private Sub lnkTrackCargo_LinkClicked(sender As Object, e As EventArgs)
         Try
-            HouseTracking.Show(MainForm1)
+            Call New HouseTracking(BoL, 0, vmasterid, "").Show(MainForm1)
 
         Catch ex As Exception
 
@@ -310,7 +310,7 @@ Partial Public Class StartPageCopy
 
     Private Sub TrackToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles TrackToolStripMenuItem.Click
         Try
-            Dim track As New HouseTracking(BoL, 0, vmasterid)
+            Dim track As New HouseTracking(BoL, 0, vmasterid, "")
 
             track.ShowDialog()
         Catch ex As Exception
@@ -419,7 +419,7 @@ Partial Public Class StartPageCopy
         End Try
     End Sub
 
-    Private Sub lnkEditAppointments_LinkClicked(sender As Object, e As EventArgs)
+    Private Sub lnkEditAppointments_LinkClicked(sender As Object, e As EventArgs) Handles lnkEditAppointments.LinkClicked
 
     End Sub
 

@@ -105,7 +105,7 @@ Partial Public Class StartPageCopy
 
     Private Async Function getLvPackages() As Task(Of String)
         Try
-            Await Task.Delay(10)
+            Await System.Threading.Tasks.Task.Delay(10)
             ' With several rows selected, packageID ends as the last one; with none, it is
             ' unchanged.
             For Each x As package In lvPackages.SelectedObjects
@@ -126,7 +126,7 @@ Partial Public Class StartPageCopy
 
     Private Async Function getLvOutgoing() As Task(Of String)
         Try
-            Await Task.Delay(10)
+            Await System.Threading.Tasks.Task.Delay(10)
             For Each x As outgoingitem In lvOutgoingPackages.SelectedObjects
                 Dim item As outgoingitem
                 item = x

@@ -252,7 +252,7 @@ Public Class UIAddHolidays
 
 
     Private Async Function GetLvObjects() As Task(Of String)
-        Await Task.Delay(10)
+        Await Threading.Tasks.Task.Delay(10)
         For Each s As leavedays In lvResults.SelectedObjects
             Dim hd As leavedays
             hd = s

@@ -320,7 +320,7 @@ Public Class UIAddMDAPermitName
     ''' read. With several rows selected, the last one fills the fields and permitID.
     ''' </summary>
     Private Async Function GetLvObjects() As Task(Of String)
-        Await Task.Delay(10)
+        Await Threading.Tasks.Task.Delay(10)
         Try
             For Each blst As permit In lvResults.SelectedObjects
                 Dim xx As permit = blst

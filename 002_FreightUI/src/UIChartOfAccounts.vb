@@ -66,7 +66,7 @@ Public Class UIChartOfAccounts
 
     Private Async Function GetLvInvoiceObject() As Task(Of String)
         Try
-            Await Task.Delay(10)
+            Await Threading.Tasks.Task.Delay(10)
             ' Reads the selection after a 10 ms pause. MultiSelect is off, so the loop sees at
             ' most one row; with nothing selected the fields keep their previous values.
             For Each eto As account In Me.lvAccounts.SelectedObjects

@@ -116,7 +116,7 @@ Public Class UIClearingDelays
 
             ' Short yield so that SelectedObjects is read only after this click event has
             ' finished.
-            Await Task.Delay(10)
+            Await Threading.Tasks.Task.Delay(10)
             ' MultiSelect is off, so this runs at most once. A click that selects nothing leaves
             ' norrarixID and the boxes as they were, and the earlier shipment stays the save
             ' target.
@@ -135,7 +135,7 @@ Public Class UIClearingDelays
     End Function
     Private Async Function GetCCVRDelayLVObjects() As Task(Of String)
         Try
-            Await Task.Delay(10)
+            Await Threading.Tasks.Task.Delay(10)
             For Each package As package In lvClearingDelays.SelectedObjects
                 With package
                     norrarixID = .norrarix.norrarixid

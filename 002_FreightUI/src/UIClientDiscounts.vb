@@ -492,7 +492,7 @@ Public Class UIClientDiscounts
     Private Async Function GetLvInvoice() As Task(Of String)
         Try
             ' Returns to the message loop before the selection is read.
-            Await Task.Delay(10)
+            Await Threading.Tasks.Task.Delay(10)
             For Each invoice As LansaVex.clientinvoice In lvInvoiceDetails.SelectedObjects
                 With invoice
                     lblOldAmountdue.Text = .amoundue

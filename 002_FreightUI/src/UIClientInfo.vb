@@ -105,7 +105,7 @@ Public Class UIClientInfo
 
         Try
 
-            Await Task.Delay(10)
+            Await Threading.Tasks.Task.Delay(10)
 
             Dim dto As client
 
@@ -142,7 +142,7 @@ Public Class UIClientInfo
 
     Private Async Function GetLvBLObjects() As Task(Of String)
 
-        Await Task.Delay(1)
+        Await Threading.Tasks.Task.Delay(1)
         Dim dto As package
         ' lvNewBL allows several selected rows; the last one overwrites the fields.
         For Each dto In lvNewBL.SelectedObjects
@@ -161,7 +161,7 @@ Public Class UIClientInfo
 
     Private Async Function GetLvTransactionObjects() As Task(Of String)
 
-        Await Task.Delay(1)
+        Await Threading.Tasks.Task.Delay(1)
         Dim dto As clientpaymentmade
         For Each dto In lvTransactions.SelectedObjects
             With dto

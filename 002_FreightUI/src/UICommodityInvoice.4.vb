@@ -28,7 +28,7 @@ Partial Public Class UICommodityInvoice
                 pnlQty.Visible = True
                 lblStock.Text = rcharge.Inventory.Qty
             End If
-            ncode = newtx.selecttaxTableNameById.Item(taxTableID)
+            ncode = New taxtable(taxTableID, "", Nothing).selecttaxTableNameById
             ' A blank tax table name is shown as "NO TAX".
             If ncode = "" Then
                 ncode = "NO TAX"

@@ -63,7 +63,7 @@ Public Class UICurrentShipment
         Dim lvitm As norrarix
         Dim ar As norrarix
         Try
-            Await Task.Delay(10)
+            Await Threading.Tasks.Task.Delay(10)
             ' With several rows selected, each pass overwrites the labels and both bills of
             ' lading, so the last selected row wins. With none selected, nothing changes and "OK"
             ' is still returned.

@@ -154,7 +154,7 @@ Public Class UIDayTruckTrips
     End Sub
     Private Async Function GetLVTruckTrip() As Task(Of String)
         Try
-            Await Task.Delay(10)
+            Await Threading.Tasks.Task.Delay(10)
 
             ' With several rows selected, the last one's values are kept. With none selected, the
             ' earlier values stay.

@@ -450,7 +450,7 @@ Public Class UIDemmurage
         Try
             ' After the await, execution resumes on the UI thread through the Windows Forms
             ' synchronization context, so the controls below can be set directly.
-            Await Task.Delay(10)
+            Await Threading.Tasks.Task.Delay(10)
             ' The upper list allows several rows to be selected. Each selected row overwrites the
             ' fields, so the last one wins.
             For Each objpackage As package In lvExaminationPending.SelectedObjects
@@ -488,7 +488,7 @@ Public Class UIDemmurage
     Private Async Function GetLvDemurrageDetailsObjects() As Task(Of String)
         Try
 
-            Await Task.Delay(10)
+            Await Threading.Tasks.Task.Delay(10)
             For Each info As demurrageinfo In lvDemurrageDetails.SelectedObjects
                 With info
                     demurrageID = .DemurrageID

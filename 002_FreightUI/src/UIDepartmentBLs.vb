@@ -302,7 +302,7 @@ Public Class UIDepartmentBLs
     End Sub
 
     Private Async Function GetLvSTaffBL() As Task(Of String)
-        Await Task.Delay(10)
+        Await Threading.Tasks.Task.Delay(10)
         Try
             ' MultiSelect is off, so at most one selected object sets the department and staff
             ' combos. The department head becomes the staff member.

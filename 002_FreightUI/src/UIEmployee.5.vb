@@ -267,7 +267,7 @@ Partial Public Class UIEmployee
     ''' </summary>
     Private Async Function GetLVEmployeeObjects() As Task(Of String)
         loadcombos()
-        Await Task.Delay(10)
+        Await Threading.Tasks.Task.Delay(10)
         ' With several rows selected, each one overwrites the fields and the last one wins;
         ' with none, only the lists are reloaded.
         For Each x As employee In lvAllEmployees.SelectedObjects

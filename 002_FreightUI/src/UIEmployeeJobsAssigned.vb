@@ -410,7 +410,7 @@ Public Class UIEmployeeJobsAssigned
         Try
             ' Awaiting the delay returns control to the click handler at once. The rest runs on
             ' the UI thread after the await, because WinForms keeps the synchronisation context.
-            Await Task.Delay(1)
+            Await Threading.Tasks.Task.Delay(1)
             ' With several rows selected, each pass overwrites the fields, so the last selected
             ' package wins.
             For Each pk As LansaVex.package In lvDeliveryPending.SelectedObjects

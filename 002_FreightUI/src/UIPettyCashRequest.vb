@@ -84,4 +84,75 @@ Partial Public Class UIPettyCashRequest
     Private CurrencyId As Integer
 
 
+    ''' <summary>
+    ''' Adds a new petty cash request from the form, in the way updateInfo edits one, and records
+    ''' the container number typed for it.
+    ''' </summary>
+    Private Sub saveInfo()
+        Dim myCarNumber As String = ""
+        Dim driverEmployeeID As Integer = 0
+        Try
+            myerrors()
+            If txtAmount.Text = "" Or cboExpDescription.Text = "" Then
+                MessageBox.Show("Please enter value", "Value Required")
+                Exit Sub
+            End If
+            ' Customer-account expenses must carry a house B/L.
+            If pnlCustomerAccount.Visible = True And txtHouseBL.Text = "" Then
+                lblResultsText.Text = "Pls enter B/L"
+                Exit Sub
+            End If
+            Dim mypettycash As New pettycashtransaction
+            Dim mycharge As New charge
+            mycharge.chargeid = DirectCast(cboExpDescription.SelectedItem, charge).chargeid
+            Dim myrecipent As New employee
+            myrecipent.employeeid = DirectCast(cboRecipient.SelectedItem, employee).employeeid
+            If txtHouseBL.Text.Length = 0 Then
+                mypettycash.myoceanmaster = New OceanMaster
+                mypettycash.customer = New client
+            Else
+                mypettycash.myoceanmaster = New OceanMaster(omid)
+                mypettycash.customer = New client(clientid)
+            End If
+            mypettycash.account = "cr"
+            mypettycash.transtype = "Payment"
+            mypettycash.myexpensedescription = mycharge
+            mypettycash.recipient = myrecipent
+            mypettycash.expenseamount = txtAmount.Text
+            mypettycash.expensedate = dtpDate.Value.Date
+            mypettycash.expenseuser = auser
+            mypettycash.BillofLading = txtBLNo.Text
+            mypettycash.PettyCashDescription = txtPettycashDescription.Text
+            mypettycash.TransCustomer = New client(transCustID)
+            ' When the vehicle panel is shown, both driver and car number are required.
+            If pnlCarNumbers.Visible = True Then
+                If cboDriver.Text = "" Or CboCarNumber.Text = "" Then
+                    myerrors()
+                    Exit Sub
+                End If
+                driverEmployeeID = DirectCast(cboDriver.SelectedItem, employee).employeeid
+                myCarNumber = CboCarNumber.Text.ToUpper
+                Dim vehicle As New logcompanyvehicle
+                vehicle.VehicleReg = myCarNumber
+                vehicle.addcarnumber(cboDriver.Text)
+                vehicle.add_destination(cboDestination.Text)
+            End If
+            transid = mypettycash.addRequest(ohid, myCarNumber, driverEmployeeID, destID, vendorid, vendortype, txtInterchange.Text)
+            If transid > 0 Then
+                lblSaveResults.Text = "Save Successful"
+                If txtContainerNumber.Text <> "" Then saveContainerNumberRequest()
+            Else
+                lblSaveResults.Text = "Save Unsuccessful"
+            End If
+            worker.Start()
+            cleaner()
+            pnlMain.Enabled = False
+            btnAdd.Text = "&Add"
+            btnExit.Text = "E&xit"
+            btnDelete.Enabled = False
+            txtHouseBL.Text = ""
+        Catch ex As Exception
+            Return
+        End Try
+    End Sub
 End Class

@@ -796,7 +796,7 @@ Public Class UIProject
     End Sub
 
     Private Sub btnForwarder_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        AddVendor.ShowDialog()
+        AddAgent.ShowDialog()
     End Sub
 
     Private Sub cboLoadingForwarder_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)

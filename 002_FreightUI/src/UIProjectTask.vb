@@ -706,7 +706,8 @@ Public Class UIProjectTask
     End Sub
     Private Sub loadAccounts()
         Dim ld As loadsticombos = New loadsticombos
-        ld.loadTransferToAccount(cboCostCenter)
+        ' No currency is chosen on this screen, so currency id 0 is passed.
+        ld.loadTransferToAccount(cboCostCenter, 0)
     End Sub
     Private Sub cboTask_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs) Handles cboTask.SelectedIndexChanged
         Try

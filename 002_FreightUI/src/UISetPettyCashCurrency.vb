@@ -17,7 +17,7 @@ Public Class UISetPettyCashCurrency
 
     Private Sub loadTransferTo()
         Dim lcbs As New loadsticombos
-        lcbs.loadTransferToAccount(cboAccount)
+        lcbs.loadTransferToAccount(cboAccount, curID)
     End Sub
 
     Private Sub fillist()
@@ -88,6 +88,8 @@ Public Class UISetPettyCashCurrency
     Private Sub cboCurrency_SelectionChangeCommitted(sender As Object, e As EventArgs) Handles cboCurrency.SelectionChangeCommitted
         curID = CType(cboCurrency.SelectedItem, freightcurrency).freightcurrencyid
         CurrencyRate = CType(cboCurrency.SelectedItem, freightcurrency).exchangerate
+        ' The accounts offered are those of the chosen currency.
+        loadTransferTo()
 
     End Sub
 

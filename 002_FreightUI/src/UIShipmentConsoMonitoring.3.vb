@@ -409,7 +409,7 @@ Partial Public Class UIShipmentConsoMonitoring
             Dim mypackage As New package
 
             'Use tab control's selected page to determine which process to run
-            If krNavShipment.SelectedPage.Name = "krPageExamination" Then
+            If krNavShipment.SelectedPage.Name = "krPageFreehand" Then
                 'Get free hand items
                 freehand = mypackage.selectFreeHandItemsByETA(firstdayOfMonth, lastdayOfMonth)
                 'Show info to the user
@@ -417,7 +417,7 @@ Partial Public Class UIShipmentConsoMonitoring
             End If
             ' Each page name string must match the designer's page Name. A page that matches none
             ' of them loads nothing.
-            If krNavShipment.SelectedPage.Name = "krPageDelivery" Then
+            If krNavShipment.SelectedPage.Name = "krPagePickup" Then
                 pickuparray = mypackage.selectPickupItems(firstdayOfMonth, lastdayOfMonth)
                 'Show info
                 lvPickUpPending1.SetObjects(pickuparray)
@@ -428,7 +428,7 @@ Partial Public Class UIShipmentConsoMonitoring
                 lvConsoLead.SetObjects(consolead)
             End If
             ' The groupage tab ignores the month range computed above.
-            If krNavShipment.SelectedPage.Name = "grppageGroupage" Then
+            If krNavShipment.SelectedPage.Name = "krPageGroupage" Then
 
                 loadGroupageShipment()
             End If

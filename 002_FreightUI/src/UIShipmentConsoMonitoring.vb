@@ -118,4 +118,111 @@ Partial Public Class UIShipmentConsoMonitoring
 #End Region
 
 
+    Private Sub loadFreeHandShipment()
+        Try
+            Dim pkg As New package
+            lvFreeHandPending.SetObjects(pkg.selectFreeHandItems)
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Private Sub loadShipmentConsoLeadShipment()
+        Try
+            Dim pkg As New package
+            lvConsoLead.SetObjects(pkg.selectConsoShipmentLeadItems)
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Private Sub loadGroupageShipment()
+        Try
+            Dim pkg As New package
+            lvGroupage.SetObjects(pkg.selectGroupageItems)
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Lists the free hand tracking records of house NorrarixID_FHS and, when it has exactly one,
+    ''' shows it in the editing fields.
+    ''' </summary>
+    Private Sub fillRel()
+        Try
+            Dim conso As New trackingconsolidation
+            lvFHS.SetObjects(conso.selecttrackingConsolidation(NorrarixID_FHS))
+            If lvFHS.GetItemCount = 1 Then
+                Dim one As trackingconsolidation = lvFHS.GetModelObject(0)
+                cboFreeHandStatus.Text = one.TrackingStatus
+                txtFreehandRemarks.Text = one.ShippingRemarks
+                chkbxFreehandPaid.Checked = one.AdminChargesPaid
+                chkbxManifestSent.Checked = one.ManifestSent
+                chkbxReadyForBilling.Checked = one.Readyforbilling
+                chkbxToBeClearedByCompany.Checked = one.ClearingByCompany
+                If one.DocsReceived Then dtpDateFileReceived.Value = one.DateDocsReceived
+            End If
+        Catch ex As Exception
+        End Try
+    End Sub
+    Private Sub btnFHSAdd_Click(sender As Object, e As EventArgs) Handles btnFHSAdd.Click
+        If NorrarixID_FHS = 0 Then
+            MsgBox("Please select BL")
+            Exit Sub
+        End If
+        ' A house without a free hand record gets one; otherwise its record is updated.
+        If lvFHS.GetItemCount = 0 Then
+            Relsaveinfo()
+            fillRel()
+        Else
+            RelUpdateInfo()
+        End If
+    End Sub
+
+    Private Sub krNavShipment_SelectedPageChanged(sender As Object, e As EventArgs) Handles krNavShipment.SelectedPageChanged
+        ' While one house is shown on every list, switching pages reloads nothing.
+        If FlagSingleHouse Then Exit Sub
+        Select Case krNavShipment.SelectedPage.Name
+            Case "krPageFreehand"
+                loadFreeHandShipment()
+            Case "krPagePickup"
+                loadPickUpPendingShipment()
+            Case "krPageConsoLead"
+                loadShipmentConsoLeadShipment()
+            Case "krPageGroupage"
+                loadGroupageShipment()
+        End Select
+    End Sub
+
+    ''' <summary>Reloads the list of the selected page and keeps the rows whose documents were received between dtpUFrom and dtpUTo.</summary>
+    Private Sub dtpUFrom_CloseUp(sender As Object, e As EventArgs) Handles dtpUFrom.CloseUp, dtpUTo.CloseUp
+        Try
+            Dim lv As BrightIdeasSoftware.ObjectListView = Nothing
+            Select Case krNavShipment.SelectedPage.Name
+                Case "krPageFreehand"
+                    loadFreeHandShipment()
+                    lv = lvFreeHandPending
+                Case "krPagePickup"
+                    loadPickUpPendingShipment()
+                    lv = lvPickUpPending1
+                Case "krPageConsoLead"
+                    loadShipmentConsoLeadShipment()
+                    lv = lvConsoLead
+                Case "krPageGroupage"
+                    loadGroupageShipment()
+                    lv = lvGroupage
+            End Select
+            If lv Is Nothing Then Exit Sub
+            Dim rows As New ArrayList
+            For Each p As package In lv.Objects
+                If p.norrarix.DateDocReceived.Date >= dtpUFrom.Value.Date And p.norrarix.DateDocReceived.Date <= dtpUTo.Value.Date Then rows.Add(p)
+            Next
+            lv.SetObjects(rows)
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Private Sub worker_Tick(sender As Object, e As EventArgs) Handles worker.Tick
+        lblRelExamSaveInfo.Text = ""
+        lblPickupSaveResults.Text = ""
+        worker.Stop()
+    End Sub
 End Class

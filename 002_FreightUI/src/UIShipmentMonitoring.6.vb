@@ -557,7 +557,7 @@ Partial Public Class UIShipmentMonitoring
 
     Private Sub lnkWarehousePackages_LinkClicked(sender As Object, e As EventArgs) Handles lnkWarehousePackages.LinkClicked
         ' Opened modally, so this screen waits until the package window closes.
-        Dim frmwarehouse As New AddPackage(BillOfLadingNo_Delivery, NorrarixID_Delivery, New client(ClientID_Delivery, ClientName_Delivery, "", "", "", "", "", "", "", "", Nothing, 1, "", Nothing, "", Nothing, False, "", "", Nothing, Nothing))
+        Dim frmwarehouse As New AddPackage(BillOfLadingNo_Delivery, NorrarixID_Delivery, New client(ClientID_Delivery, ClientName_Delivery, "", "", "", "", "", "", "", "", Nothing, 1, "", Nothing, "", Nothing, False, "", "", Nothing, Nothing), 0D)
         frmwarehouse.ShowDialog()
     End Sub
 

@@ -119,4 +119,156 @@ Partial Public Class UITransportMonitoring
     Private norrarixID_Track As Integer
     Private NorrarixID_Delivery As Integer
 
+    Private Sub loadDeliveryPendingShipment()
+        Try
+            Dim pkg As New package
+            lvDeliveryPending.SetObjects(pkg.selectTransportItems)
+            lblBLsReleased.Text = lvDeliveryPending.GetItemCount & " BLs"
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    ''' <summary>Lists the packages of house NorrarixID_Delivery with their shortages.</summary>
+    Private Sub loadShipmentPkgs()
+        Dim pkg As New package
+        lvPackages.SetObjects(pkg.SelectPackageShortageByHouse(NorrarixID_Delivery))
+    End Sub
+
+    ''' <summary>
+    ''' Lists the transport delivery records of house NorrarixID_Delivery and, when it has exactly
+    ''' one, shows it in the editing fields.
+    ''' </summary>
+    Private Sub fillRelease()
+        Try
+            Dim delivery As New trackingtransportdelivery
+            lvRelease1.SetObjects(delivery.SelecttrackingTransportDelivery(NorrarixID_Delivery))
+            If lvRelease1.GetItemCount = 1 Then
+                Dim one As trackingtransportdelivery = lvRelease1.GetModelObject(0)
+                dtpPreAlertDate.Value = one.PreAlertDate
+                dtpDocCompleteDate.Value = one.DocCompleteDate
+                dtpLoadDate.Value = one.LoadDate
+                dtpTransitDate.Value = one.TransitYardDate
+                dtpDepartureDate.Value = one.DepartureDate
+                dtpATABorderDate.Value = one.ATABorderDate
+                dtpATAFPODate.Value = one.ATAFPODate
+                dtpEmptyReturnDate.Value = one.EmptyReturnDate
+                txtFinalDestination.Text = one.FinalDestination
+                txtDeliveryRemarks.Text = one.Remarks
+                cboDeliveryStatus.Text = one.DeliveryStatus
+                txtDriver.Text = one.Driver
+                txtTruckNumber.Text = one.DriverNumber
+                chkbxDelivered.Checked = one.Delivered = 1
+                If chkbxDelivered.Checked Then dtpDateDelivered.Value = one.DeliveryDate
+            End If
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Private Sub Releasecleaner()
+        chkbxDelivered.Checked = False
+        dtpDateDelivered.Value = Now.Date
+        txtDeliveryRemarks.Text = ""
+        txtFinalDestination.Text = ""
+        cboDeliveryStatus.Text = ""
+        txtDriver.Text = ""
+        txtTruckNumber.Text = ""
+        lblReleaseSaveResults.Text = ""
+        lvRelease1.ClearObjects()
+        lvPackages.ClearObjects()
+    End Sub
+
+    ''' <summary>Shows only the shipments of house UnifiedHouseID in the delivery list.</summary>
+    Private Sub LoadAllListsByHouseID()
+        Try
+            Dim pkg As New package
+            Dim all As ArrayList = pkg.selectTransportItems
+            FlagSingleHouse = True
+            lvDeliveryPending.SetObjects((From p As package In all Where p.norrarix.norrarixid = UnifiedHouseID Select p).ToList)
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    ''' <summary>Shows only the shipments of the bill of lading in txtBL in the delivery list.</summary>
+    Private Sub LoadAllListsByHouseBL()
+        Try
+            Dim pkg As New package
+            Dim all As ArrayList = pkg.selectTransportItems
+            FlagSingleHouse = True
+            lvDeliveryPending.SetObjects((From p As package In all Where p.norrarix.billoflading = txtBL.Text Select p).ToList)
+        Catch ex As Exception
+        End Try
+    End Sub
+    ''' <summary>Saves the transport delivery record of house NorrarixID_Delivery from the form.</summary>
+    Private Sub btnReleaseAdd_Click(sender As Object, e As EventArgs) Handles btnReleaseAdd.Click
+        If NorrarixID_Delivery = 0 Then
+            MsgBox("Please select BL")
+            Exit Sub
+        End If
+        Try
+            Dim delivery As New trackingtransportdelivery
+            With delivery
+                .House = New norrarix(NorrarixID_Delivery)
+                .PreAlertDate = dtpPreAlertDate.Value.Date
+                .DocCompleteDate = dtpDocCompleteDate.Value.Date
+                .LoadDate = dtpLoadDate.Value.Date
+                .TransitYardDate = dtpTransitDate.Value.Date
+                .DepartureDate = dtpDepartureDate.Value.Date
+                .ATABorderDate = dtpATABorderDate.Value.Date
+                .ATAFPODate = dtpATAFPODate.Value.Date
+                .EmptyReturnDate = dtpEmptyReturnDate.Value.Date
+                .FinalDestination = txtFinalDestination.Text
+                .Delivered = IIf(chkbxDelivered.Checked, 1, 0)
+                .DeliveryDate = dtpDateDelivered.Value.Date
+                .Remarks = txtDeliveryRemarks.Text
+                .DeliveryStatus = cboDeliveryStatus.Text
+                .Driver = txtDriver.Text
+                .DriverNumber = txtTruckNumber.Text
+                .DelUser = New User(myuserid)
+            End With
+            If delivery.EditTrackingTransportDelivery Then
+                SaveShortages()
+                lblReleaseSaveResults.Text = "Update successful"
+                loadDeliveryPendingShipment()
+                fillRelease()
+            Else
+                lblReleaseSaveResults.Text = "Not updated"
+            End If
+            worker.Start()
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Private Sub btnReleaseCancel_Click(sender As Object, e As EventArgs) Handles btnReleaseCancel.Click
+        Releasecleaner()
+    End Sub
+
+    Private Sub chkbxDelivered_CheckedChanged(sender As Object, e As EventArgs) Handles chkbxDelivered.CheckedChanged
+        ' An undelivered house keeps the 01-01-2001 "no date" marker.
+        dtpDateDelivered.Enabled = chkbxDelivered.Checked
+        dtpDateDelivered.Value = IIf(chkbxDelivered.Checked, Now.Date, CDate("01-01-2001"))
+    End Sub
+
+    Private Sub dtpDateDelivered_CloseUp(sender As Object, e As EventArgs) Handles dtpDateDelivered.CloseUp
+        If dtpDateDelivered.Value.Date > Now.Date Then
+            MsgBox("Delivery date cannot be in the future", MsgBoxStyle.Information, "Delivery Date")
+            dtpDateDelivered.Value = Now
+        End If
+    End Sub
+
+    Private Sub krNavShipment_SelectedPageChanged(sender As Object, e As EventArgs) Handles krNavShipment.SelectedPageChanged
+        NorrarixID_Delivery = 0
+        If FlagSingleHouse = False And krNavShipment.SelectedPage Is krPageDelivery Then loadDeliveryPendingShipment()
+    End Sub
+
+    ''' <summary>Opens the resource center on the house picked.</summary>
+    Private Sub lnkInfo_LinkClicked(sender As Object, e As EventArgs) Handles lnkInfo.LinkClicked
+        Dim rc As New UIResourceCenter(0, NorrarixID_Common)
+        rc.MdiParent = MainForm1
+        rc.Show()
+    End Sub
+
+    Private Sub worker_Tick(sender As Object, e As EventArgs) Handles worker.Tick
+        lblReleaseSaveResults.Text = ""
+        worker.Stop()
+    End Sub
 End Class

@@ -324,6 +324,7 @@ Partial Public Class UITransportMonitoring
                 Dim pkc As package = pkcc
 
                 OceanMasterID_delivery = pkcc.norrarix.oceanmaster.oceanmasterid
+                NorrarixID_Delivery = pkcc.norrarix.norrarixid
                 NorrarixID_Common = pkcc.norrarix.norrarixid
                 cboDeliveryStatus.Text = pkcc.norrarix.PlaceOfDelivery
                 dtpATAFPODate.Value = pkcc.norrarix.Exm.TerminalReleaseDate

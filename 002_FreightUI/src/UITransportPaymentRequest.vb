@@ -461,7 +461,7 @@ Public Class UITransportPaymentRequest
     End Sub
 
     Private Sub LinkLabel1_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
-        UICompanycar.ShowDialog()
+        AddCompanyVehicle.ShowDialog()
         ' Refilling and reloading discards ticks not yet saved, in the same way as the
         ' outside-truck link.
         fill_InsidesideTrucks()

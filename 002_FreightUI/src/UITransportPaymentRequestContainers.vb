@@ -498,6 +498,6 @@ Partial Public Class UITransportPaymentRequestContainers
     End Sub
 
     Private Sub LinkLabel1_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
-        UICompanycar.ShowDialog()
+        AddCompanyVehicle.ShowDialog()
     End Sub
 End Class

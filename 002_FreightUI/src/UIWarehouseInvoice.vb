@@ -659,7 +659,9 @@ Public Class UIWarehouseInvoice
 
                 ' Lines are written only when the header update succeeds. The single ci object is
                 ' refilled for each row.
-                If .editclientinvoice(curID, CurrencyRate, whtax, 0) Then
+                ' This screen posts to no debit account of its own, so the account arguments are
+                ' empty.
+                If .editclientinvoice(curID, CurrencyRate, whtax, 0, 0, 0, "", "") Then
                     Dim n As Int16
                     For n = 0 To lvResults.Items.Count - 1
                         With ci

@@ -324,7 +324,7 @@ Public Class UIWarehouseWaybill
     ''' Removes the waybill link for every selected row, not every checked row. The list is reloaded
     ''' after each delete that returns 1.
     ''' </summary>
-    Function GetLvPackagesDataSync() As Task
+    Async Function GetLvPackagesDataSync() As Threading.Tasks.Task
 
         Try
             For Each rc As outgoingitem In lvPackages.SelectedObjects

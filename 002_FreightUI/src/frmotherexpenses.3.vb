@@ -544,7 +544,7 @@ Partial Public Class frmotherexpenses
     ''' The arrow keys re-run the click handler so the form follows the selection. The Delete key
     ''' goes through the same confirmation as the button.
     ''' </summary>
-    Private Sub lvResults_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub lvResults_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles lvAccountsCur.KeyUp
         If e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down Then lvResults_Click(sender, e)
         If e.KeyCode = Keys.Delete Then btnDelete.PerformClick()
     End Sub

@@ -490,22 +490,6 @@ Partial Public Class loadsticombos
 #End Region
 
 #Region "Shipping, banks, payroll and payment accounts"
-    ''' <summary>
-    ''' Fills cbo with the objects of list, shown by display and valued by value.
-    ''' </summary>
-    Private Sub fillCombo(ByVal cbo As Stimulsoft.Controls.StiComboBox, ByVal list As ArrayList, ByVal display As String, ByVal value As String)
-        Try
-            cbo.Items.Clear()
-            For Each o As Object In list
-                cbo.Items.Add(o)
-            Next
-            cbo.DisplayMember = display
-            cbo.ValueMember = value
-        Catch ex As Exception
-
-        End Try
-    End Sub
-
     Public Sub loadagents(ByVal cbo As Stimulsoft.Controls.StiComboBox)
         fillCombo(cbo, New shippingagent().selectshippingagent(), "name", "shippingagentid")
     End Sub

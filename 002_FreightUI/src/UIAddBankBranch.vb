@@ -1,0 +1,140 @@
+''' <summary>
+''' Branches of the employees' banks: pick a bank, then add or edit its branches.
+''' </summary>
+Public Class UIAddBankBranch
+
+
+    ''' <summary>
+    ''' Reloads the list of existing rows; each row keeps its object in Tag for the row click.
+    ''' </summary>
+    Private Sub loadList()
+        Try
+            Dim iCount As Integer = 0
+            lvResults.Items.Clear()
+            Dim obj As LansaVex.empbankbranch = New LansaVex.empbankbranch
+            If cboBank.SelectedIndex < 0 Then Exit Sub
+            For Each r As LansaVex.empbankbranch In obj.selectbranch(CType(cboBank.SelectedItem, LansaVex.empbank).empbankid)
+                Dim lvitem As New ListViewItem(CStr(r.name) & "")
+                lvitem.SubItems.Add(CStr(r.BranchCode) & "")
+                lvitem.SubItems.Add(CStr(r.empbank.name) & "")
+                lvitem.Tag = r
+                lvResults.Items.Add(lvitem)
+                iCount = iCount + 1
+            Next
+            If iCount = 1 Then
+                lblResults.Text = CInt(1) & " Record Found"
+            Else
+                lblResults.Text = CInt(iCount) & " Records Found"
+            End If
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub cleaner()
+        lblId.Text = "0"
+        txtBranchName.Text = ""
+        txtBranchCode.Text = ""
+        btnDelete.Enabled = False
+    End Sub
+
+    ''' <summary>
+    ''' Saves the fields: a new row when lblId is 0, else the row last clicked in the list.
+    ''' </summary>
+    Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
+        Try
+            If cboBank.SelectedIndex < 0 Then
+                MsgBox("Please select the bank", MsgBoxStyle.Exclamation)
+                cboBank.Focus()
+                Exit Sub
+            End If
+            If txtBranchName.Text.Trim = "" Then
+                MsgBox("Please enter the branch name", MsgBoxStyle.Exclamation)
+                txtBranchName.Focus()
+                Exit Sub
+            End If
+            Dim obj As LansaVex.empbankbranch = New LansaVex.empbankbranch
+            obj.branchid = CInt(lblId.Text)
+            obj.empbank = CType(cboBank.SelectedItem, LansaVex.empbank)
+            obj.name = txtBranchName.Text
+            obj.BranchCode = txtBranchCode.Text
+            Dim ok As Boolean
+            If lblId.Text = "0" Then
+                ok = obj.addbranch()
+            Else
+                ok = obj.editbranch()
+            End If
+            If ok Then
+                lblSaveResults.Text = "Save Successful"
+                cleaner()
+                loadList()
+            Else
+                lblSaveResults.Text = "Save Unsuccessful"
+            End If
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub btnDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDelete.Click
+        Try
+            If lvResults.SelectedItems.Count = 0 Then Exit Sub
+            If MsgBox("Are you sure you want to delete the selected record", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Deletion Confirmation") = MsgBoxResult.Yes Then
+                Dim obj As LansaVex.empbankbranch = CType(lvResults.SelectedItems(0).Tag, LansaVex.empbankbranch)
+                If obj.deletebranch() <> 0 Then
+                    lblSaveResults.Text = "Delete Successful"
+                    cleaner()
+                    loadList()
+                Else
+                    lblSaveResults.Text = "Delete Unsuccessful"
+                End If
+            End If
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Fills the fields from the row clicked, so Save updates that row.
+    ''' </summary>
+    Private Sub lvResults_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lvResults.Click
+        Try
+            If lvResults.SelectedItems.Count = 0 Then Exit Sub
+            Dim r As LansaVex.empbankbranch = CType(lvResults.SelectedItems(0).Tag, LansaVex.empbankbranch)
+            showRow(r)
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub showRow(ByVal r As LansaVex.empbankbranch)
+        lblId.Text = CStr(r.branchid)
+        txtBranchName.Text = r.name
+        txtBranchCode.Text = r.BranchCode
+        btnDelete.Enabled = True
+    End Sub
+
+    Private Sub btnNew_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNew.Click
+        cleaner()
+    End Sub
+
+    Private Sub btnExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExit.Click
+        Close()
+    End Sub
+
+    Private Sub UIAddBankBranch_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Try
+            Dim cb As New loadsticombos
+            cb.loadempbanks(cboBank)
+            cleaner()
+            loadList()
+
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+    Private Sub cboBank_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboBank.SelectedIndexChanged
+        cleaner()
+        loadList()
+    End Sub
+End Class

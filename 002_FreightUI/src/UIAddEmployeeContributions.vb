@@ -1,0 +1,157 @@
+''' <summary>
+''' Deductions/contributions of each employee: contribution type, employee and employer amounts.
+''' </summary>
+Public Class UIAddEmployeeContributions
+
+
+    ''' <summary>
+    ''' Reloads the list of existing rows; each row keeps its object in Tag for the row click.
+    ''' </summary>
+    Private Sub loadList()
+        Try
+            Dim iCount As Integer = 0
+            lvResults.Items.Clear()
+            Dim obj As LansaVex.employeecontribution = New LansaVex.employeecontribution
+
+            For Each r As LansaVex.employeecontribution In obj.selectallemployeecontributions()
+                Dim lvitem As New ListViewItem(CStr(r.employee.CompleteName) & "")
+                lvitem.SubItems.Add(CStr(r.contribution_type.Name) & "")
+                lvitem.SubItems.Add(CStr(r.Employeeamount) & "")
+                lvitem.SubItems.Add(CStr(r.Employeramount) & "")
+                lvitem.SubItems.Add(CStr(r.contribution_typeVariation) & "")
+                lvitem.Tag = r
+                lvResults.Items.Add(lvitem)
+                iCount = iCount + 1
+            Next
+            If iCount = 1 Then
+                lblResults.Text = CInt(1) & " Record Found"
+            Else
+                lblResults.Text = CInt(iCount) & " Records Found"
+            End If
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub cleaner()
+        lblId.Text = "0"
+        txtEmployeeAmount.Text = ""
+        txtEmployerAmount.Text = ""
+        cboVariation.SelectedIndex = 0
+        cboEmployee.Enabled = True
+        cboContribution.Enabled = True
+        btnDelete.Enabled = False
+    End Sub
+
+    ''' <summary>
+    ''' Saves the fields: a new row when lblId is 0, else the row last clicked in the list.
+    ''' </summary>
+    Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
+        Try
+            If cboEmployee.SelectedIndex < 0 Then
+                MsgBox("Please select the employee", MsgBoxStyle.Exclamation)
+                cboEmployee.Focus()
+                Exit Sub
+            End If
+            If cboContribution.SelectedIndex < 0 Then
+                MsgBox("Please select the deduction", MsgBoxStyle.Exclamation)
+                cboContribution.Focus()
+                Exit Sub
+            End If
+            If txtEmployeeAmount.Text.Trim = "" Then
+                MsgBox("Please enter the employee amount", MsgBoxStyle.Exclamation)
+                txtEmployeeAmount.Focus()
+                Exit Sub
+            End If
+            Dim obj As LansaVex.employeecontribution = New LansaVex.employeecontribution
+
+            obj.employee = CType(cboEmployee.SelectedItem, LansaVex.employee)
+            obj.contribution_type = CType(cboContribution.SelectedItem, LansaVex.contribution_type)
+            obj.Employeeamount = CDec(Val(txtEmployeeAmount.Text))
+            obj.Employeramount = CDec(Val(txtEmployerAmount.Text))
+            obj.contribution_typeVariation = cboVariation.Text
+            Dim ok As Boolean
+            If lblId.Text = "0" Then
+                ok = obj.addemployeecontribution_type()
+            Else
+                ok = obj.deleteemployeecontribution_type() <> 0 AndAlso obj.addemployeecontribution_type()
+            End If
+            If ok Then
+                lblSaveResults.Text = "Save Successful"
+                cleaner()
+                loadList()
+            Else
+                lblSaveResults.Text = "Save Unsuccessful"
+            End If
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub btnDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDelete.Click
+        Try
+            If lvResults.SelectedItems.Count = 0 Then Exit Sub
+            If MsgBox("Are you sure you want to delete the selected record", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Deletion Confirmation") = MsgBoxResult.Yes Then
+                Dim obj As LansaVex.employeecontribution = CType(lvResults.SelectedItems(0).Tag, LansaVex.employeecontribution)
+                If obj.deleteemployeecontribution_type() <> 0 Then
+                    lblSaveResults.Text = "Delete Successful"
+                    cleaner()
+                    loadList()
+                Else
+                    lblSaveResults.Text = "Delete Unsuccessful"
+                End If
+            End If
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Fills the fields from the row clicked, so Save updates that row.
+    ''' </summary>
+    Private Sub lvResults_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lvResults.Click
+        Try
+            If lvResults.SelectedItems.Count = 0 Then Exit Sub
+            Dim r As LansaVex.employeecontribution = CType(lvResults.SelectedItems(0).Tag, LansaVex.employeecontribution)
+            showRow(r)
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub showRow(ByVal r As LansaVex.employeecontribution)
+        lblId.Text = CStr(r.employee.employeeid)
+        cboEmployee.SelectedIndex = cboEmployee.FindStringExact(cboEmployee.GetItemText(r.employee))
+        cboContribution.SelectedIndex = cboContribution.FindStringExact(cboContribution.GetItemText(r.contribution_type))
+        txtEmployeeAmount.Text = CStr(r.Employeeamount)
+        txtEmployerAmount.Text = CStr(r.Employeramount)
+        cboVariation.Text = r.contribution_typeVariation
+        ' employee and deduction are the key of the row, so they stay fixed while it is edited.
+        cboEmployee.Enabled = False
+        cboContribution.Enabled = False
+        btnDelete.Enabled = True
+    End Sub
+
+    Private Sub btnNew_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNew.Click
+        cleaner()
+    End Sub
+
+    Private Sub btnExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExit.Click
+        Close()
+    End Sub
+
+    Private Sub UIAddEmployeeContributions_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Try
+            Dim cb As New loadsticombos
+            cb.LoadPayrollEmployees(cboEmployee)
+            cb.loadContributions(cboContribution)
+            cboVariation.Items.AddRange(New Object() {"FIXED", "PERCENT"})
+            cleaner()
+            loadList()
+
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+End Class

@@ -1,0 +1,150 @@
+''' <summary>
+''' Stickers/permits of each company vehicle with their expiry and last renewal dates.
+''' </summary>
+Public Class UIAddvehiclestickers
+
+
+    ''' <summary>
+    ''' Reloads the list of existing rows; each row keeps its object in Tag for the row click.
+    ''' </summary>
+    Private Sub loadList()
+        Try
+            Dim iCount As Integer = 0
+            lvResults.Items.Clear()
+            Dim obj As LansaVex.vehiclesticker = New LansaVex.vehiclesticker
+
+            For Each r As LansaVex.vehiclesticker In obj.selectAllcompanyvehiclelogsticker()
+                Dim lvitem As New ListViewItem(CStr(r.logcompanyvehicle.VehicleReg) & "")
+                lvitem.SubItems.Add(CStr(r.logsticker.stickerName) & "")
+                lvitem.SubItems.Add(CStr(r.expirydate.ToShortDateString) & "")
+                lvitem.SubItems.Add(CStr(r.LastRenewedDate.ToShortDateString) & "")
+                lvitem.SubItems.Add(CStr(r.Details) & "")
+                lvitem.Tag = r
+                lvResults.Items.Add(lvitem)
+                iCount = iCount + 1
+            Next
+            If iCount = 1 Then
+                lblResults.Text = CInt(1) & " Record Found"
+            Else
+                lblResults.Text = CInt(iCount) & " Records Found"
+            End If
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub cleaner()
+        lblId.Text = "0"
+        txtDetails.Text = ""
+        dtpExpiryDate.Value = Today
+        dtpLastRenewed.Value = Today
+        chkItemFinished.Checked = False
+        btnDelete.Enabled = False
+    End Sub
+
+    ''' <summary>
+    ''' Saves the fields: a new row when lblId is 0, else the row last clicked in the list.
+    ''' </summary>
+    Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
+        Try
+            If cboVehicle.SelectedIndex < 0 Then
+                MsgBox("Please select the vehicle", MsgBoxStyle.Exclamation)
+                cboVehicle.Focus()
+                Exit Sub
+            End If
+            If cboSticker.SelectedIndex < 0 Then
+                MsgBox("Please select the sticker", MsgBoxStyle.Exclamation)
+                cboSticker.Focus()
+                Exit Sub
+            End If
+            Dim obj As LansaVex.vehiclesticker = New LansaVex.vehiclesticker
+            obj.vehicleStickerID = CShort(lblId.Text)
+            obj.logcompanyvehicle = CType(cboVehicle.SelectedItem, LansaVex.logcompanyvehicle)
+            obj.logsticker = CType(cboSticker.SelectedItem, LansaVex.logsticker)
+            obj.expirydate = dtpExpiryDate.Value.Date
+            obj.LastRenewedDate = dtpLastRenewed.Value.Date
+            obj.Details = txtDetails.Text
+            obj.ItemFinished = CShort(If(chkItemFinished.Checked, 1, 0))
+            Dim ok As Boolean
+            If lblId.Text = "0" Then
+                ok = obj.addlogcompanyvehiclelogsticker()
+            Else
+                ok = obj.editlogcompanyvehiclelogsticker()
+            End If
+            If ok Then
+                lblSaveResults.Text = "Save Successful"
+                cleaner()
+                loadList()
+            Else
+                lblSaveResults.Text = "Save Unsuccessful"
+            End If
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub btnDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDelete.Click
+        Try
+            If lvResults.SelectedItems.Count = 0 Then Exit Sub
+            If MsgBox("Are you sure you want to delete the selected record", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Deletion Confirmation") = MsgBoxResult.Yes Then
+                Dim obj As LansaVex.vehiclesticker = CType(lvResults.SelectedItems(0).Tag, LansaVex.vehiclesticker)
+                If obj.deleteCompanyvehicleSticker() <> 0 Then
+                    lblSaveResults.Text = "Delete Successful"
+                    cleaner()
+                    loadList()
+                Else
+                    lblSaveResults.Text = "Delete Unsuccessful"
+                End If
+            End If
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Fills the fields from the row clicked, so Save updates that row.
+    ''' </summary>
+    Private Sub lvResults_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lvResults.Click
+        Try
+            If lvResults.SelectedItems.Count = 0 Then Exit Sub
+            Dim r As LansaVex.vehiclesticker = CType(lvResults.SelectedItems(0).Tag, LansaVex.vehiclesticker)
+            showRow(r)
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub showRow(ByVal r As LansaVex.vehiclesticker)
+        lblId.Text = CStr(r.vehicleStickerID)
+        cboVehicle.SelectedIndex = cboVehicle.FindStringExact(cboVehicle.GetItemText(r.logcompanyvehicle))
+        cboSticker.SelectedIndex = cboSticker.FindStringExact(cboSticker.GetItemText(r.logsticker))
+        If r.expirydate > Date.MinValue Then dtpExpiryDate.Value = r.expirydate
+        If r.LastRenewedDate > Date.MinValue Then dtpLastRenewed.Value = r.LastRenewedDate
+        txtDetails.Text = r.Details
+        chkItemFinished.Checked = (r.ItemFinished = 1)
+        btnDelete.Enabled = True
+    End Sub
+
+    Private Sub btnNew_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNew.Click
+        cleaner()
+    End Sub
+
+    Private Sub btnExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExit.Click
+        Close()
+    End Sub
+
+    Private Sub UIAddvehiclestickers_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Try
+            Dim cb As New loadsticombos
+            cb.loadCarNumbers(cboVehicle)
+            cboSticker.Items.AddRange(New LansaVex.logsticker().selectsticker().ToArray())
+            cboSticker.DisplayMember = "stickerName"
+            cleaner()
+            loadList()
+
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+End Class

@@ -1,0 +1,242 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class UIFreightSetup
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container
+        Me.lblResults = New System.Windows.Forms.Label
+        Me.lblSaveResults = New System.Windows.Forms.Label
+        Me.lblId = New System.Windows.Forms.Label
+        Me.lvResults = New System.Windows.Forms.ListView
+        Me.ColumnHeader1 = New System.Windows.Forms.ColumnHeader
+        Me.ColumnHeader2 = New System.Windows.Forms.ColumnHeader
+        Me.ColumnHeader3 = New System.Windows.Forms.ColumnHeader
+        Me.ColumnHeader4 = New System.Windows.Forms.ColumnHeader
+        Me.lblCurrencyCaption = New System.Windows.Forms.Label
+        Me.cboCurrency = New Stimulsoft.Controls.StiComboBox
+        Me.lblCommissionPercentCaption = New System.Windows.Forms.Label
+        Me.txtCommissionPercent = New System.Windows.Forms.TextBox
+        Me.lblDocCommissionCaption = New System.Windows.Forms.Label
+        Me.txtDocCommission = New System.Windows.Forms.TextBox
+        Me.chkDefaultCurrency = New System.Windows.Forms.CheckBox
+        Me.pnlMain = New System.Windows.Forms.Panel
+        Me.btnNew = New System.Windows.Forms.Button
+        Me.btnSave = New System.Windows.Forms.Button
+        Me.btnDelete = New System.Windows.Forms.Button
+        Me.btnExit = New System.Windows.Forms.Button
+        Me.SuspendLayout()
+        '
+        'lblResults
+        '
+        Me.lblResults.Location = New System.Drawing.Point(12, 496)
+        Me.lblResults.Name = "lblResults"
+        Me.lblResults.Size = New System.Drawing.Size(237, 20)
+        '
+        'lblSaveResults
+        '
+        Me.lblSaveResults.ForeColor = System.Drawing.Color.Red
+        Me.lblSaveResults.Location = New System.Drawing.Point(250, 496)
+        Me.lblSaveResults.Name = "lblSaveResults"
+        Me.lblSaveResults.Size = New System.Drawing.Size(300, 20)
+        '
+        'lblId
+        '
+        Me.lblId.Location = New System.Drawing.Point(820, 496)
+        Me.lblId.Name = "lblId"
+        Me.lblId.Size = New System.Drawing.Size(40, 20)
+        Me.lblId.Text = "0"
+        Me.lblId.Visible = False
+        '
+        'ColumnHeader1
+        '
+        Me.ColumnHeader1.Text = "Currency"
+        Me.ColumnHeader1.Width = 120
+        '
+        'ColumnHeader2
+        '
+        Me.ColumnHeader2.Text = "Commission %"
+        Me.ColumnHeader2.Width = 110
+        '
+        'ColumnHeader3
+        '
+        Me.ColumnHeader3.Text = "Doc Commission"
+        Me.ColumnHeader3.Width = 110
+        '
+        'ColumnHeader4
+        '
+        Me.ColumnHeader4.Text = "Default"
+        Me.ColumnHeader4.Width = 70
+        '
+        'lvResults
+        '
+        Me.lvResults.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+            Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.lvResults.Columns.AddRange(New System.Windows.Forms.ColumnHeader() {Me.ColumnHeader1, Me.ColumnHeader2, Me.ColumnHeader3, Me.ColumnHeader4})
+        Me.lvResults.FullRowSelect = True
+        Me.lvResults.GridLines = True
+        Me.lvResults.HideSelection = False
+        Me.lvResults.Location = New System.Drawing.Point(12, 40)
+        Me.lvResults.MultiSelect = False
+        Me.lvResults.Name = "lvResults"
+        Me.lvResults.Size = New System.Drawing.Size(500, 450)
+        Me.lvResults.UseCompatibleStateImageBehavior = False
+        Me.lvResults.View = System.Windows.Forms.View.Details
+        '
+        'lblCurrencyCaption
+        '
+        Me.lblCurrencyCaption.Location = New System.Drawing.Point(6, 13)
+        Me.lblCurrencyCaption.Name = "lblCurrencyCaption"
+        Me.lblCurrencyCaption.Size = New System.Drawing.Size(120, 18)
+        Me.lblCurrencyCaption.Text = "Currency:"
+        '
+        'cboCurrency
+        '
+        Me.cboCurrency.Location = New System.Drawing.Point(130, 10)
+        Me.cboCurrency.Name = "cboCurrency"
+        Me.cboCurrency.Size = New System.Drawing.Size(225, 22)
+        Me.cboCurrency.TabIndex = 0
+        Me.cboCurrency.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        '
+        'lblCommissionPercentCaption
+        '
+        Me.lblCommissionPercentCaption.Location = New System.Drawing.Point(6, 43)
+        Me.lblCommissionPercentCaption.Name = "lblCommissionPercentCaption"
+        Me.lblCommissionPercentCaption.Size = New System.Drawing.Size(120, 18)
+        Me.lblCommissionPercentCaption.Text = "Commission %:"
+        '
+        'txtCommissionPercent
+        '
+        Me.txtCommissionPercent.Location = New System.Drawing.Point(130, 40)
+        Me.txtCommissionPercent.Name = "txtCommissionPercent"
+        Me.txtCommissionPercent.Size = New System.Drawing.Size(225, 22)
+        Me.txtCommissionPercent.TabIndex = 1
+        '
+        'lblDocCommissionCaption
+        '
+        Me.lblDocCommissionCaption.Location = New System.Drawing.Point(6, 73)
+        Me.lblDocCommissionCaption.Name = "lblDocCommissionCaption"
+        Me.lblDocCommissionCaption.Size = New System.Drawing.Size(120, 18)
+        Me.lblDocCommissionCaption.Text = "Doc Commission:"
+        '
+        'txtDocCommission
+        '
+        Me.txtDocCommission.Location = New System.Drawing.Point(130, 70)
+        Me.txtDocCommission.Name = "txtDocCommission"
+        Me.txtDocCommission.Size = New System.Drawing.Size(225, 22)
+        Me.txtDocCommission.TabIndex = 2
+        '
+        'chkDefaultCurrency
+        '
+        Me.chkDefaultCurrency.Location = New System.Drawing.Point(130, 100)
+        Me.chkDefaultCurrency.Name = "chkDefaultCurrency"
+        Me.chkDefaultCurrency.Size = New System.Drawing.Size(225, 22)
+        Me.chkDefaultCurrency.TabIndex = 3
+        Me.chkDefaultCurrency.Text = "Default Currency"
+        '
+        'pnlMain
+        '
+        Me.pnlMain.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.pnlMain.Controls.Add(Me.lblCurrencyCaption)
+        Me.pnlMain.Controls.Add(Me.cboCurrency)
+        Me.pnlMain.Controls.Add(Me.lblCommissionPercentCaption)
+        Me.pnlMain.Controls.Add(Me.txtCommissionPercent)
+        Me.pnlMain.Controls.Add(Me.lblDocCommissionCaption)
+        Me.pnlMain.Controls.Add(Me.txtDocCommission)
+        Me.pnlMain.Controls.Add(Me.chkDefaultCurrency)
+        Me.pnlMain.Location = New System.Drawing.Point(520, 40)
+        Me.pnlMain.Name = "pnlMain"
+        Me.pnlMain.Size = New System.Drawing.Size(365, 134)
+        '
+        'btnNew
+        '
+        Me.btnNew.Location = New System.Drawing.Point(520, 184)
+        Me.btnNew.Name = "btnNew"
+        Me.btnNew.Size = New System.Drawing.Size(85, 28)
+        Me.btnNew.Text = "&New"
+        Me.btnNew.UseVisualStyleBackColor = True
+        '
+        'btnSave
+        '
+        Me.btnSave.Location = New System.Drawing.Point(610, 184)
+        Me.btnSave.Name = "btnSave"
+        Me.btnSave.Size = New System.Drawing.Size(85, 28)
+        Me.btnSave.Text = "&Save"
+        Me.btnSave.UseVisualStyleBackColor = True
+        '
+        'btnDelete
+        '
+        Me.btnDelete.Location = New System.Drawing.Point(700, 184)
+        Me.btnDelete.Name = "btnDelete"
+        Me.btnDelete.Size = New System.Drawing.Size(85, 28)
+        Me.btnDelete.Text = "&Delete"
+        Me.btnDelete.UseVisualStyleBackColor = True
+        '
+        'btnExit
+        '
+        Me.btnExit.Location = New System.Drawing.Point(790, 184)
+        Me.btnExit.Name = "btnExit"
+        Me.btnExit.Size = New System.Drawing.Size(85, 28)
+        Me.btnExit.Text = "E&xit"
+        Me.btnExit.UseVisualStyleBackColor = True
+        '
+        'UIFreightSetup
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.BackColor = System.Drawing.Color.White
+        Me.ClientSize = New System.Drawing.Size(895, 525)
+        Me.Controls.Add(Me.lblResults)
+        Me.Controls.Add(Me.lblSaveResults)
+        Me.Controls.Add(Me.lblId)
+        Me.Controls.Add(Me.lvResults)
+        Me.Controls.Add(Me.pnlMain)
+        Me.Controls.Add(Me.btnNew)
+        Me.Controls.Add(Me.btnSave)
+        Me.Controls.Add(Me.btnDelete)
+        Me.Controls.Add(Me.btnExit)
+        Me.Name = "UIFreightSetup"
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.Text = "Freight Setup"
+        Me.ResumeLayout(False)
+
+    End Sub
+    Friend WithEvents lblResults As System.Windows.Forms.Label
+    Friend WithEvents lblSaveResults As System.Windows.Forms.Label
+    Friend WithEvents lblId As System.Windows.Forms.Label
+    Friend WithEvents lvResults As System.Windows.Forms.ListView
+    Friend WithEvents ColumnHeader1 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader2 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader3 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader4 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents lblCurrencyCaption As System.Windows.Forms.Label
+    Friend WithEvents cboCurrency As Stimulsoft.Controls.StiComboBox
+    Friend WithEvents lblCommissionPercentCaption As System.Windows.Forms.Label
+    Friend WithEvents txtCommissionPercent As System.Windows.Forms.TextBox
+    Friend WithEvents lblDocCommissionCaption As System.Windows.Forms.Label
+    Friend WithEvents txtDocCommission As System.Windows.Forms.TextBox
+    Friend WithEvents chkDefaultCurrency As System.Windows.Forms.CheckBox
+    Friend WithEvents pnlMain As System.Windows.Forms.Panel
+    Friend WithEvents btnNew As System.Windows.Forms.Button
+    Friend WithEvents btnSave As System.Windows.Forms.Button
+    Friend WithEvents btnDelete As System.Windows.Forms.Button
+    Friend WithEvents btnExit As System.Windows.Forms.Button
+End Class

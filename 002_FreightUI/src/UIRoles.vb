@@ -1,0 +1,130 @@
+''' <summary>
+''' Roles of team members: name and description, with the list of existing roles.
+''' </summary>
+Public Class UIRoles
+
+
+    ''' <summary>
+    ''' Reloads the list of existing rows; each row keeps its object in Tag for the row click.
+    ''' </summary>
+    Private Sub loadList()
+        Try
+            Dim iCount As Integer = 0
+            lvResults.Items.Clear()
+            Dim obj As LansaVex.Roles = New LansaVex.Roles
+
+            For Each r As LansaVex.Roles In obj.selectroles()
+                Dim lvitem As New ListViewItem(CStr(r.Rolename) & "")
+                lvitem.SubItems.Add(CStr(r.Rolesdescription) & "")
+                lvitem.Tag = r
+                lvResults.Items.Add(lvitem)
+                iCount = iCount + 1
+            Next
+            If iCount = 1 Then
+                lblResults.Text = CInt(1) & " Record Found"
+            Else
+                lblResults.Text = CInt(iCount) & " Records Found"
+            End If
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub cleaner()
+        lblId.Text = "0"
+        txtRolename.Text = ""
+        txtDescription.Text = ""
+        btnDelete.Enabled = False
+    End Sub
+
+    ''' <summary>
+    ''' Saves the fields: a new row when lblId is 0, else the row last clicked in the list.
+    ''' </summary>
+    Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
+        Try
+            If txtRolename.Text.Trim = "" Then
+                MsgBox("Please enter the role name", MsgBoxStyle.Exclamation)
+                txtRolename.Focus()
+                Exit Sub
+            End If
+            Dim obj As LansaVex.Roles = New LansaVex.Roles
+            obj.Roleid = CInt(lblId.Text)
+            obj.Rolename = txtRolename.Text
+            obj.Rolesdescription = txtDescription.Text
+            Dim ok As Boolean
+            If lblId.Text = "0" Then
+                ok = obj.addNewrole()
+            Else
+                ok = obj.editrole()
+            End If
+            If ok Then
+                lblSaveResults.Text = "Save Successful"
+                cleaner()
+                loadList()
+            Else
+                lblSaveResults.Text = "Save Unsuccessful"
+            End If
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub btnDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDelete.Click
+        Try
+            If lvResults.SelectedItems.Count = 0 Then Exit Sub
+            If MsgBox("Are you sure you want to delete the selected record", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Deletion Confirmation") = MsgBoxResult.Yes Then
+                Dim obj As LansaVex.Roles = CType(lvResults.SelectedItems(0).Tag, LansaVex.Roles)
+                If obj.deleterole() <> 0 Then
+                    lblSaveResults.Text = "Delete Successful"
+                    cleaner()
+                    loadList()
+                Else
+                    lblSaveResults.Text = "Delete Unsuccessful"
+                End If
+            End If
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Fills the fields from the row clicked, so Save updates that row.
+    ''' </summary>
+    Private Sub lvResults_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lvResults.Click
+        Try
+            If lvResults.SelectedItems.Count = 0 Then Exit Sub
+            Dim r As LansaVex.Roles = CType(lvResults.SelectedItems(0).Tag, LansaVex.Roles)
+            showRow(r)
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub showRow(ByVal r As LansaVex.Roles)
+        lblId.Text = CStr(r.Roleid)
+        txtRolename.Text = r.Rolename
+        txtDescription.Text = r.Rolesdescription
+        btnDelete.Enabled = True
+    End Sub
+
+    Private Sub btnNew_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNew.Click
+        cleaner()
+    End Sub
+
+    Private Sub btnExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExit.Click
+        Close()
+    End Sub
+
+    Private Sub UIRoles_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Try
+            Dim cb As New loadsticombos
+
+            cleaner()
+            loadList()
+
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+End Class

@@ -1,0 +1,114 @@
+Imports LansaVex
+Imports Stimulsoft.Controls
+
+''' <summary>
+''' Loaders that only the forms AcceptShiperPayment, AddHouseOcean, Activity, AddNorraRixVehicles,
+''' AddPackage, frmClientInvoice and frmClientInvoiceMCurrency call, in the style of the other
+''' loaders of this class.
+''' </summary>
+Partial Public Class loadsticombos
+
+    ''' <summary>
+    ''' The shippers (shipping agents that ship), shown by name.
+    ''' </summary>
+    Public Sub loadShippers(ByVal cbo As StiComboBox)
+        Try
+            Dim t As New shippingagent(0, "", "", "", "", "", "", "", "")
+            cbo.Items.Clear()
+            For Each b As shippingagent In t.selectshippers
+                cbo.Items.Add(b)
+            Next
+            cbo.DisplayMember = "name"
+            cbo.ValueMember = "shippingagentid"
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' The shippers that have something to pay.
+    ''' </summary>
+    Public Sub loadShippers4Payment(ByVal cbo As StiComboBox)
+        Try
+            Dim t As New shippingagent(0, "", "", "", "", "", "", "", "")
+            cbo.Items.Clear()
+            For Each b As shippingagent In t.selectShippers4payment
+                cbo.Items.Add(b)
+            Next
+            cbo.DisplayMember = "name"
+            cbo.ValueMember = "shippingagentid"
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' The banks of currency curId.
+    ''' </summary>
+    Public Sub loadbanksByCurrency(ByVal cbo As StiComboBox, ByVal curId As Integer)
+        Try
+            cbo.Items.Clear()
+            Dim bankItem As New bank(0, "", "", Decimal.Zero, Nothing, "", New freightcurrency(curId, "", Decimal.Zero, "", Nothing, DateTime.MinValue, "", ""), "", "", False, "", "")
+            For Each bk As bank In bankItem.selectbankByCurrency
+                cbo.Items.Add(bk)
+            Next
+            cbo.DisplayMember = "name"
+            cbo.ValueMember = "bankid"
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Public Sub loadvehicletypes(ByVal cbo As StiComboBox)
+        Try
+            Dim t As New vehicletype()
+            cbo.Items.Clear()
+            For Each b As vehicletype In t.selectvehicletype
+                cbo.Items.Add(b)
+            Next
+            cbo.DisplayMember = "vehicletype"
+            cbo.ValueMember = "vehicletypeid"
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' The warehouses, shown by name.
+    ''' </summary>
+    Public Sub loadwarehouses1(ByVal cbo As StiComboBox)
+        Try
+            Dim t As New warehouse()
+            cbo.Items.Clear()
+            For Each b As warehouse In t.selectwarehouse
+                cbo.Items.Add(b)
+            Next
+            cbo.DisplayMember = "name"
+            cbo.ValueMember = "warehouseid"
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' The activity types in use in the logbook activities, each once.
+    ''' </summary>
+    Public Sub LoadActivitytype(ByVal cbo As StiComboBox)
+        Try
+            Dim t As New logactivity()
+            cbo.Items.Clear()
+            For Each b As logactivity In t.selectlogactivity
+                If b.logactivitytype <> "" AndAlso Not cbo.Items.Contains(b.logactivitytype) Then cbo.Items.Add(b.logactivitytype)
+            Next
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' The clients for a client combo (shown by clientcombo), as loadclients loads them.
+    ''' </summary>
+    Public Function selectClients() As ArrayList
+        Dim data As New client(0, "", "", "", "", "", "", "", "", "", 0, 1, "", New User(myuserid))
+        Return data.selectclient
+    End Function
+End Class

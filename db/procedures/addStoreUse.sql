@@ -1,0 +1,7 @@
+DELIMITER //
+CREATE PROCEDURE addStoreUse(IN pStoreuse VARCHAR(255))
+BEGIN
+  DELETE FROM `store`;
+  INSERT INTO `store` (StoreUse) VALUES (pStoreuse);
+END //
+DELIMITER ;

@@ -1,0 +1,6 @@
+DELIMITER //
+CREATE PROCEDURE deletebank(IN pbankid INT)
+BEGIN
+  DELETE FROM banks WHERE bankid = pbankid;
+END //
+DELIMITER ;

@@ -1,0 +1,6 @@
+DELIMITER //
+CREATE PROCEDURE deletebasicsalary(IN pemployeeid INT)
+BEGIN
+  DELETE FROM payrollbasicsalary WHERE employeeid = pemployeeid;
+END //
+DELIMITER ;

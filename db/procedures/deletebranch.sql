@@ -1,0 +1,6 @@
+DELIMITER //
+CREATE PROCEDURE deletebranch(IN pbranchid INT)
+BEGIN
+  DELETE FROM payrollempbankbranches WHERE empbankbranchid = pbranchid;
+END //
+DELIMITER ;

@@ -1,0 +1,6 @@
+DELIMITER //
+CREATE PROCEDURE deleteincometaxrate(IN pincometaxid INT)
+BEGIN
+  DELETE FROM payrollincometaxrates WHERE incometaxid = pincometaxid;
+END //
+DELIMITER ;

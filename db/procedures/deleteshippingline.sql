@@ -1,0 +1,6 @@
+DELIMITER //
+CREATE PROCEDURE deleteshippingline(IN pshippinglineid INT)
+BEGIN
+  DELETE FROM shippinglines WHERE shippinglineid = pshippinglineid;
+END //
+DELIMITER ;

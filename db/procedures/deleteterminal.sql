@@ -1,0 +1,6 @@
+DELIMITER //
+CREATE PROCEDURE deleteterminal(IN pterminalid INT)
+BEGIN
+  DELETE FROM terminals WHERE terminalid = pterminalid;
+END //
+DELIMITER ;

@@ -1,0 +1,6 @@
+DELIMITER //
+CREATE PROCEDURE deletevessel(IN pvesselid INT)
+BEGIN
+  DELETE FROM vessels WHERE vesselid = pvesselid;
+END //
+DELIMITER ;

@@ -1,0 +1,6 @@
+DELIMITER //
+CREATE PROCEDURE selectclients(IN pUserID INT)
+BEGIN
+  SELECT * FROM clients ORDER BY clientname;
+END //
+DELIMITER ;

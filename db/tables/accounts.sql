@@ -1,0 +1,11 @@
+CREATE TABLE accounts (
+  accountid INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  accountcategoryid INT NOT NULL DEFAULT 0,
+  accountType VARCHAR(50) NOT NULL DEFAULT '',
+  subaccountType VARCHAR(50) NOT NULL DEFAULT '',
+  accountName VARCHAR(150) NOT NULL,
+  accountBalance DECIMAL(16,2) NOT NULL DEFAULT 0,
+  CurrencyID INT NOT NULL DEFAULT 0,
+  AccountNumber VARCHAR(50) NOT NULL DEFAULT '',
+  AccountDescription VARCHAR(255) NOT NULL DEFAULT ''
+);

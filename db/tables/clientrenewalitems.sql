@@ -1,0 +1,10 @@
+CREATE TABLE clientrenewalitems (
+  ItemRenewalID INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  ClientID INT NOT NULL,
+  stickerid INT NOT NULL,
+  expirydate DATE NOT NULL,
+  LastRenewedDate DATE NULL,
+  Details VARCHAR(255) NOT NULL DEFAULT '',
+  ItemFinished SMALLINT NOT NULL DEFAULT 0,
+  UserID INT NOT NULL DEFAULT 0
+);

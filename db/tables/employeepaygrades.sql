@@ -1,0 +1,5 @@
+CREATE TABLE employeepaygrades (
+  paygradeid INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  PayGrade VARCHAR(100) NOT NULL,
+  paygradesalary DECIMAL(16,2) NOT NULL DEFAULT 0
+);

@@ -1,0 +1,17 @@
+CREATE TABLE employees (
+  employeeid INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  employeename VARCHAR(100) NOT NULL DEFAULT '',
+  employeemiddlename VARCHAR(100) NOT NULL DEFAULT '',
+  employeelastname VARCHAR(100) NOT NULL DEFAULT '',
+  employeeaddress VARCHAR(255) NOT NULL DEFAULT '',
+  employeecity VARCHAR(100) NOT NULL DEFAULT '',
+  employeeemail VARCHAR(150) NOT NULL DEFAULT '',
+  employeephone VARCHAR(50) NOT NULL DEFAULT '',
+  deptid INT NOT NULL DEFAULT 0,
+  locationid INT NOT NULL DEFAULT 0,
+  status VARCHAR(30) NOT NULL DEFAULT 'ACTIVE',
+  ReleaseClerk TINYINT(1) NOT NULL DEFAULT 0,
+  DeliveryClerk TINYINT(1) NOT NULL DEFAULT 0,
+  Picture LONGBLOB NULL,
+  Signature LONGBLOB NULL
+);

@@ -1,0 +1,4 @@
+CREATE TABLE `installtype` (
+  id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  installname VARCHAR(255) NULL
+);

@@ -1,0 +1,4 @@
+CREATE TABLE log_stickers (
+  stickerid INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  stickername VARCHAR(100) NOT NULL
+);

@@ -1,0 +1,4 @@
+CREATE TABLE `multicompany` (
+  id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  multi VARCHAR(255) NULL
+);

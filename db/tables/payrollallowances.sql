@@ -1,0 +1,6 @@
+CREATE TABLE payrollallowances (
+  allowanceid INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  allowancename VARCHAR(100) NOT NULL,
+  taxable TINYINT(1) NOT NULL DEFAULT 0,
+  TaxPercent DECIMAL(8,4) NOT NULL DEFAULT 0
+);

@@ -1,0 +1,5 @@
+CREATE TABLE roles (
+  roleid INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  rolename VARCHAR(100) NOT NULL,
+  roledescription VARCHAR(500) NOT NULL DEFAULT ''
+);

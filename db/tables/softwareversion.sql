@@ -1,0 +1,11 @@
+CREATE TABLE softwareversion (
+  id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  SteveDore VARCHAR(255) NULL,
+  Hr VARCHAR(255) NULL,
+  Payroll VARCHAR(255) NULL,
+  Store VARCHAR(255) NULL,
+  Consolidation VARCHAR(255) NULL,
+  Export VARCHAR(255) NULL,
+  DocManagement VARCHAR(255) NULL,
+  Transport VARCHAR(255) NULL
+);

@@ -1,0 +1,6 @@
+CREATE TABLE terminals (
+  terminalid INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  terminalname VARCHAR(150) NOT NULL,
+  portid INT NOT NULL DEFAULT 0,
+  terminalCode VARCHAR(20) NOT NULL DEFAULT ''
+);

@@ -1,0 +1,4 @@
+CREATE TABLE `warehouseuse` (
+  id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  warehouseUse VARCHAR(255) NULL
+);
