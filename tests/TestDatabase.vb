@@ -1,3 +1,5 @@
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 ' Points LansaVex at the test database that scripts/test.sh loads (freightTest), by writing the
 ' program's own settings file into a private AppDir.
 Public Module TestDatabase
