@@ -11,6 +11,12 @@ Partial Public Class MainForm1
     ''' for the user is set by Main_authorize, which the login calls before showing this window.
     ''' </summary>
     Private Sub MainForm1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+        ' Where the maximized state is not applied (Mono without a window manager), AutoSize has
+        ' shrunk the window to its docked side panel; the main window takes the screen instead.
+        If Me.AutoSize Then
+            Me.AutoSize = False
+            Me.Bounds = Screen.PrimaryScreen.WorkingArea
+        End If
         Try
             tslblUsername.Text = myUserFullName
             Dim c As company = (New company).SelectCompany
@@ -48,6 +54,9 @@ Partial Public Class MainForm1
             End With
         Catch ex As Exception
         End Try
+        For Each child As Form In Me.MdiChildren
+            child.Close()
+        Next
         Application.Exit()
     End Sub
 

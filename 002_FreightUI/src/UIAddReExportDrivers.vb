@@ -393,7 +393,7 @@ Public Class UIAddReExportDrivers
         End If
     End Sub
 
-    Private Sub lvDrivers_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lvDrivers_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lvDrivers.DoubleClick
         Try
             pnlMain.Enabled = True
             btnAdd.Text = "&Update"

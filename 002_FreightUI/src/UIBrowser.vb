@@ -60,7 +60,7 @@ Public Class UIBrowser
     Private Sub btnGo_Click(sender As System.Object, e As System.EventArgs) Handles tsbtnGo.Click
     End Sub
 
-    Private Sub btnSearch_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub btnSearch_Click(sender As System.Object, e As System.EventArgs) Handles btnSearch.Click
         ' Only MSC, DELMAS, SAFMARINE and PIL put the container number into the address. MAERSK,
         ' MOL and INTERMODAL open a search page where the number has to be typed.
         If cboShippingLine.Text = "MSC" Then
@@ -80,7 +80,7 @@ Public Class UIBrowser
         End If
     End Sub
 
-    Private Sub cboShippingLine_SelectedIndexChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub cboShippingLine_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles cboShippingLine.SelectedIndexChanged
         If cboShippingLine.Text = "MAERSK" Then
             Me.Navigate("http://www.maerskline.com/appmanager/maerskline/public?_nfpb=true&_nfls=false&_pageLabel=page_tracking3_trackSimple")
         ElseIf cboShippingLine.Text = "MOL" Then

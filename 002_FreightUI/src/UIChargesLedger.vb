@@ -120,7 +120,7 @@ Public Class UIChargesLedger
         End If
     End Sub
 
-    Private Sub ReportViewer1_ReportRefresh(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs)
+    Private Sub ReportViewer1_ReportRefresh(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles ReportViewer1.ReportRefresh
 
         btnRefresh.PerformClick()
     End Sub

@@ -286,7 +286,7 @@ Public Class UIClientEmailAuditList
         End Try
     End Sub
 
-    Private Sub lvAudits_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub lvAudits_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles lvAudits.KeyUp
         If e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down Then
             lvAudits_Click(sender, e)
         End If

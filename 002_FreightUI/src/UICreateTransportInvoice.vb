@@ -757,7 +757,7 @@ Public Class UICreateTransportInvoice
         ld.loadAccountsReceivable(cboAccountsReceivable, 1)
     End Sub
 
-    Private Sub lvResults_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub lvResults_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles lvResults.KeyUp
         If e.KeyCode = Keys.Delete Then
             btnDelete_Click(sender, e)
         End If

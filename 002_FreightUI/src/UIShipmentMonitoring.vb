@@ -553,4 +553,745 @@ Partial Public Class UIShipmentMonitoring
             If rows.Count > 0 Then krNavShipment.SelectedPage = pages(i)
         Next
     End Sub
+#Region "Events of the pages"
+    Private Sub worker_Tick(sender As Object, e As EventArgs) Handles worker.Tick
+        For Each lbl As Label In {lblSaveResults, lblfcvrsaveResults, lblBOESaveResults, lblcomplianceSaveResults, lblRelExamSaveInfo, lblReleaseSaveResults, lblShipLineSaveInfo, lblResults}
+            lbl.Text = ""
+        Next
+        worker.Stop()
+    End Sub
+
+    ''' <summary>Shows or hides the checkboxes of a stage list; hiding them clears the checks.</summary>
+    Private Sub ShowListCheckBoxes(ByVal lv As BrightIdeasSoftware.ObjectListView, ByVal show As Boolean)
+        If Not show Then lv.UncheckAll()
+        lv.CheckBoxes = show
+    End Sub
+
+    ''' <summary>Each select-all box shows or hides the checkboxes of its stage list.</summary>
+    Private Sub chkbxListCheckboxes_CheckedChanged(sender As Object, e As EventArgs) Handles chkbxIDFCheckboxes.CheckedChanged, chkbxCCVRListViewBoxes.CheckedChanged,
+            chkbxCCVRPetitionListViewBoxes.CheckedChanged, chkbxBOECheckboxes.CheckedChanged, chkbxComplianceCheckboxes.CheckedChanged,
+            chkbxShippinglineCheckboxes.CheckedChanged, chkbxExaminationCheckboxes.CheckedChanged, chkbxDeliveryCheckboxes.CheckedChanged
+        Dim lists As New Dictionary(Of Object, BrightIdeasSoftware.ObjectListView) From {
+            {chkbxIDFCheckboxes, lvPending}, {chkbxCCVRListViewBoxes, lvCCVRPending}, {chkbxCCVRPetitionListViewBoxes, lvCCVRPetitionItems},
+            {chkbxBOECheckboxes, lvBOEStatus}, {chkbxComplianceCheckboxes, lvCompliancePending}, {chkbxShippinglineCheckboxes, lvShippingLine},
+            {chkbxExaminationCheckboxes, lvExaminationPending}, {chkbxDeliveryCheckboxes, lvDeliveryPending}}
+        ShowListCheckBoxes(lists(sender), CType(sender, ComponentFactory.Krypton.Toolkit.KryptonCheckBox).Checked)
+    End Sub
+
+    ''' <summary>A move menu opens only when rows of its stage list are checked.</summary>
+    Private Sub cmuStage_Opening(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles cmuBOE.Opening, cmuCCVRPetitions.Opening,
+            cmuCompliance.Opening, cmuDelivery.Opening, cmuExamination.Opening, cmuShippingLine.Opening
+        Dim lists As New Dictionary(Of Object, BrightIdeasSoftware.ObjectListView) From {
+            {cmuBOE, lvBOEStatus}, {cmuCCVRPetitions, lvCCVRPetitionItems}, {cmuCompliance, lvCompliancePending},
+            {cmuDelivery, lvDeliveryPending}, {cmuExamination, lvExaminationPending}, {cmuShippingLine, lvShippingLine}}
+        e.Cancel = lists(sender).CheckedObjects.Count = 0
+    End Sub
+
+    ''' <summary>The Examination items move houses with the examination status code (cmuCompliance_ItemClicked, cmuDelivery_ItemClicked).</summary>
+    Private Sub ToolStripMenuItem17_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem17.Click, cmusDeliveryExamination.Click
+        housestatus = "exS"
+    End Sub
+
+    Private Sub cmnuShipClientDetails_Click(sender As Object, e As EventArgs) Handles cmnuShipClientDetails.Click
+        If _clientID = 0 Then Exit Sub
+        Dim cl As New AddClients(_clientID)
+        cl.ShowDialog()
+    End Sub
+
+    Private Sub AddDocumentToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AddDocumentToolStripMenuItem.Click
+        Dim doc As New UIAdddocument(BillOfLadingNo_Common)
+        doc.ShowDialog()
+        HouseDocuments()
+    End Sub
+
+    Private Sub lnkBLInfo_LinkClicked(sender As Object, e As EventArgs) Handles lnkBLInfo.LinkClicked
+        Dim BL As New FullLoad(OceaanMasterBL, 0, "")
+        BL.MdiParent = MainForm1
+        BL.Show()
+    End Sub
+
+    Private Sub lnkConsigneeInfo_LinkClicked(sender As Object, e As EventArgs) Handles lnkConsigneeInfo.LinkClicked
+        If _clientID = 0 Then Exit Sub
+        Dim cl As New AddClients(_clientID)
+        cl.ShowDialog()
+    End Sub
+
+    Private Sub lnkDelays_LinkClicked(sender As Object, e As EventArgs) Handles lnkDelays.LinkClicked
+        Dim delays As New UIClearingDelays
+        delays.MdiParent = MainForm1
+        delays.Show()
+    End Sub
+
+    ''' <summary>Opens the resource center on the house picked.</summary>
+    Private Sub lnkInfo_LinkClicked(sender As Object, e As EventArgs) Handles lnkInfo.LinkClicked
+        Dim rc As New UIResourceCenter(0, NorrarixID_Common)
+        rc.MdiParent = MainForm1
+        rc.Show()
+    End Sub
+
+    Private Sub lnkNewBL_LinkClicked(sender As Object, e As EventArgs) Handles lnkNewBL.LinkClicked
+        Dim newentry As New NewEntry
+        newentry.ShowDialog()
+        loadNewBLs()
+    End Sub
+
+    ''' <summary>Shows on the tracking page the BLs at the CCVR and BOE stages.</summary>
+    Private Sub lnkTrackCCVR_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles lnkTrackCCVR.LinkClicked
+        Try
+            Dim pkg As New package
+            Dim rows As New ArrayList
+            For Each p As package In pkg.selectHouseTrackingETA
+                If p.norrarix.trackingstatus = "CCVR" Or p.norrarix.trackingstatus = "BOE" Then rows.Add(p)
+            Next
+            lvTrack.SetObjects(rows)
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    ''' <summary>Shows on the tracking page the BLs whose ETA is not known (the 01-01-2001 marker or none).</summary>
+    Private Sub lnkUnknownETA_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles lnkUnknownETA.LinkClicked
+        Try
+            Dim pkg As New package
+            Dim rows As New ArrayList
+            For Each p As package In pkg.selectHouseTrackingETA
+                If p.norrarix.oceanmaster.eta.Date <= CDate("01-01-2001") Then rows.Add(p)
+            Next
+            lvTrack.SetObjects(rows)
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    ''' <summary>Shows on the tracking page the BLs due in the month of dtpETAMonth.</summary>
+    Private Sub btnETAMonth_Click(sender As Object, e As EventArgs) Handles btnETAMonth.Click
+        Try
+            Dim pkg As New package
+            Dim rows As New ArrayList
+            For Each p As package In pkg.selectHouseTrackingETA
+                If p.norrarix.oceanmaster.eta.Year = dtpETAMonth.Value.Year And p.norrarix.oceanmaster.eta.Month = dtpETAMonth.Value.Month Then rows.Add(p)
+            Next
+            lvTrack.SetObjects(rows)
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    ''' <summary>Reloads the list of the page shown and keeps the rows updated between dtpUFrom and dtpUTo.</summary>
+    Private Sub dtpUFrom_CloseUp(sender As Object, e As EventArgs) Handles dtpUFrom.CloseUp, dtpUTo.CloseUp
+        Try
+            KryptonDockableNavigator1_SelectedPageChanged(sender, e)
+            ' Each stage list is filtered on the update date of its own stage.
+            Dim lists() As BrightIdeasSoftware.ObjectListView = {lvPending, lvCCVRPending, lvCCVRPetitionItems, lvBOEStatus, lvCompliancePending, lvShippingLine, lvExaminationPending, lvDeliveryPending}
+            For i As Integer = 0 To lists.Length - 1
+                Dim rows As New ArrayList
+                For Each p As package In lists(i).Objects
+                    Dim updated As Date
+                    Try
+                        Select Case i
+                            Case 0 : updated = p.norrarix.idf.DateUpdated
+                            Case 1, 2 : updated = p.norrarix.fcvr.DateUpdated
+                            Case 3 : updated = p.norrarix.boe.BOEDateUpdated
+                            Case 4 : updated = p.norrarix.com.DateUpdated
+                            Case 5 : updated = p.norrarix.ShipLine.DateUpdated
+                            Case 6 : updated = p.norrarix.Exm.DateUpdated
+                            Case 7 : updated = p.norrarix.rel.DateUpdated
+                        End Select
+                    Catch ex As Exception
+                        Continue For
+                    End Try
+                    If updated.Date >= dtpUFrom.Value.Date And updated.Date <= dtpUTo.Value.Date Then rows.Add(p)
+                Next
+                lists(i).SetObjects(rows)
+            Next
+        Catch ex As Exception
+        End Try
+    End Sub
+#End Region
+
+#Region "IDF"
+    Private Sub btnCancel_Click(sender As Object, e As EventArgs) Handles btnCancel.Click
+        cleaner()
+        fillidf()
+    End Sub
+
+    Private Sub lvIDF_Click(sender As Object, e As EventArgs) Handles lvIDF.Click
+        Try
+            Dim itm As ListViewItem = lvIDF.SelectedItems(0)
+            txtIDF.Text = itm.SubItems(1).Text
+            dtpIDFReceived.Value = itm.SubItems(2).Text
+            chkbxSubmitted.Checked = itm.SubItems(3).Text <> "Not Submitted"
+            If chkbxSubmitted.Checked Then dtpIDFSubmitted.Value = itm.SubItems(3).Text
+            txtInvoiceNo.Text = itm.SubItems(4).Text
+            txtIDFRemarks.Text = itm.SubItems(6).Text
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Private Sub lvPending_KeyUp(sender As Object, e As KeyEventArgs) Handles lvPending.KeyUp
+        If e.KeyData = Keys.F5 Then loadPendingShipment()
+        If e.KeyData = Keys.Up Or e.KeyData = Keys.Down Then lvPending_Click(sender, e)
+    End Sub
+
+    Private Sub txtIDF_TextChanged(sender As Object, e As EventArgs) Handles txtIDF.TextChanged
+        ErrorProvider1.SetError(txtIDF, IIf(txtIDF.Text = "", "Enter the IDF number", ""))
+    End Sub
+
+    Private Sub chkbxInvoiceSubmitted_CheckedChanged(sender As Object, e As EventArgs) Handles chkbxInvoiceSubmitted.CheckedChanged
+        ' An invoice not submitted keeps the 01-01-2001 "no date" marker.
+        dtpDateInvoiceNumberSubmitted.Enabled = chkbxInvoiceSubmitted.Checked
+        dtpDateInvoiceNumberSubmitted.Value = IIf(chkbxInvoiceSubmitted.Checked, Now.Date, CDate("01-01-2001"))
+    End Sub
+#End Region
+
+#Region "CCVR"
+    ''' <summary>Saves the CCVR of the house picked on the CCVR page: added when it has none, else edited.</summary>
+    Private Sub btnFCVRAdd_Click(sender As Object, e As EventArgs) Handles btnFCVRAdd.Click
+        If norrarixID_CCVR = 0 Then
+            MsgBox("Please select BL")
+            Exit Sub
+        End If
+        CheckUpDateDates()
+        Try
+            Dim house As New norrarix(norrarixID_CCVR)
+            house.ClientBLReference = txtClientBLReference.Text
+            Dim fcvr As New trackingfcvr
+            With fcvr
+                .fcvritem = house
+                .fcvrnumber = txtCCVR.Text.ToUpper
+                .dateissued = dtpCCVRDateIssued.Value.Date
+                .datereceived = IIf(chkbxCCVRReceived.Checked, dtpCCVRReceived.Value.Date, CDate("01-01-2001"))
+                .CCVRRemarks = txtCCVRRemarks.Text
+                .CustomOfficer = txtCCVROfficer.Text
+                .CCVRStatus = cboCCVRStatus.Text
+                .Petitioned = CCVR_Petitioned
+                .PetitionEvidence = txtCCVRPetitionEvidence.Text
+                .DatePetitioned = dtpCCVRDatePetitioned.Value.Date
+                .DatePetitionResolved = IIf(chkbxPetitionResolved.Checked, dtpCCVRDateResolved.Value.Date, CDate("01-01-2001"))
+                .DateUpdated = dtpCCVRDateUpdated.Value.Date
+                .User = New User(myuserid)
+            End With
+            Dim saved As Boolean
+            If lvFCVR.GetItemCount = 0 Then
+                saved = fcvr.addtrackingfcvr
+            Else
+                saved = fcvr.edittrackingfcvr
+            End If
+            lblfcvrsaveResults.Text = IIf(saved, "Save successful", "Not saved")
+            worker.Start()
+            fillfcvr()
+            loadCCVRPendingShipment()
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Private Sub btnFCVRCancel_Click(sender As Object, e As EventArgs) Handles btnFCVRCancel.Click
+        fcvrcleaner()
+        fillfcvr()
+    End Sub
+
+    ''' <summary>Deletes nothing by itself: the CCVR fields of the house are cleared for a new entry.</summary>
+    Private Sub StiButton3_Click(sender As Object, e As EventArgs) Handles StiButton3.Click
+        If MsgBox("Clear the CCVR details shown?", MsgBoxStyle.YesNo + MsgBoxStyle.Question, "CCVR") = MsgBoxResult.Yes Then fcvrcleaner()
+    End Sub
+
+    Private Sub cboCCVRStatus_SelectionChangeCommitted(sender As Object, e As EventArgs) Handles cboCCVRStatus.SelectionChangeCommitted
+        ' A petitioned assessment records the date of the petition.
+        CCVR_Petitioned = cboCCVRStatus.Text = "ASSESSMENT PETITIONED"
+        If CCVR_Petitioned Then dtpCCVRDatePetitioned.Value = Now.Date
+    End Sub
+
+    Private Sub txtCCVR_TextChanged(sender As Object, e As EventArgs) Handles txtCCVR.TextChanged
+        ErrorProvider1.SetError(txtCCVR, IIf(txtCCVR.Text = "", "Enter the CCVR number", ""))
+    End Sub
+
+    Private Sub txtCCVR_KeyUp(sender As Object, e As KeyEventArgs) Handles txtCCVR.KeyUp
+        If e.KeyCode = Keys.Enter Then btnFCVRAdd.PerformClick()
+    End Sub
+#End Region
+
+#Region "CCVR petitions"
+    ''' <summary>Saves the petition of the CCVR of the house picked on the petitions page.</summary>
+    Private Sub btnCCVRPetitionUpdate_Click(sender As Object, e As EventArgs) Handles btnCCVRPetitionUpdate.Click
+        If norrarixID_CCVR = 0 Then
+            MsgBox("Please select BL")
+            Exit Sub
+        End If
+        Try
+            Dim fcvr As New trackingfcvr
+            With fcvr
+                .fcvritem = New norrarix(norrarixID_CCVR)
+                .fcvrnumber = txtCCVRPetition.Text.ToUpper
+                .dateissued = dtpCCVRPetitionDate.Value.Date
+                .datereceived = dtpCCVRPetitionReceived.Value.Date
+                .CCVRRemarks = txtCCVRPetitionRemarks.Text
+                .CustomOfficer = txtCCVRPetitionOfficer.Text
+                .CCVRStatus = cboCCVRPetitionStatus.Text
+                .Petitioned = chkbxCCVRPetitioned.Checked
+                .PetitionNumber = txtCCVRPetitionNumber.Text
+                .DatePetitioned = dtpCCVRPetitionDate.Value.Date
+                .DatePetitionResolved = IIf(chkbxCCVRPetitionResolved.Checked, dtpCCVRPetitionDateResolved.Value.Date, CDate("01-01-2001"))
+                .DateUpdated = dtpCCVRPetitionDateUpdated.Value.Date
+                .User = New User(myuserid)
+            End With
+            If fcvr.edittrackingfcvrPetition Then
+                MsgBox("Petition updated", MsgBoxStyle.Information, "CCVR Petition")
+            End If
+            fillfcvrPetition()
+            loadCCVRPendingShipmentPetition()
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Private Sub cboCCVRPetitionStatus_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cboCCVRPetitionStatus.SelectedIndexChanged
+        chkbxCCVRPetitionAccepted.Checked = cboCCVRPetitionStatus.Text = "ASSESSMENT ACCEPTED"
+        chkbxCCVRPetitioned.Checked = cboCCVRPetitionStatus.Text = "ASSESSMENT PETITIONED" Or chkbxCCVRPetitioned.Checked
+    End Sub
+
+    Private Sub chkbxCCVRPetitioned_CheckedChanged(sender As Object, e As EventArgs) Handles chkbxCCVRPetitioned.CheckedChanged
+        dtpCCVRPetitionDate.Enabled = chkbxCCVRPetitioned.Checked
+        txtCCVRPetitionNumber.Enabled = chkbxCCVRPetitioned.Checked
+    End Sub
+
+    Private Sub chkbxCCVRPetitionAccepted_CheckedChanged(sender As Object, e As EventArgs) Handles chkbxCCVRPetitionAccepted.CheckedChanged
+        ' An accepted petition is resolved.
+        If chkbxCCVRPetitionAccepted.Checked Then chkbxCCVRPetitionResolved.Checked = True
+    End Sub
+
+    Private Sub chkbxCCVRPetitionResolved_CheckedChanged(sender As Object, e As EventArgs) Handles chkbxCCVRPetitionResolved.CheckedChanged
+        pnlCCVRPetitionResolved.Enabled = chkbxCCVRPetitionResolved.Checked
+        dtpCCVRPetitionDateResolved.Value = IIf(chkbxCCVRPetitionResolved.Checked, Now.Date, CDate("01-01-2001"))
+    End Sub
+
+    Private Sub lvCCVRPetitionItems_KeyUp(sender As Object, e As KeyEventArgs) Handles lvCCVRPetitionItems.KeyUp
+        If e.KeyData = Keys.F5 Then loadCCVRPendingShipmentPetition()
+        If e.KeyData = Keys.Up Or e.KeyData = Keys.Down Then lvCCVRPetitions_Click(sender, e)
+    End Sub
+
+    Private Sub lvCCVRPetitionItems_FormatCell(sender As Object, e As BrightIdeasSoftware.FormatCellEventArgs) Handles lvCCVRPetitionItems.FormatCell
+        ' A petition open 3 days or more is marked red.
+        Try
+            If e.Column.AspectName = "CCVRPetitionDays" AndAlso Val(e.CellValue & "") > 2 Then e.SubItem.BackColor = Color.Red
+        Catch ex As Exception
+        End Try
+    End Sub
+#End Region
+
+#Region "BOE"
+    Private Sub btnBOECancel_Click(sender As Object, e As EventArgs) Handles btnBOECancel.Click
+        BOEcleaner()
+        fillBOE()
+    End Sub
+
+    Private Sub lvBOE_Click(sender As Object, e As EventArgs) Handles lvBOE.Click
+        Try
+            Dim itm As ListViewItem = lvBOE.SelectedItems(0)
+            txtBOE.Text = itm.Text
+            dtpEndorsed.Value = CDate(itm.SubItems(1).Text)
+            If itm.SubItems(2).Text = "Duty Not Paid" Then
+                chkbxDutyPaid.Checked = False
+            Else
+                chkbxDutyPaid.Checked = True
+                dtpDutyPaid.Value = CDate(itm.SubItems(2).Text)
+            End If
+            txtDutyAmount.Text = itm.SubItems(4).Text
+            txtBOERemarks.Text = itm.SubItems(5).Text
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Private Sub lvBOEStatus_KeyUp(sender As Object, e As KeyEventArgs) Handles lvBOEStatus.KeyUp
+        If e.KeyData = Keys.F5 Then loadShipmentBOE()
+        If e.KeyData = Keys.Up Or e.KeyData = Keys.Down Then lvBOEStatus_Click(sender, e)
+    End Sub
+
+    Private Sub lvBOEStatus_FormatRow(sender As Object, e As BrightIdeasSoftware.FormatRowEventArgs) Handles lvBOEStatus.FormatRow
+        Try
+            Dim pkg As package = e.Model
+            If pkg.norrarix.Critical Then e.Item.ForeColor = Color.Red
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Private Sub chkbxDutyPaid_CheckedChanged(sender As Object, e As EventArgs) Handles chkbxDutyPaid.CheckedChanged
+        pnlDutyPaid.Enabled = chkbxDutyPaid.Checked
+        dtpDutyPaid.Value = IIf(chkbxDutyPaid.Checked, Now.Date, CDate("01-01-2001"))
+        If chkbxDutyPaid.Checked Then cboBOEStatus.Text = "DUTY PAID"
+    End Sub
+
+    Private Sub dtpDutyPaid_CloseUp(sender As Object, e As EventArgs) Handles dtpDutyPaid.CloseUp
+        If dtpDutyPaid.Value.Date < dtpEndorsed.Value.Date Then
+            MsgBox("Duty cannot be paid before the BOE is endorsed", MsgBoxStyle.Information, "Dates")
+            dtpDutyPaid.Value = dtpEndorsed.Value
+        End If
+    End Sub
+
+    Private Sub cboCurrency_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cboCurrency.SelectedIndexChanged
+        ' The duty currency rate defaults to the rate of the currency chosen.
+        Dim cur As freightcurrency = TryCast(cboCurrency.SelectedItem, freightcurrency)
+        If cur IsNot Nothing Then txtDutyCurrencyRate.Text = cur.exchangerate
+    End Sub
+
+    Private Sub dgvOrderDetails_DefaultValuesNeeded(sender As Object, e As DataGridViewRowEventArgs) Handles dgvOrderDetails.DefaultValuesNeeded
+        ' New post entries start with an ID of 0.
+        e.Row.Cells("txtPostEntryID").Value = 0
+    End Sub
+#End Region
+
+#Region "Compliance"
+    Private Sub cboComplianceStatus_SelectionChangeCommitted(sender As Object, e As EventArgs) Handles cboComplianceStatus.SelectionChangeCommitted
+        ErrorProvider1.SetError(cboComplianceStatus, "")
+    End Sub
+
+    Private Sub rbHighRiskBOE_CheckedChanged(sender As Object, e As EventArgs) Handles rbHighRiskBOE.CheckedChanged, rbLowRiskBOE.CheckedChanged
+        ' A high risk BOE goes to scanning or examination.
+        pnlScanOrExamination.Enabled = rbHighRiskBOE.Checked
+    End Sub
+#End Region
+
+#Region "Shipping line"
+    Private Sub cboShippingLineEmployee_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cboShippingLineEmployee.SelectedIndexChanged
+        Dim emp As employee = TryCast(cboShippingLineEmployee.SelectedItem, employee)
+        If emp IsNot Nothing Then shipLineEmployeeID = emp.employeeid
+    End Sub
+
+    Private Sub cboShippingLineEmployee_SelectionChangeCommitted(sender As Object, e As EventArgs) Handles cboShippingLineEmployee.SelectionChangeCommitted
+        Try
+            shipLineEmployeeID = CType(cboShippingLineEmployee.SelectedItem, employee).employeeid
+            Dim newteamMember As New teammember(0, New employee(shipLineEmployeeID), Nothing, New norrarix(NorrarixID_ShippingLine), New User(ModMain.myuserid))
+            newteamMember.addteammemberAtTask("Shipping Line")
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Private Sub cboShippingLineChargesCurrency_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cboShippingLineChargesCurrency.SelectedIndexChanged
+        Dim cur As freightcurrency = TryCast(cboShippingLineChargesCurrency.SelectedItem, freightcurrency)
+        If cur IsNot Nothing Then ShipLineCurID = cur.freightcurrencyid
+    End Sub
+
+    Private Sub cboDemurrageCurrency_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cboDemurrageCurrency.SelectedIndexChanged
+        Dim cur As freightcurrency = TryCast(cboDemurrageCurrency.SelectedItem, freightcurrency)
+        If cur IsNot Nothing Then DemurrageCurID = cur.freightcurrencyid
+    End Sub
+
+    Private Sub lvShippingLine_FormatRow(sender As Object, e As BrightIdeasSoftware.FormatRowEventArgs) Handles lvShippingLine.FormatRow
+        Try
+            Dim pkg As package = e.Model
+            If pkg.norrarix.Critical Then e.Item.ForeColor = Color.Red
+        Catch ex As Exception
+        End Try
+    End Sub
+#End Region
+
+#Region "Examination"
+    Private Sub btnRelCancel_Click(sender As Object, e As EventArgs) Handles btnRelCancel.Click
+        Relcleaner()
+        fillRel()
+    End Sub
+
+    Private Sub lvRel_Click(sender As Object, e As EventArgs) Handles lvRel.Click
+        Try
+            Dim one As trackingRelExam = lvRel.SelectedItems(0).Tag
+            dtpShipRelDate.Value = one.ShipReleaseDate
+            If one.TerminalReleaseDate <> CDate("01/01/1970") Then dtpTerminalRelDate.Value = one.TerminalReleaseDate
+            If one.examStartDate <> CDate("01/01/1970") Then dtpExamStartDate1.Value = one.examStartDate
+            If one.examEndDate <> CDate("01/01/1970") Then dtpExamEndDate1.Value = one.examEndDate
+            txtExaminationRemarks.Text = one.relNotes
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Private Sub lvExaminationPending_KeyUp(sender As Object, e As KeyEventArgs) Handles lvExaminationPending.KeyUp
+        If e.KeyData = Keys.F5 Then loadShipmentExamination()
+        If e.KeyData = Keys.Up Or e.KeyData = Keys.Down Then lvExaminationPending_Click(sender, e)
+    End Sub
+
+    Private Sub chkbxShipRelease_CheckedChanged(sender As Object, e As EventArgs) Handles chkbxShipRelease.CheckedChanged
+        shipRelease = chkbxShipRelease.Checked
+        dtpShipRelDate.Enabled = chkbxShipRelease.Checked
+    End Sub
+
+    Private Sub chkbxTerminalRelease_CheckedChanged(sender As Object, e As EventArgs) Handles chkbxTerminalRelease.CheckedChanged
+        termRelease = chkbxTerminalRelease.Checked
+        dtpTerminalRelDate.Enabled = chkbxTerminalRelease.Checked
+        If chkbxTerminalRelease.Checked Then dtpTerminalRelDate.Value = Now.Date
+    End Sub
+
+    Private Sub dtpTerminalRelDate_ValueChanged(sender As Object, e As EventArgs) Handles dtpTerminalRelDate.ValueChanged
+        ' The terminal cannot release before the shipping line does.
+        If chkbxTerminalRelease.Checked And dtpTerminalRelDate.Value.Date < dtpShipRelDate.Value.Date Then dtpTerminalRelDate.Value = dtpShipRelDate.Value
+    End Sub
+
+    Private Sub chkbxExamStart_CheckedChanged(sender As Object, e As EventArgs) Handles chkbxExamStart.CheckedChanged
+        examStartDate = chkbxExamStart.Checked
+        dtpExamStartDate1.Enabled = chkbxExamStart.Checked
+        If chkbxExamStart.Checked Then dtpExamStartDate1.Value = Now.Date
+    End Sub
+
+    Private Sub chkbxEndDate_CheckedChanged(sender As Object, e As EventArgs) Handles chkbxEndDate.CheckedChanged
+        examEndDate = chkbxEndDate.Checked
+        dtpExamEndDate1.Enabled = chkbxEndDate.Checked
+        If chkbxEndDate.Checked Then dtpExamEndDate1.Value = Now.Date
+    End Sub
+
+    Private Sub dtpExamStartDate1_ValueChanged(sender As Object, e As EventArgs) Handles dtpExamStartDate1.ValueChanged
+        If dtpExamStartDate1.Value.Date > dtpExamEndDate1.Value.Date And chkbxEndDate.Checked Then dtpExamEndDate1.Value = dtpExamStartDate1.Value
+    End Sub
+
+    Private Sub dtpExamEndDate1_ValueChanged(sender As Object, e As EventArgs) Handles dtpExamEndDate1.ValueChanged
+        ' An examination cannot end before it starts.
+        If dtpExamEndDate1.Value.Date < dtpExamStartDate1.Value.Date Then dtpExamEndDate1.Value = dtpExamStartDate1.Value
+    End Sub
+
+    Private Sub chkbxExamMDAInspection_CheckedChanged(sender As Object, e As EventArgs) Handles chkbxExamMDAInspection.CheckedChanged
+        dtpExaminationDateMDAInspection.Enabled = chkbxExamMDAInspection.Checked
+        dtpExaminationDateMDAInspection.Value = IIf(chkbxExamMDAInspection.Checked, Now.Date, CDate("01-01-2001"))
+    End Sub
+
+    Private Sub cboExaminationEmployee_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cboExaminationEmployee.SelectedIndexChanged
+        Dim emp As employee = TryCast(cboExaminationEmployee.SelectedItem, employee)
+        If emp IsNot Nothing Then examEmployeeID = emp.employeeid
+    End Sub
+
+    Private Sub cboExamDestination_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cboExamDestination.SelectedIndexChanged
+        ErrorProvider1.SetError(cboExamDestination, "")
+    End Sub
+#End Region
+
+#Region "Delivery"
+    Private Sub cboDeliveryEmployee_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cboDeliveryEmployee.SelectedIndexChanged
+        Dim emp As employee = TryCast(cboDeliveryEmployee.SelectedItem, employee)
+        If emp IsNot Nothing Then delEmployeeID = emp.employeeid
+    End Sub
+
+    Private Sub cboDeliveryPlace_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cboDeliveryPlace.SelectedIndexChanged
+        ' Cargo delivered to a warehouse is marked as such.
+        chkbxWarehouse.Checked = cboDeliveryPlace.Text = "WAREHOUSE"
+    End Sub
+
+    Private Sub dtpDateDelivered_ValueChanged(sender As Object, e As EventArgs) Handles dtpDateDelivered.ValueChanged
+        If dtpDateDelivered.Value.Date > Now.Date Then dtpDateDelivered.Value = Now.Date
+    End Sub
+#End Region
+
+#Region "Tracking"
+    Private Sub cboShippingLine_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cboShippingLine.SelectedIndexChanged
+        Dim line As shippingline = TryCast(cboShippingLine.SelectedItem, shippingline)
+        If line Is Nothing Then Exit Sub
+        _shipLineID = line.shippinglineid
+        ' The vessels offered are those of the line chosen, or all with chkbxAllVessels.
+        If chkbxAllVessels.Checked Then
+            ld.loadAllvessels(cboVessel)
+        Else
+            ld.loadvessels(cboVessel, _shipLineID)
+        End If
+    End Sub
+
+    Private Sub cboVessel_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cboVessel.SelectedIndexChanged
+        ErrorProvider1.SetError(cboVessel, "")
+    End Sub
+
+    Private Sub cboTrackTerminal_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cboTrackTerminal.SelectedIndexChanged
+        Dim term As terminal = TryCast(cboTrackTerminal.SelectedItem, terminal)
+        If term IsNot Nothing Then TerminalID = term.terminalid
+    End Sub
+
+    Private Sub cboTrackBOEStatus_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cboTrackBOEStatus.SelectedIndexChanged
+        ' A status picked here is written with the next tracking update.
+        UpdateStatus = cboTrackBOEStatus.Text <> ""
+    End Sub
+
+    Private Sub btnTrackTerminal_Click(sender As Object, e As EventArgs) Handles btnTrackTerminal.Click
+        Dim frm As New AddTerminal(dischargePortName_Exam)
+        frm.ShowDialog()
+        ld.loadterminal(cboTrackTerminal, dischargePortID_Exam)
+    End Sub
+
+    Private Sub btnVessel_Click(sender As Object, e As EventArgs) Handles btnVessel.Click
+        Dim frm As New AddVessel("Sea", cboVessel.Text, cboShippingLine.Text)
+        frm.ShowDialog()
+        If _shipLineID <> 0 Then ld.loadvessels(cboVessel, _shipLineID)
+    End Sub
+
+    ''' <summary>Saves the ETA, terminal, line, vessel, remarks and BOE status of the house picked on the tracking page.</summary>
+    Private Sub btnTrackUpdate_Click(sender As Object, e As EventArgs) Handles btnTrackUpdate.Click
+        If norrarixID_Track = 0 Then
+            MsgBox("Please select BL")
+            Exit Sub
+        End If
+        Try
+            Dim om As New OceanMaster(oceanmasterID_All)
+            om.eta = dtpTrackETA.Value.Date
+            om.dischargeterminal = New terminal(TerminalID)
+            om.shippingline = New shippingline(_shipLineID)
+            Dim vsl As vessel = TryCast(cboVessel.SelectedItem, vessel)
+            om.mastervessel = IIf(vsl Is Nothing, New vessel(0), vsl)
+            If om.EditTrackingBL(norrarixID_Track, myuserid, txtTrackRemarks.Text & "", UpdateStatus, cboTrackBOEStatus.Text, dtpDateSentForDuty.Value.Date) Then
+                MsgBox("Tracking updated for BL: " & BillOfLadingNo_Common, MsgBoxStyle.Information, "Tracking")
+                loadHouseTrackingETA()
+            End If
+            UpdateStatus = False
+        Catch ex As Exception
+        End Try
+    End Sub
+#End Region
+
+#Region "M.D.A. permits"
+    Private Sub krtabPgMDA_Enter(sender As Object, e As EventArgs) Handles krtabPgMDA.Enter
+        cb.loadVendorsAgencyPermit(cboPermitMDA)
+    End Sub
+
+    ''' <summary>The permit names of the M.D.A. chosen (mdaID).</summary>
+    Private Sub loadPermitNames()
+        Try
+            Dim p As New permit
+            cboPermitName.Items.Clear()
+            For Each pn As permit In p.selectpermit(mdaID)
+                cboPermitName.Items.Add(pn)
+            Next
+            cboPermitName.DisplayMember = "PermitName"
+            cboPermitName.ValueMember = "permitid"
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Private Sub cboPermitMDA_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cboPermitMDA.SelectedIndexChanged
+        Dim mda As shippingagent = TryCast(cboPermitMDA.SelectedItem, shippingagent)
+        If mda Is Nothing Then Exit Sub
+        mdaID = mda.shippingagentid
+        loadPermitNames()
+    End Sub
+
+    Private Sub cboPermitName_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cboPermitName.SelectedIndexChanged, cboPermitName.SelectionChangeCommitted
+        Dim pn As permit = TryCast(cboPermitName.SelectedItem, permit)
+        If pn Is Nothing Then Exit Sub
+        permitNameID = pn.permitid
+        txtPermitDetails.Text = pn.PermitDetails
+    End Sub
+
+    Private Sub cboPermitStatus_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cboPermitStatus.SelectedIndexChanged, cboPermitStatus.SelectionChangeCommitted
+        ' Only an approved permit has a date and number.
+        pnlPermit.Enabled = cboPermitStatus.Text = "APPROVED"
+    End Sub
+
+    Private Sub dtpDateApplied_CloseUp(sender As Object, e As EventArgs) Handles dtpDateApplied.CloseUp
+        If dtpDateApplied.Value.Date > Now.Date Then dtpDateApplied.Value = Now.Date
+    End Sub
+
+    Private Sub dtpPermitDate_CloseUp(sender As Object, e As EventArgs) Handles dtpPermitDate.CloseUp
+        ' A permit is granted on or after the day it is applied for.
+        If dtpPermitDate.Value < dtpDateApplied.Value Then dtpPermitDate.Value = dtpDateApplied.Value
+    End Sub
+
+    Private Sub btnAddMDAPermit_Click(sender As Object, e As EventArgs) Handles btnAddMDAPermit.Click
+        UIAddMDAPermitName.ShowDialog()
+        loadPermitNames()
+    End Sub
+
+    ''' <summary>The caption is the mode: Add leads to Save (a new permit), a picked permit is updated.</summary>
+    Private Sub btnAddMDA_Click(sender As Object, e As EventArgs) Handles btnAddMDA.Click
+        If NorrarixID_MDA = 0 Then
+            MsgBox("Please select a shipment", vbInformation, "Permits")
+            Exit Sub
+        End If
+        If btnAddMDA.Text = "&Add" Then
+            pnlMDA.Enabled = True
+            btnAddMDA.Text = "&Save"
+            btnExitMDA.Text = "&Cancel"
+            Exit Sub
+        End If
+        If permitNameID = 0 Or cboPermitStatus.Text = "" Then
+            MsgBox("Please select the permit and its status", vbInformation, "Permits")
+            Exit Sub
+        End If
+        Try
+            Dim objPermit As New exportpermit
+            objPermit.Permit = New permit(permitNameID)
+            objPermit.DateApplied = dtpDateApplied.Value
+            objPermit.permitDescription = txtPermitDetails.Text
+            objPermit.PermitStatus = cboPermitStatus.Text
+            objPermit.permitDate = IIf(cboPermitStatus.Text = "APPROVED", dtpPermitDate.Value.Date, CDate("01-01-2001"))
+            objPermit.permitNumber = txtPermitNo.Text
+            objPermit.ImportShipment = New norrarix(NorrarixID_MDA)
+            objPermit.Remarks = txtPermitRemarks.Text
+            objPermit.Agency = New shippingagent
+            objPermit.user = New User(ModMain.myuserid)
+            objPermit.DeclarationNumber = txtDeclarationNo.Text
+            objPermit.exportPermitID = ImportPermitID
+            Dim saved As Boolean
+            If ImportPermitID = 0 Then
+                saved = objPermit.addImportPermit()
+            Else
+                saved = objPermit.EditImportPermit()
+            End If
+            lblResults.Text = IIf(saved, "Save Successful", "Save Unsuccessful")
+            worker.Start()
+            lvMDA_Click(sender, e)
+            pnlMDA.Enabled = False
+            btnAddMDA.Text = "&Add"
+            btnExitMDA.Text = "E&xit"
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Private Sub btnDeleteMDA_Click(sender As Object, e As EventArgs) Handles btnDeleteMDA.Click
+        If ImportPermitID = 0 Then Exit Sub
+        If MsgBox("Delete the permit selected?", MsgBoxStyle.YesNo + MsgBoxStyle.Question, "Permits") = MsgBoxResult.No Then Exit Sub
+        Dim objPermit As New exportpermit
+        objPermit.exportPermitID = ImportPermitID
+        lblResults.Text = IIf(objPermit.deleteImportPermit() = 0, "Delete Unsuccessful", "Delete Successful")
+        worker.Start()
+        lvMDA_Click(sender, e)
+        btnDeleteMDA.Enabled = False
+    End Sub
+
+    Private Sub btnExitMDA_Click(sender As Object, e As EventArgs) Handles btnExitMDA.Click
+        If btnExitMDA.Text = "E&xit" Then
+            Me.Close()
+        Else
+            cleanerMDA()
+            pnlMDA.Enabled = False
+            btnAddMDA.Text = "&Add"
+            btnExitMDA.Text = "E&xit"
+            btnDeleteMDA.Enabled = False
+        End If
+    End Sub
+
+    ''' <summary>Records the UCR and supplier invoice of the house picked on the M.D.A. page.</summary>
+    Private Sub btnMDASaveUCR_Click(sender As Object, e As EventArgs) Handles btnMDASaveUCR.Click
+        If NorrarixID_MDA = 0 Then Exit Sub
+        Dim house As New norrarix(NorrarixID_MDA)
+        house.UCR = txtMDAUCR.Text
+        house.SupplierInvoice = txtMDASupplierInvoice.Text
+        lblResults.Text = IIf(house.AddHouseSupplierInvoiceUCR(), "Save Successful", "Save Unsuccessful")
+        worker.Start()
+    End Sub
+
+    Private Sub lvMDA_KeyUp(sender As Object, e As KeyEventArgs) Handles lvMDA.KeyUp
+        If e.KeyData = Keys.F5 Then loadShipmentNotDeliveredMDA()
+        If e.KeyData = Keys.Up Or e.KeyData = Keys.Down Then lvMDA_Click(sender, e)
+    End Sub
+
+    Private Sub lvMDA_FormatRow(sender As Object, e As BrightIdeasSoftware.FormatRowEventArgs) Handles lvMDA.FormatRow
+        Try
+            Dim pkg As package = e.Model
+            If pkg.norrarix.Critical Then e.Item.ForeColor = Color.Red
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Private Sub lvMDA_FormatCell(sender As Object, e As BrightIdeasSoftware.FormatCellEventArgs) Handles lvMDA.FormatCell
+        ' A house in port more than 7 days is marked red.
+        Try
+            If e.Column.AspectName = "norrarix.DaysInPort" AndAlso Val(e.CellValue & "") > 7 Then e.SubItem.BackColor = Color.Red
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Private Sub lvPermits_FormatRow(sender As Object, e As BrightIdeasSoftware.FormatRowEventArgs) Handles lvPermits.FormatRow
+        Try
+            Dim p As exportpermit = e.Model
+            If p.PermitStatus = "QUERIED" Then e.Item.ForeColor = Color.Red
+            If p.PermitStatus = "APPROVED" Then e.Item.ForeColor = Color.Green
+        Catch ex As Exception
+        End Try
+    End Sub
+#End Region
 End Class

@@ -13,7 +13,7 @@ Public Class UITerms
             lvResults.Items.Clear()
             Dim obj As LansaVex.clientinvoiceterm = New LansaVex.clientinvoiceterm
 
-            For Each r As LansaVex.clientinvoiceterm In obj.selectclientinvoiceterm()
+            For Each r As LansaVex.clientinvoiceterm In obj.selectTerms()
                 Dim lvitem As New ListViewItem(CStr(r.TermName) & "")
                 lvitem.SubItems.Add(CStr(r.Description) & "")
                 lvitem.SubItems.Add(CStr(r.NoOfDays) & "")

@@ -205,7 +205,7 @@ Public Class pkgSetExpDrivers
             Me.worker.Start()
         End If
     End Sub
-    Private Sub lvDrivers_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub lvDrivers_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles lvDrivers.DoubleClick
         Try
             Me.pnlMain.Enabled = True
             Me.btnAdd.Text = "&Update"

@@ -1,5 +1,5 @@
 CREATE TABLE payrollempbanks (
   empbankid INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
   empbankname VARCHAR(150) NOT NULL,
-  BankCode VARCHAR(50) NOT NULL DEFAULT ''
+  BankCode INT NOT NULL DEFAULT 0
 );
