@@ -101,7 +101,7 @@ Public Class UIBankReconciliation
                 formname.Show()
             End If
         Catch ex As Exception
-            If ex.Message = "Object reference not set to an instance of an object." Then
+            If TypeOf ex Is NullReferenceException Then
                 formname.MdiParent = MainForm1
                 formname.Show()
             End If

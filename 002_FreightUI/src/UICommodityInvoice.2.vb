@@ -107,7 +107,7 @@ Partial Public Class UICommodityInvoice
             ' When MainForm1 has no active child, ActiveMdiChild is Nothing and reading its Name
             ' throws. This message check still shows the form in that case. Any other exception is
             ' swallowed and the form is not shown.
-            If ex.Message = "Object reference not set to an instance of an object." Then
+            If TypeOf ex Is NullReferenceException Then
                 formname.MdiParent = MainForm1
                 formname.Show()
             End If

@@ -125,7 +125,7 @@ Public Class UICreateTransportInvoice
         Catch ex As Exception
             ' Reached when no MDI child is open. ActiveMdiChild is Nothing, and comparing the
             ' exception message text tells that case apart from other failures.
-            If ex.Message = "Object reference not set to an instance of an object." Then
+            If TypeOf ex Is NullReferenceException Then
                 formname.MdiParent = MainForm1
                 formname.Show()
             End If

@@ -32,7 +32,7 @@ Public Class UIDepositList
             ' Only this exact message opens the form. It is what an English runtime reports when
             ' there is no active MDI child, so ActiveMdiChild.Name fails. Any other exception
             ' leaves the form unshown.
-            If ex.Message = "Object reference not set to an instance of an object." Then
+            If TypeOf ex Is NullReferenceException Then
                 formname.MdiParent = MainForm1
                 formname.Show()
             End If

@@ -92,7 +92,7 @@ Public Class UIEstimateList
             End If
         Catch ex As Exception
             'avoid previous one being closed
-            If ex.Message = "Object reference not set to an instance of an object." Then
+            If TypeOf ex Is NullReferenceException Then
                 formname.MdiParent = MainForm1
                 formname.Show()
             End If

@@ -145,7 +145,7 @@ Partial Public Class UIExportContainerDetails
        Catch Ex As Exception
            ' Only an exception with this exact message gets a second attempt; any other exception
            ' is dropped.
-           If Ex.Message = "Object reference not set to an instance of an object." Then
+           If TypeOf Ex Is NullReferenceException Then
                formname.MdiParent = MainForm1
                formname.Show()
            End If

@@ -129,7 +129,7 @@ Public Class UIFreightInvoiceList
             End If
 
         Catch ex As Exception
-            If ex.Message = "Object reference not set to an instance of an object." Then
+            If TypeOf ex Is NullReferenceException Then
                 formname.MdiParent = MainForm1
                 formname.Show()
             End If

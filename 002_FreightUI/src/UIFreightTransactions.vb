@@ -107,7 +107,7 @@ Public Class UIFreightTransactions
             ' With no active child, ActiveMdiChild is Nothing and the access throws. The form is
             ' shown only when the message matches this exact text. Any other exception leaves it
             ' unshown.
-            If ex.Message = "Object reference not set to an instance of an object." Then
+            If TypeOf ex Is NullReferenceException Then
                 formname.MdiParent = MainForm1
                 formname.Show()
             End If

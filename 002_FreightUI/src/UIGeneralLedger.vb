@@ -352,7 +352,7 @@ Public Class UIGeneralLedger
         Catch ex As Exception
             ' With no active MDI child the lookup above throws a null reference. Only that message
             ' leads to showing the form, so any other error leaves it unshown.
-            If ex.Message = "Object reference not set to an instance of an object." Then
+            If TypeOf ex Is NullReferenceException Then
                 formname.MdiParent = MainForm1
                 formname.Show()
             End If

@@ -71,7 +71,7 @@ Partial Public Class UIInvoiceList
             ' With no active child, ActiveMdiChild is Nothing and reading its Name throws; this
             ' branch then shows the form as the first child. Any other exception leaves the form
             ' unshown.
-            If Ex.Message = "Object reference not set to an instance of an object." Then
+            If TypeOf Ex Is NullReferenceException Then
                 formname.MdiParent = MainForm1
                 formname.Show()
             End If

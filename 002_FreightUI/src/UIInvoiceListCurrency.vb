@@ -38,7 +38,7 @@ Public Class UIInvoiceListCurrency
 
         Catch ex As Exception
             ' Only the null-reference case opens the form. Any other exception leaves it unshown.
-            If ex.Message = "Object reference not set to an instance of an object." Then
+            If TypeOf ex Is NullReferenceException Then
 
                 formname.MdiParent = MainForm1
                 formname.Show()

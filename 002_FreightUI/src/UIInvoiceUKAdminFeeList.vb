@@ -30,7 +30,7 @@ Public Class UIInvoiceUKAdminFeeList
             ' With no active MDI child, ActiveMdiChild is Nothing and the check above throws. The
             ' match is on the message text, so any other exception ends here without showing the
             ' form.
-            If ex.Message = "Object reference not set to an instance of an object." Then
+            If TypeOf ex Is NullReferenceException Then
                 formname.MdiParent = MainForm1
                 formname.Show()
             End If

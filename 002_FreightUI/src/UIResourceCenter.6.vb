@@ -497,7 +497,7 @@ Partial Public Class UIResourceCenter
             ' With no MDI child open, ActiveMdiChild is Nothing and reading its Name throws. This
             ' branch still shows the form in that case. Any other exception leaves the form
             ' unshown.
-            If ex.Message = "Object reference not set to an instance of an object." Then
+            If TypeOf ex Is NullReferenceException Then
                 formname.MdiParent = MainForm1
                 formname.Show()
             End If

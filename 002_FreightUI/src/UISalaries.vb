@@ -388,7 +388,7 @@ Public Class UISalaries
             ' With no active MDI child, ActiveMdiChild is Nothing and the comparison throws. The
             ' message text identifies that case, and the form is shown anyway. Other errors leave
             ' the form unshown.
-            If ex.Message = "Object reference not set to an instance of an object." Then
+            If TypeOf ex Is NullReferenceException Then
                 formname.MdiParent = MainForm1
                 formname.Show()
             End If

@@ -32,7 +32,7 @@ Public Class UIShipperInvoiceList
         Catch ex As Exception
             ' With no active MDI child, ActiveMdiChild is Nothing and the comparison throws; this
             ' branch still opens the form.
-            If ex.Message = "Object reference not set to an instance of an object." Then
+            If TypeOf ex Is NullReferenceException Then
                 formname.MdiParent = MainForm1
                 formname.Show()
             End If

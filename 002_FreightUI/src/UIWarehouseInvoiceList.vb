@@ -34,7 +34,7 @@ Public Class UIWarehouseInvoiceList
             ' With no active MDI child, ActiveMdiChild is Nothing and reading .Name throws. Only
             ' that exact English message leads to showing the form; any other exception is
             ' swallowed and nothing is shown.
-            If ex.Message = "Object reference not set to an instance of an object." Then
+            If TypeOf ex Is NullReferenceException Then
                 formname.MdiParent = MainForm1
                 formname.Show()
             End If

@@ -90,7 +90,7 @@ Partial Public Class addBankDeposit
             ' With no active child, ActiveMdiChild is Nothing and reading its Name throws. Only an
             ' exception with this exact message still shows the form; any other exception leaves
             ' it unshown.
-            If ex.Message = "Object reference not set to an instance of an object." Then
+            If TypeOf ex Is NullReferenceException Then
                 formname.MdiParent = MainForm1
                 formname.Show()
             End If

@@ -31,7 +31,7 @@ Public Class UIInvoiceListTransport
         Catch ex As Exception
             ' Only this exact message text is handled. Any other exception leaves the form
             ' unshown.
-            If ex.Message = "Object reference not set to an instance of an object." Then
+            If TypeOf ex Is NullReferenceException Then
                 formname.MdiParent = MainForm1
 
                 formname.Show()

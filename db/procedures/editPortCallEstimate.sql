@@ -1,0 +1,6 @@
+DELIMITER //
+CREATE PROCEDURE editPortCallEstimate(IN ppackageid INT, IN pestimateid INT, IN pShortages INT)
+BEGIN
+  UPDATE portcallpackages SET EstimateID = pestimateid, Shortages = pShortages WHERE packageid = ppackageid;
+END //
+DELIMITER ;

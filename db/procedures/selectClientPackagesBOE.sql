@@ -1,0 +1,8 @@
+DELIMITER //
+CREATE PROCEDURE selectClientPackagesBOE()
+BEGIN
+  SELECT * FROM vwpackagemonitoring
+  WHERE TrackingStatus = 'BOE'
+  ORDER BY ETA, HouseBillOfLading;
+END //
+DELIMITER ;

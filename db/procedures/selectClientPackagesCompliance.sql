@@ -1,0 +1,8 @@
+DELIMITER //
+CREATE PROCEDURE selectClientPackagesCompliance()
+BEGIN
+  SELECT * FROM vwpackagemonitoring
+  WHERE TrackingStatus = 'Compliance'
+  ORDER BY ETA, HouseBillOfLading;
+END //
+DELIMITER ;

@@ -1,0 +1,8 @@
+DELIMITER //
+CREATE PROCEDURE selectClientShippingLineRelease()
+BEGIN
+  SELECT * FROM vwpackagemonitoring
+  WHERE TrackingStatus = 'Release'
+  ORDER BY ETA, HouseBillOfLading;
+END //
+DELIMITER ;

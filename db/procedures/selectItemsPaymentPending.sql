@@ -1,0 +1,8 @@
+DELIMITER //
+CREATE PROCEDURE selectItemsPaymentPending()
+BEGIN
+  SELECT * FROM vwpackagemonitoring
+  WHERE TrackingStatus = 'Billed'
+  ORDER BY ETA, HouseBillOfLading;
+END //
+DELIMITER ;

@@ -1,0 +1,8 @@
+DELIMITER //
+CREATE PROCEDURE selectNewHouseToWorkOn()
+BEGIN
+  SELECT * FROM vwpackagemonitoring
+  WHERE TrackingStatus IN ('', 'New') AND idfdatesubmitted = '2001-01-01'
+  ORDER BY ETA, HouseBillOfLading;
+END //
+DELIMITER ;

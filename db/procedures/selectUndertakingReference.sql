@@ -1,0 +1,6 @@
+DELIMITER //
+CREATE PROCEDURE selectUndertakingReference()
+BEGIN
+  SELECT Reference FROM undertakingreferences;
+END //
+DELIMITER ;

@@ -1,0 +1,37 @@
+CREATE VIEW vwpackagemonitoring AS
+SELECT IFNULL(p.packageid, 0) packageid, n.norrarixid, m.oceanmasterid OceanMasterId, m.ETA, m.Voyage, m.NoOfUnits,
+  m.BillOfLading, m.BookingNumber, IFNULL(m.SailingDate, '2001-01-01') SailingDate,
+  m.PortOfLoadingId loadingportid, IFNULL(lp.portname, '') loadingport,
+  m.PortOfDischargeId, IFNULL(dp.portname, '') dischargeport,
+  IFNULL(sl.shippinglinename, '') ShippinglineName, IFNULL(dsa.shippingagentname, '') destshipsagname,
+  m.GrossWeight, m.Volume volume, IFNULL(fa.shippingagentname, '') Shipper, IFNULL(da.shippingagentname, '') dshippingagentname,
+  m.Status, IFNULL(lt.terminalname, '') loadingterminalName, IFNULL(v.vesselname, '') vesselName,
+  m.ContainerNumber, IFNULL(u.fullname, '') masteruser, m.masterStamp, m.Direction, m.SealNumber sealnumber,
+  IFNULL(ct.containertypename, '') containertypename, ct.containertype, m.CEPSRotation cepsrotation,
+  IFNULL(dt.terminalname, '') dischargeterminalname, m.RotationDate rotationdate, m.JobNumber jobNumber,
+  m.JobType, m.BoxFileNo, m.DeclarationNumber, m.ContainerMix,
+  n.HouseBillOfLading, n.trackingstatus TrackingStatus, n.ContainerStatus, n.Critical, n.ReferenceNumber,
+  IFNULL(i.idfdatesubmitted, '2001-01-01') idfdatesubmitted, IFNULL(i.IDFRemarks, '') IDFRemarks,
+  IFNULL(f.datereceived, '2001-01-01') datereceived, IFNULL(f.CCVRRemarks, '') CCVRRemarks, IFNULL(f.CCVRStatus, '') CCVRStatus,
+  IFNULL(f.Petitioned, 0) Petitioned, f.DatePetitionResolved,
+  n.clientid, IFNULL(c.clientname, '') clientname, IFNULL(c.clientaddress, '') clientaddress, IFNULL(c.clientcity, '') clientcity,
+  IFNULL(c.clientemail, '') clientemail, IFNULL(c.clientphone, '') clientphone,
+  IFNULL(p.description, n.JobDescription) description, IFNULL(p.packagetype, n.PackageType) packagetype,
+  IFNULL(p.NoOfPkgs, n.NoOfPkgs) NoOfPkgs, p.Category, n.employeeid
+FROM norrarix n
+JOIN oceanmasters m ON m.oceanmasterid = n.oceanmasterid
+LEFT JOIN packages p ON p.norrarixid = n.norrarixid
+LEFT JOIN clients c ON c.ClientId = n.clientid
+LEFT JOIN ports lp ON lp.portid = m.PortOfLoadingId
+LEFT JOIN ports dp ON dp.portid = m.PortOfDischargeId
+LEFT JOIN shippinglines sl ON sl.shippinglineid = m.ShippingLineId
+LEFT JOIN shippingagents fa ON fa.shippingagentid = m.ForwardingAgentId
+LEFT JOIN shippingagents da ON da.shippingagentid = m.DestinationAgentId
+LEFT JOIN shippingagents dsa ON dsa.shippingagentid = m.DestShipsAgId
+LEFT JOIN terminals lt ON lt.terminalid = m.LoadingTerminalId
+LEFT JOIN terminals dt ON dt.terminalid = m.DischargeTerminalId
+LEFT JOIN vessels v ON v.vesselid = m.VesselId
+LEFT JOIN users u ON u.userid = m.UserId
+LEFT JOIN containertypes ct ON ct.containertypeid = m.ContainerTypeID
+LEFT JOIN trackingidf i ON i.norrarixid = n.norrarixid
+LEFT JOIN trackingfcvr f ON f.norrarixid = n.norrarixid;
