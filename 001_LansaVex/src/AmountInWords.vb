@@ -70,7 +70,7 @@ Public Class AmountInWords
             Case 17
                 Return "seventeen"
             Case 18
-                Return "eightteen"
+                Return "eighteen"
             Case 19
                 Return "nineteen"
         End Select

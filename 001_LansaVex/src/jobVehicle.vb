@@ -275,6 +275,7 @@ Public Class jobVehicle
                     .Parameters.AddWithValue("pJobDone", JobDone)
                     .ExecuteNonQuery()
                 End With
+                Return True
             End If
         Catch ex As Exception
             MsgBox(ex.Message)

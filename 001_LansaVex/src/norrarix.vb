@@ -649,7 +649,7 @@ Partial Public Class norrarix
             ' Falls back to DaysInDemurrage unless a delivery demurrage payment is set and later
             ' than the exam payment.
             If rel.DelDemurragePaidDate > "01-01-0001" And rel.DelDemurragePaidDate > Exm.ExamDemurragePaidDate Then
-                Return DateDiff(DateInterval.Day, rel.DelDemurragePaidDate, Exm.ExamDemurragePaidDate, FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1)
+                Return DateDiff(DateInterval.Day, Exm.ExamDemurragePaidDate, rel.DelDemurragePaidDate, FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1)
             Else
                 Return DaysInDemurrage
             End If

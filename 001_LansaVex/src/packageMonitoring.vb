@@ -44,7 +44,7 @@ Partial Public Class package
     End Function
 
     Public Function selectClientPackagesDelivery() As ArrayList
-        Return selectClientPackagesCCVR("selectClientPackagesDelivery")
+        Return selectClientPackagesCCVR("selectClientPackagesDelivery", {New MySqlParameter("pemployeeid", 0)})
     End Function
 
     Public Function selectItemsReadyForBillingFilesReceived() As ArrayList

@@ -168,7 +168,7 @@ Imports MySql.Data.MySqlClient
                         ' lands in, and one comma more or less moves it into another parameter. A
                         ' NULL in any column, or a vehiclestickerid above Int16.MaxValue (32767),
                         ' fails the conversion and the whole list is lost.
-                        _selectlogcompanyvehiclelogsticker = New vehiclesticker(_dr.Item("vehiclestickerid"), New logcompanyvehicle(_dr.Item("VehicleID"), _dr.Item("carNumber"),,,,,,,,,,,,,,,,,,,,,,,,,,,,,,,,,,,,,,,, _dr.Item("vehicleDescription")), New logsticker(_dr.Item("stickerid"), _dr.Item("stickername")), _dr.Item("expirydate"), _dr.Item("lastrenewedDate"), _dr.Item("Details"), pItemFinished:=_dr.Item("ItemFinished"))
+                        _selectlogcompanyvehiclelogsticker = New vehiclesticker(_dr.Item("vehiclestickerid"), New logcompanyvehicle(_dr.Item("VehicleID"), _dr.Item("carNumber"),,,,,,,,,,,,,,,,,,,,,,,,,,,,,,,,,,,,,,, _dr.Item("vehicleDescription")), New logsticker(_dr.Item("stickerid"), _dr.Item("stickername")), _dr.Item("expirydate"), _dr.Item("lastrenewedDate"), _dr.Item("Details"), pItemFinished:=_dr.Item("ItemFinished"))
                         _selectlogcompanyvehiclelogstickers.Add(_selectlogcompanyvehiclelogsticker)
                     End While
                     _dr.Close()
@@ -201,7 +201,7 @@ Imports MySql.Data.MySqlClient
                     While _dr.Read
                         ' Same row shape as the per-vehicle list, so this procedure must also
                         ' return the columns VehicleID and carNumber under these names.
-                        _selectlogcompanyvehiclelogsticker = New vehiclesticker(_dr.Item("vehiclestickerid"), New logcompanyvehicle(_dr.Item("VehicleID"), _dr.Item("carNumber"),,,,,,,,,,,,,,,,,,,,,,,,,,,,,,,,,,,,,,,, _dr.Item("vehicleDescription")), New logsticker(_dr.Item("stickerid"), _dr.Item("stickername")), _dr.Item("expirydate"), _dr.Item("lastrenewedDate"), _dr.Item("Details"), pItemFinished:=_dr.Item("ItemFinished"))
+                        _selectlogcompanyvehiclelogsticker = New vehiclesticker(_dr.Item("vehiclestickerid"), New logcompanyvehicle(_dr.Item("VehicleID"), _dr.Item("carNumber"),,,,,,,,,,,,,,,,,,,,,,,,,,,,,,,,,,,,,,, _dr.Item("vehicleDescription")), New logsticker(_dr.Item("stickerid"), _dr.Item("stickername")), _dr.Item("expirydate"), _dr.Item("lastrenewedDate"), _dr.Item("Details"), pItemFinished:=_dr.Item("ItemFinished"))
                         _selectlogcompanyvehiclelogstickers.Add(_selectlogcompanyvehiclelogsticker)
                     End While
                     _dr.Close()
@@ -239,7 +239,7 @@ Imports MySql.Data.MySqlClient
                     _selectlogcompanyvehiclelogstickers = New ArrayList
                     While _dr.Read
                         ' This procedure's rows name the vehicle key carID, not VehicleID.
-                        _selectlogcompanyvehiclelogsticker = New vehiclesticker(_dr.Item("vehiclestickerid"), New logcompanyvehicle(_dr.Item("carID"), _dr.Item("carNumber"),,,,,,,,,,,,,,,,,,,,,,,,,,,,,,,,,,,,,,,, _dr.Item("vehicleDescription")), New logsticker(_dr.Item("stickerid"), _dr.Item("stickername")), _dr.Item("expirydate"), _dr.Item("lastrenewedDate"), _dr.Item("Details"), pItemFinished:=_dr.Item("ItemFinished"))
+                        _selectlogcompanyvehiclelogsticker = New vehiclesticker(_dr.Item("vehiclestickerid"), New logcompanyvehicle(_dr.Item("carID"), _dr.Item("carNumber"),,,,,,,,,,,,,,,,,,,,,,,,,,,,,,,,,,,,,,, _dr.Item("vehicleDescription")), New logsticker(_dr.Item("stickerid"), _dr.Item("stickername")), _dr.Item("expirydate"), _dr.Item("lastrenewedDate"), _dr.Item("Details"), pItemFinished:=_dr.Item("ItemFinished"))
                         _selectlogcompanyvehiclelogstickers.Add(_selectlogcompanyvehiclelogsticker)
                     End While
                     _dr.Close()

@@ -163,6 +163,25 @@ Public Class UIAccountSetup
         btnDelete.Enabled = True
     End Sub
 
+    ''' <summary>
+    ''' Selects in cbo the item that shows as item does, or else the one with the same value
+    ''' (ValueMember), e.g. a row's employee read without all the parts of its name.
+    ''' </summary>
+    Private Sub pickItem(ByVal cbo As ComboBox, ByVal item As Object)
+        If item Is Nothing Then Exit Sub
+        Dim idx As Integer = cbo.FindStringExact(cbo.GetItemText(item))
+        If idx < 0 AndAlso cbo.ValueMember <> "" Then
+            Try
+                Dim v As String = CStr(CallByName(item, cbo.ValueMember, CallType.Get))
+                For i As Integer = 0 To cbo.Items.Count - 1
+                    If CStr(CallByName(cbo.Items(i), cbo.ValueMember, CallType.Get)) = v Then idx = i
+                Next
+            Catch ex As Exception
+            End Try
+        End If
+        If idx >= 0 Then cbo.SelectedIndex = idx
+    End Sub
+
     Private Sub btnNew_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNew.Click
         cleaner()
     End Sub

@@ -146,21 +146,40 @@ Public Class UIAddEmployeeSalary
     Private Sub showRow(ByVal r As LansaVex.payrollsalary)
         lblId.Text = CStr(r.employee.employeeid)
         If cboEmployee.FindStringExact(cboEmployee.GetItemText(r.employee)) < 0 Then cboEmployee.Items.Add(r.employee)
-        cboEmployee.SelectedIndex = cboEmployee.FindStringExact(cboEmployee.GetItemText(r.employee))
+        pickItem(cboEmployee, r.employee)
         ' The employee is the key of the row, so it stays fixed while the row is edited.
         cboEmployee.Enabled = False
-        If r.employee IsNot Nothing Then cboPayGrade.SelectedIndex = cboPayGrade.FindStringExact(cboPayGrade.GetItemText(r.employee.Paygrade))
+        pickItem(cboPayGrade, r.employee.Paygrade)
         txtBasicSalary.Text = CStr(r.basicsalary)
         txtSSFNo.Text = r.ssfno
         txtTierNo.Text = r.TierNo
-        cboBank.SelectedIndex = cboBank.FindStringExact(cboBank.GetItemText(r.EmpBank))
-        cboBranch.SelectedIndex = cboBranch.FindStringExact(cboBranch.GetItemText(r.EmpBankBranch))
+        pickItem(cboBank, r.EmpBank)
+        pickItem(cboBranch, r.EmpBankBranch)
         txtAccountNo.Text = r.accountno
         chkIncomeTax.Checked = r.incometax
         chkBankPay.Checked = r.bankpay
         chkActive.Checked = r.active
         txtComments.Text = r.PayrollComments
         btnDelete.Enabled = True
+    End Sub
+
+    ''' <summary>
+    ''' Selects in cbo the item that shows as item does, or else the one with the same value
+    ''' (ValueMember), e.g. a row's employee read without all the parts of its name.
+    ''' </summary>
+    Private Sub pickItem(ByVal cbo As ComboBox, ByVal item As Object)
+        If item Is Nothing Then Exit Sub
+        Dim idx As Integer = cbo.FindStringExact(cbo.GetItemText(item))
+        If idx < 0 AndAlso cbo.ValueMember <> "" Then
+            Try
+                Dim v As String = CStr(CallByName(item, cbo.ValueMember, CallType.Get))
+                For i As Integer = 0 To cbo.Items.Count - 1
+                    If CStr(CallByName(cbo.Items(i), cbo.ValueMember, CallType.Get)) = v Then idx = i
+                Next
+            Catch ex As Exception
+            End Try
+        End If
+        If idx >= 0 Then cbo.SelectedIndex = idx
     End Sub
 
     Private Sub btnNew_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNew.Click

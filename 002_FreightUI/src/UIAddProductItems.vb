@@ -182,18 +182,37 @@ Public Class UIAddProductItems
         oldName = r.chargename
         txtProductCode.Text = r.ProductCode
         cboChargeType.Text = r.ChargeType
-        cboCategory.SelectedIndex = cboCategory.FindStringExact(cboCategory.GetItemText(r.ItemCategory))
-        cboUnit.SelectedIndex = cboUnit.FindStringExact(cboUnit.GetItemText(r.Unitmeasure))
+        pickItem(cboCategory, r.ItemCategory)
+        pickItem(cboUnit, r.Unitmeasure)
         txtPrice.Text = CStr(r.chargeRate)
-        cboCurrency.SelectedIndex = cboCurrency.FindStringExact(cboCurrency.GetItemText(r.RateCurrency))
-        cboTaxTable.SelectedIndex = cboTaxTable.FindStringExact(cboTaxTable.GetItemText(r.taxTable))
-        cboAccount.SelectedIndex = cboAccount.FindStringExact(cboAccount.GetItemText(r.accountItem))
+        pickItem(cboCurrency, r.RateCurrency)
+        pickItem(cboTaxTable, r.taxTable)
+        pickItem(cboAccount, r.accountItem)
         If r.Inventory IsNot Nothing Then
             txtCostPrice.Text = CStr(r.Inventory.CostPrice)
             txtQty.Text = CStr(r.Inventory.Qty)
             txtReorderLevel.Text = CStr(r.Inventory.ReorderLevel)
         End If
         btnDelete.Enabled = True
+    End Sub
+
+    ''' <summary>
+    ''' Selects in cbo the item that shows as item does, or else the one with the same value
+    ''' (ValueMember), e.g. a row's employee read without all the parts of its name.
+    ''' </summary>
+    Private Sub pickItem(ByVal cbo As ComboBox, ByVal item As Object)
+        If item Is Nothing Then Exit Sub
+        Dim idx As Integer = cbo.FindStringExact(cbo.GetItemText(item))
+        If idx < 0 AndAlso cbo.ValueMember <> "" Then
+            Try
+                Dim v As String = CStr(CallByName(item, cbo.ValueMember, CallType.Get))
+                For i As Integer = 0 To cbo.Items.Count - 1
+                    If CStr(CallByName(cbo.Items(i), cbo.ValueMember, CallType.Get)) = v Then idx = i
+                Next
+            Catch ex As Exception
+            End Try
+        End If
+        If idx >= 0 Then cbo.SelectedIndex = idx
     End Sub
 
     Private Sub btnNew_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNew.Click

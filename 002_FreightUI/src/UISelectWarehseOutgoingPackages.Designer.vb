@@ -26,8 +26,8 @@ Partial Class UISelectWarehseOutgoingPackages
         Me.lblResults = New System.Windows.Forms.Label
         Me.lblSaveResults = New System.Windows.Forms.Label
         Me.lblId = New System.Windows.Forms.Label
-        Me.lblClientCaption = New System.Windows.Forms.Label
-        Me.cboClient = New Stimulsoft.Controls.StiComboBox
+        Me.lblHouseCaption = New System.Windows.Forms.Label
+        Me.cboHouse = New Stimulsoft.Controls.StiComboBox
         Me.btnLoad = New System.Windows.Forms.Button
         Me.lblReleaseCaption = New System.Windows.Forms.Label
         Me.txtReleaseNo = New System.Windows.Forms.TextBox
@@ -69,24 +69,24 @@ Partial Class UISelectWarehseOutgoingPackages
         Me.lblId.Text = "0"
         Me.lblId.Visible = False
         '
-        'lblClientCaption
+        'lblHouseCaption
         '
-        Me.lblClientCaption.Location = New System.Drawing.Point(12, 6)
-        Me.lblClientCaption.Name = "lblClientCaption"
-        Me.lblClientCaption.Size = New System.Drawing.Size(50, 24)
-        Me.lblClientCaption.Text = "Client:"
-        Me.lblClientCaption.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.lblHouseCaption.Location = New System.Drawing.Point(12, 6)
+        Me.lblHouseCaption.Name = "lblHouseCaption"
+        Me.lblHouseCaption.Size = New System.Drawing.Size(50, 24)
+        Me.lblHouseCaption.Text = "House:"
+        Me.lblHouseCaption.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
-        'cboClient
+        'cboHouse
         '
-        Me.cboClient.Location = New System.Drawing.Point(68, 6)
-        Me.cboClient.Name = "cboClient"
-        Me.cboClient.Size = New System.Drawing.Size(260, 24)
-        Me.cboClient.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.cboHouse.Location = New System.Drawing.Point(68, 6)
+        Me.cboHouse.Name = "cboHouse"
+        Me.cboHouse.Size = New System.Drawing.Size(360, 24)
+        Me.cboHouse.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         '
         'btnLoad
         '
-        Me.btnLoad.Location = New System.Drawing.Point(334, 6)
+        Me.btnLoad.Location = New System.Drawing.Point(434, 6)
         Me.btnLoad.Name = "btnLoad"
         Me.btnLoad.Size = New System.Drawing.Size(70, 24)
         Me.btnLoad.Text = "&Load"
@@ -215,8 +215,8 @@ Partial Class UISelectWarehseOutgoingPackages
         Me.Controls.Add(Me.lblResults)
         Me.Controls.Add(Me.lblSaveResults)
         Me.Controls.Add(Me.lblId)
-        Me.Controls.Add(Me.lblClientCaption)
-        Me.Controls.Add(Me.cboClient)
+        Me.Controls.Add(Me.lblHouseCaption)
+        Me.Controls.Add(Me.cboHouse)
         Me.Controls.Add(Me.btnLoad)
         Me.Controls.Add(Me.lblReleaseCaption)
         Me.Controls.Add(Me.txtReleaseNo)
@@ -236,8 +236,8 @@ Partial Class UISelectWarehseOutgoingPackages
     Friend WithEvents lblResults As System.Windows.Forms.Label
     Friend WithEvents lblSaveResults As System.Windows.Forms.Label
     Friend WithEvents lblId As System.Windows.Forms.Label
-    Friend WithEvents lblClientCaption As System.Windows.Forms.Label
-    Friend WithEvents cboClient As Stimulsoft.Controls.StiComboBox
+    Friend WithEvents lblHouseCaption As System.Windows.Forms.Label
+    Friend WithEvents cboHouse As Stimulsoft.Controls.StiComboBox
     Friend WithEvents btnLoad As System.Windows.Forms.Button
     Friend WithEvents lblReleaseCaption As System.Windows.Forms.Label
     Friend WithEvents txtReleaseNo As System.Windows.Forms.TextBox

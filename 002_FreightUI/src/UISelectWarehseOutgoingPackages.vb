@@ -1,5 +1,5 @@
 ''' <summary>
-''' Picks packages of a client still in the warehouse and releases them: each ticked package is saved as an outgoing package.
+''' Picks packages of a house (BL) still in the warehouse and releases them: each ticked package is saved as an outgoing package.
 ''' </summary>
 Public Class UISelectWarehseOutgoingPackages
 
@@ -12,9 +12,9 @@ Public Class UISelectWarehseOutgoingPackages
             Dim iCount As Integer = 0
             lvResults.Items.Clear()
             Dim obj As LansaVex.package = New LansaVex.package
-            If cboClient.SelectedIndex < 0 Then Exit Sub
-            obj.client = CType(cboClient.SelectedItem, LansaVex.client)
-            Dim rows As ArrayList = obj.selectpackagebyClientExWH()
+            If cboHouse.SelectedIndex < 0 Then Exit Sub
+            obj.norrarix = CType(cboHouse.SelectedItem, LansaVex.norrarix)
+            Dim rows As ArrayList = obj.selectpackagebyNorrarixExWH()
             If rows Is Nothing Then rows = New ArrayList
             For Each r As LansaVex.package In rows
                 Dim lvitem As New ListViewItem(CStr(r.norrarix.billoflading) & "")
@@ -47,7 +47,7 @@ Public Class UISelectWarehseOutgoingPackages
     Private Sub UISelectWarehseOutgoingPackages_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             Dim cb As New loadsticombos
-            cb.loadclients4PkgReceived(cboClient)
+            cb.loadclients4PkgReceived(cboHouse)
             cb.loademployees(cboAuthorizedBy)
             loadList()
         Catch ex As Exception

@@ -29,9 +29,18 @@ Public Class UIWaiver
                 row.clientname = p.client.name & ""
                 row.clientcity = p.client.city & ""
             End If
-            row("Days") = txtDays.Text
             dsReports.dtWaiver.Rows.Add(row)
         Next
+    End Sub
+
+    ''' <summary>
+    ''' The demurrage days asked to be waived, in the report's days table.
+    ''' </summary>
+    Private Sub fillDays()
+        dsReports.dtDemurageDays.Clear()
+        Dim row As DataRow = dsReports.dtDemurageDays.NewRow
+        row("Days") = txtDays.Text
+        dsReports.dtDemurageDays.Rows.Add(row)
     End Sub
 
     Private Sub fillShipLine()
@@ -55,6 +64,7 @@ Public Class UIWaiver
             End If
             fillWaiver()
             fillShipLine()
+            fillDays()
             lblResults.Text = dsReports.dtWaiver.Rows.Count & " Package(s)"
             ReportViewer1.RefreshReport()
         Catch ex As Exception
@@ -96,6 +106,7 @@ Public Class UIWaiver
             ReportViewer1.LocalReport.ReportEmbeddedResource = "FreightUI.rptWaiver.rdlc"
             ReportViewer1.LocalReport.DataSources.Add(New Microsoft.Reporting.WinForms.ReportDataSource("dsReports_dtWaiver", dsReports.dtWaiver))
             ReportViewer1.LocalReport.DataSources.Add(New Microsoft.Reporting.WinForms.ReportDataSource("dsReports_dtWaiverShipLine", dsReports.dtWaiverShipLine))
+            ReportViewer1.LocalReport.DataSources.Add(New Microsoft.Reporting.WinForms.ReportDataSource("dsReports_dtDemurageDays", dsReports.dtDemurageDays))
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try

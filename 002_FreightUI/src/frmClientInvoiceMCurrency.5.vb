@@ -75,11 +75,12 @@ Partial Public Class frmClientInvoiceMCurrency
 
     Private Sub PortCallInvoice()
 
-        ' Only Shortages is copied from each checked port call. There is no Try here, so a failure
-        ' stops the remaining rows.
+        ' The package and its Shortages are copied from each checked port call. There is no Try
+        ' here, so a failure stops the remaining rows.
         For Each objpack As package In lvPortCallDischarge.CheckedObjects
             Dim localp As New package
             With localp
+                .packageid = objpack.packageid
                 .Shortages = objpack.Shortages
                 .editPortCallInvoice(InvoiceID)
             End With

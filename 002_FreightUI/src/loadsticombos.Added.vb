@@ -72,16 +72,17 @@ Partial Public Class loadsticombos
     End Sub
 
     ''' <summary>
-    ''' Timing items of a bank reconciliation: for "Add" the deposits in transit, otherwise the
-    ''' outstanding cheques.
+    ''' Timing items of a bank reconciliation, those that are added ("Add") listed first: deposits
+    ''' in transit are added, outstanding cheques are taken off ("Less"). The column is shared by
+    ''' all rows, so every item is offered in either mode.
     ''' </summary>
     Public Sub loadReconTimingItems(ByVal col As DataGridViewComboBoxColumn, ByVal adjustMode As String)
         Try
             col.Items.Clear()
-            If adjustMode = "Add" Then
-                col.Items.AddRange(New Object() {"Deposit in transit", "Bank error"})
+            If adjustMode = "Less" Then
+                col.Items.AddRange(New Object() {"Outstanding cheque", "Deposit in transit", "Bank error"})
             Else
-                col.Items.AddRange(New Object() {"Outstanding cheque", "Bank error"})
+                col.Items.AddRange(New Object() {"Deposit in transit", "Outstanding cheque", "Bank error"})
             End If
         Catch ex As Exception
 

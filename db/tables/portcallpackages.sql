@@ -10,6 +10,7 @@ CREATE TABLE portcallpackages (
   Shortages INT NOT NULL DEFAULT 0,
   DateDischarged DATETIME NULL,
   EstimateID INT NOT NULL DEFAULT 0,
+  InvoiceID INT NOT NULL DEFAULT 0,
   userid INT NOT NULL DEFAULT 0,
   PRIMARY KEY (PortCallID, packageid)
 );

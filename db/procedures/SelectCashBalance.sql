@@ -1,0 +1,9 @@
+DELIMITER //
+CREATE PROCEDURE SelectCashBalance(IN pCurrencyId INT)
+BEGIN
+  SELECT ai.accountItemId, ai.accountItemBalance cashbalance
+  FROM accountitems ai INNER JOIN accounts a ON a.accountid = ai.accountid
+  WHERE a.CurrencyID = pCurrencyId AND (a.subaccountType IN ('Cash', 'Bank') OR a.accountName LIKE '%Cash%') AND a.accountName NOT LIKE '%Petty%'
+  ORDER BY ai.accountItemId LIMIT 1;
+END //
+DELIMITER ;

@@ -1,0 +1,9 @@
+DELIMITER //
+CREATE PROCEDURE SelectCurrentAssetsAccount(IN pCurrencyId INT)
+BEGIN
+  SELECT ai.accountItemId, ai.accountItemName, ai.accountItemType, ai.accountItemBalance, a.accountid, a.accountName, a.accountType AccountType, a.accountBalance
+  FROM accountitems ai INNER JOIN accounts a ON a.accountid = ai.accountid
+  WHERE a.CurrencyID = pCurrencyId AND a.accountName = 'Current Assets'
+  ORDER BY a.accountName, ai.accountItemName;
+END //
+DELIMITER ;

@@ -1,0 +1,9 @@
+DELIMITER //
+CREATE PROCEDURE SelectFreightTransactionAccount()
+BEGIN
+  SELECT ai.accountItemId, ai.accountItemName, ai.accountItemType, ai.accountItemBalance, a.accountid, a.accountName, a.accountType AccountType, a.accountBalance
+  FROM accountitems ai INNER JOIN accounts a ON a.accountid = ai.accountid
+  WHERE (a.subaccountType = 'Freight' OR a.accountName LIKE '%Freight%')
+  ORDER BY a.accountName, ai.accountItemName;
+END //
+DELIMITER ;

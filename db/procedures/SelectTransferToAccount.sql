@@ -1,0 +1,9 @@
+DELIMITER //
+CREATE PROCEDURE SelectTransferToAccount(IN pCurrencyId INT)
+BEGIN
+  SELECT ai.accountItemId, ai.accountItemName, ai.accountItemType, ai.accountItemBalance, a.accountid, a.accountName, a.accountType AccountType, a.accountBalance
+  FROM accountitems ai INNER JOIN accounts a ON a.accountid = ai.accountid
+  WHERE a.CurrencyID = pCurrencyId AND a.accountType IN ('Assets', 'Liability')
+  ORDER BY a.accountName, ai.accountItemName;
+END //
+DELIMITER ;

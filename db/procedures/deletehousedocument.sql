@@ -1,0 +1,6 @@
+DELIMITER //
+CREATE PROCEDURE deletehousedocument(IN phousedocid INT)
+BEGIN
+  DELETE FROM documentshouse WHERE housedocid = phousedocid;
+END //
+DELIMITER ;

@@ -1,0 +1,7 @@
+DELIMITER //
+CREATE PROCEDURE editYardContainer(IN pyardContainerID INT, IN pDetails VARCHAR(255), IN pContainerStatus VARCHAR(50), IN pContainerID INT, IN pClientID INT)
+BEGIN
+  UPDATE yardcontainers SET Details = IFNULL(pDetails, ''), ClientID = pClientID WHERE yardContainerID = pyardContainerID;
+  UPDATE shipmentcontainers SET containerStatus = pContainerStatus WHERE shipmentcontainerid = pContainerID;
+END //
+DELIMITER ;

@@ -1,0 +1,9 @@
+DELIMITER //
+CREATE PROCEDURE selectAssetAccounts()
+BEGIN
+  SELECT ai.accountItemId, ai.accountItemName, ai.accountItemType, ai.accountItemBalance, a.accountid, a.accountName, a.accountType AccountType, a.accountBalance
+  FROM accountitems ai INNER JOIN accounts a ON a.accountid = ai.accountid
+  WHERE a.accountType = 'Assets'
+  ORDER BY a.accountName, ai.accountItemName;
+END //
+DELIMITER ;

@@ -1,0 +1,13 @@
+DELIMITER //
+CREATE PROCEDURE selectOceanmasterContainersestimate(IN pestimateid INT)
+BEGIN
+  SELECT om.ContainerNumber containernumber, pk.packagetype PackageType, pk.NoOfPkgs PackageQty, pk.description packageDescription, om.Volume volume,
+    om.masterStamp containerstamp, n.ContainerStatus containerstatus, om.SealNumber sealnumber, IFNULL(ct.containertypename, '') containertype, om.GrossWeight grossweight
+  FROM estimates e
+    INNER JOIN norrarix n ON n.norrarixid = e.houseid
+    INNER JOIN oceanmasters om ON om.oceanmasterid = n.oceanmasterid
+    LEFT JOIN packages pk ON pk.norrarixid = n.norrarixid
+    LEFT JOIN containertypes ct ON ct.containertypeid = om.ContainerTypeID
+  WHERE e.estimateid = pestimateid;
+END //
+DELIMITER ;

@@ -1,0 +1,18 @@
+DELIMITER //
+CREATE PROCEDURE selectYardContainersByClientID(IN pClientID INT)
+BEGIN
+  SELECT yc.yardContainerID, IFNULL(yc.ExpectedDateOut, CURDATE()) ActualDateOut, yc.containerid containerID, IFNULL(sc.containerNumber, '') ContainerNumber,
+    IFNULL(sc.containerStatus, '') Containerstatus, yc.logID, IFNULL(yc.ExpectedDateOut, CURDATE()) ExpectedDateOut, IFNULL(yc.DateIn, CURDATE()) DateIn, yc.YardID, IFNULL(y.yardname, '') YardName,
+    IFNULL(sa.shippingagentname, '') ShippingagentName, yc.ClientID, IFNULL(c.clientname, '') ClientName, yc.Details yardCompanyDetails,
+    yc.BookID LoadingBookingID, IFNULL(bc.clientname, '') BookedClient, IFNULL(b.BookingNumber, '') BookingNumber
+  FROM yardcontainers yc
+    LEFT JOIN shipmentcontainers sc ON sc.shipmentcontainerid = yc.containerid
+    LEFT JOIN companyyards y ON y.yardID = yc.YardID
+    LEFT JOIN shippingagents sa ON sa.shippingagentid = y.shippingagentID
+    LEFT JOIN clients c ON c.ClientId = yc.ClientID
+    LEFT JOIN bookings b ON b.bookingid = yc.BookID
+    LEFT JOIN clients bc ON bc.ClientId = b.clientid
+  WHERE yc.ClientID = pClientID
+  ORDER BY yc.ExpectedDateOut;
+END //
+DELIMITER ;

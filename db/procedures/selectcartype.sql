@@ -1,0 +1,6 @@
+DELIMITER //
+CREATE PROCEDURE selectcartype()
+BEGIN
+  SELECT cartypeid, name FROM cartypes ORDER BY name;
+END //
+DELIMITER ;

@@ -1,0 +1,6 @@
+DELIMITER $$
+CREATE PROCEDURE selectemployeeStaffTypes()
+BEGIN
+  SELECT employeeStaffTypeid, employeeStaffType FROM employeestafftypes ORDER BY employeeStaffType;
+END$$
+DELIMITER ;

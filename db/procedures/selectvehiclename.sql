@@ -1,0 +1,6 @@
+DELIMITER //
+CREATE PROCEDURE selectvehiclename()
+BEGIN
+  SELECT vehiclenameid, vehiclename FROM vehiclenames ORDER BY vehiclename;
+END //
+DELIMITER ;

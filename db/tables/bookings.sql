@@ -1,0 +1,22 @@
+CREATE TABLE bookings (
+  bookingid INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  logid INT NOT NULL DEFAULT 0,
+  NumberBooked INT NOT NULL DEFAULT 0,
+  NumberReceived INT NOT NULL DEFAULT 0,
+  BookingDate DATETIME NULL,
+  EndDate DATETIME NULL,
+  BookingNumber VARCHAR(100) NOT NULL DEFAULT '',
+  BookingCode VARCHAR(50) NULL,
+  shippinglineid INT NOT NULL DEFAULT 0,
+  vesselid INT NOT NULL DEFAULT 0,
+  clientid INT NOT NULL DEFAULT 0,
+  mainclientid INT NOT NULL DEFAULT 0,
+  BookingStatus VARCHAR(50) NOT NULL DEFAULT '',
+  BookingDetails VARCHAR(255) NULL,
+  destinationid INT NOT NULL DEFAULT 0,
+  BookingCutOffDate DATETIME NULL,
+  ETD DATETIME NULL,
+  GateOpenDate DATETIME NULL,
+  GateCloseDate DATETIME NULL,
+  PrintList TINYINT(1) NOT NULL DEFAULT 0
+);

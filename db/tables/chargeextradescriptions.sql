@@ -1,0 +1,4 @@
+CREATE TABLE chargeextradescriptions (
+  ExtraDescriptionID INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  ExtraDescription VARCHAR(255) NOT NULL
+);

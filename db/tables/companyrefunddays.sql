@@ -1,0 +1,5 @@
+CREATE TABLE companyrefunddays (
+  id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  NoOfDays INT NOT NULL DEFAULT 0
+);
+INSERT INTO companyrefunddays (NoOfDays) VALUES (0);

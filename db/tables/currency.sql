@@ -1,0 +1,4 @@
+CREATE TABLE currency (
+  currencyid INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  currencyname VARCHAR(50) NOT NULL DEFAULT ''
+);

@@ -1,0 +1,5 @@
+CREATE TABLE drivers (
+  driverid INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  drivername VARCHAR(150) NOT NULL,
+  licensenumber VARCHAR(50) NOT NULL DEFAULT ''
+);

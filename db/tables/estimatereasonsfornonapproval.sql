@@ -1,0 +1,4 @@
+CREATE TABLE estimatereasonsfornonapproval (
+  ID INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  Reason VARCHAR(255) NOT NULL
+);

@@ -1,0 +1,6 @@
+CREATE TABLE exportvehicles (
+  vehicleID INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  vehicleNumber VARCHAR(50) NOT NULL,
+  chasis VARCHAR(100) NOT NULL DEFAULT '',
+  vehiclenameID INT NOT NULL DEFAULT 0
+);

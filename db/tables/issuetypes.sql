@@ -1,0 +1,4 @@
+CREATE TABLE issuetypes (
+  issuetypeid INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  issuetype VARCHAR(100) NOT NULL
+);

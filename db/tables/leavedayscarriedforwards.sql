@@ -1,0 +1,6 @@
+CREATE TABLE leavedayscarriedforwards (
+  CarryForwardid INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  employeeId INT NOT NULL DEFAULT 0,
+  EndDate DATE NOT NULL,
+  Days DECIMAL(8,2) NOT NULL DEFAULT 0
+);

@@ -1,0 +1,5 @@
+CREATE TABLE log_activities (
+  activityid INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  activity VARCHAR(255) NOT NULL,
+  activitytype VARCHAR(100) NOT NULL DEFAULT ''
+);

@@ -1,0 +1,8 @@
+CREATE TABLE memotypes (
+  memotypeid INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  memotype VARCHAR(150) NOT NULL,
+  MemoText TEXT NULL,
+  MemoText1 TEXT NULL,
+  DeptID INT NOT NULL DEFAULT 0,
+  RequestApproval TINYINT(1) NOT NULL DEFAULT 0
+);

@@ -1,0 +1,4 @@
+CREATE TABLE orderTypes (
+  orderTypeid INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  orderTypename VARCHAR(100) NOT NULL
+);

@@ -1,0 +1,4 @@
+CREATE TABLE otherincometypes (
+  incomeTypeID INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  incomeType VARCHAR(100) NOT NULL
+);

@@ -1,0 +1,15 @@
+CREATE TABLE payroll_loanpayments (
+  loanpaymentid INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  LoanID INT NOT NULL DEFAULT 0,
+  employeeid INT NOT NULL DEFAULT 0,
+  amountpaid DECIMAL(16,2) NOT NULL DEFAULT 0,
+  Chequenumber VARCHAR(50) NOT NULL DEFAULT '',
+  paymentmode VARCHAR(50) NOT NULL DEFAULT '',
+  userid INT NOT NULL DEFAULT 0,
+  datepaid DATE NULL,
+  bankid INT NOT NULL DEFAULT 0,
+  DrAccountID INT NOT NULL DEFAULT 0,
+  DrAccountItemID INT NOT NULL DEFAULT 0,
+  DrAccountType VARCHAR(50) NOT NULL DEFAULT '',
+  AccountName VARCHAR(150) NOT NULL DEFAULT ''
+);

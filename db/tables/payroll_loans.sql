@@ -1,0 +1,11 @@
+CREATE TABLE payroll_loans (
+  loanid INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  employeeid INT NOT NULL DEFAULT 0,
+  loanamount DECIMAL(16,2) NOT NULL DEFAULT 0,
+  loanpaid DECIMAL(16,2) NOT NULL DEFAULT 0,
+  loandate DATE NULL,
+  datepaid DATE NULL,
+  user INT NOT NULL DEFAULT 0,
+  notes VARCHAR(500) NOT NULL DEFAULT '',
+  paymode VARCHAR(50) NOT NULL DEFAULT ''
+);

@@ -1,0 +1,6 @@
+CREATE TABLE payrolllocations (
+  locationid INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  locationname VARCHAR(100) NOT NULL,
+  OutStation TINYINT(1) NOT NULL DEFAULT 0,
+  Store TINYINT(1) NOT NULL DEFAULT 0
+);

@@ -1,0 +1,5 @@
+CREATE TABLE payrollsignatories (
+  SignatoryDate DATE NOT NULL PRIMARY KEY,
+  EmployeeID1 INT NOT NULL DEFAULT 0,
+  EmployeeID2 INT NOT NULL DEFAULT 0
+);

@@ -1,0 +1,16 @@
+CREATE TABLE pettycash (
+  pettycashid INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  pettycashday DATE NOT NULL,
+  paymode VARCHAR(50) NOT NULL DEFAULT '',
+  pettycashamount DECIMAL(16,2) NOT NULL DEFAULT 0,
+  chequenumber VARCHAR(50) NOT NULL DEFAULT '',
+  account VARCHAR(100) NOT NULL DEFAULT '',
+  clientid INT NOT NULL DEFAULT 0,
+  houseBL VARCHAR(100) NOT NULL DEFAULT '',
+  userid INT NOT NULL DEFAULT 0,
+  balanceBF DECIMAL(16,2) NOT NULL DEFAULT 0,
+  bankid INT NOT NULL DEFAULT 0,
+  employeeid INT NOT NULL DEFAULT 0,
+  CurrencyId INT NOT NULL DEFAULT 0,
+  endcredit DECIMAL(16,2) NULL
+);

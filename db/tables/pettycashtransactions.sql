@@ -1,0 +1,13 @@
+CREATE TABLE pettycashtransactions (
+  transactionid INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  descriptionid INT NOT NULL DEFAULT 0,
+  expenseamount DECIMAL(16,2) NOT NULL DEFAULT 0,
+  expenseuserid INT NOT NULL DEFAULT 0,
+  expensedate DATETIME NOT NULL DEFAULT CURRENT_TIMESTAMP,
+  recipientid INT NOT NULL DEFAULT 0,
+  oceanmasterid INT NOT NULL DEFAULT 0,
+  customerid INT NOT NULL DEFAULT 0,
+  transtype VARCHAR(50) NOT NULL DEFAULT '',
+  account VARCHAR(100) NOT NULL DEFAULT '',
+  CurrencyId INT NOT NULL DEFAULT 0
+);

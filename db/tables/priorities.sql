@@ -1,0 +1,4 @@
+CREATE TABLE priorities (
+  priorityid INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  priorityname VARCHAR(100) NOT NULL
+);

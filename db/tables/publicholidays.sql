@@ -1,0 +1,6 @@
+CREATE TABLE publicholidays (
+  HolidayID INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  HolidayName VARCHAR(150) NOT NULL,
+  HolidayDay INT NOT NULL DEFAULT 1,
+  HolidayMonth INT NOT NULL DEFAULT 1
+);

@@ -1,0 +1,17 @@
+CREATE TABLE shipmentcontainers (
+  shipmentcontainerid INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  oceanmasterid INT NOT NULL DEFAULT 0,
+  LogID INT NOT NULL DEFAULT 0,
+  BookingID INT NOT NULL DEFAULT 0,
+  volume DECIMAL(14,3) NOT NULL DEFAULT 0,
+  containerNumber VARCHAR(50) NOT NULL DEFAULT '',
+  packageN INT NOT NULL DEFAULT 0,
+  grossWeight DECIMAL(14,3) NOT NULL DEFAULT 0,
+  containertype VARCHAR(50) NOT NULL DEFAULT '',
+  sealNumber VARCHAR(100) NOT NULL DEFAULT '',
+  containerStatus VARCHAR(50) NOT NULL DEFAULT '',
+  PackageType VARCHAR(100) NOT NULL DEFAULT '',
+  Description VARCHAR(255) NOT NULL DEFAULT '',
+  NoOfPkgs INT NOT NULL DEFAULT 0,
+  ContainerPermit TINYINT(1) NOT NULL DEFAULT 0
+);

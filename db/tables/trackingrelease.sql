@@ -1,0 +1,22 @@
+CREATE TABLE trackingrelease (
+  norrarixid INT NOT NULL PRIMARY KEY,
+  delivered TINYINT(1) NOT NULL DEFAULT 0,
+  releasedate DATETIME NULL,
+  datedelivered DATETIME NULL,
+  Preventive TINYINT(1) NOT NULL DEFAULT 0,
+  PreventiveDate DATETIME NULL,
+  PreventiveRemarks VARCHAR(255) NOT NULL DEFAULT '',
+  GatedOut TINYINT(1) NOT NULL DEFAULT 0,
+  Gatedoutdate DATETIME NULL,
+  CompanyDelivery TINYINT(1) NOT NULL DEFAULT 0,
+  ReadyForBilling TINYINT(1) NOT NULL DEFAULT 0,
+  Billed TINYINT(1) NOT NULL DEFAULT 0,
+  ReceivedBy VARCHAR(150) NOT NULL DEFAULT '',
+  Waybill VARCHAR(100) NOT NULL DEFAULT '',
+  DeliveryRemarks VARCHAR(255) NOT NULL DEFAULT '',
+  Warehouse VARCHAR(100) NOT NULL DEFAULT '',
+  GatedOutRemarks VARCHAR(255) NOT NULL DEFAULT '',
+  PlaceOfDelivery VARCHAR(150) NOT NULL DEFAULT '',
+  DateUpdated DATETIME NULL,
+  UserID INT NOT NULL DEFAULT 0
+);

@@ -1,0 +1,16 @@
+CREATE TABLE trackingrelexam (
+  norrarixid INT NOT NULL PRIMARY KEY,
+  ShippinglineReleaseDate DATETIME NULL,
+  TerminalReleaseDate DATETIME NULL,
+  ExamStartdate DATETIME NULL,
+  ExamEnddate DATETIME NULL,
+  RelNotes VARCHAR(500) NOT NULL DEFAULT '',
+  ShipRel TINYINT(1) NOT NULL DEFAULT 0,
+  TermRel TINYINT(1) NOT NULL DEFAULT 0,
+  ExamStart TINYINT(1) NOT NULL DEFAULT 0,
+  ExamEnd TINYINT(1) NOT NULL DEFAULT 0,
+  MDAInspection TINYINT(1) NOT NULL DEFAULT 0,
+  DateMDAInspection DATETIME NULL,
+  DateUpdated DATETIME NULL,
+  UserID INT NOT NULL DEFAULT 0
+);

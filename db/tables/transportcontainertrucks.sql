@@ -1,0 +1,8 @@
+CREATE TABLE transportcontainertrucks (
+  TruckContID INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  norrarixid INT NOT NULL,
+  ContainerID INT NOT NULL,
+  TruckID INT NOT NULL DEFAULT 0,
+  RegistrationNo VARCHAR(50) NOT NULL DEFAULT '',
+  InsideTruck TINYINT(1) NOT NULL DEFAULT 0
+);

@@ -1,0 +1,4 @@
+CREATE TABLE warehousenumbers (
+  warehousenumberid INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  warehousenumber VARCHAR(50) NOT NULL
+);

@@ -1,0 +1,4 @@
+CREATE TABLE watermark (
+  watermarkid INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  watermark LONGBLOB NULL
+);

@@ -1,0 +1,2 @@
+CREATE VIEW acc_accounts AS
+SELECT * FROM accounts;

@@ -1,0 +1,3 @@
+CREATE VIEW norrarixs AS
+SELECT n.*, n.clientid consignee
+FROM norrarix n;
