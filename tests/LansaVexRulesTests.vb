@@ -65,6 +65,10 @@ Public Class LansaVexRulesTests
         h.ShipLine.DateDemurragePaid = #1/10/2026#
         Assert.Equal(11, h.DaysInDemurrage)
         Assert.Equal(6, h.FirstDaysInDemurrage)
+
+        h.DateCleared = Nothing
+        Assert.Equal(CInt(DateDiff(DateInterval.Day, #1/1/2026#, Today)), h.DaysInPort)
+        Assert.Equal(CInt(DateDiff(DateInterval.Day, #1/10/2026#, Today)), h.DaysInDemurrage)
     End Sub
 
     <Fact>

@@ -502,4 +502,28 @@ Public Class SetupFormTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub FrmFreight_SavesTheFreightOfAHouseAndListsIt()
+        TestDatabase.Use()
+        Dim bl As String = Unique("MEDU")
+        Dim symbol As String = Unique("U")
+        TestData.Currency(symbol)
+        Dim client As Integer = TestData.Insert("INSERT INTO clients (clientname) VALUES (@p0)", Unique("NESTLE"))
+        Dim master As Integer = TestData.Insert("INSERT INTO oceanmasters (BillOfLading, ETA) VALUES (@p0, '2026-12-01')", bl)
+        TestData.Insert("INSERT INTO norrarix (oceanmasterid, clientid, HouseBillOfLading) VALUES (@p0, @p1, @p2)", master, client, bl & "-1")
+        Using f As New FreightUI.frmFreight
+            Quietly(Sub() f.Show())
+            Ctl(Of Control)(f, "txtSearcher").Text = bl
+            Quietly(Sub() Click(f, "btnLoadAll"))
+            Click(f, "btnAdd")
+            PickItem(f, "cboHouse", bl & "-1")
+            PickItem(f, "cboCurrency", symbol)
+            Ctl(Of Control)(f, "txtFreight").Text = "1800"
+            Quietly(Sub() Click(f, "btnAdd"))
+            Assert.Equal("Save Successful", Ctl(Of Label)(f, "lblSaveResults").Text)
+            Dim row As ListViewItem = Assert.Single(Ctl(Of ListView)(f, "lvResults").Items.Cast(Of ListViewItem)())
+            Assert.Equal({bl, "1800", symbol}, {row.Text, CDec(row.SubItems(2).Text).ToString("0"), row.SubItems(3).Text})
+        End Using
+    End Sub
+
 End Class

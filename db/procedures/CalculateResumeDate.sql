@@ -1,0 +1,10 @@
+DELIMITER $$
+CREATE PROCEDURE CalculateResumeDate(IN pEndDate DATE)
+BEGIN
+  DECLARE d DATE DEFAULT pEndDate + INTERVAL 1 DAY;
+  WHILE DAYOFWEEK(d) IN (1, 7) OR EXISTS (SELECT 1 FROM publicholidays WHERE HolidayMonth = MONTH(d) AND HolidayDay = DAY(d)) DO
+    SET d = d + INTERVAL 1 DAY;
+  END WHILE;
+  SELECT d ResumeDate;
+END$$
+DELIMITER ;

@@ -1,0 +1,7 @@
+DELIMITER //
+CREATE PROCEDURE addHousedocumenttype(IN pname VARCHAR(150))
+BEGIN
+  INSERT INTO housedocumenttypes (documentname) VALUES (pname);
+END
+ //
+DELIMITER ;

@@ -1,0 +1,7 @@
+DELIMITER //
+CREATE PROCEDURE addevent(IN pname VARCHAR(150))
+BEGIN
+  INSERT INTO events (eventname) VALUES (pname);
+END
+ //
+DELIMITER ;

@@ -1,0 +1,7 @@
+DELIMITER //
+CREATE PROCEDURE additemcategory(IN pname VARCHAR(100))
+BEGIN
+  INSERT INTO itemcategories (itemcategoryname) VALUES (pname);
+END
+ //
+DELIMITER ;

@@ -1,0 +1,7 @@
+DELIMITER //
+CREATE PROCEDURE addpackageCategory(IN ppackageCategoryname VARCHAR(100))
+BEGIN
+  INSERT INTO packagecategories (packageCategoryname) VALUES (ppackageCategoryname);
+END
+ //
+DELIMITER ;

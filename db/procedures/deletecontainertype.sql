@@ -1,0 +1,6 @@
+DELIMITER //
+CREATE PROCEDURE deletecontainertype(IN pcontainertypeid INT)
+BEGIN
+  DELETE FROM containertypes WHERE containertypeid = pcontainertypeid;
+END //
+DELIMITER ;

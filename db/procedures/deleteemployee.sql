@@ -1,0 +1,6 @@
+DELIMITER $$
+CREATE PROCEDURE deleteemployee(IN pemployeeid INT)
+BEGIN
+  DELETE FROM employees WHERE employeeid = pemployeeid;
+END$$
+DELIMITER ;

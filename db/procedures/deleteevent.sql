@@ -1,0 +1,7 @@
+DELIMITER //
+CREATE PROCEDURE deleteevent(IN peventid INT)
+BEGIN
+  DELETE FROM events WHERE EventId = peventid;
+END
+ //
+DELIMITER ;

@@ -1,0 +1,7 @@
+DELIMITER //
+CREATE PROCEDURE deleteitemcategory(IN pitemcategoryid INT)
+BEGIN
+  DELETE FROM itemcategories WHERE itemcategoryid = pitemcategoryid;
+END
+ //
+DELIMITER ;

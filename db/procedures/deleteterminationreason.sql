@@ -1,0 +1,7 @@
+DELIMITER //
+CREATE PROCEDURE deleteterminationreason(IN pterminationreasonid INT)
+BEGIN
+  DELETE FROM employeeterminationreasons WHERE reasonid = pterminationreasonid;
+END
+ //
+DELIMITER ;

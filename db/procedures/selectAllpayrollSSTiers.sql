@@ -1,0 +1,6 @@
+DELIMITER //
+CREATE PROCEDURE selectAllpayrollSSTiers()
+BEGIN
+  SELECT tierID, tierName, contributionID, tierPercent, accountID, accountItemID, Tier FROM payrollsstierss ORDER BY Tier, tierName;
+END //
+DELIMITER ;

@@ -1,0 +1,5 @@
+CREATE TABLE leavetypeanddays (
+  ExcuseType VARCHAR(50) NOT NULL PRIMARY KEY,
+  LimitDays INT NOT NULL DEFAULT 0,
+  LimitDaysSnr INT NOT NULL DEFAULT 0
+);

@@ -1,0 +1,5 @@
+CREATE TABLE products (
+  productid INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  productname VARCHAR(150) NOT NULL,
+  productcode VARCHAR(50) NOT NULL DEFAULT ''
+);
