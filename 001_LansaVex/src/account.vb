@@ -1295,10 +1295,13 @@ Public Class account
                     Next
                     rdr = .ExecuteReader()
                     Dim slist As New ArrayList
+                    ' Lists whose procedure also returns the account's currency carry it, as the payment screens read it.
+                    Dim hasCur As Boolean = False : For i As Integer = 0 To rdr.FieldCount - 1 : If rdr.GetName(i) = "CurrencyId" Then hasCur = True
+                    Next
                     While rdr.Read()
                         slist.Add(New accountItem(rdr.Item("accountItemId"), rdr.Item("accountItemName"), rdr.Item("accountItemType"),
                                                   rdr.Item("accountItemBalance"), New account(rdr.Item("accountid"), rdr.Item("accountName"), rdr.Item("AccountType"),
-                                                                                              rdr.Item("accountBalance"))))
+                                                                                              rdr.Item("accountBalance"), Nothing, If(hasCur, New freightcurrency(CInt(rdr.Item("CurrencyId")), "", CDec(rdr.Item("exchangerate")), CStr(rdr.Item("currencysymbol"))), Nothing))))
                     End While
                     rdr.Close()
                     Return slist

@@ -116,6 +116,7 @@ Public Class AddItems
             item.itemcategory = CStr(cboCategories.Text)
             item.package = pkg
             item.Quantity = CInt(nudQuantity.Value)
+            item.name = cboItems.Text.ToUpper
             Dim itemar As New ArrayList()
             If item.additem() = True Then
                 lblSaveResults.Text = "Save Successful"

@@ -226,6 +226,7 @@ Partial Public Class AddPackage
             cboWarehouse.Text = i.SubItems(14).Text
             NorraRixId = CInt(i.SubItems(15).Text)
             txtConsignee.Text = i.SubItems(16).Text
+            clientid = CType(i.Tag, package).client.clientid
             txtNoOfLocations.Text = i.SubItems(17).Text
             txtPackagesLeft.Text = i.SubItems(18).Text
             txtValue.Text = i.SubItems(20).Text

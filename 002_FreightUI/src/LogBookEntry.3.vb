@@ -112,7 +112,7 @@ Partial Public Class LogBookEntry
             ' reordering a column in either loader shifts every index below.
             Dim mLog As ListViewItem = lvResults.SelectedItems(0)
             Cboactivity.Text = mLog.SubItems(17).Text
-            dtplogdate.Text = mLog.SubItems(2).Text
+            dtplogdate.Value = CDate(mLog.SubItems(2).Text)
             CboOrigin.Text = mLog.SubItems(15).Text
             Cbodestination.Text = mLog.SubItems(4).Text
             txtBilloflading.Text = mLog.SubItems(1).Text

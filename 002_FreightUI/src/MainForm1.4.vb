@@ -483,9 +483,9 @@ Partial Public Class MainForm1
     End Sub
 
     ''' <summary>
-    ''' Shared by krbtnInfo and krbtnJobIssues, so both buttons always open the same screen.
+    ''' Shared by krbtnInfo and krbtnJobInfo, so both buttons always open the same screen.
     ''' </summary>
-    Private Sub krbtnInfo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles krbtnInfo.Click, krbtnJobIssues.Click
+    Private Sub krbtnInfo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles krbtnInfo.Click, krbtnJobInfo.Click
         showForm(New UIResourceCenter)
     End Sub
 

@@ -212,7 +212,7 @@ Partial Public Class MainForm1
         o.ShowDialog()
     End Sub
 
-    Private Sub krbtnSaleList_Click(sender As Object, e As EventArgs) Handles krbtnTransportSalesList.Click
+    Private Sub krbtnSaleList_Click(sender As Object, e As EventArgs) Handles krbtnTransportSalesList.Click, krbtnSaleList1.Click
         showForm(New UISaleList())
     End Sub
 

@@ -256,6 +256,7 @@ Partial Public Class UIShipmentMonitoring
     Private Sub updateinfo()
         Try
             Dim ohi As New norrarix(NorrarixID_IDF)
+            ohi.consignee = New client(_clientID) With {.email = _clientEmail}
             Dim idf As New trackingidf(txtIDF.Text.ToUpper, txtInvoiceNo.Text.ToUpper, ohi, dtpIDFReceived.Value.Date)
             With idf
                 .myitem = ohi
@@ -408,6 +409,8 @@ Partial Public Class UIShipmentMonitoring
                 .examStartDate = dtpExamStartDate1.Value
                 .examEndDate = dtpExamEndDate1.Value
                 .relNotes = (cboExamStatus.Text & " " & txtExaminationRemarks.Text).Trim.ToUpper
+                .User = New User(myuserid)
+                .Employee = New employee(examEmployeeID)
             End With
             Dim saved As Boolean
             If lvRel.Items.Count = 0 Then
@@ -455,6 +458,7 @@ Partial Public Class UIShipmentMonitoring
                 .BOEStatus = cboBOEStatus.Text
                 .BOEDateUpdated = dtpBOEDateUpdated.Value.Date
                 .User = New User(myuserid)
+                .DutyPaidBy = New employee(dutyEmployeeID)
             End With
             lblBOESaveResults.Text = IIf(boe.edittrackingboe, "Update successful", "Not updated")
             loadShipmentBOE()
@@ -507,6 +511,7 @@ Partial Public Class UIShipmentMonitoring
                     .postentryDate = Now.Date
                     .NorraRix = New norrarix(norrarixID_BOE)
                     .userdetail = New User(myuserid)
+                    .Employee = New employee(dutyEmployeeID)
                     If .postentryid = 0 Then .addpostentry() Else .editpostentry()
                 End With
             Next

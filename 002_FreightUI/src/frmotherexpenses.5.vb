@@ -607,7 +607,7 @@ Partial Public Class frmotherexpenses
     ''' </summary>
     Private Sub fill_Listview()
         Try
-            Dim pct As New pettycashtransaction
+            Dim pct As New pettycashtransaction With {.Currency = New freightcurrency(CurrencyId)}
             Dim allexpenses As ArrayList = pct.selectexpenseList(dtpDate.Value.Date, dtpDate.Value.Date)
             If allexpenses Is Nothing Then allexpenses = New ArrayList
             totalexpenses = 0

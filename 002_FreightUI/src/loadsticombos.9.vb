@@ -419,11 +419,11 @@ Partial Public Class loadsticombos
     End Sub
 
     Public Sub loadFixedAccount(ByVal cbo As Stimulsoft.Controls.StiComboBox, ByVal curId As Integer)
-        fillAccountItems(cbo, New account().SelectFixedAssetAccount())
+        fillAccountItems(cbo, New account With {.Currency = New freightcurrency(curId)}.SelectFixedAssetAccount())
     End Sub
 
     Public Sub loadFixedAssetDepreciationAccount(ByVal cbo As Stimulsoft.Controls.StiComboBox, ByVal curId As Integer)
-        fillAccountItems(cbo, New account().SelectFixedAssetDepreciationAccount())
+        fillAccountItems(cbo, New account With {.Currency = New freightcurrency(curId)}.SelectFixedAssetDepreciationAccount())
     End Sub
 
     Public Sub loadIncomeExpensesAccount(ByVal cbo As Stimulsoft.Controls.StiComboBox, ByVal curId As Integer)
@@ -431,7 +431,7 @@ Partial Public Class loadsticombos
     End Sub
 
     Public Sub loadEquityCurrentAssetsAccount(ByVal cbo As Stimulsoft.Controls.StiComboBox, ByVal curId As Integer)
-        fillAccountItems(cbo, New account().SelectEquityCurrentAssetsAccount())
+        fillAccountItems(cbo, New account With {.Currency = New freightcurrency(curId)}.SelectEquityCurrentAssetsAccount())
     End Sub
 
     Public Sub loadIncomeAccount(ByVal cbo As Stimulsoft.Controls.StiComboBox)
@@ -542,7 +542,7 @@ Partial Public Class loadsticombos
     End Sub
 
     Public Sub loadAccountsPayable(ByVal cbo As Stimulsoft.Controls.StiComboBox, ByVal curId As Integer)
-        fillAccountItems(cbo, New account().SelectAccountsPayableAccount())
+        fillAccountItems(cbo, New account With {.Currency = New freightcurrency(curId)}.SelectAccountsPayableAccount())
     End Sub
 #End Region
 

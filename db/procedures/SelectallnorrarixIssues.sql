@@ -1,4 +1,5 @@
 DELIMITER //
+-- The issues of house pnorrarixID; 0 (all reports) gives every issue.
 CREATE PROCEDURE SelectallnorrarixIssues(IN pnorrarixID INT)
 BEGIN
   SELECT i.Issueid, i.IssueDetail, i.IssueDate Issuedate, i.UserID Userid, IFNULL(u.fullname, '') fullname,
@@ -15,7 +16,7 @@ BEGIN
     LEFT JOIN oceanmasters om ON om.oceanmasterid = n.oceanmasterid
     LEFT JOIN clients c ON c.ClientId = n.clientid
     LEFT JOIN priorities p ON p.priorityid = i.PriorityID
-  WHERE i.norrarixID = pnorrarixID
+  WHERE pnorrarixID = 0 OR i.norrarixID = pnorrarixID
   ORDER BY i.IssueDate DESC;
 END //
 DELIMITER ;

@@ -1,11 +1,18 @@
-DELIMITER //
+DELIMITER $$
 CREATE PROCEDURE selectEmployeesAndQualification()
 BEGIN
-  SELECT e.*, e.status EmployeeStatus, IFNULL(d.deptname, '') deptname, IFNULL(l.locationname, '') locationname, IFNULL(st.employeeStaffType, '') employeeStaffType,
-    IFNULL(pg.PayGrade, '') paygrade, IFNULL(pg.paygradesalary, 0) paygradesalary, IFNULL(s.basicsalary, 0) basicsalary, s.ssfno, s.accountno,
-    s.bankid empbankid, IFNULL(b.empbankname, '') empbankname, IFNULL(b.BankCode, 0) BankCode, s.branchid empbankbranchid, IFNULL(br.branchname, '') branchname,
-    s.incometax, s.active, s.bankpay, s.TierNo, s.PayrollComments, IFNULL(tr.terminationreason, '') terminationreason,
-    IFNULL(pc.positionclassificationname, '') positionclassificationName
+  SELECT IFNULL(q.Institution, '') Institution, IFNULL(q.QualificationPIN, '') QualificationPIN, IFNULL(q.Qualification, '') Qualification, q.QualificationDate,
+    IFNULL(a.Examtitle, '') ExamTitle, e.employeeId, e.employeename, e.employeeaddress, e.employeecity, e.employeeemail, e.employeephone, e.employeetitle,
+    e.deptid, IFNULL(d.deptname, '') deptname, IFNULL(d.DeptHeadID, 0) DeptHeadID, IFNULL(l.locationname, '') locationname,
+    e.TIN, e.employeeLastname, e.employeeMiddleName, e.NextOfKin, e.NextOfKinPhone, e.StaffNo, e.status EmployeeStatus,
+    e.MaritalStatus, e.Gender, IFNULL(e.employeeDOB, DATE '0001-01-01') employeeDOB, IFNULL(e.employeeDOE, DATE '0001-01-01') employeeDOE,
+    e.Picture, e.StaffTypeID, IFNULL(st.employeeStaffType, '') employeeStaffType, e.paygradeid, IFNULL(pg.PayGrade, '') PayGrade,
+    s.ssfno, s.accountno, s.bankid empbankid, IFNULL(b.empbankname, '') empbankname, s.branchid empbankbranchid, IFNULL(br.branchname, '') branchname,
+    IFNULL(e.TerminationDate, DATE '0001-01-01') TerminationDate, e.TerminationReasonID, IFNULL(tr.terminationreason, '') terminationreason,
+    e.ClassificationID, IFNULL(pc.positionclassificationname, '') positionclassificationName, e.Certificate,
+    IFNULL(e.DateOf1stAppoint, DATE '0001-01-01') DateOf1stAppoint, e.PositionOn1stAppointment,
+    IFNULL(e.DateOfCurrentAppointment, DATE '0001-01-01') DateOfCurrentAppointment, e.signature, e.Phone1, e.Hometown, e.MaidenName,
+    e.NonResident, e.SecondaryJob, e.IDNo, e.IDType, e.SSNO, e.ResidentialAddress, e.DigitalAddress
   FROM employees e
     LEFT JOIN payrolldepts d ON d.deptid = e.deptid
     LEFT JOIN payrolllocations l ON l.locationid = e.locationid
@@ -16,6 +23,9 @@ BEGIN
     LEFT JOIN payrollempbankbranches br ON br.empbankbranchid = s.branchid
     LEFT JOIN employeeterminationreasons tr ON tr.reasonid = e.TerminationReasonID
     LEFT JOIN employeepositionclassifications pc ON pc.positionclassificationid = e.ClassificationID
-  ORDER BY e.employeename;
-END //
+    LEFT JOIN employeeprofessions q ON q.employeeid = e.employeeid
+    LEFT JOIN employeeacademics a ON a.AcademicEmployeeID = e.employeeid
+  WHERE e.status = 'ACTIVE'
+  ORDER BY e.employeename, e.employeelastname;
+END$$
 DELIMITER ;

@@ -3,7 +3,7 @@ CREATE PROCEDURE selectInvoicesbyInterval(IN pdate1 DATE, IN pdate2 DATE)
 BEGIN
   SELECT ci.clientinvoiceid invoiceid, ci.invoicenumber, ci.invoicedate, ci.invoicenotes notes,
     IF(ci.totalamountpaid >= ci.invoiceamount - ci.discountamount, 'PAID', 'UNPAID') invoicestatus, ci.invoiceamount, ci.totalamountpaid,
-    ci.invoiceamount - ci.discountamount - ci.totalamountpaid amountdue, IF(ci.supplementary = 0, NULL, ci.supplementary) supplementary,
+    ci.invoiceamount - ci.discountamount - ci.totalamountpaid amountdue, ci.supplementary,
     ci.clientid, IFNULL(c.clientname, '') clientname, ci.houseid norrarixid, IFNULL(n.HouseBillOfLading, '') housebilloflading,
     IFNULL(om.BillOfLading, '') billoflading, IFNULL(om.ContainerNumber, '') containernumber, IFNULL(n.ContainerStatus, '') ContainerStatus,
     ci.userid UserID, 0 WithholdingTax, ci.freightcurrencyid CurrencyId, IFNULL(fc.currencysymbol, '') CurrencySymbol, ci.discountamount DiscountAmount,

@@ -14,5 +14,10 @@ CREATE TABLE payrollpayments (
   totalpaid DECIMAL(16,2) NOT NULL DEFAULT 0,
   DaysAbsent INT NOT NULL DEFAULT 0,
   userid INT NOT NULL DEFAULT 0,
-  Closed TINYINT(1) NOT NULL DEFAULT 0
+  Closed TINYINT(1) NOT NULL DEFAULT 0,
+  basicsalary DECIMAL(16,2) NOT NULL DEFAULT 0,
+  totalallowance DECIMAL(16,2) NOT NULL DEFAULT 0,
+  totalallowanceTax DECIMAL(16,2) NOT NULL DEFAULT 0,
+  totalcontribution DECIMAL(16,2) NOT NULL DEFAULT 0,
+  employerssf DECIMAL(16,2) NOT NULL DEFAULT 0
 );

@@ -1,0 +1,6 @@
+DELIMITER $$
+CREATE PROCEDURE DeleteEmployeePositionTracking(IN pPositionTrackId INT)
+BEGIN
+  DELETE FROM employeepositiontracking WHERE PositionTrackId = pPositionTrackId;
+END$$
+DELIMITER ;

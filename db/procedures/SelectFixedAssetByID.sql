@@ -1,0 +1,6 @@
+DELIMITER //
+CREATE PROCEDURE SelectFixedAssetByID(IN pAssetID INT)
+BEGIN
+  SELECT * FROM vwfixedassets WHERE assetID = pAssetID;
+END //
+DELIMITER ;

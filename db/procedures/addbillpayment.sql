@@ -1,0 +1,10 @@
+DELIMITER //
+CREATE PROCEDURE addbillpayment(IN pbillamountpaid DECIMAL(16,2), IN pbillid INT, IN pChequeNo VARCHAR(50), IN puserid INT, IN pbankid INT, IN pDatePaid DATETIME,
+  IN pCrAccountID INT, IN pCrAccountItemID INT, IN pCrAccountType VARCHAR(50), IN pCrAccountName VARCHAR(200), IN pCurrencyId INT, IN pExchangeRate DECIMAL(16,6))
+BEGIN
+  INSERT INTO billpayments (billid, amountpaid, ChequeNo, bankid, DatePaid, CrAccountID, CrAccountItemID, CrAccountType, CrAccountName, CurrencyId, ExchangeRate, userid)
+  VALUES (pbillid, pbillamountpaid, IFNULL(pChequeNo, ''), IFNULL(pbankid, 0), pDatePaid, IFNULL(pCrAccountID, 0), IFNULL(pCrAccountItemID, 0), IFNULL(pCrAccountType, ''),
+    IFNULL(pCrAccountName, ''), IFNULL(pCurrencyId, 0), IFNULL(pExchangeRate, 1), puserid);
+  UPDATE bills SET billtotalpaid = billtotalpaid + pbillamountpaid WHERE billid = pbillid;
+END //
+DELIMITER ;

@@ -1,0 +1,7 @@
+DELIMITER //
+CREATE PROCEDURE deleteclientcontactperson(IN pcontactpersonid INT)
+BEGIN
+  DELETE FROM clientcontactpersons WHERE contactpersonid = pcontactpersonid;
+END
+ //
+DELIMITER ;

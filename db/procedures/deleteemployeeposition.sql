@@ -1,0 +1,6 @@
+DELIMITER $$
+CREATE PROCEDURE deleteemployeeposition(IN pemployeepositionid INT)
+BEGIN
+  DELETE FROM employeepositions WHERE employeepositionid = pemployeepositionid;
+END$$
+DELIMITER ;

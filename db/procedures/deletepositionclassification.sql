@@ -1,0 +1,7 @@
+DELIMITER //
+CREATE PROCEDURE deletepositionclassification(IN ppositionclassificationid INT)
+BEGIN
+  DELETE FROM employeepositionclassifications WHERE positionclassificationid = ppositionclassificationid;
+END
+ //
+DELIMITER ;

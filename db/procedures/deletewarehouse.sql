@@ -1,0 +1,6 @@
+DELIMITER //
+CREATE PROCEDURE deletewarehouse(IN pwarehouseid INT)
+BEGIN
+  DELETE FROM warehouses WHERE warehouseid = pwarehouseid;
+END //
+DELIMITER ;

@@ -1,0 +1,8 @@
+DELIMITER //
+CREATE PROCEDURE selectConsoGroupage(IN pdatefrom DATETIME, IN pdateto DATETIME)
+BEGIN
+  SELECT * FROM vwpackagemonitoring
+  WHERE JobType = 'CONSOLIDATION' AND ETA BETWEEN DATE(pdatefrom) AND DATE(pdateto)
+  ORDER BY ETA, HouseBillOfLading;
+END //
+DELIMITER ;

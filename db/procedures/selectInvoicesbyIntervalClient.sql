@@ -1,0 +1,19 @@
+DELIMITER //
+CREATE PROCEDURE selectInvoicesbyIntervalClient(IN pdate1 DATE, IN pdate2 DATE, IN pClientID INT)
+BEGIN
+  SELECT ci.clientinvoiceid invoiceid, ci.invoicenumber, ci.invoicedate, ci.invoicenotes notes,
+    IF(ci.totalamountpaid >= ci.invoiceamount - ci.discountamount, 'PAID', 'UNPAID') invoicestatus, ci.invoiceamount, ci.totalamountpaid,
+    ci.invoiceamount - ci.discountamount - ci.totalamountpaid amountdue, ci.supplementary,
+    ci.clientid, IFNULL(c.clientname, '') clientname, ci.houseid norrarixid, IFNULL(n.HouseBillOfLading, '') housebilloflading,
+    IFNULL(om.BillOfLading, '') billoflading, IFNULL(om.ContainerNumber, '') containernumber, IFNULL(n.ContainerStatus, '') ContainerStatus,
+    ci.userid UserID, ci.WHT WithholdingTax, ci.freightcurrencyid CurrencyId, IFNULL(fc.currencysymbol, '') CurrencySymbol, ci.discountamount DiscountAmount,
+    IFNULL((SELECT SUM(cr.credit) FROM clientcredits cr WHERE cr.invoiceid = ci.clientinvoiceid), 0) Credit, 0 QtyInvoice
+  FROM clientinvoices ci
+    LEFT JOIN clients c ON c.ClientId = ci.clientid
+    LEFT JOIN norrarix n ON n.norrarixid = ci.houseid
+    LEFT JOIN oceanmasters om ON om.oceanmasterid = n.oceanmasterid
+    LEFT JOIN freightcurrencies fc ON fc.freightcurrencyid = ci.freightcurrencyid
+  WHERE DATE(ci.invoicedate) BETWEEN pdate1 AND pdate2 AND (pClientID = 0 OR ci.clientid = pClientID)
+  ORDER BY ci.invoicedate, ci.invoicenumber;
+END //
+DELIMITER ;

@@ -1,0 +1,6 @@
+DELIMITER $$
+CREATE PROCEDURE selectemployeeEmploymentTypes()
+BEGIN
+  SELECT employeeEmploymentTypeid, employeeEmploymentType FROM employeeemploymenttypes ORDER BY employeeEmploymentType;
+END$$
+DELIMITER ;

@@ -1,0 +1,6 @@
+DELIMITER //
+CREATE PROCEDURE selectpkgExpDriversByExpID(IN pExpID INT)
+BEGIN
+  SELECT exportid, driverid, drivername, licensenumber, vehiclenumber, quantity FROM pkgexportdrivers WHERE exportid = pExpID ORDER BY drivername;
+END //
+DELIMITER ;

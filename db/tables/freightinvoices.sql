@@ -1,0 +1,15 @@
+CREATE TABLE freightinvoices (
+  freightinvoiceid INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  invoicenumber VARCHAR(50) NOT NULL DEFAULT '',
+  invoicedate DATETIME NOT NULL DEFAULT CURRENT_TIMESTAMP,
+  houseid INT NOT NULL DEFAULT 0,
+  clientid INT NOT NULL DEFAULT 0,
+  freightcurrencyid INT NOT NULL DEFAULT 0,
+  exchangeRate DECIMAL(16,6) NOT NULL DEFAULT 1,
+  invoiceamount DECIMAL(16,2) NOT NULL DEFAULT 0,
+  totalamountpaid DECIMAL(16,2) NOT NULL DEFAULT 0,
+  supplementary SMALLINT NOT NULL DEFAULT 0,
+  notes VARCHAR(1000) NOT NULL DEFAULT '',
+  InvoiceType VARCHAR(50) NOT NULL DEFAULT '',
+  userid INT NOT NULL DEFAULT 0
+);

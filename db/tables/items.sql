@@ -1,0 +1,14 @@
+CREATE TABLE items (
+  itemid INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  packageid INT NOT NULL DEFAULT 0,
+  itemname VARCHAR(150) NOT NULL DEFAULT '',
+  itemdescription VARCHAR(255) NOT NULL DEFAULT '',
+  itemcategory VARCHAR(100) NOT NULL DEFAULT '',
+  quantity INT NOT NULL DEFAULT 0,
+  weight DECIMAL(14,3) NOT NULL DEFAULT 0,
+  quantitycollected INT NULL,
+  lastdatecollected DATETIME NULL,
+  Composition VARCHAR(255) NOT NULL DEFAULT '',
+  SAPCode VARCHAR(50) NOT NULL DEFAULT '',
+  TariffCode VARCHAR(50) NOT NULL DEFAULT ''
+);

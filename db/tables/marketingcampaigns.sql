@@ -1,0 +1,14 @@
+CREATE TABLE marketingcampaigns (
+  CampaignID INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  CampaignStatus VARCHAR(50) NOT NULL DEFAULT '',
+  CampaignStatusDetails VARCHAR(1000) NOT NULL DEFAULT '',
+  clientid INT NOT NULL DEFAULT 0,
+  ContactDate DATETIME NULL,
+  ContactMode VARCHAR(50) NOT NULL DEFAULT '',
+  ContactModeDetails VARCHAR(255) NOT NULL DEFAULT '',
+  NextContactDate DATETIME NULL,
+  userid INT NOT NULL DEFAULT 0,
+  LastFollowupDate DATETIME NULL,
+  ContactPersonID INT NOT NULL DEFAULT 0,
+  TypeOfJob VARCHAR(100) NOT NULL DEFAULT ''
+);

@@ -1,0 +1,13 @@
+CREATE TABLE payroll_claims (
+  claimid INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  employeeid INT NOT NULL DEFAULT 0,
+  deductionid INT NOT NULL DEFAULT 0,
+  claimamount DECIMAL(16,2) NOT NULL DEFAULT 0,
+  claimdate DATE NULL,
+  datepaid DATE NULL,
+  userid INT NOT NULL DEFAULT 0,
+  notes VARCHAR(500) NOT NULL DEFAULT '',
+  paymode VARCHAR(50) NOT NULL DEFAULT '',
+  bankid INT NOT NULL DEFAULT 0,
+  chequenumber VARCHAR(50) NOT NULL DEFAULT ''
+);

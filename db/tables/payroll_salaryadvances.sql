@@ -1,0 +1,18 @@
+CREATE TABLE payroll_salaryadvances (
+  SalaryAdvanceid INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  employeeid INT NOT NULL DEFAULT 0,
+  SalaryAdvanceamount DECIMAL(16,2) NOT NULL DEFAULT 0,
+  SalaryAdvancepaid DECIMAL(16,2) NOT NULL DEFAULT 0,
+  SalaryAdvancedate DATE NULL,
+  DateToPay DATE NULL,
+  userid INT NOT NULL DEFAULT 0,
+  notes VARCHAR(500) NOT NULL DEFAULT '',
+  paymode VARCHAR(50) NOT NULL DEFAULT '',
+  bankid INT NOT NULL DEFAULT 0,
+  chequenumber VARCHAR(50) NOT NULL DEFAULT '',
+  CrAccountID INT NOT NULL DEFAULT 0,
+  CrAccountItemID INT NOT NULL DEFAULT 0,
+  CrAccountType VARCHAR(50) NOT NULL DEFAULT '',
+  AccountName VARCHAR(150) NOT NULL DEFAULT '',
+  InvoiceID INT NOT NULL DEFAULT 0
+);

@@ -1,0 +1,4 @@
+CREATE TABLE portcallpurposes (
+  PortCallPurposeID INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  PortCallPurpose VARCHAR(150) NOT NULL
+);

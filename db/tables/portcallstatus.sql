@@ -1,0 +1,4 @@
+CREATE TABLE portcallstatus (
+  PortCallStatusID INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  PortCallStatus VARCHAR(150) NOT NULL
+);

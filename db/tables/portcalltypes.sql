@@ -1,0 +1,4 @@
+CREATE TABLE portcalltypes (
+  PortCallTypeID INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  PortCallType VARCHAR(150) NOT NULL
+);

@@ -1,0 +1,6 @@
+CREATE TABLE reminders_employees (
+  id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  reminderid INT NOT NULL DEFAULT 0,
+  employeeid INT NOT NULL DEFAULT 0,
+  seen TINYINT(1) NOT NULL DEFAULT 0
+);

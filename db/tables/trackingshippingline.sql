@@ -1,0 +1,20 @@
+CREATE TABLE trackingshippingline (
+  norrarixid INT NOT NULL PRIMARY KEY,
+  ShippinglineReleaseDate DATETIME NULL,
+  DemurrageCurrencyID INT NOT NULL DEFAULT 0,
+  Demurrage TINYINT(1) NOT NULL DEFAULT 0,
+  DORelease TINYINT(1) NOT NULL DEFAULT 0,
+  ShippinglineRemarks VARCHAR(500) NOT NULL DEFAULT '',
+  ShippingLineCurrencyID INT NOT NULL DEFAULT 0,
+  ShippingLineCharges DECIMAL(16,2) NOT NULL DEFAULT 0,
+  ShippinglineChargesPaid TINYINT(1) NOT NULL DEFAULT 0,
+  DemurrageAmount DECIMAL(16,2) NOT NULL DEFAULT 0,
+  ShippingLineStatus VARCHAR(100) NOT NULL DEFAULT '',
+  EmployeeID INT NOT NULL DEFAULT 0,
+  DemurragePaid TINYINT(1) NOT NULL DEFAULT 0,
+  DemurragePaidByConsignee DECIMAL(16,2) NOT NULL DEFAULT 0,
+  DemurragePaidByCompany DECIMAL(16,2) NOT NULL DEFAULT 0,
+  DemurrageDatePaid DATETIME NULL,
+  LineDateUpdated DATETIME NULL,
+  UserID INT NOT NULL DEFAULT 0
+);

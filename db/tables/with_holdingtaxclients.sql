@@ -1,0 +1,3 @@
+CREATE TABLE with_holdingtaxclients (
+  clientId INT NOT NULL PRIMARY KEY
+);

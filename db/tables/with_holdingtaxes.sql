@@ -1,0 +1,6 @@
+CREATE TABLE with_holdingtaxes (
+  with_holdingtaxid INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  chargeid INT NOT NULL DEFAULT 0,
+  ProductItemID INT NOT NULL DEFAULT 0,
+  percent DECIMAL(10,4) NOT NULL DEFAULT 0
+);

@@ -1,0 +1,2 @@
+CREATE VIEW acc_accountitems AS
+SELECT * FROM accountitems;

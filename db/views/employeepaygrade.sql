@@ -1,0 +1,1 @@
+CREATE VIEW employeepaygrade AS SELECT * FROM employeepaygrades;

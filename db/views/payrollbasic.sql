@@ -1,0 +1,2 @@
+CREATE VIEW payrollbasic AS
+SELECT * FROM payrollbasicsalary;

@@ -1,0 +1,2 @@
+CREATE VIEW payrollsalaries AS
+  SELECT p.*, MONTH(p.salarydate) salarymonth, YEAR(p.salarydate) salaryyear FROM payrollpayments p;
