@@ -731,8 +731,8 @@ Imports System.Globalization
     End Function
 
     ''' <summary>
-    ''' Every path ends in Return False, and exceptions are caught without any message, so the
-    ''' return value and the absence of an error say nothing about whether the approval was saved.
+    ''' Returns True once the approval is sent; exceptions are caught without any message and give
+    ''' False.
     ''' </summary>
     Public Function ApproveLeave() As Boolean
         Dim vAdd As New MySqlCommand
@@ -749,6 +749,7 @@ Imports System.Globalization
 
                     .ExecuteNonQuery()
                 End With
+                Return True
             End If
         Catch ex As Exception
 
@@ -788,8 +789,8 @@ Imports System.Globalization
     End Function
 
     ''' <summary>
-    ''' Reverses an approval for EmployeeLeaveID and approvedBy. Like ApproveLeave, it always
-    ''' returns False and swallows errors.
+    ''' Reverses an approval for EmployeeLeaveID and approvedBy. Like ApproveLeave, it returns True
+    ''' once sent and swallows errors.
     ''' </summary>
     Public Function UnApproveLeave() As Boolean
         Dim vAdd As New MySqlCommand
@@ -806,6 +807,7 @@ Imports System.Globalization
 
                     .ExecuteNonQuery()
                 End With
+                Return True
             End If
         Catch ex As Exception
 
@@ -901,7 +903,7 @@ Imports System.Globalization
     End Function
     ''' <summary>
     ''' Sends noOfDays and LeaveEnd along with the id, so set both to the final values before
-    ''' calling. It always returns False and swallows errors.
+    ''' calling. It returns True once sent and swallows errors.
     ''' </summary>
     Public Function LeaveResumed() As Boolean
         Dim vAdd As New MySqlCommand
@@ -919,6 +921,7 @@ Imports System.Globalization
 
                     .ExecuteNonQuery()
                 End With
+                Return True
             End If
         Catch ex As Exception
 

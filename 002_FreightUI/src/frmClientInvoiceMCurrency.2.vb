@@ -86,6 +86,7 @@ Partial Public Class frmClientInvoiceMCurrency
         End If
     End Sub
     Private Sub frmClientInvoiceMCurrency_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Activated
+        If Not clientsLoaded Then clientsLoaded = True : loadClientsAsync()
     End Sub
     Private Sub loadClients()
         Try

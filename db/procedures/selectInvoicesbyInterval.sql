@@ -6,8 +6,8 @@ BEGIN
     ci.invoiceamount - ci.discountamount - ci.totalamountpaid amountdue, ci.supplementary,
     ci.clientid, IFNULL(c.clientname, '') clientname, ci.houseid norrarixid, IFNULL(n.HouseBillOfLading, '') housebilloflading,
     IFNULL(om.BillOfLading, '') billoflading, IFNULL(om.ContainerNumber, '') containernumber, IFNULL(n.ContainerStatus, '') ContainerStatus,
-    ci.userid UserID, 0 WithholdingTax, ci.freightcurrencyid CurrencyId, IFNULL(fc.currencysymbol, '') CurrencySymbol, ci.discountamount DiscountAmount,
-    IFNULL((SELECT SUM(cr.credit) FROM clientcredits cr WHERE cr.invoiceid = ci.clientinvoiceid), 0) Credit, 0 QtyInvoice
+    ci.userid UserID, ci.WHT WithholdingTax, ci.freightcurrencyid CurrencyId, IFNULL(fc.currencysymbol, '') CurrencySymbol, ci.discountamount DiscountAmount,
+    IFNULL((SELECT SUM(cr.credit) FROM clientcredits cr WHERE cr.invoiceid = ci.clientinvoiceid), 0) Credit, ci.QtyInvoice
   FROM clientinvoices ci
     LEFT JOIN clients c ON c.ClientId = ci.clientid
     LEFT JOIN norrarix n ON n.norrarixid = ci.houseid
