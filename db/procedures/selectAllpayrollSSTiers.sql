@@ -1,6 +1,6 @@
-DELIMITER //
+DELIMITER $$
 CREATE PROCEDURE selectAllpayrollSSTiers()
 BEGIN
-  SELECT tierID, tierName, contributionID, tierPercent, accountID, accountItemID, Tier FROM payrollsstierss ORDER BY Tier, tierName;
-END //
+  SELECT tierID, tierName, contributionID, tierPercent, accountID, accountItemID, Tier FROM payrollsstierss ORDER BY tierID;
+END$$
 DELIMITER ;

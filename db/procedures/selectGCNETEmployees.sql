@@ -1,5 +1,5 @@
 DELIMITER //
--- The declaration (GCNET) staff lists: every active employee.
+-- Active employees.
 CREATE PROCEDURE selectGCNETEmployees()
 BEGIN
   SELECT e.employeeid employeeId, e.employeename, e.employeeaddress, e.employeecity, e.employeeemail, e.employeephone, e.employeetitle, IFNULL(d.deptname, '') deptname,

@@ -1,0 +1,7 @@
+CREATE TABLE employeepromotions (
+  PromotionId INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  EmployeeId INT NOT NULL DEFAULT 0,
+  DatePromoted DATE NULL,
+  NewPositionId INT NOT NULL DEFAULT 0,
+  OldPositionId INT NOT NULL DEFAULT 0
+);
