@@ -1,4 +1,5 @@
-' The employee screen (UIEmployeeNew): a new employee is saved and shows in the employee list.
+' The employee screen (UIEmployeeNew): a new employee is saved, shows in the employee list and is
+' found by a search.
 Public Class EmployeeFormTests
 
     <Fact>
@@ -25,6 +26,10 @@ Public Class EmployeeFormTests
             Assert.Empty(boxes)
             Assert.Equal("Save Successful", Ctl(Of Label)(f, "lblSaveResults").Text)
             Assert.Equal(before + 1, list.Items.Count)
+
+            Ctl(Of TextBox)(f, "txtSearcher").Text = name
+            Click(f, "btnLoadAll")
+            Assert.Equal(1, list.Items.Count)
         End Using
     End Sub
 

@@ -29,7 +29,7 @@ Public Class destination
 			Return _destinationName.ToUpper
 		End Get
 		Set(ByVal value As String)
-			_destinationName = value.ToUpper
+			_destinationName = If(value, "").ToUpper
 		End Set
 	End Property
 	Public Property destinationRate() As Decimal

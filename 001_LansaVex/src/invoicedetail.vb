@@ -602,7 +602,7 @@ Public Class invoicedetail
                     While reader.Read
                         invoicedet = New invoicedetail(reader("invoicedetailid"), reader("chargeamount"), reader("chargetax"), reader("totalcharge"),
                                                            New clientinvoice(reader("invoiceid"),,,,,,,,,,,,,,,,,, reader("WithholdingTax")), New charge(reader("chargeid"), reader("chargename"), reader("chargetype"), reader("taxable"),,,,New taxtable(reader("TaxTableID"))),
-                                                           Nothing, reader("DetailDescription"), reader("chargeLevy"))
+                                                           Nothing, reader("DetailDescription"), reader("chargeLevy"), , New taxtable(reader("TaxTableID")))
                         pclientquery.Add(invoicedet)
                     End While
                     reader.Close()

@@ -4,7 +4,7 @@ BEGIN
   DECLARE vEmp INT;
   DECLARE vNo INT;
   DECLARE done INT DEFAULT 0;
-  DECLARE cur CURSOR FOR SELECT s.employeeid FROM payrollbasicsalary s INNER JOIN employees e ON e.employeeid = s.employeeid WHERE s.active = 1 AND e.status = 'ACTIVE';
+  DECLARE cur CURSOR FOR SELECT s.employeeid FROM payrollbasicsalary s INNER JOIN employees e ON e.employeeid = s.employeeid WHERE s.active = 1 AND e.status <> 'INACTIVE';
   DECLARE CONTINUE HANDLER FOR NOT FOUND SET done = 1;
   INSERT INTO payrollprocessnumbers (processdate) VALUES (NOW());
   SET vNo = LAST_INSERT_ID();

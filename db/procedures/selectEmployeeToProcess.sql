@@ -8,7 +8,7 @@ BEGIN
     INNER JOIN payrollbasicsalary s ON s.employeeid = e.employeeid AND s.active = 1
     LEFT JOIN payrolldepts d ON d.deptid = e.deptid
     LEFT JOIN payrolllocations l ON l.locationid = e.locationid
-  WHERE e.status = 'ACTIVE'
+  WHERE e.status <> 'INACTIVE'
     AND NOT EXISTS (SELECT 1 FROM payrollpayments pp WHERE pp.employeeid = e.employeeid
                     AND YEAR(pp.salarydate) = YEAR(pSalaryDate) AND MONTH(pp.salarydate) = MONTH(pSalaryDate))
   ORDER BY e.employeename;

@@ -25,7 +25,7 @@ BEGIN
     LEFT JOIN employeepositionclassifications pc ON pc.positionclassificationid = e.ClassificationID
     LEFT JOIN employeeprofessions q ON q.employeeid = e.employeeid
     LEFT JOIN employeeacademics a ON a.AcademicEmployeeID = e.employeeid
-  WHERE e.status = 'ACTIVE'
+  WHERE e.status <> 'INACTIVE'
   ORDER BY e.employeename, e.employeelastname;
 END$$
 DELIMITER ;

@@ -9,7 +9,7 @@ BEGIN
   LEFT JOIN payrolldepts d ON d.deptid = e.deptid
   LEFT JOIN payrolllocations l ON l.locationid = e.locationid
   LEFT JOIN employeestafftypes s ON s.employeeStaffTypeid = e.StaffTypeID
-  WHERE e.status = 'ACTIVE'
+  WHERE e.status <> 'INACTIVE'
   ORDER BY e.employeename, e.employeelastname;
 END //
 DELIMITER ;

@@ -10,7 +10,7 @@ BEGIN
   FROM employees e
     CROSS JOIN (SELECT DISTINCT LeaveType FROM employeeleaveentitlement) t
     LEFT JOIN payrolldepts d ON d.deptid = e.deptid
-  WHERE e.status = 'ACTIVE') x WHERE x.DaysAccrued = 0
+  WHERE e.status <> 'INACTIVE') x WHERE x.DaysAccrued = 0
   ORDER BY x.empName, x.LeaveType;
 END$$
 DELIMITER ;

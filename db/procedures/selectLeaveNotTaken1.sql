@@ -10,7 +10,7 @@ BEGIN
   FROM employees e
     CROSS JOIN (SELECT DISTINCT LeaveType FROM employeeleaveentitlement) t
     LEFT JOIN payrolldepts d ON d.deptid = e.deptid
-  WHERE e.status = 'ACTIVE'
+  WHERE e.status <> 'INACTIVE'
   ORDER BY e.employeename, t.LeaveType;
 END$$
 DELIMITER ;

@@ -22,6 +22,7 @@ BEGIN
     LEFT JOIN payrollempbankbranches br ON br.empbankbranchid = s.branchid
     LEFT JOIN employeeterminationreasons tr ON tr.reasonid = e.TerminationReasonID
     LEFT JOIN employeepositionclassifications pc ON pc.positionclassificationid = e.ClassificationID
+  WHERE e.status <> 'INACTIVE'
   ORDER BY e.employeename, e.employeelastname;
 END$$
 DELIMITER ;

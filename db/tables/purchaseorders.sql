@@ -12,5 +12,7 @@ CREATE TABLE purchaseorders (
   TotalDiscount DECIMAL(16,2) NOT NULL DEFAULT 0,
   OrderStatus VARCHAR(50) NOT NULL DEFAULT 'PENDING',
   OrderStatusRemarks VARCHAR(255) NOT NULL DEFAULT '',
-  PurchaseOrderType VARCHAR(50) NOT NULL DEFAULT ''
+  PurchaseOrderType VARCHAR(50) NOT NULL DEFAULT '',
+  TotalLevy DECIMAL(16,2) NOT NULL DEFAULT 0,
+  StatusDate DATETIME NULL
 );

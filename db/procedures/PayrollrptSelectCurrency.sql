@@ -1,0 +1,6 @@
+DELIMITER $$
+CREATE PROCEDURE PayrollrptSelectCurrency()
+BEGIN
+  CALL selectLocalCurrency();
+END$$
+DELIMITER ;

@@ -1,0 +1,6 @@
+DELIMITER //
+CREATE PROCEDURE SelectStockIssueNo()
+BEGIN
+  SELECT CONCAT('SIV', LPAD(IFNULL(MAX(StockIssueID), 0) + 1, 5, '0')) IssueNo FROM stockissues;
+END //
+DELIMITER ;

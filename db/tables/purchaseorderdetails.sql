@@ -1,0 +1,11 @@
+CREATE TABLE purchaseorderdetails (
+  Orderdetailid INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  Orderid INT NOT NULL DEFAULT 0,
+  productitemid INT NOT NULL DEFAULT 0,
+  chargeamount DECIMAL(16,2) NOT NULL DEFAULT 0,
+  OrderQty DECIMAL(16,2) NOT NULL DEFAULT 0,
+  OrderCostPrice DECIMAL(16,2) NOT NULL DEFAULT 0,
+  QtyReceived DECIMAL(16,2) NOT NULL DEFAULT 0,
+  NeededByDate DATE NULL,
+  ItemStatus VARCHAR(50) NOT NULL DEFAULT ''
+);

@@ -1,0 +1,120 @@
+' Warehouse and transport screens: a package is received on a house bill of lading and listed, items are
+' put in it, a day's trip is logged in the log book and listed, and a house gets its waybill.
+Public Class WarehouseFormTests
+
+    Private Shared Function Unique(prefix As String) As String
+        Return prefix & (DateTime.Now.Ticks \ 10000) Mod 10000000
+    End Function
+
+    Private Shared Sub PickItem(f As Form, combo As String, text As String)
+        Dim c As ComboBox = Ctl(Of ComboBox)(f, combo)
+        c.SelectedIndex = c.FindString(text)
+        Assert.True(c.SelectedIndex >= 0, text & " is not offered in " & combo & ": " & String.Join(" | ", c.Items.Cast(Of Object).Select(Function(o) c.GetItemText(o))))
+    End Sub
+
+    Private Shared Sub Quietly(action As Action)
+        Assert.Empty(Answering(action))
+    End Sub
+
+    ' A client's house bill of lading on a master; gives the house id.
+    Private Shared Function House(bl As String, client As String) As Integer
+        Dim clientId As Integer = TestData.Insert("INSERT INTO clients (clientname) VALUES (@p0)", client)
+        Dim master As Integer = TestData.Insert("INSERT INTO oceanmasters (BillOfLading, ETA) VALUES (@p0, '2026-12-01')", bl & "M")
+        Return TestData.Insert("INSERT INTO norrarix (oceanmasterid, clientid, HouseBillOfLading) VALUES (@p0, @p1, @p2)", master, clientId, bl)
+    End Function
+
+    <Fact>
+    Public Sub AddPackage_ReceivesAPackageOnAHouseAndListsIt()
+        TestDatabase.Use()
+        Dim bl As String = Unique("HBL")
+        Dim client As String = Unique("MELCOM ")
+        House(bl, client)
+        Using f As New FreightUI.AddPackage(True)
+            Quietly(Sub() f.Show())
+            Ctl(Of Control)(f, "txtBL").Text = bl
+            Quietly(Sub() Click(f, "btnBLOK"))
+            PickItem(f, "cboHseBL", client)
+            Quietly(Sub() Click(f, "btnAddPackage"))
+            Ctl(Of Control)(f, "txtDescription").Text = "Television sets"
+            Ctl(Of Control)(f, "txtWeight").Text = "120"
+            Ctl(Of NumericUpDown)(f, "nudNoOfPkgs").Value = 3
+            Quietly(Sub() Click(f, "btnAddPackage"))
+            Assert.Equal("Save Successful", Ctl(Of Label)(f, "lblSaveResults").Text)
+            Dim row As ListViewItem = Assert.Single(Ctl(Of ListView)(f, "lvResults").Items.Cast(Of ListViewItem)())
+            Assert.Equal({"TELEVISION SETS", "120", "3", bl, client.ToUpper},
+                         {row.SubItems(2).Text, CDec(row.SubItems(7).Text).ToString("0"), row.SubItems(8).Text, row.SubItems(10).Text, row.SubItems(16).Text.ToUpper})
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AddItems_PutsAnItemInAPackageAndListsIt()
+        TestDatabase.Use()
+        Dim house As Integer = WarehouseFormTests.House(Unique("HBL"), Unique("JUMIA "))
+        Dim package As Integer = TestData.Insert("INSERT INTO packages (norrarixid, description) VALUES (@p0, 'CARTON')", house)
+        Dim name As String = Unique("LAPTOP ")
+        Dim category As String = Unique("ELECTRONICS ")
+        Quietly(Sub() Assert.True(New itemcategory(0, category).additemcategory()))
+        Using f As New FreightUI.AddItems(package, house)
+            Quietly(Sub() f.Show())
+            Click(f, "btnAdd")
+            Ctl(Of Control)(f, "cboItems").Text = name
+            Ctl(Of Control)(f, "txtDescription").Text = "Used laptops"
+            Ctl(Of NumericUpDown)(f, "nudQuantity").Value = 4
+            PickItem(f, "cboCategories", category)
+            Quietly(Sub() Click(f, "btnAdd"))
+            Assert.Equal("Save Successful", Ctl(Of Label)(f, "lblSaveResults").Text)
+            Dim row As ListViewItem = Assert.Single(Ctl(Of ListView)(f, "lvItems").Items.Cast(Of ListViewItem)())
+            Assert.Equal({category.ToUpper, "USED LAPTOPS", "4"}, {row.Text.ToUpper, row.SubItems(1).Text, row.SubItems(2).Text})
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub LogBookEntry_LogsARoadTripOfAClientAndListsIt()
+        TestDatabase.Use()
+        Dim client As String = Unique("GUINNESS ")
+        Dim reference As String = Unique("WB")
+        Dim activity As String = Unique("Delivery ")
+        Dim origin As String = Unique("Tema Port ")
+        TestData.Insert("INSERT INTO clients (clientname) VALUES (@p0)", client)
+        TestData.Insert("INSERT INTO log_activities (activity) VALUES (@p0)", activity)
+        TestData.Insert("INSERT INTO transportdestination (transportdestination) VALUES (@p0)", origin)
+        Using f As New FreightUI.LogBookEntry
+            Quietly(Sub() f.Show())
+            Click(f, "btnAdd")
+            PickItem(f, "cboCustomers", client)
+            PickItem(f, "Cboactivity", activity)
+            PickItem(f, "CboOrigin", origin)
+            Ctl(Of Control)(f, "txtBilloflading").Text = reference
+            Ctl(Of RadioButton)(f, "rbRoad").Checked = True
+            Ctl(Of Control)(f, "txtdetails").Text = "Drinks to Kumasi"
+            Assert.Equal({"FreightUI: THIS IS A/AN WAYBILL SHIPMENT"}, Answering(Sub() Click(f, "btnAdd")))
+            Assert.Equal("Save Successful", Ctl(Of Label)(f, "lblsaveresults").Text)
+            Dim row As ListViewItem = Ctl(Of ListView)(f, "lvResults").Items.Cast(Of ListViewItem)().Single(Function(i) i.SubItems(1).Text = reference)
+            Assert.Equal({client.ToUpper, "DRINKS TO KUMASI", origin.ToUpper}, {row.SubItems(3).Text.ToUpper, row.SubItems(5).Text, row.SubItems(15).Text.ToUpper})
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub UIWaybill_GeneratesAWaybillForAHouseAndListsIt()
+        TestDatabase.Use()
+        Dim bl As String = Unique("HBL")
+        Dim client As String = Unique("KASAPREKO ")
+        Dim clientId As Integer = TestData.Insert("INSERT INTO clients (clientname) VALUES (@p0)", client)
+        Dim master As Integer = TestData.Insert("INSERT INTO oceanmasters (BillOfLading, ETA) VALUES (@p0, '2026-12-01')", bl & "M")
+        Dim house As Integer = TestData.Insert("INSERT INTO norrarix (oceanmasterid, clientid, HouseBillOfLading) VALUES (@p0, @p1, @p2)", master, clientId, bl)
+        Using f As New FreightUI.UIWaybill(bl, clientId, house, master, client)
+            Quietly(Sub() f.Show())
+            Ctl(Of Control)(f, "cboDriver").Text = "Kwesi Appiah"
+            Ctl(Of Control)(f, "CboCarNumber").Text = "GT 4455-20"
+            Ctl(Of Control)(f, "cboPortOfLoading").Text = "Tema"
+            Ctl(Of Control)(f, "cboPortOfDischarge").Text = "Kumasi"
+            Quietly(Sub() Click(f, "btnGenerateWaybill"))
+            Dim row As ListViewItem = Assert.Single(Ctl(Of ListView)(f, "lvResults").Items.Cast(Of ListViewItem)())
+            Assert.NotEqual("", row.Text)
+            Assert.Equal({bl & "M", bl, "KWESI APPIAH", "GT 4455-20", house.ToString},
+                         {row.SubItems(1).Text, row.SubItems(2).Text.Split(" "c)(0), row.SubItems(4).Text.ToUpper, row.SubItems(5).Text, row.SubItems(9).Text})
+            Assert.False(Ctl(Of Button)(f, "btnGenerateWaybill").Enabled)
+        End Using
+    End Sub
+
+End Class
