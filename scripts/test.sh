@@ -4,11 +4,12 @@
 set -uo pipefail
 top=$(cd "$(dirname "$0")/.." && pwd)
 bash "$top/scripts/setup.sh" || exit 1
-bash "$top/db/load.sh" freightTest >/dev/null || exit 1
+testdb=${FREIGHT_TEST_DB:-freightTest}
+bash "$top/db/load.sh" "$testdb" >/dev/null || exit 1
 dotnet build "$top/001_LansaVex/src/LansaVex.vbproj" -nologo -v q || exit 1
 dotnet build "$top/002_FreightUI/src/FreightUI.vbproj" -nologo -v q || exit 1
 out=$(mktemp)
-MONO_IOMAP=all FREIGHT_TEST_DB=freightTest timeout 1800 xvfb-run -a -s "-screen 0 1280x1024x24" \
+MONO_IOMAP=all FREIGHT_TEST_DB=$testdb timeout 1800 xvfb-run -a -s "-screen 0 1280x1024x24" \
   dotnet test "$top/tests/Tests.vbproj" -nologo 2>&1 | tee "$out"
 passed=$(grep -oE 'Passed: +[0-9]+' "$out" | grep -oE '[0-9]+' | tail -1)
 failed=$(grep -oE 'Failed: +[0-9]+' "$out" | grep -oE '[0-9]+' | tail -1)

@@ -118,6 +118,7 @@ Partial Public Class UIPettyCashCurrency
         totalexpenses = 0
         lvResults.Items.Clear()
         Dim mychargelist As ArrayList
+        myexpense.Currency = New freightcurrency(Currencyid)
         ' The same date is passed as start and end, so only the picked day is listed.
         mychargelist = myexpense.selectexpenseList(dtpDate.Value.Date, dtpDate.Value.Date)
         For Each myexpense In mychargelist

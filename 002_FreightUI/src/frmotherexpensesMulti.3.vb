@@ -279,7 +279,7 @@ Partial Public Class frmotherexpensesMulti
         Dim itemcount As Integer = 0
 
         Dim allexpenses As ArrayList
-        Dim pct As New pettycashtransaction
+        Dim pct As New pettycashtransaction With {.Currency = New freightcurrency(CurrencyId)}
         ' The total is reset first so repeated refills do not add onto the previous total.
         totalexpenses = 0
         lvResults.Items.Clear()

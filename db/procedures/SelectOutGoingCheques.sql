@@ -1,0 +1,30 @@
+DELIMITER //
+CREATE PROCEDURE SelectOutGoingCheques(IN pdatefrom DATE, IN pdateto DATE)
+BEGIN
+  -- every payment made by cheque in the period: bills paid, customer expenses, client refunds
+  SELECT c.chequeid, c.Number, c.chequeamount, c.transaction, c.chequedate, IFNULL(b.bankname, '') bankname, IFNULL(n.HouseBillOfLading, '') HouseBillOfLading,
+    IFNULL(n.norrarixid, 0) norrarixid, c.ShippingLinename, '' employeename, '' employeeLastName, IFNULL(cl.clientname, '') clientname, c.payid, c.Transno,
+    c.TransType, c.CurrencyId, IFNULL(fc.currencysymbol, '') CurrencySymbol
+  FROM (
+    SELECT bp.id chequeid, bp.ChequeNo Number, bp.amountpaid chequeamount, 'BILL PAYMENT' transaction, bp.DatePaid chequedate, bp.bankid, 0 houseid, 0 clientid,
+      IFNULL(sa.shippingagentname, '') ShippingLinename, bp.billid payid, IFNULL(bl.billinvoicenumber, '') Transno, 'Bill' TransType, bp.CurrencyId
+    FROM billpayments bp LEFT JOIN bills bl ON bl.billid = bp.billid LEFT JOIN shippingagents sa ON sa.shippingagentid = bl.vendorid
+    WHERE bp.ChequeNo <> ''
+    UNION ALL
+    SELECT m.masterexpenseid, m.chequenumber, m.masterinvoiceamount, 'CUSTOMER EXPENSE', m.masterinvoicedate, m.bankID, m.houseid, m.clientid,
+      IFNULL(IF(m.vendortype = 's', sl.shippinglinename, sa.shippingagentname), ''), m.masterexpenseid, m.masterinvoicenumber, 'Expense', m.CurrencyID
+    FROM masterexpenses m LEFT JOIN shippinglines sl ON sl.shippinglineid = m.vendorid LEFT JOIN shippingagents sa ON sa.shippingagentid = m.vendorid
+    WHERE m.chequenumber <> ''
+    UNION ALL
+    SELECT r.refundid, r.chequenumber, r.amountpaid, 'CLIENT REFUND', r.datepaid, r.bankid, r.houseid, r.clientid, '', r.refundid, '', 'Refund', r.CurrencyId
+    FROM clientrefundpayments r
+    WHERE r.chequenumber <> ''
+  ) c
+    LEFT JOIN banks b ON b.bankid = c.bankid
+    LEFT JOIN norrarix n ON n.norrarixid = c.houseid
+    LEFT JOIN clients cl ON cl.clientid = IF(c.clientid <> 0, c.clientid, n.clientid)
+    LEFT JOIN freightcurrencies fc ON fc.freightcurrencyid = c.CurrencyId
+  WHERE DATE(c.chequedate) BETWEEN pdatefrom AND pdateto
+  ORDER BY c.chequedate, c.Number;
+END //
+DELIMITER ;
