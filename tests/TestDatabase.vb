@@ -9,7 +9,7 @@ Public Module TestDatabase
         Dim dir As String = Path.Combine(Path.GetTempPath(), "freighttests")
         Directory.CreateDirectory(Path.Combine(dir, "SFO"))
         File.WriteAllText(Path.Combine(dir, "SFO", "datasource.mgf"),
-            "<Datasource><Host>127.0.0.1</Host><Database>" & Name & "</Database><Port>3306</Port>" &
+            "<Datasource><Host>localhost</Host><Database>" & Name & "</Database><Port>3306</Port>" &
             "<Username>freight</Username><Password>" & regAccess.Encrypt("freight") & "</Password>" &
             "<ConnectionSource>XMLFile</ConnectionSource></Datasource>")
         ' MainModule reads the file from its default AppDir when first touched, before AppDir can

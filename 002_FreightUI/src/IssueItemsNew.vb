@@ -370,10 +370,10 @@ Public Class IssueItemsNew
                             Else
                                 .CostPrice = dgvStockIssues.Item("txtCostPrice", i).Value
                             End If
-                            If dgvStockIssues.Item("txtchargeamount", i).Value Is DBNull.Value Then
+                            If dgvStockIssues.Item("txtChargeAmount", i).Value Is DBNull.Value Then
                                 .chargeamount = 1
                             Else
-                                .chargeamount = dgvStockIssues.Item("txtchargeamount", i).Value
+                                .chargeamount = dgvStockIssues.Item("txtChargeAmount", i).Value
                             End If
 
 

@@ -380,10 +380,10 @@ Public Class UIEnterPurchaseOrder
                                     .CostPrice = CDec(dgvOrderDetails.Item("txtCostPrice", i).Value)
                                 End If
 
-                                If dgvOrderDetails.Item("txtchargeamount", i).Value Is System.DBNull.Value Then
+                                If dgvOrderDetails.Item("txtChargeAmount", i).Value Is System.DBNull.Value Then
                                     .chargeamount = 1
                                 Else
-                                    .chargeamount = CDec(dgvOrderDetails.Item("txtchargeamount", i).Value)
+                                    .chargeamount = CDec(dgvOrderDetails.Item("txtChargeAmount", i).Value)
                                 End If
 
                                 If dgvOrderDetails.Item("txtStatus", i).Value Is System.DBNull.Value Then
