@@ -13,10 +13,13 @@ fi
 command -v dotnet >/dev/null || { echo "the .NET SDK (dotnet) is needed"; exit 1; }
 if ! mysqladmin --no-defaults -uroot -h127.0.0.1 -P3306 ping >/dev/null 2>&1; then
   D=${FREIGHT_DB_DIR:-/var/tmp/freightdb}
+  # Table names case-insensitive, as on the Windows servers the program's SQL was written for
+  # (it writes `Currency` and `currency` alike).
   if [ ! -d "$D/mysql" ]; then
-    mariadb-install-db --no-defaults --user=root --datadir="$D" --auth-root-authentication-method=normal --skip-test-db >/dev/null
+    mariadb-install-db --no-defaults --user=root --datadir="$D" --lower-case-table-names=1 \
+      --auth-root-authentication-method=normal --skip-test-db >/dev/null
   fi
-  nohup /usr/sbin/mysqld --no-defaults --user=root --datadir="$D" --socket="$D.sock" --port=3306 \
+  nohup /usr/sbin/mysqld --no-defaults --user=root --datadir="$D" --socket="$D.sock" --port=3306 --lower-case-table-names=1 \
     --bind-address=127.0.0.1 --pid-file="$D.pid" --log-error="$D.err" >/dev/null 2>&1 </dev/null &
   for i in $(seq 1 120); do
     mysqladmin --no-defaults -uroot -h127.0.0.1 -P3306 ping >/dev/null 2>&1 && break; sleep 0.5
