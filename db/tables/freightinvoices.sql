@@ -11,5 +11,7 @@ CREATE TABLE freightinvoices (
   supplementary SMALLINT NOT NULL DEFAULT 0,
   notes VARCHAR(1000) NOT NULL DEFAULT '',
   InvoiceType VARCHAR(50) NOT NULL DEFAULT '',
+  invoicestatus VARCHAR(50) NOT NULL DEFAULT '',
+  FeeDate DATE NULL,
   userid INT NOT NULL DEFAULT 0
 );

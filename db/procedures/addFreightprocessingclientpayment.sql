@@ -1,0 +1,12 @@
+DELIMITER //
+-- The client's payment of the processing (admin) fee of one freight.
+CREATE PROCEDURE addFreightprocessingclientpayment(IN pamountpaid DECIMAL(16,2), IN pdatepaid DATE, IN pPlacePaid VARCHAR(20), IN pFreightID INT, IN puserid INT,
+  IN ppaymentmode VARCHAR(20), IN pchequeNumber VARCHAR(50), IN pBank VARCHAR(150), IN pBankID INT, IN pDrAccountID INT, IN pDrAccountItemID INT,
+  IN pDrAccountType VARCHAR(50), IN pAccountName VARCHAR(200), IN pCurrencyID INT)
+BEGIN
+  INSERT INTO freightprocessingpayments (freightid, amountpaid, datepaid, PlacePaid, paymentmode, chequeNumber, Bank, bankid, DrAccountID, DrAccountItemID,
+    DrAccountType, AccountName, CurrencyID, userid)
+  VALUES (pFreightID, pamountpaid, pdatepaid, IFNULL(pPlacePaid, ''), IFNULL(ppaymentmode, ''), IFNULL(pchequeNumber, ''), IFNULL(pBank, ''), pBankID, pDrAccountID,
+    pDrAccountItemID, IFNULL(pDrAccountType, ''), IFNULL(pAccountName, ''), pCurrencyID, puserid);
+END //
+DELIMITER ;

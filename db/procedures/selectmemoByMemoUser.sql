@@ -1,0 +1,18 @@
+DELIMITER //
+CREATE PROCEDURE selectmemoByMemoUser(IN pMemoID INT, IN pUserID INT)
+BEGIN
+  SELECT m.memoid memoId, m.Amount amount, m.userid, m.memodate, IFNULL(m.MemoContent, '') memoContent, m.memostatus,
+    IFNULL(d.deptid, 0) DeptID, IFNULL(d.deptname, '') deptname, m.MemoTypeID memotypeID, IFNULL(t.memotype, '') MemoType,
+    IFNULL(t.MemoText, '') MemoText, IFNULL(t.MemoText1, '') MemoText1, m.Subject, m.FromStaffID employeeID,
+    IFNULL(e.employeename, '') EmployeeName, IFNULL(e.employeetitle, '') employeeTitle, IFNULL(e.employeelastname, '') EmployeeLastName,
+    IFNULL(e.employeemiddlename, '') EmployeeMiddleName, m.RequestApproval, m.CashRequest, IFNULL(b.bankname, '') bankname,
+    m.Payee, m.ChequeNo, m.CurrencyID, IFNULL(c.currencysymbol, '') CurrencySymbol
+  FROM memos m
+    LEFT JOIN employees e ON e.employeeid = m.FromStaffID
+    LEFT JOIN payrolldepts d ON d.deptid = e.deptid
+    LEFT JOIN memotypes t ON t.memotypeid = m.MemoTypeID
+    LEFT JOIN banks b ON b.bankid = m.BankID
+    LEFT JOIN freightcurrencies c ON c.freightcurrencyid = m.CurrencyID
+  WHERE m.memoid = pMemoID;
+END //
+DELIMITER ;

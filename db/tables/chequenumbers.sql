@@ -1,0 +1,10 @@
+CREATE TABLE chequenumbers (
+  chequenumberid INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  Number VARCHAR(50) NOT NULL DEFAULT '',
+  Bank VARCHAR(150) NOT NULL DEFAULT '',
+  norrarixid INT NOT NULL DEFAULT 0,
+  oceanmasterid INT NOT NULL DEFAULT 0,
+  paymentid INT NOT NULL DEFAULT 0,
+  billpaymentid INT NOT NULL DEFAULT 0,
+  chequeamount DECIMAL(16,2) NOT NULL DEFAULT 0
+);

@@ -1,0 +1,5 @@
+CREATE TABLE memodepts (
+  memodeptid INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  memoid INT NOT NULL,
+  deptid INT NOT NULL
+);

@@ -1,0 +1,7 @@
+CREATE TABLE memostaff (
+  memostaffid INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  memoid INT NOT NULL,
+  employeeid INT NOT NULL,
+  ToStaffCopy TINYINT(1) NOT NULL DEFAULT 0,
+  Seen TINYINT(1) NOT NULL DEFAULT 0
+);
