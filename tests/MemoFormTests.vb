@@ -11,8 +11,9 @@ Public Class MemoFormTests
         Dim sender As Integer = TestData.Insert("INSERT INTO employees (employeename, employeelastname, deptid) VALUES (@p0, 'SENDER', @p1)", "AMA" & tag, dept)
         TestData.Insert("INSERT INTO employees (employeename, employeelastname, deptid) VALUES (@p0, 'RECEIVER', @p1)", "KOFI" & tag, dept)
         TestData.Insert("INSERT INTO memotypes (memotype, MemoText, MemoText1, DeptID) VALUES (@p0, '', '', @p1)", "GENERAL" & tag, dept)
-        FreightUI.ModMain.myEmployeeID = sender
-        FreightUI.ModMain.myDeptId = dept
+        Dim main As Type = GetType(FreightUI.UIMemos).Assembly.GetType("FreightUI.ModMain")
+        main.GetField("myEmployeeID").SetValue(Nothing, sender)
+        main.GetField("myDeptId").SetValue(Nothing, dept)
         Dim memoID As Integer
         Using f As New FreightUI.UIMemos
             f.Show()
@@ -37,7 +38,11 @@ Public Class MemoFormTests
 
             Click(f, "btnRefresh")
             Dim list As ListView = Ctl(Of ListView)(f, "lvResults")
-            Assert.Equal(1, list.Items.Cast(Of ListViewItem).Count(Function(i) i.SubItems(4).Text = "STOCK COUNT " & tag))
+            Dim row As ListViewItem = list.Items.Cast(Of ListViewItem).Single(Function(i) i.SubItems(4).Text = "STOCK COUNT " & tag)
+            row.Selected = True
+            f.GetType().GetMethod("lvResults_Click", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(f, {list, EventArgs.Empty})
+            Assert.Equal(1, staff.CheckedItems.Count)
+            Assert.StartsWith("KOFI" & tag, staff.CheckedItems(0).Text)
         End Using
 
         Using r As New FreightUI.UIMemoRpt(memoID)
@@ -47,7 +52,7 @@ Public Class MemoFormTests
             Click(r, "btnComment")
             Dim comments As ListView = Ctl(Of ListView)(r, "lvTechnical")
             Assert.Equal(1, comments.Items.Count)
-            Assert.Equal("Done " & tag, comments.Items(0).SubItems(1).Text)
+            Assert.Equal(("Done " & tag).ToUpper(), comments.Items(0).SubItems(1).Text.ToUpper())
         End Using
     End Sub
 

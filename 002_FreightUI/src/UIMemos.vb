@@ -303,7 +303,7 @@ Public Class UIMemos
                 lvStaffNew.Items(n).Checked = False
                 For Each m As memo In Me.arrToStaffList
 
-                    If m.ToStaff.employeeid = lvStaffNew.Items(n).SubItems(1).Text Then
+                    If m.ToStaff.employeeid = lvStaffNew.GetModelObject(n).ToStaff.employeeid Then
                         lvStaffNew.Items(n).Checked = True
                     End If
                 Next

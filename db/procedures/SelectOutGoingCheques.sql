@@ -7,16 +7,16 @@ BEGIN
     c.TransType, c.CurrencyId, IFNULL(fc.currencysymbol, '') CurrencySymbol
   FROM (
     SELECT bp.id chequeid, bp.ChequeNo Number, bp.amountpaid chequeamount, 'BILL PAYMENT' transaction, bp.DatePaid chequedate, bp.bankid, 0 houseid, 0 clientid,
-      IFNULL(sa.shippingagentname, '') ShippingLinename, bp.billid payid, IFNULL(bl.billinvoicenumber, '') Transno, 'Bill' TransType, bp.CurrencyId
+      IFNULL(sa.shippingagentname, '') ShippingLinename, bp.billid payid, bp.id Transno, 'Bill' TransType, bp.CurrencyId
     FROM billpayments bp LEFT JOIN bills bl ON bl.billid = bp.billid LEFT JOIN shippingagents sa ON sa.shippingagentid = bl.vendorid
     WHERE bp.ChequeNo <> ''
     UNION ALL
     SELECT m.masterexpenseid, m.chequenumber, m.masterinvoiceamount, 'CUSTOMER EXPENSE', m.masterinvoicedate, m.bankID, m.houseid, m.clientid,
-      IFNULL(IF(m.vendortype = 's', sl.shippinglinename, sa.shippingagentname), ''), m.masterexpenseid, m.masterinvoicenumber, 'Expense', m.CurrencyID
+      IFNULL(IF(m.vendortype = 's', sl.shippinglinename, sa.shippingagentname), ''), m.masterexpenseid, m.masterexpenseid, 'Expense', m.CurrencyID
     FROM masterexpenses m LEFT JOIN shippinglines sl ON sl.shippinglineid = m.vendorid LEFT JOIN shippingagents sa ON sa.shippingagentid = m.vendorid
     WHERE m.chequenumber <> ''
     UNION ALL
-    SELECT r.refundid, r.chequenumber, r.amountpaid, 'CLIENT REFUND', r.datepaid, r.bankid, r.houseid, r.clientid, '', r.refundid, '', 'Refund', r.CurrencyId
+    SELECT r.refundid, r.chequenumber, r.amountpaid, 'CLIENT REFUND', r.datepaid, r.bankid, r.houseid, r.clientid, '', r.refundid, r.refundid, 'Refund', r.CurrencyId
     FROM clientrefundpayments r
     WHERE r.chequenumber <> ''
   ) c

@@ -1,0 +1,7 @@
+DELIMITER //
+CREATE PROCEDURE EditBLDepartment(IN pOceanmasterID INT, IN pDeptID INT, IN pEmployeeID INT)
+BEGIN
+  -- Moves a master bill of lading to another department.
+  UPDATE oceanmasters SET DeptID = IFNULL(pDeptID, 0) WHERE oceanmasterid = pOceanmasterID;
+END //
+DELIMITER ;
