@@ -212,7 +212,7 @@ Public Class AddEditTracking
             lvhtrack = Me.lvResults.SelectedItems.Item(0)
             Me.cbotrackevents.Text = lvhtrack.Text
             Me.txtEventStatus.Text = lvhtrack.SubItems(1).Text
-            Me.dtpEventDate.Text = lvhtrack.SubItems(2).Text
+            Me.dtpEventDate.Value = CDate(lvhtrack.SubItems(2).Text)
             Me.txtDetails.Text = lvhtrack.SubItems(3).Text
             ' Takes the house id from the row, so the hidden label always matches the record being
             ' edited or deleted.

@@ -171,13 +171,13 @@ Partial Public Class AddMasterOcean
             txtBillLading.Text = items.Text
             txtVoyage.Text = items.SubItems(32).Text
             cboPortOfLoading.Text = items.SubItems(2).Text
-            dtpETA.Text = items.SubItems(3).Text
+            dtpETA.Value = CDate(items.SubItems(3).Text)
             txtBookNo.Text = items.SubItems(4).Text
             nudNoOfUnits.Text = items.SubItems(5).Text
             ' Column 5 feeds both the units control and NoOfContainers, so the two start with the
             ' same count.
             NoOfContainers = items.SubItems(5).Text
-            dtpSailingDate.Text = items.SubItems(6).Text
+            dtpSailingDate.Value = CDate(items.SubItems(6).Text)
             txtGrossWeight.Text = items.SubItems(7).Text
             txtVolume.Text = items.SubItems(8).Text
             txtContainerNo.Text = items.SubItems(9).Text

@@ -96,7 +96,7 @@ Partial Public Class FullLoad
                 dtpETA.Value = lstitem.SubItems.Item(3).Text
                 txtBookNo.Text = lstitem.SubItems.Item(4).Text
                 nudNoOfUnits.Text = lstitem.SubItems.Item(5).Text
-                dtpSailingDate.Text = lstitem.SubItems.Item(6).Text
+                dtpSailingDate.Value = CDate(lstitem.SubItems.Item(6).Text)
                 txtGrossWeight.Text = lstitem.SubItems.Item(7).Text
                 txtVolume.Text = lstitem.SubItems.Item(8).Text
                 txtContainerNo.Text = lstitem.SubItems.Item(9).Text
@@ -240,7 +240,7 @@ Partial Public Class FullLoad
                 dtpETA.Value = lstitem.SubItems.Item(3).Text
                 txtBookNo.Text = lstitem.SubItems.Item(4).Text
                 nudNoOfUnits.Text = lstitem.SubItems.Item(5).Text
-                dtpSailingDate.Text = lstitem.SubItems.Item(6).Text
+                dtpSailingDate.Value = CDate(lstitem.SubItems.Item(6).Text)
                 txtGrossWeight.Text = lstitem.SubItems.Item(7).Text
                 txtVolume.Text = lstitem.SubItems.Item(8).Text
                 txtContainerNo.Text = lstitem.SubItems.Item(9).Text
@@ -394,7 +394,7 @@ Partial Public Class FullLoad
                 dtpETA.Value = lstitem.SubItems.Item(3).Text
                 txtBookNo.Text = lstitem.SubItems.Item(4).Text
                 nudNoOfUnits.Text = lstitem.SubItems.Item(5).Text
-                dtpSailingDate.Text = lstitem.SubItems.Item(6).Text
+                dtpSailingDate.Value = CDate(lstitem.SubItems.Item(6).Text)
                 txtGrossWeight.Text = lstitem.SubItems.Item(7).Text
                 txtVolume.Text = lstitem.SubItems.Item(8).Text
                 txtContainerNo.Text = lstitem.SubItems.Item(9).Text

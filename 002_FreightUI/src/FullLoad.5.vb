@@ -96,7 +96,7 @@ Partial Public Class FullLoad
                 dtpETA.Value = aux.SubItems(3).Text
                 txtBookNo.Text = aux.SubItems(4).Text
                 nudNoOfUnits.Text = aux.SubItems(5).Text
-                dtpSailingDate.Text = aux.SubItems(6).Text
+                dtpSailingDate.Value = CDate(aux.SubItems(6).Text)
                 txtGrossWeight.Text = aux.SubItems(7).Text
                 txtVolume.Text = aux.SubItems(8).Text
                 txtContainerNo.Text = aux.SubItems(9).Text
@@ -233,7 +233,7 @@ Partial Public Class FullLoad
                 dtpETA.Value = aux.SubItems(3).Text
                 txtBookNo.Text = aux.SubItems(4).Text
                 nudNoOfUnits.Text = aux.SubItems(5).Text
-                dtpSailingDate.Text = aux.SubItems(6).Text
+                dtpSailingDate.Value = CDate(aux.SubItems(6).Text)
                 txtGrossWeight.Text = aux.SubItems(7).Text
                 txtVolume.Text = aux.SubItems(8).Text
                 txtContainerNo.Text = aux.SubItems(9).Text
@@ -356,7 +356,7 @@ Partial Public Class FullLoad
                 dtpETA.Value = aux.SubItems(3).Text
                 txtBookNo.Text = aux.SubItems(4).Text
                 nudNoOfUnits.Text = aux.SubItems(5).Text
-                dtpSailingDate.Text = aux.SubItems(6).Text
+                dtpSailingDate.Value = CDate(aux.SubItems(6).Text)
                 txtGrossWeight.Text = aux.SubItems(7).Text
                 txtVolume.Text = aux.SubItems(8).Text
                 txtContainerNo.Text = aux.SubItems(9).Text

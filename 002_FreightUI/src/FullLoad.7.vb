@@ -273,7 +273,7 @@ Partial Public Class FullLoad
             nudNoOfUnits.Text = lvItem.SubItems(5).Text
             ' Column 5 feeds both the unit counter and NoOfContainers, so the two start equal.
             NoOfContainers = lvItem.SubItems(5).Text
-            dtpSailingDate.Text = lvItem.SubItems(6).Text
+            dtpSailingDate.Value = CDate(lvItem.SubItems(6).Text)
             txtGrossWeight.Text = lvItem.SubItems(7).Text
             txtVolume.Text = lvItem.SubItems(8).Text
             txtContainerNo.Text = lvItem.SubItems(9).Text

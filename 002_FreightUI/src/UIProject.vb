@@ -256,11 +256,11 @@ Public Class UIProject
                 Me.txtjobNumber.Text = itech.SubItems(1).Text
                 Me.cboCustomer.Text = itech.SubItems(2).Text
                 Me.cboStatus.Text = itech.SubItems(3).Text
-                Me.dtpStartDate.Text = itech.SubItems(4).Text
+                Me.dtpStartDate.Value = CDate(itech.SubItems(4).Text)
                 Me.txtDescription.Text = itech.SubItems(7).Text
                 Me.cboOrderType.Text = itech.SubItems(8).Text
                 Me.cboProduct.Text = itech.SubItems(9).Text
-                Me.dtpendDate.Text = itech.SubItems(5).Text
+                Me.dtpendDate.Value = CDate(itech.SubItems(5).Text)
                 ' Whole days between the end and start subitems, parsed back from their display
                 ' text by CDate under the current culture.
                 Me.txtDuration.Text = CDate(itech.SubItems(5).Text).Subtract(CDate(itech.SubItems(4).Text)).Days
@@ -336,11 +336,11 @@ Public Class UIProject
                 Me.txtjobNumber.Text = itech.SubItems(1).Text
                 Me.cboCustomer.Text = itech.SubItems(2).Text
                 Me.cboStatus.Text = itech.SubItems(3).Text
-                Me.dtpStartDate.Text = itech.SubItems(4).Text
+                Me.dtpStartDate.Value = CDate(itech.SubItems(4).Text)
                 Me.txtDescription.Text = itech.SubItems(7).Text
                 Me.cboOrderType.Text = itech.SubItems(8).Text
                 Me.cboProduct.Text = itech.SubItems(9).Text
-                Me.dtpendDate.Text = itech.SubItems(5).Text
+                Me.dtpendDate.Value = CDate(itech.SubItems(5).Text)
                 Me.txtDuration.Text = CDate(itech.SubItems(5).Text).Subtract(CDate(itech.SubItems(4).Text)).Days
                 Me.cboOrderType.Text = itech.SubItems(8).Text
                 Me.cboProduct.Text = itech.SubItems(9).Text
@@ -419,11 +419,11 @@ Public Class UIProject
                 Me.txtjobNumber.Text = itech.SubItems(1).Text
                 Me.cboCustomer.Text = itech.SubItems(2).Text
                 Me.cboStatus.Text = itech.SubItems(3).Text
-                Me.dtpStartDate.Text = itech.SubItems(4).Text
+                Me.dtpStartDate.Value = CDate(itech.SubItems(4).Text)
                 Me.txtDescription.Text = itech.SubItems(7).Text
                 Me.cboOrderType.Text = itech.SubItems(8).Text
                 Me.cboProduct.Text = itech.SubItems(9).Text
-                Me.dtpendDate.Text = itech.SubItems(5).Text
+                Me.dtpendDate.Value = CDate(itech.SubItems(5).Text)
                 Me.txtDuration.Text = CDate(itech.SubItems(5).Text).Subtract(CDate(itech.SubItems(4).Text)).Days
                 Me.cboOrderType.Text = itech.SubItems(8).Text
                 Me.cboProduct.Text = itech.SubItems(9).Text
@@ -501,11 +501,11 @@ Public Class UIProject
                 Me.txtjobNumber.Text = itech.SubItems(1).Text
                 Me.cboCustomer.Text = itech.SubItems(2).Text
                 Me.cboStatus.Text = itech.SubItems(3).Text
-                Me.dtpStartDate.Text = itech.SubItems(4).Text
+                Me.dtpStartDate.Value = CDate(itech.SubItems(4).Text)
                 Me.txtDescription.Text = itech.SubItems(7).Text
                 Me.cboOrderType.Text = itech.SubItems(8).Text
                 Me.cboProduct.Text = itech.SubItems(9).Text
-                Me.dtpendDate.Text = itech.SubItems(5).Text
+                Me.dtpendDate.Value = CDate(itech.SubItems(5).Text)
                 Me.txtDuration.Text = CDate(itech.SubItems(5).Text).Subtract(CDate(itech.SubItems(4).Text)).Days
                 Me.cboOrderType.Text = itech.SubItems(8).Text
                 Me.cboProduct.Text = itech.SubItems(9).Text
@@ -644,11 +644,11 @@ Public Class UIProject
             Me.txtjobNumber.Text = itech.SubItems(1).Text
             Me.cboCustomer.Text = itech.SubItems(2).Text
             Me.cboStatus.Text = itech.SubItems(3).Text
-            Me.dtpStartDate.Text = itech.SubItems(4).Text
+            Me.dtpStartDate.Value = CDate(itech.SubItems(4).Text)
             Me.txtDescription.Text = itech.SubItems(7).Text
             Me.cboOrderType.Text = itech.SubItems(8).Text
             Me.cboProduct.Text = itech.SubItems(9).Text
-            Me.dtpendDate.Text = itech.SubItems(5).Text
+            Me.dtpendDate.Value = CDate(itech.SubItems(5).Text)
             ' Order matters here. Setting txtDuration.Text fires txtDuration_TextChanged_1, which
             ' rewrites dtpendDate as the start date plus the duration, so dtpStartDate must
             ' already hold this row's start date. For example, a start of 1 Mar and an end of 15

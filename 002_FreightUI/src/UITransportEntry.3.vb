@@ -269,7 +269,7 @@ Partial Public Class UITransportEntry
 				' Value is a Decimal, so the text is converted implicitly. NumericUpDown throws if
 				' the number falls outside Minimum..Maximum.
 				nudNoOfUnits.Value = lvi.SubItems(4).Text
-				dtpSailingDate.Text = lvi.SubItems(3).Text
+				dtpSailingDate.Value = CDate(lvi.SubItems(3).Text)
 				txtContainerNo.Text = lvi.SubItems(1).Text
 				cboPortOfDischarge.Text = lvi.SubItems(6).Text
 				' Columns 15, 16 and 17 hold the waybill, master and house ids, in the order they
@@ -371,7 +371,7 @@ Partial Public Class UITransportEntry
 				txtBillLading.Text = lvi.Text
 				cboPortOfLoading.Text = lvi.SubItems(2).Text
 				nudNoOfUnits.Text = lvi.SubItems(5).Text
-				dtpSailingDate.Text = lvi.SubItems(6).Text
+				dtpSailingDate.Value = CDate(lvi.SubItems(6).Text)
 				txtContainerNo.Text = lvi.SubItems(9).Text
 				cboPortOfDischarge.Text = lvi.SubItems(12).Text
 				lblId.Text = lvi.SubItems(18).Text

@@ -74,7 +74,7 @@ Partial Public Class UITransportEntry
                 txtBillLading.Text = litm.Text
                 cboPortOfLoading.Text = litm.SubItems(2).Text
                 nudNoOfUnits.Text = litm.SubItems(5).Text
-                dtpSailingDate.Text = litm.SubItems(6).Text
+                dtpSailingDate.Value = CDate(litm.SubItems(6).Text)
                 txtContainerNo.Text = litm.SubItems(9).Text
                 cboPortOfDischarge.Text = litm.SubItems(12).Text
 
@@ -152,7 +152,7 @@ Partial Public Class UITransportEntry
                 ' The text becomes a Decimal. A value outside the control's Minimum..Maximum
                 ' throws, and the Catch then skips every assignment after this one.
                 nudNoOfUnits.Value = litm.SubItems(4).Text
-                dtpSailingDate.Text = litm.SubItems(3).Text
+                dtpSailingDate.Value = CDate(litm.SubItems(3).Text)
                 txtContainerNo.Text = litm.SubItems(1).Text
 
                 cboPortOfDischarge.Text = litm.SubItems(6).Text
@@ -237,7 +237,7 @@ Partial Public Class UITransportEntry
                 txtBillLading.Text = litm.Text
                 cboPortOfLoading.Text = litm.SubItems(5).Text
                 nudNoOfUnits.Value = litm.SubItems(4).Text
-                dtpSailingDate.Text = litm.SubItems(3).Text
+                dtpSailingDate.Value = CDate(litm.SubItems(3).Text)
                 txtContainerNo.Text = litm.SubItems(1).Text
 
                 cboPortOfDischarge.Text = litm.SubItems(6).Text
