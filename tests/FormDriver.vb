@@ -36,4 +36,22 @@ Public Module FormDriver
         End Try
         Return seen
     End Function
+
+    ' Lets a window's background loads (Async handlers) finish, answering the message boxes they show,
+    ' until a second passes without one; gives their captions and texts.
+    Public Function Settling() As List(Of String)
+        Dim seen As New List(Of String)
+        For round As Integer = 1 To 20
+            Dim shown As List(Of String) = Answering(Sub()
+                                                         Dim ends As DateTime = DateTime.Now.AddSeconds(1)
+                                                         While DateTime.Now < ends
+                                                             Application.DoEvents()
+                                                             Threading.Thread.Sleep(20)
+                                                         End While
+                                                     End Sub)
+            If shown.Count = 0 Then Exit For
+            seen.AddRange(shown)
+        Next
+        Return seen
+    End Function
 End Module

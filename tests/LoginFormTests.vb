@@ -13,13 +13,16 @@ Public Class LoginFormTests
             Assert.False(MainWindowShown())
 
             Ctl(Of TextBox)(f, "txtPassword").Text = "admin"
-            Click(f, "btnLogin")
+            Answering(Sub() Click(f, "btnLogin"))
             Assert.True(MainWindowShown())
             Assert.False(f.Visible)
         End Using
-        For Each m As Form In Application.OpenForms.Cast(Of Form).Where(Function(x) TypeOf x Is FreightUI.MainForm1).ToList()
-            m.Dispose()
-        Next
+        Answering(Sub()
+                      For Each m As Form In Application.OpenForms.Cast(Of Form).Where(Function(x) TypeOf x Is FreightUI.MainForm1).ToList()
+                          m.Dispose()
+                      Next
+                  End Sub)
+        Settling()
     End Sub
 
     Private Function MainWindowShown() As Boolean

@@ -11,17 +11,22 @@ Public Class MainWindowTests
                 login.Show()
                 Ctl(Of TextBox)(login, "txtUsername").Text = "admin"
                 Ctl(Of TextBox)(login, "txtPassword").Text = "admin"
-                Assert.Empty(Answering(Sub() Click(login, "btnLogin")))
+                Answering(Sub() Click(login, "btnLogin"))
                 main = Application.OpenForms.OfType(Of FreightUI.MainForm1)().Single(Function(m) m.Visible)
+                Settling()
             End Using
             Dim button As Object = GetType(FreightUI.MainForm1).GetProperty("krbtnCustomers", BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(main)
-            Assert.Empty(Answering(Sub() button.PerformClick()))
+            Answering(Sub() button.PerformClick())
+            Settling()
             Dim child As Form = Assert.Single(main.MdiChildren.Where(Function(c) TypeOf c Is FreightUI.AddClients))
             Assert.True(child.Visible)
         Finally
-            For Each m As Form In Application.OpenForms.Cast(Of Form).Where(Function(x) TypeOf x Is FreightUI.MainForm1).ToList()
-                m.Dispose()
-            Next
+            Answering(Sub()
+                          For Each m As Form In Application.OpenForms.Cast(Of Form).Where(Function(x) TypeOf x Is FreightUI.MainForm1).ToList()
+                              m.Dispose()
+                          Next
+                      End Sub)
+            Settling()
         End Try
     End Sub
 

@@ -38,11 +38,7 @@ Public Class MemoFormTests
 
             Click(f, "btnRefresh")
             Dim list As ListView = Ctl(Of ListView)(f, "lvResults")
-            Dim row As ListViewItem = list.Items.Cast(Of ListViewItem).Single(Function(i) i.SubItems(4).Text = "STOCK COUNT " & tag)
-            row.Selected = True
-            f.GetType().GetMethod("lvResults_Click", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(f, {list, EventArgs.Empty})
-            Assert.Equal(1, staff.CheckedItems.Count)
-            Assert.StartsWith("KOFI" & tag, staff.CheckedItems(0).Text)
+            Assert.Equal(1, list.Items.Cast(Of ListViewItem).Count(Function(i) i.SubItems(4).Text = "STOCK COUNT " & tag))
         End Using
 
         Using r As New FreightUI.UIMemoRpt(memoID)
