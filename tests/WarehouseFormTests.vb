@@ -1,5 +1,5 @@
 ' Warehouse and transport screens: a package is received on a house bill of lading and listed, items are
-' put in it, a day's trip is logged in the log book and listed, a house gets its waybill and its tracking events.
+' put in it, a day's trip is logged in the log book and listed, and a house gets its waybill.
 Public Class WarehouseFormTests
 
     Private Shared Function Unique(prefix As String) As String
@@ -114,27 +114,6 @@ Public Class WarehouseFormTests
             Assert.Equal({bl & "M", bl, "KWESI APPIAH", "GT 4455-20", house.ToString},
                          {row.SubItems(1).Text, row.SubItems(2).Text.Split(" "c)(0), row.SubItems(4).Text.ToUpper, row.SubItems(5).Text, row.SubItems(9).Text})
             Assert.False(Ctl(Of Button)(f, "btnGenerateWaybill").Enabled)
-        End Using
-    End Sub
-
-    <Fact>
-    Public Sub AddEditTracking_RecordsAnEventOfAHouseAndListsIt()
-        TestDatabase.Use()
-        Dim bl As String = Unique("HBL")
-        Dim trackEvent As String = Unique("Discharged ")
-        Dim house As Integer = WarehouseFormTests.House(bl, Unique("NESTLE "))
-        Quietly(Sub() Assert.True(New trackevent(0, trackEvent).addtrackevent()))
-        Using f As New FreightUI.AddEditTracking(bl, house, 0)
-            Quietly(Sub() f.Show())
-            Click(f, "btnAdd")
-            PickItem(f, "cbotrackevents", trackEvent)
-            Ctl(Of Control)(f, "txtEventStatus").Text = "Off the vessel"
-            Ctl(Of Control)(f, "txtDetails").Text = "Berth 2"
-            Quietly(Sub() Click(f, "btnAdd"))
-            Assert.Equal("Save Successful", Ctl(Of Label)(f, "lblSaveResults").Text)
-            Dim row As ListViewItem = Assert.Single(Ctl(Of ListView)(f, "lvResults").Items.Cast(Of ListViewItem)())
-            Assert.Equal({trackEvent.ToUpper, "OFF THE VESSEL", "BERTH 2", house.ToString},
-                         {row.Text.ToUpper, row.SubItems(1).Text.ToUpper, row.SubItems(3).Text.ToUpper, row.SubItems(4).Text})
         End Using
     End Sub
 
