@@ -14,8 +14,9 @@ Public Module FormDriver
         Application.DoEvents()
     End Sub
 
-    ' Runs a step and closes each message box it shows; gives their captions and texts.
-    Public Function Answering(action As Action) As List(Of String)
+    ' Runs a step and closes each message box it shows (answering Yes where yes is set and the
+    ' box asks); gives their captions and texts.
+    Public Function Answering(action As Action, Optional yes As Boolean = False) As List(Of String)
         Dim seen As New List(Of String)
         Dim t As New Timer With {.Interval = 100}
         AddHandler t.Tick, Sub()
@@ -23,7 +24,8 @@ Public Module FormDriver
                                    If f.GetType().Name = "MessageBoxForm" Then
                                        Dim text As FieldInfo = f.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic)
                                        seen.Add(f.Text & ": " & If(text Is Nothing, "", CStr(text.GetValue(f))))
-                                       f.Close()
+                                       Dim yesButton As Button = f.Controls.OfType(Of Button).FirstOrDefault(Function(b) b.Text.Replace("&", "") = "Yes")
+                                       If yes AndAlso yesButton IsNot Nothing Then yesButton.PerformClick() Else f.Close()
                                    End If
                                Next
                            End Sub

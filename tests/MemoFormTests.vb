@@ -31,7 +31,7 @@ Public Class MemoFormTests
             For Each item As ListViewItem In staff.Items
                 If item.Text.StartsWith("KOFI" & tag) Then item.Checked = True
             Next
-            Dim boxes As List(Of String) = AnsweringYes(Sub() Click(f, "btnSaveMemo"))
+            Dim boxes As List(Of String) = Answering(Sub() Click(f, "btnSaveMemo"), yes:=True)
             Assert.Single(boxes)
             memoID = CInt(f.GetType().GetField("memoID", BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(f))
             Assert.True(memoID > 0)
@@ -51,27 +51,4 @@ Public Class MemoFormTests
             Assert.Equal(("Done " & tag).ToUpper(), comments.Items(0).SubItems(1).Text.ToUpper())
         End Using
     End Sub
-
-    ' Runs a step and answers Yes to each message box it shows; gives their texts.
-    Private Function AnsweringYes(action As Action) As List(Of String)
-        Dim seen As New List(Of String)
-        Dim t As New Timer With {.Interval = 100}
-        AddHandler t.Tick, Sub()
-                               For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-                                   If f.GetType().Name = "MessageBoxForm" Then
-                                       seen.Add(f.Text)
-                                       Dim yes As Button = f.Controls.OfType(Of Button).FirstOrDefault(Function(b) b.Text.Replace("&", "") = "Yes")
-                                       If yes Is Nothing Then f.Close() Else yes.PerformClick()
-                                   End If
-                               Next
-                           End Sub
-        t.Start()
-        Try
-            action()
-        Finally
-            t.Stop()
-            t.Dispose()
-        End Try
-        Return seen
-    End Function
 End Class

@@ -12,81 +12,32 @@ Partial Public Class loadsticombos
     ''' The shippers (shipping agents that ship), shown by name.
     ''' </summary>
     Public Sub loadShippers(ByVal cbo As StiComboBox)
-        Try
-            Dim t As New shippingagent(0, "", "", "", "", "", "", "", "")
-            cbo.Items.Clear()
-            For Each b As shippingagent In t.selectshippers
-                cbo.Items.Add(b)
-            Next
-            cbo.DisplayMember = "name"
-            cbo.ValueMember = "shippingagentid"
-        Catch ex As Exception
-
-        End Try
+        fillCombo(cbo, New shippingagent(0, "", "", "", "", "", "", "", "").selectshippers, "name", "shippingagentid")
     End Sub
 
     ''' <summary>
     ''' The shippers that have something to pay.
     ''' </summary>
     Public Sub loadShippers4Payment(ByVal cbo As StiComboBox)
-        Try
-            Dim t As New shippingagent(0, "", "", "", "", "", "", "", "")
-            cbo.Items.Clear()
-            For Each b As shippingagent In t.selectShippers4payment
-                cbo.Items.Add(b)
-            Next
-            cbo.DisplayMember = "name"
-            cbo.ValueMember = "shippingagentid"
-        Catch ex As Exception
-
-        End Try
+        fillCombo(cbo, New shippingagent(0, "", "", "", "", "", "", "", "").selectShippers4payment, "name", "shippingagentid")
     End Sub
 
     ''' <summary>
     ''' The banks of currency curId.
     ''' </summary>
     Public Sub loadbanksByCurrency(ByVal cbo As StiComboBox, ByVal curId As Integer)
-        Try
-            cbo.Items.Clear()
-            Dim bankItem As New bank(0, "", "", Decimal.Zero, Nothing, "", New freightcurrency(curId, "", Decimal.Zero, "", Nothing, DateTime.MinValue, "", ""), "", "", False, "", "")
-            For Each bk As bank In bankItem.selectbankByCurrency
-                cbo.Items.Add(bk)
-            Next
-            cbo.DisplayMember = "name"
-            cbo.ValueMember = "bankid"
-        Catch ex As Exception
-        End Try
+        fillCombo(cbo, New bank(0, "", "", Decimal.Zero, Nothing, "", New freightcurrency(curId, "", Decimal.Zero, "", Nothing, DateTime.MinValue, "", ""), "", "", False, "", "").selectbankByCurrency, "name", "bankid")
     End Sub
 
     Public Sub loadvehicletypes(ByVal cbo As StiComboBox)
-        Try
-            Dim t As New vehicletype()
-            cbo.Items.Clear()
-            For Each b As vehicletype In t.selectvehicletype
-                cbo.Items.Add(b)
-            Next
-            cbo.DisplayMember = "vehicletype"
-            cbo.ValueMember = "vehicletypeid"
-        Catch ex As Exception
-
-        End Try
+        fillCombo(cbo, New vehicletype().selectvehicletype, "vehicletype", "vehicletypeid")
     End Sub
 
     ''' <summary>
     ''' The warehouses, shown by name.
     ''' </summary>
     Public Sub loadwarehouses1(ByVal cbo As StiComboBox)
-        Try
-            Dim t As New warehouse()
-            cbo.Items.Clear()
-            For Each b As warehouse In t.selectwarehouse
-                cbo.Items.Add(b)
-            Next
-            cbo.DisplayMember = "name"
-            cbo.ValueMember = "warehouseid"
-        Catch ex As Exception
-
-        End Try
+        fillCombo(cbo, New warehouse().selectwarehouse, "name", "warehouseid")
     End Sub
 
     ''' <summary>
