@@ -476,21 +476,31 @@ Namespace ComponentFactory.Krypton.Ribbon
                 _popup.Dispose()
                 _popup = Nothing
             End If
+            ' Every visible group, left to right, wrapping into rows as wide as the ribbon. The sizes are set here:
+            ' under Mono the drop-down's control host does not size an AutoSize control to its contents.
             Dim host As New FlowLayoutPanel()
-            host.WrapContents = False
-            host.AutoSize = True
-            host.AutoSizeMode = AutoSizeMode.GrowAndShrink
+            host.WrapContents = True
             host.BackColor = _area.BackColor
-            host.MaximumSize = New Size(Math.Max(200, Width), AreaHeight)
+            host.Font = Font
+            host.Size = New Size(Math.Max(200, Width), AreaHeight)
+            BuildGroups(host, _selectedTab)
+            host.PerformLayout()
+            Dim w As Integer = 0
+            Dim h As Integer = 0
+            For Each c As Control In host.Controls
+                w = Math.Max(w, c.Right + c.Margin.Right)
+                h = Math.Max(h, c.Bottom + c.Margin.Bottom)
+            Next
+            host.Size = New Size(Math.Max(w, 40), Math.Max(h, 20))
             _popup = New ToolStripDropDown()
             _popup.Padding = New Padding(0)
             _popup.Font = Font
             Dim ch As New ToolStripControlHost(host)
             ch.Margin = New Padding(0)
             ch.Padding = New Padding(0)
-            ch.AutoSize = True
+            ch.AutoSize = False
+            ch.Size = host.Size
             ch.Font = Font
-            BuildGroups(host, _selectedTab)
             _popup.Items.Add(ch)
             Dim p As Point = PointToScreen(New Point(0, StripHeight))
             _popup.Show(p)
@@ -527,7 +537,12 @@ Namespace ComponentFactory.Krypton.Ribbon
                         Dim col As Control = BuildContainer(cont)
                         If col IsNot Nothing Then body.Controls.Add(col)
                     Next
-                    Dim w As Integer = Math.Max(body.PreferredSize.Width, TextRenderer.MeasureText(cap.Text, cap.Font).Width + 8)
+                    ' As wide as the laid-out buttons (under Mono the body's PreferredSize counts a column of lines twice).
+                    body.PerformLayout()
+                    Dim w As Integer = TextRenderer.MeasureText(cap.Text, cap.Font).Width + 8
+                    For Each c As Control In body.Controls
+                        w = Math.Max(w, c.Right + c.Margin.Right)
+                    Next
                     gp.Width = w + 4
                 Next
             End If
