@@ -7,6 +7,21 @@ Partial Class MainForm1
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponentPart2()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(MainForm1))
+        Dim ExplorerBarGroup1 As Janus.Windows.ExplorerBar.ExplorerBarGroup = New Janus.Windows.ExplorerBar.ExplorerBarGroup()
+        Dim ExplorerBarItem1 As Janus.Windows.ExplorerBar.ExplorerBarItem = New Janus.Windows.ExplorerBar.ExplorerBarItem()
+        Dim ExplorerBarItem2 As Janus.Windows.ExplorerBar.ExplorerBarItem = New Janus.Windows.ExplorerBar.ExplorerBarItem()
+        Dim ExplorerBarItem3 As Janus.Windows.ExplorerBar.ExplorerBarItem = New Janus.Windows.ExplorerBar.ExplorerBarItem()
+        Dim ExplorerBarItem4 As Janus.Windows.ExplorerBar.ExplorerBarItem = New Janus.Windows.ExplorerBar.ExplorerBarItem()
+        Dim ExplorerBarItem5 As Janus.Windows.ExplorerBar.ExplorerBarItem = New Janus.Windows.ExplorerBar.ExplorerBarItem()
+        Dim ExplorerBarItem6 As Janus.Windows.ExplorerBar.ExplorerBarItem = New Janus.Windows.ExplorerBar.ExplorerBarItem()
+        Dim ExplorerBarItem7 As Janus.Windows.ExplorerBar.ExplorerBarItem = New Janus.Windows.ExplorerBar.ExplorerBarItem()
+        Dim ExplorerBarItem8 As Janus.Windows.ExplorerBar.ExplorerBarItem = New Janus.Windows.ExplorerBar.ExplorerBarItem()
+        Dim ExplorerBarItem9 As Janus.Windows.ExplorerBar.ExplorerBarItem = New Janus.Windows.ExplorerBar.ExplorerBarItem()
+        Dim ExplorerBarItem10 As Janus.Windows.ExplorerBar.ExplorerBarItem = New Janus.Windows.ExplorerBar.ExplorerBarItem()
+        Dim ExplorerBarItem11 As Janus.Windows.ExplorerBar.ExplorerBarItem = New Janus.Windows.ExplorerBar.ExplorerBarItem()
+        Dim ExplorerBarItem12 As Janus.Windows.ExplorerBar.ExplorerBarItem = New Janus.Windows.ExplorerBar.ExplorerBarItem()
+        Dim ExplorerBarItem13 As Janus.Windows.ExplorerBar.ExplorerBarItem = New Janus.Windows.ExplorerBar.ExplorerBarItem()
+        Dim ExplorerBarItem14 As Janus.Windows.ExplorerBar.ExplorerBarItem = New Janus.Windows.ExplorerBar.ExplorerBarItem()
         Me.krTabAccountingSetup = New ComponentFactory.Krypton.Ribbon.KryptonRibbonTab()
         Me.krGrpAccountSetup = New ComponentFactory.Krypton.Ribbon.KryptonRibbonGroup()
         Me.KryptonRibbonGroupLines14 = New ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupLines()
@@ -118,6 +133,38 @@ Partial Class MainForm1
         Me.ExplorerMenu.Cursor = System.Windows.Forms.Cursors.Hand
         Me.ExplorerMenu.Dock = System.Windows.Forms.DockStyle.Fill
         Me.ExplorerMenu.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        ExplorerBarItem1.Key = "Item1"
+        ExplorerBarItem1.Text = "New Customer"
+        ExplorerBarItem2.Key = "Item2"
+        ExplorerBarItem2.Text = "Customer Invoice"
+        ExplorerBarItem3.Key = "Item3"
+        ExplorerBarItem3.Text = "Customer Payment"
+        ExplorerBarItem4.Key = "Item4"
+        ExplorerBarItem4.Text = "Customer Estimate"
+        ExplorerBarItem5.Key = "Item5"
+        ExplorerBarItem5.Text = "Invoice List"
+        ExplorerBarItem6.Key = "Item6"
+        ExplorerBarItem6.Text = "Accept Payment"
+        ExplorerBarItem7.Key = "Item7"
+        ExplorerBarItem7.Text = "CASH REQUEST"
+        ExplorerBarItem8.Key = "Item8"
+        ExplorerBarItem8.Text = "Email a client"
+        ExplorerBarItem9.Key = "Item9"
+        ExplorerBarItem9.Text = "Email an agent"
+        ExplorerBarItem10.Key = "Item10"
+        ExplorerBarItem10.Text = "Employees"
+        ExplorerBarItem11.Key = "Item11"
+        ExplorerBarItem11.Text = "Customer"
+        ExplorerBarItem12.Key = "Item12"
+        ExplorerBarItem12.Text = "Customer List"
+        ExplorerBarItem13.Key = "Item13"
+        ExplorerBarItem13.Text = "Shipping Agent"
+        ExplorerBarItem14.Key = "Item14"
+        ExplorerBarItem14.Text = "Shipping Line"
+        ExplorerBarGroup1.Items.AddRange(New Janus.Windows.ExplorerBar.ExplorerBarItem() {ExplorerBarItem1, ExplorerBarItem2, ExplorerBarItem3, ExplorerBarItem4, ExplorerBarItem5, ExplorerBarItem6, ExplorerBarItem7, ExplorerBarItem8, ExplorerBarItem9, ExplorerBarItem10, ExplorerBarItem11, ExplorerBarItem12, ExplorerBarItem13, ExplorerBarItem14})
+        ExplorerBarGroup1.Key = "Group1"
+        ExplorerBarGroup1.Text = "Freight Menu"
+        Me.ExplorerMenu.Groups.AddRange(New Janus.Windows.ExplorerBar.ExplorerBarGroup() {ExplorerBarGroup1})
         Me.ExplorerMenu.HoverItemFormatStyle.FontUnderline = Janus.Windows.ExplorerBar.TriState.True
         Me.ExplorerMenu.Location = New System.Drawing.Point(0, 0)
         Me.ExplorerMenu.Name = "ExplorerMenu"
