@@ -193,7 +193,7 @@ Public Class UIAccountSetup
     Private Sub UIAccountSetup_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             Dim cb As New loadsticombos
-            cboAccountType.Items.AddRange(New Object() {"Assets", "Liability", "Equity", "Income", "Expenses"})
+            cboAccountType.Items.AddRange(New Object() {"Assets", "Liability", "Equity", "Income", "Expense"})
             cb.loadAccountCategories(cboCategory)
             cb.loadfreightcurrencies(cboCurrency)
             cleaner()

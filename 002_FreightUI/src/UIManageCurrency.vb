@@ -268,10 +268,6 @@ Public Class UIManageCurrency
         Dim curr As New loadsticombos
         curr.loadfreightcurrencies(cboCurrency)
     End Sub
-    Private Sub UICurrency_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
-        MyBase.Dispose()
-        Me.components.Dispose()
-    End Sub
     Private Sub cboCurrency_SelectionChangeCommitted(sender As Object, e As EventArgs) Handles cboCurrency.SelectionChangeCommitted
         ' This assumes the combo items are freightcurrency objects as loaded by
         ' loadfreightcurrencies.

@@ -1,3 +1,4 @@
+-- The ledger: one row per movement of money, written through postTransaction (see the rule there).
 CREATE TABLE transactions (
   transactionID INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
   transactionNumber VARCHAR(50) NOT NULL DEFAULT '',
@@ -15,6 +16,8 @@ CREATE TABLE transactions (
   receiptNumber VARCHAR(50) NOT NULL DEFAULT '',
   VourcherNo VARCHAR(50) NOT NULL DEFAULT '',
   bankID INT NOT NULL DEFAULT 0,
+  DrBankID INT NOT NULL DEFAULT 0,
+  CrBankID INT NOT NULL DEFAULT 0,
   CurrencyId INT NOT NULL DEFAULT 0,
   clientid INT NOT NULL DEFAULT 0,
   norrarixid INT NOT NULL DEFAULT 0,

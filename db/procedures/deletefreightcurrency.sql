@@ -1,0 +1,6 @@
+DELIMITER //
+CREATE PROCEDURE deletefreightcurrency(IN pfreightcurrencyid INT)
+BEGIN
+  DELETE FROM freightcurrencies WHERE freightcurrencyid = pfreightcurrencyid;
+END //
+DELIMITER ;
