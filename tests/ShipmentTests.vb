@@ -92,4 +92,28 @@ Public Class ShipmentTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub ExWarehousingEntry_SavesAnEntryAndListsIt()
+        TestDatabase.Use()
+        Dim client As String = Unique("KASAPREKO ")
+        TestData.Insert("INSERT INTO clients (clientname) VALUES (@p0)", client)
+        Dim declaration As String = Unique("DEC")
+        Using f As New FreightUI.ExWarehousingEntry
+            Quietly(Sub() f.Show())
+            Ctl(Of Control)(f, "txtBillLading").Text = declaration
+            PickItem(f, "cboConsignee", client)
+            Ctl(Of Control)(f, "txtDescription").Text = "Bottled water"
+            Ctl(Of Control)(f, "txtWeight").Text = "800"
+            Ctl(Of NumericUpDown)(f, "nudNoOfPkgs").Value = 40
+            Quietly(Sub() Click(f, "btnSave"))
+            Assert.False(f.Visible)
+        End Using
+        Using f As New FreightUI.ExWarehousingEntry
+            Quietly(Sub() f.Show())
+            Quietly(Sub() Click(f, "btnSearch"))
+            Dim row As ListViewItem = Rows(f, "lvNewBL").Single(Function(r) r.SubItems(2).Text = client)
+            Assert.Equal({declaration, "EX-WAREHOUSING"}, {row.Text, row.SubItems(1).Text})
+        End Using
+    End Sub
+
 End Class

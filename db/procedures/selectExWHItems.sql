@@ -1,7 +1,8 @@
 DELIMITER //
 CREATE PROCEDURE selectExWHItems(IN pdatefrom DATE, IN pdateto DATE)
 BEGIN
-  SELECT p.packageid, p.norrarixid, n.HouseBillOfLading, p.clientid, IFNULL(c.clientname, '') clientname,
+  -- The packages of ex-warehousing and re-export entries received in the period.
+  SELECT p.packageid, p.norrarixid, n.HouseBillOfLading, n.oceanmasterid, IFNULL(m.BillOfLading, '') BillOfLading, n.ContainerStatus, p.clientid, IFNULL(c.clientname, '') clientname,
     IFNULL(c.clientaddress, '') clientaddress, IFNULL(c.clientcity, '') clientcity, IFNULL(c.clientemail, '') clientemail,
     IFNULL(c.clientphone, '') clientphone, IFNULL(c.clientcountry, '') clientcountry,
     p.description, p.packagetype, p.placeofdelivery, p.NoOfPkgs, p.placeofreceipt, p.packagestatus, p.packageweight, p.Category,
@@ -12,6 +13,7 @@ BEGIN
     p.PkgQtyLeft, p.NoOfLocationUnits, p.PackageValue
   FROM packages p
   JOIN norrarix n ON n.norrarixid = p.norrarixid
+  JOIN oceanmasters m ON m.oceanmasterid = n.oceanmasterid AND m.JobType IN ('EX-WAREHOUSING', 'RE-EXPORT')
   LEFT JOIN clients c ON c.ClientId = p.clientid
   LEFT JOIN warehouseshelves s ON s.ShelfID = p.ShelfID
   LEFT JOIN warehouseshelftypes st ON st.ShelfTypeID = s.ShelfTypeId

@@ -1,7 +1,7 @@
 DELIMITER //
 CREATE PROCEDURE selectpackagebyhouseid(IN pnorrarixid INT)
 BEGIN
-  SELECT p.packageid, p.norrarixid, n.HouseBillOfLading, p.clientid, IFNULL(c.clientname, '') clientname,
+  SELECT p.packageid, p.norrarixid, n.HouseBillOfLading, n.oceanmasterid, IFNULL(m.BillOfLading, '') BillOfLading, n.ContainerStatus, p.clientid, IFNULL(c.clientname, '') clientname,
     IFNULL(c.clientaddress, '') clientaddress, IFNULL(c.clientcity, '') clientcity, IFNULL(c.clientemail, '') clientemail,
     IFNULL(c.clientphone, '') clientphone, IFNULL(c.clientcountry, '') clientcountry,
     p.description, p.packagetype, p.placeofdelivery, p.NoOfPkgs, p.placeofreceipt, p.packagestatus, p.packageweight, p.Category,
@@ -12,6 +12,7 @@ BEGIN
     p.PkgQtyLeft, p.NoOfLocationUnits, p.PackageValue
   FROM packages p
   JOIN norrarix n ON n.norrarixid = p.norrarixid
+  LEFT JOIN oceanmasters m ON m.oceanmasterid = n.oceanmasterid
   LEFT JOIN clients c ON c.ClientId = p.clientid
   LEFT JOIN warehouseshelves s ON s.ShelfID = p.ShelfID
   LEFT JOIN warehouseshelftypes st ON st.ShelfTypeID = s.ShelfTypeId
