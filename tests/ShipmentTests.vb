@@ -26,6 +26,35 @@ Public Class ShipmentTests
         Return Ctl(Of ListView)(f, list).Items.Cast(Of ListViewItem).ToList()
     End Function
 
+    ' Runs a step and presses OK on each message box it shows (the program asks OK/Cancel there).
+    Private Shared Sub Confirming(action As Action)
+        Dim t As New Timer With {.Interval = 100}
+        AddHandler t.Tick, Sub()
+                               For Each b As Form In Application.OpenForms.Cast(Of Form).Where(Function(x) x.GetType().Name = "MessageBoxForm").ToList()
+                                   b.Controls.OfType(Of Button).First(Function(x) x.Text.Replace("&", "") = "OK").PerformClick()
+                               Next
+                           End Sub
+        t.Start()
+        Try
+            action()
+        Finally
+            t.Dispose()
+        End Try
+    End Sub
+
+    ' A user's pick in a list that acts on the pick itself (SelectionChangeCommitted).
+    Private Shared Sub Commit(f As Form, combo As String, text As String)
+        PickItem(f, combo, text)
+        GetType(ComboBox).GetMethod("OnSelectionChangeCommitted", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(Ctl(Of ComboBox)(f, combo), {EventArgs.Empty})
+    End Sub
+
+    ' A client's house bill of lading on its own master entered today; gives the house id.
+    Private Shared Function House(bl As String, client As String) As Integer
+        Dim clientId As Integer = TestData.Insert("INSERT INTO clients (clientname) VALUES (@p0)", client)
+        Dim master As Integer = TestData.Insert("INSERT INTO oceanmasters (BillOfLading, ETA, JobNumber, ContainerNumber) VALUES (@p0, CURDATE(), @p0, @p1)", bl, "CN" & bl)
+        Return TestData.Insert("INSERT INTO norrarix (oceanmasterid, clientid, HouseBillOfLading) VALUES (@p0, @p1, @p0)", master, clientId, bl)
+    End Function
+
     ' The lookups a full load entry picks from; gives the names used.
     Private Shared Function Lookups() As Dictionary(Of String, String)
         Dim n As New Dictionary(Of String, String) From {{"line", Unique("MAERSK ")}, {"vessel", Unique("MSC ANNA ")}, {"port", Unique("ANTWERP ")},
@@ -113,6 +142,28 @@ Public Class ShipmentTests
             Quietly(Sub() Click(f, "btnSearch"))
             Dim row As ListViewItem = Rows(f, "lvNewBL").Single(Function(r) r.SubItems(2).Text = client)
             Assert.Equal({declaration, "EX-WAREHOUSING"}, {row.Text, row.SubItems(1).Text})
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub UIDepartmentBLs_TagsNewBLsToADepartment()
+        TestDatabase.Use()
+        Dim bl As String = Unique("TAG")
+        House(bl & "A", Unique("NESTLE "))
+        House(bl & "B", Unique("UNILEVER "))
+        Dim dept As String = Unique("CLEARING ")
+        TestData.Insert("INSERT INTO payrolldepts (deptname) VALUES (@p0)", dept)
+        Using f As New FreightUI.UIDepartmentBLs
+            Quietly(Sub() f.Show())
+            Quietly(Sub() Click(f, "btnPendingNewBLs"))
+            Dim mine As List(Of ListViewItem) = Rows(f, "lvEmployees").Where(Function(r) r.SubItems(1).Text.StartsWith(bl)).ToList()
+            Assert.Equal(2, mine.Count)
+            mine.ForEach(Sub(r) r.Checked = True)
+            Commit(f, "cboDept", dept)
+            Confirming(Sub() Click(f, "Button1"))
+            Assert.Equal({dept, dept}, Rows(f, "lvEmployees").Where(Function(r) r.SubItems(1).Text.StartsWith(bl)).Select(Function(r) r.SubItems(4).Text))
+            Quietly(Sub() Click(f, "btnPendingNewBLs"))
+            Assert.DoesNotContain(Rows(f, "lvEmployees"), Function(r) r.SubItems(1).Text.StartsWith(bl))
         End Using
     End Sub
 
