@@ -167,4 +167,20 @@ Public Class ShipmentTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub UIResourceCenter_ListsExpectedBLsAndBLsDueInThePeriod()
+        TestDatabase.Use()
+        Dim bl As String = Unique("INFO")
+        House(bl, Unique("PZ CUSSONS "))
+        Using f As New FreightUI.UIResourceCenter
+            Quietly(Sub() f.Show())
+            Quietly(Sub() Click(f, "btnExpected"))
+            Assert.Contains(bl, Rows(f, "lvBLList").Select(Function(r) r.SubItems(2).Text))
+            Ctl(Of DateTimePicker)(f, "dtpFrom").Value = Today
+            Ctl(Of DateTimePicker)(f, "dtpTo").Value = Today
+            Quietly(Sub() Click(f, "btnRefresh"))
+            Assert.Equal(bl, Rows(f, "lvBLList").Single(Function(r) r.SubItems(2).Text = bl).Text)
+        End Using
+    End Sub
+
 End Class
