@@ -52,7 +52,7 @@ Public Class ShipmentTests
     Private Shared Function House(bl As String, client As String) As Integer
         Dim clientId As Integer = TestData.Insert("INSERT INTO clients (clientname) VALUES (@p0)", client)
         Dim master As Integer = TestData.Insert("INSERT INTO oceanmasters (BillOfLading, ETA, JobNumber, ContainerNumber) VALUES (@p0, CURDATE(), @p0, @p1)", bl, "CN" & bl)
-        Return TestData.Insert("INSERT INTO norrarix (oceanmasterid, clientid, HouseBillOfLading) VALUES (@p0, @p1, @p0)", master, clientId, bl)
+        Return TestData.Insert("INSERT INTO norrarix (oceanmasterid, clientid, HouseBillOfLading) VALUES (@p0, @p1, @p2)", master, clientId, bl)
     End Function
 
     ' The lookups a full load entry picks from; gives the names used.
@@ -180,6 +180,41 @@ Public Class ShipmentTests
             Ctl(Of DateTimePicker)(f, "dtpTo").Value = Today
             Quietly(Sub() Click(f, "btnRefresh"))
             Assert.Equal(bl, Rows(f, "lvBLList").Single(Function(r) r.SubItems(2).Text = bl).Text)
+        End Using
+    End Sub
+
+    ' Adds a charge line on an estimate screen: pick the charge, type the amount, save the line.
+    Private Shared Sub AddLine(f As Form, charge As String, amount As String)
+        Quietly(Sub() Click(f, "btnAdd"))
+        Commit(f, "cboChargeDescription", charge)
+        Ctl(Of Control)(f, "txtAmount").Text = amount
+        Quietly(Sub() Click(f, "btnAdd"))
+    End Sub
+
+    <Fact>
+    Public Sub UINewEstimate_MakesAnEstimateWithTwoLinesAndListsIt()
+        TestDatabase.Use()
+        Dim bl As String = Unique("EST")
+        Dim client As String = Unique("GUINNESS ")
+        House(bl, client)
+        Dim handling As String = Unique("HANDLING "), delivery As String = Unique("DELIVERY ")
+        TestData.Insert("INSERT INTO charges (chargename, Billable) VALUES (@p0, 1), (@p1, 1)", handling, delivery)
+        Using f As New FreightUI.UINewEstimate
+            Quietly(Sub() f.Show())
+            Ctl(Of Control)(f, "txtMasterBillofLading").Text = bl
+            Quietly(Sub() Click(f, "btnOK"))
+            Commit(f, "cboHseBL", bl)
+            AddLine(f, handling, "300")
+            AddLine(f, delivery, "450")
+            Assert.Equal("750", Ctl(Of Control)(f, "txtTotalInvoiceAmount").Text)
+            Quietly(Sub() Click(f, "btnFinalOK"))
+            Assert.False(f.Visible)
+        End Using
+        Using f As New FreightUI.UIEstimateList
+            Quietly(Sub() f.Show())
+            Quietly(Sub() Click(f, "btnRefresh"))
+            Dim row As ListViewItem = Rows(f, "lvInvoiceList").Single(Function(r) r.SubItems(4).Text = bl)
+            Assert.Equal({client.ToUpper, 750D}, {row.SubItems(3).Text.ToUpper, CDec(row.SubItems(5).Text)})
         End Using
     End Sub
 
