@@ -218,4 +218,37 @@ Public Class ShipmentTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub UIAddEstimateCurrencyOnly_MakesAQuotationWithTwoLinesAndListsIt()
+        TestDatabase.Use()
+        Dim bl As String = Unique("QUO")
+        Dim client As String = Unique("OLAM ")
+        House(bl, client)
+        Dim symbol As String = Unique("U")
+        TestData.Currency(symbol)
+        Dim storage As String = Unique("STORAGE "), trucking As String = Unique("TRUCKING ")
+        TestData.Insert("INSERT INTO charges (chargename, Billable, rate) VALUES (@p0, 1, 40), (@p1, 1, 900)", storage, trucking)
+        Using f As New FreightUI.UIAddEstimateCurrencyOnly
+            Quietly(Sub() f.Show())
+            Ctl(Of Control)(f, "txtMasterBillofLading").Text = bl
+            Quietly(Sub() Click(f, "btnOK"))
+            Commit(f, "cboHseBL", bl)
+            Commit(f, "cboCurrency", symbol)
+            Quietly(Sub() Click(f, "btnAdd"))
+            Commit(f, "cboChargeDescription", storage)
+            Ctl(Of Control)(f, "txtQty").Text = "5"
+            Quietly(Sub() Click(f, "btnAdd"))
+            AddLine(f, trucking, "900")
+            Assert.Equal(1100D, CDec(Ctl(Of Control)(f, "txtTotalEstimateAmount").Text))
+            Quietly(Sub() Click(f, "btnFinalOK"))
+            Assert.False(f.Visible)
+        End Using
+        Using f As New FreightUI.UIEstimateList
+            Quietly(Sub() f.Show())
+            Quietly(Sub() Click(f, "btnRefresh"))
+            Dim row As ListViewItem = Rows(f, "lvInvoiceList").Single(Function(r) r.SubItems(4).Text = bl)
+            Assert.Equal({symbol, client.ToUpper, "1100"}, {row.Text, row.SubItems(3).Text.ToUpper, CDec(row.SubItems(5).Text).ToString("0")})
+        End Using
+    End Sub
+
 End Class

@@ -5,7 +5,7 @@ BEGIN
     IFNULL(m.ContainerNumber, '') containernumber, IFNULL(m.JobType, '') jobType, IFNULL(n.HouseBillOfLading, '') housebilloflading, IFNULL(u.fullname, '') FullName,
     e.estimatedate, e.EstimateNotes estimatenotes, e.totaltax, IFNULL(fc.currencysymbol, '') CurrencySymbol, IFNULL(e.Validity, DATE(e.estimatedate)) Validity,
     e.estimatenumber EstimateNumber, IFNULL(e.QuoteRequestDate, e.estimatedate) QuoteRequestDate, IFNULL(e.DateSent, e.estimatedate) DateSent,
-    e.Approved, e.ReasonNotApproved, e.Remarks, 0 QtyInvoice
+    e.Approved, e.ReasonNotApproved, e.Remarks, e.QtyInvoice
   FROM estimates e
     LEFT JOIN clients c ON c.ClientId = e.clientid
     LEFT JOIN norrarix n ON n.norrarixid = e.houseid
