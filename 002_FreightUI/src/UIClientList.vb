@@ -70,6 +70,8 @@ Public Class UIClientList
                     .CommandText = "rptClientList"
                     .CommandType = CommandType.StoredProcedure
                     .Parameters.AddWithValue("ptype", pType)
+                    .Parameters.AddWithValue("pStartDate", DBNull.Value)
+                    .Parameters.AddWithValue("pEndDate", DBNull.Value)
                 End With
                 MySqlDataAdapter1.SelectCommand = cmm
             End If
@@ -93,8 +95,8 @@ Public Class UIClientList
                     .Connection = mycon._cn
                     .CommandText = "rptClientList"
                     .CommandType = CommandType.StoredProcedure
-                    ' Only the two dates are sent here, not ptype. The caller passes both dates
-                    ' cut to midnight.
+                    ' The caller passes both dates cut to midnight.
+                    .Parameters.AddWithValue("ptype", pType)
                     .Parameters.AddWithValue("pStartDate", dat1)
                     .Parameters.AddWithValue("pEndDate", dat2)
                 End With

@@ -94,6 +94,7 @@ Partial Public Class frmClientInvoiceMCurrency
                 lblCurr1.Text = CType(cboCurrency.SelectedItem, freightcurrency).currencysymbol
                 loadcharges()
                 loadTaxTables()
+                lb.loadAccountsReceivable(cboAccountsReceivable, curID)
             End If
         Catch ex As Exception
 

@@ -8,7 +8,7 @@ CREATE TABLE clients (
   clientphone VARCHAR(100) NOT NULL DEFAULT '',
   clientfax VARCHAR(100) NULL,
   clientcountry VARCHAR(100) NOT NULL DEFAULT '',
-  clientnumber VARCHAR(50) NULL,
+  clientnumber VARCHAR(50) NOT NULL DEFAULT '',
   TIN VARCHAR(50) NOT NULL DEFAULT '',
   ClientType VARCHAR(50) NOT NULL DEFAULT '',
   UserID INT NOT NULL DEFAULT 0

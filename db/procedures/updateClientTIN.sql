@@ -1,0 +1,6 @@
+DELIMITER //
+CREATE PROCEDURE updateClientTIN(IN pTIN VARCHAR(50), IN pClientID INT)
+BEGIN
+  UPDATE clients SET TIN = pTIN WHERE ClientId = pClientID;
+END //
+DELIMITER ;

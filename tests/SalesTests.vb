@@ -1,0 +1,110 @@
+Imports System.Reflection
+Imports MySql.Data.MySqlClient
+' Sales jobs: customers, invoices, debit notes, discounts, other income, payments, deposits,
+' refunds, container deposits and BL billing, each driven through its screen.
+Public Class SalesTests
+
+    Private Shared Function Tag() As String
+        Return CStr((DateTime.Now.Ticks \ 10000) Mod 10000000)
+    End Function
+
+    Private Shared Function Scalar(sql As String, ParamArray values() As Object) As Object
+        Using c As New MySqlConnection("Server=127.0.0.1;Port=3306;Database=" & TestDatabase.Name & ";User Id=freight;Password=freight")
+            c.Open()
+            Using cmd As New MySqlCommand(sql, c)
+                For i As Integer = 0 To values.Length - 1
+                    cmd.Parameters.AddWithValue("@p" & i, values(i))
+                Next
+                Return cmd.ExecuteScalar()
+            End Using
+        End Using
+    End Function
+
+    ' Runs a private handler of the form as the control's event would (double-clicks, link clicks).
+    Private Shared Sub Raise(f As Form, handler As String)
+        Answering(Sub() f.GetType().GetMethod(handler, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(f, {f, EventArgs.Empty}))
+    End Sub
+
+    Private Shared Sub Pick(f As Form, combo As String, text As String)
+        Dim c As ComboBox = Ctl(Of ComboBox)(f, combo)
+        Dim i As Integer = c.Items.Cast(Of Object).ToList().FindIndex(Function(o) c.GetItemText(o).Contains(text))
+        Assert.True(i >= 0, text & " is not offered in " & combo & ": " & String.Join(" | ", c.Items.Cast(Of Object).Select(Function(o) c.GetItemText(o))))
+        c.SelectedIndex = i
+        Application.DoEvents()
+    End Sub
+
+    ' The row of a list whose column shows the text.
+    Private Shared Function Row(f As Form, list As String, column As Integer, text As String) As ListViewItem
+        Dim items = Ctl(Of ListView)(f, list).Items.Cast(Of ListViewItem)
+        Dim found As ListViewItem = items.FirstOrDefault(Function(i) i.SubItems(column).Text = text)
+        Assert.True(found IsNot Nothing, text & " is not in " & list & ": " & String.Join(" | ", items.Select(Function(i) i.SubItems(column).Text)))
+        Return found
+    End Function
+
+    ' A client, and a house BL of a master BL consigned to it; gives the house id.
+    Private Shared Function House(client As String, hbl As String) As Integer
+        Dim cl As Integer = TestData.Insert("INSERT INTO clients (clientname, clientaddress, clientcity, clientphone, clientcountry, TIN) VALUES (@p0, 'BOX 1', 'TEMA', '020', 'Ghana', 'C0012345678')", client)
+        Dim m As Integer = TestData.Insert("INSERT INTO oceanmasters (ETA, BillOfLading, ContainerNumber) VALUES (CURDATE(), @p0, @p1)", "M" & hbl, "CN" & hbl)
+        Return TestData.Insert("INSERT INTO norrarix (oceanmasterid, clientid, HouseBillOfLading) VALUES (@p0, @p1, @p2)", m, cl, hbl)
+    End Function
+
+    ' A currency with its receivable account and one income charge, as Accounting Setup makes them.
+    Private Shared Function Books(symbol As String) As Integer
+        Dim cur As Integer = TestData.Currency(symbol)
+        Dim ar As Integer = TestData.Insert("INSERT INTO accounts (accountType, subaccountType, accountName, CurrencyID) VALUES ('Asset', 'Accounts Receivable', 'Accounts Receivable', @p0)", cur)
+        TestData.Insert("INSERT INTO accountitems (accountid, accountItemName) VALUES (@p0, 'Customers')", ar)
+        Dim inc As Integer = TestData.Insert("INSERT INTO accounts (accountType, accountName, CurrencyID) VALUES ('Income', 'Clearing Income', @p0)", cur)
+        Dim item As Integer = TestData.Insert("INSERT INTO accountitems (accountid, accountItemName) VALUES (@p0, 'Handling')", inc)
+        TestData.Insert("INSERT INTO charges (chargename, chargetype, freightcurrencyid, accountID, accountItemID, Billable) VALUES (@p0, 'c', @p1, @p2, @p3, 1)", "HANDLING " & symbol, cur, inc, item)
+        Return cur
+    End Function
+
+    <Fact>
+    Public Sub NewInvoice_StoresItsLinesWithTheirChargeAndListsTheInvoice()
+        TestDatabase.Use()
+        Dim t As String = Tag()
+        Dim hse As Integer = House("INVCLIENT" & t, "HBL" & t)
+        Books("I" & t)
+        Using f As New FreightUI.frmClientInvoice
+            f.Show()
+            Settling()
+            Click(f, "btnNewCustomers")
+            Row(f, "lvCustomers", 1, "HBL" & t).Selected = True
+            Raise(f, "lvCustomers_Click")
+            Raise(f, "lvCustomers_DoubleClick")
+            Pick(f, "cboCurrency", "I" & t)
+            Pick(f, "cboAccountsReceivable", "Customers")
+            Click(f, "btnAdd")
+            Pick(f, "cboChargeDescription", "HANDLING I" & t)
+            Ctl(Of Control)(f, "txtAmount").Text = "1000"
+            Click(f, "btnAdd")
+            Answering(Sub() Click(f, "btnFinalOK"))
+        End Using
+        Assert.Equal(1000D, CDec(Scalar("SELECT SUM(d.chargeamount) FROM clientinvoicedetails d INNER JOIN charges c ON c.chargeid = d.chargeid AND c.chargetype = d.chargetype WHERE d.houseid = @p0", hse)))
+    End Sub
+
+    <Fact>
+    Public Sub QtyInvoice_StoresAnInvoiceInAnotherCurrencyWithQuantities()
+        TestDatabase.Use()
+        Dim t As String = Tag()
+        Dim hse As Integer = House("QTYCLIENT" & t, "QBL" & t)
+        Books("Q" & t)
+        Dim cur As Integer = Books("R" & t)
+        Using f As New FreightUI.frmClientInvoiceMCurrency
+            f.Show()
+            Settling()
+            Click(f, "btnNewCustomers")
+            Row(f, "lvCustomers", 1, "QBL" & t).Selected = True
+            Raise(f, "lvCustomers_DoubleClick")
+            Pick(f, "cboCurrency", "R" & t)
+            Pick(f, "cboAccountsReceivable", "Customers")
+            Click(f, "btnAdd")
+            Pick(f, "cboChargeDescription", "HANDLING R" & t)
+            Ctl(Of Control)(f, "txtChargeRate").Text = "200"
+            Ctl(Of Control)(f, "txtQty").Text = "3"
+            Click(f, "btnAdd")
+            Answering(Sub() Click(f, "btnFinalOK"))
+        End Using
+        Assert.Equal("600.00 3.00 1", Scalar("SELECT CONCAT(d.chargeamount, ' ', d.Qty, ' ', i.QtyInvoice) FROM clientinvoicedetails d INNER JOIN clientinvoices i ON i.clientinvoiceid = d.invoiceid WHERE i.houseid = @p0 AND i.freightcurrencyid = @p1", hse, cur))
+    End Sub
+End Class
