@@ -20,6 +20,13 @@ Public Class SalesTests
         End Using
     End Function
 
+    ' A member of the form that is no control (data sets, fields).
+    Private Shared Function Member(f As Object, name As String) As Object
+        Dim flags As BindingFlags = BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public
+        Dim p As PropertyInfo = f.GetType().GetProperty(name, flags)
+        Return If(p IsNot Nothing, p.GetValue(f), f.GetType().GetField(name, flags).GetValue(f))
+    End Function
+
     ' Runs a private handler of the form as the control's event would (double-clicks, link clicks).
     Private Shared Sub Raise(f As Form, handler As String)
         Answering(Sub() f.GetType().GetMethod(handler, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(f, {f, EventArgs.Empty}))
@@ -106,5 +113,73 @@ Public Class SalesTests
             Answering(Sub() Click(f, "btnFinalOK"))
         End Using
         Assert.Equal("600.00 3.00 1", Scalar("SELECT CONCAT(d.chargeamount, ' ', d.Qty, ' ', i.QtyInvoice) FROM clientinvoicedetails d INNER JOIN clientinvoices i ON i.clientinvoiceid = d.invoiceid WHERE i.houseid = @p0 AND i.freightcurrencyid = @p1", hse, cur))
+    End Sub
+
+    <Fact>
+    Public Sub AddClients_SavesAClientFindsItBySearchAndEditsItsNumber()
+        TestDatabase.Use()
+        Dim name As String = "ACME" & Tag()
+        Using f As New FreightUI.AddClients
+            Answering(Sub() f.Show())
+            Click(f, "btnAdd")
+            Ctl(Of Control)(f, "txtname").Text = name
+            Ctl(Of Control)(f, "txtAddress").Text = "BOX 12"
+            Ctl(Of Control)(f, "txtCity").Text = "Accra"
+            Ctl(Of Control)(f, "txtPhone").Text = "0302"
+            Ctl(Of Control)(f, "cboCountry").Text = "GHANA"
+            Ctl(Of Control)(f, "txtTIN").Text = "TM123456789"
+            Assert.Empty(Answering(Sub() Click(f, "btnAdd")))
+            Assert.Equal("Save Successful", Ctl(Of Label)(f, "lblSaveResults").Text)
+            Click(f, "btnExit")
+            Ctl(Of Control)(f, "txtSearcher").Text = name.Substring(2)
+            Dim list As ListView = Ctl(Of ListView)(f, "lvClientList")
+            Assert.Equal({name}, list.Items.Cast(Of ListViewItem).Select(Function(i) i.Text))
+            list.Items(0).Selected = True
+            Raise(f, "lvClientList_Click")
+            Settling()
+            Click(f, "btnAdd")
+            Ctl(Of Control)(f, "txtClientnumber").Text = "c77"
+            Assert.Empty(Answering(Sub() Click(f, "btnAdd")))
+            Assert.Equal("Update Successful", Ctl(Of Label)(f, "lblSaveResults").Text)
+        End Using
+        Assert.Equal("C77", Scalar("SELECT clientnumber FROM clients WHERE clientname = @p0", name))
+    End Sub
+
+    <Fact>
+    Public Sub UIClientList_ListsClientsByTypeAndByClearedPeriod()
+        TestDatabase.Use()
+        Dim t As String = Tag()
+        Dim hse As Integer = House("LISTED" & t, "LBL" & t)
+        TestData.Insert("INSERT INTO trackingrelease (norrarixid, datedelivered) VALUES (@p0, CURDATE())", hse)
+        Using f As New FreightUI.UIClientList
+            Answering(Sub() f.Show())
+            Dim clients As DataTable = CType(Member(f, "DsReports"), FreightUI.dsReports).dtClients
+            Assert.Contains("LISTED" & t, clients.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("clientname"))))
+            Ctl(Of DateTimePicker)(f, "dtpfrom").Value = Date.Today.AddDays(1)
+            Ctl(Of DateTimePicker)(f, "dtpto").Value = Date.Today.AddDays(2)
+            Click(f, "btnRefresh")
+            Assert.DoesNotContain("LISTED" & t, clients.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("clientname"))))
+            Ctl(Of DateTimePicker)(f, "dtpfrom").Value = Date.Today
+            Click(f, "btnRefresh")
+            Assert.Contains("LISTED" & t, clients.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("clientname"))))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub UIMergeClients_MovesTheDuplicatesBLsToTheKeptClient()
+        TestDatabase.Use()
+        Dim t As String = Tag()
+        Dim hse As Integer = House("DUPE" & t, "DBL" & t)
+        Dim dupe As Integer = CInt(Scalar("SELECT clientid FROM norrarix WHERE norrarixid = @p0", hse))
+        Dim keep As Integer = TestData.Insert("INSERT INTO clients (clientname, TIN) VALUES (@p0, 'TM987654321')", "KEEP" & t)
+        Using f As New FreightUI.UIMergeClients
+            Answering(Sub() f.Show())
+            Row(f, "lvKeepClient", 0, "KEEP" & t).Checked = True
+            Row(f, "lvMerge", 0, "DUPE" & t).Checked = True
+            Assert.Equal(2, Answering(Sub() Click(f, "Button1"), yes:=True).Count)
+            Assert.DoesNotContain("DUPE" & t, Ctl(Of ListView)(f, "lvMerge").Items.Cast(Of ListViewItem).Select(Function(i) i.Text))
+        End Using
+        Assert.Equal(keep, CInt(Scalar("SELECT clientid FROM norrarix WHERE norrarixid = @p0", hse)))
+        Assert.Equal(0L, CLng(Scalar("SELECT COUNT(*) FROM clients WHERE clientid = @p0", dupe)))
     End Sub
 End Class
