@@ -55,6 +55,13 @@ Public Class SalesTests
         Return TestData.Insert("INSERT INTO norrarix (oceanmasterid, clientid, HouseBillOfLading) VALUES (@p0, @p1, @p2)", m, cl, hbl)
     End Function
 
+    ' An invoice of the house for the amount, as New Invoice saves it; gives its id.
+    Private Shared Function Invoice(hse As Integer, cur As Integer, amount As Decimal) As Integer
+        Dim id As Integer = TestData.Insert("INSERT INTO clientinvoices (houseid, clientid, freightcurrencyid, invoiceamount, InvoiceType) SELECT norrarixid, clientid, @p1, @p2, 'INVOICE' FROM norrarix WHERE norrarixid = @p0", hse, cur, amount)
+        TestData.Insert("UPDATE clientinvoices SET invoicenumber = CONCAT('INV', LPAD(@p0, 6, '0')) WHERE clientinvoiceid = @p0", id)
+        Return id
+    End Function
+
     ' A currency with its receivable account and one income charge, as Accounting Setup makes them.
     Private Shared Function Books(symbol As String) As Integer
         Dim cur As Integer = TestData.Currency(symbol)
@@ -181,5 +188,36 @@ Public Class SalesTests
         End Using
         Assert.Equal(keep, CInt(Scalar("SELECT clientid FROM norrarix WHERE norrarixid = @p0", hse)))
         Assert.Equal(0L, CLng(Scalar("SELECT COUNT(*) FROM clients WHERE clientid = @p0", dupe)))
+    End Sub
+
+    <Fact>
+    Public Sub UINewDebitNote_GroupsTheTickedInvoicesAndTheListShowsTheNote()
+        TestDatabase.Use()
+        Dim t As String = Tag()
+        Dim hse As Integer = House("DEBTOR" & t, "NBL" & t)
+        Dim cur As Integer = TestData.Currency("D" & t)
+        Invoice(hse, cur, 300D)
+        Invoice(hse, cur, 200D)
+        Using f As New FreightUI.UINewDebitNote
+            Answering(Sub() f.Show())
+            Pick(f, "cboClient", "DEBTOR" & t)
+            Dim invoices As ListView = Ctl(Of ListView)(f, "lvInvoices")
+            Assert.Equal(2, invoices.Items.Count)
+            For Each i As ListViewItem In invoices.Items
+                i.Checked = True
+            Next
+            Assert.Equal("500", Ctl(Of Label)(f, "lblTotalAmount").Text.Replace(".00", ""))
+            Assert.Empty(Answering(Sub() Click(f, "btnDebitNote")))
+            Assert.Empty(invoices.Items)
+        End Using
+        Using f As New FreightUI.UIClientDebitNote
+            Answering(Sub() f.Show())
+            Pick(f, "cboClient", "DEBTOR" & t)
+            Dim note As ListViewItem = Ctl(Of ListView)(f, "lvDebitNotes").Items.Cast(Of ListViewItem).Single()
+            Assert.Equal(500D, CDec(note.SubItems(3).Text))
+            note.Selected = True
+            Raise(f, "lvDebitNotes_Click")
+            Assert.Equal(2, CType(Member(f, "dsInvoiceDetail"), FreightUI.dsInvoiceDetail).dtClientDebitNote.Rows.Count)
+        End Using
     End Sub
 End Class
