@@ -62,23 +62,42 @@ Public Class SalesTests
         Return id
     End Function
 
-    ' A currency with its receivable account and one income charge, as Accounting Setup makes them.
-    Private Shared Function Books(symbol As String) As Integer
-        Dim cur As Integer = TestData.Currency(symbol)
-        Dim ar As Integer = TestData.Insert("INSERT INTO accounts (accountType, subaccountType, accountName, CurrencyID) VALUES ('Asset', 'Accounts Receivable', 'Accounts Receivable', @p0)", cur)
-        TestData.Insert("INSERT INTO accountitems (accountid, accountItemName) VALUES (@p0, 'Customers')", ar)
-        Dim inc As Integer = TestData.Insert("INSERT INTO accounts (accountType, accountName, CurrencyID) VALUES ('Income', 'Clearing Income', @p0)", cur)
-        Dim item As Integer = TestData.Insert("INSERT INTO accountitems (accountid, accountItemName) VALUES (@p0, 'Handling')", inc)
-        TestData.Insert("INSERT INTO charges (chargename, chargetype, freightcurrencyid, accountID, accountItemID, Billable) VALUES (@p0, 'c', @p1, @p2, @p3, 1)", "HANDLING " & symbol, cur, inc, item)
-        Return cur
-    End Function
+    ' A currency of its own with a chart kept in it (made as the Accounts screen makes accounts), a bank under its
+    ' checking account and a billable income charge; its item balances are what the books say.
+    Private Class Books
+        Public Sym As String = "S" & Tag(), Cur As Integer = TestData.Currency(Sym), Charge As String = "HANDLING " & Sym
+
+        Public Sub New()
+            For Each a In {({"Current Assets", "Assets", 1}), ({"Accounts Receivable", "Assets", 0}), ({"Clearing Income", "Income", 5}),
+                           ({"Customer Deposits", "Liability", 3}), ({"Discount Allowed", "Expense", 6}), ({"Other Income", "Income", 5})}
+                Scalar("CALL addaccount(@p0, @p1, '', @p2, 0, @p3, '', '')", a(2), a(1), a(0), Cur)
+            Next
+            TestData.Insert("INSERT INTO banks (bankname, AccountID, AccountItemID, CurrencyID) VALUES (@p0, @p1, @p2, @p3)", "BANK " & Sym, Account("Current Assets"), Item("Checking Account"), Cur)
+            TestData.Insert("INSERT INTO charges (chargename, chargetype, freightcurrencyid, accountID, accountItemID, Billable) VALUES (@p0, 'c', @p1, @p2, @p3, 1)", Charge, Cur, Account("Clearing Income"), Item("Clearing Income"))
+        End Sub
+
+        Public Function Account(name As String) As Integer
+            Return CInt(Scalar("SELECT accountid FROM accounts WHERE accountName = @p0 AND CurrencyID = @p1", name, Cur))
+        End Function
+
+        Public Function Item(name As String) As Integer
+            Return CInt(Scalar("SELECT ai.accountItemId FROM accountitems ai JOIN accounts a ON a.accountid = ai.accountid WHERE ai.accountItemName = @p0 AND a.CurrencyID = @p1", name, Cur))
+        End Function
+
+        ' Debits less credits that the books hold on the item; the balance kept on it must agree.
+        Public Function Net(itemName As String) As Decimal
+            Dim posted As Decimal = CDec(Scalar("SELECT IFNULL(SUM(Dr - Cr), 0) FROM vwtransactionlines WHERE accountItemId = @p0", Item(itemName)))
+            Assert.Equal(posted, CDec(Scalar("SELECT accountItemBalance FROM accountitems WHERE accountItemId = @p0", Item(itemName))))
+            Return posted
+        End Function
+    End Class
 
     <Fact>
     Public Sub NewInvoice_StoresItsLinesWithTheirChargeAndListsTheInvoice()
         TestDatabase.Use()
         Dim t As String = Tag()
         Dim hse As Integer = House("INVCLIENT" & t, "HBL" & t)
-        Books("I" & t)
+        Dim b As New Books
         Using f As New FreightUI.frmClientInvoice
             f.Show()
             Settling()
@@ -86,15 +105,17 @@ Public Class SalesTests
             Row(f, "lvCustomers", 1, "HBL" & t).Selected = True
             Raise(f, "lvCustomers_Click")
             Raise(f, "lvCustomers_DoubleClick")
-            Pick(f, "cboCurrency", "I" & t)
-            Pick(f, "cboAccountsReceivable", "Customers")
+            Pick(f, "cboCurrency", b.Sym)
+            Pick(f, "cboAccountsReceivable", "Accounts Receivable")
             Click(f, "btnAdd")
-            Pick(f, "cboChargeDescription", "HANDLING I" & t)
+            Pick(f, "cboChargeDescription", b.Charge)
             Ctl(Of Control)(f, "txtAmount").Text = "1000"
             Click(f, "btnAdd")
             Answering(Sub() Click(f, "btnFinalOK"))
         End Using
         Assert.Equal(1000D, CDec(Scalar("SELECT SUM(d.chargeamount) FROM clientinvoicedetails d INNER JOIN charges c ON c.chargeid = d.chargeid AND c.chargetype = d.chargetype WHERE d.houseid = @p0", hse)))
+        Assert.Equal(1000D, b.Net("Accounts Receivable"))
+        Assert.Equal(-1000D, b.Net("Clearing Income"))
     End Sub
 
     <Fact>
@@ -102,24 +123,24 @@ Public Class SalesTests
         TestDatabase.Use()
         Dim t As String = Tag()
         Dim hse As Integer = House("QTYCLIENT" & t, "QBL" & t)
-        Books("Q" & t)
-        Dim cur As Integer = Books("R" & t)
+        Dim b As New Books
         Using f As New FreightUI.frmClientInvoiceMCurrency
             f.Show()
             Settling()
             Click(f, "btnNewCustomers")
             Row(f, "lvCustomers", 1, "QBL" & t).Selected = True
             Raise(f, "lvCustomers_DoubleClick")
-            Pick(f, "cboCurrency", "R" & t)
-            Pick(f, "cboAccountsReceivable", "Customers")
+            Pick(f, "cboCurrency", b.Sym)
+            Pick(f, "cboAccountsReceivable", "Accounts Receivable")
             Click(f, "btnAdd")
-            Pick(f, "cboChargeDescription", "HANDLING R" & t)
+            Pick(f, "cboChargeDescription", b.Charge)
             Ctl(Of Control)(f, "txtChargeRate").Text = "200"
             Ctl(Of Control)(f, "txtQty").Text = "3"
             Click(f, "btnAdd")
             Answering(Sub() Click(f, "btnFinalOK"))
         End Using
-        Assert.Equal("600.00 3.00 1", Scalar("SELECT CONCAT(d.chargeamount, ' ', d.Qty, ' ', i.QtyInvoice) FROM clientinvoicedetails d INNER JOIN clientinvoices i ON i.clientinvoiceid = d.invoiceid WHERE i.houseid = @p0 AND i.freightcurrencyid = @p1", hse, cur))
+        Assert.Equal("600.00 3.00 1", Scalar("SELECT CONCAT(d.chargeamount, ' ', d.Qty, ' ', i.QtyInvoice) FROM clientinvoicedetails d INNER JOIN clientinvoices i ON i.clientinvoiceid = d.invoiceid WHERE i.houseid = @p0 AND i.freightcurrencyid = @p1", hse, b.Cur))
+        Assert.Equal(600D, b.Net("Accounts Receivable"))
     End Sub
 
     <Fact>

@@ -10,5 +10,7 @@ BEGIN
     DrAccountID = pDrAccountID, DrAccountItemID = pDrAccountItemID, DrAccountType = IFNULL(pDrAccountType, ''), DrAccountName = IFNULL(pDrAccountName, ''),
     ContactPersonId = pContactPersonId, InvoiceType = IFNULL(pInvoiceType, ''), TermsOfSale = IFNULL(pTermsOfSale, '')
   WHERE clientinvoiceid = pclientinvoiceid;
+  -- The invoice reaches the books again (rule in postClientInvoice).
+  CALL postClientInvoice(pclientinvoiceid);
 END //
 DELIMITER ;

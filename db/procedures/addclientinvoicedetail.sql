@@ -4,5 +4,7 @@ CREATE PROCEDURE addclientinvoicedetail(IN pchargeid INT, IN pchargetype VARCHAR
 BEGIN
   INSERT INTO clientinvoicedetails (invoiceid, chargeid, chargetype, DetailDescription, chargeamount, chargetax, chargeLevy, houseid, TaxTableID)
   VALUES (pinvoiceid, pchargeid, IFNULL(pchargetype, ''), IFNULL(pDetailDescription, ''), pchargeamount, pchargetax, pchargeLevy, phouseid, pTaxTableID);
+  -- The invoice reaches the books again (rule in postClientInvoice).
+  CALL postClientInvoice(pinvoiceid);
 END //
 DELIMITER ;

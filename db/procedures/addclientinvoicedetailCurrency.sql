@@ -5,5 +5,7 @@ BEGIN
   INSERT INTO clientinvoicedetails (invoiceid, chargeid, chargetype, DetailDescription, chargeamount, chargetax, chargeLevy, ChargeRate, houseid, Qty, TaxTableID)
   VALUES (pinvoiceid, pchargeid, IFNULL(pchargetype, ''), IFNULL(pDetailDescription, ''), pchargeamount, pchargetax, pchargeLevy, IFNULL(pChargeRate, 0), phouseid,
     IFNULL(pQty, 1), IFNULL(pTaxTableID, 0));
+  -- The invoice reaches the books again (rule in postClientInvoice).
+  CALL postClientInvoice(pinvoiceid);
 END //
 DELIMITER ;

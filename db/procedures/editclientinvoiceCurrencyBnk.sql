@@ -9,5 +9,7 @@ BEGIN
     WHT = IFNULL(pwht, 0), BankChargeRate = IFNULL(pBankChargeRate, 0), DrAccountID = pDrAccountID, DrAccountItemID = pDrAccountItemID,
     DrAccountType = IFNULL(pDrAccountType, ''), DrAccountName = IFNULL(pDrAccountName, ''), QtyInvoice = IFNULL(pQtyInvoice, 0), BankId = IFNULL(pBankId, 0)
   WHERE clientinvoiceid = pclientinvoiceid;
+  -- The invoice reaches the books again (rule in postClientInvoice).
+  CALL postClientInvoice(pclientinvoiceid);
 END //
 DELIMITER ;

@@ -11,5 +11,7 @@ BEGIN
       chargeamount = pchargeamount, chargetax = pchargetax, chargeLevy = pchargeLevy, TaxTableID = IFNULL(pTaxTableID, 0)
     WHERE invoicedetailid = pinvoicedetailid;
   END IF;
+  -- The invoice reaches the books again (rule in postClientInvoice).
+  CALL postClientInvoice(pinvoiceid);
 END //
 DELIMITER ;
