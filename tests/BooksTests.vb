@@ -1,10 +1,11 @@
 ' The books: currencies, the chart, bills and their payment, expenses, cheques, petty cash, banking, assets, the
 ' ledger and the financial reports, driven through their screens; each rule test keeps to its own currency and
 ' period so that the totals it reads are its own.
+Imports MySql.Data.MySqlClient
 Public Class BooksTests
 
     Private Shared Function Unique(prefix As String) As String
-        Return prefix & (DateTime.Now.Ticks \ 10000) Mod 10000000
+        Return prefix & ((DateTime.Now.Ticks \ 10000) Mod 10000000).ToString("D7")
     End Function
 
     Private Shared Sub PickItem(f As Form, combo As String, text As String)
@@ -51,6 +52,137 @@ Public Class BooksTests
             Quietly(Sub() Click(f, "btnExit"))
             Assert.False(f.Visible)
         End Using
+    End Sub
+
+    ' The first column of the first row that sql gives, with @p0, @p1 ... as values.
+    Private Shared Function Scalar(sql As String, ParamArray values() As Object) As Object
+        Using c As New MySqlConnection("Server=127.0.0.1;Port=3306;Database=" & TestDatabase.Name & ";User Id=freight;Password=freight")
+            c.Open()
+            Using cmd As New MySqlCommand(sql, c)
+                For i As Integer = 0 To values.Length - 1
+                    cmd.Parameters.AddWithValue("@p" & i, values(i))
+                Next
+                Return cmd.ExecuteScalar()
+            End Using
+        End Using
+    End Function
+
+    ' A currency of its own, set as the default one, with a chart kept in it (made as the Accounts screen makes
+    ' accounts), a bank under its checking account, a vendor and an expense charge.
+    Private Class Books
+        Public Sym As String = Unique("K"), Cur As Integer = TestData.Currency(Sym)
+        Public Vendor As String = Unique("VENDOR "), VendorId As Integer = TestData.Insert("INSERT INTO shippingagents (shippingagentname) VALUES (@p0)", Vendor)
+        Public Bank As String = Unique("ECOBANK "), BankId As Integer
+        Public Charge As String = Unique("Rent "), ChargeId As Integer
+
+        Public Sub New()
+            For Each a In {({"Current Assets", "Assets", 1}), ({"Accounts Payable", "Liability", 3}), ({"Office Expenses", "Expense", 6}),
+                           ({"Sales", "Income", 5}), ({"Capital", "Equity", 4}), ({"Motor Vehicles", "Assets", 2}), ({"Accumulated Depreciation", "Assets", 2}),
+                           ({"Depreciation Expense", "Expense", 6})}
+                Scalar("CALL addaccount(@p0, @p1, '', @p2, 0, @p3, '', '')", a(2), a(1), a(0), Cur)
+            Next
+            BankId = TestData.Insert("INSERT INTO banks (bankname, AccountID, AccountItemID, CurrencyID) VALUES (@p0, @p1, @p2, @p3)", Bank, Account("Current Assets"), Item("Checking Account"), Cur)
+            Scalar("CALL editcurrency(@p0, @p1)", Cur, Sym)
+            ChargeId = TestData.Insert("INSERT INTO charges (chargename, freightcurrencyid, accountID, accountItemID) VALUES (@p0, @p1, @p2, @p3)", Charge, Cur, Account("Office Expenses"), Item("Office Expenses"))
+        End Sub
+
+        Public Function Account(name As String) As Integer
+            Return CInt(Scalar("SELECT accountid FROM accounts WHERE accountName = @p0 AND CurrencyID = @p1", name, Cur))
+        End Function
+
+        Public Function Item(name As String) As Integer
+            Return CInt(Scalar("SELECT ai.accountItemId FROM accountitems ai JOIN accounts a ON a.accountid = ai.accountid WHERE ai.accountItemName = @p0 AND a.CurrencyID = @p1", name, Cur))
+        End Function
+
+        ' What the books hold for an account item of this chart: debits less credits, and the balance kept on it.
+        Public Function Net(itemName As String) As Decimal
+            Return CDec(Scalar("SELECT IFNULL(SUM(Dr - Cr), 0) FROM vwtransactionlines WHERE accountItemId = @p0", Item(itemName)))
+        End Function
+
+        Public Function Balance(itemName As String) As Decimal
+            Return CDec(Scalar("SELECT accountItemBalance FROM accountitems WHERE accountItemId = @p0", Item(itemName)))
+        End Function
+
+        Public Function BankBalance() As Decimal
+            Return CDec(Scalar("SELECT AccountBalance FROM banks WHERE bankid = @p0", BankId))
+        End Function
+    End Class
+
+    ' Enters a bill for the charge of books on AddBill as a user does, and gives the bills the screen lists.
+    Private Shared Function EnterBill(b As Books, invoice As String, amount As String) As List(Of bill)
+        Using f As New FreightUI.AddBill
+            Quietly(Sub() f.Show())
+            PickItem(f, "cboCurrency", b.Sym)
+            Click(f, "btnAdd")
+            PickItem(f, "cboAccountsPayable", "Liability : Accounts Payable")
+            PickItem(f, "cboVendor", b.Vendor)
+            Raise(Ctl(Of ComboBox)(f, "cboVendor"), "OnSelectionChangeCommitted")
+            PickItem(f, "cboChargeDescription", b.Charge)
+            Ctl(Of Control)(f, "txtInvoiceNumber").Text = invoice
+            Ctl(Of Control)(f, "txtAmount").Text = amount
+            Quietly(Sub() Click(f, "btnAdd"))
+            Assert.Equal("Save Successful", Ctl(Of Label)(f, "lblSaveResults").Text)
+            Return Rows(Of bill)(f, "lvBills")
+        End Using
+    End Function
+
+    <Fact>
+    Public Sub EnterBills_SavesTwoBillsListsThemAndPostsThemToThePayable()
+        Login()
+        Dim b As New Books
+        EnterBill(b, Unique("INV"), "1000")
+        Dim listed As List(Of bill) = EnterBill(b, Unique("INV"), "250.50")
+        Assert.Equal({1000D, 250.5D}, listed.Select(Function(x) x.Billamount))
+        Assert.Equal(1250.5D, b.Net("Office Expenses"))
+        Assert.Equal(-1250.5D, b.Net("Accounts Payable"))
+        Assert.Equal(-1250.5D, b.Balance("Accounts Payable"))
+    End Sub
+
+    ' Waits for what a screen does in the background (its Async handlers) to come to pass.
+    Private Shared Sub Until(condition As Func(Of Boolean))
+        Dim ends As DateTime = DateTime.Now.AddSeconds(10)
+        While Not condition() AndAlso DateTime.Now < ends
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        End While
+    End Sub
+
+    ' The objects an ObjectListView of the form shows.
+    Private Shared Function Rows(Of T)(f As Form, list As String) As List(Of T)
+        Dim lv As Object = Ctl(Of Control)(f, list)
+        Return CType(lv.Objects, IEnumerable).Cast(Of T)().ToList()
+    End Function
+
+    ' Clicks the row of an ObjectListView that holds the object matching pick.
+    Private Shared Sub ClickRow(f As Form, list As String, pick As Func(Of Object, Boolean))
+        Dim lv As Object = Ctl(Of Control)(f, list)
+        lv.SelectedObject = CType(lv.Objects, IEnumerable).Cast(Of Object)().First(pick)
+        Raise(CType(lv, Control), "OnClick")
+        Settling()
+    End Sub
+
+    <Fact>
+    Public Sub PayBills_PaysABillInPartByChequeFromTheBank()
+        Login()
+        Dim b As New Books
+        Dim invoice As String = Unique("INV")
+        EnterBill(b, invoice, "800")
+        Using f As New FreightUI.UIPayBills
+            Quietly(Sub() f.Show())
+            PickItem(f, "cboCurrency", b.Sym)
+            PickItem(f, "cboVendor", b.Vendor)
+            ClickRow(f, "lvBills", Function(o) CType(o, bill).BillInvoicenumber = invoice)
+            PickItem(f, "cboCashTransfer", "Assets : Current Assets : Checking Account")
+            PickItem(f, "cboCashBank", b.Bank)
+            Ctl(Of Control)(f, "txtChequeNumber").Text = "100234"
+            Ctl(Of Control)(f, "txtAmountPaid").Text = "300"
+            Quietly(Sub() Click(f, "btnAdd"))
+            Dim left As bill = Rows(Of bill)(f, "lvBills").Single()
+            Assert.Equal({300D, 500D}, {left.BillTotalPaid, left.billbalance})
+        End Using
+        Assert.Equal(-300D, b.BankBalance())
+        Assert.Equal(-300D, b.Net("Checking Account"))
+        Assert.Equal(-500D, b.Net("Accounts Payable"))
     End Sub
 
 End Class

@@ -1,8 +1,13 @@
 DELIMITER //
 CREATE PROCEDURE editbill(IN pbillid INT, IN pInvoicenumber VARCHAR(100), IN pbillDate DATE, IN pBillPayByDate DATE)
 BEGIN
-  UPDATE bills SET billinvoicenumber = IFNULL(pInvoicenumber, billinvoicenumber), billdate = IFNULL(pbillDate, billdate), billPayBydate = IFNULL(pBillPayByDate, billPayBydate)
+  -- A pay-by date the screen leaves unset (its least value) keeps the stored one.
+  UPDATE bills SET billinvoicenumber = IFNULL(pInvoicenumber, billinvoicenumber), billdate = IFNULL(pbillDate, billdate),
+    billPayBydate = IF(IFNULL(pBillPayByDate, '0001-01-01') < '1900-01-01', billPayBydate, pBillPayByDate)
   WHERE billid = pbillid;
+  -- The bill's entry follows its date and number (rule in postTransaction).
+  UPDATE transactions SET transDate = (SELECT billdate FROM bills WHERE billid = pbillid), VourcherNo = IFNULL(pInvoicenumber, VourcherNo)
+  WHERE transactionNumber = CONCAT('BILL-', pbillid);
   SELECT b.billid, b.billamount, b.billtotalpaid, b.billamount - b.billtotalpaid billbalance, b.vendorid, IFNULL(sa.shippingagentname, '') VendorName,
     IFNULL(sa.shippingagentname, '') ShippingAgentname, IFNULL(sa.shippingagentname, '') shippingagentname, b.chargeid, IFNULL(ch.chargename, '') chargename,
     IFNULL(ch.chargetype, '') chargeType, b.billinvoicenumber, b.billdate, b.billDescription, IFNULL(b.billPayBydate, b.billdate) billPayBydate, b.billTaxPaid,
