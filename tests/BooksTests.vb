@@ -74,6 +74,7 @@ Public Class BooksTests
         Public Vendor As String = Unique("VENDOR "), VendorId As Integer = TestData.Insert("INSERT INTO shippingagents (shippingagentname) VALUES (@p0)", Vendor)
         Public Bank As String = Unique("ECOBANK "), BankId As Integer
         Public Charge As String = Unique("Rent "), ChargeId As Integer
+        Public Staff As String = Unique("MENSAH"), StaffId As Integer = TestData.Insert("INSERT INTO employees (employeename, employeelastname) VALUES ('KWAME', @p0)", Staff)
 
         Public Sub New()
             For Each a In {({"Current Assets", "Assets", 1}), ({"Accounts Payable", "Liability", 3}), ({"Office Expenses", "Expense", 6}),
@@ -183,6 +184,52 @@ Public Class BooksTests
         Assert.Equal(-300D, b.BankBalance())
         Assert.Equal(-300D, b.Net("Checking Account"))
         Assert.Equal(-500D, b.Net("Accounts Payable"))
+    End Sub
+
+    <Fact>
+    Public Sub Expenses_RecordsAnExpensePaidFromTheBankAndListsIt()
+        Login()
+        Dim b As New Books
+        Using f As New FreightUI.UICompanyExpenses
+            Quietly(Sub() f.Show())
+            Click(f, "btnAdd")
+            PickItem(f, "cboExpDescription", b.Charge)
+            PickItem(f, "cboRecipient", b.Staff)
+            Ctl(Of Control)(f, "txtAmount").Text = "120"
+            PickItem(f, "cboCashTransfer", "Assets : Current Assets : Checking Account")
+            Ctl(Of Control)(f, "txtChequeNo").Text = "200111"
+            Quietly(Sub() Click(f, "btnAdd"))
+            Assert.Equal("Save Successful", Ctl(Of Label)(f, "lblSaveResults").Text)
+            Assert.Contains(Ctl(Of ListView)(f, "lvResults1").Items.Cast(Of ListViewItem), Function(i) i.Text.StartsWith(b.Charge.ToUpper) AndAlso CDec(i.SubItems(1).Text) = 120D)
+            Quietly(Sub() Click(f, "btnExit"))
+        End Using
+        Assert.Equal(-120D, b.BankBalance())
+        Assert.Equal(120D, b.Net("Office Expenses"))
+    End Sub
+
+    <Fact>
+    Public Sub ChequePayments_PaysAnExpenseByChequeShownInOutGoingCheques()
+        Login()
+        Dim b As New Books
+        Dim cheque As String = Unique("3")
+        Using f As New FreightUI.UIExpenseChequePayments
+            Quietly(Sub() f.Show())
+            Click(f, "btnAdd")
+            PickItem(f, "cboExpDescription", b.Charge)
+            PickItem(f, "cboRecipient", b.Staff)
+            Ctl(Of Control)(f, "txtAmount").Text = "75"
+            PickItem(f, "cboCashTransfer", "Assets : Current Assets : Checking Account")
+            Ctl(Of Control)(f, "txtChequeNo").Text = cheque
+            Assert.Equal({"Confirm Amount: Is the Amount, Cheque No and Bank correct?"}, Answering(Sub() Click(f, "btnAdd"), yes:=True))
+            Assert.Contains(Rows(Of companyexpenses)(f, "lvAccountsCur"), Function(x) x.expenseamount = 75D AndAlso x.cheque.Number = cheque)
+        End Using
+        Assert.Equal(-75D, b.BankBalance())
+        Using f As New FreightUI.UIOutGoingCheques
+            Quietly(Sub() f.Show())
+            Quietly(Sub() Click(f, "btnRefresh"))
+            Until(Function() Rows(Of chequenumber)(f, "lvCheques").Any(Function(c) c.Number = cheque))
+            Assert.Contains(Rows(Of chequenumber)(f, "lvCheques"), Function(c) c.Number = cheque)
+        End Using
     End Sub
 
 End Class

@@ -1,7 +1,7 @@
 DELIMITER //
 CREATE PROCEDURE SelectOutGoingCheques(IN pdatefrom DATE, IN pdateto DATE)
 BEGIN
-  -- every payment made by cheque in the period: bills paid, customer expenses, client refunds
+  -- every payment made by cheque in the period: bills paid, customer expenses, client refunds, expenses (Cheque Payments)
   SELECT c.chequeid, c.Number, c.chequeamount, c.transaction, c.chequedate, IFNULL(b.bankname, '') bankname, IFNULL(n.HouseBillOfLading, '') HouseBillOfLading,
     IFNULL(n.norrarixid, 0) norrarixid, c.ShippingLinename, '' employeename, '' employeeLastName, IFNULL(cl.clientname, '') clientname, c.payid, c.Transno,
     c.TransType, c.CurrencyId, IFNULL(fc.currencysymbol, '') CurrencySymbol
@@ -19,6 +19,11 @@ BEGIN
     SELECT r.refundid, r.chequenumber, r.amountpaid, 'CLIENT REFUND', r.datepaid, r.bankid, r.houseid, r.clientid, '', r.refundid, r.refundid, 'Refund', r.CurrencyId
     FROM clientrefundpayments r
     WHERE r.chequenumber <> ''
+    UNION ALL
+    SELECT x.expensestransid, x.chequenumber, x.expenseamount, 'CHEQUE PAYMENT', x.expensedate, x.BankID, x.houseid, x.customerid,
+      IFNULL(IF(x.vendortype = 's', sl.shippinglinename, sa.shippingagentname), ''), x.expensestransid, x.TransNo, 'Expense', x.CurrencyId
+    FROM expensestransactions x LEFT JOIN shippinglines sl ON sl.shippinglineid = x.vendorid LEFT JOIN shippingagents sa ON sa.shippingagentid = x.vendorid
+    WHERE x.chequenumber <> ''
   ) c
     LEFT JOIN banks b ON b.bankid = c.bankid
     LEFT JOIN norrarix n ON n.norrarixid = c.houseid

@@ -26,5 +26,13 @@ CREATE TABLE expensestransactions (
   oceanmasterid INT NULL,
   Paymode VARCHAR(50) NOT NULL DEFAULT '',
   TransNo VARCHAR(50) NOT NULL DEFAULT '',
-  VourcherNo VARCHAR(50) NOT NULL DEFAULT ''
+  VourcherNo VARCHAR(50) NOT NULL DEFAULT '',
+  vendorid INT NOT NULL DEFAULT 0,
+  vendortype CHAR(1) NOT NULL DEFAULT '',
+  houseid INT NOT NULL DEFAULT 0,
+  customerid INT NOT NULL DEFAULT 0,
+  ContainerNumber VARCHAR(50) NOT NULL DEFAULT '',
+  YardID INT NOT NULL DEFAULT 0,
+  PortcallID INT NOT NULL DEFAULT 0,
+  CurrencyRate DECIMAL(16,6) NOT NULL DEFAULT 1
 );
