@@ -102,6 +102,7 @@ Partial Public Class UINewFreight
 
                 mastr.JobType = "FREIGHT"
                 mastr.BoxFileNo = txtBoxFileNo.Text
+                mastr.Dept = New dept(0, "", Nothing)
 
                 Dim bill As New OceanMaster
                 bill = mastr.addoceanmaster

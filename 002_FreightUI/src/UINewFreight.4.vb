@@ -428,6 +428,7 @@ Partial Public Class UINewFreight
             Dim currentUser As New User(ModMain.myuserid, "", "", "", "", Nothing, "", True, True, True, True, True, True, False, False, False, False, False, False, False, False, False, False, False, False, False, False, False, False, False, False, True, True, False, True, True, False, False, False, False, False, False, False, False, False, False, False, False)
             house.billoflading = txtBillLading.Text.Trim.ToUpper
             house.consignee = _cons
+            house.ConsignedTo = _cons
             ' The notify party is the consignee's display text.
             house.notify = cboConsignee.Text
             house.oceanmaster = masterp

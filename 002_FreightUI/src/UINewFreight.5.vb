@@ -193,6 +193,7 @@ Partial Public Class UINewFreight
             pk.MyWarehouse = New warehouse()
             pk.supplier = New shippingagent()
             pk.DateReceived = Now.Date
+            pk.MyUser = New User(myuserid)
             myPackages = New ArrayList
             myPackages = pk.addpackage
             If myPackages.Count = 0 Then

@@ -533,12 +533,12 @@ Public Class frmAcceptFreight
     End Sub
     ''' <summary>
     ''' eRate is the default freight set-up currency's rate and is used for every conversion on this
-    ''' screen, whatever the invoice's own currency. It stays 1 if this is not reached.
+    ''' screen, whatever the invoice's own currency. It stays 1 while Freight Setup names no default.
     ''' </summary>
     Private Sub defaultFreightCurrency()
         Dim dcur As New freightcurrency(0, "", 0, "", Nothing, Nothing, "", "")
         dcur = dcur.DefaultFreightSetUpCurrency
-        eRate = dcur.exchangerate
+        If dcur IsNot Nothing Then eRate = dcur.exchangerate
     End Sub
     Private Sub loadLocalCurr()
         Dim lc As New currency(0, "")

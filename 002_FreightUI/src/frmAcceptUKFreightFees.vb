@@ -469,7 +469,7 @@ Public Class frmAcceptUKFreightFees
         Dim fc As New LansaVex.freightcurrency(0, "", 0, "", Nothing, Nothing, "", "")
         fc = fc.DefaultFreightSetUpCurrency
 
-        eRate = fc.exchangerate
+        If fc IsNot Nothing Then eRate = fc.exchangerate
 
     End Sub
 

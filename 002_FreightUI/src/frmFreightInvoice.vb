@@ -202,6 +202,7 @@ Public Class frmFreightInvoice
                     For Each ahse As norrarix In addHouseArray
                         cboHseBL.Items.Add(ahse)
                         lblOceanhseId.Text = ahse.norrarixid
+                        lblClientId.Text = ahse.consignee.clientid
                         cboHseBL.Text = ahse.billoflading
                         Dim amaster As New OceanMaster(0, Nothing, "", 0, "", "", Nothing, Nothing, Nothing, Nothing, Nothing, 0, 0, Nothing, Nothing, "Expected", Nothing, Nothing, "", Nothing, Nothing, "", "", Nothing, "", Nothing, Nothing, Nothing, "", "", "", Nothing, "", "", 0, 0, 0, False, 0, 0, False, 0, 0, Nothing, False, Nothing, "", 7)
                         amaster = ahse.oceanmaster

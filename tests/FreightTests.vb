@@ -1,0 +1,110 @@
+' FREIGHT tab: a freight document is recorded, its freight invoiced, a receipt taken, the line and the principal
+' paid, and the freight reports read back what was entered.
+Public Class FreightTests
+
+    Private Shared Function Unique(prefix As String) As String
+        Return prefix & (DateTime.Now.Ticks \ 10000) Mod 10000000
+    End Function
+
+    Private Shared Sub Pick(f As Form, combo As String, text As String)
+        Dim c As ComboBox = Ctl(Of ComboBox)(f, combo)
+        c.SelectedIndex = c.FindString(text)
+        Assert.True(c.SelectedIndex >= 0, text & " is not offered in " & combo)
+    End Sub
+
+    ' A freight document (UINewFreight) of a new client, entered as a user does; gives its document number.
+    Friend Shared Function FreightDocument(client As String) As String
+        Dim doc As String = Unique("FD")
+        Dim line As Integer = TestData.Insert("INSERT INTO shippinglines (shippinglinename) VALUES (@p0)", "LINE " & doc)
+        TestData.Insert("INSERT INTO vessels (vesselname, shippinglineid) VALUES (@p0, @p1)", "MV " & doc, line)
+        TestData.Insert("INSERT INTO shippingagents (shippingagentname) VALUES (@p0)", "AGENT " & doc)
+        TestData.Insert("INSERT INTO containertypes (containertypename, containertype) VALUES (@p0, 'DRY')", "40FT " & doc)
+        TestData.Insert("INSERT INTO ports (portname) VALUES (@p0)", "ANTWERP " & doc)
+        TestData.Insert("INSERT INTO ports (portname) VALUES (@p0)", "TEMA " & doc)
+        TestData.Insert("INSERT INTO clients (clientname) VALUES (@p0)", client)
+        Using f As New FreightUI.UINewFreight
+            Answering(Sub() f.Show())
+            Click(f, "btnAdd")
+            Ctl(Of Control)(f, "txtBillLading").Text = "BL" & doc
+            Ctl(Of Control)(f, "txtBookNo").Text = doc
+            Ctl(Of Control)(f, "txtContainerNo").Text = "MSKU" & doc
+            Ctl(Of DateTimePicker)(f, "dtpETA").Value = Date.Today
+            Pick(f, "cboShippingLine", "LINE " & doc)
+            Pick(f, "cboVessel", "MV " & doc)
+            Pick(f, "cboLoadingForwarder", "AGENT " & doc)
+            Pick(f, "cboContainerType", "40FT " & doc)
+            Pick(f, "cboPortOfLoading", "ANTWERP " & doc)
+            Pick(f, "cboPortOfDischarge", "TEMA " & doc)
+            Pick(f, "cboConsignee", client)
+            Ctl(Of Control)(f, "txtDescription").Text = "Used cars"
+            Ctl(Of Control)(f, "txtGrossWeight").Text = "1200"
+            Ctl(Of Control)(f, "txtVolume").Text = "30"
+            Assert.Equal(New String() {}, Answering(Sub() Click(f, "btnAdd")).ToArray())
+            Dim row As ListViewItem = Assert.Single(Ctl(Of ListView)(f, "lvResults").Items.Cast(Of ListViewItem)())
+            Assert.Equal({doc, "BL" & doc, client.ToUpper}, {row.Text, row.SubItems(1).Text, row.SubItems(2).Text.ToUpper})
+        End Using
+        Return doc
+    End Function
+
+    ' Raises a control's event as the keyboard or mouse does (its protected On... method).
+    Private Shared Sub Raise(c As Control, onEvent As String, args As EventArgs)
+        c.GetType().GetMethod(onEvent, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(c, {args})
+        Application.DoEvents()
+    End Sub
+
+    ' Two freights recorded on a document's house (frmFreight): 1000 of which 600 for the line, 50 and 20 commission.
+    Friend Shared Sub Freights(doc As String, currency As String)
+        Using f As New FreightUI.frmFreight
+            Answering(Sub() f.Show())
+            Ctl(Of Control)(f, "txtSearcher").Text = "BL" & doc
+            Click(f, "btnLoadAll")
+            For Each amount As String In {"1000", "400"}
+                Click(f, "btnAdd")
+                Pick(f, "cboCurrency", currency)
+                Ctl(Of Control)(f, "txtFreight").Text = amount
+                Ctl(Of Control)(f, "txtLineFreight").Text = CStr(CInt(amount) * 6 \ 10)
+                Ctl(Of Control)(f, "txtFreightCommission").Text = "50"
+                Ctl(Of Control)(f, "txtDocCommission").Text = "20"
+                Assert.Empty(Answering(Sub() Click(f, "btnAdd")))
+            Next
+            Assert.Equal({"1,000.00", "400.00"}, Ctl(Of ListView)(f, "lvResults").Items.Cast(Of ListViewItem)().Select(Function(i) i.SubItems(2).Text).OrderByDescending(Function(t) t.Length).ToArray())
+        End Using
+    End Sub
+
+    ' A freight invoice of amount on the document's house (frmFreightInvoice, the BL typed in); gives its invoice number.
+    Friend Shared Function Invoice(doc As String, amount As String, Optional yes As Boolean = False) As String
+        Using f As New FreightUI.frmFreightInvoice
+            Answering(Sub() f.Show())
+            Dim bl As ComboBox = Ctl(Of ComboBox)(f, "cboHseBL")
+            bl.Text = "BL" & doc
+            Answering(Sub() Raise(bl, "OnKeyUp", New KeyEventArgs(Keys.D0)), yes)
+            Dim number As String = Ctl(Of Control)(f, "txtInvoiceNumber").Text
+            Assert.NotEqual("", number)
+            Ctl(Of Control)(f, "txtAmount").Text = amount
+            Assert.Empty(Answering(Sub() Click(f, "btnFinalOK")))
+            Return number
+        End Using
+    End Function
+
+    <Fact>
+    Public Sub UINewFreight_RecordsAFreightDocument()
+        TestDatabase.Use()
+        FreightDocument(Unique("TOYOTA GH "))
+    End Sub
+
+    <Fact>
+    Public Sub frmFreightInvoice_InvoicesTheRecordedFreightAndListsIt()
+        TestDatabase.Use()
+        Dim client As String = Unique("MELCOM ")
+        Dim doc As String = FreightDocument(client)
+        Dim cur As String = Unique("U").Substring(0, 6)
+        TestData.Currency(cur)
+        Freights(doc, cur)
+        Dim number As String = Invoice(doc, "550")
+        Using f As New FreightUI.UIFreightInvoiceList
+            Answering(Sub() f.Show())
+            Dim row As ListViewItem = Ctl(Of ListView)(f, "lvInvoices").Items.Cast(Of ListViewItem)().Single(Function(i) i.SubItems(12).Text = number)
+            Assert.Equal({doc, client.ToUpper, "550.00", "0.00", "550.00"}, {row.SubItems(1).Text, row.SubItems(2).Text.ToUpper, CDec(row.SubItems(6).Text).ToString("0.00"), CDec(row.SubItems(7).Text).ToString("0.00"), CDec(row.SubItems(8).Text).ToString("0.00")})
+        End Using
+    End Sub
+End Class
