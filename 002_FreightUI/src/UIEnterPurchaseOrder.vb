@@ -386,7 +386,7 @@ Public Class UIEnterPurchaseOrder
                                     .chargeamount = CDec(dgvOrderDetails.Item("txtChargeAmount", i).Value)
                                 End If
 
-                                If dgvOrderDetails.Item("txtStatus", i).Value Is System.DBNull.Value Then
+                                If dgvOrderDetails.Item("txtStatus", i).Value Is System.DBNull.Value OrElse dgvOrderDetails.Item("txtStatus", i).Value Is Nothing Then
                                     .Status = ""
                                 Else
                                     .Status = CStr(dgvOrderDetails.Item("txtStatus", i).Value)
