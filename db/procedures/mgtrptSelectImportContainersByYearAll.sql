@@ -1,0 +1,26 @@
+DELIMITER //
+CREATE PROCEDURE mgtrptSelectImportContainersByYearAll(IN pdatefrom DATE, IN pdateto DATE, IN pQuery VARCHAR(30))
+BEGIN
+  -- Imports of each year in the period, all departments.
+  -- pQuery 'ETA' counts by arrival date (ETA), any other value by the date the house was delivered (cleared).
+  -- Each house bill of lading counts its master's containers: TUEs = 20FT + 2 x 40FT.
+  SELECT YEAR(IF(pQuery = 'ETA', m.ETA, DATE(r.datedelivered))) YearCleared,
+    SUM(m.F40FT) F40FT,
+    SUM(m.T20FT) T20FT,
+    SUM(m.T20FT + 2 * m.F40FT) TEU,
+    MAX(IF(pQuery = 'ETA', m.ETA, DATE(r.datedelivered))) DateCleared,
+    SUM(m.CarLCL) CARS,
+    SUM(m.LCL) LCL,
+    SUM(m.JobType = 'PICKUP') PickUp,
+    SUM(m.AirFreight = 1 OR m.JobType = 'AIR WAYBILL') AirFreight,
+    SUM(m.JobType LIKE 'BULK%') Vessel,
+    m.Direction Direction
+  FROM norrarix n
+    INNER JOIN oceanmasters m ON m.oceanmasterid = n.oceanmasterid
+    INNER JOIN clients c ON c.ClientId = n.clientid
+    LEFT JOIN trackingrelease r ON r.norrarixid = n.norrarixid
+  WHERE m.Direction = 'Import' AND m.EstimateBL = 0 AND IF(pQuery = 'ETA', m.ETA, DATE(r.datedelivered)) BETWEEN pdatefrom AND pdateto
+  GROUP BY YEAR(IF(pQuery = 'ETA', m.ETA, DATE(r.datedelivered))), m.Direction
+  ORDER BY YearCleared;
+END //
+DELIMITER ;

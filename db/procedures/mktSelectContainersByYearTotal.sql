@@ -1,0 +1,28 @@
+DELIMITER //
+CREATE PROCEDURE mktSelectContainersByYearTotal(IN pdatefrom DATE, IN pdateto DATE)
+BEGIN
+  -- All BLs entered in the period by year, with the old clients' share in the Old columns.
+  -- A old client is one with BLs before the period; TUEs = 20FT + 2 x 40FT.
+  SELECT 'ALL CLIENTS' ClientName,
+    SUM(m.F40FT) F40FT,
+    SUM(m.T20FT) T20FT,
+    SUM(m.T20FT + 2 * m.F40FT) TUEs,
+    YEAR(DATE(m.masterStamp)) YearName,
+    SUM(m.CarLCL) CARS,
+    SUM(m.LCL) LCL,
+    SUM(m.JobType LIKE 'BULK%') Vessel,
+    SUM(m.AirFreight = 1 OR m.JobType = 'AIR WAYBILL') AirFreight,
+    SUM(m.JobType = 'PICKUP') PickUp,
+    SUM(IF((SELECT MIN(DATE(m2.masterStamp)) FROM norrarix n2 INNER JOIN oceanmasters m2 ON m2.oceanmasterid = n2.oceanmasterid WHERE n2.clientid = c.ClientId AND m2.EstimateBL = 0) < pdatefrom, m.T20FT + 2 * m.F40FT, 0)) OldTUEs,
+    SUM(IF((SELECT MIN(DATE(m2.masterStamp)) FROM norrarix n2 INNER JOIN oceanmasters m2 ON m2.oceanmasterid = n2.oceanmasterid WHERE n2.clientid = c.ClientId AND m2.EstimateBL = 0) < pdatefrom, m.F40FT, 0)) OldF40FT,
+    SUM(IF((SELECT MIN(DATE(m2.masterStamp)) FROM norrarix n2 INNER JOIN oceanmasters m2 ON m2.oceanmasterid = n2.oceanmasterid WHERE n2.clientid = c.ClientId AND m2.EstimateBL = 0) < pdatefrom, m.T20FT, 0)) OldT20FT,
+    SUM(IF((SELECT MIN(DATE(m2.masterStamp)) FROM norrarix n2 INNER JOIN oceanmasters m2 ON m2.oceanmasterid = n2.oceanmasterid WHERE n2.clientid = c.ClientId AND m2.EstimateBL = 0) < pdatefrom, m.CarLCL, 0)) OldCARS,
+    SUM(IF((SELECT MIN(DATE(m2.masterStamp)) FROM norrarix n2 INNER JOIN oceanmasters m2 ON m2.oceanmasterid = n2.oceanmasterid WHERE n2.clientid = c.ClientId AND m2.EstimateBL = 0) < pdatefrom, m.LCL, 0)) OldLCL
+  FROM norrarix n
+    INNER JOIN oceanmasters m ON m.oceanmasterid = n.oceanmasterid
+    INNER JOIN clients c ON c.ClientId = n.clientid
+  WHERE m.EstimateBL = 0 AND DATE(m.masterStamp) BETWEEN pdatefrom AND pdateto
+  GROUP BY YEAR(DATE(m.masterStamp))
+  ORDER BY YEAR(DATE(m.masterStamp));
+END //
+DELIMITER ;
