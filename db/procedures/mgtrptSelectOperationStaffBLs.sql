@@ -1,0 +1,24 @@
+DELIMITER //
+CREATE PROCEDURE mgtrptSelectOperationStaffBLs(IN pdatefrom DATE, IN pdateto DATE)
+BEGIN
+  -- Each operations officer's BLs in the period, one row a BL.
+  -- The operations (port) staff are the officers entered on the examination / release stage of each house;
+  -- their jobs are dated by the end of the examination (else its start, else the terminal release). TUEs = 20FT + 2 x 40FT.
+  SELECT CONCAT(e.employeename, ' ', e.employeelastname) StaffName,
+    SUM(m.T20FT + 2 * m.F40FT) TUEs,
+    YEAR(COALESCE(x.ExamEnddate, x.ExamStartdate, x.TerminalReleaseDate)) ExamYear,
+    MONTH(COALESCE(x.ExamEnddate, x.ExamStartdate, x.TerminalReleaseDate)) ExamMonthID,
+    COUNT(DISTINCT m.oceanmasterid) BL,
+    m.BillOfLading,
+    MONTHNAME(COALESCE(x.ExamEnddate, x.ExamStartdate, x.TerminalReleaseDate)) ExamMonth,
+    c.clientname Clientname
+  FROM norrarix n
+    INNER JOIN oceanmasters m ON m.oceanmasterid = n.oceanmasterid
+    INNER JOIN clients c ON c.ClientId = n.clientid
+    INNER JOIN trackingrelexam x ON x.norrarixid = n.norrarixid
+    INNER JOIN employees e ON e.employeeid = x.EmployeeID
+  WHERE DATE(COALESCE(x.ExamEnddate, x.ExamStartdate, x.TerminalReleaseDate)) BETWEEN pdatefrom AND pdateto
+  GROUP BY e.employeeid, m.oceanmasterid, c.ClientId
+  ORDER BY StaffName, ExamMonthID;
+END //
+DELIMITER ;
