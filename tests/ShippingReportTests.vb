@@ -1,0 +1,110 @@
+Imports System.Reflection
+' SHIPPING REPORTS tab: reports by client, by department, by dates and a letter show the BLs entered.
+Public Class ShippingReportTests
+
+    Private Shared Function Unique(prefix As String) As String
+        Return prefix & (DateTime.Now.Ticks \ 10000) Mod 10000000
+    End Function
+
+    ' A client's BL: a master with its containers, tagged to a department, and the client's house on it,
+    ' delivered on the given date where one is given; gives the master's BL number.
+    Private Shared Function BL(client As Integer, dept As Integer, t20 As Integer, f40 As Integer, Optional delivered As Date? = Nothing) As String
+        Dim number As String = Unique("BL") & client
+        Dim master As Integer = TestData.Insert("INSERT INTO oceanmasters (BillOfLading, ETA, Direction, JobType, DeptID, T20FT, F40FT, masterStamp) VALUES (@p0, '2026-03-10', 'Import', 'FULL CONTAINER', @p1, @p2, @p3, '2026-03-05')", number, dept, t20, f40)
+        Dim house As Integer = TestData.Insert("INSERT INTO norrarix (oceanmasterid, clientid, HouseBillOfLading, JobDescription) VALUES (@p0, @p1, @p2, 'GENERATORS')", master, client, number & "H")
+        If delivered.HasValue Then TestData.Insert("INSERT INTO trackingrelease (norrarixid, delivered, datedelivered) VALUES (@p0, 1, @p1)", house, delivered.Value)
+        Return number
+    End Function
+
+    Private Shared Function Table(f As Form, dataset As String, name As String) As DataTable
+        Dim ds As PropertyInfo = f.GetType().GetProperty(dataset, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.IgnoreCase)
+        Return CType(ds.GetValue(f), DataSet).Tables(name)
+    End Function
+
+    Private Shared Function Rows(t As DataTable, column As String, ParamArray values() As String) As DataRow()
+        Return t.Rows.Cast(Of DataRow)().Where(Function(r) values.Contains(CStr(r(column)))).OrderBy(Function(r) CStr(r(column))).ToArray()
+    End Function
+
+    Private Shared Sub Period(f As Form, from As String, [to] As String, Optional fromName As String = "dtpCFromDate", Optional toName As String = "dtpCToDate")
+        Ctl(Of DateTimePicker)(f, fromName).Value = CDate(from)
+        Ctl(Of DateTimePicker)(f, toName).Value = CDate([to])
+    End Sub
+
+    <Fact>
+    Public Sub Imports_TotalsEachClientsContainersClearedInThePeriod()
+        TestDatabase.Use()
+        Dim a As String = Unique("ACME "), b As String = Unique("BOLT ")
+        Dim ca As Integer = TestData.Insert("INSERT INTO clients (clientname) VALUES (@p0)", a)
+        Dim cb As Integer = TestData.Insert("INSERT INTO clients (clientname) VALUES (@p0)", b)
+        BL(ca, 0, 1, 1, #3/20/2026#) : BL(ca, 0, 0, 2, #3/25/2026#) : BL(cb, 0, 2, 0, #3/21/2026#)
+        BL(cb, 0, 5, 0, #5/1/2026#) : BL(cb, 0, 5, 0)
+        Using f As New FreightUI.UIContainersByClient
+            Assert.Empty(Answering(Sub() f.Show()))
+            Period(f, "2026-03-01", "2026-03-31")
+            Assert.Empty(Answering(Sub() Click(f, "btnReport")))
+            Settling()
+            Dim totals As DataRow() = Rows(Table(f, "dsManagement", "dtClearedByClientTotal"), "ClientName", a, b)
+            Assert.Equal({a, "1", "3", "7", b, "2", "0", "2"},
+                         totals.SelectMany(Function(r) {CStr(r("ClientName")), CStr(r("T20FT")), CStr(r("F40FT")), CStr(r("TUEs"))}).ToArray())
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub DepartmentBLTotals_ListsTheBLsTheDepartmentEnteredAndTotalsTheirClients()
+        TestDatabase.Use()
+        Dim dept As String = Unique("CLEARING ")
+        Dim deptId As Integer = TestData.Insert("INSERT INTO payrolldepts (deptname) VALUES (@p0)", dept)
+        Dim a As String = Unique("CEMCO "), b As String = Unique("DANA ")
+        Dim ca As Integer = TestData.Insert("INSERT INTO clients (clientname) VALUES (@p0)", a)
+        Dim cb As Integer = TestData.Insert("INSERT INTO clients (clientname) VALUES (@p0)", b)
+        Dim bl1 As String = BL(ca, deptId, 2, 0), bl2 As String = BL(cb, deptId, 0, 1)
+        BL(cb, 0, 3, 0)
+        Using f As New FreightUI.UIDepartmentBLTotalsMgt
+            Assert.Empty(Answering(Sub() f.Show()))
+            Dim c As ComboBox = Ctl(Of ComboBox)(f, "cboDept")
+            c.SelectedIndex = c.FindStringExact(dept)
+            Period(f, "2026-03-01", "2026-03-31")
+            Assert.Empty(Answering(Sub() Click(f, "btnAllClients")))
+            Dim bls As DataRow() = Rows(Table(f, "dsTracking", "dtBOELevel"), "BillOfLading", bl1, bl2)
+            Assert.Equal({a, b}, bls.Select(Function(r) CStr(r("ClientName"))).OrderBy(Function(s) s).ToArray())
+            Dim clients As DataRow() = Rows(Table(f, "DsManagement", "dtClearedByClient"), "ClientName", a, b)
+            Assert.Equal({"2", "2"}, clients.Select(Function(r) CStr(r("TUEs"))).ToArray())
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub BLEntries_ListsTheBLsEnteredInThePeriod()
+        TestDatabase.Use()
+        Dim client As Integer = TestData.Insert("INSERT INTO clients (clientname) VALUES (@p0)", Unique("ENTRY "))
+        Dim inside As String = BL(client, 0, 1, 0)
+        Dim later As String = BL(client, 0, 1, 0)
+        TestData.Insert("UPDATE oceanmasters SET masterStamp = '2026-06-01' WHERE BillOfLading = @p0", later)
+        Using f As New FreightUI.UIBLEntrySummary
+            Assert.Empty(Answering(Sub() f.Show()))
+            Period(f, "2026-03-01", "2026-03-31", "dtpfrom", "dtpto")
+            Assert.Empty(Answering(Sub() Click(f, "btnRefresh")))
+            Dim found As DataRow = Assert.Single(Rows(Table(f, "dsFreight", "dtBLJobSummaryInitial"), "BillOfLading", inside, later))
+            Assert.Equal({inside & "H", "GENERATORS"}, {CStr(found("housebilloflading")), CStr(found("Description"))})
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub SubmissionLetter_ShowsTheBLsVesselLineAndTerminal()
+        TestDatabase.Use()
+        Dim vessel As String = Unique("MSC ANNA ")
+        Dim vesselId As Integer = TestData.Insert("INSERT INTO vessels (vesselname) VALUES (@p0)", vessel)
+        Dim lineId As Integer = TestData.Insert("INSERT INTO shippinglines (shippinglinename) VALUES ('MAERSK LINE')")
+        Dim terminalId As Integer = TestData.Insert("INSERT INTO terminals (terminalname) VALUES ('MPS TERMINAL 3')")
+        Dim number As String = BL(TestData.Insert("INSERT INTO clients (clientname) VALUES (@p0)", Unique("LETTER ")), 0, 1, 0)
+        TestData.Insert("UPDATE oceanmasters SET VesselId = @p0, ShippingLineId = @p1, DischargeTerminalId = @p2, ContainerNumber = 'MSKU1234565' WHERE BillOfLading = @p3", vesselId, lineId, terminalId, number)
+        Using f As New FreightUI.UISubmissionLetter1
+            Assert.Empty(Answering(Sub() f.Show()))
+            Ctl(Of Control)(f, "txtBillofLading").Text = number
+            Assert.Empty(Answering(Sub() Click(f, "btnRefresh")))
+            Dim letter As DataRow = Assert.Single(Table(f, "dsReports", "dtSubmissionLetter").Rows.Cast(Of DataRow)())
+            Assert.Equal({number, vessel, "MAERSK LINE", "MPS TERMINAL 3", "MSKU1234565"},
+                         {CStr(letter("billoflading")), CStr(letter("vesselname")), CStr(letter("shippinglinename")), CStr(letter("terminalname")), CStr(letter("containernumber"))})
+        End Using
+    End Sub
+
+End Class
