@@ -251,4 +251,26 @@ Public Class ShipmentTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub UIPettyCashRequest_RequestsAnExpenseAndListsItPending()
+        TestDatabase.Use()
+        TestData.Insert("INSERT INTO currency (currencyname) SELECT 'GHS' FROM DUAL WHERE NOT EXISTS (SELECT 1 FROM currency)")
+        Dim account As Integer = TestData.Insert("INSERT INTO accounts (accountName, accountType) VALUES ('Port Expenses', 'Expense')")
+        Dim charge As String = Unique("GATE FEE ")
+        TestData.Insert("INSERT INTO charges (chargename, chargetype, accountID, freightcurrencyid) SELECT @p0, 'e', @p1, MIN(currencyid) FROM currency", charge, account)
+        Dim runner As String = Unique("Yaw ")
+        TestData.Insert("INSERT INTO employees (employeename, employeelastname) VALUES (@p0, 'Boateng')", runner)
+        Using f As New FreightUI.UIPettyCashRequest
+            Quietly(Sub() f.Show())
+            Quietly(Sub() Click(f, "btnAdd"))
+            PickItem(f, "cboExpDescription", charge)
+            PickItem(f, "cboRecipient", "BOATENG, " & runner)
+            Ctl(Of Control)(f, "txtAmount").Text = "250"
+            Quietly(Sub() Click(f, "btnAdd"))
+            Dim row As ListViewItem = Rows(f, "lvAccountsCur").Single(Function(r) r.Text.StartsWith(charge))
+            Assert.Equal({250D, 1D}, {CDec(row.SubItems(1).Text), If(row.SubItems(2).Text.ToUpper.Contains(runner.ToUpper), 1D, 0D)})
+            Assert.Equal("Pending", row.SubItems(7).Text)
+        End Using
+    End Sub
+
 End Class
