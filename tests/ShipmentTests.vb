@@ -273,4 +273,28 @@ Public Class ShipmentTests
         End Using
     End Sub
 
+    ' The tracking screen's move menus (cmuIDF ... cmuDelivery) send each stage's code; the house then shows on that stage's list.
+    <Fact>
+    Public Sub MoveHouse_ListsTheHouseOnEachTrackingStageInTurn()
+        TestDatabase.Use()
+        Dim houseId As Integer = House(Unique("TRK"), Unique("CHIRANO "))
+        Dim p As New LansaVex.package()
+        Dim listed As Func(Of ArrayList, Boolean) = Function(rows) rows.Cast(Of LansaVex.package).Any(Function(x) x.norrarix.norrarixid = houseId)
+        Assert.True(listed(p.selectNewHouseToWorkOn()))
+        Dim stages As New List(Of KeyValuePair(Of String, Func(Of ArrayList))) From {
+            New KeyValuePair(Of String, Func(Of ArrayList))("ccvr", Function() p.selectClientPackagesCCVR()),
+            New KeyValuePair(Of String, Func(Of ArrayList))("boe", Function() p.selectClientPackagesBOE()),
+            New KeyValuePair(Of String, Func(Of ArrayList))("com", Function() p.selectClientPackagesCompliance()),
+            New KeyValuePair(Of String, Func(Of ArrayList))("do", Function() p.selectClientShippingLineRelease()),
+            New KeyValuePair(Of String, Func(Of ArrayList))("exS", Function() p.selectClientPackagesExamination()),
+            New KeyValuePair(Of String, Func(Of ArrayList))("trl", Function() p.selectClientPackagesDelivery())}
+        Dim moving As New LansaVex.norrarix(houseId)
+        For Each stage As KeyValuePair(Of String, Func(Of ArrayList)) In stages
+            Assert.True(moving.MoveHouse(stage.Key, "", 0, Date.MinValue))
+            Assert.True(listed(stage.Value.Invoke()), "not listed after " & stage.Key)
+        Next
+        Assert.True(moving.MoveHouse("rfb", "DELIVERY", 0, Date.MinValue))
+        Assert.False(listed(p.selectClientPackagesDelivery()))
+    End Sub
+
 End Class

@@ -2,7 +2,7 @@ DELIMITER //
 CREATE PROCEDURE selectClientShippingLineRelease()
 BEGIN
   SELECT * FROM vwpackagemonitoring
-  WHERE TrackingStatus = 'Release'
+  WHERE TrackingStatus = 'SHIPPING LINE'
   ORDER BY ETA, HouseBillOfLading;
 END //
 DELIMITER ;
