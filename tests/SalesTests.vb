@@ -55,10 +55,12 @@ Public Class SalesTests
         Return TestData.Insert("INSERT INTO norrarix (oceanmasterid, clientid, HouseBillOfLading) VALUES (@p0, @p1, @p2)", m, cl, hbl)
     End Function
 
-    ' An invoice of the house for the amount, as New Invoice saves it; gives its id.
-    Private Shared Function Invoice(hse As Integer, cur As Integer, amount As Decimal) As Integer
-        Dim id As Integer = TestData.Insert("INSERT INTO clientinvoices (houseid, clientid, freightcurrencyid, invoiceamount, InvoiceType) SELECT norrarixid, clientid, @p1, @p2, 'INVOICE' FROM norrarix WHERE norrarixid = @p0", hse, cur, amount)
-        TestData.Insert("UPDATE clientinvoices SET invoicenumber = CONCAT('INV', LPAD(@p0, 6, '0')) WHERE clientinvoiceid = @p0", id)
+    ' An invoice of the house for the amount with one line of the books' charge, saved and posted as New Invoice
+    ' saves it; gives its id.
+    Private Shared Function Invoice(hse As Integer, b As Books, amount As Decimal) As Integer
+        Dim id As Integer = TestData.Insert("INSERT INTO clientinvoices (houseid, clientid, freightcurrencyid, invoiceamount, InvoiceType, DrAccountID, DrAccountItemID) SELECT norrarixid, clientid, @p1, @p2, 'INVOICE', @p3, @p4 FROM norrarix WHERE norrarixid = @p0", hse, b.Cur, amount, b.Account("Accounts Receivable"), b.Item("Accounts Receivable"))
+        Scalar("UPDATE clientinvoices SET invoicenumber = CONCAT('INV', LPAD(@p0, 6, '0')) WHERE clientinvoiceid = @p0", id)
+        Scalar("CALL addclientinvoicedetail((SELECT chargeid FROM charges WHERE chargename = @p1), 'c', @p2, @p3, 0, 0, @p0, 0, '')", id, b.Charge, hse, amount)
         Return id
     End Function
 
@@ -216,9 +218,9 @@ Public Class SalesTests
         TestDatabase.Use()
         Dim t As String = Tag()
         Dim hse As Integer = House("DEBTOR" & t, "NBL" & t)
-        Dim cur As Integer = TestData.Currency("D" & t)
-        Invoice(hse, cur, 300D)
-        Invoice(hse, cur, 200D)
+        Dim b As New Books
+        Invoice(hse, b, 300D)
+        Invoice(hse, b, 200D)
         Using f As New FreightUI.UINewDebitNote
             Answering(Sub() f.Show())
             Pick(f, "cboClient", "DEBTOR" & t)
@@ -240,5 +242,80 @@ Public Class SalesTests
             Raise(f, "lvDebitNotes_Click")
             Assert.Equal(2, CType(Member(f, "dsInvoiceDetail"), FreightUI.dsInvoiceDetail).dtClientDebitNote.Rows.Count)
         End Using
+    End Sub
+
+    ' Receives an amount against the invoice on Receive Payments as a user does: the client ticked, the invoice
+    ' clicked, paid into cash from the receivable.
+    Private Shared Sub Receive(b As Books, client As String, invoice As Integer, amount As String)
+        Using f As New FreightUI.AcceptPaymentMulti
+            Answering(Sub() f.Show())
+            Settling()
+            Pick(f, "cboCurrency", b.Sym)
+            Row(f, "lvClients", 0, client).Checked = True
+            Settling()
+            Dim list As Object = Ctl(Of Control)(f, "lvInvoiceList")
+            list.SelectedObject = CType(list.Objects, IEnumerable).Cast(Of clientinvoice).Single(Function(i) i.clientinvoiceid = invoice)
+            Raise(f, "lvInvoiceList_Click")
+            Settling()
+            Pick(f, "cboCashTransfer", "Current Assets : Cash")
+            Pick(f, "cboCreditAccount", "Accounts Receivable")
+            Ctl(Of Control)(f, "txtAmountPaid").Text = amount
+            Answering(Sub() Click(f, "btnAdd"), yes:=True)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ReceivePayments_TakesAPartAndThenAFullPaymentAndTheBalancesFollow()
+        TestDatabase.Use()
+        Dim t As String = Tag()
+        Dim hse As Integer = House("PAYER" & t, "PBL" & t)
+        Dim b As New Books
+        Dim inv As Integer = Invoice(hse, b, 1000D)
+        Receive(b, "PAYER" & t, inv, "400")
+        Assert.Equal(400D, CDec(Scalar("SELECT totalamountpaid FROM clientinvoices WHERE clientinvoiceid = @p0", inv)))
+        Assert.Equal({600D, 400D}, {b.Net("Accounts Receivable"), b.Net("Cash")})
+        Receive(b, "PAYER" & t, inv, "600")
+        Assert.Equal({0D, 1000D}, {b.Net("Accounts Receivable"), b.Net("Cash")})
+        Assert.Equal(2L, CLng(Scalar("SELECT COUNT(*) FROM clientpayments WHERE invoiceid = @p0", inv)))
+        Using f As New FreightUI.UIPaymentList
+            Answering(Sub() f.Show())
+            Dim paid = CType(CType(Ctl(Of Control)(f, "lvInvoiceList"), Object).Objects, IEnumerable).Cast(Of clientpaymentmade).Where(Function(p) p.invoice.clientinvoiceid = inv)
+            Assert.Equal({400D, 600D}, paid.Select(Function(p) p.amountpaid).OrderBy(Function(a) a))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ClientDeposit_IsTakenOnABLListedAndPartlyRefunded()
+        TestDatabase.Use()
+        Dim t As String = Tag()
+        House("DEPOSITOR" & t, "CBL" & t)
+        Dim b As New Books
+        Using f As New FreightUI.AcceptPaymentMulti
+            Ctl(Of CheckBox)(f, "chkboxDeposit").Checked = True
+            Answering(Sub() f.Show())
+            Settling()
+            Pick(f, "cboCurrency", b.Sym)
+            Ctl(Of Control)(f, "txtHouseBL").Text = "CBL" & t
+            Pick(f, "cboCashTransfer", "Current Assets : Cash")
+            Pick(f, "cboDepositAccount", "Customer Deposits")
+            Ctl(Of Control)(f, "txtAmountPaid").Text = "500"
+            Answering(Sub() Click(f, "btnAdd"), yes:=True)
+        End Using
+        Using f As New FreightUI.UIDepositList
+            Answering(Sub() f.Show())
+            Assert.Equal("500", Row(f, "lvPaymentList", 4, "CBL" & t).SubItems(6).Text.Replace(".00", ""))
+        End Using
+        Assert.Equal({500D, -500D}, {b.Net("Cash"), b.Net("Customer Deposits")})
+        Using f As New FreightUI.ClientRefunds
+            Answering(Sub() f.Show())
+            Pick(f, "cboCurrency", b.Sym)
+            Row(f, "lvCredits", 1, "CBL" & t).Selected = True
+            Raise(f, "lvCredits_Click")
+            Pick(f, "cboCashTransfer", "Current Assets : Cash")
+            Ctl(Of Control)(f, "txtAmountPaid").Text = "200"
+            Answering(Sub() Click(f, "btnAdd"), yes:=True)
+            Assert.Equal(300D, CDec(Row(f, "lvCredits", 1, "CBL" & t).SubItems(3).Text))
+        End Using
+        Assert.Equal({300D, -300D}, {b.Net("Cash"), b.Net("Customer Deposits")})
     End Sub
 End Class

@@ -74,7 +74,7 @@ Partial Public Class MainForm1
     End Sub
 
     Private Sub krbtnReceivePayment_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles krbtnReceivePayment.Click
-        Dim frm As New AcceptPayment
+        Dim frm As New AcceptPaymentMulti
         frm.ShowDialog()
     End Sub
 

@@ -58,7 +58,7 @@ Public Class UIDepositList
             allPayments = aPayment.selectcreditpayment(txtSearchNumber.Text)
         End If
 
-        If allPayments.Count = 0 Or allPayments Is Nothing Then
+        If allPayments Is Nothing OrElse allPayments.Count = 0 Then
             Exit Sub
         End If
 
@@ -259,7 +259,7 @@ Public Class UIDepositList
 
 
     Private Sub tsNewDeposit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsNewDeposit.Click
-        Dim deposit As New AcceptPayment
+        Dim deposit As New AcceptPaymentMulti
         ' The check box is ticked and locked, so the dialog can only record a deposit.
         deposit.chkboxDeposit.Checked = True
         deposit.chkboxDeposit.Enabled = False
