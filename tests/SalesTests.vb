@@ -318,4 +318,35 @@ Public Class SalesTests
         End Using
         Assert.Equal({300D, -300D}, {b.Net("Cash"), b.Net("Customer Deposits")})
     End Sub
+
+    ' Clicks the row of an ObjectListView that holds the object matching pick.
+    Private Shared Sub ClickRow(f As Form, list As String, handler As String, pick As Func(Of Object, Boolean))
+        Dim lv As Object = Ctl(Of Control)(f, list)
+        lv.SelectedObject = CType(lv.Objects, IEnumerable).Cast(Of Object)().First(pick)
+        Raise(f, handler)
+        Settling()
+    End Sub
+
+    <Fact>
+    Public Sub Discount_LowersTheInvoiceDueAndPostsToTheDiscountAccount()
+        TestDatabase.Use()
+        Dim t As String = Tag()
+        Dim b As New Books
+        Dim inv As Integer = Invoice(House("DISCOUNTED" & t, "DSBL" & t), b, 1000D)
+        Using f As New FreightUI.UIClientDiscounts
+            Answering(Sub() f.Show())
+            Pick(f, "cboCurrency", b.Sym)
+            Pick(f, "cboClient", "DISCOUNTED" & t)
+            ClickRow(f, "lvInvoiceDetails", "lvInvoiceDetails_Click", Function(o) CType(o, clientinvoice).clientinvoiceid = inv)
+            Pick(f, "cboDiscountAccount", "Discount Allowed")
+            Pick(f, "cboAccountsReceivable", "Accounts Receivable")
+            Ctl(Of Control)(f, "txtAmountPaid").Text = "1500"
+            Assert.Equal({"Check Amount: Discount cannot be greater than amount due"}, Answering(Sub() Click(f, "btnAdd")))
+            Ctl(Of Control)(f, "txtAmountPaid").Text = "100"
+            Assert.Empty(Answering(Sub() Click(f, "btnAdd")))
+            Dim open = CType(CType(Ctl(Of Control)(f, "lvInvoiceDetails"), Object).Objects, IEnumerable).Cast(Of clientinvoice)
+            Assert.Equal(900D, open.Single(Function(i) i.clientinvoiceid = inv).amoundue)
+        End Using
+        Assert.Equal({900D, 100D}, {b.Net("Accounts Receivable"), b.Net("Discount Allowed")})
+    End Sub
 End Class
