@@ -349,4 +349,27 @@ Public Class SalesTests
         End Using
         Assert.Equal({900D, 100D}, {b.Net("Accounts Receivable"), b.Net("Discount Allowed")})
     End Sub
+
+    <Fact>
+    Public Sub OtherIncome_IsSavedListedAndPostedToIncome()
+        TestDatabase.Use()
+        Dim t As String = Tag()
+        House("TENANT" & t, "OBL" & t)
+        Dim b As New Books
+        Using f As New FreightUI.UIOtherIncome
+            Answering(Sub() f.Show())
+            Assert.Equal({"FreightUI: Please select the client"}, Answering(Sub() Click(f, "btnSave")))
+            Pick(f, "cboClient", "TENANT" & t)
+            Pick(f, "cboIncomeType", "RENT")
+            Ctl(Of Control)(f, "txtAmount").Text = "250"
+            Pick(f, "cboPaymentMode", "Cash")
+            Dim accounts As ComboBox = Ctl(Of ComboBox)(f, "cboAccount")
+            accounts.SelectedItem = accounts.Items.Cast(Of accountItem).First(Function(a) a.AccountItemId = b.Item("Cash"))
+            Ctl(Of Control)(f, "txtDescription").Text = "Shed " & t
+            Assert.Empty(Answering(Sub() Click(f, "btnSave")))
+            Assert.Equal("Save Successful", Ctl(Of Label)(f, "lblSaveResults").Text)
+            Assert.Equal("250.00", Row(f, "lvResults", 6, "SHED " & t).SubItems(3).Text)
+        End Using
+        Assert.Equal({250D, -250D}, {b.Net("Cash"), b.Net("Other Income")})
+    End Sub
 End Class
