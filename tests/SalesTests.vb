@@ -71,7 +71,8 @@ Public Class SalesTests
 
         Public Sub New()
             For Each a In {({"Current Assets", "Assets", 1}), ({"Accounts Receivable", "Assets", 0}), ({"Clearing Income", "Income", 5}),
-                           ({"Customer Deposits", "Liability", 3}), ({"Discount Allowed", "Expense", 6}), ({"Other Income", "Income", 5})}
+                           ({"Customer Deposits", "Liability", 3}), ({"Discount Allowed", "Expense", 6}), ({"Other Income", "Income", 5}),
+                           ({"Container Deposits", "Assets", 0})}
                 Scalar("CALL addaccount(@p0, @p1, '', @p2, 0, @p3, '', '')", a(2), a(1), a(0), Cur)
             Next
             TestData.Insert("INSERT INTO banks (bankname, AccountID, AccountItemID, CurrencyID) VALUES (@p0, @p1, @p2, @p3)", "BANK " & Sym, Account("Current Assets"), Item("Checking Account"), Cur)
@@ -371,5 +372,33 @@ Public Class SalesTests
             Assert.Equal("250.00", Row(f, "lvResults", 6, "SHED " & t).SubItems(3).Text)
         End Using
         Assert.Equal({250D, -250D}, {b.Net("Cash"), b.Net("Other Income")})
+    End Sub
+
+    <Fact>
+    Public Sub ContainerDeposit_IsPaidByChequeOnAHouseBLAndListedToBeRefunded()
+        TestDatabase.Use()
+        Dim t As String = Tag()
+        House("CONSIGNEE" & t, "KBL" & t)
+        Dim b As New Books
+        TestData.Insert("INSERT INTO shippinglines (shippinglinename) VALUES (@p0)", "LINE" & t)
+        Using f As New FreightUI.UICompanyDeposit
+            Answering(Sub() f.Show())
+            Pick(f, "cboCurrency", b.Sym)
+            Ctl(Of RadioButton)(f, "rbShippingLine").Checked = True
+            Ctl(Of Control)(f, "txtBillofLading").Text = "KBL" & t
+            Assert.Equal("FOUND IN DATABASE", Ctl(Of Label)(f, "lblFound").Text)
+            Pick(f, "cboVendor", "LINE" & t)
+            Pick(f, "cboCashTransfer", "Current Assets : Checking Account")
+            Pick(f, "cboDrDeposit", "Container Deposits")
+            Ctl(Of Control)(f, "txtChequeNo").Text = "7001"
+            Ctl(Of Control)(f, "txtAmountPaid").Text = "2000"
+            Answering(Sub() Click(f, "btnAdd"), yes:=True)
+        End Using
+        Assert.Equal({2000D, -2000D}, {b.Net("Container Deposits"), b.Net("Checking Account")})
+        Using f As New FreightUI.UICompanyRefundsRecord
+            Answering(Sub() f.Show())
+            Dim dep As ListViewItem = Row(f, "lvDeposits", 0, "KBL" & t)
+            Assert.Equal({"LINE" & t, "CONSIGNEE" & t, "2000"}, {dep.SubItems(1).Text, dep.SubItems(2).Text, dep.SubItems(5).Text.Replace(".00", "")})
+        End Using
     End Sub
 End Class

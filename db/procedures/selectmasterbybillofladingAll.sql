@@ -1,7 +1,7 @@
 DELIMITER //
 CREATE PROCEDURE selectmasterbybillofladingAll(IN pbilloflading VARCHAR(100))
 BEGIN
-  -- Every master with this bill of lading, with the names of its ports, line, agents, terminals, vessel, container type and user.
+  -- Every master with this bill of lading, or with a house of this bill of lading, with the names of its ports, line, agents, terminals, vessel, container type and user.
   SELECT m.oceanmasterid OceanMasterId, m.ETA, m.Voyage, m.NoOfUnits, m.BillOfLading, m.BookingNumber, IFNULL(m.SailingDate, m.ETA) SailingDate,
     m.PortOfLoadingId loadingportid, IFNULL(lp.portname, '') loadingport, IFNULL(lp.portcode, '') loadingportcode,
     m.PortOfDischargeId, IFNULL(dp.portname, '') dischargeport, IFNULL(dp.portcode, '') dischargeportcode,
@@ -31,7 +31,7 @@ BEGIN
     LEFT JOIN vessels v ON v.vesselid = m.VesselId
     LEFT JOIN users u ON u.userid = m.UserId
     LEFT JOIN containertypes ct ON ct.containertypeid = m.ContainerTypeID
-  WHERE m.BillOfLading = pbilloflading
+  WHERE m.BillOfLading = pbilloflading OR EXISTS (SELECT 1 FROM norrarix h WHERE h.oceanmasterid = m.oceanmasterid AND h.HouseBillOfLading = pbilloflading)
   ORDER BY m.oceanmasterid;
 END //
 DELIMITER ;
