@@ -401,4 +401,24 @@ Public Class SalesTests
             Assert.Equal({"LINE" & t, "CONSIGNEE" & t, "2000"}, {dep.SubItems(1).Text, dep.SubItems(2).Text, dep.SubItems(5).Text.Replace(".00", "")})
         End Using
     End Sub
+
+    <Fact>
+    Public Sub DemurrageInfo_ListsAnOverdueBLAndKeepsItsDemurrage()
+        TestDatabase.Use()
+        Dim t As String = Tag()
+        Dim hse As Integer = House("DELAYED" & t, "XBL" & t)
+        Scalar("UPDATE oceanmasters m JOIN norrarix n ON n.oceanmasterid = m.oceanmasterid SET m.ETA = DATE_SUB(CURDATE(), INTERVAL 20 DAY) WHERE n.norrarixid = @p0", hse)
+        Using f As New FreightUI.UIDemmurage
+            Answering(Sub() f.Show())
+            ClickRow(f, "lvExaminationPending", "lvExaminationPending_Click", Function(o) CType(o, package).norrarix.norrarixid = hse)
+            Ctl(Of Control)(f, "cboDelayReason").Text = "LATE DOCUMENTS"
+            Ctl(Of Control)(f, "txtDemurrageCost").Text = "500"
+            Ctl(Of Control)(f, "txtAmountPaidByCompany").Text = "0"
+            Ctl(Of Control)(f, "txtAmountPaidByConsignee").Text = "500"
+            Assert.Empty(Answering(Sub() Click(f, "btnAdd")))
+            Assert.Equal("Save Successful", Ctl(Of Label)(f, "lblSaveResults").Text)
+            Dim info = CType(CType(Ctl(Of Control)(f, "lvDemurrageDetails"), Object).Objects, IEnumerable).Cast(Of demurrageinfo).Single()
+            Assert.Equal({500D, 500D}, {info.AmountPaid, info.AmountPaidByConsignee})
+        End Using
+    End Sub
 End Class

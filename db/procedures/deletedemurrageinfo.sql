@@ -1,0 +1,6 @@
+DELIMITER //
+CREATE PROCEDURE deletedemurrageinfo(IN pDemurrageID INT)
+BEGIN
+  DELETE FROM demurrageinfos WHERE DemurrageID = pDemurrageID;
+END //
+DELIMITER ;
