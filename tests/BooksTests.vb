@@ -148,6 +148,11 @@ Public Class BooksTests
         End While
     End Sub
 
+    ' A dataset of the form that its reports are filled into.
+    Private Shared Function DataOf(f As Form, name As String) As DataSet
+        Return CType(f.GetType().GetProperty(name, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public).GetValue(f), DataSet)
+    End Function
+
     ' The objects an ObjectListView of the form shows.
     Private Shared Function Rows(Of T)(f As Form, list As String) As List(Of T)
         Dim lv As Object = Ctl(Of Control)(f, list)
@@ -229,6 +234,35 @@ Public Class BooksTests
             Quietly(Sub() Click(f, "btnRefresh"))
             Until(Function() Rows(Of chequenumber)(f, "lvCheques").Any(Function(c) c.Number = cheque))
             Assert.Contains(Rows(Of chequenumber)(f, "lvCheques"), Function(c) c.Number = cheque)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub PettyCash_TopsUpPettyCashPaysOutOfItAndShowsItInThePettyCashBook()
+        Login()
+        Dim b As New Books
+        Using f As New FreightUI.frmotherexpenses
+            Quietly(Sub() f.Show())
+            Click(f, "btnAdd")
+            Ctl(Of Control)(f, "txtAmount").Text = "500"
+            Assert.Equal({"Confirm Amount: Is the amount correct?"}, Answering(Sub() PickItem(f, "cboCashTransfer", "Equity : Capital : Capital"), yes:=True))
+            PickItem(f, "cboPettyCashAccounts", "Assets : Current Assets : Petty Cash")
+            Assert.Equal(500D, CDec(Ctl(Of Label)(f, "lblCurrentBalance").Text))
+            PickItem(f, "cboExpDescription", b.Charge)
+            PickItem(f, "cboRecipient", b.Staff)
+            Ctl(Of Control)(f, "txtAmount").Text = "40"
+            Quietly(Sub() Click(f, "btnAdd"))
+            Assert.Contains(Rows(Of pettycashtransaction)(f, "lvAccountsCur"), Function(x) x.expenseamount = 40D)
+        End Using
+        Assert.Equal({460D, 40D, -500D}, {b.Net("Petty Cash"), b.Net("Office Expenses"), b.Net("Capital")})
+        Using f As New FreightUI.UIPettyCashBook
+            Quietly(Sub() f.Show())
+            PickItem(f, "cboCurrency", b.Sym)
+            PickItem(f, "cboPettyCashAccounts", "Assets : Current Assets : Petty Cash")
+            Quietly(Sub() Click(f, "btnRefresh"))
+            Dim ds As DataSet = DataOf(f, "dsOtherExpenses")
+            Assert.Equal(500D, CDec(ds.Tables("dtCashFloat").Rows(0)("cashfloat")))
+            Assert.Contains(ds.Tables("dtPettyCashBook").Rows.Cast(Of DataRow), Function(r) CDec(r("expenseamount")) = 40D)
         End Using
     End Sub
 
