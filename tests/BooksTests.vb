@@ -72,7 +72,7 @@ Public Class BooksTests
     Private Class Books
         Public Sym As String = Unique("K"), Cur As Integer = TestData.Currency(Sym)
         Public Vendor As String = Unique("VENDOR "), VendorId As Integer = TestData.Insert("INSERT INTO shippingagents (shippingagentname) VALUES (@p0)", Vendor)
-        Public Bank As String = Unique("ECOBANK "), BankId As Integer
+        Public Bank As String = Unique("ECOBANK "), BankId As Integer, Bank2 As String = Unique("STANBIC "), Bank2Id As Integer
         Public Charge As String = Unique("Rent "), ChargeId As Integer
         Public Staff As String = Unique("MENSAH"), StaffId As Integer = TestData.Insert("INSERT INTO employees (employeename, employeelastname) VALUES ('KWAME', @p0)", Staff)
 
@@ -83,6 +83,7 @@ Public Class BooksTests
                 Scalar("CALL addaccount(@p0, @p1, '', @p2, 0, @p3, '', '')", a(2), a(1), a(0), Cur)
             Next
             BankId = TestData.Insert("INSERT INTO banks (bankname, AccountID, AccountItemID, CurrencyID) VALUES (@p0, @p1, @p2, @p3)", Bank, Account("Current Assets"), Item("Checking Account"), Cur)
+            Bank2Id = TestData.Insert("INSERT INTO banks (bankname, AccountID, AccountItemID, CurrencyID) VALUES (@p0, @p1, @p2, @p3)", Bank2, Account("Current Assets"), Item("Checking Account"), Cur)
             Scalar("CALL editcurrency(@p0, @p1)", Cur, Sym)
             ChargeId = TestData.Insert("INSERT INTO charges (chargename, freightcurrencyid, accountID, accountItemID) VALUES (@p0, @p1, @p2, @p3)", Charge, Cur, Account("Office Expenses"), Item("Office Expenses"))
         End Sub
@@ -104,8 +105,8 @@ Public Class BooksTests
             Return CDec(Scalar("SELECT accountItemBalance FROM accountitems WHERE accountItemId = @p0", Item(itemName)))
         End Function
 
-        Public Function BankBalance() As Decimal
-            Return CDec(Scalar("SELECT AccountBalance FROM banks WHERE bankid = @p0", BankId))
+        Public Function BankBalance(Optional id As Integer = 0) As Decimal
+            Return CDec(Scalar("SELECT AccountBalance FROM banks WHERE bankid = @p0", If(id = 0, BankId, id)))
         End Function
     End Class
 
@@ -264,6 +265,32 @@ Public Class BooksTests
             Assert.Equal(500D, CDec(ds.Tables("dtCashFloat").Rows(0)("cashfloat")))
             Assert.Contains(ds.Tables("dtPettyCashBook").Rows.Cast(Of DataRow), Function(r) CDec(r("expenseamount")) = 40D)
         End Using
+    End Sub
+
+    ' On Bank/Cash Balance & Transactions: picks the bank in the list, debit (into it) or credit (out of it), the account on
+    ' the other side and, where that is a bank account, which bank; then updates with the amount.
+    Private Shared Sub BankEntry(f As Form, bank As String, debit As Boolean, other As String, otherBank As String, amount As String)
+        ClickRow(f, "lvBankList", Function(o) CType(o, bank).Name = bank)
+        Ctl(Of RadioButton)(f, If(debit, "rbDebit", "rbCredit")).Checked = True
+        ClickRow(f, "lvBankList", Function(o) CType(o, bank).Name = bank)
+        PickItem(f, "CboTransfer", other)
+        If otherBank <> "" Then PickItem(f, "cboBankBankTransfer", otherBank)
+        Ctl(Of Control)(f, "txtNewBalance").Text = amount
+        Assert.Equal("Bank Balance: Bank Balance updated", Answering(Sub() Click(f, "btnUpdate"), yes:=True).Last())
+    End Sub
+
+    <Fact>
+    Public Sub BankDeposit_DepositsCashIntoABankAndTransfersToAnotherBank()
+        Login()
+        Dim b As New Books
+        Using f As New FreightUI.addBankDeposit
+            Quietly(Sub() f.Show())
+            BankEntry(f, b.Bank, True, "Assets : Current Assets : Cash", "", "1000")
+            BankEntry(f, b.Bank, False, "Assets : Current Assets : Checking Account", b.Bank2, "400")
+            Dim listed As List(Of bank) = Rows(Of bank)(f, "lvBankList")
+            Assert.Equal({600D, 400D}, {listed.Single(Function(x) x.bankid = b.BankId).AccountBalance, listed.Single(Function(x) x.bankid = b.Bank2Id).AccountBalance})
+        End Using
+        Assert.Equal({-1000D, 1000D}, {b.Net("Cash"), b.Net("Checking Account")})
     End Sub
 
 End Class
