@@ -293,4 +293,28 @@ Public Class BooksTests
         Assert.Equal({-1000D, 1000D}, {b.Net("Cash"), b.Net("Checking Account")})
     End Sub
 
+    <Fact>
+    Public Sub BankReconciliation_ListsTheBanksEntriesShowsTheDifferenceAndSavesATimingItem()
+        Login()
+        Dim b As New Books
+        ' A deposit as Bank/Cash Balance & Transactions makes it (its procedure), and a cheque that the bank has not paid yet.
+        Scalar("CALL editbankbalance1(@p0, 0, 500, 1, NOW(), 'Debit Bank', '', 'CASH DEPOSIT', @p1, @p2, @p3, @p4, '', '', 0, 1, 0, @p5)", b.BankId, b.Account("Current Assets"), b.Item("Checking Account"), b.Account("Current Assets"), b.Item("Cash"), b.Cur)
+        Scalar("CALL editbankbalance1(0, @p0, 20, 1, NOW(), 'Credit Bank', '4411', 'RENT', @p1, @p2, @p3, @p4, '', '', 0, 1, 0, @p5)", b.BankId, b.Account("Office Expenses"), b.Item("Office Expenses"), b.Account("Current Assets"), b.Item("Checking Account"), b.Cur)
+        Using f As New FreightUI.UIBankReconciliation
+            Quietly(Sub() f.Show())
+            PickItem(f, "cboReconcileBanks", b.Bank)
+            Assert.Equal({500D, 20D}, Rows(Of transaction)(f, "lvReconcileList").Select(Function(t) t.DrAccountItem.AccountItemBalance + t.CrAccountItem.AccountItemBalance))
+            Assert.Equal(480D, CDec(Ctl(Of Label)(f, "lblReconcileAmount").Text))
+            Assert.Equal("480.00", Ctl(Of Label)(f, "lblBankBalance").Text)
+            Ctl(Of Control)(f, "txtBankBalance").Text = "500"
+            Assert.Equal("Transactions Balance will increase by 20.00", Ctl(Of Label)(f, "lblDifference").Text)
+            Dim grid As DataGridView = Ctl(Of DataGridView)(f, "dgvReconciliationStatement")
+            grid.Rows.Add(New Object() {"Less", "Outstanding cheque", 20D, 0})
+            Quietly(Sub() Click(f, "btnSaveReconciliationStatement"))
+            grid.Rows.Clear()
+            Quietly(Sub() Click(f, "btnReport"))
+            Assert.Equal({"Less", "Outstanding cheque", "20.00"}, {CStr(grid.Rows(0).Cells(0).Value), CStr(grid.Rows(0).Cells(1).Value), CDec(grid.Rows(0).Cells(2).Value).ToString("0.00")})
+        End Using
+    End Sub
+
 End Class
