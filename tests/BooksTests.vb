@@ -14,6 +14,12 @@ Public Class BooksTests
         Assert.True(c.SelectedIndex >= 0, text & " is not offered in " & combo & ": " & String.Join(" | ", c.Items.Cast(Of Object).Select(Function(o) c.GetItemText(o))))
     End Sub
 
+    ' Picks the item that pick tells (where the text alone is not enough: lists of every currency's accounts).
+    Private Shared Sub PickItem(f As Form, combo As String, pick As Func(Of Object, Boolean))
+        Dim c As ComboBox = Ctl(Of ComboBox)(f, combo)
+        c.SelectedIndex = c.Items.IndexOf(c.Items.Cast(Of Object).First(pick))
+    End Sub
+
     Private Shared Sub Quietly(action As Action)
         Assert.Empty(Answering(action))
     End Sub
@@ -149,9 +155,13 @@ Public Class BooksTests
         End While
     End Sub
 
-    ' A dataset of the form that its reports are filled into.
+    ' A part of the form that is no control (its report datasets, its tool strip buttons).
+    Private Shared Function Part(Of T)(f As Form, name As String) As T
+        Return CType(f.GetType().GetProperty(name, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public).GetValue(f), T)
+    End Function
+
     Private Shared Function DataOf(f As Form, name As String) As DataSet
-        Return CType(f.GetType().GetProperty(name, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public).GetValue(f), DataSet)
+        Return Part(Of DataSet)(f, name)
     End Function
 
     ' The objects an ObjectListView of the form shows.
@@ -315,6 +325,47 @@ Public Class BooksTests
             Quietly(Sub() Click(f, "btnReport"))
             Assert.Equal({"Less", "Outstanding cheque", "20.00"}, {CStr(grid.Rows(0).Cells(0).Value), CStr(grid.Rows(0).Cells(1).Value), CDec(grid.Rows(0).Cells(2).Value).ToString("0.00")})
         End Using
+    End Sub
+
+    <Fact>
+    Public Sub Assets_EntersAnAssetTypeAndAnAssetBoughtByChequeAndDepreciatesIt()
+        Login()
+        Dim b As New Books
+        Dim type As String = Unique("VEHICLES ")
+        Using f As New FreightUI.UIAssetTypes
+            Quietly(Sub() f.Show())
+            Click(f, "btnAdd")
+            Ctl(Of Control)(f, "txtassettype").Text = type
+            Ctl(Of Control)(f, "txtAmt").Text = "20"
+            Quietly(Sub() Click(f, "btnAdd"))
+            Assert.Contains(Ctl(Of ListView)(f, "lvResults").Items.Cast(Of ListViewItem), Function(i) i.Text = type AndAlso i.SubItems(1).Text = "20")
+        End Using
+        Dim truck As String = Unique("TOYOTA HILUX ")
+        Using f As New FreightUI.UINewAssets
+            Quietly(Sub() f.Show())
+            Click(f, "btnAdd")
+            PickItem(f, "cboFixedAssetType", type)
+            Ctl(Of Control)(f, "txtDescription").Text = truck
+            Ctl(Of Control)(f, "txtAmt").Text = "12000"
+            Ctl(Of DateTimePicker)(f, "dtpDateAcquired").Value = Date.Today.AddYears(-1)
+            PickItem(f, "cboVendor", b.Vendor)
+            PickItem(f, "cboAssetAccount", "Assets : Motor Vehicles")
+            PickItem(f, "cboAccumDepreciationAccount", "Assets : Accumulated Depreciation")
+            PickItem(f, "cboDeprExpensesAccount", Function(o) CType(o, accountItem).Account.accountId = b.Account("Depreciation Expense"))
+            PickItem(f, "cboCashTransfer", "Assets : Current Assets : Checking Account")
+            Ctl(Of Control)(f, "txtChequeNumber").Text = "500600"
+            Quietly(Sub() Click(f, "btnAdd"))
+            Assert.Equal("Save Successful", Ctl(Of Label)(f, "lblSaveResults").Text)
+        End Using
+        Using f As New FreightUI.UIFixedAssets
+            Quietly(Sub() f.Show())
+            Dim list As Object = Ctl(Of Control)(f, "lvFixedAssets")
+            list.CheckedObjects = Rows(Of fixedasset)(f, "lvFixedAssets").Where(Function(a) a.Description = truck).ToList()
+            Assert.Equal({"Items Depreciation: Depreciate Selected Items to Today??"}, Answering(Sub() Part(Of ToolStripButton)(f, "tbDepreciate").PerformClick(), yes:=True))
+            Part(Of ToolStripButton)(f, "tsRefresh").PerformClick()
+            Assert.Equal(9600D, Rows(Of fixedasset)(f, "lvFixedAssets").Single(Function(a) a.Description = truck).netBookValue)
+        End Using
+        Assert.Equal({12000D, -12000D, 2400D, -2400D}, {b.Net("Motor Vehicles"), b.BankBalance(), b.Net("Depreciation Expense"), b.Net("Accumulated Depreciation")})
     End Sub
 
 End Class

@@ -609,9 +609,9 @@ Public Class fixedasset
                 End With
                 Dim fa As fixedasset = Nothing
                 While _Rd.Read
-                        ' Unlike the list readers, this one fills DepreciationPercent. It leaves
-                        ' the exchange rate at 0 and PaidFrom as Nothing, and sets Discarded to
-                        ' False whatever is stored.
+                        ' Unlike the list readers, this one fills DepreciationPercent and the
+                        ' account it was paid from (the form shows it). It leaves the exchange
+                        ' rate at 0 and sets Discarded to False whatever is stored.
                         fa = New fixedasset(_Rd("assetID"), _Rd("Description"), _Rd("SerialNo") _
                         , New assettype(_Rd("assetTypeID"), _Rd("assetTypeName"), Nothing) _
                         , _Rd("DateAcquired"), _Rd("OriginalValue"), Nothing, Nothing, _Rd("UsefulLife"), _Rd("SalvageValue"), Nothing, Nothing _
@@ -631,7 +631,7 @@ Public Class fixedasset
                         , New accountItem(_Rd("DeprAccountItemID"), _Rd("DeprAccountItemName"), "", 0, New account(_Rd("DeprAccountID"), _Rd("DeprAccountName"), _Rd("DeprAccountType"), 0, Nothing, Nothing, "", "", 0, 0, Nothing, "", "")) _
                         , Nothing, Nothing,
                         New freightcurrency(_Rd("CurrencyId"), "", 0, _Rd("currencysymbol"), Nothing, Nothing, "", "") _
-                        , False, Nothing)
+                        , False, New accountItem(_Rd("CrAccountItemID"), _Rd("CrAccountItemName"), "", 0, New account(_Rd("CrAccountID"), _Rd("CrAccountName"), _Rd("CrAccountType"), 0, Nothing, Nothing, "", "", 0, 0, Nothing, "", "")))
                 End While
                 _Rd.Close()
                 Return (fa)

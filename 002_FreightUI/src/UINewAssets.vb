@@ -304,8 +304,8 @@ Public Class UINewAssets
         btnDelete.Enabled = False
     End Sub
     Private Sub loadcombos()
-        ' The list filtered by currency depends on the current CurrencyId. Changing the currency
-        ' later does not reload these lists.
+        ' The lists filtered by currency depend on the current CurrencyId; picking another currency
+        ' reloads them (cboCurrency_SelectionChangeCommitted).
         lb.loadIncomeExpensesAccount(Me.cboDeprExpensesAccount, CurrencyId)
         lb.loadFixedAssetTypes(Me.cboFixedAssetType)
         lb.loaddepts(Me.cboDepartment)
@@ -574,6 +574,12 @@ resetting:
         txtBillCurRate.Text = CType(cboCurrency.SelectedItem, freightcurrency).exchangerate
         CurrencyId = CType(cboCurrency.SelectedItem, freightcurrency).freightcurrencyid
 
+    End Sub
+
+    Private Sub cboCurrency_SelectionChangeCommitted(sender As Object, e As EventArgs) Handles cboCurrency.SelectionChangeCommitted
+        lb.loadFixedAccount(cboAssetAccount, CurrencyId)
+        lb.loadFixedAssetDepreciationAccount(cboAccumDepreciationAccount, CurrencyId)
+        lb.loadEquityCurrentAssetsAccount(cboCashTransfer, CurrencyId)
     End Sub
 
     Private Sub cboAccumDepreciationAccount_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cboAccumDepreciationAccount.SelectedIndexChanged

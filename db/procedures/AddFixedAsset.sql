@@ -17,12 +17,10 @@ BEGIN
     IFNULL(pCrAccountItemID, 0), IFNULL(pDepreciationPercent, 0), IFNULL(PoriginalValue, 0), IFNULL(pBankID, 0), IFNULL(pChequeNo, ''), IFNULL(pChargeID, 0),
     IFNULL(pCurrencyID, 0));
   SET newID = LAST_INSERT_ID();
-  -- the purchase: the asset's cost account is debited, the paying account credited
-  INSERT INTO transactions (transactionNumber, transAmount, transDate, transDescription, DrAccountID, DrAccountItemID, CrAccountID, CrAccountItemID,
-    VourcherNo, bankID, CurrencyId, chargeid, userid)
-  VALUES (CONCAT('FA-', newID), IFNULL(PoriginalValue, 0), IFNULL(pdateAcquired, NOW()), CONCAT('FIXED ASSET ', IFNULL(Pdescription, '')), IFNULL(pcostAccountID, 0),
-    IFNULL(pcostAccountItemID, 0), IFNULL(pCrAccountID, 0), IFNULL(pCrAccountItemID, 0), IFNULL(pChequeNo, ''), IFNULL(pBankID, 0), IFNULL(pCurrencyID, 0),
-    IFNULL(pChargeID, 0), IFNULL(pUserID, 0));
+  -- The purchase reaches the books as FA-<id> (rule in postTransaction): the asset's cost item debited, the paying item
+  -- (and its bank) credited.
+  CALL postTransaction(CONCAT('FA-', newID), IFNULL(PoriginalValue, 0), IFNULL(pdateAcquired, NOW()), CONCAT('FIXED ASSET ', IFNULL(Pdescription, '')),
+    pcostAccountID, pcostAccountItemID, 0, pCrAccountID, pCrAccountItemID, IFNULL(pBankID, 0), pCurrencyID, pUserID, pChequeNo);
   SELECT newID AssetID;
 END //
 DELIMITER ;

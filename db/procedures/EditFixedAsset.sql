@@ -12,12 +12,15 @@ BEGIN
     Notes = IFNULL(pnotes, ''), assetTypeID = IFNULL(passetTypeID, 0), VendorID = IFNULL(pvendorID, 0), SaleAccountID = IFNULL(pSaleAccountID, 0),
     CostAccountID = IFNULL(pcostAccountID, 0), CostAccountItemID = IFNULL(pcostAccountItemID, 0), ExpenseAccountID = IFNULL(pexpenseAccountID, 0),
     DeprAccountID = IFNULL(paccumDepaccountID, 0), DeprAccountItemID = IFNULL(paccumDepaccountItemID, 0), UserID = IFNULL(pUserID, 0),
-    CrAccountID = IFNULL(pCrAccountID, 0), CrAccountItemID = IFNULL(pCrAccountItemID, 0), DepreciationPercent = IFNULL(pDepreciationPercent, 0),
-    BankID = IFNULL(pBankID, 0), ChequeNo = IFNULL(pChequeNo, ''), CurrencyId = IFNULL(pCurrencyId, 0),
+    CrAccountID = IF(IFNULL(pCrAccountID, 0) = 0, CrAccountID, pCrAccountID), CrAccountItemID = IF(IFNULL(pCrAccountID, 0) = 0, CrAccountItemID, pCrAccountItemID), DepreciationPercent = IFNULL(pDepreciationPercent, 0),
+    BankID = IF(IFNULL(pCrAccountID, 0) = 0, BankID, IFNULL(pBankID, 0)), ChequeNo = IF(IFNULL(pCrAccountID, 0) = 0, ChequeNo, IFNULL(pChequeNo, '')), CurrencyId = IFNULL(pCurrencyId, 0),
     Discarded = IFNULL(pDiscarded, 0)
   WHERE assetID = PassetID;
-  UPDATE transactions SET transAmount = IFNULL(PoriginalValue, 0), transDate = IFNULL(pdateAcquired, transDate), DrAccountID = IFNULL(pcostAccountID, 0),
-    DrAccountItemID = IFNULL(pcostAccountItemID, 0), CrAccountID = IFNULL(pCrAccountID, 0), CrAccountItemID = IFNULL(pCrAccountItemID, 0)
-  WHERE transactionNumber = CONCAT('FA-', PassetID);
+  -- The screen sends no paying account when editing (0): the one the asset was bought from stays. The purchase's entry
+  -- (FA-<id>) is taken back and posted again with the new values (rule in postTransaction).
+  CALL unpostTransactions(CONCAT('FA-', PassetID));
+  CALL postTransaction(CONCAT('FA-', PassetID), IFNULL(PoriginalValue, 0), IFNULL(pdateAcquired, NOW()), CONCAT('FIXED ASSET ', IFNULL(Pdescription, '')),
+    pcostAccountID, pcostAccountItemID, 0, (SELECT CrAccountID FROM fixedassets WHERE assetID = PassetID), (SELECT CrAccountItemID FROM fixedassets WHERE assetID = PassetID),
+    (SELECT BankID FROM fixedassets WHERE assetID = PassetID), pCurrencyId, pUserID, (SELECT ChequeNo FROM fixedassets WHERE assetID = PassetID));
 END //
 DELIMITER ;
