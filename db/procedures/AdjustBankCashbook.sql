@@ -11,6 +11,6 @@ BEGIN
     pDrAccountID, IFNULL((SELECT AccountItemID FROM banks WHERE bankid = pbankIDDr AND pbankIDDr <> 0), pDrAccountItemID), IFNULL(pbankIDDr, 0),
     pCrAccountID, IFNULL((SELECT AccountItemID FROM banks WHERE bankid = pbankIDCr AND pbankIDCr <> 0), pCrAccountItemID), IFNULL(pbankIDCr, 0),
     pCurrencyId, puserid, pRef);
-  UPDATE transactions SET transactionNumber = CONCAT('BANKADJ-', transactionID) WHERE transactionID = LAST_INSERT_ID() AND transactionNumber = '';
+  UPDATE transactions SET EntryKey = CONCAT('BANKADJ-', transactionID) WHERE transactionID = LAST_INSERT_ID() AND EntryKey = '';
 END //
 DELIMITER ;

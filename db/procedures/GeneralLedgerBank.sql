@@ -1,11 +1,15 @@
 DELIMITER //
+-- The bank journal of the period: the lines of the books that go into (Dr) or out of (Cr) a bank, every bank.
 CREATE PROCEDURE GeneralLedgerBank(IN pdateFrom DATE, IN pdateTo DATE)
 BEGIN
-  SELECT t.transactionID, t.transactionNumber, t.transDescription transactionDescription, t.transAmount AmountPaid, t.transDate DatePaid, t.receiptNumber,
-    t.DrAccountName DrName, t.CrAccountName CrName, IF(t.DrAccountType = 'Bank', t.transAmount, 0) Dr, IF(t.CrAccountType = 'Bank', t.transAmount, 0) Cr,
-    t.bankID, IFNULL(b.bankname, '') BankName
-  FROM transactions t LEFT JOIN banks b ON b.bankid = t.bankID
-  WHERE (t.DrAccountType = 'Bank' OR t.CrAccountType = 'Bank') AND DATE(t.transDate) BETWEEN pdateFrom AND pdateTo
-  ORDER BY t.transDate, t.transactionID;
+  SELECT l.transactionID, l.Dr + l.Cr AmountPaid, l.transDate DatePaid, l.transDescription transactionDescription,
+    IF(l.Dr <> 0, IFNULL(ai.accountItemName, ''), '') DrName, l.Dr, IF(l.Cr <> 0, IFNULL(ai.accountItemName, ''), '') CrName, l.Cr,
+    l.transactionNumber, l.bankid bankID, IFNULL(b.bankname, '') BankName, t.receiptNumber
+  FROM vwtransactionlines l
+    INNER JOIN transactions t ON t.transactionID = l.transactionID
+    LEFT JOIN accountitems ai ON ai.accountItemId = l.accountItemId
+    LEFT JOIN banks b ON b.bankid = l.bankid
+  WHERE l.bankid <> 0 AND DATE(l.transDate) BETWEEN pdateFrom AND pdateTo
+  ORDER BY l.transDate, l.transactionID, l.Cr;
 END //
 DELIMITER ;

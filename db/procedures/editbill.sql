@@ -7,7 +7,7 @@ BEGIN
   WHERE billid = pbillid;
   -- The bill's entry follows its date and number (rule in postTransaction).
   UPDATE transactions SET transDate = (SELECT billdate FROM bills WHERE billid = pbillid), VourcherNo = IFNULL(pInvoicenumber, VourcherNo)
-  WHERE transactionNumber = CONCAT('BILL-', pbillid);
+  WHERE EntryKey = CONCAT('BILL-', pbillid);
   SELECT b.billid, b.billamount, b.billtotalpaid, b.billamount - b.billtotalpaid billbalance, b.vendorid, IFNULL(sa.shippingagentname, '') VendorName,
     IFNULL(sa.shippingagentname, '') ShippingAgentname, IFNULL(sa.shippingagentname, '') shippingagentname, b.chargeid, IFNULL(ch.chargename, '') chargename,
     IFNULL(ch.chargetype, '') chargeType, b.billinvoicenumber, b.billdate, b.billDescription, IFNULL(b.billPayBydate, b.billdate) billPayBydate, b.billTaxPaid,
