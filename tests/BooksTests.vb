@@ -14,6 +14,12 @@ Public Class BooksTests
         Assert.True(c.SelectedIndex >= 0, text & " is not offered in " & combo & ": " & String.Join(" | ", c.Items.Cast(Of Object).Select(Function(o) c.GetItemText(o))))
     End Sub
 
+    ' Picks the item that pick tells (where the text alone is not enough: lists of every currency's accounts).
+    Private Shared Sub PickItem(f As Form, combo As String, pick As Func(Of Object, Boolean))
+        Dim c As ComboBox = Ctl(Of ComboBox)(f, combo)
+        c.SelectedIndex = c.Items.IndexOf(c.Items.Cast(Of Object).First(pick))
+    End Sub
+
     Private Shared Sub Quietly(action As Action)
         Assert.Empty(Answering(action))
     End Sub
@@ -72,7 +78,7 @@ Public Class BooksTests
     Private Class Books
         Public Sym As String = Unique("K"), Cur As Integer = TestData.Currency(Sym)
         Public Vendor As String = Unique("VENDOR "), VendorId As Integer = TestData.Insert("INSERT INTO shippingagents (shippingagentname) VALUES (@p0)", Vendor)
-        Public Bank As String = Unique("ECOBANK "), BankId As Integer
+        Public Bank As String = Unique("ECOBANK "), BankId As Integer, Bank2 As String = Unique("STANBIC "), Bank2Id As Integer
         Public Charge As String = Unique("Rent "), ChargeId As Integer
         Public Staff As String = Unique("MENSAH"), StaffId As Integer = TestData.Insert("INSERT INTO employees (employeename, employeelastname) VALUES ('KWAME', @p0)", Staff)
 
@@ -83,6 +89,7 @@ Public Class BooksTests
                 Scalar("CALL addaccount(@p0, @p1, '', @p2, 0, @p3, '', '')", a(2), a(1), a(0), Cur)
             Next
             BankId = TestData.Insert("INSERT INTO banks (bankname, AccountID, AccountItemID, CurrencyID) VALUES (@p0, @p1, @p2, @p3)", Bank, Account("Current Assets"), Item("Checking Account"), Cur)
+            Bank2Id = TestData.Insert("INSERT INTO banks (bankname, AccountID, AccountItemID, CurrencyID) VALUES (@p0, @p1, @p2, @p3)", Bank2, Account("Current Assets"), Item("Checking Account"), Cur)
             Scalar("CALL editcurrency(@p0, @p1)", Cur, Sym)
             ChargeId = TestData.Insert("INSERT INTO charges (chargename, freightcurrencyid, accountID, accountItemID) VALUES (@p0, @p1, @p2, @p3)", Charge, Cur, Account("Office Expenses"), Item("Office Expenses"))
         End Sub
@@ -104,8 +111,8 @@ Public Class BooksTests
             Return CDec(Scalar("SELECT accountItemBalance FROM accountitems WHERE accountItemId = @p0", Item(itemName)))
         End Function
 
-        Public Function BankBalance() As Decimal
-            Return CDec(Scalar("SELECT AccountBalance FROM banks WHERE bankid = @p0", BankId))
+        Public Function BankBalance(Optional id As Integer = 0) As Decimal
+            Return CDec(Scalar("SELECT AccountBalance FROM banks WHERE bankid = @p0", If(id = 0, BankId, id)))
         End Function
     End Class
 
@@ -147,6 +154,15 @@ Public Class BooksTests
             Threading.Thread.Sleep(20)
         End While
     End Sub
+
+    ' A part of the form that is no control (its report datasets, its tool strip buttons).
+    Private Shared Function Part(Of T)(f As Form, name As String) As T
+        Return CType(f.GetType().GetProperty(name, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public).GetValue(f), T)
+    End Function
+
+    Private Shared Function DataOf(f As Form, name As String) As DataSet
+        Return Part(Of DataSet)(f, name)
+    End Function
 
     ' The objects an ObjectListView of the form shows.
     Private Shared Function Rows(Of T)(f As Form, list As String) As List(Of T)
@@ -230,6 +246,126 @@ Public Class BooksTests
             Until(Function() Rows(Of chequenumber)(f, "lvCheques").Any(Function(c) c.Number = cheque))
             Assert.Contains(Rows(Of chequenumber)(f, "lvCheques"), Function(c) c.Number = cheque)
         End Using
+    End Sub
+
+    <Fact>
+    Public Sub PettyCash_TopsUpPettyCashPaysOutOfItAndShowsItInThePettyCashBook()
+        Login()
+        Dim b As New Books
+        Using f As New FreightUI.frmotherexpenses
+            Quietly(Sub() f.Show())
+            Click(f, "btnAdd")
+            Ctl(Of Control)(f, "txtAmount").Text = "500"
+            Assert.Equal({"Confirm Amount: Is the amount correct?"}, Answering(Sub() PickItem(f, "cboCashTransfer", "Equity : Capital : Capital"), yes:=True))
+            PickItem(f, "cboPettyCashAccounts", "Assets : Current Assets : Petty Cash")
+            Assert.Equal(500D, CDec(Ctl(Of Label)(f, "lblCurrentBalance").Text))
+            PickItem(f, "cboExpDescription", b.Charge)
+            PickItem(f, "cboRecipient", b.Staff)
+            Ctl(Of Control)(f, "txtAmount").Text = "40"
+            Quietly(Sub() Click(f, "btnAdd"))
+            Assert.Contains(Rows(Of pettycashtransaction)(f, "lvAccountsCur"), Function(x) x.expenseamount = 40D)
+        End Using
+        Assert.Equal({460D, 40D, -500D}, {b.Net("Petty Cash"), b.Net("Office Expenses"), b.Net("Capital")})
+        Using f As New FreightUI.UIPettyCashBook
+            Quietly(Sub() f.Show())
+            PickItem(f, "cboCurrency", b.Sym)
+            PickItem(f, "cboPettyCashAccounts", "Assets : Current Assets : Petty Cash")
+            Quietly(Sub() Click(f, "btnRefresh"))
+            Dim ds As DataSet = DataOf(f, "dsOtherExpenses")
+            Assert.Equal(500D, CDec(ds.Tables("dtCashFloat").Rows(0)("cashfloat")))
+            Assert.Contains(ds.Tables("dtPettyCashBook").Rows.Cast(Of DataRow), Function(r) CDec(r("expenseamount")) = 40D)
+        End Using
+    End Sub
+
+    ' On Bank/Cash Balance & Transactions: picks the bank in the list, debit (into it) or credit (out of it), the account on
+    ' the other side and, where that is a bank account, which bank; then updates with the amount.
+    Private Shared Sub BankEntry(f As Form, bank As String, debit As Boolean, other As String, otherBank As String, amount As String)
+        ClickRow(f, "lvBankList", Function(o) CType(o, bank).Name = bank)
+        Ctl(Of RadioButton)(f, If(debit, "rbDebit", "rbCredit")).Checked = True
+        ClickRow(f, "lvBankList", Function(o) CType(o, bank).Name = bank)
+        PickItem(f, "CboTransfer", other)
+        If otherBank <> "" Then PickItem(f, "cboBankBankTransfer", otherBank)
+        Ctl(Of Control)(f, "txtNewBalance").Text = amount
+        Assert.Equal("Bank Balance: Bank Balance updated", Answering(Sub() Click(f, "btnUpdate"), yes:=True).Last())
+    End Sub
+
+    <Fact>
+    Public Sub BankDeposit_DepositsCashIntoABankAndTransfersToAnotherBank()
+        Login()
+        Dim b As New Books
+        Using f As New FreightUI.addBankDeposit
+            Quietly(Sub() f.Show())
+            BankEntry(f, b.Bank, True, "Assets : Current Assets : Cash", "", "1000")
+            BankEntry(f, b.Bank, False, "Assets : Current Assets : Checking Account", b.Bank2, "400")
+            Dim listed As List(Of bank) = Rows(Of bank)(f, "lvBankList")
+            Assert.Equal({600D, 400D}, {listed.Single(Function(x) x.bankid = b.BankId).AccountBalance, listed.Single(Function(x) x.bankid = b.Bank2Id).AccountBalance})
+        End Using
+        Assert.Equal({-1000D, 1000D}, {b.Net("Cash"), b.Net("Checking Account")})
+    End Sub
+
+    <Fact>
+    Public Sub BankReconciliation_ListsTheBanksEntriesShowsTheDifferenceAndSavesATimingItem()
+        Login()
+        Dim b As New Books
+        ' A deposit as Bank/Cash Balance & Transactions makes it (its procedure), and a cheque that the bank has not paid yet.
+        Scalar("CALL editbankbalance1(@p0, 0, 500, 1, NOW(), 'Debit Bank', '', 'CASH DEPOSIT', @p1, @p2, @p3, @p4, '', '', 0, 1, 0, @p5)", b.BankId, b.Account("Current Assets"), b.Item("Checking Account"), b.Account("Current Assets"), b.Item("Cash"), b.Cur)
+        Scalar("CALL editbankbalance1(0, @p0, 20, 1, NOW(), 'Credit Bank', '4411', 'RENT', @p1, @p2, @p3, @p4, '', '', 0, 1, 0, @p5)", b.BankId, b.Account("Office Expenses"), b.Item("Office Expenses"), b.Account("Current Assets"), b.Item("Checking Account"), b.Cur)
+        Using f As New FreightUI.UIBankReconciliation
+            Quietly(Sub() f.Show())
+            PickItem(f, "cboReconcileBanks", b.Bank)
+            Assert.Equal({500D, 20D}, Rows(Of transaction)(f, "lvReconcileList").Select(Function(t) t.DrAccountItem.AccountItemBalance + t.CrAccountItem.AccountItemBalance))
+            Assert.Equal(480D, CDec(Ctl(Of Label)(f, "lblReconcileAmount").Text))
+            Assert.Equal("480.00", Ctl(Of Label)(f, "lblBankBalance").Text)
+            Ctl(Of Control)(f, "txtBankBalance").Text = "500"
+            Assert.Equal("Transactions Balance will increase by 20.00", Ctl(Of Label)(f, "lblDifference").Text)
+            Dim grid As DataGridView = Ctl(Of DataGridView)(f, "dgvReconciliationStatement")
+            grid.Rows.Add(New Object() {"Less", "Outstanding cheque", 20D, 0})
+            Quietly(Sub() Click(f, "btnSaveReconciliationStatement"))
+            grid.Rows.Clear()
+            Quietly(Sub() Click(f, "btnReport"))
+            Assert.Equal({"Less", "Outstanding cheque", "20.00"}, {CStr(grid.Rows(0).Cells(0).Value), CStr(grid.Rows(0).Cells(1).Value), CDec(grid.Rows(0).Cells(2).Value).ToString("0.00")})
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Assets_EntersAnAssetTypeAndAnAssetBoughtByChequeAndDepreciatesIt()
+        Login()
+        Dim b As New Books
+        Dim type As String = Unique("VEHICLES ")
+        Using f As New FreightUI.UIAssetTypes
+            Quietly(Sub() f.Show())
+            Click(f, "btnAdd")
+            Ctl(Of Control)(f, "txtassettype").Text = type
+            Ctl(Of Control)(f, "txtAmt").Text = "20"
+            Quietly(Sub() Click(f, "btnAdd"))
+            Assert.Contains(Ctl(Of ListView)(f, "lvResults").Items.Cast(Of ListViewItem), Function(i) i.Text = type AndAlso i.SubItems(1).Text = "20")
+        End Using
+        Dim truck As String = Unique("TOYOTA HILUX ")
+        Using f As New FreightUI.UINewAssets
+            Quietly(Sub() f.Show())
+            Click(f, "btnAdd")
+            PickItem(f, "cboFixedAssetType", type)
+            Ctl(Of Control)(f, "txtDescription").Text = truck
+            Ctl(Of Control)(f, "txtAmt").Text = "12000"
+            Ctl(Of DateTimePicker)(f, "dtpDateAcquired").Value = Date.Today.AddYears(-1)
+            PickItem(f, "cboVendor", b.Vendor)
+            PickItem(f, "cboAssetAccount", "Assets : Motor Vehicles")
+            PickItem(f, "cboAccumDepreciationAccount", "Assets : Accumulated Depreciation")
+            PickItem(f, "cboDeprExpensesAccount", Function(o) CType(o, accountItem).Account.accountId = b.Account("Depreciation Expense"))
+            PickItem(f, "cboCashTransfer", "Assets : Current Assets : Checking Account")
+            Ctl(Of Control)(f, "txtChequeNumber").Text = "500600"
+            Quietly(Sub() Click(f, "btnAdd"))
+            Assert.Equal("Save Successful", Ctl(Of Label)(f, "lblSaveResults").Text)
+        End Using
+        Using f As New FreightUI.UIFixedAssets
+            Quietly(Sub() f.Show())
+            Dim list As Object = Ctl(Of Control)(f, "lvFixedAssets")
+            list.CheckedObjects = Rows(Of fixedasset)(f, "lvFixedAssets").Where(Function(a) a.Description = truck).ToList()
+            Assert.Equal({"Items Depreciation: Depreciate Selected Items to Today??"}, Answering(Sub() Part(Of ToolStripButton)(f, "tbDepreciate").PerformClick(), yes:=True))
+            Part(Of ToolStripButton)(f, "tsRefresh").PerformClick()
+            Assert.Equal(9600D, Rows(Of fixedasset)(f, "lvFixedAssets").Single(Function(a) a.Description = truck).netBookValue)
+        End Using
+        Assert.Equal({12000D, -12000D, 2400D, -2400D}, {b.Net("Motor Vehicles"), b.BankBalance(), b.Net("Depreciation Expense"), b.Net("Accumulated Depreciation")})
     End Sub
 
 End Class
