@@ -107,4 +107,60 @@ Public Class FreightTests
             Assert.Equal({doc, client.ToUpper, "550.00", "0.00", "550.00"}, {row.SubItems(1).Text, row.SubItems(2).Text.ToUpper, CDec(row.SubItems(6).Text).ToString("0.00"), CDec(row.SubItems(7).Text).ToString("0.00"), CDec(row.SubItems(8).Text).ToString("0.00")})
         End Using
     End Sub
+
+    ' A freight cash account of the currency (its one item bears the account's name); gives the account id.
+    Friend Shared Function CashAccount(currency As String) As Integer
+        Dim acc As Integer = TestData.Insert("INSERT INTO accounts (accountcategoryid, accountType, subaccountType, accountName, CurrencyID) SELECT 1, 'Assets', 'Freight', 'Freight Local Cash', freightcurrencyid FROM freightcurrencies WHERE currencysymbol = @p0", currency)
+        TestData.Insert("INSERT INTO accountitems (accountid, accountItemName, accountItemType) VALUES (@p0, 'Freight Local Cash', 'Assets')", acc)
+        Return acc
+    End Function
+
+    Private Shared Function QueryValue(sql As String, ParamArray values() As Object) As Decimal
+        Using c As New MySql.Data.MySqlClient.MySqlConnection("Server=127.0.0.1;Port=3306;Database=" & TestDatabase.Name & ";User Id=freight;Password=freight")
+            c.Open()
+            Using cmd As New MySql.Data.MySqlClient.MySqlCommand(sql, c)
+                For i As Integer = 0 To values.Length - 1
+                    cmd.Parameters.AddWithValue("@p" & i, values(i))
+                Next
+                Dim v As Object = cmd.ExecuteScalar()
+                Return If(v Is DBNull.Value OrElse v Is Nothing, 0D, CDec(v))
+            End Using
+        End Using
+    End Function
+
+    ' Picks the only freight account offered and pays amount with btn (answering Yes to the date and amount checks).
+    Private Shared Sub PayFrom(f As Form, amount As String, btn As String)
+        Dim acc As ComboBox = Ctl(Of ComboBox)(f, "cboCashTransfer")
+        Assert.Equal(1, acc.Items.Count)
+        acc.SelectedIndex = 0
+        Ctl(Of Control)(f, "txtAmountPaid").Text = amount
+        Answering(Sub() Click(f, btn), yes:=True)
+    End Sub
+
+    <Fact>
+    Public Sub frmAcceptFreight_TakesAReceiptThatTheListsAndTheCashAccountShow()
+        TestDatabase.Use()
+        Dim client As String = Unique("KOJO MOTORS ")
+        Dim doc As String = FreightDocument(client)
+        Dim cur As String = Unique("R").Substring(0, 6)
+        TestData.Currency(cur)
+        Freights(doc, cur)
+        Dim number As String = Invoice(doc, "550")
+        Dim acc As Integer = CashAccount(cur)
+        Using f As New FreightUI.frmAcceptFreight
+            Answering(Sub() f.Show())
+            Dim clients As ComboBox = Ctl(Of ComboBox)(f, "cboClient")
+            clients.SelectedIndex = clients.FindString(client)
+            Raise(clients, "OnSelectionChangeCommitted", EventArgs.Empty)
+            Assert.Equal("550", CDec(Assert.Single(Ctl(Of ListView)(f, "lvFreight").Items.Cast(Of ListViewItem)()).SubItems(5).Text).ToString("0"))
+            PayFrom(f, "300", "btnAdd")
+            Assert.True(Ctl(Of Button)(f, "btnReceipt").Enabled)
+        End Using
+        Using f As New FreightUI.UIFreightPaymentList
+            Answering(Sub() f.Show())
+            Dim row As ListViewItem = Ctl(Of ListView)(f, "lvPaymentList").Items.Cast(Of ListViewItem)().Single(Function(i) i.SubItems(2).Text = number)
+            Assert.Equal({client.ToUpper, "CASH", "300", "250"}, {row.SubItems(5).Text.ToUpper, row.SubItems(7).Text, CDec(row.SubItems(8).Text).ToString("0"), CDec(row.SubItems(9).Text).ToString("0")})
+        End Using
+        Assert.Equal(300D, QueryValue("SELECT accountBalance FROM accounts WHERE accountid = @p0", acc))
+    End Sub
 End Class

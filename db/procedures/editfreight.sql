@@ -5,7 +5,7 @@ BEGIN
     freightDocumentCommission = pfreightDocumentCommission, freightpayment = IFNULL(pfreightpayment, 'PREPAID'), LineFreight = pLineFreight,
     FreightDate = pFreightDate, FreightInstructions = IFNULL(pFreightInstructions, ''), UserID = pUserID,
     convertedfreight = pfreight * IFNULL((SELECT exchangerate FROM freightcurrencies WHERE freightcurrencyid = pFreightCurrencyid), 1),
-    PrincipalFreightDue = pLineFreight - PrincipalTotalPaid
+    PrincipalFreightDue = GREATEST(pfreight - pLineFreight - pFreightCommission - pfreightDocumentCommission, 0) - PrincipalTotalPaid
   WHERE freightid = pfreightid;
 END //
 DELIMITER ;
