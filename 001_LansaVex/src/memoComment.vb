@@ -221,7 +221,7 @@ Public Class memoComment
                 With cmd
                     .Connection = _cn
                     .CommandType = CommandType.Text
-                    .CommandText = "delete from memoMemoComments where memoCommentid = " & memoCommentid
+                    .CommandText = "delete from MemoComments where memoCommentid = " & memoCommentid
                     .ExecuteNonQuery()
                     Return 1
                 End With

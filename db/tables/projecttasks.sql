@@ -8,5 +8,8 @@ CREATE TABLE projecttasks (
   actualCost DECIMAL(18,2) NOT NULL DEFAULT 0,
   hourlyRate DECIMAL(18,2) NOT NULL DEFAULT 0,
   duration DECIMAL(18,2) NOT NULL DEFAULT 0,
-  percentComplete DECIMAL(5,2) NOT NULL DEFAULT 0
+  percentComplete DECIMAL(5,2) NOT NULL DEFAULT 0,
+  AccountId INT NOT NULL DEFAULT 0,
+  accountItemId INT NOT NULL DEFAULT 0,
+  TaskType VARCHAR(100) NOT NULL DEFAULT ''
 );

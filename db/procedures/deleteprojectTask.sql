@@ -1,0 +1,7 @@
+DELIMITER //
+CREATE PROCEDURE deleteprojectTask(IN ptaskID INT)
+BEGIN
+  DELETE FROM projecttaskteams WHERE projecttaskid = ptaskID;
+  DELETE FROM projecttasks WHERE taskid = ptaskID;
+END //
+DELIMITER ;

@@ -1,0 +1,6 @@
+DELIMITER //
+CREATE PROCEDURE deleteprojecttaskTeam(IN pprojecttaskid INT, IN pemployeeId INT)
+BEGIN
+  DELETE FROM projecttaskteams WHERE projecttaskid = pprojecttaskid AND employeeid = pemployeeId;
+END //
+DELIMITER ;
