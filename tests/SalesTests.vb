@@ -1,0 +1,244 @@
+Imports System.Reflection
+Imports MySql.Data.MySqlClient
+' Sales jobs: customers, invoices, debit notes, discounts, other income, payments, deposits,
+' refunds, container deposits and BL billing, each driven through its screen.
+Public Class SalesTests
+
+    Private Shared Function Tag() As String
+        Return CStr((DateTime.Now.Ticks \ 10000) Mod 10000000)
+    End Function
+
+    Private Shared Function Scalar(sql As String, ParamArray values() As Object) As Object
+        Using c As New MySqlConnection("Server=127.0.0.1;Port=3306;Database=" & TestDatabase.Name & ";User Id=freight;Password=freight")
+            c.Open()
+            Using cmd As New MySqlCommand(sql, c)
+                For i As Integer = 0 To values.Length - 1
+                    cmd.Parameters.AddWithValue("@p" & i, values(i))
+                Next
+                Return cmd.ExecuteScalar()
+            End Using
+        End Using
+    End Function
+
+    ' A member of the form that is no control (data sets, fields).
+    Private Shared Function Member(f As Object, name As String) As Object
+        Dim flags As BindingFlags = BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public
+        Dim p As PropertyInfo = f.GetType().GetProperty(name, flags)
+        Return If(p IsNot Nothing, p.GetValue(f), f.GetType().GetField(name, flags).GetValue(f))
+    End Function
+
+    ' Runs a private handler of the form as the control's event would (double-clicks, link clicks).
+    Private Shared Sub Raise(f As Form, handler As String)
+        Answering(Sub() f.GetType().GetMethod(handler, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(f, {f, EventArgs.Empty}))
+    End Sub
+
+    Private Shared Sub Pick(f As Form, combo As String, text As String)
+        Dim c As ComboBox = Ctl(Of ComboBox)(f, combo)
+        Dim i As Integer = c.Items.Cast(Of Object).ToList().FindIndex(Function(o) c.GetItemText(o).Contains(text))
+        Assert.True(i >= 0, text & " is not offered in " & combo & ": " & String.Join(" | ", c.Items.Cast(Of Object).Select(Function(o) c.GetItemText(o))))
+        c.SelectedIndex = i
+        Application.DoEvents()
+    End Sub
+
+    ' The row of a list whose column shows the text.
+    Private Shared Function Row(f As Form, list As String, column As Integer, text As String) As ListViewItem
+        Dim items = Ctl(Of ListView)(f, list).Items.Cast(Of ListViewItem)
+        Dim found As ListViewItem = items.FirstOrDefault(Function(i) i.SubItems(column).Text = text)
+        Assert.True(found IsNot Nothing, text & " is not in " & list & ": " & String.Join(" | ", items.Select(Function(i) i.SubItems(column).Text)))
+        Return found
+    End Function
+
+    ' A client, and a house BL of a master BL consigned to it; gives the house id.
+    Private Shared Function House(client As String, hbl As String) As Integer
+        Dim cl As Integer = TestData.Insert("INSERT INTO clients (clientname, clientaddress, clientcity, clientphone, clientcountry, TIN) VALUES (@p0, 'BOX 1', 'TEMA', '020', 'Ghana', 'C0012345678')", client)
+        Dim m As Integer = TestData.Insert("INSERT INTO oceanmasters (ETA, BillOfLading, ContainerNumber) VALUES (CURDATE(), @p0, @p1)", "M" & hbl, "CN" & hbl)
+        Return TestData.Insert("INSERT INTO norrarix (oceanmasterid, clientid, HouseBillOfLading) VALUES (@p0, @p1, @p2)", m, cl, hbl)
+    End Function
+
+    ' An invoice of the house for the amount, as New Invoice saves it; gives its id.
+    Private Shared Function Invoice(hse As Integer, cur As Integer, amount As Decimal) As Integer
+        Dim id As Integer = TestData.Insert("INSERT INTO clientinvoices (houseid, clientid, freightcurrencyid, invoiceamount, InvoiceType) SELECT norrarixid, clientid, @p1, @p2, 'INVOICE' FROM norrarix WHERE norrarixid = @p0", hse, cur, amount)
+        TestData.Insert("UPDATE clientinvoices SET invoicenumber = CONCAT('INV', LPAD(@p0, 6, '0')) WHERE clientinvoiceid = @p0", id)
+        Return id
+    End Function
+
+    ' A currency of its own with a chart kept in it (made as the Accounts screen makes accounts), a bank under its
+    ' checking account and a billable income charge; its item balances are what the books say.
+    Private Class Books
+        Public Sym As String = "S" & Tag(), Cur As Integer = TestData.Currency(Sym), Charge As String = "HANDLING " & Sym
+
+        Public Sub New()
+            For Each a In {({"Current Assets", "Assets", 1}), ({"Accounts Receivable", "Assets", 0}), ({"Clearing Income", "Income", 5}),
+                           ({"Customer Deposits", "Liability", 3}), ({"Discount Allowed", "Expense", 6}), ({"Other Income", "Income", 5})}
+                Scalar("CALL addaccount(@p0, @p1, '', @p2, 0, @p3, '', '')", a(2), a(1), a(0), Cur)
+            Next
+            TestData.Insert("INSERT INTO banks (bankname, AccountID, AccountItemID, CurrencyID) VALUES (@p0, @p1, @p2, @p3)", "BANK " & Sym, Account("Current Assets"), Item("Checking Account"), Cur)
+            TestData.Insert("INSERT INTO charges (chargename, chargetype, freightcurrencyid, accountID, accountItemID, Billable) VALUES (@p0, 'c', @p1, @p2, @p3, 1)", Charge, Cur, Account("Clearing Income"), Item("Clearing Income"))
+        End Sub
+
+        Public Function Account(name As String) As Integer
+            Return CInt(Scalar("SELECT accountid FROM accounts WHERE accountName = @p0 AND CurrencyID = @p1", name, Cur))
+        End Function
+
+        Public Function Item(name As String) As Integer
+            Return CInt(Scalar("SELECT ai.accountItemId FROM accountitems ai JOIN accounts a ON a.accountid = ai.accountid WHERE ai.accountItemName = @p0 AND a.CurrencyID = @p1", name, Cur))
+        End Function
+
+        ' Debits less credits that the books hold on the item; the balance kept on it must agree.
+        Public Function Net(itemName As String) As Decimal
+            Dim posted As Decimal = CDec(Scalar("SELECT IFNULL(SUM(Dr - Cr), 0) FROM vwtransactionlines WHERE accountItemId = @p0", Item(itemName)))
+            Assert.Equal(posted, CDec(Scalar("SELECT accountItemBalance FROM accountitems WHERE accountItemId = @p0", Item(itemName))))
+            Return posted
+        End Function
+    End Class
+
+    <Fact>
+    Public Sub NewInvoice_StoresItsLinesWithTheirChargeAndListsTheInvoice()
+        TestDatabase.Use()
+        Dim t As String = Tag()
+        Dim hse As Integer = House("INVCLIENT" & t, "HBL" & t)
+        Dim b As New Books
+        Using f As New FreightUI.frmClientInvoice
+            f.Show()
+            Settling()
+            Click(f, "btnNewCustomers")
+            Row(f, "lvCustomers", 1, "HBL" & t).Selected = True
+            Raise(f, "lvCustomers_Click")
+            Raise(f, "lvCustomers_DoubleClick")
+            Pick(f, "cboCurrency", b.Sym)
+            Pick(f, "cboAccountsReceivable", "Accounts Receivable")
+            Click(f, "btnAdd")
+            Pick(f, "cboChargeDescription", b.Charge)
+            Ctl(Of Control)(f, "txtAmount").Text = "1000"
+            Click(f, "btnAdd")
+            Answering(Sub() Click(f, "btnFinalOK"))
+        End Using
+        Assert.Equal(1000D, CDec(Scalar("SELECT SUM(d.chargeamount) FROM clientinvoicedetails d INNER JOIN charges c ON c.chargeid = d.chargeid AND c.chargetype = d.chargetype WHERE d.houseid = @p0", hse)))
+        Assert.Equal(1000D, b.Net("Accounts Receivable"))
+        Assert.Equal(-1000D, b.Net("Clearing Income"))
+    End Sub
+
+    <Fact>
+    Public Sub QtyInvoice_StoresAnInvoiceInAnotherCurrencyWithQuantities()
+        TestDatabase.Use()
+        Dim t As String = Tag()
+        Dim hse As Integer = House("QTYCLIENT" & t, "QBL" & t)
+        Dim b As New Books
+        Using f As New FreightUI.frmClientInvoiceMCurrency
+            f.Show()
+            Settling()
+            Click(f, "btnNewCustomers")
+            Row(f, "lvCustomers", 1, "QBL" & t).Selected = True
+            Raise(f, "lvCustomers_DoubleClick")
+            Pick(f, "cboCurrency", b.Sym)
+            Pick(f, "cboAccountsReceivable", "Accounts Receivable")
+            Click(f, "btnAdd")
+            Pick(f, "cboChargeDescription", b.Charge)
+            Ctl(Of Control)(f, "txtChargeRate").Text = "200"
+            Ctl(Of Control)(f, "txtQty").Text = "3"
+            Click(f, "btnAdd")
+            Answering(Sub() Click(f, "btnFinalOK"))
+        End Using
+        Assert.Equal("600.00 3.00 1", Scalar("SELECT CONCAT(d.chargeamount, ' ', d.Qty, ' ', i.QtyInvoice) FROM clientinvoicedetails d INNER JOIN clientinvoices i ON i.clientinvoiceid = d.invoiceid WHERE i.houseid = @p0 AND i.freightcurrencyid = @p1", hse, b.Cur))
+        Assert.Equal(600D, b.Net("Accounts Receivable"))
+    End Sub
+
+    <Fact>
+    Public Sub AddClients_SavesAClientFindsItBySearchAndEditsItsNumber()
+        TestDatabase.Use()
+        Dim name As String = "ACME" & Tag()
+        Using f As New FreightUI.AddClients
+            Answering(Sub() f.Show())
+            Click(f, "btnAdd")
+            Ctl(Of Control)(f, "txtname").Text = name
+            Ctl(Of Control)(f, "txtAddress").Text = "BOX 12"
+            Ctl(Of Control)(f, "txtCity").Text = "Accra"
+            Ctl(Of Control)(f, "txtPhone").Text = "0302"
+            Ctl(Of Control)(f, "cboCountry").Text = "GHANA"
+            Ctl(Of Control)(f, "txtTIN").Text = "TM123456789"
+            Assert.Empty(Answering(Sub() Click(f, "btnAdd")))
+            Assert.Equal("Save Successful", Ctl(Of Label)(f, "lblSaveResults").Text)
+            Click(f, "btnExit")
+            Ctl(Of Control)(f, "txtSearcher").Text = name.Substring(2)
+            Dim list As ListView = Ctl(Of ListView)(f, "lvClientList")
+            Assert.Equal({name}, list.Items.Cast(Of ListViewItem).Select(Function(i) i.Text))
+            list.Items(0).Selected = True
+            Raise(f, "lvClientList_Click")
+            Settling()
+            Click(f, "btnAdd")
+            Ctl(Of Control)(f, "txtClientnumber").Text = "c77"
+            Assert.Empty(Answering(Sub() Click(f, "btnAdd")))
+            Assert.Equal("Update Successful", Ctl(Of Label)(f, "lblSaveResults").Text)
+        End Using
+        Assert.Equal("C77", Scalar("SELECT clientnumber FROM clients WHERE clientname = @p0", name))
+    End Sub
+
+    <Fact>
+    Public Sub UIClientList_ListsClientsByTypeAndByClearedPeriod()
+        TestDatabase.Use()
+        Dim t As String = Tag()
+        Dim hse As Integer = House("LISTED" & t, "LBL" & t)
+        TestData.Insert("INSERT INTO trackingrelease (norrarixid, datedelivered) VALUES (@p0, CURDATE())", hse)
+        Using f As New FreightUI.UIClientList
+            Answering(Sub() f.Show())
+            Dim clients As DataTable = CType(Member(f, "DsReports"), FreightUI.dsReports).dtClients
+            Assert.Contains("LISTED" & t, clients.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("clientname"))))
+            Ctl(Of DateTimePicker)(f, "dtpfrom").Value = Date.Today.AddDays(1)
+            Ctl(Of DateTimePicker)(f, "dtpto").Value = Date.Today.AddDays(2)
+            Click(f, "btnRefresh")
+            Assert.DoesNotContain("LISTED" & t, clients.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("clientname"))))
+            Ctl(Of DateTimePicker)(f, "dtpfrom").Value = Date.Today
+            Click(f, "btnRefresh")
+            Assert.Contains("LISTED" & t, clients.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("clientname"))))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub UIMergeClients_MovesTheDuplicatesBLsToTheKeptClient()
+        TestDatabase.Use()
+        Dim t As String = Tag()
+        Dim hse As Integer = House("DUPE" & t, "DBL" & t)
+        Dim dupe As Integer = CInt(Scalar("SELECT clientid FROM norrarix WHERE norrarixid = @p0", hse))
+        Dim keep As Integer = TestData.Insert("INSERT INTO clients (clientname, TIN) VALUES (@p0, 'TM987654321')", "KEEP" & t)
+        Using f As New FreightUI.UIMergeClients
+            Answering(Sub() f.Show())
+            Row(f, "lvKeepClient", 0, "KEEP" & t).Checked = True
+            Row(f, "lvMerge", 0, "DUPE" & t).Checked = True
+            Assert.Equal(2, Answering(Sub() Click(f, "Button1"), yes:=True).Count)
+            Assert.DoesNotContain("DUPE" & t, Ctl(Of ListView)(f, "lvMerge").Items.Cast(Of ListViewItem).Select(Function(i) i.Text))
+        End Using
+        Assert.Equal(keep, CInt(Scalar("SELECT clientid FROM norrarix WHERE norrarixid = @p0", hse)))
+        Assert.Equal(0L, CLng(Scalar("SELECT COUNT(*) FROM clients WHERE clientid = @p0", dupe)))
+    End Sub
+
+    <Fact>
+    Public Sub UINewDebitNote_GroupsTheTickedInvoicesAndTheListShowsTheNote()
+        TestDatabase.Use()
+        Dim t As String = Tag()
+        Dim hse As Integer = House("DEBTOR" & t, "NBL" & t)
+        Dim cur As Integer = TestData.Currency("D" & t)
+        Invoice(hse, cur, 300D)
+        Invoice(hse, cur, 200D)
+        Using f As New FreightUI.UINewDebitNote
+            Answering(Sub() f.Show())
+            Pick(f, "cboClient", "DEBTOR" & t)
+            Dim invoices As ListView = Ctl(Of ListView)(f, "lvInvoices")
+            Assert.Equal(2, invoices.Items.Count)
+            For Each i As ListViewItem In invoices.Items
+                i.Checked = True
+            Next
+            Assert.Equal("500", Ctl(Of Label)(f, "lblTotalAmount").Text.Replace(".00", ""))
+            Assert.Empty(Answering(Sub() Click(f, "btnDebitNote")))
+            Assert.Empty(invoices.Items)
+        End Using
+        Using f As New FreightUI.UIClientDebitNote
+            Answering(Sub() f.Show())
+            Pick(f, "cboClient", "DEBTOR" & t)
+            Dim note As ListViewItem = Ctl(Of ListView)(f, "lvDebitNotes").Items.Cast(Of ListViewItem).Single()
+            Assert.Equal(500D, CDec(note.SubItems(3).Text))
+            note.Selected = True
+            Raise(f, "lvDebitNotes_Click")
+            Assert.Equal(2, CType(Member(f, "dsInvoiceDetail"), FreightUI.dsInvoiceDetail).dtClientDebitNote.Rows.Count)
+        End Using
+    End Sub
+End Class
