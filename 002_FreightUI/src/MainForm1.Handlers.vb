@@ -7,8 +7,9 @@ Imports LansaVex
 Partial Public Class MainForm1
 
     ''' <summary>
-    ''' Shows the user and the company details, then opens the start page. The ribbon's visibility
-    ''' for the user is set by Main_authorize, which the login calls before showing this window.
+    ''' Shows the user, the company details and the user's reminder counts, then opens the start
+    ''' page. The ribbon's visibility for the user is set by Main_authorize, which the login calls
+    ''' before showing this window.
     ''' </summary>
     Private Sub MainForm1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         ' Where the maximized state is not applied (Mono without a window manager), AutoSize has
@@ -28,6 +29,7 @@ Partial Public Class MainForm1
             End If
         Catch ex As Exception
         End Try
+        reminders1()
         showForm(New StartPage)
     End Sub
 
