@@ -117,4 +117,51 @@ Public Class WarehouseFormTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub AddPackage_AllPackagesListsEveryPackageOfTheClient()
+        TestDatabase.Use()
+        Dim bl As String = Unique("HBL")
+        Dim client As String = Unique("CHIRANO ")
+        Dim house As Integer = WarehouseFormTests.House(bl, client)
+        Dim other As Integer = TestData.Insert("INSERT INTO norrarix (oceanmasterid, clientid, HouseBillOfLading) SELECT oceanmasterid, clientid, @p0 FROM norrarix WHERE norrarixid = @p1", bl & "B", house)
+        TestData.Insert("INSERT INTO packages (norrarixid, clientid, description) SELECT norrarixid, clientid, 'DRUMS' FROM norrarix WHERE norrarixid IN (@p0, @p1)", house, other)
+        Using f As New FreightUI.AddPackage(True)
+            Quietly(Sub() f.Show())
+            Ctl(Of Control)(f, "txtBL").Text = bl
+            Quietly(Sub() Click(f, "btnBLOK"))
+            PickItem(f, "cboHseBL", client)
+            Assert.Single(Ctl(Of ListView)(f, "lvResults").Items)
+            Quietly(Sub() Ctl(Of CheckBox)(f, "chkbxAllPackages").Checked = True)
+            Assert.Equal({bl, bl & "B"}, Ctl(Of ListView)(f, "lvResults").Items.Cast(Of ListViewItem)().Select(Function(i) i.SubItems(10).Text).OrderBy(Function(t) t))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub UISelectWarehseOutgoingPackages_ReleasesAPackageThatTheOutgoingListShows()
+        TestDatabase.Use()
+        Dim bl As String = Unique("HBL")
+        Dim house As Integer = WarehouseFormTests.House(bl, Unique("KOSMOS "))
+        Dim shed As Integer = TestData.Insert("INSERT INTO warehouses (warehousename) VALUES (@p0)", Unique("SHED "))
+        TestData.Insert("INSERT INTO packages (norrarixid, clientid, description, NoOfPkgs, PkgQtyLeft, WarehouseID) SELECT norrarixid, clientid, 'PIPES', 5, 5, @p1 FROM norrarix WHERE norrarixid = @p0", house, shed)
+        TestData.Insert("INSERT INTO employees (employeename, employeelastname) VALUES ('YAW', @p0)", Unique("ASANTE"))
+        Dim release As String = Unique("CR")
+        Using f As New FreightUI.UISelectWarehseOutgoingPackages
+            Quietly(Sub() f.Show())
+            Dim houses As ComboBox = Ctl(Of ComboBox)(f, "cboHouse")
+            houses.SelectedItem = houses.Items.Cast(Of norrarix).Single(Function(n) n.norrarixid = house)
+            Quietly(Sub() Click(f, "btnLoad"))
+            Ctl(Of ListView)(f, "lvResults").Items(0).Checked = True
+            Ctl(Of Control)(f, "txtReleaseNo").Text = release
+            Ctl(Of ComboBox)(f, "cboAuthorizedBy").SelectedIndex = 0
+            Quietly(Sub() Click(f, "btnRelease"))
+            Assert.Equal("1 Package(s) Released", Ctl(Of Label)(f, "lblSaveResults").Text)
+            Assert.Empty(Ctl(Of ListView)(f, "lvResults").Items)
+        End Using
+        Using f As New FreightUI.UIOutgoingPackages
+            Quietly(Sub() f.Show())
+            Dim row As ListViewItem = Ctl(Of ListView)(f, "lvResults").Items.Cast(Of ListViewItem)().Single(Function(i) i.Text = release)
+            Assert.Equal({"PIPES", "5"}, {row.SubItems(1).Text, row.SubItems(5).Text})
+        End Using
+    End Sub
+
 End Class
