@@ -269,8 +269,8 @@ Imports System.Globalization
                         ' object loaded here be passed straight to deletepayrollSalaryAdvance.
                         mySalaryAdvance = New payrollSalaryAdvance(res1("SalaryAdvanceid"), _
                         New employee(res1("employeeid"), res1("employeename"), , , , , , New dept(0, res1("deptname")), , _
-                        res1("employeeLastName"), , , , , _
-                        , , , res1("employeeMiddleName")), res1("SalaryAdvanceamount"), CDate(res1("SalaryAdvancedate")), _
+                        , res1("employeeLastName"), _
+                        res1("employeeMiddleName")), res1("SalaryAdvanceamount"), CDate(res1("SalaryAdvancedate")), _
                         New User(res1("userid"), res1("username")), res1("notes"), res1("paymode"), res1("TotalPaid"), res1("SalaryAdvanceBalance"), res1("TransactionNo"), res1("DateToPay"))
 
                         mySalaryAdvances.Add(mySalaryAdvance)
@@ -312,8 +312,8 @@ Imports System.Globalization
                         ' user.userid.
                         mySalaryAdvance = New payrollSalaryAdvance(res1("SalaryAdvanceid"), _
                         New employee(res1("employeeid"), res1("employeename"), , , , , , New dept(0, res1("deptname")), , _
-                        res1("employeeLastName"), , , , , _
-                        , , , res1("employeeMiddleName")), res1("SalaryAdvanceamount"), CDate(res1("SalaryAdvancedate")), Nothing, res1("notes"), res1("paymode"), _
+                        , res1("employeeLastName"), _
+                        res1("employeeMiddleName")), res1("SalaryAdvanceamount"), CDate(res1("SalaryAdvancedate")), Nothing, res1("notes"), res1("paymode"), _
                         res1("TotalPaid"), res1("SalaryAdvanceBalance"), res1("TransactionNo"), res1("DateToPay"))
 
                         mySalaryAdvances.Add(mySalaryAdvance)
@@ -354,8 +354,8 @@ Imports System.Globalization
                         ' returned here.
                         mySalaryAdvance = New payrollSalaryAdvance(res1("SalaryAdvanceid"), _
                         New employee(res1("employeeid"), res1("employeename"), , , , , , New dept(0, res1("deptname")), , _
-                        res1("employeeLastName"), , , , , _
-                        , , , res1("employeeMiddleName")), res1("SalaryAdvanceamount"), CDate(res1("SalaryAdvancedate")), _
+                        , res1("employeeLastName"), _
+                        res1("employeeMiddleName")), res1("SalaryAdvanceamount"), CDate(res1("SalaryAdvancedate")), _
                         New User(res1("userid"), res1("username")), res1("notes"), res1("paymode"), res1("TotalPaid"), res1("SalaryAdvanceBalance"), res1("TransactionNo"))
 
                         mySalaryAdvances.Add(mySalaryAdvance)
@@ -439,8 +439,8 @@ Imports System.Globalization
 
                         mySalaryAdvance = New payrollSalaryAdvance(res1("SalaryAdvanceid"), _
                         New employee(res1("employeeid"), res1("employeename"), , , , , , New dept(0, res1("deptname")), , _
-                        res1("employeeLastName"), , , , , _
-                        , , , res1("employeeMiddleName")), res1("SalaryAdvanceamount"), CDate(res1("SalaryAdvancedate")), _
+                        , res1("employeeLastName"), _
+                        res1("employeeMiddleName")), res1("SalaryAdvanceamount"), CDate(res1("SalaryAdvancedate")), _
                         New User(res1("userid"), res1("username")), res1("notes"), res1("paymode"), res1("TotalPaid"), res1("SalaryAdvanceBalance"), res1("TransactionNo"))
 
                         mySalaryAdvances.Add(mySalaryAdvance)
@@ -480,8 +480,8 @@ Imports System.Globalization
                     Do While res1.Read
 
                         mySalaryAdvance = New payrollSalaryAdvance(res1("SalaryAdvanceid"), _
-                        New employee(res1("employeeid"), res1("employeename"), , , , , , Nothing, Nothing, res1("employeeLastName"), , , , , _
-                        , , , res1("employeeMiddleName")), _
+                        New employee(res1("employeeid"), res1("employeename"), , , , , , Nothing, Nothing, , res1("employeeLastName"), _
+                        res1("employeeMiddleName")), _
                         IIf(res1("SalaryAdvanceamount") Is DBNull.Value, 0, res1("SalaryAdvanceamount")), Nothing, Nothing, "", "", res1("totalpaid"), _
                         res1("SalaryAdvancebalance"))
 

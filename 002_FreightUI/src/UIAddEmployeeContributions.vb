@@ -164,7 +164,7 @@ Public Class UIAddEmployeeContributions
             Dim cb As New loadsticombos
             cb.LoadPayrollEmployees(cboEmployee)
             cb.loadContributions(cboContribution)
-            cboVariation.Items.AddRange(New Object() {"FIXED", "PERCENT"})
+            cboVariation.Items.AddRange(New Object() {"FIXED", "PERCENTAGE"})
             cleaner()
             loadList()
 

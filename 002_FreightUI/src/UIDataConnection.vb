@@ -10,6 +10,23 @@ Imports System.Text
 Public Class UIDataConnection
 
     Public mydir As String = "C:\Program Files\Windows NT"
+
+    ''' <summary>
+    ''' Shows the local settings in use, from datasource.mgf; without a readable file the defaults stay.
+    ''' </summary>
+    Private Sub UIDataConnection_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Try
+            Dim doc As New XmlDocument
+            doc.Load(ModMain.AppDir & "\SFO\datasource.mgf")
+            Dim ds As XmlNode = doc.SelectSingleNode("/Datasource")
+            txtAddress.Text = ds("Host").InnerText
+            txtDatabase.Text = ds("Database").InnerText
+            txtPort.Text = ds("Port").InnerText
+            txtUsername.Text = ds("Username").InnerText
+            txtPassword.Text = Decrypt(ds("Password").InnerText)
+        Catch ex As Exception
+        End Try
+    End Sub
     Private Sub lkbTestConnection_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lkbTestConnection.LinkClicked
         Dim dc As New LansaVex.conn
         If dc.Test_connect(txtAddress.Text, txtDatabase.Text, txtUsername.Text, txtPassword.Text, txtPort.Text) Then

@@ -21,3 +21,5 @@ CREATE TABLE companydetails (
   SendEmailAlerts TINYINT(1) NOT NULL DEFAULT 0,
   MatchJobInvoiceNumber TINYINT(1) NOT NULL DEFAULT 0
 );
+-- The company's one row, whose details the Company Details screen (UICompany) shows and saves; no screen makes it.
+INSERT INTO companydetails (companyId, logo) VALUES (1, '');
