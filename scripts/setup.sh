@@ -6,6 +6,8 @@ top=$(cd "$(dirname "$0")/.." && pwd)
 need=""
 command -v mono >/dev/null || need="$need mono-complete"
 command -v xvfb-run >/dev/null || need="$need xvfb"
+# the mail test's SMTP server (scripts/mailserver.sh)
+/usr/bin/python3 -c "import aiosmtpd" 2>/dev/null || need="$need python3-aiosmtpd"
 command -v mysqld >/dev/null || [ -x /usr/sbin/mysqld ] || need="$need mariadb-server"
 if [ -n "$need" ]; then
   apt-get update -qq && DEBIAN_FRONTEND=noninteractive apt-get install -y -qq $need >/dev/null

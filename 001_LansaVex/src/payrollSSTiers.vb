@@ -134,8 +134,7 @@ Imports System.Net.Mail
     End Function
 #Disable Warning BC42105 ' Function doesn't return a value on all code paths
     ''' <summary>
-    ''' Overload that calls the multicurrency procedure. It adds the wht amount as pwht and passes
-    ''' the Contribution_type object itself, not its ID.
+    ''' Overload that calls the multicurrency procedure. It adds the wht amount as pwht.
     ''' </summary>
     Public Function addpayrollSSTiers(wht As Decimal) As Boolean
         Dim lcommand As New MySqlCommand
@@ -146,13 +145,15 @@ Imports System.Net.Mail
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "addpayrollSSTierssMulticurrencyWht"
                     .Parameters.AddWithValue("ptierName", tierName)
-                    .Parameters.AddWithValue("pcontribution_type", Contribution_type)
+                    .Parameters.AddWithValue("pcontribution_type", Contribution_type.ID)
                     .Parameters.AddWithValue("ptierPercent", tierPercent)
                     'multi currency fields
                     .Parameters.AddWithValue("pwht", wht)
                     .Parameters.AddWithValue("pAccountId", Account.accountId)
                     .Parameters.AddWithValue("paccountItemId", accountItem.AccountItemId)
+                    .ExecuteNonQuery()
                 End With
+                Return True
             End If
         Catch ex As Exception
             MsgBox(ex.Message)

@@ -7,7 +7,15 @@ Public Class FrmMailSettings
         Close()
     End Sub
 
+    ''' <summary>
+    ''' Shows the settings saved last; before any save the defaults stay.
+    ''' </summary>
     Private Sub FrmMailSettings_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Dim s As Dictionary(Of String, Object) = EmailSettingsModule.GetEmailSettings()
+        If s.Count = 0 Then Exit Sub
+        TextBoxSMTPMailServer.Text = s("smtp_server") : TextBoxSMTPOutPort.Text = s("smtp_port") : CheckBoxSMTPSSLMode.Checked = s("smtp_ssl")
+        TextBoxIMAPServer.Text = s("imap_server") : TextBoxIMAPInPort.Text = s("imap_port") : CheckBoxIMAPSSLMode.Checked = s("imap_ssl")
+        TextBoxUserID.Text = s("email_username") : TextBoxPassword.Text = s("email_password") : TextBoxEMailAddress.Text = s("emailaddress")
     End Sub
 
     Private Sub ButtonApply_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonApply.Click

@@ -104,6 +104,7 @@ Public Class FrmSendMails
         Try
             ' An empty server name means the mail settings are missing. Stop before any address
             ' checks.
+            SetMailSettings()
             If (Get_SMPTServer.Trim.Length = 0) Then
                 MessageBox.Show("Mail Setting File Not Found.", "Mail", MessageBoxButtons.OK, MessageBoxIcon.Warning)
                 Return

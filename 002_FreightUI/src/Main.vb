@@ -17,6 +17,16 @@ Module Main
     Public Get_Password As String = ""
     Public Get_SSLMode As Boolean = True
 
+    ''' <summary>
+    ''' Sets the Get_ values that the senders use from the settings the Email Settings screen saved
+    ''' (EmailSettingsModule); with none saved they stay empty.
+    ''' </summary>
+    Public Sub SetMailSettings()
+        Dim s As Dictionary(Of String, Object) = GetEmailSettings()
+        If s.Count = 0 Then Exit Sub
+        Get_SMPTServer = s("smtp_server") : Get_PortOUT = s("smtp_port") : Get_SSLMode = s("smtp_ssl") : Get_PortIN = s("imap_port")
+        Get_UserID = s("email_username") : Get_Password = s("email_password") : Get_EMail = s("emailaddress")
+    End Sub
 
     Public Sub SetSerialize()
       

@@ -259,6 +259,7 @@ Partial Public Class loadsticombos
         End If
 
         Try
+            Main.SetMailSettings()
             Dim sendMessage As New MailMessage
             Dim mailAuth As System.Net.NetworkCredential
             With sendMessage
@@ -317,6 +318,7 @@ Partial Public Class loadsticombos
         End If
 
         Try
+            Main.SetMailSettings()
             Dim sendMessage As New MailMessage
             Dim mailAuth As System.Net.NetworkCredential
             With sendMessage

@@ -5,5 +5,6 @@ CREATE TABLE payrollsstierss (
   tierPercent DECIMAL(8,4) NOT NULL DEFAULT 0,
   accountID INT NOT NULL DEFAULT 0,
   accountItemID INT NOT NULL DEFAULT 0,
-  contributionID INT NOT NULL
+  contributionID INT NOT NULL,
+  wht DECIMAL(16,2) NOT NULL DEFAULT 0
 );
