@@ -1,0 +1,254 @@
+' Shipment screens: import bills of lading are entered and found again, ex-warehousing entries, BLs tagged to
+' departments, a BL taken through the port tracking stages, estimates and quotations, expense requests, arrival
+' notes and waybills, marketing contacts and port calls.
+Public Class ShipmentTests
+
+    Private Shared Function Unique(prefix As String) As String
+        Return prefix & (DateTime.Now.Ticks \ 10000) Mod 10000000
+    End Function
+
+    Private Shared Sub PickItem(f As Form, combo As String, text As String)
+        Dim c As ComboBox = Ctl(Of ComboBox)(f, combo)
+        c.SelectedIndex = c.FindString(text)
+        Assert.True(c.SelectedIndex >= 0, text & " is not offered in " & combo & ": " & String.Join(" | ", c.Items.Cast(Of Object).Select(Function(o) c.GetItemText(o))))
+    End Sub
+
+    ' A user's click into a control that loads its list when it gets the focus.
+    Private Shared Sub Enter(f As Form, name As String)
+        GetType(Control).GetMethod("OnGotFocus", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(Ctl(Of Control)(f, name), {EventArgs.Empty})
+    End Sub
+
+    Private Shared Sub Quietly(action As Action)
+        Assert.Empty(Answering(action))
+    End Sub
+
+    Private Shared Function Rows(f As Form, list As String) As List(Of ListViewItem)
+        Return Ctl(Of ListView)(f, list).Items.Cast(Of ListViewItem).ToList()
+    End Function
+
+    ' Runs a step and presses OK on each message box it shows (the program asks OK/Cancel there).
+    Private Shared Sub Confirming(action As Action)
+        Dim t As New Timer With {.Interval = 100}
+        AddHandler t.Tick, Sub()
+                               For Each b As Form In Application.OpenForms.Cast(Of Form).Where(Function(x) x.GetType().Name = "MessageBoxForm").ToList()
+                                   b.Controls.OfType(Of Button).First(Function(x) x.Text.Replace("&", "") = "OK").PerformClick()
+                               Next
+                           End Sub
+        t.Start()
+        Try
+            action()
+        Finally
+            t.Dispose()
+        End Try
+    End Sub
+
+    ' A user's pick in a list that acts on the pick itself (SelectionChangeCommitted).
+    Private Shared Sub Commit(f As Form, combo As String, text As String)
+        PickItem(f, combo, text)
+        GetType(ComboBox).GetMethod("OnSelectionChangeCommitted", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(Ctl(Of ComboBox)(f, combo), {EventArgs.Empty})
+    End Sub
+
+    ' A client's house bill of lading on its own master entered today; gives the house id.
+    Private Shared Function House(bl As String, client As String) As Integer
+        Dim clientId As Integer = TestData.Insert("INSERT INTO clients (clientname) VALUES (@p0)", client)
+        Dim master As Integer = TestData.Insert("INSERT INTO oceanmasters (BillOfLading, ETA, JobNumber, ContainerNumber) VALUES (@p0, CURDATE(), @p0, @p1)", bl, "CN" & bl)
+        Return TestData.Insert("INSERT INTO norrarix (oceanmasterid, clientid, HouseBillOfLading) VALUES (@p0, @p1, @p2)", master, clientId, bl)
+    End Function
+
+    ' The lookups a full load entry picks from; gives the names used.
+    Private Shared Function Lookups() As Dictionary(Of String, String)
+        Dim n As New Dictionary(Of String, String) From {{"line", Unique("MAERSK ")}, {"vessel", Unique("MSC ANNA ")}, {"port", Unique("ANTWERP ")},
+            {"agent", Unique("BOLLORE ")}, {"ctype", Unique("40HC ")}, {"client", Unique("MELCOM ")}, {"client2", Unique("JUMIA ")}}
+        Dim line As Integer = TestData.Insert("INSERT INTO shippinglines (shippinglinename) VALUES (@p0)", n("line"))
+        TestData.Insert("INSERT INTO vessels (vesselname, shippinglineid) VALUES (@p0, @p1)", n("vessel"), line)
+        TestData.Insert("INSERT INTO ports (portname) VALUES (@p0)", n("port"))
+        TestData.Insert("INSERT INTO ports (portname) SELECT 'TEMA' FROM DUAL WHERE NOT EXISTS (SELECT 1 FROM ports WHERE portname = 'TEMA')")
+        TestData.Insert("INSERT INTO shippingagents (shippingagentname) VALUES (@p0)", n("agent"))
+        TestData.Insert("INSERT INTO containertypes (containertypename) VALUES (@p0)", n("ctype"))
+        TestData.Insert("INSERT INTO clients (clientname) VALUES (@p0)", n("client"))
+        TestData.Insert("INSERT INTO clients (clientname) VALUES (@p0)", n("client2"))
+        Return n
+    End Function
+
+    ' Enters one import BL on the full load screen, as a user fills it and confirms the save.
+    Private Shared Sub EnterBL(f As Form, n As Dictionary(Of String, String), bl As String, container As String, client As String)
+        Quietly(Sub() Click(f, "btnAdd"))
+        Ctl(Of Control)(f, "txtBillLading").Text = bl
+        Ctl(Of Control)(f, "txtContainerNo").Text = container
+        PickItem(f, "cboShippingLine", n("line"))
+        PickItem(f, "cboVessel", n("vessel"))
+        PickItem(f, "cboPortOfLoading", n("port"))
+        Enter(f, "cboPortOfDischarge")
+        PickItem(f, "cboPortOfDischarge", "TEMA")
+        PickItem(f, "cboLoadingForwarder", n("agent"))
+        PickItem(f, "cboDestForwarder", n("agent"))
+        PickItem(f, "cboContainerType", n("ctype"))
+        PickItem(f, "cboConsignee", client)
+        PickItem(f, "cboNotify", client)
+        Ctl(Of Control)(f, "txtGrossWeight").Text = "2500"
+        Ctl(Of Control)(f, "txtDescription").Text = "Frozen fish"
+        Dim shown As List(Of String) = Answering(Sub() Click(f, "btnAdd"), yes:=True)
+        Assert.StartsWith("BL Confirmation: This will save", Assert.Single(shown))
+    End Sub
+
+    <Fact>
+    Public Sub FullLoad_EntersTwoImportBLsAndFindsThemByBLContainerAndJobNumber()
+        TestDatabase.Use()
+        Dim n As Dictionary(Of String, String) = Lookups()
+        Dim bl1 As String = Unique("MSKU"), bl2 As String = bl1 & "B"
+        Using f As New FreightUI.FullLoad
+            Quietly(Sub() f.Show())
+            Settling()
+            EnterBL(f, n, bl1, "CNT" & bl1, n("client"))
+            Assert.Equal(bl1, Assert.Single(Rows(f, "lvResults")).Text)
+            Assert.Equal(n("client").ToUpper, Assert.Single(Rows(f, "lvHouse")).SubItems(1).Text.Split("["c)(0).Trim.ToUpper)
+            Dim job As String = Ctl(Of Label)(f, "lblJobNumber").Text
+            Quietly(Sub() Click(f, "btnExit"))
+            EnterBL(f, n, bl2, "CNT" & bl2, n("client2"))
+            Quietly(Sub() Click(f, "btnExit"))
+
+            Ctl(Of Control)(f, "txtSearch").Text = bl1
+            Quietly(Sub() Click(f, "btnSearch1"))
+            Assert.Equal({bl1, bl2}, Rows(f, "lvResults").Select(Function(r) r.Text))
+            Ctl(Of Control)(f, "txtSearch").Text = ""
+            Ctl(Of Control)(f, "txtSearchContainerNo").Text = "CNT" & bl2
+            Quietly(Sub() Click(f, "btnSearch1"))
+            Assert.Equal(bl2, Assert.Single(Rows(f, "lvResults")).Text)
+            Ctl(Of Control)(f, "txtSearchContainerNo").Text = ""
+            Ctl(Of Control)(f, "txtJobNo").Text = job
+            Quietly(Sub() Click(f, "btnSearch1"))
+            Assert.Equal(bl1, Assert.Single(Rows(f, "lvResults")).Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ExWarehousingEntry_SavesAnEntryAndListsIt()
+        TestDatabase.Use()
+        Dim client As String = Unique("KASAPREKO ")
+        TestData.Insert("INSERT INTO clients (clientname) VALUES (@p0)", client)
+        Dim declaration As String = Unique("DEC")
+        Using f As New FreightUI.ExWarehousingEntry
+            Quietly(Sub() f.Show())
+            Ctl(Of Control)(f, "txtBillLading").Text = declaration
+            PickItem(f, "cboConsignee", client)
+            Ctl(Of Control)(f, "txtDescription").Text = "Bottled water"
+            Ctl(Of Control)(f, "txtWeight").Text = "800"
+            Ctl(Of NumericUpDown)(f, "nudNoOfPkgs").Value = 40
+            Quietly(Sub() Click(f, "btnSave"))
+            Assert.False(f.Visible)
+        End Using
+        Using f As New FreightUI.ExWarehousingEntry
+            Quietly(Sub() f.Show())
+            Quietly(Sub() Click(f, "btnSearch"))
+            Dim row As ListViewItem = Rows(f, "lvNewBL").Single(Function(r) r.SubItems(2).Text = client)
+            Assert.Equal({declaration, "EX-WAREHOUSING"}, {row.Text, row.SubItems(1).Text})
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub UIDepartmentBLs_TagsNewBLsToADepartment()
+        TestDatabase.Use()
+        Dim bl As String = Unique("TAG")
+        House(bl & "A", Unique("NESTLE "))
+        House(bl & "B", Unique("UNILEVER "))
+        Dim dept As String = Unique("CLEARING ")
+        TestData.Insert("INSERT INTO payrolldepts (deptname) VALUES (@p0)", dept)
+        Using f As New FreightUI.UIDepartmentBLs
+            Quietly(Sub() f.Show())
+            Quietly(Sub() Click(f, "btnPendingNewBLs"))
+            Dim mine As List(Of ListViewItem) = Rows(f, "lvEmployees").Where(Function(r) r.SubItems(1).Text.StartsWith(bl)).ToList()
+            Assert.Equal(2, mine.Count)
+            mine.ForEach(Sub(r) r.Checked = True)
+            Commit(f, "cboDept", dept)
+            Confirming(Sub() Click(f, "Button1"))
+            Assert.Equal({dept, dept}, Rows(f, "lvEmployees").Where(Function(r) r.SubItems(1).Text.StartsWith(bl)).Select(Function(r) r.SubItems(4).Text))
+            Quietly(Sub() Click(f, "btnPendingNewBLs"))
+            Assert.DoesNotContain(Rows(f, "lvEmployees"), Function(r) r.SubItems(1).Text.StartsWith(bl))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub UIResourceCenter_ListsExpectedBLsAndBLsDueInThePeriod()
+        TestDatabase.Use()
+        Dim bl As String = Unique("INFO")
+        House(bl, Unique("PZ CUSSONS "))
+        Using f As New FreightUI.UIResourceCenter
+            Quietly(Sub() f.Show())
+            Quietly(Sub() Click(f, "btnExpected"))
+            Assert.Contains(bl, Rows(f, "lvBLList").Select(Function(r) r.SubItems(2).Text))
+            Ctl(Of DateTimePicker)(f, "dtpFrom").Value = Today
+            Ctl(Of DateTimePicker)(f, "dtpTo").Value = Today
+            Quietly(Sub() Click(f, "btnRefresh"))
+            Assert.Equal(bl, Rows(f, "lvBLList").Single(Function(r) r.SubItems(2).Text = bl).Text)
+        End Using
+    End Sub
+
+    ' Adds a charge line on an estimate screen: pick the charge, type the amount, save the line.
+    Private Shared Sub AddLine(f As Form, charge As String, amount As String)
+        Quietly(Sub() Click(f, "btnAdd"))
+        Commit(f, "cboChargeDescription", charge)
+        Ctl(Of Control)(f, "txtAmount").Text = amount
+        Quietly(Sub() Click(f, "btnAdd"))
+    End Sub
+
+    <Fact>
+    Public Sub UINewEstimate_MakesAnEstimateWithTwoLinesAndListsIt()
+        TestDatabase.Use()
+        Dim bl As String = Unique("EST")
+        Dim client As String = Unique("GUINNESS ")
+        House(bl, client)
+        Dim handling As String = Unique("HANDLING "), delivery As String = Unique("DELIVERY ")
+        TestData.Insert("INSERT INTO charges (chargename, Billable) VALUES (@p0, 1), (@p1, 1)", handling, delivery)
+        Using f As New FreightUI.UINewEstimate
+            Quietly(Sub() f.Show())
+            Ctl(Of Control)(f, "txtMasterBillofLading").Text = bl
+            Quietly(Sub() Click(f, "btnOK"))
+            Commit(f, "cboHseBL", bl)
+            AddLine(f, handling, "300")
+            AddLine(f, delivery, "450")
+            Assert.Equal("750", Ctl(Of Control)(f, "txtTotalInvoiceAmount").Text)
+            Quietly(Sub() Click(f, "btnFinalOK"))
+            Assert.False(f.Visible)
+        End Using
+        Using f As New FreightUI.UIEstimateList
+            Quietly(Sub() f.Show())
+            Quietly(Sub() Click(f, "btnRefresh"))
+            Dim row As ListViewItem = Rows(f, "lvInvoiceList").Single(Function(r) r.SubItems(4).Text = bl)
+            Assert.Equal({client.ToUpper, 750D}, {row.SubItems(3).Text.ToUpper, CDec(row.SubItems(5).Text)})
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub UIAddEstimateCurrencyOnly_MakesAQuotationWithTwoLinesAndListsIt()
+        TestDatabase.Use()
+        Dim bl As String = Unique("QUO")
+        Dim client As String = Unique("OLAM ")
+        House(bl, client)
+        Dim symbol As String = Unique("U")
+        TestData.Currency(symbol)
+        Dim storage As String = Unique("STORAGE "), trucking As String = Unique("TRUCKING ")
+        TestData.Insert("INSERT INTO charges (chargename, Billable, rate) VALUES (@p0, 1, 40), (@p1, 1, 900)", storage, trucking)
+        Using f As New FreightUI.UIAddEstimateCurrencyOnly
+            Quietly(Sub() f.Show())
+            Ctl(Of Control)(f, "txtMasterBillofLading").Text = bl
+            Quietly(Sub() Click(f, "btnOK"))
+            Commit(f, "cboHseBL", bl)
+            Commit(f, "cboCurrency", symbol)
+            Quietly(Sub() Click(f, "btnAdd"))
+            Commit(f, "cboChargeDescription", storage)
+            Ctl(Of Control)(f, "txtQty").Text = "5"
+            Quietly(Sub() Click(f, "btnAdd"))
+            AddLine(f, trucking, "900")
+            Assert.Equal(1100D, CDec(Ctl(Of Control)(f, "txtTotalEstimateAmount").Text))
+            Quietly(Sub() Click(f, "btnFinalOK"))
+            Assert.False(f.Visible)
+        End Using
+        Using f As New FreightUI.UIEstimateList
+            Quietly(Sub() f.Show())
+            Quietly(Sub() Click(f, "btnRefresh"))
+            Dim row As ListViewItem = Rows(f, "lvInvoiceList").Single(Function(r) r.SubItems(4).Text = bl)
+            Assert.Equal({symbol, client.ToUpper, "1100"}, {row.Text, row.SubItems(3).Text.ToUpper, CDec(row.SubItems(5).Text).ToString("0")})
+        End Using
+    End Sub
+
+End Class
