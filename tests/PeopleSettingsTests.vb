@@ -124,6 +124,11 @@ Public Class PeopleSettingsTests
             ' Loan amount, paid and balance of the employee's loan in the list of all loans.
             Assert.Contains(Rows(f, "lvResults"), Function(r) r.Contains("|1200.00|300.00|900.00|") AndAlso r.Contains("|" & emp & "|"))
         End Using
+        ' The books: 1200 paid out of cash and 300 received back.
+        Using c As New MySql.Data.MySqlClient.MySqlConnection("Server=127.0.0.1;Port=3306;Database=" & TestDatabase.Name & ";User Id=freight;Password=freight")
+            c.Open()
+            Assert.Equal(-900D, CDec(New MySql.Data.MySqlClient.MySqlCommand("SELECT ai.accountItemBalance FROM accountitems ai JOIN accounts a ON a.accountid = ai.accountid JOIN currency c ON c.currencyid = a.CurrencyID WHERE ai.accountItemName = 'Cash'", c).ExecuteScalar()))
+        End Using
     End Sub
 
     <Fact>
