@@ -273,6 +273,65 @@ Public Class ShipmentTests
         End Using
     End Sub
 
+    ' Shows a tracking stage's page, ticks the house's row (with the page's List Checkboxes) and picks an item of the
+    ' list's right-click menu, answering Yes to its question.
+    Private Shared Sub Move(f As Form, page As String, list As String, toggle As String, item As String, houseId As Integer)
+        Show(f, page)
+        Ctl(Of CheckBox)(f, toggle).Checked = True
+        Dim lv As ListView = Ctl(Of ListView)(f, list)
+        lv.Items.Cast(Of BrightIdeasSoftware.OLVListItem).Single(Function(r) CType(r.RowObject, LansaVex.package).norrarix.norrarixid = houseId).Checked = True
+        Dim menuItem As ToolStripItem = CType(f.GetType().GetProperty(item, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(f), ToolStripItem)
+        Answering(Sub() GetType(ToolStrip).GetMethod("OnItemClicked", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(menuItem.Owner, {New ToolStripItemClickedEventArgs(menuItem)}), yes:=True)
+        Settling()
+    End Sub
+
+    Private Shared Sub Show(f As Form, page As String)
+        Ctl(Of ComponentFactory.Krypton.Navigator.KryptonNavigator)(f, "krNavShipment").SelectedPage = Ctl(Of ComponentFactory.Krypton.Navigator.KryptonPage)(f, page)
+        Settling()
+    End Sub
+
+    ' Clicks the house's row on a stage list, as a user picks the house to update.
+    Private Shared Sub Pick(f As Form, list As String, houseId As Integer)
+        Dim lv As ListView = Ctl(Of ListView)(f, list)
+        Dim row As ListViewItem = lv.Items.Cast(Of BrightIdeasSoftware.OLVListItem).Single(Function(r) CType(r.RowObject, LansaVex.package).norrarix.norrarixid = houseId)
+        row.Selected = True
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(lv, {EventArgs.Empty})
+        Settling()
+    End Sub
+
+    <Fact>
+    Public Sub UIShipmentMonitoring_TakesAHouseThroughEachStageWithTheListMenus()
+        TestDatabase.Use()
+        Dim houseId As Integer = House(Unique("PORT"), Unique("ACCRA BREWERY "))
+        Using f As New FreightUI.UIShipmentMonitoring
+            Quietly(Sub() f.Show())
+            Move(f, "krPageNewShipment", "lvPending", "chkbxIDFCheckboxes", "cAssessment", houseId)
+            Move(f, "krpageCCVR", "lvCCVRPending", "chkbxCCVRListViewBoxes", "DeclarationToolStripMenuItem", houseId)
+            Move(f, "krPageBOE", "lvBOEStatus", "chkbxBOECheckboxes", "ToolStripMenuItem2", houseId)
+            Move(f, "krPageCompliance", "lvCompliancePending", "chkbxComplianceCheckboxes", "ToolStripMenuItem16", houseId)
+            ' The shipping line update checks that compliance requested the delivery order.
+            TestData.Insert("INSERT INTO trackingcompliance (norrarixid, DeliveryOrderRequested) VALUES (@p0, 1)", houseId)
+            Show(f, "krPageShippingLine")
+            Pick(f, "lvShippingLine", houseId)
+            Ctl(Of CheckBox)(f, "chkbxDORelease").Checked = True
+            Quietly(Sub() Click(f, "btnAddShipLineRelase"))
+            Assert.Equal("D.O. RELEASE", Ctl(Of Control)(f, "cboShipingLineStatus").Text)
+            Move(f, "krPageShippingLine", "lvShippingLine", "chkbxShippinglineCheckboxes", "cmnuShipExam", houseId)
+            Show(f, "krPageExamination")
+            Pick(f, "lvExaminationPending", houseId)
+            Ctl(Of Control)(f, "cboExamStatus").Text = "EXAMINED"
+            Quietly(Sub() Click(f, "btnRelAdd"))
+            Assert.Equal(1, Ctl(Of ListView)(f, "lvRel").Items.Count)
+            Move(f, "krPageExamination", "lvExaminationPending", "chkbxExaminationCheckboxes", "ToolStripMenuItem23", houseId)
+            Show(f, "krPageDelivery")
+            Pick(f, "lvDeliveryPending", houseId)
+            Quietly(Sub() Click(f, "btnReleaseAdd"))
+            Assert.Equal(1, Ctl(Of ListView)(f, "lvRelease1").Items.Count)
+            Move(f, "krPageDelivery", "lvDeliveryPending", "chkbxDeliveryCheckboxes", "ToolStripMenuItem26", houseId)
+            Assert.DoesNotContain(Ctl(Of ListView)(f, "lvDeliveryPending").Items.Cast(Of BrightIdeasSoftware.OLVListItem), Function(r) CType(r.RowObject, LansaVex.package).norrarix.norrarixid = houseId)
+        End Using
+    End Sub
+
     ' The tracking screen's move menus (cmuIDF ... cmuDelivery) send each stage's code; the house then shows on that stage's list.
     <Fact>
     Public Sub MoveHouse_ListsTheHouseOnEachTrackingStageInTurn()

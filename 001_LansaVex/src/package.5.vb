@@ -54,7 +54,7 @@ Partial Public Class package
                     Do While myReader.Read
                         l = New package(myReader("packageid"), _
                                         New norrarix((myReader("norrarixid")), _
-                                                      Nothing, _
+                                                      New client(myReader("clientid"), myReader("clientname")), _
                                                       "", _
                                                       New OceanMaster(myReader("OceanMasterId"), _
                                                                      myReader("ETA"), _
@@ -249,11 +249,11 @@ Partial Public Class package
                                                          Nothing, _
                                                          Nothing, _
                                                          False), _
-                                            Nothing, _
-                                            Nothing, _
-                                            Nothing, _
+                                            New trackingboe(pdatedutypaid:=myReader("DutyPaidDate")), _
+                                            New trackingcompliance(pscan:=myReader("ComplianceScan"), pDeliveryOrderRequested:=myReader("DeliveryOrderRequested")), _
+                                            New trackingrelease(pdelivered:=myReader("HouseDelivered"), pdatedelivered:=myReader("HouseDateDelivered"), pDelDemurragePaidDate:=IIf(myReader("DelDemurragePaid") Is DBNull.Value, Nothing, myReader("DelDemurragePaid"))), _
                                             True, _
-                                            Nothing, _
+                                            New trackingRelExam(pTerminalReleaseDate:=myReader("ExamTerminalRelease"), pcompliance:=New trackingcompliance(pscan:=myReader("ComplianceScan")), pExamDemurragePaidDate:=IIf(myReader("ExamDemurragePaid") Is DBNull.Value, Nothing, myReader("ExamDemurragePaid"))), _
                                             "", _
                                             Nothing, _
                                             1, _
@@ -270,7 +270,7 @@ Partial Public Class package
                                             Nothing, _
                                             "PREPAID", _
                                             Nothing, _
-                                            Nothing, _
+                                            New trackingshippingline(pDORelease:=myReader("LineDORelease"), pDateDemurragePaid:=IIf(myReader("LineDemurragePaid") Is DBNull.Value, Nothing, myReader("LineDemurragePaid"))), _
                                             Nothing, _
                                             "", _
                                             "", _

@@ -232,7 +232,6 @@ Partial Class UIShipmentMonitoring
         Me.cAssessment.Name = "cAssessment"
         Me.cAssessment.Size = New System.Drawing.Size(188, 22)
         Me.cAssessment.Text = "Assessment"
-        Me.cAssessment.Visible = False
         '
         'cmuIDFDeclaration
         '
@@ -311,7 +310,6 @@ Partial Class UIShipmentMonitoring
         Me.chkbxIDFCheckboxes.TabIndex = 177
         Me.chkbxIDFCheckboxes.Text = "List Checkboxes"
         Me.chkbxIDFCheckboxes.Values.Text = "List Checkboxes"
-        Me.chkbxIDFCheckboxes.Visible = False
         '
         'Label43
         '
@@ -963,7 +961,6 @@ Partial Class UIShipmentMonitoring
         Me.chkbxCCVRListViewBoxes.TabIndex = 176
         Me.chkbxCCVRListViewBoxes.Text = "List Checkboxes"
         Me.chkbxCCVRListViewBoxes.Values.Text = "List Checkboxes"
-        Me.chkbxCCVRListViewBoxes.Visible = False
         '
         'KryptonLabel43
         '

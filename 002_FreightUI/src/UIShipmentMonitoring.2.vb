@@ -243,7 +243,6 @@ Partial Public Class UIShipmentMonitoring
         Me.chkbxDeliveryCheckboxes.TabIndex = 204
         Me.chkbxDeliveryCheckboxes.Text = "List Checkboxes"
         Me.chkbxDeliveryCheckboxes.Values.Text = "List Checkboxes"
-        Me.chkbxDeliveryCheckboxes.Visible = False
         '
         'Label47
         '

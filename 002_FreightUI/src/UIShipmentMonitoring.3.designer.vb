@@ -422,7 +422,6 @@ Partial Class UIShipmentMonitoring
         Me.chkbxCCVRPetitionListViewBoxes.TabIndex = 176
         Me.chkbxCCVRPetitionListViewBoxes.Text = "List Checkboxes"
         Me.chkbxCCVRPetitionListViewBoxes.Values.Text = "List Checkboxes"
-        Me.chkbxCCVRPetitionListViewBoxes.Visible = False
         '
         'KryptonLabel3
         '

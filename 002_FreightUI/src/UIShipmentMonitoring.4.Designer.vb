@@ -209,7 +209,7 @@ Partial Class UIShipmentMonitoring
         Me.lvBOEStatus.CellEditActivation = BrightIdeasSoftware.ObjectListView.CellEditActivateMode.DoubleClick
         Me.lvBOEStatus.CellEditUseWholeCell = False
         Me.lvBOEStatus.Columns.AddRange(New System.Windows.Forms.ColumnHeader() {Me.OlvColumn35, Me.OlvColumn89, Me.OlvColumn151, Me.OlvColumn36, Me.OlvColumn37, Me.OlvColumn38, Me.OlvColumn39, Me.OlvColumn40, Me.OlvColumn42, Me.OlvColumn91, Me.OlvColumn125, Me.OlvColumn124})
-        Me.lvBOEStatus.ContextMenuStrip = Me.cmuBOE_1
+        Me.lvBOEStatus.ContextMenuStrip = Me.cmuBOE
         Me.lvBOEStatus.Cursor = System.Windows.Forms.Cursors.Default
         Me.lvBOEStatus.FullRowSelect = True
         Me.lvBOEStatus.GridLines = True
@@ -456,7 +456,7 @@ Partial Class UIShipmentMonitoring
         Me.lvVehicles.CellEditActivation = BrightIdeasSoftware.ObjectListView.CellEditActivateMode.DoubleClick
         Me.lvVehicles.CellEditUseWholeCell = False
         Me.lvVehicles.Columns.AddRange(New System.Windows.Forms.ColumnHeader() {Me.OlvColumn144, Me.OlvColumn145, Me.OlvColumn146})
-        Me.lvVehicles.ContextMenuStrip = Me.cmuBOE
+        Me.lvVehicles.ContextMenuStrip = Me.cmuBOE_1
         Me.lvVehicles.Cursor = System.Windows.Forms.Cursors.Default
         Me.lvVehicles.FullRowSelect = True
         Me.lvVehicles.GridLines = True
@@ -1081,7 +1081,6 @@ Partial Class UIShipmentMonitoring
         Me.chkbxBOECheckboxes.TabIndex = 179
         Me.chkbxBOECheckboxes.Text = "List Checkboxes"
         Me.chkbxBOECheckboxes.Values.Text = "List Checkboxes"
-        Me.chkbxBOECheckboxes.Visible = False
         '
         'nudDays
         '

@@ -190,7 +190,6 @@ Partial Class UIShipmentMonitoring
         Me.chkbxComplianceCheckboxes.TabIndex = 178
         Me.chkbxComplianceCheckboxes.Text = "List Checkboxes"
         Me.chkbxComplianceCheckboxes.Values.Text = "List Checkboxes"
-        Me.chkbxComplianceCheckboxes.Visible = False
         '
         'Label55
         '
@@ -842,7 +841,6 @@ Partial Class UIShipmentMonitoring
         Me.chkbxShippinglineCheckboxes.TabIndex = 202
         Me.chkbxShippinglineCheckboxes.Text = "List Checkboxes"
         Me.chkbxShippinglineCheckboxes.Values.Text = "List Checkboxes"
-        Me.chkbxShippinglineCheckboxes.Visible = False
         '
         'cboDemurrageCurrency
         '

@@ -427,7 +427,7 @@ Partial Public Class UIShipmentMonitoring
     Private Sub BOEcleaner()
         txtBOE.Text = ""
         txtBOERemarks.Text = ""
-        txtDutyAmount.Text = ""
+        txtDutyAmount.Text = "0"
         chkbxDutyPaid.Checked = False
         chkbxBOEUnifiedManifest.Checked = False
         dtpEndorsed.Value = Now.Date
@@ -861,7 +861,7 @@ Partial Public Class UIShipmentMonitoring
     End Sub
 
     Private Sub chkbxCCVRPetitionResolved_CheckedChanged(sender As Object, e As EventArgs) Handles chkbxCCVRPetitionResolved.CheckedChanged
-        pnlCCVRPetitionResolved.Enabled = chkbxCCVRPetitionResolved.Checked
+        pnlCCVRPetitionResolved.Visible = chkbxCCVRPetitionResolved.Checked
         dtpCCVRPetitionDateResolved.Value = IIf(chkbxCCVRPetitionResolved.Checked, Now.Date, CDate("01-01-2001"))
     End Sub
 
@@ -916,7 +916,7 @@ Partial Public Class UIShipmentMonitoring
     End Sub
 
     Private Sub chkbxDutyPaid_CheckedChanged(sender As Object, e As EventArgs) Handles chkbxDutyPaid.CheckedChanged
-        pnlDutyPaid.Enabled = chkbxDutyPaid.Checked
+        pnlDutyPaid.Visible = chkbxDutyPaid.Checked
         dtpDutyPaid.Value = IIf(chkbxDutyPaid.Checked, Now.Date, CDate("01-01-2001"))
         If chkbxDutyPaid.Checked Then cboBOEStatus.Text = "DUTY PAID"
     End Sub
@@ -947,7 +947,7 @@ Partial Public Class UIShipmentMonitoring
 
     Private Sub rbHighRiskBOE_CheckedChanged(sender As Object, e As EventArgs) Handles rbHighRiskBOE.CheckedChanged, rbLowRiskBOE.CheckedChanged
         ' A high risk BOE goes to scanning or examination.
-        pnlScanOrExamination.Enabled = rbHighRiskBOE.Checked
+        pnlScanOrExamination.Visible = rbHighRiskBOE.Checked
     End Sub
 #End Region
 

@@ -2,7 +2,7 @@ DELIMITER //
 CREATE PROCEDURE selectNewBLItems()
 BEGIN
   SELECT * FROM vwpackagemonitoring
-  WHERE TrackingStatus IN ('', 'New')
+  WHERE TrackingStatus IN ('', 'New', 'PENDING')
   ORDER BY ETA, HouseBillOfLading;
 END //
 DELIMITER ;

@@ -11,7 +11,7 @@ CREATE TABLE norrarix (
   weight DECIMAL(14,3) NULL,
   volume DECIMAL(14,3) NULL,
   notes VARCHAR(255) NOT NULL DEFAULT '',
-  trackingstatus VARCHAR(50) NOT NULL DEFAULT '',
+  trackingstatus VARCHAR(50) NOT NULL DEFAULT 'PENDING',
   ContainerStatus VARCHAR(50) NOT NULL DEFAULT '',
   Critical TINYINT(1) NOT NULL DEFAULT 0,
   ReferenceNumber VARCHAR(100) NOT NULL DEFAULT '',

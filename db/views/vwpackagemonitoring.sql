@@ -1,3 +1,5 @@
+-- Each house with its master, consignee and the records of its tracking stages (IDF, CCVR, duty paid, compliance, shipping line,
+-- examination, delivery) that the tracking screen's stage pages read.
 CREATE VIEW vwpackagemonitoring AS
 SELECT IFNULL(p.packageid, 0) packageid, n.norrarixid, m.oceanmasterid OceanMasterId, m.ETA, m.Voyage, m.NoOfUnits,
   m.BillOfLading, m.BookingNumber, IFNULL(m.SailingDate, '2001-01-01') SailingDate,
@@ -17,7 +19,11 @@ SELECT IFNULL(p.packageid, 0) packageid, n.norrarixid, m.oceanmasterid OceanMast
   n.clientid, IFNULL(c.clientname, '') clientname, IFNULL(c.clientaddress, '') clientaddress, IFNULL(c.clientcity, '') clientcity,
   IFNULL(c.clientemail, '') clientemail, IFNULL(c.clientphone, '') clientphone,
   IFNULL(p.description, n.JobDescription) description, IFNULL(p.packagetype, n.PackageType) packagetype,
-  IFNULL(p.NoOfPkgs, n.NoOfPkgs) NoOfPkgs, p.Category, n.employeeid
+  IFNULL(p.NoOfPkgs, n.NoOfPkgs) NoOfPkgs, p.Category, n.employeeid,
+  IFNULL(b.datedutypaid, '2001-01-01') DutyPaidDate, IFNULL(co.DeliveryOrderRequested, 0) DeliveryOrderRequested, IFNULL(co.scan, 2) ComplianceScan,
+  IFNULL(ts.DORelease, 0) LineDORelease, ts.DemurrageDatePaid LineDemurragePaid, IFNULL(x.TerminalReleaseDate, '2001-01-01') ExamTerminalRelease,
+  x.ExamDemurrageDatePaid ExamDemurragePaid, IFNULL(r.delivered, 0) HouseDelivered, IFNULL(r.datedelivered, '2001-01-01') HouseDateDelivered,
+  r.DemurageDatePaid DelDemurragePaid
 FROM norrarix n
 JOIN oceanmasters m ON m.oceanmasterid = n.oceanmasterid
 LEFT JOIN packages p ON p.norrarixid = n.norrarixid
@@ -34,4 +40,9 @@ LEFT JOIN vessels v ON v.vesselid = m.VesselId
 LEFT JOIN users u ON u.userid = m.UserId
 LEFT JOIN containertypes ct ON ct.containertypeid = m.ContainerTypeID
 LEFT JOIN trackingidf i ON i.norrarixid = n.norrarixid
-LEFT JOIN trackingfcvr f ON f.norrarixid = n.norrarixid;
+LEFT JOIN trackingfcvr f ON f.norrarixid = n.norrarixid
+LEFT JOIN trackingboe b ON b.norrarixid = n.norrarixid
+LEFT JOIN trackingcompliance co ON co.norrarixid = n.norrarixid
+LEFT JOIN trackingshippingline ts ON ts.norrarixid = n.norrarixid
+LEFT JOIN trackingrelexam x ON x.norrarixid = n.norrarixid
+LEFT JOIN trackingrelease r ON r.norrarixid = n.norrarixid;
