@@ -5,7 +5,7 @@ BEGIN
   FROM vwtransactionlines l
     INNER JOIN accounts a ON a.accountid = l.accountid
     LEFT JOIN accountitems ai ON ai.accountItemId = l.accountItemId
-  WHERE DATE(l.transDate) BETWEEN pDateFrom AND pDateTo AND a.accountType IN ('Fixed Assets', 'Assets')
+  WHERE DATE(l.transDate) BETWEEN pDateFrom AND pDateTo AND (a.accountType = 'Fixed Assets' OR a.accountcategoryid IN (SELECT accountcategoryid FROM acc_accountcategories WHERE accountCategoryName = 'Fixed Assets'))
   GROUP BY a.accountName, ai.accountItemName
   ORDER BY accName;
 END //

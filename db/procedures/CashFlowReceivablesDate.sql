@@ -5,7 +5,7 @@ BEGIN
   FROM vwtransactionlines l
     INNER JOIN accounts a ON a.accountid = l.accountid
     LEFT JOIN accountitems ai ON ai.accountItemId = l.accountItemId
-  WHERE DATE(l.transDate) BETWEEN pDateFrom AND pDateTo AND a.accountType = 'Accounts Receivable'
+  WHERE DATE(l.transDate) BETWEEN pDateFrom AND pDateTo AND (a.accountType = 'Accounts Receivable' OR a.subaccountType = 'Accounts Receivable' OR a.accountName LIKE '%Receivable%')
   GROUP BY a.accountName, ai.accountItemName
   ORDER BY accName;
 END //
