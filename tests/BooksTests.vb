@@ -157,7 +157,9 @@ Public Class BooksTests
 
     ' A part of the form that is no control (its report datasets, its tool strip buttons).
     Private Shared Function Part(Of T)(f As Form, name As String) As T
-        Return CType(f.GetType().GetProperty(name, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public).GetValue(f), T)
+        Dim flags As Reflection.BindingFlags = Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.IgnoreCase
+        Dim prop As Reflection.PropertyInfo = f.GetType().GetProperty(name, flags)
+        Return CType(If(prop IsNot Nothing, prop.GetValue(f), f.GetType().GetField(name, flags).GetValue(f)), T)
     End Function
 
     Private Shared Function DataOf(f As Form, name As String) As DataSet
@@ -366,6 +368,61 @@ Public Class BooksTests
             Assert.Equal(9600D, Rows(Of fixedasset)(f, "lvFixedAssets").Single(Function(a) a.Description = truck).netBookValue)
         End Using
         Assert.Equal({12000D, -12000D, 2400D, -2400D}, {b.Net("Motor Vehicles"), b.BankBalance(), b.Net("Depreciation Expense"), b.Net("Accumulated Depreciation")})
+    End Sub
+
+    ' Opens a report screen on the period, runs it (its Refresh button) and gives the dataset named.
+    Private Shared Function Report(f As Form, dataset As String, from As Date, upto As Date, Optional pick As Action(Of Form) = Nothing) As DataSet
+        Quietly(Sub() f.Show())
+        Ctl(Of DateTimePicker)(f, "dtpfrom").Value = from
+        Ctl(Of DateTimePicker)(f, "dtpto").Value = upto
+        If pick IsNot Nothing Then pick(f)
+        Quietly(Sub() Click(f, "btnReport"))
+        Return If(dataset = "", Nothing, DataOf(f, dataset))
+    End Function
+
+    Private Shared Function Total(t As DataTable, column As String, Optional where As Func(Of DataRow, Boolean) = Nothing) As Decimal
+        Return t.Rows.Cast(Of DataRow).Where(If(where, Function(r) True)).Sum(Function(r) If(IsDBNull(r(column)), 0D, CDec(r(column))))
+    End Function
+
+    <Fact>
+    Public Sub Reports_ShowTheMonthsEntriesWithTotalsThatAddUp()
+        Login()
+        Dim b As New Books
+        ' A month of its own: two bills, one paid in part by cheque, an expense and a cash deposit to the bank, and a sale
+        ' for cash, each entered through the procedure its screen calls.
+        Dim m As New Date(2200 + CInt(DateTime.Now.Ticks Mod 700), 3, 1)
+        Dim ap As Integer = b.Item("Accounts Payable"), exp As Integer = b.Item("Office Expenses"), chk As Integer = b.Item("Checking Account"), cash As Integer = b.Item("Cash")
+        Dim bill1 As Integer = CInt(Scalar("CALL addbill(1000, @p0, 1, 'B1', @p1, @p2, '', @p1, @p3, @p4, 'Expense', '', @p5, @p6, '', '', 0, 0, 1, 0, @p7, 1)", b.VendorId, m, b.ChargeId, b.Account("Office Expenses"), exp, b.Account("Accounts Payable"), ap, b.Cur))
+        Scalar("CALL addbill(500, @p0, 1, 'B2', @p1, @p2, '', @p1, @p3, @p4, 'Expense', '', @p5, @p6, '', '', 0, 0, 1, 0, @p7, 1)", b.VendorId, m.AddDays(1), b.ChargeId, b.Account("Office Expenses"), exp, b.Account("Accounts Payable"), ap, b.Cur)
+        Scalar("CALL addbillpayment(300, @p0, '7001', 1, @p1, @p2, @p3, @p4, '', '', @p5, 1)", bill1, b.BankId, m.AddDays(5), b.Account("Current Assets"), chk, b.Cur)
+        Scalar("CALL addexpensetransaction(@p0, 120, 1, @p1, 0, '7002', @p2, @p3, '', '', @p4, @p5, '', '', @p6, '', '', 0, 0, 0, 0, 'TONER', @p7)", b.ChargeId, m.AddDays(6), b.Account("Office Expenses"), exp, b.Account("Current Assets"), chk, b.BankId, b.Cur)
+        Scalar("CALL editbankbalance1(@p0, 0, 2000, 1, @p1, 'Debit Bank', '', 'CASH DEPOSIT', @p2, @p3, @p2, @p4, '', '', 0, 1, 0, @p5)", b.BankId, m.AddDays(2), b.Account("Current Assets"), chk, cash, b.Cur)
+        Scalar("CALL Addtransaction(800, @p0, 'CASH SALE', @p1, @p2, '', '', @p3, @p4, '', '', 1, @p5, 1)", m.AddDays(3), b.Account("Current Assets"), cash, b.Account("Sales"), b.Item("Sales"), b.Cur)
+        Dim upto As Date = m.AddMonths(1).AddDays(-1)
+
+        Dim tb As DataTable = Report(New FreightUI.UITrialBalance, "DsReports", m, upto).Tables("dtTrialBalance")
+        Assert.Equal({4720D, 4720D}, {Total(tb, "Dr"), Total(tb, "Cr")})
+        Dim bs As DataSet = Report(New FreightUI.UIBalanceSheetNew, "DsSolutionReport", m, upto)
+        Assert.Equal({380D, -1200D, 820D}, {Total(bs.Tables("dtBalanceSheetAssets"), "NetBalance"), Total(bs.Tables("dtBalanceSheetLiability"), "NetBalance"), Total(bs.Tables("dtBalanceSheetProfit"), "NetBalance")})
+        Dim inc As DataSet = Report(New FreightUI.UITotalIncomeStatement, "DsReports", m, upto)
+        Assert.Equal({-800D, 1620D}, {Total(inc.Tables("dtBalanceSheetAssets"), "NetBalance"), Total(inc.Tables("dtBalanceSheetLiability"), "NetBalance")})
+        Dim pl As DataTable = Report(New FreightUI.UIProfitAndLossByPeriod, "DsReports", m, upto).Tables("dtProfitAndLossByMonthAccrual")
+        Assert.Equal({800D, 1620D}, {Total(pl, "IncAmountPaid"), Total(pl, "ExpAmountPaid")})
+        Dim bank As DataTable = Report(New FreightUI.UIBankTransactions, "dsReports", m, upto, Sub(f) PickItem(f, "cboBank", b.Bank)).Tables("dtBankTransactions")
+        Assert.Equal({2000D, 420D, 1580D}, {Total(bank, "Dr"), Total(bank, "Cr"), CDec(bank.Rows(bank.Rows.Count - 1)("Balance"))})
+        Dim cf As DataTable = Report(New FreightUI.UICashFlowStatement, "DsReports", m, upto).Tables("dtBankTransactions")
+        Assert.Equal(Total(cf, "Dr") - Total(cf, "Cr"), 380D)
+        Dim vendor As DataTable = Report(New FreightUI.UIVendorStatement, "dsInvoice", m, upto, Sub(f)
+                                                                                                     PickItem(f, "cboClients", b.Vendor)
+                                                                                                     Raise(Ctl(Of ComboBox)(f, "cboClients"), "OnSelectionChangeCommitted")
+                                                                                                 End Sub).Tables("dtCustomerStatement1")
+        Assert.Equal({1500D, 300D, 1200D}, {Total(vendor, "Cr"), Total(vendor, "Dr"), CDec(vendor.Rows(vendor.Rows.Count - 1)("Balance"))})
+        Using f As New FreightUI.UIGeneralLedger
+            Report(f, "", m, upto, Sub(g) Ctl(Of RadioButton)(g, "rbGeneralLedger").Checked = True)
+            Dim lines = Ctl(Of ListView)(f, "lvLedger").Items.Cast(Of ListViewItem)
+            Assert.Equal(12, lines.Count)
+            Assert.Equal(4720D, lines.Sum(Function(i) Val(i.SubItems(4).Text)))
+        End Using
     End Sub
 
 End Class
