@@ -417,6 +417,12 @@ Public Class BooksTests
                                                                                                      Raise(Ctl(Of ComboBox)(f, "cboClients"), "OnSelectionChangeCommitted")
                                                                                                  End Sub).Tables("dtCustomerStatement1")
         Assert.Equal({1500D, 300D, 1200D}, {Total(vendor, "Cr"), Total(vendor, "Dr"), CDec(vendor.Rows(vendor.Rows.Count - 1)("Balance"))})
+        Dim ac As DataSet = Report(New FreightUI.UIAccountTransactions, "dsReports", m, upto, Sub(f) PickItem(f, "cboAccount", Function(o) CType(o, accountItem).AccountItemId = ap))
+        Assert.Equal({300D, 1500D}, {Total(ac.Tables("dtBankTransactions"), "Dr"), Total(ac.Tables("dtBankTransactions"), "Cr")})
+        Using f As New FreightUI.UIVendorAgeReport
+            Quietly(Sub() f.Show())
+            Assert.Equal(1200D, Total(DataOf(f, "dsReports").Tables("dtVendorAge"), "total", Function(r) CStr(r("VendorName")) = b.Vendor))
+        End Using
         Using f As New FreightUI.UIGeneralLedger
             Report(f, "", m, upto, Sub(g) Ctl(Of RadioButton)(g, "rbGeneralLedger").Checked = True)
             Dim lines = Ctl(Of ListView)(f, "lvLedger").Items.Cast(Of ListViewItem)

@@ -55,8 +55,11 @@ Partial Public Class loadsticombos
         fillCombo(cbo, New country().selectcountry(), "countryname", "countryid")
     End Sub
 
+    ''' <summary>
+    ''' Every account item with its account; the screens read the items back as accountItem.
+    ''' </summary>
     Public Sub loadAllAccounts(ByVal cbo As StiComboBox)
-        fillCombo(cbo, New account().selectaccounts(), "AccountNameCombo", "accountid")
+        fillCombo(cbo, New account().selectItemaccounts(), "AccountCombo", "accountid")
     End Sub
 
     Public Sub loadActiveAccountPeriod(ByVal cbo As StiComboBox)
