@@ -431,4 +431,33 @@ Public Class BooksTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub Accounts_SavesAnAccountWhoseItemsABankIsKeptUnder()
+        Login()
+        Dim sym As String = Unique("A"), cur As Integer = TestData.Currency(sym), bank As String = Unique("GCB ")
+        Using f As New FreightUI.UIAccountSetup
+            Quietly(Sub() f.Show())
+            Ctl(Of Control)(f, "txtAccountName").Text = "Current Assets"
+            PickItem(f, "cboAccountType", "Assets")
+            PickItem(f, "cboCategory", "Current Assets")
+            PickItem(f, "cboCurrency", sym)
+            Quietly(Sub() Click(f, "btnSave"))
+            Assert.Equal("Save Successful", Ctl(Of Label)(f, "lblSaveResults").Text)
+            Assert.Contains(Ctl(Of ListView)(f, "lvResults").Items.Cast(Of ListViewItem), Function(i) i.Text = "Current Assets")
+        End Using
+        Using f As New FreightUI.AddBank
+            Quietly(Sub() f.Show())
+            Click(f, "btnAdd")
+            Ctl(Of Control)(f, "txtname").Text = bank
+            Ctl(Of Control)(f, "txtAccountNo").Text = "1020304050"
+            PickItem(f, "cboCurrency", sym)
+            Assert.Equal({"Assets : Current Assets : Checking Account"}, Ctl(Of ComboBox)(f, "cboAccount").Items.Cast(Of accountItem).Select(Function(i) i.AccountCombo))
+            Assert.Equal({"Value Required: Please select the ledger account"}, Answering(Sub() Click(f, "btnAdd")))
+            PickItem(f, "cboAccount", "Assets : Current Assets : Checking Account")
+            Quietly(Sub() Click(f, "btnAdd"))
+            Assert.Equal("Save Successful", Ctl(Of Label)(f, "lblSaveResults").Text)
+        End Using
+        Assert.Equal(cur, CInt(Scalar("SELECT b.CurrencyID FROM banks b JOIN accountitems ai ON ai.accountItemId = b.AccountItemID WHERE b.bankname = @p0 AND ai.accountItemName = 'Checking Account'", bank)))
+    End Sub
+
 End Class
