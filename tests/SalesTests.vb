@@ -55,10 +55,12 @@ Public Class SalesTests
         Return TestData.Insert("INSERT INTO norrarix (oceanmasterid, clientid, HouseBillOfLading) VALUES (@p0, @p1, @p2)", m, cl, hbl)
     End Function
 
-    ' An invoice of the house for the amount, as New Invoice saves it; gives its id.
-    Private Shared Function Invoice(hse As Integer, cur As Integer, amount As Decimal) As Integer
-        Dim id As Integer = TestData.Insert("INSERT INTO clientinvoices (houseid, clientid, freightcurrencyid, invoiceamount, InvoiceType) SELECT norrarixid, clientid, @p1, @p2, 'INVOICE' FROM norrarix WHERE norrarixid = @p0", hse, cur, amount)
-        TestData.Insert("UPDATE clientinvoices SET invoicenumber = CONCAT('INV', LPAD(@p0, 6, '0')) WHERE clientinvoiceid = @p0", id)
+    ' An invoice of the house for the amount with one line of the books' charge, saved and posted as New Invoice
+    ' saves it; gives its id.
+    Private Shared Function Invoice(hse As Integer, b As Books, amount As Decimal) As Integer
+        Dim id As Integer = TestData.Insert("INSERT INTO clientinvoices (houseid, clientid, freightcurrencyid, invoiceamount, InvoiceType, DrAccountID, DrAccountItemID) SELECT norrarixid, clientid, @p1, @p2, 'INVOICE', @p3, @p4 FROM norrarix WHERE norrarixid = @p0", hse, b.Cur, amount, b.Account("Accounts Receivable"), b.Item("Accounts Receivable"))
+        Scalar("UPDATE clientinvoices SET invoicenumber = CONCAT('INV', LPAD(@p0, 6, '0')) WHERE clientinvoiceid = @p0", id)
+        Scalar("CALL addclientinvoicedetail((SELECT chargeid FROM charges WHERE chargename = @p1), 'c', @p2, @p3, 0, 0, @p0, 0, '')", id, b.Charge, hse, amount)
         Return id
     End Function
 
@@ -69,7 +71,8 @@ Public Class SalesTests
 
         Public Sub New()
             For Each a In {({"Current Assets", "Assets", 1}), ({"Accounts Receivable", "Assets", 0}), ({"Clearing Income", "Income", 5}),
-                           ({"Customer Deposits", "Liability", 3}), ({"Discount Allowed", "Expense", 6}), ({"Other Income", "Income", 5})}
+                           ({"Customer Deposits", "Liability", 3}), ({"Discount Allowed", "Expense", 6}), ({"Other Income", "Income", 5}),
+                           ({"Container Deposits", "Assets", 0})}
                 Scalar("CALL addaccount(@p0, @p1, '', @p2, 0, @p3, '', '')", a(2), a(1), a(0), Cur)
             Next
             TestData.Insert("INSERT INTO banks (bankname, AccountID, AccountItemID, CurrencyID) VALUES (@p0, @p1, @p2, @p3)", "BANK " & Sym, Account("Current Assets"), Item("Checking Account"), Cur)
@@ -216,9 +219,9 @@ Public Class SalesTests
         TestDatabase.Use()
         Dim t As String = Tag()
         Dim hse As Integer = House("DEBTOR" & t, "NBL" & t)
-        Dim cur As Integer = TestData.Currency("D" & t)
-        Invoice(hse, cur, 300D)
-        Invoice(hse, cur, 200D)
+        Dim b As New Books
+        Invoice(hse, b, 300D)
+        Invoice(hse, b, 200D)
         Using f As New FreightUI.UINewDebitNote
             Answering(Sub() f.Show())
             Pick(f, "cboClient", "DEBTOR" & t)
@@ -239,6 +242,183 @@ Public Class SalesTests
             note.Selected = True
             Raise(f, "lvDebitNotes_Click")
             Assert.Equal(2, CType(Member(f, "dsInvoiceDetail"), FreightUI.dsInvoiceDetail).dtClientDebitNote.Rows.Count)
+        End Using
+    End Sub
+
+    ' Receives an amount against the invoice on Receive Payments as a user does: the client ticked, the invoice
+    ' clicked, paid into cash from the receivable.
+    Private Shared Sub Receive(b As Books, client As String, invoice As Integer, amount As String)
+        Using f As New FreightUI.AcceptPaymentMulti
+            Answering(Sub() f.Show())
+            Settling()
+            Pick(f, "cboCurrency", b.Sym)
+            Row(f, "lvClients", 0, client).Checked = True
+            Settling()
+            Dim list As Object = Ctl(Of Control)(f, "lvInvoiceList")
+            list.SelectedObject = CType(list.Objects, IEnumerable).Cast(Of clientinvoice).Single(Function(i) i.clientinvoiceid = invoice)
+            Raise(f, "lvInvoiceList_Click")
+            Settling()
+            Pick(f, "cboCashTransfer", "Current Assets : Cash")
+            Pick(f, "cboCreditAccount", "Accounts Receivable")
+            Ctl(Of Control)(f, "txtAmountPaid").Text = amount
+            Answering(Sub() Click(f, "btnAdd"), yes:=True)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ReceivePayments_TakesAPartAndThenAFullPaymentAndTheBalancesFollow()
+        TestDatabase.Use()
+        Dim t As String = Tag()
+        Dim hse As Integer = House("PAYER" & t, "PBL" & t)
+        Dim b As New Books
+        Dim inv As Integer = Invoice(hse, b, 1000D)
+        Receive(b, "PAYER" & t, inv, "400")
+        Assert.Equal(400D, CDec(Scalar("SELECT totalamountpaid FROM clientinvoices WHERE clientinvoiceid = @p0", inv)))
+        Assert.Equal({600D, 400D}, {b.Net("Accounts Receivable"), b.Net("Cash")})
+        Receive(b, "PAYER" & t, inv, "600")
+        Assert.Equal({0D, 1000D}, {b.Net("Accounts Receivable"), b.Net("Cash")})
+        Assert.Equal(2L, CLng(Scalar("SELECT COUNT(*) FROM clientpayments WHERE invoiceid = @p0", inv)))
+        Using f As New FreightUI.UIPaymentList
+            Answering(Sub() f.Show())
+            Dim paid = CType(CType(Ctl(Of Control)(f, "lvInvoiceList"), Object).Objects, IEnumerable).Cast(Of clientpaymentmade).Where(Function(p) p.invoice.clientinvoiceid = inv)
+            Assert.Equal({400D, 600D}, paid.Select(Function(p) p.amountpaid).OrderBy(Function(a) a))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ClientDeposit_IsTakenOnABLListedAndPartlyRefunded()
+        TestDatabase.Use()
+        Dim t As String = Tag()
+        House("DEPOSITOR" & t, "CBL" & t)
+        Dim b As New Books
+        Using f As New FreightUI.AcceptPaymentMulti
+            Ctl(Of CheckBox)(f, "chkboxDeposit").Checked = True
+            Answering(Sub() f.Show())
+            Settling()
+            Pick(f, "cboCurrency", b.Sym)
+            Ctl(Of Control)(f, "txtHouseBL").Text = "CBL" & t
+            Pick(f, "cboCashTransfer", "Current Assets : Cash")
+            Pick(f, "cboDepositAccount", "Customer Deposits")
+            Ctl(Of Control)(f, "txtAmountPaid").Text = "500"
+            Answering(Sub() Click(f, "btnAdd"), yes:=True)
+        End Using
+        Using f As New FreightUI.UIDepositList
+            Answering(Sub() f.Show())
+            Assert.Equal("500", Row(f, "lvPaymentList", 4, "CBL" & t).SubItems(6).Text.Replace(".00", ""))
+        End Using
+        Assert.Equal({500D, -500D}, {b.Net("Cash"), b.Net("Customer Deposits")})
+        Using f As New FreightUI.ClientRefunds
+            Answering(Sub() f.Show())
+            Pick(f, "cboCurrency", b.Sym)
+            Row(f, "lvCredits", 1, "CBL" & t).Selected = True
+            Raise(f, "lvCredits_Click")
+            Pick(f, "cboCashTransfer", "Current Assets : Cash")
+            Ctl(Of Control)(f, "txtAmountPaid").Text = "200"
+            Answering(Sub() Click(f, "btnAdd"), yes:=True)
+            Assert.Equal(300D, CDec(Row(f, "lvCredits", 1, "CBL" & t).SubItems(3).Text))
+        End Using
+        Assert.Equal({300D, -300D}, {b.Net("Cash"), b.Net("Customer Deposits")})
+    End Sub
+
+    ' Clicks the row of an ObjectListView that holds the object matching pick.
+    Private Shared Sub ClickRow(f As Form, list As String, handler As String, pick As Func(Of Object, Boolean))
+        Dim lv As Object = Ctl(Of Control)(f, list)
+        lv.SelectedObject = CType(lv.Objects, IEnumerable).Cast(Of Object)().First(pick)
+        Raise(f, handler)
+        Settling()
+    End Sub
+
+    <Fact>
+    Public Sub Discount_LowersTheInvoiceDueAndPostsToTheDiscountAccount()
+        TestDatabase.Use()
+        Dim t As String = Tag()
+        Dim b As New Books
+        Dim inv As Integer = Invoice(House("DISCOUNTED" & t, "DSBL" & t), b, 1000D)
+        Using f As New FreightUI.UIClientDiscounts
+            Answering(Sub() f.Show())
+            Pick(f, "cboCurrency", b.Sym)
+            Pick(f, "cboClient", "DISCOUNTED" & t)
+            ClickRow(f, "lvInvoiceDetails", "lvInvoiceDetails_Click", Function(o) CType(o, clientinvoice).clientinvoiceid = inv)
+            Pick(f, "cboDiscountAccount", "Discount Allowed")
+            Pick(f, "cboAccountsReceivable", "Accounts Receivable")
+            Ctl(Of Control)(f, "txtAmountPaid").Text = "1500"
+            Assert.Equal({"Check Amount: Discount cannot be greater than amount due"}, Answering(Sub() Click(f, "btnAdd")))
+            Ctl(Of Control)(f, "txtAmountPaid").Text = "100"
+            Assert.Empty(Answering(Sub() Click(f, "btnAdd")))
+            Dim open = CType(CType(Ctl(Of Control)(f, "lvInvoiceDetails"), Object).Objects, IEnumerable).Cast(Of clientinvoice)
+            Assert.Equal(900D, open.Single(Function(i) i.clientinvoiceid = inv).amoundue)
+        End Using
+        Assert.Equal({900D, 100D}, {b.Net("Accounts Receivable"), b.Net("Discount Allowed")})
+    End Sub
+
+    <Fact>
+    Public Sub OtherIncome_IsSavedListedAndPostedToIncome()
+        TestDatabase.Use()
+        Dim t As String = Tag()
+        House("TENANT" & t, "OBL" & t)
+        Dim b As New Books
+        Using f As New FreightUI.UIOtherIncome
+            Answering(Sub() f.Show())
+            Assert.Equal({"FreightUI: Please select the client"}, Answering(Sub() Click(f, "btnSave")))
+            Pick(f, "cboClient", "TENANT" & t)
+            Pick(f, "cboIncomeType", "RENT")
+            Ctl(Of Control)(f, "txtAmount").Text = "250"
+            Pick(f, "cboPaymentMode", "Cash")
+            Dim accounts As ComboBox = Ctl(Of ComboBox)(f, "cboAccount")
+            accounts.SelectedItem = accounts.Items.Cast(Of accountItem).First(Function(a) a.AccountItemId = b.Item("Cash"))
+            Ctl(Of Control)(f, "txtDescription").Text = "Shed " & t
+            Assert.Empty(Answering(Sub() Click(f, "btnSave")))
+            Assert.Equal("Save Successful", Ctl(Of Label)(f, "lblSaveResults").Text)
+            Assert.Equal("250.00", Row(f, "lvResults", 6, "SHED " & t).SubItems(3).Text)
+        End Using
+        Assert.Equal({250D, -250D}, {b.Net("Cash"), b.Net("Other Income")})
+    End Sub
+
+    <Fact>
+    Public Sub ContainerDeposit_IsPaidByChequeOnAHouseBLAndListedToBeRefunded()
+        TestDatabase.Use()
+        Dim t As String = Tag()
+        House("CONSIGNEE" & t, "KBL" & t)
+        Dim b As New Books
+        TestData.Insert("INSERT INTO shippinglines (shippinglinename) VALUES (@p0)", "LINE" & t)
+        Using f As New FreightUI.UICompanyDeposit
+            Answering(Sub() f.Show())
+            Pick(f, "cboCurrency", b.Sym)
+            Ctl(Of RadioButton)(f, "rbShippingLine").Checked = True
+            Ctl(Of Control)(f, "txtBillofLading").Text = "KBL" & t
+            Assert.Equal("FOUND IN DATABASE", Ctl(Of Label)(f, "lblFound").Text)
+            Pick(f, "cboVendor", "LINE" & t)
+            Pick(f, "cboCashTransfer", "Current Assets : Checking Account")
+            Pick(f, "cboDrDeposit", "Container Deposits")
+            Ctl(Of Control)(f, "txtChequeNo").Text = "7001"
+            Ctl(Of Control)(f, "txtAmountPaid").Text = "2000"
+            Answering(Sub() Click(f, "btnAdd"), yes:=True)
+        End Using
+        Assert.Equal({2000D, -2000D}, {b.Net("Container Deposits"), b.Net("Checking Account")})
+        Using f As New FreightUI.UICompanyRefundsRecord
+            Answering(Sub() f.Show())
+            Dim dep As ListViewItem = Row(f, "lvDeposits", 0, "KBL" & t)
+            Assert.Equal({"LINE" & t, "CONSIGNEE" & t, "2000"}, {dep.SubItems(1).Text, dep.SubItems(2).Text, dep.SubItems(5).Text.Replace(".00", "")})
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub DemurrageInfo_ListsAnOverdueBLAndKeepsItsDemurrage()
+        TestDatabase.Use()
+        Dim t As String = Tag()
+        Dim hse As Integer = House("DELAYED" & t, "XBL" & t)
+        Scalar("UPDATE oceanmasters m JOIN norrarix n ON n.oceanmasterid = m.oceanmasterid SET m.ETA = DATE_SUB(CURDATE(), INTERVAL 20 DAY) WHERE n.norrarixid = @p0", hse)
+        Using f As New FreightUI.UIDemmurage
+            Answering(Sub() f.Show())
+            ClickRow(f, "lvExaminationPending", "lvExaminationPending_Click", Function(o) CType(o, package).norrarix.norrarixid = hse)
+            Ctl(Of Control)(f, "cboDelayReason").Text = "LATE DOCUMENTS"
+            Ctl(Of Control)(f, "txtDemurrageCost").Text = "500"
+            Ctl(Of Control)(f, "txtAmountPaidByCompany").Text = "0"
+            Ctl(Of Control)(f, "txtAmountPaidByConsignee").Text = "500"
+            Assert.Empty(Answering(Sub() Click(f, "btnAdd")))
+            Assert.Equal("Save Successful", Ctl(Of Label)(f, "lblSaveResults").Text)
+            Dim info = CType(CType(Ctl(Of Control)(f, "lvDemurrageDetails"), Object).Objects, IEnumerable).Cast(Of demurrageinfo).Single()
+            Assert.Equal({500D, 500D}, {info.AmountPaid, info.AmountPaidByConsignee})
         End Using
     End Sub
 End Class
