@@ -130,6 +130,7 @@ Public Class BooksTests
             Ctl(Of Control)(f, "txtAmount").Text = amount
             Quietly(Sub() Click(f, "btnAdd"))
             Assert.Equal("Save Successful", Ctl(Of Label)(f, "lblSaveResults").Text)
+            Assert.Equal(Rows(Of bill)(f, "lvBills").Count, Ctl(Of ListView)(f, "lvBills").Items.Count)
             Return Rows(Of bill)(f, "lvBills")
         End Using
     End Function

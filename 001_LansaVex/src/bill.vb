@@ -186,7 +186,8 @@ Imports System.Globalization
                     Dim arybill As New ArrayList
                     While dr.Read
                         ' Only the vendor name is known from the row, so the vendor id is 0. User
-                        ' and account are left as Nothing.
+                        ' and account are left as Nothing; the currency and payable item are read,
+                        ' as the bill list shows them.
                         objbill = New bill(CInt(dr.Item("billid")), CDec(dr.Item("billamount")), CDec(dr.Item("billtotalpaid")),
                                            CDec(dr.Item("billbalance")),
                                            New shippingagent(0, CStr(dr.Item("VendorName")), "", "", "", "", "", "", ""),
@@ -194,7 +195,10 @@ Imports System.Globalization
                                                       CStr(dr.Item("chargename")), CStr(dr.Item("chargeType"))), Nothing,
                                            CStr(dr.Item("billinvoicenumber")),
                                            CDate(dr.Item("billdate")), CStr(dr.Item("billDescription")), CDate(dr.Item("billPayBydate")),
-                                           CDec(dr.Item("billTaxPaid")), Nothing, CInt(dr.Item("BillQty")), CDec(dr.Item("BillCostPrice")))
+                                           CDec(dr.Item("billTaxPaid")), Nothing, CInt(dr.Item("BillQty")), CDec(dr.Item("BillCostPrice")),
+                                           New freightcurrency(CInt(dr.Item("CurrencyId")), CStr(dr.Item("CurrencyName")), CDec(dr.Item("ExchangeRate")), CStr(dr.Item("CurrencySymbol"))),
+                                           New accountItem(CInt(dr.Item("BillAccountItemId")), CStr(dr.Item("accountItemName")), CStr(dr.Item("AccountType")), 0,
+                                                           New account(CInt(dr.Item("BillAccountId")), CStr(dr.Item("AccountName")), CStr(dr.Item("AccountType")), 0, Nothing, Nothing, "", "", 0, 0, Date.MinValue, "", "", ""), ""))
 
                         arybill.Add(objbill)
                     End While
@@ -929,7 +933,10 @@ Imports System.Globalization
                     Dim billedit As bill
                     Dim aryEditbill As New ArrayList
                     While rs.Read
-                        billedit = New bill(CInt(rs.Item("billid")), CDec(rs.Item("billamount")), CDec(rs.Item("billtotalpaid")), CDec(rs.Item("billbalance")), New shippingagent(0, CStr(rs.Item("ShippingAgentname")), "", "", "", "", "", "", ""), New charge(CInt(rs.Item("chargeid")), CStr(rs.Item("chargename"))), Nothing, CStr(rs.Item("billinvoicenumber")), CDate(rs.Item("billdate")))
+                        billedit = New bill(CInt(rs.Item("billid")), CDec(rs.Item("billamount")), CDec(rs.Item("billtotalpaid")), CDec(rs.Item("billbalance")), New shippingagent(0, CStr(rs.Item("ShippingAgentname")), "", "", "", "", "", "", ""), New charge(CInt(rs.Item("chargeid")), CStr(rs.Item("chargename"))), Nothing, CStr(rs.Item("billinvoicenumber")), CDate(rs.Item("billdate")),
+                                            pCurrency:=New freightcurrency(CInt(rs.Item("CurrencyId")), CStr(rs.Item("CurrencyName")), CDec(rs.Item("ExchangeRate")), CStr(rs.Item("CurrencySymbol"))),
+                                            pBillAccountItem:=New accountItem(CInt(rs.Item("BillAccountItemId")), CStr(rs.Item("accountItemName")), CStr(rs.Item("AccountType")), 0,
+                                                                              New account(CInt(rs.Item("BillAccountId")), CStr(rs.Item("AccountName")), CStr(rs.Item("AccountType")), 0, Nothing, Nothing, "", "", 0, 0, Date.MinValue, "", "", ""), ""))
                         aryEditbill.Add(billedit)
                     End While
                     rs.Close()
