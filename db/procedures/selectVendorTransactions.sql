@@ -18,6 +18,6 @@ BEGIN
         LEFT JOIN freightcurrencies fc ON fc.freightcurrencyid = b.CurrencyId
       WHERE b.vendorid = pVendorID AND DATE(p.DatePaid) <= pdateto) s) m
   WHERE m.DatePaid >= pdatefrom
-  ORDER BY m.DatePaid;
+  ORDER BY m.DatePaid, m.ord, m.id;
 END //
 DELIMITER ;
