@@ -12,13 +12,12 @@ BEGIN
     CrAccountItemID = IFNULL(pCrAccountItemID, 0), CrAccountName = IFNULL(pCrAccountName, ''), CrAccountType = IFNULL(pCrAccountType, ''),
     bankID = IFNULL(pBankID, 0), BillOfLading = IFNULL(pBL, ''), QtyCharge = IFNULL(pQtyCharge, 0), ExchRate = IFNULL(pExchRate, 1), CurrencyID = IFNULL(pCurID, 0)
   WHERE masterexpenseid = pinvoiceid;
-  -- the expense is posted once: a later save of the same expense replaces its posting
-  DELETE FROM transactions WHERE transactionNumber = CONCAT('ME-', pinvoiceid);
-  INSERT INTO transactions (transactionNumber, transAmount, transDate, transDescription, DrAccountID, DrAccountItemID, DrAccountName, DrAccountType,
-    CrAccountID, CrAccountItemID, CrAccountName, CrAccountType, receiptNumber, VourcherNo, bankID, CurrencyId, clientid, norrarixid, userid)
-  VALUES (CONCAT('ME-', pinvoiceid), IFNULL(pinvoiceamount, 0), IFNULL(pinvoicedate, NOW()), CONCAT('EXPENSE ', IFNULL(pinvoicenumber, ''), ' ', IFNULL(pBL, '')),
-    IFNULL(pDrAccountID, 0), IFNULL(pDrAccountItemID, 0), IFNULL(pDrAccountName, ''), IFNULL(pDrAccountType, ''),
-    IFNULL(pCrAccountID, 0), IFNULL(pCrAccountItemID, 0), IFNULL(pCrAccountName, ''), IFNULL(pCrAccountType, ''),
-    IFNULL(pinvoicenumber, ''), IFNULL(pchequenumber, ''), IFNULL(pBankID, 0), IFNULL(pCurID, 0), IFNULL(pcustomerid, 0), IFNULL(phseid, 0), IFNULL(puserid, 0));
+  -- The expense reaches the books as ME-<id> (rule in postTransaction): a later save of the same expense takes back its
+  -- entry and posts it again; the paying bank moves with it.
+  CALL unpostTransactions(CONCAT('ME-', pinvoiceid));
+  CALL postTransaction(CONCAT('ME-', pinvoiceid), IFNULL(pinvoiceamount, 0), IFNULL(pinvoicedate, NOW()), CONCAT('EXPENSE ', IFNULL(pinvoicenumber, ''), ' ', IFNULL(pBL, '')),
+    pDrAccountID, pDrAccountItemID, 0, pCrAccountID, pCrAccountItemID, IFNULL(pBankID, 0), pCurID, puserid, pchequenumber);
+  UPDATE transactions SET receiptNumber = IFNULL(pinvoicenumber, ''), clientid = IFNULL(pcustomerid, 0), norrarixid = IFNULL(phseid, 0)
+  WHERE EntryKey = CONCAT('ME-', pinvoiceid);
 END //
 DELIMITER ;
