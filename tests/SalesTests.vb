@@ -421,4 +421,38 @@ Public Class SalesTests
             Assert.Equal({500D, 500D}, {info.AmountPaid, info.AmountPaidByConsignee})
         End Using
     End Sub
+
+    ' The BLs an ObjectListView of the form lists, by house BL.
+    Private Shared Function HouseBLs(f As Form, list As String) As IEnumerable(Of String)
+        Return CType(CType(Ctl(Of Control)(f, list), Object).Objects, IEnumerable).Cast(Of package).Select(Function(p) p.norrarix.billoflading).ToList()
+    End Function
+
+    <Fact>
+    Public Sub BLBillingStatus_MovesADeliveredBLFromFilesReceivedToBilled()
+        TestDatabase.Use()
+        Dim t As String = Tag()
+        Dim hse As Integer = House("BILLED" & t, "BBL" & t)
+        Scalar("CALL rptInvoiceDeliveredStatus(@p0)", hse)
+        Using f As New FreightUI.UIShipmentReadyForBilling
+            Answering(Sub() f.Show())
+            Dim pages As Object = Ctl(Of Control)(f, "KryptonNavigator1")
+            pages.SelectedPage = CType(pages.Pages, IEnumerable).Cast(Of Control).Single(Function(p) p.Name = "krPageClearingJobs")
+            ClickRow(f, "lvClearingBilling", "lvClearingPending_Click", Function(o) CType(o, package).norrarix.norrarixid = hse)
+            Ctl(Of CheckBox)(f, "chkbxFilesReceived").Checked = True
+            Ctl(Of DateTimePicker)(f, "dtpFilesReceived").Value = Date.Today
+            Pick(f, "cboBillStatus", "FILE RECEIVED")
+            Assert.Empty(Answering(Sub() Click(f, "btnBillAdd")))
+            Assert.False(HouseBLs(f, "lvClearingBilling").Contains("BBL" & t), "still closed by operations")
+            pages.SelectedPage = CType(pages.Pages, IEnumerable).Cast(Of Control).Single(Function(p) p.Name = "krPageFilesReceived")
+            ClickRow(f, "lvClearingBillingFilesReceived", "lvClearingBillingFilesReceived_Click", Function(o) CType(o, package).norrarix.norrarixid = hse)
+            Pick(f, "cboFileReceivedStatus", "BILL COMPLETED")
+            Ctl(Of Control)(f, "txtBillNumber").Text = "INV" & t
+            Ctl(Of Control)(f, "txtTotalInvoiceAmount").Text = "1500"
+            Assert.Empty(Answering(Sub() Click(f, "btnBillAddFilesReceived")))
+            Assert.False(HouseBLs(f, "lvClearingBillingFilesReceived").Contains("BBL" & t), "still to be billed")
+            pages.SelectedPage = CType(pages.Pages, IEnumerable).Cast(Of Control).Single(Function(p) p.Name = "krPageBilled")
+            Assert.Contains("BBL" & t, HouseBLs(f, "lvClearingBillingBilled"))
+        End Using
+        Assert.Equal("INV" & t & " 1500.00", Scalar("SELECT CONCAT(BillNumber, ' ', BillAmount) FROM trackingblbill WHERE norrarixid = @p0", hse))
+    End Sub
 End Class

@@ -48,15 +48,45 @@ Partial Public Class package
     End Function
 
     Public Function selectItemsReadyForBillingFilesReceived() As ArrayList
-        Return selectClientPackagesCCVR("selectItemsReadyForBillingFilesReceived")
+        Return withBills(selectClientPackagesCCVR("selectItemsReadyForBillingFilesReceived"))
     End Function
 
     Public Function selectItemsReadyForBillingDispatched() As ArrayList
-        Return selectClientPackagesCCVR("selectItemsReadyForBillingDispatched")
+        Return withBills(selectClientPackagesCCVR("selectItemsReadyForBillingDispatched"))
     End Function
 
     Public Function selectItemsPaymentPending() As ArrayList
-        Return selectClientPackagesCCVR("selectItemsPaymentPending")
+        Return withBills(selectClientPackagesCCVR("selectItemsPaymentPending"))
+    End Function
+
+    ''' <summary>
+    ''' The billing lists show and edit each BL's bill stages (norrarix.Bil: file received, bill number and
+    ''' amount, amount due) and the dates its file was closed and the BL delivered (norrarix.rel), which the
+    ''' monitoring row does not carry: they are read per BL.
+    ''' </summary>
+    Private Function withBills(ByVal rows As ArrayList) As ArrayList
+        If rows Is Nothing Then Return Nothing
+        For Each p As package In rows
+            Dim bills As ArrayList = New trackingBLBill().selecttrackingblbill(p.norrarix.norrarixid)
+            If bills IsNot Nothing AndAlso bills.Count > 0 Then p.norrarix.Bil = CType(bills(0), trackingBLBill)
+            Dim cmd As New MySqlCommand
+            Try
+                If connect() Then
+                    cmd.Connection = _cn
+                    cmd.CommandType = CommandType.StoredProcedure
+                    cmd.CommandText = "selectBLReleaseDates"
+                    cmd.Parameters.AddWithValue("pNorrarixID", p.norrarix.norrarixid)
+                    Dim rd As MySqlDataReader = cmd.ExecuteReader()
+                    If rd.Read() Then p.norrarix.rel = New trackingrelease(p.norrarix) With {.dateClosed = CDate(rd("DateClosed")), .datedelivered = CDate(rd("datedelivered"))}
+                    rd.Close()
+                End If
+            Catch ex As Exception
+            Finally
+                cmd.Connection.Close()
+                cmd.Dispose()
+            End Try
+        Next
+        Return rows
     End Function
 
     Public Function selectPendingFreightCharges() As ArrayList

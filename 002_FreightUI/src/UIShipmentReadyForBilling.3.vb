@@ -280,7 +280,7 @@ Partial Public Class UIShipmentReadyForBilling
     End Sub
 
     Private Sub txtTotalInvoiceAmount_TextChanged(sender As Object, e As EventArgs) Handles txtTotalInvoiceAmount.TextChanged
-        If txtTotalInvoiceAmount.TextLength > 1 And CType(txtTotalInvoiceAmount.Text, Decimal) > 0 Then
+        If txtTotalInvoiceAmount.TextLength > 1 AndAlso CType(txtTotalInvoiceAmount.Text, Decimal) > 0 Then
             cboFileReceivedStatus.Text = "BILL COMPLETED"
         End If
     End Sub
