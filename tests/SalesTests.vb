@@ -454,5 +454,15 @@ Public Class SalesTests
             Assert.Contains("BBL" & t, HouseBLs(f, "lvClearingBillingBilled"))
         End Using
         Assert.Equal("INV" & t & " 1500.00", Scalar("SELECT CONCAT(BillNumber, ' ', BillAmount) FROM trackingblbill WHERE norrarixid = @p0", hse))
+        Using f As New FreightUI.UIBillInvoiceTracking
+            Answering(Sub() f.Show())
+            Pick(f, "cboBillStatus", "COMPLETED")
+            Ctl(Of DateTimePicker)(f, "dtpfrom").Value = Date.Today
+            Ctl(Of DateTimePicker)(f, "dtpto").Value = Date.Today
+            Click(f, "btnRefresh")
+            Settling()
+            Dim tracked As DataTable = CType(Member(f, "dsTracking"), FreightUI.dsTracking).dtInvoiceTracking
+            Assert.Contains("INV" & t, tracked.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("BillNumber"))))
+        End Using
     End Sub
 End Class
