@@ -1,16 +1,23 @@
 ' The books: currencies, the chart, bills and their payment, expenses, cheques, petty cash, banking, assets, the
 ' ledger and the financial reports, driven through their screens; each rule test keeps to its own currency and
 ' period so that the totals it reads are its own.
+Imports MySql.Data.MySqlClient
 Public Class BooksTests
 
     Private Shared Function Unique(prefix As String) As String
-        Return prefix & (DateTime.Now.Ticks \ 10000) Mod 10000000
+        Return prefix & ((DateTime.Now.Ticks \ 10000) Mod 10000000).ToString("D7")
     End Function
 
     Private Shared Sub PickItem(f As Form, combo As String, text As String)
         Dim c As ComboBox = Ctl(Of ComboBox)(f, combo)
         c.SelectedIndex = c.FindString(text)
         Assert.True(c.SelectedIndex >= 0, text & " is not offered in " & combo & ": " & String.Join(" | ", c.Items.Cast(Of Object).Select(Function(o) c.GetItemText(o))))
+    End Sub
+
+    ' Picks the item that pick tells (where the text alone is not enough: lists of every currency's accounts).
+    Private Shared Sub PickItem(f As Form, combo As String, pick As Func(Of Object, Boolean))
+        Dim c As ComboBox = Ctl(Of ComboBox)(f, combo)
+        c.SelectedIndex = c.Items.IndexOf(c.Items.Cast(Of Object).First(pick))
     End Sub
 
     Private Shared Sub Quietly(action As Action)
@@ -51,6 +58,314 @@ Public Class BooksTests
             Quietly(Sub() Click(f, "btnExit"))
             Assert.False(f.Visible)
         End Using
+    End Sub
+
+    ' The first column of the first row that sql gives, with @p0, @p1 ... as values.
+    Private Shared Function Scalar(sql As String, ParamArray values() As Object) As Object
+        Using c As New MySqlConnection("Server=127.0.0.1;Port=3306;Database=" & TestDatabase.Name & ";User Id=freight;Password=freight")
+            c.Open()
+            Using cmd As New MySqlCommand(sql, c)
+                For i As Integer = 0 To values.Length - 1
+                    cmd.Parameters.AddWithValue("@p" & i, values(i))
+                Next
+                Return cmd.ExecuteScalar()
+            End Using
+        End Using
+    End Function
+
+    ' A currency of its own, set as the default one, with a chart kept in it (made as the Accounts screen makes
+    ' accounts), a bank under its checking account, a vendor and an expense charge.
+    Private Class Books
+        Public Sym As String = Unique("K"), Cur As Integer = TestData.Currency(Sym)
+        Public Vendor As String = Unique("VENDOR "), VendorId As Integer = TestData.Insert("INSERT INTO shippingagents (shippingagentname) VALUES (@p0)", Vendor)
+        Public Bank As String = Unique("ECOBANK "), BankId As Integer, Bank2 As String = Unique("STANBIC "), Bank2Id As Integer
+        Public Charge As String = Unique("Rent "), ChargeId As Integer
+        Public Staff As String = Unique("MENSAH"), StaffId As Integer = TestData.Insert("INSERT INTO employees (employeename, employeelastname) VALUES ('KWAME', @p0)", Staff)
+
+        Public Sub New()
+            For Each a In {({"Current Assets", "Assets", 1}), ({"Accounts Payable", "Liability", 3}), ({"Office Expenses", "Expense", 6}),
+                           ({"Sales", "Income", 5}), ({"Capital", "Equity", 4}), ({"Motor Vehicles", "Assets", 2}), ({"Accumulated Depreciation", "Assets", 2}),
+                           ({"Depreciation Expense", "Expense", 6})}
+                Scalar("CALL addaccount(@p0, @p1, '', @p2, 0, @p3, '', '')", a(2), a(1), a(0), Cur)
+            Next
+            BankId = TestData.Insert("INSERT INTO banks (bankname, AccountID, AccountItemID, CurrencyID) VALUES (@p0, @p1, @p2, @p3)", Bank, Account("Current Assets"), Item("Checking Account"), Cur)
+            Bank2Id = TestData.Insert("INSERT INTO banks (bankname, AccountID, AccountItemID, CurrencyID) VALUES (@p0, @p1, @p2, @p3)", Bank2, Account("Current Assets"), Item("Checking Account"), Cur)
+            Scalar("CALL editcurrency(@p0, @p1)", Cur, Sym)
+            ChargeId = TestData.Insert("INSERT INTO charges (chargename, freightcurrencyid, accountID, accountItemID) VALUES (@p0, @p1, @p2, @p3)", Charge, Cur, Account("Office Expenses"), Item("Office Expenses"))
+        End Sub
+
+        Public Function Account(name As String) As Integer
+            Return CInt(Scalar("SELECT accountid FROM accounts WHERE accountName = @p0 AND CurrencyID = @p1", name, Cur))
+        End Function
+
+        Public Function Item(name As String) As Integer
+            Return CInt(Scalar("SELECT ai.accountItemId FROM accountitems ai JOIN accounts a ON a.accountid = ai.accountid WHERE ai.accountItemName = @p0 AND a.CurrencyID = @p1", name, Cur))
+        End Function
+
+        ' What the books hold for an account item of this chart: debits less credits, and the balance kept on it.
+        Public Function Net(itemName As String) As Decimal
+            Return CDec(Scalar("SELECT IFNULL(SUM(Dr - Cr), 0) FROM vwtransactionlines WHERE accountItemId = @p0", Item(itemName)))
+        End Function
+
+        Public Function Balance(itemName As String) As Decimal
+            Return CDec(Scalar("SELECT accountItemBalance FROM accountitems WHERE accountItemId = @p0", Item(itemName)))
+        End Function
+
+        Public Function BankBalance(Optional id As Integer = 0) As Decimal
+            Return CDec(Scalar("SELECT AccountBalance FROM banks WHERE bankid = @p0", If(id = 0, BankId, id)))
+        End Function
+    End Class
+
+    ' Enters a bill for the charge of books on AddBill as a user does, and gives the bills the screen lists.
+    Private Shared Function EnterBill(b As Books, invoice As String, amount As String) As List(Of bill)
+        Using f As New FreightUI.AddBill
+            Quietly(Sub() f.Show())
+            PickItem(f, "cboCurrency", b.Sym)
+            Click(f, "btnAdd")
+            PickItem(f, "cboAccountsPayable", "Liability : Accounts Payable")
+            PickItem(f, "cboVendor", b.Vendor)
+            Raise(Ctl(Of ComboBox)(f, "cboVendor"), "OnSelectionChangeCommitted")
+            PickItem(f, "cboChargeDescription", b.Charge)
+            Ctl(Of Control)(f, "txtInvoiceNumber").Text = invoice
+            Ctl(Of Control)(f, "txtAmount").Text = amount
+            Quietly(Sub() Click(f, "btnAdd"))
+            Assert.Equal("Save Successful", Ctl(Of Label)(f, "lblSaveResults").Text)
+            Return Rows(Of bill)(f, "lvBills")
+        End Using
+    End Function
+
+    <Fact>
+    Public Sub EnterBills_SavesTwoBillsListsThemAndPostsThemToThePayable()
+        Login()
+        Dim b As New Books
+        EnterBill(b, Unique("INV"), "1000")
+        Dim listed As List(Of bill) = EnterBill(b, Unique("INV"), "250.50")
+        Assert.Equal({1000D, 250.5D}, listed.Select(Function(x) x.Billamount))
+        Assert.Equal(1250.5D, b.Net("Office Expenses"))
+        Assert.Equal(-1250.5D, b.Net("Accounts Payable"))
+        Assert.Equal(-1250.5D, b.Balance("Accounts Payable"))
+    End Sub
+
+    ' Waits for what a screen does in the background (its Async handlers) to come to pass.
+    Private Shared Sub Until(condition As Func(Of Boolean))
+        Dim ends As DateTime = DateTime.Now.AddSeconds(10)
+        While Not condition() AndAlso DateTime.Now < ends
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        End While
+    End Sub
+
+    ' A part of the form that is no control (its report datasets, its tool strip buttons).
+    Private Shared Function Part(Of T)(f As Form, name As String) As T
+        Return CType(f.GetType().GetProperty(name, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public).GetValue(f), T)
+    End Function
+
+    Private Shared Function DataOf(f As Form, name As String) As DataSet
+        Return Part(Of DataSet)(f, name)
+    End Function
+
+    ' The objects an ObjectListView of the form shows.
+    Private Shared Function Rows(Of T)(f As Form, list As String) As List(Of T)
+        Dim lv As Object = Ctl(Of Control)(f, list)
+        Return CType(lv.Objects, IEnumerable).Cast(Of T)().ToList()
+    End Function
+
+    ' Clicks the row of an ObjectListView that holds the object matching pick.
+    Private Shared Sub ClickRow(f As Form, list As String, pick As Func(Of Object, Boolean))
+        Dim lv As Object = Ctl(Of Control)(f, list)
+        lv.SelectedObject = CType(lv.Objects, IEnumerable).Cast(Of Object)().First(pick)
+        Raise(CType(lv, Control), "OnClick")
+        Settling()
+    End Sub
+
+    <Fact>
+    Public Sub PayBills_PaysABillInPartByChequeFromTheBank()
+        Login()
+        Dim b As New Books
+        Dim invoice As String = Unique("INV")
+        EnterBill(b, invoice, "800")
+        Using f As New FreightUI.UIPayBills
+            Quietly(Sub() f.Show())
+            PickItem(f, "cboCurrency", b.Sym)
+            PickItem(f, "cboVendor", b.Vendor)
+            ClickRow(f, "lvBills", Function(o) CType(o, bill).BillInvoicenumber = invoice)
+            PickItem(f, "cboCashTransfer", "Assets : Current Assets : Checking Account")
+            PickItem(f, "cboCashBank", b.Bank)
+            Ctl(Of Control)(f, "txtChequeNumber").Text = "100234"
+            Ctl(Of Control)(f, "txtAmountPaid").Text = "300"
+            Quietly(Sub() Click(f, "btnAdd"))
+            Dim left As bill = Rows(Of bill)(f, "lvBills").Single()
+            Assert.Equal({300D, 500D}, {left.BillTotalPaid, left.billbalance})
+        End Using
+        Assert.Equal(-300D, b.BankBalance())
+        Assert.Equal(-300D, b.Net("Checking Account"))
+        Assert.Equal(-500D, b.Net("Accounts Payable"))
+    End Sub
+
+    <Fact>
+    Public Sub Expenses_RecordsAnExpensePaidFromTheBankAndListsIt()
+        Login()
+        Dim b As New Books
+        Using f As New FreightUI.UICompanyExpenses
+            Quietly(Sub() f.Show())
+            Click(f, "btnAdd")
+            PickItem(f, "cboExpDescription", b.Charge)
+            PickItem(f, "cboRecipient", b.Staff)
+            Ctl(Of Control)(f, "txtAmount").Text = "120"
+            PickItem(f, "cboCashTransfer", "Assets : Current Assets : Checking Account")
+            Ctl(Of Control)(f, "txtChequeNo").Text = "200111"
+            Quietly(Sub() Click(f, "btnAdd"))
+            Assert.Equal("Save Successful", Ctl(Of Label)(f, "lblSaveResults").Text)
+            Assert.Contains(Ctl(Of ListView)(f, "lvResults1").Items.Cast(Of ListViewItem), Function(i) i.Text.StartsWith(b.Charge.ToUpper) AndAlso CDec(i.SubItems(1).Text) = 120D)
+            Quietly(Sub() Click(f, "btnExit"))
+        End Using
+        Assert.Equal(-120D, b.BankBalance())
+        Assert.Equal(120D, b.Net("Office Expenses"))
+    End Sub
+
+    <Fact>
+    Public Sub ChequePayments_PaysAnExpenseByChequeShownInOutGoingCheques()
+        Login()
+        Dim b As New Books
+        Dim cheque As String = Unique("3")
+        Using f As New FreightUI.UIExpenseChequePayments
+            Quietly(Sub() f.Show())
+            Click(f, "btnAdd")
+            PickItem(f, "cboExpDescription", b.Charge)
+            PickItem(f, "cboRecipient", b.Staff)
+            Ctl(Of Control)(f, "txtAmount").Text = "75"
+            PickItem(f, "cboCashTransfer", "Assets : Current Assets : Checking Account")
+            Ctl(Of Control)(f, "txtChequeNo").Text = cheque
+            Assert.Equal({"Confirm Amount: Is the Amount, Cheque No and Bank correct?"}, Answering(Sub() Click(f, "btnAdd"), yes:=True))
+            Assert.Contains(Rows(Of companyexpenses)(f, "lvAccountsCur"), Function(x) x.expenseamount = 75D AndAlso x.cheque.Number = cheque)
+        End Using
+        Assert.Equal(-75D, b.BankBalance())
+        Using f As New FreightUI.UIOutGoingCheques
+            Quietly(Sub() f.Show())
+            Quietly(Sub() Click(f, "btnRefresh"))
+            Until(Function() Rows(Of chequenumber)(f, "lvCheques").Any(Function(c) c.Number = cheque))
+            Assert.Contains(Rows(Of chequenumber)(f, "lvCheques"), Function(c) c.Number = cheque)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub PettyCash_TopsUpPettyCashPaysOutOfItAndShowsItInThePettyCashBook()
+        Login()
+        Dim b As New Books
+        Using f As New FreightUI.frmotherexpenses
+            Quietly(Sub() f.Show())
+            Click(f, "btnAdd")
+            Ctl(Of Control)(f, "txtAmount").Text = "500"
+            Assert.Equal({"Confirm Amount: Is the amount correct?"}, Answering(Sub() PickItem(f, "cboCashTransfer", "Equity : Capital : Capital"), yes:=True))
+            PickItem(f, "cboPettyCashAccounts", "Assets : Current Assets : Petty Cash")
+            Assert.Equal(500D, CDec(Ctl(Of Label)(f, "lblCurrentBalance").Text))
+            PickItem(f, "cboExpDescription", b.Charge)
+            PickItem(f, "cboRecipient", b.Staff)
+            Ctl(Of Control)(f, "txtAmount").Text = "40"
+            Quietly(Sub() Click(f, "btnAdd"))
+            Assert.Contains(Rows(Of pettycashtransaction)(f, "lvAccountsCur"), Function(x) x.expenseamount = 40D)
+        End Using
+        Assert.Equal({460D, 40D, -500D}, {b.Net("Petty Cash"), b.Net("Office Expenses"), b.Net("Capital")})
+        Using f As New FreightUI.UIPettyCashBook
+            Quietly(Sub() f.Show())
+            PickItem(f, "cboCurrency", b.Sym)
+            PickItem(f, "cboPettyCashAccounts", "Assets : Current Assets : Petty Cash")
+            Quietly(Sub() Click(f, "btnRefresh"))
+            Dim ds As DataSet = DataOf(f, "dsOtherExpenses")
+            Assert.Equal(500D, CDec(ds.Tables("dtCashFloat").Rows(0)("cashfloat")))
+            Assert.Contains(ds.Tables("dtPettyCashBook").Rows.Cast(Of DataRow), Function(r) CDec(r("expenseamount")) = 40D)
+        End Using
+    End Sub
+
+    ' On Bank/Cash Balance & Transactions: picks the bank in the list, debit (into it) or credit (out of it), the account on
+    ' the other side and, where that is a bank account, which bank; then updates with the amount.
+    Private Shared Sub BankEntry(f As Form, bank As String, debit As Boolean, other As String, otherBank As String, amount As String)
+        ClickRow(f, "lvBankList", Function(o) CType(o, bank).Name = bank)
+        Ctl(Of RadioButton)(f, If(debit, "rbDebit", "rbCredit")).Checked = True
+        ClickRow(f, "lvBankList", Function(o) CType(o, bank).Name = bank)
+        PickItem(f, "CboTransfer", other)
+        If otherBank <> "" Then PickItem(f, "cboBankBankTransfer", otherBank)
+        Ctl(Of Control)(f, "txtNewBalance").Text = amount
+        Assert.Equal("Bank Balance: Bank Balance updated", Answering(Sub() Click(f, "btnUpdate"), yes:=True).Last())
+    End Sub
+
+    <Fact>
+    Public Sub BankDeposit_DepositsCashIntoABankAndTransfersToAnotherBank()
+        Login()
+        Dim b As New Books
+        Using f As New FreightUI.addBankDeposit
+            Quietly(Sub() f.Show())
+            BankEntry(f, b.Bank, True, "Assets : Current Assets : Cash", "", "1000")
+            BankEntry(f, b.Bank, False, "Assets : Current Assets : Checking Account", b.Bank2, "400")
+            Dim listed As List(Of bank) = Rows(Of bank)(f, "lvBankList")
+            Assert.Equal({600D, 400D}, {listed.Single(Function(x) x.bankid = b.BankId).AccountBalance, listed.Single(Function(x) x.bankid = b.Bank2Id).AccountBalance})
+        End Using
+        Assert.Equal({-1000D, 1000D}, {b.Net("Cash"), b.Net("Checking Account")})
+    End Sub
+
+    <Fact>
+    Public Sub BankReconciliation_ListsTheBanksEntriesShowsTheDifferenceAndSavesATimingItem()
+        Login()
+        Dim b As New Books
+        ' A deposit as Bank/Cash Balance & Transactions makes it (its procedure), and a cheque that the bank has not paid yet.
+        Scalar("CALL editbankbalance1(@p0, 0, 500, 1, NOW(), 'Debit Bank', '', 'CASH DEPOSIT', @p1, @p2, @p3, @p4, '', '', 0, 1, 0, @p5)", b.BankId, b.Account("Current Assets"), b.Item("Checking Account"), b.Account("Current Assets"), b.Item("Cash"), b.Cur)
+        Scalar("CALL editbankbalance1(0, @p0, 20, 1, NOW(), 'Credit Bank', '4411', 'RENT', @p1, @p2, @p3, @p4, '', '', 0, 1, 0, @p5)", b.BankId, b.Account("Office Expenses"), b.Item("Office Expenses"), b.Account("Current Assets"), b.Item("Checking Account"), b.Cur)
+        Using f As New FreightUI.UIBankReconciliation
+            Quietly(Sub() f.Show())
+            PickItem(f, "cboReconcileBanks", b.Bank)
+            Assert.Equal({500D, 20D}, Rows(Of transaction)(f, "lvReconcileList").Select(Function(t) t.DrAccountItem.AccountItemBalance + t.CrAccountItem.AccountItemBalance))
+            Assert.Equal(480D, CDec(Ctl(Of Label)(f, "lblReconcileAmount").Text))
+            Assert.Equal("480.00", Ctl(Of Label)(f, "lblBankBalance").Text)
+            Ctl(Of Control)(f, "txtBankBalance").Text = "500"
+            Assert.Equal("Transactions Balance will increase by 20.00", Ctl(Of Label)(f, "lblDifference").Text)
+            Dim grid As DataGridView = Ctl(Of DataGridView)(f, "dgvReconciliationStatement")
+            grid.Rows.Add(New Object() {"Less", "Outstanding cheque", 20D, 0})
+            Quietly(Sub() Click(f, "btnSaveReconciliationStatement"))
+            grid.Rows.Clear()
+            Quietly(Sub() Click(f, "btnReport"))
+            Assert.Equal({"Less", "Outstanding cheque", "20.00"}, {CStr(grid.Rows(0).Cells(0).Value), CStr(grid.Rows(0).Cells(1).Value), CDec(grid.Rows(0).Cells(2).Value).ToString("0.00")})
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Assets_EntersAnAssetTypeAndAnAssetBoughtByChequeAndDepreciatesIt()
+        Login()
+        Dim b As New Books
+        Dim type As String = Unique("VEHICLES ")
+        Using f As New FreightUI.UIAssetTypes
+            Quietly(Sub() f.Show())
+            Click(f, "btnAdd")
+            Ctl(Of Control)(f, "txtassettype").Text = type
+            Ctl(Of Control)(f, "txtAmt").Text = "20"
+            Quietly(Sub() Click(f, "btnAdd"))
+            Assert.Contains(Ctl(Of ListView)(f, "lvResults").Items.Cast(Of ListViewItem), Function(i) i.Text = type AndAlso i.SubItems(1).Text = "20")
+        End Using
+        Dim truck As String = Unique("TOYOTA HILUX ")
+        Using f As New FreightUI.UINewAssets
+            Quietly(Sub() f.Show())
+            Click(f, "btnAdd")
+            PickItem(f, "cboFixedAssetType", type)
+            Ctl(Of Control)(f, "txtDescription").Text = truck
+            Ctl(Of Control)(f, "txtAmt").Text = "12000"
+            Ctl(Of DateTimePicker)(f, "dtpDateAcquired").Value = Date.Today.AddYears(-1)
+            PickItem(f, "cboVendor", b.Vendor)
+            PickItem(f, "cboAssetAccount", "Assets : Motor Vehicles")
+            PickItem(f, "cboAccumDepreciationAccount", "Assets : Accumulated Depreciation")
+            PickItem(f, "cboDeprExpensesAccount", Function(o) CType(o, accountItem).Account.accountId = b.Account("Depreciation Expense"))
+            PickItem(f, "cboCashTransfer", "Assets : Current Assets : Checking Account")
+            Ctl(Of Control)(f, "txtChequeNumber").Text = "500600"
+            Quietly(Sub() Click(f, "btnAdd"))
+            Assert.Equal("Save Successful", Ctl(Of Label)(f, "lblSaveResults").Text)
+        End Using
+        Using f As New FreightUI.UIFixedAssets
+            Quietly(Sub() f.Show())
+            Dim list As Object = Ctl(Of Control)(f, "lvFixedAssets")
+            list.CheckedObjects = Rows(Of fixedasset)(f, "lvFixedAssets").Where(Function(a) a.Description = truck).ToList()
+            Assert.Equal({"Items Depreciation: Depreciate Selected Items to Today??"}, Answering(Sub() Part(Of ToolStripButton)(f, "tbDepreciate").PerformClick(), yes:=True))
+            Part(Of ToolStripButton)(f, "tsRefresh").PerformClick()
+            Assert.Equal(9600D, Rows(Of fixedasset)(f, "lvFixedAssets").Single(Function(a) a.Description = truck).netBookValue)
+        End Using
+        Assert.Equal({12000D, -12000D, 2400D, -2400D}, {b.Net("Motor Vehicles"), b.BankBalance(), b.Net("Depreciation Expense"), b.Net("Accumulated Depreciation")})
     End Sub
 
 End Class
