@@ -163,4 +163,125 @@ Public Class FreightTests
         End Using
         Assert.Equal(300D, QueryValue("SELECT accountBalance FROM accounts WHERE accountid = @p0", acc))
     End Sub
+
+    ' The document's freights as the Pay Line search finds them: principal share and line freight due of each.
+    Private Shared Function Shares(doc As String) As String()
+        Return New Freight().selectFreightByParameter(doc).Cast(Of Freight)().OrderByDescending(Function(r) r.freight).Select(Function(r) r.PrincipalAmt.ToString("0") & "/" & r.LinePrincipalFreightDue.ToString("0")).ToArray()
+    End Function
+
+    <Fact>
+    Public Sub Freight_PrincipalShareIsFreightLessLineShareAndCommissions()
+        TestDatabase.Use()
+        Dim doc As String = FreightDocument(Unique("GOIL "))
+        Dim cur As String = Unique("P").Substring(0, 6)
+        TestData.Currency(cur)
+        Freights(doc, cur)
+        Assert.Equal({"330/600", "90/240"}, Shares(doc))
+    End Sub
+
+    <Fact>
+    Public Sub UIFreightLinePayments_PaysTheLineOfAFreightAndTheLinePayListShowsIt()
+        TestDatabase.Use()
+        Dim doc As String = FreightDocument(Unique("DZATA "))
+        Dim cur As String = Unique("L").Substring(0, 6)
+        TestData.Currency(cur)
+        Freights(doc, cur)
+        Dim acc As Integer = CashAccount(cur)
+        Dim owed As Decimal
+        Using f As New FreightUI.UIFreightLinePayments
+            Answering(Sub() f.Show())
+            owed = CDec(Ctl(Of Label)(f, "lblTotalLiability").Text)
+            Dim lv As ListView = Ctl(Of ListView)(f, "lvFreight")
+            Dim row As ListViewItem = lv.Items.Cast(Of ListViewItem)().Single(Function(i) i.SubItems(2).Text = "BL" & doc AndAlso CDec(i.SubItems(5).Text) = 600)
+            row.Selected = True
+            Raise(lv, "OnClick", EventArgs.Empty)
+            PayFrom(f, "600", "btnRecord")
+        End Using
+        Assert.Equal({"330/0", "90/240"}, Shares(doc))
+        Using f As New FreightUI.UIFreightLinePayments
+            Answering(Sub() f.Show())
+            Assert.Equal(owed - 600, CDec(Ctl(Of Label)(f, "lblTotalLiability").Text))
+        End Using
+        Using f As New FreightUI.UILineFreightPaymentList
+            Answering(Sub() f.Show())
+            Dim row As ListViewItem = Ctl(Of ListView)(f, "lvFreight").Items.Cast(Of ListViewItem)().Single(Function(i) i.SubItems(2).Text = doc)
+            Assert.Equal({"CASH", "600"}, {row.SubItems(7).Text, CDec(row.SubItems(8).Text).ToString("0")})
+        End Using
+        Assert.Equal(-600D, QueryValue("SELECT accountBalance FROM accounts WHERE accountid = @p0", acc))
+    End Sub
+
+    <Fact>
+    Public Sub UIPayFreightPrincipal_PaysThePrincipalsFromTheDefaultCurrencysAccount()
+        TestDatabase.Use()
+        Dim doc As String = FreightDocument(Unique("BLUE SKIES "))
+        Dim cur As String = Unique("D").Substring(0, 6)
+        Dim curId As Integer = TestData.Currency(cur)
+        Freights(doc, cur)
+        TestData.Insert("UPDATE freightsetup SET DefaultCurrency = 0; INSERT INTO freightsetup (CurrencyID, DefaultCurrency) VALUES (@p0, 1)", curId)
+        Dim acc As Integer = CashAccount(cur)
+        Dim owed As Decimal
+        Using f As New FreightUI.UIPayFreightPrincipal
+            Answering(Sub() f.Show())
+            owed = CDec(Ctl(Of Control)(f, "lnkTotalFreightLiability").Text)
+            PayFrom(f, "100", "btnRecord")
+            Assert.Equal(owed - 100, CDec(Ctl(Of Control)(f, "lnkTotalFreightLiability").Text))
+        End Using
+        Assert.Equal(-100D, QueryValue("SELECT accountBalance FROM accounts WHERE accountid = @p0", acc))
+    End Sub
+
+    Private Shared Function DataOf(f As Form, name As String) As DataSet
+        Dim flags As Reflection.BindingFlags = Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public
+        Return CType(f.GetType().GetProperty(name, flags).GetValue(f), DataSet)
+    End Function
+
+    ' The rows of a report screen's table that hold the value in the column.
+    Private Shared Function ReportRows(f As Form, data As String, table As String, column As String, value As String) As DataRow()
+        Return DataOf(f, data).Tables(table).Rows.Cast(Of DataRow)().Where(Function(r) CStr(r(column)) = value).ToArray()
+    End Function
+
+    <Fact>
+    Public Sub FreightReports_ShowTheFreightsReceiptsAndLinePaymentsEntered()
+        TestDatabase.Use()
+        Dim client As String = Unique("KINAPHARMA ")
+        Dim doc As String = FreightDocument(client)
+        Dim cur As String = Unique("T").Substring(0, 6)
+        TestData.Currency(cur)
+        Freights(doc, cur)
+        Invoice(doc, "550")
+        Dim acc As Integer = CashAccount(cur)
+        Dim item As Integer = CInt(QueryValue("SELECT accountItemId FROM accountitems WHERE accountid = @p0", acc))
+        Dim inv As freightinvoice = CType(New freightinvoice(0, 0, Nothing, New client(CInt(QueryValue("SELECT clientid FROM clients WHERE clientname = @p0", client)))).selectopenfreightinvoice()(0), freightinvoice)
+        Dim pay As New freightpayment(0, 550, 200, 0, Date.Today, New User(1), "CASH", New chequenumber(), inv)
+        Assert.NotNull(pay.addfreightpayment(0, acc, item, "Assets", "Freight Local Cash"))
+        Dim line As Freight = New Freight().selectFreightByParameter(doc).Cast(Of Freight)().Single(Function(r) r.freight = 1000)
+        pay = New freightpayment(0, 600, 600, 0, Date.Today, New User(1), "CASH", New chequenumber(), New freightinvoice(pFreight:=New Freight(line.freightid, 0, line.myfreightcurrency)))
+        Assert.NotNull(pay.addLineFreightPayment(0, acc, item, "Assets", "Freight Local Cash"))
+        Using f As New FreightUI.UIFreightReport
+            Answering(Sub() f.Show())
+            Dim r As DataRow = Assert.Single(ReportRows(f, "DsFreight", "dtFreightPayments1", "BookingNumber", doc))
+            Assert.Equal({"200", "CASH", "350"}, {CDec(r("Cash")).ToString("0"), CStr(r("paymentmode")), CDec(r("balance")).ToString("0")})
+        End Using
+        Using f As New FreightUI.UIFreightReceiptsInHouse
+            Answering(Sub() f.Show())
+            Click(f, "btnRefresh")
+            Assert.Equal({"200/350", "200/350"}, ReportRows(f, "DsFreight", "dtFreight", "BookingNumber", doc).Select(Function(r) CDec(r("customerTotalPaid")).ToString("0") & "/" & CDec(r("customerAmtDue")).ToString("0")).ToArray())
+        End Using
+        Using f As New FreightUI.UIFreightLinePaymentsRpt
+            Answering(Sub() f.Show())
+            Click(f, "btnRefresh")
+            Dim r As DataRow = Assert.Single(ReportRows(f, "DsFreight", "dtFreight1", "BookingNumber", doc))
+            Assert.Equal({"600", "0", "330"}, {CDec(r("LineFreightPaid")).ToString("0"), CDec(r("LineFreightDue")).ToString("0"), CDec(r("PrincipalAmt")).ToString("0")})
+        End Using
+        Using f As New FreightUI.UIFreightLineDue
+            Answering(Sub() f.Show())
+            Click(f, "btnAll")
+            Dim r As DataRow = Assert.Single(ReportRows(f, "DsFreight", "dtFreight1", "BookingNumber", doc))
+            Assert.Equal("240", CDec(r("LineFreightDue")).ToString("0"))
+        End Using
+        Using f As New FreightUI.UIFreightTrialBalance
+            Answering(Sub() f.Show())
+            Dim rows As DataRow() = DataOf(f, "DsReports").Tables("dtTrialBalance").Rows.Cast(Of DataRow)().Where(Function(r) CStr(r("AccountName")) = "Freight Local Cash").ToArray()
+            Assert.True(rows.Sum(Function(r) CDec(r("Dr"))) >= 200 AndAlso rows.Sum(Function(r) CDec(r("Cr"))) >= 600)
+        End Using
+    End Sub
 End Class
