@@ -35,6 +35,7 @@ Public Class UIDelayedTerminalReleaseBLs
                 With oledbAdapter
                     .Connection = mycon._cn
                     .CommandText = "SelectTerminalReleaseDelayBLs"
+                    .CommandType = CommandType.StoredProcedure
                 End With
 
                 ' One adapter serves all four fills, so its SelectCommand is replaced each time
@@ -66,6 +67,7 @@ Public Class UIDelayedTerminalReleaseBLs
                 With oledbAdapter
                     .Connection = mycon._cn
                     .CommandText = "SelectManifestMatchedItems"
+                    .CommandType = CommandType.StoredProcedure
                 End With
 
                 Me.MySqlDataAdapter1.SelectCommand = oledbAdapter
@@ -92,6 +94,7 @@ Public Class UIDelayedTerminalReleaseBLs
                 With oledbAdapter
                     .Connection = mycon._cn
                     .CommandText = "SelectAssessmentAppliedItems"
+                    .CommandType = CommandType.StoredProcedure
                 End With
 
                 Me.MySqlDataAdapter1.SelectCommand = oledbAdapter
@@ -118,6 +121,7 @@ Public Class UIDelayedTerminalReleaseBLs
                 With oledbAdapter
                     .Connection = mycon._cn
                     .CommandText = "SelectDutyPaidNotReleased"
+                    .CommandType = CommandType.StoredProcedure
                 End With
 
                 Me.MySqlDataAdapter1.SelectCommand = oledbAdapter
