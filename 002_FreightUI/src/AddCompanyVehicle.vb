@@ -156,6 +156,7 @@ Public Class AddCompanyVehicle
         txtVehicleReg.Text = ""
         txtVehicleMake.Text = ""
         txtChasis.Text = ""
+        cboVehicleType.SelectedIndex = -1
         cboVehicleType.Text = ""
         txtYearOfManuf.Text = ""
         txtColour.Text = ""

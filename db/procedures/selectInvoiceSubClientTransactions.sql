@@ -1,11 +1,10 @@
 DELIMITER //
--- The log book entries of client pClientID not invoiced yet.
+-- Transport Invoice: the client's log book trips not invoiced yet.
 CREATE PROCEDURE selectInvoiceSubClientTransactions(IN pClientID INT)
 BEGIN
-  SELECT l.logID, l.employeeID employeeid, IFNULL(e.employeename, '') employeename, IFNULL(v.VehicleReg, '') carNumber, l.logDate logdate,
-    l.logStamp, IFNULL(s.transportdestination, '') OriginName, IFNULL(t.transportdestination, '') DestinationName, l.userid, l.logDetails,
-    l.Billoflading, l.ClientID, IFNULL(c.clientname, '') Clientname, l.LogStatus, l.Rate, l.DeliveryNote, l.Amount, l.Tonnage,
-    l.PackageDescription, l.Qty
+  SELECT l.logID, l.employeeID employeeid, IFNULL(e.employeename, '') employeename, IFNULL(v.VehicleReg, '') carNumber, l.logDate logdate, l.logStamp,
+    IFNULL(s.transportdestination, '') OriginName, t.transportdestination DestinationName, l.userid, l.logDetails, l.Billoflading, l.ClientID, IFNULL(c.clientname, '') Clientname,
+    l.LogStatus, l.Rate, l.DeliveryNote, l.Amount, l.Tonnage, l.PackageDescription, l.Qty
   FROM logbook l
     LEFT JOIN employees e ON e.employeeid = l.employeeID
     LEFT JOIN log_companyvehicles v ON v.VehicleID = l.carID

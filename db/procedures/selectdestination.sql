@@ -1,7 +1,7 @@
 DELIMITER //
 CREATE PROCEDURE selectdestination()
 BEGIN
-  SELECT transportdestinationID destinationID, transportdestination destination, 0 destinationRate, 0 destination40Rate
+  SELECT transportdestinationID destinationID, transportdestination destination, DestinationRate destinationRate, Destination40Rate destination40Rate
   FROM transportdestination ORDER BY transportdestination;
 END //
 DELIMITER ;
