@@ -93,4 +93,67 @@ Public Class ExportTransportTests
             Assert.Equal("GOLDEN JUBILEE " & tag, row.Text)
         End Using
     End Sub
+
+    <Fact>
+    Public Sub AddCompanyVehicle_SavesTwoTrucksInARowThatTheVehicleDetailsReportShows()
+        TestDatabase.Use()
+        Dim tag As String = Unique("GT ")
+        Dim dept As Integer = TestData.Insert("INSERT INTO payrolldepts (deptname) VALUES (@p0)", "TRANSPORT " & tag)
+        Dim emp As Integer = TestData.Insert("INSERT INTO employees (employeename, employeelastname, deptid) VALUES (@p0, 'MENSAH', @p1)", "KWAKU" & tag, dept)
+        TestData.Insert("INSERT INTO payrollbasicsalary (employeeid) VALUES (@p0)", emp)
+        Using f As New FreightUI.AddCompanyVehicle
+            Answering(Sub() f.Show())
+            For Each reg As String In {tag & "-1", tag & "-2"}
+                Click(f, "btnAdd")
+                Ctl(Of Control)(f, "txtVehicleReg").Text = reg
+                Ctl(Of Control)(f, "txtVehicleMake").Text = "DAF"
+                Ctl(Of Control)(f, "txtChasis").Text = "CH" & reg
+                Pick(f, "cboVehicleType", "TRUCK")
+                Pick(f, "cboEmployee", "MENSAH, KWAKU" & tag)
+                Assert.Empty(Answering(Sub() Click(f, "btnAdd")))
+            Next
+        End Using
+        Using f As New FreightUI.UIAllVehicleDetails
+            Answering(Sub() f.Show())
+            Dim trucks As DataRow() = Table(f, "dsContainers", "dtVehicledetails").Where(Function(r) CStr(r("Carnumber")).StartsWith(tag.ToUpper)).ToArray()
+            Assert.Equal({"TRUCK KWAKU" & tag, "TRUCK KWAKU" & tag}, trucks.Select(Function(r) r("VehicleType") & " " & r("EmployeeName")).ToArray())
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub UIDayTruckTrips1_ShowsEachTrucksTripsByDayAndByMonth()
+        TestDatabase.Use()
+        Dim reg As String = Unique("GR ")
+        Dim truck As Integer = TestData.Insert("INSERT INTO log_companyvehicles (VehicleReg, VehicleType) VALUES (@p0, 'TRUCK')", reg)
+        TestData.Insert("INSERT INTO TruckTrips (TruckID, Trips, TripDate, TripStatus) VALUES (@p0, 3, CURDATE(), 'WORKING'), (@p0, 2, CURDATE() - INTERVAL 1 DAY, 'WORKING')", truck)
+        Using f As New FreightUI.UIDayTruckTrips1
+            Answering(Sub() f.Show())
+            Ctl(Of DateTimePicker)(f, "dtpfrom").Value = Date.Today.AddDays(-1)
+            Ctl(Of DateTimePicker)(f, "dtpMonthDateFrom").Value = Date.Today.AddDays(-1)
+            Click(f, "btnRefresh")
+            CType(Ctl(Of Control)(f, "KryptonNavigator1"), Object).SelectedIndex = 1
+            Click(f, "btnMonthTrip")
+            Assert.Equal({"3", "2"}, Table(f, "dsTracking", "dtTruckTrip").Where(Function(r) CStr(r("carnumber")) = reg).OrderByDescending(Function(r) r("TripDate")).Select(Function(r) CStr(r("Trips"))).ToArray())
+            Assert.Equal(If(Date.Today.Day = 1, 2, 1), Table(f, "dsTracking", "dtTruckMonthTrip").Count(Function(r) CStr(r("carnumber")) = reg))
+            Assert.Equal(5, Table(f, "dsTracking", "dtTruckMonthTrip").Where(Function(r) CStr(r("carnumber")) = reg).Sum(Function(r) CInt(r("Trips"))))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub UIDriverAllowance_ShowsTheAllowancePaidOnAnInterchangedContainer()
+        TestDatabase.Use()
+        Dim tag As String = Unique("")
+        Dim driver As Integer = TestData.Insert("INSERT INTO employees (employeename, employeelastname) VALUES (@p0, 'ADJEI')", "YAW" & tag)
+        TestData.Insert("INSERT INTO interchangewaybills (interchange, interchangeDate, Containers, DriverName, Destination, TruckNumber) VALUES (@p0, CURDATE(), @p1, @p2, 'KUMASI', 'GT 77')", "IC" & tag, "TGHU" & tag, "YAW" & tag)
+        TestData.Insert("INSERT INTO expensestransactions (expenseamount, expensedate, recipientid, ContainerNumber) VALUES (150, NOW(), @p0, @p1)", driver, "TGHU" & tag)
+        Using f As New FreightUI.UIDriverAllowance
+            Answering(Sub() f.Show())
+            Dim paid As DataRow = Table(f, "dsNorrarix", "dtDriverAllowance").Single(Function(r) CStr(r("containernumber")) = "TGHU" & tag)
+            Assert.Equal({"IC" & tag, "150", "GT 77"}, {CStr(paid("Interchange")), CDec(paid("expenseamount")).ToString("0"), CStr(paid("carnumber"))})
+            Dim asked As DataRow = Table(f, "dsNorrarix", "dtDriverAllowanceRequests").Single(Function(r) CStr(r("Interchange")) = "IC" & tag)
+            Assert.Equal("150", CDec(asked("expenseamount")).ToString("0"))
+            Dim summary As DataRow = Table(f, "dsReports", "dtInterchangeSummary").Single(Function(r) CStr(r("EmployeeName")) = "YAW" & tag)
+            Assert.Equal({1, 150D}, {CInt(summary("Interchanges")), CDec(summary("ExpenseAmount"))})
+        End Using
+    End Sub
 End Class
