@@ -156,4 +156,72 @@ Public Class ExportTransportTests
             Assert.Equal({1, 150D}, {CInt(summary("Interchanges")), CDec(summary("ExpenseAmount"))})
         End Using
     End Sub
+
+    Private Shared Function Scalar(sql As String, ParamArray values() As Object) As Integer
+        Using c As New MySql.Data.MySqlClient.MySqlConnection("Server=127.0.0.1;Port=3306;Database=" & TestDatabase.Name & ";User Id=freight;Password=freight")
+            c.Open()
+            Using cmd As New MySql.Data.MySqlClient.MySqlCommand(sql, c)
+                For i As Integer = 0 To values.Length - 1
+                    cmd.Parameters.AddWithValue("@p" & i, values(i))
+                Next
+                Dim v As Object = cmd.ExecuteScalar()
+                Return If(v Is Nothing OrElse v Is DBNull.Value, 0, CInt(v))
+            End Using
+        End Using
+    End Function
+
+    Private Shared Sub Raise(c As Control, onEvent As String, args As EventArgs)
+        c.GetType().GetMethod(onEvent, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(c, {args})
+        Application.DoEvents()
+    End Sub
+
+    <Fact>
+    Public Sub UICreateTransportInvoice_InvoicesATripThatIsPaidAndListed()
+        TestDatabase.Use()
+        Dim tag As String = Unique("")
+        Dim client As String = "NESTLE " & tag
+        Dim cl As Integer = TestData.Insert("INSERT INTO clients (clientname) VALUES (@p0)", client)
+        Dim dest As Integer = TestData.Insert("INSERT INTO transportdestination (transportdestination) VALUES (@p0)", "TAKORADI " & tag)
+        TestData.Insert("INSERT INTO logbook (logDate, ClientID, Billoflading, logDestLocationID, Qty, Rate, Amount) VALUES (CURDATE(), @p0, @p1, @p2, 2, 400, 800)", cl, "WB" & tag, dest)
+        If Scalar("SELECT COUNT(*) FROM currency") = 0 Then TestData.Insert("INSERT INTO currency (currencyid, currencyname) VALUES (@p0, 'GHS')", TestData.Currency("GHS"))
+        Dim local As Integer = Scalar("SELECT currencyid FROM currency LIMIT 1")
+        For Each a In {({"Accounts Receivable " & tag, "Assets", 0}), ({"Cash " & tag, "Assets", 1}), ({"Haulage Income " & tag, "Income", 5})}
+            Scalar("CALL addaccount(@p0, @p1, '', @p2, 0, @p3, '', '')", a(2), a(1), a(0), local)
+        Next
+        TestData.Insert("INSERT INTO charges (chargename, chargetype, accountID, accountItemID, Billable) SELECT @p0, 'c', a.accountid, ai.accountItemId, 1 FROM accounts a JOIN accountitems ai ON ai.accountid = a.accountid WHERE a.accountName = @p1", "HAULAGE " & tag, "Haulage Income " & tag)
+        Using f As New FreightUI.UICreateTransportInvoice
+            Answering(Sub() f.Show())
+            Pick(f, "cboSearchClient", client)
+            Raise(Ctl(Of ComboBox)(f, "cboSearchClient"), "OnSelectionChangeCommitted", EventArgs.Empty)
+            Dim trip As ListViewItem = Assert.Single(Rows(f, "lvLogs1"))
+            trip.Selected = True
+            Raise(Ctl(Of ListView)(f, "lvLogs1"), "OnClick", EventArgs.Empty)
+            Answering(Sub() Raise(Ctl(Of LinkLabel)(f, "lnkCreateInvoice"), "OnLinkClicked", New LinkLabelLinkClickedEventArgs(Nothing)))
+            Assert.NotEqual("", Ctl(Of Control)(f, "txtInvoiceNumber").Text)
+            trip.Checked = True
+            Click(f, "btnAdd")
+            Pick(f, "cboChargeDescription", "HAULAGE " & tag)
+            Click(f, "btnAdd")
+            Assert.Empty(Answering(Sub() Click(f, "btnFinalOK")))
+        End Using
+        Using f As New FreightUI.UIInvoiceListTransport
+            Answering(Sub() f.Show())
+            Dim row As ListViewItem = Rows(f, "lvInvoices").Single(Function(i) i.Text.Contains(client) OrElse i.SubItems.Cast(Of ListViewItem.ListViewSubItem)().Any(Function(x) x.Text = client))
+            Assert.Contains(row.SubItems.Cast(Of ListViewItem.ListViewSubItem)(), Function(x) x.Text = "800" OrElse x.Text = "800.00")
+        End Using
+        Using f As New FreightUI.UIClientTransportPayment
+            Answering(Sub() f.Show())
+            Pick(f, "cboClient", client)
+            Raise(Ctl(Of ComboBox)(f, "cboClient"), "OnSelectionChangeCommitted", EventArgs.Empty)
+            Pick(f, "cboCashTransfer", "Assets : Cash " & tag & " : Cash")
+            Pick(f, "cboCreditAccount", "Assets : Accounts Receivable " & tag)
+            Ctl(Of Control)(f, "txtAmountPaid").Text = "500"
+            Answering(Sub() Click(f, "btnAdd"), yes:=True)
+        End Using
+        Using f As New FreightUI.UITransportPaymentList
+            Answering(Sub() f.Show())
+            Dim paid As Object = Ctl(Of Control)(f, "lvPayList")
+            Assert.Contains(CType(paid.Objects, IEnumerable).Cast(Of clientpaymentmade)(), Function(p) p.amountpaid = 500 AndAlso p.invoice.LogBook.Billoflading = "WB" & tag)
+        End Using
+    End Sub
 End Class
