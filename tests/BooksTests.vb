@@ -14,6 +14,12 @@ Public Class BooksTests
         Assert.True(c.SelectedIndex >= 0, text & " is not offered in " & combo & ": " & String.Join(" | ", c.Items.Cast(Of Object).Select(Function(o) c.GetItemText(o))))
     End Sub
 
+    ' Picks the item that pick tells (where the text alone is not enough: lists of every currency's accounts).
+    Private Shared Sub PickItem(f As Form, combo As String, pick As Func(Of Object, Boolean))
+        Dim c As ComboBox = Ctl(Of ComboBox)(f, combo)
+        c.SelectedIndex = c.Items.IndexOf(c.Items.Cast(Of Object).First(pick))
+    End Sub
+
     Private Shared Sub Quietly(action As Action)
         Assert.Empty(Answering(action))
     End Sub
@@ -72,7 +78,7 @@ Public Class BooksTests
     Private Class Books
         Public Sym As String = Unique("K"), Cur As Integer = TestData.Currency(Sym)
         Public Vendor As String = Unique("VENDOR "), VendorId As Integer = TestData.Insert("INSERT INTO shippingagents (shippingagentname) VALUES (@p0)", Vendor)
-        Public Bank As String = Unique("ECOBANK "), BankId As Integer
+        Public Bank As String = Unique("ECOBANK "), BankId As Integer, Bank2 As String = Unique("STANBIC "), Bank2Id As Integer
         Public Charge As String = Unique("Rent "), ChargeId As Integer
         Public Staff As String = Unique("MENSAH"), StaffId As Integer = TestData.Insert("INSERT INTO employees (employeename, employeelastname) VALUES ('KWAME', @p0)", Staff)
 
@@ -83,6 +89,7 @@ Public Class BooksTests
                 Scalar("CALL addaccount(@p0, @p1, '', @p2, 0, @p3, '', '')", a(2), a(1), a(0), Cur)
             Next
             BankId = TestData.Insert("INSERT INTO banks (bankname, AccountID, AccountItemID, CurrencyID) VALUES (@p0, @p1, @p2, @p3)", Bank, Account("Current Assets"), Item("Checking Account"), Cur)
+            Bank2Id = TestData.Insert("INSERT INTO banks (bankname, AccountID, AccountItemID, CurrencyID) VALUES (@p0, @p1, @p2, @p3)", Bank2, Account("Current Assets"), Item("Checking Account"), Cur)
             Scalar("CALL editcurrency(@p0, @p1)", Cur, Sym)
             ChargeId = TestData.Insert("INSERT INTO charges (chargename, freightcurrencyid, accountID, accountItemID) VALUES (@p0, @p1, @p2, @p3)", Charge, Cur, Account("Office Expenses"), Item("Office Expenses"))
         End Sub
@@ -104,8 +111,8 @@ Public Class BooksTests
             Return CDec(Scalar("SELECT accountItemBalance FROM accountitems WHERE accountItemId = @p0", Item(itemName)))
         End Function
 
-        Public Function BankBalance() As Decimal
-            Return CDec(Scalar("SELECT AccountBalance FROM banks WHERE bankid = @p0", BankId))
+        Public Function BankBalance(Optional id As Integer = 0) As Decimal
+            Return CDec(Scalar("SELECT AccountBalance FROM banks WHERE bankid = @p0", If(id = 0, BankId, id)))
         End Function
     End Class
 
@@ -123,6 +130,7 @@ Public Class BooksTests
             Ctl(Of Control)(f, "txtAmount").Text = amount
             Quietly(Sub() Click(f, "btnAdd"))
             Assert.Equal("Save Successful", Ctl(Of Label)(f, "lblSaveResults").Text)
+            Assert.Equal(Rows(Of bill)(f, "lvBills").Count, Ctl(Of ListView)(f, "lvBills").Items.Count)
             Return Rows(Of bill)(f, "lvBills")
         End Using
     End Function
@@ -147,6 +155,17 @@ Public Class BooksTests
             Threading.Thread.Sleep(20)
         End While
     End Sub
+
+    ' A part of the form that is no control (its report datasets, its tool strip buttons).
+    Private Shared Function Part(Of T)(f As Form, name As String) As T
+        Dim flags As Reflection.BindingFlags = Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.IgnoreCase
+        Dim prop As Reflection.PropertyInfo = f.GetType().GetProperty(name, flags)
+        Return CType(If(prop IsNot Nothing, prop.GetValue(f), f.GetType().GetField(name, flags).GetValue(f)), T)
+    End Function
+
+    Private Shared Function DataOf(f As Form, name As String) As DataSet
+        Return Part(Of DataSet)(f, name)
+    End Function
 
     ' The objects an ObjectListView of the form shows.
     Private Shared Function Rows(Of T)(f As Form, list As String) As List(Of T)
@@ -230,6 +249,216 @@ Public Class BooksTests
             Until(Function() Rows(Of chequenumber)(f, "lvCheques").Any(Function(c) c.Number = cheque))
             Assert.Contains(Rows(Of chequenumber)(f, "lvCheques"), Function(c) c.Number = cheque)
         End Using
+    End Sub
+
+    <Fact>
+    Public Sub PettyCash_TopsUpPettyCashPaysOutOfItAndShowsItInThePettyCashBook()
+        Login()
+        Dim b As New Books
+        Using f As New FreightUI.frmotherexpenses
+            Quietly(Sub() f.Show())
+            Click(f, "btnAdd")
+            Ctl(Of Control)(f, "txtAmount").Text = "500"
+            Assert.Equal({"Confirm Amount: Is the amount correct?"}, Answering(Sub() PickItem(f, "cboCashTransfer", "Equity : Capital : Capital"), yes:=True))
+            PickItem(f, "cboPettyCashAccounts", "Assets : Current Assets : Petty Cash")
+            Assert.Equal(500D, CDec(Ctl(Of Label)(f, "lblCurrentBalance").Text))
+            PickItem(f, "cboExpDescription", b.Charge)
+            PickItem(f, "cboRecipient", b.Staff)
+            Ctl(Of Control)(f, "txtAmount").Text = "40"
+            Quietly(Sub() Click(f, "btnAdd"))
+            Assert.Contains(Rows(Of pettycashtransaction)(f, "lvAccountsCur"), Function(x) x.expenseamount = 40D)
+        End Using
+        Assert.Equal({460D, 40D, -500D}, {b.Net("Petty Cash"), b.Net("Office Expenses"), b.Net("Capital")})
+        Using f As New FreightUI.UIPettyCashBook
+            Quietly(Sub() f.Show())
+            PickItem(f, "cboCurrency", b.Sym)
+            PickItem(f, "cboPettyCashAccounts", "Assets : Current Assets : Petty Cash")
+            Quietly(Sub() Click(f, "btnRefresh"))
+            Dim ds As DataSet = DataOf(f, "dsOtherExpenses")
+            Assert.Equal(500D, CDec(ds.Tables("dtCashFloat").Rows(0)("cashfloat")))
+            Assert.Contains(ds.Tables("dtPettyCashBook").Rows.Cast(Of DataRow), Function(r) CDec(r("expenseamount")) = 40D)
+        End Using
+    End Sub
+
+    ' On Bank/Cash Balance & Transactions: picks the bank in the list, debit (into it) or credit (out of it), the account on
+    ' the other side and, where that is a bank account, which bank; then updates with the amount.
+    Private Shared Sub BankEntry(f As Form, bank As String, debit As Boolean, other As String, otherBank As String, amount As String)
+        ClickRow(f, "lvBankList", Function(o) CType(o, bank).Name = bank)
+        Ctl(Of RadioButton)(f, If(debit, "rbDebit", "rbCredit")).Checked = True
+        ClickRow(f, "lvBankList", Function(o) CType(o, bank).Name = bank)
+        PickItem(f, "CboTransfer", other)
+        If otherBank <> "" Then PickItem(f, "cboBankBankTransfer", otherBank)
+        Ctl(Of Control)(f, "txtNewBalance").Text = amount
+        Assert.Equal("Bank Balance: Bank Balance updated", Answering(Sub() Click(f, "btnUpdate"), yes:=True).Last())
+    End Sub
+
+    <Fact>
+    Public Sub BankDeposit_DepositsCashIntoABankAndTransfersToAnotherBank()
+        Login()
+        Dim b As New Books
+        Using f As New FreightUI.addBankDeposit
+            Quietly(Sub() f.Show())
+            BankEntry(f, b.Bank, True, "Assets : Current Assets : Cash", "", "1000")
+            BankEntry(f, b.Bank, False, "Assets : Current Assets : Checking Account", b.Bank2, "400")
+            Dim listed As List(Of bank) = Rows(Of bank)(f, "lvBankList")
+            Assert.Equal({600D, 400D}, {listed.Single(Function(x) x.bankid = b.BankId).AccountBalance, listed.Single(Function(x) x.bankid = b.Bank2Id).AccountBalance})
+        End Using
+        Assert.Equal({-1000D, 1000D}, {b.Net("Cash"), b.Net("Checking Account")})
+    End Sub
+
+    <Fact>
+    Public Sub BankReconciliation_ListsTheBanksEntriesShowsTheDifferenceAndSavesATimingItem()
+        Login()
+        Dim b As New Books
+        ' A deposit as Bank/Cash Balance & Transactions makes it (its procedure), and a cheque that the bank has not paid yet.
+        Scalar("CALL editbankbalance1(@p0, 0, 500, 1, NOW(), 'Debit Bank', '', 'CASH DEPOSIT', @p1, @p2, @p3, @p4, '', '', 0, 1, 0, @p5)", b.BankId, b.Account("Current Assets"), b.Item("Checking Account"), b.Account("Current Assets"), b.Item("Cash"), b.Cur)
+        Scalar("CALL editbankbalance1(0, @p0, 20, 1, NOW(), 'Credit Bank', '4411', 'RENT', @p1, @p2, @p3, @p4, '', '', 0, 1, 0, @p5)", b.BankId, b.Account("Office Expenses"), b.Item("Office Expenses"), b.Account("Current Assets"), b.Item("Checking Account"), b.Cur)
+        Using f As New FreightUI.UIBankReconciliation
+            Quietly(Sub() f.Show())
+            PickItem(f, "cboReconcileBanks", b.Bank)
+            Assert.Equal({500D, 20D}, Rows(Of transaction)(f, "lvReconcileList").Select(Function(t) t.DrAccountItem.AccountItemBalance + t.CrAccountItem.AccountItemBalance))
+            Assert.Equal(480D, CDec(Ctl(Of Label)(f, "lblReconcileAmount").Text))
+            Assert.Equal("480.00", Ctl(Of Label)(f, "lblBankBalance").Text)
+            Ctl(Of Control)(f, "txtBankBalance").Text = "500"
+            Assert.Equal("Transactions Balance will increase by 20.00", Ctl(Of Label)(f, "lblDifference").Text)
+            Dim grid As DataGridView = Ctl(Of DataGridView)(f, "dgvReconciliationStatement")
+            grid.Rows.Add(New Object() {"Less", "Outstanding cheque", 20D, 0})
+            Quietly(Sub() Click(f, "btnSaveReconciliationStatement"))
+            grid.Rows.Clear()
+            Quietly(Sub() Click(f, "btnReport"))
+            Assert.Equal({"Less", "Outstanding cheque", "20.00"}, {CStr(grid.Rows(0).Cells(0).Value), CStr(grid.Rows(0).Cells(1).Value), CDec(grid.Rows(0).Cells(2).Value).ToString("0.00")})
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Assets_EntersAnAssetTypeAndAnAssetBoughtByChequeAndDepreciatesIt()
+        Login()
+        Dim b As New Books
+        Dim type As String = Unique("VEHICLES ")
+        Using f As New FreightUI.UIAssetTypes
+            Quietly(Sub() f.Show())
+            Click(f, "btnAdd")
+            Ctl(Of Control)(f, "txtassettype").Text = type
+            Ctl(Of Control)(f, "txtAmt").Text = "20"
+            Quietly(Sub() Click(f, "btnAdd"))
+            Assert.Contains(Ctl(Of ListView)(f, "lvResults").Items.Cast(Of ListViewItem), Function(i) i.Text = type AndAlso i.SubItems(1).Text = "20")
+        End Using
+        Dim truck As String = Unique("TOYOTA HILUX ")
+        Using f As New FreightUI.UINewAssets
+            Quietly(Sub() f.Show())
+            Click(f, "btnAdd")
+            PickItem(f, "cboFixedAssetType", type)
+            Ctl(Of Control)(f, "txtDescription").Text = truck
+            Ctl(Of Control)(f, "txtAmt").Text = "12000"
+            Ctl(Of DateTimePicker)(f, "dtpDateAcquired").Value = Date.Today.AddYears(-1)
+            PickItem(f, "cboVendor", b.Vendor)
+            PickItem(f, "cboAssetAccount", "Assets : Motor Vehicles")
+            PickItem(f, "cboAccumDepreciationAccount", "Assets : Accumulated Depreciation")
+            PickItem(f, "cboDeprExpensesAccount", Function(o) CType(o, accountItem).Account.accountId = b.Account("Depreciation Expense"))
+            PickItem(f, "cboCashTransfer", "Assets : Current Assets : Checking Account")
+            Ctl(Of Control)(f, "txtChequeNumber").Text = "500600"
+            Quietly(Sub() Click(f, "btnAdd"))
+            Assert.Equal("Save Successful", Ctl(Of Label)(f, "lblSaveResults").Text)
+        End Using
+        Using f As New FreightUI.UIFixedAssets
+            Quietly(Sub() f.Show())
+            Dim list As Object = Ctl(Of Control)(f, "lvFixedAssets")
+            list.CheckedObjects = Rows(Of fixedasset)(f, "lvFixedAssets").Where(Function(a) a.Description = truck).ToList()
+            Assert.Equal({"Items Depreciation: Depreciate Selected Items to Today??"}, Answering(Sub() Part(Of ToolStripButton)(f, "tbDepreciate").PerformClick(), yes:=True))
+            Part(Of ToolStripButton)(f, "tsRefresh").PerformClick()
+            Assert.Equal(9600D, Rows(Of fixedasset)(f, "lvFixedAssets").Single(Function(a) a.Description = truck).netBookValue)
+        End Using
+        Assert.Equal({12000D, -12000D, 2400D, -2400D}, {b.Net("Motor Vehicles"), b.BankBalance(), b.Net("Depreciation Expense"), b.Net("Accumulated Depreciation")})
+    End Sub
+
+    ' Opens a report screen on the period, runs it (its Refresh button) and gives the dataset named.
+    Private Shared Function Report(f As Form, dataset As String, from As Date, upto As Date, Optional pick As Action(Of Form) = Nothing) As DataSet
+        Quietly(Sub() f.Show())
+        Ctl(Of DateTimePicker)(f, "dtpfrom").Value = from
+        Ctl(Of DateTimePicker)(f, "dtpto").Value = upto
+        If pick IsNot Nothing Then pick(f)
+        Quietly(Sub() Click(f, "btnReport"))
+        Return If(dataset = "", Nothing, DataOf(f, dataset))
+    End Function
+
+    Private Shared Function Total(t As DataTable, column As String, Optional where As Func(Of DataRow, Boolean) = Nothing) As Decimal
+        Return t.Rows.Cast(Of DataRow).Where(If(where, Function(r) True)).Sum(Function(r) If(IsDBNull(r(column)), 0D, CDec(r(column))))
+    End Function
+
+    <Fact>
+    Public Sub Reports_ShowTheMonthsEntriesWithTotalsThatAddUp()
+        Login()
+        Dim b As New Books
+        ' A month of its own: two bills, one paid in part by cheque, an expense and a cash deposit to the bank, and a sale
+        ' for cash, each entered through the procedure its screen calls.
+        Dim m As New Date(2200 + CInt(DateTime.Now.Ticks Mod 700), 3, 1)
+        Dim ap As Integer = b.Item("Accounts Payable"), exp As Integer = b.Item("Office Expenses"), chk As Integer = b.Item("Checking Account"), cash As Integer = b.Item("Cash")
+        Dim bill1 As Integer = CInt(Scalar("CALL addbill(1000, @p0, 1, 'B1', @p1, @p2, '', @p1, @p3, @p4, 'Expense', '', @p5, @p6, '', '', 0, 0, 1, 0, @p7, 1)", b.VendorId, m, b.ChargeId, b.Account("Office Expenses"), exp, b.Account("Accounts Payable"), ap, b.Cur))
+        Scalar("CALL addbill(500, @p0, 1, 'B2', @p1, @p2, '', @p1, @p3, @p4, 'Expense', '', @p5, @p6, '', '', 0, 0, 1, 0, @p7, 1)", b.VendorId, m.AddDays(1), b.ChargeId, b.Account("Office Expenses"), exp, b.Account("Accounts Payable"), ap, b.Cur)
+        Scalar("CALL addbillpayment(300, @p0, '7001', 1, @p1, @p2, @p3, @p4, '', '', @p5, 1)", bill1, b.BankId, m.AddDays(5), b.Account("Current Assets"), chk, b.Cur)
+        Scalar("CALL addexpensetransaction(@p0, 120, 1, @p1, 0, '7002', @p2, @p3, '', '', @p4, @p5, '', '', @p6, '', '', 0, 0, 0, 0, 'TONER', @p7)", b.ChargeId, m.AddDays(6), b.Account("Office Expenses"), exp, b.Account("Current Assets"), chk, b.BankId, b.Cur)
+        Scalar("CALL editbankbalance1(@p0, 0, 2000, 1, @p1, 'Debit Bank', '', 'CASH DEPOSIT', @p2, @p3, @p2, @p4, '', '', 0, 1, 0, @p5)", b.BankId, m.AddDays(2), b.Account("Current Assets"), chk, cash, b.Cur)
+        Scalar("CALL Addtransaction(800, @p0, 'CASH SALE', @p1, @p2, '', '', @p3, @p4, '', '', 1, @p5, 1)", m.AddDays(3), b.Account("Current Assets"), cash, b.Account("Sales"), b.Item("Sales"), b.Cur)
+        Dim upto As Date = m.AddMonths(1).AddDays(-1)
+
+        Dim tb As DataTable = Report(New FreightUI.UITrialBalance, "DsReports", m, upto).Tables("dtTrialBalance")
+        Assert.Equal({4720D, 4720D}, {Total(tb, "Dr"), Total(tb, "Cr")})
+        Dim bs As DataSet = Report(New FreightUI.UIBalanceSheetNew, "DsSolutionReport", m, upto)
+        Assert.Equal({380D, -1200D, 820D}, {Total(bs.Tables("dtBalanceSheetAssets"), "NetBalance"), Total(bs.Tables("dtBalanceSheetLiability"), "NetBalance"), Total(bs.Tables("dtBalanceSheetProfit"), "NetBalance")})
+        Dim inc As DataSet = Report(New FreightUI.UITotalIncomeStatement, "DsReports", m, upto)
+        Assert.Equal({-800D, 1620D}, {Total(inc.Tables("dtBalanceSheetAssets"), "NetBalance"), Total(inc.Tables("dtBalanceSheetLiability"), "NetBalance")})
+        Dim pl As DataTable = Report(New FreightUI.UIProfitAndLossByPeriod, "DsReports", m, upto).Tables("dtProfitAndLossByMonthAccrual")
+        Assert.Equal({800D, 1620D}, {Total(pl, "IncAmountPaid"), Total(pl, "ExpAmountPaid")})
+        Dim bank As DataTable = Report(New FreightUI.UIBankTransactions, "dsReports", m, upto, Sub(f) PickItem(f, "cboBank", b.Bank)).Tables("dtBankTransactions")
+        Assert.Equal({2000D, 420D, 1580D}, {Total(bank, "Dr"), Total(bank, "Cr"), CDec(bank.Rows(bank.Rows.Count - 1)("Balance"))})
+        Dim cf As DataTable = Report(New FreightUI.UICashFlowStatement, "DsReports", m, upto).Tables("dtBankTransactions")
+        Assert.Equal(Total(cf, "Dr") - Total(cf, "Cr"), 380D)
+        Dim vendor As DataTable = Report(New FreightUI.UIVendorStatement, "dsInvoice", m, upto, Sub(f)
+                                                                                                     PickItem(f, "cboClients", b.Vendor)
+                                                                                                     Raise(Ctl(Of ComboBox)(f, "cboClients"), "OnSelectionChangeCommitted")
+                                                                                                 End Sub).Tables("dtCustomerStatement1")
+        Assert.Equal({1500D, 300D, 1200D}, {Total(vendor, "Cr"), Total(vendor, "Dr"), CDec(vendor.Rows(vendor.Rows.Count - 1)("Balance"))})
+        Dim ac As DataSet = Report(New FreightUI.UIAccountTransactions, "dsReports", m, upto, Sub(f) PickItem(f, "cboAccount", Function(o) CType(o, accountItem).AccountItemId = ap))
+        Assert.Equal({300D, 1500D}, {Total(ac.Tables("dtBankTransactions"), "Dr"), Total(ac.Tables("dtBankTransactions"), "Cr")})
+        Using f As New FreightUI.UIVendorAgeReport
+            Quietly(Sub() f.Show())
+            Assert.Equal(1200D, Total(DataOf(f, "dsReports").Tables("dtVendorAge"), "total", Function(r) CStr(r("VendorName")) = b.Vendor))
+        End Using
+        Using f As New FreightUI.UIGeneralLedger
+            Report(f, "", m, upto, Sub(g) Ctl(Of RadioButton)(g, "rbGeneralLedger").Checked = True)
+            Dim lines = Ctl(Of ListView)(f, "lvLedger").Items.Cast(Of ListViewItem)
+            Assert.Equal(12, lines.Count)
+            Assert.Equal(4720D, lines.Sum(Function(i) Val(i.SubItems(4).Text)))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Accounts_SavesAnAccountWhoseItemsABankIsKeptUnder()
+        Login()
+        Dim sym As String = Unique("A"), cur As Integer = TestData.Currency(sym), bank As String = Unique("GCB ")
+        Using f As New FreightUI.UIAccountSetup
+            Quietly(Sub() f.Show())
+            Ctl(Of Control)(f, "txtAccountName").Text = "Current Assets"
+            PickItem(f, "cboAccountType", "Assets")
+            PickItem(f, "cboCategory", "Current Assets")
+            PickItem(f, "cboCurrency", sym)
+            Quietly(Sub() Click(f, "btnSave"))
+            Assert.Equal("Save Successful", Ctl(Of Label)(f, "lblSaveResults").Text)
+            Assert.Contains(Ctl(Of ListView)(f, "lvResults").Items.Cast(Of ListViewItem), Function(i) i.Text = "Current Assets")
+        End Using
+        Using f As New FreightUI.AddBank
+            Quietly(Sub() f.Show())
+            Click(f, "btnAdd")
+            Ctl(Of Control)(f, "txtname").Text = bank
+            Ctl(Of Control)(f, "txtAccountNo").Text = "1020304050"
+            PickItem(f, "cboCurrency", sym)
+            Assert.Equal({"Assets : Current Assets : Checking Account"}, Ctl(Of ComboBox)(f, "cboAccount").Items.Cast(Of accountItem).Select(Function(i) i.AccountCombo))
+            Assert.Equal({"Value Required: Please select the ledger account"}, Answering(Sub() Click(f, "btnAdd")))
+            PickItem(f, "cboAccount", "Assets : Current Assets : Checking Account")
+            Quietly(Sub() Click(f, "btnAdd"))
+            Assert.Equal("Save Successful", Ctl(Of Label)(f, "lblSaveResults").Text)
+        End Using
+        Assert.Equal(cur, CInt(Scalar("SELECT b.CurrencyID FROM banks b JOIN accountitems ai ON ai.accountItemId = b.AccountItemID WHERE b.bankname = @p0 AND ai.accountItemName = 'Checking Account'", bank)))
     End Sub
 
 End Class
