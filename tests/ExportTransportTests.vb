@@ -93,4 +93,135 @@ Public Class ExportTransportTests
             Assert.Equal("GOLDEN JUBILEE " & tag, row.Text)
         End Using
     End Sub
+
+    <Fact>
+    Public Sub AddCompanyVehicle_SavesTwoTrucksInARowThatTheVehicleDetailsReportShows()
+        TestDatabase.Use()
+        Dim tag As String = Unique("GT ")
+        Dim dept As Integer = TestData.Insert("INSERT INTO payrolldepts (deptname) VALUES (@p0)", "TRANSPORT " & tag)
+        Dim emp As Integer = TestData.Insert("INSERT INTO employees (employeename, employeelastname, deptid) VALUES (@p0, 'MENSAH', @p1)", "KWAKU" & tag, dept)
+        TestData.Insert("INSERT INTO payrollbasicsalary (employeeid) VALUES (@p0)", emp)
+        Using f As New FreightUI.AddCompanyVehicle
+            Answering(Sub() f.Show())
+            For Each reg As String In {tag & "-1", tag & "-2"}
+                Click(f, "btnAdd")
+                Ctl(Of Control)(f, "txtVehicleReg").Text = reg
+                Ctl(Of Control)(f, "txtVehicleMake").Text = "DAF"
+                Ctl(Of Control)(f, "txtChasis").Text = "CH" & reg
+                Pick(f, "cboVehicleType", "TRUCK")
+                Pick(f, "cboEmployee", "MENSAH, KWAKU" & tag)
+                Assert.Empty(Answering(Sub() Click(f, "btnAdd")))
+            Next
+        End Using
+        Using f As New FreightUI.UIAllVehicleDetails
+            Answering(Sub() f.Show())
+            Dim trucks As DataRow() = Table(f, "dsContainers", "dtVehicledetails").Where(Function(r) CStr(r("Carnumber")).StartsWith(tag.ToUpper)).ToArray()
+            Assert.Equal({"TRUCK KWAKU" & tag, "TRUCK KWAKU" & tag}, trucks.Select(Function(r) r("VehicleType") & " " & r("EmployeeName")).ToArray())
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub UIDayTruckTrips1_ShowsEachTrucksTripsByDayAndByMonth()
+        TestDatabase.Use()
+        Dim reg As String = Unique("GR ")
+        Dim truck As Integer = TestData.Insert("INSERT INTO log_companyvehicles (VehicleReg, VehicleType) VALUES (@p0, 'TRUCK')", reg)
+        TestData.Insert("INSERT INTO TruckTrips (TruckID, Trips, TripDate, TripStatus) VALUES (@p0, 3, CURDATE(), 'WORKING'), (@p0, 2, CURDATE() - INTERVAL 1 DAY, 'WORKING')", truck)
+        Using f As New FreightUI.UIDayTruckTrips1
+            Answering(Sub() f.Show())
+            Ctl(Of DateTimePicker)(f, "dtpfrom").Value = Date.Today.AddDays(-1)
+            Ctl(Of DateTimePicker)(f, "dtpMonthDateFrom").Value = Date.Today.AddDays(-1)
+            Click(f, "btnRefresh")
+            CType(Ctl(Of Control)(f, "KryptonNavigator1"), Object).SelectedIndex = 1
+            Click(f, "btnMonthTrip")
+            Assert.Equal({"3", "2"}, Table(f, "dsTracking", "dtTruckTrip").Where(Function(r) CStr(r("carnumber")) = reg).OrderByDescending(Function(r) r("TripDate")).Select(Function(r) CStr(r("Trips"))).ToArray())
+            Assert.Equal(If(Date.Today.Day = 1, 2, 1), Table(f, "dsTracking", "dtTruckMonthTrip").Count(Function(r) CStr(r("carnumber")) = reg))
+            Assert.Equal(5, Table(f, "dsTracking", "dtTruckMonthTrip").Where(Function(r) CStr(r("carnumber")) = reg).Sum(Function(r) CInt(r("Trips"))))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub UIDriverAllowance_ShowsTheAllowancePaidOnAnInterchangedContainer()
+        TestDatabase.Use()
+        Dim tag As String = Unique("")
+        Dim driver As Integer = TestData.Insert("INSERT INTO employees (employeename, employeelastname) VALUES (@p0, 'ADJEI')", "YAW" & tag)
+        TestData.Insert("INSERT INTO interchangewaybills (interchange, interchangeDate, Containers, DriverName, Destination, TruckNumber) VALUES (@p0, CURDATE(), @p1, @p2, 'KUMASI', 'GT 77')", "IC" & tag, "TGHU" & tag, "YAW" & tag)
+        TestData.Insert("INSERT INTO expensestransactions (expenseamount, expensedate, recipientid, ContainerNumber) VALUES (150, NOW(), @p0, @p1)", driver, "TGHU" & tag)
+        Using f As New FreightUI.UIDriverAllowance
+            Answering(Sub() f.Show())
+            Dim paid As DataRow = Table(f, "dsNorrarix", "dtDriverAllowance").Single(Function(r) CStr(r("containernumber")) = "TGHU" & tag)
+            Assert.Equal({"IC" & tag, "150", "GT 77"}, {CStr(paid("Interchange")), CDec(paid("expenseamount")).ToString("0"), CStr(paid("carnumber"))})
+            Dim asked As DataRow = Table(f, "dsNorrarix", "dtDriverAllowanceRequests").Single(Function(r) CStr(r("Interchange")) = "IC" & tag)
+            Assert.Equal("150", CDec(asked("expenseamount")).ToString("0"))
+            Dim summary As DataRow = Table(f, "dsReports", "dtInterchangeSummary").Single(Function(r) CStr(r("EmployeeName")) = "YAW" & tag)
+            Assert.Equal({1, 150D}, {CInt(summary("Interchanges")), CDec(summary("ExpenseAmount"))})
+        End Using
+    End Sub
+
+    Private Shared Function Scalar(sql As String, ParamArray values() As Object) As Integer
+        Using c As New MySql.Data.MySqlClient.MySqlConnection("Server=127.0.0.1;Port=3306;Database=" & TestDatabase.Name & ";User Id=freight;Password=freight")
+            c.Open()
+            Using cmd As New MySql.Data.MySqlClient.MySqlCommand(sql, c)
+                For i As Integer = 0 To values.Length - 1
+                    cmd.Parameters.AddWithValue("@p" & i, values(i))
+                Next
+                Dim v As Object = cmd.ExecuteScalar()
+                Return If(v Is Nothing OrElse v Is DBNull.Value, 0, CInt(v))
+            End Using
+        End Using
+    End Function
+
+    Private Shared Sub Raise(c As Control, onEvent As String, args As EventArgs)
+        c.GetType().GetMethod(onEvent, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(c, {args})
+        Application.DoEvents()
+    End Sub
+
+    <Fact>
+    Public Sub UICreateTransportInvoice_InvoicesATripThatIsPaidAndListed()
+        TestDatabase.Use()
+        Dim tag As String = Unique("")
+        Dim client As String = "NESTLE " & tag
+        Dim cl As Integer = TestData.Insert("INSERT INTO clients (clientname) VALUES (@p0)", client)
+        Dim dest As Integer = TestData.Insert("INSERT INTO transportdestination (transportdestination) VALUES (@p0)", "TAKORADI " & tag)
+        TestData.Insert("INSERT INTO logbook (logDate, ClientID, Billoflading, logDestLocationID, Qty, Rate, Amount) VALUES (CURDATE(), @p0, @p1, @p2, 2, 400, 800)", cl, "WB" & tag, dest)
+        If Scalar("SELECT COUNT(*) FROM currency") = 0 Then TestData.Insert("INSERT INTO currency (currencyid, currencyname) VALUES (@p0, 'GHS')", TestData.Currency("GHS"))
+        Dim local As Integer = Scalar("SELECT currencyid FROM currency LIMIT 1")
+        For Each a In {({"Accounts Receivable " & tag, "Assets", 0}), ({"Cash " & tag, "Assets", 1}), ({"Haulage Income " & tag, "Income", 5})}
+            Scalar("CALL addaccount(@p0, @p1, '', @p2, 0, @p3, '', '')", a(2), a(1), a(0), local)
+        Next
+        TestData.Insert("INSERT INTO charges (chargename, chargetype, accountID, accountItemID, Billable) SELECT @p0, 'c', a.accountid, ai.accountItemId, 1 FROM accounts a JOIN accountitems ai ON ai.accountid = a.accountid WHERE a.accountName = @p1", "HAULAGE " & tag, "Haulage Income " & tag)
+        Using f As New FreightUI.UICreateTransportInvoice
+            Answering(Sub() f.Show())
+            Pick(f, "cboSearchClient", client)
+            Raise(Ctl(Of ComboBox)(f, "cboSearchClient"), "OnSelectionChangeCommitted", EventArgs.Empty)
+            Dim trip As ListViewItem = Assert.Single(Rows(f, "lvLogs1"))
+            trip.Selected = True
+            Raise(Ctl(Of ListView)(f, "lvLogs1"), "OnClick", EventArgs.Empty)
+            Answering(Sub() Raise(Ctl(Of LinkLabel)(f, "lnkCreateInvoice"), "OnLinkClicked", New LinkLabelLinkClickedEventArgs(Nothing)))
+            Assert.NotEqual("", Ctl(Of Control)(f, "txtInvoiceNumber").Text)
+            trip.Checked = True
+            Click(f, "btnAdd")
+            Pick(f, "cboChargeDescription", "HAULAGE " & tag)
+            Click(f, "btnAdd")
+            Assert.Empty(Answering(Sub() Click(f, "btnFinalOK")))
+        End Using
+        Using f As New FreightUI.UIInvoiceListTransport
+            Answering(Sub() f.Show())
+            Dim row As ListViewItem = Rows(f, "lvInvoices").Single(Function(i) i.Text.Contains(client) OrElse i.SubItems.Cast(Of ListViewItem.ListViewSubItem)().Any(Function(x) x.Text = client))
+            Assert.Contains(row.SubItems.Cast(Of ListViewItem.ListViewSubItem)(), Function(x) x.Text = "800" OrElse x.Text = "800.00")
+        End Using
+        Using f As New FreightUI.UIClientTransportPayment
+            Answering(Sub() f.Show())
+            Pick(f, "cboClient", client)
+            Raise(Ctl(Of ComboBox)(f, "cboClient"), "OnSelectionChangeCommitted", EventArgs.Empty)
+            Pick(f, "cboCashTransfer", "Assets : Cash " & tag & " : Cash")
+            Pick(f, "cboCreditAccount", "Assets : Accounts Receivable " & tag)
+            Ctl(Of Control)(f, "txtAmountPaid").Text = "500"
+            Answering(Sub() Click(f, "btnAdd"), yes:=True)
+        End Using
+        Using f As New FreightUI.UITransportPaymentList
+            Answering(Sub() f.Show())
+            Dim paid As Object = Ctl(Of Control)(f, "lvPayList")
+            Assert.Contains(CType(paid.Objects, IEnumerable).Cast(Of clientpaymentmade)(), Function(p) p.amountpaid = 500 AndAlso p.invoice.LogBook.Billoflading = "WB" & tag)
+        End Using
+    End Sub
 End Class
