@@ -266,7 +266,7 @@ Public Class frmShipperInvoiceMCurrency
             Me.Cursor = Cursors.WaitCursor
             Dim omaster As New OceanMaster(0, Nothing, "", 0, "", "", Nothing, _
                                       Nothing, Nothing, Nothing, Nothing, 0, 0, Nothing, _
-                                      Nothing, "Expected", Nothing, Nothing, "", Nothing, _
+                                      Nothing, "Expected", Nothing, Nothing, "", auser, _
                                       Nothing, "", "", Nothing, "", Nothing, Nothing, _
                                       Nothing, "", "", "", Nothing, "", "", 0, 0, 0, False, 0, _
                                       0, False, 0, 0, Nothing, False, Nothing, "", 7)
@@ -295,7 +295,7 @@ Public Class frmShipperInvoiceMCurrency
             Me.Cursor = Cursors.WaitCursor
             Dim omaster As New OceanMaster(0, Nothing, "", 0, "", "", Nothing, _
                                       Nothing, Nothing, Nothing, Nothing, 0, 0, Nothing, _
-                                      Nothing, "Expected", Nothing, Nothing, "", Nothing, _
+                                      Nothing, "Expected", Nothing, Nothing, "", auser, _
                                       Nothing, "", "", Nothing, "", Nothing, Nothing, _
                                       Nothing, "", "", "", Nothing, "", "", 0, 0, 0, False, 0, _
                                       0, False, 0, 0, Nothing, False, Nothing, "", 7)

@@ -1,0 +1,10 @@
+CREATE TABLE shipperinvoicedetails (
+  shipperinvoicedetailid INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  invoiceid INT NOT NULL DEFAULT 0,
+  chargeid INT NOT NULL DEFAULT 0,
+  chargetype VARCHAR(20) NOT NULL DEFAULT '',
+  chargeamount DECIMAL(16,2) NOT NULL DEFAULT 0,
+  chargetax DECIMAL(16,2) NOT NULL DEFAULT 0,
+  ChargeRate DECIMAL(16,2) NOT NULL DEFAULT 0,
+  Qty INT NOT NULL DEFAULT 0
+);

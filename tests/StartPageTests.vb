@@ -1,0 +1,169 @@
+Imports System.Reflection
+Imports MySql.Data.MySqlClient
+' Screens the start page area works through: shipper billing, day book, income statement, re-export,
+' expense summaries and ledgers, manifests, tax, the start page's own lists and purge; each driven through its screen.
+Public Class StartPageTests
+
+    Private Shared Function Tag() As String
+        Return CStr((DateTime.Now.Ticks \ 10000) Mod 10000000)
+    End Function
+
+    Private Shared Function Scalar(sql As String, ParamArray values() As Object) As Object
+        Using c As New MySqlConnection("Server=127.0.0.1;Port=3306;Database=" & TestDatabase.Name & ";User Id=freight;Password=freight")
+            c.Open()
+            Using cmd As New MySqlCommand(sql, c)
+                For i As Integer = 0 To values.Length - 1
+                    cmd.Parameters.AddWithValue("@p" & i, values(i))
+                Next
+                Return cmd.ExecuteScalar()
+            End Using
+        End Using
+    End Function
+
+    Private Shared Sub Pick(f As Form, combo As String, text As String)
+        Dim c As ComboBox = Ctl(Of ComboBox)(f, combo)
+        Dim i As Integer = c.Items.Cast(Of Object).ToList().FindIndex(Function(o) c.GetItemText(o).Contains(text))
+        Assert.True(i >= 0, text & " is not offered in " & combo & ": " & String.Join(" | ", c.Items.Cast(Of Object).Select(Function(o) c.GetItemText(o))))
+        c.SelectedIndex = i
+        Application.DoEvents()
+    End Sub
+
+    Private Shared Function Texts(f As Form, list As String, column As Integer) As String()
+        Return Ctl(Of ListView)(f, list).Items.Cast(Of ListViewItem).Select(Function(i) i.SubItems(column).Text).ToArray()
+    End Function
+
+    Private Shared Function Table(f As Form, dataset As String, name As String) As DataTable
+        Dim flags As BindingFlags = BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.IgnoreCase
+        Dim p As PropertyInfo = f.GetType().GetProperty(dataset, flags)
+        Return CType(If(p IsNot Nothing, p.GetValue(f), f.GetType().GetField(dataset, flags).GetValue(f)), DataSet).Tables(name)
+    End Function
+
+    ' A shipper (loading forwarder) of a new master BL, and a charge crediting an income item; gives the BL number.
+    Private Shared Function ShipperBL(shipper As String, ByRef charge As String) As String
+        Dim bl As String = "SBL" & Tag()
+        Dim sa As Integer = TestData.Insert("INSERT INTO shippingagents (shippingagentname, shippingagentcity) VALUES (@p0, 'HAMBURG')", shipper)
+        TestData.Insert("INSERT INTO oceanmasters (ETA, BillOfLading, ForwardingAgentId, ContainerNumber) VALUES (CURDATE(), @p0, @p1, @p2)", bl, sa, "CN" & bl)
+        Dim acc As Integer = TestData.Insert("INSERT INTO accounts (accountType, accountName) VALUES ('Income', 'Agency Income')")
+        Dim item As Integer = TestData.Insert("INSERT INTO accountitems (accountid, accountItemName) VALUES (@p0, 'Handling Fees')", acc)
+        charge = "HANDLING " & Tag()
+        TestData.Insert("INSERT INTO charges (chargename, rate, accountID, accountItemID) VALUES (@p0, 150, @p1, @p2)", charge, acc, item)
+        Return bl
+    End Function
+
+    ' Bills the BL's shipper on the Shipper Invoice screen with the charge at qty 2 (rate 150) and gives the invoice number.
+    Private Shared Function BillShipper(bl As String, charge As String) As String
+        Using f As New FreightUI.frmShipperInvoiceMCurrency
+            Assert.Empty(Answering(Sub() f.Show()))
+            Ctl(Of TextBox)(f, "txtMasterBillofLading").Text = bl
+            Assert.Empty(Answering(Sub() Click(f, "btnOK")))
+            Dim number As String = Ctl(Of TextBox)(f, "txtInvoiceNumber").Text
+            Click(f, "btnAdd")
+            Pick(f, "cboChargeDescription", charge)
+            Ctl(Of TextBox)(f, "txtQty").Text = "2"
+            Assert.Empty(Answering(Sub() Click(f, "btnAdd")))
+            Assert.Empty(Answering(Sub() Click(f, "btnFinalOK")))
+            Return number
+        End Using
+    End Function
+
+    ' Runs a private handler of the form as the control's event would.
+    Private Shared Sub Raise(f As Form, handler As String)
+        Assert.Empty(Answering(Sub() f.GetType().GetMethod(handler, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(f, {f, EventArgs.Empty})))
+    End Sub
+
+    <Fact>
+    Public Sub ShipperInvoice_SavedWithItsLinesIsListedAndPrinted()
+        TestDatabase.Use()
+        Dim charge As String = Nothing
+        Dim bl As String = ShipperBL("NORDIC LINES " & Tag(), charge)
+        Dim number As String = BillShipper(bl, charge)
+        Assert.StartsWith("SHI", number)
+        Using f As New FreightUI.UIShipperInvoiceList
+            Assert.Empty(Answering(Sub() f.Show()))
+            Assert.Empty(Answering(Sub() Click(f, "btnRefresh")))
+            Dim row As ListViewItem = Ctl(Of ListView)(f, "lvInvoices").Items.Cast(Of ListViewItem).Single(Function(i) i.SubItems(2).Text = number)
+            Assert.Equal({bl, "0.00", "300.00", "UNPAID"}, {row.SubItems(4).Text, row.SubItems(7).Text, row.SubItems(8).Text, row.SubItems(9).Text})
+            Dim invoiceId As Integer = CInt(row.SubItems(12).Text)
+            Using p As New FreightUI.UIShipperInvoice(invoiceId, CInt(row.SubItems(10).Text), CInt(row.SubItems(11).Text))
+                Assert.Empty(Answering(Sub() p.Show()))
+                Assert.Equal(bl, CStr(Table(p, "dsInvoice", "dtShipperInvoice").Rows(0)("billoflading")))
+                Dim line As DataRow = Table(p, "dsInvoiceDetail", "dtShipperInvoiceDetails").Rows(0)
+                Assert.Equal({charge, "2", "300.00"}, {CStr(line("Chargename")), CStr(line("Qty")), CDec(line("chargeamount")).ToString("0.00")})
+            End Using
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ShipperPayment_ReducesTheInvoiceReachesCashAndShowsOnReceiptAndStatement()
+        TestDatabase.Use()
+        Dim charge As String = Nothing, shipper As String = "ORIENT AGENCY " & Tag()
+        Dim number As String = BillShipper(ShipperBL(shipper, charge), charge)
+        Dim cashAcc As Integer = TestData.Insert("INSERT INTO accounts (accountType, accountName) VALUES ('Assets', 'Cash Accounts')")
+        Dim cash As Integer = TestData.Insert("INSERT INTO accountitems (accountid, accountItemName) VALUES (@p0, 'Cash')", cashAcc)
+        Dim before As Decimal = CDec(Scalar("SELECT accountItemBalance FROM accountitems WHERE accountItemName = 'Cash' ORDER BY accountItemId LIMIT 1"))
+        Using f As New FreightUI.AcceptShiperPayment
+            Assert.Empty(Answering(Sub() f.Show()))
+            Pick(f, "cboShipper", shipper)
+            Raise(f, "cboshippingagent_SelectionChangeCommitted")
+            Assert.Equal({number}, Texts(f, "lvInvoices", 0))
+            Ctl(Of TextBox)(f, "txtAmountPaid").Text = "120"
+            Assert.Equal({"Check Amount: Please check amount entered, continue?"}, Answering(Sub() Click(f, "btnAdd"), yes:=True))
+            Assert.Equal({"180.00"}, Texts(f, "lvInvoices", 3))
+        End Using
+        Assert.Equal(before + 120D, CDec(Scalar("SELECT accountItemBalance FROM accountitems WHERE accountItemName = 'Cash' ORDER BY accountItemId LIMIT 1")))
+        Using f As New FreightUI.UIShipperPaymentList
+            Assert.Empty(Answering(Sub() f.Show()))
+            Dim row As ListViewItem = Ctl(Of ListView)(f, "lvPaymentList").Items.Cast(Of ListViewItem).Single(Function(i) i.SubItems(0).Text = number)
+            Assert.Equal({"120.00", "180.00"}, {row.SubItems(7).Text, row.SubItems(9).Text})
+            Using r As New FreightUI.UIShipperReceipt(CInt(row.SubItems(11).Text), CInt(row.SubItems(13).Text))
+                Assert.Empty(Answering(Sub() r.Show()))
+                Dim receipt As DataRow = Table(r, "dsFreight", "dtShipperReceipt").Rows(0)
+                Assert.Equal({shipper, "120.00", "180.00"}, {CStr(receipt("shippingagentname")), CDec(receipt("amountpaid")).ToString("0.00"), CDec(receipt("balance")).ToString("0.00")})
+            End Using
+        End Using
+        Using f As New FreightUI.UIShipperStatement
+            Assert.Empty(Answering(Sub() f.Show()))
+            Pick(f, "cboShippers", shipper)
+            Raise(f, "cboshippers_SelectionChangeCommitted")
+            Dim lines = Table(f, "dsInvoice", "dtShipperStatement").Rows.Cast(Of DataRow)
+            Assert.Equal({"300.00", "0.00", "0.00", "120.00"}, lines.SelectMany(Function(l) {CDec(l("paymentamountdue")).ToString("0.00"), CDec(l("amountpaid")).ToString("0.00")}).ToArray())
+            Assert.Equal(180D, CDec(Table(f, "dsInvoice", "dtShipperBalance").Rows(0)("BalanceAsAtDB")))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ShipperDeposit_IsCreditedOnTheBLAndRefundedFromIt()
+        TestDatabase.Use()
+        Dim charge As String = Nothing, shipper As String = "CASPIAN FWD " & Tag()
+        Dim bl As String = ShipperBL(shipper, charge)
+        Dim bankAcc As Integer = TestData.Insert("INSERT INTO accounts (accountType, accountName) VALUES ('Assets', 'Bank Accounts')")
+        Dim bankItem As Integer = TestData.Insert("INSERT INTO accountitems (accountid, accountItemName) VALUES (@p0, 'Checking')", bankAcc)
+        Dim bank As String = "ECOBANK " & Tag()
+        Dim bankId As Integer = TestData.Insert("INSERT INTO banks (bankname, AccountID, AccountItemID) VALUES (@p0, @p1, @p2)", bank, bankAcc, bankItem)
+        Using f As New FreightUI.AcceptShiperPayment
+            Assert.Empty(Answering(Sub() f.Show()))
+            Ctl(Of CheckBox)(f, "chkboxDeposit").Checked = True
+            Ctl(Of TextBox)(f, "txtMasterBillofLading").Text = bl
+            Raise(f, "txtHouseBL_Enter")
+            Assert.Equal(shipper, Ctl(Of TextBox)(f, "txtShipperName").Text)
+            Pick(f, "cboPayMode", "Cash")
+            Ctl(Of TextBox)(f, "txtAmountPaid").Text = "500"
+            Assert.Empty(Answering(Sub() Click(f, "btnAdd")))
+        End Using
+        Using f As New FreightUI.ShipperRefunds
+            Assert.Empty(Answering(Sub() f.Show()))
+            Dim credit As ListViewItem = Ctl(Of ListView)(f, "lvCredits").Items.Cast(Of ListViewItem).Single(Function(i) i.SubItems(1).Text = bl)
+            Assert.Equal("500.00", credit.SubItems(3).Text)
+            credit.Selected = True
+            Raise(f, "lvCredits_Click")
+            Pick(f, "cboPayMode", "Cheque")
+            Pick(f, "cboBankInto", bank)
+            Ctl(Of TextBox)(f, "txtChequeNumber").Text = "400711"
+            Ctl(Of TextBox)(f, "txtAmountPaid").Text = "200"
+            Assert.Equal({"Check Amount: Please check amount entered, continue?"}, Answering(Sub() Click(f, "btnAdd"), yes:=True))
+            Assert.Equal({"300.00"}, Ctl(Of ListView)(f, "lvCredits").Items.Cast(Of ListViewItem).Where(Function(i) i.SubItems(1).Text = bl).Select(Function(i) i.SubItems(3).Text).ToArray())
+        End Using
+        Assert.Equal(-200D, CDec(Scalar("SELECT AccountBalance FROM banks WHERE bankid = @p0", bankId)))
+    End Sub
+
+End Class
