@@ -166,4 +166,52 @@ Public Class StartPageTests
         Assert.Equal(-200D, CDec(Scalar("SELECT AccountBalance FROM banks WHERE bankid = @p0", bankId)))
     End Sub
 
+    <Fact>
+    Public Sub DayBook_ShowsTheDaysInvoicesReceiptsAndBills()
+        TestDatabase.Use()
+        Dim t As String = Tag()
+        Dim client As Integer = TestData.Insert("INSERT INTO clients (clientname) VALUES (@p0)", "DAYBOOK CLIENT " & t)
+        Dim sa As Integer = TestData.Insert("INSERT INTO shippingagents (shippingagentname) VALUES (@p0)", "DAYBOOK AGENT " & t)
+        Dim inv As Integer = TestData.Insert("INSERT INTO clientinvoices (clientid, invoicenumber, invoicedate, invoiceamount) VALUES (@p0, @p1, '2026-02-03 10:00', 850)", client, "INV" & t)
+        TestData.Insert("INSERT INTO clientpayments (invoiceid, clientid, amountpaid, receiptnumber, paymentmode, DatePaid) VALUES (@p0, @p1, 500, @p2, 'CASH', '2026-02-03')", inv, client, "RCT" & t)
+        Dim si As Integer = TestData.Insert("INSERT INTO shipperinvoices (shipperid, invoicenumber, invoicedate, invoiceamount) VALUES (@p0, @p1, '2026-02-03 11:00', 1200)", sa, "SHI" & t)
+        TestData.Insert("INSERT INTO shipperpayments (invoiceid, shipperid, amountpaid, receiptnumber, datepaid) VALUES (@p0, @p1, 1200, @p2, '2026-02-03')", si, sa, "SRC" & t)
+        TestData.Insert("INSERT INTO bills (vendorid, billinvoicenumber, billdate, billDescription, billamount) VALUES (@p0, @p1, '2026-02-03', 'TRUCKING', 300)", sa, "B" & t)
+        TestData.Insert("INSERT INTO shipperinvoices (shipperid, invoicenumber, invoicedate, invoiceamount) VALUES (@p0, @p1, '2026-02-04', 99)", sa, "NEXT" & t)
+        Using f As New FreightUI.UIDayBook1
+            Assert.Empty(Answering(Sub() f.Show()))
+            Ctl(Of DateTimePicker)(f, "dtpDate").Value = #2/3/2026#
+            Assert.Empty(Answering(Sub() Click(f, "Button1")))
+            Dim one = Function(name As String, col As String, key As String) Table(f, "DAccounting", name).Rows.Cast(Of DataRow).Where(Function(r) CStr(r(col)).Contains(t)).Select(Function(r) CDec(r(key)).ToString("0")).ToArray()
+            Assert.Equal({"850"}, one("dtDayBookInvoices", "invoicenumber", "invoiceamount"))
+            Assert.Equal({"500"}, one("dtDayBookCustReceipt", "receiptnumber", "amountpaid"))
+            Assert.Equal({"1200"}, one("dtDayBookShipperInvoices", "invoicenumber", "invoiceamount"))
+            Assert.Equal({"1200"}, one("dtDayBookShipperReceipt", "receiptnumber", "amountpaid"))
+            Assert.Equal({"300"}, one("dtDayBookBillsPayable", "billinvoicenumber", "billamount"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub IncomeStatement_TotalsThePeriodsChargesBillsAndRefunds()
+        TestDatabase.Use()
+        Dim t As String = Tag()
+        Dim charge As Integer = TestData.Insert("INSERT INTO charges (chargename) VALUES (@p0)", "AGENCY FEE " & t)
+        Dim inv As Integer = TestData.Insert("INSERT INTO clientinvoices (invoicenumber, invoicedate, invoiceamount) VALUES (@p0, '2031-05-10', 700)", "I" & t)
+        TestData.Insert("INSERT INTO clientinvoicedetails (invoiceid, chargeid, chargeamount) VALUES (@p0, @p1, 400), (@p0, @p1, 300)", inv, charge)
+        Dim si As Integer = TestData.Insert("INSERT INTO shipperinvoices (invoicenumber, invoicedate, invoiceamount, CurrencyRate) VALUES (@p0, '2031-05-20', 500, 2)", "S" & t)
+        TestData.Insert("INSERT INTO shipperinvoicedetails (invoiceid, chargeid, chargeamount) VALUES (@p0, @p1, 250)", si, charge)
+        TestData.Insert("INSERT INTO bills (billdate, billDescription, billamount) VALUES ('2031-05-11', @p0, 120), ('2031-05-12', @p0, 80), ('2031-06-01', @p0, 999)", "RENT " & t)
+        TestData.Insert("INSERT INTO clientrefundpayments (amountpaid, datepaid) VALUES (60, '2031-05-15')")
+        Using f As New FreightUI.UIIncomeStatement
+            Assert.Empty(Answering(Sub() f.Show()))
+            Ctl(Of DateTimePicker)(f, "dtpfrom").Value = #5/1/2031#
+            Ctl(Of DateTimePicker)(f, "dtpto").Value = #5/31/2031#
+            Assert.Empty(Answering(Sub() Click(f, "btnRefresh")))
+            Dim sum = Function(name As String, key As String) Table(f, "DAccounting", name).Rows.Cast(Of DataRow).Where(Function(r) CStr(r("chargename")).Contains(t)).Select(Function(r) CDec(r(key)).ToString("0")).ToArray()
+            Assert.Equal({"1200"}, sum("dtIncomeStatementServiceCharges", "amount"))
+            Assert.Equal({"200"}, sum("dtIncomeStatementBills", "amount"))
+            Assert.Equal(60D, CDec(Table(f, "DAccounting", "dtClientRefund").Rows(0)("amount")))
+        End Using
+    End Sub
+
 End Class
