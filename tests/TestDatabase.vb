@@ -6,7 +6,7 @@ Public Module TestDatabase
     Public ReadOnly Name As String = If(Environment.GetEnvironmentVariable("FREIGHT_TEST_DB"), "freightTest")
 
     Public Sub Use()
-        Dim dir As String = Path.Combine(Path.GetTempPath(), "freighttests")
+        Dim dir As String = Path.Combine(Path.GetTempPath(), "freighttests_" & Name)
         Directory.CreateDirectory(Path.Combine(dir, "SFO"))
         File.WriteAllText(Path.Combine(dir, "SFO", "datasource.mgf"),
             "<Datasource><Host>localhost</Host><Database>" & Name & "</Database><Port>3306</Port>" &
