@@ -124,8 +124,11 @@ Namespace MaskedTextBox
                     Return Char.IsDigit(c) OrElse (c = "."c AndAlso Not rest.Contains(".")) OrElse
                         (c = "("c AndAlso SelectionStart = 0 AndAlso Not rest.Contains("(")) OrElse
                         (c = ")"c AndAlso SelectionStart = rest.Length AndAlso rest.StartsWith("(") AndAlso Not rest.Contains(")"))
-                Case Mask.Alpha, Mask.ABC, Mask.AlphabeticUpper, Mask.UpperLetter
+                Case Mask.UpperLetter
                     Return Char.IsLetter(c) OrElse c = " "c
+                Case Mask.Alpha, Mask.ABC, Mask.AlphabeticUpper
+                    ' the program gives these only to cheque number boxes: letters and digits
+                    Return Char.IsLetterOrDigit(c) OrElse c = " "c
                 Case Mask.AlphaNumeric
                     Return Char.IsLetterOrDigit(c) OrElse c = " "c
                 Case Mask.AlphaNumericNoSpace
