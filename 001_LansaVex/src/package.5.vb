@@ -266,7 +266,7 @@ Partial Public Class package
                                             "", _
                                             myReader("Critical"), _
                                             Nothing, _
-                                            Nothing, _
+                                            myReader("DateDocReceived"), _
                                             Nothing, _
                                             "PREPAID", _
                                             Nothing, _

@@ -1,5 +1,5 @@
--- Each house with its master, consignee and the records of its tracking stages (IDF, CCVR, duty paid, compliance, shipping line,
--- examination, delivery) that the tracking screen's stage pages read.
+-- Each house with its master, consignee, the date its documents came in (the house's entry) and the records of its tracking stages (IDF, CCVR,
+-- duty paid, compliance, shipping line, examination, delivery) that the tracking screens' stage pages read.
 CREATE VIEW vwpackagemonitoring AS
 SELECT IFNULL(p.packageid, 0) packageid, n.norrarixid, m.oceanmasterid OceanMasterId, m.ETA, m.Voyage, m.NoOfUnits,
   m.BillOfLading, m.BookingNumber, IFNULL(m.SailingDate, '2001-01-01') SailingDate,
@@ -19,7 +19,7 @@ SELECT IFNULL(p.packageid, 0) packageid, n.norrarixid, m.oceanmasterid OceanMast
   n.clientid, IFNULL(c.clientname, '') clientname, IFNULL(c.clientaddress, '') clientaddress, IFNULL(c.clientcity, '') clientcity,
   IFNULL(c.clientemail, '') clientemail, IFNULL(c.clientphone, '') clientphone,
   IFNULL(p.description, n.JobDescription) description, IFNULL(p.packagetype, n.PackageType) packagetype,
-  IFNULL(p.NoOfPkgs, n.NoOfPkgs) NoOfPkgs, p.Category, n.employeeid,
+  IFNULL(p.NoOfPkgs, n.NoOfPkgs) NoOfPkgs, p.Category, n.employeeid, n.stamp DateDocReceived,
   IFNULL(b.datedutypaid, '2001-01-01') DutyPaidDate, IFNULL(co.DeliveryOrderRequested, 0) DeliveryOrderRequested, IFNULL(co.scan, 2) ComplianceScan,
   IFNULL(ts.DORelease, 0) LineDORelease, ts.DemurrageDatePaid LineDemurragePaid, IFNULL(x.TerminalReleaseDate, '2001-01-01') ExamTerminalRelease,
   x.ExamDemurrageDatePaid ExamDemurragePaid, IFNULL(r.delivered, 0) HouseDelivered, IFNULL(r.datedelivered, '2001-01-01') HouseDateDelivered,
