@@ -1,4 +1,5 @@
 DELIMITER //
+-- The open marketing campaigns of the user, with the client's contact person spoken to (Marketing list, Market Rpt).
 CREATE PROCEDURE SelectMarketingPipelineCampaigns(IN pUserID INT)
 BEGIN
   SELECT m.CampaignID, m.ContactDate, m.ContactMode, m.CampaignStatus, m.CampaignStatusDetails, m.LastFollowupDate LastFollowUpDate, m.TypeOfJob,
@@ -6,12 +7,13 @@ BEGIN
     IFNULL(c.clientcity, '') ClientCity, IFNULL(c.clientcountry, '') Clientcountry, IFNULL(c.clientemail, '') Clientemail, m.userid, IFNULL(u.username, '') UserName,
     IFNULL(e.employeeid, 0) EmployeeID, IFNULL(e.employeename, '') employeename, IFNULL(e.employeemiddlename, '') EmployeeMiddleName,
     IFNULL(e.employeelastname, '') employeeLastName, IFNULL(e.deptid, 0) DeptID, IFNULL(d.deptname, '') deptname,
-    '' contactname, '' contactnumber, '' contactposition
+    IFNULL(cp.contactname, '') contactname, IFNULL(cp.contactNumber, '') contactnumber, IFNULL(cp.contactposition, '') contactposition
   FROM marketingcampaigns m
     LEFT JOIN clients c ON c.ClientId = m.clientid
     LEFT JOIN users u ON u.userid = m.userid
     LEFT JOIN employees e ON e.employeeid = u.employeeid
     LEFT JOIN payrolldepts d ON d.deptid = e.deptid
+    LEFT JOIN clientcontactpersons cp ON cp.contactpersonid = m.ContactPersonID
   WHERE m.userid = pUserID AND m.CampaignStatus <> 'CLOSED'
   ORDER BY m.NextContactDate;
 END //
