@@ -214,7 +214,7 @@ Public Class UIClientEmailAudit
 
     End Sub
 
-    Private Sub cboClient_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cboClient_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboClient.SelectedIndexChanged
         Try
             clientID = CType(cboClient.SelectedItem, client).clientid
         Catch ex As Exception
