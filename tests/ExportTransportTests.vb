@@ -183,7 +183,7 @@ Public Class ExportTransportTests
         Dim cl As Integer = TestData.Insert("INSERT INTO clients (clientname) VALUES (@p0)", client)
         Dim dest As Integer = TestData.Insert("INSERT INTO transportdestination (transportdestination) VALUES (@p0)", "TAKORADI " & tag)
         TestData.Insert("INSERT INTO logbook (logDate, ClientID, Billoflading, logDestLocationID, Qty, Rate, Amount) VALUES (CURDATE(), @p0, @p1, @p2, 2, 400, 800)", cl, "WB" & tag, dest)
-        If Scalar("SELECT COUNT(*) FROM currency") = 0 Then TestData.Insert("INSERT INTO currency (currencyid, currencyname) VALUES (@p0, 'GHS')", TestData.Currency("GHS"))
+        TestData.Insert("INSERT INTO currency (currencyname) SELECT 'GHS' FROM DUAL WHERE NOT EXISTS (SELECT 1 FROM currency)")
         Dim local As Integer = Scalar("SELECT currencyid FROM currency LIMIT 1")
         For Each a In {({"Accounts Receivable " & tag, "Assets", 0}), ({"Cash " & tag, "Assets", 1}), ({"Haulage Income " & tag, "Income", 5})}
             Scalar("CALL addaccount(@p0, @p1, '', @p2, 0, @p3, '', '')", a(2), a(1), a(0), local)
