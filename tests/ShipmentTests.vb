@@ -251,4 +251,50 @@ Public Class ShipmentTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub UIPettyCashRequest_RequestsAnExpenseAndListsItPending()
+        TestDatabase.Use()
+        TestData.Insert("INSERT INTO currency (currencyname) SELECT 'GHS' FROM DUAL WHERE NOT EXISTS (SELECT 1 FROM currency)")
+        Dim account As Integer = TestData.Insert("INSERT INTO accounts (accountName, accountType) VALUES ('Port Expenses', 'Expense')")
+        Dim charge As String = Unique("GATE FEE ")
+        TestData.Insert("INSERT INTO charges (chargename, chargetype, accountID, freightcurrencyid) SELECT @p0, 'e', @p1, MIN(currencyid) FROM currency", charge, account)
+        Dim runner As String = Unique("Yaw ")
+        TestData.Insert("INSERT INTO employees (employeename, employeelastname) VALUES (@p0, 'Boateng')", runner)
+        Using f As New FreightUI.UIPettyCashRequest
+            Quietly(Sub() f.Show())
+            Quietly(Sub() Click(f, "btnAdd"))
+            PickItem(f, "cboExpDescription", charge)
+            PickItem(f, "cboRecipient", "BOATENG, " & runner)
+            Ctl(Of Control)(f, "txtAmount").Text = "250"
+            Quietly(Sub() Click(f, "btnAdd"))
+            Dim row As ListViewItem = Rows(f, "lvAccountsCur").Single(Function(r) r.Text.StartsWith(charge))
+            Assert.Equal({250D, 1D}, {CDec(row.SubItems(1).Text), If(row.SubItems(2).Text.ToUpper.Contains(runner.ToUpper), 1D, 0D)})
+            Assert.Equal("Pending", row.SubItems(7).Text)
+        End Using
+    End Sub
+
+    ' The tracking screen's move menus (cmuIDF ... cmuDelivery) send each stage's code; the house then shows on that stage's list.
+    <Fact>
+    Public Sub MoveHouse_ListsTheHouseOnEachTrackingStageInTurn()
+        TestDatabase.Use()
+        Dim houseId As Integer = House(Unique("TRK"), Unique("CHIRANO "))
+        Dim p As New LansaVex.package()
+        Dim listed As Func(Of ArrayList, Boolean) = Function(rows) rows.Cast(Of LansaVex.package).Any(Function(x) x.norrarix.norrarixid = houseId)
+        Assert.True(listed(p.selectNewHouseToWorkOn()))
+        Dim stages As New List(Of KeyValuePair(Of String, Func(Of ArrayList))) From {
+            New KeyValuePair(Of String, Func(Of ArrayList))("ccvr", Function() p.selectClientPackagesCCVR()),
+            New KeyValuePair(Of String, Func(Of ArrayList))("boe", Function() p.selectClientPackagesBOE()),
+            New KeyValuePair(Of String, Func(Of ArrayList))("com", Function() p.selectClientPackagesCompliance()),
+            New KeyValuePair(Of String, Func(Of ArrayList))("do", Function() p.selectClientShippingLineRelease()),
+            New KeyValuePair(Of String, Func(Of ArrayList))("exS", Function() p.selectClientPackagesExamination()),
+            New KeyValuePair(Of String, Func(Of ArrayList))("trl", Function() p.selectClientPackagesDelivery())}
+        Dim moving As New LansaVex.norrarix(houseId)
+        For Each stage As KeyValuePair(Of String, Func(Of ArrayList)) In stages
+            Assert.True(moving.MoveHouse(stage.Key, "", 0, Date.MinValue))
+            Assert.True(listed(stage.Value.Invoke()), "not listed after " & stage.Key)
+        Next
+        Assert.True(moving.MoveHouse("rfb", "DELIVERY", 0, Date.MinValue))
+        Assert.False(listed(p.selectClientPackagesDelivery()))
+    End Sub
+
 End Class
