@@ -75,22 +75,6 @@ Public Class MailTests
         End Try
     End Sub
 
-    ' Runs a step, pressing OK on the confirmation box it shows.
-    Private Shared Sub Confirming(action As Action)
-        Dim t As New Timer With {.Interval = 100}
-        AddHandler t.Tick, Sub()
-                               For Each b As Button In Application.OpenForms.Cast(Of Form).Where(Function(w) w.GetType().Name = "MessageBoxForm").SelectMany(Function(w) w.Controls.OfType(Of Button)).Where(Function(x) x.Text.Replace("&", "") = "OK").ToList()
-                                   b.PerformClick()
-                               Next
-                           End Sub
-        t.Start()
-        Try
-            action()
-        Finally
-            t.Dispose()
-        End Try
-    End Sub
-
     <Fact>
     Public Sub UISalaries_EmailsThePaySlipOfAProcessedSalaryAsAnAttachment()
         TestDatabase.Use()
@@ -109,7 +93,7 @@ Public Class MailTests
                 Ctl(Of DateTimePicker)(f, "dtpFrom").Value = month
                 Click(f, "btnRefresh")
                 Ctl(Of ListView)(f, "lvProcessedSalaries").Items.Cast(Of ListViewItem).Single(Function(i) i.Text.Contains(name)).Checked = True
-                Confirming(Sub() CType(f.GetType().GetProperty("tsEmailEmployee", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(f), ToolStripItem).PerformClick())
+                PeopleSettingsTests.Confirming(Sub() CType(f.GetType().GetProperty("tsEmailEmployee", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(f), ToolStripItem).PerformClick())
             End Using
             Dim mail As String = Arrived(box).Single()
             Assert.Contains("To: kwame@freight.test", mail)

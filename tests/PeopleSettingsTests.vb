@@ -34,6 +34,51 @@ Public Class PeopleSettingsTests
         Return emp
     End Function
 
+    Private Shared Function Scalar(sql As String) As Object
+        Using c As New MySql.Data.MySqlClient.MySqlConnection("Server=127.0.0.1;Port=3306;Database=" & TestDatabase.Name & ";User Id=freight;Password=freight")
+            c.Open()
+            Return New MySql.Data.MySqlClient.MySqlCommand(sql, c).ExecuteScalar()
+        End Using
+    End Function
+
+    ' Runs a step, pressing OK on the confirmation box it shows.
+    Friend Shared Sub Confirming(action As Action)
+        Dim t As New Timer With {.Interval = 100}
+        AddHandler t.Tick, Sub()
+                               For Each b As Button In Application.OpenForms.Cast(Of Form).Where(Function(w) w.GetType().Name = "MessageBoxForm").SelectMany(Function(w) w.Controls.OfType(Of Button)).Where(Function(x) x.Text.Replace("&", "") = "OK").ToList()
+                                   b.PerformClick()
+                               Next
+                           End Sub
+        t.Start()
+        Try
+            action()
+        Finally
+            t.Dispose()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub UIProcessSalary_ProcessesTheCheckedEmployeeWithItsLoanDeductionAndAdvance()
+        TestDatabase.Use()
+        Dim name As String = Tag("EFUA")
+        Dim emp As Integer = Employee(name)
+        TestData.Insert("INSERT INTO payroll_loans (employeeid, loanamount, loandate) VALUES (@p0, 1200, CURDATE())", emp)
+        TestData.Insert("INSERT INTO payroll_loanmonthlydeductions (employeeid, MonthlyDeduct) VALUES (@p0, 200)", emp)
+        TestData.Insert("INSERT INTO payroll_salaryadvances (employeeid, SalaryAdvanceamount, SalaryAdvancedate) VALUES (@p0, 400, CURDATE())", emp)
+        Using f As New FreightUI.UIProcessSalary
+            f.Show()
+            Ctl(Of DateTimePicker)(f, "dtpSalaryDate").Value = New Date(2034, 1 + CInt(DateTime.Now.Ticks Mod 12), 28)
+            Click(f, "btnEmployees")
+            Dim row As ListViewItem = Ctl(Of ListView)(f, "lvEmpToProcess").Items.Cast(Of ListViewItem).Single(Function(i) i.Text.Contains(name))
+            Assert.Equal("0", row.SubItems(3).Text)
+            row.Checked = True
+            Confirming(Sub() Click(f, "btnProcess"))
+            Settling()
+        End Using
+        ' 2000 less the month's loan deduction (200) and the advance (400); nobody absent.
+        Assert.Equal(1400D, CDec(Scalar("SELECT netpay FROM payrollpayments WHERE employeeid = " & emp)))
+    End Sub
+
     <Fact>
     Public Sub UIDept_SavesDepartmentsAndListsThem()
         TestDatabase.Use()
@@ -125,10 +170,7 @@ Public Class PeopleSettingsTests
             Assert.Contains(Rows(f, "lvResults"), Function(r) r.Contains("|1200.00|300.00|900.00|") AndAlso r.Contains("|" & emp & "|"))
         End Using
         ' The books: 1200 paid out of cash and 300 received back.
-        Using c As New MySql.Data.MySqlClient.MySqlConnection("Server=127.0.0.1;Port=3306;Database=" & TestDatabase.Name & ";User Id=freight;Password=freight")
-            c.Open()
-            Assert.Equal(-900D, CDec(New MySql.Data.MySqlClient.MySqlCommand("SELECT ai.accountItemBalance FROM accountitems ai JOIN accounts a ON a.accountid = ai.accountid JOIN currency c ON c.currencyid = a.CurrencyID WHERE ai.accountItemName = 'Cash'", c).ExecuteScalar()))
-        End Using
+        Assert.Equal(-900D, CDec(Scalar("SELECT ai.accountItemBalance FROM accountitems ai JOIN accounts a ON a.accountid = ai.accountid JOIN currency c ON c.currencyid = a.CurrencyID WHERE ai.accountItemName = 'Cash'")))
     End Sub
 
     <Fact>

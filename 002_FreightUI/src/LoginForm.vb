@@ -16,6 +16,7 @@ Public Class LoginForm
             Dim c As company = (New company).SelectCompany
             If c IsNot Nothing Then
                 ModMain.CompanyName = c.name
+                ModMain.myCompany = c.name
                 lblCompany.Text = c.name
             End If
         Catch ex As Exception

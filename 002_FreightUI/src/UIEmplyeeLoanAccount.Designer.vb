@@ -1,3 +1,4 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class UIEmplyeeLoanAccount
     Inherits System.Windows.Forms.Form
 

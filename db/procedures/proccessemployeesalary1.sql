@@ -1,20 +1,10 @@
 DELIMITER $$
+-- Run when the Process Salaries screen picks a month or lists its staff, before it lists the employees still to be
+-- processed (selectEmployeeToProcess) and asks which to process. It readies the month's attendance (the screen's
+-- "present"); no attendance is recorded here, so nothing is readied: the days absent start at 0 in the list, and the
+-- salaries are processed only by the screen's Process Salaries button (ProcessEmployeeSalary for each one checked,
+-- with its loan deduction and salary advance).
 CREATE PROCEDURE proccessemployeesalary1(IN pSalaryDate DATE, IN puserid INT)
 BEGIN
-  DECLARE vEmp INT;
-  DECLARE vNo INT;
-  DECLARE done INT DEFAULT 0;
-  DECLARE cur CURSOR FOR SELECT s.employeeid FROM payrollbasicsalary s INNER JOIN employees e ON e.employeeid = s.employeeid WHERE s.active = 1 AND e.status <> 'INACTIVE';
-  DECLARE CONTINUE HANDLER FOR NOT FOUND SET done = 1;
-  INSERT INTO payrollprocessnumbers (processdate) VALUES (NOW());
-  SET vNo = LAST_INSERT_ID();
-  OPEN cur;
-  emps: LOOP
-    FETCH cur INTO vEmp;
-    IF done = 1 THEN LEAVE emps; END IF;
-    CALL ProcessEmployeeSalary(pSalaryDate, puserid, vEmp, vNo, 0, 0, 0);
-    SET done = 0;
-  END LOOP;
-  CLOSE cur;
 END$$
 DELIMITER ;
