@@ -1,0 +1,227 @@
+' EXPORT and TRANSPORT tabs: activities and bookings are logged, booked containers are placed in a shipyard, transport
+' is invoiced and paid, vehicles and trips are recorded, and the transport reports read back what was entered.
+Public Class ExportTransportTests
+
+    Private Shared Function Unique(prefix As String) As String
+        Return prefix & (DateTime.Now.Ticks \ 10000) Mod 10000000
+    End Function
+
+    Private Shared Sub Pick(f As Form, combo As String, text As String)
+        Dim c As ComboBox = Ctl(Of ComboBox)(f, combo)
+        c.SelectedIndex = c.FindString(text)
+        Assert.True(c.SelectedIndex >= 0, text & " is not offered in " & combo)
+    End Sub
+
+    Private Shared Function Rows(f As Form, list As String) As ListViewItem()
+        Return Ctl(Of ListView)(f, list).Items.Cast(Of ListViewItem)().ToArray()
+    End Function
+
+    Private Shared Function Table(f As Form, data As String, name As String) As DataRow()
+        Dim ds As DataSet = CType(f.GetType().GetProperty(data, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public).GetValue(f), DataSet)
+        Return ds.Tables(name).Rows.Cast(Of DataRow)().ToArray()
+    End Function
+
+    ' Runs a step and answers each message box it shows with OK (FormDriver.Answering answers only Yes).
+    Private Shared Sub Confirming(action As Action)
+        Dim t As New Timer With {.Interval = 100}
+        AddHandler t.Tick, Sub()
+                               For Each box As Form In Application.OpenForms.Cast(Of Form).Where(Function(b) b.GetType().Name = "MessageBoxForm").ToList()
+                                   Dim ok As Button = box.Controls.OfType(Of Button).FirstOrDefault(Function(b) b.Text.Replace("&", "") = "OK" OrElse b.Text.Replace("&", "") = "Yes")
+                                   If ok IsNot Nothing Then ok.PerformClick() Else box.Close()
+                               Next
+                           End Sub
+        t.Start()
+        Try
+            action()
+        Finally
+            t.Dispose()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Activity_AddsAnActivityOfASeededTypeThatTheLogBookOffers()
+        TestDatabase.Use()
+        Dim name As String = Unique("Empty Booking ")
+        Using f As New FreightUI.Activity
+            Answering(Sub() f.Show())
+            Click(f, "btnAdd")
+            Pick(f, "cboActivityType", "EXPORT")
+            Ctl(Of Control)(f, "txtActivity").Text = name
+            Assert.Empty(Answering(Sub() Click(f, "btnAdd")))
+            Assert.Contains(Rows(f, "lvResults"), Function(i) i.Text = name.ToUpper AndAlso i.SubItems(1).Text = "EXPORT")
+        End Using
+        Using f As New FreightUI.LogBookEntry
+            Answering(Sub() f.Show())
+            Pick(f, "Cboactivity", name.ToUpper)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub BookingList_PlacesABookedContainerInAShipyardThatTheShipyardAndShippingActivitiesShow()
+        TestDatabase.Use()
+        Dim tag As String = Unique("")
+        Dim client As Integer = TestData.Insert("INSERT INTO clients (clientname) VALUES (@p0)", "COCOBOD " & tag)
+        Dim log As Integer = TestData.Insert("INSERT INTO logbook (logDate, ClientID, Billoflading, logActivity) SELECT CURDATE(), @p0, @p1, activityid FROM log_activities WHERE activitytype = 'EXPORT' LIMIT 1", client, "BK" & tag)
+        TestData.Insert("INSERT INTO bookings (logid, NumberBooked, BookingDate) VALUES (@p0, 2, CURDATE())", log)
+        TestData.Insert("INSERT INTO companyyards (yardname, ShipYard) VALUES (@p0, 1)", "GOLDEN JUBILEE " & tag)
+        TestData.Insert("INSERT INTO containertypes (containertypename) VALUES (@p0)", "20FT " & tag)
+        Using f As New FreightUI.UIExportContainerDetails
+            Answering(Sub() f.Show())
+            Settling()
+            Dim booked As Object = Ctl(Of Control)(f, "lvBookedContainers")
+            Assert.Contains(CType(booked.Objects, IEnumerable).Cast(Of LogBook)(), Function(l) l.LogID = log)
+        End Using
+        Using f As New FreightUI.UITransportContainers(0, "BK" & tag, client, log)
+            Answering(Sub() f.Show())
+            Click(f, "btnAdd")
+            Ctl(Of Control)(f, "txtContainerNo").Text = "GESU" & tag
+            Dim types As ComboBox = Ctl(Of ComboBox)(f, "cboContainerType")
+            types.SelectedIndex = types.FindString("20FT " & tag)
+            Assert.Equal(New String() {}, Answering(Sub() Click(f, "btnAdd")).ToArray())
+        End Using
+        Using f As New FreightUI.UIBookingList
+            Answering(Sub() f.Show())
+            Rows(f, "lvResults").Single(Function(i) i.SubItems(2).Text = "GESU" & tag).Checked = True
+            Pick(f, "cboDestYard", "GOLDEN JUBILEE " & tag)
+            Pick(f, "cboCustomers", "COCOBOD " & tag)
+            Confirming(Sub() Click(f, "btnAdd"))
+            Assert.DoesNotContain(Rows(f, "lvResults"), Function(i) i.SubItems(2).Text = "GESU" & tag)
+        End Using
+        Using f As New FreightUI.UIShipYardContainers
+            Answering(Sub() f.Show())
+            Dim row As ListViewItem = Rows(f, "lvResults").Single(Function(i) i.SubItems(1).Text = "GESU" & tag)
+            Assert.Equal("GOLDEN JUBILEE " & tag, row.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AddCompanyVehicle_SavesTwoTrucksInARowThatTheVehicleDetailsReportShows()
+        TestDatabase.Use()
+        Dim tag As String = Unique("GT ")
+        Dim dept As Integer = TestData.Insert("INSERT INTO payrolldepts (deptname) VALUES (@p0)", "TRANSPORT " & tag)
+        Dim emp As Integer = TestData.Insert("INSERT INTO employees (employeename, employeelastname, deptid) VALUES (@p0, 'MENSAH', @p1)", "KWAKU" & tag, dept)
+        TestData.Insert("INSERT INTO payrollbasicsalary (employeeid) VALUES (@p0)", emp)
+        Using f As New FreightUI.AddCompanyVehicle
+            Answering(Sub() f.Show())
+            For Each reg As String In {tag & "-1", tag & "-2"}
+                Click(f, "btnAdd")
+                Ctl(Of Control)(f, "txtVehicleReg").Text = reg
+                Ctl(Of Control)(f, "txtVehicleMake").Text = "DAF"
+                Ctl(Of Control)(f, "txtChasis").Text = "CH" & reg
+                Pick(f, "cboVehicleType", "TRUCK")
+                Pick(f, "cboEmployee", "MENSAH, KWAKU" & tag)
+                Assert.Empty(Answering(Sub() Click(f, "btnAdd")))
+            Next
+        End Using
+        Using f As New FreightUI.UIAllVehicleDetails
+            Answering(Sub() f.Show())
+            Dim trucks As DataRow() = Table(f, "dsContainers", "dtVehicledetails").Where(Function(r) CStr(r("Carnumber")).StartsWith(tag.ToUpper)).ToArray()
+            Assert.Equal({"TRUCK KWAKU" & tag, "TRUCK KWAKU" & tag}, trucks.Select(Function(r) r("VehicleType") & " " & r("EmployeeName")).ToArray())
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub UIDayTruckTrips1_ShowsEachTrucksTripsByDayAndByMonth()
+        TestDatabase.Use()
+        Dim reg As String = Unique("GR ")
+        Dim truck As Integer = TestData.Insert("INSERT INTO log_companyvehicles (VehicleReg, VehicleType) VALUES (@p0, 'TRUCK')", reg)
+        TestData.Insert("INSERT INTO TruckTrips (TruckID, Trips, TripDate, TripStatus) VALUES (@p0, 3, CURDATE(), 'WORKING'), (@p0, 2, CURDATE() - INTERVAL 1 DAY, 'WORKING')", truck)
+        Using f As New FreightUI.UIDayTruckTrips1
+            Answering(Sub() f.Show())
+            Ctl(Of DateTimePicker)(f, "dtpfrom").Value = Date.Today.AddDays(-1)
+            Ctl(Of DateTimePicker)(f, "dtpMonthDateFrom").Value = Date.Today.AddDays(-1)
+            Click(f, "btnRefresh")
+            CType(Ctl(Of Control)(f, "KryptonNavigator1"), Object).SelectedIndex = 1
+            Click(f, "btnMonthTrip")
+            Assert.Equal({"3", "2"}, Table(f, "dsTracking", "dtTruckTrip").Where(Function(r) CStr(r("carnumber")) = reg).OrderByDescending(Function(r) r("TripDate")).Select(Function(r) CStr(r("Trips"))).ToArray())
+            Assert.Equal(If(Date.Today.Day = 1, 2, 1), Table(f, "dsTracking", "dtTruckMonthTrip").Count(Function(r) CStr(r("carnumber")) = reg))
+            Assert.Equal(5, Table(f, "dsTracking", "dtTruckMonthTrip").Where(Function(r) CStr(r("carnumber")) = reg).Sum(Function(r) CInt(r("Trips"))))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub UIDriverAllowance_ShowsTheAllowancePaidOnAnInterchangedContainer()
+        TestDatabase.Use()
+        Dim tag As String = Unique("")
+        Dim driver As Integer = TestData.Insert("INSERT INTO employees (employeename, employeelastname) VALUES (@p0, 'ADJEI')", "YAW" & tag)
+        TestData.Insert("INSERT INTO interchangewaybills (interchange, interchangeDate, Containers, DriverName, Destination, TruckNumber) VALUES (@p0, CURDATE(), @p1, @p2, 'KUMASI', 'GT 77')", "IC" & tag, "TGHU" & tag, "YAW" & tag)
+        TestData.Insert("INSERT INTO expensestransactions (expenseamount, expensedate, recipientid, ContainerNumber) VALUES (150, NOW(), @p0, @p1)", driver, "TGHU" & tag)
+        Using f As New FreightUI.UIDriverAllowance
+            Answering(Sub() f.Show())
+            Dim paid As DataRow = Table(f, "dsNorrarix", "dtDriverAllowance").Single(Function(r) CStr(r("containernumber")) = "TGHU" & tag)
+            Assert.Equal({"IC" & tag, "150", "GT 77"}, {CStr(paid("Interchange")), CDec(paid("expenseamount")).ToString("0"), CStr(paid("carnumber"))})
+            Dim asked As DataRow = Table(f, "dsNorrarix", "dtDriverAllowanceRequests").Single(Function(r) CStr(r("Interchange")) = "IC" & tag)
+            Assert.Equal("150", CDec(asked("expenseamount")).ToString("0"))
+            Dim summary As DataRow = Table(f, "dsReports", "dtInterchangeSummary").Single(Function(r) CStr(r("EmployeeName")) = "YAW" & tag)
+            Assert.Equal({1, 150D}, {CInt(summary("Interchanges")), CDec(summary("ExpenseAmount"))})
+        End Using
+    End Sub
+
+    Private Shared Function Scalar(sql As String, ParamArray values() As Object) As Integer
+        Using c As New MySql.Data.MySqlClient.MySqlConnection("Server=127.0.0.1;Port=3306;Database=" & TestDatabase.Name & ";User Id=freight;Password=freight")
+            c.Open()
+            Using cmd As New MySql.Data.MySqlClient.MySqlCommand(sql, c)
+                For i As Integer = 0 To values.Length - 1
+                    cmd.Parameters.AddWithValue("@p" & i, values(i))
+                Next
+                Dim v As Object = cmd.ExecuteScalar()
+                Return If(v Is Nothing OrElse v Is DBNull.Value, 0, CInt(v))
+            End Using
+        End Using
+    End Function
+
+    Private Shared Sub Raise(c As Control, onEvent As String, args As EventArgs)
+        c.GetType().GetMethod(onEvent, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(c, {args})
+        Application.DoEvents()
+    End Sub
+
+    <Fact>
+    Public Sub UICreateTransportInvoice_InvoicesATripThatIsPaidAndListed()
+        TestDatabase.Use()
+        Dim tag As String = Unique("")
+        Dim client As String = "NESTLE " & tag
+        Dim cl As Integer = TestData.Insert("INSERT INTO clients (clientname) VALUES (@p0)", client)
+        Dim dest As Integer = TestData.Insert("INSERT INTO transportdestination (transportdestination) VALUES (@p0)", "TAKORADI " & tag)
+        TestData.Insert("INSERT INTO logbook (logDate, ClientID, Billoflading, logDestLocationID, Qty, Rate, Amount) VALUES (CURDATE(), @p0, @p1, @p2, 2, 400, 800)", cl, "WB" & tag, dest)
+        If Scalar("SELECT COUNT(*) FROM currency") = 0 Then TestData.Insert("INSERT INTO currency (currencyid, currencyname) VALUES (@p0, 'GHS')", TestData.Currency("GHS"))
+        Dim local As Integer = Scalar("SELECT currencyid FROM currency LIMIT 1")
+        For Each a In {({"Accounts Receivable " & tag, "Assets", 0}), ({"Cash " & tag, "Assets", 1}), ({"Haulage Income " & tag, "Income", 5})}
+            Scalar("CALL addaccount(@p0, @p1, '', @p2, 0, @p3, '', '')", a(2), a(1), a(0), local)
+        Next
+        TestData.Insert("INSERT INTO charges (chargename, chargetype, accountID, accountItemID, Billable) SELECT @p0, 'c', a.accountid, ai.accountItemId, 1 FROM accounts a JOIN accountitems ai ON ai.accountid = a.accountid WHERE a.accountName = @p1", "HAULAGE " & tag, "Haulage Income " & tag)
+        Using f As New FreightUI.UICreateTransportInvoice
+            Answering(Sub() f.Show())
+            Pick(f, "cboSearchClient", client)
+            Raise(Ctl(Of ComboBox)(f, "cboSearchClient"), "OnSelectionChangeCommitted", EventArgs.Empty)
+            Dim trip As ListViewItem = Assert.Single(Rows(f, "lvLogs1"))
+            trip.Selected = True
+            Raise(Ctl(Of ListView)(f, "lvLogs1"), "OnClick", EventArgs.Empty)
+            Answering(Sub() Raise(Ctl(Of LinkLabel)(f, "lnkCreateInvoice"), "OnLinkClicked", New LinkLabelLinkClickedEventArgs(Nothing)))
+            Assert.NotEqual("", Ctl(Of Control)(f, "txtInvoiceNumber").Text)
+            trip.Checked = True
+            Click(f, "btnAdd")
+            Pick(f, "cboChargeDescription", "HAULAGE " & tag)
+            Click(f, "btnAdd")
+            Assert.Empty(Answering(Sub() Click(f, "btnFinalOK")))
+        End Using
+        Using f As New FreightUI.UIInvoiceListTransport
+            Answering(Sub() f.Show())
+            Dim row As ListViewItem = Rows(f, "lvInvoices").Single(Function(i) i.Text.Contains(client) OrElse i.SubItems.Cast(Of ListViewItem.ListViewSubItem)().Any(Function(x) x.Text = client))
+            Assert.Contains(row.SubItems.Cast(Of ListViewItem.ListViewSubItem)(), Function(x) x.Text = "800" OrElse x.Text = "800.00")
+        End Using
+        Using f As New FreightUI.UIClientTransportPayment
+            Answering(Sub() f.Show())
+            Pick(f, "cboClient", client)
+            Raise(Ctl(Of ComboBox)(f, "cboClient"), "OnSelectionChangeCommitted", EventArgs.Empty)
+            Pick(f, "cboCashTransfer", "Assets : Cash " & tag & " : Cash")
+            Pick(f, "cboCreditAccount", "Assets : Accounts Receivable " & tag)
+            Ctl(Of Control)(f, "txtAmountPaid").Text = "500"
+            Answering(Sub() Click(f, "btnAdd"), yes:=True)
+        End Using
+        Using f As New FreightUI.UITransportPaymentList
+            Answering(Sub() f.Show())
+            Dim paid As Object = Ctl(Of Control)(f, "lvPayList")
+            Assert.Contains(CType(paid.Objects, IEnumerable).Cast(Of clientpaymentmade)(), Function(p) p.amountpaid = 500 AndAlso p.invoice.LogBook.Billoflading = "WB" & tag)
+        End Using
+    End Sub
+End Class
