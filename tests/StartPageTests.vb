@@ -71,6 +71,29 @@ Public Class StartPageTests
         Assert.Empty(Answering(Sub() f.GetType().GetMethod(handler, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(f, {f, EventArgs.Empty})))
     End Sub
 
+    ' Runs a step and presses OK (or Yes) on each message box it shows; gives their captions and texts.
+    Private Shared Function Confirming(action As Action) As List(Of String)
+        Dim seen As New List(Of String)
+        Dim t As New Timer With {.Interval = 100}
+        AddHandler t.Tick, Sub()
+                               For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+                                   If f.GetType().Name = "MessageBoxForm" Then
+                                       seen.Add(f.Text)
+                                       Dim ok As Button = f.Controls.OfType(Of Button).FirstOrDefault(Function(b) {"OK", "Yes"}.Contains(b.Text.Replace("&", "")))
+                                       If ok IsNot Nothing Then ok.PerformClick() Else f.Close()
+                                   End If
+                               Next
+                           End Sub
+        t.Start()
+        Try
+            action()
+        Finally
+            t.Stop()
+            t.Dispose()
+        End Try
+        Return seen
+    End Function
+
     <Fact>
     Public Sub ShipperInvoice_SavedWithItsLinesIsListedAndPrinted()
         TestDatabase.Use()
@@ -211,6 +234,61 @@ Public Class StartPageTests
             Assert.Equal({"1200"}, sum("dtIncomeStatementServiceCharges", "amount"))
             Assert.Equal({"200"}, sum("dtIncomeStatementBills", "amount"))
             Assert.Equal(60D, CDec(Table(f, "DAccounting", "dtClientRefund").Rows(0)("amount")))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ReExport_TakesPackagesOutOfTheWarehouseAndListsTheExports()
+        TestDatabase.Use()
+        Dim t As String = Tag()
+        Dim client As Integer = TestData.Insert("INSERT INTO clients (clientname) VALUES (@p0)", "REEXPORT CLIENT " & t)
+        Dim m As Integer = TestData.Insert("INSERT INTO oceanmasters (ETA, BillOfLading) VALUES (CURDATE(), @p0)", "RX" & t)
+        Dim h As Integer = TestData.Insert("INSERT INTO norrarix (oceanmasterid, clientid, HouseBillOfLading) VALUES (@p0, @p1, @p2)", m, client, "RXH" & t)
+        Dim pkg As Integer = TestData.Insert("INSERT INTO packages (norrarixid, clientid, description, NoOfPkgs, PkgQtyLeft, WarehouseID) VALUES (@p0, @p1, 'GENERATOR PARTS', 10, 10, 1)", h, client)
+        Using f As New FreightUI.UIReExport
+            Assert.Empty(Answering(Sub() f.Show()))
+            Dim packages As BrightIdeasSoftware.ObjectListView = Ctl(Of BrightIdeasSoftware.ObjectListView)(f, "lvWarehousePkgs")
+            packages.SelectedObject = packages.Objects.Cast(Of package).Single(Function(p) p.packageid = pkg)
+            Raise(f, "lvWarehousePkgs_Click")
+            Settling()
+            For Each export In {({"4", "DEC" & t & "A", "BURKINA FASO"}), ({"3", "DEC" & t & "B", "MALI"})}
+                Click(f, "btnAdd")
+                Ctl(Of TextBox)(f, "txtQuantity").Text = export(0)
+                Ctl(Of TextBox)(f, "txtDeclarationNumber").Text = export(1)
+                Ctl(Of ComboBox)(f, "cboDestination").Text = export(2)
+                Assert.Equal({"Removal Confirmation"}, Confirming(Sub() Click(f, "btnAdd")))
+            Next
+            Assert.Equal({"DEC" & t & "A", "DEC" & t & "B"}, Texts(f, "lvExports", 1))
+            Assert.Equal({"BURKINA FASO", "MALI"}, Texts(f, "lvExports", 4))
+        End Using
+        Assert.Equal(3, CInt(Scalar("SELECT PkgQtyLeft FROM packages WHERE packageid = @p0", pkg)))
+    End Sub
+
+    <Fact>
+    Public Sub ReExportVehiclesAndDrivers_AreSavedAndListed()
+        TestDatabase.Use()
+        Dim t As String = Tag()
+        TestData.Insert("INSERT INTO vehiclenames (vehiclename) VALUES (@p0)", "ARTICULATOR " & t)
+        Using f As New FreightUI.UIReExportVehicles
+            Assert.Empty(Answering(Sub() f.Show()))
+            For Each v In {"GT" & t & "A", "GT" & t & "B"}
+                Click(f, "btnAdd")
+                Ctl(Of TextBox)(f, "txtVehicleNo").Text = v
+                Ctl(Of TextBox)(f, "txtChasisNumber").Text = "CH" & v
+                Pick(f, "cboVehicleType", "ARTICULATOR " & t)
+                Assert.Empty(Answering(Sub() Click(f, "btnAdd")))
+            Next
+            Assert.Equal({"ARTICULATOR " & t, "ARTICULATOR " & t}, Texts(f, "lvDrivers", 2).Where(Function(x) x.EndsWith(t)).ToArray())
+        End Using
+        Using f As New FreightUI.pkgSetExpDrivers
+            Assert.Empty(Answering(Sub() f.Show()))
+            Click(f, "btnAdd")
+            Ctl(Of TextBox)(f, "txtName").Text = "KOFI " & t
+            Ctl(Of TextBox)(f, "txtLicenseNo").Text = "DL" & t
+            Pick(f, "cboVehicleNo", "GT" & t & "B")
+            Assert.Empty(Answering(Sub() Click(f, "btnAdd")))
+            Dim row As ListViewItem = Ctl(Of ListView)(f, "lvDrivers").Items.Cast(Of ListViewItem).Single(Function(i) i.Text = "KOFI " & t)
+            Assert.Equal({"GT" & t & "B", "DL" & t}, {row.SubItems(1).Text, row.SubItems(2).Text})
         End Using
     End Sub
 

@@ -1,6 +1,6 @@
 DELIMITER //
 CREATE PROCEDURE selectpkgExpDriversByExpID(IN pExpID INT)
 BEGIN
-  SELECT exportid, driverid, drivername, licensenumber, vehiclenumber, quantity FROM pkgexportdrivers WHERE exportid = pExpID ORDER BY drivername;
+  SELECT exportid, driverid, drivername, licensenumber, vehiclenumber, quantity FROM wh_pkgexportdrivers WHERE exportid = pExpID ORDER BY drivername;
 END //
 DELIMITER ;

@@ -1,4 +1,5 @@
-CREATE TABLE pkgexportdrivers (
+-- The drivers (wh_otherdrivers) carrying a package export (pkgexports), with the quantity each carries.
+CREATE TABLE wh_pkgexportdrivers (
   pkgexportdriverid INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
   exportid INT NOT NULL DEFAULT 0,
   driverid INT NOT NULL DEFAULT 0,
