@@ -292,4 +292,32 @@ Public Class StartPageTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub ExWarehousing_SavesTheDeclarationRowsOfAPackageAndCountsWhatIsLeft()
+        TestDatabase.Use()
+        Dim t As String = Tag()
+        Dim client As Integer = TestData.Insert("INSERT INTO clients (clientname) VALUES (@p0)", "BONDED " & t)
+        Dim m As Integer = TestData.Insert("INSERT INTO oceanmasters (ETA, BillOfLading) VALUES (CURDATE(), @p0)", "WH" & t)
+        Dim h As Integer = TestData.Insert("INSERT INTO norrarix (oceanmasterid, clientid, HouseBillOfLading) VALUES (@p0, @p1, @p2)", m, client, "WHH" & t)
+        Dim pkg As Integer = TestData.Insert("INSERT INTO packages (norrarixid, clientid, description, NoOfPkgs, PkgQtyLeft, WarehouseID) VALUES (@p0, @p1, 'TYRES', 10, 10, 1)", h, client)
+        Using f As New FreightUI.UIExWarehousing
+            Assert.Empty(Answering(Sub() f.Show()))
+            Pick(f, "cboHseBL", "BONDED " & t)
+            Dim bls As BrightIdeasSoftware.ObjectListView = Ctl(Of BrightIdeasSoftware.ObjectListView)(f, "lvClearingBilling")
+            bls.SelectedObject = bls.Objects.Cast(Of package).First()
+            Raise(f, "lvClearingBilling_Click")
+            Settling()
+            Dim packages As BrightIdeasSoftware.ObjectListView = Ctl(Of BrightIdeasSoftware.ObjectListView)(f, "lvWarehousePkgs")
+            packages.SelectedObject = packages.Objects.Cast(Of package).Single(Function(p) p.packageid = pkg)
+            Raise(f, "lvWarehousePkgs_Click")
+            Settling()
+            Dim grid As DataGridView = Ctl(Of DataGridView)(f, "dgvDeclarationItems")
+            grid.Rows.Add(True, #3/2/2026#, "4071000", "IN" & t, "C100" & t, 10, 1000D, 900D, 0D, 5000D, 300D, 50D, 5350D, 0D, 0D, 0, 0, 1D)
+            grid.Rows.Add(False, #3/9/2026#, "3071000", "OUT" & t, "C200" & t, 4, 400D, 360D, 0D, 2000D, 120D, 20D, 2140D, 0D, 0D, 0, 0, 1D)
+            Assert.Equal({"Inserted!"}, Answering(Sub() Click(f, "btnAdd")).Select(Function(m2) m2.Split(":"c)(1).Trim()).ToArray())
+            Assert.Equal({"C100" & t, "C200" & t}, grid.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) CStr(r.Cells("txtCPCDeclarationNo").Value)).ToArray())
+        End Using
+        Assert.Equal(6, CInt(Scalar("SELECT PkgQtyLeft FROM packages WHERE packageid = @p0", pkg)))
+    End Sub
+
 End Class
