@@ -320,4 +320,45 @@ Public Class StartPageTests
         Assert.Equal(6, CInt(Scalar("SELECT PkgQtyLeft FROM packages WHERE packageid = @p0", pkg)))
     End Sub
 
+    <Fact>
+    Public Sub ExpensesOnContainer_ListsTheAgentLineAndPettyCashExpensesOfItsBL()
+        TestDatabase.Use()
+        Dim t As String = Tag(), cont As String = "MSKU" & t
+        Dim m As Integer = TestData.Insert("INSERT INTO oceanmasters (ETA, BillOfLading, ContainerNumber) VALUES ('2026-04-02', @p0, @p1)", "CE" & t, cont)
+        Dim sa As Integer = TestData.Insert("INSERT INTO shippingagents (shippingagentname) VALUES (@p0)", "CLEARING AGENT " & t)
+        Dim sl As Integer = TestData.Insert("INSERT INTO shippinglines (shippinglinename) VALUES (@p0)", "LINE " & t)
+        For Each v In {({"a", sa, "AGT" & t, 250D}), ({"s", sl, "SL" & t, 900D})}
+            Dim e As Integer = TestData.Insert("INSERT INTO masterexpenses (masterid, masterinvoicenumber, masterinvoicedate, vendortype, vendorid) VALUES (@p0, @p1, '2026-04-05', @p2, @p3)", m, v(2), v(0), v(1))
+            TestData.Insert("INSERT INTO masterexpensesdetails (masterinvoiceid, masterchargeamount, Description) VALUES (@p0, @p1, 'HANDLING')", e, v(3))
+        Next
+        TestData.Insert("INSERT INTO pettycashtransactions (expenseamount, expensedate, ContainerNumber, Description) VALUES (40, '2026-04-06', @p0, 'GATE PASS')", cont)
+        Using f As New FreightUI.UIExpensesOnContainer
+            Assert.Empty(Answering(Sub() f.Show()))
+            Ctl(Of TextBox)(f, "txtContainer").Text = cont
+            Assert.Empty(Answering(Sub() Click(f, "btnRefresh")))
+            Dim amounts = Function(name As String, col As String) Table(f, "dsOtherExpenses", name).Rows.Cast(Of DataRow).Select(Function(r) CStr(r(col)) & " " & CDec(r(If(name = "dtContainerPettyCashExp", "amount", "masterchargeamount"))).ToString("0")).ToArray()
+            Assert.Equal({"CLEARING AGENT " & t & " 250"}, amounts("dtMasterExpensesSA", "Payee"))
+            Assert.Equal({"LINE " & t & " 900"}, amounts("dtMasterExpensesSL", "Payee"))
+            Assert.Equal({"GATE PASS 40"}, amounts("dtContainerPettyCashExp", "expensesdescription"))
+            Assert.Equal("CE" & t, CStr(Table(f, "dsOtherExpenses", "dtMasterDetails").Rows(0)("billoflading")))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ExpensesSummary_TotalsThePeriodsPettyCashByDescriptionAndTransport()
+        TestDatabase.Use()
+        Dim t As String = Tag()
+        Dim d As Integer = TestData.Insert("INSERT INTO pettycashexpensesdescriptions (expensesdescription) VALUES (@p0)", "FUEL " & t)
+        TestData.Insert("INSERT INTO pettycashtransactions (descriptionid, expenseamount, expensedate, transtype, carnumber, Driver) VALUES (@p0, 60, '2032-07-01', 'Transport', 'GR 1', 'ADJEI'), (@p0, 25, '2032-07-02', '', '', ''), (@p0, 99, '2032-08-01', '', '', '')", d)
+        Using f As New FreightUI.UIExpensesSummary
+            Assert.Empty(Answering(Sub() f.Show()))
+            Ctl(Of DateTimePicker)(f, "dtpfrom").Value = #7/1/2032#
+            Ctl(Of DateTimePicker)(f, "dtpto").Value = #7/31/2032#
+            Assert.Empty(Answering(Sub() Click(f, "btnRefresh")))
+            Assert.Equal({"85"}, Table(f, "DAccounting", "dtDailySummary").Rows.Cast(Of DataRow).Where(Function(r) CStr(r("expensesdescription")) = "FUEL " & t).Select(Function(r) CDec(r("amount")).ToString("0")).ToArray())
+            Assert.Equal(60D, CDec(Table(f, "DAccounting", "dtTransportExpenses").Rows(0)("transportAccount")))
+            Assert.Equal({"ADJEI GR 1"}, Table(f, "DAccounting", "dtDriverAccDetails").Rows.Cast(Of DataRow).Select(Function(r) CStr(r("driver")) & " " & CStr(r("carnumber"))).ToArray())
+        End Using
+    End Sub
+
 End Class
