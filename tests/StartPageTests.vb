@@ -361,4 +361,50 @@ Public Class StartPageTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub DisbursementLedgers_ListThePeriodsBLExpensesByLineAndAgent()
+        TestDatabase.Use()
+        Dim t As String = Tag()
+        Dim m As Integer = TestData.Insert("INSERT INTO oceanmasters (ETA, BillOfLading) VALUES ('2033-01-02', @p0)", "DL" & t)
+        Dim sa As Integer = TestData.Insert("INSERT INTO shippingagents (shippingagentname) VALUES (@p0)", "AGENCY " & t)
+        Dim sl As Integer = TestData.Insert("INSERT INTO shippinglines (shippinglinename) VALUES (@p0)", "CARRIER " & t)
+        For Each v In {({"a", sa, 150D, "2033-01-05"}), ({"s", sl, 700D, "2033-01-06"}), ({"s", sl, 55D, "2033-02-06"})}
+            Dim e As Integer = TestData.Insert("INSERT INTO masterexpenses (masterid, masterinvoicenumber, masterinvoicedate, vendortype, vendorid, chequenumber) VALUES (@p0, @p1, @p2, @p3, @p4, '100200')", m, "E" & t, v(3), v(0), v(1))
+            TestData.Insert("INSERT INTO masterexpensesdetails (masterinvoiceid, masterchargeamount, Description) VALUES (@p0, @p1, 'THC')", e, v(2))
+        Next
+        For Each ledger As Form In {New FreightUI.UIDisbursements, CType(New FreightUI.UIShippingDisbursementLedger, Form)}
+            Using f As Form = ledger
+                Assert.Empty(Answering(Sub() f.Show()))
+                Ctl(Of DateTimePicker)(f, "dtpfrom").Value = #1/1/2033#
+                Ctl(Of DateTimePicker)(f, "dtpto").Value = #1/31/2033#
+                Ctl(Of RadioButton)(f, "rbAll").Checked = True
+                Assert.Empty(Answering(Sub() Click(f, "btnReport")))
+                Dim rows = Table(f, "dsOtherExpenses", "dtShippinglineLedger").Rows.Cast(Of DataRow).Concat(Table(f, "dsOtherExpenses", "dtAgentLedger").Rows.Cast(Of DataRow))
+                Assert.Equal({"150", "700"}, rows.Where(Function(r) CStr(r("masterinvoicenumber")) = "E" & t).Select(Function(r) CDec(r("masterchargeamount")).ToString("0")).OrderBy(Function(x) CDec(x)).ToArray())
+            End Using
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub ChargesLedger_ListsTheClientsInvoiceLinesOfTheCharge()
+        TestDatabase.Use()
+        Dim t As String = Tag()
+        Dim client As Integer = TestData.Insert("INSERT INTO clients (clientname) VALUES (@p0)", "LEDGER CLIENT " & t)
+        Dim c1 As Integer = TestData.Insert("INSERT INTO charges (chargename) VALUES (@p0)", "DELIVERY " & t)
+        Dim c2 As Integer = TestData.Insert("INSERT INTO charges (chargename) VALUES (@p0)", "STORAGE " & t)
+        For Each v In {({"A", "2034-03-03", c1, 120D}), ({"B", "2034-03-20", c1, 80D}), ({"C", "2034-03-21", c2, 999D})}
+            Dim i As Integer = TestData.Insert("INSERT INTO clientinvoices (clientid, invoicenumber, invoicedate) VALUES (@p0, @p1, @p2)", client, v(0) & t, v(1))
+            TestData.Insert("INSERT INTO clientinvoicedetails (invoiceid, chargeid, chargeamount) VALUES (@p0, @p1, @p2)", i, v(2), v(3))
+        Next
+        Using f As New FreightUI.UIChargesLedger
+            Assert.Empty(Answering(Sub() f.Show()))
+            Pick(f, "cboConsignee", "LEDGER CLIENT " & t)
+            Pick(f, "cboCharge", "DELIVERY " & t)
+            Ctl(Of DateTimePicker)(f, "dtpfrom").Value = #3/1/2034#
+            Ctl(Of DateTimePicker)(f, "dtpto").Value = #3/31/2034#
+            Assert.Empty(Answering(Sub() Click(f, "btnRefresh")))
+            Assert.Equal({"A" & t & " 120", "B" & t & " 80"}, Table(f, "dsReports", "dtChargesLedger").Rows.Cast(Of DataRow).Select(Function(r) CStr(r("invoicenumber")) & " " & CDec(r("chargeamount")).ToString("0")).ToArray())
+        End Using
+    End Sub
+
 End Class
