@@ -407,4 +407,33 @@ Public Class StartPageTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub Manifests_FindTheBLsAndShowTheirHousesTogetherAndWithShippers()
+        TestDatabase.Use()
+        Dim t As String = Tag()
+        Dim client As Integer = TestData.Insert("INSERT INTO clients (clientname) VALUES (@p0)", "MANIFEST CLIENT " & t)
+        Dim sa As Integer = TestData.Insert("INSERT INTO shippingagents (shippingagentname) VALUES (@p0)", "ORIGIN SHIPPER " & t)
+        For Each v In {({"A", 12000D}), ({"B", 9000D})}
+            Dim m As Integer = TestData.Insert("INSERT INTO oceanmasters (ETA, BillOfLading, ContainerNumber, GrossWeight) VALUES (CURDATE(), @p0, @p1, @p2)", "MF" & t & v(0), "C" & t & v(0), v(1))
+            Dim h As Integer = TestData.Insert("INSERT INTO norrarix (oceanmasterid, clientid, HouseBillOfLading, weight) VALUES (@p0, @p1, @p2, 1000)", m, client, "H" & t & v(0))
+            TestData.Insert("INSERT INTO houseshippers (houseid, agentid) VALUES (@p0, @p1)", h, sa)
+        Next
+        Using f As New FreightUI.UIManifestList
+            Assert.Empty(Answering(Sub() f.Show()))
+            Ctl(Of TextBox)(f, "txtHseBillofLading").Text = "MF" & t
+            Assert.Empty(Answering(Sub() Click(f, "btnOK")))
+            Assert.Equal({"MF" & t & "A", "MF" & t & "B"}, Texts(f, "lvManifest", 0))
+        End Using
+        Using f As New FreightUI.UIManifestMoreBLs("MF" & t & "A", "MF" & t & "B", "")
+            Assert.Empty(Answering(Sub() f.Show()))
+            Assert.Equal({"H" & t & "A", "H" & t & "B"}, {CStr(Table(f, "dsFreight", "dtManifest").Rows(0)("HouseBillofLading")), CStr(Table(f, "dsFreight", "dtManifest1").Rows(0)("HouseBillofLading"))})
+            Dim w As DataRow = Table(f, "dsFreight", "dtManifestGwt2BLs").Rows(0)
+            Assert.Equal({12000D, 9000D}, {CDec(w("gross1")), CDec(w("gross2"))})
+        End Using
+        Using f As New FreightUI.UIManifestShipper("MF" & t & "A", "C" & t & "A")
+            Assert.Empty(Answering(Sub() f.Show()))
+            Assert.Equal("ORIGIN SHIPPER " & t, CStr(Table(f, "dsFreight", "dtManifestShippers").Rows(0)("Shippingagentname")))
+        End Using
+    End Sub
+
 End Class

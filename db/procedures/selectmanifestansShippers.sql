@@ -1,0 +1,27 @@
+DELIMITER //
+-- The manifest of a master BL (see selectmanifest) with each house's shipper (houseshippers).
+CREATE PROCEDURE selectmanifestansShippers(IN pBOL VARCHAR(100))
+BEGIN
+  SELECT om.ETA, om.Voyage, om.BillOfLading BillofLading, om.SailingDate, om.ContainerNumber, IFNULL(ct.containertypename, '') ContainerTypeName,
+    IFNULL(v.vesselname, '') VesselName, IFNULL(c.clientname, '') Consignee, n.HouseBillOfLading HouseBillofLading, n.JobDescription Description, IFNULL(n.weight, 0) Weight,
+    IFNULL(c.clientname, '') Clientname, IFNULL(c.clientaddress, '') clientaddress, om.BookingNumber, IFNULL(v.vesselname, '') vesselname, IFNULL(lp.portname, '') loadingport,
+    IFNULL(dp.portname, '') destinationport, IFNULL(da.shippingagentname, '') destagent, IFNULL(da.shippingagentaddress, '') destagentaddress, IFNULL(n.volume, 0) volume,
+    n.NoOfPkgs, IFNULL(sl.shippinglinename, '') shippinglinename, IFNULL(sl.shippinglineaddress, '') shippinglineaddress, om.NoOfUnits, om.SealNumber sealNumber,
+    IFNULL(c.clientcity, '') Clientcity, IFNULL(c.clientphone, '') Clientphone, IFNULL(da.shippingagentcity, '') destagentcity, IFNULL(v.vesselname, '') vesname, n.notify,
+    n.PackageType packagetype, om.Direction, IFNULL(hs.shippingagentname, '') Shippingagentname, IFNULL(hs.shippingagentaddress, '') shippingagentaddress,
+    IFNULL(hs.shippingagentcity, '') shippingagentcity, IFNULL(hs.shippingagentcountry, '') shippingagentcountry
+  FROM oceanmasters om
+    INNER JOIN norrarix n ON n.oceanmasterid = om.oceanmasterid
+    LEFT JOIN clients c ON c.ClientId = n.clientid
+    LEFT JOIN containertypes ct ON ct.containertypeid = om.ContainerTypeID
+    LEFT JOIN vessels v ON v.vesselid = om.VesselId
+    LEFT JOIN ports lp ON lp.portid = om.PortOfLoadingId
+    LEFT JOIN ports dp ON dp.portid = om.PortOfDischargeId
+    LEFT JOIN shippingagents da ON da.shippingagentid = om.DestinationAgentId
+    LEFT JOIN shippinglines sl ON sl.shippinglineid = om.ShippingLineId
+    LEFT JOIN houseshippers h ON h.houseid = n.norrarixid
+    LEFT JOIN shippingagents hs ON hs.shippingagentid = h.agentid
+  WHERE om.BillOfLading = pBOL AND n.ShowInManifest = 1
+  ORDER BY n.HouseBillOfLading;
+END //
+DELIMITER ;
