@@ -436,4 +436,26 @@ Public Class StartPageTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub GoodsReceipt_DeliversItemsOfAPackageAndCountsWhatIsLeft()
+        TestDatabase.Use()
+        Dim t As String = Tag()
+        Dim client As Integer = TestData.Insert("INSERT INTO clients (clientname) VALUES (@p0)", "RECEIVER " & t)
+        Dim m As Integer = TestData.Insert("INSERT INTO oceanmasters (ETA, BillOfLading) VALUES (CURDATE(), @p0)", "GR" & t)
+        Dim h As Integer = TestData.Insert("INSERT INTO norrarix (oceanmasterid, clientid, HouseBillOfLading) VALUES (@p0, @p1, @p2)", m, client, "GRH" & t)
+        Dim pkg As Integer = TestData.Insert("INSERT INTO packages (norrarixid, clientid, description, NoOfPkgs, PkgQtyLeft) VALUES (@p0, @p1, 'CARTONS', 2, 2)", h, client)
+        TestData.Insert("INSERT INTO items (packageid, itemname, itemdescription, quantity) VALUES (@p0, 'FANS', 'FANS', 5), (@p0, 'IRONS', 'IRONS', 3)", pkg)
+        Using f As New FreightUI.UIGoodsReceipt
+            Assert.Empty(Answering(Sub() f.Show()))
+            Pick(f, "cboConsignees", "GRH" & t)
+            Raise(f, "cboConsignees_SelectionChangeCommitted")
+            Ctl(Of ListView)(f, "lvPackages").Items(0).Selected = True
+            Raise(f, "lvPackages_Click")
+            Ctl(Of ListView)(f, "lvItems").Items.Cast(Of ListViewItem).Single(Function(i) i.SubItems(1).Text = "FANS").Text = "2"
+            Assert.Equal({"Delivery Confirmation"}, Confirming(Sub() Click(f, "btnSave")))
+            Dim left = Ctl(Of ListView)(f, "lvItems").Items.Cast(Of ListViewItem).OrderBy(Function(i) i.SubItems(1).Text).Select(Function(i) i.SubItems(1).Text & " " & i.SubItems(3).Text & " " & i.SubItems(4).Text)
+            Assert.Equal({"FANS 2 3", "IRONS 3 0"}, left.ToArray())
+        End Using
+    End Sub
+
 End Class
