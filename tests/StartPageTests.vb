@@ -458,4 +458,32 @@ Public Class StartPageTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub TaxCalculations_ApplyEachTaxToThePeriodsTaxableCharges()
+        TestDatabase.Use()
+        Dim t As String = Tag()
+        TestData.Insert("INSERT INTO taxes (taxname, taxrate) VALUES (@p0, 0.125)", "VAT " & t)
+        Dim client As Integer = TestData.Insert("INSERT INTO clients (clientname) VALUES (@p0)", "TAXED " & t)
+        Dim taxed As Integer = TestData.Insert("INSERT INTO charges (chargename, taxable) VALUES (@p0, 1)", "AGENCY " & t)
+        Dim free As Integer = TestData.Insert("INSERT INTO charges (chargename, taxable) VALUES (@p0, 0)", "DUTY " & t)
+        Dim i As Integer = TestData.Insert("INSERT INTO clientinvoices (clientid, invoicenumber, invoicedate) VALUES (@p0, @p1, '2035-09-09')", client, "T" & t)
+        TestData.Insert("INSERT INTO clientinvoicedetails (invoiceid, chargeid, chargeamount, chargetax) VALUES (@p0, @p1, 800, 100), (@p0, @p2, 500, 0)", i, taxed, free)
+        Using f As New FreightUI.UITaxableCharges
+            Assert.Empty(Answering(Sub() f.Show()))
+            Ctl(Of DateTimePicker)(f, "dtpfrom").Value = #9/1/2035#
+            Ctl(Of DateTimePicker)(f, "dtpto").Value = #9/30/2035#
+            Assert.Empty(Answering(Sub() Click(f, "btnRefresh")))
+            Assert.Equal({"AGENCY " & t & " 800 100"}, Table(f, "dsInvoice", "dtTaxableCharges").Rows.Cast(Of DataRow).Where(Function(r) CStr(r("ClientName")) = "TAXED " & t).Select(Function(r) r("ChargeName") & " " & CDec(r("Amount")).ToString("0") & " " & CDec(r("Tax")).ToString("0")).ToArray())
+        End Using
+        Using f As New FreightUI.UITaxCalculations
+            Assert.Empty(Answering(Sub() f.Show()))
+            Ctl(Of DateTimePicker)(f, "dtpfrom").Value = #9/1/2035#
+            Ctl(Of DateTimePicker)(f, "dtpto").Value = #9/30/2035#
+            Assert.Empty(Answering(Sub() Click(f, "btnRefresh")))
+            Assert.Equal(800D, CDec(Table(f, "dsOtherExpenses", "dtTaxable").Rows(0)("taxableincome")))
+            Assert.Equal({"100"}, Table(f, "dsOtherExpenses", "dtTaxes").Rows.Cast(Of DataRow).Where(Function(r) CStr(r("taxname")) = "VAT " & t).Select(Function(r) CDec(r("tax")).ToString("0")).ToArray())
+            Assert.Equal(1300D, CDec(Table(f, "dsOtherExpenses", "dtIncome").Rows(0)("totalIncome")))
+        End Using
+    End Sub
+
 End Class
