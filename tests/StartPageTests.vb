@@ -512,4 +512,35 @@ Public Class StartPageTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub StartPageCopy_ListsOutgoingPackagesAndMyOpenTasks()
+        TestDatabase.Use()
+        Dim t As String = Tag()
+        Dim client As Integer = TestData.Insert("INSERT INTO clients (clientname) VALUES (@p0)", "DISPATCH " & t)
+        Dim m As Integer = TestData.Insert("INSERT INTO oceanmasters (ETA, BillOfLading) VALUES (CURDATE(), @p0)", "SP" & t)
+        Dim h As Integer = TestData.Insert("INSERT INTO norrarix (oceanmasterid, clientid, HouseBillOfLading) VALUES (@p0, @p1, @p2)", m, client, "SPH" & t)
+        Dim pkg As Integer = TestData.Insert("INSERT INTO packages (norrarixid, clientid, description, NoOfPkgs, PkgQtyLeft) VALUES (@p0, @p1, 'BALES', 5, 5)", h, client)
+        TestData.Insert("INSERT INTO outgoingpackages (PackageID, OutgoingQty, CargoReleaseNo) VALUES (@p0, 2, @p1)", pkg, "CR" & t)
+        Dim emp As Integer = TestData.Insert("INSERT INTO employees (employeename, employeelastname) VALUES ('AMA', @p0)", "TASKER" & t)
+        For Each task In {"STUFF CONTAINER " & t, "CLEAR CARGO " & t}
+            Dim id As Integer = TestData.Insert("INSERT INTO projecttasks (Norrarixid, taskname, taskEnd, percentComplete) VALUES (@p0, @p1, CURDATE() + INTERVAL LENGTH(@p1) DAY, IF(@p1 LIKE 'STUFF%', 100, 40))", h, task)
+            TestData.Insert("INSERT INTO projecttaskteams (projecttaskid, employeeid) VALUES (@p0, @p1)", id, emp)
+        Next
+        Dim modMain As Type = GetType(FreightUI.StartPageCopy).Assembly.GetType("FreightUI.ModMain")
+        Dim was() As Object = {modMain.GetField("WarehouseUse").GetValue(Nothing), modMain.GetField("myEmployeeID").GetValue(Nothing)}
+        modMain.GetField("WarehouseUse").SetValue(Nothing, "WarehouseExclusive")
+        modMain.GetField("myEmployeeID").SetValue(Nothing, emp)
+        Try
+            Using f As New FreightUI.StartPageCopy
+                Answering(Sub() f.Show())
+                Dim outgoing = Ctl(Of BrightIdeasSoftware.ObjectListView)(f, "lvOutgoingPackages").Objects.Cast(Of outgoingitem)
+                Assert.Equal({2}, outgoing.Where(Function(o) o.CargoReleaseNo = "CR" & t).Select(Function(o) o.OutgoingQty).ToArray())
+                Assert.Equal({"CLEAR CARGO " & t}, Texts(f, "lvAssignment", 0))
+            End Using
+        Finally
+            modMain.GetField("WarehouseUse").SetValue(Nothing, was(0))
+            modMain.GetField("myEmployeeID").SetValue(Nothing, was(1))
+        End Try
+    End Sub
+
 End Class
