@@ -543,4 +543,27 @@ Public Class StartPageTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub PurgeDatabase_RemovesOldMastersAndOfficeExpensesOnly()
+        TestDatabase.Use()
+        Dim t As String = Tag()
+        Dim old As Integer = TestData.Insert("INSERT INTO oceanmasters (ETA, BillOfLading) VALUES ('2001-03-03', @p0)", "OLD" & t)
+        Dim h As Integer = TestData.Insert("INSERT INTO norrarix (oceanmasterid, HouseBillOfLading) VALUES (@p0, @p1)", old, "OLDH" & t)
+        TestData.Insert("INSERT INTO packages (norrarixid, description) VALUES (@p0, 'OLD CRATE')", h)
+        TestData.Insert("INSERT INTO oceanmasters (ETA, BillOfLading) VALUES (CURDATE(), @p0)", "NEW" & t)
+        TestData.Insert("INSERT INTO expensestransactions (expenseamount, expensedate, DescribeExpense) VALUES (10, '2001-03-04', @p0), (20, CURDATE(), @p0)", "PURGE " & t)
+        Using f As New FreightUI.UIPurgeDatabase
+            Assert.Empty(Answering(Sub() f.Show()))
+            Ctl(Of DateTimePicker)(f, "dtpFrom").Value = #1/1/2001#
+            Ctl(Of DateTimePicker)(f, "dtpTo").Value = #12/31/2001#
+            Ctl(Of CheckBox)(f, "chkMaster").Checked = True
+            Ctl(Of CheckBox)(f, "chkbxOfficeExpenses").Checked = True
+            Assert.Equal({"Deletion Confirmation", "Purged: Master deleted", "Purged: Office expenses deleted"},
+                         Answering(Sub() Click(f, "btnPurge"), yes:=True).Select(Function(m) If(m.StartsWith("Deletion"), "Deletion Confirmation", m)).ToArray())
+        End Using
+        Assert.Equal({0L, 0L, 1L}, {CLng(Scalar("SELECT COUNT(*) FROM oceanmasters WHERE BillOfLading = @p0", "OLD" & t)), CLng(Scalar("SELECT COUNT(*) FROM norrarix WHERE norrarixid = @p0", h)),
+                                    CLng(Scalar("SELECT COUNT(*) FROM oceanmasters WHERE BillOfLading = @p0", "NEW" & t))})
+        Assert.Equal(20D, CDec(Scalar("SELECT SUM(expenseamount) FROM expensestransactions WHERE DescribeExpense = @p0", "PURGE " & t)))
+    End Sub
+
 End Class

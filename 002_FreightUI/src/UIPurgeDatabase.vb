@@ -103,7 +103,7 @@ Public Class UIPurgeDatabase
 
 
                 If chkbxOfficeExpenses.Checked = True Then
-                    If purge.purgecreditpayments(fromdate, toDate) <> 0 Then
+                    If purge.purgeofficeexpenses(fromdate, toDate) <> 0 Then
                         MsgBox("Office expenses deleted", MsgBoxStyle.Information, "Purged")
                     Else
                         MsgBox("Error", MsgBoxStyle.Information, "Purged")
