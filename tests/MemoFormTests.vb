@@ -1,7 +1,19 @@
 Imports System.Reflection
-' The memo screen (UIMemos): a memo to one staff member is saved and listed; the memo window
-' (UIMemoRpt) opens it and takes a comment.
+' The memo screen (UIMemos): a memo to one staff member is saved and listed, one without a subject is
+' refused; the memo window (UIMemoRpt) opens it and takes a comment, which can be deleted. A reminder
+' goes from one user to another (AddReminder, My Reminders, the main window).
 Public Class MemoFormTests
+    Implements IDisposable
+
+    ' The program's globals (user, rights) as they were before the test, put back after it.
+    Private ReadOnly saved As Dictionary(Of FieldInfo, Object) = GetType(FreightUI.UIMemos).Assembly.GetType("FreightUI.ModMain").GetFields(BindingFlags.Public Or BindingFlags.Static).
+        Where(Function(x) Not x.IsInitOnly AndAlso Not x.IsLiteral).ToDictionary(Function(x) x, Function(x) x.GetValue(Nothing))
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each kv In saved
+            kv.Key.SetValue(Nothing, kv.Value)
+        Next
+    End Sub
 
     <Fact>
     Public Sub UIMemos_SavesAMemoForStaffListsItAndTakesAComment()

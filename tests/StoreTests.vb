@@ -3,6 +3,17 @@ Imports System.Reflection
 ' received and issued; the inventory counts each store's stock and the store reports show the
 ' purchases, issues and running totals.
 Public Class StoreTests
+    Implements IDisposable
+
+    ' The program's globals (user, rights) as they were before the test, put back after it.
+    Private ReadOnly saved As Dictionary(Of FieldInfo, Object) = GetType(FreightUI.UIMemos).Assembly.GetType("FreightUI.ModMain").GetFields(BindingFlags.Public Or BindingFlags.Static).
+        Where(Function(x) Not x.IsInitOnly AndAlso Not x.IsLiteral).ToDictionary(Function(x) x, Function(x) x.GetValue(Nothing))
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each kv In saved
+            kv.Key.SetValue(Nothing, kv.Value)
+        Next
+    End Sub
 
     Private Shared Function Unique(prefix As String) As String
         Return prefix & (DateTime.Now.Ticks \ 10000) Mod 10000000
