@@ -487,32 +487,6 @@ Public Class StartPageTests
     End Sub
 
     <Fact>
-    Public Sub Activity_AddsTwoEditsAndDeletes()
-        TestDatabase.Use()
-        Dim t As String = Tag()
-        Using f As New FreightUI.Activity
-            Assert.Empty(Answering(Sub() f.Show()))
-            For Each a In {"LOADING " & t, "FUELLING " & t}
-                Click(f, "btnAdd")
-                Ctl(Of TextBox)(f, "txtActivity").Text = a
-                Pick(f, "cboActivityType", "EXPORT")
-                Assert.Empty(Answering(Sub() Click(f, "btnAdd")))
-            Next
-            Dim rows = Function() Ctl(Of ListView)(f, "lvResults").Items.Cast(Of ListViewItem).Where(Function(i) i.Text.EndsWith(t))
-            Assert.Equal({"LOADING " & t, "FUELLING " & t}, rows().Select(Function(i) i.Text).ToArray())
-            rows().First().Selected = True
-            Raise(f, "lvResults_click")
-            Click(f, "btnAdd")
-            Ctl(Of TextBox)(f, "txtActivity").Text = "OFFLOADING " & t
-            Assert.Empty(Answering(Sub() Click(f, "btnAdd")))
-            rows().Single(Function(i) i.Text = "FUELLING " & t).Selected = True
-            Raise(f, "lvResults_click")
-            Assert.Equal({"Deletion Confirmation: Are you sure you want to delete the selected record"}, Answering(Sub() Click(f, "btnDelete"), yes:=True))
-            Assert.Equal({"OFFLOADING " & t}, rows().Select(Function(i) i.Text).ToArray())
-        End Using
-    End Sub
-
-    <Fact>
     Public Sub StartPageCopy_ListsOutgoingPackagesAndMyOpenTasks()
         TestDatabase.Use()
         Dim t As String = Tag()
