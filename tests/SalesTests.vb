@@ -122,6 +122,50 @@ Public Class SalesTests
     End Sub
 
     <Fact>
+    Public Sub NewInvoice_ShowsItsBottomStripInsideTheWindow()
+        TestDatabase.Use()
+        Using f As New FreightUI.frmClientInvoice
+            f.Show()
+            Settling()
+            For Each c As String In {"cboAccountsReceivable", "btnFinalOK", "btnExit"}
+                Assert.True(Ctl(Of Control)(f, c).Top + Ctl(Of Control)(f, c).Height \ 2 < f.ClientSize.Height, c & " lies below the window's edge")
+            Next
+        End Using
+    End Sub
+
+    ' Opened as the ribbon's New Invoice opens it (a dialog): answering No to another invoice closes it without
+    ' disposing it inside its own modal loop (which took the main window down).
+    <Fact>
+    Public Sub NewInvoice_AnsweredNoToAnotherClosesTheDialogWithoutDisposingIt()
+        TestDatabase.Use()
+        Dim t As String = Tag()
+        Dim hse As Integer = House("DLGCLIENT" & t, "DBL" & t)
+        Dim b As New Books
+        Dim f As New FreightUI.frmClientInvoice
+        Dim drive As New Timer With {.Interval = 300}
+        AddHandler drive.Tick, Sub()
+                                   drive.Stop()
+                                   Ctl(Of Control)(f, "txtMasterBillofLading").Text = "DBL" & t
+                                   Click(f, "btnOK")
+                                   Settling()
+                                   Pick(f, "cboCurrency", b.Sym)
+                                   Pick(f, "cboAccountsReceivable", "Accounts Receivable")
+                                   Click(f, "btnAdd")
+                                   Pick(f, "cboChargeDescription", b.Charge)
+                                   Ctl(Of Control)(f, "txtAmount").Text = "700"
+                                   Click(f, "btnAdd")
+                                   Answering(Sub() Click(f, "btnFinalOK"))
+                               End Sub
+        drive.Start()
+        f.ShowDialog()
+        Settling()
+        Assert.Equal(700D, b.Net("Accounts Receivable"))
+        Assert.False(f.Visible)
+        Assert.False(f.IsDisposed, "the dialog disposed itself while closing")
+        f.Dispose()
+    End Sub
+
+    <Fact>
     Public Sub QtyInvoice_StoresAnInvoiceInAnotherCurrencyWithQuantities()
         TestDatabase.Use()
         Dim t As String = Tag()

@@ -47,7 +47,6 @@ Partial Public Class frmClientInvoice
 
     Private Sub frmClientInvoice_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         Try
-            MyBase.Dispose()
             components.Dispose()
         Catch ex As Exception
         End Try

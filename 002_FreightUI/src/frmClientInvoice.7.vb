@@ -534,6 +534,15 @@ Partial Public Class frmClientInvoice
     ''' <summary>
     ''' The charges button is shown only when the chart of accounts is enabled.
     ''' </summary>
+    ''' <summary>
+    ''' The designer sets the caption after ControlBox = False; Mono had sized the window for no caption and keeps that
+    ''' size, so the caption covered the bottom strip. The client size is set again once the caption exists.
+    ''' </summary>
+    Protected Overrides Sub OnTextChanged(e As EventArgs)
+        MyBase.OnTextChanged(e)
+        If Not IsHandleCreated Then Me.ClientSize = Me.ClientSize
+    End Sub
+
     Private Async Sub ClientInvoice_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         If ModMain.ChartOfAccounts Then
             Me.btnCharges.Visible = True

@@ -1,7 +1,6 @@
 DELIMITER //
 -- HOW AN INVOICE REACHES THE BOOKS (rule in postTransaction), as 'INV-<clientinvoiceid>': each line debits the receivable
--- the invoice raises (clientinvoices.DrAccountID/DrAccountItemID, picked on the invoice screen, else the first receivable
--- of its currency) and credits the income item
+-- the invoice raises (clientinvoices.DrAccountID/DrAccountItemID, picked on the invoice screen) and credits the income item
 -- of its charge (charges.accountID/accountItemID) with its amount; its tax and levy credit the item of the first tax (levy)
 -- entry of the line's tax table, or the charge's item where the table has none. Every procedure that saves an invoice or one
 -- of its lines CALLs this last: what the invoice posted before is taken back and all its lines are posted again, so an edit
@@ -23,13 +22,6 @@ BEGIN
     WHERE d.invoiceid = pinvoiceid ORDER BY d.invoicedetailid;
   DECLARE CONTINUE HANDLER FOR NOT FOUND SET done = 1;
   CALL unpostTransactions(vNo);
-  -- An invoice saved without a receivable picked raises the first receivable of its currency (the list the invoice
-  -- screen offers), and keeps it for its receipts.
-  UPDATE clientinvoices i SET i.DrAccountID = IFNULL((SELECT a.accountid FROM accountitems ai INNER JOIN accounts a ON a.accountid = ai.accountid
-      WHERE a.CurrencyID = i.freightcurrencyid AND (a.subaccountType = 'Accounts Receivable' OR a.accountName LIKE '%Receivable%') ORDER BY a.accountName, ai.accountItemName LIMIT 1), 0),
-    i.DrAccountItemID = IFNULL((SELECT ai.accountItemId FROM accountitems ai INNER JOIN accounts a ON a.accountid = ai.accountid
-      WHERE a.CurrencyID = i.freightcurrencyid AND (a.subaccountType = 'Accounts Receivable' OR a.accountName LIKE '%Receivable%') ORDER BY a.accountName, ai.accountItemName LIMIT 1), 0)
-  WHERE i.clientinvoiceid = pinvoiceid AND i.DrAccountID = 0 AND i.DrAccountItemID = 0;
   SELECT i.DrAccountID, i.DrAccountItemID, i.freightcurrencyid, i.invoicedate, i.userid, CONCAT(i.invoicenumber, ' ', IFNULL(cl.clientname, ''))
     INTO @invDrAcc, @invDrItem, @invCur, @invDate, @invUser, @invDesc
     FROM clientinvoices i LEFT JOIN clients cl ON cl.ClientId = i.clientid WHERE i.clientinvoiceid = pinvoiceid;
