@@ -71,6 +71,29 @@ Public Class StartPageTests
         Assert.Empty(Answering(Sub() f.GetType().GetMethod(handler, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(f, {f, EventArgs.Empty})))
     End Sub
 
+    ' Runs a step and presses OK (or Yes) on each message box it shows; gives their captions and texts.
+    Private Shared Function Confirming(action As Action) As List(Of String)
+        Dim seen As New List(Of String)
+        Dim t As New Timer With {.Interval = 100}
+        AddHandler t.Tick, Sub()
+                               For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+                                   If f.GetType().Name = "MessageBoxForm" Then
+                                       seen.Add(f.Text)
+                                       Dim ok As Button = f.Controls.OfType(Of Button).FirstOrDefault(Function(b) {"OK", "Yes"}.Contains(b.Text.Replace("&", "")))
+                                       If ok IsNot Nothing Then ok.PerformClick() Else f.Close()
+                                   End If
+                               Next
+                           End Sub
+        t.Start()
+        Try
+            action()
+        Finally
+            t.Stop()
+            t.Dispose()
+        End Try
+        Return seen
+    End Function
+
     <Fact>
     Public Sub ShipperInvoice_SavedWithItsLinesIsListedAndPrinted()
         TestDatabase.Use()
@@ -212,6 +235,309 @@ Public Class StartPageTests
             Assert.Equal({"200"}, sum("dtIncomeStatementBills", "amount"))
             Assert.Equal(60D, CDec(Table(f, "DAccounting", "dtClientRefund").Rows(0)("amount")))
         End Using
+    End Sub
+
+    <Fact>
+    Public Sub ReExport_TakesPackagesOutOfTheWarehouseAndListsTheExports()
+        TestDatabase.Use()
+        Dim t As String = Tag()
+        Dim client As Integer = TestData.Insert("INSERT INTO clients (clientname) VALUES (@p0)", "REEXPORT CLIENT " & t)
+        Dim m As Integer = TestData.Insert("INSERT INTO oceanmasters (ETA, BillOfLading) VALUES (CURDATE(), @p0)", "RX" & t)
+        Dim h As Integer = TestData.Insert("INSERT INTO norrarix (oceanmasterid, clientid, HouseBillOfLading) VALUES (@p0, @p1, @p2)", m, client, "RXH" & t)
+        Dim pkg As Integer = TestData.Insert("INSERT INTO packages (norrarixid, clientid, description, NoOfPkgs, PkgQtyLeft, WarehouseID) VALUES (@p0, @p1, 'GENERATOR PARTS', 10, 10, 1)", h, client)
+        Using f As New FreightUI.UIReExport
+            Assert.Empty(Answering(Sub() f.Show()))
+            Dim packages As BrightIdeasSoftware.ObjectListView = Ctl(Of BrightIdeasSoftware.ObjectListView)(f, "lvWarehousePkgs")
+            packages.SelectedObject = packages.Objects.Cast(Of package).Single(Function(p) p.packageid = pkg)
+            Raise(f, "lvWarehousePkgs_Click")
+            Settling()
+            For Each export In {({"4", "DEC" & t & "A", "BURKINA FASO"}), ({"3", "DEC" & t & "B", "MALI"})}
+                Click(f, "btnAdd")
+                Ctl(Of TextBox)(f, "txtQuantity").Text = export(0)
+                Ctl(Of TextBox)(f, "txtDeclarationNumber").Text = export(1)
+                Ctl(Of ComboBox)(f, "cboDestination").Text = export(2)
+                Assert.Equal({"Removal Confirmation"}, Confirming(Sub() Click(f, "btnAdd")))
+            Next
+            Assert.Equal({"DEC" & t & "A", "DEC" & t & "B"}, Texts(f, "lvExports", 1))
+            Assert.Equal({"BURKINA FASO", "MALI"}, Texts(f, "lvExports", 4))
+        End Using
+        Assert.Equal(3, CInt(Scalar("SELECT PkgQtyLeft FROM packages WHERE packageid = @p0", pkg)))
+    End Sub
+
+    <Fact>
+    Public Sub ReExportVehiclesAndDrivers_AreSavedAndListed()
+        TestDatabase.Use()
+        Dim t As String = Tag()
+        TestData.Insert("INSERT INTO vehiclenames (vehiclename) VALUES (@p0)", "ARTICULATOR " & t)
+        Using f As New FreightUI.UIReExportVehicles
+            Assert.Empty(Answering(Sub() f.Show()))
+            For Each v In {"GT" & t & "A", "GT" & t & "B"}
+                Click(f, "btnAdd")
+                Ctl(Of TextBox)(f, "txtVehicleNo").Text = v
+                Ctl(Of TextBox)(f, "txtChasisNumber").Text = "CH" & v
+                Pick(f, "cboVehicleType", "ARTICULATOR " & t)
+                Assert.Empty(Answering(Sub() Click(f, "btnAdd")))
+            Next
+            Assert.Equal({"ARTICULATOR " & t, "ARTICULATOR " & t}, Texts(f, "lvDrivers", 2).Where(Function(x) x.EndsWith(t)).ToArray())
+        End Using
+        Using f As New FreightUI.pkgSetExpDrivers
+            Assert.Empty(Answering(Sub() f.Show()))
+            Click(f, "btnAdd")
+            Ctl(Of TextBox)(f, "txtName").Text = "KOFI " & t
+            Ctl(Of TextBox)(f, "txtLicenseNo").Text = "DL" & t
+            Pick(f, "cboVehicleNo", "GT" & t & "B")
+            Assert.Empty(Answering(Sub() Click(f, "btnAdd")))
+            Dim row As ListViewItem = Ctl(Of ListView)(f, "lvDrivers").Items.Cast(Of ListViewItem).Single(Function(i) i.Text = "KOFI " & t)
+            Assert.Equal({"GT" & t & "B", "DL" & t}, {row.SubItems(1).Text, row.SubItems(2).Text})
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ExWarehousing_SavesTheDeclarationRowsOfAPackageAndCountsWhatIsLeft()
+        TestDatabase.Use()
+        Dim t As String = Tag()
+        Dim client As Integer = TestData.Insert("INSERT INTO clients (clientname) VALUES (@p0)", "BONDED " & t)
+        Dim m As Integer = TestData.Insert("INSERT INTO oceanmasters (ETA, BillOfLading) VALUES (CURDATE(), @p0)", "WH" & t)
+        Dim h As Integer = TestData.Insert("INSERT INTO norrarix (oceanmasterid, clientid, HouseBillOfLading) VALUES (@p0, @p1, @p2)", m, client, "WHH" & t)
+        Dim pkg As Integer = TestData.Insert("INSERT INTO packages (norrarixid, clientid, description, NoOfPkgs, PkgQtyLeft, WarehouseID) VALUES (@p0, @p1, 'TYRES', 10, 10, 1)", h, client)
+        Using f As New FreightUI.UIExWarehousing
+            Assert.Empty(Answering(Sub() f.Show()))
+            Pick(f, "cboHseBL", "BONDED " & t)
+            Dim bls As BrightIdeasSoftware.ObjectListView = Ctl(Of BrightIdeasSoftware.ObjectListView)(f, "lvClearingBilling")
+            bls.SelectedObject = bls.Objects.Cast(Of package).First()
+            Raise(f, "lvClearingBilling_Click")
+            Settling()
+            Dim packages As BrightIdeasSoftware.ObjectListView = Ctl(Of BrightIdeasSoftware.ObjectListView)(f, "lvWarehousePkgs")
+            packages.SelectedObject = packages.Objects.Cast(Of package).Single(Function(p) p.packageid = pkg)
+            Raise(f, "lvWarehousePkgs_Click")
+            Settling()
+            Dim grid As DataGridView = Ctl(Of DataGridView)(f, "dgvDeclarationItems")
+            grid.Rows.Add(True, #3/2/2026#, "4071000", "IN" & t, "C100" & t, 10, 1000D, 900D, 0D, 5000D, 300D, 50D, 5350D, 0D, 0D, 0, 0, 1D)
+            grid.Rows.Add(False, #3/9/2026#, "3071000", "OUT" & t, "C200" & t, 4, 400D, 360D, 0D, 2000D, 120D, 20D, 2140D, 0D, 0D, 0, 0, 1D)
+            Assert.Equal({"Inserted!"}, Answering(Sub() Click(f, "btnAdd")).Select(Function(m2) m2.Split(":"c)(1).Trim()).ToArray())
+            Assert.Equal({"C100" & t, "C200" & t}, grid.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) CStr(r.Cells("txtCPCDeclarationNo").Value)).ToArray())
+        End Using
+        Assert.Equal(6, CInt(Scalar("SELECT PkgQtyLeft FROM packages WHERE packageid = @p0", pkg)))
+    End Sub
+
+    <Fact>
+    Public Sub ExpensesOnContainer_ListsTheAgentLineAndPettyCashExpensesOfItsBL()
+        TestDatabase.Use()
+        Dim t As String = Tag(), cont As String = "MSKU" & t
+        Dim m As Integer = TestData.Insert("INSERT INTO oceanmasters (ETA, BillOfLading, ContainerNumber) VALUES ('2026-04-02', @p0, @p1)", "CE" & t, cont)
+        Dim sa As Integer = TestData.Insert("INSERT INTO shippingagents (shippingagentname) VALUES (@p0)", "CLEARING AGENT " & t)
+        Dim sl As Integer = TestData.Insert("INSERT INTO shippinglines (shippinglinename) VALUES (@p0)", "LINE " & t)
+        For Each v In {({"a", sa, "AGT" & t, 250D}), ({"s", sl, "SL" & t, 900D})}
+            Dim e As Integer = TestData.Insert("INSERT INTO masterexpenses (masterid, masterinvoicenumber, masterinvoicedate, vendortype, vendorid) VALUES (@p0, @p1, '2026-04-05', @p2, @p3)", m, v(2), v(0), v(1))
+            TestData.Insert("INSERT INTO masterexpensesdetails (masterinvoiceid, masterchargeamount, Description) VALUES (@p0, @p1, 'HANDLING')", e, v(3))
+        Next
+        TestData.Insert("INSERT INTO pettycashtransactions (expenseamount, expensedate, ContainerNumber, Description) VALUES (40, '2026-04-06', @p0, 'GATE PASS')", cont)
+        Using f As New FreightUI.UIExpensesOnContainer
+            Assert.Empty(Answering(Sub() f.Show()))
+            Ctl(Of TextBox)(f, "txtContainer").Text = cont
+            Assert.Empty(Answering(Sub() Click(f, "btnRefresh")))
+            Dim amounts = Function(name As String, col As String) Table(f, "dsOtherExpenses", name).Rows.Cast(Of DataRow).Select(Function(r) CStr(r(col)) & " " & CDec(r(If(name = "dtContainerPettyCashExp", "amount", "masterchargeamount"))).ToString("0")).ToArray()
+            Assert.Equal({"CLEARING AGENT " & t & " 250"}, amounts("dtMasterExpensesSA", "Payee"))
+            Assert.Equal({"LINE " & t & " 900"}, amounts("dtMasterExpensesSL", "Payee"))
+            Assert.Equal({"GATE PASS 40"}, amounts("dtContainerPettyCashExp", "expensesdescription"))
+            Assert.Equal("CE" & t, CStr(Table(f, "dsOtherExpenses", "dtMasterDetails").Rows(0)("billoflading")))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ExpensesSummary_TotalsThePeriodsPettyCashByDescriptionAndTransport()
+        TestDatabase.Use()
+        Dim t As String = Tag()
+        Dim d As Integer = TestData.Insert("INSERT INTO pettycashexpensesdescriptions (expensesdescription) VALUES (@p0)", "FUEL " & t)
+        TestData.Insert("INSERT INTO pettycashtransactions (descriptionid, expenseamount, expensedate, transtype, carnumber, Driver) VALUES (@p0, 60, '2032-07-01', 'Transport', 'GR 1', 'ADJEI'), (@p0, 25, '2032-07-02', '', '', ''), (@p0, 99, '2032-08-01', '', '', '')", d)
+        Using f As New FreightUI.UIExpensesSummary
+            Assert.Empty(Answering(Sub() f.Show()))
+            Ctl(Of DateTimePicker)(f, "dtpfrom").Value = #7/1/2032#
+            Ctl(Of DateTimePicker)(f, "dtpto").Value = #7/31/2032#
+            Assert.Empty(Answering(Sub() Click(f, "btnRefresh")))
+            Assert.Equal({"85"}, Table(f, "DAccounting", "dtDailySummary").Rows.Cast(Of DataRow).Where(Function(r) CStr(r("expensesdescription")) = "FUEL " & t).Select(Function(r) CDec(r("amount")).ToString("0")).ToArray())
+            Assert.Equal(60D, CDec(Table(f, "DAccounting", "dtTransportExpenses").Rows(0)("transportAccount")))
+            Assert.Equal({"ADJEI GR 1"}, Table(f, "DAccounting", "dtDriverAccDetails").Rows.Cast(Of DataRow).Select(Function(r) CStr(r("driver")) & " " & CStr(r("carnumber"))).ToArray())
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub DisbursementLedgers_ListThePeriodsBLExpensesByLineAndAgent()
+        TestDatabase.Use()
+        Dim t As String = Tag()
+        Dim m As Integer = TestData.Insert("INSERT INTO oceanmasters (ETA, BillOfLading) VALUES ('2033-01-02', @p0)", "DL" & t)
+        Dim sa As Integer = TestData.Insert("INSERT INTO shippingagents (shippingagentname) VALUES (@p0)", "AGENCY " & t)
+        Dim sl As Integer = TestData.Insert("INSERT INTO shippinglines (shippinglinename) VALUES (@p0)", "CARRIER " & t)
+        For Each v In {({"a", sa, 150D, "2033-01-05"}), ({"s", sl, 700D, "2033-01-06"}), ({"s", sl, 55D, "2033-02-06"})}
+            Dim e As Integer = TestData.Insert("INSERT INTO masterexpenses (masterid, masterinvoicenumber, masterinvoicedate, vendortype, vendorid, chequenumber) VALUES (@p0, @p1, @p2, @p3, @p4, '100200')", m, "E" & t, v(3), v(0), v(1))
+            TestData.Insert("INSERT INTO masterexpensesdetails (masterinvoiceid, masterchargeamount, Description) VALUES (@p0, @p1, 'THC')", e, v(2))
+        Next
+        For Each ledger As Form In {New FreightUI.UIDisbursements, CType(New FreightUI.UIShippingDisbursementLedger, Form)}
+            Using f As Form = ledger
+                Assert.Empty(Answering(Sub() f.Show()))
+                Ctl(Of DateTimePicker)(f, "dtpfrom").Value = #1/1/2033#
+                Ctl(Of DateTimePicker)(f, "dtpto").Value = #1/31/2033#
+                Ctl(Of RadioButton)(f, "rbAll").Checked = True
+                Assert.Empty(Answering(Sub() Click(f, "btnReport")))
+                Dim rows = Table(f, "dsOtherExpenses", "dtShippinglineLedger").Rows.Cast(Of DataRow).Concat(Table(f, "dsOtherExpenses", "dtAgentLedger").Rows.Cast(Of DataRow))
+                Assert.Equal({"150", "700"}, rows.Where(Function(r) CStr(r("masterinvoicenumber")) = "E" & t).Select(Function(r) CDec(r("masterchargeamount")).ToString("0")).OrderBy(Function(x) CDec(x)).ToArray())
+            End Using
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub ChargesLedger_ListsTheClientsInvoiceLinesOfTheCharge()
+        TestDatabase.Use()
+        Dim t As String = Tag()
+        Dim client As Integer = TestData.Insert("INSERT INTO clients (clientname) VALUES (@p0)", "LEDGER CLIENT " & t)
+        Dim c1 As Integer = TestData.Insert("INSERT INTO charges (chargename) VALUES (@p0)", "DELIVERY " & t)
+        Dim c2 As Integer = TestData.Insert("INSERT INTO charges (chargename) VALUES (@p0)", "STORAGE " & t)
+        For Each v In {({"A", "2034-03-03", c1, 120D}), ({"B", "2034-03-20", c1, 80D}), ({"C", "2034-03-21", c2, 999D})}
+            Dim i As Integer = TestData.Insert("INSERT INTO clientinvoices (clientid, invoicenumber, invoicedate) VALUES (@p0, @p1, @p2)", client, v(0) & t, v(1))
+            TestData.Insert("INSERT INTO clientinvoicedetails (invoiceid, chargeid, chargeamount) VALUES (@p0, @p1, @p2)", i, v(2), v(3))
+        Next
+        Using f As New FreightUI.UIChargesLedger
+            Assert.Empty(Answering(Sub() f.Show()))
+            Pick(f, "cboConsignee", "LEDGER CLIENT " & t)
+            Pick(f, "cboCharge", "DELIVERY " & t)
+            Ctl(Of DateTimePicker)(f, "dtpfrom").Value = #3/1/2034#
+            Ctl(Of DateTimePicker)(f, "dtpto").Value = #3/31/2034#
+            Assert.Empty(Answering(Sub() Click(f, "btnRefresh")))
+            Assert.Equal({"A" & t & " 120", "B" & t & " 80"}, Table(f, "dsReports", "dtChargesLedger").Rows.Cast(Of DataRow).Select(Function(r) CStr(r("invoicenumber")) & " " & CDec(r("chargeamount")).ToString("0")).ToArray())
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Manifests_FindTheBLsAndShowTheirHousesTogetherAndWithShippers()
+        TestDatabase.Use()
+        Dim t As String = Tag()
+        Dim client As Integer = TestData.Insert("INSERT INTO clients (clientname) VALUES (@p0)", "MANIFEST CLIENT " & t)
+        Dim sa As Integer = TestData.Insert("INSERT INTO shippingagents (shippingagentname) VALUES (@p0)", "ORIGIN SHIPPER " & t)
+        For Each v In {({"A", 12000D}), ({"B", 9000D})}
+            Dim m As Integer = TestData.Insert("INSERT INTO oceanmasters (ETA, BillOfLading, ContainerNumber, GrossWeight) VALUES (CURDATE(), @p0, @p1, @p2)", "MF" & t & v(0), "C" & t & v(0), v(1))
+            Dim h As Integer = TestData.Insert("INSERT INTO norrarix (oceanmasterid, clientid, HouseBillOfLading, weight) VALUES (@p0, @p1, @p2, 1000)", m, client, "H" & t & v(0))
+            TestData.Insert("INSERT INTO houseshippers (houseid, agentid) VALUES (@p0, @p1)", h, sa)
+        Next
+        Using f As New FreightUI.UIManifestList
+            Assert.Empty(Answering(Sub() f.Show()))
+            Ctl(Of TextBox)(f, "txtHseBillofLading").Text = "MF" & t
+            Assert.Empty(Answering(Sub() Click(f, "btnOK")))
+            Assert.Equal({"MF" & t & "A", "MF" & t & "B"}, Texts(f, "lvManifest", 0))
+        End Using
+        Using f As New FreightUI.UIManifestMoreBLs("MF" & t & "A", "MF" & t & "B", "")
+            Assert.Empty(Answering(Sub() f.Show()))
+            Assert.Equal({"H" & t & "A", "H" & t & "B"}, {CStr(Table(f, "dsFreight", "dtManifest").Rows(0)("HouseBillofLading")), CStr(Table(f, "dsFreight", "dtManifest1").Rows(0)("HouseBillofLading"))})
+            Dim w As DataRow = Table(f, "dsFreight", "dtManifestGwt2BLs").Rows(0)
+            Assert.Equal({12000D, 9000D}, {CDec(w("gross1")), CDec(w("gross2"))})
+        End Using
+        Using f As New FreightUI.UIManifestShipper("MF" & t & "A", "C" & t & "A")
+            Assert.Empty(Answering(Sub() f.Show()))
+            Assert.Equal("ORIGIN SHIPPER " & t, CStr(Table(f, "dsFreight", "dtManifestShippers").Rows(0)("Shippingagentname")))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub GoodsReceipt_DeliversItemsOfAPackageAndCountsWhatIsLeft()
+        TestDatabase.Use()
+        Dim t As String = Tag()
+        Dim client As Integer = TestData.Insert("INSERT INTO clients (clientname) VALUES (@p0)", "RECEIVER " & t)
+        Dim m As Integer = TestData.Insert("INSERT INTO oceanmasters (ETA, BillOfLading) VALUES (CURDATE(), @p0)", "GR" & t)
+        Dim h As Integer = TestData.Insert("INSERT INTO norrarix (oceanmasterid, clientid, HouseBillOfLading) VALUES (@p0, @p1, @p2)", m, client, "GRH" & t)
+        Dim pkg As Integer = TestData.Insert("INSERT INTO packages (norrarixid, clientid, description, NoOfPkgs, PkgQtyLeft) VALUES (@p0, @p1, 'CARTONS', 2, 2)", h, client)
+        TestData.Insert("INSERT INTO items (packageid, itemname, itemdescription, quantity) VALUES (@p0, 'FANS', 'FANS', 5), (@p0, 'IRONS', 'IRONS', 3)", pkg)
+        Using f As New FreightUI.UIGoodsReceipt
+            Assert.Empty(Answering(Sub() f.Show()))
+            Pick(f, "cboConsignees", "GRH" & t)
+            Raise(f, "cboConsignees_SelectionChangeCommitted")
+            Ctl(Of ListView)(f, "lvPackages").Items(0).Selected = True
+            Raise(f, "lvPackages_Click")
+            Ctl(Of ListView)(f, "lvItems").Items.Cast(Of ListViewItem).Single(Function(i) i.SubItems(1).Text = "FANS").Text = "2"
+            Assert.Equal({"Delivery Confirmation"}, Confirming(Sub() Click(f, "btnSave")))
+            Dim left = Ctl(Of ListView)(f, "lvItems").Items.Cast(Of ListViewItem).OrderBy(Function(i) i.SubItems(1).Text).Select(Function(i) i.SubItems(1).Text & " " & i.SubItems(3).Text & " " & i.SubItems(4).Text)
+            Assert.Equal({"FANS 2 3", "IRONS 3 0"}, left.ToArray())
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub TaxCalculations_ApplyEachTaxToThePeriodsTaxableCharges()
+        TestDatabase.Use()
+        Dim t As String = Tag()
+        TestData.Insert("INSERT INTO taxes (taxname, taxrate) VALUES (@p0, 0.125)", "VAT " & t)
+        Dim client As Integer = TestData.Insert("INSERT INTO clients (clientname) VALUES (@p0)", "TAXED " & t)
+        Dim taxed As Integer = TestData.Insert("INSERT INTO charges (chargename, taxable) VALUES (@p0, 1)", "AGENCY " & t)
+        Dim free As Integer = TestData.Insert("INSERT INTO charges (chargename, taxable) VALUES (@p0, 0)", "DUTY " & t)
+        Dim i As Integer = TestData.Insert("INSERT INTO clientinvoices (clientid, invoicenumber, invoicedate) VALUES (@p0, @p1, '2035-09-09')", client, "T" & t)
+        TestData.Insert("INSERT INTO clientinvoicedetails (invoiceid, chargeid, chargeamount, chargetax) VALUES (@p0, @p1, 800, 100), (@p0, @p2, 500, 0)", i, taxed, free)
+        Using f As New FreightUI.UITaxableCharges
+            Assert.Empty(Answering(Sub() f.Show()))
+            Ctl(Of DateTimePicker)(f, "dtpfrom").Value = #9/1/2035#
+            Ctl(Of DateTimePicker)(f, "dtpto").Value = #9/30/2035#
+            Assert.Empty(Answering(Sub() Click(f, "btnRefresh")))
+            Assert.Equal({"AGENCY " & t & " 800 100"}, Table(f, "dsInvoice", "dtTaxableCharges").Rows.Cast(Of DataRow).Where(Function(r) CStr(r("ClientName")) = "TAXED " & t).Select(Function(r) r("ChargeName") & " " & CDec(r("Amount")).ToString("0") & " " & CDec(r("Tax")).ToString("0")).ToArray())
+        End Using
+        Using f As New FreightUI.UITaxCalculations
+            Assert.Empty(Answering(Sub() f.Show()))
+            Ctl(Of DateTimePicker)(f, "dtpfrom").Value = #9/1/2035#
+            Ctl(Of DateTimePicker)(f, "dtpto").Value = #9/30/2035#
+            Assert.Empty(Answering(Sub() Click(f, "btnRefresh")))
+            Assert.Equal(800D, CDec(Table(f, "dsOtherExpenses", "dtTaxable").Rows(0)("taxableincome")))
+            Assert.Equal({"100"}, Table(f, "dsOtherExpenses", "dtTaxes").Rows.Cast(Of DataRow).Where(Function(r) CStr(r("taxname")) = "VAT " & t).Select(Function(r) CDec(r("tax")).ToString("0")).ToArray())
+            Assert.Equal(1300D, CDec(Table(f, "dsOtherExpenses", "dtIncome").Rows(0)("totalIncome")))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub StartPageCopy_ListsOutgoingPackagesAndMyOpenTasks()
+        TestDatabase.Use()
+        Dim t As String = Tag()
+        Dim client As Integer = TestData.Insert("INSERT INTO clients (clientname) VALUES (@p0)", "DISPATCH " & t)
+        Dim m As Integer = TestData.Insert("INSERT INTO oceanmasters (ETA, BillOfLading) VALUES (CURDATE(), @p0)", "SP" & t)
+        Dim h As Integer = TestData.Insert("INSERT INTO norrarix (oceanmasterid, clientid, HouseBillOfLading) VALUES (@p0, @p1, @p2)", m, client, "SPH" & t)
+        Dim pkg As Integer = TestData.Insert("INSERT INTO packages (norrarixid, clientid, description, NoOfPkgs, PkgQtyLeft) VALUES (@p0, @p1, 'BALES', 5, 5)", h, client)
+        TestData.Insert("INSERT INTO outgoingpackages (PackageID, OutgoingQty, CargoReleaseNo) VALUES (@p0, 2, @p1)", pkg, "CR" & t)
+        Dim emp As Integer = TestData.Insert("INSERT INTO employees (employeename, employeelastname) VALUES ('AMA', @p0)", "TASKER" & t)
+        For Each task In {"STUFF CONTAINER " & t, "CLEAR CARGO " & t}
+            Dim id As Integer = TestData.Insert("INSERT INTO projecttasks (Norrarixid, taskname, taskEnd, percentComplete) VALUES (@p0, @p1, CURDATE() + INTERVAL LENGTH(@p1) DAY, IF(@p1 LIKE 'STUFF%', 100, 40))", h, task)
+            TestData.Insert("INSERT INTO projecttaskteams (projecttaskid, employeeid) VALUES (@p0, @p1)", id, emp)
+        Next
+        Dim modMain As Type = GetType(FreightUI.StartPageCopy).Assembly.GetType("FreightUI.ModMain")
+        Dim was() As Object = {modMain.GetField("WarehouseUse").GetValue(Nothing), modMain.GetField("myEmployeeID").GetValue(Nothing)}
+        modMain.GetField("WarehouseUse").SetValue(Nothing, "WarehouseExclusive")
+        modMain.GetField("myEmployeeID").SetValue(Nothing, emp)
+        Try
+            Using f As New FreightUI.StartPageCopy
+                Answering(Sub() f.Show())
+                Dim outgoing = Ctl(Of BrightIdeasSoftware.ObjectListView)(f, "lvOutgoingPackages").Objects.Cast(Of outgoingitem)
+                Assert.Equal({2}, outgoing.Where(Function(o) o.CargoReleaseNo = "CR" & t).Select(Function(o) o.OutgoingQty).ToArray())
+                Assert.Equal({"CLEAR CARGO " & t}, Texts(f, "lvAssignment", 0))
+            End Using
+        Finally
+            modMain.GetField("WarehouseUse").SetValue(Nothing, was(0))
+            modMain.GetField("myEmployeeID").SetValue(Nothing, was(1))
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub PurgeDatabase_RemovesOldMastersAndOfficeExpensesOnly()
+        TestDatabase.Use()
+        Dim t As String = Tag()
+        Dim old As Integer = TestData.Insert("INSERT INTO oceanmasters (ETA, BillOfLading) VALUES ('2001-03-03', @p0)", "OLD" & t)
+        Dim h As Integer = TestData.Insert("INSERT INTO norrarix (oceanmasterid, HouseBillOfLading) VALUES (@p0, @p1)", old, "OLDH" & t)
+        TestData.Insert("INSERT INTO packages (norrarixid, description) VALUES (@p0, 'OLD CRATE')", h)
+        TestData.Insert("INSERT INTO oceanmasters (ETA, BillOfLading) VALUES (CURDATE(), @p0)", "NEW" & t)
+        TestData.Insert("INSERT INTO expensestransactions (expenseamount, expensedate, DescribeExpense) VALUES (10, '2001-03-04', @p0), (20, CURDATE(), @p0)", "PURGE " & t)
+        Using f As New FreightUI.UIPurgeDatabase
+            Assert.Empty(Answering(Sub() f.Show()))
+            Ctl(Of DateTimePicker)(f, "dtpFrom").Value = #1/1/2001#
+            Ctl(Of DateTimePicker)(f, "dtpTo").Value = #12/31/2001#
+            Ctl(Of CheckBox)(f, "chkMaster").Checked = True
+            Ctl(Of CheckBox)(f, "chkbxOfficeExpenses").Checked = True
+            Assert.Equal({"Deletion Confirmation", "Purged: Master deleted", "Purged: Office expenses deleted"},
+                         Answering(Sub() Click(f, "btnPurge"), yes:=True).Select(Function(m) If(m.StartsWith("Deletion"), "Deletion Confirmation", m)).ToArray())
+        End Using
+        Assert.Equal({0L, 0L, 1L}, {CLng(Scalar("SELECT COUNT(*) FROM oceanmasters WHERE BillOfLading = @p0", "OLD" & t)), CLng(Scalar("SELECT COUNT(*) FROM norrarix WHERE norrarixid = @p0", h)),
+                                    CLng(Scalar("SELECT COUNT(*) FROM oceanmasters WHERE BillOfLading = @p0", "NEW" & t))})
+        Assert.Equal(20D, CDec(Scalar("SELECT SUM(expenseamount) FROM expensestransactions WHERE DescribeExpense = @p0", "PURGE " & t)))
     End Sub
 
 End Class
