@@ -280,13 +280,13 @@ Public Class ShipmentTests
         Ctl(Of CheckBox)(f, toggle).Checked = True
         Dim lv As ListView = Ctl(Of ListView)(f, list)
         lv.Items.Cast(Of BrightIdeasSoftware.OLVListItem).Single(Function(r) CType(r.RowObject, LansaVex.package).norrarix.norrarixid = houseId).Checked = True
-        Dim menuItem As ToolStripItem = CType(f.GetType().GetProperty(item, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(f), ToolStripItem)
+        Dim menuItem As ToolStripItem = Part(Of ToolStripItem)(f, item)
         Answering(Sub() GetType(ToolStrip).GetMethod("OnItemClicked", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(menuItem.Owner, {New ToolStripItemClickedEventArgs(menuItem)}), yes:=True)
         Settling()
     End Sub
 
-    Private Shared Sub Show(f As Form, page As String)
-        Ctl(Of ComponentFactory.Krypton.Navigator.KryptonNavigator)(f, "krNavShipment").SelectedPage = Ctl(Of ComponentFactory.Krypton.Navigator.KryptonPage)(f, page)
+    Private Shared Sub Show(f As Form, page As String, Optional navigator As String = "krNavShipment")
+        Ctl(Of ComponentFactory.Krypton.Navigator.KryptonNavigator)(f, navigator).SelectedPage = Ctl(Of ComponentFactory.Krypton.Navigator.KryptonPage)(f, page)
         Settling()
     End Sub
 
@@ -330,6 +330,185 @@ Public Class ShipmentTests
             Move(f, "krPageDelivery", "lvDeliveryPending", "chkbxDeliveryCheckboxes", "ToolStripMenuItem26", houseId)
             Assert.DoesNotContain(Ctl(Of ListView)(f, "lvDeliveryPending").Items.Cast(Of BrightIdeasSoftware.OLVListItem), Function(r) CType(r.RowObject, LansaVex.package).norrarix.norrarixid = houseId)
         End Using
+    End Sub
+
+    ' A form's component that is no control (a menu item, a data set).
+    Private Shared Function Part(Of T)(f As Form, name As String) As T
+        Return CType(f.GetType().GetProperty(name, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(f), T)
+    End Function
+
+    ' Runs a step with a session value of the program (ModMain) set as a user's login sets it.
+    Private Shared Sub AsUser(field As String, value As Object, action As Action)
+        Dim fi As Reflection.FieldInfo = GetType(FreightUI.UIMemos).Assembly.GetType("FreightUI.ModMain").GetField(field)
+        Dim old As Object = fi.GetValue(Nothing)
+        fi.SetValue(Nothing, value)
+        Try
+            action()
+        Finally
+            fi.SetValue(Nothing, old)
+        End Try
+    End Sub
+
+    Private Shared Function Table(f As Form, dataSet As String, name As String) As DataTable
+        Return Part(Of DataSet)(f, dataSet).Tables(name)
+    End Function
+
+    <Fact>
+    Public Sub UIShipmentConsoMonitoring_ShowsTheDateTheDocumentsCameIn()
+        TestDatabase.Use()
+        Dim bl As String = Unique("FH")
+        Dim houseId As Integer = House(bl, Unique("TOYOTA GH "))
+        TestData.Insert("UPDATE oceanmasters SET JobType = 'FREE HAND SHIPMENT' WHERE BillOfLading = @p0", bl)
+        Using f As New FreightUI.UIShipmentConsoMonitoring
+            Quietly(Sub() f.Show())
+            Show(f, "krPagePickup")
+            Show(f, "krPageFreehand")
+            Dim row As ListViewItem = Rows(f, "lvFreeHandPending").Single(Function(r) CType(CType(r, BrightIdeasSoftware.OLVListItem).RowObject, LansaVex.package).norrarix.norrarixid = houseId)
+            Assert.Equal(Today.ToString("d/M/yyyy"), row.SubItems(1).Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub UITrackingContainers_ReportsTheHousesAtTheShippingLineStage()
+        TestDatabase.Use()
+        Dim bl As String = Unique("JP")
+        Assert.True(New LansaVex.norrarix(House(bl, Unique("NESTLE GH "))).MoveHouse("do", "", 0, Date.MinValue))
+        AsUser("Operations", True, Sub()
+                                       Using f As New FreightUI.UITrackingContainers
+                                           Quietly(Sub() f.Show())
+                                           Show(f, "krPageShipLine", "KryptonNavigator1")
+                                           Quietly(Sub() Click(f, "btnExam"))
+                                           Assert.Contains(bl, Table(f, "dsFreight", "dtBLJobSummaryShippingLineRelease").Rows.Cast(Of DataRow).Select(Function(r) CStr(r("housebilloflading"))))
+                                       End Using
+                                   End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub UIArrivalNotice_PrintsTheNoticeOfAHouse()
+        TestDatabase.Use()
+        Dim bl As String = Unique("AN")
+        Dim client As String = Unique("UNIBANK ")
+        House(bl, client)
+        Using f As New FreightUI.UIArrivalNotice
+            Quietly(Sub() f.Show())
+            Ctl(Of Control)(f, "txtMasterBillofLading").Text = bl
+            Quietly(Sub() Click(f, "btnOK"))
+            PickItem(f, "cboHseBL", bl)
+            Quietly(Sub() Click(f, "btnNote"))
+            Dim row As DataRow = Assert.Single(Table(f, "DsSolutionReport", "dtDeliveryNote").Rows.Cast(Of DataRow))
+            Assert.Equal({bl, client}, {CStr(row("housebilloflading")), CStr(row("clientname"))})
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub UIWaybill_GeneratesAWaybillForABLAndPrintsIt()
+        TestDatabase.Use()
+        Dim bl As String = Unique("WB")
+        Dim houseId As Integer = House(bl, Unique("VOLTA STAR "))
+        Using f As New FreightUI.UIWaybill
+            Quietly(Sub() f.Show())
+            Ctl(Of Control)(f, "txtBillofLading").Text = bl
+            Quietly(Sub() Click(f, "btnRefresh"))
+            Commit(f, "cboConsignee", bl)
+            Ctl(Of Control)(f, "cboDriver").Text = "KOFI MENSAH"
+            Ctl(Of Control)(f, "CboCarNumber").Text = "GT 1234-20"
+            Ctl(Of Control)(f, "cboPortOfLoading").Text = "TEMA"
+            Ctl(Of Control)(f, "cboPortOfDischarge").Text = "KUMASI"
+            Quietly(Sub() Click(f, "btnGenerateWaybill"))
+            Assert.Equal("KOFI MENSAH", Assert.Single(Rows(f, "lvResults")).SubItems(4).Text)
+        End Using
+        Using r As New FreightUI.UIWaybillRpt(houseId)
+            Quietly(Sub() r.Show())
+            Assert.Equal("GT 1234-20", CStr(Assert.Single(Table(r, "dsReports", "dtWayBill").Rows.Cast(Of DataRow))("vehiclereg")))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub UIMarketing_RecordsAContactWithAClient()
+        TestDatabase.Use()
+        Dim client As String = Unique("GOIL ")
+        Dim contact As String = Unique("AMA ")
+        TestData.Insert("INSERT INTO clientcontactpersons (clientid, contactname) VALUES (@p0, @p1)", TestData.Insert("INSERT INTO clients (clientname) VALUES (@p0)", client), contact)
+        Using f As New FreightUI.UIMarketing
+            Quietly(Sub() f.Show())
+            Quietly(Sub() Click(f, "btnAdd"))
+            PickItem(f, "cboClient", client)
+            PickItem(f, "cboContactPerson", contact)
+            PickItem(f, "cboContactMode", "PHONE CALL")
+            Ctl(Of Control)(f, "txtProgressStatus").Text = "Wants rates for 3 containers"
+            Quietly(Sub() Click(f, "btnAdd"))
+            Dim campaign As LansaVex.marketingcampaign = Ctl(Of BrightIdeasSoftware.ObjectListView)(f, "lvCampaigns").Objects.Cast(Of LansaVex.marketingcampaign).Single(Function(c) c.client.name = client)
+            Assert.Equal({contact, "NEW LEAD"}, {campaign.ContactPerson.contactname, campaign.CampaignStatus})
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub UIMarketingReport_ReportsTheCampaignsAtAStatusInThePeriod()
+        TestDatabase.Use()
+        Dim client As String = Unique("KASAPREKO ")
+        Dim user As Object = GetType(FreightUI.UIMemos).Assembly.GetType("FreightUI.ModMain").GetField("myuserid").GetValue(Nothing)
+        TestData.Insert("INSERT INTO marketingcampaigns (CampaignStatus, clientid, ContactDate, ContactMode, NextContactDate, userid, LastFollowupDate) " &
+                        "VALUES ('HOT', @p0, CURDATE(), 'EMAIL', CURDATE(), @p1, CURDATE())", TestData.Insert("INSERT INTO clients (clientname) VALUES (@p0)", client), user)
+        Using f As New FreightUI.UIMarketingReport
+            Quietly(Sub() f.Show())
+            Commit(f, "cboSearchByStatus", "HOT")
+            Assert.Contains(client, Table(f, "dsReports", "dtMarketingCampaign").Rows.Cast(Of DataRow).Select(Function(r) CStr(r("clientname"))))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub UIPortCalls_AddsAPortCallForABL()
+        TestDatabase.Use()
+        Dim bl As String = Unique("PC")
+        House(bl, Unique("GHACEM "))
+        Using f As New FreightUI.UIPortCalls
+            Quietly(Sub() f.Show())
+            Ctl(Of Control)(f, "txtBLNo").Text = bl
+            Ctl(Of Control)(f, "txtCallNumber").Text = "CALL-" & bl
+            Quietly(Sub() Click(f, "btnAdd"))
+            Assert.Contains("CALL-" & bl, Ctl(Of BrightIdeasSoftware.ObjectListView)(f, "lvStevedore").Objects.Cast(Of LansaVex.portcall).Select(Function(c) c.PortCallNumber))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub UIClientEmailAudit_SavesAnAuditListedWithItsHistory()
+        TestDatabase.Use()
+        Dim client As String = Unique("COCOBOD ")
+        TestData.Insert("INSERT INTO clients (clientname) VALUES (@p0)", client)
+        Using f As New FreightUI.UIClientEmailAudit
+            Quietly(Sub() f.Show())
+            Quietly(Sub() Click(f, "btnAdd"))
+            PickItem(f, "cboClient", client)
+            Ctl(Of Control)(f, "txtDetails").Text = "Arrival notice sent"
+            Quietly(Sub() Click(f, "btnAdd"))
+        End Using
+        Using f As New FreightUI.UIClientEmailAuditList
+            Quietly(Sub() f.Show())
+            Quietly(Sub() Click(f, "btnAllReports"))
+            Dim lv As BrightIdeasSoftware.ObjectListView = Ctl(Of BrightIdeasSoftware.ObjectListView)(f, "lvAudits")
+            lv.SelectedObject = lv.Objects.Cast(Of LansaVex.clientemailaudit).Single(Function(a) a.Client.name = client)
+            GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(lv, {EventArgs.Empty})
+            Settling()
+            Assert.Equal("ARRIVAL NOTICE SENT", Assert.Single(Ctl(Of BrightIdeasSoftware.ObjectListView)(f, "lvIssueHistory").Objects.Cast(Of LansaVex.clientemailaudit)).Details)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub UILeaveManagement_SavesALeaveAndListsItPending()
+        TestDatabase.Use()
+        Dim name As String = Unique("KWAME")
+        TestData.Insert("INSERT INTO employees (employeename, employeelastname) VALUES (@p0, 'ASANTE'), ('ESI', @p0)", name)
+        AsUser("Hr", True, Sub()
+                               Using f As New FreightUI.UILeaveManagement
+                                   Quietly(Sub() f.Show())
+                                   Commit(f, "cboEmployees", "ASANTE, " & name)
+                                   PickItem(f, "cboRelievedBy", name & ", ESI")
+                                   Dim link As LinkLabel = Ctl(Of LinkLabel)(f, "lnkAddLeave")
+                                   Answering(Sub() GetType(LinkLabel).GetMethod("OnLinkClicked", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(link, {New LinkLabelLinkClickedEventArgs(Nothing)}), yes:=True)
+                                   Dim row As ListViewItem = Assert.Single(Rows(f, "lvEmployeeLeave"))
+                                   Assert.Equal({"PAID ANNUAL LEAVE", "PENDING"}, {row.Text, row.SubItems(5).Text})
+                               End Using
+                           End Sub)
     End Sub
 
     ' The tracking screen's move menus (cmuIDF ... cmuDelivery) send each stage's code; the house then shows on that stage's list.
