@@ -302,9 +302,14 @@ Public Class ShipmentTests
     <Fact>
     Public Sub UIShipmentMonitoring_TakesAHouseThroughEachStageWithTheListMenus()
         TestDatabase.Use()
-        Dim houseId As Integer = House(Unique("PORT"), Unique("ACCRA BREWERY "))
+        Dim bl As String = Unique("PORT")
+        Dim houseId As Integer = House(bl, Unique("ACCRA BREWERY "))
         Using f As New FreightUI.UIShipmentMonitoring
             Quietly(Sub() f.Show())
+            ' Search BL: a new house is shown on the PENDING (IDF) list, and its page selected.
+            Ctl(Of Control)(f, "txtBL").Text = bl
+            Assert.Equal("krPageNewShipment", Ctl(Of ComponentFactory.Krypton.Navigator.KryptonNavigator)(f, "krNavShipment").SelectedPage.Name)
+            Ctl(Of Control)(f, "txtBL").Text = ""
             Move(f, "krPageNewShipment", "lvPending", "chkbxIDFCheckboxes", "cAssessment", houseId)
             Move(f, "krpageCCVR", "lvCCVRPending", "chkbxCCVRListViewBoxes", "DeclarationToolStripMenuItem", houseId)
             Move(f, "krPageBOE", "lvBOEStatus", "chkbxBOECheckboxes", "ToolStripMenuItem2", houseId)
