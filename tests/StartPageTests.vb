@@ -245,6 +245,8 @@ Public Class StartPageTests
         Dim m As Integer = TestData.Insert("INSERT INTO oceanmasters (ETA, BillOfLading) VALUES (CURDATE(), @p0)", "RX" & t)
         Dim h As Integer = TestData.Insert("INSERT INTO norrarix (oceanmasterid, clientid, HouseBillOfLading) VALUES (@p0, @p1, @p2)", m, client, "RXH" & t)
         Dim pkg As Integer = TestData.Insert("INSERT INTO packages (norrarixid, clientid, description, NoOfPkgs, PkgQtyLeft, WarehouseID) VALUES (@p0, @p1, 'GENERATOR PARTS', 10, 10, 1)", h, client)
+        TestData.Insert("INSERT INTO items (packageid, itemname, itemdescription, itemcategory, quantity) VALUES (@p0, 'ALTERNATOR', 'ALTERNATOR', 'SPARES', 6)", pkg)
+        TestData.Insert("INSERT INTO employees (employeename, employeelastname, status) VALUES ('YAW', @p0, 'ON DUTY')", "STOREMAN" & t)
         Using f As New FreightUI.UIReExport
             Assert.Empty(Answering(Sub() f.Show()))
             Dim packages As BrightIdeasSoftware.ObjectListView = Ctl(Of BrightIdeasSoftware.ObjectListView)(f, "lvWarehousePkgs")
@@ -260,6 +262,16 @@ Public Class StartPageTests
             Next
             Assert.Equal({"DEC" & t & "A", "DEC" & t & "B"}, Texts(f, "lvExports", 1))
             Assert.Equal({"BURKINA FASO", "MALI"}, Texts(f, "lvExports", 4))
+            Ctl(Of ListView)(f, "lvItems").Items(0).Selected = True
+            Raise(f, "lvItems_Click")
+            Pick(f, "cboAuthorisedBy", "STOREMAN" & t)
+            Ctl(Of TextBox)(f, "txtItemQty").Text = "2"
+            Assert.Equal({"Item Reduction", "Item Collection"}, Confirming(Sub() Click(f, "btnRecordItemTaken")))
+            Assert.Equal({"4"}, Texts(f, "lvItems", 4))
+        End Using
+        Using f As New FreightUI.uiWarehouseItemTransferRecord(pkg)
+            Assert.Empty(Answering(Sub() f.Show()))
+            Assert.Equal({"2"}, Texts(f, "lvItems", 2))
         End Using
         Assert.Equal(3, CInt(Scalar("SELECT PkgQtyLeft FROM packages WHERE packageid = @p0", pkg)))
     End Sub
