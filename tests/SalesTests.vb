@@ -329,6 +329,33 @@ Public Class SalesTests
         End Using
     End Sub
 
+    ' AcceptPayment as BL Billing Status opens it for a BL: its client list and cash account take a payment.
+    <Fact>
+    Public Sub AcceptPayment_FromBLBillingStatusTakesAPaymentOnTheBLsInvoice()
+        TestDatabase.Use()
+        Dim t As String = Tag()
+        Dim hse As Integer = House("RFBPAYER" & t, "RBL" & t)
+        Dim b As New Books
+        Dim inv As Integer = Invoice(hse, b, 800D)
+        Using f As New FreightUI.AcceptPayment(CInt(Scalar("SELECT clientid FROM norrarix WHERE norrarixid = @p0", hse)), "RFBPAYER" & t, hse, "RFB")
+            Answering(Sub() f.Show())
+            Settling()
+            Pick(f, "cboCurrency", b.Sym)
+            Row(f, "lvClients", 0, "RFBPAYER" & t).Checked = True
+            Settling()
+            Dim list As Object = Ctl(Of Control)(f, "lvInvoiceList")
+            list.SelectedObject = CType(list.Objects, IEnumerable).Cast(Of clientinvoice).Single(Function(i) i.clientinvoiceid = inv)
+            Raise(f, "lvInvoiceList_Click")
+            Settling()
+            Pick(f, "cboCashTransfer", "Current Assets : Cash")
+            Pick(f, "cboCreditAccount", "Accounts Receivable")
+            Ctl(Of Control)(f, "txtAmountPaid").Text = "300"
+            f.GetType().GetMethod("txtAmountPaid_KeyUp", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(f, {f, New KeyEventArgs(Keys.D0)})
+            Answering(Sub() Click(f, "btnAdd"), yes:=True)
+        End Using
+        Assert.Equal({500D, 300D}, {b.Net("Accounts Receivable"), b.Net("Cash")})
+    End Sub
+
     <Fact>
     Public Sub ClientDeposit_IsTakenOnABLListedAndPartlyRefunded()
         TestDatabase.Use()
