@@ -356,6 +356,24 @@ Public Class SalesTests
         Assert.Equal({500D, 300D}, {b.Net("Accounts Receivable"), b.Net("Cash")})
     End Sub
 
+    ' Dash Board (BL Tracking): an invoice less its receipt shows unpaid, and the invoice's charge in the year's revenue.
+    <Fact>
+    Public Sub DashBoard_ShowsWhatTheInvoicesLessTheirReceiptsLeaveUnpaid()
+        TestDatabase.Use()
+        Dim t As String = Tag()
+        Dim b As New Books
+        Dim inv As Integer = Invoice(House("DASHED" & t, "DSH" & t), b, 900D)
+        Receive(b, "DASHED" & t, inv, "400")
+        Using f As New FreightUI.UIAccountingDashboard
+            Answering(Sub() f.Show())
+            Settling()
+            Dim unpaid As DataTable = CType(Member(f, "dsAccountingData"), FreightUI.dsAccountingData).dtUnpaidInvoices
+            Assert.Equal(500D, CDec(unpaid.Rows.Cast(Of DataRow).Single(Function(r) CStr(r("CurrencySymbol")) = b.Sym)("AmtNotDue")))
+            Dim revenue = CType(CType(Ctl(Of Control)(f, "lvYearlyRevenue"), Object).Objects, IEnumerable).Cast(Of charge)
+            Assert.Equal(900D, revenue.Where(Function(c) c.chargename = b.Charge).Sum(Function(c) c.chargeRate))
+        End Using
+    End Sub
+
     <Fact>
     Public Sub ClientDeposit_IsTakenOnABLListedAndPartlyRefunded()
         TestDatabase.Use()
