@@ -461,4 +461,179 @@ Public Class BooksTests
         Assert.Equal(cur, CInt(Scalar("SELECT b.CurrencyID FROM banks b JOIN accountitems ai ON ai.accountItemId = b.AccountItemID WHERE b.bankname = @p0 AND ai.accountItemName = 'Checking Account'", bank)))
     End Sub
 
+    ' The accounts a processed salary posts to (ProcessEmployeeSalary), kept in the chart of books, and an employee on the
+    ' payroll with a basic salary.
+    Private Shared Function Payroll(b As Books, basic As Integer, Optional tax As Integer = 0) As Integer
+        For Each a In {({"Salaries", "Expense", 6}), ({"Salaries Payable", "Liability", 3}), ({"Income Tax Payable", "Liability", 3}), ({"SSF Payable", "Liability", 3}),
+                       ({"SSF Employer", "Expense", 6}), ({"Staff Loans", "Assets", 2}), ({"Salary Advance", "Assets", 2})}
+            Scalar("CALL addaccount(@p0, @p1, '', @p2, 0, @p3, '', '')", a(2), a(1), a(0), b.Cur)
+        Next
+        Dim emp As Integer = TestData.Insert("INSERT INTO employees (employeename, employeelastname) VALUES (@p0, 'ASARE')", Unique("ADJOA"))
+        TestData.Insert("INSERT INTO payrollbasicsalary (employeeid, basicsalary, incometax) VALUES (@p0, @p1, @p2)", emp, basic, tax)
+        Return emp
+    End Function
+
+    ' Debits less credits of the lines that sql (a WHERE on vwtransactionlines, with @p0, @p1 ...) picks.
+    Private Shared Function Lines(where As String, ParamArray values() As Object) As Decimal
+        Return CDec(Scalar("SELECT IFNULL(SUM(Dr - Cr), 0) FROM vwtransactionlines WHERE " & where, values))
+    End Function
+
+    <Fact>
+    Public Sub ProcessSalaries_PostsTheSalaryToTheBooksAndTheRollbackTakesItBack()
+        Login()
+        Dim b As New Books
+        Dim emp As Integer = Payroll(b, 3000)
+        Dim m As New Date(2300 + CInt(DateTime.Now.Ticks Mod 600), 1 + CInt(DateTime.Now.Ticks Mod 12), 28)
+        Using f As New FreightUI.UIProcessSalary
+            Quietly(Sub() f.Show())
+            Ctl(Of DateTimePicker)(f, "dtpSalaryDate").Value = m
+            Quietly(Sub() Click(f, "btnEmployees"))
+            Dim name As String = CStr(Scalar("SELECT employeename FROM employees WHERE employeeid = @p0", emp))
+            Ctl(Of ListView)(f, "lvEmpToProcess").Items.Cast(Of ListViewItem).Single(Function(i) i.Text.Contains(name)).Checked = True
+            PeopleSettingsTests.Confirming(Sub() Click(f, "btnProcess"))
+            Settling()
+            Assert.Equal({3000D, -3000D}, {b.Net("Salaries"), b.Net("Salaries Payable")})
+            Dim tb As DataTable = Report(New FreightUI.UITrialBalance, "DsReports", m.AddDays(-27), m).Tables("dtTrialBalance")
+            Assert.Equal({3000D, 3000D}, {Total(tb, "Dr", Function(r) CStr(r("AccountName")) = "Salaries"), Total(tb, "Cr", Function(r) CStr(r("AccountName")) = "Salaries Payable")})
+            PeopleSettingsTests.Confirming(Sub() Click(f, "btnRollBack"))
+        End Using
+        Assert.Equal({0D, 0D}, {b.Net("Salaries"), b.Net("Salaries Payable")})
+    End Sub
+
+    <Fact>
+    Public Sub SalaryPosting_BalancesAndSendsEachDeductionWhereItGoes()
+        Login()
+        Dim b As New Books
+        Dim emp As Integer = Payroll(b, 2000, 1)
+        Dim ssf As Integer = TestData.Insert("INSERT INTO pay_contribution_type (Contribution_Type_Name, SSF, DrAccountID, DrAccountItemID, CrAccountID) VALUES (@p0, 1, @p1, @p2, @p3)",
+                                             Unique("SSNIT"), b.Account("SSF Employer"), b.Item("SSF Employer"), b.Account("SSF Payable"))
+        TestData.Insert("INSERT INTO payrollemployeecontributions (employeeid, contributionid, EmployeeAmount, EmployerAmount, variation) VALUES (@p0, @p1, 5.5, 13, 'PERCENTAGE')", emp, ssf)
+        Dim m As New Date(2300 + CInt(DateTime.Now.Ticks Mod 600), 1 + CInt(DateTime.Now.Ticks Mod 12), 20)
+        ' A staff loan and a salary advance paid out of cash, as their screens pay them, are recovered through this pay.
+        Scalar("CALL addemployeeloan(@p0, 1000, 0, @p1, 1, '', 'Cash', 0, '', @p2, @p3, 'Assets', 'Cash', 0)", emp, m.AddDays(-10), b.Account("Current Assets"), b.Item("Cash"))
+        Scalar("CALL addemployeeSalaryAdvance(@p0, 300, 0, @p1, 1, '', 'Cash', 0, '', @p2, @p3, 'Assets', 'Cash', 0, @p1)", emp, m.AddDays(-5), b.Account("Current Assets"), b.Item("Cash"))
+        Dim s As New payrollprocesssalary With {.salarydate = m, .auser = New User(1), .employee = New employee(emp), .loans = 200, .SalaryAdvance = 300}
+        Assert.True(s.AddEmplyeeSalary(s.ProcesNumber()).Result)
+        Dim sal As String = "SAL-" & CStr(Scalar("SELECT salaryid FROM payrollpayments WHERE employeeid = @p0", emp))
+        Dim pay As Func(Of String, Decimal) = Function(c) CDec(Scalar("SELECT " & c & " FROM payrollpayments WHERE employeeid = @p0", emp))
+        Assert.Equal(0D, Lines("EntryKey = @p0", sal))
+        Assert.Equal({pay("grosspay"), -pay("netpay"), -pay("incometax"), -pay("ssfdeduction") - pay("employerssf"), pay("employerssf")},
+                     {b.Net("Salaries"), b.Net("Salaries Payable"), b.Net("Income Tax Payable"), Lines("accountid = @p0", b.Account("SSF Payable")), b.Net("SSF Employer")})
+        ' What was paid out as the loan and the advance, less what the pay took back, on the items they were paid to.
+        For Each kept In {({"LOAN-", "payroll_loans", "loanid", 800}), ({"ADV-", "payroll_salaryadvances", "SalaryAdvanceid", 0})}
+            Dim paidOut As String = kept(0) & CStr(Scalar("SELECT MAX(" & kept(2) & ") FROM " & kept(1) & " WHERE employeeid = @p0", emp))
+            Assert.Equal(CDec(kept(3)), Lines("EntryKey IN (@p0, @p1) AND (accountid, accountItemId) = (SELECT DrAccountID, DrAccountItemID FROM transactions WHERE EntryKey = @p0)", paidOut, sal))
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub BankLetters_OffersTheCompanyBankAndPrintsItOnTheLetter()
+        Login()
+        Dim b As New Books
+        Using f As New FreightUI.UIBankLetters
+            Quietly(Sub() f.Show())
+            PickItem(f, "cboEmpBank", b.Bank)
+            Quietly(Sub() Click(f, "btnLetter"))
+            Assert.Equal(b.Bank, CStr(DataOf(f, "dsPayRollStuff").Tables("dtBankDetails").Rows.Cast(Of DataRow).Single()("bankname")))
+        End Using
+    End Sub
+
+    ' A day of petty cash in the currency of books: a float of 500 in cash, and payments out of it: 40 on a customer's
+    ' shipment, 60 for a truck and 25 to staff.
+    Private Shared Function PettyCashDay(b As Books) As Date
+        Dim d As New Date(2500 + CInt(DateTime.Now.Ticks Mod 400), 1 + CInt(DateTime.Now.Ticks Mod 12), 1 + CInt(DateTime.Now.Ticks Mod 28))
+        TestData.Insert("INSERT INTO pettycash (pettycashday, paymode, pettycashamount, CurrencyId) VALUES (@p0, 'Cash', 500, @p1)", d, b.Cur)
+        Dim client As Integer = TestData.Insert("INSERT INTO clients (clientname) VALUES (@p0)", Unique("CLIENT "))
+        For Each p In {({40, client, ""}), ({60, 0, "GR 1234-20"}), ({25, 0, ""})}
+            TestData.Insert("INSERT INTO pettycashtransactions (descriptionid, expenseamount, expenseuserid, expensedate, recipientid, customerid, carnumber, account, transtype, CurrencyId) " &
+                            "VALUES (@p0, @p1, 1, @p2, @p3, @p4, @p5, 'cr', 'Payment', @p6)", b.ChargeId, p(0), d, b.StaffId, p(1), p(2), b.Cur)
+        Next
+        Return d
+    End Function
+
+    <Fact>
+    Public Sub DailyFloats_ShowsTheDaysFloatItsPaymentsAndTheApproval()
+        Login()
+        Dim b As New Books
+        Dim d As Date = PettyCashDay(b)
+        ' Only the Boss group approves a day.
+        Dim group As Reflection.FieldInfo = GetType(FreightUI.UIManageCurrency).Assembly.GetType("FreightUI.ModMain").GetField("UserGroup")
+        Dim was As Object = group.GetValue(Nothing)
+        group.SetValue(Nothing, "Boss")
+        Using f As New FreightUI.UINewDailySummary
+            Quietly(Sub() f.Show())
+            Ctl(Of DateTimePicker)(f, "dtpfrom").Value = d
+            Ctl(Of DateTimePicker)(f, "dtpto").Value = d
+            Quietly(Sub() Click(f, "btnRefresh"))
+            Dim ds As DataSet = DataOf(f, "DAccounting")
+            Assert.Equal({500D, 125D}, {Total(ds.Tables("dtPettyCashPayments"), "pettycashamount"), Total(ds.Tables("dtDailySummary"), "amount")})
+            Assert.Equal({40D, 60D, 25D}, {Total(ds.Tables("dtCustomerAccDetails"), "Amount"), Total(ds.Tables("dtDriverAccDetails"), "amount"), Total(DataOf(f, "dsOtherExpenses").Tables("dtDailySummaryEmpAcc"), "amount")})
+            Quietly(Sub() Click(f, "btnApprove"))
+            Assert.Equal("APPROVED", CStr(ds.Tables("dtApproveSummary").Rows(0)("Approved")))
+        End Using
+        group.SetValue(Nothing, was)
+    End Sub
+
+    <Fact>
+    Public Sub PettyCashCreditTransactions_ListsThePeriodsPaymentsAndTheirTotal()
+        Login()
+        Dim b As New Books
+        Dim d As Date = PettyCashDay(b)
+        Using f As New FreightUI.UIPettCashTransactionsCredits
+            Quietly(Sub() f.Show())
+            Ctl(Of DateTimePicker)(f, "dtpfrom").Value = d
+            Ctl(Of DateTimePicker)(f, "dtpto").Value = d
+            Quietly(Sub() Click(f, "btnRefresh"))
+            Dim ds As DataSet = DataOf(f, "dsOtherExpenses")
+            Assert.Equal({40D, 60D, 25D}, ds.Tables("dtPettyCashBook").Rows.Cast(Of DataRow).Select(Function(r) CDec(r("expenseamount"))))
+            Assert.Equal(b.Sym & " 125.00", String.Join(";", ds.Tables("dtPettyCashBookSum").Rows.Cast(Of DataRow).Select(Function(r) r("CurrencySymbol") & " " & CDec(r("expenseamount")).ToString("0.00"))))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub PettyCashRequests_ListsTheDaysRequestsWithWhoAskedAndForWhat()
+        Login()
+        Dim b As New Books
+        Dim d As New Date(2500 + CInt(DateTime.Now.Ticks Mod 400), 1 + CInt(DateTime.Now.Ticks Mod 12), 1 + CInt(DateTime.Now.Ticks Mod 28))
+        For Each amount In {150, 75}
+            TestData.Insert("INSERT INTO pettycashrequests (descriptionid, expenseamount, expenseuserid, expensedate, recipientid, Description) VALUES (@p0, @p1, 1, @p2, @p3, 'FUEL')", b.ChargeId, amount, d, b.StaffId)
+        Next
+        Using f As New FreightUI.UIPettyCashRequestRpt
+            Quietly(Sub() f.Show())
+            Ctl(Of DateTimePicker)(f, "dtpfrom").Value = d
+            Quietly(Sub() Click(f, "btnRefresh"))
+            Dim listed = DataOf(f, "dsOtherExpenses").Tables("dtPettyCashRequest").Rows.Cast(Of DataRow)
+            Assert.Equal({150D, 75D}, listed.Select(Function(r) CDec(r("expenseamount"))))
+            Assert.All(listed, Sub(r) Assert.Equal({b.Charge, "KWAME", "FUEL"}, {CStr(r("chargename")), CStr(r("employeename")), CStr(r("Description"))}))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub MarginsTransactions_ListsTheIncomeAndExpensesWithTheRunningMargin()
+        Login()
+        Dim b As New Books
+        Dim m As New Date(2900 + CInt(DateTime.Now.Ticks Mod 90), 1 + CInt(DateTime.Now.Ticks Mod 12), 1)
+        Scalar("CALL addexpensetransaction(@p0, 120, 1, @p1, 0, '', @p2, @p3, '', '', @p4, @p5, '', '', 0, '', '', 0, 0, 0, 0, 'TONER', @p6)", b.ChargeId, m.AddDays(2), b.Account("Office Expenses"), b.Item("Office Expenses"), b.Account("Current Assets"), b.Item("Cash"), b.Cur)
+        Scalar("CALL Addtransaction(800, @p0, 'CASH SALE', @p1, @p2, '', '', @p3, @p4, '', '', 1, @p5, 1)", m.AddDays(1), b.Account("Current Assets"), b.Item("Cash"), b.Account("Sales"), b.Item("Sales"), b.Cur)
+        Dim t As DataTable = Report(New FreightUI.UIAllAccountTransactions, "dsReports", m, m.AddDays(5)).Tables("dtDetailedTransactions")
+        Assert.Equal({"Income 800 0 800", "Expense 0 120 680"}, t.Rows.Cast(Of DataRow).Select(Function(r) $"{r("IncType")} {CDec(r("Cr")):0} {CDec(r("Dr")):0} {CDec(r("Balance")):0}"))
+    End Sub
+
+    <Fact>
+    Public Sub InvoiceAge_ByHouseBL_ShowsWhatIsStillOwedOnEachHouse()
+        Login()
+        Dim b As New Books
+        Dim client As Integer = TestData.Insert("INSERT INTO clients (clientname) VALUES (@p0)", Unique("CLIENT "))
+        Dim house As String = Unique("HBL")
+        Dim hid As Integer = TestData.Insert("INSERT INTO norrarix (HouseBillOfLading, clientid) VALUES (@p0, @p1)", house, client)
+        TestData.Insert("INSERT INTO clientinvoices (invoicenumber, invoicedate, houseid, clientid, freightcurrencyid, invoiceamount, totalamountpaid) VALUES ('I1', NOW() - INTERVAL 40 DAY, @p0, @p1, @p2, 900, 300)", hid, client, b.Cur)
+        Using f As New FreightUI.UIInvoiceAgeReport
+            Quietly(Sub() f.Show())
+            Dim nav As Object = Ctl(Of Control)(f, "KryptonNavigator1")
+            Quietly(Sub() nav.SelectedPage = Ctl(Of Control)(f, "krPageByBOL"))
+            Dim row As DataRow = DataOf(f, "dsReports").Tables("dtInvoiceAgeByBL").Rows.Cast(Of DataRow).Single(Function(r) CStr(r("HouseBillOfLading")) = house)
+            Assert.Equal({600D, 600D}, {CDec(row("a31To60Days")), CDec(row("total"))})
+        End Using
+    End Sub
+
 End Class
