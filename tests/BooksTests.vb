@@ -636,4 +636,24 @@ Public Class BooksTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub CashInHand_ShowsTheCashOfTheScreensCurrencyWhenPayingOutOfCash()
+        Login()
+        Dim b As New Books
+        Scalar("CALL Addtransaction(800, NOW(), 'CASH SALE', @p0, @p1, '', '', @p2, @p3, '', '', 1, @p4, 1)", b.Account("Current Assets"), b.Item("Cash"), b.Account("Sales"), b.Item("Sales"), b.Cur)
+        Using f As New FreightUI.frmotherexpenses
+            Quietly(Sub() f.Show())
+            Click(f, "btnAdd")
+            Ctl(Of Control)(f, "txtAmount").Text = "50"
+            ' The cash in hand as petty cash is topped up by 50 out of it; 750 is left for the staff loan screen.
+            Assert.Equal({"Confirm Amount: Is the amount correct?"}, Answering(Sub() PickItem(f, "cboCashTransfer", "Assets : Current Assets : Cash"), yes:=True))
+            Assert.Equal(800D, CDec(Ctl(Of Label)(f, "lblCashInHand").Text))
+        End Using
+        Using f As New FreightUI.UIAddEmployeeLoan
+            Quietly(Sub() f.Show())
+            PickItem(f, "cboCashTransfer", "Assets : Current Assets : Cash")
+            Assert.Equal(750D, CDec(Ctl(Of Control)(f, "LblCashInHand").Text))
+        End Using
+    End Sub
+
 End Class

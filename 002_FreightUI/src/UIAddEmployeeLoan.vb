@@ -556,7 +556,7 @@ Public Class UIAddEmployeeLoan
     End Sub
     Private Sub cashBalance()
         Dim acc As New accountItem(0, "", "", 0, Nothing, "")
-        acc = acc.selectcashbalance(1)
+        acc = acc.selectcashbalance(CurrencyId)
         LblCashInHand.Text = acc.AccountItemBalance
     End Sub
     Private Sub lnkLoanPayment_LinkClicked(sender As Object, e As EventArgs) Handles lnkLoanPayment.LinkClicked

@@ -636,7 +636,7 @@ Partial Public Class frmotherexpenses
     ''' </summary>
     Private Sub cashBalance()
         Dim chkbalance As New accountItem()
-        chkbalance = chkbalance.selectcashbalance(1)
+        chkbalance = chkbalance.selectcashbalance(CurrencyId)
         lblCashInHand.Text = chkbalance.AccountItemBalance
     End Sub
 
