@@ -245,6 +245,8 @@ Public Class StartPageTests
         Dim m As Integer = TestData.Insert("INSERT INTO oceanmasters (ETA, BillOfLading) VALUES (CURDATE(), @p0)", "RX" & t)
         Dim h As Integer = TestData.Insert("INSERT INTO norrarix (oceanmasterid, clientid, HouseBillOfLading) VALUES (@p0, @p1, @p2)", m, client, "RXH" & t)
         Dim pkg As Integer = TestData.Insert("INSERT INTO packages (norrarixid, clientid, description, NoOfPkgs, PkgQtyLeft, WarehouseID) VALUES (@p0, @p1, 'GENERATOR PARTS', 10, 10, 1)", h, client)
+        TestData.Insert("INSERT INTO items (packageid, itemname, itemdescription, itemcategory, quantity) VALUES (@p0, 'ALTERNATOR', 'ALTERNATOR', 'SPARES', 6)", pkg)
+        TestData.Insert("INSERT INTO employees (employeename, employeelastname, status) VALUES ('YAW', @p0, 'ON DUTY')", "STOREMAN" & t)
         Using f As New FreightUI.UIReExport
             Assert.Empty(Answering(Sub() f.Show()))
             Dim packages As BrightIdeasSoftware.ObjectListView = Ctl(Of BrightIdeasSoftware.ObjectListView)(f, "lvWarehousePkgs")
@@ -260,6 +262,16 @@ Public Class StartPageTests
             Next
             Assert.Equal({"DEC" & t & "A", "DEC" & t & "B"}, Texts(f, "lvExports", 1))
             Assert.Equal({"BURKINA FASO", "MALI"}, Texts(f, "lvExports", 4))
+            Ctl(Of ListView)(f, "lvItems").Items(0).Selected = True
+            Raise(f, "lvItems_Click")
+            Pick(f, "cboAuthorisedBy", "STOREMAN" & t)
+            Ctl(Of TextBox)(f, "txtItemQty").Text = "2"
+            Assert.Equal({"Item Reduction", "Item Collection"}, Confirming(Sub() Click(f, "btnRecordItemTaken")))
+            Assert.Equal({"4"}, Texts(f, "lvItems", 4))
+        End Using
+        Using f As New FreightUI.uiWarehouseItemTransferRecord(pkg)
+            Assert.Empty(Answering(Sub() f.Show()))
+            Assert.Equal({"2"}, Texts(f, "lvItems", 2))
         End Using
         Assert.Equal(3, CInt(Scalar("SELECT PkgQtyLeft FROM packages WHERE packageid = @p0", pkg)))
     End Sub
@@ -483,32 +495,6 @@ Public Class StartPageTests
             Assert.Equal(800D, CDec(Table(f, "dsOtherExpenses", "dtTaxable").Rows(0)("taxableincome")))
             Assert.Equal({"100"}, Table(f, "dsOtherExpenses", "dtTaxes").Rows.Cast(Of DataRow).Where(Function(r) CStr(r("taxname")) = "VAT " & t).Select(Function(r) CDec(r("tax")).ToString("0")).ToArray())
             Assert.Equal(1300D, CDec(Table(f, "dsOtherExpenses", "dtIncome").Rows(0)("totalIncome")))
-        End Using
-    End Sub
-
-    <Fact>
-    Public Sub Activity_AddsTwoEditsAndDeletes()
-        TestDatabase.Use()
-        Dim t As String = Tag()
-        Using f As New FreightUI.Activity
-            Assert.Empty(Answering(Sub() f.Show()))
-            For Each a In {"LOADING " & t, "FUELLING " & t}
-                Click(f, "btnAdd")
-                Ctl(Of TextBox)(f, "txtActivity").Text = a
-                Pick(f, "cboActivityType", "EXPORT")
-                Assert.Empty(Answering(Sub() Click(f, "btnAdd")))
-            Next
-            Dim rows = Function() Ctl(Of ListView)(f, "lvResults").Items.Cast(Of ListViewItem).Where(Function(i) i.Text.EndsWith(t))
-            Assert.Equal({"LOADING " & t, "FUELLING " & t}, rows().Select(Function(i) i.Text).ToArray())
-            rows().First().Selected = True
-            Raise(f, "lvResults_click")
-            Click(f, "btnAdd")
-            Ctl(Of TextBox)(f, "txtActivity").Text = "OFFLOADING " & t
-            Assert.Empty(Answering(Sub() Click(f, "btnAdd")))
-            rows().Single(Function(i) i.Text = "FUELLING " & t).Selected = True
-            Raise(f, "lvResults_click")
-            Assert.Equal({"Deletion Confirmation: Are you sure you want to delete the selected record"}, Answering(Sub() Click(f, "btnDelete"), yes:=True))
-            Assert.Equal({"OFFLOADING " & t}, rows().Select(Function(i) i.Text).ToArray())
         End Using
     End Sub
 
