@@ -1,5 +1,5 @@
 DELIMITER //
--- Deletes an asset with its depreciation charges, taking their entries (FA-<id>, DEPR-<id>) out of the books (rule in
+-- Deletes an asset with its depreciation charges, taking their entries (FA-<id>, DEPR-<id>, DISCARD-<id>) out of the books (rule in
 -- postTransaction).
 CREATE PROCEDURE DeleteFixedAsset(IN pAssetID INT)
 BEGIN
@@ -15,6 +15,7 @@ BEGIN
   END LOOP;
   CLOSE deps;
   CALL unpostTransactions(CONCAT('FA-', pAssetID));
+  CALL unpostTransactions(CONCAT('DISCARD-', pAssetID));
   DELETE FROM fixedassetdepreciations WHERE AssetID = pAssetID;
   DELETE FROM fixedassets WHERE assetID = pAssetID;
 END //
