@@ -284,4 +284,46 @@ Public Class FreightTests
             Assert.True(rows.Sum(Function(r) CDec(r("Dr"))) >= 200 AndAlso rows.Sum(Function(r) CDec(r("Cr"))) >= 600)
         End Using
     End Sub
+
+    ' The freight trial balance's Freight Liability line (credits less debits).
+    Private Shared Function LiabilityHeld() As Decimal
+        Using f As New FreightUI.UIFreightTrialBalance
+            Answering(Sub() f.Show())
+            Return DataOf(f, "DsReports").Tables("dtTrialBalance").Rows.Cast(Of DataRow)().Where(Function(r) CStr(r("AccountName")) = "Freight Liability").Sum(Function(r) CDec(r("Cr")) - CDec(r("Dr")))
+        End Using
+    End Function
+
+    <Fact>
+    Public Sub frmAcceptFreight_ReceiptInLocalMoneyCountsAtTheDefaultRateAndTheLiabilityHoldsItUntilTheLineIsPaid()
+        TestDatabase.Use()
+        Dim client As String = Unique("JAPAN MOTORS ")
+        Dim doc As String = FreightDocument(client)
+        Dim cur As String = Unique("E").Substring(0, 6)
+        Dim curId As Integer = TestData.Currency(cur)
+        TestData.Insert("UPDATE freightcurrencies SET exchangerate = 2 WHERE freightcurrencyid = @p0; UPDATE freightsetup SET DefaultCurrency = 0; INSERT INTO freightsetup (CurrencyID, DefaultCurrency) VALUES (@p0, 1)", curId)
+        Freights(doc, cur)
+        Dim number As String = Invoice(doc, "550")
+        Dim acc As Integer = CashAccount(cur)
+        TestData.Insert("UPDATE accounts SET accountType = 'Freight Local Assets' WHERE accountid = @p0", acc)
+        Dim held As Decimal = LiabilityHeld()
+        Using f As New FreightUI.frmAcceptFreight
+            Answering(Sub() f.Show())
+            Dim clients As ComboBox = Ctl(Of ComboBox)(f, "cboClient")
+            clients.SelectedIndex = clients.FindString(client)
+            Raise(clients, "OnSelectionChangeCommitted", EventArgs.Empty)
+            PayFrom(f, "300", "btnAdd")
+        End Using
+        Using f As New FreightUI.UIFreightInvoiceList
+            Answering(Sub() f.Show())
+            Dim row As ListViewItem = Ctl(Of ListView)(f, "lvInvoices").Items.Cast(Of ListViewItem)().Single(Function(i) i.SubItems(12).Text = number)
+            Assert.Equal({"150.00", "400.00"}, {CDec(row.SubItems(7).Text).ToString("0.00"), CDec(row.SubItems(8).Text).ToString("0.00")})
+        End Using
+        Assert.Equal(held + 300, LiabilityHeld())
+        Dim line As Freight = New Freight().selectFreightByParameter(doc).Cast(Of Freight)().Single(Function(r) r.freight = 400)
+        Dim item As Integer = CInt(QueryValue("SELECT accountItemId FROM accountitems WHERE accountid = @p0", acc))
+        Dim pay As New freightpayment(0, 240, 240, 0, Date.Today, New User(1), "CASH", New chequenumber(), New freightinvoice(pFreight:=New Freight(line.freightid, 0, line.myfreightcurrency)))
+        Assert.NotNull(pay.addLineFreightPayment(0, acc, item, "Freight Local Assets", "Freight Local Cash"))
+        Assert.Equal(held + 60, LiabilityHeld())
+        Assert.Equal(60D, QueryValue("SELECT accountBalance FROM accounts WHERE accountid = @p0", acc))
+    End Sub
 End Class

@@ -1,6 +1,6 @@
 DELIMITER //
--- A payment to the shipping line of one freight's line share: the freight cash or bank account it is paid from is
--- credited in transactions (postTransaction, FRPAY-<id>).
+-- A payment to the shipping line of one freight's line share, posted as FRPAY-<id> (postTransaction): the Freight Liability
+-- (which the receipts credited) debited, the freight cash or bank account it is paid from credited.
 CREATE PROCEDURE addLinefreightpayment(IN pamountpaid DECIMAL(16,2), IN pdatepaid DATETIME, IN pamountdue DECIMAL(16,2), IN ppaymentmode VARCHAR(50), IN puserid INT, IN pFreightID INT,
   IN pchequeNumber VARCHAR(50), IN pBank VARCHAR(150), IN pbankID INT, IN pCurrencyid INT, IN pCrAccountID INT, IN pCrAccountItemID INT, IN pCrAccountType VARCHAR(50),
   IN pAccountName VARCHAR(200), IN pCurrency VARCHAR(10), OUT payid INT)
@@ -13,6 +13,7 @@ BEGIN
   SET payid = LAST_INSERT_ID();
   SELECT CONCAT('Line freight paid ', om.BillOfLading) INTO vDesc
   FROM freights f JOIN norrarix n ON n.norrarixid = f.houseID JOIN oceanmasters om ON om.oceanmasterid = n.oceanmasterid WHERE f.freightid = pFreightID;
-  CALL postTransaction(CONCAT('FRPAY-', payid), pamountpaid, pdatepaid, vDesc, 0, 0, 0, pCrAccountID, pCrAccountItemID, IFNULL(pbankID, 0), pCurrencyid, puserid, '');
+  CALL postTransaction(CONCAT('FRPAY-', payid), pamountpaid, pdatepaid, vDesc, (SELECT accountid FROM accounts WHERE subaccountType = 'Freight' AND accountName = 'Freight Liability' ORDER BY accountid LIMIT 1), 0, 0,
+    pCrAccountID, pCrAccountItemID, IFNULL(pbankID, 0), pCurrencyid, puserid, '');
 END //
 DELIMITER ;

@@ -1,6 +1,7 @@
 DELIMITER //
--- A payment to the principals against what is owed to them (freightPrincipalsummary): the freight cash or bank account
--- it is paid from is credited in transactions (postTransaction, FRPAY-<id>).
+-- A payment to the principals against what is owed to them (freightPrincipalsummary), posted as FRPAY-<id>
+-- (postTransaction): the Freight Liability (which the receipts credited) debited, the freight cash or bank account it is
+-- paid from credited.
 CREATE PROCEDURE addPrincipalfreightpayment(IN pamountpaid DECIMAL(16,2), IN pdatepaid DATETIME, IN pamountdue DECIMAL(16,2), IN ppaymentmode VARCHAR(50), IN puserid INT, IN pBankID INT,
   IN pCurrencyid INT, IN pCrAccountID INT, IN pCrAccountItemID INT, IN pCrAccountType VARCHAR(50), IN pAccountName VARCHAR(200), IN pCurrency VARCHAR(10))
 BEGIN
@@ -8,6 +9,7 @@ BEGIN
   INSERT INTO freightpayments (PaymentType, amountpaid, amountdue, datepaid, paymentmode, bankid, CurrencyID, CrAccountID, CrAccountItemID, AccountName, userid)
   VALUES ('PRINCIPAL', pamountpaid, pamountdue, pdatepaid, IFNULL(ppaymentmode, ''), IFNULL(pBankID, 0), pCurrencyid, pCrAccountID, pCrAccountItemID, IFNULL(pAccountName, ''), puserid);
   SET payid = LAST_INSERT_ID();
-  CALL postTransaction(CONCAT('FRPAY-', payid), pamountpaid, pdatepaid, 'Freight paid to principal', 0, 0, 0, pCrAccountID, pCrAccountItemID, IFNULL(pBankID, 0), pCurrencyid, puserid, '');
+  CALL postTransaction(CONCAT('FRPAY-', payid), pamountpaid, pdatepaid, 'Freight paid to principal',
+    (SELECT accountid FROM accounts WHERE subaccountType = 'Freight' AND accountName = 'Freight Liability' ORDER BY accountid LIMIT 1), 0, 0, pCrAccountID, pCrAccountItemID, IFNULL(pBankID, 0), pCurrencyid, puserid, '');
 END //
 DELIMITER ;

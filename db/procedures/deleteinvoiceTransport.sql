@@ -1,5 +1,5 @@
 DELIMITER //
--- Removes a transport invoice, its lines and what it posted. Transport invoices are client invoices of InvoiceType
+-- Removes a transport invoice, its lines and what it and its withholding tax posted. Transport invoices are client invoices of InvoiceType
 -- TRANSPORT raised on a log book trip (logID); they reach the books as every invoice does (postClientInvoice).
 CREATE PROCEDURE deleteinvoiceTransport(IN pinvoiceid INT)
 BEGIN
@@ -7,5 +7,6 @@ BEGIN
   DELETE FROM clientinvoicedetails WHERE invoiceid = pinvoiceid;
   DELETE FROM clientinvoices WHERE clientinvoiceid = pinvoiceid;
   CALL unpostTransactions(CONCAT('INV-', pinvoiceid));
+  CALL unpostTransactions(CONCAT('WHTT-', pinvoiceid));
 END //
 DELIMITER ;
