@@ -106,6 +106,21 @@ Public Class StoreTests
         Return lv.Items.Cast(Of ListViewItem).ToList().FindIndex(Function(i) i.SubItems(column).Text = text)
     End Function
 
+    ' Types a line into the grid's new row as a user does: each cell is entered and edited (a
+    ' drop-down cell by picking the item showing the text) and committed as the user leaves it.
+    Private Shared Sub TypeLine(grid As DataGridView, ParamArray cells() As String)
+        Dim row As Integer = grid.NewRowIndex
+        For i As Integer = 0 To cells.Length - 1 Step 2
+            grid.CurrentCell = grid(cells(i), row)
+            grid.BeginEdit(True)
+            Dim cbo As ComboBox = TryCast(grid.EditingControl, ComboBox)
+            If cbo Is Nothing Then grid.EditingControl.Text = cells(i + 1) Else cbo.SelectedIndex = cbo.FindStringExact(cells(i + 1))
+            grid.EndEdit()
+        Next
+        grid.CurrentCell = grid(0, grid.NewRowIndex)
+        Pump(100)
+    End Sub
+
     <Fact>
     Public Sub UILocation_CreatesAStoreAndListsIt()
         TestDatabase.Use()
@@ -143,10 +158,11 @@ Public Class StoreTests
     End Sub
 
     <Fact>
-    Public Sub UINewRequisition_SavesARequestThatListRequestsShowsWithItsLinesAndApproves()
+    Public Sub UINewRequisition_SavesLinesPickedInTheGridThatListRequestsShowsAndApproves()
         TestDatabase.Use()
         Dim tag As String = Unique("")
         Dim x = Fixture(tag)
+        TestData.Insert("INSERT INTO productitems (chargename, CostPrice) VALUES (@p0, 150)", "TONER " & tag)
         TestData.Insert("INSERT INTO inventory (ProductItemID, StoreID, Qty, costPrice) VALUES (@p0, @p1, 40, 12.5)", x.Product, x.Store)
         SetGlobal("POApprover", True)
         Dim number As String
@@ -155,15 +171,16 @@ Public Class StoreTests
             Click(f, "btnAdd")
             number = Ctl(Of Control)(f, "txtInvoiceNumber").Text
             Pick(f, "cboLocation", "MAIN STORE " & tag)
-            Ctl(Of DataGridView)(f, "dgvOrderDetails").Rows.Add(x.Product, 6, "", "WO1", 0)
+            TypeLine(Ctl(Of DataGridView)(f, "dgvOrderDetails"), "cboDescription", "A4 PAPER " & tag, "txtQty", "6", "txtWordsOrderNo", "WO1")
+            TypeLine(Ctl(Of DataGridView)(f, "dgvOrderDetails"), "cboDescription", "TONER " & tag, "txtQty", "2")
             Assert.Empty(Confirming(Sub() Click(f, "btnFinalOK")))
         End Using
         Using f As New FreightUI.UIRequests
             Assert.Empty(Confirming(Sub() f.Show()))
             Dim list As ListView = Ctl(Of ListView)(f, "lvRequisitions")
             ClickRow(list, RowOf(list, 2, number))
-            Dim line As itemrequestdetail = Assert.Single(Models(Of itemrequestdetail)(f, "lvBillDetails"))
-            Assert.Equal({"A4 PAPER " & tag, "6", "40", "6"}, {line.mycharge.chargename, CStr(line.Qty), CStr(line.mycharge.Inventory.Qty), CStr(line.QtyToIssue)})
+            Assert.Equal({"A4 PAPER " & tag & " 6 40 6", "TONER " & tag & " 2 0 0"},
+                         Models(Of itemrequestdetail)(f, "lvBillDetails").Select(Function(l) l.mycharge.chargename & " " & l.Qty & " " & l.mycharge.Inventory.Qty & " " & l.QtyToIssue))
             Click(f, "btnApprove")
             Raise(Ctl(Of LinkLabel)(f, "lnkRefresh"), "OnLinkClicked", New LinkLabelLinkClickedEventArgs(Nothing))
             Assert.Equal("APPROVED", Models(Of itemrequest)(f, "lvRequisitions").Single(Function(r) r.ItemRequestNumber = number).ItemRequestStatus)
@@ -171,10 +188,11 @@ Public Class StoreTests
     End Sub
 
     <Fact>
-    Public Sub UIEnterPurchaseOrder_StoresATypedLineAndManageApprovesTheOrder()
+    Public Sub UIEnterPurchaseOrder_StoresLinesPickedInTheGridAndManageApprovesTheOrder()
         TestDatabase.Use()
         Dim tag As String = Unique("")
         Dim x = Fixture(tag)
+        TestData.Insert("INSERT INTO productitems (chargename, CostPrice) VALUES (@p0, 150)", "TONER " & tag)
         TestData.Insert("INSERT INTO suppliers (Suppliername) VALUES (@p0)", "OFFICE MART " & tag)
         SetGlobal("POApprover", True)
         Dim number As String
@@ -183,7 +201,8 @@ Public Class StoreTests
             Click(f, "btnAdd")
             number = Ctl(Of Control)(f, "txtInvoiceNumber").Text
             Pick(f, "cboSupplier", "OFFICE MART " & tag)
-            Ctl(Of DataGridView)(f, "dgvOrderDetails").Rows.Add(x.Product, "", 10, 12.5)
+            TypeLine(Ctl(Of DataGridView)(f, "dgvOrderDetails"), "cboDescription", "A4 PAPER " & tag, "txtQty", "10", "txtCostPrice", "12.5")
+            TypeLine(Ctl(Of DataGridView)(f, "dgvOrderDetails"), "cboDescription", "TONER " & tag, "txtQty", "2", "txtCostPrice", "150")
             Ctl(Of CheckBox)(f, "chkbxApprove").Checked = False
             Assert.Empty(Confirming(Sub() Click(f, "btnFinalOK")))
         End Using
@@ -191,10 +210,10 @@ Public Class StoreTests
             Assert.Empty(Confirming(Sub() f.Show()))
             Dim list As ListView = Ctl(Of ListView)(f, "lvPurchaseOrders")
             Dim index As Integer = RowOf(list, 1, number)
-            Assert.Equal({"PENDING", "125.00"}, {list.Items(index).SubItems(3).Text, list.Items(index).SubItems(6).Text})
+            Assert.Equal({"PENDING", "425.00"}, {list.Items(index).SubItems(3).Text, list.Items(index).SubItems(6).Text})
             ClickRow(list, index)
-            Dim line As purchaseorderdetail = Assert.Single(Models(Of purchaseorderdetail)(f, "lvpurchaseorderDetails"))
-            Assert.Equal({"A4 PAPER " & tag, "10", "125"}, {line.mycharge.chargename, CStr(line.Qty), CStr(CInt(line.chargeamount))})
+            Assert.Equal({"A4 PAPER " & tag & " 10 125", "TONER " & tag & " 2 300"},
+                         Models(Of purchaseorderdetail)(f, "lvpurchaseorderDetails").Select(Function(l) l.mycharge.chargename & " " & l.Qty & " " & CInt(l.chargeamount)))
             Assert.Single(Confirming(Sub() Click(f, "btnApprove")))
             Assert.Equal("APPROVED", Models(Of purchaseorder)(f, "lvPurchaseOrders").Single(Function(o) o.BillInvoicenumber = number).BillStatus)
         End Using

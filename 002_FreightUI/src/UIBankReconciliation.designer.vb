@@ -64,7 +64,7 @@ Partial Class UIBankReconciliation
         Me.btnAdjustCashBook = New ComponentFactory.Krypton.Toolkit.KryptonButton()
         Me.dgvOrderDetails = New System.Windows.Forms.DataGridView()
         Me.dtpTransDate = New UIProjectTask.CalendarColumn()
-        Me.cboAccountItem = New System.Windows.Forms.DataGridViewComboBoxColumn()
+        Me.cboAccountItem = New ItemComboBoxColumn()
         Me.txtRef = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.txtDrItem = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.txtCrItem = New System.Windows.Forms.DataGridViewTextBoxColumn()

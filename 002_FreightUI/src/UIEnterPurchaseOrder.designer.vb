@@ -80,7 +80,7 @@ Partial Class UIEnterPurchaseOrder
         Me.lnkItems = New System.Windows.Forms.LinkLabel()
         Me.LinkLabel1 = New System.Windows.Forms.LinkLabel()
         Me.LinkLabel2 = New System.Windows.Forms.LinkLabel()
-        Me.cboDescription = New System.Windows.Forms.DataGridViewComboBoxColumn()
+        Me.cboDescription = New ItemComboBoxColumn()
         Me.txtUOM = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.txtQty = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.txtCostPrice = New System.Windows.Forms.DataGridViewTextBoxColumn()

@@ -48,7 +48,7 @@ Partial Class UINewRequisition
         Me.btnFinalOK = New Stimulsoft.Controls.StiButton()
         Me.lnkCharges = New System.Windows.Forms.LinkLabel()
         Me.btnRemove = New ComponentFactory.Krypton.Toolkit.KryptonButton()
-        Me.cboDescription = New System.Windows.Forms.DataGridViewComboBoxColumn()
+        Me.cboDescription = New ItemComboBoxColumn()
         Me.txtQty = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.txtAmountInWords = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.txtWordsOrderNo = New System.Windows.Forms.DataGridViewTextBoxColumn()

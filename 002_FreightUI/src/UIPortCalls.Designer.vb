@@ -75,7 +75,7 @@ Partial Class UIPortCalls
         Me.OlvColumn11 = New BrightIdeasSoftware.OLVColumn()
         Me.worker = New System.Windows.Forms.Timer(Me.components)
         Me.lnkRefreshList = New System.Windows.Forms.LinkLabel()
-        Me.colDescription = New System.Windows.Forms.DataGridViewComboBoxColumn()
+        Me.colDescription = New ItemComboBoxColumn()
         Me.colDateDischarged = New UIProjectTask.CalendarColumn()
         Me.colTonnageDischarged = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.colQuantityDischarged = New System.Windows.Forms.DataGridViewTextBoxColumn()

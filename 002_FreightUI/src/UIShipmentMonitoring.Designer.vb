@@ -372,7 +372,7 @@ Partial Class UIShipmentMonitoring
         txtRemarks = New DataGridViewTextBoxColumn()
         txtReasonCode = New DataGridViewTextBoxColumn()
         txtPostEntryID = New DataGridViewTextBoxColumn()
-        cboStaff = New DataGridViewComboBoxColumn()
+        cboStaff = New ItemComboBoxColumn()
         lnkVehicles = New ComponentFactory.Krypton.Toolkit.KryptonLinkLabel()
         lvVehicles = New ObjectListView()
         OlvColumn144 = New OLVColumn()

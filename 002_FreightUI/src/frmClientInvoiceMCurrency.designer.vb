@@ -37,7 +37,7 @@ Partial Class frmClientInvoiceMCurrency
         Me.chkbxAddBankCharges = New ComponentFactory.Krypton.Toolkit.KryptonCheckBox()
         Me.chkbxBreakDown = New ComponentFactory.Krypton.Toolkit.KryptonCheckBox()
         Me.dgvBreakDownDetails = New System.Windows.Forms.DataGridView()
-        Me.cboBreakdownDescription = New System.Windows.Forms.DataGridViewComboBoxColumn()
+        Me.cboBreakdownDescription = New ItemComboBoxColumn()
         Me.txtPercentage = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.txtBreakDownAmt = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.txtDetailID = New System.Windows.Forms.DataGridViewTextBoxColumn()
