@@ -107,4 +107,94 @@ Public Class ShippingReportTests
         End Using
     End Sub
 
+    ' A number read from the program's tables (TestData.Insert gives the first value of the first result).
+    Private Shared Function ValueOf(sql As String, ParamArray values() As Object) As Integer
+        Return TestData.Insert(sql, values)
+    End Function
+
+    Private Shared Sub PrintFrom(viewer As Control)
+        viewer.Controls.OfType(Of ToolStrip)().Single().Items.Cast(Of ToolStripItem)().Single(Function(i) i.Text = "Print").PerformClick()
+    End Sub
+
+    <Fact>
+    Public Sub ReExportReport_ShowsAnExportOfTheBLWithItsDriverAndTheBLsTotal()
+        TestDatabase.Use()
+        Dim client As String = Unique("REX ")
+        Dim clientId As Integer = TestData.Insert("INSERT INTO clients (clientname) VALUES (@p0)", client)
+        Dim number As String = BL(clientId, 0, 1, 0)
+        Dim pkg As Integer = TestData.Insert("INSERT INTO packages (norrarixid, clientid, description, packagetype, NoOfPkgs) SELECT norrarixid, @p0, 'TYRES', 'PALLETS', 10 FROM norrarix WHERE HouseBillOfLading = @p1", clientId, number & "H")
+        Dim first As Integer = TestData.Insert("INSERT INTO pkgexports (packageid, quantity, declarationnumber, destination) VALUES (@p0, 4, @p1, 'MALI')", pkg, "D" & number)
+        TestData.Insert("INSERT INTO pkgexports (packageid, quantity, declarationnumber, destination) VALUES (@p0, 3, @p1, 'NIGER')", pkg, "E" & number)
+        TestData.Insert("INSERT INTO exportvehicles (vehicleNumber, chasis, vehiclenameID) VALUES (@p0, 'CH1', @p1)", "GT" & number, TestData.Insert("INSERT INTO vehiclenames (vehiclename) VALUES ('ARTICULATOR')"))
+        TestData.Insert("INSERT INTO wh_pkgexportdrivers (exportid, drivername, vehiclenumber, quantity) VALUES (@p0, 'KOFI', @p1, 4)", first, "GT" & number)
+        Using f As New FreightUI.UIReExportRpt
+            Assert.Empty(Answering(Sub() f.Show()))
+            Dim box As TextBox = Ctl(Of TextBox)(f, "txtBOL")
+            box.Text = number
+            GetType(Control).GetMethod("OnKeyUp", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(box, {New KeyEventArgs(Keys.Enter)})
+            Dim exports As ComboBox = Ctl(Of ComboBox)(f, "cboExport")
+            Assert.Equal({"D" & number & " - 4 - MALI", "E" & number & " - 3 - NIGER"}, exports.Items.Cast(Of LansaVex.pkgExport)().Select(Function(x) x.ExportCombo))
+            Assert.Empty(Answering(Sub() exports.SelectedIndex = 0))
+            Dim export As DataRow = Assert.Single(Table(f, "dsOtherExpenses", "dtPackagesExport").Rows.Cast(Of DataRow)())
+            Assert.Equal({client, "TYRES", "4", number}, {CStr(export("clientname")), CStr(export("description")), CStr(export("quantity")), CStr(export("billoflading"))})
+            Dim driver As DataRow = Assert.Single(Table(f, "dsReports", "dtExportDrivers").Rows.Cast(Of DataRow)())
+            Assert.Equal({"KOFI", "ARTICULATOR", "D" & number}, {CStr(driver("drivername")), CStr(driver("vehicleTypeName")), CStr(driver("declarationnumber"))})
+            Assert.Equal(7D, CDec(Table(f, "dsReports", "dtTotalExports").Rows(0)("TotalQuantity")))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub SaturdayJobs_ListsTheBLsSetForTheComingSaturdayUntilTakenOff()
+        TestDatabase.Use()
+        Dim clientId As Integer = TestData.Insert("INSERT INTO clients (clientname) VALUES (@p0)", Unique("SAT "))
+        Dim numbers As String() = {BL(clientId, 0, 1, 0), BL(clientId, 0, 0, 1), BL(clientId, 0, 2, 0)}
+        Dim exam = Function(n As String) New LansaVex.trackingRelExam(New LansaVex.norrarix(ValueOf("SELECT norrarixid FROM norrarix WHERE HouseBillOfLading = @p0", n & "H")))
+        Assert.True(exam(numbers(0)).SetForSaturday(Today.AddDays(6 - Today.DayOfWeek)))
+        Assert.True(exam(numbers(1)).SetForSaturday(Today.AddDays(6 - Today.DayOfWeek)))
+        Assert.True(exam(numbers(1)).RemoveFromSaturday())
+        Assert.True(exam(numbers(2)).SetForSaturday(Today.AddDays(-1 - Today.DayOfWeek)))
+        Assert.True(exam(numbers(0)).SelectBLSaturdayJob() > 0)
+        Using f As New FreightUI.UISaturdayReports
+            Assert.Empty(Answering(Sub() f.Show()))
+            Dim job As DataRow = Assert.Single(Rows(Table(f, "dsTracking", "dtSaturdayJobs"), "BillOfLading", numbers))
+            Assert.Equal({numbers(0), "GENERATORS", "1"}, {CStr(job("BillOfLading")), CStr(job("Description")), CStr(job("T20FT"))})
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub TerminalDeliveryOrder_ListsTheHousesOfAContainerAndLogsItsPrint()
+        TestDatabase.Use()
+        Dim clientId As Integer = TestData.Insert("INSERT INTO clients (clientname) VALUES (@p0)", Unique("TDO "))
+        Dim number As String = BL(clientId, 0, 1, 0), other As String = BL(clientId, 0, 1, 0)
+        TestData.Insert("UPDATE oceanmasters SET ContainerNumber = CONCAT('C', BillOfLading) WHERE BillOfLading IN (@p0, @p1)", number, other)
+        Using f As New FreightUI.UIDelivryOrderTerminalLX300
+            Assert.Empty(Answering(Sub() f.Show()))
+            Ctl(Of TextBox)(f, "txtContainer").Text = "C" & number
+            Assert.Empty(Answering(Sub() Click(f, "btnRefresh")))
+            Dim houses As ComboBox = Ctl(Of ComboBox)(f, "cboHseBL")
+            Assert.Equal({number & "H"}, houses.Items.Cast(Of LansaVex.norrarix)().Select(Function(h) h.billoflading))
+            houses.SelectedIndex = 0
+            GetType(ComboBox).GetMethod("OnSelectionChangeCommitted", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(houses, {EventArgs.Empty})
+            Assert.Equal(number, CStr(Assert.Single(Table(f, "dsFreight", "dtDeliveryOrderTerminal").Rows.Cast(Of DataRow)())("billoflading")))
+            PrintFrom(Ctl(Of Control)(f, "ReportViewer1"))
+        End Using
+        Assert.Equal(1, ValueOf("SELECT COUNT(*) FROM norrarixtracking t JOIN norrarix n ON n.norrarixid = t.norrarixid WHERE n.HouseBillOfLading = @p0 AND t.eventname = 'TERMINAL DELIVERY ORDER PRINTED'", number & "H"))
+    End Sub
+
+    <Fact>
+    Public Sub FreightInvoiceEtaSearch_ListsTheHousesArrivingThatDay()
+        TestDatabase.Use()
+        Dim clientId As Integer = TestData.Insert("INSERT INTO clients (clientname) VALUES (@p0)", Unique("ETA "))
+        Dim numbers As String() = {BL(clientId, 0, 1, 0), BL(clientId, 0, 1, 0), BL(clientId, 0, 1, 0)}
+        TestData.Insert("UPDATE oceanmasters SET ETA = '2026-03-11' WHERE BillOfLading = @p0", numbers(2))
+        Using f As New FreightUI.frmFreightInvoice
+            Assert.Empty(Answering(Sub() f.Show()))
+            Dim eta As DateTimePicker = Ctl(Of DateTimePicker)(f, "dtpETA")
+            eta.Value = #3/10/2026#
+            Assert.Empty(Answering(Sub() GetType(DateTimePicker).GetMethod("OnCloseUp", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(eta, {EventArgs.Empty})))
+            Dim houses As String() = Ctl(Of ComboBox)(f, "cboHseBL").Items.Cast(Of LansaVex.norrarix)().Select(Function(h) h.billoflading).ToArray()
+            Assert.Equal({numbers(0) & "H", numbers(1) & "H"}, houses.Where(Function(h) numbers.Contains(h.TrimEnd("H"c))).OrderBy(Function(h) h))
+        End Using
+    End Sub
+
 End Class

@@ -128,7 +128,7 @@ Partial Public Class loadsticombos
     End Sub
 
     Public Sub loadBOLExports(ByVal cbo As StiComboBox, ByVal bol As String)
-        fillCombo(cbo, New pkgExport().searchpkgexport(bol), "ExportCombo", "exportid")
+        fillCombo(cbo, New pkgExport().selectpkgexportsbyBOL(bol), "ExportCombo", "exportid")
     End Sub
 
     Public Sub loadPortCallPurposes(ByVal cbo As StiComboBox)

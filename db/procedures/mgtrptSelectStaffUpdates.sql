@@ -2,7 +2,8 @@ DELIMITER //
 CREATE PROCEDURE mgtrptSelectStaffUpdates(IN pdeptID INT)
 BEGIN
   -- This year's tracking updates of the staff of one department (0: every one), by month, staff and event.
-  -- The Port Staff Jobs screen calls it without a department; that call cannot be served (the dashboard's can).
+  -- The Dashboard's call (its department pick) is served. UIOperationsLineStaff (Port Staff Jobs) has a caller without a department,
+  -- but its report() never runs it, so no screen makes that call; dropping pdeptID would only make the Dashboard ignore its pick.
   SELECT MONTHNAME(MIN(k.trackingdate)) UpdateMonth, IFNULL(CONCAT(e.employeename, ' ', e.employeelastname), u.fullname) Staff, COUNT(*) updates,
     MONTH(MIN(k.trackingdate)) MonthID, IFNULL(d.deptname, '') DeptName, IFNULL(e.deptid, 0) DeptID, k.eventname EventName
   FROM norrarixtracking k
