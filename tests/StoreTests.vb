@@ -188,13 +188,15 @@ Public Class StoreTests
     End Sub
 
     <Fact>
-    Public Sub UIEnterPurchaseOrder_StoresLinesPickedInTheGridAndManageApprovesTheOrder()
+    Public Sub UIEnterPurchaseOrder_StoresLinesPickedInTheGridAndManageApprovesAndPrintsTheOrder()
         TestDatabase.Use()
         Dim tag As String = Unique("")
         Dim x = Fixture(tag)
         TestData.Insert("INSERT INTO productitems (chargename, CostPrice) VALUES (@p0, 150)", "TONER " & tag)
         TestData.Insert("INSERT INTO suppliers (Suppliername) VALUES (@p0)", "OFFICE MART " & tag)
         SetGlobal("POApprover", True)
+        ' The default currency, as Manage Currency sets it: a new order is in it and its printed copy shows it.
+        Call New currency(TestData.Currency("GH" & tag), "GH" & tag).editcurrency()
         Dim number As String
         Using f As New FreightUI.UIEnterPurchaseOrder
             Assert.Empty(Confirming(Sub() f.Show()))
@@ -214,6 +216,7 @@ Public Class StoreTests
             ClickRow(list, index)
             Assert.Equal({"A4 PAPER " & tag & " 10 125", "TONER " & tag & " 2 300"},
                          Models(Of purchaseorderdetail)(f, "lvpurchaseorderDetails").Select(Function(l) l.mycharge.chargename & " " & l.Qty & " " & CInt(l.chargeamount)))
+            Assert.Equal("GH" & tag, Assert.Single(f.currency().Rows.Cast(Of DataRow))("currencysymbol"))
             Assert.Single(Confirming(Sub() Click(f, "btnApprove")))
             Assert.Equal("APPROVED", Models(Of purchaseorder)(f, "lvPurchaseOrders").Single(Function(o) o.BillInvoicenumber = number).BillStatus)
         End Using

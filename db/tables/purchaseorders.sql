@@ -14,5 +14,6 @@ CREATE TABLE purchaseorders (
   OrderStatusRemarks VARCHAR(255) NOT NULL DEFAULT '',
   PurchaseOrderType VARCHAR(50) NOT NULL DEFAULT '',
   TotalLevy DECIMAL(16,2) NOT NULL DEFAULT 0,
+  currencyid INT NOT NULL DEFAULT 0,
   StatusDate DATETIME NULL
 );
