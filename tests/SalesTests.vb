@@ -516,6 +516,23 @@ Public Class SalesTests
         Return CType(CType(Ctl(Of Control)(f, list), Object).Objects, IEnumerable).Cast(Of package).Select(Function(p) p.norrarix.billoflading).ToList()
     End Function
 
+    ' BL Billing Status: the free hand and the pick-up pages list the houses of those jobs whose charges are still to be paid.
+    <Fact>
+    Public Sub BLBillingStatus_ListsFreeHandAndPickUpShipmentsWithChargesToPay()
+        TestDatabase.Use()
+        Dim t As String = Tag()
+        Scalar("UPDATE oceanmasters m JOIN norrarix n ON n.oceanmasterid = m.oceanmasterid SET m.JobType = 'FREE HAND SHIPMENT' WHERE n.norrarixid = @p0", House("FREEHAND" & t, "FHB" & t))
+        Scalar("UPDATE oceanmasters m JOIN norrarix n ON n.oceanmasterid = m.oceanmasterid SET m.JobType = 'PICKUP' WHERE n.norrarixid = @p0", House("PICKED" & t, "PUB" & t))
+        Using f As New FreightUI.UIShipmentReadyForBilling
+            Answering(Sub() f.Show())
+            Dim pages As Object = Ctl(Of Control)(f, "KryptonNavigator1")
+            pages.SelectedPage = CType(pages.Pages, IEnumerable).Cast(Of Control).Single(Function(p) p.Name = "krPageFreehand")
+            Assert.Contains("FHB" & t, HouseBLs(f, "lvFreehandList"))
+            pages.SelectedPage = CType(pages.Pages, IEnumerable).Cast(Of Control).Single(Function(p) p.Name = "krpagePickup")
+            Assert.Contains("PUB" & t, HouseBLs(f, "lvPickUpFreight"))
+        End Using
+    End Sub
+
     <Fact>
     Public Sub BLBillingStatus_MovesADeliveredBLFromFilesReceivedToBilled()
         TestDatabase.Use()

@@ -47,7 +47,7 @@ Partial Public Class UIShipmentReadyForBilling
         If CType(KryptonNavigator1.SelectedPage, Control).Name = "krPageFreehand" Then
             Call loadPendingFreightCharges()
         End If
-        If CType(KryptonNavigator1.SelectedPage, Control).Name = "krPagePickup" Then
+        If CType(KryptonNavigator1.SelectedPage, Control).Name = "krpagePickup" Then
             Call loadPendingPickUpCharges()
         End If
     End Sub
