@@ -369,6 +369,17 @@ Public Class BooksTests
             Assert.Equal(9600D, Rows(Of fixedasset)(f, "lvFixedAssets").Single(Function(a) a.Description = truck).netBookValue)
         End Using
         Assert.Equal({12000D, -12000D, 2400D, -2400D}, {b.Net("Motor Vehicles"), b.BankBalance(), b.Net("Depreciation Expense"), b.Net("Accumulated Depreciation")})
+        ' Discarded, it leaves the list of assets in use and the books: what was left of its value is written off.
+        Using f As New FreightUI.UIFixedAssets
+            Quietly(Sub() f.Show())
+            Dim list As Object = Ctl(Of Control)(f, "lvFixedAssets")
+            list.CheckedObjects = Rows(Of fixedasset)(f, "lvFixedAssets").Where(Function(a) a.Description = truck).ToList()
+            Part(Of ToolStripButton)(f, "tbDiscardAsset").PerformClick()
+            Assert.DoesNotContain(Rows(Of fixedasset)(f, "lvFixedAssets"), Function(a) a.Description = truck)
+            Part(Of ToolStripButton)(f, "tsDiscardedItems").PerformClick()
+            Assert.Contains(Rows(Of fixedasset)(f, "lvFixedAssets"), Function(a) a.Description = truck)
+        End Using
+        Assert.Equal({0D, 12000D, 0D}, {b.Net("Motor Vehicles"), b.Net("Depreciation Expense"), b.Net("Accumulated Depreciation")})
     End Sub
 
     ' Opens a report screen on the period, runs it (its Refresh button) and gives the dataset named.
@@ -653,6 +664,42 @@ Public Class BooksTests
             Quietly(Sub() f.Show())
             PickItem(f, "cboCashTransfer", "Assets : Current Assets : Cash")
             Assert.Equal(750D, CDec(Ctl(Of Control)(f, "LblCashInHand").Text))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Receivables_ShowTheCustomersInvoiceReceiptDebtAndJobProfit()
+        Login()
+        Dim b As New Books
+        Dim d As New Date(2400 + CInt(DateTime.Now.Ticks Mod 90), 1 + CInt(DateTime.Now.Ticks Mod 12), 10)
+        Dim name As String = Unique("CLIENT "), client As Integer = TestData.Insert("INSERT INTO clients (clientname, clientnumber) VALUES (@p0, 'C1')", name)
+        Dim house As Integer = TestData.Insert("INSERT INTO norrarix (HouseBillOfLading, clientid, stamp) VALUES (@p0, @p1, @p2)", Unique("HBL"), client, d)
+        Dim inv As Integer = TestData.Insert("INSERT INTO clientinvoices (invoicenumber, invoicedate, houseid, clientid, freightcurrencyid, invoiceamount, totalamountpaid) VALUES ('I1', @p0, @p1, @p2, @p3, 900, 300)", d, house, client, b.Cur)
+        TestData.Insert("INSERT INTO clientpayments (invoiceid, clientid, norrarixid, amountpaid, receiptnumber, DatePaid, CurrencyId) VALUES (@p0, @p1, @p2, 300, 'R1', @p3, @p4)", inv, client, house, d.AddDays(5), b.Cur)
+        TestData.Insert("INSERT INTO pettycashtransactions (descriptionid, expenseamount, expensedate, houseid, customerid, account, CurrencyId) VALUES (@p0, 40, @p1, @p2, @p3, 'cr', @p4)", b.ChargeId, d, house, client, b.Cur)
+        Dim upto As Date = d.AddDays(20)
+        Dim statement As DataTable = Report(New FreightUI.UICustomerStatement, "dsInvoice", d.AddDays(-5), upto, Sub(f)
+                                                                                                          PickItem(f, "cboClients", name)
+                                                                                                          Raise(Ctl(Of ComboBox)(f, "cboClients"), "OnSelectionChangeCommitted")
+                                                                                                      End Sub).Tables("dtCustomerStatement")
+        Assert.Equal({"900 0 900", "0 300 600"}, statement.Rows.Cast(Of DataRow).Select(Function(r) $"{CDec(r("Dr")):0} {CDec(r("Cr")):0} {CDec(r("Balance")):0}"))
+        Dim paid As DataTable = Report(New FreightUI.UIClientPaymentsRpt, "dsReports", d, upto).Tables("dtClientPayments")
+        Assert.Equal(300D, Total(paid, "amountpaid", Function(r) CStr(r("clientname")) = name))
+        Using f As New FreightUI.UIDebtorsNew
+            Quietly(Sub() f.Show())
+            Ctl(Of DateTimePicker)(f, "dtpfrom").Value = d
+            Ctl(Of DateTimePicker)(f, "dtpto").Value = upto
+            Quietly(Sub() Click(f, "btnDebtors"))
+            Assert.Equal(600D, Total(DataOf(f, "dsReports").Tables("dtDebtors"), "AmountDue", Function(r) CStr(r("Clientname")) = name))
+        End Using
+        Using f As New FreightUI.UIClientJobsProfitLoss
+            Quietly(Sub() f.Show())
+            PickItem(f, "cboClient", name)
+            Ctl(Of DateTimePicker)(f, "dtpfrom").Value = d
+            Ctl(Of DateTimePicker)(f, "dtpto").Value = upto
+            Quietly(Sub() Click(f, "btnRefresh"))
+            Dim job As DataRow = DataOf(f, "DsSolutionReport").Tables("dtClientJobsProfitLoss").Rows.Cast(Of DataRow).Single()
+            Assert.Equal({900D, 40D, 860D}, {CDec(job("TotalIncome")), CDec(job("TotalExpenses")), CDec(job("ProfitLoss"))})
         End Using
     End Sub
 
