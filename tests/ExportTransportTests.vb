@@ -224,4 +224,87 @@ Public Class ExportTransportTests
             Assert.Contains(CType(paid.Objects, IEnumerable).Cast(Of clientpaymentmade)(), Function(p) p.amountpaid = 500 AndAlso p.invoice.LogBook.Billoflading = "WB" & tag)
         End Using
     End Sub
+
+    ' An export BL of a new client with one 40FT container (entered under Add Export AWB/BL) and a shipyard; gives the tag.
+    Private Shared Function ExportBL(tag As String, client As String) As Integer
+        Dim c As Integer = TestData.Insert("INSERT INTO clients (clientname) VALUES (@p0)", client)
+        Dim m As Integer = TestData.Insert("INSERT INTO oceanmasters (ETA, BillOfLading, Direction, ContainerMix) VALUES (CURDATE(), @p0, 'Export', '1 X 40FT')", "EX" & tag)
+        TestData.Insert("INSERT INTO norrarix (oceanmasterid, clientid, HouseBillOfLading) VALUES (@p0, @p1, @p2)", m, c, "EX" & tag)
+        TestData.Insert("INSERT INTO companyyards (yardname, ShipYard) VALUES (@p0, 1)", "SHIPYARD " & tag)
+        Return m
+    End Function
+
+    ' Brings forward the page of the navigator (as a click on its tab does).
+    Private Shared Sub Page(f As Form, navigator As String, index As Integer)
+        CType(Ctl(Of Control)(f, navigator), Object).SelectedIndex = index
+        Application.DoEvents()
+    End Sub
+
+    ' Selects (or checks) the row of the container in an ObjectListView and clicks it, letting its background load finish.
+    Private Shared Function PickContainer(f As Form, list As String, container As String, Optional check As Boolean = False) As Boolean
+        Assert.Empty(Settling())
+        Dim lv As Object = Ctl(Of Control)(f, list)
+        Dim row As Object = CType(lv.Objects, IEnumerable).Cast(Of package)().FirstOrDefault(Function(p) p.norrarix.oceanmaster.ShipmentContainer.containerNumber = container)
+        If row Is Nothing Then Return False
+        If check Then lv.CheckObject(row)
+        lv.SelectedObject = row
+        Raise(CType(lv, Control), "OnClick", EventArgs.Empty)
+        Assert.Empty(Settling())
+        Return True
+    End Function
+
+    <Fact>
+    Public Sub UIExportContainerDetails_FollowsAContainerToTheTerminalShipsideAndShippedThatTheShipmentReportShows()
+        TestDatabase.Use()
+        Dim tag As String = Unique("")
+        Dim m As Integer = ExportBL(tag, "SHEA " & tag)
+        TestData.Insert("INSERT INTO shipmentcontainers (oceanmasterid, containerNumber, containertype) VALUES (@p0, @p1, '40FT')", m, "TCLU" & tag)
+        Using f As New FreightUI.UIExportContainerDetails
+            Answering(Sub() f.Show())
+            Page(f, "krNavContainer", 1)
+            Assert.True(PickContainer(f, "lvPending", "TCLU" & tag))
+            Ctl(Of ComboBox)(f, "cboPendingStatus").Text = "AT GATE"
+            Ctl(Of CheckBox)(f, "chkbxTransportToTerminal").Checked = True
+            Click(f, "btnFHSAdd")
+            Assert.Empty(Settling())
+            Assert.False(PickContainer(f, "lvPending", "TCLU" & tag))
+            Page(f, "krNavContainer", 2)
+            Page(f, "KryptonNavigator2", 2)
+            Assert.True(PickContainer(f, "lvTerminal", "TCLU" & tag))
+            Ctl(Of ComboBox)(f, "cboTerminalContainerStatus").Text = "GATED IN"
+            For Each box As String In {"chkbxGateOpened", "chkbxTerminalChargesPaid", "chkbxEvacuatedToShipside"}
+                Ctl(Of CheckBox)(f, box).Checked = True
+            Next
+            Pick(f, "cboTerminal", "SHIPYARD " & tag)
+            Raise(Ctl(Of ComboBox)(f, "cboTerminal"), "OnSelectionChangeCommitted", EventArgs.Empty)
+            Ctl(Of ComboBox)(f, "cboPayments").Text = "THC"
+            Ctl(Of Control)(f, "txtAmount").Text = "350"
+            Click(f, "btnTerminalUpdate")
+            Assert.Empty(Settling())
+            Dim paid As Object = Ctl(Of Control)(f, "lvPaymentsMade")
+            Assert.Equal("THC 350", String.Join(",", CType(paid.Objects, IEnumerable).Cast(Of exportpaymentmade)().Select(Function(p) p.payment & " " & p.Amount.ToString("0"))))
+            Assert.False(PickContainer(f, "lvTerminal", "TCLU" & tag))
+            Page(f, "krNavContainer", 3)
+            Assert.True(PickContainer(f, "lvShipside", "TCLU" & tag, check:=True))
+            Ctl(Of ComboBox)(f, "cboShipSideStatus").Text = "LOADED"
+            Ctl(Of CheckBox)(f, "chkbxLoaded").Checked = True
+            Ctl(Of CheckBox)(f, "chkbxVesselDeparture").Checked = True
+            Click(f, "btnShpsideUpdate")
+            Page(f, "krNavContainer", 4)
+            Raise(Ctl(Of LinkLabel)(f, "lnkRefresh"), "OnLinkClicked", New LinkLabelLinkClickedEventArgs(Nothing))
+            Assert.Empty(Settling())
+            Assert.False(PickContainer(f, "lvShipside", "TCLU" & tag))
+            Assert.True(PickContainer(f, "lvShipped", "TCLU" & tag))
+        End Using
+        Using f As New FreightUI.UIShipYardContainers
+            Answering(Sub() f.Show())
+            Assert.Equal("SHIPYARD " & tag, Rows(f, "lvResults").Single(Function(i) i.SubItems(1).Text = "TCLU" & tag).Text)
+        End Using
+        Using f As New FreightUI.UIExportPending
+            Answering(Sub() f.Show())
+            Click(f, "btnRefresh")
+            Dim shipped As DataRow = Table(f, "dsNorrarix", "dtExportShipped").Single(Function(r) CStr(r("ContainerNumber")) = "TCLU" & tag)
+            Assert.Equal({"SHIPPED", "THC 350.00", "LOADED"}, {CStr(shipped("exportStatus")), CStr(shipped("payments")), CStr(shipped("ContainerStatus"))})
+        End Using
+    End Sub
 End Class

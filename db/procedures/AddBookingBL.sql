@@ -1,8 +1,8 @@
 DELIMITER //
--- Shipyard / Terminal, Add to BL: the container clicked (of the booking and log book job given) is shipped on the export BL
--- whose number is typed (entered under Add Export AWB/BL), so it follows that BL through the Shipping Activities; its job
--- takes the BL, and a booking number typed (pBookNo) becomes the BL's when it has none. A BL number that no export BL has is
--- refused with a message.
+-- Shipyard / Terminal, Add to BL: the container clicked and the other containers of its booking (pBookingID) are shipped on
+-- the export BL whose number is typed (entered under Add Export AWB/BL), so they follow that BL through the Shipping
+-- Activities; the log book job takes the BL, and a booking number typed (pBookNo) becomes the BL's when it has none. A BL
+-- number that no export BL has is refused with a message.
 CREATE PROCEDURE AddBookingBL(IN pBookingID INT, IN pUserID INT, IN pClientID INT, IN pContainerID INT, IN pLogID INT, IN pBL VARCHAR(100), IN pBookNo VARCHAR(100))
 BEGIN
   DECLARE vMaster INT DEFAULT NULL;
@@ -12,8 +12,9 @@ BEGIN
     SET vMsg = CONCAT('No export BL ', IFNULL(pBL, ''), ' has been entered (Add Export AWB/BL)');
     SIGNAL SQLSTATE '45000' SET MESSAGE_TEXT = vMsg;
   END IF;
-  UPDATE shipmentcontainers SET oceanmasterid = vMaster, BookingID = IF(IFNULL(pBookingID, 0) <> 0, pBookingID, BookingID), LogID = IF(IFNULL(pLogID, 0) <> 0, pLogID, LogID)
-  WHERE shipmentcontainerid = pContainerID;
+  UPDATE shipmentcontainers SET oceanmasterid = vMaster, BookingID = IF(IFNULL(pBookingID, 0) <> 0, pBookingID, BookingID)
+  WHERE shipmentcontainerid = pContainerID OR (IFNULL(pBookingID, 0) <> 0 AND (BookingID = pBookingID
+    OR shipmentcontainerid IN (SELECT yc.containerid FROM yardcontainers yc WHERE yc.BookID = pBookingID)));
   UPDATE logbook SET OceanmasterID = vMaster WHERE logID = pLogID AND pLogID <> 0;
   UPDATE oceanmasters SET BookingNumber = pBookNo WHERE oceanmasterid = vMaster AND BookingNumber = '' AND IFNULL(pBookNo, '') <> '';
 END //
