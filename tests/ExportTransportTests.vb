@@ -307,4 +307,77 @@ Public Class ExportTransportTests
             Assert.Equal({"SHIPPED", "THC 350.00", "LOADED"}, {CStr(shipped("exportStatus")), CStr(shipped("payments")), CStr(shipped("ContainerStatus"))})
         End Using
     End Sub
+
+    ' A container of the log book job put in the shipyard (as the Booking List does).
+    Private Shared Sub InShipyard(tag As String, container As String)
+        Dim sc As Integer = TestData.Insert("INSERT INTO shipmentcontainers (containerNumber, containertype, containerStatus) VALUES (@p0, '40FT', 'EMPTY')", container)
+        TestData.Insert("INSERT INTO yardcontainers (YardID, containerid, DateIn, ExpectedDateOut) SELECT yardID, @p0, CURDATE(), CURDATE() FROM companyyards WHERE yardname = @p1", sc, "SHIPYARD " & tag)
+    End Sub
+
+    <Fact>
+    Public Sub UIShippingLineBooking_BooksShipyardContainersWithTheirPermitsThatAddToBLShipsOnTheExportBL()
+        TestDatabase.Use()
+        Dim tag As String = Unique("")
+        Dim client As String = "OLAM " & tag
+        ExportBL(tag, client)
+        Dim line As Integer = TestData.Insert("INSERT INTO shippinglines (shippinglinename, CarrierType) VALUES (@p0, 'Shipline')", "CMA " & tag)
+        TestData.Insert("INSERT INTO vessels (vesselname, shippinglineid) VALUES (@p0, @p1)", "MV KOTA " & tag, line)
+        InShipyard(tag, "CMAU1" & tag)
+        InShipyard(tag, "CMAU2" & tag)
+        Using f As New FreightUI.UIShippingLineBooking
+            Answering(Sub() f.Show())
+            Pick(f, "cboMainClient", client)
+            Click(f, "btnAddShiplineBooking")
+            Ctl(Of Control)(f, "txtBookingNo").Text = "BK" & tag
+            Pick(f, "cboShippingline", "CMA " & tag)
+            Pick(f, "cboVessel", "MV KOTA " & tag)
+            Pick(f, "cboClient", client)
+            Confirming(Sub() Click(f, "btnAddShiplineBooking"))
+            Rows(f, "lvBookingResults").Single(Function(i) i.SubItems(1).Text = "BK" & tag).Selected = True
+            Raise(Ctl(Of ListView)(f, "lvBookingResults"), "OnClick", EventArgs.Empty)
+            For Each i As ListViewItem In Rows(f, "lvYardContainers").Where(Function(r) r.SubItems(1).Text.EndsWith(tag))
+                i.Checked = True
+            Next
+            Confirming(Sub() Click(f, "btnAddBookedContainer"))
+            Dim booked As ListViewItem() = Rows(f, "lvBookedContainers")
+            Assert.Equal({"NO BOOKED FOR SHIPMENT", "NO BOOKED FOR SHIPMENT"}, booked.Select(Function(i) i.SubItems(2).Text & " " & i.SubItems(3).Text).ToArray())
+            booked(0).Checked = True
+            Confirming(Sub() Raise(Ctl(Of LinkLabel)(f, "lnkContainerPermitTaken"), "OnLinkClicked", New LinkLabelLinkClickedEventArgs(Nothing)))
+            Assert.Equal({"YES", "NO"}, Rows(f, "lvBookedContainers").Select(Function(i) i.SubItems(2).Text).ToArray())
+        End Using
+        Using f As New FreightUI.UIShipYardContainers
+            Answering(Sub() f.Show())
+            Assert.Equal({"BK" & tag, "BK" & tag}, Rows(f, "lvResults").Where(Function(i) i.SubItems(1).Text.EndsWith(tag)).Select(Function(i) i.SubItems(7).Text).ToArray())
+            Rows(f, "lvResults").Single(Function(i) i.SubItems(1).Text = "CMAU1" & tag).Selected = True
+            Raise(Ctl(Of ListView)(f, "lvResults"), "OnClick", EventArgs.Empty)
+            Ctl(Of Control)(f, "txtBLNo").Text = "EX" & tag
+            Assert.Equal({"Done"}, Answering(Sub() Raise(Ctl(Of LinkLabel)(f, "lnkBL"), "OnLinkClicked", New LinkLabelLinkClickedEventArgs(Nothing))).Select(Function(t) t.Split(":"c).Last().Trim()).ToArray())
+        End Using
+        Using f As New FreightUI.UIExportContainerDetails
+            Answering(Sub() f.Show())
+            Page(f, "krNavContainer", 1)
+            Assert.True(PickContainer(f, "lvPending", "CMAU1" & tag))
+            Assert.True(PickContainer(f, "lvPending", "CMAU2" & tag))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub UIShipYardContainers_SavesTheLoadedContainersOfTheBookingPickedOnTheExportBL()
+        TestDatabase.Use()
+        Dim tag As String = Unique("")
+        Dim m As Integer = ExportBL(tag, "WILMAR " & tag)
+        InShipyard(tag, "SEGU" & tag)
+        TestData.Insert("INSERT INTO bookings (BookingNumber) VALUES (@p0); UPDATE yardcontainers yc JOIN shipmentcontainers sc ON sc.shipmentcontainerid = yc.containerid SET yc.BookID = LAST_INSERT_ID(), sc.containerStatus = 'LOADED' WHERE sc.containerNumber = @p1", "BK" & tag, "SEGU" & tag)
+        Using f As New FreightUI.UIShipYardContainers(m, 0)
+            Answering(Sub() f.Show())
+            Rows(f, "lvResults").Single(Function(i) i.SubItems(1).Text = "SEGU" & tag).Selected = True
+            Raise(Ctl(Of ListView)(f, "lvResults"), "OnClick", EventArgs.Empty)
+            Confirming(Sub() Click(f, "btnSaveBLContainers"))
+        End Using
+        Using f As New FreightUI.UIExportContainerDetails
+            Answering(Sub() f.Show())
+            Page(f, "krNavContainer", 1)
+            Assert.True(PickContainer(f, "lvPending", "SEGU" & tag))
+        End Using
+    End Sub
 End Class
