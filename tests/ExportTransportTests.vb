@@ -380,4 +380,62 @@ Public Class ExportTransportTests
             Assert.True(PickContainer(f, "lvPending", "SEGU" & tag))
         End Using
     End Sub
+
+    <Fact>
+    Public Sub UIClientTransportPayment_WithholdingTaxCountsAsPaidThatTheInvoiceListFindsAndShowsPending()
+        TestDatabase.Use()
+        Dim tag As String = Unique("")
+        Dim client As String = "GOIL " & tag
+        Dim cl As Integer = TestData.Insert("INSERT INTO clients (clientname) VALUES (@p0)", client)
+        TestData.Insert("INSERT INTO currency (currencyname) SELECT 'GHS' FROM DUAL WHERE NOT EXISTS (SELECT 1 FROM currency)")
+        Dim local As Integer = Scalar("SELECT currencyid FROM currency LIMIT 1")
+        For Each name As String In {"Accounts Receivable " & tag, "Withholding Tax " & tag}
+            Scalar("CALL addaccount(0, 'Assets', '', @p0, 0, @p1, '', '')", name, local)
+        Next
+        Dim inv As Integer = TestData.Insert("INSERT INTO clientinvoices (clientid, invoicenumber, invoicedate, invoiceamount, InvoiceType) VALUES (@p0, @p1, CURDATE(), 800, 'TRANSPORT')", cl, "TI" & tag)
+        Using f As New FreightUI.UIClientTransportPayment
+            Answering(Sub() f.Show())
+            Pick(f, "cboClient", client)
+            Raise(Ctl(Of ComboBox)(f, "cboClient"), "OnSelectionChangeCommitted", EventArgs.Empty)
+            Pick(f, "cboCreditAccount", "Assets : Accounts Receivable " & tag)
+            Pick(f, "cboWitholdingTaxAccount", "Assets : Withholding Tax " & tag)
+            Ctl(Of Control)(f, "txtWHTAmount").Text = "40"
+            Answering(Sub() Raise(Ctl(Of LinkLabel)(f, "lnkWithholdingTax"), "OnLinkClicked", New LinkLabelLinkClickedEventArgs(Nothing)), yes:=True)
+        End Using
+        Assert.Equal({40, -40}, {Scalar("SELECT accountBalance FROM accounts WHERE accountName = @p0", "Withholding Tax " & tag), Scalar("SELECT accountBalance FROM accounts WHERE accountName = @p0", "Accounts Receivable " & tag)})
+        Using f As New FreightUI.UIInvoiceList
+            Answering(Sub() f.Show())
+            Ctl(Of Control)(f, "txtMasterBillofLading").Text = "TI" & tag
+            Click(f, "btnOK")
+            Assert.Empty(Settling())
+            Dim found As Object = Ctl(Of Control)(f, "lvInvoiceList")
+            Assert.Equal({"40 760"}, CType(found.Objects, IEnumerable).Cast(Of clientinvoice)().Select(Function(i) i.totalamountpaid.ToString("0") & " " & i.amoundue.ToString("0")).ToArray())
+            Raise(Ctl(Of LinkLabel)(f, "lnkPendingInvoices"), "OnLinkClicked", New LinkLabelLinkClickedEventArgs(Nothing))
+            Assert.Empty(Settling())
+            Assert.Contains(CType(found.Objects, IEnumerable).Cast(Of clientinvoice)(), Function(i) i.invoicenumber = "TI" & tag)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub UIVehicleSales_ShowsATrucksSalesAndExpensesOfThePeriod()
+        TestDatabase.Use()
+        Dim reg As String = Unique("GW ")
+        Dim cl As Integer = TestData.Insert("INSERT INTO clients (clientname) VALUES (@p0)", "UNILEVER " & reg)
+        TestData.Insert("INSERT INTO logbook (logDate, ClientID, Billoflading) VALUES (CURDATE(), @p0, @p1)", cl, "WB" & reg)
+        TestData.Insert("INSERT INTO sales (saledate, saleamount, BillofLading, vehiclenumber, paymode) VALUES (CURDATE(), 900, @p0, @p1, 'Cash')", "WB" & reg, reg)
+        Dim fuel As Integer = TestData.Insert("INSERT INTO charges (chargename) VALUES (@p0)", "FUEL " & reg)
+        TestData.Insert("INSERT INTO expensestransactions (chargeid, expenseamount, expensedate, carnumber, BillofLading, TransCustomerid) VALUES (@p0, 120, NOW(), @p1, @p2, @p3), (@p0, 80, NOW(), @p1, @p2, @p3)", fuel, reg, "WB" & reg, cl)
+        Using f As New FreightUI.UIVehicleSales
+            Answering(Sub() f.Show())
+            Ctl(Of ComboBox)(f, "cboCarNumber").Text = reg
+            Click(f, "btnReport")
+            Dim sale As DataRow = Assert.Single(Table(f, "dsReports", "dtTransportSales"))
+            Assert.Equal({"UNILEVER " & reg, "900"}, {CStr(sale("clientname")), CDec(sale("saleamount")).ToString("0")})
+            Assert.Equal("UNILEVER " & reg, CStr(Assert.Single(Table(f, "dsReports", "dtCustomerSales"))("clientname")))
+            Assert.Equal(2, Table(f, "dsReports", "dtVehicleExpenses").Length)
+            Assert.Equal(2, Table(f, "dsReports", "dtCustomerExpenses").Length)
+            Dim summary As DataRow = Assert.Single(Table(f, "dsReports", "dtVehicleExpenseSummary"))
+            Assert.Equal({"FUEL " & reg, "200"}, {CStr(summary("expensedescription")), CDec(summary("expenseamount")).ToString("0")})
+        End Using
+    End Sub
 End Class

@@ -633,6 +633,7 @@ Public Class UIClientTransportPayment
 
         loadAccountReceivables()
         loadCashTransferFrom()
+        cb.loadWithholdingAccounts(cboWitholdingTaxAccount, CurrencyId)
         loadclients()
     End Sub
     ''' <summary>
