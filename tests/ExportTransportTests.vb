@@ -224,4 +224,218 @@ Public Class ExportTransportTests
             Assert.Contains(CType(paid.Objects, IEnumerable).Cast(Of clientpaymentmade)(), Function(p) p.amountpaid = 500 AndAlso p.invoice.LogBook.Billoflading = "WB" & tag)
         End Using
     End Sub
+
+    ' An export BL of a new client with one 40FT container (entered under Add Export AWB/BL) and a shipyard; gives the tag.
+    Private Shared Function ExportBL(tag As String, client As String) As Integer
+        Dim c As Integer = TestData.Insert("INSERT INTO clients (clientname) VALUES (@p0)", client)
+        Dim m As Integer = TestData.Insert("INSERT INTO oceanmasters (ETA, BillOfLading, Direction, ContainerMix) VALUES (CURDATE(), @p0, 'Export', '1 X 40FT')", "EX" & tag)
+        TestData.Insert("INSERT INTO norrarix (oceanmasterid, clientid, HouseBillOfLading) VALUES (@p0, @p1, @p2)", m, c, "EX" & tag)
+        TestData.Insert("INSERT INTO companyyards (yardname, ShipYard) VALUES (@p0, 1)", "SHIPYARD " & tag)
+        Return m
+    End Function
+
+    ' Brings forward the page of the navigator (as a click on its tab does).
+    Private Shared Sub Page(f As Form, navigator As String, index As Integer)
+        CType(Ctl(Of Control)(f, navigator), Object).SelectedIndex = index
+        Application.DoEvents()
+    End Sub
+
+    ' Selects (or checks) the row of the container in an ObjectListView and clicks it, letting its background load finish.
+    Private Shared Function PickContainer(f As Form, list As String, container As String, Optional check As Boolean = False) As Boolean
+        Assert.Empty(Settling())
+        Dim lv As Object = Ctl(Of Control)(f, list)
+        Dim row As Object = CType(lv.Objects, IEnumerable).Cast(Of package)().FirstOrDefault(Function(p) p.norrarix.oceanmaster.ShipmentContainer.containerNumber = container)
+        If row Is Nothing Then Return False
+        If check Then lv.CheckObject(row)
+        lv.SelectedObject = row
+        Raise(CType(lv, Control), "OnClick", EventArgs.Empty)
+        Assert.Empty(Settling())
+        Return True
+    End Function
+
+    <Fact>
+    Public Sub UIExportContainerDetails_FollowsAContainerToTheTerminalShipsideAndShippedThatTheShipmentReportShows()
+        TestDatabase.Use()
+        Dim tag As String = Unique("")
+        Dim m As Integer = ExportBL(tag, "SHEA " & tag)
+        TestData.Insert("INSERT INTO shipmentcontainers (oceanmasterid, containerNumber, containertype) VALUES (@p0, @p1, '40FT')", m, "TCLU" & tag)
+        Using f As New FreightUI.UIExportContainerDetails
+            Answering(Sub() f.Show())
+            Page(f, "krNavContainer", 1)
+            Assert.True(PickContainer(f, "lvPending", "TCLU" & tag))
+            Ctl(Of ComboBox)(f, "cboPendingStatus").Text = "AT GATE"
+            Ctl(Of CheckBox)(f, "chkbxTransportToTerminal").Checked = True
+            Click(f, "btnFHSAdd")
+            Assert.Empty(Settling())
+            Assert.False(PickContainer(f, "lvPending", "TCLU" & tag))
+            Page(f, "krNavContainer", 2)
+            Page(f, "KryptonNavigator2", 2)
+            Assert.True(PickContainer(f, "lvTerminal", "TCLU" & tag))
+            Ctl(Of ComboBox)(f, "cboTerminalContainerStatus").Text = "GATED IN"
+            For Each box As String In {"chkbxGateOpened", "chkbxTerminalChargesPaid", "chkbxEvacuatedToShipside"}
+                Ctl(Of CheckBox)(f, box).Checked = True
+            Next
+            Pick(f, "cboTerminal", "SHIPYARD " & tag)
+            Raise(Ctl(Of ComboBox)(f, "cboTerminal"), "OnSelectionChangeCommitted", EventArgs.Empty)
+            Ctl(Of ComboBox)(f, "cboPayments").Text = "THC"
+            Ctl(Of Control)(f, "txtAmount").Text = "350"
+            Click(f, "btnTerminalUpdate")
+            Assert.Empty(Settling())
+            Dim paid As Object = Ctl(Of Control)(f, "lvPaymentsMade")
+            Assert.Equal("THC 350", String.Join(",", CType(paid.Objects, IEnumerable).Cast(Of exportpaymentmade)().Select(Function(p) p.payment & " " & p.Amount.ToString("0"))))
+            Assert.False(PickContainer(f, "lvTerminal", "TCLU" & tag))
+            Page(f, "krNavContainer", 3)
+            Assert.True(PickContainer(f, "lvShipside", "TCLU" & tag, check:=True))
+            Ctl(Of ComboBox)(f, "cboShipSideStatus").Text = "LOADED"
+            Ctl(Of CheckBox)(f, "chkbxLoaded").Checked = True
+            Ctl(Of CheckBox)(f, "chkbxVesselDeparture").Checked = True
+            Click(f, "btnShpsideUpdate")
+            Page(f, "krNavContainer", 4)
+            Raise(Ctl(Of LinkLabel)(f, "lnkRefresh"), "OnLinkClicked", New LinkLabelLinkClickedEventArgs(Nothing))
+            Assert.Empty(Settling())
+            Assert.False(PickContainer(f, "lvShipside", "TCLU" & tag))
+            Assert.True(PickContainer(f, "lvShipped", "TCLU" & tag))
+        End Using
+        Using f As New FreightUI.UIShipYardContainers
+            Answering(Sub() f.Show())
+            Assert.Equal("SHIPYARD " & tag, Rows(f, "lvResults").Single(Function(i) i.SubItems(1).Text = "TCLU" & tag).Text)
+        End Using
+        Using f As New FreightUI.UIExportPending
+            Answering(Sub() f.Show())
+            Click(f, "btnRefresh")
+            Dim shipped As DataRow = Table(f, "dsNorrarix", "dtExportShipped").Single(Function(r) CStr(r("ContainerNumber")) = "TCLU" & tag)
+            Assert.Equal({"SHIPPED", "THC 350.00", "LOADED"}, {CStr(shipped("exportStatus")), CStr(shipped("payments")), CStr(shipped("ContainerStatus"))})
+        End Using
+    End Sub
+
+    ' A container of the log book job put in the shipyard (as the Booking List does).
+    Private Shared Sub InShipyard(tag As String, container As String)
+        Dim sc As Integer = TestData.Insert("INSERT INTO shipmentcontainers (containerNumber, containertype, containerStatus) VALUES (@p0, '40FT', 'EMPTY')", container)
+        TestData.Insert("INSERT INTO yardcontainers (YardID, containerid, DateIn, ExpectedDateOut) SELECT yardID, @p0, CURDATE(), CURDATE() FROM companyyards WHERE yardname = @p1", sc, "SHIPYARD " & tag)
+    End Sub
+
+    <Fact>
+    Public Sub UIShippingLineBooking_BooksShipyardContainersWithTheirPermitsThatAddToBLShipsOnTheExportBL()
+        TestDatabase.Use()
+        Dim tag As String = Unique("")
+        Dim client As String = "OLAM " & tag
+        ExportBL(tag, client)
+        Dim line As Integer = TestData.Insert("INSERT INTO shippinglines (shippinglinename, CarrierType) VALUES (@p0, 'Shipline')", "CMA " & tag)
+        TestData.Insert("INSERT INTO vessels (vesselname, shippinglineid) VALUES (@p0, @p1)", "MV KOTA " & tag, line)
+        InShipyard(tag, "CMAU1" & tag)
+        InShipyard(tag, "CMAU2" & tag)
+        Using f As New FreightUI.UIShippingLineBooking
+            Answering(Sub() f.Show())
+            Pick(f, "cboMainClient", client)
+            Click(f, "btnAddShiplineBooking")
+            Ctl(Of Control)(f, "txtBookingNo").Text = "BK" & tag
+            Pick(f, "cboShippingline", "CMA " & tag)
+            Pick(f, "cboVessel", "MV KOTA " & tag)
+            Pick(f, "cboClient", client)
+            Confirming(Sub() Click(f, "btnAddShiplineBooking"))
+            Rows(f, "lvBookingResults").Single(Function(i) i.SubItems(1).Text = "BK" & tag).Selected = True
+            Raise(Ctl(Of ListView)(f, "lvBookingResults"), "OnClick", EventArgs.Empty)
+            For Each i As ListViewItem In Rows(f, "lvYardContainers").Where(Function(r) r.SubItems(1).Text.EndsWith(tag))
+                i.Checked = True
+            Next
+            Confirming(Sub() Click(f, "btnAddBookedContainer"))
+            Dim booked As ListViewItem() = Rows(f, "lvBookedContainers")
+            Assert.Equal({"NO BOOKED FOR SHIPMENT", "NO BOOKED FOR SHIPMENT"}, booked.Select(Function(i) i.SubItems(2).Text & " " & i.SubItems(3).Text).ToArray())
+            booked(0).Checked = True
+            Confirming(Sub() Raise(Ctl(Of LinkLabel)(f, "lnkContainerPermitTaken"), "OnLinkClicked", New LinkLabelLinkClickedEventArgs(Nothing)))
+            Assert.Equal({"YES", "NO"}, Rows(f, "lvBookedContainers").Select(Function(i) i.SubItems(2).Text).ToArray())
+        End Using
+        Using f As New FreightUI.UIShipYardContainers
+            Answering(Sub() f.Show())
+            Assert.Equal({"BK" & tag, "BK" & tag}, Rows(f, "lvResults").Where(Function(i) i.SubItems(1).Text.EndsWith(tag)).Select(Function(i) i.SubItems(7).Text).ToArray())
+            Rows(f, "lvResults").Single(Function(i) i.SubItems(1).Text = "CMAU1" & tag).Selected = True
+            Raise(Ctl(Of ListView)(f, "lvResults"), "OnClick", EventArgs.Empty)
+            Ctl(Of Control)(f, "txtBLNo").Text = "EX" & tag
+            Assert.Equal({"Done"}, Answering(Sub() Raise(Ctl(Of LinkLabel)(f, "lnkBL"), "OnLinkClicked", New LinkLabelLinkClickedEventArgs(Nothing))).Select(Function(t) t.Split(":"c).Last().Trim()).ToArray())
+        End Using
+        Using f As New FreightUI.UIExportContainerDetails
+            Answering(Sub() f.Show())
+            Page(f, "krNavContainer", 1)
+            Assert.True(PickContainer(f, "lvPending", "CMAU1" & tag))
+            Assert.True(PickContainer(f, "lvPending", "CMAU2" & tag))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub UIShipYardContainers_SavesTheLoadedContainersOfTheBookingPickedOnTheExportBL()
+        TestDatabase.Use()
+        Dim tag As String = Unique("")
+        Dim m As Integer = ExportBL(tag, "WILMAR " & tag)
+        InShipyard(tag, "SEGU" & tag)
+        TestData.Insert("INSERT INTO bookings (BookingNumber) VALUES (@p0); UPDATE yardcontainers yc JOIN shipmentcontainers sc ON sc.shipmentcontainerid = yc.containerid SET yc.BookID = LAST_INSERT_ID(), sc.containerStatus = 'LOADED' WHERE sc.containerNumber = @p1", "BK" & tag, "SEGU" & tag)
+        Using f As New FreightUI.UIShipYardContainers(m, 0)
+            Answering(Sub() f.Show())
+            Rows(f, "lvResults").Single(Function(i) i.SubItems(1).Text = "SEGU" & tag).Selected = True
+            Raise(Ctl(Of ListView)(f, "lvResults"), "OnClick", EventArgs.Empty)
+            Confirming(Sub() Click(f, "btnSaveBLContainers"))
+        End Using
+        Using f As New FreightUI.UIExportContainerDetails
+            Answering(Sub() f.Show())
+            Page(f, "krNavContainer", 1)
+            Assert.True(PickContainer(f, "lvPending", "SEGU" & tag))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub UIClientTransportPayment_WithholdingTaxCountsAsPaidThatTheInvoiceListFindsAndShowsPending()
+        TestDatabase.Use()
+        Dim tag As String = Unique("")
+        Dim client As String = "GOIL " & tag
+        Dim cl As Integer = TestData.Insert("INSERT INTO clients (clientname) VALUES (@p0)", client)
+        TestData.Insert("INSERT INTO currency (currencyname) SELECT 'GHS' FROM DUAL WHERE NOT EXISTS (SELECT 1 FROM currency)")
+        Dim local As Integer = Scalar("SELECT currencyid FROM currency LIMIT 1")
+        For Each name As String In {"Accounts Receivable " & tag, "Withholding Tax " & tag}
+            Scalar("CALL addaccount(0, 'Assets', '', @p0, 0, @p1, '', '')", name, local)
+        Next
+        Dim inv As Integer = TestData.Insert("INSERT INTO clientinvoices (clientid, invoicenumber, invoicedate, invoiceamount, InvoiceType) VALUES (@p0, @p1, CURDATE(), 800, 'TRANSPORT')", cl, "TI" & tag)
+        Using f As New FreightUI.UIClientTransportPayment
+            Answering(Sub() f.Show())
+            Pick(f, "cboClient", client)
+            Raise(Ctl(Of ComboBox)(f, "cboClient"), "OnSelectionChangeCommitted", EventArgs.Empty)
+            Pick(f, "cboCreditAccount", "Assets : Accounts Receivable " & tag)
+            Pick(f, "cboWitholdingTaxAccount", "Assets : Withholding Tax " & tag)
+            Ctl(Of Control)(f, "txtWHTAmount").Text = "40"
+            Answering(Sub() Raise(Ctl(Of LinkLabel)(f, "lnkWithholdingTax"), "OnLinkClicked", New LinkLabelLinkClickedEventArgs(Nothing)), yes:=True)
+        End Using
+        Assert.Equal({40, -40}, {Scalar("SELECT accountBalance FROM accounts WHERE accountName = @p0", "Withholding Tax " & tag), Scalar("SELECT accountBalance FROM accounts WHERE accountName = @p0", "Accounts Receivable " & tag)})
+        Using f As New FreightUI.UIInvoiceList
+            Answering(Sub() f.Show())
+            Ctl(Of Control)(f, "txtMasterBillofLading").Text = "TI" & tag
+            Click(f, "btnOK")
+            Assert.Empty(Settling())
+            Dim found As Object = Ctl(Of Control)(f, "lvInvoiceList")
+            Assert.Equal({"40 760"}, CType(found.Objects, IEnumerable).Cast(Of clientinvoice)().Select(Function(i) i.totalamountpaid.ToString("0") & " " & i.amoundue.ToString("0")).ToArray())
+            Raise(Ctl(Of LinkLabel)(f, "lnkPendingInvoices"), "OnLinkClicked", New LinkLabelLinkClickedEventArgs(Nothing))
+            Assert.Empty(Settling())
+            Assert.Contains(CType(found.Objects, IEnumerable).Cast(Of clientinvoice)(), Function(i) i.invoicenumber = "TI" & tag)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub UIVehicleSales_ShowsATrucksSalesAndExpensesOfThePeriod()
+        TestDatabase.Use()
+        Dim reg As String = Unique("GW ")
+        Dim cl As Integer = TestData.Insert("INSERT INTO clients (clientname) VALUES (@p0)", "UNILEVER " & reg)
+        TestData.Insert("INSERT INTO logbook (logDate, ClientID, Billoflading) VALUES (CURDATE(), @p0, @p1)", cl, "WB" & reg)
+        TestData.Insert("INSERT INTO sales (saledate, saleamount, BillofLading, vehiclenumber, paymode) VALUES (CURDATE(), 900, @p0, @p1, 'Cash')", "WB" & reg, reg)
+        Dim fuel As Integer = TestData.Insert("INSERT INTO charges (chargename) VALUES (@p0)", "FUEL " & reg)
+        TestData.Insert("INSERT INTO expensestransactions (chargeid, expenseamount, expensedate, carnumber, BillofLading, TransCustomerid) VALUES (@p0, 120, NOW(), @p1, @p2, @p3), (@p0, 80, NOW(), @p1, @p2, @p3)", fuel, reg, "WB" & reg, cl)
+        Using f As New FreightUI.UIVehicleSales
+            Answering(Sub() f.Show())
+            Ctl(Of ComboBox)(f, "cboCarNumber").Text = reg
+            Click(f, "btnReport")
+            Dim sale As DataRow = Assert.Single(Table(f, "dsReports", "dtTransportSales"))
+            Assert.Equal({"UNILEVER " & reg, "900"}, {CStr(sale("clientname")), CDec(sale("saleamount")).ToString("0")})
+            Assert.Equal("UNILEVER " & reg, CStr(Assert.Single(Table(f, "dsReports", "dtCustomerSales"))("clientname")))
+            Assert.Equal(2, Table(f, "dsReports", "dtVehicleExpenses").Length)
+            Assert.Equal(2, Table(f, "dsReports", "dtCustomerExpenses").Length)
+            Dim summary As DataRow = Assert.Single(Table(f, "dsReports", "dtVehicleExpenseSummary"))
+            Assert.Equal({"FUEL " & reg, "200"}, {CStr(summary("expensedescription")), CDec(summary("expenseamount")).ToString("0")})
+        End Using
+    End Sub
 End Class
