@@ -254,10 +254,13 @@ Public Class ShipmentTests
     <Fact>
     Public Sub UIPettyCashRequest_RequestsAnExpenseAndListsItPending()
         TestDatabase.Use()
-        TestData.Insert("INSERT INTO currency (currencyname) SELECT 'GHS' FROM DUAL WHERE NOT EXISTS (SELECT 1 FROM currency)")
+        ' the default currency, as the Currency screen keeps it, under a symbol no other test uses
+        Dim symbol As String = Unique("C")
+        Dim cur As Integer = TestData.Currency(symbol)
+        TestData.Insert("DELETE FROM currency; INSERT INTO currency (currencyid, currencyname) VALUES (@p0, @p1)", cur, symbol)
         Dim account As Integer = TestData.Insert("INSERT INTO accounts (accountName, accountType) VALUES ('Port Expenses', 'Expense')")
         Dim charge As String = Unique("GATE FEE ")
-        TestData.Insert("INSERT INTO charges (chargename, chargetype, accountID, freightcurrencyid) SELECT @p0, 'e', @p1, MIN(currencyid) FROM currency", charge, account)
+        TestData.Insert("INSERT INTO charges (chargename, chargetype, accountID, freightcurrencyid) VALUES (@p0, 'e', @p1, @p2)", charge, account, cur)
         Dim runner As String = Unique("Yaw ")
         TestData.Insert("INSERT INTO employees (employeename, employeelastname) VALUES (@p0, 'Boateng')", runner)
         Using f As New FreightUI.UIPettyCashRequest
