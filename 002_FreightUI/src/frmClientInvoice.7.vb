@@ -532,9 +532,6 @@ Partial Public Class frmClientInvoice
     End Sub
 
     ''' <summary>
-    ''' The charges button is shown only when the chart of accounts is enabled.
-    ''' </summary>
-    ''' <summary>
     ''' The designer sets the caption after ControlBox = False; Mono had sized the window for no caption and keeps that
     ''' size, so the caption covered the bottom strip. The client size is set again once the caption exists.
     ''' </summary>
@@ -543,6 +540,9 @@ Partial Public Class frmClientInvoice
         If Not IsHandleCreated Then Me.ClientSize = Me.ClientSize
     End Sub
 
+    ''' <summary>
+    ''' The charges button is shown only when the chart of accounts is enabled.
+    ''' </summary>
     Private Async Sub ClientInvoice_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         If ModMain.ChartOfAccounts Then
             Me.btnCharges.Visible = True
