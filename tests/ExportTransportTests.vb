@@ -230,7 +230,7 @@ Public Class ExportTransportTests
         Dim c As Integer = TestData.Insert("INSERT INTO clients (clientname) VALUES (@p0)", client)
         Dim m As Integer = TestData.Insert("INSERT INTO oceanmasters (ETA, BillOfLading, Direction, ContainerMix) VALUES (CURDATE(), @p0, 'Export', '1 X 40FT')", "EX" & tag)
         TestData.Insert("INSERT INTO norrarix (oceanmasterid, clientid, HouseBillOfLading) VALUES (@p0, @p1, @p2)", m, c, "EX" & tag)
-        TestData.Insert("INSERT INTO companyyards (yardname, ShipYard) VALUES (@p0, 1)", "SHIPYARD " & tag)
+        TestData.Insert("INSERT INTO companyyards (yardname, ShipYard) VALUES (@p0, 1)", "PIER " & tag)
         Return m
     End Function
 
@@ -275,7 +275,7 @@ Public Class ExportTransportTests
             For Each box As String In {"chkbxGateOpened", "chkbxTerminalChargesPaid", "chkbxEvacuatedToShipside"}
                 Ctl(Of CheckBox)(f, box).Checked = True
             Next
-            Pick(f, "cboTerminal", "SHIPYARD " & tag)
+            Pick(f, "cboTerminal", "PIER " & tag)
             Raise(Ctl(Of ComboBox)(f, "cboTerminal"), "OnSelectionChangeCommitted", EventArgs.Empty)
             Ctl(Of ComboBox)(f, "cboPayments").Text = "THC"
             Ctl(Of Control)(f, "txtAmount").Text = "350"
@@ -298,7 +298,7 @@ Public Class ExportTransportTests
         End Using
         Using f As New FreightUI.UIShipYardContainers
             Answering(Sub() f.Show())
-            Assert.Equal("SHIPYARD " & tag, Rows(f, "lvResults").Single(Function(i) i.SubItems(1).Text = "TCLU" & tag).Text)
+            Assert.Equal("PIER " & tag, Rows(f, "lvResults").Single(Function(i) i.SubItems(1).Text = "TCLU" & tag).Text)
         End Using
         Using f As New FreightUI.UIExportPending
             Answering(Sub() f.Show())
@@ -311,7 +311,7 @@ Public Class ExportTransportTests
     ' A container of the log book job put in the shipyard (as the Booking List does).
     Private Shared Sub InShipyard(tag As String, container As String)
         Dim sc As Integer = TestData.Insert("INSERT INTO shipmentcontainers (containerNumber, containertype, containerStatus) VALUES (@p0, '40FT', 'EMPTY')", container)
-        TestData.Insert("INSERT INTO yardcontainers (YardID, containerid, DateIn, ExpectedDateOut) SELECT yardID, @p0, CURDATE(), CURDATE() FROM companyyards WHERE yardname = @p1", sc, "SHIPYARD " & tag)
+        TestData.Insert("INSERT INTO yardcontainers (YardID, containerid, DateIn, ExpectedDateOut) SELECT yardID, @p0, CURDATE(), CURDATE() FROM companyyards WHERE yardname = @p1", sc, "PIER " & tag)
     End Sub
 
     <Fact>

@@ -294,7 +294,7 @@ Public Class FreightTests
     End Function
 
     <Fact>
-    Public Sub frmAcceptFreight_ReceiptInLocalMoneyCountsAtTheDefaultRateAndTheLiabilityHoldsItUntilTheLineIsPaid()
+    Public Sub frmAcceptFreight_ReceiptIntoALocalAccountPostsAtTheDefaultRateAndTheLiabilityHoldsItUntilTheLineIsPaid()
         TestDatabase.Use()
         Dim client As String = Unique("JAPAN MOTORS ")
         Dim doc As String = FreightDocument(client)
@@ -316,14 +316,14 @@ Public Class FreightTests
         Using f As New FreightUI.UIFreightInvoiceList
             Answering(Sub() f.Show())
             Dim row As ListViewItem = Ctl(Of ListView)(f, "lvInvoices").Items.Cast(Of ListViewItem)().Single(Function(i) i.SubItems(12).Text = number)
-            Assert.Equal({"150.00", "400.00"}, {CDec(row.SubItems(7).Text).ToString("0.00"), CDec(row.SubItems(8).Text).ToString("0.00")})
+            Assert.Equal({"300.00", "250.00"}, {CDec(row.SubItems(7).Text).ToString("0.00"), CDec(row.SubItems(8).Text).ToString("0.00")})
         End Using
-        Assert.Equal(held + 300, LiabilityHeld())
+        Assert.Equal(held + 600, LiabilityHeld())
         Dim line As Freight = New Freight().selectFreightByParameter(doc).Cast(Of Freight)().Single(Function(r) r.freight = 400)
         Dim item As Integer = CInt(QueryValue("SELECT accountItemId FROM accountitems WHERE accountid = @p0", acc))
         Dim pay As New freightpayment(0, 240, 240, 0, Date.Today, New User(1), "CASH", New chequenumber(), New freightinvoice(pFreight:=New Freight(line.freightid, 0, line.myfreightcurrency)))
         Assert.NotNull(pay.addLineFreightPayment(0, acc, item, "Freight Local Assets", "Freight Local Cash"))
-        Assert.Equal(held + 60, LiabilityHeld())
-        Assert.Equal(60D, QueryValue("SELECT accountBalance FROM accounts WHERE accountid = @p0", acc))
+        Assert.Equal(held + 120, LiabilityHeld())
+        Assert.Equal(120D, QueryValue("SELECT accountBalance FROM accounts WHERE accountid = @p0", acc))
     End Sub
 End Class

@@ -2,7 +2,7 @@
 -- (invoiceid), LINE a payment to the shipping line of one freight (freightid), PRINCIPAL a payment to the principals,
 -- EXPENSE office spending of freight money, FEE a transfer of admin/commission fees (invoiceid of the fee invoice).
 -- Each row goes to transactions as 'FRPAY-<paymentid>' (postTransaction), its cash or bank side and the other (the Freight
--- Liability for receipts, line and principal payments). ExchangeRate: the rate a receipt in local money counts on its invoice at.
+-- Liability for receipts, line and principal payments).
 CREATE TABLE freightpayments (
   paymentid INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
   invoiceid INT NOT NULL DEFAULT 0,
@@ -23,6 +23,5 @@ CREATE TABLE freightpayments (
   AccountName VARCHAR(200) NOT NULL DEFAULT '',
   Description VARCHAR(500) NOT NULL DEFAULT '',
   receiptnumber VARCHAR(50) NOT NULL DEFAULT '',
-  ExchangeRate DECIMAL(16,6) NOT NULL DEFAULT 1,
   userid INT NOT NULL DEFAULT 0
 );
