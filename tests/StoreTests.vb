@@ -258,6 +258,24 @@ Public Class StoreTests
         End Using
     End Sub
 
+    ' Receive Past Order: an approved order whose goods came in before it was entered leaves the
+    ' orders to receive, its lines received in full.
+    <Fact>
+    Public Sub UIReceivePurchaseOrders_ReceivesAPastOrder()
+        TestDatabase.Use()
+        Dim tag As String = Unique("")
+        Dim number As String = ApprovedOrder(Fixture(tag), tag)
+        Using f As New FreightUI.UIReceivePurchaseOrders
+            Assert.Empty(Confirming(Sub() f.Show()))
+            Assert.Empty(Confirming(Sub() Click(f, "btnRefresh")))
+            ClickRow(Ctl(Of ListView)(f, "lvPurchaseOrders"), RowOf(Ctl(Of ListView)(f, "lvPurchaseOrders"), 1, number))
+            CType(f.GetType().GetProperty("cmuReceivePastOrder", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(f), ToolStripMenuItem).PerformClick()
+            Pump()
+            Assert.DoesNotContain(number, Models(Of purchaseorder)(f, "lvPurchaseOrders").Select(Function(o) o.BillInvoicenumber))
+        End Using
+        Assert.Equal("RECEIVED 10", Scalar("SELECT CONCAT(o.OrderStatus, ' ', CAST(d.QtyReceived AS SIGNED)) FROM purchaseorders o JOIN purchaseorderdetails d ON d.Orderid = o.Orderid WHERE o.Orderinvoicenumber = @p0", number))
+    End Sub
+
     <Fact>
     Public Sub IssueItemsNew_IssuesARequestFromStoreStockAndTheStockIssuesReportShowsIt()
         TestDatabase.Use()
@@ -326,6 +344,44 @@ Public Class StoreTests
             Raise(Ctl(Of Control)(f, "lnkCalculateStock"), "OnLinkClicked", New LinkLabelLinkClickedEventArgs(Nothing))
             Dim row As DataRow = Assert.Single(Rows(f, "dsLogistics", "dtRunningTotalBalances"))
             Assert.Equal({"MAIN STORE " & tag, "50", "6", "44"}, {row("Entity"), CStr(row("Dr")), CStr(row("Cr")), CStr(row("Balance"))})
+        End Using
+    End Sub
+    ' A memo's table: rows typed under TABLE are saved with the memo, come back when it is opened
+    ' and are listed on its printed copy.
+    <Fact>
+    Public Sub UIMemos_KeepsAMemosTableRowsAndItsPrintListsThem()
+        TestDatabase.Use()
+        Dim tag As String = Unique("T")
+        Dim dept As Integer = TestData.Insert("INSERT INTO payrolldepts (deptname) VALUES (@p0)", "WORKSHOP " & tag)
+        SetGlobal("myEmployeeID", TestData.Insert("INSERT INTO employees (employeename, employeelastname, deptid) VALUES (@p0, 'MENSAH', @p1)", "KOJO " & tag, dept))
+        SetGlobal("myDeptId", dept)
+        TestData.Insert("INSERT INTO memotypes (memotype, MemoText, MemoText1, DeptID) VALUES (@p0, '', '', @p1)", "PURCHASE " & tag, dept)
+        Dim memoID As Integer
+        Using f As New FreightUI.UIMemos
+            f.Show()
+            Click(f, "btnSaveMemo")
+            Pick(f, "cboMemoType", "PURCHASE " & tag)
+            Ctl(Of Control)(f, "txtSubject").Text = "Truck repair " & tag
+            Ctl(Of Control)(f, "txtMemoNotes").Text = "Parts for the truck."
+            Ctl(Of ListView)(f, "lvDepts").Items.Cast(Of ListViewItem).Single(Function(i) i.Text = "WORKSHOP " & tag).Checked = True
+            Ctl(Of TabControl)(f, "tabProjectExpenses").SelectedTab = Ctl(Of TabPage)(f, "TabTable")
+            For Each row In {({"TYRES", "4", "250"}), ({"BATTERY", "1", "900"})}
+                Ctl(Of Control)(f, "txtItemDescription").Text = row(0)
+                Ctl(Of Control)(f, "txtChargeRate").Text = row(2)
+                Ctl(Of Control)(f, "txtQty").Text = row(1)
+                Click(f, "btnAddToTable")
+            Next
+            Answering(Sub() Click(f, "btnSaveMemo"), yes:=True)
+            memoID = CInt(f.GetType().GetField("memoID", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(f))
+        End Using
+        Using f As New FreightUI.UIMemos(memoID)
+            f.Show()
+            Assert.Equal({"TYRES 4 250.00 1000.00", "BATTERY 1 900.00 900.00"},
+                         Ctl(Of ListView)(f, "lvTable").Items.Cast(Of ListViewItem).Select(Function(i) String.Join(" ", i.SubItems.Cast(Of ListViewItem.ListViewSubItem).Take(4).Select(Function(x) x.Text))))
+        End Using
+        Using r As New FreightUI.UIMemoRpt(memoID)
+            r.Show()
+            Assert.Equal({"TYRES 1000", "BATTERY 900"}, Rows(r, "DsReports", "dtMemoTable").Select(Function(x) x("Description") & " " & CInt(x("Amount"))))
         End Using
     End Sub
 End Class

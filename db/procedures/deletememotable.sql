@@ -1,0 +1,6 @@
+DELIMITER //
+CREATE PROCEDURE deletememotable(IN pItemid INT)
+BEGIN
+  DELETE FROM memotable WHERE ItemID = pItemid;
+END //
+DELIMITER ;
