@@ -160,6 +160,15 @@ Public Class UICreateTransportInvoice
 
     End Sub
 
+    ''' <summary>
+    ''' The designer sets the caption after ControlBox = False; Mono had sized the window for no caption and keeps that
+    ''' size, so the caption covered the bottom strip. The client size is set again once the caption exists.
+    ''' </summary>
+    Protected Overrides Sub OnTextChanged(e As EventArgs)
+        MyBase.OnTextChanged(e)
+        If Not IsHandleCreated Then Me.ClientSize = Me.ClientSize
+    End Sub
+
     Private Sub ClientInvoice_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         If invID <> 0 Then
             loadinvoicedetails()

@@ -410,6 +410,15 @@ Partial Public Class UINewEstimate
     End Sub
 #Region " Form, customers and house picks "
 
+    ''' <summary>
+    ''' The designer sets the caption after ControlBox = False; Mono had sized the window for no caption and keeps that
+    ''' size, so the caption covered the bottom strip. The client size is set again once the caption exists.
+    ''' </summary>
+    Protected Overrides Sub OnTextChanged(e As EventArgs)
+        MyBase.OnTextChanged(e)
+        If Not IsHandleCreated Then Me.ClientSize = Me.ClientSize
+    End Sub
+
     Private Sub UINewEstimate_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         auser = New User(myuserid)
         loadcharges()
