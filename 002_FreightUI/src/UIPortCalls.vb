@@ -257,9 +257,8 @@ Public Class UIPortCalls
         Me.dgvDischarges.AllowUserToAddRows = True
         Dim newRow As DataGridViewRow = Nothing
         Try
-            For Each row As DataGridViewRow In dgvDischarges.Rows
-                dgvDischarges.Rows.Clear()
-            Next row
+            ' Cleared at once: clearing inside a loop over the rows threw when the loop moved on, which skipped the rows below.
+            dgvDischarges.Rows.Clear()
             For Each pc As package In callpackages
                 Dim porpc As package = pc
                 ' The seven values follow the designer column order. colDescription receives the
