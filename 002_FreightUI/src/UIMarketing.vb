@@ -168,6 +168,13 @@ Public Class UIMarketing
         lblSaveResults.Text = ""
         worker.Stop()
     End Sub
+    ''' <summary>
+    ''' Deletes the campaign picked and lists the campaigns again without it.
+    ''' </summary>
+    Private Sub btnDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDelete.Click
+        deleteInfo()
+        loadCampaigns()
+    End Sub
     Private Sub btnExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExit.Click
         ' Any caption other than E&xit means an add or edit is in progress, so the button cancels
         ' it instead of closing.
@@ -541,6 +548,8 @@ Public Class UIMarketing
             If DeptId = myDeptId Then
                 btnAdd.Text = "&Edit Campaign"
                 btnExit.Text = "&Cancel"
+                ' Delete Campaign is offered for the campaign picked; cancel, save and delete turn it off again.
+                btnDelete.Enabled = True
                 pnlMain.Enabled = False
                 pnlControls.Visible = True
                 cboStatus.Enabled = True
