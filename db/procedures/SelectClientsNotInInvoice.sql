@@ -1,8 +1,9 @@
 DELIMITER //
+-- The Tax Free Clients list (clients.NotInInvoice, set by updateClientNotInInvoice, cleared by DeleteClientNotInInvoice).
 CREATE PROCEDURE SelectClientsNotInInvoice()
 BEGIN
   SELECT c.* FROM clients c
-  WHERE NOT EXISTS (SELECT 1 FROM clientinvoices ci WHERE ci.clientid = c.ClientId)
+  WHERE c.NotInInvoice = 1
   ORDER BY c.clientname;
 END //
 DELIMITER ;

@@ -11,5 +11,7 @@ CREATE TABLE clients (
   clientnumber VARCHAR(50) NOT NULL DEFAULT '',
   TIN VARCHAR(50) NOT NULL DEFAULT '',
   ClientType VARCHAR(50) NOT NULL DEFAULT '',
-  UserID INT NOT NULL DEFAULT 0
+  UserID INT NOT NULL DEFAULT 0,
+  -- On the Tax Free Clients list (UINonInvoiceClients: Add to List / Delete from List).
+  NotInInvoice TINYINT(1) NOT NULL DEFAULT 0
 );
