@@ -1052,7 +1052,7 @@ Public Class invoicedetail
                                                 reader("invoicenumber"), reader("invoicedate"), reader("notes"),
                                                 reader("invoicestatus"),
                                                 reader("totalamountpaid"),
-                                                reader("amountdue"), IIf(reader("supplementary") Is System.DBNull.Value, "Invoice", "Supplementary")), New charge(,,,,, New freightcurrency(, , reader("currencyrate"), reader("Currencysymbol"))))
+                                                reader("amountdue"), IIf(reader("supplementary") Is System.DBNull.Value, "Invoice", "Supplementary"), , , , , , , , New freightcurrency(, , reader("currencyrate"), reader("Currencysymbol")), , , , , New clientcreditpayment(, 0)), New charge(,,,,, New freightcurrency(, , reader("currencyrate"), reader("Currencysymbol"))))
                         pclientquery.Add(cl)
                     End While
                     reader.Close()

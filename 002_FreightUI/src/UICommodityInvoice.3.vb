@@ -26,6 +26,15 @@ Partial Public Class UICommodityInvoice
         End If
     End Sub
 
+    ''' <summary>
+    ''' The designer sets the caption after ControlBox = False; Mono had sized the window for no caption and keeps that
+    ''' size, so the caption covered the bottom strip. The client size is set again once the caption exists.
+    ''' </summary>
+    Protected Overrides Sub OnTextChanged(e As EventArgs)
+        MyBase.OnTextChanged(e)
+        If Not IsHandleCreated Then Me.ClientSize = Me.ClientSize
+    End Sub
+
     Private Sub ClientInvoice_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Existing lines are loaded before the combos are filled.
         If invID <> 0 Then

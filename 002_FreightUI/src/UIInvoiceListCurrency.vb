@@ -66,7 +66,8 @@ Public Class UIInvoiceListCurrency
         lvInvoices.Items.Clear()
         Try
             invoicesl = invoicedetaill.selectInvoiceListCurrency(dtpFrom.Value.Date, dtpTo.Value.Date)
-            lvInvoiceList.SetObjects(invoicesl)
+            ' The grouped list shows the invoices themselves (its columns and group totals read clientinvoice).
+            lvInvoiceList.SetObjects(invoicesl.Cast(Of invoicedetail).Select(Function(d) d.invoice).ToList())
 
 
             If invoicesl.Count = 0 Then

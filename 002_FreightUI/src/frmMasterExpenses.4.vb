@@ -5,6 +5,15 @@ Partial Public Class frmMasterExpenses
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
+    ''' The designer sets the caption after ControlBox = False; Mono had sized the window for no caption and keeps that
+    ''' size, so the caption covered the bottom strip. The client size is set again once the caption exists.
+    ''' </summary>
+    Protected Overrides Sub OnTextChanged(e As EventArgs)
+        MyBase.OnTextChanged(e)
+        If Not IsHandleCreated Then Me.ClientSize = Me.ClientSize
+    End Sub
+
+    ''' <summary>
     ''' With a preset charge name the form ticks shipping line and customer payment and clicks Add
     ''' before recipients, currency and payment sources are loaded.
     ''' </summary>
