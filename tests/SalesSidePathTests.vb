@@ -304,4 +304,26 @@ Public Class SalesSidePathTests
             End Using
         Next
     End Sub
+
+    ' 3rd Party Transport: the payment requested on a house BL is saved, shown again when the BL is looked up, and updated.
+    <Fact>
+    Public Sub ThirdPartyTransport_SavesTheRequestShowsItAgainAndUpdatesIt()
+        TestDatabase.Use()
+        Dim t As String = Tag()
+        Dim hse As Integer = House("HAULED" & t, "PBL" & t)
+        For Each amount In {"850", "900"}
+            Using f As New FreightUI.UITransportPaymentRequestContainers
+                Answering(Sub() f.Show())
+                Ctl(Of Control)(f, "txtBL").Text = "PBL" & t
+                Click(f, "btnSearch")
+                Assert.Equal(If(amount = "850", "&Save", "&Update"), Ctl(Of Control)(f, "btnSave").Text)
+                If amount = "900" Then Assert.Equal({"850", "Q" & t}, {CDec(Ctl(Of Control)(f, "txtAmount").Text).ToString("0"), Ctl(Of Control)(f, "txtChequeNo").Text})
+                Ctl(Of Control)(f, "txtAmount").Text = amount
+                Ctl(Of Control)(f, "txtChequeNo").Text = "Q" & t
+                Assert.Empty(Answering(Sub() Click(f, "btnSave")))
+                Assert.Equal("&Update", Ctl(Of Control)(f, "btnSave").Text)
+            End Using
+        Next
+        Assert.Equal(900D, CDec(Scalar("SELECT PaymentAmount FROM transportrequestpayments WHERE norrarixID = @p0", hse)))
+    End Sub
 End Class
