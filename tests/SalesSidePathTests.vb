@@ -325,5 +325,10 @@ Public Class SalesSidePathTests
             End Using
         Next
         Assert.Equal(900D, CDec(Scalar("SELECT PaymentAmount FROM transportrequestpayments WHERE norrarixID = @p0", hse)))
+        Using f As New FreightUI.UITransportPaymentRequestRpt(hse, "PBL" & t)
+            Answering(Sub() f.Show())
+            Dim row As DataRow = CType(Member(f, "dsReports"), FreightUI.dsReports).dtTransportPaymentRequest.Rows.Cast(Of DataRow).Single()
+            Assert.Equal({"HAULED" & t, "900"}, {CStr(row("ClientName")), CDec(row("PaymentAmount")).ToString("0")})
+        End Using
     End Sub
 End Class
