@@ -116,6 +116,7 @@ Partial Public Class package
                     ' pdatefrom by name. The order in which they are added does not bind them.
                     .Parameters.AddWithValue("pdateto", datto)
                     .Parameters.AddWithValue("pdatefrom", datefrm)
+                    .Parameters.AddWithValue("pClientID", 0)
 
                     rd = .ExecuteReader
                 End With

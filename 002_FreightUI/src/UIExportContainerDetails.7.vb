@@ -247,6 +247,11 @@ Partial Public Class UIExportContainerDetails
             .TransportToTerminal = chkbxTransportToTerminal.Checked
         End With
         If tce.addtrackingContainerExport Then
+            ' Sent to the terminal: the Terminal screen lists it (at its BL's loading terminal, not yet loaded).
+            If tce.TransportToTerminal Then
+                Dim tc As New terminalContainer(0, 0, Nothing, tce.ShipmentContainer, New LogBook(LogID), tce.User, #1/1/2000#, Now.Date, New terminal(0), New client(ClientID))
+                tc.addterminalContainer()
+            End If
             lblRelExamSaveInfo.Text = "Update Successful"
             fillRel()
             loadPendingShipment()

@@ -53,6 +53,15 @@ Public Class frmFreightInvoice
     End Sub
 
     ''' <summary>
+    ''' The designer sets the caption after ControlBox = False; Mono had sized the window for no caption and keeps that
+    ''' size, so the caption covered the bottom strip. The client size is set again once the caption exists.
+    ''' </summary>
+    Protected Overrides Sub OnTextChanged(e As EventArgs)
+        MyBase.OnTextChanged(e)
+        If Not IsHandleCreated Then Me.ClientSize = Me.ClientSize
+    End Sub
+
+    ''' <summary>
     ''' The local currency name is appended to the design-time captions, so this must run once per
     ''' form. Any failure leaves the captions without it.
     ''' </summary>

@@ -1,8 +1,7 @@
 DELIMITER //
 -- The containers of export BLs whose vessel departed in the period (Shipping Activities, shipped this month; Shipment Report,
--- shipped). The Shipment Report also passes its client (pClientID), which the other caller does not; it is not declared, so
--- that report shows every client's.
-CREATE PROCEDURE selectExportShipsideContainersByDate(IN pdatefrom DATE, IN pdateto DATE)
+-- shipped), of the client picked on the Shipment Report (pClientID; 0, as Shipping Activities passes, is every client's).
+CREATE PROCEDURE selectExportShipsideContainersByDate(IN pdatefrom DATE, IN pdateto DATE, IN pClientID INT)
 BEGIN
   SELECT v.packageid, v.norrarixid, v.clientid, v.clientname, v.clientaddress, v.clientcity, v.clientemail, v.clientphone,
     v.OceanMasterId, v.ETA, v.Voyage, v.NoOfUnits, v.BillOfLading, v.BookingNumber, v.SailingDate Sailingdate, v.loadingportid, v.loadingport loadingPort,
@@ -30,6 +29,7 @@ BEGIN
         MAX(EvacuationDate) EvacuationDate, MAX(VesselDepartureDate) DepartureDate FROM trackingcontainerexport GROUP BY ContainerID) tr
       ON tr.ContainerID = sc.shipmentcontainerid
   WHERE v.Direction = 'Export' AND IFNULL(tr.Departed, 0) AND DATE(tr.DepartureDate) BETWEEN pdatefrom AND pdateto
+    AND (IFNULL(pClientID, 0) = 0 OR v.clientid = pClientID)
   ORDER BY tr.DepartureDate, sc.containerNumber;
 END //
 DELIMITER ;

@@ -9,6 +9,7 @@ CREATE TABLE yardcontainers (
   ExpectedDateOut DATETIME NULL,
   Details VARCHAR(255) NOT NULL DEFAULT '',
   BookID INT NOT NULL DEFAULT 0,
+  ExportPermitID INT NOT NULL DEFAULT 0,
   YardType VARCHAR(100) NOT NULL DEFAULT '',
   userid INT NOT NULL DEFAULT 0
 );
