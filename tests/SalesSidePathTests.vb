@@ -331,4 +331,28 @@ Public Class SalesSidePathTests
             Assert.Equal({"HAULED" & t, "900"}, {CStr(row("ClientName")), CDec(row("PaymentAmount")).ToString("0")})
         End Using
     End Sub
+
+    ' 3rd Party Transport, Trucks & Containers form: the third party truck ticked with its trips is kept with the request.
+    <Fact>
+    Public Sub ThirdPartyTransportTrucks_KeepsTheTickedTruckWithItsTrips()
+        TestDatabase.Use()
+        Dim t As String = Tag()
+        Dim hse As Integer = House("TRUCKED" & t, "KTB" & t)
+        Dim truck As Integer = TestData.Insert("INSERT INTO outsidetrucks (registrationNo) VALUES (@p0)", "GT" & t)
+        Dim row = Function(f As Form) Ctl(Of ListView)(f, "lvOutsideTrucks").Items.Cast(Of ListViewItem).Single(Function(i) i.SubItems(2).Text = CStr(truck))
+        Using f As New FreightUI.UITransportPaymentRequest
+            Answering(Sub() f.Show())
+            Ctl(Of Control)(f, "txtBL").Text = "KTB" & t
+            Answering(Sub() Click(f, "btnSearch"))
+            row(f).Checked = True
+            row(f).Text = "3"
+            Ctl(Of Control)(f, "txtAmount").Text = "400"
+            Ctl(Of Control)(f, "txtChequeNo").Text = "K" & t
+            Assert.Contains("Saved", String.Join("|", Answering(Sub() Click(f, "btnSave"))))
+            Ctl(Of Control)(f, "txtBL").Text = "KTB" & t
+            Answering(Sub() Click(f, "btnSearch"))
+            Assert.Equal({True, "3"}, {CObj(row(f).Checked), row(f).Text})
+        End Using
+        Assert.Equal(400D, CDec(Scalar("SELECT PaymentAmount FROM transportrequestpayments WHERE norrarixID = @p0", hse)))
+    End Sub
 End Class
