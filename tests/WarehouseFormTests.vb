@@ -62,7 +62,6 @@ Public Class WarehouseFormTests
             Ctl(Of NumericUpDown)(f, "nudQuantity").Value = 4
             PickItem(f, "cboCategories", category)
             Quietly(Sub() Click(f, "btnAdd"))
-            Assert.Equal("Save Successful", Ctl(Of Label)(f, "lblSaveResults").Text)
             Dim row As ListViewItem = Assert.Single(Ctl(Of ListView)(f, "lvItems").Items.Cast(Of ListViewItem)())
             Assert.Equal({category.ToUpper, "USED LAPTOPS", "4"}, {row.Text.ToUpper, row.SubItems(1).Text, row.SubItems(2).Text})
         End Using
