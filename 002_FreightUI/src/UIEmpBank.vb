@@ -17,7 +17,7 @@ Public Class UIEmpBank
             With New LansaVex.empbank(0, "", 0)
                 ' Names are always stored upper-cased.
                 .name = txtEmpBank.Text.ToUpper
-                .BankCode = txtBankCode.Text
+                .BankCode = Val(txtBankCode.Text)
                 If .addempbank Then
                     lblSaveResults.Text = "Save Successful"
                     Call cleaner()
@@ -76,7 +76,7 @@ Public Class UIEmpBank
             With New LansaVex.empbank(0, "", 0)
                 .empbankid = lblId.Text
                 .name = txtEmpBank.Text.ToUpper
-                .BankCode = txtBankCode.Text
+                .BankCode = Val(txtBankCode.Text)
                 If .editempbank Then
                     lblSaveResults.Text = "Update Successful"
                     Call cleaner()

@@ -1,0 +1,150 @@
+' The books' and people screens' side jobs: an account's transactions from the chart, withholding tax on a bill in
+' Pay Bills, petty cash put in and taken out on Bank/Cash Balance & Transactions, an employee bank with no code, and
+' the HR report by date. Each keeps to its own currency so that the figures it reads are its own.
+Imports MySql.Data.MySqlClient
+Public Class BooksSidePathTests
+
+    Private Shared Function Unique(prefix As String) As String
+        Return prefix & ((DateTime.Now.Ticks \ 10000) Mod 10000000).ToString("D7")
+    End Function
+
+    Private Shared Function Scalar(sql As String, ParamArray values() As Object) As Object
+        Using c As New MySqlConnection("Server=127.0.0.1;Port=3306;Database=" & TestDatabase.Name & ";User Id=freight;Password=freight")
+            c.Open()
+            Using cmd As New MySqlCommand(sql, c)
+                For i As Integer = 0 To values.Length - 1
+                    cmd.Parameters.AddWithValue("@p" & i, values(i))
+                Next
+                Return cmd.ExecuteScalar()
+            End Using
+        End Using
+    End Function
+
+    ' A default currency of its own with a chart made as the Accounts screen makes it, and a vendor.
+    Private Class Chart
+        Public Sym As String = Unique("W"), Cur As Integer = TestData.Currency(Sym)
+        Public Vendor As String = Unique("VENDOR "), VendorId As Integer = TestData.Insert("INSERT INTO shippingagents (shippingagentname) VALUES (@p0)", Vendor)
+
+        Public Sub New()
+            TestDatabase.Use()
+            GetType(FreightUI.UIPayBills).Assembly.GetType("FreightUI.ModMain").GetField("myuserid").SetValue(Nothing, 1)
+            For Each a In {({"Current Assets", "Assets", 1}), ({"Accounts Payable", "Liability", 3}), ({"Withholding Tax Payable", "Liability", 3}), ({"Office Expenses", "Expense", 6})}
+                Scalar("CALL addaccount(@p0, @p1, '', @p2, 0, @p3, '', '')", a(2), a(1), a(0), Cur)
+            Next
+            Scalar("CALL editcurrency(@p0, @p1)", Cur, Sym)
+        End Sub
+
+        Public Function Item(name As String) As Integer
+            Return CInt(Scalar("SELECT ai.accountItemId FROM accountitems ai JOIN accounts a ON a.accountid = ai.accountid WHERE ai.accountItemName = @p0 AND a.CurrencyID = @p1", name, Cur))
+        End Function
+
+        Public Function Net(name As String) As Decimal
+            Return CDec(Scalar("SELECT IFNULL(SUM(Dr - Cr), 0) FROM vwtransactionlines WHERE accountItemId = @p0", Item(name)))
+        End Function
+
+        Public Sub Post(amount As Decimal, dr As String, cr As String)
+            Scalar("CALL postTransaction('', @p0, NOW(), 'TEST', 0, @p1, 0, 0, @p2, 0, @p3, 1, '')", amount, Item(dr), Item(cr), Cur)
+        End Sub
+    End Class
+
+    Private Shared Function Objects(Of T)(f As Form, list As String) As List(Of T)
+        Return CType(CObj(Ctl(Of Control)(f, list)).Objects, IEnumerable).Cast(Of T)().ToList()
+    End Function
+
+    Private Shared Sub PickItem(f As Form, combo As String, text As String)
+        Dim c As ComboBox = Ctl(Of ComboBox)(f, combo)
+        c.SelectedIndex = c.FindString(text)
+        Assert.True(c.SelectedIndex >= 0, text & " is not offered in " & combo)
+    End Sub
+
+    <Fact>
+    Public Sub ChartAccountTransactions_ListsTheAccountsLinesWithItsRunningBalanceAndTheWholeEntries()
+        Dim c As New Chart
+        c.Post(100D, "Office Expenses", "Cash")
+        c.Post(30D, "Checking Account", "Office Expenses")
+        Dim acc As Integer = CInt(Scalar("SELECT accountid FROM accountitems WHERE accountItemId = @p0", c.Item("Office Expenses")))
+        Using f As New FreightUI.UIChartAccountTransactions(acc, "Office Expenses")
+            Assert.Empty(Answering(Sub() f.Show()))
+            Dim lines As List(Of account) = Objects(Of account)(f, "lvBLExpenses")
+            Assert.Equal({"100|0|100|Cash", "0|30|70|Checking Account"}, lines.Select(Function(l) CInt(l.DrBalance) & "|" & CInt(l.CrBalance) & "|" & CInt(l.accountBalance) & "|" & l.JoinedAccountName))
+            Assert.Equal(4, Objects(Of account)(f, "lvTransDetails").Count)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub PayBills_WithholdingTaxSettlesPartOfTheBillAndIsReversed()
+        Dim c As New Chart
+        Dim invoice As String = Unique("INV")
+        Scalar("CALL addbill(1000, @p0, 1, @p1, CURDATE(), 0, 'RENT', CURDATE(), 0, @p2, '', '', 0, @p3, '', '', 0, 0, 1, 1000, @p4, 1)", c.VendorId, invoice, c.Item("Office Expenses"), c.Item("Accounts Payable"), c.Cur)
+        Using f As New FreightUI.UIPayBills
+            Assert.Empty(Answering(Sub() f.Show()))
+            PickItem(f, "cboCurrency", c.Sym)
+            PickItem(f, "cboVendor", c.Vendor)
+            PickItem(f, "cboWitholdingTaxAccount", "Liability : Withholding Tax Payable")
+            Dim link As LinkLabel = Ctl(Of LinkLabel)(f, "lnkWithholdingTax")
+            Dim clickRow = Sub()
+                               Dim lv As Object = Ctl(Of Control)(f, "lvBills")
+                               lv.SelectedObject = Objects(Of bill)(f, "lvBills").First(Function(x) x.BillInvoicenumber = invoice)
+                               lv.GetType().GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(lv, {EventArgs.Empty})
+                               Settling()
+                           End Sub
+            Dim clickLink = Sub() link.GetType().GetMethod("OnLinkClicked", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(link, {New LinkLabelLinkClickedEventArgs(link.Links(0))})
+            clickRow()
+            Ctl(Of Control)(f, "txtWHTAmount").Text = "50"
+            Assert.Equal({"WHT: Is the WHT Amount and Date Correct?"}, Answering(clickLink, yes:=True))
+            Dim b As bill = Objects(Of bill)(f, "lvBills").Single(Function(x) x.BillInvoicenumber = invoice)
+            Assert.Equal({50D, 950D, 50D}, {b.BillTotalPaid, b.billbalance, b.WithholdingTax})
+            Assert.Equal({-50D, -950D}, {c.Net("Withholding Tax Payable"), c.Net("Accounts Payable")})
+            clickRow()
+            Assert.Equal("Reverse Withholding Tax", link.Text)
+            Assert.Empty(Answering(clickLink))
+            Assert.Equal(1000D, Objects(Of bill)(f, "lvBills").Single(Function(x) x.BillInvoicenumber = invoice).billbalance)
+            Assert.Equal({0D, -1000D}, {c.Net("Withholding Tax Payable"), c.Net("Accounts Payable")})
+        End Using
+    End Sub
+
+    ' What the petty cash tab of Bank/Cash Balance & Transactions sends (editPettyCashBalance): a top up from a bank
+    ' kept under the checking account, then cash taken out of petty cash into the cash item.
+    <Fact>
+    Public Sub PettyCashTab_TopUpFromABankAndTakeOutMoveTheBooksAndTheBank()
+        Dim c As New Chart
+        Dim bank As Integer = TestData.Insert("INSERT INTO banks (bankname, AccountItemID, CurrencyID) VALUES (@p0, @p1, @p2)", Unique("GCB "), c.Item("Checking Account"), c.Cur)
+        Dim tab As New cashtransactions With {.cashbalance = 200D, .Transdate = Today, .cashtransid = bank}
+        Assert.True(tab.editPettyCashBalance(1, "Debit Pettycash", "Checking Account", 0, c.Item("Petty Cash"), 0, c.Item("Checking Account"), "Checking Account", "Assets", "Assets", 0, "FLOAT", ""))
+        tab = New cashtransactions With {.cashbalance = 60D, .Transdate = Today, .cashtransid = bank}
+        Assert.True(tab.editPettyCashBalance(1, "Credit Pettycash", "Cash", 0, c.Item("Cash"), 0, c.Item("Petty Cash"), "Cash", "Assets", "Assets", 0, "BACK", ""))
+        Assert.Equal({140D, -200D, 60D}, {c.Net("Petty Cash"), c.Net("Checking Account"), c.Net("Cash")})
+        Assert.Equal(-200D, CDec(Scalar("SELECT AccountBalance FROM banks WHERE bankid = @p0", bank)))
+        Assert.Equal(200D, CDec(Scalar("SELECT SUM(pettycashamount) FROM pettycash WHERE CurrencyId = @p0", c.Cur)))
+    End Sub
+
+    <Fact>
+    Public Sub UIEmpBank_SavesABankWithoutACode()
+        TestDatabase.Use()
+        Dim name As String = Unique("ZENITH")
+        Using f As New FreightUI.UIEmpBank
+            f.Show()
+            Click(f, "btnAdd")
+            Ctl(Of Control)(f, "txtEmpBank").Text = name
+            Assert.Empty(Answering(Sub() Click(f, "btnAdd")))
+            Assert.Equal("Save Successful", Ctl(Of Label)(f, "lblSaveResults").Text)
+            Assert.Contains(Ctl(Of ListView)(f, "lvResults").Items.Cast(Of ListViewItem), Function(i) i.Text = name AndAlso i.SubItems(1).Text = "0")
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub HRReportByDate_ListsTheLeaveTakenInThePeriod()
+        TestDatabase.Use()
+        Dim name As String = Unique("ABENA")
+        Dim emp As Integer = TestData.Insert("INSERT INTO employees (employeename, employeelastname) VALUES (@p0, 'BOATENG')", name)
+        TestData.Insert("INSERT INTO employeeleaves (employeeid, ExcuseType, NoOfDays, LeaveDate, LeaveEnd, Status) VALUES (@p0, 'ANNUAL', 5, '2031-03-02', '2031-03-06', 'AUTHORIZED')", emp)
+        Using f As New FreightUI.UIHRREportByDate
+            f.Show()
+            Ctl(Of DateTimePicker)(f, "dtpDateFrom").Value = #3/1/2031#
+            Ctl(Of DateTimePicker)(f, "dtpDateTo").Value = #3/31/2031#
+            Assert.Empty(Answering(Sub() Click(f, "btnOK")))
+            Dim ds As DataSet = CType(f.GetType().GetProperty("dsHr", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(f), DataSet)
+            Assert.Contains(ds.Tables("dtEmployeesOnLeave").Rows.Cast(Of DataRow), Function(r) CStr(r("employeename")) = name AndAlso CInt(r("NoOfDays")) = 5)
+        End Using
+    End Sub
+End Class
