@@ -147,4 +147,21 @@ Public Class BooksSidePathTests
             Assert.Contains(ds.Tables("dtEmployeesOnLeave").Rows.Cast(Of DataRow), Function(r) CStr(r("employeename")) = name AndAlso CInt(r("NoOfDays")) = 5)
         End Using
     End Sub
+
+    <Fact>
+    Public Sub MergePorts_MovesTheDuplicatesShipmentsToThePortKeptAndDeletesIt()
+        TestDatabase.Use()
+        Dim keep As Integer = TestData.Insert("INSERT INTO ports (portname) VALUES (@p0)", Unique("TEMA "))
+        Dim dup As Integer = TestData.Insert("INSERT INTO ports (portname) VALUES (@p0)", Unique("TEMA PORT "))
+        Dim master As Integer = TestData.Insert("INSERT INTO oceanmasters (ETA, BillOfLading, PortOfDischargeId) VALUES (CURDATE(), @p0, @p1)", Unique("MSKU"), dup)
+        Using f As New FreightUI.UIMergePorts
+            f.Show()
+            Ctl(Of ListView)(f, "lvKeep").Items.Cast(Of ListViewItem).Single(Function(i) i.SubItems(1).Text = CStr(keep)).Checked = True
+            Ctl(Of ListView)(f, "lvMerge").Items.Cast(Of ListViewItem).Single(Function(i) i.SubItems(1).Text = CStr(dup)).Checked = True
+            Dim seen As List(Of String) = Answering(Sub() Click(f, "Button1"), yes:=True)
+            Assert.Equal("Merge projects: ports will be merged, cannot be reversed.", seen.First())
+            Assert.EndsWith(": Merged", seen.Last())
+        End Using
+        Assert.Equal({0, keep}, {CInt(Scalar("SELECT COUNT(*) FROM ports WHERE portid = @p0", dup)), CInt(Scalar("SELECT PortOfDischargeId FROM oceanmasters WHERE oceanmasterid = @p0", master))})
+    End Sub
 End Class
