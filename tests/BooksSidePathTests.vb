@@ -164,4 +164,20 @@ Public Class BooksSidePathTests
         End Using
         Assert.Equal({0, keep}, {CInt(Scalar("SELECT COUNT(*) FROM ports WHERE portid = @p0", dup)), CInt(Scalar("SELECT PortOfDischargeId FROM oceanmasters WHERE oceanmasterid = @p0", master))})
     End Sub
+
+    <Fact>
+    Public Sub BLDisbursements_FindsTheShipmentByItsHouseBLAndTellsAConsolidationIsNotPaidByTheCustomer()
+        TestDatabase.Use()
+        Dim hbl As String = Unique("HBL")
+        Dim master As Integer = TestData.Insert("INSERT INTO oceanmasters (ETA, BillOfLading, JobType) VALUES (CURDATE(), @p0, 'CONSOLIDATION')", Unique("MSCU"))
+        Dim freight As Integer = TestData.Insert("INSERT INTO oceanmasters (ETA, BillOfLading, JobType) VALUES (CURDATE(), @p0, 'FREIGHT')", Unique("FRT"))
+        TestData.Insert("INSERT INTO norrarix (oceanmasterid, HouseBillOfLading) VALUES (@p0, @p1), (@p2, @p1)", master, hbl, freight)
+        Using f As New FreightUI.frmMasterExpenses
+            Assert.Empty(Answering(Sub() f.Show()))
+            Ctl(Of Control)(f, "txtHseBillofLading").Text = hbl
+            Assert.Empty(Answering(Sub() Click(f, "btnSearchBL")))
+            Assert.Equal({CStr(master)}, Ctl(Of ListView)(f, "lvMaster").Items.Cast(Of ListViewItem).Select(Function(i) i.SubItems(19).Text))
+            Assert.False(Ctl(Of CheckBox)(f, "chkbxCustomerPayment").Checked)
+        End Using
+    End Sub
 End Class
