@@ -180,4 +180,39 @@ Public Class BooksSidePathTests
             Assert.False(Ctl(Of CheckBox)(f, "chkbxCustomerPayment").Checked)
         End Using
     End Sub
+
+    <Fact>
+    Public Sub ChequePayments_APaymentForAHouseBLShowsItsCustomerWhenPickedAgain()
+        Dim c As New Chart
+        Dim charge As String = Unique("Handling ")
+        TestData.Insert("INSERT INTO charges (chargename, freightcurrencyid, accountID, accountItemID) SELECT @p0, @p1, accountid, accountItemId FROM accountitems WHERE accountItemId = @p2", charge, c.Cur, c.Item("Office Expenses"))
+        TestData.Insert("INSERT INTO banks (bankname, AccountID, AccountItemID, CurrencyID) SELECT @p0, accountid, accountItemId, @p2 FROM accountitems WHERE accountItemId = @p1", Unique("GCB "), c.Item("Checking Account"), c.Cur)
+        Dim client As String = Unique("ACME ")
+        Dim clientId As Integer = TestData.Insert("INSERT INTO clients (clientname, clientnumber) VALUES (@p0, 'C-77')", client)
+        Dim master As Integer = TestData.Insert("INSERT INTO oceanmasters (ETA, BillOfLading) VALUES (CURDATE(), @p0)", Unique("MSCU"))
+        Dim hbl As String = Unique("HBL"), staff As String = Unique("ASANTE")
+        TestData.Insert("INSERT INTO employees (employeename, employeelastname) VALUES ('KOFI', @p0)", staff)
+        TestData.Insert("INSERT INTO norrarix (oceanmasterid, HouseBillOfLading, clientid) VALUES (@p0, @p1, @p2)", master, hbl, clientId)
+        Using f As New FreightUI.UIExpenseChequePayments
+            Assert.Empty(Answering(Sub() f.Show()))
+            Click(f, "btnAdd")
+            PickItem(f, "cboExpDescription", charge)
+            PickItem(f, "cboRecipient", staff)
+            Ctl(Of Control)(f, "txtAmount").Text = "90"
+            PickItem(f, "cboCashTransfer", "Assets : Current Assets : Checking Account")
+            Ctl(Of Control)(f, "txtChequeNo").Text = Unique("4")
+            Ctl(Of Control)(f, "txtHouseBL").Text = hbl
+            Ctl(Of RadioButton)(f, "rbAgent").Checked = True
+            PickItem(f, "cboVendor", c.Vendor)
+            Assert.Equal({"Confirm Amount: Is the Amount, Cheque No and Bank correct?"}, Answering(Sub() Click(f, "btnAdd"), yes:=True))
+            Ctl(Of Control)(f, "txtClientName").Text = ""
+            Dim lv As Object = Ctl(Of Control)(f, "lvAccountsCur")
+            lv.SelectedObject = Objects(Of companyexpenses)(f, "lvAccountsCur").Single(Function(x) x.myoceanmaster.oceanmasterid = master)
+            Assert.Empty(Answering(Sub()
+                                       lv.GetType().GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(lv, {EventArgs.Empty})
+                                       Settling()
+                                   End Sub))
+            Assert.Matches("^" & client & " \[ ?C-77 \]$", Ctl(Of Control)(f, "txtClientName").Text)
+        End Using
+    End Sub
 End Class
