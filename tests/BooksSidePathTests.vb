@@ -215,4 +215,18 @@ Public Class BooksSidePathTests
             Assert.Matches("^" & client & " \[ ?C-77 \]$", Ctl(Of Control)(f, "txtClientName").Text)
         End Using
     End Sub
+
+    <Fact>
+    Public Sub PayrollLiabilities_ShowWhatTheProcessedSalariesStillOweByAccount()
+        Dim c As New Chart
+        Scalar("CALL postTransaction(@p0, 700, NOW(), 'SALARY', 0, @p1, 0, 0, @p2, 0, @p3, 1, '')", Unique("SAL-"), c.Item("Office Expenses"), c.Item("Withholding Tax Payable"), c.Cur)
+        c.Post(200D, "Withholding Tax Payable", "Cash")
+        Dim acc As String = CStr(Scalar("SELECT accountName FROM accounts WHERE accountid = (SELECT accountid FROM accountitems WHERE accountItemId = @p0)", c.Item("Withholding Tax Payable")))
+        Using f As New FreightUI.UIPayrollLiabilities
+            Assert.Empty(Answering(Sub() f.Show()))
+            Dim ds As DataSet = CType(f.GetType().GetProperty("DAccounting", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(f), DataSet)
+            Dim owed = ds.Tables("dtTransLiabilities").Rows.Cast(Of DataRow).Where(Function(r) CStr(r("AccountName")) = acc)
+            Assert.Contains(500D, owed.Select(Function(r) CDec(r("Amount"))))
+        End Using
+    End Sub
 End Class
