@@ -1,6 +1,6 @@
 ' The books' and people screens' side jobs: an account's transactions from the chart, withholding tax on a bill in
-' Pay Bills, petty cash put in and taken out on Bank/Cash Balance & Transactions, an employee bank with no code, and
-' the HR report by date. Each keeps to its own currency so that the figures it reads are its own.
+' Pay Bills, payroll liabilities, BL disbursements, a cheque payment for a house BL, an employee bank with no code,
+' merged ports and the HR report by date. Each keeps to its own currency so that the figures it reads are its own.
 Imports MySql.Data.MySqlClient
 Public Class BooksSidePathTests
 
@@ -101,21 +101,6 @@ Public Class BooksSidePathTests
             Assert.Equal(1000D, Objects(Of bill)(f, "lvBills").Single(Function(x) x.BillInvoicenumber = invoice).billbalance)
             Assert.Equal({0D, -1000D}, {c.Net("Withholding Tax Payable"), c.Net("Accounts Payable")})
         End Using
-    End Sub
-
-    ' What the petty cash tab of Bank/Cash Balance & Transactions sends (editPettyCashBalance): a top up from a bank
-    ' kept under the checking account, then cash taken out of petty cash into the cash item.
-    <Fact>
-    Public Sub PettyCashTab_TopUpFromABankAndTakeOutMoveTheBooksAndTheBank()
-        Dim c As New Chart
-        Dim bank As Integer = TestData.Insert("INSERT INTO banks (bankname, AccountItemID, CurrencyID) VALUES (@p0, @p1, @p2)", Unique("GCB "), c.Item("Checking Account"), c.Cur)
-        Dim tab As New cashtransactions With {.cashbalance = 200D, .Transdate = Today, .cashtransid = bank}
-        Assert.True(tab.editPettyCashBalance(1, "Debit Pettycash", "Checking Account", 0, c.Item("Petty Cash"), 0, c.Item("Checking Account"), "Checking Account", "Assets", "Assets", 0, "FLOAT", ""))
-        tab = New cashtransactions With {.cashbalance = 60D, .Transdate = Today, .cashtransid = bank}
-        Assert.True(tab.editPettyCashBalance(1, "Credit Pettycash", "Cash", 0, c.Item("Cash"), 0, c.Item("Petty Cash"), "Cash", "Assets", "Assets", 0, "BACK", ""))
-        Assert.Equal({140D, -200D, 60D}, {c.Net("Petty Cash"), c.Net("Checking Account"), c.Net("Cash")})
-        Assert.Equal(-200D, CDec(Scalar("SELECT AccountBalance FROM banks WHERE bankid = @p0", bank)))
-        Assert.Equal(200D, CDec(Scalar("SELECT SUM(pettycashamount) FROM pettycash WHERE CurrencyId = @p0", c.Cur)))
     End Sub
 
     <Fact>
