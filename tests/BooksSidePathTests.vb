@@ -214,4 +214,22 @@ Public Class BooksSidePathTests
             Assert.Contains(500D, owed.Select(Function(r) CDec(r("Amount"))))
         End Using
     End Sub
+
+    <Fact>
+    Public Sub ChequePayments_FindsTheShipmentOfAPortCallByItsNumber()
+        TestDatabase.Use()
+        Dim client As String = Unique("OCEANIC ")
+        Dim clientId As Integer = TestData.Insert("INSERT INTO clients (clientname) VALUES (@p0)", client)
+        Dim master As Integer = TestData.Insert("INSERT INTO oceanmasters (ETA, BillOfLading) VALUES (CURDATE(), @p0)", Unique("MSCU"))
+        Dim house As Integer = TestData.Insert("INSERT INTO norrarix (oceanmasterid, HouseBillOfLading, clientid) VALUES (@p0, @p1, @p2)", master, Unique("HBL"), clientId)
+        Dim vessel As Integer = TestData.Insert("INSERT INTO vessels (vesselname) VALUES (@p0)", Unique("MV ASTRA "))
+        Dim callNo As String = Unique("PC")
+        TestData.Insert("INSERT INTO portcalls (NorrarixID, VesselID, PortCallNumber) VALUES (@p0, @p1, @p2)", house, vessel, callNo)
+        Using f As New FreightUI.UIExpenseChequePayments
+            Assert.Empty(Answering(Sub() f.Show()))
+            Click(f, "btnAdd")
+            Assert.Empty(Answering(Sub() Ctl(Of Control)(f, "txtCallNumberVessel").Text = callNo))
+            Assert.StartsWith(client & " [  ] - MV ASTRA ", Ctl(Of Control)(f, "txtClientName").Text)
+        End Using
+    End Sub
 End Class
