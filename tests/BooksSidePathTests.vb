@@ -232,4 +232,27 @@ Public Class BooksSidePathTests
             Assert.StartsWith(client & " [  ] - MV ASTRA ", Ctl(Of Control)(f, "txtClientName").Text)
         End Using
     End Sub
+
+    <Fact>
+    Public Sub ChequePayments_ATransportPaymentShowsItsTruckDriverAndRouteWhenPickedAgain()
+        Dim c As New Chart
+        Scalar("CALL addaccount(6, 'Expense', '', 'Transport Expenses', 0, @p0, '', '')", c.Cur)
+        Dim charge As Integer = TestData.Insert("INSERT INTO charges (chargename, freightcurrencyid, accountID, accountItemID) SELECT @p0, @p1, accountid, accountItemId FROM accountitems WHERE accountItemId = @p2", Unique("Haulage "), c.Cur, c.Item("Transport Expenses"))
+        Dim driver As Integer = TestData.Insert("INSERT INTO employees (employeename, employeelastname) VALUES ('YAW', @p0)", Unique("DRIVER"))
+        Dim dest As Integer = TestData.Insert("INSERT INTO transportdestination (transportdestination) VALUES (@p0)", Unique("KUMASI "))
+        Dim truck As String = Unique("GT-")
+        Dim exp As Integer = TestData.Insert("INSERT INTO expensestransactions (chargeid, expenseamount, expensedate, carnumber, employeeid, destinationID, BillofLading, CurrencyId, DrAccountItemID) VALUES (@p0, 60, NOW(), @p1, @p2, @p3, 'BL-9', @p4, @p5)", charge, truck, driver, dest, c.Cur, c.Item("Transport Expenses"))
+        Scalar("UPDATE expensestransactions e JOIN accountitems ai ON ai.accountItemId = e.DrAccountItemID JOIN accounts a ON a.accountid = ai.accountid SET e.TransNo = e.expensestransid, e.DrAccountID = a.accountid, e.DrAccountName = a.accountName WHERE e.expensestransid = @p0", exp)
+        Using f As New FreightUI.UIExpenseChequePayments
+            Assert.Empty(Answering(Sub() f.Show()))
+            Dim lv As Object = Ctl(Of Control)(f, "lvAccountsCur")
+            lv.SelectedObject = Objects(Of companyexpenses)(f, "lvAccountsCur").Single(Function(x) x.companyexpensesid = exp)
+            Assert.Empty(Answering(Sub()
+                                       lv.GetType().GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(lv, {EventArgs.Empty})
+                                       Settling()
+                                   End Sub))
+            Assert.Equal({truck, "BL-9"}, {Ctl(Of Control)(f, "CboCarNumber").Text, Ctl(Of Control)(f, "txtBLNo").Text})
+            Assert.StartsWith("KUMASI ", Ctl(Of Control)(f, "cboDestination").Text)
+        End Using
+    End Sub
 End Class

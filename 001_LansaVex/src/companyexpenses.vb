@@ -777,11 +777,12 @@ Public Class companyexpenses
                     rd = .ExecuteReader
                     Dim mycol As New ArrayList
                     ' Rows are flattened into one list of nine entries per row, in this order:
-                    ' employeename, destination, clientid, BillofLading, client label, origin,
-                    ' NorrarixID, OceanmasterID, carnumber. Entry k of row r is at index r*9+k,
-                    ' so the second row's carnumber is at 1*9+8 = 17. Adding, removing or
-                    ' reordering an Add shifts every index callers rely on.
+                    ' carnumber, employeename, destination, clientid, BillofLading, client label,
+                    ' origin, NorrarixID, OceanmasterID (the order the screens read). Entry k of
+                    ' row r is at index r*9+k. Adding, removing or reordering an Add shifts every
+                    ' index callers rely on.
                     While rd.Read
+                        mycol.Add(rd.Item("carnumber"))
                         mycol.Add(rd.Item("employeename"))
                         mycol.Add(IIf(rd.Item("destination") Is DBNull.Value, "", rd.Item("destination")))
                         mycol.Add((rd.Item("clientid")))
@@ -794,7 +795,6 @@ Public Class companyexpenses
                         mycol.Add(IIf(rd.Item("origin") Is DBNull.Value, "", rd.Item("origin")))
                         mycol.Add(IIf(rd.Item("NorrarixID") Is DBNull.Value, "", rd.Item("NorrarixID")))
                         mycol.Add(IIf(rd.Item("OceanmasterID") Is DBNull.Value, "", rd.Item("OceanmasterID")))
-                        mycol.Add(rd.Item("carnumber"))
                     End While
                     rd.Close()
                     selectTransportExpenseList = mycol
