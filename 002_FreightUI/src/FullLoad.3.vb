@@ -63,7 +63,7 @@ Partial Public Class FullLoad
                 Dim z = New shippingagent(CType(cboDestForwarder.SelectedItem, shippingagent).shippingagentid, "", "", "", "", "", "", "", "")
 
                 ' On save the destination ship's agent is always id 1, whatever cboDestShipsAgent
-                ' shows. updateInfo reads the combo.
+                ' shows. updateInfo does the same.
                 Dim z1 = New shippingagent(1, "", "", "", "", "", "", "", "")
                 ' updateInfo passes the same positional flag list to User.
                 Dim zx = New User(myuserid, "", "", "", "", Nothing, "", True, True, True, True, True, True, False, False, False, False, False, False, False, False, False, False, False, False, False, False, False, False, False, False, True, True, False, True, True, False, False, False, False, False, False, False, False, False, False, False, False)
@@ -263,9 +263,8 @@ Partial Public Class FullLoad
 
                 Dim w = New shippingagent(CType(cboLoadingForwarder.SelectedItem, shippingagent).shippingagentid, "", "", "", "", "", "", "", "")
                 Dim z = New shippingagent(CType(cboDestForwarder.SelectedItem, shippingagent).shippingagentid, "", "", "", "", "", "", "", "")
-                ' Unlike saveInfo, the destination ship's agent must be selected. A missing
-                ' selection throws into the outer Catch.
-                Dim z1 = New shippingagent(CType(cboDestShipsAgent.SelectedItem, shippingagent).shippingagentid, "", "", "", "", "", "", "", "")
+                ' As on save, the destination ship's agent is id 1 (its combo sits in the hidden panel).
+                Dim z1 = New shippingagent(1, "", "", "", "", "", "", "", "")
                 Dim zx = New User(myuserid, "", "", "", "", Nothing, "", True, True, True, True, True, True, _
                                   False, False, False, False, False, False, False, False, False, False, False, False, False, False, False, False, False, False, True, True, False, True, True, False, False, False, False, False, False, False, False, False, False, False, False)
 

@@ -1,5 +1,14 @@
 Public Class UIReleaseDate
 
+    ''' <summary>
+    ''' The designer sets the caption after ControlBox = False; Mono had sized the window for no caption and keeps that
+    ''' size, so the caption covered the bottom strip. The client size is set again once the caption exists.
+    ''' </summary>
+    Protected Overrides Sub OnTextChanged(e As EventArgs)
+        MyBase.OnTextChanged(e)
+        If Not IsHandleCreated Then Me.ClientSize = Me.ClientSize
+    End Sub
+
     Private Sub dtpReleaseDate_ValueChanged(sender As Object, e As EventArgs) Handles dtpReleaseDate.ValueChanged
         Try
             g_releaseDate = dtpReleaseDate.Value.Date

@@ -1,0 +1,89 @@
+' Shipment entry and tracking (first half): a full load BL entered again after Cancel and updated once found by search,
+' a quick entry's container, and a house's new BL documents on the port tracking screen.
+Public Class ShipmentEntryTests
+
+    Private Shared Function Unique(prefix As String) As String
+        Return prefix & (DateTime.Now.Ticks \ 10000) Mod 10000000
+    End Function
+
+    Private Shared Sub Pick(f As Form, combo As String, text As String)
+        Dim c As ComboBox = Ctl(Of ComboBox)(f, combo)
+        c.SelectedIndex = c.FindString(text)
+        Assert.True(c.SelectedIndex >= 0, text & " is not offered in " & combo)
+    End Sub
+
+    Private Shared Function Scalar(sql As String, ParamArray values() As Object) As Integer
+        Return TestData.Insert(sql, values)
+    End Function
+
+    <Fact>
+    Public Sub FullLoad_AsksAgainForTheListsClearedByCancelAndUpdatesABLFoundBySearch()
+        TestDatabase.Use()
+        Dim line As String = Unique("LINE "), vessel As String = Unique("VSL "), port As String = Unique("PORT "), agent As String = Unique("AGENT ")
+        Dim cntType As String = Unique("CT "), client As String = Unique("CLIENT "), bl As String = Unique("FLU")
+        TestData.Insert("INSERT INTO vessels (vesselname, shippinglineid) VALUES (@p0, @p1)", vessel, TestData.Insert("INSERT INTO shippinglines (shippinglinename) VALUES (@p0)", line))
+        TestData.Insert("INSERT INTO ports (portname) VALUES (@p0), (@p1)", port, port & "D")
+        TestData.Insert("INSERT INTO shippingagents (shippingagentname) VALUES (@p0)", agent)
+        TestData.Insert("INSERT INTO containertypes (containertypename) VALUES (@p0)", cntType)
+        TestData.Insert("INSERT INTO clients (clientname) VALUES (@p0)", client)
+        Using f As New FreightUI.FullLoad
+            Answering(Sub() f.Show())
+            Settling()
+            Answering(Sub() Click(f, "btnAdd"))
+            Ctl(Of Control)(f, "txtBillLading").Text = bl
+            Ctl(Of Control)(f, "txtContainerNo").Text = "CN" & bl
+            Pick(f, "cboShippingLine", line)
+            Pick(f, "cboVessel", vessel)
+            Pick(f, "cboPortOfLoading", port)
+            GetType(Control).GetMethod("OnGotFocus", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(Ctl(Of Control)(f, "cboPortOfDischarge"), {EventArgs.Empty})
+            Pick(f, "cboPortOfDischarge", port & "D")
+            For Each c As String In {"cboLoadingForwarder", "cboDestForwarder"}
+                Pick(f, c, agent)
+            Next
+            Pick(f, "cboContainerType", cntType)
+            Pick(f, "cboConsignee", client)
+            Pick(f, "cboNotify", client)
+            Ctl(Of Control)(f, "txtDescription").Text = "Frozen fish"
+            Assert.Single(Answering(Sub() Click(f, "btnAdd"), yes:=True))
+            Answering(Sub() Click(f, "btnExit"))
+
+            ' After Cancel the reloaded lists stand empty: a second save asks for them, as the program says.
+            Answering(Sub() Click(f, "btnAdd"))
+            Assert.Equal("", Ctl(Of Control)(f, "cboLoadingForwarder").Text)
+            Ctl(Of Control)(f, "txtBillLading").Text = bl & "B"
+            Ctl(Of Control)(f, "txtContainerNo").Text = "CN" & bl & "B"
+            Ctl(Of Control)(f, "txtDescription").Text = "Rice"
+            Assert.Single(Answering(Sub() Click(f, "btnAdd"), yes:=True))
+            Assert.Equal(" Value(s) Required", Ctl(Of Label)(f, "lblResults").Text)
+            Answering(Sub() Click(f, "btnExit"))
+
+            Ctl(Of Control)(f, "txtSearch").Text = bl
+            Answering(Sub() Click(f, "btnSearch1"))
+            Dim lv As ListView = Ctl(Of ListView)(f, "lvResults")
+            lv.Items(0).Selected = True
+            Assert.Empty(Answering(Sub() GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(lv, {EventArgs.Empty})))
+            Answering(Sub() Click(f, "btnAdd"))
+            Ctl(Of Control)(f, "txtVoyage").Text = "V77"
+            Ctl(Of Control)(f, "txtSealNumber").Text = "SEAL1"
+            Assert.Empty(Answering(Sub() Click(f, "btnAdd")))
+        End Using
+        Assert.Equal(1, Scalar("SELECT COUNT(*) FROM oceanmasters WHERE BillOfLading = @p0 AND Voyage = 'V77' AND SealNumber = 'SEAL1'", bl))
+        Assert.Equal(1, Scalar("SELECT COUNT(*) FROM norrarix WHERE HouseBillOfLading = @p0", bl))
+    End Sub
+
+    <Fact>
+    Public Sub NewEntry_KeepsTheQuickEntrysContainerWithTheShipment()
+        TestDatabase.Use()
+        Dim client As String = Unique("QCLIENT "), bl As String = Unique("QE")
+        TestData.Insert("INSERT INTO clients (clientname) VALUES (@p0)", client)
+        Using f As New FreightUI.NewEntry
+            Answering(Sub() f.Show())
+            Ctl(Of Control)(f, "txtBillLading").Text = bl
+            Pick(f, "cboConsignee", client)
+            Ctl(Of Control)(f, "txtDescription").Text = "Spare parts"
+            Assert.Empty(Answering(Sub() Click(f, "btnSave")))
+            Assert.Equal(bl, Ctl(Of ListView)(f, "lvResults").Items(0).Text)
+        End Using
+        Assert.Equal(1, Scalar("SELECT COUNT(*) FROM shipmentcontainers c JOIN oceanmasters m ON m.oceanmasterid = c.oceanmasterid WHERE m.BillOfLading = @p0 AND c.containerNumber = @p0", bl))
+    End Sub
+End Class
