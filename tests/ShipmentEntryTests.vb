@@ -86,4 +86,52 @@ Public Class ShipmentEntryTests
         End Using
         Assert.Equal(1, Scalar("SELECT COUNT(*) FROM shipmentcontainers c JOIN oceanmasters m ON m.oceanmasterid = c.oceanmasterid WHERE m.BillOfLading = @p0 AND c.containerNumber = @p0", bl))
     End Sub
+    Private Shared Sub Raise(c As Object, handler As String, Optional t As Type = Nothing)
+        If t Is Nothing Then t = GetType(Control)
+        t.GetMethod(handler, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(c, {EventArgs.Empty})
+        Settling()
+    End Sub
+
+    ' Selects a page of the tracking screen (by way of another, so its list loads) and clicks the house's row on its list.
+    Private Shared Sub PickOn(f As Form, page As String, list As String, houseId As Integer)
+        Dim nav = Ctl(Of ComponentFactory.Krypton.Navigator.KryptonNavigator)(f, "krNavShipment")
+        nav.SelectedPage = Ctl(Of ComponentFactory.Krypton.Navigator.KryptonPage)(f, "krtabPgMDA")
+        nav.SelectedPage = Ctl(Of ComponentFactory.Krypton.Navigator.KryptonPage)(f, page)
+        Settling()
+        Dim lv As ListView = Ctl(Of ListView)(f, list)
+        lv.Items.Cast(Of BrightIdeasSoftware.OLVListItem).Single(Function(r) CType(r.RowObject, LansaVex.package).norrarix.norrarixid = houseId).Selected = True
+        Raise(lv, "OnClick")
+    End Sub
+
+    <Fact>
+    Public Sub UIShipmentMonitoring_RecordsANewBLsDocumentsItsETAAndItsTracking()
+        TestDatabase.Use()
+        Dim bl As String = Unique("TRK"), doc As String = Unique("PACKING LIST ")
+        Dim master As Integer = TestData.Insert("INSERT INTO oceanmasters (BillOfLading, ETA, JobNumber, ContainerNumber) VALUES (@p0, CURDATE(), @p0, @p0)", bl)
+        Dim houseId As Integer = TestData.Insert("INSERT INTO norrarix (oceanmasterid, clientid, HouseBillOfLading) VALUES (@p0, @p1, @p2)", master, TestData.Insert("INSERT INTO clients (clientname) VALUES (@p0)", Unique("TEMA STEEL ")), bl)
+        Dim docId As Integer = TestData.Insert("INSERT INTO housedocumenttypes (documentname) VALUES (@p0)", doc)
+        Using f As New FreightUI.UIShipmentMonitoring
+            Answering(Sub() f.Show())
+            PickOn(f, "krPageNewBLs", "lvNewBL", houseId)
+            Dim docs = Ctl(Of BrightIdeasSoftware.ObjectListView)(f, "lvHouseDocuments")
+            Dim row As LansaVex.housedocumentreceived = docs.Objects.Cast(Of LansaVex.housedocumentreceived).Single(Function(d) d.HouseDocument.Housedocumenttypeid = docId)
+            row.DateReceived = Today
+            docs.CheckObject(row)
+            Ctl(Of Control)(f, "cboNewBLStatus").Text = "SENT FOR DOCUMENTATION"
+            Assert.Empty(Answering(Sub() Click(f, "btnUpdateNewBL")))
+            Ctl(Of DateTimePicker)(f, "dtpNewETA").Value = Today.AddDays(3)
+            Assert.Equal({"FreightUI: ETA Updated for BL: " & bl}, Answering(Sub() Raise(Ctl(Of DateTimePicker)(f, "dtpNewETA"), "OnCloseUp", GetType(DateTimePicker))))
+            ' Picked again, the house shows the document received.
+            PickOn(f, "krPageNewBLs", "lvNewBL", houseId)
+            Assert.True(docs.IsChecked(docs.Objects.Cast(Of LansaVex.housedocumentreceived).Single(Function(d) d.HouseDocument.Housedocumenttypeid = docId)))
+
+            PickOn(f, "krPageTrack", "lvTrack", houseId)
+            Ctl(Of DateTimePicker)(f, "dtpTrackETA").Value = Today.AddDays(5)
+            Ctl(Of Control)(f, "txtTrackRemarks").Text = "Vessel at anchorage"
+            Assert.Equal({"Tracking: Tracking updated for BL: " & bl}, Answering(Sub() Click(f, "btnTrackUpdate")))
+        End Using
+        Assert.Equal(1, Scalar("SELECT COUNT(*) FROM trackingnewblsreceived WHERE Norrarixid = @p0 AND BLStatus = 'SENT FOR DOCUMENTATION'", houseId))
+        Assert.Equal(1, Scalar("SELECT COUNT(*) FROM oceanmasters WHERE oceanmasterid = @p0 AND ETA = CURDATE() + INTERVAL 5 DAY", master))
+        Assert.Equal(1, Scalar("SELECT COUNT(*) FROM norrarixtracking WHERE norrarixid = @p0 AND details = 'VESSEL AT ANCHORAGE'", houseId))
+    End Sub
 End Class

@@ -275,7 +275,7 @@ Partial Public Class package
                                             "", _
                                             "", _
                                             "", _
-                                            Nothing, _
+                                            New trackingNewBLsReceived(Nothing, myReader("NewBLDateReceived"), myReader("NewBLDateFinalDocumentsReceived"), myReader("NewBLRemarks"), myReader("NewBLStatus"), myReader("NewBLDateSentForIDF")), _
                                             "", _
                                             myReader("ReferenceNumber"), _
                                             "", _

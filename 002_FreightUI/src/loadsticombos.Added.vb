@@ -19,7 +19,7 @@ Partial Public Class loadsticombos
         Try
             cbo.DataSource = Nothing
             cbo.Items.Clear()
-            cbo.Text = "" ' as Windows empties the edit box with the list (Mono keeps the old text with no item behind it)
+            If cbo.Text <> "" Then cbo.Text = "" ' as Windows empties the edit box with the list (Mono keeps the old text with no item behind it)
             If items Is Nothing Then Exit Sub
             For Each o As Object In items
                 cbo.Items.Add(o)

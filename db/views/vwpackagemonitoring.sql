@@ -23,7 +23,9 @@ SELECT IFNULL(p.packageid, 0) packageid, n.norrarixid, m.oceanmasterid OceanMast
   IFNULL(b.datedutypaid, '2001-01-01') DutyPaidDate, IFNULL(co.DeliveryOrderRequested, 0) DeliveryOrderRequested, IFNULL(co.scan, 2) ComplianceScan,
   IFNULL(ts.DORelease, 0) LineDORelease, ts.DemurrageDatePaid LineDemurragePaid, IFNULL(x.TerminalReleaseDate, '2001-01-01') ExamTerminalRelease,
   x.ExamDemurrageDatePaid ExamDemurragePaid, IFNULL(r.delivered, 0) HouseDelivered, IFNULL(r.datedelivered, '2001-01-01') HouseDateDelivered,
-  r.DemurageDatePaid DelDemurragePaid
+  r.DemurageDatePaid DelDemurragePaid, IFNULL(nb.DateReceived, DATE(m.masterStamp)) NewBLDateReceived,
+  IFNULL(nb.DateFinalDocumentsReceived, '2001-01-01') NewBLDateFinalDocumentsReceived, IFNULL(nb.DateBLSentForIDF, '2001-01-01') NewBLDateSentForIDF,
+  IFNULL(nb.BLStatus, '') NewBLStatus, IFNULL(nb.BLRemarks, '') NewBLRemarks
 FROM norrarix n
 JOIN oceanmasters m ON m.oceanmasterid = n.oceanmasterid
 LEFT JOIN packages p ON p.norrarixid = n.norrarixid
@@ -45,4 +47,5 @@ LEFT JOIN trackingboe b ON b.norrarixid = n.norrarixid
 LEFT JOIN trackingcompliance co ON co.norrarixid = n.norrarixid
 LEFT JOIN trackingshippingline ts ON ts.norrarixid = n.norrarixid
 LEFT JOIN trackingrelexam x ON x.norrarixid = n.norrarixid
-LEFT JOIN trackingrelease r ON r.norrarixid = n.norrarixid;
+LEFT JOIN trackingrelease r ON r.norrarixid = n.norrarixid
+LEFT JOIN trackingnewblsreceived nb ON nb.Norrarixid = n.norrarixid;

@@ -1,0 +1,10 @@
+CREATE TABLE trackingnewblsreceived (
+  Norrarixid INT NOT NULL PRIMARY KEY,
+  DateReceived DATE NULL,
+  DateFinalDocumentsReceived DATE NULL,
+  DateBLSentForIDF DATE NULL,
+  BLStatus VARCHAR(100) NOT NULL DEFAULT '',
+  BLRemarks VARCHAR(255) NOT NULL DEFAULT '',
+  userid INT NOT NULL DEFAULT 0,
+  DateUpdated DATETIME NOT NULL DEFAULT CURRENT_TIMESTAMP
+);
