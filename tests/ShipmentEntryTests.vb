@@ -134,4 +134,26 @@ Public Class ShipmentEntryTests
         Assert.Equal(1, Scalar("SELECT COUNT(*) FROM oceanmasters WHERE oceanmasterid = @p0 AND ETA = CURDATE() + INTERVAL 5 DAY", master))
         Assert.Equal(1, Scalar("SELECT COUNT(*) FROM norrarixtracking WHERE norrarixid = @p0 AND details = 'VESSEL AT ANCHORAGE'", houseId))
     End Sub
+    <Fact>
+    Public Sub UIContainers_AddsAContainerToAShipmentAndSetsItsUnits()
+        TestDatabase.Use()
+        Dim bl As String = Unique("CTN"), cntType As String = Unique("20GP ")
+        TestData.Insert("INSERT INTO containertypes (containertypename) VALUES (@p0)", cntType)
+        Dim master As Integer = TestData.Insert("INSERT INTO oceanmasters (BillOfLading, ETA, JobNumber, ContainerNumber) VALUES (@p0, CURDATE(), @p0, @p0)", bl)
+        TestData.Insert("INSERT INTO shipmentcontainers (oceanmasterid, containerNumber) VALUES (@p0, @p1)", master, "MSCU" & bl)
+        Using f As New FreightUI.UIContainers(master, bl)
+            Answering(Sub() f.Show())
+            Settling()
+            Click(f, "btnAdd")
+            Ctl(Of Control)(f, "txtContainerNo").Text = "TGHU" & bl
+            Ctl(Of Control)(f, "txtSealNumber").Text = "SL" & bl
+            Ctl(Of Control)(f, "txtGrossWeight").Text = "2400"
+            Pick(f, "cboContainerType", cntType)
+            Assert.Empty(Answering(Sub() Click(f, "btnAdd")))
+            Assert.Equal({"MSCU" & bl, "TGHU" & bl}, Ctl(Of ListView)(f, "lvContainers").Items.Cast(Of ListViewItem).Select(Function(r) r.Text))
+            Answering(Sub() GetType(LinkLabel).GetMethod("OnLinkClicked", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(Ctl(Of LinkLabel)(f, "lnkSyncNumbers"), {New LinkLabelLinkClickedEventArgs(Nothing)}))
+            Settling()
+            Assert.Equal("2", Ctl(Of Label)(f, "lblNoOfUnits").Text)
+        End Using
+    End Sub
 End Class

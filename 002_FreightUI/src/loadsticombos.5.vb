@@ -383,6 +383,7 @@ Partial Public Class loadsticombos
             Dim data As New client(, , , , , , , , , , , , , New User(myuserid))
             cbo.DataSource = Nothing
             cbo.Items.Clear()
+            If cbo.Text <> "" Then cbo.Text = "" ' as Windows empties the edit box with the list (Mono keeps the old text with no item behind it)
             Dim vegetables As ArrayList = data.selectclient()
             For Each veggie As client In vegetables
                 cbo.Items.Add(veggie)
