@@ -156,4 +156,21 @@ Public Class ShipmentEntryTests
             Assert.Equal("2", Ctl(Of Label)(f, "lblNoOfUnits").Text)
         End Using
     End Sub
+    <Fact>
+    Public Sub UIResourceCenter_FindsABLByItsNumberAndShowsItsConsignees()
+        TestDatabase.Use()
+        Dim bl As String = Unique("INF"), client As String = Unique("GOIL ")
+        Dim master As Integer = TestData.Insert("INSERT INTO oceanmasters (BillOfLading, ETA, JobNumber, ContainerNumber) VALUES (@p0, CURDATE(), @p0, @p1)", bl, "CN" & bl)
+        TestData.Insert("INSERT INTO norrarix (oceanmasterid, clientid, HouseBillOfLading) VALUES (@p0, @p1, @p2)", master, TestData.Insert("INSERT INTO clients (clientname) VALUES (@p0)", client), bl)
+        Using f As New FreightUI.UIResourceCenter
+            Answering(Sub() f.Show())
+            Settling()
+            Ctl(Of Control)(f, "txtSearchContainerNo").Text = bl
+            Dim lv As ListView = Ctl(Of ListView)(f, "lvBLList")
+            Assert.Equal(bl, Assert.Single(lv.Items.Cast(Of BrightIdeasSoftware.OLVListItem)).RowObject.billoflading)
+            lv.Items(0).Selected = True
+            Assert.Empty(Answering(Sub() Raise(lv, "OnClick")))
+            Assert.Contains(Ctl(Of ListView)(f, "lvHouse").Items.Cast(Of ListViewItem), Function(r) r.SubItems(1).Text = client)
+        End Using
+    End Sub
 End Class

@@ -1,7 +1,8 @@
 DELIMITER //
 CREATE PROCEDURE selectmasterbycontainerResource(IN pcontainernumber VARCHAR(100), IN pUserID INT)
 BEGIN
-  -- The masters carrying the container (as entered or among their containers) (Info), with the names of their ports, line, agents, terminals, vessel, container type and user.
+  -- The masters whose BL, document (declaration) number or job number holds the text, or carrying the container (as entered or among
+  -- their containers) (Info: BL / Container / Doc. No / JOB NO.), with the names of their ports, line, agents, terminals, vessel, container type and user.
   SELECT m.oceanmasterid OceanMasterId, m.ETA, m.Voyage, m.NoOfUnits, m.BillOfLading, m.BookingNumber, IFNULL(m.SailingDate, m.ETA) SailingDate,
     m.PortOfLoadingId loadingportid, IFNULL(lp.portname, '') loadingport, IFNULL(lp.portcode, '') loadingportcode,
     m.PortOfDischargeId, IFNULL(dp.portname, '') dischargeport, IFNULL(dp.portcode, '') dischargeportcode,
@@ -34,7 +35,8 @@ BEGIN
     LEFT JOIN users u ON u.userid = m.UserId
     LEFT JOIN containertypes ct ON ct.containertypeid = m.ContainerTypeID
     LEFT JOIN payrolldepts pd ON pd.deptid = m.DeptID
-  WHERE (m.ContainerNumber LIKE CONCAT('%', pcontainernumber, '%') OR EXISTS (SELECT 1 FROM shipmentcontainers sc WHERE sc.oceanmasterid = m.oceanmasterid AND sc.containerNumber LIKE CONCAT('%', pcontainernumber, '%')))
+  WHERE (m.ContainerNumber LIKE CONCAT('%', pcontainernumber, '%') OR m.BillOfLading LIKE CONCAT('%', pcontainernumber, '%')
+    OR m.DeclarationNumber LIKE CONCAT('%', pcontainernumber, '%') OR m.JobNumber LIKE CONCAT('%', pcontainernumber, '%') OR EXISTS (SELECT 1 FROM shipmentcontainers sc WHERE sc.oceanmasterid = m.oceanmasterid AND sc.containerNumber LIKE CONCAT('%', pcontainernumber, '%')))
   ORDER BY m.oceanmasterid;
 END //
 DELIMITER ;
