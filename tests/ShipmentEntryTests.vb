@@ -171,6 +171,26 @@ Public Class ShipmentEntryTests
             lv.Items(0).Selected = True
             Assert.Empty(Answering(Sub() Raise(lv, "OnClick")))
             Assert.Contains(Ctl(Of ListView)(f, "lvHouse").Items.Cast(Of ListViewItem), Function(r) r.SubItems(1).Text = client)
+            Click(f, "btnUpdateNote")
+            Ctl(Of Control)(f, "lblNotes").Text = "Call client on arrival"
+            Assert.Empty(Answering(Sub() Click(f, "btnUpdateNote")))
+        End Using
+        Assert.Equal(1, Scalar("SELECT COUNT(*) FROM norrarix WHERE HouseBillOfLading = @p0 AND notes = 'Call client on arrival'", bl))
+    End Sub
+
+    <Fact>
+    Public Sub UIAddMDAPermitName_AddsAPermitNameOfAnAgencyAndListsIt()
+        TestDatabase.Use()
+        Dim agency As String = Unique("FDA "), permitName As String = Unique("IMPORT PERMIT ")
+        TestData.Insert("INSERT INTO shippingagents (shippingagentname) VALUES (@p0)", agency)
+        Using f As New FreightUI.UIAddMDAPermitName
+            Answering(Sub() f.Show())
+            Click(f, "btnAdd")
+            Pick(f, "cboMDAs", agency)
+            Ctl(Of Control)(f, "txtPermitName").Text = permitName
+            Ctl(Of Control)(f, "txtDetails").Text = "Food and drugs"
+            Assert.Empty(Answering(Sub() Click(f, "btnAdd")))
+            Assert.Contains(Ctl(Of BrightIdeasSoftware.ObjectListView)(f, "lvResults").Objects.Cast(Of LansaVex.permit), Function(x) x.PermitName = permitName)
         End Using
     End Sub
 End Class
