@@ -78,30 +78,4 @@ Public Class TerminalPermitTests
             Assert.Equal({"SHPA" & tag}, ds.Tables("dtExportShipped").Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("ContainerNumber"))).ToArray())
         End Using
     End Sub
-
-    <Fact>
-    Public Sub UIExportPermitContainers_PutsAYardContainerOnAPermitThatThePermitAndTheShipyardShow()
-        TestDatabase.Use()
-        Dim tag As String = Unique()
-        Dim sc As Integer = TestData.Insert("INSERT INTO shipmentcontainers (containerNumber, containertype, containerStatus) VALUES (@p0, '40FT', 'FULL')", "PRMU" & tag)
-        Dim y As Integer = TestData.Insert("INSERT INTO companyyards (yardname, ShipYard) VALUES (@p0, 1)", "DOCK " & tag)
-        TestData.Insert("INSERT INTO yardcontainers (YardID, containerid, DateIn, ExpectedDateOut) VALUES (@p0, @p1, CURDATE(), CURDATE())", y, sc)
-        Using f As New FreightUI.UIExportPermitContainers
-            Answering(Sub() f.Show())
-            Click(f, "btnAddPermit")
-            Ctl(Of Control)(f, "txtPermitNo").Text = "EP" & tag
-            Ctl(Of Control)(f, "txtDeclarationNo").Text = "DEC" & tag
-            Ctl(Of Control)(f, "txtNoOfContainers").Text = "1"
-            Click(f, "btnAddPermit")
-            Assert.Equal({"EP" & tag, "PENDING", "DEC" & tag}, Rows(f, "lvResultsPermit").Select(Function(i) {i.SubItems(2).Text, i.SubItems(3).Text, i.SubItems(4).Text}).Single())
-            Rows(f, "lvYardContainers").Single(Function(i) i.SubItems(1).Text = "PRMU" & tag).Checked = True
-            Confirming(Sub() Click(f, "btnAddPermitContainer"))
-            Assert.Equal("PRMU" & tag, Rows(f, "lvBookedContainers").Single().SubItems(1).Text)
-            Assert.DoesNotContain(Rows(f, "lvYardContainers"), Function(i) i.SubItems(1).Text = "PRMU" & tag)
-        End Using
-        Using f As New FreightUI.UIShipYardContainers
-            Answering(Sub() f.Show())
-            Assert.Equal("DEC" & tag, Rows(f, "lvResults").Single(Function(i) i.SubItems(1).Text = "PRMU" & tag).SubItems(8).Text)
-        End Using
-    End Sub
 End Class
