@@ -123,7 +123,7 @@ Public Class StartPageTests
         Dim number As String = BillShipper(ShipperBL(shipper, charge), charge)
         Dim cashAcc As Integer = TestData.Insert("INSERT INTO accounts (accountType, accountName) VALUES ('Assets', 'Cash Accounts')")
         Dim cash As Integer = TestData.Insert("INSERT INTO accountitems (accountid, accountItemName) VALUES (@p0, 'Cash')", cashAcc)
-        Dim before As Decimal = CDec(Scalar("SELECT accountItemBalance FROM accountitems WHERE accountItemName = 'Cash' ORDER BY accountItemId LIMIT 1"))
+        Dim before As Decimal = CDec(Scalar("SELECT SUM(accountItemBalance) FROM accountitems WHERE accountItemName = 'Cash'"))
         Using f As New FreightUI.AcceptShiperPayment
             Assert.Empty(Answering(Sub() f.Show()))
             Pick(f, "cboShipper", shipper)
@@ -133,7 +133,7 @@ Public Class StartPageTests
             Assert.Equal({"Check Amount: Please check amount entered, continue?"}, Answering(Sub() Click(f, "btnAdd"), yes:=True))
             Assert.Equal({"180.00"}, Texts(f, "lvInvoices", 3))
         End Using
-        Assert.Equal(before + 120D, CDec(Scalar("SELECT accountItemBalance FROM accountitems WHERE accountItemName = 'Cash' ORDER BY accountItemId LIMIT 1")))
+        Assert.Equal(before + 120D, CDec(Scalar("SELECT SUM(accountItemBalance) FROM accountitems WHERE accountItemName = 'Cash'")))
         Using f As New FreightUI.UIShipperPaymentList
             Assert.Empty(Answering(Sub() f.Show()))
             Dim row As ListViewItem = Ctl(Of ListView)(f, "lvPaymentList").Items.Cast(Of ListViewItem).Single(Function(i) i.SubItems(0).Text = number)
