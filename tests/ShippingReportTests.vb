@@ -2,8 +2,11 @@ Imports System.Reflection
 ' SHIPPING REPORTS tab: reports by client, by department, by dates and a letter show the BLs entered.
 Public Class ShippingReportTests
 
+    Private Shared last As Long
+
     Private Shared Function Unique(prefix As String) As String
-        Return prefix & (DateTime.Now.Ticks \ 10000) Mod 10000000
+        last = Math.Max(last + 1, (DateTime.Now.Ticks \ 10000) Mod 10000000)
+        Return prefix & last
     End Function
 
     ' A client's BL: a master with its containers, tagged to a department, and the client's house on it,
