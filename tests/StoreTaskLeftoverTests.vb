@@ -52,6 +52,41 @@ Public Class StoreTaskLeftoverTests
         End Using
     End Sub
 
+    ' Rule: a line whose date needed by was never picked keeps the screen's placeholder (01-01-2001).
+    <Fact>
+    Public Sub UIEnterPurchaseOrder_ALineWithoutADateNeededByKeepsThePlaceholderDate()
+        TestDatabase.Use()
+        Dim t As String = Unique()
+        TestData.Insert("INSERT INTO productitems (chargename, CostPrice) VALUES (@p0, 12.5)", "STAPLES " & t)
+        TestData.Insert("INSERT INTO suppliers (Suppliername) VALUES (@p0)", "OFFICE MART " & t)
+        Dim number As String
+        Using f As New FreightUI.UIEnterPurchaseOrder
+            Assert.Empty(Answering(Sub() f.Show()))
+            Click(f, "btnAdd")
+            number = Ctl(Of Control)(f, "txtInvoiceNumber").Text
+            Dim supplier As ComboBox = Ctl(Of ComboBox)(f, "cboSupplier")
+            supplier.SelectedIndex = supplier.FindString("OFFICE MART " & t)
+            Dim grid As DataGridView = Ctl(Of DataGridView)(f, "dgvOrderDetails")
+            Dim row As Integer = grid.NewRowIndex
+            For Each cell In {("cboDescription", "STAPLES " & t), ("txtQty", "3"), ("txtCostPrice", "12.5")}
+                grid.CurrentCell = grid(cell.Item1, row)
+                grid.BeginEdit(True)
+                Dim cbo As ComboBox = TryCast(grid.EditingControl, ComboBox)
+                If cbo Is Nothing Then grid.EditingControl.Text = cell.Item2 Else cbo.SelectedIndex = cbo.FindStringExact(cell.Item2)
+                grid.EndEdit()
+            Next
+            grid.CurrentCell = grid(0, grid.NewRowIndex)
+            Application.DoEvents()
+            Assert.Empty(Answering(Sub() Click(f, "btnFinalOK")))
+        End Using
+        Using c As New MySql.Data.MySqlClient.MySqlConnection("Server=127.0.0.1;Port=3306;Database=" & TestDatabase.Name & ";User Id=freight;Password=freight")
+            c.Open()
+            Dim cmd As New MySql.Data.MySqlClient.MySqlCommand("SELECT d.NeededByDate FROM purchaseorderdetails d JOIN purchaseorders o ON o.Orderid = d.Orderid WHERE o.Orderinvoicenumber = @n", c)
+            cmd.Parameters.AddWithValue("@n", number)
+            Assert.Equal(#1/1/2001#, CDate(cmd.ExecuteScalar()))
+        End Using
+    End Sub
+
     <Fact>
     Public Sub UIProjectTask_AStaffMemberPickedFromAllEmployeesJoinsTheJobsTeam()
         TestDatabase.Use()

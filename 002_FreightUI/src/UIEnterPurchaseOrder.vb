@@ -392,7 +392,7 @@ Public Class UIEnterPurchaseOrder
                                     .Status = CStr(dgvOrderDetails.Item("txtStatus", i).Value)
                                 End If
 
-                                If dgvOrderDetails.Item("dtpDateNeededBy", i).Value Is System.DBNull.Value Then
+                                If dgvOrderDetails.Item("dtpDateNeededBy", i).Value Is System.DBNull.Value OrElse dgvOrderDetails.Item("dtpDateNeededBy", i).Value Is Nothing Then
                                     ' Day and month are both 01, so this value is the same under
                                     ' either day-month order. It stands in for a date that was
                                     ' never picked.
