@@ -1,6 +1,7 @@
 Imports System.Reflection
-' Store and task jobs left after the main ones: Inventory's metrics, and a task given to a staff
-' member picked from all employees.
+' Store, task and start page jobs left after the main ones: Inventory's metrics, a purchase order
+' line's date, a task given to a staff member picked from all employees, an expected BL discharged
+' and transferred from the start page.
 Public Class StoreTaskLeftoverTests
     Implements IDisposable
 
@@ -105,5 +106,28 @@ Public Class StoreTaskLeftoverTests
             Assert.Empty(Answering(Sub() Raise(c, "OnSelectionChangeCommitted", EventArgs.Empty)))
         End Using
         Assert.Equal({"AMA" & t}, New employee().selectNorrarixemployees(house).Cast(Of employee).Select(Function(e) e.Name))
+    End Sub
+
+    ' Rule: an event of a master BL becomes its status; a discharged BL stays on the expected list,
+    ' a transferred one leaves it.
+    <Fact>
+    Public Sub StartPage_DischargesThenTransfersAnExpectedBL()
+        TestDatabase.Use()
+        Dim bl As String = "SPBL" & Unique()
+        TestData.Insert("INSERT INTO oceanmasters (BillOfLading, ETA, Status) VALUES (@p0, CURDATE() - INTERVAL 1 DAY, 'Expected')", bl)
+        Using f As New FreightUI.StartPage
+            Settling()
+            f.Show()
+            Settling()
+            Dim list As ListView = Ctl(Of ListView)(f, "lvConsolidations")
+            Dim row As Func(Of ListViewItem) = Function() list.Items.Cast(Of ListViewItem).FirstOrDefault(Function(i) i.Text = bl)
+            For Each st In {("btnDischarge", "DISCHARGED / LOADED"), ("btnTransferred", Nothing)}
+                row().Selected = True
+                Raise(list, "OnClick", EventArgs.Empty)
+                Assert.Empty(Answering(Sub() Click(f, st.Item1)))
+                Settling()
+                Assert.Equal(st.Item2, row()?.SubItems(6).Text)
+            Next
+        End Using
     End Sub
 End Class
