@@ -115,10 +115,17 @@ Public Class StoreTaskLeftoverTests
         TestDatabase.Use()
         Dim bl As String = "SPBL" & Unique()
         TestData.Insert("INSERT INTO oceanmasters (BillOfLading, ETA, Status) VALUES (@p0, CURDATE() - INTERVAL 1 DAY, 'Expected')", bl)
-        Using f As New FreightUI.StartPage
-            Settling()
-            f.Show()
-            Settling()
+        Dim main As FreightUI.MainForm1 = Nothing
+        Try
+            Using login As New FreightUI.LoginForm
+                login.Show()
+                Ctl(Of TextBox)(login, "txtUsername").Text = "admin"
+                Ctl(Of TextBox)(login, "txtPassword").Text = "admin"
+                Answering(Sub() Click(login, "btnLogin"))
+                main = Application.OpenForms.OfType(Of FreightUI.MainForm1)().Single(Function(m) m.Visible)
+                Settling()
+            End Using
+            Dim f As Form = main.MdiChildren.OfType(Of FreightUI.StartPage)().First()
             Dim list As ListView = Ctl(Of ListView)(f, "lvConsolidations")
             Dim row As Func(Of ListViewItem) = Function() list.Items.Cast(Of ListViewItem).FirstOrDefault(Function(i) i.Text = bl)
             For Each st In {("btnDischarge", "DISCHARGED / LOADED"), ("btnTransferred", Nothing)}
@@ -128,6 +135,13 @@ Public Class StoreTaskLeftoverTests
                 Settling()
                 Assert.Equal(st.Item2, row()?.SubItems(6).Text)
             Next
-        End Using
+        Finally
+            Answering(Sub()
+                          For Each m As Form In Application.OpenForms.Cast(Of Form).Where(Function(x) TypeOf x Is FreightUI.MainForm1).ToList()
+                              m.Dispose()
+                          Next
+                      End Sub)
+            Settling()
+        End Try
     End Sub
 End Class
