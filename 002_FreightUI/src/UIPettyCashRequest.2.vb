@@ -154,7 +154,7 @@ Partial Public Class UIPettyCashRequest
             Return
         End Try
     End Sub
-    Private Sub lvAccountsCur_FormatRow(sender As Object, e As BrightIdeasSoftware.FormatRowEventArgs)
+    Private Sub lvAccountsCur_FormatRow(sender As Object, e As BrightIdeasSoftware.FormatRowEventArgs) Handles lvAccountsCur.FormatRow
         Try
             Dim mypettycash As New pettycashtransaction
             mypettycash = e.Model

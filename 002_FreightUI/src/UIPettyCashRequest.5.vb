@@ -254,7 +254,7 @@ Partial Public Class UIPettyCashRequest
     ''' pass, then apply the second row's status. "Pending" is matched case-insensitively; the other
     ''' statuses must be uppercase.
     ''' </summary>
-    Private Sub lvAccountsCur_ItemChecked(sender As Object, e As ItemCheckedEventArgs)
+    Private Sub lvAccountsCur_ItemChecked(sender As Object, e As ItemCheckedEventArgs) Handles lvAccountsCur.ItemChecked
         Dim ltotaltopay As Decimal = 0
         ' With nothing checked, the loop is skipped and the total shows 0.
         If lvAccountsCur.CheckedObjects.Count = 0 Then
@@ -313,7 +313,7 @@ Partial Public Class UIPettyCashRequest
         lblTotalToPay.Text = ltotaltopay
     End Sub
 
-    Private Sub lvAccountsCur_DoubleClick(sender As Object, e As EventArgs)
+    Private Sub lvAccountsCur_DoubleClick(sender As Object, e As EventArgs) Handles lvAccountsCur.DoubleClick
         pnlMain.Enabled = True
         btnAdd.Text = "&Update"
         cboExpDescription.Focus()
@@ -325,7 +325,7 @@ Partial Public Class UIPettyCashRequest
     ''' The arrow keys reuse the click handler to load the newly selected row. Delete goes through
     ''' btnDelete so the same checks apply.
     ''' </summary>
-    Private Sub lvAccountsCur_KeyUp(sender As Object, e As KeyEventArgs)
+    Private Sub lvAccountsCur_KeyUp(sender As Object, e As KeyEventArgs) Handles lvAccountsCur.KeyUp
         If e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down Then
             lvAccountsCur_Click(sender, e)
         End If
@@ -334,7 +334,7 @@ Partial Public Class UIPettyCashRequest
         End If
     End Sub
 
-    Private Sub btnRefreshList_Click(sender As Object, e As EventArgs)
+    Private Sub btnRefreshList_Click(sender As Object, e As EventArgs) Handles btnRefreshList.Click
         fill_Listview()
     End Sub
 
@@ -378,7 +378,7 @@ Partial Public Class UIPettyCashRequest
     ''' excludes account names containing "petty cash" so they reach the petty cash branch. An item
     ''' "Petty Cash" under an account named "Cash" still takes the cash branch.
     ''' </summary>
-    Private Sub cboCashTransfer_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub cboCashTransfer_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cboCashTransfer.SelectedIndexChanged
         Try
             ' The IDs are zeroed first, so a failed cast leaves 0 rather than the previous
             ' account's IDs. The name fields keep their earlier values in that case.
@@ -435,7 +435,7 @@ Partial Public Class UIPettyCashRequest
     ''' <summary>
     ''' The bank ID updates only on a user's commit, not when the list is reloaded in code.
     ''' </summary>
-    Private Sub cboCashBank_SelectionChangeCommitted(sender As Object, e As EventArgs)
+    Private Sub cboCashBank_SelectionChangeCommitted(sender As Object, e As EventArgs) Handles cboCashBank.SelectionChangeCommitted
         Try
             checkBankID = DirectCast(cboCashBank.SelectedItem, bank).bankid
         Catch ex As Exception

@@ -20,6 +20,8 @@ BEGIN
     IFNULL(pYardID, 0), IFNULL(pBillofLading, ''), IFNULL(pcarnumber, ''), IFNULL(pemployeeid, 0), IFNULL(pDriver, ''), IFNULL(pContainerNumber, ''),
     IFNULL(pdestinationID, 0), IFNULL(pOriginID, 0), IFNULL(pVourcherNo, ''), IFNULL(pInterchange, ''), IFNULL(pPortCallID, 0));
   SET pPettycasshTransID = LAST_INSERT_ID();
+  -- An authorized expense request paid here (Expense Request > PAY) is PAID by this payment (TransNo; reversed by deletepettycashtransactionByTransNo).
+  UPDATE pettycashrequests SET RequestStatus = 'PAID', TransNo = pPettycasshTransID WHERE pettycashRequestid = IFNULL(pRequestID, 0) AND RequestStatus = 'AUTHORIZED';
   CALL postTransaction(CONCAT('PETTY-', pPettycasshTransID), pexpenseamount, pexpensedate,
     CONCAT('PETTY CASH ', IFNULL((SELECT chargename FROM charges WHERE chargeid = pdescriptionid), ''), ' ', IFNULL(pPettyCashDescription, '')),
     pDrAccID, pDrAccItemID, 0, pCrAccountId, pCrAccountItemId, 0, pCurrencyId, pexpenseuserid, pVourcherNo);

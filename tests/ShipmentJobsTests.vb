@@ -1,0 +1,125 @@
+Imports LansaVex
+Imports MySql.Data.MySqlClient
+' Shipment screens, their further jobs: an expense request approved, authorized, paid and reversed; estimate lines
+' deleted and estimates listed by period; marketing clients and their contacts; the combo lists many screens load.
+Public Class ShipmentJobsTests
+
+    Private Shared Function Unique(prefix As String) As String
+        Return prefix & ((DateTime.Now.Ticks \ 10000) Mod 10000000).ToString("D7")
+    End Function
+
+    Private Shared Sub PickItem(f As Form, combo As String, text As String)
+        Dim c As ComboBox = Ctl(Of ComboBox)(f, combo)
+        c.SelectedIndex = c.FindString(text)
+        Assert.True(c.SelectedIndex >= 0, text & " is not offered in " & combo & ": " & String.Join(" | ", c.Items.Cast(Of Object).Select(Function(o) c.GetItemText(o))))
+    End Sub
+
+    Private Shared Sub Quietly(action As Action)
+        Assert.Empty(Answering(action))
+    End Sub
+
+    ' Runs a step and presses OK on each message box it shows; gives their texts.
+    Private Shared Function Confirming(action As Action) As List(Of String)
+        Dim seen As New List(Of String)
+        Dim t As New Timer With {.Interval = 100}
+        AddHandler t.Tick, Sub()
+                               For Each b As Form In Application.OpenForms.Cast(Of Form).Where(Function(x) x.GetType().Name = "MessageBoxForm").ToList()
+                                   seen.Add(b.Text)
+                                   b.Controls.OfType(Of Button).First(Function(x) x.Text.Replace("&", "") = "OK" OrElse x.Text.Replace("&", "") = "Yes").PerformClick()
+                               Next
+                           End Sub
+        t.Start()
+        Try
+            action()
+        Finally
+            t.Dispose()
+        End Try
+        Return seen
+    End Function
+
+    Private Shared Function Scalar(sql As String, ParamArray values() As Object) As Object
+        Using c As New MySqlConnection("Server=127.0.0.1;Port=3306;Database=" & TestDatabase.Name & ";User Id=freight;Password=freight")
+            c.Open()
+            Using cmd As New MySqlCommand(sql, c)
+                For i As Integer = 0 To values.Length - 1
+                    cmd.Parameters.AddWithValue("@p" & i, values(i))
+                Next
+                Return cmd.ExecuteScalar()
+            End Using
+        End Using
+    End Function
+
+    ' The logged-in user's rights (ModMain), as the login sets them.
+    Private Shared Sub Rights(value As Boolean, ParamArray names() As String)
+        Dim m As Type = GetType(FreightUI.UIPettyCashRequest).Assembly.GetType("FreightUI.ModMain")
+        m.GetField("myuserid").SetValue(Nothing, 1)
+        For Each n As String In names
+            m.GetField(n).SetValue(Nothing, value)
+        Next
+    End Sub
+
+    Private Shared Function Rows(Of T)(f As Form, list As String) As List(Of T)
+        Return CType(CType(Ctl(Of Control)(f, list), Object).Objects, IEnumerable).Cast(Of T)().ToList()
+    End Function
+
+    ' Ticks the rows of an ObjectListView whose objects pick tells, as a user ticks their boxes.
+    Private Shared Sub Tick(f As Form, list As String, pick As Func(Of Object, Boolean))
+        For Each it As BrightIdeasSoftware.OLVListItem In Ctl(Of ListView)(f, list).Items
+            it.Checked = pick(it.RowObject)
+        Next
+        Application.DoEvents()
+    End Sub
+
+    <Fact>
+    Public Sub UIPettyCashRequest_ApprovesAuthorizesPaysAndReversesARequest()
+        TestDatabase.Use()
+        Dim sym As String = Unique("R"), cur As Integer = TestData.Currency(sym)
+        Scalar("CALL editcurrency(@p0, @p1)", cur, sym)
+        For Each a In {({"Current Assets", "Assets", 1}), ({"Office Expenses", "Expense", 6}), ({"Capital", "Equity", 4})}
+            Scalar("CALL addaccount(@p0, @p1, '', @p2, 0, @p3, '', '')", a(2), a(1), a(0), cur)
+        Next
+        Dim item As Func(Of String, Integer) = Function(n) CInt(Scalar("SELECT ai.accountItemId FROM accountitems ai JOIN accounts a ON a.accountid = ai.accountid WHERE ai.accountItemName = @p0 AND a.CurrencyID = @p1", n, cur))
+        Dim acc As Func(Of Integer, Integer) = Function(i) CInt(Scalar("SELECT accountid FROM accountitems WHERE accountItemId = @p0", i))
+        Dim petty As Integer = item("Petty Cash"), office As Integer = item("Office Expenses")
+        Scalar("CALL postTransaction(@p0, 500, NOW(), 'float', @p1, @p2, 0, @p3, @p4, 0, @p5, 1, '')", Unique("FLOAT-"), acc(petty), petty, acc(item("Capital")), item("Capital"), cur)
+        Dim charge As String = Unique("PORT FEE ")
+        TestData.Insert("INSERT INTO charges (chargename, freightcurrencyid, accountID, accountItemID) VALUES (@p0, @p1, @p2, @p3)", charge, cur, acc(office), office)
+        Dim runner As String = Unique("Kofi ")
+        TestData.Insert("INSERT INTO employees (employeename, employeelastname) VALUES (@p0, 'Asante')", runner)
+        Rights(True, "Accounts", "AccountingApprover", "AccountsPayable")
+        Try
+            Using f As New FreightUI.UIPettyCashRequest
+                Quietly(Sub() f.Show())
+                Dim mine As Func(Of Object, Boolean) = Function(o) CType(o, pettycashtransaction).myexpensedescription.chargename = charge
+                Dim status As Func(Of String) = Function() Rows(Of pettycashtransaction)(f, "lvAccountsCur").Single(Function(o) mine(o)).RequestStatus
+                Quietly(Sub() Click(f, "btnAdd"))
+                PickItem(f, "cboExpDescription", charge)
+                PickItem(f, "cboRecipient", "ASANTE, " & runner)
+                Ctl(Of Control)(f, "txtAmount").Text = "120"
+                Quietly(Sub() Click(f, "btnAdd"))
+                Tick(f, "lvAccountsCur", mine)
+                Assert.Equal({"Petty Cash Approval"}, Confirming(Sub() Click(f, "btnApprove")))
+                Assert.Equal("APPROVED", status())
+                Rights(True, "AccountingAuthorizer")
+                Tick(f, "lvAccountsCur", mine)
+                Assert.Equal("AUTHORIZE", Ctl(Of Control)(f, "btnAuthorize").Text)
+                Confirming(Sub() Click(f, "btnAuthorize"))
+                Assert.Equal("AUTHORIZED", status())
+                Tick(f, "lvAccountsCur", mine)
+                PickItem(f, "cboCashTransfer", "Assets : Current Assets : Petty Cash")
+                Assert.Equal(500D, CDec(Ctl(Of Control)(f, "lblCurrentBalance").Text))
+                Assert.Equal({"Payment Date: Is the payment date correct?"}, Answering(Sub() Click(f, "btnPay"), yes:=True))
+                Assert.Equal("PAID", status())
+                Assert.Equal(380D, CDec(Scalar("SELECT accountItemBalance FROM accountitems WHERE accountItemId = @p0", petty)))
+                Tick(f, "lvAccountsCur", mine)
+                Dim reverse As Control = Ctl(Of Control)(f, "lnkReversePayment")
+                Assert.True(reverse.Visible)
+                Confirming(Sub() GetType(LinkLabel).GetMethod("OnLinkClicked", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(reverse, {New LinkLabelLinkClickedEventArgs(Nothing)}))
+                Assert.Equal("AUTHORIZED", status())
+                Assert.Equal(500D, CDec(Scalar("SELECT accountItemBalance FROM accountitems WHERE accountItemId = @p0", petty)))
+            End Using
+        Finally
+            Rights(False, "Accounts", "AccountingApprover", "AccountingAuthorizer", "AccountsPayable")
+        End Try
+    End Sub
+End Class
