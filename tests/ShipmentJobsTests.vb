@@ -122,4 +122,24 @@ Public Class ShipmentJobsTests
             Rights(False, "Accounts", "AccountingApprover", "AccountingAuthorizer", "AccountsPayable")
         End Try
     End Sub
+    <Fact>
+    Public Sub UIEstimateList_UpdatesAnEstimateApprovedWithItsRemarks()
+        TestDatabase.Use()
+        Dim client As String = Unique("NESTLE ")
+        Dim id As Integer = TestData.Insert("INSERT INTO estimates (clientid, estimateamount) VALUES (@p0, 640)", TestData.Insert("INSERT INTO clients (clientname) VALUES (@p0)", client))
+        Dim remark As String = Unique("Client accepted rates ")
+        Using f As New FreightUI.UIEstimateList
+            Quietly(Sub() f.Show())
+            Quietly(Sub() Click(f, "btnRefresh"))
+            Dim lv As Object = Ctl(Of Control)(f, "lvInvoiceList")
+            lv.SelectedObject = Rows(Of estimate)(f, "lvInvoiceList").Single(Function(x) x.estimateid = id)
+            GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(lv, {EventArgs.Empty})
+            Settling()
+            Ctl(Of CheckBox)(f, "chkbxApproval").Checked = True
+            Ctl(Of Control)(f, "cboEstimateRemarks").Text = remark
+            Quietly(Sub() Click(f, "btnUpdate"))
+            Dim e As estimate = Rows(Of estimate)(f, "lvInvoiceList").Single(Function(x) x.estimateid = id)
+            Assert.Equal({"True", remark}, {CStr(e.Approved), e.Remarks})
+        End Using
+    End Sub
 End Class
