@@ -142,4 +142,44 @@ Public Class ShipmentJobsTests
             Assert.Equal({"True", remark}, {CStr(e.Approved), e.Remarks})
         End Using
     End Sub
+    ' Clicks the row of an ObjectListView whose object pick tells, as a user clicks it.
+    Private Shared Sub ClickRow(f As Form, list As String, pick As Func(Of Object, Boolean))
+        Dim lv As Object = Ctl(Of Control)(f, list)
+        lv.SelectedObject = CType(lv.Objects, IEnumerable).Cast(Of Object)().First(pick)
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(lv, {EventArgs.Empty})
+        Settling()
+    End Sub
+
+    <Fact>
+    Public Sub AddClientsMarketing_EditsAClientAndKeepsItsContactPersons()
+        TestDatabase.Use()
+        Rights(True)
+        Dim name As String = Unique("KASAPREKO ")
+        Dim id As Integer = TestData.Insert("INSERT INTO clients (clientname, clientaddress, clientcity, clientphone, clientcountry, TIN) VALUES (@p0, 'Spintex Rd', 'ACCRA', '0302000000', 'GHANA', 'C0012345678')", name)
+        Using c As New FreightUI.AddClientContactsMarketing(id)
+            Quietly(Sub() c.Show())
+            Ctl(Of Control)(c, "txtContactName").Text = "Ama Owusu"
+            Ctl(Of Control)(c, "txtPosition").Text = "Buyer"
+            Ctl(Of Control)(c, "txtPhone").Text = "0244000000"
+            Quietly(Sub() Click(c, "btnSave"))
+        End Using
+        Dim contact As Integer = CInt(Scalar("SELECT MAX(contactpersonid) FROM clientcontactpersons WHERE clientid = @p0", id))
+        Using c As New FreightUI.AddClientContactsMarketing(CShort(contact), id, "AMA OWUSU", "BUYER", "0244000000", False)
+            Quietly(Sub() c.Show())
+            Ctl(Of Control)(c, "txtPosition").Text = "Head of Purchasing"
+            Quietly(Sub() Click(c, "btnSave"))
+        End Using
+        Using f As New FreightUI.AddClientsMarketing
+            Quietly(Sub() f.Show())
+            Quietly(Sub() Click(f, "btnLoadAll"))
+            ClickRow(f, "lvClientList", Function(o) CType(o, client).clientid = id)
+            Dim row As ListViewItem = Ctl(Of ListView)(f, "lvContacts").Items.Cast(Of ListViewItem).Single()
+            Assert.Equal({"AMA OWUSU", "HEAD OF PURCHASING"}, {row.Text, row.SubItems(1).Text})
+            Quietly(Sub() Click(f, "btnAdd"))
+            Ctl(Of Control)(f, "txtname").Text = name & " LTD"
+            Quietly(Sub() Click(f, "btnAdd"))
+            Assert.Equal("Update Successful", Ctl(Of Control)(f, "lblSaveResults").Text)
+        End Using
+        Assert.Equal(name & " LTD", CStr(Scalar("SELECT clientname FROM clients WHERE ClientId = @p0", id)))
+    End Sub
 End Class
