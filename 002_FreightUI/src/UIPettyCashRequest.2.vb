@@ -74,6 +74,7 @@ Partial Public Class UIPettyCashRequest
                     managerid = DirectCast(cboDriver.SelectedItem, employee).employeeid
                     myCarNumber = CboCarNumber.Text.ToUpper
                     vehicle.VehicleReg = myCarNumber
+                    vehicle.employeeUser = New employee(managerid, cboDriver.Text)
                     vehicle.addcarnumber(cboDriver.Text)
                     vehicle.add_destination(cboDestination.Text)
                 End If

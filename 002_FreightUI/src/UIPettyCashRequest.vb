@@ -134,6 +134,7 @@ Partial Public Class UIPettyCashRequest
                 myCarNumber = CboCarNumber.Text.ToUpper
                 Dim vehicle As New logcompanyvehicle
                 vehicle.VehicleReg = myCarNumber
+                vehicle.employeeUser = New employee(driverEmployeeID, cboDriver.Text)
                 vehicle.addcarnumber(cboDriver.Text)
                 vehicle.add_destination(cboDestination.Text)
             End If
