@@ -182,4 +182,22 @@ Public Class ShipmentJobsTests
         End Using
         Assert.Equal(name & " LTD", CStr(Scalar("SELECT clientname FROM clients WHERE ClientId = @p0", id)))
     End Sub
+    <Fact>
+    Public Sub UIShipmentConsoMonitoring_MovesAGroupageHouseToTheShippingLineStage()
+        TestDatabase.Use()
+        Dim bl As String = Unique("GRP")
+        Dim master As Integer = TestData.Insert("INSERT INTO oceanmasters (BillOfLading, ETA, JobNumber, JobType) VALUES (@p0, CURDATE(), @p0, 'CONSOLIDATION')", bl)
+        Dim houseId As Integer = TestData.Insert("INSERT INTO norrarix (oceanmasterid, clientid, HouseBillOfLading, trackingstatus) VALUES (@p0, @p1, @p2, 'EXPECTED')", master, TestData.Insert("INSERT INTO clients (clientname) VALUES (@p0)", Unique("SHOPRITE ")), bl)
+        Using f As New FreightUI.UIShipmentConsoMonitoring
+            Quietly(Sub() f.Show())
+            Ctl(Of ComponentFactory.Krypton.Navigator.KryptonNavigator)(f, "krNavShipment").SelectedPage = Ctl(Of ComponentFactory.Krypton.Navigator.KryptonPage)(f, "krPageGroupage")
+            Settling()
+            Dim lv As Object = Ctl(Of Control)(f, "lvGroupage")
+            lv.SelectedObject = Rows(Of package)(f, "lvGroupage").First(Function(p) p.norrarix.norrarixid = houseId)
+            Dim move As ToolStripMenuItem = CType(f.GetType().GetProperty("ToUnstuffingShippinglineToolStripMenuItem", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public).GetValue(f), ToolStripMenuItem)
+            Assert.Equal({"Move Confirmation: Are you sure you want to move items to Unstuffing (Shipping Line Release)?"}, Answering(Sub() move.PerformClick(), yes:=True))
+            Settling()
+        End Using
+        Assert.Equal("SHIPPING LINE", CStr(Scalar("SELECT trackingstatus FROM norrarix WHERE norrarixid = @p0", houseId)))
+    End Sub
 End Class
