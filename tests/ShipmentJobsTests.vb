@@ -200,4 +200,31 @@ Public Class ShipmentJobsTests
         End Using
         Assert.Equal("SHIPPING LINE", CStr(Scalar("SELECT trackingstatus FROM norrarix WHERE norrarixid = @p0", houseId)))
     End Sub
+    <Fact>
+    Public Sub UIDeliveryOrderLetter_KeepsTheCollectorAndShowsTheHouseOnTheLetter()
+        TestDatabase.Use()
+        Rights(True)
+        Dim bl As String = Unique("DO")
+        Dim master As Integer = TestData.Insert("INSERT INTO oceanmasters (BillOfLading, ETA, JobNumber, ContainerNumber) VALUES (@p0, CURDATE(), @p0, 'MSKU1234567')", bl)
+        Dim houseId As Integer = TestData.Insert("INSERT INTO norrarix (oceanmasterid, clientid, HouseBillOfLading) VALUES (@p0, @p1, @p2)", master, TestData.Insert("INSERT INTO clients (clientname) VALUES (@p0)", Unique("GOIL ")), bl)
+        TestData.Insert("INSERT INTO clientinvoices (houseid, invoiceamount, totalamountpaid) VALUES (@p0, 900, 400)", houseId)
+        Using f As New FreightUI.UIDeliveryOrderLetter
+            Quietly(Sub() f.Show())
+            Ctl(Of Control)(f, "txtHseBillofLading").Text = bl
+            Quietly(Sub() Click(f, "btnRefresh"))
+            Ctl(Of Control)(f, "txtCollectorName").Text = "Yaw Darko"
+            Ctl(Of Control)(f, "txtIDType").Text = "PASSPORT"
+            Ctl(Of Control)(f, "txtIDNumber").Text = "G1234567"
+            Assert.Equal({"FreightUI: Saved"}, Answering(Sub() PickItem(f, "cboHseBL", bl)))
+            Assert.Equal(500D, CDec(f.GetType().GetField("AmtDue", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(f)))
+            Dim ds As DataSet = CType(f.GetType().GetProperty("dsFreight", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public).GetValue(f), DataSet)
+            Assert.Equal("MSKU1234567", CStr(Assert.Single(ds.Tables("dtDeliveryNote").Rows.Cast(Of DataRow))("ContainerNumber")))
+        End Using
+        Using f As New FreightUI.UIDeliveryOrderLetter(bl)
+            Quietly(Sub() f.Show())
+            Quietly(Sub() Click(f, "btnRefresh"))
+            Quietly(Sub() PickItem(f, "cboHseBL", bl))
+            Assert.Equal("YAW DARKO", Ctl(Of Control)(f, "txtCollectorName").Text)
+        End Using
+    End Sub
 End Class
