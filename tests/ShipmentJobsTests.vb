@@ -227,4 +227,19 @@ Public Class ShipmentJobsTests
             Assert.Equal("YAW DARKO", Ctl(Of Control)(f, "txtCollectorName").Text)
         End Using
     End Sub
+    <Fact>
+    Public Sub UIWarehouseWaybillReport_PrintsTheWaybillsOfTheHouse()
+        TestDatabase.Use()
+        Dim bl As String = Unique("LX")
+        Dim master As Integer = TestData.Insert("INSERT INTO oceanmasters (BillOfLading, ETA, JobNumber) VALUES (@p0, CURDATE(), @p0)", bl)
+        Dim client As Integer = TestData.Insert("INSERT INTO clients (clientname) VALUES (@p0)", Unique("DANGOTE "))
+        Dim houseId As Integer = TestData.Insert("INSERT INTO norrarix (oceanmasterid, clientid, HouseBillOfLading) VALUES (@p0, @p1, @p2)", master, client, bl)
+        TestData.Insert("INSERT INTO waybills (waybillnumber, norrarixid, clientid, drivername, destination) VALUES (@p0, @p1, @p2, 'KOJO ANSAH', 'TAMALE')", "WB" & bl, houseId, client)
+        Using r As New FreightUI.UIWarehouseWaybillReport(houseId)
+            Quietly(Sub() r.Show())
+            Dim ds As DataSet = CType(r.GetType().GetProperty("DsWarehouse", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public).GetValue(r), DataSet)
+            Dim row As DataRow = Assert.Single(ds.Tables("dtWarehouseWaybill").Rows.Cast(Of DataRow))
+            Assert.Equal({"WB" & bl, "TAMALE", bl}, {CStr(row("waybillnumber")), CStr(row("Destination")), CStr(row("HouseBillOfLading"))})
+        End Using
+    End Sub
 End Class
