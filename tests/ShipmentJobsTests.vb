@@ -242,4 +242,41 @@ Public Class ShipmentJobsTests
             Assert.Equal({"WB" & bl, "TAMALE", bl}, {CStr(row("waybillnumber")), CStr(row("Destination")), CStr(row("HouseBillOfLading"))})
         End Using
     End Sub
+    <Fact>
+    Public Sub UIPettyCashRequest_RequestsABillableExpenseOnAHouseAndItsContainer()
+        TestDatabase.Use()
+        Rights(True)
+        Dim sym As String = Unique("B"), cur As Integer = TestData.Currency(sym)
+        Scalar("CALL editcurrency(@p0, @p1)", cur, sym)
+        Dim account As Integer = TestData.Insert("INSERT INTO accounts (accountName, accountType, CurrencyID) VALUES ('Clearing Expenses', 'Expense', @p0)", cur)
+        Dim charge As String = Unique("DEMURRAGE ")
+        TestData.Insert("INSERT INTO charges (chargename, chargetype, accountID, freightcurrencyid, Billable) VALUES (@p0, 'e', @p1, @p2, 1)", charge, account, cur)
+        TestData.Insert("INSERT INTO employees (employeename, employeelastname) VALUES ('Esi', 'Quaye')")
+        Dim agent As String = Unique("GLOBAL AGENCY ")
+        TestData.Insert("INSERT INTO shippingagents (shippingagentname) VALUES (@p0)", agent)
+        Dim bl As String = Unique("HB"), box As String = "TGHU" & Unique("")
+        Dim master As Integer = TestData.Insert("INSERT INTO oceanmasters (BillOfLading, ETA, JobNumber, ContainerNumber) VALUES (@p0, CURDATE(), @p0, @p1)", bl, box)
+        TestData.Insert("INSERT INTO shipmentcontainers (oceanmasterid, containerNumber) VALUES (@p0, @p1)", master, box)
+        Dim houseId As Integer = TestData.Insert("INSERT INTO norrarix (oceanmasterid, clientid, HouseBillOfLading) VALUES (@p0, @p1, @p2)", master, TestData.Insert("INSERT INTO clients (clientname) VALUES (@p0)", Unique("UNILEVER ")), bl)
+        Using f As New FreightUI.UIPettyCashRequest
+            Quietly(Sub() f.Show())
+            Quietly(Sub() Click(f, "btnAdd"))
+            PickItem(f, "cboExpDescription", charge)
+            Ctl(Of Control)(f, "txtHouseBL").Text = bl
+            Assert.Equal(box, Ctl(Of ListView)(f, "lvContainers").Items(0).Text)
+            Ctl(Of RadioButton)(f, "rbAgent").Checked = True
+            PickItem(f, "cboVendor", agent)
+            PickItem(f, "cboRecipient", "QUAYE, Esi")
+            Ctl(Of Control)(f, "txtAmount").Text = "340"
+            Quietly(Sub() Ctl(Of Control)(f, "txtContainerNumber").Text = box)
+            Quietly(Sub() Click(f, "btnAdd"))
+            Dim mine As Func(Of Object, Boolean) = Function(o) CType(o, pettycashtransaction).myexpensedescription.chargename = charge
+            Dim lv As Object = Ctl(Of Control)(f, "lvAccountsCur")
+            lv.SelectedObject = Rows(Of pettycashtransaction)(f, "lvAccountsCur").Single(Function(o) mine(o))
+            GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(lv, {EventArgs.Empty})
+            Assert.Empty(Settling())
+            Assert.True(Ctl(Of ListView)(f, "lvContainers").Items(0).Checked)
+        End Using
+        Assert.Equal(houseId, CInt(Scalar("SELECT norrarixid FROM pettycashrequests WHERE ContainerNumber = @p0", box)))
+    End Sub
 End Class
