@@ -279,4 +279,27 @@ Public Class ShipmentJobsTests
         End Using
         Assert.Equal(houseId, CInt(Scalar("SELECT norrarixid FROM pettycashrequests WHERE ContainerNumber = @p0", box)))
     End Sub
+    <Fact>
+    Public Sub UIAddEstimateCurrencyOnly_OpensAQuotationWithItsLinesAndDeletesOne()
+        TestDatabase.Use()
+        Dim bl As String = Unique("QT")
+        Dim master As Integer = TestData.Insert("INSERT INTO oceanmasters (BillOfLading, ETA, JobNumber) VALUES (@p0, CURDATE(), @p0)", bl)
+        Dim client As Integer = TestData.Insert("INSERT INTO clients (clientname) VALUES (@p0)", Unique("CARGILL "))
+        Dim houseId As Integer = TestData.Insert("INSERT INTO norrarix (oceanmasterid, clientid, HouseBillOfLading) VALUES (@p0, @p1, @p2)", master, client, bl)
+        Dim est As Integer = TestData.Insert("INSERT INTO estimates (houseid, clientid, estimateamount, QtyInvoice) VALUES (@p0, @p1, 700, 1)", houseId, client)
+        Dim handling As String = Unique("HANDLING "), haulage As String = Unique("HAULAGE ")
+        For Each line In {({handling, "200"}), ({haulage, "500"})}
+            TestData.Insert("INSERT INTO estimatedetails (estimateid, chargeid, chargeamount, ChargeRate, Qty) VALUES (@p0, @p1, @p2, @p2, 1)", est, TestData.Insert("INSERT INTO charges (chargename, rate) VALUES (@p0, @p1)", line(0), line(1)), line(1))
+        Next
+        Using f As New FreightUI.UIAddEstimateCurrencyOnly(houseId, bl, est, "CARGILL", Today, "Q-1", client, "")
+            Quietly(Sub() f.Show())
+            Dim lv As ListView = Ctl(Of ListView)(f, "lvResults")
+            Assert.Equal({handling, haulage}, lv.Items.Cast(Of ListViewItem).Select(Function(i) i.Text).ToArray())
+            lv.Items(0).Selected = True
+            GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(lv, {EventArgs.Empty})
+            Quietly(Sub() Click(f, "btnDelete"))
+            Assert.Equal({haulage}, lv.Items.Cast(Of ListViewItem).Select(Function(i) i.Text).ToArray())
+        End Using
+        Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM estimatedetails WHERE estimateid = @p0", est)))
+    End Sub
 End Class
