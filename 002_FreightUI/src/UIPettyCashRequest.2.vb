@@ -74,6 +74,7 @@ Partial Public Class UIPettyCashRequest
                     managerid = DirectCast(cboDriver.SelectedItem, employee).employeeid
                     myCarNumber = CboCarNumber.Text.ToUpper
                     vehicle.VehicleReg = myCarNumber
+                    vehicle.employeeUser = New employee(managerid, cboDriver.Text)
                     vehicle.addcarnumber(cboDriver.Text)
                     vehicle.add_destination(cboDestination.Text)
                 End If
@@ -154,7 +155,7 @@ Partial Public Class UIPettyCashRequest
             Return
         End Try
     End Sub
-    Private Sub lvAccountsCur_FormatRow(sender As Object, e As BrightIdeasSoftware.FormatRowEventArgs)
+    Private Sub lvAccountsCur_FormatRow(sender As Object, e As BrightIdeasSoftware.FormatRowEventArgs) Handles lvAccountsCur.FormatRow
         Try
             Dim mypettycash As New pettycashtransaction
             mypettycash = e.Model
