@@ -44,4 +44,44 @@ Public Class ShipmentTrackingTests
             group.SetValue(Nothing, was)
         End Try
     End Sub
+
+    <Fact>
+    Public Sub UIShipmentMonitoring_ListsAHouseNotDeliveredOnTheMDAPage()
+        TestDatabase.Use()
+        Dim bl As String = Unique("CLR")
+        Dim master As Integer = TestData.Insert("INSERT INTO oceanmasters (BillOfLading, ETA, JobNumber) VALUES (@p0, CURDATE(), @p0)", bl)
+        Dim house As Integer = TestData.Insert("INSERT INTO norrarix (oceanmasterid, HouseBillOfLading) VALUES (@p0, @p1)", master, bl)
+        Using f As New FreightUI.UIShipmentMonitoring
+            Answering(Sub() f.Show())
+            Dim nav = Ctl(Of ComponentFactory.Krypton.Navigator.KryptonNavigator)(f, "krNavShipment")
+            nav.SelectedPage = Ctl(Of ComponentFactory.Krypton.Navigator.KryptonPage)(f, "krtabPgMDA")
+            Settling()
+            Dim isHouse As Func(Of Object, Boolean) = Function(o) CType(o, LansaVex.package).norrarix.norrarixid = house
+            Assert.True(Ctl(Of BrightIdeasSoftware.ObjectListView)(f, "lvMDA").Objects.Cast(Of Object).Any(isHouse))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub UIResourceCenter_CountsAForwardersShipmentsAndContainers()
+        TestDatabase.Use()
+        Dim agent As String = Unique("FWD ")
+        Dim agentId As Integer = TestData.Insert("INSERT INTO shippingagents (shippingagentname) VALUES (@p0)", agent)
+        TestData.Insert("INSERT INTO oceanmasters (BillOfLading, ETA, ForwardingAgentId, NoOfUnits, Direction) VALUES (@p0, CURDATE(), @p1, 2, 'Import'), (@p2, CURDATE(), @p1, 3, 'Export')", Unique("FA"), agentId, Unique("FB"))
+        Using f As New FreightUI.UIResourceCenter
+            Answering(Sub() f.Show())
+            Settling()
+            Ctl(Of Janus.Windows.UI.Tab.UITab)(f, "mytab").SelectedTab = Ctl(Of Janus.Windows.UI.Tab.UITabPage)(f, "UiTabPage4")
+            Settling()
+            Ctl(Of DateTimePicker)(f, "dtpFdatefrom").Value = Today
+            Ctl(Of DateTimePicker)(f, "dtpFdateto").Value = Today
+            Dim cbo As ComboBox = Ctl(Of ComboBox)(f, "cboForwarders")
+            GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(cbo, {EventArgs.Empty})
+            cbo.SelectedIndex = cbo.FindStringExact(agent)
+            Assert.True(cbo.SelectedIndex >= 0, cbo.Items.Count & " forwarders")
+            f.GetType().GetMethod("cboForwarders_SelectionChangeCommitted", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(f, {cbo, EventArgs.Empty})
+            Assert.Empty(Answering(Sub() Click(f, "btnForwarderRefresh")))
+            ' The screen shows a container count as the shipments added to the containers.
+            Assert.Equal({"2", "7", "1", "3"}, {"lblNoShipment", "lblContainersSent", "lblShipmentImports", "lblContainersImports"}.Select(Function(n) Ctl(Of Label)(f, n).Text))
+        End Using
+    End Sub
 End Class
