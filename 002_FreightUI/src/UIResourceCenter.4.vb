@@ -70,10 +70,10 @@ Partial Public Class UIResourceCenter
                 ' The next step is chosen by the exact link text, which must match the strings set
                 ' in lblStatus_TextChanged and below.
                 If lnkChangeStatus.Text = "Change status to discharged" Then
-                    ' The third column of the selected master row is parsed as the ETA. Only dates
-                    ' after today block discharge, so an arrival today is allowed. With no
-                    ' selected row, the exception is swallowed and nothing changes.
-                    If CDate(lvMaster.SelectedItems(0).SubItems(2).Text) > Now.Date Then
+                    ' The ETA of the master selected in the BL list. Only dates after today block
+                    ' discharge, so an arrival today is allowed. With no selected row, the
+                    ' exception is swallowed and nothing changes.
+                    If CType(lvBLList.SelectedObject, OceanMaster).eta.Date > Now.Date Then
                         MsgBox("You cannot discharge shipment that has not arrived", MsgBoxStyle.Exclamation, "Check ETA")
                         Exit Sub
                     Else
