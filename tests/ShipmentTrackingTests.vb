@@ -46,7 +46,7 @@ Public Class ShipmentTrackingTests
     End Sub
 
     <Fact>
-    Public Sub UIShipmentMonitoring_ListsAHouseNotDeliveredOnTheMDAPage()
+    Public Sub UIShipmentMonitoring_RecordsTheUCROfAHouseNotDeliveredOnTheMDAPage()
         TestDatabase.Use()
         Dim bl As String = Unique("CLR")
         Dim master As Integer = TestData.Insert("INSERT INTO oceanmasters (BillOfLading, ETA, JobNumber) VALUES (@p0, CURDATE(), @p0)", bl)
@@ -57,7 +57,17 @@ Public Class ShipmentTrackingTests
             nav.SelectedPage = Ctl(Of ComponentFactory.Krypton.Navigator.KryptonPage)(f, "krtabPgMDA")
             Settling()
             Dim isHouse As Func(Of Object, Boolean) = Function(o) CType(o, LansaVex.package).norrarix.norrarixid = house
-            Assert.True(Ctl(Of BrightIdeasSoftware.ObjectListView)(f, "lvMDA").Objects.Cast(Of Object).Any(isHouse))
+            Dim lv = Ctl(Of BrightIdeasSoftware.ObjectListView)(f, "lvMDA")
+            lv.Items.Cast(Of BrightIdeasSoftware.OLVListItem).Single(Function(r) isHouse(r.RowObject)).Selected = True
+            GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(lv, {EventArgs.Empty})
+            Settling()
+            Ctl(Of Control)(f, "txtMDASupplierInvoice").Text = "INV-5531"
+            Ctl(Of Control)(f, "txtMDAUCR").Text = "UCR-88"
+            Assert.Empty(Answering(Sub() Click(f, "btnMDASaveUCR")))
+            nav.SelectedPage = Ctl(Of ComponentFactory.Krypton.Navigator.KryptonPage)(f, "krPageNewBLs")
+            nav.SelectedPage = Ctl(Of ComponentFactory.Krypton.Navigator.KryptonPage)(f, "krtabPgMDA")
+            Settling()
+            Assert.Equal("UCR-88", CType(lv.Objects.Cast(Of Object).Single(isHouse), LansaVex.package).norrarix.UCR)
         End Using
     End Sub
 
