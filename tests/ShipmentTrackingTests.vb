@@ -94,4 +94,25 @@ Public Class ShipmentTrackingTests
             Assert.Equal({"2", "7", "1", "3"}, {"lblNoShipment", "lblContainersSent", "lblShipmentImports", "lblContainersImports"}.Select(Function(n) Ctl(Of Label)(f, n).Text))
         End Using
     End Sub
+
+    <Fact>
+    Public Sub UIClearingDelays_StoresWhyAHousesCCVRIsDelayedAndListsIt()
+        TestDatabase.Use()
+        Dim bl As String = Unique("DLY")
+        Dim master As Integer = TestData.Insert("INSERT INTO oceanmasters (BillOfLading, ETA) VALUES (@p0, CURDATE() - INTERVAL 3 DAY)", bl)
+        Dim house As Integer = TestData.Insert("INSERT INTO norrarix (oceanmasterid, HouseBillOfLading, trackingstatus) VALUES (@p0, @p1, 'CCVR')", master, bl)
+        Using f As New FreightUI.UIClearingDelays
+            Answering(Sub() f.Show())
+            Settling()
+            Dim lv = Ctl(Of BrightIdeasSoftware.ObjectListView)(f, "lvClearingDelays")
+            Dim row As Func(Of LansaVex.package) = Function() lv.Objects.Cast(Of LansaVex.package).Single(Function(p) p.norrarix.norrarixid = house)
+            lv.Items.Cast(Of BrightIdeasSoftware.OLVListItem).Single(Function(r) r.RowObject Is row()).Selected = True
+            GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(lv, {EventArgs.Empty})
+            Settling()
+            Ctl(Of Control)(f, "cboCCVRDelayReason").Text = "AWAITING INVOICE"
+            Ctl(Of Control)(f, "txtDelayUpdate").Text = "Shipper to resend"
+            Assert.Empty(Answering(Sub() Click(f, "btnAddShipLineRelase")))
+            Assert.Equal({"AWAITING INVOICE", "SHIPPER TO RESEND"}, {row().norrarix.DelayReason, row().norrarix.DelayReasonUpdate})
+        End Using
+    End Sub
 End Class
