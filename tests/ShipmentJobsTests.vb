@@ -86,6 +86,7 @@ Public Class ShipmentJobsTests
         TestData.Insert("INSERT INTO charges (chargename, freightcurrencyid, accountID, accountItemID) VALUES (@p0, @p1, @p2, @p3)", charge, cur, acc(office), office)
         Dim runner As String = Unique("Kofi ")
         TestData.Insert("INSERT INTO employees (employeename, employeelastname) VALUES (@p0, 'Asante')", runner)
+        Rights(False, "AccountingAuthorizer")
         Rights(True, "Accounts", "AccountingApprover", "AccountsPayable")
         Try
             Using f As New FreightUI.UIPettyCashRequest
