@@ -62,18 +62,19 @@ Public Class SalesSidePathTests
         Return CInt(Scalar("SELECT clientid FROM norrarix WHERE norrarixid = @p0", hse))
     End Function
 
-    ' A currency with its own chart (as the Accounts screen makes accounts), a bank and a billable charge.
+    ' A currency, made the company's (Receive Payments opens in it), with its own chart (as the Accounts screen
+    ' makes accounts), a bank and a billable charge.
     Private Class Books
-        Public Sym As String = "W" & Tag(), Cur As Integer = TestData.Currency(Sym), Charge As String = "CLEARING " & Sym, WhtCur As Integer
+        Public Sym As String = "W" & Tag(), Cur As Integer = TestData.Currency(Sym), Charge As String = "CLEARING " & Sym
 
         Public Sub New()
             For Each a In {({"Current Assets", "Assets", 1}), ({"Accounts Receivable", "Assets", 0}), ({"Clearing Income", "Income", 5}),
                            ({"Container Deposits", "Assets", 0})}
                 Scalar("CALL addaccount(@p0, @p1, '', @p2, 0, @p3, '', '')", a(2), a(1), a(0), Cur)
             Next
-            ' Receive Payments lists the withholding accounts of the currency it opens in (the company's, else 0).
-            WhtCur = CInt(Scalar("SELECT IFNULL(MIN(currencyid), 0) FROM currency"))
-            Scalar("CALL addaccount(0, 'Assets', '', @p0, 0, @p1, '', '')", "Withholding Tax " & Sym, WhtCur)
+            ' Receive Payments lists the withholding accounts of the currency it opens in.
+            Scalar("CALL editcurrency(@p0, @p1)", Cur, Sym)
+            Scalar("CALL addaccount(0, 'Assets', '', @p0, 0, @p1, '', '')", "Withholding Tax " & Sym, Cur)
             TestData.Insert("INSERT INTO banks (bankname, AccountID, AccountItemID, CurrencyID) VALUES (@p0, @p1, @p2, @p3)", "BANK " & Sym, Account("Current Assets"), Item("Checking Account"), Cur)
             TestData.Insert("INSERT INTO charges (chargename, chargetype, freightcurrencyid, accountID, accountItemID, Billable) VALUES (@p0, 'c', @p1, @p2, @p3, 1)", Charge, Cur, Account("Clearing Income"), Item("Clearing Income"))
         End Sub
@@ -83,7 +84,7 @@ Public Class SalesSidePathTests
         End Function
 
         Public Function Item(name As String) As Integer
-            Return CInt(Scalar("SELECT ai.accountItemId FROM accountitems ai JOIN accounts a ON a.accountid = ai.accountid WHERE ai.accountItemName = @p0 AND a.CurrencyID = IF(@p0 LIKE 'Withholding Tax %', @p2, @p1)", name, Cur, WhtCur))
+            Return CInt(Scalar("SELECT ai.accountItemId FROM accountitems ai JOIN accounts a ON a.accountid = ai.accountid WHERE ai.accountItemName = @p0 AND a.CurrencyID = @p1", name, Cur))
         End Function
 
         ' Debits less credits that the books hold on the item; the balance kept on it must agree.
