@@ -630,10 +630,10 @@ Imports MySql.Data.MySqlClient
                     .Parameters.AddWithValue("pdatepaid", datepaid)
                     .Parameters.AddWithValue("pCurrencyId", curId)
 
-                    .Parameters.AddWithValue("pDrAccountID", CrAccID)
-                    .Parameters.AddWithValue("pDrAccountItemID", CrAccItemID)
-                    .Parameters.AddWithValue("pDrAccountType", CraccType)
-                    .Parameters.AddWithValue("pAccountName", CraccName)
+                    .Parameters.AddWithValue("pCrAccountID", CrAccID)
+                    .Parameters.AddWithValue("pCrAccountItemID", CrAccItemID)
+                    .Parameters.AddWithValue("pCrAccountType", CraccType)
+                    .Parameters.AddWithValue("pCrAccountName", CraccName)
                     .ExecuteNonQuery()
                     Return True
                 End With
