@@ -1724,8 +1724,8 @@ Imports System.Globalization
         End Try
     End Function
     ''' <summary>
-    ''' Deletes by TransNo, not by pettycashtransid. TransNo is 0 unless the object came from the
-    ''' date-range request list or was set by hand.
+    ''' Deletes the payment TransNo of request pettycashtransid. TransNo is 0 unless the object came
+    ''' from the date-range request list or was set by hand.
     ''' </summary>
     Function deletepettycashtransactionByTransNo() As Integer
         Dim command As New MySqlCommand
@@ -1736,6 +1736,7 @@ Imports System.Globalization
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "deletepettycashtransactionByTransNo"
                     .Parameters.AddWithValue("pTransNo", TransNo)
+                    .Parameters.AddWithValue("pRequestID", pettycashtransid)
                     .ExecuteNonQuery()
                     deletepettycashtransactionByTransNo = 1
                 End With
