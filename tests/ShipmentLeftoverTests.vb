@@ -1,0 +1,110 @@
+' Shipment screens, their side paths: a house's vehicles, the loading port's terminals, a house's MDA permit
+' deleted, Document Management's search by BL.
+Public Class ShipmentLeftoverTests
+
+    Private Shared Function Unique(prefix As String) As String
+        Return prefix & ((DateTime.Now.Ticks \ 10000) Mod 10000000).ToString("D7")
+    End Function
+
+    Private Shared Function House(bl As String) As Integer
+        Dim master As Integer = TestData.Insert("INSERT INTO oceanmasters (BillOfLading, ETA, JobNumber) VALUES (@p0, CURDATE(), @p0)", bl)
+        Return TestData.Insert("INSERT INTO norrarix (oceanmasterid, HouseBillOfLading) VALUES (@p0, @p1)", master, bl)
+    End Function
+
+    Private Shared Sub Pick(f As Form, combo As String, text As String)
+        Dim c As ComboBox = Ctl(Of ComboBox)(f, combo)
+        c.SelectedIndex = c.FindStringExact(text)
+        Assert.True(c.SelectedIndex >= 0, text & " is not offered in " & combo)
+    End Sub
+
+    Private Shared Sub Raise(c As Control, name As String)
+        GetType(Control).GetMethod(name, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(c, {EventArgs.Empty})
+        Settling()
+    End Sub
+
+    <Fact>
+    Public Sub AddNorraRixVehicles_AddsEditsAndDeletesAHousesVehicle()
+        TestDatabase.Use()
+        Dim hse As Integer = House(Unique("VEH")), chassis As String = Unique("CH"), make As String = Unique("MAKE ")
+        TestData.Insert("INSERT INTO vehiclemodels (vehiclemodel, vehiclenameid) VALUES ('COROLLA', @p0), ('RAV4', @p0)", TestData.Insert("INSERT INTO vehiclenames (vehiclename) VALUES (@p0)", make))
+        Dim group As Reflection.FieldInfo = GetType(FreightUI.AddNorraRixVehicles).Assembly.GetType("FreightUI.ModMain").GetField("UserGroup")
+        group.SetValue(Nothing, "Admin")
+        Using f As New FreightUI.AddNorraRixVehicles(0, 0, hse)
+            Answering(Sub() f.Show())
+            Click(f, "btnAdd")
+            Ctl(Of Control)(f, "txtChassisNo").Text = chassis
+            Ctl(Of Control)(f, "txtYearofManufacture").Text = "2015"
+            Pick(f, "cbovehiclename", make)
+            Pick(f, "cbomodel", "COROLLA")
+            Assert.Empty(Answering(Sub() Click(f, "btnAdd")))
+            Assert.Equal("Save Successful", Ctl(Of Control)(f, "lblSaveResults").Text)
+        End Using
+        Using f As New FreightUI.AddNorraRixVehicles(0, 0, hse)
+            Answering(Sub() f.Show())
+            Dim lv As ListView = Ctl(Of ListView)(f, "LViewNorraRixVehicles")
+            Assert.Equal(chassis, Assert.Single(lv.Items.Cast(Of ListViewItem)).Text)
+            Click(f, "btnAdd")
+            Pick(f, "cbomodel", "RAV4")
+            Assert.Empty(Answering(Sub() Click(f, "btnAdd")))
+            Assert.Equal("RAV4", Assert.Single(lv.Items.Cast(Of ListViewItem)).SubItems(6).Text)
+            Assert.Single(Answering(Sub() Click(f, "BtnDelete"), yes:=True))
+            Assert.Equal("Delete Successful", Ctl(Of Control)(f, "lblSaveResults").Text)
+        End Using
+        Using f As New FreightUI.AddNorraRixVehicles(0, 0, hse)
+            Answering(Sub() f.Show())
+            Assert.Empty(Ctl(Of ListView)(f, "LViewNorraRixVehicles").Items)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub FullLoad_OffersTheTerminalsOfThePortOfLoading()
+        TestDatabase.Use()
+        Dim port As String = Unique("TPORT "), terminal As String = Unique("TERM ")
+        Dim portId As Integer = TestData.Insert("INSERT INTO ports (portname) VALUES (@p0)", port)
+        TestData.Insert("INSERT INTO terminals (terminalname, portid) VALUES (@p0, @p1), (@p2, 0)", terminal, portId, terminal & "X")
+        Using f As New FreightUI.FullLoad
+            Answering(Sub() f.Show())
+            Settling()
+            Pick(f, "cboPortOfLoading", port)
+            Dim t As ComboBox = Ctl(Of ComboBox)(f, "cboLoadTerminal")
+            Assert.Equal({terminal}, t.Items.Cast(Of Object).Select(Function(o) t.GetItemText(o)).ToArray())
+            Answering(Sub() f.Close())
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub UIShipmentMonitoring_DeletesAHousesMDAPermit()
+        TestDatabase.Use()
+        Dim hse As Integer = House(Unique("MDA"))
+        TestData.Insert("INSERT INTO importpermits (NorrarixID, PermitID, DateApplied, permitNumber, PermitStatus) VALUES (@p0, 0, CURDATE(), 'P-1', 'APPLIED')", hse)
+        Using f As New FreightUI.UIShipmentMonitoring
+            Answering(Sub() f.Show())
+            Ctl(Of ComponentFactory.Krypton.Navigator.KryptonNavigator)(f, "krNavShipment").SelectedPage = Ctl(Of ComponentFactory.Krypton.Navigator.KryptonPage)(f, "krtabPgMDA")
+            Settling()
+            Dim lv = Ctl(Of BrightIdeasSoftware.ObjectListView)(f, "lvMDA")
+            lv.Items.Cast(Of BrightIdeasSoftware.OLVListItem).Single(Function(r) CType(r.RowObject, LansaVex.package).norrarix.norrarixid = hse).Selected = True
+            Raise(lv, "OnClick")
+            Dim permits = Ctl(Of BrightIdeasSoftware.ObjectListView)(f, "lvPermits")
+            Assert.Single(permits.Items).Selected = True
+            Raise(permits, "OnClick")
+            Assert.Single(Answering(Sub() Click(f, "btnDeleteMDA"), yes:=True))
+            Settling()
+            Assert.Equal("Delete Successful", Ctl(Of Control)(f, "lblResults").Text)
+            Assert.Empty(permits.Objects)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub FrmDocumentManagement_FindsAHouseByItsBL()
+        TestDatabase.Use()
+        Dim bl As String = Unique("DOC")
+        Dim hse As Integer = House(bl)
+        Using f As New FreightUI.frmDocumentManagement
+            Answering(Sub() f.Show())
+            Ctl(Of Control)(f, "txtBL").Text = bl
+            Settling()
+            Dim found = Ctl(Of BrightIdeasSoftware.ObjectListView)(f, "lvPending").Objects.Cast(Of LansaVex.package)()
+            Assert.Equal(hse, Assert.Single(found).norrarix.norrarixid)
+        End Using
+    End Sub
+End Class
