@@ -1,5 +1,5 @@
 ' Shipment screens, their side paths: a house's vehicles, the loading port's terminals, a house's MDA permit
-' deleted, Document Management's search by BL.
+' deleted, Document Management's search by BL, Info's invoice lines in the invoice's currency.
 Public Class ShipmentLeftoverTests
 
     Private Shared Function Unique(prefix As String) As String
@@ -105,6 +105,38 @@ Public Class ShipmentLeftoverTests
             Settling()
             Dim found = Ctl(Of BrightIdeasSoftware.ObjectListView)(f, "lvPending").Objects.Cast(Of LansaVex.package)()
             Assert.Equal(hse, Assert.Single(found).norrarix.norrarixid)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub UIResourceCenter_ShowsAHouseInvoicesLinesInItsCurrency()
+        TestDatabase.Use()
+        Dim bl As String = Unique("INV"), sym As String = Unique("C")
+        Dim hse As Integer = House(bl)
+        Dim cl As Integer = TestData.Insert("INSERT INTO clients (clientname) VALUES (@p0)", Unique("CL "))
+        TestData.Insert("UPDATE norrarix SET clientid = @p0 WHERE norrarixid = @p1", cl, hse)
+        Dim inv As Integer = TestData.Insert("INSERT INTO clientinvoices (clientid, houseid, invoicenumber, invoicedate, invoiceamount, freightcurrencyid, currencyrate) VALUES (@p0, @p1, @p2, CURDATE(), 150, @p3, 12.5)", cl, hse, bl, TestData.Currency(sym))
+        Dim chg As Integer = TestData.Insert("INSERT INTO charges (chargename) VALUES (@p0)", Unique("HANDLING "))
+        TestData.Insert("INSERT INTO clientinvoicedetails (invoiceid, chargeid, chargeamount, ChargeRate, Qty) VALUES (@p0, @p1, 100, 50, 2), (@p0, @p1, 50, 50, 1)", inv, chg)
+        Using f As New FreightUI.UIResourceCenter
+            Answering(Sub() f.Show())
+            Settling()
+            Ctl(Of Control)(f, "txtSearchContainerNo").Text = bl
+            Dim lv As ListView = Ctl(Of ListView)(f, "lvBLList")
+            lv.Items(0).Selected = True
+            Raise(lv, "OnClick")
+            Dim houses As ListView = Ctl(Of ListView)(f, "lvHouse")
+            houses.Items(0).Selected = True
+            Raise(houses, "OnClick")
+            Ctl(Of Janus.Windows.UI.Tab.UITab)(f, "mytab").SelectedTab = Ctl(Of Janus.Windows.UI.Tab.UITabPage)(f, "tabClientcharges")
+            Settling()
+            Dim invoices As ListView = Ctl(Of ListView)(f, "lvInvoices")
+            Assert.Single(invoices.Items).Selected = True
+            Raise(invoices, "OnClick")
+            Dim lines = Ctl(Of ListView)(f, "lvInvDetCurrency").Items.Cast(Of ListViewItem)
+            Assert.Equal({2D, 1D}, lines.Select(Function(r) CDec(r.SubItems(2).Text)))
+            Assert.Equal(sym, Ctl(Of Control)(f, "lblCurrency").Text)
+            Assert.Equal(12.5D, CDec(Ctl(Of Control)(f, "lblRate").Text))
         End Using
     End Sub
 End Class
