@@ -1,5 +1,6 @@
 ' Shipment screens, their side paths: a house's vehicles, the loading port's terminals, a house's MDA permit
-' deleted, Document Management's search by BL, Info's invoice lines in the invoice's currency.
+' deleted, Document Management's search by BL, Info's invoice lines in the invoice's currency, the vehicles' values
+' kept with a house's bill of entry.
 Public Class ShipmentLeftoverTests
 
     Private Shared Function Unique(prefix As String) As String
@@ -138,5 +139,36 @@ Public Class ShipmentLeftoverTests
             Assert.Equal(sym, Ctl(Of Control)(f, "lblCurrency").Text)
             Assert.Equal(12.5D, CDec(Ctl(Of Control)(f, "lblRate").Text))
         End Using
+    End Sub
+
+    <Fact>
+    Public Sub UIShipmentMonitoring_KeepsTheVehiclesValuesWithTheBillOfEntry()
+        TestDatabase.Use()
+        Dim hse As Integer = House(Unique("BOE")), chassis As String = Unique("VIN")
+        TestData.Insert("INSERT INTO trackingfcvr (norrarixid, datereceived) VALUES (@p0, CURDATE())", hse)
+        TestData.Insert("UPDATE oceanmasters m JOIN norrarix n ON n.oceanmasterid = m.oceanmasterid SET m.PortOfLoadingId = @p0, n.clientid = @p1 WHERE n.norrarixid = @p2",
+                        TestData.Insert("INSERT INTO ports (portname) VALUES (@p0)", Unique("ANTWERP ")), TestData.Insert("INSERT INTO clients (clientname) VALUES (@p0)", Unique("AUTO ")), hse)
+        Dim moving As New LansaVex.norrarix(hse)
+        moving.MoveHouse("boe", "", 0, Date.MinValue)
+        TestData.Insert("INSERT INTO norrarixvehicles (HouseID, ChasisNumber, YearOfManufacture, VehicleName, Model) VALUES (@p0, @p1, '2019', 'NISSAN', 'NAVARA')", hse, chassis)
+        Using f As New FreightUI.UIShipmentMonitoring
+            Answering(Sub() f.Show())
+            Ctl(Of ComponentFactory.Krypton.Navigator.KryptonNavigator)(f, "krNavShipment").SelectedPage = Ctl(Of ComponentFactory.Krypton.Navigator.KryptonPage)(f, "krPageBOE")
+            Settling()
+            Dim lv As ListView = Ctl(Of ListView)(f, "lvBOEStatus")
+            lv.Items.Cast(Of BrightIdeasSoftware.OLVListItem).Single(Function(r) CType(r.RowObject, LansaVex.package).norrarix.norrarixid = hse).Selected = True
+            Raise(lv, "OnClick")
+            ' The user types the assessed FOB and duty into the vehicle's row.
+            Dim car As LansaVex.norrarixvehicle = Ctl(Of BrightIdeasSoftware.ObjectListView)(f, "lvVehicles").Objects.Cast(Of LansaVex.norrarixvehicle).Single()
+            car.AssessedFOB = 9500
+            car.DutyAmount = 2100
+            Ctl(Of Control)(f, "txtBOE").Text = "BOE-" & chassis
+            Ctl(Of Control)(f, "cboBOEStatus").Text = "DUTY ADVICE"
+            Ctl(Of Control)(f, "txtDutyCurrencyRate").Text = "12.5"
+            Assert.Empty(Answering(Sub() Click(f, "btnBOEAdd")))
+        End Using
+        Dim found As New LansaVex.norrarixvehicle With {.House = New LansaVex.norrarix(hse)}
+        Dim saved As LansaVex.norrarixvehicle = found.selectnorrarixvehicleByHouseID().Cast(Of LansaVex.norrarixvehicle).Single()
+        Assert.Equal({9500D, 2100D}, {CDec(saved.AssessedFOB), CDec(saved.DutyAmount)})
     End Sub
 End Class
