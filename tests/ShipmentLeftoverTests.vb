@@ -1,6 +1,6 @@
 ' Shipment screens, their side paths: a house's vehicles, the loading port's terminals, a house's MDA permit
 ' deleted, Document Management's search by BL, Info's invoice lines in the invoice's currency, the vehicles' values
-' kept with a house's bill of entry.
+' kept with a house's bill of entry, the containers of an expense request paid by cheque.
 Public Class ShipmentLeftoverTests
 
     Private Shared Function Unique(prefix As String) As String
@@ -14,7 +14,7 @@ Public Class ShipmentLeftoverTests
 
     Private Shared Sub Pick(f As Form, combo As String, text As String)
         Dim c As ComboBox = Ctl(Of ComboBox)(f, combo)
-        c.SelectedIndex = c.FindStringExact(text)
+        c.SelectedIndex = c.FindString(text)
         Assert.True(c.SelectedIndex >= 0, text & " is not offered in " & combo)
     End Sub
 
@@ -29,6 +29,7 @@ Public Class ShipmentLeftoverTests
         Dim hse As Integer = House(Unique("VEH")), chassis As String = Unique("CH"), make As String = Unique("MAKE ")
         TestData.Insert("INSERT INTO vehiclemodels (vehiclemodel, vehiclenameid) VALUES ('COROLLA', @p0), ('RAV4', @p0)", TestData.Insert("INSERT INTO vehiclenames (vehiclename) VALUES (@p0)", make))
         Dim group As Reflection.FieldInfo = GetType(FreightUI.AddNorraRixVehicles).Assembly.GetType("FreightUI.ModMain").GetField("UserGroup")
+        Dim was As Object = group.GetValue(Nothing)
         group.SetValue(Nothing, "Admin")
         Using f As New FreightUI.AddNorraRixVehicles(0, 0, hse)
             Answering(Sub() f.Show())
@@ -55,6 +56,7 @@ Public Class ShipmentLeftoverTests
             Answering(Sub() f.Show())
             Assert.Empty(Ctl(Of ListView)(f, "LViewNorraRixVehicles").Items)
         End Using
+        group.SetValue(Nothing, was)
     End Sub
 
     <Fact>
@@ -170,5 +172,103 @@ Public Class ShipmentLeftoverTests
         Dim found As New LansaVex.norrarixvehicle With {.House = New LansaVex.norrarix(hse)}
         Dim saved As LansaVex.norrarixvehicle = found.selectnorrarixvehicleByHouseID().Cast(Of LansaVex.norrarixvehicle).Single()
         Assert.Equal({9500D, 2100D}, {CDec(saved.AssessedFOB), CDec(saved.DutyAmount)})
+    End Sub
+
+    Private Shared Sub Rights(value As Boolean, ParamArray names() As String)
+        Dim m As Type = GetType(FreightUI.UIPettyCashRequest).Assembly.GetType("FreightUI.ModMain")
+        m.GetField("myuserid").SetValue(Nothing, 1)
+        For Each n As String In names
+            m.GetField(n).SetValue(Nothing, value)
+        Next
+    End Sub
+
+    ' Runs a step and presses OK (or Yes) on each message box it shows.
+    Private Shared Sub Confirming(action As Action)
+        Dim t As New Timer With {.Interval = 100}
+        AddHandler t.Tick, Sub()
+                               For Each b As Form In Application.OpenForms.Cast(Of Form).Where(Function(x) x.GetType().Name = "MessageBoxForm").ToList()
+                                   b.Controls.OfType(Of Button).First(Function(x) x.Text.Replace("&", "") = "OK" OrElse x.Text.Replace("&", "") = "Yes").PerformClick()
+                               Next
+                           End Sub
+        t.Start()
+        Try
+            action()
+        Finally
+            t.Dispose()
+        End Try
+    End Sub
+
+    Private Shared Function Scalar(sql As String, ParamArray values() As Object) As Object
+        Using c As New MySql.Data.MySqlClient.MySqlConnection("Server=127.0.0.1;Port=3306;Database=" & TestDatabase.Name & ";User Id=freight;Password=freight")
+            c.Open()
+            Using cmd As New MySql.Data.MySqlClient.MySqlCommand(sql, c)
+                For i As Integer = 0 To values.Length - 1
+                    cmd.Parameters.AddWithValue("@p" & i, values(i))
+                Next
+                Return cmd.ExecuteScalar()
+            End Using
+        End Using
+    End Function
+
+    <Fact>
+    Public Sub UIPettyCashRequest_PaysARequestByChequeWithItsContainer()
+        TestDatabase.Use()
+        Dim sym As String = Unique("Q"), cur As Integer = TestData.Currency(sym)
+        Scalar("CALL editcurrency(@p0, @p1)", cur, sym)
+        For Each a In {({"Current Assets", "Assets", 1}), ({"Office Expenses", "Expense", 6})}
+            Scalar("CALL addaccount(@p0, @p1, '', @p2, 0, @p3, '', '')", a(2), a(1), a(0), cur)
+        Next
+        Dim item As Func(Of String, Integer) = Function(n) CInt(Scalar("SELECT ai.accountItemId FROM accountitems ai JOIN accounts a ON a.accountid = ai.accountid WHERE ai.accountItemName = @p0 AND a.CurrencyID = @p1", n, cur))
+        Dim bank As String = Unique("GCB ")
+        TestData.Insert("INSERT INTO banks (bankname, AccountID, AccountItemID, CurrencyID) SELECT @p0, accountid, accountItemId, @p2 FROM accountitems WHERE accountItemId = @p1", bank, item("Checking Account"), cur)
+        Dim charge As String = Unique("HAULAGE ")
+        TestData.Insert("INSERT INTO charges (chargename, freightcurrencyid, accountID, accountItemID) SELECT @p0, @p1, accountid, accountItemId FROM accountitems WHERE accountItemId = @p2", charge, cur, item("Office Expenses"))
+        TestData.Insert("INSERT INTO employees (employeename, employeelastname) VALUES ('Yaw', 'Boateng')")
+        Dim agent As String = Unique("HAULIER ")
+        TestData.Insert("INSERT INTO shippingagents (shippingagentname) VALUES (@p0)", agent)
+        Dim bl As String = Unique("CQ"), box As String = "MSKU" & Unique("")
+        Dim master As Integer = TestData.Insert("INSERT INTO oceanmasters (BillOfLading, ETA, JobNumber, ContainerNumber) VALUES (@p0, CURDATE(), @p0, @p1)", bl, box)
+        Dim boxId As Integer = TestData.Insert("INSERT INTO shipmentcontainers (oceanmasterid, containerNumber) VALUES (@p0, @p1)", master, box)
+        TestData.Insert("INSERT INTO norrarix (oceanmasterid, clientid, HouseBillOfLading) VALUES (@p0, @p1, @p2)", master, TestData.Insert("INSERT INTO clients (clientname) VALUES (@p0)", Unique("NESTLE ")), bl)
+        Rights(False, "AccountingAuthorizer")
+        Rights(True, "Accounts", "AccountingApprover", "AccountsPayable")
+        Try
+            Using f As New FreightUI.UIPettyCashRequest
+                Answering(Sub() f.Show())
+                Dim lv As Object = Ctl(Of Control)(f, "lvAccountsCur")
+                Dim mine As Func(Of pettycashtransaction) = Function() CType(lv.Objects, System.Collections.IEnumerable).Cast(Of pettycashtransaction).Single(Function(o) o.myexpensedescription.chargename = charge)
+                Dim tick As Action = Sub()
+                                         For Each it As BrightIdeasSoftware.OLVListItem In CType(lv, ListView).Items
+                                             it.Checked = it.RowObject Is mine()
+                                         Next
+                                     End Sub
+                Answering(Sub() Click(f, "btnAdd"))
+                Pick(f, "cboExpDescription", charge)
+                Ctl(Of Control)(f, "txtHouseBL").Text = bl
+                Ctl(Of RadioButton)(f, "rbAgent").Checked = True
+                Pick(f, "cboVendor", agent)
+                Pick(f, "cboRecipient", "BOATENG, Yaw")
+                Ctl(Of Control)(f, "txtAmount").Text = "260"
+                Answering(Sub() Ctl(Of Control)(f, "txtContainerNumber").Text = box)
+                Assert.Empty(Answering(Sub() Click(f, "btnAdd")))
+                tick()
+                Confirming(Sub() Click(f, "btnApprove"))
+                Rights(True, "AccountingAuthorizer")
+                tick()
+                Confirming(Sub() Click(f, "btnAuthorize"))
+                Assert.Equal("AUTHORIZED", mine().RequestStatus)
+                lv.SelectedObject = mine()
+                Raise(CType(lv, Control), "OnClick")
+                tick()
+                Pick(f, "cboCashTransfer", "Assets : Current Assets : Checking Account")
+                Pick(f, "cboCashBank", bank)
+                Ctl(Of Control)(f, "txtChequeNo").Text = "004417"
+                Assert.True(Ctl(Of ListView)(f, "lvContainers").Items(0).Checked)
+                Confirming(Sub() Click(f, "btnPay"))
+            End Using
+        Finally
+            Rights(False, "Accounts", "AccountingApprover", "AccountingAuthorizer", "AccountsPayable")
+        End Try
+        Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM expensetransactioncontainers ec JOIN expensestransactions e ON e.expensestransid = ec.ExpenseID WHERE ec.ContainerID = @p0 AND e.chequenumber = '004417'", boxId)))
     End Sub
 End Class
