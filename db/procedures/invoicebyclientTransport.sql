@@ -1,5 +1,6 @@
 DELIMITER //
-CREATE PROCEDURE invoicebyclientTransport(IN pinvoiceid1 INT)
+-- Read by the invoice preview (UIInvoiceTransport) under pinvoiceid; UITransportInvoice, which passes pinvoiceid1, is opened by no screen.
+CREATE PROCEDURE invoicebyclientTransport(IN pinvoiceid INT)
 BEGIN
   SELECT ci.invoicenumber, IFNULL(om.BillOfLading, '') billoflading, IFNULL(n.HouseBillOfLading, '') housebilloflading, IFNULL(om.ContainerNumber, '') ContainerNumber,
     IFNULL(c.clientname, '') ClientName, ci.invoiceamount, IFNULL(v.vesselname, '') vesselname, IFNULL(om.Voyage, '') voyage, om.ETA eta, om.SailingDate sailingdate,
@@ -20,6 +21,6 @@ BEGIN
     LEFT JOIN freightcurrencies fc ON fc.freightcurrencyid = ci.freightcurrencyid
     LEFT JOIN ports dp ON dp.portid = om.PortOfDischargeId
     LEFT JOIN ports lp ON lp.portid = om.PortOfLoadingId
-  WHERE ci.clientinvoiceid = pinvoiceid1;
+  WHERE ci.clientinvoiceid = pinvoiceid;
 END //
 DELIMITER ;

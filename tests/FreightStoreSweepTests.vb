@@ -1,0 +1,39 @@
+' FREIGHT, EXPORT, TRANSPORT and STORE tabs: faults that showed only when each screen's buttons were used.
+Public Class FreightStoreSweepTests
+
+    Private Shared Function Unique(prefix As String) As String
+        Return prefix & (DateTime.Now.Ticks \ 10000) Mod 10000000
+    End Function
+
+    Private Shared Sub Raise(c As Control, onEvent As String, args As EventArgs)
+        c.GetType().GetMethod(onEvent, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(c, {args})
+        Application.DoEvents()
+    End Sub
+
+    Private Shared Function Member(o As Object, name As String) As Object
+        Dim flags As Reflection.BindingFlags = Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public
+        Dim p As Reflection.PropertyInfo = o.GetType().GetProperty(name, flags)
+        Return If(p IsNot Nothing, p.GetValue(o), o.GetType().GetField(name, flags).GetValue(o))
+    End Function
+
+    <Fact>
+    Public Sub TransportInvoiceList_InvoicePreview_ShowsTheInvoicesHeader()
+        TestDatabase.Use()
+        Dim tag As String = Unique("TI")
+        Dim cl As Integer = TestData.Insert("INSERT INTO clients (clientname) VALUES (@p0)", "KOKO " & tag)
+        Dim trip As Integer = TestData.Insert("INSERT INTO logbook (logDate, ClientID, Billoflading, Qty, Rate, Amount) VALUES (CURDATE(), @p0, @p1, 1, 300, 300)", cl, "WB" & tag)
+        TestData.Insert("INSERT INTO clientinvoices (invoicenumber, invoicedate, clientid, invoiceamount, InvoiceType, logID) VALUES (@p0, CURDATE(), @p1, 300, 'TRANSPORT', @p2)", tag, cl, trip)
+        Using f As New FreightUI.UIInvoiceListTransport
+            Answering(Sub() f.Show())
+            Dim lv As ListView = Ctl(Of ListView)(f, "lvInvoices")
+            lv.Items.Cast(Of ListViewItem)().Single(Function(i) i.SubItems.Cast(Of ListViewItem.ListViewSubItem)().Any(Function(s) s.Text = tag)).Selected = True
+            Raise(lv, "OnClick", EventArgs.Empty)
+            Answering(Sub() CType(Member(f, "tsInvoicePreview"), ToolStripItem).PerformClick())
+            Using preview As Form = Application.OpenForms.OfType(Of FreightUI.UIInvoiceTransport)().Single()
+                Dim ds As DataSet = Member(preview, "dsReports")
+                Assert.Equal({tag}, ds.Tables("dtInvoiceCurrency").Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("invoicenumber"))).ToArray())
+            End Using
+        End Using
+    End Sub
+
+End Class
