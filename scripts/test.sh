@@ -15,4 +15,5 @@ passed=$(grep -oE 'Passed: +[0-9]+' "$out" | grep -oE '[0-9]+' | tail -1)
 failed=$(grep -oE 'Failed: +[0-9]+' "$out" | grep -oE '[0-9]+' | tail -1)
 passed=${passed:-0}; failed=${failed:-0}
 echo "$passed passed, $failed failed"
+! grep -q "Test Run Aborted" "$out" || { echo "the test run was aborted"; exit 1; }
 [ "$failed" = 0 ] && [ "$passed" -gt 0 ]

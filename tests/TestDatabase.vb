@@ -6,6 +6,10 @@ Public Module TestDatabase
     Public ReadOnly Name As String = If(Environment.GetEnvironmentVariable("FREIGHT_TEST_DB"), "freightTest")
 
     Public Sub Use()
+        ' Fonts of the forms earlier tests closed are finalized here, while no form is being made: libgdiplus was seen
+        ' to free a font family twice when the finalizer deleted fonts beside the test's own drawing.
+        GC.Collect()
+        GC.WaitForPendingFinalizers()
         Dim dir As String = Path.Combine(Path.GetTempPath(), "freighttests_" & Name)
         Directory.CreateDirectory(Path.Combine(dir, "SFO"))
         File.WriteAllText(Path.Combine(dir, "SFO", "datasource.mgf"),
