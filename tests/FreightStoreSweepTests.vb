@@ -36,4 +36,18 @@ Public Class FreightStoreSweepTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub FreightOutstandingInvoices_ListsAnUnpaidFreightInvoice()
+        TestDatabase.Use()
+        Dim tag As String = Unique("FO")
+        Dim cl As Integer = TestData.Insert("INSERT INTO clients (clientname) VALUES (@p0)", "MAERSK " & tag)
+        TestData.Insert("INSERT INTO freightinvoices (invoicenumber, clientid, invoiceamount, totalamountpaid) VALUES (@p0, @p1, 500, 200)", tag, cl)
+        Using f As New FreightUI.UIFreightOutstandingInvoices
+            Answering(Sub() f.Show())
+            Dim ds As DataSet = Member(f, "DsFreight")
+            Dim row As DataRow = ds.Tables("dtFreightInvoice").Rows.Cast(Of DataRow)().Single(Function(r) CStr(r("invoicenumber")) = tag)
+            Assert.Equal(300D, CDec(row("amountdue")))
+        End Using
+    End Sub
+
 End Class

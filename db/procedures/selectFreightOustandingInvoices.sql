@@ -5,7 +5,7 @@ BEGIN
     IFNULL(c.clientname, '') ClientName, fi.invoiceamount, IFNULL(v.vesselname, '') vesselname, IFNULL(om.Voyage, '') voyage, om.ETA eta, om.SailingDate sailingdate,
     fi.invoicedate, IFNULL(om.SealNumber, '') sealnumber, fi.supplementary, IFNULL(c.clientaddress, '') Clientaddress, fi.invoiceamount - fi.totalamountpaid amountdue,
     fi.totalamountpaid, IFNULL(fc.currencysymbol, '') currencysymbol, IFNULL(om.BookingNumber, '') BookingNumber, IFNULL(om.BoxFileNo, '') BoxFileNo, fi.exchangeRate,
-    MONTHNAME(fi.invoicedate) InvoiceMonth, YEAR(fi.invoicedate) InvoiceYear, fi.InvoiceType
+    MONTH(fi.invoicedate) InvoiceMonth, YEAR(fi.invoicedate) InvoiceYear, fi.InvoiceType
   FROM freightinvoices fi
     LEFT JOIN clients c ON c.ClientId = fi.clientid
     LEFT JOIN norrarix n ON n.norrarixid = fi.houseid
