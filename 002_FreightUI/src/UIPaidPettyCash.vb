@@ -3,6 +3,7 @@ Imports LansaVex
 Public Class UIPaidPettyCash
     Dim auser As New User(myuserid)
     Dim totalexpenses As Decimal = 0
+    Dim CurrencyId As Integer
     Public Sub New()
         InitializeComponent()
     End Sub
@@ -10,8 +11,9 @@ Public Class UIPaidPettyCash
     ''' This constructor fills the list at once; the parameterless one leaves it empty until a date
     ''' is picked.
     ''' </summary>
-    Public Sub New(ByVal vdate As Date)
+    Public Sub New(ByVal vdate As Date, ByVal vCurrencyId As Integer)
         InitializeComponent()
+        CurrencyId = vCurrencyId
         Me.dtpDate.Value = vdate
         Call fill_Listview()
     End Sub
@@ -38,7 +40,7 @@ Public Class UIPaidPettyCash
     Private Sub fill_Listview()
         Dim counter As Integer = 0
         Dim records As ArrayList
-        Dim ptcobj As New pettycashtransaction()
+        Dim ptcobj As New pettycashtransaction() With {.Currency = New freightcurrency(CurrencyId)}
         ' Reset so a refill for another day does not add onto the previous total.
         totalexpenses = 0
         Me.lvResults.Items.Clear()

@@ -76,8 +76,8 @@ Partial Public Class UIPettyCashRequest
     End Sub
 
     Private Sub btnViewPaid_Click(sender As Object, e As EventArgs) Handles btnViewPaid.Click
-        ' Only the date part of the request date is passed.
-        Dim upettycash As New UIPaidPettyCash(dtpDate.Value.Date)
+        ' Only the date part of the request date is passed, with the request's currency.
+        Dim upettycash As New UIPaidPettyCash(dtpDate.Value.Date, CurrencyId)
 
 
         upettycash.ShowDialog()
