@@ -240,14 +240,6 @@ Public Class AddAllowances
         End Try
     End Sub
 
-    Private Sub Addallowance_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        Try
-            Me.Dispose()
-            components.Dispose()
-        Catch ex As Exception
-
-        End Try
-    End Sub
 
     Private Sub UIallowance_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try

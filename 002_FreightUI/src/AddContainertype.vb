@@ -232,15 +232,6 @@ Public Class AddContainertype
     End Sub
 
 
-    Private Sub AddContainertype_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        Try
-            MyBase.Dispose()
-            components.Dispose()
-
-        Catch ex As Exception
-
-        End Try
-    End Sub
 
     Private Sub UIContainerType_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 

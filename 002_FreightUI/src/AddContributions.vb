@@ -366,16 +366,6 @@ Public Class AddContributions
         End Try
     End Sub
 
-    Private Sub Addcontribution_type_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        Try
-
-            Me.Dispose()
-            Me.components.Dispose()
-
-        Catch ex As Exception
-
-        End Try
-    End Sub
     Dim CurrencyId As Integer
     Private Sub UIcontribution_type_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try

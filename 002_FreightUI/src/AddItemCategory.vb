@@ -225,14 +225,6 @@ Public Class AddItemCategory
         End Try
     End Sub
 
-    Private Sub AddItemCategory_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        Try
-            MyBase.Dispose()
-            components.Dispose()
-        Catch ex As Exception
-
-        End Try
-    End Sub
 
     Private Sub lnkLoadAll_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkLoadAll.LinkClicked
         Try

@@ -255,13 +255,6 @@ Public Class AddPort
             fill_Listview(txtSearcher.Text)
         End If
     End Sub
-    Private Sub AddPort_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        Try
-            MyBase.Dispose()
-            components.Dispose()
-        Catch ex As Exception
-        End Try
-    End Sub
     Private Sub Addports_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         Dim loadit As New loadsticombos
         loadit.loadcountries(cboCountry)

@@ -225,13 +225,6 @@ Public Class AddTrackEvent
         End Try
     End Sub
 
-    Private Sub AddTrackEvent_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        Try
-            Me.Dispose()
-            components.Dispose()
-        Catch ex As Exception
-        End Try
-    End Sub
     
     Private Sub UItrackevent_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try

@@ -284,15 +284,6 @@ Public Class AddYard
         fill_Listview(txtSearcher.Text)
 
     End Sub
-    Private Sub Addyard_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
-        Try
-            Me.Dispose()
-            Me.components.Dispose()
-        Catch ex As Exception
-
-        End Try
-
-    End Sub
 
     Private Sub Addyards_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Dim stic As New loadsticombos

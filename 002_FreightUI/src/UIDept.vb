@@ -238,15 +238,6 @@ Public Class UIDept
         End Try
     End Sub
 
-    Private Sub Adddept_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        Try
-            Me.Dispose()
-            Me.components.Dispose()
-        Catch ex As Exception
-
-        End Try
-
-    End Sub
     Private Sub loadcombos()
 
         Dim todo As New loadsticombos

@@ -265,15 +265,6 @@ Public Class UIDestination
 
     End Sub
 
-    Private Sub AddPort_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
-        Try
-            MyBase.Dispose()
-            components.Dispose()
-        Catch ex As Exception
-
-        End Try
-
-    End Sub
     Private Sub myerrors()
         ' Only the name and the 40' rate are flagged here.
         If txtDestinationName.Text = "" Then

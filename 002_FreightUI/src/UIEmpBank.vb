@@ -223,14 +223,6 @@ Public Class UIEmpBank
 
         End Try
     End Sub
-    Private Sub Addempbank_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        Try
-            Me.Dispose()
-            components.Dispose()
-        Catch ex As Exception
-
-        End Try
-    End Sub
     Private Sub UIempbank_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             Call select_empbank()
