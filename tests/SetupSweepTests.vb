@@ -1,4 +1,4 @@
-' Setup screens of the MAINTENANCE and PAYROLL tabs as the ribbon opens them (as dialogs): Exit
+' Setup screens of the MAINTENANCE and PAYROLL tabs as the ribbon and their screens open them (as dialogs): Exit
 ' closes them and gives the main window back (they disposed themselves while closing, and the
 ' program hung).
 Public Class SetupSweepTests
@@ -14,6 +14,10 @@ Public Class SetupSweepTests
     <InlineData("AddContributions")>
     <InlineData("UIDept")>
     <InlineData("UIEmpBank")>
+    <InlineData("AddPayGrade")>
+    <InlineData("AddPositionClassification")>
+    <InlineData("AddTerminationReason")>
+    <InlineData("UIAssetTypes")>
     Public Sub SetupDialog_ExitClosesIt(screen As String)
         TestDatabase.Use()
         Using f As Form = CType(Activator.CreateInstance(GetType(FreightUI.MainForm1).Assembly.GetType("FreightUI." & screen)), Form)

@@ -231,14 +231,6 @@ Public Class AddPayGrade
         End Try
     End Sub
 
-    Private Sub Addpaygrade_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
-        Try
-            MyBase.Dispose()
-            Me.components.Dispose()
-        Catch ex As Exception
-        End Try
-
-    End Sub
 
     Private Sub UIpaygrade_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try

@@ -223,16 +223,6 @@ Public Class AddPositionClassification
 
     End Sub
 
-    Private Sub Addpositionclassification_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        Try
-
-            Me.Dispose()
-            components.Dispose()
-        Catch ex As Exception
-
-        End Try
-
-    End Sub
 
     Private Sub UIpositionclassification_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try

@@ -242,14 +242,6 @@ Public Class AddTerminationReason
         End Try
     End Sub
 
-    Private Sub Addterminationreason_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        'Release all reference to the objects in the form
-        Try
-            Me.Dispose()
-            components.Dispose()
-        Catch ex As Exception
-        End Try
-    End Sub
 
     Private Sub UIterminationreason_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try

@@ -248,13 +248,6 @@ Public Class UIAssetTypes
         End Try
     End Sub
 
-    Private Sub Addassettype_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        Try
-            MyBase.Dispose()
-            Me.components.Dispose()
-        Catch ex As Exception
-        End Try
-    End Sub
 
     Private Sub UIassettype_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
