@@ -6,8 +6,7 @@ DELIMITER //
 CREATE PROCEDURE deletepettycashtransactionByTransNo(IN pTransNo INT, IN pRequestID INT)
 BEGIN
   IF EXISTS (SELECT 1 FROM expensestransactions WHERE expensestransid = pTransNo AND RequestID = pRequestID AND pRequestID > 0) THEN
-    CALL unpostTransactions(CONCAT('EXP-', pTransNo));
-    DELETE FROM expensestransactions WHERE expensestransid = pTransNo;
+    CALL deletecompanyexpenses(pTransNo, '');
   ELSE
     CALL unpostTransactions(CONCAT('PETTY-', pTransNo));
     DELETE FROM pettycashtransactions WHERE transactionid = pTransNo;
