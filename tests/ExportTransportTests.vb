@@ -95,6 +95,26 @@ Public Class ExportTransportTests
     End Sub
 
     <Fact>
+    Public Sub AddContainersToBooking_ListsAndStoresEachBookingsOwnContainers()
+        TestDatabase.Use()
+        Dim tag As String = Unique("")
+        Dim client As Integer = TestData.Insert("INSERT INTO clients (clientname) VALUES (@p0)", "OLAM " & tag)
+        TestData.Insert("INSERT INTO containertypes (containertypename) VALUES (@p0)", "40FT " & tag)
+        For Each ref As String In {"BA", "BB"}
+            Dim log As Integer = TestData.Insert("INSERT INTO logbook (logDate, ClientID, Billoflading) VALUES (CURDATE(), @p0, @p1)", client, ref & tag)
+            Using f As New FreightUI.UITransportContainers(0, ref & tag, client, log)
+                Answering(Sub() f.Show())
+                Assert.Empty(Rows(f, "lvContainers"))
+                Click(f, "btnAdd")
+                Ctl(Of Control)(f, "txtContainerNo").Text = "MSKU" & ref & tag
+                Pick(f, "cboContainerType", "40FT " & tag)
+                Assert.Empty(Answering(Sub() Click(f, "btnAdd")))
+                Assert.Equal({"MSKU" & ref & tag & " " & log}, Rows(f, "lvContainers").Select(Function(i) i.Text & " " & i.SubItems(10).Text).ToArray())
+            End Using
+        Next
+    End Sub
+
+    <Fact>
     Public Sub AddCompanyVehicle_SavesTwoTrucksInARowThatTheVehicleDetailsReportShows()
         TestDatabase.Use()
         Dim tag As String = Unique("GT ")

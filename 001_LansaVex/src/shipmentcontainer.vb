@@ -730,10 +730,10 @@ Public Class shipmentcontainer
     End Function
 
     ''' <summary>
-    ''' Keyed by log id, and each object gets a LogBook holding that row's LogID. Errors produce no
-    ''' message.
+    ''' Keyed by master id (with master 0, by the booking's log id lid), and each object gets a LogBook
+    ''' holding that row's LogID. Errors produce no message.
     ''' </summary>
-    Function selectTransportShipmentcontainer(ByVal mid As Integer) As ArrayList
+    Function selectTransportShipmentcontainer(ByVal mid As Integer, ByVal lid As Integer) As ArrayList
         Dim comm As New MySqlCommand
         Dim dr As MySqlDataReader
         Try
@@ -743,6 +743,7 @@ Public Class shipmentcontainer
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "selectTransportshipmentcontainer"
                     .Parameters.AddWithValue("pLogID", mid)
+                    .Parameters.AddWithValue("pBookingLogID", lid)
                     dr = .ExecuteReader
                     Dim ls As New ArrayList
                     Dim expens As shipmentcontainer

@@ -160,7 +160,7 @@ Public Class UITransportContainers
         Me.lvContainers.Items.Clear()
         Try
 
-            _ar = lcont.selectTransportShipmentcontainer(Me.OmID)
+            _ar = lcont.selectTransportShipmentcontainer(Me.OmID, Me.logID)
 
             If _ar.Count < 1 Or _ar Is Nothing Then Exit Sub
 
