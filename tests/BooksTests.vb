@@ -216,14 +216,39 @@ Public Class BooksTests
             PickItem(f, "cboRecipient", b.Staff)
             Ctl(Of Control)(f, "txtAmount").Text = "120"
             PickItem(f, "cboCashTransfer", "Assets : Current Assets : Checking Account")
+            PickItem(f, "cboCashBank", b.Bank2)
             Ctl(Of Control)(f, "txtChequeNo").Text = "200111"
             Quietly(Sub() Click(f, "btnAdd"))
             Assert.Equal("Save Successful", Ctl(Of Label)(f, "lblSaveResults").Text)
             Assert.Contains(Ctl(Of ListView)(f, "lvResults1").Items.Cast(Of ListViewItem), Function(i) i.Text.StartsWith(b.Charge.ToUpper) AndAlso CDec(i.SubItems(1).Text) = 120D)
             Quietly(Sub() Click(f, "btnExit"))
         End Using
-        Assert.Equal(-120D, b.BankBalance())
+        Assert.Equal({0D, -120D}, {b.BankBalance(), b.BankBalance(b.Bank2Id)})
         Assert.Equal(120D, b.Net("Office Expenses"))
+    End Sub
+
+    <Fact>
+    Public Sub ContainerYardExpenses_PaysOutOfCashInHandAndChargesTheBankPicked()
+        Login()
+        Dim b As New Books
+        Scalar("CALL Addtransaction(600, NOW(), 'CASH SALE', @p0, @p1, '', '', @p2, @p3, '', '', 1, @p4, 1)", b.Account("Current Assets"), b.Item("Cash"), b.Account("Sales"), b.Item("Sales"), b.Cur)
+        ' The screen offers the expense charges kept in currency 1 only.
+        Dim charge As String = Unique("Lift On ")
+        TestData.Insert("INSERT INTO charges (chargename, freightcurrencyid, accountID, accountItemID) VALUES (@p0, 1, @p1, @p2)", charge, b.Account("Office Expenses"), b.Item("Office Expenses"))
+        Using f As New FreightUI.UITransportCompanyExpenses
+            Quietly(Sub() f.Show())
+            For Each source As String In {"Cash", "Checking Account"}
+                Click(f, "btnAdd")
+                PickItem(f, "cboExpDescription", charge)
+                PickItem(f, "cboRecipient", b.Staff)
+                Ctl(Of Control)(f, "txtAmount").Text = If(source = "Cash", "20", "70")
+                PickItem(f, "cboCashTransfer", "Assets : Current Assets : " & source)
+                If source <> "Cash" Then PickItem(f, "cboCashBank", b.Bank2)
+                Quietly(Sub() Click(f, "btnAdd"))
+                Assert.Equal("Save Successful", Ctl(Of Label)(f, "lblSaveResults").Text)
+            Next
+        End Using
+        Assert.Equal({580D, 0D, -70D}, {b.Balance("Cash"), b.BankBalance(), b.BankBalance(b.Bank2Id)})
     End Sub
 
     <Fact>

@@ -51,9 +51,9 @@ Public Class UICompanyExpenses
 
         Try
             myerrors()
-            ' Only amount, expense and transfer account are checked here. The recipient and bank
-            ' casts below still need a selection, and without one they fall into the catch's
-            ' message box.
+            ' Only amount, expense and transfer account are checked here. The recipient cast and,
+            ' for a bank source, the bank cast below still need a selection, and without one they
+            ' fall into the catch's message box.
             If txtAmount.Text = "" Or cboExpDescription.Text = "" Or cboCashTransfer.Text = "" Then
                 MessageBox.Show("Please enter value", "Value Required")
                 Exit Sub
@@ -62,7 +62,9 @@ Public Class UICompanyExpenses
             Dim co As New charge(CType(cboExpDescription.SelectedItem, charge).chargeid, "", "", 0, 0.0, Nothing, 0.0, Nothing, Nothing, Nothing, Nothing, "", "", Nothing, 0.0, Nothing, "", False, Nothing)
             Dim c As New employee(CType(cboRecipient.SelectedItem, employee).employeeid, "", "", "", "", "", "", Nothing, Nothing, "", "", "", "", "", "", "", "", "", #12:00:00 AM#, #12:00:00 AM#, Nothing, Nothing, Nothing, Nothing, Nothing, #12:00:00 AM#, Nothing, Nothing, "", "ON DUTY", Nothing, #12:00:00 AM#, "", #12:00:00 AM#, Nothing, "", Nothing, "", False, False, "", "", "", "", "", False, False)
             Dim ch As New chequenumber(0, txtChequeNo.Text, "", Nothing, 0, txtAmount.Text, Nothing, #12:00:00 AM#, "", Nothing, 0, "", Nothing)
-            bnkid = CType(cboCashBank.SelectedItem, bank).bankid
+            ' The bank picked is the one charged; a cash source (no bank box shown) charges no bank.
+            If pnlCheque.Visible Then bnkid = CType(cboCashBank.SelectedItem, bank).bankid Else bnkid = 0
+            checkBankID = bnkid
             Dim b As New bank(bnkid, "", "", 0.0, Nothing, "", Nothing, "", "", False, "", "")
             ' Every expense saved from this screen is marked "cr".
             c1.account = "cr"

@@ -80,7 +80,9 @@ Public Class UITransportCompanyExpenses
             Dim mycheque As New LansaVex.chequenumber(0, txtChequeNo.Text, "", Nothing, 0, CDec(txtAmount.Text),
                                                  Nothing, Nothing, "", Nothing, 0)
 
-            bnkid = CType(cboCashBank.SelectedItem, LansaVex.bank).bankid
+            ' The bank picked is the one charged; a cash source (no bank box shown) charges no bank.
+            If pnlCheque.Visible Then bnkid = CType(cboCashBank.SelectedItem, LansaVex.bank).bankid Else bnkid = 0
+            checkBankID = bnkid
             Dim abnk As New LansaVex.bank(bnkid)
             myCompExpenses.account = "cr"
             myCompExpenses.myexpensedescription = myOtherExpensesCharge
@@ -567,8 +569,8 @@ Public Class UITransportCompanyExpenses
 
             Dim myloadsticmbo As New loadsticombos()
             ' Bank-type sources load their bank list and take the first loaded bank as
-            ' checkBankID. A cash source shows the balance that saveInfo checks the amount
-            ' against.
+            ' checkBankID until saveInfo reads the bank picked. A cash source shows the balance
+            ' that saveInfo checks the amount against.
             If AccountItemName.ToUpper = "Checking Account".ToUpper Or CraccType.Contains("Bank") Then
                 myloadsticmbo.loadCheckingbanks(cboCashBank, CurrencyId, CrAccountID, CrAccountItemID)
                 checkBankID = CShort(CType(cboCashBank.SelectedItem, LansaVex.bank).bankid)
