@@ -23,4 +23,30 @@ Public Class LeaveTests
         Assert.Equal("AUTHORIZED", leave.selectemployeeLeave().Cast(Of employeeLeave).Single().Status)
     End Sub
 
+    ' The days Set Leave Days keeps for a position's ANNUAL leave are the leave screen's allowance for PAID ANNUAL LEAVE:
+    ' a leave within them is not refused.
+    <Fact>
+    Public Sub UILeaveManagement_FindsTheDaysSetForThePositionOfTheLeavePicked()
+        TestDatabase.Use()
+        Dim name As String = "L" & DateTime.Now.Ticks Mod 100000
+        Dim position As Integer = TestData.Insert("INSERT INTO employeepositionclassifications (positionclassificationname) VALUES (@p0)", name)
+        TestData.Insert("INSERT INTO employeeleaveentitlement (EndDuration, PositionClassificationID, NoOfDays, LeaveType) VALUES (5, @p0, 21, 'ANNUAL')", position)
+        TestData.Insert("INSERT INTO employees (employeename, employeelastname, ClassificationID) VALUES (@p0, 'OWUSU', @p1)", name, position)
+        Dim hr As Reflection.FieldInfo = GetType(FreightUI.UILeaveManagement).Assembly.GetType("FreightUI.ModMain").GetField("Hr")
+        hr.SetValue(Nothing, True)
+        Try
+            Using f As New FreightUI.UILeaveManagement
+                Answering(Sub() f.Show())
+                Dim employees As ComboBox = Ctl(Of ComboBox)(f, "cboEmployees")
+                employees.SelectedIndex = employees.FindString("OWUSU, " & name)
+                GetType(ComboBox).GetMethod("OnSelectionChangeCommitted", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(employees, {EventArgs.Empty})
+                Assert.Equal("21", Ctl(Of Control)(f, "lblMaxDays").Text)
+                Dim leaveEnd As DateTimePicker = Ctl(Of DateTimePicker)(f, "dtpLeaveEndDate")
+                Assert.Empty(Answering(Sub() leaveEnd.Value = Ctl(Of DateTimePicker)(f, "dtpLeaveDate").Value.AddDays(4)))
+            End Using
+        Finally
+            hr.SetValue(Nothing, False)
+        End Try
+    End Sub
+
 End Class
