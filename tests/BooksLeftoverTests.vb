@@ -1,5 +1,6 @@
-' The books' side paths left: an expense request paid by cheque from a bank is PAID and in the books once; its
-' reversal takes the cheque out again. Keeps to its own currency so that the figures it reads are its own.
+' The books' side paths left: an expense request paid by cheque from a bank (of the checking or the savings account
+' item) is PAID and in the books once; its reversal takes the cheque out again. Keeps to its own currency so that the
+' figures it reads are its own.
 Imports LansaVex
 Imports MySql.Data.MySqlClient
 Public Class BooksLeftoverTests
@@ -51,20 +52,21 @@ Public Class BooksLeftoverTests
         End Try
     End Sub
 
-    <Fact>
-    Public Sub UIPettyCashRequest_PaysAnAuthorizedRequestByChequeAndReversesIt()
+    <Theory, InlineData("Checking Account"), InlineData("Savings Account")>
+    Public Sub UIPettyCashRequest_PaysAnAuthorizedRequestByChequeAndReversesIt(from As String)
         TestDatabase.Use()
         Dim sym As String = Unique("Q"), cur As Integer = TestData.Currency(sym)
         Scalar("CALL editcurrency(@p0, @p1)", cur, sym)
         For Each a In {({"Current Assets", "Assets", 1}), ({"Office Expenses", "Expense", 6})}
             Scalar("CALL addaccount(@p0, @p1, '', @p2, 0, @p3, '', '')", a(2), a(1), a(0), cur)
         Next
+        TestData.Insert("INSERT INTO accountitems (accountid, accountItemName) SELECT accountid, 'Savings Account' FROM accounts WHERE accountName = 'Current Assets' AND CurrencyID = @p0", cur)
         Dim item As Func(Of String, Integer) = Function(n) CInt(Scalar("SELECT ai.accountItemId FROM accountitems ai JOIN accounts a ON a.accountid = ai.accountid WHERE ai.accountItemName = @p0 AND a.CurrencyID = @p1", n, cur))
         Dim net As Func(Of String, Decimal) = Function(n) CDec(Scalar("SELECT IFNULL(SUM(Dr - Cr), 0) FROM vwtransactionlines WHERE accountItemId = @p0", item(n)))
         Dim charge As String = Unique("GATE FEE ")
         TestData.Insert("INSERT INTO charges (chargename, freightcurrencyid, accountID, accountItemID) SELECT @p0, @p1, accountid, accountItemId FROM accountitems WHERE accountItemId = @p2", charge, cur, item("Office Expenses"))
         Dim bank As String = Unique("GCB ")
-        TestData.Insert("INSERT INTO banks (bankname, AccountID, AccountItemID, CurrencyID) SELECT @p0, accountid, accountItemId, @p2 FROM accountitems WHERE accountItemId = @p1", bank, item("Checking Account"), cur)
+        TestData.Insert("INSERT INTO banks (bankname, AccountID, AccountItemID, CurrencyID) SELECT @p0, accountid, accountItemId, @p2 FROM accountitems WHERE accountItemId = @p1", bank, item(from), cur)
         Dim request As Integer = TestData.Insert("INSERT INTO pettycashrequests (descriptionid, expenseamount, expenseuserid, expensedate, RequestStatus, CurrencyId) SELECT chargeid, 120, 1, NOW(), 'AUTHORIZED', @p1 FROM charges WHERE chargename = @p0", charge, cur)
         Rights(True, "Accounts", "AccountsPayable")
         Try
@@ -79,19 +81,19 @@ Public Class BooksLeftoverTests
                                          Application.DoEvents()
                                      End Sub
                 tick()
-                PickItem(f, "cboCashTransfer", "Assets : Current Assets : Checking Account")
-                Dim banks As ComboBox = Ctl(Of ComboBox)(f, "cboCashBank")
-                banks.SelectedIndex = banks.FindString(bank)
-                GetType(ComboBox).GetMethod("OnSelectionChangeCommitted", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(banks, {EventArgs.Empty})
+                PickItem(f, "cboCashTransfer", "Assets : Current Assets : " & from)
+                PickItem(f, "cboCashBank", bank)
+                GetType(ComboBox).GetMethod("OnSelectionChangeCommitted", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(Ctl(Of ComboBox)(f, "cboCashBank"), {EventArgs.Empty})
                 Ctl(Of Control)(f, "txtChequeNo").Text = Unique("7")
                 Assert.Equal({"Payment Date: Is the payment date correct?"}, Answering(Sub() Click(f, "btnPay"), yes:=True))
                 Assert.Equal("PAID", status())
-                Assert.Equal({-120D, 120D}, {net("Checking Account"), net("Office Expenses")})
+                Assert.Equal({-120D, 120D}, {net(from), net("Office Expenses")})
+                Assert.Equal(-120D, CDec(Scalar("SELECT AccountBalance FROM banks WHERE bankname = @p0", bank)))
                 Assert.Equal(1L, CLng(Scalar("SELECT COUNT(*) FROM expensestransactions WHERE RequestID = @p0", request)))
                 tick()
                 Confirming(Sub() GetType(LinkLabel).GetMethod("OnLinkClicked", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(Ctl(Of Control)(f, "lnkReversePayment"), {New LinkLabelLinkClickedEventArgs(Nothing)}))
                 Assert.Equal("AUTHORIZED", status())
-                Assert.Equal({0D, 0D}, {net("Checking Account"), net("Office Expenses")})
+                Assert.Equal({0D, 0D}, {net(from), net("Office Expenses")})
             End Using
         Finally
             Rights(False, "Accounts", "AccountsPayable")

@@ -613,7 +613,7 @@ Public Class bank
                 With cmd
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
-                    .CommandText = "selectbankType"
+                    .CommandText = "selectSavingsbank"
                     .Parameters.AddWithValue("pType", "Saving")
                     .Parameters.AddWithValue("pCurrencyId", CurrId)
                     rd = .ExecuteReader

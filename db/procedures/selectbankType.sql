@@ -1,9 +1,7 @@
 DELIMITER //
 -- The banks kept under one bank account item (Checking Account) of one account and currency: the bank list of a
 -- payment or deposit once the user picks that item (bank.selectCheckingbank passes pAccountId, pAccountItemId,
--- pCurrencyId). bank.selectSavingsbank passes pType and pCurrencyId instead; that set cannot be served by the same
--- procedure (MySql.Data needs every declared parameter). The screens take that path only for an item named exactly
--- "Savings Account", which the seeded chart (acc_subaccountcategories) does not hold.
+-- pCurrencyId). The savings banks come from selectSavingsbank.
 CREATE PROCEDURE selectbankType(IN pAccountId INT, IN pAccountItemId INT, IN pCurrencyId INT)
 BEGIN
   SELECT b.bankid, b.bankname, b.accounttype, b.AccountBalance, b.AccountItemID accountItemId, b.CurrencyID,
