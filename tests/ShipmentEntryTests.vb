@@ -1,5 +1,6 @@
-' Shipment entry and tracking (first half): a full load BL entered again after Cancel and updated once found by search,
-' a quick entry's container, and a house's new BL documents on the port tracking screen.
+' Shipment entry and tracking (first half): a full load BL entered again after Cancel and updated once found by search
+' (its house keeping its tracking status), a quick entry's container and its BL on the start page's expected list, and a
+' house's new BL documents on the port tracking screen.
 Public Class ShipmentEntryTests
 
     Private Shared Function Unique(prefix As String) As String
@@ -57,6 +58,8 @@ Public Class ShipmentEntryTests
             Assert.Equal(" Value(s) Required", Ctl(Of Label)(f, "lblResults").Text)
             Answering(Sub() Click(f, "btnExit"))
 
+            ' The house has been moved on by tracking; the update keeps that status.
+            Scalar("UPDATE norrarix SET trackingstatus = 'BOE' WHERE HouseBillOfLading = @p0", bl)
             Ctl(Of Control)(f, "txtSearch").Text = bl
             Answering(Sub() Click(f, "btnSearch1"))
             Dim lv As ListView = Ctl(Of ListView)(f, "lvResults")
@@ -68,7 +71,7 @@ Public Class ShipmentEntryTests
             Assert.Empty(Answering(Sub() Click(f, "btnAdd")))
         End Using
         Assert.Equal(1, Scalar("SELECT COUNT(*) FROM oceanmasters WHERE BillOfLading = @p0 AND Voyage = 'V77' AND SealNumber = 'SEAL1'", bl))
-        Assert.Equal(1, Scalar("SELECT COUNT(*) FROM norrarix WHERE HouseBillOfLading = @p0", bl))
+        Assert.Equal(1, Scalar("SELECT COUNT(*) FROM norrarix WHERE HouseBillOfLading = @p0 AND trackingstatus = 'BOE'", bl))
     End Sub
 
     <Fact>
@@ -85,6 +88,26 @@ Public Class ShipmentEntryTests
             Assert.Equal(bl, Ctl(Of ListView)(f, "lvResults").Items(0).Text)
         End Using
         Assert.Equal(1, Scalar("SELECT COUNT(*) FROM shipmentcontainers c JOIN oceanmasters m ON m.oceanmasterid = c.oceanmasterid WHERE m.BillOfLading = @p0 AND c.containerNumber = @p0", bl))
+    End Sub
+
+    ' A quick entry BL is stored Expected, as a full load BL is, so the start page lists it among the expected shipments.
+    <Fact>
+    Public Sub NewEntry_PutsItsBLAmongTheStartPagesExpectedShipments()
+        TestDatabase.Use()
+        Dim client As String = Unique("QCLIENT "), bl As String = Unique("QX")
+        TestData.Insert("INSERT INTO clients (clientname) VALUES (@p0)", client)
+        Using f As New FreightUI.NewEntry
+            Answering(Sub() f.Show())
+            Ctl(Of Control)(f, "txtBillLading").Text = bl
+            Pick(f, "cboConsignee", client)
+            Ctl(Of Control)(f, "txtDescription").Text = "Tyres"
+            Assert.Empty(Answering(Sub() Click(f, "btnSave")))
+        End Using
+        Using p As New FreightUI.StartPage
+            Answering(Sub() p.Show())
+            Settling()
+            Assert.Contains(bl, Ctl(Of ListView)(p, "lvConsolidations").Items.Cast(Of ListViewItem).Select(Function(i) i.Text))
+        End Using
     End Sub
     Private Shared Sub Raise(c As Object, handler As String, Optional t As Type = Nothing)
         If t Is Nothing Then t = GetType(Control)
