@@ -92,6 +92,24 @@ Public Class FreightTests
         FreightDocument(Unique("TOYOTA GH "))
     End Sub
 
+    ' A document found by its number, edited and updated, is found again with its new weight and description.
+    <Fact>
+    Public Sub UINewFreight_UpdatesADocumentAndListsTheChange()
+        TestDatabase.Use()
+        Dim doc As String = FreightDocument(Unique("NISSAN GH "))
+        Using f As New FreightUI.UINewFreight
+            Answering(Sub() f.Show())
+            Ctl(Of Control)(f, "txtSearch").Text = doc
+            Click(f, "btnSearch1")
+            Click(f, "btnAdd")
+            Ctl(Of Control)(f, "txtGrossWeight").Text = "900"
+            Ctl(Of Control)(f, "txtDescription").Text = "Used buses"
+            Assert.Empty(Answering(Sub() Click(f, "btnAdd")))
+            Click(f, "btnSearch1")
+            Assert.Equal({"900.000", "USED BUSES"}, {Ctl(Of Control)(f, "txtGrossWeight").Text, Ctl(Of Control)(f, "txtDescription").Text.ToUpper})
+        End Using
+    End Sub
+
     <Fact>
     Public Sub frmFreightInvoice_InvoicesTheRecordedFreightAndListsIt()
         TestDatabase.Use()

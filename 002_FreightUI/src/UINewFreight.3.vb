@@ -88,6 +88,9 @@ Partial Public Class UINewFreight
 			port = New LansaVex.port(1, "", "", "", "")
 			obj.portoftransit = port
 			obj.BoxFileNo = txtBoxFileNo.Text
+			' As on add: a freight document is of job type FREIGHT, in no department.
+			obj.JobType = "FREIGHT"
+			obj.Dept = New dept(0, "", Nothing)
 			Dim result As Boolean = obj.editoceanmaster
 
 			If result = True Then

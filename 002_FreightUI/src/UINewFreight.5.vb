@@ -127,6 +127,8 @@ Partial Public Class UINewFreight
             hw.agentNotify = False
             hw.PlaceOfDelivery = "DIRECT"
             hw.user = _user
+            ' As on save, the house is consigned to its consignee (editnorrarix reads ConsignedTo).
+            hw.ConsignedTo = _consignee
             If hw.editnorrarix Then
                 lblSaveResults.Text = "Updating house successful"
                 ' Form fields describe only one package. With several listed, overwriting them all
