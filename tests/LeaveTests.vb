@@ -49,4 +49,22 @@ Public Class LeaveTests
         End Try
     End Sub
 
+    ' A PAID ANNUAL LEAVE taken counts against the ANNUAL days Set Leave Days keeps, on the leave reports' pages
+    ' Staff Leave Taken and Staff Not Gone on Leave.
+    <Fact>
+    Public Sub LeaveReports_CountTheLeaveTakenUnderTheLeaveScreensName()
+        TestDatabase.Use()
+        Dim name As String = "L" & DateTime.Now.Ticks Mod 100000
+        Dim position As Integer = TestData.Insert("INSERT INTO employeepositionclassifications (positionclassificationname) VALUES (@p0)", name)
+        TestData.Insert("INSERT INTO employeeleaveentitlement (EndDuration, PositionClassificationID, NoOfDays, LeaveType) VALUES (5, @p0, 21, 'ANNUAL')", position)
+        Dim emp As Integer = TestData.Insert("INSERT INTO employees (employeename, employeelastname, ClassificationID) VALUES (@p0, 'OWUSU', @p1)", name, position)
+        TestData.Insert("INSERT INTO employeeleaves (employeeid, ExcuseType, NoOfDays, LeaveDate, Status) VALUES (@p0, 'PAID ANNUAL LEAVE', 5, CURDATE(), 'AUTHORIZED')", emp)
+        Using f As New FreightUI.UIEmployeeLeaveTimeTableRpt
+            f.Show()
+            Dim ds As DataSet = CType(f.GetType().GetProperty("dsHr", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(f), DataSet)
+            Assert.Contains(ds.Tables("dtLeaveTaken").Rows.Cast(Of DataRow), Function(r) CStr(r("empName")) = name AndAlso CStr(r("LeaveType")) = "ANNUAL" AndAlso CInt(r("DaysAccrued")) = 5)
+            Assert.Contains(ds.Tables("dtLeaveNotTaken1").Rows.Cast(Of DataRow), Function(r) CStr(r("employeeName")) = name AndAlso CStr(r("LeaveType")) = "ANNUAL" AndAlso CInt(r("DaysLeft")) = 16)
+        End Using
+    End Sub
+
 End Class
