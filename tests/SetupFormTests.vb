@@ -322,26 +322,26 @@ Public Class SetupFormTests
         End Using
     End Sub
 
+    ' The currency is added as the Currency screen adds it, which gives it its tax table; the category is a seeded one.
     <Fact>
     Public Sub UIAddcharges_SavesAChargeOnItsAccountAndListsIt()
         TestDatabase.Use()
         Dim symbol As String = Unique("H")
         Dim name As String = Unique("HANDLING")
-        Dim currency As Integer = TestData.Currency(symbol)
-        Dim account As Integer = TestData.Insert("INSERT INTO accounts (accountType, accountName, CurrencyID) VALUES ('Income', 'Charges', @p0)", currency)
+        Dim cur As New freightcurrency(0, "CEDI " & symbol, 1, symbol) With {.freightcurrencyuser = New User(1)}
+        Quietly(Sub() Assert.True(cur.addfreightcurrency()))
+        Dim account As Integer = TestData.Insert("INSERT INTO accounts (accountType, accountName, CurrencyID) SELECT 'Income', 'Charges', freightcurrencyid FROM freightcurrencies WHERE currencysymbol = @p0", symbol)
         TestData.Insert("INSERT INTO accountitems (accountid, accountItemName) VALUES (@p0, @p1)", account, name & " Income")
-        TestData.Insert("INSERT INTO taxtables (TaxTableName, CurrencyId) VALUES (@p0, @p1)", name & " Tax", currency)
-        TestData.Insert("INSERT INTO chargecategories (ChargeCategoryName) VALUES (@p0)", name & " Fees")
         Using f As New FreightUI.UIAddcharges
             Quietly(Sub() f.Show())
             Click(f, "btnNew")
             Ctl(Of Control)(f, "txtChargeName").Text = name
             PickItem(f, "cboType", "c")
-            PickItem(f, "cboTaxTable", name & " Tax")
+            PickItem(f, "cboTaxTable", "CEDI " & symbol)
             Ctl(Of Control)(f, "txtRate").Text = "120"
             PickItem(f, "cboCurrency", symbol)
             PickItem(f, "cboAccount", "Income : Charges : " & name)
-            PickItem(f, "cboCategory", name & " Fees")
+            PickItem(f, "cboCategory", "CLEARING")
             Quietly(Sub() Click(f, "btnSave"))
             Assert.Equal("Save Successful", Ctl(Of Label)(f, "lblSaveResults").Text)
             Dim row As ListViewItem = Ctl(Of ListView)(f, "lvResults").Items.Cast(Of ListViewItem)().Single(Function(i) i.Text.ToUpper = name)

@@ -134,6 +134,33 @@ Public Class ShipmentEntryTests
         Assert.Equal(1, Scalar("SELECT COUNT(*) FROM oceanmasters WHERE oceanmasterid = @p0 AND ETA = CURDATE() + INTERVAL 5 DAY", master))
         Assert.Equal(1, Scalar("SELECT COUNT(*) FROM norrarixtracking WHERE norrarixid = @p0 AND details = 'VESSEL AT ANCHORAGE'", houseId))
     End Sub
+
+    ' Two documents of seeded types are stored on a house and found again, with the document database set to the
+    ' program's own (the section that Database Details writes).
+    <Fact>
+    Public Sub UIAdddocument_StoresTwoDocumentsOnAHouseAndFindsThemAgain()
+        TestDatabase.Use()
+        Dim mgf As String = Path.Combine(Path.GetTempPath(), "freighttests_" & TestDatabase.Name, "SFO", "datasource.mgf"), main As String = File.ReadAllText(mgf)
+        File.WriteAllText(mgf, main.Replace("</Datasource>", "<RemoteDatasource><DocumentDatasource>" & main.Substring(12, main.IndexOf("<ConnectionSource>") - 12) & "</DocumentDatasource></RemoteDatasource></Datasource>"))
+        Dim bl As String = Unique("DOC")
+        TestData.Insert("INSERT INTO norrarix (oceanmasterid, clientid, HouseBillOfLading) VALUES (@p0, @p1, @p2)", TestData.Insert("INSERT INTO oceanmasters (BillOfLading, ETA) VALUES (@p0, CURDATE())", bl), TestData.Insert("INSERT INTO clients (clientname) VALUES (@p0)", Unique("TEMA STEEL ")), bl)
+        Using f As New FreightUI.UIAdddocument(bl)
+            Assert.Empty(Answering(Sub() f.Show()))
+            Assert.Empty(Settling())
+            For Each doc As String In {"PACKING LIST", "COMMERCIAL INVOICE"}
+                Pick(f, "cboDocType", doc)
+                Ctl(Of Control)(f, "txtDocName").Text = doc & " " & bl
+                Ctl(Of Control)(f, "txtFile").Text = "/tmp/" & doc & ".pdf"
+                Assert.Empty(Answering(Sub() Click(f, "btnSave")))
+                Assert.Empty(Settling())
+            Next
+        End Using
+        Using f As New FreightUI.UIAdddocument(bl)
+            Assert.Empty(Answering(Sub() f.Show()))
+            Assert.Empty(Settling())
+            Assert.Equal({"PACKING LIST", "COMMERCIAL INVOICE"}, Ctl(Of ListView)(f, "lvResults").Items.Cast(Of ListViewItem).Select(Function(i) i.SubItems(1).Text))
+        End Using
+    End Sub
     <Fact>
     Public Sub UIContainers_AddsAContainerToAShipmentAndSetsItsUnits()
         TestDatabase.Use()

@@ -138,6 +138,33 @@ Public Class StoreTests
         Assert.Contains(name, New location(0, "", False, False).selectStorelocations().Cast(Of location)().Select(Function(l) l.name))
     End Sub
 
+    ' An item is saved with a seeded unit and the tax table that its currency got when added as the Currency screen adds it.
+    <Fact>
+    Public Sub UIAddProductItems_SavesAnItemWithAUnitAndListsIt()
+        TestDatabase.Use()
+        Dim tag As String = Unique("P")
+        Dim cur As New freightcurrency(0, "CEDI " & tag, 1, tag) With {.freightcurrencyuser = New User(1)}
+        Assert.Empty(Confirming(Sub() Assert.True(cur.addfreightcurrency())))
+        TestData.Insert("INSERT INTO itemcategories (itemcategoryname) VALUES (@p0)", "STATIONERY " & tag)
+        For Each kind As String In {"Income", "Expense"}
+            Dim account As Integer = TestData.Insert("INSERT INTO accounts (accountType, accountName, CurrencyID) SELECT @p0, @p1, freightcurrencyid FROM freightcurrencies WHERE currencysymbol = @p1", kind, tag)
+            TestData.Insert("INSERT INTO accountitems (accountid, accountItemName) VALUES (@p0, @p1)", account, kind)
+        Next
+        Using f As New FreightUI.UIAddProductItems
+            Assert.Empty(Confirming(Sub() f.Show()))
+            Ctl(Of Control)(f, "txtName").Text = "TONER " & tag
+            Pick(f, "cboCategory", "STATIONERY " & tag)
+            Pick(f, "cboUnit", "PIECE")
+            Pick(f, "cboCurrency", tag)
+            Pick(f, "cboTaxTable", "CEDI " & tag)
+            Pick(f, "cboAccount", "Income : " & tag)
+            Pick(f, "cboCostAccount", "Expense : " & tag)
+            Assert.Empty(Confirming(Sub() Click(f, "btnSave")))
+            Assert.Equal("Save Successful", Ctl(Of Label)(f, "lblSaveResults").Text)
+            Assert.Equal("PIECE", Ctl(Of ListView)(f, "lvResults").Items.Cast(Of ListViewItem).Single(Function(i) i.Text = "TONER " & tag).SubItems(4).Text)
+        End Using
+    End Sub
+
     <Fact>
     Public Sub UIOpenBalances_SetsAStoresOpeningStockAndSavingAgainKeepsIt()
         TestDatabase.Use()
