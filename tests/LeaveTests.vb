@@ -29,9 +29,7 @@ Public Class LeaveTests
     Public Sub UILeaveManagement_FindsTheDaysSetForThePositionOfTheLeavePicked()
         TestDatabase.Use()
         Dim name As String = "L" & DateTime.Now.Ticks Mod 100000
-        Dim position As Integer = TestData.Insert("INSERT INTO employeepositionclassifications (positionclassificationname) VALUES (@p0)", name)
-        TestData.Insert("INSERT INTO employeeleaveentitlement (EndDuration, PositionClassificationID, NoOfDays, LeaveType) VALUES (5, @p0, 21, 'ANNUAL')", position)
-        TestData.Insert("INSERT INTO employees (employeename, employeelastname, ClassificationID) VALUES (@p0, 'OWUSU', @p1)", name, position)
+        AnnualClerk(name)
         Dim hr As Reflection.FieldInfo = GetType(FreightUI.UILeaveManagement).Assembly.GetType("FreightUI.ModMain").GetField("Hr")
         hr.SetValue(Nothing, True)
         Try
@@ -55,9 +53,7 @@ Public Class LeaveTests
     Public Sub LeaveReports_CountTheLeaveTakenUnderTheLeaveScreensName()
         TestDatabase.Use()
         Dim name As String = "L" & DateTime.Now.Ticks Mod 100000
-        Dim position As Integer = TestData.Insert("INSERT INTO employeepositionclassifications (positionclassificationname) VALUES (@p0)", name)
-        TestData.Insert("INSERT INTO employeeleaveentitlement (EndDuration, PositionClassificationID, NoOfDays, LeaveType) VALUES (5, @p0, 21, 'ANNUAL')", position)
-        Dim emp As Integer = TestData.Insert("INSERT INTO employees (employeename, employeelastname, ClassificationID) VALUES (@p0, 'OWUSU', @p1)", name, position)
+        Dim emp As Integer = AnnualClerk(name)
         TestData.Insert("INSERT INTO employeeleaves (employeeid, ExcuseType, NoOfDays, LeaveDate, Status) VALUES (@p0, 'PAID ANNUAL LEAVE', 5, CURDATE(), 'AUTHORIZED')", emp)
         Using f As New FreightUI.UIEmployeeLeaveTimeTableRpt
             f.Show()
@@ -66,5 +62,12 @@ Public Class LeaveTests
             Assert.Contains(ds.Tables("dtLeaveNotTaken1").Rows.Cast(Of DataRow), Function(r) CStr(r("employeeName")) = name AndAlso CStr(r("LeaveType")) = "ANNUAL" AndAlso CInt(r("DaysLeft")) = 16)
         End Using
     End Sub
+
+    ' An employee OWUSU, name, of a new position class that Set Leave Days gives 21 ANNUAL days.
+    Private Shared Function AnnualClerk(name As String) As Integer
+        Dim position As Integer = TestData.Insert("INSERT INTO employeepositionclassifications (positionclassificationname) VALUES (@p0)", name)
+        TestData.Insert("INSERT INTO employeeleaveentitlement (EndDuration, PositionClassificationID, NoOfDays, LeaveType) VALUES (5, @p0, 21, 'ANNUAL')", position)
+        Return TestData.Insert("INSERT INTO employees (employeename, employeelastname, ClassificationID) VALUES (@p0, 'OWUSU', @p1)", name, position)
+    End Function
 
 End Class
