@@ -227,6 +227,35 @@ Public Class BooksTests
         Assert.Equal(120D, b.Net("Office Expenses"))
     End Sub
 
+    ' A bank kept under the Current Assets account's Savings Account item: cash put into it on Bank/Cash Balance &
+    ' Transactions raises it, and General / Transport Expenses paid from it lower it.
+    <Fact>
+    Public Sub Expenses_PaysFromASavingsBankThatACashTransferFilled()
+        Login()
+        Dim b As New Books
+        Dim savings As String = Unique("FIDELITY ")
+        Dim savingsId As Integer = TestData.Insert("INSERT INTO banks (bankname, AccountID, AccountItemID, CurrencyID) VALUES (@p0, @p1, @p2, @p3)", savings, b.Account("Current Assets"), b.Item("Savings Account"), b.Cur)
+        Using f As New FreightUI.addBankDeposit
+            Quietly(Sub() f.Show())
+            BankEntry(f, savings, True, "Assets : Current Assets : Cash", "", "500")
+        End Using
+        Using f As New FreightUI.UICompanyExpenses
+            Quietly(Sub() f.Show())
+            For Each amount As String In {"120", "30"}
+                Click(f, "btnAdd")
+                PickItem(f, "cboExpDescription", b.Charge)
+                PickItem(f, "cboRecipient", b.Staff)
+                Ctl(Of Control)(f, "txtAmount").Text = amount
+                PickItem(f, "cboCashTransfer", "Assets : Current Assets : Savings Account")
+                PickItem(f, "cboCashBank", savings)
+                Ctl(Of Control)(f, "txtChequeNo").Text = Unique("5")
+                Quietly(Sub() Click(f, "btnAdd"))
+                Assert.Equal("Save Successful", Ctl(Of Label)(f, "lblSaveResults").Text)
+            Next
+        End Using
+        Assert.Equal(350D, b.BankBalance(savingsId))
+    End Sub
+
     <Fact>
     Public Sub ContainerYardExpenses_PaysOutOfCashInHandAndChargesTheBankPicked()
         Login()
@@ -488,13 +517,13 @@ Public Class BooksTests
             Ctl(Of Control)(f, "txtname").Text = bank
             Ctl(Of Control)(f, "txtAccountNo").Text = "1020304050"
             PickItem(f, "cboCurrency", sym)
-            Assert.Equal({"Assets : Current Assets : Checking Account"}, Ctl(Of ComboBox)(f, "cboAccount").Items.Cast(Of accountItem).Select(Function(i) i.AccountCombo))
+            Assert.Equal({"Assets : Current Assets : Checking Account", "Assets : Current Assets : Savings Account"}, Ctl(Of ComboBox)(f, "cboAccount").Items.Cast(Of accountItem).Select(Function(i) i.AccountCombo))
             Assert.Equal({"Value Required: Please select the ledger account"}, Answering(Sub() Click(f, "btnAdd")))
-            PickItem(f, "cboAccount", "Assets : Current Assets : Checking Account")
+            PickItem(f, "cboAccount", "Assets : Current Assets : Savings Account")
             Quietly(Sub() Click(f, "btnAdd"))
             Assert.Equal("Save Successful", Ctl(Of Label)(f, "lblSaveResults").Text)
         End Using
-        Assert.Equal(cur, CInt(Scalar("SELECT b.CurrencyID FROM banks b JOIN accountitems ai ON ai.accountItemId = b.AccountItemID WHERE b.bankname = @p0 AND ai.accountItemName = 'Checking Account'", bank)))
+        Assert.Equal(cur, CInt(Scalar("SELECT b.CurrencyID FROM banks b JOIN accountitems ai ON ai.accountItemId = b.AccountItemID WHERE b.bankname = @p0 AND ai.accountItemName = 'Savings Account'", bank)))
     End Sub
 
     ' The accounts a processed salary posts to (ProcessEmployeeSalary), kept in the chart of books, and an employee on the

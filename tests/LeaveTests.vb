@@ -63,6 +63,48 @@ Public Class LeaveTests
         End Using
     End Sub
 
+    ' The allowance of a new leave of another employee is looked up, then the last leave listed is clicked and
+    ' authorized: its days are kept, and listed on the Leave TimeTable, under its own employee, type and dates.
+    <Fact>
+    Public Sub UILeaveManagement_AuthorizesTheLeaveClickedForItsOwnEmployee()
+        TestDatabase.Use()
+        Dim name As String = "L" & DateTime.Now.Ticks Mod 100000
+        AnnualClerk(name)
+        Dim kofi As Integer = TestData.Insert("INSERT INTO employees (employeename, employeelastname) VALUES (@p0, 'MENSAH')", "K" & name)
+        ' Later than any other leave, so it is listed last.
+        Dim leaveDate As New Date(2099, 12, 7), leaveEnd As New Date(2099, 12, 10)
+        TestData.Insert("INSERT INTO employeeleaves (employeeid, ExcuseType, NoOfDays, LeaveDate, LeaveEnd, Status) VALUES (@p0, 'PAID ANNUAL LEAVE', 4, @p1, @p2, 'APPROVED')", kofi, leaveDate, leaveEnd)
+        Dim modMain As Type = GetType(FreightUI.UILeaveManagement).Assembly.GetType("FreightUI.ModMain")
+        modMain.GetField("Hr").SetValue(Nothing, True)
+        modMain.GetField("GM").SetValue(Nothing, True)
+        Try
+            Using f As New FreightUI.UILeaveManagement
+                Answering(Sub() f.Show())
+                Dim employees As ComboBox = Ctl(Of ComboBox)(f, "cboEmployees")
+                employees.SelectedIndex = employees.FindString("OWUSU, " & name)
+                GetType(ComboBox).GetMethod("OnSelectionChangeCommitted", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(employees, {EventArgs.Empty})
+                Dim pending As Object = Ctl(Of Control)(f, "lvPending1")
+                pending.SelectedObject = CType(pending.Objects, IEnumerable).Cast(Of Object).Last()
+                GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(pending, {EventArgs.Empty})
+                Settling()
+                Assert.Equal({"Authorized"}, Answering(Sub() Click(f, "btnAuthorize")).Select(Function(m) m.Split(":"c).Last().Trim()))
+            End Using
+        Finally
+            modMain.GetField("Hr").SetValue(Nothing, False)
+            modMain.GetField("GM").SetValue(Nothing, False)
+        End Try
+        Using f As New FreightUI.UIEmployeeLeaveTimeTableRpt
+            f.Show()
+            Ctl(Of DateTimePicker)(f, "dtpDateFrom").Value = leaveDate
+            Ctl(Of DateTimePicker)(f, "dtpDateTo").Value = leaveEnd.AddDays(10)
+            Click(f, "btnOK")
+            Dim ds As DataSet = CType(f.GetType().GetProperty("dsHr", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(f), DataSet)
+            Dim days As DataRow() = ds.Tables("dtLeaveTimeTable").Select()
+            Assert.Equal({"7", "8", "9", "10"}, days.Select(Function(r) CStr(r("Days"))))
+            Assert.All(days, Sub(r) Assert.Equal({CStr(kofi), "PAID ANNUAL LEAVE"}, {CStr(r("EmployeeID")), CStr(r("LeaveType"))}))
+        End Using
+    End Sub
+
     ' An employee OWUSU, name, of a new position class that Set Leave Days gives 21 ANNUAL days.
     Private Shared Function AnnualClerk(name As String) As Integer
         Dim position As Integer = TestData.Insert("INSERT INTO employeepositionclassifications (positionclassificationname) VALUES (@p0)", name)

@@ -220,11 +220,8 @@ Partial Public Class UILeaveManagement
 
     Private Sub lvPending1_FormatRow(sender As Object, e As BrightIdeasSoftware.FormatRowEventArgs) Handles lvPending1.FormatRow
         Try
-            ' p is the same field that maxAndAccrued fills in, so the model of the most recently
-            ' formatted row is the object it changes.
-            p = e.Model
             ' Leaves ending today or earlier are shown in red.
-            If p.LeaveEnd <= Now.Date Then
+            If CType(e.Model, employeeLeave).LeaveEnd <= Now.Date Then
                 e.Item.ForeColor = Color.Red
             End If
         Catch ex As Exception
@@ -233,9 +230,8 @@ Partial Public Class UILeaveManagement
     End Sub
 
     ''' <summary>
-    ''' Fills in the shared field p, which lvPending1_FormatRow also assigns, so this overwrites the
-    ''' type, employee and end date of that model object. If p is Nothing this throws, and the
-    ''' callers' empty Catch blocks swallow it.
+    ''' Fills in the field p with the new leave's type, employee and end date and shows its accrued
+    ''' and allowed days.
     ''' </summary>
     Private Sub maxAndAccrued()
         With p

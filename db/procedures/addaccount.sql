@@ -1,6 +1,6 @@
 DELIMITER //
 -- A new account of the chart with its items (no screen adds items): one item for each sub-account category of the
--- account's category (acc_subaccountcategories: Checking Account, Cash, Petty Cash of Current Assets), or, for a
+-- account's category (acc_subaccountcategories: Checking Account, Cash, Petty Cash, Savings Account of Current Assets), or, for a
 -- category without any, one item bearing the account's name. The first item carries the opening balance.
 CREATE PROCEDURE addaccount(IN paccountCategoryid INT, IN paccountType VARCHAR(50), IN psubaccountType VARCHAR(50), IN paccountName VARCHAR(150), IN paccountBalance DECIMAL(16,2), IN pCurrencyId INT, IN pAccountNumber VARCHAR(50), IN pAccountDescription VARCHAR(255))
 BEGIN
