@@ -60,7 +60,6 @@ Public Class BooksLeftoverTests
         For Each a In {({"Current Assets", "Assets", 1}), ({"Office Expenses", "Expense", 6})}
             Scalar("CALL addaccount(@p0, @p1, '', @p2, 0, @p3, '', '')", a(2), a(1), a(0), cur)
         Next
-        TestData.Insert("INSERT INTO accountitems (accountid, accountItemName) SELECT accountid, 'Savings Account' FROM accounts WHERE accountName = 'Current Assets' AND CurrencyID = @p0", cur)
         Dim item As Func(Of String, Integer) = Function(n) CInt(Scalar("SELECT ai.accountItemId FROM accountitems ai JOIN accounts a ON a.accountid = ai.accountid WHERE ai.accountItemName = @p0 AND a.CurrencyID = @p1", n, cur))
         Dim net As Func(Of String, Decimal) = Function(n) CDec(Scalar("SELECT IFNULL(SUM(Dr - Cr), 0) FROM vwtransactionlines WHERE accountItemId = @p0", item(n)))
         Dim charge As String = Unique("GATE FEE ")
