@@ -35,9 +35,7 @@ Public Class LeaveTests
         Try
             Using f As New FreightUI.UILeaveManagement
                 Answering(Sub() f.Show())
-                Dim employees As ComboBox = Ctl(Of ComboBox)(f, "cboEmployees")
-                employees.SelectedIndex = employees.FindString("OWUSU, " & name)
-                GetType(ComboBox).GetMethod("OnSelectionChangeCommitted", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(employees, {EventArgs.Empty})
+                PickEmployee(f, name)
                 Assert.Equal("21", Ctl(Of Control)(f, "lblMaxDays").Text)
                 Dim leaveEnd As DateTimePicker = Ctl(Of DateTimePicker)(f, "dtpLeaveEndDate")
                 Assert.Empty(Answering(Sub() leaveEnd.Value = Ctl(Of DateTimePicker)(f, "dtpLeaveDate").Value.AddDays(4)))
@@ -80,9 +78,7 @@ Public Class LeaveTests
         Try
             Using f As New FreightUI.UILeaveManagement
                 Answering(Sub() f.Show())
-                Dim employees As ComboBox = Ctl(Of ComboBox)(f, "cboEmployees")
-                employees.SelectedIndex = employees.FindString("OWUSU, " & name)
-                GetType(ComboBox).GetMethod("OnSelectionChangeCommitted", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(employees, {EventArgs.Empty})
+                PickEmployee(f, name)
                 Dim pending As Object = Ctl(Of Control)(f, "lvPending1")
                 pending.SelectedObject = CType(pending.Objects, IEnumerable).Cast(Of Object).Last()
                 GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(pending, {EventArgs.Empty})
@@ -103,6 +99,13 @@ Public Class LeaveTests
             Assert.Equal({"7", "8", "9", "10"}, days.Select(Function(r) CStr(r("Days"))))
             Assert.All(days, Sub(r) Assert.Equal({CStr(kofi), "PAID ANNUAL LEAVE"}, {CStr(r("EmployeeID")), CStr(r("LeaveType"))}))
         End Using
+    End Sub
+
+    ' Picks OWUSU, name on the leave screen as a user does: the allowance of a new leave of that employee is looked up.
+    Private Shared Sub PickEmployee(f As Form, name As String)
+        Dim employees As ComboBox = Ctl(Of ComboBox)(f, "cboEmployees")
+        employees.SelectedIndex = employees.FindString("OWUSU, " & name)
+        GetType(ComboBox).GetMethod("OnSelectionChangeCommitted", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(employees, {EventArgs.Empty})
     End Sub
 
     ' An employee OWUSU, name, of a new position class that Set Leave Days gives 21 ANNUAL days.
