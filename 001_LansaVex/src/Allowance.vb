@@ -78,7 +78,7 @@ Public Class allowance
             MsgBox(ex.Message)
             Return False
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return False
@@ -129,7 +129,7 @@ Public Class allowance
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -161,7 +161,7 @@ Public Class allowance
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -188,7 +188,7 @@ Public Class allowance
             MsgBox(ex.Message)
             Return False
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return False
@@ -214,7 +214,7 @@ Public Class allowance
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
             Return 0
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return 0
@@ -241,7 +241,7 @@ Public Class allowance
             MsgBox(ex.Message)
             Return False
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return False
@@ -272,7 +272,7 @@ Public Class allowance
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
