@@ -91,7 +91,7 @@ Public Class ChargeCategory
 
         Finally
 
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
 
@@ -140,7 +140,7 @@ Public Class ChargeCategory
                         index = ") or ("
                     Next
 
-                    search = "select * from ChargeCategorys where ((" + search + "))"
+                    search = "select * from chargecategories where ((" + search + "))"
                     .CommandText = search
                     .CommandType = CommandType.Text
                     Dim ChargeCategory As ChargeCategory
@@ -173,7 +173,7 @@ Public Class ChargeCategory
             Return Nothing
 
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
 
@@ -221,7 +221,7 @@ Public Class ChargeCategory
             Return Nothing
 
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
 
@@ -257,7 +257,7 @@ Public Class ChargeCategory
             Return False
 
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
 
@@ -276,7 +276,7 @@ Public Class ChargeCategory
                 With cmd
                     .Connection = _cn
                     .CommandType = CommandType.Text
-                    .CommandText = "delete from acc_accountcategories where ChargeCategoryid = @pid"
+                    .CommandText = "delete from chargecategories where ChargeCategoryid = @pid"
                     .Parameters.AddWithValue("@pid", ChargeCategoryid)
                     .ExecuteNonQuery()
                 End With
@@ -289,7 +289,7 @@ Public Class ChargeCategory
             Return 0
 
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
 
