@@ -63,7 +63,7 @@ Public Class ChargeSubCategory
             MsgBox(ex.Message)
             Return False
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return False
@@ -108,7 +108,7 @@ Public Class ChargeSubCategory
 
                     ' The outer double brackets close the first and last word groups, which the
                     ' loop leaves open.
-                    stCon = "select * from payrollChargeSubCategory v, payrollChargeCategorys s where s.ChargeCategoryid = v.ChargeCategoryid and ((" + stCon & "))"
+                    stCon = "select * from payrollChargeSubCategory v, chargecategories s where s.ChargeCategoryid = v.ChargeCategoryid and ((" + stCon & "))"
                     .CommandText = stCon
                     .CommandType = CommandType.Text
                     Dim arr As New ArrayList
@@ -123,7 +123,7 @@ Public Class ChargeSubCategory
             End If
         Catch ex As Exception
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         ' Errors are swallowed without a message; Nothing comes back on failure, while no match
@@ -152,8 +152,9 @@ Public Class ChargeSubCategory
                 End With
             End If
         Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -179,8 +180,9 @@ Public Class ChargeSubCategory
                 End With
             End If
         Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -204,7 +206,7 @@ Public Class ChargeSubCategory
         Catch ex As Exception
             Return False
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return False
@@ -229,7 +231,7 @@ Public Class ChargeSubCategory
             MsgBox(ex.Message, vbExclamation, "")
             Return 0
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return 0
