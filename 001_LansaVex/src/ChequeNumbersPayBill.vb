@@ -47,6 +47,7 @@ Imports MailKit.Net.Smtp
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "addchargeunitmeasure"
+                    .Parameters.Clear()
                     ' Me.chargeunitmeasurename is read through the getter, so the procedure always
                     ' receives the name in upper case.
                     .Parameters.AddWithValue("pchargeunitmeasure", Me.chargeunitmeasurename)
@@ -58,7 +59,7 @@ Imports MailKit.Net.Smtp
             MsgBox(ex.Message)
             Return False
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return False
     End Function
@@ -70,7 +71,7 @@ Imports MailKit.Net.Smtp
                     Dim field As String = ""
                     Dim r As String = ""
                     Dim myfield = ""
-                    Dim fields() = {"chargeunitmeasurename"}
+                    Dim fields() = {"chargeunitmeasure"}
                     ' The input is split on single spaces only. An empty input, or two spaces in a
                     ' row, gives an empty word whose pattern "%%" matches every non-null name, so
                     ' every row is returned.
@@ -113,11 +114,12 @@ Imports MailKit.Net.Smtp
                 End With
             End If
         Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
-        ' The result is Nothing when connect() fails or any error occurs. No message is shown for
-        ' errors in this search, so callers must check for Nothing.
+        ' The result is Nothing when connect() fails or any error occurs. The error message is
+        ' shown for errors in this search, and callers must check for Nothing.
         Return Nothing
     End Function
     Function selectchargeunitmeasures() As ArrayList
@@ -142,11 +144,12 @@ Imports MailKit.Net.Smtp
                 End With
             End If
         Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
-        ' The result is Nothing on failure, with no message, so callers must check before
-        ' iterating.
+        ' The result is Nothing on failure, after the error message is shown, so callers must
+        ' check before iterating.
         Return Nothing
     End Function
     Function editchargeunitmeasure() As Boolean
@@ -157,6 +160,7 @@ Imports MailKit.Net.Smtp
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "editchargeunitmeasure"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pchargeunitmeasureid", Me.chargeunitmeasureid)
                     .Parameters.AddWithValue("pchargeunitmeasure", Me.chargeunitmeasurename)
                     .ExecuteNonQuery()
@@ -167,7 +171,7 @@ Imports MailKit.Net.Smtp
             MsgBox(ex.Message)
             Return False
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return False
     End Function
@@ -179,6 +183,7 @@ Imports MailKit.Net.Smtp
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "deletechargeunitmeasure"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pchargeunitmeasureid", Me.chargeunitmeasureid)
                     Dim i = .ExecuteNonQuery()
                     ' The return is 1 whenever the procedure runs without error, not the number of
@@ -192,7 +197,7 @@ Imports MailKit.Net.Smtp
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
             Return 0
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
 
         End Try
         Return 0
@@ -301,7 +306,7 @@ End Class
             MsgBox(ex.Message)
             Return False
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
             _cm.Dispose()
         End Try
         Return False
@@ -360,8 +365,8 @@ End Class
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            _cm.Connection.Close()
-
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
+            _cm.Dispose()
         End Try
         ' The result is Nothing on failure, after the error message is shown, so callers must
         ' check.
@@ -395,7 +400,7 @@ End Class
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
             _cm.Dispose()
         End Try
         ' The result is Nothing on failure, as in searchchequenumber.
@@ -423,7 +428,7 @@ End Class
             MsgBox(ex.Message)
             Return False
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
             _cm.Dispose()
         End Try
     End Function
@@ -449,7 +454,7 @@ End Class
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
             Return 0
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
             _cm.Dispose()
         End Try
         Return 0
