@@ -58,16 +58,16 @@ Public Class ChildValueUpdateEventArgs
             _employeeid = value
         End Set
     End Property
-    Public Property Id() As Int16
+    Public Property Id() As Int32
         Get
             ' Nothing here is the Int32 default, so this tests for 0; an unset id reads back as 0.
             If _id = Nothing Then
                 Return Nothing
             Else
-                Return CType(_id, Int16)
+                Return _id
             End If
         End Get
-        Set(value As Int16)
+        Set(value As Int32)
             _id = value
         End Set
     End Property
@@ -181,7 +181,7 @@ Public Class ChildValueUpdateEventArgs
         Finally
             ' The Finally block runs after the Return above too, so the connection is closed on
             ' every path.
-            mcm.Connection.Close()
+            If mcm.Connection IsNot Nothing Then mcm.Connection.Close()
             mcm.Dispose()
         End Try
         Return Nothing
