@@ -147,7 +147,7 @@ Public Class Clientfollowup
             MsgBox(ex.Message)
             Return False
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return False
@@ -186,7 +186,7 @@ Public Class Clientfollowup
             MsgBox(ex.Message)
             Return False
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return False
@@ -223,7 +223,7 @@ Public Class Clientfollowup
             Return Nothing
 
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -262,7 +262,7 @@ Public Class Clientfollowup
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -301,7 +301,7 @@ Public Class Clientfollowup
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -341,7 +341,7 @@ Public Class Clientfollowup
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -364,12 +364,14 @@ Public Class Clientfollowup
         Catch ex As MySqlException
             If ex.Number = 1451 Then
                 MsgBox("Cannot Delete", MsgBoxStyle.Critical, "Cannot delete")
+            Else
+                MsgBox(ex.Message, MsgBoxStyle.Exclamation, "FollowUp Delete")
             End If
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "FollowUp Delete")
             Return Nothing
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
