@@ -167,7 +167,7 @@ Public Class CreditNoteDetail
             ' mapping error.
             Return Nothing
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         cmd.Cancel()
@@ -207,7 +207,7 @@ Public Class CreditNoteDetail
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         cmd.Cancel()
@@ -246,7 +246,7 @@ Public Class CreditNoteDetail
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         cmd.Cancel()
@@ -283,7 +283,7 @@ Public Class CreditNoteDetail
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         cmd.Cancel()
@@ -326,7 +326,7 @@ Public Class CreditNoteDetail
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         cmd.Cancel()
@@ -371,7 +371,7 @@ Public Class CreditNoteDetail
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         cmd.Cancel()
@@ -407,7 +407,7 @@ Public Class CreditNoteDetail
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         cmd.Cancel()
@@ -442,7 +442,7 @@ Public Class CreditNoteDetail
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         cmd.Cancel()
@@ -511,7 +511,7 @@ Public Class CreditNoteDetail
         Finally
 
 
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
 
         End Try
@@ -549,7 +549,7 @@ Public Class CreditNoteDetail
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -593,7 +593,7 @@ Public Class CreditNoteDetail
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -630,7 +630,7 @@ Public Class CreditNoteDetail
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -667,7 +667,7 @@ Public Class CreditNoteDetail
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -704,7 +704,7 @@ Public Class CreditNoteDetail
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -744,7 +744,7 @@ Public Class CreditNoteDetail
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -782,7 +782,7 @@ Public Class CreditNoteDetail
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -821,7 +821,7 @@ Public Class CreditNoteDetail
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -861,7 +861,7 @@ Public Class CreditNoteDetail
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -898,7 +898,7 @@ Public Class CreditNoteDetail
             MsgBox(ex.Message)
 
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
 
         End Try
@@ -941,7 +941,7 @@ Public Class CreditNoteDetail
             MsgBox(ex.Message)
 
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
 
         End Try
@@ -981,7 +981,7 @@ Public Class CreditNoteDetail
             MsgBox(ex.Message)
 
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
 
         End Try
@@ -1021,7 +1021,7 @@ Public Class CreditNoteDetail
             MsgBox(ex.Message)
 
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
 
         End Try
@@ -1056,7 +1056,7 @@ Public Class CreditNoteDetail
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
             Return 0
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
 
