@@ -39,7 +39,7 @@ Public Class Logger
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            cm.Connection.Close()
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
         End Try
     End Sub
@@ -83,6 +83,7 @@ End Class
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "addpositionclassification"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("ppositionclassificationname", positionclassificationname)
                     .ExecuteNonQuery()
                     Return True
@@ -92,7 +93,7 @@ End Class
             MsgBox(ex.Message)
             Return False
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
     End Function
     Public Function searchpositionclassification(ByVal sql As String) As ArrayList
@@ -150,7 +151,7 @@ End Class
             End If
         Catch ex As Exception
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -173,8 +174,9 @@ End Class
                 End With
             End If
         Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return Nothing
 
@@ -187,6 +189,7 @@ End Class
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "editpositionclassification"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("ppositionclassificationid", positionclassificationid)
                     .Parameters.AddWithValue("ppositionclassificationname", positionclassificationname)
 
@@ -197,7 +200,7 @@ End Class
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return False
     End Function
@@ -213,6 +216,7 @@ End Class
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "deletepositionclassification"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("ppositionclassificationid", positionclassificationid)
 
                     .ExecuteNonQuery()
@@ -223,7 +227,7 @@ End Class
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
             Return 0
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return 0
     End Function
@@ -295,7 +299,7 @@ End Class
             MsgBox(ex.Message)
             Return False
         Finally
-            cm.Connection.Close()
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
         End Try
         Return False
@@ -336,7 +340,7 @@ End Class
                     Dim Reader As MySqlDataReader
                     Reader = .ExecuteReader()
                     Do While Reader.Read
-                        Dim emp As New paygrade(Reader.Item("paygradeid"), Reader.Item("salary"))
+                        Dim emp As New paygrade(Reader.Item("paygradeid"), psalary:=Reader.Item("salary"))
 
                         Results.Add(emp)
                     Loop
@@ -348,7 +352,7 @@ End Class
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            cm.Connection.Close()
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
         End Try
         Return Nothing
@@ -381,7 +385,7 @@ End Class
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            cm.Connection.Close()
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
         End Try
         Return Nothing
@@ -411,7 +415,7 @@ End Class
             MsgBox(ex.Message)
             Return 0
         Finally
-            cm.Connection.Close()
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
         End Try
         Return False
@@ -436,7 +440,7 @@ End Class
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
             Return 0
         Finally
-            cm.Connection.Close()
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
         End Try
         Return 0
