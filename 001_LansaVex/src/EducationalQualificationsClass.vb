@@ -213,7 +213,7 @@ Public Class SecondaryEducationValueUpdatedEventArgs : Inherits EventArgs
         Finally
             ' This runs after the Return above has taken the list. The list is fully read and the
             ' reader is closed by then, so closing the connection does not affect the caller.
-            _cmd.Connection.Close()
+            If _cmd.Connection IsNot Nothing Then _cmd.Connection.Close()
             _cmd.Dispose()
         End Try
         ' Reached only when connect() returns False. Callers cannot tell this apart from an error,
@@ -473,7 +473,7 @@ Public Class HigherEducationValueUpdatedEventArgs : Inherits EventArgs
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            _cmd.Connection.Close()
+            If _cmd.Connection IsNot Nothing Then _cmd.Connection.Close()
             _cmd.Dispose()
         End Try
         Return Nothing
@@ -716,7 +716,7 @@ Public Class ExamsEducationValueUpdatedEventArgs : Inherits EventArgs
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            _cmd.Connection.Close()
+            If _cmd.Connection IsNot Nothing Then _cmd.Connection.Close()
             _cmd.Dispose()
         End Try
         Return Nothing
