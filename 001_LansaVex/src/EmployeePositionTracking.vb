@@ -59,7 +59,7 @@ Public Class EmployeePositionTracking
             MsgBox(ex.Message)
             Return False
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return False
@@ -107,7 +107,7 @@ Public Class EmployeePositionTracking
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
 
@@ -157,7 +157,7 @@ Public Class EmployeePositionTracking
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
         End Try
 
         Return Nothing
@@ -184,7 +184,7 @@ Public Class EmployeePositionTracking
             MsgBox("Error: " & ex.Message)
             Return False
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
         End Try
         Return False
     End Function
