@@ -27,13 +27,14 @@ Public Class EstimateReasonsForNonApproval
                 .CommandText = query
             End With
 
-            Dim dr As MySqlDataReader = cmd.ExecuteReader()
+            Using dr As MySqlDataReader = cmd.ExecuteReader()
 
             While dr.Read()
                 ' ToString turns a null Reason into an empty string.
                 Dim reasonForNonApproval As New EstimateReasonsForNonApproval(Convert.ToInt32(dr("ID")), dr("Reason").ToString())
                 reasonsList.Add(reasonForNonApproval)
             End While
+            End Using
         End If
 
         Return reasonsList
