@@ -32,13 +32,14 @@ Public Class EstimateRemarks
                 .CommandText = "SELECT * FROM estimateremarks"
             End With
 
-            Dim dr As MySqlDataReader = cmd.ExecuteReader()
+            Using dr As MySqlDataReader = cmd.ExecuteReader()
 
-            While dr.Read()
-                ' ToString turns a null Remarks into an empty string.
-                Dim estimateRemark As New EstimateRemarks(Convert.ToInt32(dr("ID")), dr("Remarks").ToString())
-                remarksList.Add(estimateRemark)
-            End While
+                While dr.Read()
+                    ' ToString turns a null Remarks into an empty string.
+                    Dim estimateRemark As New EstimateRemarks(Convert.ToInt32(dr("ID")), dr("Remarks").ToString())
+                    remarksList.Add(estimateRemark)
+                End While
+            End Using
         End If
 
         Return remarksList
