@@ -153,7 +153,7 @@ Public Class freightcurrency
             Return False
 
         Finally
-            cmd.Connection.Close()
+            cmd.Connection?.Close()
             cmd.Dispose()
         End Try
 
@@ -201,7 +201,7 @@ Public Class freightcurrency
             Return Nothing
 
         Finally
-            cmd.Connection.Close()
+            cmd.Connection?.Close()
             cmd.Dispose()
         End Try
 
@@ -251,7 +251,7 @@ Public Class freightcurrency
             Return Nothing
 
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
 
@@ -299,7 +299,7 @@ Public Class freightcurrency
             Return Nothing
 
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
 
@@ -348,7 +348,7 @@ Public Class freightcurrency
             Return Nothing
 
         Finally
-            cmd.Connection.Close()
+            cmd.Connection?.Close()
             cmd.Dispose()
         End Try
 
@@ -393,7 +393,7 @@ Public Class freightcurrency
             Return False
 
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
 
@@ -431,7 +431,7 @@ Public Class freightcurrency
             Return False
 
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
 
@@ -463,7 +463,7 @@ Public Class freightcurrency
             MsgBox(ex.Message, vbExclamation, "")
             Return 0
         Finally
-            cmd.Connection.Close()
+            cmd.Connection?.Close()
         End Try
 
     End Function
@@ -502,7 +502,7 @@ Public Class freightcurrency
             Return Nothing
 
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
 
