@@ -183,12 +183,13 @@ Imports MySql.Data.MySqlClient
             End With
 badconnection:
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
         Finally
             ' Connection is only set after DocConnect succeeds, so a failed connect leaves nothing
             ' to close.
             If pcmd.Connection IsNot Nothing Then pcmd.Connection.Close()
         End Try
-        ' Nothing means the connection failed or an exception was swallowed. An empty list means
+        ' Nothing means the connection failed or an exception was reported. An empty list means
         ' no rows matched, so callers must tell the two apart.
         Return Nothing
     End Function
@@ -220,6 +221,7 @@ badconnection:
             End With
 badconnection:
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
         Finally
             If pcmd.Connection IsNot Nothing Then pcmd.Connection.Close()
         End Try
@@ -266,6 +268,7 @@ badconnection:
             End With
 badconnection:
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
         Finally
             If pcmd.Connection IsNot Nothing Then pcmd.Connection.Close()
             pcmd.Dispose()
@@ -327,7 +330,7 @@ badconnection:
             End With
 badconnection:
         Catch ex As Exception
-            ' Unlike the other methods, delete reports the error to the user in a message box
+            ' Like the select and add methods, delete reports the error to the user in a message box
             ' instead of swallowing it.
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
         Finally
