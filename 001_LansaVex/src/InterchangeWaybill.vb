@@ -200,7 +200,7 @@ Imports System.Globalization
             MsgBox(ex.Message)
             Return False
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
 
@@ -211,7 +211,7 @@ Imports System.Globalization
     ''' date, driver and destination are filled, so the counts stay 0 and Containers stays "".
     ''' </summary>
     Public Function selectinterchangewaybill(ByVal pnorrarixID As Integer) As ArrayList
-        Dim rd As MySqlDataReader
+        Dim rd As MySqlDataReader = Nothing
         Dim cmd As New MySqlCommand
         Try
             If connect() Then
@@ -241,6 +241,8 @@ Imports System.Globalization
         Catch ex As Exception
 
         Finally
+            If rd IsNot Nothing Then rd.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -279,6 +281,7 @@ Imports System.Globalization
         Catch ex As Exception
 
         Finally
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -315,6 +318,7 @@ Imports System.Globalization
         Catch ex As Exception
 
         Finally
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -354,6 +358,7 @@ Imports System.Globalization
         Catch ex As Exception
 
         Finally
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -386,6 +391,7 @@ Imports System.Globalization
         Catch ex As Exception
             Return False
         Finally
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
 
@@ -420,6 +426,7 @@ Imports System.Globalization
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
             Return 0
         Finally
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return 0
@@ -447,7 +454,7 @@ Imports System.Globalization
             MsgBox(ex.Message)
             Return False
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Function
