@@ -65,7 +65,7 @@ Imports System.Globalization
             MsgBox(ex.Message)
             Return False
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
             _cm.Dispose()
         End Try
         Return False
@@ -103,13 +103,9 @@ Imports System.Globalization
                     Dim ar As New ArrayList
                     Dim rd As MySqlDataReader = .ExecuteReader
                     Do While rd.Read
-                        ' A null email is passed on as a single space.
+                        ' clientinvoice holds no address, phone or postcode, so only its id and number are kept.
                         Dim invoicedoc As New InvoiceDocNumber(rd.Item("docid"), rd.Item("docdocNumber"),
-                                        New clientinvoice(rd.Item("clientinvoiceid"), rd.Item("clientinvoicedocNumber"),
-                                                    rd.Item("clientinvoiceaddress"), rd.Item("clientinvoicecity"),
-                                                    IIf(rd.Item("clientinvoiceemail") Is System.DBNull.Value, " ", rd.Item("clientinvoiceemail")),
-                                                    rd.Item("clientinvoicephone"), CDate(IIf(rd.Item("clientinvoicepostcode") Is System.DBNull.Value, " ", rd.Item("clientinvoicepostcode"))),
-                                                    rd.Item("clientinvoicecarriercode"), rd.Item("clientinvoicecountry")))
+                                        New clientinvoice(rd.Item("clientinvoiceid"), pinvoicenumber:=rd.Item("clientinvoicedocNumber")))
                         ar.Add(invoicedoc)
                     Loop
                     rd.Close()
@@ -118,7 +114,7 @@ Imports System.Globalization
             End If
         Catch ex As Exception
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
             _cm.Dispose()
         End Try
         Return Nothing
@@ -149,7 +145,7 @@ Imports System.Globalization
             End If
         Catch ex As Exception
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
             _cm.Dispose()
         End Try
         Return Nothing
@@ -176,7 +172,7 @@ Imports System.Globalization
         Catch ex As Exception
             Return False
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
             _cm.Dispose()
         End Try
         Return False
@@ -201,7 +197,7 @@ Imports System.Globalization
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
             Return 0
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
             _cm.Dispose()
         End Try
         Return 0
