@@ -83,7 +83,7 @@ Public Class Issue
             Return False
         Finally
             cmd.Parameters.Clear()
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Function
@@ -117,7 +117,7 @@ Public Class Issue
             MsgBox(ex.Message)
             Return False
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Function
@@ -131,7 +131,7 @@ Public Class Issue
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "SelectIssueByProject"
-                    .Parameters.AddWithValue("pnorrarixID", Me.User.userid)
+                    .Parameters.AddWithValue("pnorrarixID", Me.norrarix.norrarixid)
                     data = .ExecuteReader
 
 
@@ -155,7 +155,7 @@ Public Class Issue
             End If
         Catch ex As Exception
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         ' Nothing, not an empty list, means the query failed. A query with no rows returns an
@@ -187,7 +187,7 @@ Public Class Issue
             End If
         Catch ex As Exception
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         ' Zero is returned both when nothing is pending and when the query fails, because the
@@ -218,7 +218,7 @@ Public Class Issue
             End If
         Catch ex As Exception
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         ' As with pending issues, zero also stands for a failed query.
@@ -259,7 +259,7 @@ Public Class Issue
             End If
         Catch ex As Exception
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -297,7 +297,7 @@ Public Class Issue
             End If
         Catch ex As Exception
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -334,7 +334,7 @@ Public Class Issue
             End If
         Catch ex As Exception
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -361,10 +361,10 @@ Public Class Issue
                 End With
             End If
         Catch ex As Exception
-            MsgBox(ex.InnerException, MsgBoxStyle.OkOnly)
+            MsgBox(ex.Message, MsgBoxStyle.OkOnly)
             Return False
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
 
