@@ -84,7 +84,7 @@ Public Class LeaveDaysCarriedForward
             MsgBox(ex.Message)
             Return False
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return False
@@ -122,7 +122,7 @@ Public Class LeaveDaysCarriedForward
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -151,7 +151,7 @@ Public Class LeaveDaysCarriedForward
             MsgBox(ex.Message)
             Return 0
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return 0
@@ -177,7 +177,7 @@ Public Class LeaveDaysCarriedForward
             MsgBox(ex.Message, vbExclamation, "")
             Return 0
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return 0
@@ -211,7 +211,7 @@ Public Class LeaveDaysCarriedForward
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return 0
