@@ -75,7 +75,7 @@ Imports System.Globalization
             MsgBox(ex.Message)
             Return False
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
             _cm.Dispose()
         End Try
         Return False
@@ -121,7 +121,7 @@ Imports System.Globalization
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
             _cm.Dispose()
         End Try
         Return Nothing
@@ -154,7 +154,7 @@ Imports System.Globalization
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
             _cm.Dispose()
         End Try
         Return Nothing
@@ -186,7 +186,7 @@ Imports System.Globalization
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
             _cm.Dispose()
         End Try
         Return Nothing
@@ -217,7 +217,7 @@ Imports System.Globalization
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
             _cm.Dispose()
         End Try
         Return Nothing
@@ -246,7 +246,7 @@ Imports System.Globalization
             MsgBox(ex.Message)
             Return False
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
             _cm.Dispose()
         End Try
         Return False
@@ -271,7 +271,7 @@ Imports System.Globalization
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
             Return 0
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
             _cm.Dispose()
         End Try
         Return 0
