@@ -62,11 +62,18 @@ Public Module MainModule
 
     ''' <summary>
     ''' Module fields are initialised in declaration order when the module is first used, so
-    ''' AppDir must stay above this line. If GetConnectionString throws here, the first use of
-    ''' anything in the module fails with a TypeInitializationException. It also sets
+    ''' AppDir must stay above this line. If GetConnectionString throws here, connectionString
+    ''' is left empty and the module still loads. It also sets
     ''' DatabaseInUse and DatabaseConn as a side effect.
     ''' </summary>
-    Private connectionString As String = GetConnectionString()
+    Private connectionString As String = LoadConnectionString()
+    Public Function LoadConnectionString() As String
+        Try
+            Return GetConnectionString()
+        Catch ex As Exception
+            Return String.Empty
+        End Try
+    End Function
     Public Function ConnSource() As String
         Try
             Dim conString As String
@@ -106,6 +113,7 @@ Public Module MainModule
                 port1 = regAccess.Decrypt(regAccess.GetKeyValue("Datasource", "port"))
                 database1 = regAccess.Decrypt(regAccess.GetKeyValue("Datasource", "db"))
 
+                If _cn IsNot Nothing Then _cn.Close()
                 _cn = New MySqlConnection
                 With _cn
                     ' default command timeout is in seconds, so 3600 lets each command run for
@@ -141,6 +149,7 @@ Public Module MainModule
     Public Function Test_connect(ByVal server As String, ByVal database As String, ByVal username As String, ByVal password As String, ByVal port As String) As Boolean
 
         Try
+            If _cn IsNot Nothing Then _cn.Close()
             _cn = New MySqlConnection
             Dim _con As String
             With _cn
@@ -190,6 +199,7 @@ Public Module MainModule
     Public Function Test_connect_Remote(ByVal server As String, ByVal database As String, ByVal username As String, ByVal password As String, ByVal port As String) As Boolean
 
         Try
+            If _cn IsNot Nothing Then _cn.Close()
             _cn = New MySqlConnection
             Dim _con As String
             With _cn
@@ -247,7 +257,7 @@ Public Module MainModule
             Dim Password As String = regAccess.Decrypt(node("Password")?.InnerText)
 
             ' Build connection string
-            If System.Text.RegularExpressions.Regex.IsMatch(Host, "^\d{1,3}(\.\d{1,3}){3}$") AndAlso Not Host.StartsWith("192.168.") Then
+            If System.Text.RegularExpressions.Regex.IsMatch(Host, "^\d{1,3}(\.\d{1,3}){3}$") AndAlso Not System.Text.RegularExpressions.Regex.IsMatch(Host, "^(10\.|127\.|192\.168\.|172\.(1[6-9]|2\d|3[01])\.)") Then
 
                 DatabaseInUse = "Remote"
                 DatabaseConn = "Remote Connection"
@@ -312,10 +322,10 @@ Public Module MainModule
                 _cn.Open()
 
                 ' Check if the IP is remote by trying to match it to a private network
-                If System.Text.RegularExpressions.Regex.IsMatch(serverloc, "^\d{1,3}(\.\d{1,3}){3}$") AndAlso Not serverloc.StartsWith("192.168.") Then
+                If System.Text.RegularExpressions.Regex.IsMatch(serverloc, "^\d{1,3}(\.\d{1,3}){3}$") AndAlso Not System.Text.RegularExpressions.Regex.IsMatch(serverloc, "^(10\.|127\.|192\.168\.|172\.(1[6-9]|2\d|3[01])\.)") Then
 
                     ' Same rule as in GetConnectionString: a dotted four-number host outside
-                    ' "192.168." is Remote, and everything else is Local.
+                    ' the private and loopback ranges is Remote, and everything else is Local.
                     DatabaseInUse = "Remote"
                     DatabaseConn = "Remote Connection"
 
@@ -339,8 +349,8 @@ Public Module MainModule
                 MsgBox("Connection failed: " & ex.Message, MsgBoxStyle.Exclamation, "Connection Error")
 
                 ' This loop runs on the calling thread and blocks it, retrying every 5 seconds
-                ' (5000 ms). It ends only once Open succeeds, so the user is not asked
-                ' anything until the server answers.
+                ' (5000 ms). It ends once Open succeeds or the user chooses Cancel after a
+                ' failed attempt.
                 While conn.CanConnect = False
 
                     System.Threading.Thread.Sleep(5000)
@@ -348,10 +358,10 @@ Public Module MainModule
                         _cn.Open()
                         If _cn.State = ConnectionState.Open Then
                             conn.CanConnect = True
-                            ' After a retry the label follows a different rule. Only a
-                            ' "192.168." prefix or exactly "localhost" is Local, so any other
-                            ' host name is labelled Remote.
-                            DatabaseConn = If(serverloc.StartsWith("192.168.") OrElse serverloc = "localhost", "Local Connection", "Remote Connection")
+                            ' After a retry the label follows a different rule. Only a private
+                            ' or loopback address prefix or exactly "localhost" is Local, so any
+                            ' other host name is labelled Remote.
+                            DatabaseConn = If(System.Text.RegularExpressions.Regex.IsMatch(serverloc, "^(10\.|127\.|192\.168\.|172\.(1[6-9]|2\d|3[01])\.)") OrElse serverloc = "localhost", "Local Connection", "Remote Connection")
                             If MsgBox("Connection Available" & vbCrLf & "Do you want to connect to it?", vbQuestion + vbYesNo, "Database Reconnected") = MsgBoxResult.Yes Then
 
                                 Return True
@@ -360,6 +370,9 @@ Public Module MainModule
                             End If
                         End If
                     Catch exp As Exception
+                        If MsgBox("Connection failed: " & exp.Message & vbCrLf & "Click RETRY to try again or CANCEL to stop.", MsgBoxStyle.RetryCancel + MsgBoxStyle.Exclamation, "Connection Error") = MsgBoxResult.Cancel Then
+                            Return False
+                        End If
                     End Try
 
                 End While
@@ -447,6 +460,7 @@ Public Module MainModule
         Dim xmlLocNod As XPath.XPathNodeIterator = Nothing
         Dim myXPathDoc As XPath.XPathDocument = Nothing
         Dim myXPathNav As XPath.XPathNavigator = Nothing
+        Dim cnCreated As Boolean = False
 
         Try
             myXPathDoc = New XPath.XPathDocument(AppDir & "\SFO\datasource.mgf")
@@ -468,6 +482,7 @@ Public Module MainModule
             Password = regAccess.Decrypt(nodes(0)("Password").InnerText)
 
             _cn = New MySqlConnection
+            cnCreated = True
             With _cn
                 ' Connect Timeout=120 gives the remote server two minutes to accept the
                 ' connection.
@@ -498,9 +513,12 @@ Public Module MainModule
             conn.CanConnect = False
             DatabaseConn = "No Connection"
             MsgBox("Connection failed: " & e.Message, MsgBoxStyle.Exclamation, "Connection Error")
+            If Not cnCreated Then
+                Return False
+            End If
 
-            ' Retries the same _cn every 5 seconds on the calling thread and ends only once it
-            ' opens.
+            ' Retries the same _cn every 5 seconds on the calling thread and ends once it
+            ' opens or the user chooses Cancel after a failed attempt.
             While conn.CanConnect = False
 
                 System.Threading.Thread.Sleep(5000)
@@ -508,9 +526,9 @@ Public Module MainModule
                     _cn.Open()
                     If _cn.State = ConnectionState.Open Then
                         conn.CanConnect = True
-                        ' Same rule as in connect: only a "192.168." prefix or "localhost" is
-                        ' labelled Local. DatabaseInUse is not updated here.
-                        DatabaseConn = If(Host.StartsWith("192.168.") OrElse Host = "localhost", "Local Connection", "Remote Connection")
+                        ' Same rule as in connect: only a private or loopback address prefix or
+                        ' "localhost" is labelled Local. DatabaseInUse is not updated here.
+                        DatabaseConn = If(System.Text.RegularExpressions.Regex.IsMatch(Host, "^(10\.|127\.|192\.168\.|172\.(1[6-9]|2\d|3[01])\.)") OrElse Host = "localhost", "Local Connection", "Remote Connection")
                         If MsgBox("Connection Available" & vbCrLf & "Do you want to connect to it?", vbQuestion + vbYesNo, "Database Reconnected") = MsgBoxResult.Yes Then
 
                             Return True
@@ -519,6 +537,9 @@ Public Module MainModule
                         End If
                     End If
                 Catch exp As Exception
+                    If MsgBox("Connection failed: " & exp.Message & vbCrLf & "Click RETRY to try again or CANCEL to stop.", MsgBoxStyle.RetryCancel + MsgBoxStyle.Exclamation, "Connection Error") = MsgBoxResult.Cancel Then
+                        Return False
+                    End If
                 End Try
 
             End While
@@ -554,11 +575,13 @@ Public Module MainModule
             uidloc = docNode("Username").InnerText
             passloc = regAccess.Decrypt(docNode("Password").InnerText)
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Information, "Saving XML Settings")
+            Return False
         End Try
 
         ' The file is recreated from scratch with only the six elements written below, so
         ' anything else in it, such as a RemoteDatasource section, is not carried over. If the
-        ' read above failed, Host, Port, Username and Password are written as empty values.
+        ' read above failed, nothing is written and False is returned.
         Try
             Dim settings As New XmlWriterSettings
             Dim Unicode As New UnicodeEncoding
@@ -702,6 +725,7 @@ Public Module MainModule
     Public Function XMLTest_connect(ByVal host As String, ByVal database As String, ByVal username As String,
                                     ByVal password As String, ByVal port As String) As Boolean
         Try
+            If _cn IsNot Nothing Then _cn.Close()
             _cn = New MySqlConnection
             Dim _con As String
             With _cn
@@ -750,7 +774,7 @@ Public Module MainModule
     ''' Always inserts a new row. Earlier rows stay, and GetEmailSettings reads only the one
     ''' with the highest id, so the latest save wins. This uses the connection string built once
     ''' at module start, not _cn, so it keeps pointing at the database named in the file at that
-    ''' time. Failures are written to the console only, and the caller gets no signal.
+    ''' time. Failures are written to the console and shown to the user.
     ''' </summary>
     Public Sub SaveEmailSettings(smtpServer As String, smtpPort As Integer, smtpSSL As Boolean, imapServer As String, imapPort As Integer, imapSSL As Boolean, emailUsername As String, emailPassword As String)
         Try
@@ -783,6 +807,7 @@ Public Module MainModule
         Catch ex As Exception
             ' Handle exceptions
             Console.WriteLine("Error saving settings: " & ex.Message)
+            MsgBox("Error saving email settings: " & ex.Message, MsgBoxStyle.Exclamation, "Email Settings")
         End Try
     End Sub
 
@@ -834,8 +859,8 @@ Public Module MainModule
 
             Dim smtpServer As String = emailSettings("smtp_server").ToString()
             Dim smtpPort As Integer = Convert.ToInt32(emailSettings("smtp_port"))
-            ' True selects STARTTLS: the session starts in plain text on the given port and is
-            ' upgraded before login. False sends with no encryption at all.
+            ' True requires encryption: implicit SSL on port 465, otherwise STARTTLS before
+            ' login. False sends with no encryption at all.
             Dim smtpSSL As Boolean = Convert.ToBoolean(emailSettings("smtp_ssl"))
             Dim emailUsername As String = emailSettings("email_username").ToString()
             Dim emailPassword As String = emailSettings("email_password").ToString()
@@ -855,7 +880,7 @@ Public Module MainModule
             ' Setup SMTP client
             Using client As New MailKit.Net.Smtp.SmtpClient()
                 ' Decide whether to use SSL
-                Dim secureSocketOptions As MailKit.Security.SecureSocketOptions = If(smtpSSL = True, MailKit.Security.SecureSocketOptions.StartTls, MailKit.Security.SecureSocketOptions.None)
+                Dim secureSocketOptions As MailKit.Security.SecureSocketOptions = If(smtpSSL = True, If(smtpPort = 465, MailKit.Security.SecureSocketOptions.SslOnConnect, MailKit.Security.SecureSocketOptions.StartTls), MailKit.Security.SecureSocketOptions.None)
 
                 ' Connect to the server
                 client.Connect(smtpServer, smtpPort, secureSocketOptions)
@@ -873,6 +898,7 @@ Public Module MainModule
             Console.WriteLine("Email sent successfully.")
         Catch ex As Exception
             Console.WriteLine("Error sending email: " & ex.Message)
+            MsgBox("Error sending email: " & ex.Message, MsgBoxStyle.Exclamation, "Send Email")
         End Try
     End Sub
 
@@ -987,6 +1013,7 @@ Public Module MainModule
             Dim con As New MySqlConnection
             ' Connection Timeout=3600 lets OpenAsync wait up to an hour before failing.
             con.ConnectionString = String.Format("Persist Security Info=False;Server={0};Database={1};User Id={2};Password={3};port={4};Connection Timeout=3600;", serverloc, lp, uidloc, passloc, portloc)
+            Dim previousCn As MySqlConnection = _cn
             _cn = con
 
             ' Test if the connection succeeded
@@ -1007,8 +1034,8 @@ Public Module MainModule
                 ' Check DatabaseInUse and ask the user if they want to switch to Local Database if in use
                 If DatabaseInUse = "Remote" Then
                     ' At this point _cn already holds the newly opened local connection. If
-                    ' the user answers No, the flags below go back to Remote and False is
-                    ' returned, but _cn is still that local connection.
+                    ' the user answers No, it is closed, _cn goes back to the previous
+                    ' connection, the flags below go back to Remote and False is returned.
                     Dim res = Await System.Threading.Tasks.Task.Run(Function()
                                                  Return MsgBox("Local Connection Available" & vbCrLf &
                                                                "Do you want to connect to it", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Local database")
@@ -1021,6 +1048,8 @@ Public Module MainModule
                         remoteDialog = False
                         Return True
                     End If
+                    con.Close()
+                    _cn = previousCn
                     DatabaseInUse = "Remote"
                     DatabaseConn = "Remote Connection"
                     flagRemote = True
