@@ -53,6 +53,7 @@ Public Class MarketingFollowUp
                     .CommandText = "InsertFollowUp"
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pFollowUpId", Me.FollowUpId)
                     .Parameters.AddWithValue("premarks", Me.Remarks)
                     .Parameters.AddWithValue("pclientId", Me.Client.clientid)
@@ -67,7 +68,7 @@ Public Class MarketingFollowUp
             MsgBox(ex.Message)
             Return False
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
             _cm.Dispose()
         End Try
     End Function
@@ -79,8 +80,8 @@ Public Class MarketingFollowUp
                 cmd.CommandType = CommandType.StoredProcedure
                 cmd.Parameters.AddWithValue("@followUpId", _followUpId)
                 cmd.Parameters.AddWithValue("@remarks", _remarks)
-                cmd.Parameters.AddWithValue("@clientId", _clientId)
-                cmd.Parameters.AddWithValue("@userId", _userId)
+                cmd.Parameters.AddWithValue("@clientId", Me.Client.clientid)
+                cmd.Parameters.AddWithValue("@userId", Me.User.userid)
                 cmd.ExecuteNonQuery()
             End Using
         End Using
@@ -92,7 +93,7 @@ Public Class MarketingFollowUp
     ''' it stays at its default.
     ''' </summary>
     Public Function GetAllFollowUps() As ArrayList
-        Dim rd As MySqlDataReader
+        Dim rd As MySqlDataReader = Nothing
         Dim cm As New MySqlCommand
         Dim ar As New ArrayList
         Try
@@ -129,6 +130,8 @@ Public Class MarketingFollowUp
         Catch ex As Exception
 
         Finally
+            If rd IsNot Nothing AndAlso Not rd.IsClosed Then rd.Close()
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
         End Try
         Return ar
     End Function
