@@ -76,7 +76,7 @@ Partial Public Class OceanMaster
             ' The error is shown to the user and not rethrown, so the caller only sees Nothing.
             MsgBox(ex.Message)
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -143,7 +143,7 @@ Partial Public Class OceanMaster
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
