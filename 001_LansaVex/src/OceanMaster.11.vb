@@ -66,7 +66,7 @@ Partial Public Class OceanMaster
         Finally
             ' Closing the connection also releases a reader left open when a row throws before
             ' reader.Close.
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         ' Reached when connect() returns False or after an exception has been shown.
@@ -132,7 +132,7 @@ Partial Public Class OceanMaster
         Finally
             ' Closing the connection also releases a reader left open when a row throws before
             ' reader.Close.
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         ' Reached when connect() returns False or after an exception has been shown.
