@@ -49,7 +49,7 @@ Partial Public Class OceanMaster
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         ' Reached only when connect() returns False or after an exception was caught.
@@ -87,7 +87,7 @@ Partial Public Class OceanMaster
             ' either way.
             Return Nothing
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -135,7 +135,7 @@ Partial Public Class OceanMaster
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
