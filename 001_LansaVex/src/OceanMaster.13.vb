@@ -89,7 +89,7 @@ Partial Public Class OceanMaster
 
           ' This runs on every path, including the Return inside the With block. The connection
           ' held in _cn is therefore closed after each call, successful or not.
-          command.Connection.Close()
+          If command.Connection IsNot Nothing Then command.Connection.Close()
           command.Dispose()
       End Try
       ' This line is reached only when connect() returned False or an exception was caught.
@@ -181,7 +181,7 @@ Partial Public Class OceanMaster
           MsgBox(ex.Message)
       Finally
 
-          command.Connection.Close()
+          If command.Connection IsNot Nothing Then command.Connection.Close()
           command.Dispose()
       End Try
       Return Nothing
@@ -270,7 +270,7 @@ Partial Public Class OceanMaster
 
           ' Runs after both the successful Return and the Catch, so every call leaves the
           ' connection in _cn closed.
-          command.Connection.Close()
+          If command.Connection IsNot Nothing Then command.Connection.Close()
           command.Dispose()
       End Try
       ' Nothing here means the load failed, either because connect() returned False or because
