@@ -24,7 +24,7 @@ Partial Public Class OceanMaster
             MsgBox(ex.Message)
             Return False
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
         End Try
         ' This is reached only when connect() returns False.
         Return False
@@ -47,7 +47,7 @@ Partial Public Class OceanMaster
             MsgBox(ex.Message)
             Return False
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
         End Try
         Return False
     End Function
@@ -90,7 +90,7 @@ Partial Public Class OceanMaster
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
         End Try
         ' Reached when connect() fails or when the Catch has already shown an error.
         Return Nothing
@@ -133,7 +133,7 @@ Partial Public Class OceanMaster
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -173,7 +173,7 @@ Partial Public Class OceanMaster
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -253,7 +253,7 @@ Partial Public Class OceanMaster
         Finally
             ' Finally runs after the Return in the Try, so the connection is closed on success, on
             ' error and on early exit alike.
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Function
@@ -283,7 +283,7 @@ Partial Public Class OceanMaster
             MsgBox(ex.Message)
             Return False
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Function
@@ -315,7 +315,7 @@ Partial Public Class OceanMaster
             MsgBox(ex.Message)
             Return False
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Function
@@ -345,7 +345,7 @@ Partial Public Class OceanMaster
             MsgBox(ex.Message)
             Return False
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Function
@@ -415,7 +415,7 @@ Partial Public Class OceanMaster
             MsgBox(ex.Message)
             Return False
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Function
@@ -475,7 +475,7 @@ Partial Public Class OceanMaster
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
         End Try
 
     End Function
