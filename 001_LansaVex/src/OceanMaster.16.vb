@@ -27,7 +27,7 @@ Partial Public Class OceanMaster
         Finally
             ' Runs on every exit, including the Return inside the With block. The shared
             ' connection is closed after each call.
-            lcmd.Connection.Close()
+            If lcmd.Connection IsNot Nothing Then lcmd.Connection.Close()
             lcmd.Dispose()
         End Try
     End Function
@@ -53,7 +53,7 @@ Partial Public Class OceanMaster
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
             Return 0
         Finally
-            lcmd.Connection.Close()
+            If lcmd.Connection IsNot Nothing Then lcmd.Connection.Close()
             lcmd.Dispose()
         End Try
     End Function
@@ -133,7 +133,7 @@ Partial Public Class OceanMaster
         Finally
             ' The list is filled before this runs, so closing the connection does not affect the
             ' values already returned.
-            lcmd.Connection.Close()
+            If lcmd.Connection IsNot Nothing Then lcmd.Connection.Close()
             lcmd.Dispose()
         End Try
         Return Nothing
@@ -203,7 +203,7 @@ Partial Public Class OceanMaster
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            lcmd.Connection.Close()
+            If lcmd.Connection IsNot Nothing Then lcmd.Connection.Close()
             lcmd.Dispose()
         End Try
         Return Nothing
@@ -247,7 +247,7 @@ Partial Public Class OceanMaster
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            lcmd.Connection.Close()
+            If lcmd.Connection IsNot Nothing Then lcmd.Connection.Close()
             lcmd.Dispose()
         End Try
         Return Nothing
