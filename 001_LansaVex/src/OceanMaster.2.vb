@@ -117,6 +117,7 @@ Partial Public Class OceanMaster
                     Return Nothing
             End Select
         Finally
+            If command.Connection IsNot Nothing Then command.Connection.Close()
             command.Dispose()
         End Try
         Return Nothing
@@ -180,6 +181,7 @@ Partial Public Class OceanMaster
                     Return Nothing
             End Select
         Finally
+            If command.Connection IsNot Nothing Then command.Connection.Close()
             command.Dispose()
         End Try
         Return Nothing
