@@ -135,7 +135,7 @@ Partial Public Class OceanMaster
             Finally
                 ' This runs on every exit, including after a successful Return, so the connection
                 ' is closed once the list is built.
-                cmd.Connection.Close()
+                If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             End Try
         End Using
         Return Nothing
@@ -190,7 +190,7 @@ Partial Public Class OceanMaster
             MsgBox(ex.Message)
         Finally
             ' The connection is closed on every exit from the Try block.
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
         End Try
         Return Nothing
     End Function
