@@ -65,9 +65,10 @@ Partial Public Class OceanMaster
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            ' Runs after Return as well, so the shared connection _cn is closed after every call,
-            ' including successful ones.
-            cmddetail.Connection.Close()
+            ' Runs after Return as well, so the shared connection _cn is closed after every call
+            ' that connected, including successful ones.
+            If cmddetail.Connection IsNot Nothing Then cmddetail.Connection.Close()
+            cmddetail.Dispose()
         End Try
         Return Nothing
     End Function
@@ -112,7 +113,7 @@ Partial Public Class OceanMaster
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            cmddetail.Connection.Close()
+            If cmddetail.Connection IsNot Nothing Then cmddetail.Connection.Close()
             cmddetail.Dispose()
         End Try
         Return Nothing
@@ -149,7 +150,7 @@ Partial Public Class OceanMaster
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            cmddetail.Connection.Close()
+            If cmddetail.Connection IsNot Nothing Then cmddetail.Connection.Close()
             cmddetail.Dispose()
         End Try
         Return Nothing
