@@ -78,7 +78,7 @@ Partial Public Class OceanMaster
         Finally
             ' Runs on every exit, including the successful Return, so the connection is closed
             ' whether the lookup worked or not.
-            cmd2.Connection.Close()
+            If cmd2.Connection IsNot Nothing Then cmd2.Connection.Close()
             cmd2.Dispose()
 
 
@@ -155,7 +155,7 @@ Partial Public Class OceanMaster
             ' The error is swallowed after the message box, and the caller receives Nothing.
             MsgBox(ex.Message)
         Finally
-            cmd2.Connection.Close()
+            If cmd2.Connection IsNot Nothing Then cmd2.Connection.Close()
             cmd2.Dispose()
 
 
@@ -247,7 +247,7 @@ Partial Public Class OceanMaster
             ' The error is shown and swallowed, so callers only see Nothing.
             MsgBox(ex.Message)
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
 
