@@ -45,7 +45,7 @@ Partial Public Class OceanMaster
             ' return.
             MsgBox(ex.Message)
         Finally
-            _Command.Connection.Close()
+            If _Command.Connection IsNot Nothing Then _Command.Connection.Close()
             _Command.Dispose()
         End Try
         ' Reached only when connect() returns False or the Try block raised an exception.
@@ -90,7 +90,7 @@ Partial Public Class OceanMaster
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            _Command.Connection.Close()
+            If _Command.Connection IsNot Nothing Then _Command.Connection.Close()
             _Command.Dispose()
         End Try
         Return Nothing
@@ -131,7 +131,7 @@ Partial Public Class OceanMaster
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            _Command.Connection.Close()
+            If _Command.Connection IsNot Nothing Then _Command.Connection.Close()
             _Command.Dispose()
         End Try
         Return Nothing
@@ -170,7 +170,7 @@ Partial Public Class OceanMaster
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            _Command.Connection.Close()
+            If _Command.Connection IsNot Nothing Then _Command.Connection.Close()
             _Command.Dispose()
         End Try
         Return Nothing
@@ -206,7 +206,7 @@ Partial Public Class OceanMaster
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            _Command.Connection.Close()
+            If _Command.Connection IsNot Nothing Then _Command.Connection.Close()
             _Command.Dispose()
         End Try
         Return Nothing
