@@ -56,7 +56,7 @@ Partial Public Class OceanMaster
         Finally
             ' Finally also runs after the Return above, so the connection is closed once the list
             ' has been built.
-            _cmd.Connection.Close()
+            If _cmd.Connection IsNot Nothing Then _cmd.Connection.Close()
             _cmd.Dispose()
         End Try
         ' Reached after an exception has been caught and shown.
@@ -103,7 +103,7 @@ Partial Public Class OceanMaster
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            _cmd.Connection.Close()
+            If _cmd.Connection IsNot Nothing Then _cmd.Connection.Close()
             _cmd.Dispose()
         End Try
         Return Nothing
@@ -149,7 +149,7 @@ Partial Public Class OceanMaster
             ' Finally still runs before this Return takes effect.
             Return Nothing
         Finally
-            _cmd.Connection.Close()
+            If _cmd.Connection IsNot Nothing Then _cmd.Connection.Close()
             _cmd.Dispose()
         End Try
         Return Nothing
