@@ -85,7 +85,7 @@ Partial Public Class package
         Finally
             ' This runs on every exit, including the returns inside the Try, so the connection is
             ' released before the caller gets the list.
-            cmdd.Connection.Close()
+            If cmdd.Connection IsNot Nothing Then cmdd.Connection.Close()
             cmdd.Dispose()
         End Try
     End Function
