@@ -98,7 +98,7 @@ Partial Public Class package
             ' This runs after the Return above too, so the connection is closed on success and
             ' after an exception. On the success path the reader is already closed before its
             ' connection.
-            sqlComm.Connection.Close()
+            If sqlComm.Connection IsNot Nothing Then sqlComm.Connection.Close()
             sqlComm.Dispose()
         End Try
         ' Reached when connect() returns False or any exception is thrown. Callers must treat
@@ -215,7 +215,7 @@ Partial Public Class package
 
         Catch ex As Exception
         Finally
-            sqlComm.Connection.Close()
+            If sqlComm.Connection IsNot Nothing Then sqlComm.Connection.Close()
             sqlComm.Dispose()
         End Try
         ' Reached when connect() returns False or any exception is thrown; an empty list means
