@@ -70,7 +70,7 @@ Public Class payrollemployeededuction
             Return False
         Finally
             ' The connection is closed after every call, whether it succeeded or not.
-            comm.Connection.Close()
+            If comm.Connection IsNot Nothing Then comm.Connection.Close()
             comm.Dispose()
         End Try
         Return False
@@ -107,7 +107,7 @@ Public Class payrollemployeededuction
             End If
         Catch ex As Exception
         Finally
-            comm.Connection.Close()
+            If comm.Connection IsNot Nothing Then comm.Connection.Close()
             comm.Dispose()
         End Try
         Return Nothing
@@ -136,7 +136,7 @@ Public Class payrollemployeededuction
             ' yields False.
             Return False
         Finally
-            comm.Connection.Close()
+            If comm.Connection IsNot Nothing Then comm.Connection.Close()
             comm.Dispose()
         End Try
         Return Nothing
@@ -163,7 +163,7 @@ Public Class payrollemployeededuction
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
             Return 0
         Finally
-            comm.Connection.Close()
+            If comm.Connection IsNot Nothing Then comm.Connection.Close()
             comm.Dispose()
         End Try
         Return 0
