@@ -62,7 +62,7 @@ Public Class ProductUnit
             MsgBox(ex.Message)
             Return False
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Function
@@ -92,7 +92,7 @@ Public Class ProductUnit
             MsgBox(ex.Message)
             Return False
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Function
@@ -123,7 +123,7 @@ Public Class ProductUnit
         Catch ex As Exception
             Return False
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Function
@@ -163,7 +163,7 @@ Public Class ProductUnit
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -205,7 +205,7 @@ Public Class ProductUnit
             Return False
         Finally
             cmd.Parameters.Clear()
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Function
