@@ -52,6 +52,7 @@ Public Class ReconciliationStatement
                     End With
                 End If
             Catch ex As Exception
+                If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
                 MsgBox(ex.Message())
                 Return False
             End Try
@@ -75,9 +76,9 @@ Public Class ReconciliationStatement
                     Dim fields = {"collectorDetails", "collectorAdding", "collectorReconciliationAmount", "collectorReconciliationDate"}
                     Dim wordIndex As Integer = 0
 
-                    ' Splitting on a single space turns each extra space into an empty word. An
-                    ' empty word becomes "%%", which matches every non-null value.
-                    For Each word In sql.Split(" ")
+                    ' Extra spaces are dropped. Only a blank search leaves one empty word, which
+                    ' becomes "%%" and matches every non-null value.
+                    For Each word In If(sql.Trim() = "", {""}, sql.Split({" "c}, StringSplitOptions.RemoveEmptyEntries))
                         strSrch += delimitter
                         wordor = ""
                         For Each field In fields
@@ -110,9 +111,10 @@ Public Class ReconciliationStatement
                 End With
             End If
         Catch ex As Exception
+            MsgBox(ex.Message())
         Finally
             ' Runs even after an error, so the connection is closed on every path. Errors are
-            ' swallowed, and the caller gets Nothing.
+            ' shown, and the caller gets Nothing.
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
 
         End Try
@@ -121,7 +123,7 @@ Public Class ReconciliationStatement
     End Function
 
     Function selectReconciliationStatementByDate(datefrom As Date, dateto As Date) As ArrayList
-        Dim rdr As MySqlDataReader
+        Dim rdr As MySqlDataReader = Nothing
 
         Using cmd As New MySqlCommand
             Try
@@ -150,9 +152,12 @@ Public Class ReconciliationStatement
 
                 End If
             Catch ex As Exception
+                If rdr IsNot Nothing Then rdr.Close()
+                If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
+                MsgBox(ex.Message())
             End Try
         End Using
-        ' Nothing means either that connect() failed or that an error was swallowed. An empty list
+        ' Nothing means either that connect() failed or that an error occurred. An empty list
         ' means no rows matched.
         Return Nothing
     End Function
@@ -186,6 +191,8 @@ Public Class ReconciliationStatement
 
                 End If
             Catch ex As Exception
+                If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
+                MsgBox(ex.Message())
             End Try
         End Using
         Return Nothing
@@ -212,6 +219,7 @@ Public Class ReconciliationStatement
                     End With
                 End If
             Catch ex As Exception
+                If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
                 MsgBox(ex.Message())
                 Return False
             End Try
@@ -235,6 +243,7 @@ Public Class ReconciliationStatement
                     End With
                 End If
             Catch myerror As MySql.Data.MySqlClient.MySqlException
+                If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
                 ' 1451 is MySQL's foreign-key error for a row that other rows still reference.
                 ' Other MySqlExceptions show nothing. Both cases fall through and return 0, the
                 ' Integer default.
@@ -243,6 +252,7 @@ Public Class ReconciliationStatement
                 End If
 
             Catch ex As Exception
+                If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
                 MsgBox(ex.Message(), MsgBoxStyle.Exclamation, "")
                 Return 0
             End Try
