@@ -1,7 +1,7 @@
 Imports MySql.Data.MySqlClient
 ''' <summary>
-''' One command is kept per instance and reused by every method. Only searchvehiclename clears the
-''' parameters it collects.
+''' One command is kept per instance and reused by every method. Each method that adds parameters
+''' clears them first.
 ''' </summary>
 Public Class Roles
     Private _roleid As Integer
@@ -58,6 +58,7 @@ Public Class Roles
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "addnewrole"
+                    .Parameters.Clear()
                     ' ToTitleCase leaves words that are entirely uppercase unchanged. A name set
                     ' through the setter such as "ADMIN" is sent as "ADMIN", while "sales admin"
                     ' from the constructor is sent as "Sales Admin". The description is always
@@ -72,7 +73,7 @@ Public Class Roles
             MsgBox(ex.Message)
             Return False
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
     End Function
 
@@ -121,7 +122,7 @@ Public Class Roles
         Catch ex As Exception
 
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -145,9 +146,9 @@ Public Class Roles
                 End With
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -160,6 +161,7 @@ Public Class Roles
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "editrole"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("proleid", _roleid)
                     ' rolename is title cased and the description uppercased, the same as in
                     ' addNewrole.
@@ -173,7 +175,7 @@ Public Class Roles
             MsgBox(ex.Message)
             Return False
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
 
     End Function
@@ -185,6 +187,7 @@ Public Class Roles
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "deleterole"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("proleid", _roleid)
 
                     .ExecuteNonQuery()
@@ -197,7 +200,7 @@ Public Class Roles
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
             Return 0
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
     End Function
 
