@@ -256,7 +256,7 @@ Public Class sale
         Finally
             ' The shared connection is closed after every call, so each method reopens it through
             ' MainModule.connect.
-            cm.Connection.Close()
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
         End Try
         Return False
@@ -301,7 +301,7 @@ Public Class sale
             MsgBox(ex.Message)
             Return False
         Finally
-            cm.Connection.Close()
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
         End Try
         Return False
@@ -331,7 +331,7 @@ Public Class sale
             MsgBox(ex.Message)
             Return False
         Finally
-            cm.Connection.Close()
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
         End Try
         Return False
@@ -376,7 +376,7 @@ Public Class sale
             End If
         Catch ex As Exception
         Finally
-            cm.Connection.Close()
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
         End Try
         Return Nothing
@@ -407,7 +407,7 @@ Public Class sale
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            cm.Connection.Close()
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
         End Try
     End Function
@@ -437,7 +437,7 @@ Public Class sale
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
             Return 0
         Finally
-            cm.Connection.Close()
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
         End Try
         ' False converts to 0 for this Integer return.
