@@ -55,6 +55,7 @@ Imports MySql.Data.MySqlClient
         _invoicedate = pinvoicedate
         _totalamountpaid = ptotalamountpaid
         _invoicestatus = pinvoicestatus
+        _notes = pnotes
         _invoiceamount = pinvoiceamount
         _amountdue = pamountdue
         _invoicetype = pinvoicetype
@@ -217,7 +218,7 @@ Imports MySql.Data.MySqlClient
             ' The Finally block also runs after the Return inside Try, so the shared connection is
             ' closed after every call.
             cmd.Parameters.Clear()
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         ' Reached only when MainModule.connect() returns False.
@@ -280,7 +281,7 @@ Imports MySql.Data.MySqlClient
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -319,7 +320,7 @@ Imports MySql.Data.MySqlClient
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -356,7 +357,7 @@ Imports MySql.Data.MySqlClient
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -393,7 +394,7 @@ Imports MySql.Data.MySqlClient
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -431,7 +432,7 @@ Imports MySql.Data.MySqlClient
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -465,7 +466,7 @@ Imports MySql.Data.MySqlClient
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -498,7 +499,7 @@ Imports MySql.Data.MySqlClient
             MsgBox(ex.Message)
             Return False
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return False
@@ -533,7 +534,7 @@ Imports MySql.Data.MySqlClient
             MsgBox(ex.Message)
             Return False
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return False
@@ -561,7 +562,7 @@ Imports MySql.Data.MySqlClient
             MsgBox(ex.Message)
             Return False
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return False
@@ -597,7 +598,7 @@ Imports MySql.Data.MySqlClient
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -649,7 +650,7 @@ Imports MySql.Data.MySqlClient
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -673,7 +674,7 @@ Imports MySql.Data.MySqlClient
                     Dim reader As MySqlDataReader = .ExecuteReader()
                     Dim invoice As shipperinvoice
                     Do While reader.Read()
-                        invoice = New shipperinvoice(CInt(reader("shipperinvoiceId")), CDec(reader("amount")), New OceanMaster(CInt(reader("oceanmasterid")), Date.MinValue, "", 0, "", "", Date.MinValue, Nothing, Nothing, Nothing, Nothing, 0, 0, Nothing, Nothing, "Expected", Nothing, Nothing, "", Nothing, Date.MinValue, "", "", Nothing, "", Nothing, Nothing, Date.MinValue, "", "", "", Nothing, "", "", 0, 0, 0, False, 0, 0, False, 0, 0, Nothing, False, Nothing, "", 7), New shippingagent(CInt(reader("shipperid")), "", "", "", "", "", "", "", ""), CType(reader("tax"), User), CStr(reader("totalamount")), Date.MinValue, "", "", 0, 0, "", 0, 0)
+                        invoice = New shipperinvoice(CInt(reader("shipperinvoiceId")), CDec(reader("amount")), New OceanMaster(CInt(reader("oceanmasterid")), Date.MinValue, "", 0, "", "", Date.MinValue, Nothing, Nothing, Nothing, Nothing, 0, 0, Nothing, Nothing, "Expected", Nothing, Nothing, "", Nothing, Date.MinValue, "", "", Nothing, "", Nothing, Nothing, Date.MinValue, "", "", "", Nothing, "", "", 0, 0, 0, False, 0, 0, False, 0, 0, Nothing, False, Nothing, "", 7), New shippingagent(CInt(reader("shipperid")), "", "", "", "", "", "", "", ""), Nothing, CStr(reader("totalamount")), Date.MinValue, "", "", 0, 0, "", CDec(reader("tax")), 0)
                         results.Add(invoice)
                     Loop
                     reader.Close()
@@ -684,7 +685,7 @@ Imports MySql.Data.MySqlClient
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -722,7 +723,7 @@ Imports MySql.Data.MySqlClient
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -761,7 +762,7 @@ Imports MySql.Data.MySqlClient
             ' to Return Nothing.
             MsgBox(ex.Message)
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -788,7 +789,7 @@ Imports MySql.Data.MySqlClient
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
             Return 0
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return 0
