@@ -189,7 +189,7 @@ Public Class transportrequestpayment
             Return False
         Finally
             cmd.Parameters.Clear()
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Function
@@ -218,7 +218,7 @@ Public Class transportrequestpayment
             Return False
         Finally
             cmd.Parameters.Clear()
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Function
@@ -246,7 +246,7 @@ Public Class transportrequestpayment
             Return False
         Finally
             cmd.Parameters.Clear()
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Function
@@ -274,7 +274,7 @@ Public Class transportrequestpayment
             Return False
         Finally
             cmd.Parameters.Clear()
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Function
@@ -301,7 +301,7 @@ Public Class transportrequestpayment
             Return False
         Finally
             cmd.Parameters.Clear()
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Function
@@ -336,10 +336,10 @@ Public Class transportrequestpayment
                 Return True
             End If
         Catch ex As Exception
-            MsgBox(ex.InnerException)
+            MsgBox(ex.Message)
             Return False
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Function
@@ -347,7 +347,7 @@ Public Class transportrequestpayment
 
     ''' <summary>
     ''' Returns the payment row for this shipment, or Nothing when there are no rows or any error
-    ''' occurs, because the Catch is empty.
+    ''' occurs; an error is shown first.
     ''' </summary>
     Public Function SelectTransportRequestPayment() As transportrequestpayment
         Dim cmd As New MySqlCommand
@@ -366,8 +366,8 @@ Public Class transportrequestpayment
                 ' returned.
                 While dr.Read
                     ' The reader values are Objects and are converted to the constructor's
-                    ' parameter types. A NULL column fails that conversion and ends up as Nothing
-                    ' through the empty Catch.
+                    ' parameter types. A NULL column fails that conversion, and the error is shown
+                    ' before Nothing is returned.
                     mo = New transportrequestpayment(dr.Item("TransportPayID"), dr.Item("DepositDate"),
                                                      dr.Item("ChequeNo"), New LansaVex.User(dr.Item("Userid")), dr.Item("PaymentAmount"), New norrarix(dr.Item("norrarixID"), , , New OceanMaster(, , , dr.Item("NoofUnits"),
                                                      dr.Item("Billoflading"), , , , , , , , , , , "Expected" _
@@ -379,8 +379,9 @@ Public Class transportrequestpayment
 
             End If
         Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -415,7 +416,7 @@ Public Class transportrequestpayment
             End If
         Catch ex As Exception
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -455,7 +456,7 @@ Public Class transportrequestpayment
             End If
         Catch ex As Exception
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -490,12 +491,12 @@ Public Class transportrequestpayment
 
             End If
         Catch ex As Exception
-            ' This reader shows the error before returning Nothing, while the other readers return
+            ' This reader shows the error before returning Nothing, while most other readers return
             ' Nothing silently.
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -531,7 +532,7 @@ Public Class transportrequestpayment
             End If
         Catch ex As Exception
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -571,7 +572,7 @@ Public Class transportrequestpayment
             End If
         Catch ex As Exception
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
