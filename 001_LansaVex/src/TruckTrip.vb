@@ -94,6 +94,7 @@ Public Class TruckTrip
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "addTruckTrip"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pTruckID", Vehicle.vehicleid)
                     .Parameters.AddWithValue("puserid", user.userid)
                     .Parameters.AddWithValue("pTrips", Trips)
@@ -109,7 +110,7 @@ Public Class TruckTrip
             MsgBox(ex.Message)
             Return False
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return False
     End Function
@@ -120,6 +121,7 @@ Public Class TruckTrip
                     .Connection = _cn
                     Dim lsql As String = "select * from TruckTrips where ((" : Dim or1 As String = "" : Dim or2 As String = ""
                     Dim fields As String() = {"TruckTrip", "TripDate"}
+                    .Parameters.Clear()
                     Dim n As Integer = 0
                     For Each i As String In sql.Split(" ")
                         lsql += or1
@@ -136,7 +138,7 @@ Public Class TruckTrip
                     Dim al As New ArrayList
                     Dim re As MySqlDataReader = .ExecuteReader
                     Do While re.Read
-                        Dim ld As New TruckTrip(re.Item("TruckTripid"), re.Item("TruckTrip"), re.Item("Vehicle"),
+                        Dim ld As New TruckTrip(re.Item("TruckTripid"), re.Item("TruckTrip"), New logcompanyvehicle(re.Item("Vehicle")),
                                                 re.Item("TruckStatus"), re.Item("Location"), re.Item("TripDate"),
                                                 New User(re.Item("userid")))
                         al.Add(ld)
@@ -149,7 +151,7 @@ Public Class TruckTrip
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -160,6 +162,7 @@ Public Class TruckTrip
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "selectDailyTruckTripList"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pdate", adate1)
                     Dim re As MySqlDataReader = .ExecuteReader
                     Dim al As New ArrayList
@@ -176,7 +179,7 @@ Public Class TruckTrip
         Catch ex As Exception
             MsgBox(ex.Message, , "TruckTrip List")
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -187,8 +190,9 @@ Public Class TruckTrip
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "editTruckTrip"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pTruckTripid", TruckTripid)
-                    .Parameters.AddWithValue("pVehicle", Vehicle)
+                    .Parameters.AddWithValue("pVehicle", Vehicle.vehicleid)
                     .Parameters.AddWithValue("puserid", user.userid)
                     .Parameters.AddWithValue("pTruckTrip", Trips)
                     .Parameters.AddWithValue("pTripDate", TripDate)
@@ -202,7 +206,7 @@ Public Class TruckTrip
             MsgBox(ex.Message)
             Return False
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return False
     End Function
@@ -212,6 +216,7 @@ Public Class TruckTrip
                 With _cm
                     .Connection = _cn
                     .CommandText = "selectuserTruckTrip"
+                    .Parameters.Clear()
                     .CommandType = CommandType.StoredProcedure
                     With .Parameters
                         .AddWithValue("puserid", user.userid)
@@ -221,7 +226,7 @@ Public Class TruckTrip
                     Dim al As New ArrayList
                     Dim re As MySqlDataReader = .ExecuteReader
                     Do While re.Read
-                        Dim ld As New TruckTrip(re.Item("TruckTripid"), re.Item("TruckTrip"), re.Item("Vehicle"),
+                        Dim ld As New TruckTrip(re.Item("TruckTripid"), re.Item("TruckTrip"), New logcompanyvehicle(re.Item("Vehicle")),
                                                 re.Item("TruckStatus"), re.Item("Location"), re.Item("TripDate"),
                                                 New User(re.Item("userid")))
                         al.Add(ld)
@@ -233,7 +238,7 @@ Public Class TruckTrip
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -247,7 +252,7 @@ Public Class TruckTrip
                     Dim al As New ArrayList
                     Dim re As MySqlDataReader = .ExecuteReader
                     Do While re.Read
-                        Dim ld As New TruckTrip(re.Item("TruckTripid"), re.Item("TruckTrip"), re.Item("Vehicle"),
+                        Dim ld As New TruckTrip(re.Item("TruckTripid"), re.Item("TruckTrip"), New logcompanyvehicle(re.Item("Vehicle")),
                                                 re.Item("TruckStatus"), re.Item("Location"), re.Item("TripDate"),
                                                 New User(re.Item("userid")))
                         al.Add(ld)
@@ -259,7 +264,7 @@ Public Class TruckTrip
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -282,7 +287,7 @@ Public Class TruckTrip
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -298,7 +303,7 @@ Public Class TruckTrip
                     Dim al As New ArrayList
                     Dim re As MySqlDataReader = .ExecuteReader
                     Do While re.Read
-                        Dim ld As New TruckTrip(re.Item("TruckTripid"), re.Item("Vehicle"), , re.Item("TruckStatus"))
+                        Dim ld As New TruckTrip(re.Item("TruckTripid"), , New logcompanyvehicle(re.Item("Vehicle")), re.Item("TruckStatus"))
                         al.Add(ld)
                     Loop
                     re.Close()
@@ -308,7 +313,7 @@ Public Class TruckTrip
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -319,6 +324,7 @@ Public Class TruckTrip
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "deleteTruckTrip"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pTruckTripid", TruckTripid)
                     .ExecuteNonQuery()
                 End With
@@ -328,7 +334,7 @@ Public Class TruckTrip
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
             Return 0
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
     End Function
 End Class
