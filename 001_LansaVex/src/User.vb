@@ -513,7 +513,7 @@ Imports MySql.Data.MySqlClient
             MsgBox(ex.Message)
             Return False
         Finally
-            _mysqlcmd.Connection.Close()
+            If _mysqlcmd.Connection IsNot Nothing Then _mysqlcmd.Connection.Close()
             _mysqlcmd.Dispose()
         End Try
     End Function
@@ -583,7 +583,7 @@ Imports MySql.Data.MySqlClient
             Return False
         Finally
             _mysqlcmd.Parameters.Clear()
-            _mysqlcmd.Connection.Close()
+            If _mysqlcmd.Connection IsNot Nothing Then _mysqlcmd.Connection.Close()
             _mysqlcmd.Dispose()
         End Try
     End Function
@@ -607,7 +607,7 @@ Imports MySql.Data.MySqlClient
             MsgBox(ex.Message)
             Return False
         Finally
-            _mysqlcmd.Connection.Close()
+            If _mysqlcmd.Connection IsNot Nothing Then _mysqlcmd.Connection.Close()
             _mysqlcmd.Dispose()
         End Try
     End Function
@@ -633,7 +633,7 @@ Imports MySql.Data.MySqlClient
             MsgBox(ex.Message)
             Return False
         Finally
-            _mysqlcmd.Connection.Close()
+            If _mysqlcmd.Connection IsNot Nothing Then _mysqlcmd.Connection.Close()
             _mysqlcmd.Dispose()
         End Try
     End Function
@@ -697,9 +697,9 @@ FROM users u INNER JOIN vwemployee em ON (u.employeeid = em.employeeid) where ((
                 End With
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         Finally
-            _mysqlcmd.Connection.Close()
+            If _mysqlcmd.Connection IsNot Nothing Then _mysqlcmd.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -745,9 +745,9 @@ FROM users u INNER JOIN vwemployee em ON (u.employeeid = em.employeeid) where ((
                 End With
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         Finally
-            _mysqlcmd.Connection.Close()
+            If _mysqlcmd.Connection IsNot Nothing Then _mysqlcmd.Connection.Close()
             _mysqlcmd.Dispose()
         End Try
         Return Nothing
@@ -781,9 +781,9 @@ FROM users u INNER JOIN vwemployee em ON (u.employeeid = em.employeeid) where ((
                 End With
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         Finally
-            _mysqlcmd.Connection.Close()
+            If _mysqlcmd.Connection IsNot Nothing Then _mysqlcmd.Connection.Close()
             _mysqlcmd.Dispose()
         End Try
         Return Nothing
@@ -808,7 +808,7 @@ FROM users u INNER JOIN vwemployee em ON (u.employeeid = em.employeeid) where ((
             MsgBox(ex.Message)
             Return False
         Finally
-            _mysqlcmd.Connection.Close()
+            If _mysqlcmd.Connection IsNot Nothing Then _mysqlcmd.Connection.Close()
             _mysqlcmd.Dispose()
         End Try
     End Function
@@ -832,7 +832,7 @@ FROM users u INNER JOIN vwemployee em ON (u.employeeid = em.employeeid) where ((
             MsgBox(ex.Message)
             Return False
         Finally
-            _mysqlcmd.Connection.Close()
+            If _mysqlcmd.Connection IsNot Nothing Then _mysqlcmd.Connection.Close()
             _mysqlcmd.Dispose()
         End Try
 
@@ -867,9 +867,9 @@ FROM users u INNER JOIN vwemployee em ON (u.employeeid = em.employeeid) where ((
                 End With
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         Finally
-            _mysqlcmd.Connection.Close()
+            If _mysqlcmd.Connection IsNot Nothing Then _mysqlcmd.Connection.Close()
             _mysqlcmd.Dispose()
         End Try
         Return Nothing
@@ -912,9 +912,9 @@ FROM users u INNER JOIN vwemployee em ON (u.employeeid = em.employeeid) where ((
                 End With
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         Finally
-            _mysqlcmd.Connection.Close()
+            If _mysqlcmd.Connection IsNot Nothing Then _mysqlcmd.Connection.Close()
             _mysqlcmd.Dispose()
         End Try
         Return Nothing
@@ -940,7 +940,7 @@ FROM users u INNER JOIN vwemployee em ON (u.employeeid = em.employeeid) where ((
             MsgBox(ex.Message)
             Return False
         Finally
-            _mysqlcmd.Connection.Close()
+            If _mysqlcmd.Connection IsNot Nothing Then _mysqlcmd.Connection.Close()
             _mysqlcmd.Dispose()
         End Try
     End Function
@@ -965,7 +965,7 @@ FROM users u INNER JOIN vwemployee em ON (u.employeeid = em.employeeid) where ((
             MsgBox(ex.Message)
             Return False
         Finally
-            _mysqlcmd.Connection.Close()
+            If _mysqlcmd.Connection IsNot Nothing Then _mysqlcmd.Connection.Close()
             _mysqlcmd.Dispose()
         End Try
     End Function
@@ -1033,7 +1033,7 @@ FROM users u INNER JOIN vwemployee em ON (u.employeeid = em.employeeid) where ((
             MsgBox(ex.Message)
             Return False
         Finally
-            _mysqlcmd.Connection.Close()
+            If _mysqlcmd.Connection IsNot Nothing Then _mysqlcmd.Connection.Close()
             _mysqlcmd.Dispose()
         End Try
     End Function
@@ -1055,7 +1055,7 @@ FROM users u INNER JOIN vwemployee em ON (u.employeeid = em.employeeid) where ((
             MsgBox(ex.Message, vbExclamation, "")
             Return 0
         Finally
-            _mysqlcmd.Connection.Close()
+            If _mysqlcmd.Connection IsNot Nothing Then _mysqlcmd.Connection.Close()
             _mysqlcmd.Dispose()
         End Try
     End Function
@@ -1091,7 +1091,7 @@ FROM users u INNER JOIN vwemployee em ON (u.employeeid = em.employeeid) where ((
         Catch ex As Exception
             MsgBox(ex.Message, vbInformation, "Something went wrong")
         Finally
-            _mysqlcmd.Connection.Close()
+            If _mysqlcmd.Connection IsNot Nothing Then _mysqlcmd.Connection.Close()
             _mysqlcmd.Dispose()
         End Try
         Return New User(Nothing, "", "", "", "", Nothing, "", True, True, True, True, True, True,
