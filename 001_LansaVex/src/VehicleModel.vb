@@ -52,6 +52,7 @@ Public Class vehiclemodel
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "addvehiclemodel"
 
+                    .Parameters.Clear()
                     ' The text is sent as typed here, while editvehiclemodel uppercases it.
                     .Parameters.AddWithValue("pvehiclemodel", vehiclemodel)
                     .Parameters.AddWithValue("pvehiclemakeid", Me.myvehiclename.vehiclenameid)
@@ -64,7 +65,7 @@ Public Class vehiclemodel
             MsgBox(ex.Message)
             Return False
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
             _cm.Dispose()
         End Try
         Return False
@@ -126,7 +127,7 @@ Public Class vehiclemodel
             End If
         Catch ex As Exception
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -142,6 +143,7 @@ Public Class vehiclemodel
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "selectvehiclemodels"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pvehiclenameid", Me.myvehiclename.vehiclenameid)
                     reader = .ExecuteReader
                 End With
@@ -158,6 +160,7 @@ Public Class vehiclemodel
             End If
         Catch ex As Exception
         Finally
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
             _cm.Dispose()
         End Try
         Return Nothing
@@ -173,6 +176,7 @@ Public Class vehiclemodel
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "deletevehiclemodel"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pvehiclemodelid", vehiclemodelid)
                     .ExecuteNonQuery()
                 End With
@@ -182,7 +186,7 @@ Public Class vehiclemodel
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
             Return 0
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
             _cm.Dispose()
         End Try
     End Function
@@ -220,7 +224,7 @@ Public Class vehiclemodel
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
             _cm.Dispose()
         End Try
         Return Nothing
@@ -257,7 +261,7 @@ Public Class vehiclemodel
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
             _cm.Dispose()
         End Try
         Return Nothing
@@ -272,6 +276,7 @@ Public Class vehiclemodel
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "editvehiclemodel"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pvehiclemodelid", vehiclemodelid)
                     ' The model is stored uppercased. A vehiclemodel of Nothing throws inside the Try and
                     ' returns False.
@@ -284,7 +289,7 @@ Public Class vehiclemodel
         Catch ex As Exception
             Return False
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
             _cm.Dispose()
         End Try
         Return False
