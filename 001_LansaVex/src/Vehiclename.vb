@@ -46,6 +46,7 @@ Public Class vehiclename
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "addvehiclemake"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pvehiclemake", vehiclename)
                     .ExecuteNonQuery()
                 End With
@@ -55,7 +56,7 @@ Public Class vehiclename
             MsgBox(ex.Message)
             Return False
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
     End Function
     ''' <summary>
@@ -111,7 +112,7 @@ Public Class vehiclename
             End If
         Catch ex As Exception
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -126,6 +127,7 @@ Public Class vehiclename
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "selectvehiclename"
+                    .Parameters.Clear()
                     reader = .ExecuteReader
                 End With
                 Dim collection As New ArrayList
@@ -139,7 +141,7 @@ Public Class vehiclename
             End If
         Catch ex As Exception
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -155,6 +157,7 @@ Public Class vehiclename
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "editvehiclemake"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pvehiclenameid", vehiclenameid)
                     .Parameters.AddWithValue("pvehiclename", ti.ToTitleCase(vehiclename))
                     .ExecuteNonQuery()
@@ -165,7 +168,7 @@ Public Class vehiclename
             MsgBox(ex.Message)
             Return False
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
     End Function
     ''' <summary>
@@ -179,6 +182,7 @@ Public Class vehiclename
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "deletevehiclename"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pvehiclenameid", vehiclenameid)
                     .ExecuteNonQuery()
                 End With
@@ -188,7 +192,7 @@ Public Class vehiclename
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
             Return 0
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
     End Function
 End Class
