@@ -85,6 +85,7 @@ Public Class WarehouseShelfType
         End Try
     End Function
     Public Function searchWarehouseShelfType(ByVal sql As String) As ArrayList
+        Dim rs As MySql.Data.MySqlClient.MySqlDataReader = Nothing
         Dim _sqlCmd As New MySql.Data.MySqlClient.MySqlCommand
         Try
             If connect() Then
@@ -124,7 +125,7 @@ Public Class WarehouseShelfType
                     .CommandText = whereCmd
                     .CommandType = CommandType.Text
                     Dim WarehouseShelfTypes As New ArrayList
-                    Dim rs As MySql.Data.MySqlClient.MySqlDataReader = .ExecuteReader
+                    rs = .ExecuteReader
                     Do While rs.Read = True
                         ' A null CostPerUnit becomes 0. The joined charge columns are not passed
                         ' on, so myCharge stays Nothing for these results.
@@ -138,6 +139,8 @@ Public Class WarehouseShelfType
             End If
         Catch ex As Exception
         Finally
+            If rs IsNot Nothing Then rs.Close()
+            If _sqlCmd.Connection IsNot Nothing Then _sqlCmd.Connection.Close()
             _sqlCmd.Dispose()
         End Try
         ' Reached when connect() fails or any error is raised; errors are swallowed, so callers
@@ -145,6 +148,7 @@ Public Class WarehouseShelfType
         searchWarehouseShelfType = Nothing
     End Function
     Public Function selectUnitWarehouseShelfTypes() As ArrayList
+        Dim rs As MySql.Data.MySqlClient.MySqlDataReader = Nothing
         Dim _sqlCmd As New MySql.Data.MySqlClient.MySqlCommand
         Try
             If connect() Then
@@ -152,7 +156,7 @@ Public Class WarehouseShelfType
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "selectWarehouseShelfTypes"
-                    Dim rs As MySql.Data.MySqlClient.MySqlDataReader = .ExecuteReader
+                    rs = .ExecuteReader
                     Dim WarehouseShelfTypes As New ArrayList
                     Do While rs.Read = True
                         ' Only a null ShelfType is replaced with placeholder text. A null in any
@@ -167,6 +171,8 @@ Public Class WarehouseShelfType
             End If
         Catch ex As Exception
         Finally
+            If rs IsNot Nothing Then rs.Close()
+            If _sqlCmd.Connection IsNot Nothing Then _sqlCmd.Connection.Close()
             _sqlCmd.Dispose()
         End Try
         selectUnitWarehouseShelfTypes = Nothing
@@ -192,6 +198,7 @@ Public Class WarehouseShelfType
             End If
         Catch ex As Exception
         Finally
+            If _sqlCmd.Connection IsNot Nothing Then _sqlCmd.Connection.Close()
             _sqlCmd.Dispose()
         End Try
         selectWarehouseShelfTypes = Nothing
@@ -217,6 +224,7 @@ Public Class WarehouseShelfType
             ' Failures are reported only through the False result; no message is shown.
             editWarehouseShelfType = False
         Finally
+            If _sqlCmd.Connection IsNot Nothing Then _sqlCmd.Connection.Close()
             _sqlCmd.Dispose()
         End Try
     End Function
@@ -247,6 +255,7 @@ Public Class WarehouseShelfType
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
             deleteWarehouseShelfType = 0
         Finally
+            If _sqlCmd.Connection IsNot Nothing Then _sqlCmd.Connection.Close()
             _sqlCmd.Dispose()
         End Try
         deleteWarehouseShelfType = 0
