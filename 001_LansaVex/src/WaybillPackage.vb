@@ -55,6 +55,7 @@ Public Class WaybillPackage
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "addWaybillPackage"
+                    .Parameters.Clear()
                     ' Waybill and outgoingitem must be set. If either is Nothing, this throws and
                     ' the function returns False.
                     .Parameters.AddWithValue("pWaybillID", Me.Waybill.waybillid)
@@ -68,7 +69,7 @@ Public Class WaybillPackage
             MsgBox(ex.Message)
             Return False
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
     End Function
 
@@ -123,7 +124,7 @@ Public Class WaybillPackage
             End If
         Catch ex As Exception
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         ' Reached when connect() fails or an error is swallowed by the empty catch. Callers get
         ' Nothing, not an empty list, and see no message.
@@ -139,6 +140,7 @@ Public Class WaybillPackage
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "selectWaybillPackages"
+                    .Parameters.Clear()
                     Dim dr As MySqlDataReader = .ExecuteReader
                     Dim WaybillPackagelist As New ArrayList
                     While dr.Read
@@ -151,7 +153,7 @@ Public Class WaybillPackage
             End If
         Catch ex As Exception
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         ' Same contract as the search: Nothing on any failure, and an empty list when there are no
         ' rows.
@@ -169,8 +171,9 @@ Public Class WaybillPackage
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "editWaybillPackage"
-                    .Parameters.AddWithValue("pWaybillid", WaybillPackageID)
-                    .Parameters.AddWithValue("pWaybillID", Waybill)
+                    .Parameters.Clear()
+                    .Parameters.AddWithValue("pWaybillPackageid", WaybillPackageID)
+                    .Parameters.AddWithValue("pWaybillID", Me.Waybill.waybillid)
                     .Parameters.AddWithValue("pOutgoingitemID", Me.outgoingitem.outgoingitemID)
                     .ExecuteNonQuery()
                     Return True
@@ -180,7 +183,7 @@ Public Class WaybillPackage
             MsgBox(ex.Message)
             Return False
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
     End Function
     ' +++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++
@@ -193,6 +196,7 @@ Public Class WaybillPackage
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "deleteWaybillPackage"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pWaybillPackageid", WaybillPackageID)
                     .ExecuteNonQuery()
                     Return 1
@@ -202,7 +206,7 @@ Public Class WaybillPackage
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
             Return 0
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
     End Function
 End Class
