@@ -162,9 +162,9 @@ Public Class account
             MsgBox(ex.Message)
             Return False
         Finally
-            ' Finally runs after every Return inside the Try as well, so the connection is closed
-            ' and the command disposed on each call.
-            dbcmd.Connection.Close()
+            ' Finally runs after every Return inside the Try as well, so the connection, if one was
+            ' assigned, is closed and the command disposed on each call.
+            If dbcmd.Connection IsNot Nothing Then dbcmd.Connection.Close()
             dbcmd.Dispose()
         End Try
         Return False
@@ -204,7 +204,7 @@ Public Class account
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            dbcmd.Connection.Close()
+            If dbcmd.Connection IsNot Nothing Then dbcmd.Connection.Close()
             dbcmd.Dispose()
         End Try
         Return Nothing
@@ -231,7 +231,7 @@ Public Class account
             MsgBox(ex.Message)
             Return False
         Finally
-            dbcmd.Connection.Close()
+            If dbcmd.Connection IsNot Nothing Then dbcmd.Connection.Close()
             dbcmd.Dispose()
         End Try
         Return False
@@ -268,7 +268,7 @@ Public Class account
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            dbcmd.Connection.Close()
+            If dbcmd.Connection IsNot Nothing Then dbcmd.Connection.Close()
             dbcmd.Dispose()
         End Try
         Return Nothing
@@ -305,7 +305,7 @@ Public Class account
             MsgBox(ex.Message)
             Return False
         Finally
-            dbcmd.Connection.Close()
+            If dbcmd.Connection IsNot Nothing Then dbcmd.Connection.Close()
             dbcmd.Dispose()
         End Try
         Return False
@@ -332,7 +332,7 @@ Public Class account
 
             Return False
         Finally
-            dbcmd.Connection.Close()
+            If dbcmd.Connection IsNot Nothing Then dbcmd.Connection.Close()
             dbcmd.Dispose()
         End Try
 
@@ -378,7 +378,7 @@ Public Class account
             End If
         Catch ex As Exception
         Finally
-            dbcmd.Connection.Close()
+            If dbcmd.Connection IsNot Nothing Then dbcmd.Connection.Close()
             dbcmd.Dispose()
         End Try
 
@@ -416,7 +416,7 @@ Public Class account
             End If
         Catch ex As Exception
         Finally
-            dbcmd.Connection.Close()
+            If dbcmd.Connection IsNot Nothing Then dbcmd.Connection.Close()
             dbcmd.Dispose()
         End Try
 
@@ -453,7 +453,7 @@ Public Class account
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            dbcmd.Connection.Close()
+            If dbcmd.Connection IsNot Nothing Then dbcmd.Connection.Close()
             dbcmd.Dispose()
         End Try
         Return Nothing
@@ -494,7 +494,7 @@ Public Class account
         Catch ex As Exception
             Return False
         Finally
-            dbcmd.Connection.Close()
+            If dbcmd.Connection IsNot Nothing Then dbcmd.Connection.Close()
             dbcmd.Dispose()
         End Try
     End Function
@@ -530,7 +530,7 @@ Public Class account
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            dbcmd.Connection.Close()
+            If dbcmd.Connection IsNot Nothing Then dbcmd.Connection.Close()
             dbcmd.Dispose()
         End Try
         Return Nothing
@@ -565,7 +565,7 @@ Public Class account
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            dbcmd.Connection.Close()
+            If dbcmd.Connection IsNot Nothing Then dbcmd.Connection.Close()
             dbcmd.Dispose()
         End Try
         Return Nothing
@@ -601,7 +601,7 @@ Public Class account
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            dbcmd.Connection.Close()
+            If dbcmd.Connection IsNot Nothing Then dbcmd.Connection.Close()
             dbcmd.Dispose()
         End Try
         Return Nothing
@@ -637,7 +637,7 @@ Public Class account
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            dbcmd.Connection.Close()
+            If dbcmd.Connection IsNot Nothing Then dbcmd.Connection.Close()
             dbcmd.Dispose()
         End Try
         ' Reached when no row matches or when an error was caught.
@@ -661,7 +661,7 @@ Public Class account
                     Dim slist As New ArrayList
                     While rdr.Read()
                         Dim Acc As New account(rdr.Item("accountid"), rdr.Item("accountName"), rdr.Item("accountType"),
-                                                   rdr.Item("accountbBalance"), New accountcategory(rdr.Item("accountCategoryid"), ""))
+                                                   rdr.Item("accountBalance"), New accountcategory(rdr.Item("accountCategoryid"), ""))
                         slist.Add(Acc)
                     End While
                     rdr.Close()
@@ -672,7 +672,7 @@ Public Class account
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            dbcmd.Connection.Close()
+            If dbcmd.Connection IsNot Nothing Then dbcmd.Connection.Close()
             dbcmd.Dispose()
         End Try
         Return Nothing
@@ -705,7 +705,7 @@ Public Class account
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            dbcmd.Connection.Close()
+            If dbcmd.Connection IsNot Nothing Then dbcmd.Connection.Close()
             dbcmd.Dispose()
         End Try
         Return Nothing
@@ -741,7 +741,7 @@ Public Class account
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            dbcmd.Connection.Close()
+            If dbcmd.Connection IsNot Nothing Then dbcmd.Connection.Close()
             dbcmd.Dispose()
         End Try
         Return Nothing
@@ -776,7 +776,7 @@ Public Class account
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            dbcmd.Connection.Close()
+            If dbcmd.Connection IsNot Nothing Then dbcmd.Connection.Close()
             dbcmd.Dispose()
         End Try
         Return Nothing
@@ -814,7 +814,7 @@ Public Class account
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            dbcmd.Connection.Close()
+            If dbcmd.Connection IsNot Nothing Then dbcmd.Connection.Close()
             dbcmd.Dispose()
         End Try
         Return Nothing
@@ -844,7 +844,7 @@ Public Class account
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            dbcmd.Connection.Close()
+            If dbcmd.Connection IsNot Nothing Then dbcmd.Connection.Close()
             dbcmd.Dispose()
         End Try
         Return Nothing
@@ -877,7 +877,7 @@ Public Class account
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            dbcmd.Connection.Close()
+            If dbcmd.Connection IsNot Nothing Then dbcmd.Connection.Close()
             dbcmd.Dispose()
         End Try
         Return Nothing
@@ -915,7 +915,7 @@ Public Class account
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            dbcmd.Connection.Close()
+            If dbcmd.Connection IsNot Nothing Then dbcmd.Connection.Close()
             dbcmd.Dispose()
         End Try
         Return Nothing
@@ -953,7 +953,7 @@ Public Class account
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            dbcmd.Connection.Close()
+            If dbcmd.Connection IsNot Nothing Then dbcmd.Connection.Close()
             dbcmd.Dispose()
         End Try
         Return Nothing
@@ -987,7 +987,7 @@ Public Class account
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            dbcmd.Connection.Close()
+            If dbcmd.Connection IsNot Nothing Then dbcmd.Connection.Close()
             dbcmd.Dispose()
         End Try
         Return Nothing
@@ -1020,7 +1020,7 @@ Public Class account
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            dbcmd.Connection.Close()
+            If dbcmd.Connection IsNot Nothing Then dbcmd.Connection.Close()
             dbcmd.Dispose()
         End Try
         Return Nothing
@@ -1057,7 +1057,7 @@ Public Class account
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            dbcmd.Connection.Close()
+            If dbcmd.Connection IsNot Nothing Then dbcmd.Connection.Close()
             dbcmd.Dispose()
         End Try
         Return Nothing
@@ -1090,7 +1090,7 @@ Public Class account
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            dbcmd.Connection.Close()
+            If dbcmd.Connection IsNot Nothing Then dbcmd.Connection.Close()
             dbcmd.Dispose()
         End Try
         Return Nothing
@@ -1123,7 +1123,7 @@ Public Class account
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            dbcmd.Connection.Close()
+            If dbcmd.Connection IsNot Nothing Then dbcmd.Connection.Close()
             dbcmd.Dispose()
         End Try
         Return Nothing
@@ -1162,7 +1162,7 @@ Public Class account
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            dbcmd.Connection.Close()
+            If dbcmd.Connection IsNot Nothing Then dbcmd.Connection.Close()
             dbcmd.Dispose()
         End Try
         Return Nothing
@@ -1198,7 +1198,7 @@ Public Class account
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            dbcmd.Connection.Close()
+            If dbcmd.Connection IsNot Nothing Then dbcmd.Connection.Close()
             dbcmd.Dispose()
         End Try
         Return Nothing
@@ -1234,7 +1234,7 @@ Public Class account
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            dbcmd.Connection.Close()
+            If dbcmd.Connection IsNot Nothing Then dbcmd.Connection.Close()
             dbcmd.Dispose()
         End Try
         Return Nothing
@@ -1270,7 +1270,7 @@ Public Class account
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            dbcmd.Connection.Close()
+            If dbcmd.Connection IsNot Nothing Then dbcmd.Connection.Close()
             dbcmd.Dispose()
         End Try
         Return Nothing
@@ -1310,7 +1310,7 @@ Public Class account
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            dbcmd.Connection.Close()
+            If dbcmd.Connection IsNot Nothing Then dbcmd.Connection.Close()
             dbcmd.Dispose()
         End Try
         Return Nothing
