@@ -109,7 +109,7 @@ Imports System.Globalization
             MsgBox(ex.Message)
             Return False
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return False
@@ -140,7 +140,7 @@ Imports System.Globalization
             MsgBox(ex.Message)
             Return False
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return False
@@ -166,7 +166,7 @@ Imports System.Globalization
         Catch ex As Exception
             Return False
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
 
         End Try
@@ -202,7 +202,7 @@ Imports System.Globalization
         Catch ex As Exception
             Return False
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
 
         End Try
@@ -243,7 +243,7 @@ Imports System.Globalization
         Finally
             ' Finally also runs after the Return inside With, so the connection is closed on every
             ' path.
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -279,7 +279,7 @@ Imports System.Globalization
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -302,10 +302,11 @@ Imports System.Globalization
                     Dim accountPeriod As accountPeriod
                     While reader.Read()
                         accountPeriod = New accountPeriod((CInt(reader.Item("accountPeriodid"))),
-                                        CStr(reader.Item("startDate")),
+                                        "",
+                                        CDate(reader.Item("startDate")),
                                         CDate(reader.Item("endDate")),
-                                        CDate(reader.Item("Status")),
-                                        CStr(reader.Item("profit")))
+                                        CStr(reader.Item("Status")),
+                                        CDec(reader.Item("profit")))
                         accountPeriods.Add(accountPeriod)
                     End While
                     reader.Close()
@@ -315,7 +316,7 @@ Imports System.Globalization
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -344,14 +345,14 @@ Imports System.Globalization
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return 0
     End Function
     ''' <summary>
-    ''' CStr formats the date with the current culture, so the text compared against startDate
-    ''' depends on regional settings. The last row wins, and no match gives 0.
+    ''' The date part of accName is sent as a Date parameter and compared against startDate.
+    ''' The last row wins, and no match gives 0.
     ''' </summary>
     Public Function GetaccountPeriodID(ByVal accName As Date) As Short
         Dim cmd As New MySqlCommand
@@ -361,7 +362,7 @@ Imports System.Globalization
                     .Connection = _cn
                     .CommandType = CommandType.Text
                     .CommandText = "select accountPeriodID from acc_accountPeriods where startDate = @accName"
-                    .Parameters.AddWithValue("@accName", CStr(accName))
+                    .Parameters.AddWithValue("@accName", accName.Date)
                     Dim reader As MySqlDataReader = .ExecuteReader()
                     Dim eR As Short
                     While reader.Read()
@@ -374,7 +375,7 @@ Imports System.Globalization
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return 0
