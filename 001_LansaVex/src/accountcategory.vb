@@ -91,7 +91,7 @@ Public Class accountcategory
 
         Finally
 
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
 
@@ -140,7 +140,7 @@ Public Class accountcategory
                         index = ") or ("
                     Next
 
-                    search = "select * from accountcategorys where ((" + search + "))"
+                    search = "select * from acc_accountcategories where ((" + search + "))"
                     .CommandText = search
                     .CommandType = CommandType.Text
                     Dim accountcategory As accountcategory
@@ -173,7 +173,7 @@ Public Class accountcategory
             Return Nothing
 
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
 
@@ -218,7 +218,7 @@ Public Class accountcategory
             Return Nothing
 
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
 
@@ -254,7 +254,7 @@ Public Class accountcategory
             Return False
 
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
 
@@ -286,7 +286,7 @@ Public Class accountcategory
             Return 0
 
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
 
