@@ -63,7 +63,7 @@ Public Class assettype
             MsgBox(ex.Message)
             Return False
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
             _cm.Dispose()
         End Try
         Return False
@@ -128,7 +128,7 @@ Public Class assettype
             Return Nothing
         Finally
             ' Runs on every path, so the shared connection is closed after each call.
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
             _cm.Dispose()
         End Try
         Return Nothing
@@ -155,7 +155,7 @@ Public Class assettype
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
             _cm.Dispose()
         End Try
         Return Nothing
@@ -183,7 +183,7 @@ Public Class assettype
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
             _cm.Dispose()
         End Try
         Return Nothing
@@ -215,7 +215,7 @@ Public Class assettype
 
             Return False
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
             _cm.Dispose()
         End Try
         Return False
@@ -248,7 +248,7 @@ Public Class assettype
 
             Return 0
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
             _cm.Dispose()
         End Try
         Return 0
