@@ -178,7 +178,7 @@ Public Class bank
             MsgBox(h.Message)
             Return False
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         ' Reached only when connect() returns False.
@@ -220,7 +220,7 @@ Public Class bank
             MsgBox(h.Message)
             Return 0
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return 0
@@ -243,9 +243,8 @@ Public Class bank
                     ' Every row overwrites x, so with several rows only the last one is returned;
                     ' with no rows the result is Nothing.
                     While rd.Read
-                        x = New bank(0, "", "", 0, New accountItem(0, "", "", 0, Nothing, ""), "",
-                                     New freightcurrency(rd("CurrencyID"), "", 0, rd("currencySymbol")),
-                                     rd("Bankbalance")
+                        x = New bank(0, "", "", rd("Bankbalance"), New accountItem(0, "", "", 0, Nothing, ""), "",
+                                     New freightcurrency(rd("CurrencyID"), "", 0, rd("currencySymbol"))
                                      )
                     End While
                     rd.Close()
@@ -253,8 +252,9 @@ Public Class bank
                 End With
             End If
         Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -306,7 +306,7 @@ Public Class bank
                     Dim arl As New ArrayList
                     Dim rd1 As MySqlDataReader = .ExecuteReader
                     While rd1.Read
-                        Dim saler As New bank(rd1("bankid"), rd1("bankname"), "", rd1("pAccountNo"))
+                        Dim saler As New bank(rd1("bankid"), rd1("bankname"), "", 0, Nothing, rd1("pAccountNo"))
                         arl.Add(saler)
                     End While
                     rd1.Close()
@@ -315,7 +315,7 @@ Public Class bank
             End If
         Catch ex As Exception
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -351,7 +351,7 @@ Public Class bank
             End If
         Catch ex As Exception
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -388,7 +388,7 @@ Public Class bank
             End If
         Catch ex As Exception
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         ' Nothing means there was no connection or an error was swallowed. An empty ArrayList
@@ -426,7 +426,7 @@ Public Class bank
             End If
         Catch ex As Exception
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -464,7 +464,7 @@ Public Class bank
             End If
         Catch ex As Exception
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -498,7 +498,7 @@ Public Class bank
             End If
         Catch ex As Exception
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -533,7 +533,7 @@ Public Class bank
             End If
         Catch ex As Exception
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -565,7 +565,7 @@ Public Class bank
             End If
         Catch ex As Exception
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -597,7 +597,7 @@ Public Class bank
             End If
         Catch ex As Exception
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -631,7 +631,7 @@ Public Class bank
             End If
         Catch ex As Exception
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -667,7 +667,7 @@ Public Class bank
         Catch ex As Exception
             Return False
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return False
@@ -693,7 +693,7 @@ Public Class bank
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
             Return 0
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return 0
@@ -731,7 +731,7 @@ Public Class bank
             End If
         Catch ex As Exception
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
