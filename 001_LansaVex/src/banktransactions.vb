@@ -82,6 +82,7 @@ Public Class banktransactions
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "addbankbalance"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pbankbalance", bankbalance)
                     ' mybank must be set. If it is Nothing, the error is shown in a message box
                     ' and the method returns False.
@@ -96,7 +97,7 @@ Public Class banktransactions
             MsgBox(ex.Message)
             Return False
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return False
     End Function
@@ -124,7 +125,7 @@ Public Class banktransactions
         Catch ex As Exception
 
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -135,6 +136,7 @@ Public Class banktransactions
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "selectbankbalancebybankid"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pbankid", bankid)
                     ' SingleRow fetches at most one row. If no row matches, the caller gets a bank
                     ' built with the parameterless constructor, not Nothing. Nothing means the
@@ -151,9 +153,9 @@ Public Class banktransactions
                 End With
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -170,6 +172,7 @@ Public Class banktransactions
                     ' shorter overloads. It moves an amount between a debit side and a credit
                     ' side, each with its own account, item and type.
                     .CommandText = "editbankbalance1"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pDrbankId", DrBankId)
                     ' The credit bank id is an Int16, so it only holds values from -32768 to
                     ' 32767. The debit bank id is a full Integer.
@@ -202,7 +205,7 @@ Public Class banktransactions
             MsgBox(ex.Message, MsgBoxStyle.Information, "Entry Error")
             Return False
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
             ' Clearing here lets the next call on this instance add its parameters to an empty
             ' list, because every method shares the one command object in _cm.
             _cm.Parameters.Clear()
@@ -220,6 +223,7 @@ Public Class banktransactions
                     ' This is the freight variant. It passes no bank ids, no exchange rate, no
                     ' recipient and no currency.
                     .CommandText = "editFreightbankbalance"
+                    .Parameters.Clear()
 
                     .Parameters.AddWithValue("pbankbalance", bankbalance)
                     .Parameters.AddWithValue("puserid", uid)
@@ -243,7 +247,7 @@ Public Class banktransactions
             MsgBox(ex.Message, MsgBoxStyle.Information, "Entry Error")
             Return False
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return False
     End Function
@@ -255,6 +259,7 @@ Public Class banktransactions
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "IncreasePettyCash"
+                    .Parameters.Clear()
                     ' mybank must be set, because its id names the account being topped up. The
                     ' amount is taken from bankbalance.
                     .Parameters.AddWithValue("pbankid", mybank.bankid)
@@ -274,7 +279,7 @@ Public Class banktransactions
             ' Errors are swallowed without a message. The caller only sees False.
             Return False
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return False
     End Function
@@ -290,6 +295,7 @@ Public Class banktransactions
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "SetPettyCashCurrency"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pCurID", CurID)
                     .Parameters.AddWithValue("pCrAccountID", CrAccountID)
                     .Parameters.AddWithValue("pCrAccountItemID", CrAccountItemID)
@@ -300,7 +306,7 @@ Public Class banktransactions
         Catch ex As Exception
             Return False
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return False
     End Function
@@ -315,6 +321,7 @@ Public Class banktransactions
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "UpdatePettyCashCurrency"
+                    .Parameters.Clear()
                     '  pCurID, pCrAccountID, pCrAccountItemID
                     .Parameters.AddWithValue("pCurID", CurID)
                     .Parameters.AddWithValue("pCrAccountID", CrAccountID)
@@ -327,7 +334,7 @@ Public Class banktransactions
 
             Return False
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return False
     End Function
@@ -358,9 +365,9 @@ Public Class banktransactions
                 End With
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -373,6 +380,7 @@ Public Class banktransactions
                     ' This overload passes pbanktransid, so it targets an existing transaction.
                     ' The overload below passes pcharge instead.
                     .CommandText = "editbankbalance"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pbankid", mybank.bankid)
                     .Parameters.AddWithValue("pbankbalance", bankbalance)
                     .Parameters.AddWithValue("puserid", uid)
@@ -386,7 +394,7 @@ Public Class banktransactions
 
             Return False
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return False
     End Function
@@ -399,6 +407,7 @@ Public Class banktransactions
                     ' Same procedure as the overload above, but with pcharge in place of
                     ' pbanktransid. The procedure receives the parameters by name.
                     .CommandText = "editbankbalance"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pbankid", mybank.bankid)
                     .Parameters.AddWithValue("pbankbalance", bankbalance)
                     .Parameters.AddWithValue("puserid", uid)
@@ -412,7 +421,7 @@ Public Class banktransactions
 
             Return False
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return False
     End Function
@@ -425,6 +434,7 @@ Public Class banktransactions
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "deletebankbalance"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pbanktransid", banktransid)
                     ' Returns the number of rows the procedure reports as affected.
                     Return .ExecuteNonQuery()
@@ -436,7 +446,7 @@ Public Class banktransactions
             ' Also 0 after the message is shown.
             Return Nothing
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         ' In an Integer function, Nothing becomes 0, so a failed delete and a delete that matched
         ' no row both return 0.
