@@ -444,7 +444,7 @@ Public Class Freight
         Finally
             ' Runs on both the success and the error path, so the connection is closed whether or
             ' not the procedure succeeded.
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
 
@@ -509,7 +509,7 @@ Public Class Freight
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -549,7 +549,7 @@ Public Class Freight
             MsgBox(ex.Message)
             Return False
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
 
@@ -599,7 +599,7 @@ Public Class Freight
             Return Nothing
         Finally
             ' This method closes the connection but does not dispose the command.
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -645,7 +645,7 @@ Public Class Freight
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -686,7 +686,7 @@ Public Class Freight
             ' No Return in this Catch, so the method continues past Finally to Return Nothing.
             MsgBox(ex.Message)
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -725,7 +725,7 @@ Public Class Freight
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -764,7 +764,7 @@ Public Class Freight
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -810,7 +810,7 @@ Public Class Freight
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -855,7 +855,7 @@ Public Class Freight
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -900,7 +900,7 @@ Public Class Freight
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -945,7 +945,7 @@ Public Class Freight
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -972,7 +972,7 @@ Public Class Freight
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
             Return 0
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Function
@@ -1005,7 +1005,7 @@ Public Class Freight
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
             Return 0
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Function
@@ -1034,7 +1034,7 @@ Public Class Freight
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
             Return 0
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Function
@@ -1064,7 +1064,7 @@ Public Class Freight
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
             Return 0
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Function

@@ -378,7 +378,7 @@ Public Class LogBook
             MsgBox(ex.Message)
             Return 0
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
             _cm.Dispose()
         End Try
 
@@ -446,7 +446,7 @@ Public Class LogBook
             MsgBox(ex.Message)
             Return 0
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
             _cm.Dispose()
         End Try
 
@@ -497,7 +497,7 @@ Public Class LogBook
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
 
         Return Nothing
@@ -564,7 +564,7 @@ Public Class LogBook
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
 
         Return Nothing
@@ -622,7 +622,7 @@ Public Class LogBook
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
 
         Return Nothing
@@ -685,7 +685,7 @@ Public Class LogBook
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
 
         Return Nothing
@@ -730,7 +730,7 @@ Public Class LogBook
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
             _cm.Dispose()
         End Try
 
@@ -772,7 +772,7 @@ Public Class LogBook
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
 
         Return Nothing
@@ -813,7 +813,7 @@ Public Class LogBook
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
             _cm.Dispose()
         End Try
 
@@ -881,7 +881,7 @@ Public Class LogBook
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
 
         Return Nothing
@@ -931,7 +931,7 @@ Public Class LogBook
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
 
         Return Nothing
@@ -986,7 +986,7 @@ Public Class LogBook
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
 
         Return Nothing
@@ -1038,7 +1038,7 @@ Public Class LogBook
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
 
         Return Nothing
@@ -1069,7 +1069,7 @@ Public Class LogBook
             MsgBox(ex.Message)
             Return 0
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
 
         Return 0
@@ -1101,7 +1101,7 @@ Public Class LogBook
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
 
         Return 0
@@ -1136,7 +1136,7 @@ Public Class LogBook
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
 
         Return Nothing
@@ -1182,7 +1182,7 @@ Public Class LogBook
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
             _cm.Dispose()
         End Try
 
@@ -1235,7 +1235,7 @@ Public Class LogBook
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
             _cm.Dispose()
         End Try
 

@@ -55,7 +55,7 @@ Partial Public Class norrarix
             MsgBox(ex.Message, MsgBoxStyle.Information, "Adding House")
             Return Nothing
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -101,7 +101,7 @@ Partial Public Class norrarix
             MsgBox(ex.Message, MsgBoxStyle.Information, "Adding House")
             Return Nothing
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -131,7 +131,7 @@ Partial Public Class norrarix
             MsgBox(ex.Message, MsgBoxStyle.Information, "temp Number")
             Return Nothing
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -163,7 +163,7 @@ Partial Public Class norrarix
             MsgBox(ex.Message, MsgBoxStyle.Information, "temp Number")
             Return Nothing
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -193,7 +193,7 @@ Partial Public Class norrarix
             MsgBox(ex.Message, MsgBoxStyle.Information, "temp Number")
             Return Nothing
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -218,7 +218,7 @@ Partial Public Class norrarix
             MsgBox(ex.Message, MsgBoxStyle.Information, "Adding Temp Job")
             Return False
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return False
@@ -244,7 +244,7 @@ Partial Public Class norrarix
             MsgBox(ex.Message, MsgBoxStyle.Information, "Adding Temp Job")
             Return False
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return False
@@ -277,7 +277,7 @@ Partial Public Class norrarix
             MsgBox(ex.Message, MsgBoxStyle.Information, "Moving Shipment")
             Return False
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return False
@@ -304,7 +304,7 @@ Partial Public Class norrarix
             MsgBox(ex.Message, MsgBoxStyle.Information, "Moving Shipment")
             Return False
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return False
@@ -332,7 +332,7 @@ Partial Public Class norrarix
             MsgBox(ex.Message, MsgBoxStyle.Information, "Adding Temp Job")
             Return False
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return False
@@ -357,7 +357,7 @@ Partial Public Class norrarix
             MsgBox(ex.Message, MsgBoxStyle.Information, "Adding Temp Job")
             Return False
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return False
@@ -383,7 +383,7 @@ Partial Public Class norrarix
             MsgBox(ex.Message, MsgBoxStyle.Information, "Adding House")
             Return False
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return False

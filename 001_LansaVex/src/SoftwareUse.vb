@@ -183,7 +183,7 @@ Public Class SoftwareUse
             MsgBox(ex.Message)
             Return False
         Finally
-            vcmd.Connection.Close()
+            If vcmd.Connection IsNot Nothing Then vcmd.Connection.Close()
             vcmd.Dispose()
         End Try
         Return False
@@ -220,7 +220,7 @@ Public Class SoftwareUse
             MsgBox(ex.Message)
             Return False
         Finally
-            vcmd.Connection.Close()
+            If vcmd.Connection IsNot Nothing Then vcmd.Connection.Close()
             vcmd.Dispose()
         End Try
         Return False
@@ -248,7 +248,7 @@ Public Class SoftwareUse
             MsgBox(ex.Message)
             Return False
         Finally
-            vcmd.Connection.Close()
+            If vcmd.Connection IsNot Nothing Then vcmd.Connection.Close()
             vcmd.Parameters.Clear()
             vcmd.Dispose()
         End Try
@@ -276,7 +276,7 @@ Public Class SoftwareUse
             MsgBox(ex.Message)
             Return False
         Finally
-            vcmd.Connection.Close()
+            If vcmd.Connection IsNot Nothing Then vcmd.Connection.Close()
             vcmd.Parameters.Clear()
             vcmd.Dispose()
         End Try
@@ -300,7 +300,7 @@ Public Class SoftwareUse
             MsgBox(ex.Message)
             Return False
         Finally
-            vcmd.Connection.Close()
+            If vcmd.Connection IsNot Nothing Then vcmd.Connection.Close()
             vcmd.Parameters.Clear()
             vcmd.Dispose()
         End Try
@@ -324,7 +324,7 @@ Public Class SoftwareUse
             MsgBox(ex.Message)
             Return False
         Finally
-            vcmd.Connection.Close()
+            If vcmd.Connection IsNot Nothing Then vcmd.Connection.Close()
             vcmd.Parameters.Clear()
             vcmd.Dispose()
         End Try
@@ -350,7 +350,7 @@ Public Class SoftwareUse
             MsgBox(ex.Message)
             Return False
         Finally
-            vcmd.Connection.Close()
+            If vcmd.Connection IsNot Nothing Then vcmd.Connection.Close()
             vcmd.Parameters.Clear()
             vcmd.Dispose()
         End Try
@@ -381,7 +381,7 @@ Public Class SoftwareUse
             MsgBox(ex.Message)
             Return False
         Finally
-            vcmd.Connection.Close()
+            If vcmd.Connection IsNot Nothing Then vcmd.Connection.Close()
             vcmd.Dispose()
         End Try
         Return False
@@ -429,7 +429,7 @@ Public Class SoftwareUse
             ' produces, so 0 means the read failed.
             Return False
         Finally
-            vcmd.Connection.Close()
+            If vcmd.Connection IsNot Nothing Then vcmd.Connection.Close()
             vcmd.Dispose()
         End Try
         Return False
@@ -475,7 +475,7 @@ Public Class SoftwareUse
             MsgBox(ex.Message)
             Return False
         Finally
-            vcmd.Connection.Close()
+            If vcmd.Connection IsNot Nothing Then vcmd.Connection.Close()
             vcmd.Dispose()
         End Try
         Return False
@@ -516,7 +516,7 @@ Public Class SoftwareUse
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            vcmd.Connection.Close()
+            If vcmd.Connection IsNot Nothing Then vcmd.Connection.Close()
             vcmd.Dispose()
         End Try
         Return Nothing
@@ -576,7 +576,7 @@ Public Class SoftwareUse
             ' error.
             Return False
         Finally
-            vcmd.Connection.Close()
+            If vcmd.Connection IsNot Nothing Then vcmd.Connection.Close()
             vcmd.Dispose()
         End Try
         Return False
@@ -614,7 +614,7 @@ Public Class SoftwareUse
             ' Unlike the add methods, read failures here are silent: no message box, just False.
             Return False
         Finally
-            vcmd.Connection.Close()
+            If vcmd.Connection IsNot Nothing Then vcmd.Connection.Close()
             vcmd.Dispose()
         End Try
         Return False
@@ -654,7 +654,7 @@ Public Class SoftwareUse
         Catch ex As Exception
             Return "WarehouseNone"
         Finally
-            vcmd.Connection.Close()
+            If vcmd.Connection IsNot Nothing Then vcmd.Connection.Close()
             vcmd.Dispose()
         End Try
         Return "WarehouseNone"
@@ -692,7 +692,7 @@ Public Class SoftwareUse
         Catch ex As Exception
             Return "ExportNone"
         Finally
-            vcmd.Connection.Close()
+            If vcmd.Connection IsNot Nothing Then vcmd.Connection.Close()
             vcmd.Dispose()
         End Try
         Return "ExportNone"
@@ -730,7 +730,7 @@ Public Class SoftwareUse
         Catch ex As Exception
             Return "None"
         Finally
-            vcmd.Connection.Close()
+            If vcmd.Connection IsNot Nothing Then vcmd.Connection.Close()
             vcmd.Dispose()
         End Try
         Return "None"
@@ -766,7 +766,7 @@ Public Class SoftwareUse
         Catch ex As Exception
             Return "None"
         Finally
-            vcmd.Connection.Close()
+            If vcmd.Connection IsNot Nothing Then vcmd.Connection.Close()
             vcmd.Dispose()
         End Try
         Return "None"
@@ -814,7 +814,7 @@ Public Class SoftwareUse
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
             Return 0
         Finally
-            vcmd.Connection.Close()
+            If vcmd.Connection IsNot Nothing Then vcmd.Connection.Close()
             vcmd.Dispose()
         End Try
         Return 0

@@ -48,7 +48,7 @@ Public Class usergroup
             MsgBox(ex.Message)
             Return False
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return False
     End Function
@@ -110,7 +110,7 @@ Public Class usergroup
             End If
         Catch ex As Exception
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -138,7 +138,7 @@ Public Class usergroup
             End If
         Catch ex As Exception
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -163,7 +163,7 @@ Public Class usergroup
             MsgBox(ex.Message)
             Return False
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
     End Function
     ''' <summary>
@@ -186,7 +186,7 @@ Public Class usergroup
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
             Return 0
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
     End Function
 End Class

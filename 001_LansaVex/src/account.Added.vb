@@ -32,7 +32,7 @@ Partial Public Class account
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            dbcmd.Connection.Close()
+            If dbcmd.Connection IsNot Nothing Then dbcmd.Connection.Close()
             dbcmd.Dispose()
         End Try
         Return Nothing

@@ -132,7 +132,7 @@ Public Class bid
             MsgBox(ex.Message)
             add_bid = False
         Finally
-            mycommand.Connection.Close()
+            If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             mycommand.Dispose()
         End Try
     End Function
@@ -172,7 +172,7 @@ Public Class bid
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            mycommand.Connection.Close()
+            If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             mycommand.Dispose()
         End Try
     End Function
@@ -208,7 +208,7 @@ Public Class bid
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            mycommand.Connection.Close()
+            If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             mycommand.Dispose()
         End Try
     End Function
@@ -239,7 +239,7 @@ Public Class bid
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            mycommand.Connection.Close()
+            If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             mycommand.Dispose()
         End Try
     End Function
@@ -273,7 +273,7 @@ Public Class bid
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            mycommand.Connection.Close()
+            If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             mycommand.Dispose()
         End Try
     End Function
@@ -303,7 +303,7 @@ Public Class bid
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            mycommand.Connection.Close()
+            If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             mycommand.Dispose()
         End Try
     End Function
@@ -332,7 +332,7 @@ Public Class bid
             ' The exception is dropped without a message, so False is the only sign of failure.
             editBid = False
         Finally
-            mycommand.Connection.Close()
+            If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             mycommand.Dispose()
         End Try
     End Function
@@ -354,7 +354,7 @@ Public Class bid
             ' The exception is dropped without a message, so False is the only sign of failure.
             deletebid = False
         Finally
-            mycommand.Connection.Close()
+            If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             mycommand.Dispose()
         End Try
     End Function
@@ -388,7 +388,7 @@ Public Class bid
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            mycommand.Connection.Close()
+            If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             mycommand.Dispose()
         End Try
     End Function
@@ -422,7 +422,7 @@ Public Class bid
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            mycommand.Connection.Close()
+            If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             mycommand.Dispose()
         End Try
         Return Nothing
@@ -452,7 +452,7 @@ Public Class bid
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            mycommand.Connection.Close()
+            If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             mycommand.Dispose()
         End Try
         Return Nothing
@@ -482,7 +482,7 @@ Public Class bid
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            mycommand.Connection.Close()
+            If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             mycommand.Dispose()
         End Try
         Return Nothing

@@ -96,7 +96,7 @@ Imports System.Globalization
         Finally
             ' Runs on every path, including after Return True, so each call leaves the shared _cn
             ' closed.
-            cm.Connection.Close()
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
         End Try
     End Function
@@ -136,7 +136,7 @@ Imports System.Globalization
             MsgBox(ex.Message)
             Return False
         Finally
-            cm.Connection.Close()
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
         End Try
     End Function
@@ -211,7 +211,7 @@ Imports System.Globalization
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         ' Reached only when connect() fails or an exception has been caught and shown.
         Return Nothing
@@ -270,7 +270,7 @@ Imports System.Globalization
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -307,7 +307,7 @@ Imports System.Globalization
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -349,7 +349,7 @@ Imports System.Globalization
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            cm.Connection.Close()
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
         End Try
         Return Nothing
@@ -384,7 +384,7 @@ Imports System.Globalization
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            cm.Connection.Close()
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
         End Try
         Return Nothing
@@ -416,7 +416,7 @@ Imports System.Globalization
             MsgBox(ex.Message)
             Return False
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return False
     End Function
@@ -460,7 +460,7 @@ Imports System.Globalization
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -499,7 +499,7 @@ Imports System.Globalization
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -540,7 +540,7 @@ Imports System.Globalization
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -589,7 +589,7 @@ Imports System.Globalization
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -630,7 +630,7 @@ Imports System.Globalization
             ' Titled "Bill List" so the message can be told apart from the other methods' boxes.
             MsgBox(ex.Message, , "Bill List")
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -815,7 +815,7 @@ Imports System.Globalization
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -849,7 +849,7 @@ Imports System.Globalization
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -875,7 +875,7 @@ Imports System.Globalization
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
             Return 0
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
     End Function
     ''' <summary>
@@ -907,7 +907,7 @@ Imports System.Globalization
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -946,7 +946,7 @@ Imports System.Globalization
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -980,7 +980,7 @@ Imports System.Globalization
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return Nothing
     End Function

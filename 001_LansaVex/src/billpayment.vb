@@ -65,7 +65,7 @@ Public Class billpayment
             MsgBox(ex.Message)
             Return False
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return False
     End Function
@@ -95,7 +95,7 @@ Public Class billpayment
             MsgBox(ex.Message)
             Return False
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return False
     End Function
@@ -145,7 +145,7 @@ Public Class billpayment
             MsgBox(ex.Message)
             Return 0
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return 0
     End Function
@@ -189,7 +189,7 @@ Public Class billpayment
             ' instance.
             _cm.Parameters.Clear()
             _cm.Dispose()
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return False
     End Function
@@ -247,7 +247,7 @@ Public Class billpayment
         Catch ex As Exception
 
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
 
         Return Nothing
@@ -280,7 +280,7 @@ Public Class billpayment
         Catch ex As Exception
 
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
 
         Return Nothing
@@ -310,7 +310,7 @@ Public Class billpayment
         Catch ex As Exception
 
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
 
         Return Nothing
@@ -342,7 +342,7 @@ Public Class billpayment
         Catch ex As Exception
 
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
 
         Return Nothing
@@ -373,7 +373,7 @@ Public Class billpayment
         Catch ex As Exception
 
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
 
         Return Nothing
@@ -408,7 +408,7 @@ Public Class billpayment
             MsgBox(ex.Message)
             Return False
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
     End Function
     Public Function selectbillpaymentbyid(sid As Integer) As ArrayList
@@ -441,7 +441,7 @@ Public Class billpayment
             Return Nothing
 
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -466,7 +466,7 @@ Public Class billpayment
             MsgBox(ex.Message, vbExclamation, "")
             Return 0
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return 0
     End Function
@@ -499,7 +499,7 @@ Public Class billpayment
         Catch ex As Exception
 
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
 
         Return Nothing
@@ -534,7 +534,7 @@ Public Class billpayment
         Catch ex As Exception
 
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
 
         Return Nothing
@@ -569,7 +569,7 @@ Public Class billpayment
             MsgBox(ex.Message)
 
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
 
         Return Nothing

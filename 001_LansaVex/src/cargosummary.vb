@@ -80,7 +80,7 @@ Public Class cargosummary
         Finally
             ' This runs on both success and failure, so the connection taken from _cn is closed
             ' after every call.
-            com.Connection.Close()
+            If com.Connection IsNot Nothing Then com.Connection.Close()
             com.Dispose()
         End Try
     End Function
@@ -131,7 +131,7 @@ Public Class cargosummary
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            com.Connection.Close()
+            If com.Connection IsNot Nothing Then com.Connection.Close()
             com.Dispose()
         End Try
     End Function
@@ -184,7 +184,7 @@ Public Class cargosummary
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            com.Connection.Close()
+            If com.Connection IsNot Nothing Then com.Connection.Close()
             com.Dispose()
         End Try
     End Function
@@ -227,7 +227,7 @@ Public Class cargosummary
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            com.Connection.Close()
+            If com.Connection IsNot Nothing Then com.Connection.Close()
             com.Dispose()
         End Try
     End Function
@@ -261,7 +261,7 @@ Public Class cargosummary
             MsgBox(ex.Message)
             Return 0
         Finally
-            com.Connection.Close()
+            If com.Connection IsNot Nothing Then com.Connection.Close()
             com.Dispose()
         End Try
     End Function
@@ -291,7 +291,7 @@ Public Class cargosummary
             MsgBox(ex.Message)
             Return 0
         Finally
-            com.Connection.Close()
+            If com.Connection IsNot Nothing Then com.Connection.Close()
             com.Dispose()
         End Try
     End Function
@@ -320,7 +320,7 @@ Public Class cargosummary
             MsgBox(ex.Message)
             Return 0
         Finally
-            com.Connection.Close()
+            If com.Connection IsNot Nothing Then com.Connection.Close()
             com.Dispose()
         End Try
     End Function
@@ -349,7 +349,7 @@ Public Class cargosummary
             MsgBox(ex.Message)
             Return 0
         Finally
-            com.Connection.Close()
+            If com.Connection IsNot Nothing Then com.Connection.Close()
             com.Dispose()
         End Try
     End Function
@@ -378,7 +378,7 @@ Public Class cargosummary
             MsgBox(ex.Message)
             Return 0
         Finally
-            com.Connection.Close()
+            If com.Connection IsNot Nothing Then com.Connection.Close()
             com.Dispose()
         End Try
     End Function

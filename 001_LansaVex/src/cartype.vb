@@ -58,7 +58,7 @@ Public Class cartype
             Return False
 
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
 
         End Try
@@ -123,7 +123,7 @@ Public Class cartype
             Return Nothing
 
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
 
         End Try
@@ -160,7 +160,7 @@ Public Class cartype
             Return Nothing
 
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
 
         End Try
@@ -194,7 +194,7 @@ Public Class cartype
             Return False
 
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
 
         End Try
@@ -228,7 +228,7 @@ Public Class cartype
             Return 0
 
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
 
         End Try

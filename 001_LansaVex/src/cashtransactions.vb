@@ -55,7 +55,7 @@ Imports System.Globalization
         Finally
             ' Finally runs even after the Return inside the Try, so the connection is closed on
             ' success, on failure and on an early return.
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         ' This line is reached only when connect() returns False.
         Return False
@@ -88,7 +88,7 @@ Imports System.Globalization
         Catch ex As Exception
 
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         ' For an Integer return, Nothing becomes 0.
         Return Nothing
@@ -117,7 +117,7 @@ Imports System.Globalization
         Catch ex As Exception
 
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -139,7 +139,7 @@ Imports System.Globalization
             MsgBox(ex.Message)
             Return False
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return False
     End Function
@@ -174,7 +174,7 @@ Imports System.Globalization
         Catch ex As Exception
 
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         ' Nothing is returned only when the connection is unavailable or an exception occurs.
         ' Callers can use this to tell a failure apart from an empty balance.
@@ -203,7 +203,7 @@ Imports System.Globalization
             MsgBox(ex.Message)
             Return False
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return False
     End Function
@@ -229,7 +229,7 @@ Imports System.Globalization
             MsgBox(ex.Message)
             Return False
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return False
     End Function
@@ -259,7 +259,7 @@ Imports System.Globalization
         Catch ex As Exception
 
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -292,7 +292,7 @@ Imports System.Globalization
         Catch ex As Exception
 
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -317,7 +317,7 @@ Imports System.Globalization
         Catch ex As Exception
 
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -343,7 +343,7 @@ Imports System.Globalization
         Catch ex As Exception
 
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -368,7 +368,7 @@ Imports System.Globalization
         Catch ex As Exception
 
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -394,7 +394,7 @@ Imports System.Globalization
         Catch ex As Exception
 
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -440,7 +440,7 @@ Imports System.Globalization
             ' catch a failed posting.
             Return False
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return False
     End Function
@@ -479,7 +479,7 @@ Imports System.Globalization
         Catch ex As Exception
             Return False
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return False
     End Function
@@ -518,7 +518,7 @@ Imports System.Globalization
         Catch ex As Exception
             Return False
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return False
     End Function
@@ -545,7 +545,7 @@ Imports System.Globalization
             ' Errors are swallowed here as well, and False is the only signal.
             Return False
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return False
     End Function
@@ -572,7 +572,7 @@ Imports System.Globalization
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
             Return 0
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return 0
     End Function

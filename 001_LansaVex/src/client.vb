@@ -679,7 +679,7 @@ Public Class client
             Return False
         Finally
             mycommand.Parameters.Clear()
-            mycommand.Connection.Close()
+            If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             mycommand.Dispose()
         End Try
     End Function
@@ -712,7 +712,7 @@ Public Class client
             End If
         Catch ex As Exception
         Finally
-            mycommand.Connection.Close()
+            If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             mycommand.Dispose()
         End Try
         Return Nothing
@@ -840,7 +840,7 @@ Public Class client
             End If
         Catch ex As Exception
         Finally
-            mycommand.Connection.Close()
+            If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             mycommand.Dispose()
         End Try
         Return Nothing
@@ -877,7 +877,7 @@ Public Class client
         Catch ex As Exception
             Return 0
         Finally
-            mycommand.Connection.Close()
+            If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             mycommand.Dispose()
         End Try
         Return 0
@@ -914,7 +914,7 @@ Public Class client
         Catch ex As Exception
             Return 0
         Finally
-            mycommand.Connection.Close()
+            If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             mycommand.Dispose()
         End Try
         Return 0
@@ -947,7 +947,7 @@ Public Class client
         Catch ex As Exception
             Return 0
         Finally
-            mycommand.Connection.Close()
+            If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             mycommand.Dispose()
         End Try
         Return 0
@@ -1022,7 +1022,7 @@ Public Class client
             End If
         Catch ex As Exception
         Finally
-            mycommand.Connection.Close()
+            If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             mycommand.Dispose()
         End Try
         Return Nothing
@@ -1057,7 +1057,7 @@ Public Class client
             End If
         Catch ex As Exception
         Finally
-            mycommand.Connection.Close()
+            If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             mycommand.Dispose()
         End Try
         Return Nothing
@@ -1092,7 +1092,7 @@ Public Class client
             End If
         Catch ex As Exception
         Finally
-            mycommand.Connection.Close()
+            If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             mycommand.Dispose()
         End Try
         Return Nothing
@@ -1131,7 +1131,7 @@ Public Class client
             End If
         Catch ex As Exception
         Finally
-            mycommand.Connection.Close()
+            If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             mycommand.Dispose()
         End Try
         Return Nothing
@@ -1168,7 +1168,7 @@ Public Class client
             End If
         Catch ex As Exception
         Finally
-            mycommand.Connection.Close()
+            If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             mycommand.Dispose()
         End Try
         Return Nothing
@@ -1202,7 +1202,7 @@ Public Class client
             End If
         Catch ex As Exception
         Finally
-            mycommand.Connection.Close()
+            If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             mycommand.Dispose()
         End Try
         Return Nothing
@@ -1239,7 +1239,7 @@ Public Class client
             End If
         Catch ex As Exception
         Finally
-            mycommand.Connection.Close()
+            If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             mycommand.Dispose()
         End Try
         Return Nothing
@@ -1276,7 +1276,7 @@ Public Class client
             End If
         Catch ex As Exception
         Finally
-            mycommand.Connection.Close()
+            If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             mycommand.Dispose()
         End Try
         Return Nothing
@@ -1313,7 +1313,7 @@ Public Class client
             End If
         Catch ex As Exception
         Finally
-            mycommand.Connection.Close()
+            If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             mycommand.Dispose()
         End Try
         Return Nothing
@@ -1349,7 +1349,7 @@ Public Class client
             End If
         Catch ex As Exception
         Finally
-            mycommand.Connection.Close()
+            If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             mycommand.Dispose()
         End Try
         Return Nothing
@@ -1385,7 +1385,7 @@ Public Class client
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            mycommand.Connection.Close()
+            If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             mycommand.Dispose()
         End Try
         Return Nothing
@@ -1738,7 +1738,7 @@ Public Class client
             MsgBox(ex.Message)
             Return False
         Finally
-            mycommand.Connection.Close()
+            If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             mycommand.Dispose()
         End Try
     End Function
@@ -1767,7 +1767,7 @@ Public Class client
             MsgBox(ex.Message)
             Return False
         Finally
-            mycommand.Connection.Close()
+            If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             mycommand.Dispose()
         End Try
     End Function
@@ -1790,7 +1790,7 @@ Public Class client
             MsgBox(ex.Message)
             Return False
         Finally
-            mycommand.Connection.Close()
+            If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             mycommand.Dispose()
         End Try
     End Function
@@ -1824,7 +1824,7 @@ Public Class client
             MsgBox(ex.Message)
             Return 0
         Finally
-            mycommand.Connection.Close()
+            If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             mycommand.Dispose()
         End Try
     End Function
@@ -1858,7 +1858,7 @@ Public Class client
             MsgBox(ex.Message)
             Return 0
         Finally
-            mycommand.Connection.Close()
+            If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             mycommand.Dispose()
         End Try
     End Function
@@ -1889,7 +1889,7 @@ Public Class client
             MsgBox(ex.Message)
             Return 0
         Finally
-            mycommand.Connection.Close()
+            If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             mycommand.Dispose()
         End Try
     End Function
@@ -1916,7 +1916,7 @@ Public Class client
             MsgBox(ex.Message)
             Return False
         Finally
-            mycommand.Connection.Close()
+            If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             mycommand.Dispose()
         End Try
     End Function
@@ -1964,7 +1964,7 @@ Public Class client
             If dr IsNot Nothing Then
                 dr.Close()
             End If
-            mycommand.Connection.Close()
+            If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             mycommand.Dispose()
         End Try
         Return Nothing

@@ -289,7 +289,7 @@ Public Class clientbill
         Finally
             ' The shared connection is closed after every call, so nothing read from it can
             ' outlive the method.
-            _cmd.Connection.Close()
+            If _cmd.Connection IsNot Nothing Then _cmd.Connection.Close()
             _cmd.Dispose()
         End Try
 
@@ -325,7 +325,7 @@ Public Class clientbill
             MsgBox(ex.Message)
             Return False
         Finally
-            _cmd.Connection.Close()
+            If _cmd.Connection IsNot Nothing Then _cmd.Connection.Close()
             _cmd.Dispose()
         End Try
 
@@ -408,7 +408,7 @@ Public Class clientbill
             ' list (no matches).
             Return Nothing
         Finally
-            _cmd.Connection.Close()
+            If _cmd.Connection IsNot Nothing Then _cmd.Connection.Close()
             _cmd.Dispose()
         End Try
         Return Nothing
@@ -442,7 +442,7 @@ Public Class clientbill
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            _cmd.Connection.Close()
+            If _cmd.Connection IsNot Nothing Then _cmd.Connection.Close()
             _cmd.Dispose()
         End Try
         Return Nothing
@@ -474,7 +474,7 @@ Public Class clientbill
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            _cmd.Connection.Close()
+            If _cmd.Connection IsNot Nothing Then _cmd.Connection.Close()
             _cmd.Dispose()
         End Try
         Return Nothing
@@ -508,7 +508,7 @@ Public Class clientbill
             MsgBox(ex.Message)
             Return False
         Finally
-            _cmd.Connection.Close()
+            If _cmd.Connection IsNot Nothing Then _cmd.Connection.Close()
             _cmd.Dispose()
         End Try
 
@@ -543,7 +543,7 @@ Public Class clientbill
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            _cmd.Connection.Close()
+            If _cmd.Connection IsNot Nothing Then _cmd.Connection.Close()
             _cmd.Dispose()
         End Try
         Return Nothing
@@ -621,7 +621,7 @@ Public Class clientbill
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            _cmd.Connection.Close()
+            If _cmd.Connection IsNot Nothing Then _cmd.Connection.Close()
             _cmd.Dispose()
         End Try
         Return Nothing
@@ -678,7 +678,7 @@ Public Class clientbill
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            _cmd.Connection.Close()
+            If _cmd.Connection IsNot Nothing Then _cmd.Connection.Close()
             _cmd.Dispose()
         End Try
         Return Nothing
@@ -728,7 +728,7 @@ Public Class clientbill
             ' the last line.
             MsgBox(ex.Message)
         Finally
-            _cmd.Connection.Close()
+            If _cmd.Connection IsNot Nothing Then _cmd.Connection.Close()
             _cmd.Dispose()
         End Try
         Return Nothing
@@ -761,7 +761,7 @@ Public Class clientbill
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
             Return 0
         Finally
-            _cmd.Connection.Close()
+            If _cmd.Connection IsNot Nothing Then _cmd.Connection.Close()
             _cmd.Dispose()
         End Try
 

@@ -131,7 +131,7 @@ Imports MySql.Data.MySqlClient
             MsgBox(ex.Message, MsgBoxStyle.Information, "")
             Return False
         Finally
-            cmnd.Connection.Close()
+            If cmnd.Connection IsNot Nothing Then cmnd.Connection.Close()
             cmnd.Dispose()
         End Try
         ' Reached only when connect() returns False, so no row is written.
@@ -164,7 +164,7 @@ Imports MySql.Data.MySqlClient
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            cmnd.Connection.Close()
+            If cmnd.Connection IsNot Nothing Then cmnd.Connection.Close()
             cmnd.Dispose()
         End Try
         Return Nothing
@@ -193,7 +193,7 @@ Imports MySql.Data.MySqlClient
             End If
         Catch ex As Exception
         Finally
-            cmnd.Connection.Close()
+            If cmnd.Connection IsNot Nothing Then cmnd.Connection.Close()
             cmnd.Dispose()
         End Try
         Return Nothing
@@ -221,7 +221,7 @@ Imports MySql.Data.MySqlClient
         Catch ex As Exception
             Return False
         Finally
-            cmnd.Connection.Close()
+            If cmnd.Connection IsNot Nothing Then cmnd.Connection.Close()
             cmnd.Dispose()
         End Try
     End Function
@@ -249,7 +249,7 @@ Imports MySql.Data.MySqlClient
         Catch ex As Exception
             Return False
         Finally
-            cmnd.Connection.Close()
+            If cmnd.Connection IsNot Nothing Then cmnd.Connection.Close()
             cmnd.Dispose()
         End Try
     End Function
@@ -274,7 +274,7 @@ Imports MySql.Data.MySqlClient
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
             Return 0
         Finally
-            cmnd.Connection.Close()
+            If cmnd.Connection IsNot Nothing Then cmnd.Connection.Close()
             cmnd.Dispose()
         End Try
         Return 0
@@ -310,7 +310,7 @@ Imports MySql.Data.MySqlClient
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            cmnd.Connection.Close()
+            If cmnd.Connection IsNot Nothing Then cmnd.Connection.Close()
             cmnd.Dispose()
         End Try
         Return Nothing
@@ -341,7 +341,7 @@ Imports MySql.Data.MySqlClient
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information, "Select Total Open Invoice Discount")
         Finally
-            cmnd.Connection.Close()
+            If cmnd.Connection IsNot Nothing Then cmnd.Connection.Close()
             cmnd.Dispose()
         End Try
         Return Nothing
@@ -369,7 +369,7 @@ Imports MySql.Data.MySqlClient
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information, "Select Total Open Invoice Discount1")
         Finally
-            cmnd.Connection.Close()
+            If cmnd.Connection IsNot Nothing Then cmnd.Connection.Close()
             cmnd.Dispose()
         End Try
         Return Nothing
@@ -395,7 +395,7 @@ Imports MySql.Data.MySqlClient
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information, "Select Total Invoice Discount")
         Finally
-            cmnd.Connection.Close()
+            If cmnd.Connection IsNot Nothing Then cmnd.Connection.Close()
             cmnd.Dispose()
         End Try
         Return Nothing
@@ -425,7 +425,7 @@ Imports MySql.Data.MySqlClient
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information, "Select Total Invoice Discount")
         Finally
-            cmnd.Connection.Close()
+            If cmnd.Connection IsNot Nothing Then cmnd.Connection.Close()
             cmnd.Dispose()
         End Try
         Return Nothing
@@ -455,7 +455,7 @@ Imports MySql.Data.MySqlClient
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information, "Select Master Discount")
         Finally
-            cmnd.Connection.Close()
+            If cmnd.Connection IsNot Nothing Then cmnd.Connection.Close()
             cmnd.Dispose()
         End Try
         Return Nothing
@@ -488,7 +488,7 @@ Imports MySql.Data.MySqlClient
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information, "Select Credit")
         Finally
-            cmnd.Connection.Close()
+            If cmnd.Connection IsNot Nothing Then cmnd.Connection.Close()
             cmnd.Dispose()
         End Try
         Return Nothing
@@ -517,7 +517,7 @@ Imports MySql.Data.MySqlClient
         Catch ex As Exception
             Return False
         Finally
-            cmnd.Connection.Close()
+            If cmnd.Connection IsNot Nothing Then cmnd.Connection.Close()
             cmnd.Dispose()
         End Try
     End Function

@@ -179,7 +179,7 @@ Public Class clientemailaudit
             cmd.Parameters.Clear()
             ' The shared _cn is closed after every call, which is why each method calls connect()
             ' again before using it.
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Function
@@ -212,7 +212,7 @@ Public Class clientemailaudit
             MsgBox(ex.Message)
             Return False
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
 
@@ -249,7 +249,7 @@ Public Class clientemailaudit
         Catch ex As Exception
 
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Function
@@ -283,7 +283,7 @@ Public Class clientemailaudit
         Catch ex As Exception
 
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Function
@@ -316,7 +316,7 @@ Public Class clientemailaudit
         Catch ex As Exception
 
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return 0
@@ -348,7 +348,7 @@ Public Class clientemailaudit
         Catch ex As Exception
 
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Function
@@ -380,7 +380,7 @@ Public Class clientemailaudit
         Catch ex As Exception
 
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Function
@@ -414,7 +414,7 @@ Public Class clientemailaudit
         Catch ex As Exception
 
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Function
@@ -443,7 +443,7 @@ Public Class clientemailaudit
             MsgBox(ex.InnerException)
             Return False
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Function

@@ -406,7 +406,7 @@ Imports System.Data.Common
             Return Nothing
 
         Finally
-            addinvCmd.Connection.Close()
+            If addinvCmd.Connection IsNot Nothing Then addinvCmd.Connection.Close()
             addinvCmd.Dispose()
         End Try
         Return Nothing
@@ -449,7 +449,7 @@ Imports System.Data.Common
             Return Nothing
 
         Finally
-            addinvCmd.Connection.Close()
+            If addinvCmd.Connection IsNot Nothing Then addinvCmd.Connection.Close()
             addinvCmd.Dispose()
         End Try
         Return Nothing
@@ -480,7 +480,7 @@ Imports System.Data.Common
             MsgBox(ex.Message)
             Return False
         Finally
-            addinvCmd.Connection.Close()
+            If addinvCmd.Connection IsNot Nothing Then addinvCmd.Connection.Close()
             addinvCmd.Dispose()
         End Try
         Return False
@@ -514,7 +514,7 @@ Imports System.Data.Common
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            addinvCmd.Connection.Close()
+            If addinvCmd.Connection IsNot Nothing Then addinvCmd.Connection.Close()
             addinvCmd.Dispose()
         End Try
         Return Nothing
@@ -576,7 +576,7 @@ Imports System.Data.Common
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            searchinvCmd.Connection.Close()
+            If searchinvCmd.Connection IsNot Nothing Then searchinvCmd.Connection.Close()
             searchinvCmd.Dispose()
         End Try
         Return Nothing
@@ -605,7 +605,7 @@ Imports System.Data.Common
             MsgBox(ex.Message)
             Return False
         Finally
-            editinvCmd.Connection.Close()
+            If editinvCmd.Connection IsNot Nothing Then editinvCmd.Connection.Close()
             editinvCmd.Dispose()
         End Try
     End Function
@@ -647,7 +647,7 @@ Imports System.Data.Common
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            selectinvCmd.Connection.Close()
+            If selectinvCmd.Connection IsNot Nothing Then selectinvCmd.Connection.Close()
             selectinvCmd.Dispose()
         End Try
         Return Nothing
@@ -688,7 +688,7 @@ Imports System.Data.Common
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            selectinvCmd.Connection.Close()
+            If selectinvCmd.Connection IsNot Nothing Then selectinvCmd.Connection.Close()
             selectinvCmd.Dispose()
         End Try
         Return Nothing
@@ -723,7 +723,7 @@ Imports System.Data.Common
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            selectinvCmd.Connection.Close()
+            If selectinvCmd.Connection IsNot Nothing Then selectinvCmd.Connection.Close()
             selectinvCmd.Dispose()
         End Try
         Return Nothing
@@ -773,7 +773,7 @@ Imports System.Data.Common
             Return False
 
         Finally
-            editinvCmd.Connection.Close()
+            If editinvCmd.Connection IsNot Nothing Then editinvCmd.Connection.Close()
             editinvCmd.Dispose()
         End Try
 
@@ -823,7 +823,7 @@ Imports System.Data.Common
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            selectinvCmd.Connection.Close()
+            If selectinvCmd.Connection IsNot Nothing Then selectinvCmd.Connection.Close()
             selectinvCmd.Dispose()
         End Try
         Return Nothing
@@ -869,7 +869,7 @@ Imports System.Data.Common
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            selectinvCmd.Connection.Close()
+            If selectinvCmd.Connection IsNot Nothing Then selectinvCmd.Connection.Close()
             selectinvCmd.Dispose()
         End Try
         Return Nothing
@@ -916,7 +916,7 @@ Imports System.Data.Common
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            selectinvCmd.Connection.Close()
+            If selectinvCmd.Connection IsNot Nothing Then selectinvCmd.Connection.Close()
             selectinvCmd.Dispose()
         End Try
         Return Nothing
@@ -963,7 +963,7 @@ Imports System.Data.Common
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            selectinvCmd.Connection.Close()
+            If selectinvCmd.Connection IsNot Nothing Then selectinvCmd.Connection.Close()
             selectinvCmd.Dispose()
         End Try
         Return Nothing
@@ -1010,7 +1010,7 @@ Imports System.Data.Common
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            selectinvCmd.Connection.Close()
+            If selectinvCmd.Connection IsNot Nothing Then selectinvCmd.Connection.Close()
             selectinvCmd.Dispose()
         End Try
         Return Nothing
@@ -1058,7 +1058,7 @@ Imports System.Data.Common
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            selectinvCmd.Connection.Close()
+            If selectinvCmd.Connection IsNot Nothing Then selectinvCmd.Connection.Close()
             selectinvCmd.Dispose()
         End Try
         Return Nothing
@@ -1104,7 +1104,7 @@ Imports System.Data.Common
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            selectinvCmd.Connection.Close()
+            If selectinvCmd.Connection IsNot Nothing Then selectinvCmd.Connection.Close()
             selectinvCmd.Dispose()
         End Try
         Return Nothing
@@ -1157,7 +1157,7 @@ Imports System.Data.Common
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            selectinvCmd.Connection.Close()
+            If selectinvCmd.Connection IsNot Nothing Then selectinvCmd.Connection.Close()
             selectinvCmd.Dispose()
         End Try
         Return Nothing
@@ -1193,7 +1193,7 @@ Imports System.Data.Common
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            selectinvCmd.Connection.Close()
+            If selectinvCmd.Connection IsNot Nothing Then selectinvCmd.Connection.Close()
             selectinvCmd.Dispose()
         End Try
         Return Nothing
@@ -1243,7 +1243,7 @@ Imports System.Data.Common
             Return False
 
         Finally
-            editinvCmd.Connection.Close()
+            If editinvCmd.Connection IsNot Nothing Then editinvCmd.Connection.Close()
             editinvCmd.Dispose()
         End Try
 
@@ -1287,7 +1287,7 @@ Imports System.Data.Common
             Return False
 
         Finally
-            editinvCmd.Connection.Close()
+            If editinvCmd.Connection IsNot Nothing Then editinvCmd.Connection.Close()
             editinvCmd.Dispose()
         End Try
 
@@ -1330,7 +1330,7 @@ Imports System.Data.Common
             Return False
 
         Finally
-            editinvCmd.Connection.Close()
+            If editinvCmd.Connection IsNot Nothing Then editinvCmd.Connection.Close()
             editinvCmd.Dispose()
         End Try
 
@@ -1360,7 +1360,7 @@ Imports System.Data.Common
             Return False
 
         Finally
-            editinvCmd.Connection.Close()
+            If editinvCmd.Connection IsNot Nothing Then editinvCmd.Connection.Close()
             editinvCmd.Dispose()
         End Try
 
@@ -1413,7 +1413,7 @@ Imports System.Data.Common
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            selectinvCmd.Connection.Close()
+            If selectinvCmd.Connection IsNot Nothing Then selectinvCmd.Connection.Close()
             selectinvCmd.Dispose()
         End Try
         Return Nothing
@@ -1459,7 +1459,7 @@ Imports System.Data.Common
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            selectinvCmd.Connection.Close()
+            If selectinvCmd.Connection IsNot Nothing Then selectinvCmd.Connection.Close()
             selectinvCmd.Dispose()
         End Try
         Return Nothing
@@ -1501,7 +1501,7 @@ Imports System.Data.Common
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            selectinvCmd.Connection.Close()
+            If selectinvCmd.Connection IsNot Nothing Then selectinvCmd.Connection.Close()
             selectinvCmd.Dispose()
         End Try
         Return Nothing
@@ -1535,7 +1535,7 @@ Imports System.Data.Common
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            selectinvCmd.Connection.Close()
+            If selectinvCmd.Connection IsNot Nothing Then selectinvCmd.Connection.Close()
             selectinvCmd.Dispose()
         End Try
         Return Nothing
@@ -1568,7 +1568,7 @@ Imports System.Data.Common
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            selectinvCmd.Connection.Close()
+            If selectinvCmd.Connection IsNot Nothing Then selectinvCmd.Connection.Close()
             selectinvCmd.Dispose()
         End Try
         Return Nothing
@@ -1604,7 +1604,7 @@ Imports System.Data.Common
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            selectinvCmd.Connection.Close()
+            If selectinvCmd.Connection IsNot Nothing Then selectinvCmd.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -1655,7 +1655,7 @@ Imports System.Data.Common
             Return False
 
         Finally
-            editinvCmd.Connection.Close()
+            If editinvCmd.Connection IsNot Nothing Then editinvCmd.Connection.Close()
             editinvCmd.Dispose()
         End Try
 
@@ -1707,7 +1707,7 @@ Imports System.Data.Common
             Return False
 
         Finally
-            editinvCmd.Connection.Close()
+            If editinvCmd.Connection IsNot Nothing Then editinvCmd.Connection.Close()
             editinvCmd.Dispose()
         End Try
 
@@ -1748,7 +1748,7 @@ Imports System.Data.Common
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            selectInvCmd.Connection.Close()
+            If selectInvCmd.Connection IsNot Nothing Then selectInvCmd.Connection.Close()
             selectInvCmd.Dispose()
         End Try
         Return Nothing
@@ -1802,7 +1802,7 @@ Imports System.Data.Common
             Return False
 
         Finally
-            editinvCmd.Connection.Close()
+            If editinvCmd.Connection IsNot Nothing Then editinvCmd.Connection.Close()
             editinvCmd.Dispose()
         End Try
 
@@ -1853,7 +1853,7 @@ Imports System.Data.Common
             Return False
 
         Finally
-            editinvCmd.Connection.Close()
+            If editinvCmd.Connection IsNot Nothing Then editinvCmd.Connection.Close()
             editinvCmd.Dispose()
         End Try
 
@@ -1879,7 +1879,7 @@ Imports System.Data.Common
             MsgBox(ex.Message)
             Return False
         Finally
-            add.Connection.Close()
+            If add.Connection IsNot Nothing Then add.Connection.Close()
             add.Dispose()
         End Try
     End Function
@@ -1902,7 +1902,7 @@ Imports System.Data.Common
             MsgBox(ex.Message)
             Return False
         Finally
-            add.Connection.Close()
+            If add.Connection IsNot Nothing Then add.Connection.Close()
             add.Dispose()
         End Try
     End Function
@@ -1927,7 +1927,7 @@ Imports System.Data.Common
             MsgBox(ex.Message)
             Return False
         Finally
-            add.Connection.Close()
+            If add.Connection IsNot Nothing Then add.Connection.Close()
             add.Dispose()
         End Try
     End Function
@@ -1960,7 +1960,7 @@ Imports System.Data.Common
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            select1Cmd.Connection.Close()
+            If select1Cmd.Connection IsNot Nothing Then select1Cmd.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -2014,7 +2014,7 @@ Imports System.Data.Common
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            selectinvcmd.Connection.Close()
+            If selectinvcmd.Connection IsNot Nothing Then selectinvcmd.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -2050,7 +2050,7 @@ Imports System.Data.Common
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            select1cmd.Connection.Close()
+            If select1cmd.Connection IsNot Nothing Then select1cmd.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -2089,7 +2089,7 @@ Imports System.Data.Common
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            select1cmd.Connection.Close()
+            If select1cmd.Connection IsNot Nothing Then select1cmd.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -2126,7 +2126,7 @@ Imports System.Data.Common
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            select2Cmd.Connection.Close()
+            If select2Cmd.Connection IsNot Nothing Then select2Cmd.Connection.Close()
             select2Cmd.Dispose()
         End Try
         Return Nothing
@@ -2166,7 +2166,7 @@ Imports System.Data.Common
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            select2Cmd.Connection.Close()
+            If select2Cmd.Connection IsNot Nothing Then select2Cmd.Connection.Close()
             select2Cmd.Dispose()
         End Try
         Return Nothing
@@ -2204,7 +2204,7 @@ Imports System.Data.Common
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            select2Cmd.Connection.Close()
+            If select2Cmd.Connection IsNot Nothing Then select2Cmd.Connection.Close()
             select2Cmd.Dispose()
         End Try
         Return Nothing
@@ -2237,7 +2237,7 @@ Imports System.Data.Common
             MsgBox(ex.Message)
         Finally
             selInvCmd.Parameters.Clear()
-            selInvCmd.Connection.Close()
+            If selInvCmd.Connection IsNot Nothing Then selInvCmd.Connection.Close()
             selInvCmd.Dispose()
         End Try
         Return 0
@@ -2263,7 +2263,7 @@ Imports System.Data.Common
             MsgBox(ex.Message, vbExclamation, "")
             Return 0
         Finally
-            deleteinvoicecmd.Connection.Close()
+            If deleteinvoicecmd.Connection IsNot Nothing Then deleteinvoicecmd.Connection.Close()
             deleteinvoicecmd.Dispose()
         End Try
     End Function
@@ -2288,7 +2288,7 @@ Imports System.Data.Common
             MsgBox(ex.Message, vbExclamation, "")
             Return 0
         Finally
-            deleteinvoicecmd.Connection.Close()
+            If deleteinvoicecmd.Connection IsNot Nothing Then deleteinvoicecmd.Connection.Close()
             deleteinvoicecmd.Dispose()
         End Try
     End Function
@@ -2330,7 +2330,7 @@ Imports System.Data.Common
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            select2Cmd.Connection.Close()
+            If select2Cmd.Connection IsNot Nothing Then select2Cmd.Connection.Close()
             select2Cmd.Dispose()
 
         End Try
@@ -2374,7 +2374,7 @@ Imports System.Data.Common
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            select2Cmd.Connection.Close()
+            If select2Cmd.Connection IsNot Nothing Then select2Cmd.Connection.Close()
             select2Cmd.Dispose()
 
         End Try
@@ -2413,7 +2413,7 @@ Imports System.Data.Common
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            select2Cmd.Connection.Close()
+            If select2Cmd.Connection IsNot Nothing Then select2Cmd.Connection.Close()
             select2Cmd.Dispose()
 
         End Try

@@ -108,7 +108,7 @@ Imports System.Globalization
             MsgBox(ex.Message)
             Return False
         Finally
-            Sqlcomm.Connection.Close()
+            If Sqlcomm.Connection IsNot Nothing Then Sqlcomm.Connection.Close()
             Sqlcomm.Dispose()
         End Try
         Return False
@@ -148,7 +148,7 @@ Imports System.Globalization
         Catch ex As Exception
 
         Finally
-            Sqlcomm.Connection.Close()
+            If Sqlcomm.Connection IsNot Nothing Then Sqlcomm.Connection.Close()
             Sqlcomm.Dispose()
         End Try
         Return Nothing
@@ -178,7 +178,7 @@ Imports System.Globalization
         Catch ex As Exception
 
         Finally
-            Sqlcomm.Connection.Close()
+            If Sqlcomm.Connection IsNot Nothing Then Sqlcomm.Connection.Close()
             Sqlcomm.Dispose()
         End Try
         Return Nothing
@@ -209,7 +209,7 @@ Imports System.Globalization
         Catch ex As Exception
 
         Finally
-            Sqlcomm.Connection.Close()
+            If Sqlcomm.Connection IsNot Nothing Then Sqlcomm.Connection.Close()
             Sqlcomm.Dispose()
         End Try
         Return Nothing
@@ -238,7 +238,7 @@ Imports System.Globalization
         Catch ex As Exception
 
         Finally
-            Sqlcomm.Connection.Close()
+            If Sqlcomm.Connection IsNot Nothing Then Sqlcomm.Connection.Close()
             Sqlcomm.Dispose()
         End Try
         Return Nothing
@@ -265,7 +265,7 @@ Imports System.Globalization
         Catch ex As Exception
 
         Finally
-            Sqlcomm.Connection.Close()
+            If Sqlcomm.Connection IsNot Nothing Then Sqlcomm.Connection.Close()
             Sqlcomm.Dispose()
         End Try
         Return Nothing
@@ -294,7 +294,7 @@ Imports System.Globalization
         Catch ex As Exception
             Return False
         Finally
-            Sqlcomm.Connection.Close()
+            If Sqlcomm.Connection IsNot Nothing Then Sqlcomm.Connection.Close()
             Sqlcomm.Dispose()
         End Try
         Return False
@@ -323,7 +323,7 @@ Imports System.Globalization
             MsgBox(ex.Message, vbExclamation, "")
             Return 0
         Finally
-            Sqlcomm.Connection.Close()
+            If Sqlcomm.Connection IsNot Nothing Then Sqlcomm.Connection.Close()
             Sqlcomm.Dispose()
         End Try
         Return 0

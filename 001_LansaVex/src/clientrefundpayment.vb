@@ -129,7 +129,7 @@ Public Class clientrefundpayment
             MsgBox(ex.Message, MsgBoxStyle.Information, "")
             Return False
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         ' Reached only when connect() returns False.
@@ -160,7 +160,7 @@ Public Class clientrefundpayment
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         ' Nothing means the query failed or no connection was made. A client with no payments gets
@@ -192,7 +192,7 @@ Public Class clientrefundpayment
             End If
         Catch ex As Exception
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -219,7 +219,7 @@ Public Class clientrefundpayment
         Catch ex As Exception
             Return False
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Function
@@ -247,7 +247,7 @@ Public Class clientrefundpayment
         Catch ex As Exception
             Return False
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Function
@@ -272,7 +272,7 @@ Public Class clientrefundpayment
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
             Return Nothing
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -306,7 +306,7 @@ Public Class clientrefundpayment
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -338,7 +338,7 @@ Public Class clientrefundpayment
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information, "Select Credit")
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -369,7 +369,7 @@ Public Class clientrefundpayment
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information, "Select Credit")
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -396,7 +396,7 @@ Public Class clientrefundpayment
         Catch ex As Exception
             Return False
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Function
@@ -423,7 +423,7 @@ Public Class clientrefundpayment
         Catch ex As Exception
             Return False
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Function

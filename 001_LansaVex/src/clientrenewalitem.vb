@@ -159,7 +159,7 @@ Public Class clientrenewalitem
         Finally
             ' Finally runs on every exit path, including after Return True, so the connection is
             ' closed before the caller gets the result.
-            _cmd.Connection.Close()
+            If _cmd.Connection IsNot Nothing Then _cmd.Connection.Close()
             _cmd.Dispose()
         End Try
 
@@ -200,7 +200,7 @@ Public Class clientrenewalitem
         Catch ex As Exception
 
         Finally
-            _cmd.Connection.Close()
+            If _cmd.Connection IsNot Nothing Then _cmd.Connection.Close()
             _cmd.Dispose()
         End Try
         Return Nothing
@@ -236,7 +236,7 @@ Public Class clientrenewalitem
         Catch ex As Exception
 
         Finally
-            _cmd.Connection.Close()
+            If _cmd.Connection IsNot Nothing Then _cmd.Connection.Close()
             _cmd.Dispose()
         End Try
         Return Nothing
@@ -276,7 +276,7 @@ Public Class clientrenewalitem
         Catch ex As Exception
 
         Finally
-            _cmd.Connection.Close()
+            If _cmd.Connection IsNot Nothing Then _cmd.Connection.Close()
             _cmd.Dispose()
         End Try
         Return Nothing
@@ -313,7 +313,7 @@ Public Class clientrenewalitem
         Catch ex As Exception
 
         Finally
-            _cmd.Connection.Close()
+            If _cmd.Connection IsNot Nothing Then _cmd.Connection.Close()
             _cmd.Dispose()
         End Try
         Return Nothing
@@ -348,7 +348,7 @@ Public Class clientrenewalitem
         Catch ex As Exception
 
         Finally
-            _cmd.Connection.Close()
+            If _cmd.Connection IsNot Nothing Then _cmd.Connection.Close()
             _cmd.Dispose()
         End Try
         Return 0
@@ -383,7 +383,7 @@ Public Class clientrenewalitem
         Catch ex As Exception
 
         Finally
-            _cmd.Connection.Close()
+            If _cmd.Connection IsNot Nothing Then _cmd.Connection.Close()
             _cmd.Dispose()
         End Try
         Return Nothing
@@ -423,7 +423,7 @@ Public Class clientrenewalitem
 
             Return False
         Finally
-            _cmd.Connection.Close()
+            If _cmd.Connection IsNot Nothing Then _cmd.Connection.Close()
             _cmd.Dispose()
         End Try
 
@@ -455,7 +455,7 @@ Public Class clientrenewalitem
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
             Return 0
         Finally
-            _cmd.Connection.Close()
+            If _cmd.Connection IsNot Nothing Then _cmd.Connection.Close()
             _cmd.Dispose()
         End Try
 

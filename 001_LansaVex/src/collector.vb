@@ -146,7 +146,7 @@ Public Class collector
         Catch ex As Exception
 
         Finally
-            Sqlcomm.Connection.Close()
+            If Sqlcomm.Connection IsNot Nothing Then Sqlcomm.Connection.Close()
         End Try
         Return Nothing
     End Function

@@ -644,7 +644,7 @@ Public Class commodityinvoice
             MsgBox(exp.Message) : Return Nothing
         Finally
             ' Closes the connection without disposing the command.
-            dbcmd.Connection.Close()
+            If dbcmd.Connection IsNot Nothing Then dbcmd.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -873,7 +873,7 @@ Public Class commodityinvoice
         Catch exp As Exception
             MsgBox(exp.Message) : Return Nothing
         Finally
-            dbcmd.Connection.Close()
+            If dbcmd.Connection IsNot Nothing Then dbcmd.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -937,7 +937,7 @@ Public Class commodityinvoice
         Catch exp As Exception
             MsgBox(exp.Message)
         Finally
-            dbcmd.Connection.Close()
+            If dbcmd.Connection IsNot Nothing Then dbcmd.Connection.Close()
         End Try
         ' Reached when connect() fails or after an error; callers must handle Nothing.
         Return Nothing
@@ -979,7 +979,7 @@ Public Class commodityinvoice
         Catch exp As Exception
             MsgBox(exp.Message)
         Finally
-            dbcmd.Connection.Close()
+            If dbcmd.Connection IsNot Nothing Then dbcmd.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -1009,7 +1009,7 @@ Public Class commodityinvoice
         Catch exp As Exception
             MsgBox(exp.Message)
         Finally
-            dbcmd.Connection.Close()
+            If dbcmd.Connection IsNot Nothing Then dbcmd.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -1036,7 +1036,7 @@ Public Class commodityinvoice
         Catch exp As Exception
             MsgBox(exp.Message)
         Finally
-            dbcmd.Connection.Close()
+            If dbcmd.Connection IsNot Nothing Then dbcmd.Connection.Close()
         End Try
         ' Failure or no connection also returns 0, the same as having no invoices due.
         Return 0
@@ -1075,7 +1075,7 @@ Public Class commodityinvoice
         Catch exp As Exception
             MsgBox(exp.Message)
         Finally
-            dbcmd.Connection.Close()
+            If dbcmd.Connection IsNot Nothing Then dbcmd.Connection.Close()
             dbcmd.Dispose()
         End Try
         Return Nothing
@@ -1115,7 +1115,7 @@ Public Class commodityinvoice
         Catch exp As Exception
             MsgBox(exp.Message)
         Finally
-            dbcmd.Connection.Close()
+            If dbcmd.Connection IsNot Nothing Then dbcmd.Connection.Close()
             dbcmd.Dispose()
         End Try
         Return Nothing

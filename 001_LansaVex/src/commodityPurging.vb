@@ -35,7 +35,7 @@ Imports MySql.Data.MySqlClient
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
             Return False
         Finally
-            _cmd.Connection.Close()
+            If _cmd.Connection IsNot Nothing Then _cmd.Connection.Close()
             _cmd.Dispose()
         End Try
         
@@ -63,7 +63,7 @@ Imports MySql.Data.MySqlClient
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
             Return False
         Finally
-            _cmd.Connection.Close()
+            If _cmd.Connection IsNot Nothing Then _cmd.Connection.Close()
             _cmd.Dispose()
         End Try
 
@@ -91,7 +91,7 @@ Imports MySql.Data.MySqlClient
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
             Return False
         Finally
-            _cmd.Connection.Close()
+            If _cmd.Connection IsNot Nothing Then _cmd.Connection.Close()
             _cmd.Dispose()
         End Try
 

@@ -99,7 +99,7 @@ Public Class commoditycontainertype
             MsgBox(ex.Message)
             addcontainertype = False
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Function
@@ -148,7 +148,7 @@ Public Class commoditycontainertype
             End If
         Catch ex As Exception
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Function
@@ -175,7 +175,7 @@ Public Class commoditycontainertype
             End If
         Catch ex As Exception
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Function
@@ -200,7 +200,7 @@ Public Class commoditycontainertype
             End If
         Catch ex As Exception
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Function
@@ -228,7 +228,7 @@ Public Class commoditycontainertype
             ' Unlike add and delete, a failure here returns False without showing a message.
             Return False
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return editcontainertype
@@ -253,7 +253,7 @@ Public Class commoditycontainertype
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
             deletecontainertype = 0
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return deletecontainertype

@@ -119,7 +119,7 @@ Public Class commodityinvoicedetail
             MsgBox(ex.Message)
             Return False
         Finally
-            command.Connection.Close()
+            If command.Connection IsNot Nothing Then command.Connection.Close()
             command.Dispose()
         End Try
         command.Cancel()
@@ -157,7 +157,7 @@ Public Class commodityinvoicedetail
             MsgBox(ex.Message)
             Return False
         Finally
-            command.Connection.Close()
+            If command.Connection IsNot Nothing Then command.Connection.Close()
             command.Dispose()
         End Try
         command.Cancel()
@@ -198,7 +198,7 @@ Public Class commodityinvoicedetail
             MsgBox(ex.Message)
             Return False
         Finally
-            command.Connection.Close()
+            If command.Connection IsNot Nothing Then command.Connection.Close()
             command.Dispose()
         End Try
         command.Cancel()
@@ -234,7 +234,7 @@ Public Class commodityinvoicedetail
             MsgBox(ex.Message)
             Return False
         Finally
-            command.Connection.Close()
+            If command.Connection IsNot Nothing Then command.Connection.Close()
             command.Dispose()
         End Try
         command.Cancel()
@@ -272,7 +272,7 @@ Public Class commodityinvoicedetail
             MsgBox(ex.Message)
             Return False
         Finally
-            command.Connection.Close()
+            If command.Connection IsNot Nothing Then command.Connection.Close()
             command.Dispose()
         End Try
         command.Cancel()
@@ -347,7 +347,7 @@ Public Class commodityinvoicedetail
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            command.Connection.Close()
+            If command.Connection IsNot Nothing Then command.Connection.Close()
             command.Dispose()
         End Try
         Return Nothing
@@ -388,7 +388,7 @@ Public Class commodityinvoicedetail
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            command.Connection.Close()
+            If command.Connection IsNot Nothing Then command.Connection.Close()
             command.Dispose()
         End Try
         Return Nothing
@@ -428,7 +428,7 @@ Public Class commodityinvoicedetail
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            command.Connection.Close()
+            If command.Connection IsNot Nothing Then command.Connection.Close()
             command.Dispose()
         End Try
         Return Nothing
@@ -470,7 +470,7 @@ Public Class commodityinvoicedetail
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            command.Connection.Close()
+            If command.Connection IsNot Nothing Then command.Connection.Close()
             command.Dispose()
         End Try
         Return Nothing
@@ -509,7 +509,7 @@ Public Class commodityinvoicedetail
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            command.Connection.Close()
+            If command.Connection IsNot Nothing Then command.Connection.Close()
             command.Dispose()
         End Try
         Return Nothing
@@ -552,7 +552,7 @@ Public Class commodityinvoicedetail
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            command.Connection.Close()
+            If command.Connection IsNot Nothing Then command.Connection.Close()
             command.Dispose()
         End Try
         Return Nothing
@@ -585,7 +585,7 @@ Public Class commodityinvoicedetail
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            command.Connection.Close()
+            If command.Connection IsNot Nothing Then command.Connection.Close()
             command.Dispose()
         End Try
         Return Nothing
@@ -623,7 +623,7 @@ Public Class commodityinvoicedetail
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            command.Connection.Close()
+            If command.Connection IsNot Nothing Then command.Connection.Close()
             command.Dispose()
         End Try
         Return Nothing
@@ -665,7 +665,7 @@ Public Class commodityinvoicedetail
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            command.Connection.Close()
+            If command.Connection IsNot Nothing Then command.Connection.Close()
             command.Dispose()
         End Try
         Return Nothing
@@ -706,7 +706,7 @@ Public Class commodityinvoicedetail
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            command.Connection.Close()
+            If command.Connection IsNot Nothing Then command.Connection.Close()
             command.Dispose()
         End Try
         Return Nothing
@@ -744,7 +744,7 @@ Public Class commodityinvoicedetail
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            command.Connection.Close()
+            If command.Connection IsNot Nothing Then command.Connection.Close()
             command.Dispose()
         End Try
         Return Nothing
@@ -772,7 +772,7 @@ Public Class commodityinvoicedetail
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
             Return 0
         Finally
-            command.Connection.Close()
+            If command.Connection IsNot Nothing Then command.Connection.Close()
             command.Dispose()
         End Try
     End Function

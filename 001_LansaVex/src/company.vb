@@ -275,7 +275,7 @@ Imports MySql.Data.MySqlClient
             Return Nothing
         Finally
             cmd.Dispose()
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -360,7 +360,7 @@ Imports MySql.Data.MySqlClient
         Catch ex As Exception
             Return Nothing
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
         End Try
         Return Nothing
 
@@ -396,7 +396,7 @@ Imports MySql.Data.MySqlClient
         Catch ex As Exception
             Return Nothing
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
         End Try
         Return Nothing
 
@@ -427,7 +427,7 @@ Imports MySql.Data.MySqlClient
         Catch ex As Exception
             Return Nothing
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -462,7 +462,7 @@ Imports MySql.Data.MySqlClient
             MsgBox(ex.Message(), vbInformation)
             Return Nothing
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -496,7 +496,7 @@ Imports MySql.Data.MySqlClient
             MsgBox(ex.Message(), vbInformation)
             Return Nothing
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -540,7 +540,7 @@ Imports MySql.Data.MySqlClient
             MsgBox(ex.Message(), vbInformation)
             Return Nothing
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -567,7 +567,7 @@ Imports MySql.Data.MySqlClient
             MsgBox(ex.Message(), vbInformation)
             Return Nothing
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -624,7 +624,7 @@ Imports MySql.Data.MySqlClient
                     Return True
                 Catch ex As Exception
                 Finally
-                    cmd.Connection.Close()
+                    If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
                     cmd.Dispose()
                     ' Raised in Finally, so listeners get "Completed" after success and after
                     ' failure alike; on success OnCreateComplete fires twice, first with "2".
@@ -669,7 +669,7 @@ Imports MySql.Data.MySqlClient
             MsgBox(ex.Message(), vbExclamation)
             Return 0
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return 0

@@ -289,7 +289,7 @@ Public Class companyexpenses
             MsgBox(ex.Message)
             addexpense = False
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Function
@@ -338,7 +338,7 @@ Public Class companyexpenses
             MsgBox(ex.Message)
             addexpenseTransport = False
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Function
@@ -380,7 +380,7 @@ Public Class companyexpenses
             addexpense = False
         Finally
             cmd.Parameters.Clear()
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Function
@@ -410,7 +410,7 @@ Public Class companyexpenses
             MsgBox(ex.Message)
             AddExpenseContainer = False
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Function
@@ -483,7 +483,7 @@ Public Class companyexpenses
             MsgBox(ex.Message)
             addChequeExpense = 0
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
 
             cmd.Dispose()
         End Try
@@ -511,7 +511,7 @@ Public Class companyexpenses
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
             deleteChequetransaction = 0
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
         End Try
 
     End Function
@@ -548,7 +548,7 @@ Public Class companyexpenses
         Catch ex As Exception
             MsgBox(ex.Message, , "Petty Cash Customer")
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         ' Reached after a caught exception, so Nothing means failure, while a blank instance means
@@ -607,7 +607,7 @@ Public Class companyexpenses
         Catch ex As Exception
             MsgBox(ex.Message, , "Expense List")
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         ' Nothing signals a caught error; an empty ArrayList means the query ran and returned no
@@ -657,7 +657,7 @@ Public Class companyexpenses
         Catch ex As Exception
             MsgBox(ex.Message, , "Expense List")
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -706,7 +706,7 @@ Public Class companyexpenses
         Catch ex As Exception
             MsgBox(ex.Message, , "Expense List")
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -756,7 +756,7 @@ Public Class companyexpenses
         Catch ex As Exception
             MsgBox(ex.Message, , "Expense List")
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -804,7 +804,7 @@ Public Class companyexpenses
         Catch ex As Exception
             MsgBox(ex.Message, , "Expense List")
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -837,7 +837,7 @@ Public Class companyexpenses
         Catch ex As Exception
             MsgBox(ex.Message, , "Petty Cash Customer")
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -871,7 +871,7 @@ Public Class companyexpenses
             MsgBox(ex.Message)
             editexpense = False
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Function
@@ -911,7 +911,7 @@ Public Class companyexpenses
             MsgBox(ex.Message)
             editexpense = False
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Function
@@ -952,7 +952,7 @@ Public Class companyexpenses
             MsgBox(ex.Message)
             editexpense = False
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Function
@@ -980,7 +980,7 @@ Public Class companyexpenses
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
             deletecompanyexpenses = 0
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
         End Try
 
     End Function

@@ -171,7 +171,7 @@ Public Class companyshippingrefund
             ' Finally runs after Return True as well. The shared connection is closed after every
             ' call, so each method relies on connect() to open _cn again.
             cm2.Parameters.Clear()
-            cm2.Connection.Close()
+            If cm2.Connection IsNot Nothing Then cm2.Connection.Close()
             cm2.Dispose()
         End Try
         ' Reached only when connect() returns False, so no message is shown in that case.
@@ -207,7 +207,7 @@ Public Class companyshippingrefund
 
         Finally
 
-            cm2.Connection.Close()
+            If cm2.Connection IsNot Nothing Then cm2.Connection.Close()
             cm2.Dispose()
 
         End Try
@@ -252,7 +252,7 @@ Public Class companyshippingrefund
 
         Finally
 
-            cm2.Connection.Close()
+            If cm2.Connection IsNot Nothing Then cm2.Connection.Close()
             cm2.Dispose()
 
         End Try
@@ -279,7 +279,7 @@ Public Class companyshippingrefund
 
             Return False
         Finally
-            cm2.Connection.Close()
+            If cm2.Connection IsNot Nothing Then cm2.Connection.Close()
             cm2.Dispose()
         End Try
     End Function
@@ -309,7 +309,7 @@ Public Class companyshippingrefund
 
             Return False
         Finally
-            cm2.Connection.Close()
+            If cm2.Connection IsNot Nothing Then cm2.Connection.Close()
             cm2.Dispose()
         End Try
     End Function
@@ -336,7 +336,7 @@ Public Class companyshippingrefund
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
             Return 0
         Finally
-            cm2.Connection.Close()
+            If cm2.Connection IsNot Nothing Then cm2.Connection.Close()
             cm2.Dispose()
         End Try
 
@@ -367,7 +367,7 @@ Public Class companyshippingrefund
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            cm2.Connection.Close()
+            If cm2.Connection IsNot Nothing Then cm2.Connection.Close()
             cm2.Dispose()
         End Try
         Return Nothing
@@ -411,7 +411,7 @@ Public Class companyshippingrefund
             MsgBox(ex.Message, MsgBoxStyle.Information, "Select Credit")
 
         Finally
-            cm2.Connection.Close()
+            If cm2.Connection IsNot Nothing Then cm2.Connection.Close()
             cm2.Dispose()
 
         End Try
@@ -446,7 +446,7 @@ Public Class companyshippingrefund
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information, "Select Credit")
         Finally
-            cm2.Connection.Close()
+            If cm2.Connection IsNot Nothing Then cm2.Connection.Close()
             cm2.Dispose()
         End Try
         Return Nothing
@@ -476,7 +476,7 @@ Public Class companyshippingrefund
         Catch ex As Exception
             Return False
         Finally
-            cm2.Connection.Close()
+            If cm2.Connection IsNot Nothing Then cm2.Connection.Close()
             cm2.Dispose()
         End Try
     End Function
@@ -502,7 +502,7 @@ Public Class companyshippingrefund
             MsgBox(ex.Message, MsgBoxStyle.Information, "Update Refund Days")
             Return 0
         Finally
-            cm2.Connection.Close()
+            If cm2.Connection IsNot Nothing Then cm2.Connection.Close()
             cm2.Dispose()
         End Try
     End Function
@@ -535,7 +535,7 @@ Public Class companyshippingrefund
             End If
         Catch ex As Exception
         Finally
-            cm2.Connection.Close()
+            If cm2.Connection IsNot Nothing Then cm2.Connection.Close()
             cm2.Dispose()
         End Try
         Return 0

@@ -95,7 +95,7 @@ Public Class contactperson
             MsgBox(ex.Message)
             Return False
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         cmd.Cancel()
@@ -129,7 +129,7 @@ Public Class contactperson
             MsgBox(ex.Message)
             Return 0
         Finally
-            cms.Connection.Close()
+            If cms.Connection IsNot Nothing Then cms.Connection.Close()
             cms.Dispose()
         End Try
         cms.Cancel()
@@ -161,7 +161,7 @@ Public Class contactperson
             MsgBox(ex.Message)
             Return False
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         cmd.Cancel()
@@ -219,7 +219,7 @@ Public Class contactperson
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -256,7 +256,7 @@ Public Class contactperson
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            cms.Connection.Close()
+            If cms.Connection IsNot Nothing Then cms.Connection.Close()
             cms.Dispose()
         End Try
         Return Nothing
@@ -281,7 +281,7 @@ Public Class contactperson
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
             Return 0
         Finally
-            cmp.Connection.Close()
+            If cmp.Connection IsNot Nothing Then cmp.Connection.Close()
             cmp.Dispose()
         End Try
     End Function
@@ -315,7 +315,7 @@ Public Class contactperson
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            cms.Connection.Close()
+            If cms.Connection IsNot Nothing Then cms.Connection.Close()
             cms.Dispose()
         End Try
         Return Nothing
@@ -411,7 +411,7 @@ Public Class containerdeposit
             MsgBox(ex.Message)
             Return False
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return False
@@ -438,7 +438,7 @@ Public Class containerdeposit
             ' Errors are swallowed here with no message box, so False is the only sign of failure.
             Return False
         Finally
-            cmp.Connection.Close()
+            If cmp.Connection IsNot Nothing Then cmp.Connection.Close()
             cmp.Dispose()
         End Try
 
@@ -461,7 +461,7 @@ Public Class containerdeposit
         Catch ex As Exception
             Return False
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Function
@@ -485,7 +485,7 @@ Public Class containerdeposit
         Catch ex As Exception
             Return False
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Function
@@ -521,7 +521,7 @@ Public Class containerdeposit
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            cms.Connection.Close()
+            If cms.Connection IsNot Nothing Then cms.Connection.Close()
             cms.Dispose()
         End Try
         Return Nothing
@@ -559,7 +559,7 @@ Public Class containerdeposit
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            cms.Connection.Close()
+            If cms.Connection IsNot Nothing Then cms.Connection.Close()
             cms.Dispose()
         End Try
         Return Nothing
@@ -591,7 +591,7 @@ Public Class containerdeposit
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            cms.Connection.Close()
+            If cms.Connection IsNot Nothing Then cms.Connection.Close()
             cms.Dispose()
         End Try
         Return Nothing

@@ -97,7 +97,7 @@ Public Class containertype
             MsgBox(ex.Message)
             Return False
         Finally
-            cn.Connection.Close()
+            If cn.Connection IsNot Nothing Then cn.Connection.Close()
             cn.Dispose()
         End Try
         Return False
@@ -155,7 +155,7 @@ Public Class containertype
         Catch ex As Exception
 
         Finally
-            cn.Connection.Close()
+            If cn.Connection IsNot Nothing Then cn.Connection.Close()
             cn.Dispose()
         End Try
         ' Reached on any error or when connect() fails, without telling the user. Callers must
@@ -209,7 +209,7 @@ Public Class containertype
         Catch ex As Exception
 
         Finally
-            cn.Connection.Close()
+            If cn.Connection IsNot Nothing Then cn.Connection.Close()
             cn.Dispose()
         End Try
         Return Nothing
@@ -285,7 +285,7 @@ Public Class containertype
         Catch ex As Exception
 
         Finally
-            cn.Connection.Close()
+            If cn.Connection IsNot Nothing Then cn.Connection.Close()
             cn.Dispose()
         End Try
         Return Nothing
@@ -323,7 +323,7 @@ Public Class containertype
         Catch ex As Exception
 
         Finally
-            cn.Connection.Close()
+            If cn.Connection IsNot Nothing Then cn.Connection.Close()
             cn.Dispose()
         End Try
         Return Nothing
@@ -354,7 +354,7 @@ Public Class containertype
         Catch ex As Exception
             Return False
         Finally
-            cn.Connection.Close()
+            If cn.Connection IsNot Nothing Then cn.Connection.Close()
             cn.Dispose()
         End Try
         Return False
@@ -382,7 +382,7 @@ Public Class containertype
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
             Return 0
         Finally
-            cn.Connection.Close()
+            If cn.Connection IsNot Nothing Then cn.Connection.Close()
             cn.Dispose()
         End Try
 
@@ -415,7 +415,7 @@ Public Class containertype
         Catch ex As Exception
 
         Finally
-            cn.Connection.Close()
+            If cn.Connection IsNot Nothing Then cn.Connection.Close()
             cn.Dispose()
         End Try
         Return Nothing

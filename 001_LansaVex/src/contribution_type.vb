@@ -160,7 +160,7 @@ Public Class contribution_type
                     Return False
                 Finally
                     cmd.Parameters.Clear()
-                    cmd.Connection.Close()
+                    If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
                     cmd.Dispose()
 
                 End Try
@@ -193,7 +193,7 @@ Public Class contribution_type
                 Catch ex As Exception
                     Return False
                 Finally
-                    cmd.Connection.Close()
+                    If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
                     cmd.Dispose()
 
                 End Try
@@ -228,7 +228,7 @@ Public Class contribution_type
                 Catch ex As Exception
                     Return False
                 Finally
-                    cmd.Connection.Close()
+                    If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
                     cmd.Dispose()
                 End Try
             End With
@@ -265,7 +265,7 @@ Public Class contribution_type
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
 
         End Try
@@ -292,7 +292,7 @@ Public Class contribution_type
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
             Return 0
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return 0

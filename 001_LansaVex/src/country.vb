@@ -68,7 +68,7 @@ Public Class country
             MsgBox(et.Message)
             Return False
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         ' Reached only when connect() returns False.
         Return False
@@ -133,7 +133,7 @@ Public Class country
             End If
         Catch exs As Exception
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         ' Errors are swallowed, so callers get Nothing rather than a message.
         Return Nothing
@@ -160,7 +160,7 @@ Public Class country
             End If
         Catch ex As Exception
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -182,7 +182,7 @@ Public Class country
             ' Unlike add and delete, shows no message on failure.
             Return False
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return False
     End Function
@@ -205,7 +205,7 @@ Public Class country
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
             Return 0
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return 0
     End Function

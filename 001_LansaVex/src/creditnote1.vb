@@ -156,7 +156,7 @@ Imports MySql.Data.MySqlClient
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            cm.Connection.Close()
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
         End Try
         Return Nothing
@@ -221,7 +221,7 @@ Imports MySql.Data.MySqlClient
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            cm.Connection.Close()
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
         End Try
         Return Nothing
@@ -259,7 +259,7 @@ Imports MySql.Data.MySqlClient
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            cm.Connection.Close()
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
         End Try
         Return Nothing
@@ -291,7 +291,7 @@ Imports MySql.Data.MySqlClient
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            cm.Connection.Close()
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
         End Try
         Return Nothing
@@ -321,7 +321,7 @@ Imports MySql.Data.MySqlClient
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            cm.Connection.Close()
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
         End Try
         Return Nothing
@@ -355,7 +355,7 @@ Imports MySql.Data.MySqlClient
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            cm.Connection.Close()
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
         End Try
         Return Nothing
@@ -385,7 +385,7 @@ Imports MySql.Data.MySqlClient
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            cm.Connection.Close()
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -412,7 +412,7 @@ Imports MySql.Data.MySqlClient
             MsgBox(ex.Message)
             Return False
         Finally
-            cm.Connection.Close()
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
         End Try
     End Function
@@ -440,7 +440,7 @@ Imports MySql.Data.MySqlClient
             MsgBox(ex.Message)
             Return False
         Finally
-            cm.Connection.Close()
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
         End Try
     End Function
@@ -473,7 +473,7 @@ Imports MySql.Data.MySqlClient
             MsgBox(ex.Message)
             Return False
         Finally
-            cm.Connection.Close()
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
         End Try
     End Function
@@ -497,7 +497,7 @@ Imports MySql.Data.MySqlClient
             MsgBox(ex.Message)
             Return False
         Finally
-            cm.Connection.Close()
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
         End Try
     End Function
@@ -522,7 +522,7 @@ Imports MySql.Data.MySqlClient
             MsgBox(ex.Message)
             Return False
         Finally
-            cm.Connection.Close()
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
         End Try
     End Function
@@ -552,7 +552,7 @@ Imports MySql.Data.MySqlClient
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            cm.Connection.Close()
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -587,7 +587,7 @@ Imports MySql.Data.MySqlClient
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            cm.Connection.Close()
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -623,7 +623,7 @@ Imports MySql.Data.MySqlClient
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            cm.Connection.Close()
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -664,7 +664,7 @@ Imports MySql.Data.MySqlClient
             ' There is no Return here. After Finally the method falls through to Return Nothing.
             MsgBox(ex.Message)
         Finally
-            cm.Connection.Close()
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
         End Try
         Return Nothing
@@ -691,7 +691,7 @@ Imports MySql.Data.MySqlClient
             MsgBox(ex.Message(), MsgBoxStyle.Exclamation, "")
             Return 0
         Finally
-            cm.Connection.Close()
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
         End Try
     End Function

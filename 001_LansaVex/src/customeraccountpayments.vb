@@ -67,7 +67,7 @@ Imports MySql.Data.MySqlClient
             MsgBox(ex.Message)
             Return False
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return False
     End Function
@@ -99,7 +99,7 @@ Imports MySql.Data.MySqlClient
         Catch ex As Exception
 
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         ' Reached when connect() fails or any exception is caught. No message is shown in either
         ' case.
@@ -126,7 +126,7 @@ Imports MySql.Data.MySqlClient
             ' Unlike addcurrency, the error is not shown here. The caller only receives False.
             Return False
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return False
     End Function
@@ -151,7 +151,7 @@ Imports MySql.Data.MySqlClient
             MsgBox(ex.Message, vbExclamation, "")
             Return 0
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return 0
     End Function
@@ -321,7 +321,7 @@ End Class
         Finally
             ' This runs after the Return in the Try block, so the connection is always closed
             ' before the caller sees the result.
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
             _cm.Dispose()
         End Try
         Return Nothing
@@ -362,7 +362,7 @@ End Class
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
             _cm.Dispose()
         End Try
         Return Nothing
@@ -410,7 +410,7 @@ End Class
         Catch ex As Exception
             MsgBox(ex.Message, , "Expense List")
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
             _cm.Dispose()
         End Try
         Return Nothing
@@ -450,7 +450,7 @@ End Class
         Catch ex As Exception
             MsgBox(ex.Message, , "Petty Cash Customer")
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
             _cm.Dispose()
         End Try
         Return Nothing
@@ -484,7 +484,7 @@ End Class
             MsgBox(ex.Message)
             Return False
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
             _cm.Dispose()
         End Try
         ' Reached only when connect() fails. Nothing converts to False for a Boolean result.
@@ -512,7 +512,7 @@ End Class
             MsgBox(ex.Message, vbExclamation, "")
             Return 0
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         ' Reached only when connect() fails. Nothing converts to 0 for an Integer result.
         Return Nothing

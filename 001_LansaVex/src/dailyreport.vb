@@ -137,7 +137,7 @@ Public Class dailyreport
         Finally
             ' The Finally block runs on every path, including the Return inside Try, so the
             ' connection is closed after each call.
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -189,7 +189,7 @@ Public Class dailyreport
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -217,7 +217,7 @@ Public Class dailyreport
         Catch ex As Exception
             MsgBox(ex.Message, , "dailyreport List")
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -246,7 +246,7 @@ Public Class dailyreport
             MsgBox(ex.Message)
             Return False
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return False
     End Function
@@ -283,7 +283,7 @@ Public Class dailyreport
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -317,7 +317,7 @@ Public Class dailyreport
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -350,7 +350,7 @@ Public Class dailyreport
             MsgBox(ex.Message)
             Return 0
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return 0
     End Function
@@ -385,7 +385,7 @@ Public Class dailyreport
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -410,7 +410,7 @@ Public Class dailyreport
             MsgBox(ex.Message, vbExclamation, "")
             Return 0
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
     End Function
 

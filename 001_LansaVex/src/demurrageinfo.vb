@@ -192,7 +192,7 @@ Public Class demurrageinfo
             selectdemurrageinfo = Nothing
 
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
         End Try
     End Function
 
@@ -229,7 +229,7 @@ Public Class demurrageinfo
             selectdemurrageinfo = Nothing
 
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
         End Try
     End Function
 
@@ -269,7 +269,7 @@ Public Class demurrageinfo
             selectdemurrageinfoByDate = Nothing
 
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
         End Try
     End Function
 
@@ -307,7 +307,7 @@ Public Class demurrageinfo
             SelectMarketingPipelineDemurrages = Nothing
 
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
         End Try
     End Function
 
@@ -345,7 +345,7 @@ Public Class demurrageinfo
             SelectHousedemurrageinfo = Nothing
 
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
         End Try
     End Function
 
@@ -383,7 +383,7 @@ Public Class demurrageinfo
             selectdemurrageinfoByStatus = Nothing
 
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
         End Try
 
     End Function
@@ -416,7 +416,7 @@ Public Class demurrageinfo
             selectdemurrageReasons = Nothing
 
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
         End Try
     End Function
     ''' <summary>
@@ -456,7 +456,7 @@ Public Class demurrageinfo
             selectdemurrageinfoByStatusPeriod = Nothing
 
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
         End Try
 
     End Function
@@ -498,7 +498,7 @@ Public Class demurrageinfo
             MsgBox(ex.Message)
             adddemurrageinfo = False
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Function
@@ -531,7 +531,7 @@ Public Class demurrageinfo
         Catch ex As Exception
             editdemurrageinfo = False
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Function
@@ -557,7 +557,7 @@ Public Class demurrageinfo
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
             delete = 0
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Function

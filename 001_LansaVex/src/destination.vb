@@ -86,7 +86,7 @@ Public Class destination
 			MsgBox(ex.Message)
 			Return False
 		Finally
-			_cm.Connection.Close()
+			If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
 		End Try
 		Return False
 	End Function
@@ -135,7 +135,7 @@ Public Class destination
 			End If
 		Catch ex As Exception
 		Finally
-			_cm.Connection.Close()
+			If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
 		End Try
 		Return Nothing
 	End Function
@@ -158,7 +158,7 @@ Public Class destination
 			End If
 		Catch ex As Exception
 		Finally
-			_cm.Connection.Close()
+			If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
 		End Try
 		Return Nothing
 	End Function
@@ -187,7 +187,7 @@ Public Class destination
 		Catch ex As Exception
 			Return Nothing
 		Finally
-			Cmd.Connection.Close()
+			If Cmd.Connection IsNot Nothing Then Cmd.Connection.Close()
 		End Try
 		Return Nothing
 	End Function
@@ -209,7 +209,7 @@ Public Class destination
 		Catch ex As Exception
 			Return False
 		Finally
-			_cm.Connection.Close()
+			If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
 		End Try
 		Return False
 	End Function
@@ -232,7 +232,7 @@ Public Class destination
 			MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
 			Return 0
 		Finally
-			_cm.Connection.Close()
+			If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
 		End Try
 		Return 0
 	End Function

@@ -59,7 +59,7 @@ Public Class empbank
 			MsgBox(ex.Message)
 			Return False
 		Finally
-			cmd.Connection.Close()
+			If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
 			cmd.Dispose()
 		End Try
 		Return False
@@ -109,7 +109,7 @@ Public Class empbank
 		Catch ex As Exception
 			MsgBox(ex.Message)
 		Finally
-			cmd.Connection.Close()
+			If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
 			cmd.Dispose()
 		End Try
 		Return Nothing
@@ -140,7 +140,7 @@ Public Class empbank
 			MsgBox(ex.Message)
 			Return Nothing
 		Finally
-			Cmd.Connection.Close()
+			If Cmd.Connection IsNot Nothing Then Cmd.Connection.Close()
 			Cmd.Dispose()
 		End Try
 		Return Nothing
@@ -164,7 +164,7 @@ Public Class empbank
 			MsgBox(ex.Message)
 			Return False
 		Finally
-			Cmd.Connection.Close()
+			If Cmd.Connection IsNot Nothing Then Cmd.Connection.Close()
 			Cmd.Dispose()
 		End Try
 		Return False
@@ -186,7 +186,7 @@ Public Class empbank
 			MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
 			Return 0
 		Finally
-			cmd.Connection.Close()
+			If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
 			cmd.Dispose()
 		End Try
 		Return 0

@@ -65,7 +65,7 @@ Public Class empbankbranch
 			MsgBox(ex.Message)
 			Return False
 		Finally
-			cmd.Connection.Close()
+			If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
 			cmd.Dispose()
 		End Try
 		Return False
@@ -117,7 +117,7 @@ Public Class empbankbranch
 			End If
 		Catch ex As Exception
 		Finally
-			cmd.Connection.Close()
+			If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
 			cmd.Dispose()
 		End Try
 		Return Nothing
@@ -149,7 +149,7 @@ Public Class empbankbranch
 		Catch ex As Exception
 
 		Finally
-			Cmd.Connection.Close()
+			If Cmd.Connection IsNot Nothing Then Cmd.Connection.Close()
 			Cmd.Dispose()
 		End Try
 		Return Nothing
@@ -177,7 +177,7 @@ Public Class empbankbranch
 
 			Return False
 		Finally
-			Cmd.Connection.Close()
+			If Cmd.Connection IsNot Nothing Then Cmd.Connection.Close()
 			Cmd.Dispose()
 		End Try
 		Return False
@@ -202,7 +202,7 @@ Public Class empbankbranch
 			MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
 			Return 0
 		Finally
-			cmd.Connection.Close()
+			If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
 			cmd.Dispose()
 		End Try
 		Return 0

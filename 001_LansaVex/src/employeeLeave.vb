@@ -270,7 +270,7 @@ Imports System.Globalization
             ' The Finally block runs on every path, including the early Return True, so the
             ' connection is closed after each call.
             vaddUser.Parameters.Clear()
-            vaddUser.Connection.Close()
+            If vaddUser.Connection IsNot Nothing Then vaddUser.Connection.Close()
             vaddUser.Dispose()
         End Try
         Return False
@@ -303,7 +303,7 @@ Imports System.Globalization
             Return False
         Finally
             vaddUser.Parameters.Clear()
-            vaddUser.Connection.Close()
+            If vaddUser.Connection IsNot Nothing Then vaddUser.Connection.Close()
             vaddUser.Dispose()
         End Try
         Return False
@@ -350,7 +350,7 @@ Imports System.Globalization
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            vinvoicelist.Connection.Close()
+            If vinvoicelist.Connection IsNot Nothing Then vinvoicelist.Connection.Close()
             vinvoicelist.Dispose()
         End Try
         Return Nothing
@@ -393,7 +393,7 @@ Imports System.Globalization
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            vinvoicelist.Connection.Close()
+            If vinvoicelist.Connection IsNot Nothing Then vinvoicelist.Connection.Close()
             vinvoicelist.Dispose()
         End Try
         Return Nothing
@@ -427,7 +427,7 @@ Imports System.Globalization
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            vinvoicelist.Connection.Close()
+            If vinvoicelist.Connection IsNot Nothing Then vinvoicelist.Connection.Close()
             vinvoicelist.Dispose()
         End Try
         Return 0
@@ -471,7 +471,7 @@ Imports System.Globalization
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            vinvoicelist.Connection.Close()
+            If vinvoicelist.Connection IsNot Nothing Then vinvoicelist.Connection.Close()
             vinvoicelist.Dispose()
         End Try
         Return Nothing
@@ -519,7 +519,7 @@ Imports System.Globalization
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            vinvoicelist.Connection.Close()
+            If vinvoicelist.Connection IsNot Nothing Then vinvoicelist.Connection.Close()
             vinvoicelist.Dispose()
         End Try
         Return Nothing
@@ -561,7 +561,7 @@ Imports System.Globalization
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            vinvoicelist.Connection.Close()
+            If vinvoicelist.Connection IsNot Nothing Then vinvoicelist.Connection.Close()
             vinvoicelist.Dispose()
         End Try
         Return Nothing
@@ -594,7 +594,7 @@ Imports System.Globalization
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            vinvoicelist.Connection.Close()
+            If vinvoicelist.Connection IsNot Nothing Then vinvoicelist.Connection.Close()
             vinvoicelist.Dispose()
         End Try
         Return 0
@@ -626,7 +626,7 @@ Imports System.Globalization
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            vinvoicelist.Connection.Close()
+            If vinvoicelist.Connection IsNot Nothing Then vinvoicelist.Connection.Close()
             vinvoicelist.Dispose()
         End Try
         Return 0
@@ -660,7 +660,7 @@ Imports System.Globalization
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            vinvoicelist.Connection.Close()
+            If vinvoicelist.Connection IsNot Nothing Then vinvoicelist.Connection.Close()
             vinvoicelist.Dispose()
         End Try
         Return 0
@@ -693,7 +693,7 @@ Imports System.Globalization
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            vinvoicelist.Connection.Close()
+            If vinvoicelist.Connection IsNot Nothing Then vinvoicelist.Connection.Close()
             vinvoicelist.Dispose()
         End Try
         Return 0
@@ -724,7 +724,7 @@ Imports System.Globalization
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            vinvoicelist.Connection.Close()
+            If vinvoicelist.Connection IsNot Nothing Then vinvoicelist.Connection.Close()
             vinvoicelist.Dispose()
         End Try
         Return Nothing
@@ -754,7 +754,7 @@ Imports System.Globalization
         Catch ex As Exception
 
         Finally
-            vAdd.Connection.Close()
+            If vAdd.Connection IsNot Nothing Then vAdd.Connection.Close()
             vAdd.Dispose()
 
         End Try
@@ -781,7 +781,7 @@ Imports System.Globalization
         Catch ex As Exception
 
         Finally
-            vAdd.Connection.Close()
+            If vAdd.Connection IsNot Nothing Then vAdd.Connection.Close()
             vAdd.Dispose()
 
         End Try
@@ -812,7 +812,7 @@ Imports System.Globalization
         Catch ex As Exception
 
         Finally
-            vAdd.Connection.Close()
+            If vAdd.Connection IsNot Nothing Then vAdd.Connection.Close()
             vAdd.Dispose()
 
         End Try
@@ -842,7 +842,7 @@ Imports System.Globalization
         Catch ex As Exception
             Return False
         Finally
-            vAdd.Connection.Close()
+            If vAdd.Connection IsNot Nothing Then vAdd.Connection.Close()
             vAdd.Dispose()
 
         End Try
@@ -868,7 +868,7 @@ Imports System.Globalization
         Catch ex As Exception
             Return False
         Finally
-            vAdd.Connection.Close()
+            If vAdd.Connection IsNot Nothing Then vAdd.Connection.Close()
             vAdd.Dispose()
 
         End Try
@@ -895,7 +895,7 @@ Imports System.Globalization
         Catch ex As Exception
             Return False
         Finally
-            vCredit.Connection.Close()
+            If vCredit.Connection IsNot Nothing Then vCredit.Connection.Close()
             vCredit.Dispose()
 
         End Try
@@ -926,7 +926,7 @@ Imports System.Globalization
         Catch ex As Exception
 
         Finally
-            vAdd.Connection.Close()
+            If vAdd.Connection IsNot Nothing Then vAdd.Connection.Close()
             vAdd.Dispose()
 
         End Try
@@ -955,7 +955,7 @@ Imports System.Globalization
         Catch ex As Exception
             Return False
         Finally
-            vEdit.Connection.Close()
+            If vEdit.Connection IsNot Nothing Then vEdit.Connection.Close()
             vEdit.Dispose()
         End Try
     End Function
@@ -995,7 +995,7 @@ Imports System.Globalization
             Return False
         Finally
             vaddUser.Parameters.Clear()
-            vaddUser.Connection.Close()
+            If vaddUser.Connection IsNot Nothing Then vaddUser.Connection.Close()
             vaddUser.Dispose()
         End Try
         Return False
@@ -1028,7 +1028,7 @@ Imports System.Globalization
             Return False
         Finally
             vaddUser.Parameters.Clear()
-            vaddUser.Connection.Close()
+            If vaddUser.Connection IsNot Nothing Then vaddUser.Connection.Close()
             vaddUser.Dispose()
         End Try
         Return False
@@ -1056,7 +1056,7 @@ Imports System.Globalization
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
             Return 0
         Finally
-            vDelete.Connection.Close()
+            If vDelete.Connection IsNot Nothing Then vDelete.Connection.Close()
             vDelete.Dispose()
         End Try
         Return 0
@@ -1083,7 +1083,7 @@ Imports System.Globalization
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
             Return 0
         Finally
-            vDelete.Connection.Close()
+            If vDelete.Connection IsNot Nothing Then vDelete.Connection.Close()
             vDelete.Dispose()
         End Try
         Return 0
@@ -1111,7 +1111,7 @@ Imports System.Globalization
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
             Return 0
         Finally
-            vDelete.Connection.Close()
+            If vDelete.Connection IsNot Nothing Then vDelete.Connection.Close()
             vDelete.Dispose()
         End Try
         Return 0
@@ -1141,7 +1141,7 @@ Imports System.Globalization
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            vinvoicelist.Connection.Close()
+            If vinvoicelist.Connection IsNot Nothing Then vinvoicelist.Connection.Close()
             vinvoicelist.Dispose()
         End Try
         Return 0
@@ -1172,7 +1172,7 @@ Imports System.Globalization
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information, "Select Credit")
         Finally
-            vinvoicelist.Connection.Close()
+            If vinvoicelist.Connection IsNot Nothing Then vinvoicelist.Connection.Close()
             vinvoicelist.Dispose()
         End Try
         Return Nothing
@@ -1203,7 +1203,7 @@ Imports System.Globalization
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information, "Select Credit")
         Finally
-            vinvoicelist.Connection.Close()
+            If vinvoicelist.Connection IsNot Nothing Then vinvoicelist.Connection.Close()
             vinvoicelist.Dispose()
         End Try
         Return Nothing
@@ -1231,7 +1231,7 @@ Imports System.Globalization
         Catch ex As Exception
             Return False
         Finally
-            vEdit.Connection.Close()
+            If vEdit.Connection IsNot Nothing Then vEdit.Connection.Close()
             vEdit.Dispose()
         End Try
     End Function
@@ -1256,7 +1256,7 @@ Imports System.Globalization
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information, "Update Deposit Days")
         Finally
-            updateCredit.Connection.Close()
+            If updateCredit.Connection IsNot Nothing Then updateCredit.Connection.Close()
             updateCredit.Dispose()
         End Try
         Return 0
@@ -1286,7 +1286,7 @@ Imports System.Globalization
             End If
         Catch ex As Exception
         Finally
-            selectCredit.Connection.Close()
+            If selectCredit.Connection IsNot Nothing Then selectCredit.Connection.Close()
             selectCredit.Dispose()
         End Try
         Return 0
@@ -1310,7 +1310,7 @@ Imports System.Globalization
         Catch ex As Exception
             Return False
         Finally
-            updateCredit.Connection.Close()
+            If updateCredit.Connection IsNot Nothing Then updateCredit.Connection.Close()
             updateCredit.Dispose()
         End Try
     End Function
@@ -1333,7 +1333,7 @@ Imports System.Globalization
         Catch ex As Exception
             Return False
         Finally
-            updateCredit.Connection.Close()
+            If updateCredit.Connection IsNot Nothing Then updateCredit.Connection.Close()
             updateCredit.Dispose()
         End Try
     End Function
@@ -1374,7 +1374,7 @@ Imports System.Globalization
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            vinvoicelist.Connection.Close()
+            If vinvoicelist.Connection IsNot Nothing Then vinvoicelist.Connection.Close()
             vinvoicelist.Dispose()
         End Try
         Return Nothing

@@ -56,7 +56,7 @@ Public Class employeeStaffType
             MsgBox(ex.Message, MsgBoxStyle.OkOnly)
             Return False
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return False
@@ -110,7 +110,7 @@ Public Class employeeStaffType
             MsgBox(ex.Message, MsgBoxStyle.OkOnly)
             Return Nothing
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -142,7 +142,7 @@ Public Class employeeStaffType
             MsgBox(ex.Message, MsgBoxStyle.OkOnly)
             Return Nothing
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -169,7 +169,7 @@ Public Class employeeStaffType
             Return False
 
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return False
@@ -198,7 +198,7 @@ Public Class employeeStaffType
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
             Return 0
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return 0

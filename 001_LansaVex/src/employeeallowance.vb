@@ -96,7 +96,7 @@ Public Class employeeallowance
         Finally
             ' Finally runs on every exit, including after the Return above, so the connection is
             ' closed before the caller gets the result.
-            _cmd.Connection.Close()
+            If _cmd.Connection IsNot Nothing Then _cmd.Connection.Close()
             _cmd.Dispose()
         End Try
         Return False
@@ -137,7 +137,7 @@ Public Class employeeallowance
         Catch ex As Exception
 
         Finally
-            _cmd.Connection.Close()
+            If _cmd.Connection IsNot Nothing Then _cmd.Connection.Close()
             _cmd.Dispose()
         End Try
         Return Nothing
@@ -174,7 +174,7 @@ Public Class employeeallowance
         Catch ex As Exception
 
         Finally
-            _cmd.Connection.Close()
+            If _cmd.Connection IsNot Nothing Then _cmd.Connection.Close()
             _cmd.Dispose()
         End Try
         Return Nothing
@@ -203,7 +203,7 @@ Public Class employeeallowance
         Catch ex As Exception
             Return False
         Finally
-            _cmd.Connection.Close()
+            If _cmd.Connection IsNot Nothing Then _cmd.Connection.Close()
             _cmd.Dispose()
         End Try
         Return False
@@ -229,7 +229,7 @@ Public Class employeeallowance
         Catch ex As Exception
             Return False
         Finally
-            _cmd.Connection.Close()
+            If _cmd.Connection IsNot Nothing Then _cmd.Connection.Close()
             _cmd.Dispose()
         End Try
         Return False
@@ -257,7 +257,7 @@ Public Class employeeallowance
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
             Return 0
         Finally
-            _cmd.Connection.Close()
+            If _cmd.Connection IsNot Nothing Then _cmd.Connection.Close()
             _cmd.Dispose()
         End Try
         Return 0

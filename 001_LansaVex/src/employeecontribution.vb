@@ -95,7 +95,7 @@ Public Class employeecontribution
         Finally
             ' This also runs after the Return in the Try, so the shared _cn connection is closed
             ' once every call finishes.
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         ' Reached only when connect() returns False. Database errors and a missing employee or
@@ -123,7 +123,7 @@ Public Class employeecontribution
             MsgBox(ex.Message)
             Return False
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return False
@@ -163,7 +163,7 @@ Public Class employeecontribution
             MsgBox(ex.Message)
             Return False
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return False
@@ -198,7 +198,7 @@ Public Class employeecontribution
             End If
         Catch ex As Exception
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         ' Nothing means an error or a failed connection. An employee with no rows gets an empty
@@ -238,7 +238,7 @@ Public Class employeecontribution
         Finally
             ' Closes the reader even when reading fails partway through the rows.
             If reader IsNot Nothing Then reader.Close()
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -272,7 +272,7 @@ Public Class employeecontribution
             End If
         Catch ex As Exception
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -306,7 +306,7 @@ Public Class employeecontribution
             End If
         Catch ex As Exception
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         ' Nothing for a Decimal is 0, so an error or a failed connection looks the same as a zero
@@ -342,7 +342,7 @@ Public Class employeecontribution
             End If
         Catch ex As Exception
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -371,7 +371,7 @@ Public Class employeecontribution
             End If
         Catch ex As Exception
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -398,7 +398,7 @@ Public Class employeecontribution
             ' False.
             Return False
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return False
@@ -426,7 +426,7 @@ Public Class employeecontribution
             ' Nothing for an Integer is 0, the same value as a failed connection below.
             Return Nothing
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return 0

@@ -46,7 +46,7 @@ Public Class employeepromotion
         Finally
             ' This runs after the Return as well, so the shared connection is closed on every path
             ' that reaches it.
-            cm.Connection.Close()
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
         End Try
         Return False
@@ -78,7 +78,7 @@ Public Class employeepromotion
             MsgBox(ex.Message, MsgBoxStyle.Information, "")
             Return False
         Finally
-            cm.Connection.Close()
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
         End Try
         Return False
@@ -119,7 +119,7 @@ Public Class employeepromotion
         Catch ex As Exception
             Return Nothing
         Finally
-            cm.Connection.Close()
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
         End Try
 
         Return Nothing

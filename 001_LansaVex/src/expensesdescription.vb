@@ -68,7 +68,7 @@ Public Class expensesdescription
             MsgBox(ex.Message)
             Return False
         Finally
-            mycm.Connection.Close()
+            If mycm.Connection IsNot Nothing Then mycm.Connection.Close()
             mycm.Dispose()
         End Try
         Return False
@@ -99,7 +99,7 @@ Public Class expensesdescription
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            mycm.Connection.Close()
+            If mycm.Connection IsNot Nothing Then mycm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -129,7 +129,7 @@ Public Class expensesdescription
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            mycm.Connection.Close()
+            If mycm.Connection IsNot Nothing Then mycm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -152,7 +152,7 @@ Public Class expensesdescription
             MsgBox(ex.Message)
             Return False
         Finally
-            mycm.Connection.Close()
+            If mycm.Connection IsNot Nothing Then mycm.Connection.Close()
             mycm.Dispose()
         End Try
         Return False
@@ -178,7 +178,7 @@ Public Class expensesdescription
             MsgBox(ex.Message, vbExclamation, "")
             Return 0
         Finally
-            mycm.Connection.Close()
+            If mycm.Connection IsNot Nothing Then mycm.Connection.Close()
             mycm.Dispose()
         End Try
 

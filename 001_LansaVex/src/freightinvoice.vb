@@ -213,7 +213,7 @@ Public Class freightinvoice
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            cm.Connection.Close()
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
         End Try
         Return Nothing
@@ -250,7 +250,7 @@ Public Class freightinvoice
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            cm.Connection.Close()
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
         End Try
         Return Nothing
@@ -281,7 +281,7 @@ Public Class freightinvoice
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            cm.Connection.Close()
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
         End Try
         Return Nothing
@@ -346,7 +346,7 @@ Public Class freightinvoice
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            cm.Connection.Close()
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
         End Try
         Return Nothing
@@ -378,7 +378,7 @@ Public Class freightinvoice
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            cm.Connection.Close()
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
         End Try
         Return Nothing
@@ -412,7 +412,7 @@ Public Class freightinvoice
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            cm.Connection.Close()
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
         End Try
         Return Nothing
@@ -454,7 +454,7 @@ Public Class freightinvoice
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            cm.Connection.Close()
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
         End Try
         Return Nothing
@@ -493,7 +493,7 @@ Public Class freightinvoice
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            cm.Connection.Close()
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
         End Try
         Return Nothing
@@ -531,7 +531,7 @@ Public Class freightinvoice
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            cm.Connection.Close()
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
         End Try
         Return Nothing
@@ -567,7 +567,7 @@ Public Class freightinvoice
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            cm.Connection.Close()
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
         End Try
         Return Nothing
@@ -595,7 +595,7 @@ Public Class freightinvoice
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            cm.Connection.Close()
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -626,7 +626,7 @@ Public Class freightinvoice
             MsgBox(ex.Message)
             Return False
         Finally
-            cm.Connection.Close()
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
         End Try
     End Function
@@ -652,7 +652,7 @@ Public Class freightinvoice
             MsgBox(ex.Message)
             Return False
         Finally
-            cm.Connection.Close()
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
         End Try
     End Function
     ''' <summary>
@@ -681,7 +681,7 @@ Public Class freightinvoice
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            cm.Connection.Close()
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -731,7 +731,7 @@ Public Class freightinvoice
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            cm.Connection.Close()
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -760,7 +760,7 @@ Public Class freightinvoice
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            cm.Connection.Close()
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -801,7 +801,7 @@ Public Class freightinvoice
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            cm.Connection.Close()
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
         End Try
         Return Nothing
@@ -844,7 +844,7 @@ Public Class freightinvoice
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            cm.Connection.Close()
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
         End Try
         Return Nothing
@@ -886,7 +886,7 @@ Public Class freightinvoice
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            cm.Connection.Close()
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
         End Try
         Return Nothing
@@ -913,7 +913,7 @@ Public Class freightinvoice
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
             Return 0
         Finally
-            lcommand.Connection.Close()
+            If lcommand.Connection IsNot Nothing Then lcommand.Connection.Close()
             lcommand.Dispose()
         End Try
     End Function
@@ -939,7 +939,7 @@ Public Class freightinvoice
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
             Return 0
         Finally
-            lcommand.Connection.Close()
+            If lcommand.Connection IsNot Nothing Then lcommand.Connection.Close()
             lcommand.Dispose()
         End Try
     End Function

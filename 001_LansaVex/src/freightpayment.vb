@@ -95,7 +95,7 @@ Public Class freightpayment
         Finally
             ' This also runs after the Return above, so the connection is closed before the caller
             ' gets the result.
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -142,7 +142,7 @@ Public Class freightpayment
             Return Nothing
 
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -196,7 +196,7 @@ Public Class freightpayment
             Return Nothing
 
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -235,7 +235,7 @@ Public Class freightpayment
             Return False
 
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return False
@@ -272,7 +272,7 @@ Public Class freightpayment
             Return Nothing
 
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -318,7 +318,7 @@ Public Class freightpayment
             Return False
 
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return False
@@ -355,7 +355,7 @@ Public Class freightpayment
         Catch ex As Exception
 
         Finally
-            command.Connection.Close()
+            If command.Connection IsNot Nothing Then command.Connection.Close()
             command.Dispose()
         End Try
         Return Nothing
@@ -402,7 +402,7 @@ Public Class freightpayment
             Return Nothing
 
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -453,7 +453,7 @@ Public Class freightpayment
             End If
         Catch ex As Exception
         Finally
-            command.Connection.Close()
+            If command.Connection IsNot Nothing Then command.Connection.Close()
             command.Dispose()
         End Try
         Return Nothing
@@ -488,7 +488,7 @@ Public Class freightpayment
             End If
         Catch ex As Exception
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -524,7 +524,7 @@ Public Class freightpayment
             End If
         Catch ex As Exception
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -553,7 +553,7 @@ Public Class freightpayment
             End If
         Catch ex As Exception
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -584,7 +584,7 @@ Public Class freightpayment
             End If
         Catch ex As Exception
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -615,7 +615,7 @@ Public Class freightpayment
             End If
         Catch ex As Exception
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -638,7 +638,7 @@ Public Class freightpayment
         Catch ex As Exception
 
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return False
@@ -670,7 +670,7 @@ Public Class freightpayment
         Catch ex As Exception
             Return False
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return False
@@ -702,7 +702,7 @@ Public Class freightpayment
             MsgBox(ex.Message)
             Return False
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
 
         End Try
@@ -729,7 +729,7 @@ Public Class freightpayment
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
             Return 0
         Finally
-            res.Connection.Close()
+            If res.Connection IsNot Nothing Then res.Connection.Close()
             res.Dispose()
         End Try
         Return 0
@@ -752,7 +752,7 @@ Public Class freightpayment
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
             Return 0
         Finally
-            res.Connection.Close()
+            If res.Connection IsNot Nothing Then res.Connection.Close()
             res.Dispose()
         End Try
         Return 0
@@ -781,7 +781,7 @@ Public Class freightpayment
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
             Return 0
         Finally
-            res.Connection.Close()
+            If res.Connection IsNot Nothing Then res.Connection.Close()
             res.Dispose()
         End Try
         Return 0
@@ -817,7 +817,7 @@ Public Class freightpayment
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            res.Connection.Close()
+            If res.Connection IsNot Nothing Then res.Connection.Close()
             res.Dispose()
         End Try
         Return Nothing
@@ -854,7 +854,7 @@ Public Class freightpayment
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            res.Connection.Close()
+            If res.Connection IsNot Nothing Then res.Connection.Close()
             res.Dispose()
         End Try
         Return Nothing
@@ -890,7 +890,7 @@ Public Class freightpayment
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -922,7 +922,7 @@ Public Class freightpayment
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing

@@ -151,7 +151,7 @@ Public Class internaldeliveryorder
         Finally
             ' Finally runs even after the Return statements above, so the connection is closed on
             ' every path that opened it.
-            dbCommand.Connection.Close()
+            If dbCommand.Connection IsNot Nothing Then dbCommand.Connection.Close()
         End Try
 
         Return Nothing
@@ -187,7 +187,7 @@ Public Class internaldeliveryorder
         Catch ex As Exception
             Return Nothing
         Finally
-            dbCommand.Connection.Close()
+            If dbCommand.Connection IsNot Nothing Then dbCommand.Connection.Close()
         End Try
 
         Return Nothing
@@ -222,7 +222,7 @@ Public Class internaldeliveryorder
         Catch ex As Exception
             Return 0
         Finally
-            dbCommand.Connection.Close()
+            If dbCommand.Connection IsNot Nothing Then dbCommand.Connection.Close()
             dbCommand.Dispose()
         End Try
 
@@ -257,7 +257,7 @@ Public Class internaldeliveryorder
         Catch ex As Exception
             Return 0
         Finally
-            dbCommand.Connection.Close()
+            If dbCommand.Connection IsNot Nothing Then dbCommand.Connection.Close()
             dbCommand.Dispose()
         End Try
 
@@ -282,7 +282,7 @@ Public Class internaldeliveryorder
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
             Return 0
         Finally
-            dbCommand.Connection.Close()
+            If dbCommand.Connection IsNot Nothing Then dbCommand.Connection.Close()
             dbCommand.Dispose()
         End Try
 

@@ -243,7 +243,7 @@ Imports MySql.Data.MySqlClient
         Finally
             ' Finally runs after the Return inside Try, so the connection is closed on success
             ' as well as after an error.
-            command.Connection.Close()
+            If command.Connection IsNot Nothing Then command.Connection.Close()
             command.Dispose()
         End Try
         Return Nothing
@@ -282,7 +282,7 @@ Imports MySql.Data.MySqlClient
             MsgBox(ex.Message)
             Return False
         Finally
-            command.Connection.Close()
+            If command.Connection IsNot Nothing Then command.Connection.Close()
             command.Dispose()
         End Try
     End Function
@@ -341,7 +341,7 @@ Imports MySql.Data.MySqlClient
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            command.Connection.Close()
+            If command.Connection IsNot Nothing Then command.Connection.Close()
             command.Dispose()
         End Try
         Return Nothing
@@ -390,7 +390,7 @@ Imports MySql.Data.MySqlClient
             ' Return Nothing.
             MsgBox(ex.Message)
         Finally
-            command.Connection.Close()
+            If command.Connection IsNot Nothing Then command.Connection.Close()
             command.Dispose()
         End Try
         Return Nothing
@@ -419,7 +419,7 @@ Imports MySql.Data.MySqlClient
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            command.Connection.Close()
+            If command.Connection IsNot Nothing Then command.Connection.Close()
             command.Dispose()
         End Try
         Return Nothing
@@ -452,7 +452,7 @@ Imports MySql.Data.MySqlClient
             ' the caller as a count of zero.
             Return Nothing
         Finally
-            command.Connection.Close()
+            If command.Connection IsNot Nothing Then command.Connection.Close()
             command.Dispose()
         End Try
         Return 0
@@ -486,7 +486,7 @@ Imports MySql.Data.MySqlClient
             MsgBox(ex.Message)
             Return 0
         Finally
-            command.Connection.Close()
+            If command.Connection IsNot Nothing Then command.Connection.Close()
             command.Dispose()
         End Try
     End Function
@@ -518,7 +518,7 @@ Imports MySql.Data.MySqlClient
             MsgBox(ex.Message)
             Return 0
         Finally
-            command.Connection.Close()
+            If command.Connection IsNot Nothing Then command.Connection.Close()
             command.Dispose()
         End Try
     End Function
@@ -543,7 +543,7 @@ Imports MySql.Data.MySqlClient
             MsgBox(ex.Message, vbExclamation, "")
             Return 0
         Finally
-            command.Connection.Close()
+            If command.Connection IsNot Nothing Then command.Connection.Close()
             command.Dispose()
         End Try
     End Function
@@ -572,7 +572,7 @@ Imports MySql.Data.MySqlClient
             MsgBox(ex.Message, vbExclamation, "")
             Return 0
         Finally
-            command.Connection.Close()
+            If command.Connection IsNot Nothing Then command.Connection.Close()
             command.Dispose()
         End Try
     End Function
@@ -598,7 +598,7 @@ Imports MySql.Data.MySqlClient
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            command.Connection.Close()
+            If command.Connection IsNot Nothing Then command.Connection.Close()
             command.Dispose()
         End Try
 
@@ -648,7 +648,7 @@ Imports MySql.Data.MySqlClient
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            command.Connection.Close()
+            If command.Connection IsNot Nothing Then command.Connection.Close()
             command.Dispose()
         End Try
         Return Nothing
@@ -692,7 +692,7 @@ Imports MySql.Data.MySqlClient
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            command.Connection.Close()
+            If command.Connection IsNot Nothing Then command.Connection.Close()
             command.Dispose()
         End Try
         Return Nothing

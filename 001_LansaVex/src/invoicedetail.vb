@@ -172,7 +172,7 @@ Public Class invoicedetail
         Finally
             ' Finally closes the command's connection, which is the shared _cn, so every call
             ' leaves it closed. Each method calls connect() before using it again.
-            command1.Connection.Close()
+            If command1.Connection IsNot Nothing Then command1.Connection.Close()
             command1.Dispose()
         End Try
         command1.Cancel()
@@ -209,7 +209,7 @@ Public Class invoicedetail
             MsgBox(ex.Message)
             Return False
         Finally
-            command1.Connection.Close()
+            If command1.Connection IsNot Nothing Then command1.Connection.Close()
             command1.Dispose()
         End Try
         command1.Cancel()
@@ -248,7 +248,7 @@ Public Class invoicedetail
             MsgBox(ex.Message)
             Return False
         Finally
-            command1.Connection.Close()
+            If command1.Connection IsNot Nothing Then command1.Connection.Close()
             command1.Dispose()
         End Try
         command1.Cancel()
@@ -285,7 +285,7 @@ Public Class invoicedetail
             MsgBox(ex.Message)
             Return False
         Finally
-            command1.Connection.Close()
+            If command1.Connection IsNot Nothing Then command1.Connection.Close()
             command1.Dispose()
         End Try
         command1.Cancel()
@@ -326,7 +326,7 @@ Public Class invoicedetail
             MsgBox(ex.Message)
             Return False
         Finally
-            command1.Connection.Close()
+            If command1.Connection IsNot Nothing Then command1.Connection.Close()
             command1.Dispose()
         End Try
         command1.Cancel()
@@ -368,7 +368,7 @@ Public Class invoicedetail
             MsgBox(ex.Message)
             Return False
         Finally
-            command1.Connection.Close()
+            If command1.Connection IsNot Nothing Then command1.Connection.Close()
             command1.Dispose()
         End Try
         command1.Cancel()
@@ -410,7 +410,7 @@ Public Class invoicedetail
             MsgBox(ex.Message)
             Return False
         Finally
-            command1.Connection.Close()
+            If command1.Connection IsNot Nothing Then command1.Connection.Close()
             command1.Dispose()
         End Try
         command1.Cancel()
@@ -452,7 +452,7 @@ Public Class invoicedetail
             MsgBox(ex.Message)
             Return False
         Finally
-            command1.Connection.Close()
+            If command1.Connection IsNot Nothing Then command1.Connection.Close()
             command1.Dispose()
         End Try
         command1.Cancel()
@@ -494,7 +494,7 @@ Public Class invoicedetail
             MsgBox(ex.Message)
             Return False
         Finally
-            command1.Connection.Close()
+            If command1.Connection IsNot Nothing Then command1.Connection.Close()
             command1.Dispose()
         End Try
         command1.Cancel()
@@ -573,7 +573,7 @@ Public Class invoicedetail
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            command.Connection.Close()
+            If command.Connection IsNot Nothing Then command.Connection.Close()
             command.Dispose()
         End Try
         Return Nothing
@@ -614,7 +614,7 @@ Public Class invoicedetail
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            command.Connection.Close()
+            If command.Connection IsNot Nothing Then command.Connection.Close()
             command.Dispose()
         End Try
         Return Nothing
@@ -654,7 +654,7 @@ Public Class invoicedetail
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            command.Connection.Close()
+            If command.Connection IsNot Nothing Then command.Connection.Close()
             command.Dispose()
         End Try
         Return Nothing
@@ -699,7 +699,7 @@ Public Class invoicedetail
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            command.Connection.Close()
+            If command.Connection IsNot Nothing Then command.Connection.Close()
             command.Dispose()
         End Try
         Return Nothing
@@ -744,7 +744,7 @@ Public Class invoicedetail
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            command.Connection.Close()
+            If command.Connection IsNot Nothing Then command.Connection.Close()
             command.Dispose()
         End Try
         Return Nothing
@@ -782,7 +782,7 @@ Public Class invoicedetail
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            command.Connection.Close()
+            If command.Connection IsNot Nothing Then command.Connection.Close()
             command.Dispose()
         End Try
         Return Nothing
@@ -815,7 +815,7 @@ Public Class invoicedetail
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            command.Connection.Close()
+            If command.Connection IsNot Nothing Then command.Connection.Close()
             command.Dispose()
         End Try
         Return Nothing
@@ -858,7 +858,7 @@ Public Class invoicedetail
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            command.Connection.Close()
+            If command.Connection IsNot Nothing Then command.Connection.Close()
             command.Dispose()
         End Try
         Return Nothing
@@ -898,7 +898,7 @@ Public Class invoicedetail
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            command.Connection.Close()
+            If command.Connection IsNot Nothing Then command.Connection.Close()
             command.Dispose()
         End Try
         Return Nothing
@@ -939,7 +939,7 @@ Public Class invoicedetail
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            command.Connection.Close()
+            If command.Connection IsNot Nothing Then command.Connection.Close()
             command.Dispose()
         End Try
         Return Nothing
@@ -977,7 +977,7 @@ Public Class invoicedetail
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            command.Connection.Close()
+            If command.Connection IsNot Nothing Then command.Connection.Close()
             command.Dispose()
         End Try
         Return Nothing
@@ -1018,7 +1018,7 @@ Public Class invoicedetail
             ' Nothing. The currency, warehouse and transport lists behave the same way.
             MsgBox(ex.Message)
         Finally
-            command.Connection.Close()
+            If command.Connection IsNot Nothing Then command.Connection.Close()
             command.Dispose()
         End Try
         Return Nothing
@@ -1064,7 +1064,7 @@ Public Class invoicedetail
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            command.Connection.Close()
+            If command.Connection IsNot Nothing Then command.Connection.Close()
             command.Dispose()
         End Try
         Return Nothing
@@ -1109,7 +1109,7 @@ Public Class invoicedetail
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            command.Connection.Close()
+            If command.Connection IsNot Nothing Then command.Connection.Close()
             command.Dispose()
         End Try
         Return Nothing
@@ -1152,7 +1152,7 @@ Public Class invoicedetail
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            command.Connection.Close()
+            If command.Connection IsNot Nothing Then command.Connection.Close()
             command.Dispose()
         End Try
         Return Nothing
@@ -1179,7 +1179,7 @@ Public Class invoicedetail
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
             Return (0)
         Finally
-            command.Connection.Close()
+            If command.Connection IsNot Nothing Then command.Connection.Close()
             command.Dispose()
         End Try
     End Function
@@ -1205,7 +1205,7 @@ Public Class invoicedetail
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
             Return (0)
         Finally
-            command.Connection.Close()
+            If command.Connection IsNot Nothing Then command.Connection.Close()
             command.Dispose()
         End Try
     End Function

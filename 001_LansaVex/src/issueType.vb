@@ -78,7 +78,7 @@ Public Class issuetype
             MsgBox(ex.Message)
             Return False
         Finally
-            command.Connection.Close()
+            If command.Connection IsNot Nothing Then command.Connection.Close()
             command.Dispose()
 
 
@@ -154,7 +154,7 @@ Public Class issuetype
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            command.Connection.Close()
+            If command.Connection IsNot Nothing Then command.Connection.Close()
             command.Dispose()
 
         End Try
@@ -195,7 +195,7 @@ Public Class issuetype
             MsgBox(ex.Message)
 
         Finally
-            command.Connection.Close()
+            If command.Connection IsNot Nothing Then command.Connection.Close()
 
             command.Dispose()
 
@@ -227,7 +227,7 @@ Public Class issuetype
             MsgBox(ex.Message)
             Return False
         Finally
-            command.Connection.Close
+            If command.Connection IsNot Nothing Then command.Connection.Close()
             command.Dispose()
         End Try
         Return False
@@ -256,7 +256,7 @@ Public Class issuetype
             MsgBox(ex.Message, vbExclamation, "")
             Return 0
         Finally
-            command.Connection.Close
+            If command.Connection IsNot Nothing Then command.Connection.Close()
             command.Dispose()
         End Try
         Return 0

@@ -430,7 +430,7 @@ Public Class item
             End If
         Catch ex As Exception
         Finally
-            lcmd.Connection.Close()
+            If lcmd.Connection IsNot Nothing Then lcmd.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -462,7 +462,7 @@ Public Class item
             End If
         Catch ex As Exception
         Finally
-            lcmd.Connection.Close()
+            If lcmd.Connection IsNot Nothing Then lcmd.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -500,7 +500,7 @@ Public Class item
             End If
         Catch ex As Exception
         Finally
-            lcmd.Connection.Close()
+            If lcmd.Connection IsNot Nothing Then lcmd.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -635,7 +635,7 @@ Public Class item
         Catch ex As Exception
             Return Nothing
         Finally
-            lcmd.Connection.Close()
+            If lcmd.Connection IsNot Nothing Then lcmd.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -671,7 +671,7 @@ Public Class item
         Catch ex As Exception
             Return Nothing
         Finally
-            lcmd.Connection.Close()
+            If lcmd.Connection IsNot Nothing Then lcmd.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -705,7 +705,7 @@ Public Class item
         Catch ex As Exception
             Return Nothing
         Finally
-            lcmd.Connection.Close()
+            If lcmd.Connection IsNot Nothing Then lcmd.Connection.Close()
         End Try
         Return Nothing
     End Function

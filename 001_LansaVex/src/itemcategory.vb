@@ -63,7 +63,7 @@ Public Class itemcategory
             MsgBox(ex.Message)
             Return False
         Finally
-            cn.Connection.Close()
+            If cn.Connection IsNot Nothing Then cn.Connection.Close()
             cn.Dispose()
         End Try
         Return False
@@ -117,7 +117,7 @@ Public Class itemcategory
             MsgBox(ex.Message)
 
         Finally
-            cn.Connection.Close()
+            If cn.Connection IsNot Nothing Then cn.Connection.Close()
             cn.Dispose()
         End Try
         Return Nothing
@@ -152,7 +152,7 @@ Public Class itemcategory
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            cn.Connection.Close()
+            If cn.Connection IsNot Nothing Then cn.Connection.Close()
         End Try
         Return Nothing
 
@@ -181,7 +181,7 @@ Public Class itemcategory
             MsgBox(ex.Message)
             Return False
         Finally
-            cn.Connection.Close()
+            If cn.Connection IsNot Nothing Then cn.Connection.Close()
             cn.Dispose()
         End Try
         Return False
@@ -208,7 +208,7 @@ Public Class itemcategory
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
             Return 0
         Finally
-            cn.Connection.Close()
+            If cn.Connection IsNot Nothing Then cn.Connection.Close()
             cn.Dispose()
         End Try
 

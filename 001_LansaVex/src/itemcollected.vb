@@ -114,7 +114,7 @@ Public Class itemcollected
             MsgBox(ex.Message)
             Return False
         Finally
-            command.Connection.Close()
+            If command.Connection IsNot Nothing Then command.Connection.Close()
             command.Dispose()
 
 
@@ -249,7 +249,7 @@ Public Class itemcollected
             MsgBox(ex.Message)
             Return False
         Finally
-            command.Connection.Close()
+            If command.Connection IsNot Nothing Then command.Connection.Close()
             command.Dispose()
 
 
@@ -288,7 +288,7 @@ Public Class itemcollected
 
         Catch ex As Exception
         Finally
-            command.Connection.Close()
+            If command.Connection IsNot Nothing Then command.Connection.Close()
         End Try
 
         Return Nothing
@@ -341,7 +341,7 @@ Public Class itemcollected
         Catch ex As Exception
             Return Nothing
         Finally
-            command.Connection.Close
+            If command.Connection IsNot Nothing Then command.Connection.Close()
         End Try
 
         Return Nothing
@@ -380,7 +380,7 @@ Public Class itemcollected
         Catch ex As Exception
             Return Nothing
         Finally
-            command.Connection.Close
+            If command.Connection IsNot Nothing Then command.Connection.Close()
         End Try
 
         Return Nothing
@@ -414,7 +414,7 @@ Public Class itemcollected
             Return 0
         Finally
 
-            command.Connection.Close()
+            If command.Connection IsNot Nothing Then command.Connection.Close()
             command.Dispose()
 
         End Try

@@ -350,7 +350,7 @@ Public Class itemrequestdetail
             MsgBox(ex.Message)
             Return False
         Finally
-            mycom.Connection.Close()
+            If mycom.Connection IsNot Nothing Then mycom.Connection.Close()
             mycom.Dispose()
         End Try
         mycom.Cancel()
@@ -385,7 +385,7 @@ Public Class itemrequestdetail
             MsgBox(ex.Message)
             Return False
         Finally
-            mycom.Connection.Close()
+            If mycom.Connection IsNot Nothing Then mycom.Connection.Close()
             mycom.Dispose()
         End Try
         mycom.Cancel()
@@ -420,7 +420,7 @@ Public Class itemrequestdetail
             MsgBox(ex.Message)
             Return False
         Finally
-            mycom.Connection.Close()
+            If mycom.Connection IsNot Nothing Then mycom.Connection.Close()
             mycom.Dispose()
         End Try
         mycom.Cancel()
@@ -462,7 +462,7 @@ Public Class itemrequestdetail
             Return False
         Finally
             mycom.Parameters.Clear()
-            mycom.Connection.Close()
+            If mycom.Connection IsNot Nothing Then mycom.Connection.Close()
             mycom.Dispose()
         End Try
     End Function
@@ -493,7 +493,7 @@ Public Class itemrequestdetail
             Return False
         Finally
             mycom.Parameters.Clear()
-            mycom.Connection.Close()
+            If mycom.Connection IsNot Nothing Then mycom.Connection.Close()
             mycom.Dispose()
         End Try
     End Function
@@ -518,7 +518,7 @@ Public Class itemrequestdetail
             MsgBox(ex.Message)
             Return False
         Finally
-            mycom.Connection.Close()
+            If mycom.Connection IsNot Nothing Then mycom.Connection.Close()
             mycom.Dispose()
         End Try
         mycom.Cancel()
@@ -546,7 +546,7 @@ Public Class itemrequestdetail
             MsgBox(ex.Message)
             Return False
         Finally
-            mycom.Connection.Close()
+            If mycom.Connection IsNot Nothing Then mycom.Connection.Close()
             mycom.Dispose()
         End Try
     End Function
@@ -585,7 +585,7 @@ Public Class itemrequestdetail
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            mycom.Connection.Close()
+            If mycom.Connection IsNot Nothing Then mycom.Connection.Close()
             mycom.Dispose()
         End Try
         Return Nothing
@@ -624,7 +624,7 @@ Public Class itemrequestdetail
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            mycom.Connection.Close()
+            If mycom.Connection IsNot Nothing Then mycom.Connection.Close()
             mycom.Dispose()
         End Try
         Return Nothing
@@ -659,7 +659,7 @@ Public Class itemrequestdetail
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            mycom.Connection.Close()
+            If mycom.Connection IsNot Nothing Then mycom.Connection.Close()
             mycom.Dispose()
         End Try
         Return Nothing
@@ -695,7 +695,7 @@ Public Class itemrequestdetail
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            mycom.Connection.Close()
+            If mycom.Connection IsNot Nothing Then mycom.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -734,7 +734,7 @@ Public Class itemrequestdetail
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            mycom.Connection.Close()
+            If mycom.Connection IsNot Nothing Then mycom.Connection.Close()
             mycom.Dispose()
         End Try
         Return Nothing
@@ -774,7 +774,7 @@ Public Class itemrequestdetail
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            mycom.Connection.Close()
+            If mycom.Connection IsNot Nothing Then mycom.Connection.Close()
             mycom.Dispose()
         End Try
         Return Nothing
@@ -819,7 +819,7 @@ Public Class itemrequestdetail
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            mycom.Connection.Close()
+            If mycom.Connection IsNot Nothing Then mycom.Connection.Close()
             mycom.Dispose()
         End Try
         Return Nothing
@@ -860,7 +860,7 @@ Public Class itemrequestdetail
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            mycom.Connection.Close()
+            If mycom.Connection IsNot Nothing Then mycom.Connection.Close()
             mycom.Dispose()
         End Try
         Return Nothing
@@ -896,7 +896,7 @@ Public Class itemrequestdetail
                 MsgBox(ex.Message)
                 Return Nothing
             Finally
-                mycom.Connection.Close()
+                If mycom.Connection IsNot Nothing Then mycom.Connection.Close()
                 mycom.Dispose()
             End Try
             Return Nothing
@@ -927,7 +927,7 @@ Public Class itemrequestdetail
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            mycom.Connection.Close()
+            If mycom.Connection IsNot Nothing Then mycom.Connection.Close()
             mycom.Dispose()
         End Try
         Return Nothing
@@ -955,7 +955,7 @@ Public Class itemrequestdetail
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
             Return 0
         Finally
-            mycom.Connection.Close()
+            If mycom.Connection IsNot Nothing Then mycom.Connection.Close()
             mycom.Dispose()
         End Try
     End Function
@@ -987,7 +987,7 @@ Public Class itemrequestdetail
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
             Return 0
         Finally
-            mycom.Connection.Close()
+            If mycom.Connection IsNot Nothing Then mycom.Connection.Close()
             mycom.Dispose()
         End Try
     End Function
@@ -1014,7 +1014,7 @@ Public Class itemrequestdetail
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
             Return 0
         Finally
-            mycom.Connection.Close()
+            If mycom.Connection IsNot Nothing Then mycom.Connection.Close()
             mycom.Dispose()
         End Try
     End Function
@@ -1041,7 +1041,7 @@ Public Class itemrequestdetail
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
             Return 0
         Finally
-            mycom.Connection.Close()
+            If mycom.Connection IsNot Nothing Then mycom.Connection.Close()
             mycom.Dispose()
         End Try
     End Function

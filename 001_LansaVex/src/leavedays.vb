@@ -108,7 +108,7 @@ Public Class leavedays
             MsgBox(ex.Message)
             Return False
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return False
@@ -172,7 +172,7 @@ Public Class leavedays
             MsgBox(ex.Message)
             Return False
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return False
@@ -197,7 +197,7 @@ Public Class leavedays
             MsgBox(ex.Message, vbExclamation, "")
             Return 0
         Finally
-            mCMD.Connection.Close()
+            If mCMD.Connection IsNot Nothing Then mCMD.Connection.Close()
             mCMD.Dispose()
         End Try
         Return 0
@@ -430,7 +430,7 @@ Public Class leavedays
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            mCMD.Connection.Close()
+            If mCMD.Connection IsNot Nothing Then mCMD.Connection.Close()
             mCMD.Dispose()
         End Try
     End Sub
@@ -457,7 +457,7 @@ Public Class leavedays
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            mCMD.Connection.Close()
+            If mCMD.Connection IsNot Nothing Then mCMD.Connection.Close()
             mCMD.Dispose()
         End Try
     End Sub

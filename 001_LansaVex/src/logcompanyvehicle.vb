@@ -566,7 +566,7 @@ Imports MySql.Data.MySqlClient
             MsgBox(ex.Message, , "addvehicles")
             Return False
         Finally
-            tocmd.Connection.Close()
+            If tocmd.Connection IsNot Nothing Then tocmd.Connection.Close()
             tocmd.Dispose()
         End Try
     End Function
@@ -630,7 +630,7 @@ Imports MySql.Data.MySqlClient
             MsgBox(ex.Message, , "Adding employee vehicles")
             Return False
         Finally
-            tocmd.Connection.Close()
+            If tocmd.Connection IsNot Nothing Then tocmd.Connection.Close()
             tocmd.Dispose()
         End Try
     End Function
@@ -679,7 +679,7 @@ Imports MySql.Data.MySqlClient
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            tocmd.Connection.Close()
+            If tocmd.Connection IsNot Nothing Then tocmd.Connection.Close()
             tocmd.Dispose()
         End Try
         Return Nothing
@@ -714,7 +714,7 @@ Imports MySql.Data.MySqlClient
         Catch ex As Exception
             MsgBox(ex.Message, , " List")
         Finally
-            tocmd.Connection.Close()
+            If tocmd.Connection IsNot Nothing Then tocmd.Connection.Close()
             tocmd.Dispose()
         End Try
         ' Reached both when connect() fails and after an error, since the Catch shows a message
@@ -781,7 +781,7 @@ Imports MySql.Data.MySqlClient
             MsgBox(ex.Message)
             Return False
         Finally
-            tocmd.Connection.Close()
+            If tocmd.Connection IsNot Nothing Then tocmd.Connection.Close()
             tocmd.Dispose()
         End Try
     End Function
@@ -808,7 +808,7 @@ Imports MySql.Data.MySqlClient
             MsgBox(ex.Message, vbExclamation, "")
             Return False
         Finally
-            tocmd.Connection.Close()
+            If tocmd.Connection IsNot Nothing Then tocmd.Connection.Close()
         End Try
     End Function
     Function deleteVehicle() As Boolean
@@ -831,7 +831,7 @@ Imports MySql.Data.MySqlClient
             MsgBox(ex.Message, vbExclamation, "")
             Return False
         Finally
-            tocmd.Connection.Close()
+            If tocmd.Connection IsNot Nothing Then tocmd.Connection.Close()
         End Try
     End Function
     Function selectvehicleInfo() As ArrayList
@@ -860,7 +860,7 @@ Imports MySql.Data.MySqlClient
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            tocmd.Connection.Close()
+            If tocmd.Connection IsNot Nothing Then tocmd.Connection.Close()
             tocmd.Dispose()
         End Try
         Return Nothing
@@ -889,7 +889,7 @@ Imports MySql.Data.MySqlClient
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            tocmd.Connection.Close()
+            If tocmd.Connection IsNot Nothing Then tocmd.Connection.Close()
             tocmd.Dispose()
         End Try
         Return Nothing
@@ -921,7 +921,7 @@ Imports MySql.Data.MySqlClient
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            tocmd.Connection.Close()
+            If tocmd.Connection IsNot Nothing Then tocmd.Connection.Close()
             tocmd.Dispose()
         End Try
         Return Nothing
@@ -950,7 +950,7 @@ Imports MySql.Data.MySqlClient
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            tocmd.Connection.Close()
+            If tocmd.Connection IsNot Nothing Then tocmd.Connection.Close()
             tocmd.Dispose()
         End Try
         Return Nothing
@@ -985,7 +985,7 @@ Imports MySql.Data.MySqlClient
         Catch ex As Exception
             Return Nothing
         Finally
-            tocmd.Connection.Close()
+            If tocmd.Connection IsNot Nothing Then tocmd.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -1015,7 +1015,7 @@ Imports MySql.Data.MySqlClient
         Catch ex As Exception
             Return Nothing
         Finally
-            tocmd.Connection.Close()
+            If tocmd.Connection IsNot Nothing Then tocmd.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -1043,7 +1043,7 @@ Imports MySql.Data.MySqlClient
         Catch ex As Exception
             Return Nothing
         Finally
-            tocmd.Connection.Close()
+            If tocmd.Connection IsNot Nothing Then tocmd.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -1072,7 +1072,7 @@ Imports MySql.Data.MySqlClient
         Catch ex As Exception
             Return Nothing
         Finally
-            tocmd.Connection.Close()
+            If tocmd.Connection IsNot Nothing Then tocmd.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -1106,7 +1106,7 @@ Imports MySql.Data.MySqlClient
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            tocmd.Connection.Close()
+            If tocmd.Connection IsNot Nothing Then tocmd.Connection.Close()
             tocmd.Dispose()
         End Try
         Return Nothing
@@ -1133,7 +1133,7 @@ Imports MySql.Data.MySqlClient
         Catch ex As Exception
             Return Nothing
         Finally
-            tocmd.Connection.Close()
+            If tocmd.Connection IsNot Nothing Then tocmd.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -1158,7 +1158,7 @@ Imports MySql.Data.MySqlClient
         Catch ex As Exception
             Return Nothing
         Finally
-            tocmd.Connection.Close()
+            If tocmd.Connection IsNot Nothing Then tocmd.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -1194,7 +1194,7 @@ Imports MySql.Data.MySqlClient
         Catch ex As Exception
             Return Nothing
         Finally
-            tocmd.Connection.Close()
+            If tocmd.Connection IsNot Nothing Then tocmd.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -1221,7 +1221,7 @@ Imports MySql.Data.MySqlClient
         Catch ex As Exception
             Return Nothing
         Finally
-            tocmd.Connection.Close()
+            If tocmd.Connection IsNot Nothing Then tocmd.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -1246,7 +1246,7 @@ Imports MySql.Data.MySqlClient
         Catch ex As Exception
             Return Nothing
         Finally
-            tocmd.Connection.Close()
+            If tocmd.Connection IsNot Nothing Then tocmd.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -1281,7 +1281,7 @@ Imports MySql.Data.MySqlClient
             End If
         Catch ex As Exception
         Finally
-            tocmd.Connection.Close()
+            If tocmd.Connection IsNot Nothing Then tocmd.Connection.Close()
         End Try
         ' The Catch above swallows errors without a message, so an error and a failed connect both
         ' end here with Nothing.
@@ -1312,7 +1312,7 @@ Imports MySql.Data.MySqlClient
             MsgBox(ex.Message, vbInformation, "")
             Return False
         Finally
-            tocmd.Connection.Close()
+            If tocmd.Connection IsNot Nothing Then tocmd.Connection.Close()
             tocmd.Dispose()
         End Try
         Return False
@@ -1337,7 +1337,7 @@ Imports MySql.Data.MySqlClient
             MsgBox(ex.Message, vbInformation, "")
             Return False
         Finally
-            tocmd.Connection.Close()
+            If tocmd.Connection IsNot Nothing Then tocmd.Connection.Close()
             tocmd.Dispose()
         End Try
         Return False
@@ -1363,7 +1363,7 @@ Imports MySql.Data.MySqlClient
             MsgBox(ex.Message, vbInformation, "")
             Return False
         Finally
-            tocmd.Connection.Close()
+            If tocmd.Connection IsNot Nothing Then tocmd.Connection.Close()
             tocmd.Dispose()
         End Try
         Return False
@@ -1391,7 +1391,7 @@ Imports MySql.Data.MySqlClient
             MsgBox(ex.Message, vbInformation, "")
             Return False
         Finally
-            tocmd.Connection.Close()
+            If tocmd.Connection IsNot Nothing Then tocmd.Connection.Close()
             tocmd.Dispose()
         End Try
         Return False
@@ -1417,7 +1417,7 @@ Imports MySql.Data.MySqlClient
             MsgBox(ex.Message, vbExclamation, "")
             Return 0
         Finally
-            tocmd.Connection.Close()
+            If tocmd.Connection IsNot Nothing Then tocmd.Connection.Close()
             tocmd.Dispose()
         End Try
         Return 0
@@ -1446,7 +1446,7 @@ Imports MySql.Data.MySqlClient
             MsgBox(ex.Message, vbExclamation, "")
             Return 0
         Finally
-            tocmd.Connection.Close()
+            If tocmd.Connection IsNot Nothing Then tocmd.Connection.Close()
             tocmd.Dispose()
         End Try
         Return 0

@@ -30,7 +30,7 @@ Public Class logistics
             MsgBox(ex.Message, MsgBoxStyle.Information, "")
             Return False
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
             _cm.Dispose()
         End Try
         Return False

@@ -53,7 +53,7 @@ Public Class logsticker
             MsgBox(ex.Message)
             Return False
         Finally
-            mycm.Connection.Close()
+            If mycm.Connection IsNot Nothing Then mycm.Connection.Close()
             mycm.Dispose()
         End Try
         Return False
@@ -114,7 +114,7 @@ Public Class logsticker
             ' returns an empty list instead.
             Return Nothing
         Finally
-            mycm.Connection.Close()
+            If mycm.Connection IsNot Nothing Then mycm.Connection.Close()
             mycm.Dispose()
         End Try
         Return Nothing
@@ -144,7 +144,7 @@ Public Class logsticker
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            mycm.Connection.Close()
+            If mycm.Connection IsNot Nothing Then mycm.Connection.Close()
             mycm.Dispose()
         End Try
         Return Nothing
@@ -170,7 +170,7 @@ Public Class logsticker
             MsgBox(ex.Message)
             Return False
         Finally
-            mycm.Connection.Close()
+            If mycm.Connection IsNot Nothing Then mycm.Connection.Close()
             mycm.Dispose()
         End Try
         Return False
@@ -196,7 +196,7 @@ Public Class logsticker
             MsgBox(ex.Message, vbExclamation, "")
             Return 0
         Finally
-            mycm.Connection.Close()
+            If mycm.Connection IsNot Nothing Then mycm.Connection.Close()
             mycm.Dispose()
         End Try
         Return 0

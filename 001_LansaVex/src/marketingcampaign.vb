@@ -252,7 +252,7 @@ Imports MySql.Data.MySqlClient
         Catch ex As Exception
             Return Nothing
         Finally
-            acc.Connection.Close()
+            If acc.Connection IsNot Nothing Then acc.Connection.Close()
         End Try
     End Function
 
@@ -334,7 +334,7 @@ Imports MySql.Data.MySqlClient
         Catch ex As Exception
             Return Nothing
         Finally
-            acc.Connection.Close()
+            If acc.Connection IsNot Nothing Then acc.Connection.Close()
         End Try
     End Function
 
@@ -416,7 +416,7 @@ Imports MySql.Data.MySqlClient
         Catch ex As Exception
             Return Nothing
         Finally
-            acc.Connection.Close()
+            If acc.Connection IsNot Nothing Then acc.Connection.Close()
         End Try
     End Function
 
@@ -492,7 +492,7 @@ Imports MySql.Data.MySqlClient
         Catch ex As Exception
             Return Nothing
         Finally
-            acc.Connection.Close()
+            If acc.Connection IsNot Nothing Then acc.Connection.Close()
         End Try
     End Function
     ''' <summary>
@@ -566,7 +566,7 @@ Imports MySql.Data.MySqlClient
         Catch ex As Exception
             Return Nothing
         Finally
-            acc.Connection.Close()
+            If acc.Connection IsNot Nothing Then acc.Connection.Close()
         End Try
     End Function
 
@@ -642,7 +642,7 @@ Imports MySql.Data.MySqlClient
         Catch ex As Exception
             Return Nothing
         Finally
-            acc.Connection.Close()
+            If acc.Connection IsNot Nothing Then acc.Connection.Close()
         End Try
     End Function
 
@@ -722,7 +722,7 @@ Imports MySql.Data.MySqlClient
         Catch ex As Exception
             Return Nothing
         Finally
-            acc.Connection.Close()
+            If acc.Connection IsNot Nothing Then acc.Connection.Close()
         End Try
     End Function
 
@@ -766,7 +766,7 @@ Imports MySql.Data.MySqlClient
             MsgBox(ex.Message)
             Return False
         Finally
-            acc.Connection.Close()
+            If acc.Connection IsNot Nothing Then acc.Connection.Close()
             acc.Dispose()
         End Try
     End Function
@@ -809,7 +809,7 @@ Imports MySql.Data.MySqlClient
         Catch ex As Exception
             Return False
         Finally
-            acc.Connection.Close()
+            If acc.Connection IsNot Nothing Then acc.Connection.Close()
             acc.Dispose()
         End Try
     End Function
@@ -841,7 +841,7 @@ Imports MySql.Data.MySqlClient
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
             Return 0
         Finally
-            acc.Connection.Close()
+            If acc.Connection IsNot Nothing Then acc.Connection.Close()
             acc.Dispose()
 
         End Try

@@ -147,7 +147,7 @@ Public Class masterdocument
         Catch ex As Exception
             Return Nothing
         Finally
-            mycm.Connection.Close()
+            If mycm.Connection IsNot Nothing Then mycm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -178,7 +178,7 @@ Public Class masterdocument
         Catch ex As Exception
             Return Nothing
         Finally
-            mycm.Connection.Close()
+            If mycm.Connection IsNot Nothing Then mycm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -223,7 +223,7 @@ Public Class masterdocument
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            mycm.Connection.Close()
+            If mycm.Connection IsNot Nothing Then mycm.Connection.Close()
             mycm.Dispose()
         End Try
         Return Nothing
@@ -254,7 +254,7 @@ Public Class masterdocument
         Catch ex As Exception
             Return False
         Finally
-            mycm.Connection.Close()
+            If mycm.Connection IsNot Nothing Then mycm.Connection.Close()
             mycm.Dispose()
         End Try
         Return False
@@ -280,7 +280,7 @@ Public Class masterdocument
             MsgBox(ex.Message, vbExclamation, "")
             Return 0
         Finally
-            mycm.Connection.Close()
+            If mycm.Connection IsNot Nothing Then mycm.Connection.Close()
             mycm.Dispose()
         End Try
         Return 0

@@ -228,7 +228,7 @@ Imports System.Globalization
         Finally
             ' _cn is shared by every method and is closed after each call, so every method goes
             ' through connect() before touching it.
-            lcomm.Connection.Close()
+            If lcomm.Connection IsNot Nothing Then lcomm.Connection.Close()
             lcomm.Dispose()
         End Try
         Return Nothing
@@ -284,7 +284,7 @@ Imports System.Globalization
             MsgBox(myerror.Message)
             Return Nothing
         Finally
-            lcomm.Connection.Close()
+            If lcomm.Connection IsNot Nothing Then lcomm.Connection.Close()
         End Try
         Return Nothing
 
@@ -320,7 +320,7 @@ Imports System.Globalization
             MsgBox(myerror.Message)
             Return Nothing
         Finally
-            lcomm.Connection.Close()
+            If lcomm.Connection IsNot Nothing Then lcomm.Connection.Close()
             lcomm.Dispose()
         End Try
         Return Nothing
@@ -353,7 +353,7 @@ Imports System.Globalization
             MsgBox(myerror.Message)
             Return Nothing
         Finally
-            lcomm.Connection.Close()
+            If lcomm.Connection IsNot Nothing Then lcomm.Connection.Close()
             lcomm.Dispose()
         End Try
         Return Nothing
@@ -383,7 +383,7 @@ Imports System.Globalization
             MsgBox(myerror.Message)
             Return False
         Finally
-            lcomm.Connection.Close()
+            If lcomm.Connection IsNot Nothing Then lcomm.Connection.Close()
             lcomm.Dispose()
         End Try
     End Function
@@ -415,7 +415,7 @@ Imports System.Globalization
             MsgBox(myerror.Message)
             Return Nothing
         Finally
-            lcomm.Connection.Close()
+            If lcomm.Connection IsNot Nothing Then lcomm.Connection.Close()
             lcomm.Dispose()
         End Try
         Return Nothing
@@ -452,7 +452,7 @@ Imports System.Globalization
             MsgBox(myerror.Message)
             Return Nothing
         Finally
-            lcomm.Connection.Close()
+            If lcomm.Connection IsNot Nothing Then lcomm.Connection.Close()
             lcomm.Dispose()
         End Try
         Return Nothing
@@ -486,7 +486,7 @@ Imports System.Globalization
             MsgBox(myerror.Message)
             Return Nothing
         Finally
-            lcomm.Connection.Close()
+            If lcomm.Connection IsNot Nothing Then lcomm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -532,7 +532,7 @@ Imports System.Globalization
             MsgBox(myerror.Message)
             Return False
         Finally
-            lcomm.Connection.Close()
+            If lcomm.Connection IsNot Nothing Then lcomm.Connection.Close()
             lcomm.Dispose()
         End Try
     End Function
@@ -582,7 +582,7 @@ Imports System.Globalization
             MsgBox(myerror.Message)
             Return False
         Finally
-            lcomm.Connection.Close()
+            If lcomm.Connection IsNot Nothing Then lcomm.Connection.Close()
             lcomm.Dispose()
         End Try
     End Function
@@ -608,7 +608,7 @@ Imports System.Globalization
             MsgBox(myerror.Message)
             Return False
         Finally
-            lcomm.Connection.Close()
+            If lcomm.Connection IsNot Nothing Then lcomm.Connection.Close()
             lcomm.Dispose()
         End Try
     End Function
@@ -638,7 +638,7 @@ Imports System.Globalization
             MsgBox(myerror.Message)
             Return Nothing
         Finally
-            lcomm.Connection.Close()
+            If lcomm.Connection IsNot Nothing Then lcomm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -685,7 +685,7 @@ Imports System.Globalization
             MsgBox(myerror.Message)
             Return Nothing
         Finally
-            lcomm.Connection.Close()
+            If lcomm.Connection IsNot Nothing Then lcomm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -725,7 +725,7 @@ Imports System.Globalization
             MsgBox(myerror.Message)
             Return Nothing
         Finally
-            lcomm.Connection.Close()
+            If lcomm.Connection IsNot Nothing Then lcomm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -769,7 +769,7 @@ Imports System.Globalization
             MsgBox(myerror.Message)
             Return Nothing
         Finally
-            lcomm.Connection.Close()
+            If lcomm.Connection IsNot Nothing Then lcomm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -808,7 +808,7 @@ Imports System.Globalization
             MsgBox(myerror.Message)
             Return Nothing
         Finally
-            lcomm.Connection.Close()
+            If lcomm.Connection IsNot Nothing Then lcomm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -860,7 +860,7 @@ Imports System.Globalization
             MsgBox(myerror.Message)
             Return Nothing
         Finally
-            lcomm.Connection.Close()
+            If lcomm.Connection IsNot Nothing Then lcomm.Connection.Close()
             lcomm.Dispose()
         End Try
         Return Nothing
@@ -893,7 +893,7 @@ Imports System.Globalization
             MsgBox(myerror.Message)
             Return Nothing
         Finally
-            lcomm.Connection.Close()
+            If lcomm.Connection IsNot Nothing Then lcomm.Connection.Close()
             lcomm.Dispose()
         End Try
         Return Nothing
@@ -924,7 +924,7 @@ Imports System.Globalization
             MsgBox(myerror.Message)
             Return Nothing
         Finally
-            lcomm.Connection.Close()
+            If lcomm.Connection IsNot Nothing Then lcomm.Connection.Close()
             lcomm.Dispose()
         End Try
         Return Nothing
@@ -960,7 +960,7 @@ Imports System.Globalization
             MsgBox(myerror.Message)
             Return Nothing
         Finally
-            lcomm.Connection.Close()
+            If lcomm.Connection IsNot Nothing Then lcomm.Connection.Close()
             lcomm.Dispose()
         End Try
         Return Nothing
@@ -996,7 +996,7 @@ Imports System.Globalization
             MsgBox(myerror.Message)
             Return Nothing
         Finally
-            lcomm.Connection.Close()
+            If lcomm.Connection IsNot Nothing Then lcomm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -1047,7 +1047,7 @@ Imports System.Globalization
             MsgBox(myerror.Message)
             Return Nothing
         Finally
-            lcomm.Connection.Close()
+            If lcomm.Connection IsNot Nothing Then lcomm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -1082,7 +1082,7 @@ Imports System.Globalization
             ' the Return Nothing after the Try block.
             MsgBox(myerror.Message)
         Finally
-            lcomm.Connection.Close()
+            If lcomm.Connection IsNot Nothing Then lcomm.Connection.Close()
             lcomm.Dispose()
         End Try
         Return Nothing
@@ -1112,7 +1112,7 @@ Imports System.Globalization
             MsgBox(myerror.Message, MsgBoxStyle.Exclamation, "")
             Return 0
         Finally
-            lcomm.Connection.Close()
+            If lcomm.Connection IsNot Nothing Then lcomm.Connection.Close()
             lcomm.Dispose()
 
         End Try

@@ -152,7 +152,7 @@ Public Class masterexpensesdetail
             Return False
         Finally
 
-            add_invoice.Connection.Close()
+            If add_invoice.Connection IsNot Nothing Then add_invoice.Connection.Close()
 
             add_invoice.Dispose()
 
@@ -207,7 +207,7 @@ Public Class masterexpensesdetail
             Return False
         Finally
 
-            add_invoice.Connection.Close()
+            If add_invoice.Connection IsNot Nothing Then add_invoice.Connection.Close()
 
             add_invoice.Dispose()
 
@@ -355,7 +355,7 @@ Public Class masterexpensesdetail
         Finally
             ' Runs on every path, including after Return aryresult, so the reader's connection is
             ' released.
-            sp_select.Connection.Close()
+            If sp_select.Connection IsNot Nothing Then sp_select.Connection.Close()
             sp_select.Dispose()
         End Try
         Return Nothing
@@ -394,7 +394,7 @@ Public Class masterexpensesdetail
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            sp_select.Connection.Close()
+            If sp_select.Connection IsNot Nothing Then sp_select.Connection.Close()
             sp_select.Dispose()
         End Try
         Return Nothing
@@ -477,7 +477,7 @@ Public Class masterexpensesdetail
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            sp_select.Connection.Close()
+            If sp_select.Connection IsNot Nothing Then sp_select.Connection.Close()
             sp_select.Dispose()
         End Try
         Return Nothing
@@ -531,7 +531,7 @@ Public Class masterexpensesdetail
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            sp_select.Connection.Close()
+            If sp_select.Connection IsNot Nothing Then sp_select.Connection.Close()
             sp_select.Dispose()
         End Try
         Return Nothing
@@ -750,7 +750,7 @@ Public Class masterexpensesdetail
             MsgBox(ex.Message)
 
         Finally
-            sp_select.Connection.Close()
+            If sp_select.Connection IsNot Nothing Then sp_select.Connection.Close()
             sp_select.Dispose()
         End Try
         Return Nothing
@@ -776,7 +776,7 @@ Public Class masterexpensesdetail
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
             Return 0
         Finally
-            delete_masterexpenses.Connection.Close()
+            If delete_masterexpenses.Connection IsNot Nothing Then delete_masterexpenses.Connection.Close()
             delete_masterexpenses.Dispose()
         End Try
     End Function

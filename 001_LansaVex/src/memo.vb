@@ -350,7 +350,7 @@ Public Class memo
             MsgBox(ex.Message)
             Return 0
         Finally
-            command.Connection.Close()
+            If command.Connection IsNot Nothing Then command.Connection.Close()
             command.Dispose()
         End Try
         Return 0
@@ -384,7 +384,7 @@ Public Class memo
             MsgBox(ex.Message)
             Return 0
         Finally
-            command.Connection.Close()
+            If command.Connection IsNot Nothing Then command.Connection.Close()
             command.Dispose()
         End Try
         Return 0
@@ -417,7 +417,7 @@ Public Class memo
             MsgBox(ex.Message)
             Return 0
         Finally
-            command.Connection.Close()
+            If command.Connection IsNot Nothing Then command.Connection.Close()
             command.Dispose()
         End Try
         Return 0
@@ -447,7 +447,7 @@ Public Class memo
             MsgBox(ex.Message)
             Return 0
         Finally
-            command.Connection.Close()
+            If command.Connection IsNot Nothing Then command.Connection.Close()
             command.Dispose()
         End Try
         Return 0
@@ -473,7 +473,7 @@ Public Class memo
             MsgBox(ex.Message)
             Return 0
         Finally
-            command.Connection.Close()
+            If command.Connection IsNot Nothing Then command.Connection.Close()
             command.Dispose()
         End Try
         Return 0
@@ -499,7 +499,7 @@ Public Class memo
             MsgBox(ex.Message)
             Return 0
         Finally
-            command.Connection.Close()
+            If command.Connection IsNot Nothing Then command.Connection.Close()
             command.Dispose()
         End Try
         Return 0
@@ -525,7 +525,7 @@ Public Class memo
             MsgBox(ex.Message)
             Return 0
         Finally
-            command.Connection.Close()
+            If command.Connection IsNot Nothing Then command.Connection.Close()
             command.Dispose()
         End Try
         Return 0
@@ -566,7 +566,7 @@ Public Class memo
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            command.Connection.Close()
+            If command.Connection IsNot Nothing Then command.Connection.Close()
             command.Dispose()
         End Try
         Return Nothing
@@ -589,7 +589,7 @@ Public Class memo
             MsgBox(ex.Message)
             Return 0
         Finally
-            command.Connection.Close()
+            If command.Connection IsNot Nothing Then command.Connection.Close()
             command.Dispose()
         End Try
         Return 0
@@ -616,7 +616,7 @@ Public Class memo
             MsgBox(ex.Message)
             Return 0
         Finally
-            command.Connection.Close()
+            If command.Connection IsNot Nothing Then command.Connection.Close()
             command.Dispose()
         End Try
         Return 0
@@ -642,7 +642,7 @@ Public Class memo
             MsgBox(ex.Message)
             Return 0
         Finally
-            command.Connection.Close()
+            If command.Connection IsNot Nothing Then command.Connection.Close()
             command.Dispose()
         End Try
         Return 0
@@ -669,7 +669,7 @@ Public Class memo
             MsgBox(ex.Message)
             Return 0
         Finally
-            command.Connection.Close()
+            If command.Connection IsNot Nothing Then command.Connection.Close()
             command.Dispose()
         End Try
         Return 0
@@ -692,7 +692,7 @@ Public Class memo
             MsgBox(ex.Message)
             Return 0
         Finally
-            command.Connection.Close()
+            If command.Connection IsNot Nothing Then command.Connection.Close()
             command.Dispose()
         End Try
         Return 0
@@ -719,7 +719,7 @@ Public Class memo
             MsgBox(ex.Message)
             Return False
         Finally
-            command.Connection.Close()
+            If command.Connection IsNot Nothing Then command.Connection.Close()
             command.Dispose()
         End Try
     End Function
@@ -745,7 +745,7 @@ Public Class memo
             MsgBox(ex.Message)
             Return False
         Finally
-            command.Connection.Close()
+            If command.Connection IsNot Nothing Then command.Connection.Close()
             command.Dispose()
         End Try
     End Function
@@ -776,7 +776,7 @@ Public Class memo
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            command.Connection.Close()
+            If command.Connection IsNot Nothing Then command.Connection.Close()
             command.Dispose()
         End Try
         Return Nothing
@@ -809,7 +809,7 @@ Public Class memo
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            command.Connection.Close()
+            If command.Connection IsNot Nothing Then command.Connection.Close()
             command.Dispose()
         End Try
         Return Nothing
@@ -849,7 +849,7 @@ Public Class memo
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            command.Connection.Close()
+            If command.Connection IsNot Nothing Then command.Connection.Close()
             command.Dispose()
         End Try
         Return Nothing
@@ -883,7 +883,7 @@ Public Class memo
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            command.Connection.Close()
+            If command.Connection IsNot Nothing Then command.Connection.Close()
             command.Dispose()
         End Try
         Return Nothing
@@ -916,7 +916,7 @@ Public Class memo
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            command.Connection.Close()
+            If command.Connection IsNot Nothing Then command.Connection.Close()
             command.Dispose()
         End Try
         Return Nothing
@@ -949,7 +949,7 @@ Public Class memo
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            command.Connection.Close()
+            If command.Connection IsNot Nothing Then command.Connection.Close()
             command.Dispose()
         End Try
         Return Nothing
@@ -984,7 +984,7 @@ Public Class memo
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            command.Connection.Close()
+            If command.Connection IsNot Nothing Then command.Connection.Close()
             command.Dispose()
         End Try
         Return Nothing
@@ -1014,7 +1014,7 @@ Public Class memo
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            command.Connection.Close()
+            If command.Connection IsNot Nothing Then command.Connection.Close()
             command.Dispose()
         End Try
         Return Nothing
@@ -1049,7 +1049,7 @@ Public Class memo
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            command.Connection.Close()
+            If command.Connection IsNot Nothing Then command.Connection.Close()
             command.Dispose()
         End Try
         Return Nothing
@@ -1081,7 +1081,7 @@ Public Class memo
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            command.Connection.Close()
+            If command.Connection IsNot Nothing Then command.Connection.Close()
             command.Dispose()
         End Try
         Return Nothing
@@ -1115,7 +1115,7 @@ Public Class memo
             Return Nothing
         Finally
             command.Parameters.Clear()
-            command.Connection.Close()
+            If command.Connection IsNot Nothing Then command.Connection.Close()
             command.Dispose()
         End Try
         Return Nothing
@@ -1143,7 +1143,7 @@ Public Class memo
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            command.Connection.Close()
+            If command.Connection IsNot Nothing Then command.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -1182,7 +1182,7 @@ Public Class memo
             MsgBox(ex.Message)
             Return False
         Finally
-            command.Connection.Close()
+            If command.Connection IsNot Nothing Then command.Connection.Close()
             command.Dispose()
         End Try
     End Function
@@ -1214,7 +1214,7 @@ Public Class memo
             MsgBox(ex.Message)
         Finally
 
-            command.Connection.Close()
+            If command.Connection IsNot Nothing Then command.Connection.Close()
             command.Dispose()
         End Try
         Return Nothing
@@ -1255,7 +1255,7 @@ Public Class memo
             MsgBox(ex.Message)
             Return False
         Finally
-            command.Connection.Close()
+            If command.Connection IsNot Nothing Then command.Connection.Close()
             command.Dispose()
         End Try
     End Function
@@ -1290,7 +1290,7 @@ Public Class memo
         Catch ex As Exception
             Return Nothing
         Finally
-            command.Connection.Close()
+            If command.Connection IsNot Nothing Then command.Connection.Close()
             command.Dispose()
         End Try
         Return Nothing
@@ -1316,7 +1316,7 @@ Public Class memo
             MsgBox(ex.Message)
             Return False
         Finally
-            command.Connection.Close()
+            If command.Connection IsNot Nothing Then command.Connection.Close()
             command.Dispose()
         End Try
     End Function
@@ -1341,7 +1341,7 @@ Public Class memo
             MsgBox(ex.Message)
             Return False
         Finally
-            command.Connection.Close()
+            If command.Connection IsNot Nothing Then command.Connection.Close()
             command.Dispose()
         End Try
     End Function
@@ -1368,7 +1368,7 @@ Public Class memo
             MsgBox(ex.Message)
             Return False
         Finally
-            command.Connection.Close()
+            If command.Connection IsNot Nothing Then command.Connection.Close()
             command.Dispose()
         End Try
     End Function
@@ -1394,7 +1394,7 @@ Public Class memo
             MsgBox(ex.Message)
             Return False
         Finally
-            command.Connection.Close()
+            If command.Connection IsNot Nothing Then command.Connection.Close()
             command.Dispose()
         End Try
     End Function
@@ -1422,7 +1422,7 @@ Public Class memo
             MsgBox(ex.Message)
             Return False
         Finally
-            command.Connection.Close()
+            If command.Connection IsNot Nothing Then command.Connection.Close()
             command.Dispose()
         End Try
         Return False
@@ -1449,7 +1449,7 @@ Public Class memo
             MsgBox(ex.Message)
             Return False
         Finally
-            command.Connection.Close()
+            If command.Connection IsNot Nothing Then command.Connection.Close()
             command.Dispose()
         End Try
     End Function
@@ -1481,7 +1481,7 @@ Public Class memo
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            command.Connection.Close()
+            If command.Connection IsNot Nothing Then command.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -1548,7 +1548,7 @@ Public Class memo
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            command1.Connection.Close()
+            If command1.Connection IsNot Nothing Then command1.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -1582,7 +1582,7 @@ Public Class memo
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            command.Connection.Close()
+            If command.Connection IsNot Nothing Then command.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -1619,7 +1619,7 @@ Public Class memo
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            command.Connection.Close()
+            If command.Connection IsNot Nothing Then command.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -1651,7 +1651,7 @@ Public Class memo
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            command.Connection.Close()
+            If command.Connection IsNot Nothing Then command.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -1686,7 +1686,7 @@ Public Class memo
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            command.Connection.Close()
+            If command.Connection IsNot Nothing Then command.Connection.Close()
             command.Dispose()
         End Try
         Return Nothing
@@ -1712,7 +1712,7 @@ Public Class memo
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
             Return 0
         Finally
-            command.Connection.Close()
+            If command.Connection IsNot Nothing Then command.Connection.Close()
             command.Dispose()
         End Try
     End Function
@@ -1739,7 +1739,7 @@ Public Class memo
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
             Return 0
         Finally
-            command.Connection.Close()
+            If command.Connection IsNot Nothing Then command.Connection.Close()
             command.Dispose()
         End Try
     End Function
@@ -1776,7 +1776,7 @@ Public Class memo
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            command.Connection.Close()
+            If command.Connection IsNot Nothing Then command.Connection.Close()
             command.Dispose()
         End Try
         Return Nothing

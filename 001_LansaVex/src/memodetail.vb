@@ -237,7 +237,7 @@ Public Class memodetail
             MsgBox(ex.Message)
             Return False
         Finally
-            mysqlCmd.Connection.Close()
+            If mysqlCmd.Connection IsNot Nothing Then mysqlCmd.Connection.Close()
             mysqlCmd.Dispose()
         End Try
         mysqlCmd.Cancel()
@@ -281,7 +281,7 @@ Public Class memodetail
             MsgBox(ex.Message)
             Return False
         Finally
-            mysqlCmd.Connection.Close()
+            If mysqlCmd.Connection IsNot Nothing Then mysqlCmd.Connection.Close()
             mysqlCmd.Dispose()
         End Try
         mysqlCmd.Cancel()
@@ -322,7 +322,7 @@ Public Class memodetail
             MsgBox(ex.Message)
             Return False
         Finally
-            mysqlCmd.Connection.Close()
+            If mysqlCmd.Connection IsNot Nothing Then mysqlCmd.Connection.Close()
             mysqlCmd.Dispose()
         End Try
         mysqlCmd.Cancel()
@@ -363,7 +363,7 @@ Public Class memodetail
             MsgBox(ex.Message)
             Return False
         Finally
-            mysqlCmd.Connection.Close()
+            If mysqlCmd.Connection IsNot Nothing Then mysqlCmd.Connection.Close()
             mysqlCmd.Dispose()
         End Try
         mysqlCmd.Cancel()
@@ -392,7 +392,7 @@ Public Class memodetail
             MsgBox(ex.Message)
             Return False
         Finally
-            mysqlCmd.Connection.Close()
+            If mysqlCmd.Connection IsNot Nothing Then mysqlCmd.Connection.Close()
             mysqlCmd.Dispose()
         End Try
     End Function
@@ -420,7 +420,7 @@ Public Class memodetail
             MsgBox(ex.Message)
             Return False
         Finally
-            mysqlCmd.Connection.Close()
+            If mysqlCmd.Connection IsNot Nothing Then mysqlCmd.Connection.Close()
             mysqlCmd.Dispose()
         End Try
     End Function
@@ -457,7 +457,7 @@ Public Class memodetail
             MsgBox(ex.Message)
             Return False
         Finally
-            mysqlCmd.Connection.Close()
+            If mysqlCmd.Connection IsNot Nothing Then mysqlCmd.Connection.Close()
             mysqlCmd.Dispose()
         End Try
         mysqlCmd.Cancel()
@@ -485,7 +485,7 @@ Public Class memodetail
             MsgBox(ex.Message)
             Return False
         Finally
-            mysqlCmd.Connection.Close()
+            If mysqlCmd.Connection IsNot Nothing Then mysqlCmd.Connection.Close()
             mysqlCmd.Dispose()
         End Try
         mysqlCmd.Cancel()
@@ -516,7 +516,7 @@ Public Class memodetail
             MsgBox(ex.Message)
             Return False
         Finally
-            mysqlCmd.Connection.Close()
+            If mysqlCmd.Connection IsNot Nothing Then mysqlCmd.Connection.Close()
             mysqlCmd.Dispose()
         End Try
 
@@ -563,7 +563,7 @@ Public Class memodetail
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            mysqlCmd.Connection.Close()
+            If mysqlCmd.Connection IsNot Nothing Then mysqlCmd.Connection.Close()
             mysqlCmd.Dispose()
         End Try
         Return Nothing
@@ -602,7 +602,7 @@ Public Class memodetail
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            mysqlCmd.Connection.Close()
+            If mysqlCmd.Connection IsNot Nothing Then mysqlCmd.Connection.Close()
             mysqlCmd.Dispose()
         End Try
         Return Nothing
@@ -643,7 +643,7 @@ Public Class memodetail
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            mysqlCmd.Connection.Close()
+            If mysqlCmd.Connection IsNot Nothing Then mysqlCmd.Connection.Close()
             mysqlCmd.Dispose()
         End Try
         Return Nothing
@@ -687,7 +687,7 @@ Public Class memodetail
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            mysqlCmd.Connection.Close()
+            If mysqlCmd.Connection IsNot Nothing Then mysqlCmd.Connection.Close()
             mysqlCmd.Dispose()
         End Try
         Return Nothing
@@ -731,7 +731,7 @@ Public Class memodetail
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            mysqlCmd.Connection.Close()
+            If mysqlCmd.Connection IsNot Nothing Then mysqlCmd.Connection.Close()
             mysqlCmd.Dispose()
         End Try
         Return Nothing
@@ -767,7 +767,7 @@ Public Class memodetail
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            mysqlCmd.Connection.Close()
+            If mysqlCmd.Connection IsNot Nothing Then mysqlCmd.Connection.Close()
             mysqlCmd.Dispose()
         End Try
         Return Nothing
@@ -803,7 +803,7 @@ Public Class memodetail
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            mysqlCmd.Connection.Close()
+            If mysqlCmd.Connection IsNot Nothing Then mysqlCmd.Connection.Close()
             mysqlCmd.Dispose()
         End Try
         Return Nothing
@@ -833,7 +833,7 @@ Public Class memodetail
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
             Return 0
         Finally
-            mysqlCmd.Connection.Close()
+            If mysqlCmd.Connection IsNot Nothing Then mysqlCmd.Connection.Close()
             mysqlCmd.Dispose()
         End Try
 
@@ -864,7 +864,7 @@ Public Class memodetail
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
             Return 0
         Finally
-            mysqlCmd.Connection.Close()
+            If mysqlCmd.Connection IsNot Nothing Then mysqlCmd.Connection.Close()
             mysqlCmd.Dispose()
         End Try
 

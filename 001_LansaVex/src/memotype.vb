@@ -95,7 +95,7 @@ Public Class memotype
             ' connect() both end as False.
             Return Nothing
         Finally
-            sqlCommand.Connection.Close()
+            If sqlCommand.Connection IsNot Nothing Then sqlCommand.Connection.Close()
             sqlCommand.Dispose()
         End Try
         Return Nothing
@@ -156,7 +156,7 @@ Public Class memotype
             ' before use.
             Return Nothing
         Finally
-            sqlCommand.Connection.Close()
+            If sqlCommand.Connection IsNot Nothing Then sqlCommand.Connection.Close()
             sqlCommand.Dispose()
         End Try
         Return Nothing
@@ -186,7 +186,7 @@ Public Class memotype
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            sqlCommand.Connection.Close()
+            If sqlCommand.Connection IsNot Nothing Then sqlCommand.Connection.Close()
             sqlCommand.Dispose()
         End Try
         Return Nothing
@@ -215,7 +215,7 @@ Public Class memotype
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            sqlCommand.Connection.Close()
+            If sqlCommand.Connection IsNot Nothing Then sqlCommand.Connection.Close()
             sqlCommand.Dispose()
         End Try
         Return Nothing
@@ -246,7 +246,7 @@ Public Class memotype
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            sqlCommand.Connection.Close()
+            If sqlCommand.Connection IsNot Nothing Then sqlCommand.Connection.Close()
             sqlCommand.Dispose()
         End Try
         Return Nothing
@@ -273,7 +273,7 @@ Public Class memotype
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            sqlCommand.Connection.Close()
+            If sqlCommand.Connection IsNot Nothing Then sqlCommand.Connection.Close()
             sqlCommand.Dispose()
         End Try
         Return Nothing
@@ -297,7 +297,7 @@ Public Class memotype
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
             Return Nothing
         Finally
-            sqlCommand.Connection.Close()
+            If sqlCommand.Connection IsNot Nothing Then sqlCommand.Connection.Close()
             sqlCommand.Dispose()
         End Try
         Return Nothing

@@ -241,7 +241,7 @@ Public Class BasicEducationValueUpdatedEventArgs
             MsgBox(ex.Message)
 
         Finally
-            _cmd.Connection.Close()
+            If _cmd.Connection IsNot Nothing Then _cmd.Connection.Close()
             _cmd.Dispose()
         End Try
 

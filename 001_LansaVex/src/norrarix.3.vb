@@ -71,7 +71,7 @@ Partial Public Class norrarix
         Catch ex As Exception
             MsgBox(ex.Message, vbInformation, "Search House")
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         ' Reached only when connect() fails or an exception was caught. Callers must handle
@@ -131,7 +131,7 @@ Partial Public Class norrarix
             End If
         Catch ex As Exception
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -186,7 +186,7 @@ Partial Public Class norrarix
             End If
         Catch ex As Exception
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -246,7 +246,7 @@ Partial Public Class norrarix
             End If
         Catch ex As Exception
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -287,7 +287,7 @@ Partial Public Class norrarix
         Catch ex As Exception
             MsgBox(ex.Message, vbInformation, "Select House")
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -333,7 +333,7 @@ Partial Public Class norrarix
         Catch ex As Exception
             MsgBox(ex.Message, vbInformation, "Select House")
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing

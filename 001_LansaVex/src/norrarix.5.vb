@@ -42,7 +42,7 @@ Partial Public Class norrarix
             ' never see the exception itself.
             Return Nothing
         Finally
-            _adapter.Connection.Close()
+            If _adapter.Connection IsNot Nothing Then _adapter.Connection.Close()
             _adapter.Dispose()
         End Try
         ' The list functions return Nothing when connect() fails or any error occurs, and an empty
@@ -88,7 +88,7 @@ Partial Public Class norrarix
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
             Return Nothing
         Finally
-            _adapter.Connection.Close()
+            If _adapter.Connection IsNot Nothing Then _adapter.Connection.Close()
             _adapter.Dispose()
         End Try
         Return Nothing
@@ -126,7 +126,7 @@ Partial Public Class norrarix
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
             Return Nothing
         Finally
-            _adapter.Connection.Close()
+            If _adapter.Connection IsNot Nothing Then _adapter.Connection.Close()
             _adapter.Dispose()
         End Try
         Return Nothing
@@ -168,7 +168,7 @@ Partial Public Class norrarix
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
             Return Nothing
         Finally
-            _adapter.Connection.Close()
+            If _adapter.Connection IsNot Nothing Then _adapter.Connection.Close()
             _adapter.Dispose()
         End Try
         Return Nothing
@@ -199,7 +199,7 @@ Partial Public Class norrarix
             ' through the False result.
             Return False
         Finally
-            _Adapter.Connection.Close()
+            If _Adapter.Connection IsNot Nothing Then _Adapter.Connection.Close()
             _Adapter.Dispose()
         End Try
         ' A Boolean function returning Nothing yields False, so an unavailable connection reads
@@ -245,7 +245,7 @@ Partial Public Class norrarix
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
             Return Nothing
         Finally
-            _adapter.Connection.Close()
+            If _adapter.Connection IsNot Nothing Then _adapter.Connection.Close()
             _adapter.Dispose()
         End Try
         Return Nothing
@@ -289,7 +289,7 @@ Partial Public Class norrarix
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Select ETA")
             Return Nothing
         Finally
-            _adapter.Connection.Close()
+            If _adapter.Connection IsNot Nothing Then _adapter.Connection.Close()
             _adapter.Dispose()
         End Try
         Return Nothing
@@ -331,7 +331,7 @@ Partial Public Class norrarix
             ' This is also 0, the same value as a bill of lading with no match.
             Return Nothing
         Finally
-            _adapter.Connection.Close()
+            If _adapter.Connection IsNot Nothing Then _adapter.Connection.Close()
             _adapter.Dispose()
         End Try
         ' Nothing in an Integer function is 0, so callers cannot tell "not found", "no connection"
@@ -372,7 +372,7 @@ Partial Public Class norrarix
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            _adapter.Connection.Close()
+            If _adapter.Connection IsNot Nothing Then _adapter.Connection.Close()
             _adapter.Dispose()
         End Try
         Return Nothing
@@ -413,7 +413,7 @@ Partial Public Class norrarix
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
             Return Nothing
         Finally
-            _adapter.Connection.Close()
+            If _adapter.Connection IsNot Nothing Then _adapter.Connection.Close()
             _adapter.Dispose()
         End Try
         Return Nothing

@@ -45,7 +45,7 @@ Partial Public Class norrarix
         Finally
             ' This runs after Return mylist has been evaluated, so the list is already complete.
             ' It closes the shared _cn, so the next lookup depends on connect() opening it again.
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Function
@@ -77,7 +77,7 @@ Partial Public Class norrarix
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
             Return Nothing
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Function
@@ -111,7 +111,7 @@ Partial Public Class norrarix
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
             Return Nothing
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Function
@@ -144,7 +144,7 @@ Partial Public Class norrarix
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
             Return Nothing
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Function
@@ -176,7 +176,7 @@ Partial Public Class norrarix
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
             Return Nothing
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Function
@@ -211,7 +211,7 @@ Partial Public Class norrarix
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
             Return Nothing
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Function
@@ -248,7 +248,7 @@ Partial Public Class norrarix
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
             Return Nothing
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Function
@@ -285,7 +285,7 @@ Partial Public Class norrarix
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
             Return Nothing
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Function

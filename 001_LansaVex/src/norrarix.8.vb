@@ -48,7 +48,7 @@ Partial Public Class norrarix
         Finally
             ' This runs after the Return value has been computed, so the list is already built
             ' when the connection closes.
-            _stmt.Connection.Close()
+            If _stmt.Connection IsNot Nothing Then _stmt.Connection.Close()
         End Try
 
     End Function
@@ -91,7 +91,7 @@ Partial Public Class norrarix
         Catch ex As Exception
             Return Nothing
         Finally
-            _stmt.Connection.Close()
+            If _stmt.Connection IsNot Nothing Then _stmt.Connection.Close()
         End Try
 
     End Function
@@ -129,7 +129,7 @@ Partial Public Class norrarix
         Catch ex As Exception
             Return Nothing
         Finally
-            _stmt.Connection.Close()
+            If _stmt.Connection IsNot Nothing Then _stmt.Connection.Close()
         End Try
 
     End Function
@@ -167,7 +167,7 @@ Partial Public Class norrarix
         Catch ex As Exception
             Return Nothing
         Finally
-            _stmt.Connection.Close()
+            If _stmt.Connection IsNot Nothing Then _stmt.Connection.Close()
         End Try
 
     End Function
@@ -205,7 +205,7 @@ Partial Public Class norrarix
         Catch ex As Exception
             Return Nothing
         Finally
-            _stmt.Connection.Close()
+            If _stmt.Connection IsNot Nothing Then _stmt.Connection.Close()
         End Try
 
     End Function
@@ -244,7 +244,7 @@ Partial Public Class norrarix
         Catch ex As Exception
             Return Nothing
         Finally
-            _stmt.Connection.Close()
+            If _stmt.Connection IsNot Nothing Then _stmt.Connection.Close()
         End Try
 
     End Function
@@ -282,7 +282,7 @@ Partial Public Class norrarix
         Catch ex As Exception
             Return Nothing
         Finally
-            _stmt.Connection.Close()
+            If _stmt.Connection IsNot Nothing Then _stmt.Connection.Close()
         End Try
 
     End Function
@@ -318,7 +318,7 @@ Partial Public Class norrarix
         Catch ex As Exception
             Return Nothing
         Finally
-            _stmt.Connection.Close()
+            If _stmt.Connection IsNot Nothing Then _stmt.Connection.Close()
         End Try
 
     End Function
@@ -356,7 +356,7 @@ Partial Public Class norrarix
         Catch ex As Exception
             Return Nothing
         Finally
-            _stmt.Connection.Close()
+            If _stmt.Connection IsNot Nothing Then _stmt.Connection.Close()
         End Try
 
     End Function

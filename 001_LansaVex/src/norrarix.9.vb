@@ -43,7 +43,7 @@ Partial Public Class norrarix
         Finally
             ' Finally runs after the Return above as well, so the connection is closed on success
             ' too.
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
         End Try
         ' Reached only when connect() is not True or an exception was caught.
         Return Nothing
@@ -74,7 +74,7 @@ Partial Public Class norrarix
         Catch ex As Exception
 
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
         End Try
         Return Nothing
     End Function

@@ -230,7 +230,7 @@ Public Class norrarixvehicle
             MsgBox(ex.Message)
             Return False
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
 
         End Try
     End Function
@@ -286,7 +286,7 @@ Public Class norrarixvehicle
             End If
         Catch ex As Exception
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
 
         End Try
 
@@ -323,7 +323,7 @@ Public Class norrarixvehicle
             End If
         Catch ex As Exception
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
 
         End Try
         Return Nothing
@@ -355,7 +355,7 @@ Public Class norrarixvehicle
             End If
         Catch ex As Exception
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
 
         End Try
         Return Nothing
@@ -392,7 +392,7 @@ Public Class norrarixvehicle
             MsgBox(ex.Message)
             Return False
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
 
         End Try
 
@@ -425,7 +425,7 @@ Public Class norrarixvehicle
             ' Clearing here lets the same instance send another update without carrying these
             ' parameters over.
             _cm.Parameters.Clear()
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
 
         End Try
 
@@ -462,7 +462,7 @@ Public Class norrarixvehicle
         Catch ex As Exception
             Return Nothing
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
 
         End Try
         Return Nothing
@@ -490,7 +490,7 @@ Public Class norrarixvehicle
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
             Return Nothing
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
 
 
         End Try

@@ -36,7 +36,7 @@ Public Class notification
         Finally
             ' This Finally block runs after the Return in the Try as well, so the connection is
             ' closed on every path that gets this far.
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
             _cm.Dispose()
         End Try
         Return Nothing

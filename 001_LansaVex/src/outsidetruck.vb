@@ -105,7 +105,7 @@ Public Class outsidetruck
             MsgBox(ex.Message)
             Return False
         Finally
-            _cmd.Connection.Close()
+            If _cmd.Connection IsNot Nothing Then _cmd.Connection.Close()
             _cmd.Dispose()
         End Try
         _cmd.Cancel()
@@ -144,7 +144,7 @@ Public Class outsidetruck
             MsgBox(ex.Message)
             Return 0
         Finally
-            _cmd.Connection.Close()
+            If _cmd.Connection IsNot Nothing Then _cmd.Connection.Close()
             _cmd.Dispose()
         End Try
         _cmd.Cancel()
@@ -177,7 +177,7 @@ Public Class outsidetruck
             MsgBox(ex.Message)
             Return False
         Finally
-            _cmd.Connection.Close()
+            If _cmd.Connection IsNot Nothing Then _cmd.Connection.Close()
             _cmd.Dispose()
         End Try
         _cmd.Cancel()
@@ -249,7 +249,7 @@ Public Class outsidetruck
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            _cmd.Connection.Close()
+            If _cmd.Connection IsNot Nothing Then _cmd.Connection.Close()
             _cmd.Dispose()
         End Try
         Return Nothing
@@ -286,7 +286,7 @@ Public Class outsidetruck
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            _cmd.Connection.Close()
+            If _cmd.Connection IsNot Nothing Then _cmd.Connection.Close()
             _cmd.Dispose()
         End Try
         Return Nothing
@@ -322,7 +322,7 @@ Public Class outsidetruck
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            _cmd.Connection.Close()
+            If _cmd.Connection IsNot Nothing Then _cmd.Connection.Close()
             _cmd.Dispose()
         End Try
         Return Nothing
@@ -362,7 +362,7 @@ Public Class outsidetruck
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            _cmd.Connection.Close()
+            If _cmd.Connection IsNot Nothing Then _cmd.Connection.Close()
             _cmd.Dispose()
         End Try
         Return Nothing
@@ -389,7 +389,7 @@ Public Class outsidetruck
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
             Return 0
         Finally
-            _cmd.Connection.Close()
+            If _cmd.Connection IsNot Nothing Then _cmd.Connection.Close()
             _cmd.Dispose()
         End Try
         Return 0

@@ -50,7 +50,7 @@ Partial Public Class package
         Finally
             ' cmd.Connection is _cn, so every call leaves the shared connection closed. The next
             ' query depends on connect() to reopen it.
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         ' This is reached only when connect() returned False or an exception was swallowed.
@@ -93,7 +93,7 @@ Partial Public Class package
         Catch ex As Exception
 
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -138,7 +138,7 @@ Partial Public Class package
         Catch ex As Exception
 
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -176,7 +176,7 @@ Partial Public Class package
         Catch ex As Exception
 
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -204,7 +204,7 @@ Partial Public Class package
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            mySQLCommand.Connection.Close()
+            If mySQLCommand.Connection IsNot Nothing Then mySQLCommand.Connection.Close()
             mySQLCommand.Dispose()
         End Try
         Return False
@@ -238,7 +238,7 @@ Partial Public Class package
             End If
         Catch ex As Exception
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return list

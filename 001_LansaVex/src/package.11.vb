@@ -61,7 +61,7 @@ Partial Public Class package
             End If
         Catch ex As Exception
         Finally
-            _cmd.Connection.Close()
+            If _cmd.Connection IsNot Nothing Then _cmd.Connection.Close()
             _cmd.Dispose()
         End Try
         ' Reached only when connect() returned False or an exception was caught.

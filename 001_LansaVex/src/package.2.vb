@@ -41,7 +41,7 @@ Partial Public Class package
             End If
         Catch ex As Exception
         Finally
-            myCommand.Connection.Close()
+            If myCommand.Connection IsNot Nothing Then myCommand.Connection.Close()
             myCommand.Dispose()
         End Try
     End Function
@@ -86,7 +86,7 @@ Partial Public Class package
             End If
         Catch ex As Exception
         Finally
-            myCommand.Connection.Close()
+            If myCommand.Connection IsNot Nothing Then myCommand.Connection.Close()
             myCommand.Dispose()
         End Try
     End Function
@@ -126,7 +126,7 @@ Partial Public Class package
             End If
         Catch ex As Exception
         Finally
-            myCommand.Connection.Close()
+            If myCommand.Connection IsNot Nothing Then myCommand.Connection.Close()
             myCommand.Dispose()
         End Try
     End Function
@@ -168,7 +168,7 @@ Partial Public Class package
             End If
         Catch ex As Exception
         Finally
-            myCommand.Connection.Close()
+            If myCommand.Connection IsNot Nothing Then myCommand.Connection.Close()
             myCommand.Dispose()
         End Try
     End Function

@@ -86,7 +86,7 @@ Partial Public Class package
         Finally
             ' The shared connection is closed on every path, including the successful return. Each
             ' later fetch therefore depends on connect() being called again.
-            _cmd.Connection.Close()
+            If _cmd.Connection IsNot Nothing Then _cmd.Connection.Close()
             _cmd.Dispose()
         End Try
         ' Reached only when connect() returns False or an exception was caught.
@@ -127,7 +127,7 @@ Partial Public Class package
             End If
         Catch ex As Exception
         Finally
-            _cmd.Connection.Close()
+            If _cmd.Connection IsNot Nothing Then _cmd.Connection.Close()
             _cmd.Dispose()
         End Try
         ' Nothing here means failure, while an empty list means the client has no warehouse
@@ -164,7 +164,7 @@ Partial Public Class package
             End If
         Catch ex As Exception
         Finally
-            _cmd.Connection.Close()
+            If _cmd.Connection IsNot Nothing Then _cmd.Connection.Close()
             _cmd.Dispose()
         End Try
         ' Nothing here means failure, while an empty list means no warehouse packages exist.

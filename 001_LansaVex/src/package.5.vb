@@ -360,7 +360,7 @@ Partial Public Class package
             ' Runs on every exit: after a successful Return, after a swallowed exception, and when
             ' connect() returned False. It closes _cn itself, because Connection was set to that
             ' object above.
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             ' Only the command is disposed. The connection is closed but not disposed, so _cn can
             ' be opened again by a later call.
             cmd.Dispose()
@@ -700,7 +700,7 @@ Partial Public Class package
         Finally
             ' Runs on every exit path and closes _cn itself, since the command holds that same
             ' object.
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             ' Disposes only the command. _cn is closed but left reusable for the next call.
             cmd.Dispose()
         End Try
@@ -1102,7 +1102,7 @@ Partial Public Class package
         Finally
             ' Runs on every exit path and closes _cn itself, since the command holds that same
             ' object.
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             ' Only the command is disposed. The connection is closed but stays usable for the next
             ' call.
             cmd.Dispose()

@@ -78,7 +78,7 @@ Partial Public Class package
         Catch ex As Exception
         Finally
             ' This runs on success, on failure and after the early return above.
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         ' This is reached only when connect() returned False or an exception was caught.
@@ -148,7 +148,7 @@ Partial Public Class package
             End If
         Catch ex As Exception
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -222,7 +222,7 @@ Partial Public Class package
             End If
         Catch ex As Exception
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing

@@ -88,7 +88,7 @@ Partial Public Class package
             ' This runs after the Return in the Try has produced its value, so the list is
             ' complete before the connection closes. Each call closes the connection that
             ' connect() set on _cn.
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -164,7 +164,7 @@ Partial Public Class package
         Catch ex As Exception
 
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -201,7 +201,7 @@ Partial Public Class package
         Catch ex As Exception
 
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing

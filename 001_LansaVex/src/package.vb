@@ -640,7 +640,7 @@ Partial Public Class package
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            mySQLCommand.Connection.Close()
+            If mySQLCommand.Connection IsNot Nothing Then mySQLCommand.Connection.Close()
             mySQLCommand.Dispose()
         End Try
     End Function
@@ -666,7 +666,7 @@ Partial Public Class package
             MsgBox(ex.Message)
             Return 0
         Finally
-            mySQLCommand.Connection.Close()
+            If mySQLCommand.Connection IsNot Nothing Then mySQLCommand.Connection.Close()
             mySQLCommand.Dispose()
         End Try
     End Function
@@ -697,7 +697,7 @@ Partial Public Class package
             MsgBox(ex.Message)
             Return False
         Finally
-            mySQLCommand.Connection.Close()
+            If mySQLCommand.Connection IsNot Nothing Then mySQLCommand.Connection.Close()
             mySQLCommand.Dispose()
         End Try
     End Function
@@ -729,7 +729,7 @@ Partial Public Class package
             MsgBox(ex.Message)
             Return False
         Finally
-            mySQLCommand.Connection.Close()
+            If mySQLCommand.Connection IsNot Nothing Then mySQLCommand.Connection.Close()
             mySQLCommand.Dispose()
         End Try
     End Function
@@ -777,7 +777,7 @@ Partial Public Class package
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            mySQLCommand.Connection.Close()
+            If mySQLCommand.Connection IsNot Nothing Then mySQLCommand.Connection.Close()
             mySQLCommand.Dispose()
         End Try
     End Function

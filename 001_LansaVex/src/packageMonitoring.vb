@@ -82,7 +82,7 @@ Partial Public Class package
                 End If
             Catch ex As Exception
             Finally
-                cmd.Connection.Close()
+                If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
                 cmd.Dispose()
             End Try
         Next
@@ -171,7 +171,7 @@ Partial Public Class package
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            myCommand.Connection.Close()
+            If myCommand.Connection IsNot Nothing Then myCommand.Connection.Close()
             myCommand.Dispose()
         End Try
         Return packages
@@ -225,7 +225,7 @@ Partial Public Class package
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            myCommand.Connection.Close()
+            If myCommand.Connection IsNot Nothing Then myCommand.Connection.Close()
             myCommand.Dispose()
         End Try
         Return references
@@ -247,7 +247,7 @@ Partial Public Class package
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            mySQLCommand.Connection.Close()
+            If mySQLCommand.Connection IsNot Nothing Then mySQLCommand.Connection.Close()
             mySQLCommand.Dispose()
         End Try
         Return False

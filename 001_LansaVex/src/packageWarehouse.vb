@@ -45,7 +45,7 @@ Partial Public Class package
             MsgBox(ex.Message)
             Return False
         Finally
-            mySQLCommand.Connection.Close()
+            If mySQLCommand.Connection IsNot Nothing Then mySQLCommand.Connection.Close()
             mySQLCommand.Dispose()
         End Try
         Return False
@@ -76,7 +76,7 @@ Partial Public Class package
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            mySQLCommand.Connection.Close()
+            If mySQLCommand.Connection IsNot Nothing Then mySQLCommand.Connection.Close()
             mySQLCommand.Dispose()
         End Try
         Return 0
@@ -101,7 +101,7 @@ Partial Public Class package
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            mySQLCommand.Connection.Close()
+            If mySQLCommand.Connection IsNot Nothing Then mySQLCommand.Connection.Close()
             mySQLCommand.Dispose()
         End Try
         Return ""
@@ -144,7 +144,7 @@ Partial Public Class package
             End If
         Catch ex As Exception
         Finally
-            myCommand.Connection.Close()
+            If myCommand.Connection IsNot Nothing Then myCommand.Connection.Close()
             myCommand.Dispose()
         End Try
         Return Nothing
@@ -183,7 +183,7 @@ Partial Public Class package
             End If
         Catch ex As Exception
         Finally
-            myCommand.Connection.Close()
+            If myCommand.Connection IsNot Nothing Then myCommand.Connection.Close()
             myCommand.Dispose()
         End Try
         Return packages
@@ -210,7 +210,7 @@ Partial Public Class package
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            mySQLCommand.Connection.Close()
+            If mySQLCommand.Connection IsNot Nothing Then mySQLCommand.Connection.Close()
             mySQLCommand.Dispose()
         End Try
         Return False

@@ -129,7 +129,7 @@ Public Class packageshortage
         Finally
             ' This runs on success and on failure, so the method leaves no connection open for the
             ' next call. Every method below closes its connection the same way.
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return False
@@ -171,7 +171,7 @@ Public Class packageshortage
         Catch cex As Exception
             MsgBox(cex.Message)
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -212,7 +212,7 @@ Public Class packageshortage
             End If
         Catch cex As Exception
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -239,7 +239,7 @@ Public Class packageshortage
         Catch ex As Exception
             Return False
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Function
@@ -268,7 +268,7 @@ Public Class packageshortage
         Catch ex As Exception
             Return False
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Function
@@ -293,7 +293,7 @@ Public Class packageshortage
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
             Return Nothing
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -351,7 +351,7 @@ Public Class packageshortage
         Catch cex As Exception
             MsgBox(cex.Message)
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -384,7 +384,7 @@ Public Class packageshortage
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information, "Select Total Open NorraRix Package")
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -413,7 +413,7 @@ Public Class packageshortage
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information, "Select Total Open NorraRix Package1")
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -443,7 +443,7 @@ Public Class packageshortage
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information, "Select Total NorraRix Package")
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -469,7 +469,7 @@ Public Class packageshortage
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information, "Select Total NorraRix Package")
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -499,7 +499,7 @@ Public Class packageshortage
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information, "Select Master Package")
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -549,7 +549,7 @@ Public Class packageshortage
         Catch cex As Exception
             MsgBox(cex.Message, MsgBoxStyle.Information, "Select Credit")
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -578,7 +578,7 @@ Public Class packageshortage
         Catch ex As Exception
             Return False
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing

@@ -127,7 +127,7 @@ Imports System.Net.Mail
         Finally
             ' Finally runs even after the Return inside Try, so the connection is closed on
             ' success and after an error alike.
-            lcommand.Connection.Close()
+            If lcommand.Connection IsNot Nothing Then lcommand.Connection.Close()
             lcommand.Dispose()
         End Try
         Return False
@@ -159,7 +159,7 @@ Imports System.Net.Mail
             MsgBox(ex.Message)
             Return False
         Finally
-            lcommand.Connection.Close()
+            If lcommand.Connection IsNot Nothing Then lcommand.Connection.Close()
             lcommand.Dispose()
         End Try
     End Function
@@ -217,7 +217,7 @@ Imports System.Net.Mail
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            lcommand.Connection.Close()
+            If lcommand.Connection IsNot Nothing Then lcommand.Connection.Close()
             lcommand.Dispose()
         End Try
         Return Nothing
@@ -260,7 +260,7 @@ Imports System.Net.Mail
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            lcommand.Connection.Close()
+            If lcommand.Connection IsNot Nothing Then lcommand.Connection.Close()
             lcommand.Dispose()
         End Try
         Return Nothing
@@ -298,7 +298,7 @@ Imports System.Net.Mail
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            lcommand.Connection.Close()
+            If lcommand.Connection IsNot Nothing Then lcommand.Connection.Close()
             lcommand.Dispose()
         End Try
         Return Nothing
@@ -332,7 +332,7 @@ Imports System.Net.Mail
             MsgBox(ex.Message)
             Return 0
         Finally
-            lcommand.Connection.Close()
+            If lcommand.Connection IsNot Nothing Then lcommand.Connection.Close()
             lcommand.Dispose()
         End Try
         Return 0
@@ -358,7 +358,7 @@ Imports System.Net.Mail
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
             Return 0
         Finally
-            lcommand.Connection.Close()
+            If lcommand.Connection IsNot Nothing Then lcommand.Connection.Close()
             lcommand.Dispose()
         End Try
         Return 0

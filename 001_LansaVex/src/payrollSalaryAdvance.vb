@@ -191,7 +191,7 @@ Imports System.Globalization
             MsgBox(ex.Message)
             Return False
         Finally
-            MyCommand.Connection.Close()
+            If MyCommand.Connection IsNot Nothing Then MyCommand.Connection.Close()
             MyCommand.Dispose()
         End Try
     End Function
@@ -239,7 +239,7 @@ Imports System.Globalization
             MsgBox(ex.Message)
             Return False
         Finally
-            MyCommand.Connection.Close()
+            If MyCommand.Connection IsNot Nothing Then MyCommand.Connection.Close()
             MyCommand.Dispose()
         End Try
     End Function
@@ -412,7 +412,7 @@ Imports System.Globalization
             MsgBox(ex.Message)
             Return False
         Finally
-            MyCommand.Connection.Close()
+            If MyCommand.Connection IsNot Nothing Then MyCommand.Connection.Close()
             MyCommand.Dispose()
         End Try
     End Function

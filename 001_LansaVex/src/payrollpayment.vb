@@ -159,7 +159,7 @@ Public Class payrollpayment
             MsgBox(ex.Message, MsgBoxStyle.Information, ("Adding salary payment"))
             Return Nothing
         Finally
-            comm.Connection.Close()
+            If comm.Connection IsNot Nothing Then comm.Connection.Close()
             comm.Dispose()
         End Try
     End Function
@@ -204,7 +204,7 @@ Public Class payrollpayment
             MsgBox(ex.Message, MsgBoxStyle.Information, ("Adding salary payment"))
             Return Nothing
         Finally
-            comm.Connection.Close()
+            If comm.Connection IsNot Nothing Then comm.Connection.Close()
             comm.Dispose()
         End Try
     End Function
@@ -235,7 +235,7 @@ Public Class payrollpayment
             MsgBox(ex.Message, MsgBoxStyle.Information, "Adding salary payment cheque")
             Return False
         Finally
-            comm.Connection.Close()
+            If comm.Connection IsNot Nothing Then comm.Connection.Close()
             comm.Dispose()
         End Try
         Return False
@@ -265,7 +265,7 @@ Public Class payrollpayment
             MsgBox(ex.Message, MsgBoxStyle.Information, "Adding salary payment cheque")
             Return False
         Finally
-            comm.Connection.Close()
+            If comm.Connection IsNot Nothing Then comm.Connection.Close()
             comm.Dispose()
         End Try
         Return False
@@ -310,7 +310,7 @@ Public Class payrollpayment
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information, ("Select House"))
         Finally
-            comm.Connection.Close()
+            If comm.Connection IsNot Nothing Then comm.Connection.Close()
             comm.Dispose()
         End Try
         Return Nothing
@@ -347,7 +347,7 @@ Public Class payrollpayment
         Catch ex As Exception
             Return Nothing
         Finally
-            comm.Connection.Close()
+            If comm.Connection IsNot Nothing Then comm.Connection.Close()
             comm.Dispose()
         End Try
     End Function
@@ -374,7 +374,7 @@ Public Class payrollpayment
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
             Return 0
         Finally
-            comm.Connection.Close()
+            If comm.Connection IsNot Nothing Then comm.Connection.Close()
             comm.Dispose()
         End Try
         Return 0

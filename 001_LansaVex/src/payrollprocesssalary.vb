@@ -256,7 +256,7 @@ Public Class payrollprocesssalary
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information, "Select Salary by date")
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
 
@@ -296,7 +296,7 @@ Public Class payrollprocesssalary
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information, "Salary Employees")
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
 
@@ -331,7 +331,7 @@ Public Class payrollprocesssalary
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information, "Salary Employees Processed")
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
 
@@ -368,7 +368,7 @@ Public Class payrollprocesssalary
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information, "Salary Employees Processed")
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
 
@@ -419,7 +419,7 @@ Public Class payrollprocesssalary
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information, "Payroll Liabilities")
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
 
@@ -444,7 +444,7 @@ Public Class payrollprocesssalary
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information, "Salary Rollback")
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
 
@@ -472,7 +472,7 @@ Public Class payrollprocesssalary
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information, "Salary Rollback")
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
 
@@ -497,7 +497,7 @@ Public Class payrollprocesssalary
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information, "Salary Transaction Rollback")
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
 
@@ -524,7 +524,7 @@ Public Class payrollprocesssalary
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information, "Process Salaries")
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
 
@@ -557,7 +557,7 @@ Public Class payrollprocesssalary
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information, "Process Salaries")
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
 
@@ -596,7 +596,7 @@ Public Class payrollprocesssalary
         Catch ex As Exception
             Return Nothing
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Function
@@ -620,7 +620,7 @@ Public Class payrollprocesssalary
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
             Return Nothing
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Function
@@ -653,7 +653,7 @@ Public Class payrollprocesssalary
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information, "Process Employee Salary")
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
 

@@ -325,7 +325,7 @@ Imports System.Globalization
             ' This closes the shared _cn, not a private connection. After any method here returns,
             ' callers cannot rely on _cn still being open. Each method reopens it through
             ' connect().
-            command.Connection.Close()
+            If command.Connection IsNot Nothing Then command.Connection.Close()
             command.Dispose()
         End Try
     End Function
@@ -365,7 +365,7 @@ Imports System.Globalization
             MsgBox(ex.Message)
             addexpense = False
         Finally
-            command.Connection.Close()
+            If command.Connection IsNot Nothing Then command.Connection.Close()
             command.Dispose()
         End Try
     End Function
@@ -412,7 +412,7 @@ Imports System.Globalization
             MsgBox(ex.Message)
             addexpense = False
         Finally
-            command.Connection.Close()
+            If command.Connection IsNot Nothing Then command.Connection.Close()
             command.Dispose()
         End Try
     End Function
@@ -485,7 +485,7 @@ Imports System.Globalization
             ' detect failure.
             addexpense = Nothing
         Finally
-            command.Connection.Close()
+            If command.Connection IsNot Nothing Then command.Connection.Close()
             command.Dispose()
         End Try
     End Function
@@ -551,7 +551,7 @@ Imports System.Globalization
             MsgBox(ex.Message)
             addChequeExpense = Nothing
         Finally
-            command.Connection.Close()
+            If command.Connection IsNot Nothing Then command.Connection.Close()
             command.Dispose()
         End Try
     End Function
@@ -606,7 +606,7 @@ Imports System.Globalization
             MsgBox(ex.Message)
             addexpenseCurrency = Nothing
         Finally
-            command.Connection.Close()
+            If command.Connection IsNot Nothing Then command.Connection.Close()
             command.Dispose()
         End Try
     End Function
@@ -653,7 +653,7 @@ Imports System.Globalization
             MsgBox(ex.Message)
             addRequest = Nothing
         Finally
-            command.Connection.Close()
+            If command.Connection IsNot Nothing Then command.Connection.Close()
             command.Dispose()
         End Try
     End Function
@@ -707,7 +707,7 @@ Imports System.Globalization
             MsgBox(ex.Message)
             addRequest = Nothing
         Finally
-            command.Connection.Close()
+            If command.Connection IsNot Nothing Then command.Connection.Close()
             command.Dispose()
         End Try
     End Function
@@ -764,7 +764,7 @@ Imports System.Globalization
             MsgBox(ex.Message)
             aAddPettyCashContainer = False
         Finally
-            command.Connection.Close()
+            If command.Connection IsNot Nothing Then command.Connection.Close()
             command.Dispose()
         End Try
     End Function
@@ -792,7 +792,7 @@ Imports System.Globalization
             MsgBox(ex.Message)
             AddExpenseContainer = False
         Finally
-            command.Connection.Close()
+            If command.Connection IsNot Nothing Then command.Connection.Close()
             command.Dispose()
         End Try
     End Function
@@ -819,7 +819,7 @@ Imports System.Globalization
             MsgBox(ex.Message)
             AddPettyCashContainerNumber = False
         Finally
-            command.Connection.Close()
+            If command.Connection IsNot Nothing Then command.Connection.Close()
             command.Dispose()
         End Try
     End Function
@@ -846,7 +846,7 @@ Imports System.Globalization
             MsgBox(ex.Message)
             AddPettyCashContainerNumberRequest = False
         Finally
-            command.Connection.Close()
+            If command.Connection IsNot Nothing Then command.Connection.Close()
             command.Dispose()
         End Try
     End Function
@@ -873,7 +873,7 @@ Imports System.Globalization
             MsgBox(ex.Message)
             AddPettyCashRequestContainer = False
         Finally
-            command.Connection.Close()
+            If command.Connection IsNot Nothing Then command.Connection.Close()
             command.Dispose()
         End Try
     End Function
@@ -906,7 +906,7 @@ Imports System.Globalization
             MsgBox(ex.Message)
             selectexpense = Nothing
         Finally
-            command.Connection.Close()
+            If command.Connection IsNot Nothing Then command.Connection.Close()
             command.Dispose()
         End Try
     End Function
@@ -947,7 +947,7 @@ Imports System.Globalization
             ' list.
             MsgBox(ex.Message, MsgBoxStyle.OkOnly, "Expense List")
         Finally
-            command.Connection.Close()
+            If command.Connection IsNot Nothing Then command.Connection.Close()
             command.Dispose()
         End Try
     End Function
@@ -978,7 +978,7 @@ Imports System.Globalization
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.OkOnly, "Expense List")
         Finally
-            command.Connection.Close()
+            If command.Connection IsNot Nothing Then command.Connection.Close()
             command.Dispose()
         End Try
     End Function
@@ -1017,7 +1017,7 @@ Imports System.Globalization
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.OkOnly, "Expense List")
         Finally
-            command.Connection.Close()
+            If command.Connection IsNot Nothing Then command.Connection.Close()
             command.Dispose()
         End Try
     End Function
@@ -1055,7 +1055,7 @@ Imports System.Globalization
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.OkOnly, "Expense List")
         Finally
-            command.Connection.Close()
+            If command.Connection IsNot Nothing Then command.Connection.Close()
             command.Dispose()
         End Try
     End Function
@@ -1084,7 +1084,7 @@ Imports System.Globalization
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.OkOnly, "Expense List")
         Finally
-            command.Connection.Close()
+            If command.Connection IsNot Nothing Then command.Connection.Close()
             command.Dispose()
         End Try
     End Function
@@ -1127,7 +1127,7 @@ Imports System.Globalization
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.OkOnly, "Expense List")
         Finally
-            command.Connection.Close()
+            If command.Connection IsNot Nothing Then command.Connection.Close()
             command.Dispose()
         End Try
     End Function
@@ -1165,7 +1165,7 @@ Imports System.Globalization
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.OkOnly, "Expense List")
         Finally
-            command.Connection.Close()
+            If command.Connection IsNot Nothing Then command.Connection.Close()
             command.Dispose()
         End Try
     End Function
@@ -1204,7 +1204,7 @@ Imports System.Globalization
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.OkOnly, "Expense List")
         Finally
-            command.Connection.Close()
+            If command.Connection IsNot Nothing Then command.Connection.Close()
             command.Dispose()
         End Try
     End Function
@@ -1245,7 +1245,7 @@ Imports System.Globalization
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.OkOnly, "Petty Cash Customer")
         Finally
-            command.Connection.Close()
+            If command.Connection IsNot Nothing Then command.Connection.Close()
             command.Dispose()
         End Try
     End Function
@@ -1281,7 +1281,7 @@ Imports System.Globalization
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.OkOnly, "Petty Cash Customer")
         Finally
-            command.Connection.Close()
+            If command.Connection IsNot Nothing Then command.Connection.Close()
             command.Dispose()
         End Try
     End Function
@@ -1317,7 +1317,7 @@ Imports System.Globalization
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.OkOnly, "Petty Cash Customer")
         Finally
-            command.Connection.Close()
+            If command.Connection IsNot Nothing Then command.Connection.Close()
             command.Dispose()
         End Try
     End Function
@@ -1352,7 +1352,7 @@ Imports System.Globalization
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.OkOnly, "Petty Cash Request Customer")
         Finally
-            command.Connection.Close()
+            If command.Connection IsNot Nothing Then command.Connection.Close()
             command.Dispose()
         End Try
     End Function
@@ -1390,7 +1390,7 @@ Imports System.Globalization
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.OkOnly, "Petty Cash Vendor")
         Finally
-            command.Connection.Close()
+            If command.Connection IsNot Nothing Then command.Connection.Close()
             command.Dispose()
         End Try
         Return Nothing
@@ -1431,7 +1431,7 @@ Imports System.Globalization
             MsgBox(ex.Message)
             editexpense = False
         Finally
-            command.Connection.Close()
+            If command.Connection IsNot Nothing Then command.Connection.Close()
             command.Dispose()
         End Try
     End Function
@@ -1457,7 +1457,7 @@ Imports System.Globalization
             MsgBox(ex.Message)
             ApprovePettyCash = False
         Finally
-            command.Connection.Close()
+            If command.Connection IsNot Nothing Then command.Connection.Close()
             command.Dispose()
         End Try
     End Function
@@ -1482,7 +1482,7 @@ Imports System.Globalization
             MsgBox(ex.Message)
             UnApprovePettyCash = False
         Finally
-            command.Connection.Close()
+            If command.Connection IsNot Nothing Then command.Connection.Close()
             command.Dispose()
         End Try
     End Function
@@ -1507,7 +1507,7 @@ Imports System.Globalization
             MsgBox(ex.Message)
             AuthorizePettyCash = False
         Finally
-            command.Connection.Close()
+            If command.Connection IsNot Nothing Then command.Connection.Close()
             command.Dispose()
         End Try
     End Function
@@ -1532,7 +1532,7 @@ Imports System.Globalization
             MsgBox(ex.Message)
             UnAuthorizePettyCash = False
         Finally
-            command.Connection.Close()
+            If command.Connection IsNot Nothing Then command.Connection.Close()
             command.Dispose()
         End Try
     End Function
@@ -1580,7 +1580,7 @@ Imports System.Globalization
             MsgBox(ex.Message)
             editexpense = False
         Finally
-            command.Connection.Close()
+            If command.Connection IsNot Nothing Then command.Connection.Close()
             command.Dispose()
         End Try
     End Function
@@ -1625,7 +1625,7 @@ Imports System.Globalization
             MsgBox(ex.Message)
             editRequest = False
         Finally
-            command.Connection.Close()
+            If command.Connection IsNot Nothing Then command.Connection.Close()
             command.Dispose()
         End Try
     End Function
@@ -1665,7 +1665,7 @@ Imports System.Globalization
             MsgBox(ex.Message)
             editexpense = False
         Finally
-            command.Connection.Close()
+            If command.Connection IsNot Nothing Then command.Connection.Close()
             command.Dispose()
         End Try
     End Function
@@ -1693,7 +1693,7 @@ Imports System.Globalization
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
             deleteChequetransaction = 0
         Finally
-            command.Connection.Close()
+            If command.Connection IsNot Nothing Then command.Connection.Close()
         End Try
     End Function
     ''' <summary>
@@ -1720,7 +1720,7 @@ Imports System.Globalization
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
             deletepettycashtransaction = 0
         Finally
-            command.Connection.Close()
+            If command.Connection IsNot Nothing Then command.Connection.Close()
         End Try
     End Function
     ''' <summary>
@@ -1745,7 +1745,7 @@ Imports System.Globalization
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
             deletepettycashtransactionByTransNo = 0
         Finally
-            command.Connection.Close()
+            If command.Connection IsNot Nothing Then command.Connection.Close()
         End Try
     End Function
     ''' <summary>
@@ -1772,7 +1772,7 @@ Imports System.Globalization
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
             deletepettycashRequest = 0
         Finally
-            command.Connection.Close()
+            If command.Connection IsNot Nothing Then command.Connection.Close()
         End Try
     End Function
 End Class

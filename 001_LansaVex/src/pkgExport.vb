@@ -188,7 +188,7 @@ Public Class pkgExport
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            er.Connection.Close()
+            If er.Connection IsNot Nothing Then er.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -334,7 +334,7 @@ Public Class pkgExport
         Catch ex As Exception
 
         Finally
-            er.Connection.Close()
+            If er.Connection IsNot Nothing Then er.Connection.Close()
             er.Dispose()
         End Try
         Return Nothing
@@ -371,7 +371,7 @@ Public Class pkgExport
         Catch ex As Exception
 
         Finally
-            er.Connection.Close()
+            If er.Connection IsNot Nothing Then er.Connection.Close()
             er.Dispose()
         End Try
         Return Nothing
@@ -407,7 +407,7 @@ Public Class pkgExport
         Catch ex As Exception
 
         Finally
-            er.Connection.Close()
+            If er.Connection IsNot Nothing Then er.Connection.Close()
             er.Dispose()
         End Try
         Return Nothing
@@ -681,7 +681,7 @@ Public Class pkgExport
         Catch ex As Exception
 
         Finally
-            er.Connection.Close()
+            If er.Connection IsNot Nothing Then er.Connection.Close()
             er.Dispose()
         End Try
         Return Nothing

@@ -237,7 +237,7 @@ Public Class pkgReExportDriver
             Return Nothing
         Finally
             ' Here the connection is closed in Finally rather than the command being disposed.
-            sqlCmd.Connection.Close()
+            If sqlCmd.Connection IsNot Nothing Then sqlCmd.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -265,7 +265,7 @@ Public Class pkgReExportDriver
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            sqlCmd.Connection.Close()
+            If sqlCmd.Connection IsNot Nothing Then sqlCmd.Connection.Close()
         End Try
         Return Nothing
     End Function

@@ -175,7 +175,7 @@ Public Class pkgReExportVehicle
             MsgBox(ex.Message)
 
         Finally
-            cm.Connection.Close()
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
         End Try
     End Function
 
@@ -201,7 +201,7 @@ Public Class pkgReExportVehicle
             MsgBox(ex.Message)
 
         Finally
-            cm.Connection.Close()
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
         End Try
     End Function
 

@@ -139,7 +139,7 @@ Public Class port
             Return False
         Finally
             _cmd.Parameters.Clear()
-            _cmd.Connection.Close()
+            If _cmd.Connection IsNot Nothing Then _cmd.Connection.Close()
             _cmd.Dispose()
         End Try
     End Function
@@ -202,7 +202,7 @@ Public Class port
             End If
         Catch ex As Exception
         Finally
-            _cmd.Connection.Close()
+            If _cmd.Connection IsNot Nothing Then _cmd.Connection.Close()
         End Try
         ' Any error or a failed connect() gives Nothing, not an empty list.
         Return Nothing

@@ -145,7 +145,7 @@ Public Class postentry
             MsgBox(ex.Message, MsgBoxStyle.Information, "")
             Return False
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
 
         End Try
@@ -186,7 +186,7 @@ Public Class postentry
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -226,7 +226,7 @@ Public Class postentry
         Catch ex As Exception
 
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -253,7 +253,7 @@ Public Class postentry
         Catch ex As Exception
             Return False
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Function
@@ -283,7 +283,7 @@ Public Class postentry
         Catch ex As Exception
             Return False
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Function
@@ -309,7 +309,7 @@ Public Class postentry
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
             Return 0
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
 
         End Try
@@ -347,7 +347,7 @@ Public Class postentry
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information, "Select Total Open NorraRix ReasonCode")
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -377,7 +377,7 @@ Public Class postentry
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information, "Select Total Open NorraRix ReasonCode1")
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -407,7 +407,7 @@ Public Class postentry
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information, "Select Total NorraRix ReasonCode")
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -438,7 +438,7 @@ Public Class postentry
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information, "Select Total NorraRix ReasonCode")
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -469,7 +469,7 @@ Public Class postentry
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information, "Select Master ReasonCode")
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -498,7 +498,7 @@ Public Class postentry
         Catch ex As Exception
             Return False
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Function

@@ -56,7 +56,7 @@ Imports System.Net.Mail
             MsgBox(ex.Message)
             Return False
         Finally
-            lcommand.Connection.Close()
+            If lcommand.Connection IsNot Nothing Then lcommand.Connection.Close()
             lcommand.Dispose()
         End Try
         Return False
@@ -113,7 +113,7 @@ Imports System.Net.Mail
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            lcommand.Connection.Close()
+            If lcommand.Connection IsNot Nothing Then lcommand.Connection.Close()
             lcommand.Dispose()
         End Try
         Return Nothing
@@ -145,7 +145,7 @@ Imports System.Net.Mail
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            lcommand.Connection.Close()
+            If lcommand.Connection IsNot Nothing Then lcommand.Connection.Close()
             lcommand.Dispose()
         End Try
         Return Nothing
@@ -175,7 +175,7 @@ Imports System.Net.Mail
             MsgBox(ex.Message)
             Return False
         Finally
-            lcommand.Connection.Close()
+            If lcommand.Connection IsNot Nothing Then lcommand.Connection.Close()
             lcommand.Dispose()
         End Try
         Return False
@@ -201,7 +201,7 @@ Imports System.Net.Mail
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
             Return 0
         Finally
-            lcommand.Connection.Close()
+            If lcommand.Connection IsNot Nothing Then lcommand.Connection.Close()
             lcommand.Dispose()
         End Try
         Return 0

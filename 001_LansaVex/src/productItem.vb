@@ -268,7 +268,7 @@ Public Class productItem
         Finally
             ' Finally runs after the Return value is taken, so the connection is closed on success
             ' and on failure alike.
-            mysqlcomm.Connection.Close()
+            If mysqlcomm.Connection IsNot Nothing Then mysqlcomm.Connection.Close()
             mysqlcomm.Dispose()
         End Try
     End Function
@@ -321,7 +321,7 @@ Public Class productItem
             MsgBox(ex.Message)
             Return False
         Finally
-            mysqlcomm.Connection.Close()
+            If mysqlcomm.Connection IsNot Nothing Then mysqlcomm.Connection.Close()
             mysqlcomm.Dispose()
         End Try
     End Function
@@ -351,7 +351,7 @@ Public Class productItem
             MsgBox(ex.Message)
             Return False
         Finally
-            mysqlcomm.Connection.Close()
+            If mysqlcomm.Connection IsNot Nothing Then mysqlcomm.Connection.Close()
             mysqlcomm.Dispose()
         End Try
     End Function
@@ -378,7 +378,7 @@ Public Class productItem
             MsgBox(ex.Message)
             Return False
         Finally
-            mysqlcomm.Connection.Close()
+            If mysqlcomm.Connection IsNot Nothing Then mysqlcomm.Connection.Close()
             mysqlcomm.Dispose()
         End Try
     End Function
@@ -412,7 +412,7 @@ Public Class productItem
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            mysqlconn.Connection.Close()
+            If mysqlconn.Connection IsNot Nothing Then mysqlconn.Connection.Close()
             mysqlconn.Dispose()
         End Try
         Return 0
@@ -443,7 +443,7 @@ Public Class productItem
             MsgBox(ex.Message)
             Return False
         Finally
-            mysqlcomm.Connection.Close()
+            If mysqlcomm.Connection IsNot Nothing Then mysqlcomm.Connection.Close()
             mysqlcomm.Dispose()
         End Try
     End Function
@@ -514,7 +514,7 @@ Public Class productItem
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            mysqlconn.Connection.Close()
+            If mysqlconn.Connection IsNot Nothing Then mysqlconn.Connection.Close()
             mysqlconn.Dispose()
         End Try
         Return Nothing
@@ -551,7 +551,7 @@ Public Class productItem
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            mysqlconn.Connection.Close()
+            If mysqlconn.Connection IsNot Nothing Then mysqlconn.Connection.Close()
             mysqlconn.Dispose()
         End Try
         Return Nothing
@@ -583,7 +583,7 @@ Public Class productItem
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            mysqlconn.Connection.Close()
+            If mysqlconn.Connection IsNot Nothing Then mysqlconn.Connection.Close()
             mysqlconn.Dispose()
         End Try
         Return Nothing
@@ -618,7 +618,7 @@ Public Class productItem
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            mysqlconn.Connection.Close()
+            If mysqlconn.Connection IsNot Nothing Then mysqlconn.Connection.Close()
             mysqlconn.Dispose()
         End Try
         Return Nothing
@@ -644,7 +644,7 @@ Public Class productItem
             MsgBox(ex.Message)
             Return False
         Finally
-            mysqlconn.Connection.Close()
+            If mysqlconn.Connection IsNot Nothing Then mysqlconn.Connection.Close()
             mysqlconn.Dispose()
         End Try
         Return False
@@ -688,7 +688,7 @@ Public Class productItem
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            mysqlconn.Connection.Close()
+            If mysqlconn.Connection IsNot Nothing Then mysqlconn.Connection.Close()
             mysqlconn.Dispose()
         End Try
         Return Nothing
@@ -731,7 +731,7 @@ Public Class productItem
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            mysqlconn.Connection.Close()
+            If mysqlconn.Connection IsNot Nothing Then mysqlconn.Connection.Close()
             mysqlconn.Dispose()
         End Try
         Return Nothing
@@ -771,7 +771,7 @@ Public Class productItem
             Return False
         Finally
             mysqlcomm.Parameters.Clear()
-            mysqlcomm.Connection.Close()
+            If mysqlcomm.Connection IsNot Nothing Then mysqlcomm.Connection.Close()
             mysqlcomm.Dispose()
         End Try
     End Function
@@ -808,7 +808,7 @@ Public Class productItem
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            mysqlconn.Connection.Close()
+            If mysqlconn.Connection IsNot Nothing Then mysqlconn.Connection.Close()
             mysqlconn.Dispose()
         End Try
         Return Nothing
@@ -856,7 +856,7 @@ Public Class productItem
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            mysqlconn.Connection.Close()
+            If mysqlconn.Connection IsNot Nothing Then mysqlconn.Connection.Close()
             mysqlconn.Dispose()
         End Try
         Return Nothing
@@ -898,7 +898,7 @@ Public Class productItem
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            mysqlconn.Connection.Close()
+            If mysqlconn.Connection IsNot Nothing Then mysqlconn.Connection.Close()
             mysqlconn.Dispose()
         End Try
         Return Nothing
@@ -950,7 +950,7 @@ Public Class productItem
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            mysqlconn.Connection.Close()
+            If mysqlconn.Connection IsNot Nothing Then mysqlconn.Connection.Close()
             mysqlconn.Dispose()
         End Try
         Return Nothing
@@ -990,7 +990,7 @@ Public Class productItem
             MsgBox(ex.Message)
         Finally
             mysqlconn.Parameters.Clear()
-            mysqlconn.Connection.Close()
+            If mysqlconn.Connection IsNot Nothing Then mysqlconn.Connection.Close()
             mysqlconn.Dispose()
         End Try
         Return Nothing
@@ -1029,7 +1029,7 @@ Public Class productItem
             MsgBox(ex.Message)
         Finally
             mysqlconn.Parameters.Clear()
-            mysqlconn.Connection.Close()
+            If mysqlconn.Connection IsNot Nothing Then mysqlconn.Connection.Close()
             mysqlconn.Dispose()
         End Try
         Return Nothing
@@ -1069,7 +1069,7 @@ Public Class productItem
             MsgBox(ex.Message)
         Finally
             mysqlconn.Parameters.Clear()
-            mysqlconn.Connection.Close()
+            If mysqlconn.Connection IsNot Nothing Then mysqlconn.Connection.Close()
             mysqlconn.Dispose()
         End Try
         Return Nothing
@@ -1109,7 +1109,7 @@ Public Class productItem
             MsgBox(ex.Message)
         Finally
             mysqlconn.Parameters.Clear()
-            mysqlconn.Connection.Close()
+            If mysqlconn.Connection IsNot Nothing Then mysqlconn.Connection.Close()
             mysqlconn.Dispose()
         End Try
         Return Nothing
@@ -1145,7 +1145,7 @@ Public Class productItem
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            mysqlconn.Connection.Close()
+            If mysqlconn.Connection IsNot Nothing Then mysqlconn.Connection.Close()
             mysqlconn.Dispose()
         End Try
         Return Nothing
@@ -1181,7 +1181,7 @@ Public Class productItem
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            mysqlconn.Connection.Close()
+            If mysqlconn.Connection IsNot Nothing Then mysqlconn.Connection.Close()
             mysqlconn.Dispose()
         End Try
         Return Nothing
@@ -1216,7 +1216,7 @@ Public Class productItem
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            mysqlconn.Connection.Close()
+            If mysqlconn.Connection IsNot Nothing Then mysqlconn.Connection.Close()
             mysqlconn.Dispose()
         End Try
         Return Nothing
@@ -1251,7 +1251,7 @@ Public Class productItem
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            mysqlconn.Connection.Close()
+            If mysqlconn.Connection IsNot Nothing Then mysqlconn.Connection.Close()
             mysqlconn.Dispose()
         End Try
         Return Nothing
@@ -1290,7 +1290,7 @@ Public Class productItem
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            mysqlconn.Connection.Close()
+            If mysqlconn.Connection IsNot Nothing Then mysqlconn.Connection.Close()
             mysqlconn.Dispose()
         End Try
         Return Nothing
@@ -1323,7 +1323,7 @@ Public Class productItem
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            mysqlconn.Connection.Close()
+            If mysqlconn.Connection IsNot Nothing Then mysqlconn.Connection.Close()
             mysqlconn.Dispose()
         End Try
         Return Nothing
@@ -1362,7 +1362,7 @@ Public Class productItem
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            mysqlconn.Connection.Close()
+            If mysqlconn.Connection IsNot Nothing Then mysqlconn.Connection.Close()
             mysqlconn.Dispose()
         End Try
         Return Nothing
@@ -1395,7 +1395,7 @@ Public Class productItem
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            mysqlconn.Connection.Close()
+            If mysqlconn.Connection IsNot Nothing Then mysqlconn.Connection.Close()
             mysqlconn.Dispose()
         End Try
         Return Nothing
@@ -1427,7 +1427,7 @@ Public Class productItem
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            mysqlconn.Connection.Close()
+            If mysqlconn.Connection IsNot Nothing Then mysqlconn.Connection.Close()
             mysqlconn.Dispose()
         End Try
         Return Nothing
@@ -1462,7 +1462,7 @@ Public Class productItem
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            mysqlconn.Connection.Close()
+            If mysqlconn.Connection IsNot Nothing Then mysqlconn.Connection.Close()
             mysqlconn.Dispose()
         End Try
         Return Nothing
@@ -1498,7 +1498,7 @@ Public Class productItem
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            mysqlcomm.Connection.Close()
+            If mysqlcomm.Connection IsNot Nothing Then mysqlcomm.Connection.Close()
             mysqlcomm.Dispose()
         End Try
         Return 0
@@ -1534,7 +1534,7 @@ Public Class productItem
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            mysqlcomm.Connection.Close()
+            If mysqlcomm.Connection IsNot Nothing Then mysqlcomm.Connection.Close()
             mysqlcomm.Dispose()
         End Try
         Return 0
@@ -1569,7 +1569,7 @@ Public Class productItem
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            mysqlcomm.Connection.Close()
+            If mysqlcomm.Connection IsNot Nothing Then mysqlcomm.Connection.Close()
             mysqlcomm.Dispose()
         End Try
         Return 0
@@ -1624,7 +1624,7 @@ Public Class productItem
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            mysqlcomm.Connection.Close()
+            If mysqlcomm.Connection IsNot Nothing Then mysqlcomm.Connection.Close()
             mysqlcomm.Dispose()
         End Try
         Return 0
@@ -1652,7 +1652,7 @@ Public Class productItem
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            mysqlcomm.Connection.Close()
+            If mysqlcomm.Connection IsNot Nothing Then mysqlcomm.Connection.Close()
             mysqlcomm.Dispose()
         End Try
         Return 0
@@ -1682,7 +1682,7 @@ Public Class productItem
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
             Return 0
         Finally
-            mysqlcomm.Connection.Close()
+            If mysqlcomm.Connection IsNot Nothing Then mysqlcomm.Connection.Close()
             mysqlcomm.Dispose()
         End Try
     End Function
@@ -1721,7 +1721,7 @@ Public Class productItem
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            mysqlconn.Connection.Close()
+            If mysqlconn.Connection IsNot Nothing Then mysqlconn.Connection.Close()
             mysqlconn.Dispose()
         End Try
         Return Nothing
@@ -1760,7 +1760,7 @@ Public Class productItem
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            mysqlconn.Connection.Close()
+            If mysqlconn.Connection IsNot Nothing Then mysqlconn.Connection.Close()
             mysqlconn.Dispose()
         End Try
         Return Nothing

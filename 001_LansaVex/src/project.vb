@@ -358,7 +358,7 @@ Imports MySql.Data.MySqlClient
         Finally
             ' The Finally runs after the Return inside the With block, so the connection is closed
             ' on success and after a caught error.
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         ' Nothing is returned only when connect() fails or an error was caught. A query with no
@@ -398,7 +398,7 @@ Imports MySql.Data.MySqlClient
         Catch myex As Exception
             MsgBox(myex.Message)
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -432,7 +432,7 @@ Imports MySql.Data.MySqlClient
         Catch myex As Exception
             MsgBox(myex.Message)
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -471,7 +471,7 @@ Imports MySql.Data.MySqlClient
         Catch myex As Exception
             MsgBox(myex.Message)
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -506,7 +506,7 @@ Imports MySql.Data.MySqlClient
         Catch myex As Exception
             MsgBox(myex.Message)
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -537,7 +537,7 @@ Imports MySql.Data.MySqlClient
         Catch myex As Exception
             MsgBox(myex.Message)
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -566,7 +566,7 @@ Imports MySql.Data.MySqlClient
         Catch myex As Exception
             MsgBox(myex.Message)
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -595,7 +595,7 @@ Imports MySql.Data.MySqlClient
         Catch myex As Exception
             MsgBox(myex.Message)
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -624,7 +624,7 @@ Imports MySql.Data.MySqlClient
         Catch myex As Exception
             MsgBox(myex.Message)
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -662,7 +662,7 @@ Imports MySql.Data.MySqlClient
         Catch myex As Exception
             MsgBox(myex.Message)
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -700,7 +700,7 @@ Imports MySql.Data.MySqlClient
         Catch myex As Exception
             MsgBox(myex.Message)
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -736,7 +736,7 @@ Imports MySql.Data.MySqlClient
         Catch myex As Exception
             MsgBox(myex.Message)
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -782,7 +782,7 @@ Imports MySql.Data.MySqlClient
         Catch myex As Exception
             MsgBox(myex.Message)
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -826,7 +826,7 @@ Imports MySql.Data.MySqlClient
         Catch myex As Exception
             MsgBox(myex.Message)
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -869,7 +869,7 @@ Imports MySql.Data.MySqlClient
         Catch myex As Exception
             MsgBox(myex.Message)
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -905,7 +905,7 @@ Imports MySql.Data.MySqlClient
         Catch myex As Exception
             MsgBox(myex.Message)
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -942,7 +942,7 @@ Imports MySql.Data.MySqlClient
         Catch myex As Exception
             MsgBox(myex.Message)
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -967,7 +967,7 @@ Imports MySql.Data.MySqlClient
             MsgBox(myex.Message)
             Return False
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return False
@@ -1005,7 +1005,7 @@ Imports MySql.Data.MySqlClient
         Catch myex As Exception
             MsgBox(myex.Message)
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -1049,7 +1049,7 @@ Imports MySql.Data.MySqlClient
         Catch myex As Exception
             MsgBox(myex.Message)
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -1081,7 +1081,7 @@ Imports MySql.Data.MySqlClient
         Catch myex As Exception
             MsgBox(myex.Message, MsgBoxStyle.Exclamation, "")
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -1113,7 +1113,7 @@ Imports MySql.Data.MySqlClient
         Catch myex As Exception
             MsgBox(myex.Message)
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -1150,7 +1150,7 @@ Imports MySql.Data.MySqlClient
         Catch myex As Exception
             MsgBox(myex.Message)
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -1185,7 +1185,7 @@ Imports MySql.Data.MySqlClient
         Catch myex As Exception
             MsgBox(myex.Message)
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -1221,7 +1221,7 @@ Imports MySql.Data.MySqlClient
         Catch myex As Exception
             MsgBox(myex.Message)
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -1262,7 +1262,7 @@ Imports MySql.Data.MySqlClient
         Catch myex As Exception
             MsgBox(myex.Message)
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -1296,7 +1296,7 @@ Imports MySql.Data.MySqlClient
         Catch myex As Exception
             MsgBox(myex.Message)
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -1333,7 +1333,7 @@ Imports MySql.Data.MySqlClient
         Finally
             ' No parameters are added here, so clearing them changes nothing for this command.
             cmd.Parameters.Clear()
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -1378,7 +1378,7 @@ Imports MySql.Data.MySqlClient
         Catch myex As Exception
             MsgBox(myex.Message)
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -1404,7 +1404,7 @@ Imports MySql.Data.MySqlClient
             MsgBox(myex.Message)
             Return False
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
         End Try
         Return False
     End Function
@@ -1442,7 +1442,7 @@ Imports MySql.Data.MySqlClient
         Catch myex As Exception
             MsgBox(myex.Message)
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -1475,7 +1475,7 @@ Imports MySql.Data.MySqlClient
         Catch myex As Exception
             MsgBox(myex.Message)
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -1513,7 +1513,7 @@ Imports MySql.Data.MySqlClient
             Return False
         Finally
             cmd.Parameters.Clear()
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         ' In a Boolean function Return Nothing yields False, so False covers both a failed
@@ -1540,7 +1540,7 @@ Imports MySql.Data.MySqlClient
             MsgBox(myex.Message, MsgBoxStyle.Exclamation, "")
             Return Nothing
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         ' In an Integer function Nothing is 0, so the result is 1 after the procedure ran and 0
@@ -1567,7 +1567,7 @@ Imports MySql.Data.MySqlClient
             MsgBox(myex.Message, MsgBoxStyle.Exclamation, "")
             Return Nothing
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing

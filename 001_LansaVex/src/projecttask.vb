@@ -219,7 +219,7 @@ Public Class projecttask
             ' Finally also runs after Return -1, so the command is cleared and the connection
             ' closed before the caller sees the result.
             sqlComm.Parameters.Clear()
-            sqlComm.Connection.Close()
+            If sqlComm.Connection IsNot Nothing Then sqlComm.Connection.Close()
             sqlComm.Dispose()
         End Try
         ' Reached only when connect() returns False, giving the same 0 as a failed insert.
@@ -365,7 +365,7 @@ Public Class projecttask
             MsgBox(ex.Message, MsgBoxStyle.Information, "Norrarix Task Selection")
             Return Nothing
         Finally
-            sqlComm.Connection.Close()
+            If sqlComm.Connection IsNot Nothing Then sqlComm.Connection.Close()
             sqlComm.Dispose()
         End Try
         Return Nothing
@@ -415,7 +415,7 @@ Public Class projecttask
             MsgBox(ex.Message, MsgBoxStyle.Information, "Norrarix Task Selection")
             Return Nothing
         Finally
-            sqlComm.Connection.Close()
+            If sqlComm.Connection IsNot Nothing Then sqlComm.Connection.Close()
             sqlComm.Dispose()
         End Try
         Return Nothing
@@ -460,7 +460,7 @@ Public Class projecttask
             MsgBox(ex.Message, MsgBoxStyle.Information, "Norrarix Task Selection")
             Return Nothing
         Finally
-            sqlComm.Connection.Close()
+            If sqlComm.Connection IsNot Nothing Then sqlComm.Connection.Close()
             sqlComm.Dispose()
         End Try
         Return Nothing
@@ -501,7 +501,7 @@ Public Class projecttask
             MsgBox(ex.Message, MsgBoxStyle.Information, "Norrarix Task Selection")
             Return Nothing
         Finally
-            sqlComm.Connection.Close()
+            If sqlComm.Connection IsNot Nothing Then sqlComm.Connection.Close()
             sqlComm.Dispose()
         End Try
         Return Nothing
@@ -532,7 +532,7 @@ Public Class projecttask
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            sqlComm.Connection.Close()
+            If sqlComm.Connection IsNot Nothing Then sqlComm.Connection.Close()
             sqlComm.Dispose()
 
         End Try
@@ -574,7 +574,7 @@ Public Class projecttask
 
         Finally
 
-            sqlComm.Connection.Close()
+            If sqlComm.Connection IsNot Nothing Then sqlComm.Connection.Close()
             sqlComm.Dispose()
         End Try
         Return Nothing
@@ -618,7 +618,7 @@ Public Class projecttask
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            sqlComm.Connection.Close()
+            If sqlComm.Connection IsNot Nothing Then sqlComm.Connection.Close()
             sqlComm.Dispose()
         End Try
         Return Nothing
@@ -646,7 +646,7 @@ Public Class projecttask
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
             Return 0
         Finally
-            sqlComm.Connection.Close()
+            If sqlComm.Connection IsNot Nothing Then sqlComm.Connection.Close()
             sqlComm.Dispose()
         End Try
         Return 0

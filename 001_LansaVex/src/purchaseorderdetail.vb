@@ -424,7 +424,7 @@ Public Class purchaseorderdetail
             MsgBox(ex.Message)
             Return False
         Finally
-            objcheck.Connection.Close()
+            If objcheck.Connection IsNot Nothing Then objcheck.Connection.Close()
             objcheck.Dispose()
         End Try
         objcheck.Cancel()
@@ -466,7 +466,7 @@ Public Class purchaseorderdetail
             MsgBox(ex.Message)
             Return False
         Finally
-            objcheck.Connection.Close()
+            If objcheck.Connection IsNot Nothing Then objcheck.Connection.Close()
             objcheck.Dispose()
         End Try
         objcheck.Cancel()
@@ -504,7 +504,7 @@ Public Class purchaseorderdetail
             MsgBox(ex.Message)
             Return False
         Finally
-            objcheck.Connection.Close()
+            If objcheck.Connection IsNot Nothing Then objcheck.Connection.Close()
             objcheck.Dispose()
         End Try
         objcheck.Cancel()
@@ -545,7 +545,7 @@ Public Class purchaseorderdetail
             MsgBox(ex.Message)
             Return False
         Finally
-            objcheck.Connection.Close()
+            If objcheck.Connection IsNot Nothing Then objcheck.Connection.Close()
             objcheck.Dispose()
         End Try
         objcheck.Cancel()
@@ -593,7 +593,7 @@ Public Class purchaseorderdetail
             Return False
         Finally
             objcheck.Parameters.Clear()
-            objcheck.Connection.Close()
+            If objcheck.Connection IsNot Nothing Then objcheck.Connection.Close()
             objcheck.Dispose()
         End Try
     End Function
@@ -620,7 +620,7 @@ Public Class purchaseorderdetail
             MsgBox(ex.Message)
             Return False
         Finally
-            objcheck.Connection.Close()
+            If objcheck.Connection IsNot Nothing Then objcheck.Connection.Close()
             objcheck.Dispose()
         End Try
         objcheck.Cancel()
@@ -650,7 +650,7 @@ Public Class purchaseorderdetail
             MsgBox(ex.Message)
             Return False
         Finally
-            objcheck.Connection.Close()
+            If objcheck.Connection IsNot Nothing Then objcheck.Connection.Close()
             objcheck.Dispose()
         End Try
 
@@ -694,7 +694,7 @@ Public Class purchaseorderdetail
             Return False
         Finally
             objcheck.Parameters.Clear()
-            objcheck.Connection.Close()
+            If objcheck.Connection IsNot Nothing Then objcheck.Connection.Close()
             objcheck.Dispose()
         End Try
     End Function
@@ -742,7 +742,7 @@ Public Class purchaseorderdetail
             Return False
         Finally
             objcheck.Parameters.Clear()
-            objcheck.Connection.Close()
+            If objcheck.Connection IsNot Nothing Then objcheck.Connection.Close()
             objcheck.Dispose()
         End Try
     End Function
@@ -778,7 +778,7 @@ Public Class purchaseorderdetail
             Return False
         Finally
             objcheck.Parameters.Clear()
-            objcheck.Connection.Close()
+            If objcheck.Connection IsNot Nothing Then objcheck.Connection.Close()
             objcheck.Dispose()
         End Try
     End Function
@@ -816,7 +816,7 @@ Public Class purchaseorderdetail
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            objcheck.Connection.Close()
+            If objcheck.Connection IsNot Nothing Then objcheck.Connection.Close()
             objcheck.Dispose()
         End Try
         Return Nothing
@@ -850,7 +850,7 @@ Public Class purchaseorderdetail
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            objcheck.Connection.Close()
+            If objcheck.Connection IsNot Nothing Then objcheck.Connection.Close()
             objcheck.Dispose()
         End Try
         Return Nothing
@@ -883,7 +883,7 @@ Public Class purchaseorderdetail
             MsgBox(ex.Message)
             Return 0
         Finally
-            objcheck.Connection.Close()
+            If objcheck.Connection IsNot Nothing Then objcheck.Connection.Close()
         End Try
         Return 0
     End Function
@@ -922,7 +922,7 @@ Public Class purchaseorderdetail
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            objcheck.Connection.Close()
+            If objcheck.Connection IsNot Nothing Then objcheck.Connection.Close()
             objcheck.Dispose()
         End Try
         Return Nothing
@@ -961,7 +961,7 @@ Public Class purchaseorderdetail
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            objcheck.Connection.Close()
+            If objcheck.Connection IsNot Nothing Then objcheck.Connection.Close()
             objcheck.Dispose()
         End Try
         Return Nothing
@@ -996,7 +996,7 @@ Public Class purchaseorderdetail
             Return False
         Finally
             objcheck.Parameters.Clear()
-            objcheck.Connection.Close()
+            If objcheck.Connection IsNot Nothing Then objcheck.Connection.Close()
             objcheck.Dispose()
         End Try
     End Function
@@ -1036,7 +1036,7 @@ Public Class purchaseorderdetail
             Return Nothing
         Finally
             objcheck.Parameters.Clear()
-            objcheck.Connection.Close()
+            If objcheck.Connection IsNot Nothing Then objcheck.Connection.Close()
             objcheck.Dispose()
         End Try
         Return Nothing
@@ -1077,7 +1077,7 @@ Public Class purchaseorderdetail
             Return Nothing
         Finally
             objcheck.Parameters.Clear()
-            objcheck.Connection.Close()
+            If objcheck.Connection IsNot Nothing Then objcheck.Connection.Close()
             objcheck.Dispose()
         End Try
         Return Nothing
@@ -1117,7 +1117,7 @@ Public Class purchaseorderdetail
             Return Nothing
         Finally
             objcheck.Parameters.Clear()
-            objcheck.Connection.Close()
+            If objcheck.Connection IsNot Nothing Then objcheck.Connection.Close()
             objcheck.Dispose()
         End Try
         Return Nothing
@@ -1158,7 +1158,7 @@ Public Class purchaseorderdetail
             Return Nothing
         Finally
             objcheck.Parameters.Clear()
-            objcheck.Connection.Close()
+            If objcheck.Connection IsNot Nothing Then objcheck.Connection.Close()
             objcheck.Dispose()
         End Try
         Return Nothing
@@ -1199,7 +1199,7 @@ Public Class purchaseorderdetail
             Return Nothing
         Finally
             objcheck.Parameters.Clear()
-            objcheck.Connection.Close()
+            If objcheck.Connection IsNot Nothing Then objcheck.Connection.Close()
             objcheck.Dispose()
         End Try
         Return Nothing
@@ -1253,7 +1253,7 @@ Public Class purchaseorderdetail
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            objcheck.Connection.Close()
+            If objcheck.Connection IsNot Nothing Then objcheck.Connection.Close()
             objcheck.Dispose()
         End Try
         Return Nothing
@@ -1292,7 +1292,7 @@ Public Class purchaseorderdetail
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            objcheck.Connection.Close()
+            If objcheck.Connection IsNot Nothing Then objcheck.Connection.Close()
             objcheck.Dispose()
         End Try
         Return Nothing
@@ -1339,7 +1339,7 @@ Public Class purchaseorderdetail
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            objcheck.Connection.Close()
+            If objcheck.Connection IsNot Nothing Then objcheck.Connection.Close()
             objcheck.Dispose()
         End Try
         Return Nothing
@@ -1380,7 +1380,7 @@ Public Class purchaseorderdetail
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            objcheck.Connection.Close()
+            If objcheck.Connection IsNot Nothing Then objcheck.Connection.Close()
             objcheck.Dispose()
         End Try
         Return Nothing
@@ -1410,7 +1410,7 @@ Public Class purchaseorderdetail
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            objcheck.Connection.Close()
+            If objcheck.Connection IsNot Nothing Then objcheck.Connection.Close()
             objcheck.Dispose()
         End Try
         Return Nothing
@@ -1437,7 +1437,7 @@ Public Class purchaseorderdetail
             MsgBox(ex.Message, vbExclamation, "")
             returnValue = 0
         Finally
-            check.Connection.Close()
+            If check.Connection IsNot Nothing Then check.Connection.Close()
             check.Dispose()
         End Try
         Return returnValue
@@ -1464,7 +1464,7 @@ Public Class purchaseorderdetail
             MsgBox(ex.Message, vbExclamation, "")
             returnValue = 0
         Finally
-            check.Connection.Close()
+            If check.Connection IsNot Nothing Then check.Connection.Close()
             check.Dispose()
         End Try
         Return returnValue
@@ -1495,7 +1495,7 @@ Public Class purchaseorderdetail
             MsgBox(ex.Message, vbExclamation, "")
             returnValue = 0
         Finally
-            check.Connection.Close()
+            If check.Connection IsNot Nothing Then check.Connection.Close()
             check.Dispose()
         End Try
         Return returnValue
@@ -1524,7 +1524,7 @@ Public Class purchaseorderdetail
             MsgBox(ex.Message, vbExclamation, "")
             returnValue = 0
         Finally
-            check.Connection.Close()
+            If check.Connection IsNot Nothing Then check.Connection.Close()
             check.Dispose()
         End Try
         Return returnValue
@@ -1551,7 +1551,7 @@ Public Class purchaseorderdetail
             MsgBox(ex.Message, vbExclamation, "")
             returnValue = 0
         Finally
-            check.Connection.Close()
+            If check.Connection IsNot Nothing Then check.Connection.Close()
             check.Dispose()
         End Try
         Return returnValue
@@ -1577,7 +1577,7 @@ Public Class purchaseorderdetail
             MsgBox(ex.Message, vbExclamation, "")
             returnValue = 0
         Finally
-            check.Connection.Close()
+            If check.Connection IsNot Nothing Then check.Connection.Close()
             check.Dispose()
         End Try
         Return returnValue

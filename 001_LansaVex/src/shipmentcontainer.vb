@@ -231,7 +231,7 @@ Public Class shipmentcontainer
             MsgBox(ex.Message)
             Return False
         Finally
-            comm.Connection.Close()
+            If comm.Connection IsNot Nothing Then comm.Connection.Close()
             comm.Dispose()
         End Try
     End Function
@@ -258,7 +258,7 @@ Public Class shipmentcontainer
             MsgBox(ex.Message)
             Return False
         Finally
-            comm.Connection.Close()
+            If comm.Connection IsNot Nothing Then comm.Connection.Close()
             comm.Dispose()
         End Try
     End Function
@@ -283,7 +283,7 @@ Public Class shipmentcontainer
             MsgBox(ex.Message)
             Return False
         Finally
-            comm.Connection.Close()
+            If comm.Connection IsNot Nothing Then comm.Connection.Close()
             comm.Dispose()
         End Try
     End Function
@@ -318,7 +318,7 @@ Public Class shipmentcontainer
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            comm.Connection.Close()
+            If comm.Connection IsNot Nothing Then comm.Connection.Close()
             comm.Dispose()
         End Try
         ' Nothing means no connection or an error. A query with no rows returns an empty list
@@ -350,7 +350,7 @@ Public Class shipmentcontainer
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            comm.Connection.Close()
+            If comm.Connection IsNot Nothing Then comm.Connection.Close()
             comm.Dispose()
         End Try
         Return Nothing
@@ -380,7 +380,7 @@ Public Class shipmentcontainer
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            comm.Connection.Close()
+            If comm.Connection IsNot Nothing Then comm.Connection.Close()
             comm.Dispose()
         End Try
         Return Nothing
@@ -410,7 +410,7 @@ Public Class shipmentcontainer
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            comm.Connection.Close()
+            If comm.Connection IsNot Nothing Then comm.Connection.Close()
             comm.Dispose()
         End Try
         Return Nothing
@@ -443,7 +443,7 @@ Public Class shipmentcontainer
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            comm.Connection.Close()
+            If comm.Connection IsNot Nothing Then comm.Connection.Close()
             comm.Dispose()
         End Try
         Return Nothing
@@ -471,7 +471,7 @@ Public Class shipmentcontainer
             MsgBox(ex.Message)
             Return False
         Finally
-            comm.Connection.Close()
+            If comm.Connection IsNot Nothing Then comm.Connection.Close()
             comm.Dispose()
         End Try
     End Function
@@ -498,7 +498,7 @@ Public Class shipmentcontainer
             MsgBox(ex.Message)
             Return False
         Finally
-            comm.Connection.Close()
+            If comm.Connection IsNot Nothing Then comm.Connection.Close()
             comm.Dispose()
         End Try
     End Function
@@ -536,7 +536,7 @@ Public Class shipmentcontainer
             MsgBox(ex.Message)
             Return False
         Finally
-            comm.Connection.Close()
+            If comm.Connection IsNot Nothing Then comm.Connection.Close()
             comm.Dispose()
         End Try
     End Function
@@ -567,7 +567,7 @@ Public Class shipmentcontainer
             Return False
         Finally
             comm.Parameters.Clear()
-            comm.Connection.Close()
+            If comm.Connection IsNot Nothing Then comm.Connection.Close()
         End Try
         ' Reached only when connect() returns False.
         Return False
@@ -594,7 +594,7 @@ Public Class shipmentcontainer
             MsgBox(ex.Message)
             Return False
         Finally
-            comm.Connection.Close()
+            If comm.Connection IsNot Nothing Then comm.Connection.Close()
             comm.Dispose()
         End Try
     End Function
@@ -651,7 +651,7 @@ Public Class shipmentcontainer
             End If
         Catch ex As Exception
         Finally
-            comm.Connection.Close()
+            If comm.Connection IsNot Nothing Then comm.Connection.Close()
             comm.Dispose()
         End Try
         Return Nothing
@@ -688,7 +688,7 @@ Public Class shipmentcontainer
             End If
         Catch ex As Exception
         Finally
-            comm.Connection.Close()
+            If comm.Connection IsNot Nothing Then comm.Connection.Close()
             comm.Dispose()
         End Try
         Return Nothing
@@ -723,7 +723,7 @@ Public Class shipmentcontainer
             End If
         Catch ex As Exception
         Finally
-            comm.Connection.Close()
+            If comm.Connection IsNot Nothing Then comm.Connection.Close()
             comm.Dispose()
         End Try
         Return Nothing
@@ -759,7 +759,7 @@ Public Class shipmentcontainer
             End If
         Catch ex As Exception
         Finally
-            comm.Connection.Close()
+            If comm.Connection IsNot Nothing Then comm.Connection.Close()
             comm.Dispose()
         End Try
         Return Nothing
@@ -793,7 +793,7 @@ Public Class shipmentcontainer
             End If
         Catch ex As Exception
         Finally
-            comm.Connection.Close()
+            If comm.Connection IsNot Nothing Then comm.Connection.Close()
             comm.Dispose()
         End Try
         Return Nothing
@@ -826,7 +826,7 @@ Public Class shipmentcontainer
             End If
         Catch ex As Exception
         Finally
-            comm.Connection.Close()
+            If comm.Connection IsNot Nothing Then comm.Connection.Close()
             comm.Dispose()
         End Try
         Return Nothing
@@ -857,7 +857,7 @@ Public Class shipmentcontainer
             End If
         Catch ex As Exception
         Finally
-            comm.Connection.Close()
+            If comm.Connection IsNot Nothing Then comm.Connection.Close()
             comm.Dispose()
         End Try
         Return Nothing
@@ -892,7 +892,7 @@ Public Class shipmentcontainer
             MsgBox(ex.Message)
             Return False
         Finally
-            comm.Connection.Close()
+            If comm.Connection IsNot Nothing Then comm.Connection.Close()
             comm.Dispose()
         End Try
     End Function
@@ -916,7 +916,7 @@ Public Class shipmentcontainer
             MsgBox(ex.Message)
             Return False
         Finally
-            comm.Connection.Close()
+            If comm.Connection IsNot Nothing Then comm.Connection.Close()
             comm.Dispose()
         End Try
     End Function
@@ -952,7 +952,7 @@ Public Class shipmentcontainer
             MsgBox(ex.Message)
             Return False
         Finally
-            comm.Connection.Close()
+            If comm.Connection IsNot Nothing Then comm.Connection.Close()
             comm.Dispose()
         End Try
     End Function
@@ -979,7 +979,7 @@ Public Class shipmentcontainer
             MsgBox(ex.Message)
             Return False
         Finally
-            comm.Connection.Close()
+            If comm.Connection IsNot Nothing Then comm.Connection.Close()
             comm.Dispose()
         End Try
     End Function
@@ -1010,7 +1010,7 @@ Public Class shipmentcontainer
         Catch ex As Exception
             Return Nothing
         Finally
-            comm.Connection.Close()
+            If comm.Connection IsNot Nothing Then comm.Connection.Close()
             comm.Dispose()
         End Try
         Return Nothing
@@ -1033,7 +1033,7 @@ Public Class shipmentcontainer
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
             Return False
         Finally
-            comm.Connection.Close()
+            If comm.Connection IsNot Nothing Then comm.Connection.Close()
             comm.Dispose()
         End Try
     End Function
@@ -1054,7 +1054,7 @@ Public Class shipmentcontainer
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
             Return False
         Finally
-            comm.Connection.Close()
+            If comm.Connection IsNot Nothing Then comm.Connection.Close()
             comm.Dispose()
         End Try
     End Function
@@ -1082,7 +1082,7 @@ Public Class shipmentcontainer
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            comm.Connection.Close()
+            If comm.Connection IsNot Nothing Then comm.Connection.Close()
             comm.Dispose()
         End Try
         Return Nothing
@@ -1115,7 +1115,7 @@ Public Class shipmentcontainer
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            comm.Connection.Close()
+            If comm.Connection IsNot Nothing Then comm.Connection.Close()
             comm.Dispose()
         End Try
         Return Nothing

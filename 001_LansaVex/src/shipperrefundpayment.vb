@@ -145,7 +145,7 @@ Public Class shipperrefundpayment
             ' Finally runs even after Return True, so the connection is closed on both success and
             ' failure.
             mycommand.Parameters.Clear()
-            mycommand.Connection.Close()
+            If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             mycommand.Dispose()
         End Try
         ' Reached only when connect() returns False.
@@ -189,7 +189,7 @@ Public Class shipperrefundpayment
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            mycommand.Connection.Close()
+            If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             mycommand.Dispose()
         End Try
         Return Nothing
@@ -227,7 +227,7 @@ Public Class shipperrefundpayment
             End If
         Catch ex As Exception
         Finally
-            mycommand.Connection.Close()
+            If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             mycommand.Dispose()
         End Try
         Return Nothing
@@ -250,7 +250,7 @@ Public Class shipperrefundpayment
         Catch ex As Exception
             Return False
         Finally
-            mycommand.Connection.Close()
+            If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             mycommand.Dispose()
         End Try
     End Function
@@ -277,7 +277,7 @@ Public Class shipperrefundpayment
         Catch ex As Exception
             Return False
         Finally
-            mycommand.Connection.Close()
+            If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             mycommand.Dispose()
         End Try
     End Function
@@ -302,7 +302,7 @@ Public Class shipperrefundpayment
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
             Return 0
         Finally
-            mycommand.Connection.Close()
+            If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             mycommand.Dispose()
         End Try
         Return 0
@@ -351,7 +351,7 @@ Public Class shipperrefundpayment
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            mycommand.Connection.Close()
+            If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             mycommand.Dispose()
         End Try
         Return Nothing
@@ -385,7 +385,7 @@ Public Class shipperrefundpayment
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information, "Select shipper Credit")
         Finally
-            mycommand.Connection.Close()
+            If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             mycommand.Dispose()
         End Try
         Return Nothing
@@ -417,7 +417,7 @@ Public Class shipperrefundpayment
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information, "Select Credit")
         Finally
-            mycommand.Connection.Close()
+            If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             mycommand.Dispose()
         End Try
         Return Nothing
@@ -445,7 +445,7 @@ Public Class shipperrefundpayment
         Catch ex As Exception
             Return False
         Finally
-            mycommand.Connection.Close()
+            If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             mycommand.Dispose()
         End Try
     End Function

@@ -139,7 +139,7 @@ Imports System.Globalization
             MsgBox(ex.Message)
             Return False
         Finally
-            mc.Connection.Close()
+            If mc.Connection IsNot Nothing Then mc.Connection.Close()
             mc.Dispose()
 
         End Try
@@ -218,7 +218,7 @@ Imports System.Globalization
             End If
         Catch ex As Exception
         Finally
-            mc.Connection.Close()
+            If mc.Connection IsNot Nothing Then mc.Connection.Close()
             mc.Dispose()
 
         End Try
@@ -275,7 +275,7 @@ Imports System.Globalization
             End If
         Catch ex As Exception
         Finally
-            mc.Connection.Close()
+            If mc.Connection IsNot Nothing Then mc.Connection.Close()
             mc.Dispose()
 
         End Try
@@ -308,7 +308,7 @@ Imports System.Globalization
         Catch ex As Exception
 
         Finally
-            mc.Connection.Close()
+            If mc.Connection IsNot Nothing Then mc.Connection.Close()
             mc.Dispose()
 
         End Try
@@ -340,7 +340,7 @@ Imports System.Globalization
         Catch ex As Exception
 
         Finally
-            mc.Connection.Close()
+            If mc.Connection IsNot Nothing Then mc.Connection.Close()
             mc.Dispose()
 
         End Try
@@ -371,7 +371,7 @@ Imports System.Globalization
         Catch ex As Exception
 
         Finally
-            mc.Connection.Close()
+            If mc.Connection IsNot Nothing Then mc.Connection.Close()
             mc.Dispose()
 
         End Try
@@ -404,7 +404,7 @@ Imports System.Globalization
         Catch ex As Exception
 
         Finally
-            mc.Connection.Close()
+            If mc.Connection IsNot Nothing Then mc.Connection.Close()
             mc.Dispose()
 
         End Try
@@ -436,7 +436,7 @@ Imports System.Globalization
         Catch ex As Exception
 
         Finally
-            mc.Connection.Close()
+            If mc.Connection IsNot Nothing Then mc.Connection.Close()
             mc.Dispose()
 
         End Try
@@ -469,7 +469,7 @@ Imports System.Globalization
         Catch ex As Exception
 
         Finally
-            mc.Connection.Close()
+            If mc.Connection IsNot Nothing Then mc.Connection.Close()
             mc.Dispose()
 
         End Try
@@ -508,7 +508,7 @@ Imports System.Globalization
             MsgBox(ex.Message)
             Return False
         Finally
-            mc.Connection.Close()
+            If mc.Connection IsNot Nothing Then mc.Connection.Close()
             mc.Dispose()
 
         End Try
@@ -539,7 +539,7 @@ Imports System.Globalization
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            mc.Connection.Close()
+            If mc.Connection IsNot Nothing Then mc.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -574,7 +574,7 @@ Imports System.Globalization
         Catch ex As Exception
             Return Nothing
         Finally
-            mc.Connection.Close()
+            If mc.Connection IsNot Nothing Then mc.Connection.Close()
             mc.Dispose()
 
         End Try
@@ -605,7 +605,7 @@ Imports System.Globalization
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            mc.Connection.Close()
+            If mc.Connection IsNot Nothing Then mc.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -637,7 +637,7 @@ Imports System.Globalization
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
             Return Nothing
         Finally
-            mc.Connection.Close()
+            If mc.Connection IsNot Nothing Then mc.Connection.Close()
             mc.Dispose()
 
         End Try
@@ -670,7 +670,7 @@ Imports System.Globalization
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            mc.Connection.Close()
+            If mc.Connection IsNot Nothing Then mc.Connection.Close()
             mc.Dispose()
         End Try
         Return Nothing
@@ -709,7 +709,7 @@ Imports System.Globalization
             MsgBox(ex.Message)
         Finally
             mc.Parameters.Clear()
-            mc.Connection.Close()
+            If mc.Connection IsNot Nothing Then mc.Connection.Close()
             mc.Dispose()
         End Try
         Return Nothing
@@ -744,7 +744,7 @@ Imports System.Globalization
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            mc.Connection.Close()
+            If mc.Connection IsNot Nothing Then mc.Connection.Close()
             mc.Dispose()
         End Try
         Return Nothing
@@ -779,7 +779,7 @@ Imports System.Globalization
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            mc.Connection.Close()
+            If mc.Connection IsNot Nothing Then mc.Connection.Close()
             mc.Dispose()
         End Try
         Return Nothing
@@ -806,7 +806,7 @@ Imports System.Globalization
             MsgBox(ex.Message)
             Return False
         Finally
-            mc.Connection.Close()
+            If mc.Connection IsNot Nothing Then mc.Connection.Close()
             mc.Dispose()
 
         End Try
@@ -836,7 +836,7 @@ Imports System.Globalization
             MsgBox(ex.Message)
             Return False
         Finally
-            mc.Connection.Close()
+            If mc.Connection IsNot Nothing Then mc.Connection.Close()
             mc.Dispose()
 
         End Try
@@ -870,7 +870,7 @@ Imports System.Globalization
         Catch ex As Exception
 
         Finally
-            mc.Connection.Close()
+            If mc.Connection IsNot Nothing Then mc.Connection.Close()
             mc.Dispose()
         End Try
         Return Nothing
@@ -904,7 +904,7 @@ Imports System.Globalization
         Catch ex As Exception
 
         Finally
-            mc.Connection.Close()
+            If mc.Connection IsNot Nothing Then mc.Connection.Close()
             mc.Dispose()
         End Try
         Return Nothing

@@ -190,7 +190,7 @@ Imports MySql.Data.MySqlClient
             MsgBox(ex.Message)
             Return False
         Finally
-            scmd.Connection.Close()
+            If scmd.Connection IsNot Nothing Then scmd.Connection.Close()
             scmd.Dispose()
         End Try
 
@@ -448,7 +448,7 @@ Imports MySql.Data.MySqlClient
             MsgBox(ex.Message)
             Return False
         Finally
-            scmd.Connection.Close()
+            If scmd.Connection IsNot Nothing Then scmd.Connection.Close()
             scmd.Dispose()
         End Try
         Return False
@@ -480,7 +480,7 @@ Imports MySql.Data.MySqlClient
         Catch ex As Exception
             Return Nothing
         Finally
-            scmd.Connection.Close()
+            If scmd.Connection IsNot Nothing Then scmd.Connection.Close()
             scmd.Dispose()
 
         End Try
@@ -518,7 +518,7 @@ Imports MySql.Data.MySqlClient
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
             Return 0
         Finally
-            scmd.Connection.Close()
+            If scmd.Connection IsNot Nothing Then scmd.Connection.Close()
             scmd.Dispose()
 
         End Try
@@ -551,7 +551,7 @@ Imports MySql.Data.MySqlClient
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            scmd.Connection.Close()
+            If scmd.Connection IsNot Nothing Then scmd.Connection.Close()
             scmd.Dispose()
 
         End Try

@@ -59,7 +59,7 @@
         Finally
             ' Closing here after every call means each method opens its connection afresh through
             ' connect().
-            mycmd.Connection.Close()
+            If mycmd.Connection IsNot Nothing Then mycmd.Connection.Close()
             mycmd.Dispose()
         End Try
         Return False
@@ -120,7 +120,7 @@
             ' apart.
             Return Nothing
         Finally
-            mycmd.Connection.Close()
+            If mycmd.Connection IsNot Nothing Then mycmd.Connection.Close()
             mycmd.Dispose()
         End Try
         ' Reached only when connect() returns False.
@@ -149,7 +149,7 @@
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            mycmd.Connection.Close()
+            If mycmd.Connection IsNot Nothing Then mycmd.Connection.Close()
             mycmd.Dispose()
         End Try
         Return Nothing
@@ -182,7 +182,7 @@
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            mycmd.Connection.Close()
+            If mycmd.Connection IsNot Nothing Then mycmd.Connection.Close()
             mycmd.Dispose()
         End Try
         Return Nothing
@@ -207,7 +207,7 @@
             MsgBox(ex.Message)
             Return False
         Finally
-            mycmd.Connection.Close()
+            If mycmd.Connection IsNot Nothing Then mycmd.Connection.Close()
             mycmd.Dispose()
         End Try
         Return False
@@ -233,7 +233,7 @@
             MsgBox(ex.Message)
             Return False
         Finally
-            mycmd.Connection.Close()
+            If mycmd.Connection IsNot Nothing Then mycmd.Connection.Close()
             mycmd.Dispose()
         End Try
         Return False
@@ -258,7 +258,7 @@
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
             Return 0
         Finally
-            mycmd.Connection.Close()
+            If mycmd.Connection IsNot Nothing Then mycmd.Connection.Close()
             mycmd.Dispose()
         End Try
         Return 0

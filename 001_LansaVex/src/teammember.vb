@@ -173,7 +173,7 @@ Public Class teammember
             Return False
         Finally
             mycommand.Parameters.Clear()
-            mycommand.Connection.Close()
+            If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             mycommand.Dispose()
         End Try
         ' Reached only when connect() returns False.
@@ -204,7 +204,7 @@ Public Class teammember
             MsgBox(ex.Message, MsgBoxStyle.Information, "Adding Team member")
             Return False
         Finally
-            mycommand.Connection.Close()
+            If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             mycommand.Dispose()
         End Try
         Return False
@@ -234,7 +234,7 @@ Public Class teammember
             MsgBox(ex.Message, MsgBoxStyle.Information, "Adding Team members by Dept.")
             Return False
         Finally
-            mycommand.Connection.Close()
+            If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             mycommand.Dispose()
         End Try
         Return False
@@ -271,7 +271,7 @@ Public Class teammember
             MsgBox(ex.Message, MsgBoxStyle.Information, "Adding House")
             Return Nothing
         Finally
-            mycommand.Connection.Close()
+            If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             mycommand.Dispose()
         End Try
         Return Nothing
@@ -300,7 +300,7 @@ Public Class teammember
             MsgBox(ex.Message, MsgBoxStyle.Information, "Adding House")
             Return False
         Finally
-            mycommand.Connection.Close()
+            If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             mycommand.Dispose()
         End Try
         Return False
@@ -358,7 +358,7 @@ Public Class teammember
             ' must test for Nothing.
             MsgBox(ex.Message, MsgBoxStyle.Information, "Search House")
         Finally
-            mycommand.Connection.Close()
+            If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             mycommand.Dispose()
         End Try
         Return Nothing
@@ -404,7 +404,7 @@ Public Class teammember
             End If
         Catch ex As Exception
         Finally
-            mycommand.Connection.Close()
+            If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -453,7 +453,7 @@ Public Class teammember
             End If
         Catch ex As Exception
         Finally
-            mycommand.Connection.Close()
+            If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -491,7 +491,7 @@ Public Class teammember
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information, "Select House")
         Finally
-            mycommand.Connection.Close()
+            If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             mycommand.Dispose()
         End Try
         Return Nothing
@@ -531,7 +531,7 @@ Public Class teammember
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information, "Select Employee norrarixs")
         Finally
-            mycommand.Connection.Close()
+            If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             mycommand.Dispose()
         End Try
         Return Nothing
@@ -571,7 +571,7 @@ Public Class teammember
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information, "Select House Shipper")
         Finally
-            mycommand.Connection.Close()
+            If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             mycommand.Dispose()
         End Try
         Return Nothing
@@ -603,7 +603,7 @@ Public Class teammember
         Catch ex As Exception
             Return False
         Finally
-            mycommand.Connection.Close()
+            If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             mycommand.Dispose()
         End Try
         Return False
@@ -641,7 +641,7 @@ Public Class teammember
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
             Return Nothing
         Finally
-            mycommand.Connection.Close()
+            If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             mycommand.Dispose()
         End Try
         Return Nothing
@@ -687,7 +687,7 @@ Public Class teammember
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
             Return Nothing
         Finally
-            mycommand.Connection.Close()
+            If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             mycommand.Dispose()
         End Try
         Return Nothing
@@ -722,7 +722,7 @@ Public Class teammember
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
             Return Nothing
         Finally
-            mycommand.Connection.Close()
+            If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             mycommand.Dispose()
         End Try
         Return Nothing
@@ -750,7 +750,7 @@ Public Class teammember
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
             Return 0
         Finally
-            mycommand.Connection.Close()
+            If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             mycommand.Dispose()
         End Try
         Return 0
@@ -774,7 +774,7 @@ Public Class teammember
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
             Return 0
         Finally
-            mycommand.Connection.Close()
+            If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             mycommand.Dispose()
         End Try
         Return 0

@@ -78,7 +78,7 @@ Public Class terminal
             MsgBox(ex.Message)
             Return False
         Finally
-            cm.Connection.Close()
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
         End Try
     End Function
@@ -107,7 +107,7 @@ Public Class terminal
         Finally
             ' Parameters are cleared before disposal.
             cm.Parameters.Clear()
-            cm.Connection.Close()
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
         End Try
     End Function

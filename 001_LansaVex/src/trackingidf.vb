@@ -199,7 +199,7 @@ Imports System.Globalization
             MsgBox(ex.Message)
             RES = False
         Finally
-            mycommand.Connection.Close()
+            If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             mycommand.Dispose()
         End Try
 

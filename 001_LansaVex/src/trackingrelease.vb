@@ -394,7 +394,7 @@
             MsgBox(ex.Message)
             Return False
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
 
             cmd.Dispose()
         End Try
@@ -423,7 +423,7 @@
             MsgBox(ex.Message)
             Return False
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
 
             cmd.Dispose()
         End Try

@@ -261,7 +261,7 @@ Public Class transaction
             ' Clearing keeps this call's parameters from being sent again on the shared command's
             ' next use.
             _cm.Parameters.Clear()
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
             _cm.Dispose()
 
         End Try
@@ -304,7 +304,7 @@ Public Class transaction
             Return False
         Finally
             _cm.Parameters.Clear()
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
             _cm.Dispose()
 
         End Try
@@ -357,7 +357,7 @@ Public Class transaction
             Return False
         Finally
             ' Only the local command's connection is closed here.
-            cm.Connection.Close()
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
         End Try
         Return False
@@ -409,7 +409,7 @@ Public Class transaction
             Return 0
         Finally
 
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
             _cm.Dispose()
         End Try
         Return 0
@@ -453,7 +453,7 @@ Public Class transaction
             MsgBox(ex.Message)
 
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -496,7 +496,7 @@ Public Class transaction
             MsgBox(ex.Message)
 
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -539,7 +539,7 @@ Public Class transaction
             MsgBox(ex.Message)
 
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -585,7 +585,7 @@ Public Class transaction
             MsgBox(ex.Message)
 
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -630,7 +630,7 @@ Public Class transaction
             MsgBox(ex.Message)
 
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -676,7 +676,7 @@ Public Class transaction
             MsgBox(ex.Message)
 
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -703,7 +703,7 @@ Public Class transaction
             MsgBox(ex.Message)
 
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return False
     End Function
@@ -749,7 +749,7 @@ Public Class transaction
             MsgBox(ex.Message)
 
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -782,7 +782,7 @@ Public Class transaction
             MsgBox(ex.Message)
 
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
             _cm.Dispose()
         End Try
         ' Nothing returned from a Boolean function gives False.
@@ -829,7 +829,7 @@ Public Class transaction
             Return False
         Finally
             _cm.Parameters.Clear()
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
             _cm.Dispose()
 
         End Try
@@ -880,7 +880,7 @@ Public Class transaction
             Return False
         Finally
             _cm.Parameters.Clear()
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
             _cm.Dispose()
 
         End Try
@@ -930,7 +930,7 @@ Public Class transaction
             Return False
         Finally
             _cm.Parameters.Clear()
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
             _cm.Dispose()
 
         End Try
@@ -979,7 +979,7 @@ Public Class transaction
             Return False
         Finally
             _cm.Parameters.Clear()
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
             _cm.Dispose()
 
         End Try
@@ -1030,7 +1030,7 @@ Public Class transaction
             Return False
         Finally
             _cm.Parameters.Clear()
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
             _cm.Dispose()
 
         End Try

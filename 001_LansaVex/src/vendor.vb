@@ -146,7 +146,7 @@ Public Class vendor
             MsgBox(ex.Message)
             Return False
         Finally
-            mcd.Connection.Close()
+            If mcd.Connection IsNot Nothing Then mcd.Connection.Close()
             mcd.Dispose()
         End Try
     End Function
@@ -220,7 +220,7 @@ Public Class vendor
             End If
         Catch ex As Exception
         Finally
-            mcd.Connection.Close()
+            If mcd.Connection IsNot Nothing Then mcd.Connection.Close()
             mcd.Dispose()
         End Try
         Return Nothing
@@ -248,7 +248,7 @@ Public Class vendor
             End If
         Catch ex As Exception
         Finally
-            mcd.Connection.Close()
+            If mcd.Connection IsNot Nothing Then mcd.Connection.Close()
             mcd.Dispose()
         End Try
         Return Nothing
@@ -275,7 +275,7 @@ Public Class vendor
             End If
         Catch ex As Exception
         Finally
-            mcd.Connection.Close()
+            If mcd.Connection IsNot Nothing Then mcd.Connection.Close()
             mcd.Dispose()
         End Try
         Return Nothing
@@ -303,7 +303,7 @@ Public Class vendor
             End If
         Catch ex As Exception
         Finally
-            mcd.Connection.Close()
+            If mcd.Connection IsNot Nothing Then mcd.Connection.Close()
             mcd.Dispose()
         End Try
         Return Nothing
@@ -339,7 +339,7 @@ Public Class vendor
             MsgBox(ex.Message)
             Return False
         Finally
-            mcd.Connection.Close()
+            If mcd.Connection IsNot Nothing Then mcd.Connection.Close()
             mcd.Dispose()
         End Try
     End Function
@@ -369,7 +369,7 @@ Public Class vendor
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            mcd.Connection.Close()
+            If mcd.Connection IsNot Nothing Then mcd.Connection.Close()
         End Try
         Return Nothing
 
@@ -405,7 +405,7 @@ Public Class vendor
         Catch ex As Exception
             Return Nothing
         Finally
-            mcd.Connection.Close()
+            If mcd.Connection IsNot Nothing Then mcd.Connection.Close()
             mcd.Dispose()
         End Try
         Return Nothing
@@ -435,7 +435,7 @@ Public Class vendor
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            mcd.Connection.Close()
+            If mcd.Connection IsNot Nothing Then mcd.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -466,7 +466,7 @@ Public Class vendor
             MsgBox(ex.Message, vbExclamation, "")
             Return 0
         Finally
-            mcd.Connection.Close()
+            If mcd.Connection IsNot Nothing Then mcd.Connection.Close()
             mcd.Dispose()
         End Try
     End Function
@@ -494,7 +494,7 @@ Public Class vendor
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            mcd.Connection.Close()
+            If mcd.Connection IsNot Nothing Then mcd.Connection.Close()
             mcd.Dispose()
         End Try
         Return Nothing
@@ -527,7 +527,7 @@ Public Class vendor
             MsgBox(ex.Message)
         Finally
             mcd.Parameters.Clear()
-            mcd.Connection.Close()
+            If mcd.Connection IsNot Nothing Then mcd.Connection.Close()
             mcd.Dispose()
         End Try
         Return Nothing
@@ -556,7 +556,7 @@ Public Class vendor
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            mcd.Connection.Close()
+            If mcd.Connection IsNot Nothing Then mcd.Connection.Close()
             mcd.Dispose()
         End Try
         Return Nothing
@@ -585,7 +585,7 @@ Public Class vendor
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            mcd.Connection.Close()
+            If mcd.Connection IsNot Nothing Then mcd.Connection.Close()
             mcd.Dispose()
         End Try
         Return Nothing
@@ -608,7 +608,7 @@ Public Class vendor
             MsgBox(ex.Message)
             Return False
         Finally
-            mcd.Connection.Close()
+            If mcd.Connection IsNot Nothing Then mcd.Connection.Close()
             mcd.Dispose()
         End Try
     End Function
@@ -632,7 +632,7 @@ Public Class vendor
             MsgBox(ex.Message)
             Return False
         Finally
-            mcd.Connection.Close()
+            If mcd.Connection IsNot Nothing Then mcd.Connection.Close()
             mcd.Dispose()
         End Try
     End Function
@@ -661,7 +661,7 @@ Public Class vendor
             End If
         Catch ex As Exception
         Finally
-            mcd.Connection.Close()
+            If mcd.Connection IsNot Nothing Then mcd.Connection.Close()
             mcd.Dispose()
         End Try
         Return Nothing
@@ -691,7 +691,7 @@ Public Class vendor
             End If
         Catch ex As Exception
         Finally
-                mcd.Connection.Close()
+                If mcd.Connection IsNot Nothing Then mcd.Connection.Close()
                 mcd.Dispose()
 
         End Try

@@ -149,7 +149,7 @@ Public Class warehouseshelf
             MsgBox(ex.Message)
             Return False
         Finally
-            cmdnx.Connection.Close()
+            If cmdnx.Connection IsNot Nothing Then cmdnx.Connection.Close()
             cmdnx.Dispose()
         End Try
 

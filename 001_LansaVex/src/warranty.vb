@@ -150,7 +150,7 @@ Public Class warranty
             MsgBox(ex.Message)
             Return False
         Finally
-            comm.Connection.Close()
+            If comm.Connection IsNot Nothing Then comm.Connection.Close()
             comm.Dispose()
         End Try
         Return False
@@ -184,7 +184,7 @@ Public Class warranty
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            comm.Connection.Close()
+            If comm.Connection IsNot Nothing Then comm.Connection.Close()
             comm.Dispose()
         End Try
         Return Nothing
@@ -211,7 +211,7 @@ Public Class warranty
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            comm.Connection.Close()
+            If comm.Connection IsNot Nothing Then comm.Connection.Close()
             comm.Dispose()
         End Try
         Return Nothing
@@ -246,7 +246,7 @@ Public Class warranty
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            comm.Connection.Close()
+            If comm.Connection IsNot Nothing Then comm.Connection.Close()
             comm.Dispose()
         End Try
         Return Nothing
@@ -279,7 +279,7 @@ Public Class warranty
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            comm.Connection.Close()
+            If comm.Connection IsNot Nothing Then comm.Connection.Close()
             comm.Dispose()
         End Try
         Return Nothing
@@ -312,7 +312,7 @@ Public Class warranty
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            comm.Connection.Close()
+            If comm.Connection IsNot Nothing Then comm.Connection.Close()
             comm.Dispose()
         End Try
         Return Nothing
@@ -347,7 +347,7 @@ Public Class warranty
         Catch ex As Exception
             Return False
         Finally
-            comm.Connection.Close()
+            If comm.Connection IsNot Nothing Then comm.Connection.Close()
             comm.Dispose()
         End Try
     End Function
@@ -373,7 +373,7 @@ Public Class warranty
         Catch ex As Exception
             Return False
         Finally
-            comm.Connection.Close()
+            If comm.Connection IsNot Nothing Then comm.Connection.Close()
             comm.Dispose()
         End Try
     End Function
@@ -410,7 +410,7 @@ Public Class warranty
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            comm.Connection.Close()
+            If comm.Connection IsNot Nothing Then comm.Connection.Close()
             comm.Dispose()
         End Try
         Return Nothing
@@ -441,7 +441,7 @@ Public Class warranty
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            comm.Connection.Close()
+            If comm.Connection IsNot Nothing Then comm.Connection.Close()
             comm.Dispose()
         End Try
         Return Nothing
@@ -473,7 +473,7 @@ Public Class warranty
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            comm.Connection.Close()
+            If comm.Connection IsNot Nothing Then comm.Connection.Close()
             comm.Dispose()
         End Try
         Return Nothing
@@ -501,7 +501,7 @@ Public Class warranty
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            comm.Connection.Close()
+            If comm.Connection IsNot Nothing Then comm.Connection.Close()
             comm.Dispose()
         End Try
         Return Nothing

@@ -337,7 +337,7 @@ Public Class waybill
         Finally
             ' Runs on success, on error and after Return alike, so the shared connection is closed
             ' after every call.
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -467,7 +467,7 @@ Public Class waybill
             End Select
             Return False
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
 
         End Try
@@ -505,7 +505,7 @@ Public Class waybill
             End Select
             Return False
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
 
         End Try

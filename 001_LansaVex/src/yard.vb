@@ -96,7 +96,7 @@ Public Class yard
             Return False
         Finally
             ' Closes the connection on success and on error alike.
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Function

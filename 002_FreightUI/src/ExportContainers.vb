@@ -84,7 +84,7 @@ Public Class ExportContainers
         Finally
             ' The connection is closed and the command disposed on every path, including after a
             ' caught error.
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
 
             cmd.Dispose()
 
@@ -126,7 +126,7 @@ Public Class ExportContainers
         Catch ex As Exception
 
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
 
             cmd.Dispose()
 
@@ -168,7 +168,7 @@ Public Class ExportContainers
         Catch ex As Exception
 
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
 
             cmd.Dispose()
 
@@ -211,7 +211,7 @@ Public Class ExportContainers
         Catch ex As Exception
 
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
 
             cmd.Dispose()
 
@@ -253,7 +253,7 @@ Public Class ExportContainers
         Catch ex As Exception
 
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
 
             cmd.Dispose()
 
@@ -294,7 +294,7 @@ Public Class ExportContainers
         Catch ex As Exception
 
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
 
             cmd.Dispose()
 
@@ -487,7 +487,7 @@ Public Class ExportContainers
         Catch ex As Exception
             Exit Sub
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
 
         End Try
@@ -612,7 +612,7 @@ Public Class ExportContainers
         Catch ex As Exception
 
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
 
             cmd.Dispose()
 
@@ -657,7 +657,7 @@ Public Class ExportContainers
         Catch ex As Exception
 
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
 
             cmd.Dispose()
 

@@ -115,7 +115,7 @@ Public Class UIAccountTransactions
         Catch ex As Exception
 
         Finally
-            s.Connection.Close()
+            If s.Connection IsNot Nothing Then s.Connection.Close()
             s.Dispose()
         End Try
 
@@ -147,7 +147,7 @@ Public Class UIAccountTransactions
         Catch ex As Exception
 
         Finally
-            s.Connection.Close()
+            If s.Connection IsNot Nothing Then s.Connection.Close()
             s.Dispose()
         End Try
 
@@ -179,7 +179,7 @@ Public Class UIAccountTransactions
         Catch ex As Exception
 
         Finally
-            s.Connection.Close()
+            If s.Connection IsNot Nothing Then s.Connection.Close()
             s.Dispose()
         End Try
 
@@ -212,7 +212,7 @@ Public Class UIAccountTransactions
         Catch ex As Exception
 
         Finally
-            s.Connection.Close()
+            If s.Connection IsNot Nothing Then s.Connection.Close()
             s.Dispose()
         End Try
 
@@ -245,7 +245,7 @@ Public Class UIAccountTransactions
         Catch ex As Exception
 
         Finally
-            s.Connection.Close()
+            If s.Connection IsNot Nothing Then s.Connection.Close()
             s.Dispose()
         End Try
 
@@ -278,7 +278,7 @@ Public Class UIAccountTransactions
         Catch ex As Exception
 
         Finally
-            s.Connection.Close()
+            If s.Connection IsNot Nothing Then s.Connection.Close()
             s.Dispose()
         End Try
 
@@ -371,7 +371,7 @@ Public Class UIAccountTransactions
         Catch ex As Exception
 
         Finally
-            s.Connection.Close()
+            If s.Connection IsNot Nothing Then s.Connection.Close()
             s.Dispose()
         End Try
 
@@ -404,7 +404,7 @@ Public Class UIAccountTransactions
         Catch ex As Exception
 
         Finally
-            s.Connection.Close()
+            If s.Connection IsNot Nothing Then s.Connection.Close()
             s.Dispose()
         End Try
 
@@ -431,7 +431,7 @@ Public Class UIAccountTransactions
         Catch ex As Exception
 
         Finally
-            s.Connection.Close()
+            If s.Connection IsNot Nothing Then s.Connection.Close()
             s.Dispose()
         End Try
 
@@ -788,7 +788,7 @@ Public Class UIAccountTransactions
         Catch ex As Exception
 
         Finally
-            s.Connection.Close()
+            If s.Connection IsNot Nothing Then s.Connection.Close()
             s.Dispose()
         End Try
 
@@ -820,7 +820,7 @@ Public Class UIAccountTransactions
         Catch ex As Exception
 
         Finally
-            s.Connection.Close()
+            If s.Connection IsNot Nothing Then s.Connection.Close()
             s.Dispose()
         End Try
 

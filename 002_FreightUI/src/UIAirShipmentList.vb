@@ -54,7 +54,7 @@ Public Class UIAirShipmentList
             Me.MySqlDataAdapter1.Fill(Me.dsManagement.dtClearedByClientTotal30)
         Catch ex As Exception
         Finally
-            com.Connection.Close()
+            If com.Connection IsNot Nothing Then com.Connection.Close()
             com.Dispose()
         End Try
     End Sub
@@ -78,7 +78,7 @@ Public Class UIAirShipmentList
             Me.MySqlDataAdapter1.Fill(Me.dsManagement.dtClearedByDept)
         Catch ex As Exception
         Finally
-            com.Connection.Close()
+            If com.Connection IsNot Nothing Then com.Connection.Close()
             com.Dispose()
         End Try
     End Sub
@@ -106,7 +106,7 @@ Public Class UIAirShipmentList
             Me.MySqlDataAdapter1.Fill(Me.dsManagement.dtAirWaybillList)
         Catch ex As Exception
         Finally
-            com.Connection.Close()
+            If com.Connection IsNot Nothing Then com.Connection.Close()
             com.Dispose()
         End Try
     End Sub
@@ -130,7 +130,7 @@ Public Class UIAirShipmentList
             Me.MySqlDataAdapter1.Fill(Me.dsManagement.dtVesselClient)
         Catch ex As Exception
         Finally
-            com.Connection.Close()
+            If com.Connection IsNot Nothing Then com.Connection.Close()
             com.Dispose()
         End Try
     End Sub
@@ -276,7 +276,7 @@ Public Class UIAirShipmentList
             Me.MySqlDataAdapter1.Fill(Me.dsFreight.dtCompanyDetails)
         Catch ex As Exception
         Finally
-            com.Connection.Close()
+            If com.Connection IsNot Nothing Then com.Connection.Close()
             com.Dispose()
         End Try
     End Sub
@@ -367,7 +367,7 @@ Public Class UIAirShipmentList
             Await Me.MySqlDataAdapter1.FillAsync(Me.dsManagement.dtAirByQuarter)
         Catch ex As Exception
         Finally
-            com.Connection.Close()
+            If com.Connection IsNot Nothing Then com.Connection.Close()
             com.Dispose()
         End Try
     End Sub
@@ -394,7 +394,7 @@ Public Class UIAirShipmentList
             Await Me.MySqlDataAdapter1.FillAsync(Me.dsManagement.dtAirByQuarter)
         Catch ex As Exception
         Finally
-            com.Connection.Close()
+            If com.Connection IsNot Nothing Then com.Connection.Close()
             com.Dispose()
         End Try
     End Sub

@@ -92,7 +92,7 @@ Public Class UIAllAccountTransactions
         Finally
             ' Each loader closes the shared connection when it finishes, so the next loader has to
             ' go through mycon.connect again.
-            mycomm.Connection.Close()
+            If mycomm.Connection IsNot Nothing Then mycomm.Connection.Close()
             mycomm.Dispose()
         End Try
     End Sub
@@ -118,7 +118,7 @@ Public Class UIAllAccountTransactions
         Catch ex As Exception
 
         Finally
-            mycomm.Connection.Close()
+            If mycomm.Connection IsNot Nothing Then mycomm.Connection.Close()
             mycomm.Dispose()
         End Try
     End Sub
@@ -145,7 +145,7 @@ Public Class UIAllAccountTransactions
         Catch ex As Exception
 
         Finally
-            mycomm.Connection.Close()
+            If mycomm.Connection IsNot Nothing Then mycomm.Connection.Close()
             mycomm.Dispose()
         End Try
     End Sub
@@ -172,7 +172,7 @@ Public Class UIAllAccountTransactions
         Catch ex As Exception
 
         Finally
-            mycomm.Connection.Close()
+            If mycomm.Connection IsNot Nothing Then mycomm.Connection.Close()
             mycomm.Dispose()
         End Try
     End Sub
@@ -199,7 +199,7 @@ Public Class UIAllAccountTransactions
         Catch ex As Exception
 
         Finally
-            mycomm.Connection.Close()
+            If mycomm.Connection IsNot Nothing Then mycomm.Connection.Close()
             mycomm.Dispose()
         End Try
     End Sub
@@ -226,7 +226,7 @@ Public Class UIAllAccountTransactions
         Catch ex As Exception
 
         Finally
-            mycomm.Connection.Close()
+            If mycomm.Connection IsNot Nothing Then mycomm.Connection.Close()
             mycomm.Dispose()
         End Try
     End Sub
@@ -261,7 +261,7 @@ Public Class UIAllAccountTransactions
         Catch ex As Exception
 
         Finally
-            mycomm.Connection.Close()
+            If mycomm.Connection IsNot Nothing Then mycomm.Connection.Close()
             mycomm.Dispose()
         End Try
     End Sub
@@ -563,7 +563,7 @@ dsReports.Tables("dtTitle").Columns(0)
         Catch ex As Exception
 
         Finally
-            mycomm.Connection.Close()
+            If mycomm.Connection IsNot Nothing Then mycomm.Connection.Close()
             mycomm.Dispose()
         End Try
     End Sub
@@ -590,7 +590,7 @@ dsReports.Tables("dtTitle").Columns(0)
         Catch ex As Exception
 
         Finally
-            mycomm.Connection.Close()
+            If mycomm.Connection IsNot Nothing Then mycomm.Connection.Close()
             mycomm.Dispose()
         End Try
     End Sub

@@ -100,7 +100,7 @@ Public Class UIArrivalNotice
         Catch ex As Exception
 
         Finally
-            sqlcmd.Connection.Close()
+            If sqlcmd.Connection IsNot Nothing Then sqlcmd.Connection.Close()
             sqlcmd.Dispose()
         End Try
     End Sub
@@ -119,7 +119,7 @@ Public Class UIArrivalNotice
         Catch ex As Exception
 
         Finally
-            sqlcmd.Connection.Close()
+            If sqlcmd.Connection IsNot Nothing Then sqlcmd.Connection.Close()
             sqlcmd.Dispose()
         End Try
     End Sub
@@ -141,7 +141,7 @@ Public Class UIArrivalNotice
         Catch ex As Exception
 
         Finally
-            sqlcmd.Connection.Close()
+            If sqlcmd.Connection IsNot Nothing Then sqlcmd.Connection.Close()
             sqlcmd.Dispose()
         End Try
     End Sub

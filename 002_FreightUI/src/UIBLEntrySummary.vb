@@ -83,7 +83,7 @@ Public Class UIBLEntrySummary
 
         Catch ex As Exception
         Finally
-            cm.Connection.Close()
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
         End Try
 
@@ -119,7 +119,7 @@ Public Class UIBLEntrySummary
             ' otherwise the next call would add a second pdatefrom, pdateto and pClientID to the
             ' same list.
             _cm.Parameters.Clear()
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
             _cm.Dispose()
         End Try
         rptvwrIDFCCVRINCOMPLETE.RefreshReport()
@@ -148,7 +148,7 @@ Public Class UIBLEntrySummary
 
         Finally
             _cm.Parameters.Clear()
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
             _cm.Dispose()
         End Try
         rptvwrIDFCCVRINCOMPLETE.RefreshReport()
@@ -185,7 +185,7 @@ Public Class UIBLEntrySummary
 
         Finally
             _cm.Parameters.Clear()
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
             _cm.Dispose()
         End Try
     End Sub
@@ -219,7 +219,7 @@ Public Class UIBLEntrySummary
 
         Finally
             _cm.Parameters.Clear()
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
             _cm.Dispose()
         End Try
     End Sub
@@ -245,7 +245,7 @@ Public Class UIBLEntrySummary
 
         Finally
             _cm.Parameters.Clear()
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
             _cm.Dispose()
         End Try
     End Sub
@@ -271,7 +271,7 @@ Public Class UIBLEntrySummary
 
         Finally
             _cm.Parameters.Clear()
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
             _cm.Dispose()
         End Try
     End Sub
@@ -297,7 +297,7 @@ Public Class UIBLEntrySummary
 
         Finally
             _cm.Parameters.Clear()
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
             _cm.Dispose()
         End Try
     End Sub
@@ -322,7 +322,7 @@ Public Class UIBLEntrySummary
 
         Finally
             _cm.Parameters.Clear()
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
             _cm.Dispose()
         End Try
     End Sub
@@ -346,7 +346,7 @@ Public Class UIBLEntrySummary
 
         Finally
             _cm.Parameters.Clear()
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
             _cm.Dispose()
         End Try
     End Sub
@@ -371,7 +371,7 @@ Public Class UIBLEntrySummary
 
         Finally
             _cm.Parameters.Clear()
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
             _cm.Dispose()
         End Try
     End Sub

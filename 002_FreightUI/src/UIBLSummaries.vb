@@ -87,7 +87,7 @@ Public Class UIBLSummaries
         Catch ex As Exception
 
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
             _cm.Dispose()
         End Try
     End Sub
@@ -130,7 +130,7 @@ Public Class UIBLSummaries
             ' Parameters are cleared so the next fill on the shared command does not send leftover
             ' parameters.
             _cm.Parameters.Clear()
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
             _cm.Dispose()
         End Try
 
@@ -158,7 +158,7 @@ Public Class UIBLSummaries
 
         Finally
             _cm.Parameters.Clear()
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
             _cm.Dispose()
         End Try
 
@@ -186,7 +186,7 @@ Public Class UIBLSummaries
 
         Finally
             _cm.Parameters.Clear()
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
             _cm.Dispose()
         End Try
 
@@ -212,7 +212,7 @@ Public Class UIBLSummaries
 
         Finally
             _cm.Parameters.Clear()
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
             _cm.Dispose()
         End Try
     End Sub
@@ -238,7 +238,7 @@ Public Class UIBLSummaries
 
         Finally
             _cm.Parameters.Clear()
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
             _cm.Dispose()
         End Try
 

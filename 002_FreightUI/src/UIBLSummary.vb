@@ -37,7 +37,7 @@ Public Class UIBLSummary
             MySqlDataAdapter1.Fill(Me.dsFreight.dtCompanyDetails)
         Catch ex As Exception
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
             _cm.Dispose()
         End Try
     End Sub
@@ -63,7 +63,7 @@ Public Class UIBLSummary
             ' _cm is shared by every fill, so its parameters are cleared here or the next query
             ' would inherit them.
             _cm.Parameters.Clear()
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
             _cm.Dispose()
         End Try
 
@@ -85,7 +85,7 @@ Public Class UIBLSummary
         Catch ex As Exception
         Finally
             _cm.Parameters.Clear()
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
             _cm.Dispose()
         End Try
     End Sub
@@ -107,7 +107,7 @@ Public Class UIBLSummary
         Catch ex As Exception
         Finally
             _cm.Parameters.Clear()
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
             _cm.Dispose()
         End Try
     End Sub

@@ -62,7 +62,7 @@ Public Class UIBalanceSheetNew
         Finally
             ' The connection belongs to mycon and is closed after each load, so the next load
             ' opens it again through mycon.connect.
-            cmdCompany.Connection.Close()
+            If cmdCompany.Connection IsNot Nothing Then cmdCompany.Connection.Close()
             cmdCompany.Dispose()
         End Try
     End Sub
@@ -109,7 +109,7 @@ Public Class UIBalanceSheetNew
         Catch ex As Exception
 
         Finally
-            cmdBalanceSheetAssets.Connection.Close()
+            If cmdBalanceSheetAssets.Connection IsNot Nothing Then cmdBalanceSheetAssets.Connection.Close()
             cmdBalanceSheetAssets.Dispose()
         End Try
     End Sub
@@ -132,7 +132,7 @@ Public Class UIBalanceSheetNew
             MySqlDataAdapter1.Fill(Me.DsSolutionReport.dtBalanceSheetEquity)
         Catch ex As Exception
         Finally
-            cmdBalanceSheetEquity.Connection.Close()
+            If cmdBalanceSheetEquity.Connection IsNot Nothing Then cmdBalanceSheetEquity.Connection.Close()
             cmdBalanceSheetEquity.Dispose()
         End Try
     End Sub
@@ -155,7 +155,7 @@ Public Class UIBalanceSheetNew
             MySqlDataAdapter1.Fill(Me.DsSolutionReport.dtBalanceSheetLiability)
         Catch ex As Exception
         Finally
-            cmdBalanceSheetLiabilities.Connection.Close()
+            If cmdBalanceSheetLiabilities.Connection IsNot Nothing Then cmdBalanceSheetLiabilities.Connection.Close()
             cmdBalanceSheetLiabilities.Dispose()
         End Try
     End Sub
@@ -179,7 +179,7 @@ Public Class UIBalanceSheetNew
             MySqlDataAdapter1.Fill(dsSolutionReport.dtBalanceSheetProfit)
         Catch ex As Exception
         Finally
-            cmdBalanceSheetProfit.Connection.Close()
+            If cmdBalanceSheetProfit.Connection IsNot Nothing Then cmdBalanceSheetProfit.Connection.Close()
             cmdBalanceSheetProfit.Dispose()
         End Try
     End Sub

@@ -30,7 +30,7 @@ Public Class UIBankAccount
             Me.MySqlDataAdapter1.Fill(Me.dsReports.dtCompanyDetails)
         Catch ex As Exception
         Finally
-            sqlcmd.Connection.Close()
+            If sqlcmd.Connection IsNot Nothing Then sqlcmd.Connection.Close()
             sqlcmd.Dispose()
         End Try
     End Sub
@@ -56,7 +56,7 @@ Public Class UIBankAccount
             Me.MySqlDataAdapter1.Fill(Me.dsReports.dtBankAccount)
         Catch ex As Exception
         Finally
-            sqlcmd.Connection.Close()
+            If sqlcmd.Connection IsNot Nothing Then sqlcmd.Connection.Close()
             sqlcmd.Dispose()
         End Try
 
@@ -103,7 +103,7 @@ Public Class UIBankAccount
             End If
         Catch ex As Exception
         Finally
-            sqlcmd.Connection.Close()
+            If sqlcmd.Connection IsNot Nothing Then sqlcmd.Connection.Close()
             sqlcmd.Dispose()
         End Try
     End Sub

@@ -42,7 +42,7 @@ Public Class UIBankStatement
             ' The connection is closed after every fill, and each query calls mycon.connect again
             ' first.
             If dtcomp.Connection IsNot Nothing Then
-                dtcomp.Connection.Close()
+                If dtcomp.Connection IsNot Nothing Then dtcomp.Connection.Close()
             End If
             dtcomp.Dispose()
         End Try
@@ -91,7 +91,7 @@ Public Class UIBankStatement
 
         Finally
             If dt.Connection IsNot Nothing Then
-                dt.Connection.Close()
+                If dt.Connection IsNot Nothing Then dt.Connection.Close()
             End If
             dt.Dispose()
         End Try

@@ -67,7 +67,7 @@ Public Class UIBillInvoiceTracking
             MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
         Catch ex As Exception
         Finally
-            cm.Connection.Close()
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
         End Try
     End Sub
@@ -96,7 +96,7 @@ Public Class UIBillInvoiceTracking
             ' _cm is shared by every fill routine, and each one adds its own parameters. Clearing
             ' them here keeps one procedure's parameters from being sent with the next.
             _cm.Parameters.Clear()
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
             _cm.Dispose()
         End Try
         ' This runs even when the query throws, because the exception is swallowed. In that case
@@ -132,7 +132,7 @@ Public Class UIBillInvoiceTracking
         Catch ex As Exception
         Finally
             _cm.Parameters.Clear()
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
             _cm.Dispose()
         End Try
     End Sub
@@ -162,7 +162,7 @@ Public Class UIBillInvoiceTracking
         Catch ex As Exception
         Finally
             _cm.Parameters.Clear()
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
             _cm.Dispose()
         End Try
     End Sub
@@ -192,7 +192,7 @@ Public Class UIBillInvoiceTracking
         Catch ex As Exception
         Finally
             _cm.Parameters.Clear()
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
             _cm.Dispose()
         End Try
     End Sub
@@ -222,7 +222,7 @@ Public Class UIBillInvoiceTracking
         Catch ex As Exception
         Finally
             _cm.Parameters.Clear()
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
             _cm.Dispose()
         End Try
     End Sub
@@ -241,7 +241,7 @@ Public Class UIBillInvoiceTracking
         Catch ex As Exception
         Finally
             _cm.Parameters.Clear()
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
             _cm.Dispose()
         End Try
     End Sub
@@ -263,7 +263,7 @@ Public Class UIBillInvoiceTracking
         Catch ex As Exception
         Finally
             _cm.Parameters.Clear()
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
             _cm.Dispose()
         End Try
         rvwrInitial.RefreshReport()
@@ -286,7 +286,7 @@ Public Class UIBillInvoiceTracking
         Catch ex As Exception
         Finally
             _cm.Parameters.Clear()
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
             _cm.Dispose()
         End Try
         ReportViewer1.RefreshReport()
@@ -306,7 +306,7 @@ Public Class UIBillInvoiceTracking
         Catch ex As Exception
         Finally
             _cm.Parameters.Clear()
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
             _cm.Dispose()
         End Try
     End Sub
@@ -326,7 +326,7 @@ Public Class UIBillInvoiceTracking
         Catch ex As Exception
         Finally
             _cm.Parameters.Clear()
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
             _cm.Dispose()
         End Try
     End Sub
@@ -581,7 +581,7 @@ Public Class UIBillInvoiceTracking
         Catch ex As Exception
         Finally
             _cm.Parameters.Clear()
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
             _cm.Dispose()
         End Try
         rvwrInitial.RefreshReport()

@@ -196,7 +196,7 @@ Public Class UIBillOfEntryReports
 
             ' Without this Clear, the next fill would add its date parameters on top of these.
             _cm.Parameters.Clear()
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
             _cm.Dispose()
 
         End Try
@@ -223,7 +223,7 @@ Public Class UIBillOfEntryReports
         Finally
 
             _cm.Parameters.Clear()
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
             _cm.Dispose()
 
         End Try
@@ -277,7 +277,7 @@ Public Class UIBillOfEntryReports
         Finally
 
             _cm.Parameters.Clear()
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
             _cm.Dispose()
 
         End Try
@@ -306,7 +306,7 @@ Public Class UIBillOfEntryReports
         Finally
 
             _cm.Parameters.Clear()
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
             _cm.Dispose()
 
         End Try
@@ -335,7 +335,7 @@ Public Class UIBillOfEntryReports
         Finally
 
             _cm.Parameters.Clear()
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
             _cm.Dispose()
 
         End Try
@@ -365,7 +365,7 @@ Public Class UIBillOfEntryReports
         Finally
 
             _cm.Parameters.Clear()
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
             _cm.Dispose()
 
         End Try
@@ -394,7 +394,7 @@ Public Class UIBillOfEntryReports
         Finally
 
             _cm.Parameters.Clear()
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
             _cm.Dispose()
 
         End Try
@@ -444,7 +444,7 @@ Public Class UIBillOfEntryReports
         Catch ex As Exception
         Finally
 
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
             _cm.Dispose()
 
         End Try

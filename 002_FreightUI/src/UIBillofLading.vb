@@ -61,7 +61,7 @@ Public Class UIBillofLading
             MySqlDataAdapter1.Fill(dsOtherExpenses.dthouseBOL)
         Catch ex As Exception
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Sub
@@ -81,7 +81,7 @@ Public Class UIBillofLading
             MySqlDataAdapter1.Fill(dsOtherExpenses.dtFreightPayableAt)
         Catch ex As Exception
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Sub
@@ -102,7 +102,7 @@ Public Class UIBillofLading
             MySqlDataAdapter2.Fill(dsOtherExpenses.dtBillofLading)
         Catch ex As Exception
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Sub
@@ -120,7 +120,7 @@ Public Class UIBillofLading
             MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
         Catch ex As Exception
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Sub
@@ -315,7 +315,7 @@ Public Class UIBillofLading
             End If
         Catch ex As Exception
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Sub

@@ -125,7 +125,7 @@ Public Class UIBillofLadingJalritra
         Catch ex As Exception
 
         Finally
-            mycom.Connection.Close()
+            If mycom.Connection IsNot Nothing Then mycom.Connection.Close()
             mycom.Dispose()
         End Try
 
@@ -171,7 +171,7 @@ Public Class UIBillofLadingJalritra
         Catch ex As Exception
 
         Finally
-            mycom.Connection.Close()
+            If mycom.Connection IsNot Nothing Then mycom.Connection.Close()
             mycom.Dispose()
         End Try
 
@@ -199,7 +199,7 @@ Public Class UIBillofLadingJalritra
         Catch ex As Exception
 
         Finally
-            mycom.Connection.Close()
+            If mycom.Connection IsNot Nothing Then mycom.Connection.Close()
             mycom.Dispose()
         End Try
 
@@ -225,7 +225,7 @@ Public Class UIBillofLadingJalritra
         Catch ex As Exception
 
         Finally
-            mycom.Connection.Close()
+            If mycom.Connection IsNot Nothing Then mycom.Connection.Close()
             mycom.Dispose()
         End Try
 

@@ -59,7 +59,7 @@ Public Class UIBillofLadingLogo
             Me.MySqlDataAdapter1.Fill(Me.dsOtherExpenses.dthouseBOL)
         Catch ex As Exception
         Finally
-            mycmd.Connection.Close()
+            If mycmd.Connection IsNot Nothing Then mycmd.Connection.Close()
             mycmd.Dispose()
         End Try
 
@@ -81,7 +81,7 @@ Public Class UIBillofLadingLogo
             Me.MySqlDataAdapter1.Fill(Me.dsOtherExpenses.dtFreightPayableAt)
         Catch ex As Exception
         Finally
-            mycmd.Connection.Close()
+            If mycmd.Connection IsNot Nothing Then mycmd.Connection.Close()
             mycmd.Dispose()
         End Try
 
@@ -144,7 +144,7 @@ Public Class UIBillofLadingLogo
             Me.MySqlDataAdapter2.Fill(Me.dsOtherExpenses.dtBillofLading)
         Catch ex As Exception
         Finally
-            mycmd.Connection.Close()
+            If mycmd.Connection IsNot Nothing Then mycmd.Connection.Close()
             mycmd.Dispose()
         End Try
 
@@ -164,7 +164,7 @@ Public Class UIBillofLadingLogo
             Me.MySqlDataAdapter1.Fill(Me.dsFreight.dtCompanyDetails)
         Catch ex As Exception
         Finally
-            mycmd.Connection.Close()
+            If mycmd.Connection IsNot Nothing Then mycmd.Connection.Close()
             mycmd.Dispose()
         End Try
 
@@ -335,7 +335,7 @@ Public Class UIBillofLadingLogo
             End If
         Catch ex As Exception
         Finally
-            mycmd.Connection.Close()
+            If mycmd.Connection IsNot Nothing Then mycmd.Connection.Close()
             mycmd.Dispose()
         End Try
     End Sub

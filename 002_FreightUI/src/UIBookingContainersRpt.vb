@@ -80,7 +80,7 @@ Public Class UIBookingContainersRpt
         Catch ex As Exception
 
         Finally
-            ComSelect.Connection.Close()
+            If ComSelect.Connection IsNot Nothing Then ComSelect.Connection.Close()
             ComSelect.Dispose()
         End Try
 
@@ -243,7 +243,7 @@ Public Class UIBookingContainersRpt
         Catch ex As Exception
 
         Finally
-            ComSelect.Connection.Close()
+            If ComSelect.Connection IsNot Nothing Then ComSelect.Connection.Close()
             ComSelect.Dispose()
         End Try
     End Sub
@@ -264,7 +264,7 @@ Public Class UIBookingContainersRpt
             MySqlDataAdapter1.Fill(DsContainers.dtCompanyDetails)
         Catch ex As Exception
         Finally
-            ComSelect.Connection.Close()
+            If ComSelect.Connection IsNot Nothing Then ComSelect.Connection.Close()
             ComSelect.Dispose()
         End Try
     End Sub

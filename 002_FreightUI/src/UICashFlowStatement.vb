@@ -34,7 +34,7 @@ Public Class UICashFlowStatement
         Finally
             ' This closes the shared connection, and the next loader reopens it through
             ' mycon.connect.
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Sub
@@ -56,7 +56,7 @@ Public Class UICashFlowStatement
             MySqlDataAdapter1.Fill(Me.DsReports.dtBalanceSheetAssets)
         Catch ex As Exception
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Sub
@@ -80,7 +80,7 @@ Public Class UICashFlowStatement
             MySqlDataAdapter1.Fill(Me.DsReports.dtBalanceSheetAssets)
         Catch ex As Exception
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Sub
@@ -101,7 +101,7 @@ Public Class UICashFlowStatement
             MySqlDataAdapter1.Fill(Me.DsReports.dtBalanceSheetLiability)
         Catch ex As Exception
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Sub
@@ -124,7 +124,7 @@ Public Class UICashFlowStatement
             MySqlDataAdapter1.Fill(Me.DsReports.dtBalanceSheetLiability)
         Catch ex As Exception
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Sub
@@ -168,7 +168,7 @@ Public Class UICashFlowStatement
         Catch ex As Exception
 
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Sub
@@ -213,7 +213,7 @@ Public Class UICashFlowStatement
             MySqlDataAdapter1.Fill(Me.DsReports.dtBalanceSheetProfit)
         Catch ex As Exception
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
 
@@ -238,7 +238,7 @@ Public Class UICashFlowStatement
             MySqlDataAdapter1.Fill(Me.DsReports.dtCashFlowReceivables)
         Catch ex As Exception
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
 
@@ -263,7 +263,7 @@ Public Class UICashFlowStatement
             MySqlDataAdapter1.Fill(Me.DsReports.dtCashFlowInventory)
         Catch ex As Exception
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
 
@@ -288,7 +288,7 @@ Public Class UICashFlowStatement
             MySqlDataAdapter1.Fill(Me.DsReports.dtCashFlowNonCash)
         Catch ex As Exception
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
 
@@ -313,7 +313,7 @@ Public Class UICashFlowStatement
             MySqlDataAdapter1.Fill(Me.DsReports.dtCashFlowPayables)
         Catch ex As Exception
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
 
@@ -489,7 +489,7 @@ Public Class UICashFlowStatement
             MySqlDataAdapter1.Fill(Me.DsReports.dtBankTransactions)
         Catch ex As Exception
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Sub

@@ -37,7 +37,7 @@ Public Class UICashTrans
         Catch ex As Exception
 
         Finally
-            mycommand.Connection.Close()
+            If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             mycommand.Dispose()
         End Try
     End Sub
@@ -62,7 +62,7 @@ Public Class UICashTrans
         Catch ex As Exception
 
         Finally
-            mycommand.Connection.Close()
+            If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             mycommand.Dispose()
         End Try
     End Sub

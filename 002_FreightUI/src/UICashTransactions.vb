@@ -81,7 +81,7 @@ Public Class UICashTransactions
         Finally
             ' Each loader closes the connection when done and reconnects through mycon.connect on
             ' the next load.
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
 
@@ -103,7 +103,7 @@ Public Class UICashTransactions
         Catch ex As Exception
 
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
 
         End Try
@@ -131,7 +131,7 @@ Public Class UICashTransactions
             MySqlDataAdapter1.Fill(dsReports.dtAccountNameCurrency)
         Catch ex As Exception
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
 

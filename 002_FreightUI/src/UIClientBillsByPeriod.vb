@@ -215,7 +215,7 @@ Public Class UIClientBillsByPeriod
             MySqlDataAdapter1.Fill(dsInvoice.dtOpenInvoices)
         Catch ex As Exception
         Finally
-            sqlcomm.Connection.Close()
+            If sqlcomm.Connection IsNot Nothing Then sqlcomm.Connection.Close()
             sqlcomm.Dispose()
         End Try
     End Sub
@@ -237,7 +237,7 @@ Public Class UIClientBillsByPeriod
             MySqlDataAdapter1.Fill(dsInvoice.dtOpenInvoicesDetails)
         Catch ex As Exception
         Finally
-            sqlcomm.Connection.Close()
+            If sqlcomm.Connection IsNot Nothing Then sqlcomm.Connection.Close()
             sqlcomm.Dispose()
         End Try
     End Sub
@@ -256,7 +256,7 @@ Public Class UIClientBillsByPeriod
             MySqlDataAdapter1.Fill(dsFreight.dtCurrency)
         Catch ex As Exception
         Finally
-            sqlcomm.Connection.Close()
+            If sqlcomm.Connection IsNot Nothing Then sqlcomm.Connection.Close()
             sqlcomm.Dispose()
         End Try
     End Sub
@@ -274,7 +274,7 @@ Public Class UIClientBillsByPeriod
             MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
         Catch ex As Exception
         Finally
-            sqlcomm.Connection.Close()
+            If sqlcomm.Connection IsNot Nothing Then sqlcomm.Connection.Close()
             sqlcomm.Dispose()
         End Try
     End Sub

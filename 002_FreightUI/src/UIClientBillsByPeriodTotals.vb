@@ -200,7 +200,7 @@ Public Class UIClientBillsByPeriodTotals
         Catch ex As Exception
 
         Finally
-            MySqlSelectCom.Connection.Close()
+            If MySqlSelectCom.Connection IsNot Nothing Then MySqlSelectCom.Connection.Close()
             MySqlSelectCom.Dispose()
         End Try
     End Sub
@@ -223,7 +223,7 @@ Public Class UIClientBillsByPeriodTotals
         Catch ex As Exception
 
         Finally
-            MySqlSelectCom.Connection.Close()
+            If MySqlSelectCom.Connection IsNot Nothing Then MySqlSelectCom.Connection.Close()
             MySqlSelectCom.Dispose()
         End Try
     End Sub
@@ -242,7 +242,7 @@ Public Class UIClientBillsByPeriodTotals
         Catch ex As Exception
 
         Finally
-            MySqlSelectCom.Connection.Close()
+            If MySqlSelectCom.Connection IsNot Nothing Then MySqlSelectCom.Connection.Close()
             MySqlSelectCom.Dispose()
         End Try
     End Sub
@@ -261,7 +261,7 @@ Public Class UIClientBillsByPeriodTotals
         Catch ex As Exception
 
         Finally
-            MySqlSelectCom.Connection.Close()
+            If MySqlSelectCom.Connection IsNot Nothing Then MySqlSelectCom.Connection.Close()
             MySqlSelectCom.Dispose()
         End Try
     End Sub

@@ -64,7 +64,7 @@ Public Class UIClientDebitNote
         Catch ex As Exception
 
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Sub
@@ -95,7 +95,7 @@ Public Class UIClientDebitNote
         Catch ex As Exception
 
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Sub
@@ -122,7 +122,7 @@ Public Class UIClientDebitNote
 
         Finally
 
-            cmt.Connection.Close()
+            If cmt.Connection IsNot Nothing Then cmt.Connection.Close()
             cmt.Dispose()
         End Try
     End Sub
@@ -198,7 +198,7 @@ Public Class UIClientDebitNote
 
         Finally
 
-            cmp4.Connection.Close()
+            If cmp4.Connection IsNot Nothing Then cmp4.Connection.Close()
             cmp4.Dispose()
         End Try
     End Sub
@@ -230,7 +230,7 @@ Public Class UIClientDebitNote
         Catch ex As Exception
 
         Finally
-            cmp5.Connection.Close()
+            If cmp5.Connection IsNot Nothing Then cmp5.Connection.Close()
             cmp5.Dispose()
         End Try
 

@@ -106,7 +106,7 @@ Public Class UIClientJobsProfitLoss
             MySqlDataAdapter1.Fill(Me.DsSolutionReport.dtClientJobsProfitLoss)
         Catch ex As Exception
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Sub
@@ -129,7 +129,7 @@ Public Class UIClientJobsProfitLoss
             MySqlDataAdapter1.Fill(Me.dsOtherExpenses.dtDailySummaryEmpAcc)
         Catch ex As Exception
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Sub
@@ -164,7 +164,7 @@ Public Class UIClientJobsProfitLoss
             MySqlDataAdapter1.Fill(Me.dsFreight.dtCurrency)
         Catch ex As Exception
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Sub
@@ -187,7 +187,7 @@ Public Class UIClientJobsProfitLoss
             MySqlDataAdapter1.Fill(Me.DAccounting.dtCustomerAccDetails)
         Catch ex As Exception
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
 
@@ -211,7 +211,7 @@ Public Class UIClientJobsProfitLoss
             MySqlDataAdapter1.Fill(Me.DAccounting.dtDriverAccDetails)
         Catch ex As Exception
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
 
@@ -296,7 +296,7 @@ Public Class UIClientJobsProfitLoss
             Catch ex As Exception
                 MsgBox(ex.Message, MsgBoxStyle.Information, "Approval")
             Finally
-                cmd.Connection.Close()
+                If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
                 cmd.Dispose()
             End Try
         End If
@@ -321,7 +321,7 @@ Public Class UIClientJobsProfitLoss
 
         Catch ex As Exception
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Sub

@@ -28,7 +28,7 @@ Public Class UIClientListLastDateCleared
             'failed to load data
 
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Sub
@@ -64,7 +64,7 @@ Public Class UIClientListLastDateCleared
             'failed to load data
 
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Sub
@@ -97,7 +97,7 @@ Public Class UIClientListLastDateCleared
             'failed to load data
 
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Sub

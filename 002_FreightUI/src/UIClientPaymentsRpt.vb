@@ -63,7 +63,7 @@ Public Class UIClientPaymentsRpt
         Catch ex As Exception
 
         Finally
-            mysqlcmd.Connection.Close()
+            If mysqlcmd.Connection IsNot Nothing Then mysqlcmd.Connection.Close()
             mysqlcmd.Dispose()
         End Try
 
@@ -93,7 +93,7 @@ Public Class UIClientPaymentsRpt
         Catch ex As Exception
 
         Finally
-            mysqlcmd.Connection.Close()
+            If mysqlcmd.Connection IsNot Nothing Then mysqlcmd.Connection.Close()
             mysqlcmd.Dispose()
         End Try
 
@@ -117,7 +117,7 @@ Public Class UIClientPaymentsRpt
         Catch ex As Exception
 
         Finally
-            mysqlcmd.Connection.Close()
+            If mysqlcmd.Connection IsNot Nothing Then mysqlcmd.Connection.Close()
             mysqlcmd.Dispose()
         End Try
     End Sub
@@ -136,7 +136,7 @@ Public Class UIClientPaymentsRpt
         Catch ex As Exception
 
         Finally
-            mysqlcmd.Connection.Close()
+            If mysqlcmd.Connection IsNot Nothing Then mysqlcmd.Connection.Close()
             mysqlcmd.Dispose()
         End Try
     End Sub

@@ -30,7 +30,7 @@ Public Class UICompanyDepositRefund
         Catch ex As Exception
 
         Finally
-            mycomm.Connection.Close()
+            If mycomm.Connection IsNot Nothing Then mycomm.Connection.Close()
             mycomm.Dispose()
         End Try
 
@@ -86,7 +86,7 @@ Public Class UICompanyDepositRefund
         Catch ex As Exception
 
         Finally
-            mycomm.Connection.Close()
+            If mycomm.Connection IsNot Nothing Then mycomm.Connection.Close()
             mycomm.Dispose()
         End Try
 
@@ -111,7 +111,7 @@ Public Class UICompanyDepositRefund
         Catch ex As Exception
 
         Finally
-            mycomm.Connection.Close()
+            If mycomm.Connection IsNot Nothing Then mycomm.Connection.Close()
             mycomm.Dispose()
         End Try
     End Sub

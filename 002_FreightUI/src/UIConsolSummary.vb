@@ -66,7 +66,7 @@ Public Class UIConsolSummary
             MySqlDataAdapter1.Fill(Me.dsManagement.dtClearedByClientTotal30)
         Catch ex As Exception
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Sub
@@ -91,7 +91,7 @@ Public Class UIConsolSummary
             MySqlDataAdapter1.Fill(Me.dsManagement.dtClearedByDept)
         Catch ex As Exception
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Sub
@@ -116,7 +116,7 @@ Public Class UIConsolSummary
             MySqlDataAdapter1.Fill(Me.dsManagement.dtClearedByMonth)
         Catch ex As Exception
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Sub
@@ -142,7 +142,7 @@ Public Class UIConsolSummary
             MySqlDataAdapter1.Fill(Me.dsManagement.dtClearedByClient5)
         Catch ex As Exception
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Sub
@@ -169,7 +169,7 @@ Public Class UIConsolSummary
             MySqlDataAdapter1.Fill(Me.dsManagement.dtClearedByClient)
         Catch ex As Exception
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Sub
@@ -196,7 +196,7 @@ Public Class UIConsolSummary
             MySqlDataAdapter1.Fill(Me.dsManagement.dtVesselClient)
         Catch ex As Exception
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Sub
@@ -426,7 +426,7 @@ Public Class UIConsolSummary
             MySqlDataAdapter1.Fill(Me.dsFreight.dtCompanyDetails)
         Catch ex As Exception
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Sub
@@ -534,7 +534,7 @@ Public Class UIConsolSummary
             Await MySqlDataAdapter1.FillAsync(Me.dsManagement.dtClearedByQuarter)
         Catch ex As Exception
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Sub
@@ -560,7 +560,7 @@ Public Class UIConsolSummary
             Await MySqlDataAdapter1.FillAsync(Me.dsManagement.dtConsoJobType)
         Catch ex As Exception
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Sub
@@ -586,7 +586,7 @@ Public Class UIConsolSummary
             Await MySqlDataAdapter1.FillAsync(Me.dsManagement.dtClearedByClientTotal)
         Catch ex As Exception
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Sub

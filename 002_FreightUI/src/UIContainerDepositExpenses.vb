@@ -29,7 +29,7 @@ Public Class UIContainerDepositExpenses
         Finally
             ' Closes the connection after every load; the next load reconnects through
             ' mycon.connect.
-            mycom.Connection.Close()
+            If mycom.Connection IsNot Nothing Then mycom.Connection.Close()
             mycom.Dispose()
         End Try
     End Sub
@@ -53,7 +53,7 @@ Public Class UIContainerDepositExpenses
         Catch ex As Exception
 
         Finally
-            mycom.Connection.Close()
+            If mycom.Connection IsNot Nothing Then mycom.Connection.Close()
             mycom.Dispose()
         End Try
     end sub
@@ -72,7 +72,7 @@ Public Class UIContainerDepositExpenses
         Catch ex As Exception
 
         Finally
-            mycom.Connection.Close()
+            If mycom.Connection IsNot Nothing Then mycom.Connection.Close()
             mycom.Dispose()
         End Try
     End Sub
@@ -95,7 +95,7 @@ Public Class UIContainerDepositExpenses
         Catch ex As Exception
 
         Finally
-            mycom.Connection.Close()
+            If mycom.Connection IsNot Nothing Then mycom.Connection.Close()
             mycom.Dispose()
         End Try
     End Sub
@@ -119,7 +119,7 @@ Public Class UIContainerDepositExpenses
         Catch ex As Exception
 
         Finally
-            mycom.Connection.Close()
+            If mycom.Connection IsNot Nothing Then mycom.Connection.Close()
             mycom.Dispose()
         End Try
     End Sub
@@ -140,7 +140,7 @@ Public Class UIContainerDepositExpenses
         Catch ex As Exception
 
         Finally
-            mycom.Connection.Close()
+            If mycom.Connection IsNot Nothing Then mycom.Connection.Close()
             mycom.Dispose()
         End Try
     End Sub

@@ -55,7 +55,7 @@ Public Class UIContainerExpenses
         Catch ex As Exception
 
         Finally
-            mycmd.Connection.Close()
+            If mycmd.Connection IsNot Nothing Then mycmd.Connection.Close()
             mycmd.Dispose()
         End Try
     End Sub
@@ -93,7 +93,7 @@ Public Class UIContainerExpenses
         Finally
             ' The shared connection is closed after every query, so each query reconnects through
             ' mycon.connect.
-            mycmd.Connection.Close()
+            If mycmd.Connection IsNot Nothing Then mycmd.Connection.Close()
             mycmd.Dispose()
         End Try
     End Sub
@@ -119,7 +119,7 @@ Public Class UIContainerExpenses
         Catch ex As Exception
 
         Finally
-            mycmd.Connection.Close()
+            If mycmd.Connection IsNot Nothing Then mycmd.Connection.Close()
             mycmd.Dispose()
         End Try
     End Sub
@@ -145,7 +145,7 @@ Public Class UIContainerExpenses
         Catch ex As Exception
 
         Finally
-            mycmd.Connection.Close()
+            If mycmd.Connection IsNot Nothing Then mycmd.Connection.Close()
             mycmd.Dispose()
         End Try
     End Sub
@@ -165,7 +165,7 @@ Public Class UIContainerExpenses
         Catch ex As Exception
 
         Finally
-            mycmd.Connection.Close()
+            If mycmd.Connection IsNot Nothing Then mycmd.Connection.Close()
             mycmd.Dispose()
         End Try
     End Sub

@@ -60,7 +60,7 @@ Public Class UIContainersByDepartment
 
         Catch ex As Exception
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
 
         End Try
@@ -95,7 +95,7 @@ Public Class UIContainersByDepartment
 
         Catch ex As Exception
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
 
         End Try
@@ -132,7 +132,7 @@ Public Class UIContainersByDepartment
 
         Catch ex As Exception
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
 
         End Try
@@ -162,7 +162,7 @@ Public Class UIContainersByDepartment
 
         Catch ex As Exception
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
 
         End Try
@@ -193,7 +193,7 @@ Public Class UIContainersByDepartment
 
         Catch ex As Exception
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
 
         End Try
@@ -223,7 +223,7 @@ Public Class UIContainersByDepartment
 
         Catch ex As Exception
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
 
         End Try
@@ -255,7 +255,7 @@ Public Class UIContainersByDepartment
 
         Catch ex As Exception
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
 
         End Try
@@ -478,7 +478,7 @@ Public Class UIContainersByDepartment
 
         Catch ex As Exception
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
 
@@ -590,7 +590,7 @@ Public Class UIContainersByDepartment
             Await MySqlDataAdapter1.FillAsync(DsDashBoard.dtOperationStaffYear)
         Catch ex As Exception
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
 
@@ -616,7 +616,7 @@ Public Class UIContainersByDepartment
             Await MySqlDataAdapter1.FillAsync(DsDashBoard.dtShiplineStaff)
         Catch ex As Exception
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
 
@@ -642,7 +642,7 @@ Public Class UIContainersByDepartment
             Await MySqlDataAdapter1.FillAsync(DsDashBoard.dtCCVRToCleared)
         Catch ex As Exception
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
 
@@ -673,7 +673,7 @@ Public Class UIContainersByDepartment
 
         Catch ex As Exception
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
 
         End Try
@@ -703,7 +703,7 @@ Public Class UIContainersByDepartment
 
         Catch ex As Exception
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
 
         End Try

@@ -34,7 +34,7 @@ Public Class UICreditors
 
         Finally
             If cmm.Connection IsNot Nothing Then
-                cmm.Connection.Close()
+                If cmm.Connection IsNot Nothing Then cmm.Connection.Close()
             End If
             cmm.Dispose()
         End Try
@@ -60,7 +60,7 @@ Public Class UICreditors
         Finally
             ' Closes the shared connection, so every loader reconnects through connect.
             If cmm.Connection IsNot Nothing Then
-                cmm.Connection.Close()
+                If cmm.Connection IsNot Nothing Then cmm.Connection.Close()
             End If
             cmm.Dispose()
         End Try
@@ -83,7 +83,7 @@ Public Class UICreditors
 
         Finally
             If cmm.Connection IsNot Nothing Then
-                cmm.Connection.Close()
+                If cmm.Connection IsNot Nothing Then cmm.Connection.Close()
             End If
             cmm.Dispose()
         End Try

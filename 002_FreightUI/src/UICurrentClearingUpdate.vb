@@ -94,7 +94,7 @@ Public Class UICurrentClearingUpdate
         Catch ex As Exception
 
         Finally
-            _cmCompany.Connection.Close()
+            If _cmCompany.Connection IsNot Nothing Then _cmCompany.Connection.Close()
             _cmCompany.Dispose()
         End Try
     End Sub
@@ -144,7 +144,7 @@ Public Class UICurrentClearingUpdate
             ' _cm is shared by every fill method. Clearing its parameters here lets the next fill
             ' add pdatefrom, pdateto and pClientID again without duplicates.
             _cm.Parameters.Clear()
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
             _cm.Dispose()
         End Try
         ' The IDF/CCVR viewer binds the same dtBLJobSummaryInitial source as rvwrInitial, so both
@@ -188,7 +188,7 @@ Public Class UICurrentClearingUpdate
 
         Finally
             _cm.Parameters.Clear()
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
             _cm.Dispose()
         End Try
         rptVwrDuty.RefreshReport()
@@ -226,7 +226,7 @@ Public Class UICurrentClearingUpdate
         Catch ex As Exception
         Finally
             _cm.Parameters.Clear()
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
             _cm.Dispose()
         End Try
         rptVwrCompliance.RefreshReport()
@@ -258,7 +258,7 @@ Public Class UICurrentClearingUpdate
 
         Finally
             _cm.Parameters.Clear()
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
             _cm.Dispose()
         End Try
         rptVwrTerminal.RefreshReport()
@@ -291,7 +291,7 @@ Public Class UICurrentClearingUpdate
 
         Finally
             _cm.Parameters.Clear()
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
             _cm.Dispose()
         End Try
         rptVwrDelivery.RefreshReport()
@@ -320,7 +320,7 @@ Public Class UICurrentClearingUpdate
 
         Finally
             _cm.Parameters.Clear()
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
             _cm.Dispose()
         End Try
     End Sub
@@ -350,7 +350,7 @@ Public Class UICurrentClearingUpdate
 
         Finally
             _cm.Parameters.Clear()
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
             _cm.Dispose()
         End Try
     End Sub
@@ -378,7 +378,7 @@ Public Class UICurrentClearingUpdate
 
         Finally
             _cm.Parameters.Clear()
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
             _cm.Dispose()
         End Try
     End Sub
@@ -407,7 +407,7 @@ Public Class UICurrentClearingUpdate
 
         Finally
             _cm.Parameters.Clear()
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
             _cm.Dispose()
         End Try
     End Sub

@@ -38,7 +38,7 @@ Public Class UICustomerStatement
             MySqlDataAdapter1.Fill(Me.dsFreight.dtCompanyDetails)
         Catch ex As Exception
         Finally
-            myCmd.Connection.Close()
+            If myCmd.Connection IsNot Nothing Then myCmd.Connection.Close()
             myCmd.Dispose()
         End Try
 
@@ -57,7 +57,7 @@ Public Class UICustomerStatement
             MySqlDataAdapter1.Fill(Me.dsFreight.dtCurrency)
         Catch ex As Exception
         Finally
-            myCmd.Connection.Close()
+            If myCmd.Connection IsNot Nothing Then myCmd.Connection.Close()
             myCmd.Dispose()
         End Try
     End Sub
@@ -84,7 +84,7 @@ Public Class UICustomerStatement
             MySqlDataAdapter1.Fill(Me.dsInvoice.dtCustomerStatement)
         Catch ex As Exception
         Finally
-            myCmd.Connection.Close()
+            If myCmd.Connection IsNot Nothing Then myCmd.Connection.Close()
             myCmd.Dispose()
         End Try
 
@@ -123,7 +123,7 @@ Public Class UICustomerStatement
             MySqlDataAdapter1.Fill(Me.dsInvoice.dtClient)
         Catch ex As Exception
         Finally
-            myCmd.Connection.Close()
+            If myCmd.Connection IsNot Nothing Then myCmd.Connection.Close()
             myCmd.Dispose()
         End Try
 

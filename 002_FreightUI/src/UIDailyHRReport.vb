@@ -63,7 +63,7 @@ Public Class UIDailyHRReport
             MySqlDataAdapter1.Fill(dsHr.dtEmployeesOnLeave)
         Catch ex As Exception
         Finally
-            oCommand.Connection.Close()
+            If oCommand.Connection IsNot Nothing Then oCommand.Connection.Close()
             oCommand.Dispose()
         End Try
     End Sub
@@ -87,7 +87,7 @@ Public Class UIDailyHRReport
             MySqlDataAdapter1.Fill(dsHr.dtEmployeesOnLeave1)
         Catch ex As Exception
         Finally
-            oCommand.Connection.Close()
+            If oCommand.Connection IsNot Nothing Then oCommand.Connection.Close()
             oCommand.Dispose()
         End Try
     End Sub
@@ -112,7 +112,7 @@ Public Class UIDailyHRReport
             MySqlDataAdapter1.Fill(DsPayRollStuff.dtGeneralManager)
         Catch ex As Exception
         Finally
-            oCommand.Connection.Close()
+            If oCommand.Connection IsNot Nothing Then oCommand.Connection.Close()
             oCommand.Dispose()
         End Try
     End Sub

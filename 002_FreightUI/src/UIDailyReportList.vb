@@ -228,7 +228,7 @@ Public Class UIDailyReportList
         Finally
             ' Each refresh uses its own command and closes the connection it opened.
             mysql.Parameters.Clear()
-            mysql.Connection.Close()
+            If mysql.Connection IsNot Nothing Then mysql.Connection.Close()
             mysql.Dispose()
         End Try
     End Sub
@@ -254,7 +254,7 @@ Public Class UIDailyReportList
         Catch ex As Exception
         Finally
             mysql.Parameters.Clear()
-            mysql.Connection.Close()
+            If mysql.Connection IsNot Nothing Then mysql.Connection.Close()
             mysql.Dispose()
         End Try
     End Sub
@@ -280,7 +280,7 @@ Public Class UIDailyReportList
         Catch ex As Exception
         Finally
             mysql.Parameters.Clear()
-            mysql.Connection.Close()
+            If mysql.Connection IsNot Nothing Then mysql.Connection.Close()
             mysql.Dispose()
         End Try
     End Sub

@@ -60,7 +60,7 @@ Public Class UIDailySummary
         Catch ex As Exception
 
         Finally
-            mycmd.Connection.Close()
+            If mycmd.Connection IsNot Nothing Then mycmd.Connection.Close()
             mycmd.Dispose()
         End Try
     End Sub
@@ -83,7 +83,7 @@ Public Class UIDailySummary
         Catch ex As Exception
 
         Finally
-            mycmd.Connection.Close()
+            If mycmd.Connection IsNot Nothing Then mycmd.Connection.Close()
             mycmd.Dispose()
         End Try
     End Sub
@@ -106,7 +106,7 @@ Public Class UIDailySummary
         Catch ex As Exception
 
         Finally
-            mycmd.Connection.Close()
+            If mycmd.Connection IsNot Nothing Then mycmd.Connection.Close()
             mycmd.Dispose()
         End Try
     End Sub
@@ -169,7 +169,7 @@ Public Class UIDailySummary
         Catch ex As Exception
 
         Finally
-            mycmd.Connection.Close()
+            If mycmd.Connection IsNot Nothing Then mycmd.Connection.Close()
             mycmd.Dispose()
         End Try
     End Sub
@@ -213,7 +213,7 @@ Public Class UIDailySummary
         Catch ex As Exception
 
         Finally
-            mycmd.Connection.Close()
+            If mycmd.Connection IsNot Nothing Then mycmd.Connection.Close()
             mycmd.Dispose()
         End Try
     End Sub

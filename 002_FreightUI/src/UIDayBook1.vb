@@ -37,7 +37,7 @@ Public Class UIDayBook1
         Catch ex As Exception
 
         Finally
-            mycmd.Connection.Close()
+            If mycmd.Connection IsNot Nothing Then mycmd.Connection.Close()
             mycmd.Dispose()
         End Try
  
@@ -92,7 +92,7 @@ Public Class UIDayBook1
 
         Catch ex As Exception
         Finally
-            mycmd.Connection.Close()
+            If mycmd.Connection IsNot Nothing Then mycmd.Connection.Close()
             mycmd.Dispose()
         End Try
     End Sub
@@ -118,7 +118,7 @@ Public Class UIDayBook1
 
         Catch ex As Exception
         Finally
-            mycmd.Connection.Close()
+            If mycmd.Connection IsNot Nothing Then mycmd.Connection.Close()
             mycmd.Dispose()
         End Try
     End Sub
@@ -144,7 +144,7 @@ Public Class UIDayBook1
 
         Catch ex As Exception
         Finally
-            mycmd.Connection.Close()
+            If mycmd.Connection IsNot Nothing Then mycmd.Connection.Close()
             mycmd.Dispose()
         End Try
     End Sub
@@ -171,7 +171,7 @@ Public Class UIDayBook1
 
         Catch ex As Exception
         Finally
-            mycmd.Connection.Close()
+            If mycmd.Connection IsNot Nothing Then mycmd.Connection.Close()
             mycmd.Dispose()
         End Try
     End Sub
@@ -197,7 +197,7 @@ Public Class UIDayBook1
 
         Catch ex As Exception
         Finally
-            mycmd.Connection.Close()
+            If mycmd.Connection IsNot Nothing Then mycmd.Connection.Close()
             mycmd.Dispose()
         End Try
     End Sub
@@ -223,7 +223,7 @@ Public Class UIDayBook1
 
         Catch ex As Exception
         Finally
-            mycmd.Connection.Close()
+            If mycmd.Connection IsNot Nothing Then mycmd.Connection.Close()
             mycmd.Dispose()
         End Try
     End Sub
@@ -249,7 +249,7 @@ Public Class UIDayBook1
 
         Catch ex As Exception
         Finally
-            mycmd.Connection.Close()
+            If mycmd.Connection IsNot Nothing Then mycmd.Connection.Close()
             mycmd.Dispose()
         End Try
     End Sub
@@ -275,7 +275,7 @@ Public Class UIDayBook1
 
         Catch ex As Exception
         Finally
-            mycmd.Connection.Close()
+            If mycmd.Connection IsNot Nothing Then mycmd.Connection.Close()
             mycmd.Dispose()
         End Try
     End Sub
@@ -301,7 +301,7 @@ Public Class UIDayBook1
 
         Catch ex As Exception
         Finally
-            mycmd.Connection.Close()
+            If mycmd.Connection IsNot Nothing Then mycmd.Connection.Close()
             mycmd.Dispose()
         End Try
     End Sub
@@ -327,7 +327,7 @@ Public Class UIDayBook1
 
         Catch ex As Exception
         Finally
-            mycmd.Connection.Close()
+            If mycmd.Connection IsNot Nothing Then mycmd.Connection.Close()
             mycmd.Dispose()
         End Try
     End Sub
@@ -353,7 +353,7 @@ Public Class UIDayBook1
 
         Catch ex As Exception
         Finally
-            mycmd.Connection.Close()
+            If mycmd.Connection IsNot Nothing Then mycmd.Connection.Close()
             mycmd.Dispose()
         End Try
     End Sub
@@ -379,7 +379,7 @@ Public Class UIDayBook1
 
         Catch ex As Exception
         Finally
-            mycmd.Connection.Close()
+            If mycmd.Connection IsNot Nothing Then mycmd.Connection.Close()
             mycmd.Dispose()
         End Try
     End Sub
@@ -405,7 +405,7 @@ Public Class UIDayBook1
 
         Catch ex As Exception
         Finally
-            mycmd.Connection.Close()
+            If mycmd.Connection IsNot Nothing Then mycmd.Connection.Close()
             mycmd.Dispose()
         End Try
     End Sub
@@ -431,7 +431,7 @@ Public Class UIDayBook1
 
         Catch ex As Exception
         Finally
-            mycmd.Connection.Close()
+            If mycmd.Connection IsNot Nothing Then mycmd.Connection.Close()
             mycmd.Dispose()
         End Try
     End Sub
@@ -457,7 +457,7 @@ Public Class UIDayBook1
 
         Catch ex As Exception
         Finally
-            mycmd.Connection.Close()
+            If mycmd.Connection IsNot Nothing Then mycmd.Connection.Close()
             mycmd.Dispose()
         End Try
     End Sub
@@ -487,7 +487,7 @@ Public Class UIDayBook1
             ' ShippinglineRefunds. The other loaders dispose the command with its parameter still
             ' attached.
             mycmd.Parameters.Clear()
-            mycmd.Connection.Close()
+            If mycmd.Connection IsNot Nothing Then mycmd.Connection.Close()
             mycmd.Dispose()
         End Try
     End Sub
@@ -514,7 +514,7 @@ Public Class UIDayBook1
         Catch ex As Exception
         Finally
             mycmd.Parameters.Clear()
-            mycmd.Connection.Close()
+            If mycmd.Connection IsNot Nothing Then mycmd.Connection.Close()
             mycmd.Dispose()
         End Try
     End Sub
@@ -540,7 +540,7 @@ Public Class UIDayBook1
 
         Catch ex As Exception
         Finally
-            mycmd.Connection.Close()
+            If mycmd.Connection IsNot Nothing Then mycmd.Connection.Close()
             mycmd.Dispose()
         End Try
     End Sub
@@ -566,7 +566,7 @@ Public Class UIDayBook1
 
         Catch ex As Exception
         Finally
-            mycmd.Connection.Close()
+            If mycmd.Connection IsNot Nothing Then mycmd.Connection.Close()
             mycmd.Dispose()
         End Try
     End Sub

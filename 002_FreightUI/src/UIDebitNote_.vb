@@ -74,7 +74,7 @@ Public Class UIDebitNote_
         Catch ex As Exception
 
         Finally
-            mycom.Connection.Close()
+            If mycom.Connection IsNot Nothing Then mycom.Connection.Close()
             mycom.Dispose()
         End Try
     End Sub
@@ -165,7 +165,7 @@ Public Class UIDebitNote_
         Catch ex As Exception
 
         Finally
-            mycom.Connection.Close()
+            If mycom.Connection IsNot Nothing Then mycom.Connection.Close()
             mycom.Dispose()
         End Try
 
@@ -188,7 +188,7 @@ Public Class UIDebitNote_
         Catch ex As Exception
 
         Finally
-            mycom.Connection.Close()
+            If mycom.Connection IsNot Nothing Then mycom.Connection.Close()
             mycom.Dispose()
         End Try
 
@@ -212,7 +212,7 @@ Public Class UIDebitNote_
         Catch ex As Exception
 
         Finally
-            mycom.Connection.Close()
+            If mycom.Connection IsNot Nothing Then mycom.Connection.Close()
             mycom.Dispose()
         End Try
     End Sub
@@ -239,7 +239,7 @@ Public Class UIDebitNote_
         Catch ex As Exception
 
         Finally
-            mycom.Connection.Close()
+            If mycom.Connection IsNot Nothing Then mycom.Connection.Close()
             mycom.Dispose()
         End Try
     End Sub
@@ -265,7 +265,7 @@ Public Class UIDebitNote_
         Catch ex As Exception
 
         Finally
-            mycom.Connection.Close()
+            If mycom.Connection IsNot Nothing Then mycom.Connection.Close()
             mycom.Dispose()
         End Try
     End Sub
@@ -288,7 +288,7 @@ Public Class UIDebitNote_
         Catch ex As Exception
 
         Finally
-            mycom.Connection.Close()
+            If mycom.Connection IsNot Nothing Then mycom.Connection.Close()
             mycom.Dispose()
         End Try
 

@@ -29,7 +29,7 @@ Public Class UIDebtors
             MySqlDataAdapter1.Fill(Me.dsReports.dtCurrency)
         Catch ex As Exception
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Sub
@@ -52,7 +52,7 @@ Public Class UIDebtors
             MySqlDataAdapter1.Fill(Me.dsReports.dtDebtors)
         Catch ex As Exception
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Sub
@@ -71,7 +71,7 @@ Public Class UIDebtors
             MySqlDataAdapter1.Fill(Me.dsReports.dtDebtors)
         Catch ex As Exception
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Sub
@@ -108,7 +108,7 @@ Public Class UIDebtors
             MySqlDataAdapter1.Fill(Me.dsReports.dtCompanyDetails)
         Catch ex As Exception
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Sub

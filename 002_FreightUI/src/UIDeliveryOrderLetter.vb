@@ -38,7 +38,7 @@ Public Class UIDeliveryOrderLetter
             MySqlDataAdapter1.Fill(dsFreight.dtDeliveryNote)
         Catch ex As Exception
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Sub
@@ -61,7 +61,7 @@ Public Class UIDeliveryOrderLetter
             MySqlDataAdapter1.Fill(dsFreight.dtDepartmentHead)
         Catch ex As Exception
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Sub
@@ -99,7 +99,7 @@ Public Class UIDeliveryOrderLetter
             MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
         Catch ex As Exception
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Sub
@@ -188,7 +188,7 @@ Public Class UIDeliveryOrderLetter
             End If
         Catch ex As Exception
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Sub

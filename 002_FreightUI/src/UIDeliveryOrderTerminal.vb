@@ -24,7 +24,7 @@ Public Class UIDeliveryOrderTerminal
 
     Finally
         cmd.Parameters.Clear()
-        cmd.Connection.Close()
+        If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
         cmd.Dispose()
 
     End Try
@@ -63,7 +63,7 @@ Public Class UIDeliveryOrderTerminal
         MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
     Catch ex As Exception
     Finally
-        cmd.Connection.Close()
+        If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
         cmd.Dispose()
     End Try
     End Sub
@@ -177,7 +177,7 @@ Public Class UIDeliveryOrderTerminal
         End If
     Catch ex As Exception
     Finally
-        cmd.Connection.Close()
+        If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
         cmd.Dispose()
     End Try
     End Sub

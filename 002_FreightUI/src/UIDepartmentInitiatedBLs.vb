@@ -267,7 +267,7 @@ Public Class UIDepartmentInitiatedBLs
             End With
         Catch ex As Exception
         Finally
-            thiscmd.Connection.Close()
+            If thiscmd.Connection IsNot Nothing Then thiscmd.Connection.Close()
             thiscmd.Dispose()
         End Try
     End Sub
@@ -297,7 +297,7 @@ Public Class UIDepartmentInitiatedBLs
             End With
         Catch ex As Exception
         Finally
-            thiscmd.Connection.Close()
+            If thiscmd.Connection IsNot Nothing Then thiscmd.Connection.Close()
             thiscmd.Dispose()
         End Try
     End Sub
@@ -327,7 +327,7 @@ Public Class UIDepartmentInitiatedBLs
             End With
         Catch ex As Exception
         Finally
-            thiscmd.Connection.Close()
+            If thiscmd.Connection IsNot Nothing Then thiscmd.Connection.Close()
             thiscmd.Dispose()
         End Try
     End Sub
@@ -357,7 +357,7 @@ Public Class UIDepartmentInitiatedBLs
             End With
         Catch ex As Exception
         Finally
-            thiscmd.Connection.Close()
+            If thiscmd.Connection IsNot Nothing Then thiscmd.Connection.Close()
             thiscmd.Dispose()
         End Try
     End Sub
@@ -388,7 +388,7 @@ Public Class UIDepartmentInitiatedBLs
             End With
         Catch ex As Exception
         Finally
-            thiscmd.Connection.Close()
+            If thiscmd.Connection IsNot Nothing Then thiscmd.Connection.Close()
             thiscmd.Dispose()
         End Try
     End Sub
@@ -418,7 +418,7 @@ Public Class UIDepartmentInitiatedBLs
             End With
         Catch ex As Exception
         Finally
-            thiscmd.Connection.Close()
+            If thiscmd.Connection IsNot Nothing Then thiscmd.Connection.Close()
             thiscmd.Dispose()
         End Try
     End Sub
@@ -448,7 +448,7 @@ Public Class UIDepartmentInitiatedBLs
             End With
         Catch ex As Exception
         Finally
-            thiscmd.Connection.Close()
+            If thiscmd.Connection IsNot Nothing Then thiscmd.Connection.Close()
             thiscmd.Dispose()
         End Try
     End Sub
@@ -478,7 +478,7 @@ Public Class UIDepartmentInitiatedBLs
             End With
         Catch ex As Exception
         Finally
-            thiscmd.Connection.Close()
+            If thiscmd.Connection IsNot Nothing Then thiscmd.Connection.Close()
             thiscmd.Dispose()
         End Try
     End Sub
@@ -508,7 +508,7 @@ Public Class UIDepartmentInitiatedBLs
             End With
         Catch ex As Exception
         Finally
-            thiscmd.Connection.Close()
+            If thiscmd.Connection IsNot Nothing Then thiscmd.Connection.Close()
             thiscmd.Dispose()
         End Try
     End Sub
@@ -539,7 +539,7 @@ Public Class UIDepartmentInitiatedBLs
             End With
         Catch ex As Exception
         Finally
-            thiscmd.Connection.Close()
+            If thiscmd.Connection IsNot Nothing Then thiscmd.Connection.Close()
             thiscmd.Dispose()
         End Try
     End Sub
@@ -569,7 +569,7 @@ Public Class UIDepartmentInitiatedBLs
             End With
         Catch ex As Exception
         Finally
-            thiscmd.Connection.Close()
+            If thiscmd.Connection IsNot Nothing Then thiscmd.Connection.Close()
             thiscmd.Dispose()
         End Try
     End Sub

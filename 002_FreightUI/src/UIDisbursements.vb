@@ -69,7 +69,7 @@ Public Class UIDisbursements
         Catch ex As Exception
 
         Finally
-            oCommand.Connection.Close()
+            If oCommand.Connection IsNot Nothing Then oCommand.Connection.Close()
             oCommand.Dispose()
         End Try
     End Sub
@@ -97,7 +97,7 @@ Public Class UIDisbursements
         Catch ex As Exception
 
         Finally
-            oCommand.Connection.Close()
+            If oCommand.Connection IsNot Nothing Then oCommand.Connection.Close()
             oCommand.Dispose()
         End Try
     End Sub
@@ -123,7 +123,7 @@ Public Class UIDisbursements
         Catch ex As Exception
 
         Finally
-            oCommand.Connection.Close()
+            If oCommand.Connection IsNot Nothing Then oCommand.Connection.Close()
             oCommand.Dispose()
         End Try
     End Sub
@@ -458,7 +458,7 @@ Public Class UIDisbursements
         Catch ex As Exception
 
         Finally
-            oCommand.Connection.Close()
+            If oCommand.Connection IsNot Nothing Then oCommand.Connection.Close()
             oCommand.Dispose()
         End Try
     End Sub

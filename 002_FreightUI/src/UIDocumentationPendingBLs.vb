@@ -58,7 +58,7 @@ Public Class UIDocumentationPendingBLs
 
             Finally
                 _cm.Parameters.Clear()
-                _cm.Connection.Close()
+                If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
                 _cm.Dispose()
             End Try
         Else
@@ -84,7 +84,7 @@ Public Class UIDocumentationPendingBLs
 
             Finally
                 _cm.Parameters.Clear()
-                _cm.Connection.Close()
+                If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
                 _cm.Dispose()
             End Try
         End If

@@ -152,7 +152,7 @@ Public Class UIDocumentsReleased
         Catch ex As Exception
 
         Finally
-            comm.Connection.Close()
+            If comm.Connection IsNot Nothing Then comm.Connection.Close()
             comm.Dispose()
         End Try
     End Sub
@@ -174,7 +174,7 @@ Public Class UIDocumentsReleased
         Catch ex As Exception
 
         Finally
-            comm.Connection.Close()
+            If comm.Connection IsNot Nothing Then comm.Connection.Close()
             comm.Dispose()
         End Try
     End Sub
@@ -193,7 +193,7 @@ Public Class UIDocumentsReleased
         Catch ex As Exception
 
         Finally
-            comm.Connection.Close()
+            If comm.Connection IsNot Nothing Then comm.Connection.Close()
             comm.Dispose()
         End Try
     End Sub

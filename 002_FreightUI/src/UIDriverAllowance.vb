@@ -202,7 +202,7 @@ Public Class UIDriverAllowance
 
         Catch ex As Exception
         Finally
-            sqlcmd.Connection.Close()
+            If sqlcmd.Connection IsNot Nothing Then sqlcmd.Connection.Close()
             sqlcmd.Dispose()
         End Try
     End Sub
@@ -225,7 +225,7 @@ Public Class UIDriverAllowance
 
         Catch ex As Exception
         Finally
-            sqlcmd.Connection.Close()
+            If sqlcmd.Connection IsNot Nothing Then sqlcmd.Connection.Close()
             sqlcmd.Dispose()
         End Try
     End Sub
@@ -248,7 +248,7 @@ Public Class UIDriverAllowance
 
         Catch ex As Exception
         Finally
-            sqlcmd.Connection.Close()
+            If sqlcmd.Connection IsNot Nothing Then sqlcmd.Connection.Close()
             sqlcmd.Dispose()
         End Try
     End Sub
@@ -272,7 +272,7 @@ Public Class UIDriverAllowance
 
         Catch ex As Exception
         Finally
-            sqlcmd.Connection.Close()
+            If sqlcmd.Connection IsNot Nothing Then sqlcmd.Connection.Close()
             sqlcmd.Dispose()
         End Try
     End Sub
@@ -292,7 +292,7 @@ Public Class UIDriverAllowance
 
         Catch ex As Exception
         Finally
-            sqlcmd.Connection.Close()
+            If sqlcmd.Connection IsNot Nothing Then sqlcmd.Connection.Close()
             sqlcmd.Dispose()
         End Try
     End Sub
@@ -311,7 +311,7 @@ Public Class UIDriverAllowance
             Me.MySqlDataAdapter1.Fill(Me.dsFreight.dtCompanyDetails)
         Catch ex As Exception
         Finally
-            sqlcmd.Connection.Close()
+            If sqlcmd.Connection IsNot Nothing Then sqlcmd.Connection.Close()
             sqlcmd.Dispose()
         End Try
 

@@ -32,7 +32,7 @@ Public Class UIEmplyeeLoanAccount
         Finally
             ' Every loader closes its connection when it finishes, so each one opens its own
             ' through mycon.connect.
-            mysql.Connection.Close()
+            If mysql.Connection IsNot Nothing Then mysql.Connection.Close()
             mysql.Dispose()
         End Try
     End Sub
@@ -51,7 +51,7 @@ Public Class UIEmplyeeLoanAccount
         Catch ex As Exception
 
         Finally
-            mysql.Connection.Close()
+            If mysql.Connection IsNot Nothing Then mysql.Connection.Close()
             mysql.Dispose()
         End Try
     End Sub
@@ -77,7 +77,7 @@ Public Class UIEmplyeeLoanAccount
         Catch ex As Exception
 
         Finally
-            mysql.Connection.Close()
+            If mysql.Connection IsNot Nothing Then mysql.Connection.Close()
             mysql.Dispose()
         End Try
     End Sub
@@ -100,7 +100,7 @@ Public Class UIEmplyeeLoanAccount
         Catch ex As Exception
 
         Finally
-            mysql.Connection.Close()
+            If mysql.Connection IsNot Nothing Then mysql.Connection.Close()
             mysql.Dispose()
         End Try
     End Sub
@@ -162,7 +162,7 @@ Public Class UIEmplyeeLoanAccount
         Catch ex As Exception
 
         Finally
-            mysql.Connection.Close()
+            If mysql.Connection IsNot Nothing Then mysql.Connection.Close()
             mysql.Dispose()
         End Try
     End Sub

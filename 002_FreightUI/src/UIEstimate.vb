@@ -80,7 +80,7 @@ Public Class UIEstimate
 
         Finally
             scomm.Parameters.Clear()
-            scomm.Connection.Close()
+            If scomm.Connection IsNot Nothing Then scomm.Connection.Close()
             scomm.Dispose()
         End Try
     End Sub
@@ -106,7 +106,7 @@ Public Class UIEstimate
 
         Finally
             scomm.Parameters.Clear()
-            scomm.Connection.Close()
+            If scomm.Connection IsNot Nothing Then scomm.Connection.Close()
             scomm.Dispose()
         End Try
     End Sub
@@ -156,7 +156,7 @@ Public Class UIEstimate
         Catch ex As Exception
 
         Finally
-            scomm.Connection.Close()
+            If scomm.Connection IsNot Nothing Then scomm.Connection.Close()
             scomm.Dispose()
         End Try
     End Sub
@@ -176,7 +176,7 @@ Public Class UIEstimate
         Catch ex As Exception
 
         Finally
-            scomm.Connection.Close()
+            If scomm.Connection IsNot Nothing Then scomm.Connection.Close()
             scomm.Dispose()
         End Try
     End Sub
@@ -202,7 +202,7 @@ Public Class UIEstimate
         Catch ex As Exception
 
         Finally
-            scomm.Connection.Close()
+            If scomm.Connection IsNot Nothing Then scomm.Connection.Close()
             scomm.Dispose()
         End Try
 
@@ -254,7 +254,7 @@ Public Class UIEstimate
         Catch ex As Exception
 
         Finally
-            cmdcompany.Connection.Close()
+            If cmdcompany.Connection IsNot Nothing Then cmdcompany.Connection.Close()
             cmdcompany.Dispose()
         End Try
     End Sub

@@ -64,7 +64,7 @@ Public Class UIEstimateCurrency
             mc.Parameters.Clear()
             ' Each loader closes the connection when it finishes, so the next loader connects
             ' again through mycon.connect.
-            mc.Connection.Close()
+            If mc.Connection IsNot Nothing Then mc.Connection.Close()
             mc.Dispose()
         End Try
     End Sub
@@ -85,7 +85,7 @@ Public Class UIEstimateCurrency
             MySqlDataAdapter1.Fill(DsInvoice.dtInvoiceCurrency)
         Catch ex As Exception
         Finally
-            mc.Connection.Close()
+            If mc.Connection IsNot Nothing Then mc.Connection.Close()
             mc.Dispose()
         End Try
 
@@ -107,7 +107,7 @@ Public Class UIEstimateCurrency
         Catch ex As Exception
         Finally
             mc.Parameters.Clear()
-            mc.Connection.Close()
+            If mc.Connection IsNot Nothing Then mc.Connection.Close()
             mc.Dispose()
         End Try
     End Sub
@@ -129,7 +129,7 @@ Public Class UIEstimateCurrency
         Catch ex As Exception
         Finally
             mc.Parameters.Clear()
-            mc.Connection.Close()
+            If mc.Connection IsNot Nothing Then mc.Connection.Close()
             mc.Dispose()
         End Try
     End Sub
@@ -150,7 +150,7 @@ Public Class UIEstimateCurrency
         Catch ex As Exception
         Finally
             mc.Parameters.Clear()
-            mc.Connection.Close()
+            If mc.Connection IsNot Nothing Then mc.Connection.Close()
             mc.Dispose()
         End Try
     End Sub
@@ -172,7 +172,7 @@ Public Class UIEstimateCurrency
             MySqlDataAdapter1.Fill(DsFreight.dtCompanyDetails)
         Catch ex As Exception
         Finally
-            mc.Connection.Close()
+            If mc.Connection IsNot Nothing Then mc.Connection.Close()
             mc.Dispose()
         End Try
     End Sub
@@ -244,7 +244,7 @@ Public Class UIEstimateCurrency
         Catch ex As Exception
 
         Finally
-            mc.Connection.Close()
+            If mc.Connection IsNot Nothing Then mc.Connection.Close()
             mc.Dispose()
         End Try
     End Sub
@@ -274,7 +274,7 @@ Public Class UIEstimateCurrency
         Catch ex As Exception
 
         Finally
-            mc.Connection.Close()
+            If mc.Connection IsNot Nothing Then mc.Connection.Close()
             mc.Dispose()
         End Try
     End Sub

@@ -77,7 +77,7 @@ Public Class UIEstimateCurrencyBulk
             cmd.Parameters.Clear()
             ' Fill leaves an already open connection open, so it is closed here once the fill is
             ' done.
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
 
@@ -102,7 +102,7 @@ Public Class UIEstimateCurrencyBulk
 
         Finally
             cmd.Parameters.Clear()
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
 
@@ -130,7 +130,7 @@ Public Class UIEstimateCurrencyBulk
         Catch ex As Exception
 
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Sub
@@ -153,7 +153,7 @@ Public Class UIEstimateCurrencyBulk
 
         Finally
             cmd.Parameters.Clear()
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Sub
@@ -176,7 +176,7 @@ Public Class UIEstimateCurrencyBulk
 
         Finally
             cmd.Parameters.Clear()
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
 
@@ -198,7 +198,7 @@ Public Class UIEstimateCurrencyBulk
             Me.MySqlDataAdapter1.Fill(DsFreight.dtCompanyDetails)
         Catch ex As Exception
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Sub
@@ -266,7 +266,7 @@ Public Class UIEstimateCurrencyBulk
             Me.MySqlDataAdapter1.Fill(DsInvoice.dtInvoiceBankRate)
         Catch ex As Exception
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Sub
@@ -307,7 +307,7 @@ Public Class UIEstimateCurrencyBulk
             Me.MySqlDataAdapter1.Fill(DsInvoice.dtTonnageDischarged)
         Catch ex As Exception
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Sub
@@ -329,7 +329,7 @@ Public Class UIEstimateCurrencyBulk
         Catch ex As Exception
 
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Sub
@@ -359,7 +359,7 @@ Public Class UIEstimateCurrencyBulk
             Me.MySqlDataAdapter1.Fill(DsFreight.dtCurrency)
         Catch ex As Exception
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Sub

@@ -74,7 +74,7 @@ Public Class UIEstimateCurrencyDravaVik
             ' Handle the exception if needed
         Finally
             cmd.Parameters.Clear()
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Sub
@@ -119,7 +119,7 @@ Public Class UIEstimateCurrencyDravaVik
             ' Handle the exception if needed
         Finally
             cmd.Parameters.Clear()
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Sub
@@ -148,7 +148,7 @@ Public Class UIEstimateCurrencyDravaVik
         Catch ex As Exception
         Finally
 
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
 
         End Try
@@ -177,7 +177,7 @@ Public Class UIEstimateCurrencyDravaVik
             ' Handle the exception if needed
         Finally
             cmd.Parameters.Clear()
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Sub
@@ -204,7 +204,7 @@ Public Class UIEstimateCurrencyDravaVik
             ' Handle the exception if needed
         Finally
             cmd.Parameters.Clear()
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Sub
@@ -227,7 +227,7 @@ Public Class UIEstimateCurrencyDravaVik
         Catch ex As Exception
         Finally
 
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
 
         End Try
@@ -314,7 +314,7 @@ Public Class UIEstimateCurrencyDravaVik
         Catch ex As Exception
         Finally
 
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
 
         End Try
@@ -348,7 +348,7 @@ Public Class UIEstimateCurrencyDravaVik
 
         Catch ex As Exception
         Finally
-            cmmd.Connection.Close()
+            If cmmd.Connection IsNot Nothing Then cmmd.Connection.Close()
             cmmd.Dispose()
         End Try
     End Sub
@@ -376,7 +376,7 @@ Public Class UIEstimateCurrencyDravaVik
 
         Finally
 
-            cmdShip.Connection.Close()
+            If cmdShip.Connection IsNot Nothing Then cmdShip.Connection.Close()
             cmdShip.Dispose()
         End Try
 

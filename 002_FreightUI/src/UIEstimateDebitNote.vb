@@ -103,7 +103,7 @@ Public Class UIEstimateDebitNote
         Finally
             ' The connection is closed after each fill. The next loader opens it again through
             ' mycon.connect.
-            mycmd.Connection.Close()
+            If mycmd.Connection IsNot Nothing Then mycmd.Connection.Close()
             mycmd.Dispose()
         End Try
     End Sub
@@ -124,7 +124,7 @@ Public Class UIEstimateDebitNote
         Catch ex As Exception
 
         Finally
-            mycmd.Connection.Close()
+            If mycmd.Connection IsNot Nothing Then mycmd.Connection.Close()
             mycmd.Dispose()
         End Try
     End Sub
@@ -150,7 +150,7 @@ Public Class UIEstimateDebitNote
         Catch ex As Exception
 
         Finally
-            mycmd.Connection.Close()
+            If mycmd.Connection IsNot Nothing Then mycmd.Connection.Close()
             mycmd.Dispose()
         End Try
     End Sub
@@ -192,7 +192,7 @@ Public Class UIEstimateDebitNote
         Catch ex As Exception
 
         Finally
-            mycmd.Connection.Close()
+            If mycmd.Connection IsNot Nothing Then mycmd.Connection.Close()
             mycmd.Dispose()
         End Try
     End Sub

@@ -28,7 +28,7 @@ Public Class UIExpensesByMonth
 
         Finally
             If mysqlcomd.Connection IsNot Nothing Then
-                mysqlcomd.Connection.Close()
+                If mysqlcomd.Connection IsNot Nothing Then mysqlcomd.Connection.Close()
             End If
             mysqlcomd.Dispose()
         End Try

@@ -40,7 +40,7 @@ Public Class UIExpensesOnContainer
             ' Connection is set only when connect() succeeded; closing it here lets the next
             ' loader connect again.
             If mycommand.Connection IsNot Nothing Then
-                mycommand.Connection.Close()
+                If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             End If
             mycommand.Dispose()
 
@@ -68,7 +68,7 @@ Public Class UIExpensesOnContainer
 
         Finally
             If mycommand.Connection IsNot Nothing Then
-                mycommand.Connection.Close()
+                If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             End If
             mycommand.Dispose()
 
@@ -94,7 +94,7 @@ Public Class UIExpensesOnContainer
 
         Finally
             If mycommand.Connection IsNot Nothing Then
-                mycommand.Connection.Close()
+                If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             End If
             mycommand.Dispose()
 
@@ -122,7 +122,7 @@ Public Class UIExpensesOnContainer
 
         Finally
             If mycommand.Connection IsNot Nothing Then
-                mycommand.Connection.Close()
+                If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             End If
             mycommand.Dispose()
 
@@ -150,7 +150,7 @@ Public Class UIExpensesOnContainer
 
         Finally
             If mycommand.Connection IsNot Nothing Then
-                mycommand.Connection.Close()
+                If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             End If
             mycommand.Dispose()
 

@@ -132,7 +132,7 @@ Public Class UIExportPending
 
         Finally
             Me._cm.Parameters.Clear()
-            Me._cm.Connection.Close()
+            If Me._cm.Connection IsNot Nothing Then Me._cm.Connection.Close()
             Me._cm.Dispose()
         End Try
     End Sub
@@ -154,7 +154,7 @@ Public Class UIExportPending
 
         Finally
             Me._cm.Parameters.Clear()
-            Me._cm.Connection.Close()
+            If Me._cm.Connection IsNot Nothing Then Me._cm.Connection.Close()
             Me._cm.Dispose()
         End Try
     End Sub
@@ -180,7 +180,7 @@ Public Class UIExportPending
 
         Finally
             Me._cm.Parameters.Clear()
-            Me._cm.Connection.Close()
+            If Me._cm.Connection IsNot Nothing Then Me._cm.Connection.Close()
             Me._cm.Dispose()
         End Try
 
@@ -207,7 +207,7 @@ Public Class UIExportPending
 
         Finally
             Me._cm.Parameters.Clear()
-            Me._cm.Connection.Close()
+            If Me._cm.Connection IsNot Nothing Then Me._cm.Connection.Close()
             Me._cm.Dispose()
         End Try
 
@@ -237,7 +237,7 @@ Public Class UIExportPending
 
         Finally
             Me._cm.Parameters.Clear()
-            Me._cm.Connection.Close()
+            If Me._cm.Connection IsNot Nothing Then Me._cm.Connection.Close()
             Me._cm.Dispose()
         End Try
     End Sub
@@ -262,7 +262,7 @@ Public Class UIExportPending
 
         Finally
             Me._cm.Parameters.Clear()
-            Me._cm.Connection.Close()
+            If Me._cm.Connection IsNot Nothing Then Me._cm.Connection.Close()
             Me._cm.Dispose()
         End Try
     End Sub
@@ -288,7 +288,7 @@ Public Class UIExportPending
 
         Finally
             Me._cm.Parameters.Clear()
-            Me._cm.Connection.Close()
+            If Me._cm.Connection IsNot Nothing Then Me._cm.Connection.Close()
             Me._cm.Dispose()
         End Try
 
@@ -318,7 +318,7 @@ Public Class UIExportPending
 
         Finally
             Me._cm.Parameters.Clear()
-            Me._cm.Connection.Close()
+            If Me._cm.Connection IsNot Nothing Then Me._cm.Connection.Close()
             Me._cm.Dispose()
         End Try
     End Sub
@@ -343,7 +343,7 @@ Public Class UIExportPending
 
         Finally
             Me._cm.Parameters.Clear()
-            Me._cm.Connection.Close()
+            If Me._cm.Connection IsNot Nothing Then Me._cm.Connection.Close()
             Me._cm.Dispose()
         End Try
     End Sub
@@ -368,7 +368,7 @@ Public Class UIExportPending
 
         Finally
             Me._cm.Parameters.Clear()
-            Me._cm.Connection.Close()
+            If Me._cm.Connection IsNot Nothing Then Me._cm.Connection.Close()
             Me._cm.Dispose()
         End Try
     End Sub

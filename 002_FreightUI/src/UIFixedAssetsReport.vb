@@ -29,7 +29,7 @@ Public Class UIFixedAssetsReport
             MySqlDataAdapter1.Fill(Me.dsFreight.dtCompanyDetails)
         Catch ex2 As Exception
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Sub
@@ -52,7 +52,7 @@ Public Class UIFixedAssetsReport
             Me.MySqlDataAdapter1.Fill(Me.DAccounting.dtBankAccount)
         Catch ex2 As Exception
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Sub
@@ -97,7 +97,7 @@ Public Class UIFixedAssetsReport
             Me.MySqlDataAdapter1.Fill(Me.DsReports.dtFixedAssets)
         Catch ex2 As Exception
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Sub
@@ -122,7 +122,7 @@ Public Class UIFixedAssetsReport
             Me.MySqlDataAdapter1.Fill(Me.DsReports.dtFixedAssets)
         Catch ex2 As Exception
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Sub

@@ -57,7 +57,7 @@ Public Class UIForwarderShipmentInfo
             MySqlDataAdapter1.Fill(DsReports.dtTotalContainers)
         Catch ex As Exception
         Finally
-            mycommand.Connection.Close()
+            If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             mycommand.Dispose()
         End Try
     End Sub
@@ -230,7 +230,7 @@ Public Class UIForwarderShipmentInfo
             MySqlDataAdapter1.Fill(DsReports.dtTotalContainers)
         Catch ex As Exception
         Finally
-            mycommand.Connection.Close()
+            If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             mycommand.Dispose()
         End Try
     End Sub
@@ -340,7 +340,7 @@ Public Class UIForwarderShipmentInfo
             MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
         Catch ex As Exception
         Finally
-            mycommand.Connection.Close()
+            If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             mycommand.Dispose()
         End Try
 

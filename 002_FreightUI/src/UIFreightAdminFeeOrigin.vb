@@ -50,7 +50,7 @@ Public Class UIFreightAdminFeeOrigin
         Catch ex As Exception
 
         Finally
-            MycmTemp.Connection.Close()
+            If MycmTemp.Connection IsNot Nothing Then MycmTemp.Connection.Close()
             MycmTemp.Dispose()
         End Try
     End Sub
@@ -205,7 +205,7 @@ Public Class UIFreightAdminFeeOrigin
         Catch ex As Exception
 
         Finally
-            MyCmTemp.Connection.Close()
+            If MyCmTemp.Connection IsNot Nothing Then MyCmTemp.Connection.Close()
             MyCmTemp.Dispose()
         End Try
     End Sub
@@ -225,7 +225,7 @@ Public Class UIFreightAdminFeeOrigin
         Catch ex As Exception
 
         Finally
-            MycmTemp.Connection.Close()
+            If MycmTemp.Connection IsNot Nothing Then MycmTemp.Connection.Close()
             MycmTemp.Dispose()
         End Try
     End Sub

@@ -35,7 +35,7 @@ Public Class UIFreightFeeExpenses
         Catch ex As Exception
         Finally
             ' This runs even when Fill throws, so the connection is always closed after each load.
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Sub
@@ -57,7 +57,7 @@ Public Class UIFreightFeeExpenses
             MySqlDataAdapter1.Fill(Me.DsFreight.dtCompanyDetails)
         Catch ex As Exception
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Sub

@@ -62,7 +62,7 @@ Public Class UIFreightInvoice
             ' This closes the shared mycon connection after every query, so the next method relies
             ' on mycon.connect to open it again.
             If myCommand.Connection IsNot Nothing Then
-                myCommand.Connection.Close()
+                If myCommand.Connection IsNot Nothing Then myCommand.Connection.Close()
             End If
             myCommand.Dispose()
         End Try
@@ -88,7 +88,7 @@ Public Class UIFreightInvoice
 
         Finally
             If myCommand.Connection IsNot Nothing Then
-                myCommand.Connection.Close()
+                If myCommand.Connection IsNot Nothing Then myCommand.Connection.Close()
             End If
             myCommand.Dispose()
         End Try
@@ -118,7 +118,7 @@ Public Class UIFreightInvoice
 
         Finally
             If myCommand.Connection IsNot Nothing Then
-                myCommand.Connection.Close()
+                If myCommand.Connection IsNot Nothing Then myCommand.Connection.Close()
             End If
             myCommand.Dispose()
         End Try
@@ -145,7 +145,7 @@ Public Class UIFreightInvoice
 
         Finally
             If myCommand.Connection IsNot Nothing Then
-                myCommand.Connection.Close()
+                If myCommand.Connection IsNot Nothing Then myCommand.Connection.Close()
             End If
             myCommand.Dispose()
         End Try

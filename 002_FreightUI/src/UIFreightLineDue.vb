@@ -26,7 +26,7 @@ Public Class UIFreightLineDue
             MySqlDataAdapter1.Fill(DsFreight.dtFreight1)
         Catch ex As Exception
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Sub
@@ -48,7 +48,7 @@ Public Class UIFreightLineDue
             MySqlDataAdapter1.Fill(DsFreight.dtFreight1)
         Catch ex As Exception
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Sub
@@ -70,7 +70,7 @@ Public Class UIFreightLineDue
             MySqlDataAdapter1.Fill(DsFreight.dtMonthlyCommision)
         Catch ex As Exception
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Sub
@@ -88,7 +88,7 @@ Public Class UIFreightLineDue
             MySqlDataAdapter1.Fill(DsFreight.dtCompanyDetails)
         Catch ex As Exception
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Sub

@@ -34,7 +34,7 @@ Public Class UIFreightOutstandingInvoices
 
         Finally
             If mycmd.Connection IsNot Nothing Then
-                mycmd.Connection.Close()
+                If mycmd.Connection IsNot Nothing Then mycmd.Connection.Close()
             End If
             mycmd.Dispose()
         End Try

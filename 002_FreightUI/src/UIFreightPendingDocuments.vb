@@ -40,7 +40,7 @@ Public Class UIFreightPendingDocuments
 
         Finally
             If mycmd.Connection IsNot Nothing Then
-                mycmd.Connection.Close()
+                If mycmd.Connection IsNot Nothing Then mycmd.Connection.Close()
             End If
             mycmd.Dispose()
         End Try
@@ -66,7 +66,7 @@ Public Class UIFreightPendingDocuments
 
         Finally
             If mycmd.Connection IsNot Nothing Then
-                mycmd.Connection.Close()
+                If mycmd.Connection IsNot Nothing Then mycmd.Connection.Close()
             End If
             mycmd.Dispose()
         End Try

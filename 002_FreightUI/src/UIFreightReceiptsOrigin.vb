@@ -155,7 +155,7 @@ Public Class UIFreightReceiptsOrigin
 
         Catch ex As Exception
         Finally
-            cm.Connection.Close()
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
 
         End Try
@@ -179,7 +179,7 @@ Public Class UIFreightReceiptsOrigin
 
         Catch ex As Exception
         Finally
-            cm.Connection.Close()
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
 
         End Try

@@ -59,7 +59,7 @@ Public Class UIGCNetSummary
         Finally
             ' The connection is closed after every fill, so each routine opens its own through
             ' mycon.connect.
-            sqlcomm.Connection.Close()
+            If sqlcomm.Connection IsNot Nothing Then sqlcomm.Connection.Close()
             sqlcomm.Dispose()
         End Try
     End Sub
@@ -95,7 +95,7 @@ Public Class UIGCNetSummary
         Catch ex As Exception
 
         Finally
-            sqlcomm.Connection.Close()
+            If sqlcomm.Connection IsNot Nothing Then sqlcomm.Connection.Close()
             sqlcomm.Dispose()
         End Try
     End Sub
@@ -129,7 +129,7 @@ Public Class UIGCNetSummary
         Catch ex As Exception
 
         Finally
-            sqlcomm.Connection.Close()
+            If sqlcomm.Connection IsNot Nothing Then sqlcomm.Connection.Close()
             sqlcomm.Dispose()
         End Try
     End Sub
@@ -162,7 +162,7 @@ Public Class UIGCNetSummary
         Catch ex As Exception
 
         Finally
-            sqlcomm.Connection.Close()
+            If sqlcomm.Connection IsNot Nothing Then sqlcomm.Connection.Close()
             sqlcomm.Dispose()
         End Try
     End Sub
@@ -196,7 +196,7 @@ Public Class UIGCNetSummary
         Catch ex As Exception
 
         Finally
-            sqlcomm.Connection.Close()
+            If sqlcomm.Connection IsNot Nothing Then sqlcomm.Connection.Close()
             sqlcomm.Dispose()
         End Try
     End Sub
@@ -230,7 +230,7 @@ Public Class UIGCNetSummary
         Catch ex As Exception
 
         Finally
-            sqlcomm.Connection.Close()
+            If sqlcomm.Connection IsNot Nothing Then sqlcomm.Connection.Close()
             sqlcomm.Dispose()
         End Try
     End Sub
@@ -418,7 +418,7 @@ Public Class UIGCNetSummary
         Catch ex As Exception
 
         Finally
-            sqlcomm.Connection.Close()
+            If sqlcomm.Connection IsNot Nothing Then sqlcomm.Connection.Close()
             sqlcomm.Dispose()
         End Try
     End Sub
@@ -517,7 +517,7 @@ Public Class UIGCNetSummary
         Catch ex As Exception
 
         Finally
-            sqlcomm.Connection.Close()
+            If sqlcomm.Connection IsNot Nothing Then sqlcomm.Connection.Close()
             sqlcomm.Dispose()
         End Try
     End Sub
@@ -552,7 +552,7 @@ Public Class UIGCNetSummary
         Catch ex As Exception
 
         Finally
-            sqlcomm.Connection.Close()
+            If sqlcomm.Connection IsNot Nothing Then sqlcomm.Connection.Close()
             sqlcomm.Dispose()
         End Try
     End Sub

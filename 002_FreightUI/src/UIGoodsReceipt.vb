@@ -199,7 +199,7 @@ Public Class UIGoodsReceipt
 
         Catch ex As Exception
         Finally
-            cmd3.Connection.Close()
+            If cmd3.Connection IsNot Nothing Then cmd3.Connection.Close()
             cmd3.Dispose()
         End Try
     End Sub
@@ -223,7 +223,7 @@ Public Class UIGoodsReceipt
 
         Catch ex As Exception
         Finally
-            cmd2.Connection.Close()
+            If cmd2.Connection IsNot Nothing Then cmd2.Connection.Close()
             cmd2.Dispose()
         End Try
 

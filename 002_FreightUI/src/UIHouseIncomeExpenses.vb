@@ -25,7 +25,7 @@ Public Class UIHouseIncomeExpenses
             Me.MySqlDataAdapter1.Fill(Me.dsFreight.dtCurrency)
         Catch ex As Exception
         Finally 
-            mycmd.Connection.Close()
+            If mycmd.Connection IsNot Nothing Then mycmd.Connection.Close()
             mycmd.Dispose()
         End Try
     End Sub
@@ -52,7 +52,7 @@ Public Class UIHouseIncomeExpenses
             Me.MySqlDataAdapter1.Fill(Me.dsInvoice.dtExpensesSummary)
         Catch ex As Exception
         Finally
-            mycmd.Connection.Close()
+            If mycmd.Connection IsNot Nothing Then mycmd.Connection.Close()
             mycmd.Dispose()
         End Try
     End Sub
@@ -81,7 +81,7 @@ Public Class UIHouseIncomeExpenses
             ' Unlike the other loaders, this one shows its error to the user.
             MsgBox(ex.Message)
         Finally
-            mycmd.Connection.Close()
+            If mycmd.Connection IsNot Nothing Then mycmd.Connection.Close()
             mycmd.Dispose()
         End Try
     End Sub
@@ -102,7 +102,7 @@ Public Class UIHouseIncomeExpenses
             Me.MySqlDataAdapter1.Fill(Me.dsInvoiceDetail.dtHouseIncomeExpenses)
         Catch ex As Exception
         Finally
-            mycmd.Connection.Close()
+            If mycmd.Connection IsNot Nothing Then mycmd.Connection.Close()
             mycmd.Dispose()
         End Try
     End Sub
@@ -120,7 +120,7 @@ Public Class UIHouseIncomeExpenses
             Me.MySqlDataAdapter1.Fill(Me.dsFreight.dtCompanyDetails)
         Catch ex As Exception
         Finally
-            mycmd.Connection.Close()
+            If mycmd.Connection IsNot Nothing Then mycmd.Connection.Close()
             mycmd.Dispose()
         End Try
     End Sub

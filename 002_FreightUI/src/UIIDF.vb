@@ -49,7 +49,7 @@ Public Class UIIDF
 
         Catch ex As Exception
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
 
@@ -204,7 +204,7 @@ Public Class UIIDF
             MySqlDataAdapter1.Fill(dsOtherExpenses.dtIDFs)
         Catch ex As Exception
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Sub

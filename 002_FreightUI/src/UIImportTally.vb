@@ -32,7 +32,7 @@ Public Class UIImportTally
             ' The shared connection is closed after every query, so each method opens it again
             ' through mycon.connect.
             If mycommand.Connection IsNot Nothing Then
-                mycommand.Connection.Close()
+                If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             End If
             mycommand.Dispose()
 
@@ -64,7 +64,7 @@ Public Class UIImportTally
 
         Finally
             If mycommand.Connection IsNot Nothing Then
-                mycommand.Connection.Close()
+                If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             End If
             mycommand.Dispose()
 
@@ -94,7 +94,7 @@ Public Class UIImportTally
 
         Finally
             If mycommand.Connection IsNot Nothing Then
-                mycommand.Connection.Close()
+                If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             End If
             mycommand.Dispose()
 
@@ -122,7 +122,7 @@ Public Class UIImportTally
 
         Finally
             If mycommand.Connection IsNot Nothing Then
-                mycommand.Connection.Close()
+                If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             End If
             mycommand.Dispose()
 

@@ -33,7 +33,7 @@ Public Class UIIncomeTaxPaid
             Me.MySqlDataAdapter1.Fill(Me.dsPayRollStuff.dtIncomeTaxPaid)
         Catch ex As Exception
         Finally
-            sqlcomm.Connection.Close()
+            If sqlcomm.Connection IsNot Nothing Then sqlcomm.Connection.Close()
             sqlcomm.Dispose()
 
         End Try
@@ -66,7 +66,7 @@ Public Class UIIncomeTaxPaid
             Me.MySqlDataAdapter1.Fill(Me.dsPayRollStuff.dtCompany)
         Catch ex As Exception
         Finally
-            sqlcomm.Connection.Close()
+            If sqlcomm.Connection IsNot Nothing Then sqlcomm.Connection.Close()
             sqlcomm.Dispose()
 
         End Try
@@ -109,7 +109,7 @@ Public Class UIIncomeTaxPaid
             Me.MySqlDataAdapter1.Fill(Me.dsPayRollStuff.dtCurrency)
         Catch ex As Exception
         Finally
-            sqlcomm.Connection.Close()
+            If sqlcomm.Connection IsNot Nothing Then sqlcomm.Connection.Close()
             sqlcomm.Dispose()
 
         End Try

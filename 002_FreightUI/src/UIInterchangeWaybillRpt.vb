@@ -33,7 +33,7 @@ Public Class UIInterchangeWaybillRpt
             MySqlDataAdapter1.Fill(DsFreight.dtCompanyDetails)
         Catch ex As Exception
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Sub
@@ -67,7 +67,7 @@ Public Class UIInterchangeWaybillRpt
             MySqlDataAdapter1.Fill(dsReports.dtInterchangeWaybill)
         Catch ex As Exception
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Sub

@@ -44,7 +44,7 @@ Public Class UIInternalDeliveryNoteLX300
             Me.MySqlDataAdapter1.Fill(Me.dsFreight.dtDeliveryNote)
         Catch ex As Exception
         Finally
-            mycommand.Connection.Close()
+            If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             mycommand.Dispose()
         End Try
     End Sub
@@ -99,7 +99,7 @@ Public Class UIInternalDeliveryNoteLX300
             Me.MySqlDataAdapter1.Fill(Me.dsFreight.dtCompanyDetails)
         Catch ex As Exception
         Finally
-            mycommand.Connection.Close()
+            If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             mycommand.Dispose()
         End Try
     End Sub
@@ -227,7 +227,7 @@ Public Class UIInternalDeliveryNoteLX300
 
         Catch ex As Exception
         Finally
-            mycommand.Connection.Close()
+            If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             mycommand.Dispose()
         End Try
     End Sub

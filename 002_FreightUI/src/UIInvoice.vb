@@ -152,7 +152,7 @@ Public Class UIInvoice
             Me.MySqlDataAdapter1.Fill(DsFreight.dtCurrency)
         Catch ex As Exception
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Sub
@@ -174,7 +174,7 @@ Public Class UIInvoice
             Me.MySqlDataAdapter1.Fill(Me.dsInvoice.Taxes)
         Catch ex As Exception
         Finally
-            tcmd.Connection.Close()
+            If tcmd.Connection IsNot Nothing Then tcmd.Connection.Close()
             tcmd.Dispose()
         End Try
     End Sub
@@ -194,7 +194,7 @@ Public Class UIInvoice
             Me.MySqlDataAdapter1.Fill(DsFreight.dtInvoice)
         Catch ex As Exception
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Sub
@@ -218,7 +218,7 @@ Public Class UIInvoice
             Me.MySqlDataAdapter1.Fill(DsFreight.dtMatchJob)
         Catch ex As Exception
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Sub
@@ -238,7 +238,7 @@ Public Class UIInvoice
             Me.MySqlDataAdapter1.Fill(DsReports.dtContainers)
         Catch ex As Exception
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Sub
@@ -257,7 +257,7 @@ Public Class UIInvoice
             Me.MySqlDataAdapter1.Fill(Me.dsInvoice.dtwaterMark)
         Catch ex As Exception
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Sub
@@ -277,7 +277,7 @@ Public Class UIInvoice
             Me.MySqlDataAdapter1.Fill(Me.DAccounting.dtDiscount)
         Catch ex As Exception
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Sub
@@ -301,7 +301,7 @@ Public Class UIInvoice
             Me.MySqlDataAdapter2.Fill(DsFreight.dtInvoiceDetails)
         Catch ex As Exception
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Sub
@@ -320,7 +320,7 @@ Public Class UIInvoice
             Me.MySqlDataAdapter1.Fill(DsFreight.dtCompanyDetails)
         Catch ex As Exception
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Sub
@@ -401,7 +401,7 @@ Public Class UIInvoice
         Catch ex As Exception
         Finally
             tcmd.Parameters.Clear()
-            tcmd.Connection.Close()
+            If tcmd.Connection IsNot Nothing Then tcmd.Connection.Close()
             tcmd.Dispose()
         End Try
     End Sub
@@ -423,7 +423,7 @@ Public Class UIInvoice
         Catch ex As Exception
         Finally
             tcmd.Parameters.Clear()
-            tcmd.Connection.Close()
+            If tcmd.Connection IsNot Nothing Then tcmd.Connection.Close()
             tcmd.Dispose()
         End Try
     End Sub
@@ -452,7 +452,7 @@ Public Class UIInvoice
             End If
         Catch ex As Exception
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Sub

@@ -77,7 +77,7 @@ Public Class UIInvoiceCover1
         Catch ex As Exception
 
         Finally
-            mySqlCommand.Connection.Close()
+            If mySqlCommand.Connection IsNot Nothing Then mySqlCommand.Connection.Close()
             mySqlCommand.Dispose()
         End Try
     End Sub
@@ -95,7 +95,7 @@ Public Class UIInvoiceCover1
             MySqlDataAdapter1.Fill(DsFreight.dtCurrency)
         Catch ex As Exception
         Finally
-            mysqlCommand.Connection.Close()
+            If mysqlCommand.Connection IsNot Nothing Then mysqlCommand.Connection.Close()
             mysqlCommand.Dispose()
         End Try
     End Sub
@@ -120,7 +120,7 @@ Public Class UIInvoiceCover1
 
         Finally
             mySqlCommand.Parameters.Clear()
-            mySqlCommand.Connection.Close()
+            If mySqlCommand.Connection IsNot Nothing Then mySqlCommand.Connection.Close()
             mySqlCommand.Dispose()
         End Try
     End Sub
@@ -143,7 +143,7 @@ Public Class UIInvoiceCover1
 
         Finally
             mySqlCommand.Parameters.Clear()
-            mySqlCommand.Connection.Close()
+            If mySqlCommand.Connection IsNot Nothing Then mySqlCommand.Connection.Close()
             mySqlCommand.Dispose()
         End Try
     End Sub
@@ -167,7 +167,7 @@ Public Class UIInvoiceCover1
 
         Finally
             mySqlCommand.Parameters.Clear()
-            mySqlCommand.Connection.Close()
+            If mySqlCommand.Connection IsNot Nothing Then mySqlCommand.Connection.Close()
             mySqlCommand.Dispose()
         End Try
     End Sub
@@ -185,7 +185,7 @@ Public Class UIInvoiceCover1
             MySqlDataAdapter1.Fill(DsInvoice.dtTaxes1)
         Catch ex As Exception
         Finally
-            mySqlCommand.Connection.Close()
+            If mySqlCommand.Connection IsNot Nothing Then mySqlCommand.Connection.Close()
             mySqlCommand.Dispose()
         End Try
     End Sub
@@ -203,7 +203,7 @@ Public Class UIInvoiceCover1
             MySqlDataAdapter1.Fill(DsReports.dtCompanyDetails)
         Catch ex As Exception
         Finally
-            mysqlCommand.Connection.Close()
+            If mysqlCommand.Connection IsNot Nothing Then mysqlCommand.Connection.Close()
             mysqlCommand.Dispose()
         End Try
     End Sub

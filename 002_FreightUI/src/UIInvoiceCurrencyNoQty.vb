@@ -71,7 +71,7 @@ Public Class UIInvoiceCurrencyNoQty
 
         Finally
             myCmd.Parameters.Clear()
-            myCmd.Connection.Close()
+            If myCmd.Connection IsNot Nothing Then myCmd.Connection.Close()
 
 
             myCmd.Dispose()
@@ -106,7 +106,7 @@ Public Class UIInvoiceCurrencyNoQty
         Finally
 
 
-            myCmd.Connection.Close()
+            If myCmd.Connection IsNot Nothing Then myCmd.Connection.Close()
 
 
             myCmd.Dispose()
@@ -134,7 +134,7 @@ Public Class UIInvoiceCurrencyNoQty
 
         Finally
             myCmd.Parameters.Clear()
-            myCmd.Connection.Close()
+            If myCmd.Connection IsNot Nothing Then myCmd.Connection.Close()
 
 
             myCmd.Dispose()
@@ -165,7 +165,7 @@ Public Class UIInvoiceCurrencyNoQty
 
         Finally
             myCmd.Parameters.Clear()
-            myCmd.Connection.Close()
+            If myCmd.Connection IsNot Nothing Then myCmd.Connection.Close()
 
 
             myCmd.Dispose()
@@ -195,7 +195,7 @@ Public Class UIInvoiceCurrencyNoQty
 
 
             myCmd.Parameters.Clear()
-            myCmd.Connection.Close()
+            If myCmd.Connection IsNot Nothing Then myCmd.Connection.Close()
 
             myCmd.Dispose()
 
@@ -221,7 +221,7 @@ Public Class UIInvoiceCurrencyNoQty
         Finally
 
 
-            myCmd.Connection.Close()
+            If myCmd.Connection IsNot Nothing Then myCmd.Connection.Close()
 
 
             myCmd.Dispose()
@@ -310,7 +310,7 @@ Public Class UIInvoiceCurrencyNoQty
         Finally
 
 
-            myCmd.Connection.Close()
+            If myCmd.Connection IsNot Nothing Then myCmd.Connection.Close()
 
 
             myCmd.Dispose()
@@ -338,7 +338,7 @@ Public Class UIInvoiceCurrencyNoQty
         Finally
 
 
-            myCmd.Connection.Close()
+            If myCmd.Connection IsNot Nothing Then myCmd.Connection.Close()
 
 
             myCmd.Dispose()
@@ -373,7 +373,7 @@ Public Class UIInvoiceCurrencyNoQty
         Finally
 
 
-            myCmd.Connection.Close()
+            If myCmd.Connection IsNot Nothing Then myCmd.Connection.Close()
 
 
             myCmd.Dispose()

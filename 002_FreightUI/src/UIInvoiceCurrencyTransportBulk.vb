@@ -83,7 +83,7 @@ Public Class UIInvoiceCurrencyTransportBulk
             Me.MySqlDataAdapter1.Fill(Me.dsInvoice.dtInvoiceCurrency)
         Catch ex As Exception
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Sub
@@ -105,7 +105,7 @@ Public Class UIInvoiceCurrencyTransportBulk
         Catch ex As Exception
         Finally
             cmd.Parameters.Clear()
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Sub
@@ -128,7 +128,7 @@ Public Class UIInvoiceCurrencyTransportBulk
         Catch ex As Exception
         Finally
             cmd.Parameters.Clear()
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Sub
@@ -151,7 +151,7 @@ Public Class UIInvoiceCurrencyTransportBulk
         Catch ex As Exception
         Finally
             cmd.Parameters.Clear()
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Sub
@@ -176,7 +176,7 @@ Public Class UIInvoiceCurrencyTransportBulk
         Catch ex As Exception
         Finally
             cmd.Parameters.Clear()
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Sub
@@ -195,7 +195,7 @@ Public Class UIInvoiceCurrencyTransportBulk
             Me.MySqlDataAdapter1.Fill(Me.dsFreight.dtCompanyDetails)
         Catch ex As Exception
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Sub
@@ -268,7 +268,7 @@ Public Class UIInvoiceCurrencyTransportBulk
             Me.MySqlDataAdapter1.Fill(Me.DAccounting.dtDiscount)
         Catch ex As Exception
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Sub
@@ -290,7 +290,7 @@ Public Class UIInvoiceCurrencyTransportBulk
             Me.MySqlDataAdapter1.Fill(Me.DsReports.dtContainers)
         Catch ex As Exception
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Sub
@@ -313,7 +313,7 @@ Public Class UIInvoiceCurrencyTransportBulk
             Me.MySqlDataAdapter1.Fill(Me.dsInvoiceDetail.dtInvoiceBreakdown)
         Catch ex As Exception
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Sub
@@ -336,7 +336,7 @@ Public Class UIInvoiceCurrencyTransportBulk
             Me.MySqlDataAdapter1.Fill(Me.dsInvoiceDetail.dtBulkInvoiceDestination)
         Catch ex As Exception
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Sub
@@ -363,7 +363,7 @@ Public Class UIInvoiceCurrencyTransportBulk
             Me.MySqlDataAdapter1.Fill(Me.dsFreight.dtCurrency)
         Catch ex As Exception
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Sub

@@ -105,7 +105,7 @@ Public Class UIInvoiceLX300
                 Me.MySqlDataAdapter1.Fill(Me.dsFreight.dtCurrency)
             Catch ex As Exception
             Finally
-                cmd.Connection.Close()
+                If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
                 cmd.Dispose()
             End Try
         End Using
@@ -122,7 +122,7 @@ Public Class UIInvoiceLX300
                 Me.MySqlDataAdapter1.Fill(Me.dsInvoice.Taxes)
             Catch ex As Exception
             Finally
-                cmd.Connection.Close()
+                If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
                 cmd.Dispose()
             End Try
         End Using
@@ -155,7 +155,7 @@ Public Class UIInvoiceLX300
             Finally
                 ' Closing here closes mycon._cn itself, the connection every query on this form
                 ' shares, so each loader must call mycon.connect before using it.
-                cmd.Connection.Close()
+                If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
                 cmd.Dispose()
             End Try
         End Using
@@ -173,7 +173,7 @@ Public Class UIInvoiceLX300
                 Me.MySqlDataAdapter1.Fill(Me.dsInvoice.dtwaterMark)
             Catch ex As Exception
             Finally
-                cmd.Connection.Close()
+                If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
                 cmd.Dispose()
             End Try
         End Using
@@ -197,7 +197,7 @@ Public Class UIInvoiceLX300
                 Me.MySqlDataAdapter1.Fill(Me.DAccounting.dtDiscount)
             Catch ex As Exception
             Finally
-                cmd.Connection.Close()
+                If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
                 cmd.Dispose()
             End Try
         End Using
@@ -219,7 +219,7 @@ Public Class UIInvoiceLX300
                 Me.MySqlDataAdapter2.Fill(Me.dsFreight.dtInvoiceDetails)
             Catch ex As Exception
             Finally
-                cmd.Connection.Close()
+                If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
                 cmd.Dispose()
             End Try
         End Using
@@ -238,7 +238,7 @@ Public Class UIInvoiceLX300
                 Me.MySqlDataAdapter2.Fill(Me.dsOtherExpenses.dtTaxes)
             Catch ex As Exception
             Finally
-                cmd.Connection.Close()
+                If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
                 cmd.Dispose()
             End Try
         End Using
@@ -259,7 +259,7 @@ Public Class UIInvoiceLX300
             Catch ex As Exception
             Finally
                 cmd.Parameters.Clear()
-                cmd.Connection.Close()
+                If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
                 cmd.Dispose()
             End Try
         End Using
@@ -277,7 +277,7 @@ Public Class UIInvoiceLX300
                 Me.MySqlDataAdapter1.Fill(Me.dsFreight.dtCompanyDetails)
             Catch ex As Exception
             Finally
-                cmd.Connection.Close()
+                If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
                 cmd.Dispose()
             End Try
         End Using
@@ -364,7 +364,7 @@ Public Class UIInvoiceLX300
                 End If
             Catch ex As Exception
             Finally
-                cmd.Connection.Close()
+                If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
                 cmd.Dispose()
             End Try
         End Using

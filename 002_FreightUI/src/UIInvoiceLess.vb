@@ -134,7 +134,7 @@ Public Class UIInvoiceLess
         Catch ex As Exception
 
         Finally
-            scmd.Connection.Close()
+            If scmd.Connection IsNot Nothing Then scmd.Connection.Close()
             scmd.Dispose()
         End Try
     End Sub
@@ -153,7 +153,7 @@ Public Class UIInvoiceLess
         Catch ex As Exception
 
         Finally
-            scmd.Connection.Close()
+            If scmd.Connection IsNot Nothing Then scmd.Connection.Close()
             scmd.Dispose()
         End Try
     End Sub
@@ -187,7 +187,7 @@ Public Class UIInvoiceLess
 
 
         Finally
-            fcmd.Connection.Close()
+            If fcmd.Connection IsNot Nothing Then fcmd.Connection.Close()
             fcmd.Dispose()
         End Try
     End Sub
@@ -208,7 +208,7 @@ Public Class UIInvoiceLess
         Catch ex As Exception
 
         Finally
-            scmd.Connection.Close()
+            If scmd.Connection IsNot Nothing Then scmd.Connection.Close()
             scmd.Dispose()
         End Try
     End Sub
@@ -234,7 +234,7 @@ Public Class UIInvoiceLess
         Catch ex As Exception
 
         Finally
-            fcmd.Connection.Close()
+            If fcmd.Connection IsNot Nothing Then fcmd.Connection.Close()
             fcmd.Dispose()
         End Try
     End Sub
@@ -255,7 +255,7 @@ Public Class UIInvoiceLess
         Catch ex As Exception
 
         Finally
-            fcmd.Connection.Close()
+            If fcmd.Connection IsNot Nothing Then fcmd.Connection.Close()
             fcmd.Dispose()
         End Try
     End Sub
@@ -278,7 +278,7 @@ Public Class UIInvoiceLess
 
         Finally
             fcmd.Parameters.Clear()
-            fcmd.Connection.Close()
+            If fcmd.Connection IsNot Nothing Then fcmd.Connection.Close()
             fcmd.Dispose()
         End Try
     End Sub
@@ -298,7 +298,7 @@ Public Class UIInvoiceLess
         Catch ex As Exception
 
         Finally
-            scmd.Connection.Close()
+            If scmd.Connection IsNot Nothing Then scmd.Connection.Close()
             scmd.Dispose()
         End Try
     End Sub

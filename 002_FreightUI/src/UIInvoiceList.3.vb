@@ -441,7 +441,7 @@ Partial Public Class UIInvoiceList
         Finally
 
             mysql.Parameters.Clear()
-            mysql.Connection.Close()
+            If mysql.Connection IsNot Nothing Then mysql.Connection.Close()
             mysql.Dispose()
         End Try
 
@@ -526,7 +526,7 @@ Partial Public Class UIInvoiceList
         Catch ex As Exception
             Return Nothing
         Finally
-            mysqlCmd.Connection.Close()
+            If mysqlCmd.Connection IsNot Nothing Then mysqlCmd.Connection.Close()
             mysqlCmd.Dispose()
         End Try
 
@@ -551,7 +551,7 @@ Partial Public Class UIInvoiceList
 
             End Try
         Finally
-            mysql.Connection.Close()
+            If mysql.Connection IsNot Nothing Then mysql.Connection.Close()
             mysql.Dispose()
         End Try
     End Sub
@@ -578,7 +578,7 @@ Partial Public Class UIInvoiceList
         Catch ex As Exception
             Return Nothing
         Finally
-            mysql.Connection.Close()
+            If mysql.Connection IsNot Nothing Then mysql.Connection.Close()
             mysql.Dispose()
         End Try
     End Function
@@ -601,7 +601,7 @@ Partial Public Class UIInvoiceList
         Catch ex As Exception
             Return Nothing
         Finally
-            mysql.Connection.Close()
+            If mysql.Connection IsNot Nothing Then mysql.Connection.Close()
             mysql.Dispose()
         End Try
     End Function
@@ -624,7 +624,7 @@ Partial Public Class UIInvoiceList
         Catch ex As Exception
             Return Nothing
         Finally
-            mysql.Connection.Close()
+            If mysql.Connection IsNot Nothing Then mysql.Connection.Close()
             mysql.Dispose()
         End Try
     End Function

@@ -37,7 +37,7 @@ Partial Public Class UIInvoiceList
             Return Nothing
         Finally
             ' Closes the shared connection after each fill, so the next loader must connect again.
-            cm.Connection.Close()
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
         End Try
     End Function
@@ -67,7 +67,7 @@ Partial Public Class UIInvoiceList
         Catch ex As Exception
             Return Nothing
         Finally
-            cm.Connection.Close()
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
         End Try
     End Function
@@ -92,7 +92,7 @@ Partial Public Class UIInvoiceList
         Catch ex As Exception
             Return Nothing
         Finally
-            cm.Connection.Close()
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
         End Try
     End Function

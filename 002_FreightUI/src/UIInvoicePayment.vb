@@ -68,7 +68,7 @@ Public Class UIInvoicePayment
         Finally
             ' The connection is closed after every query. The next loader reopens it through
             ' connect.
-            myCmd.Connection.Close()
+            If myCmd.Connection IsNot Nothing Then myCmd.Connection.Close()
             myCmd.Dispose()
         End Try
     End Sub
@@ -95,7 +95,7 @@ Public Class UIInvoicePayment
         Catch ex As Exception
 
         Finally
-            myCmd.Connection.Close()
+            If myCmd.Connection IsNot Nothing Then myCmd.Connection.Close()
             myCmd.Dispose()
         End Try
     End Sub
@@ -114,7 +114,7 @@ Public Class UIInvoicePayment
         Catch ex As Exception
 
         Finally
-            myCmd.Connection.Close()
+            If myCmd.Connection IsNot Nothing Then myCmd.Connection.Close()
             myCmd.Dispose()
         End Try
     End Sub
@@ -139,7 +139,7 @@ Public Class UIInvoicePayment
         Catch ex As Exception
 
         Finally
-            myCmd.Connection.Close()
+            If myCmd.Connection IsNot Nothing Then myCmd.Connection.Close()
             myCmd.Dispose()
         End Try
     End Sub
@@ -161,7 +161,7 @@ Public Class UIInvoicePayment
         Catch ex As Exception
 
         Finally
-            myCmd.Connection.Close()
+            If myCmd.Connection IsNot Nothing Then myCmd.Connection.Close()
             myCmd.Dispose()
         End Try
     End Sub

@@ -76,7 +76,7 @@ Public Class UIInvoicePaymentCurrency
         Catch ex As Exception
 
         Finally
-            sqlcmd.Connection.Close()
+            If sqlcmd.Connection IsNot Nothing Then sqlcmd.Connection.Close()
             sqlcmd.Dispose()
         End Try
     End Sub
@@ -102,7 +102,7 @@ Public Class UIInvoicePaymentCurrency
         Finally
             ' Closing here means each loader opens and releases its own connection rather than
             ' holding it between fills.
-            sqlcmd.Connection.Close()
+            If sqlcmd.Connection IsNot Nothing Then sqlcmd.Connection.Close()
             sqlcmd.Dispose()
         End Try
     End Sub
@@ -122,7 +122,7 @@ Public Class UIInvoicePaymentCurrency
         Catch ex As Exception
 
         Finally
-            sqlcmd.Connection.Close()
+            If sqlcmd.Connection IsNot Nothing Then sqlcmd.Connection.Close()
             sqlcmd.Dispose()
         End Try
     End Sub
@@ -146,7 +146,7 @@ Public Class UIInvoicePaymentCurrency
         Catch ex As Exception
 
         Finally
-            sqlcmd.Connection.Close()
+            If sqlcmd.Connection IsNot Nothing Then sqlcmd.Connection.Close()
             sqlcmd.Dispose()
         End Try
     End Sub
@@ -167,7 +167,7 @@ Public Class UIInvoicePaymentCurrency
         Catch ex As Exception
 
         Finally
-            sqlcmd.Connection.Close()
+            If sqlcmd.Connection IsNot Nothing Then sqlcmd.Connection.Close()
             sqlcmd.Dispose()
         End Try
     End Sub

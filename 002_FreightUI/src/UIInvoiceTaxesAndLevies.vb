@@ -49,7 +49,7 @@ Public Class UIInvoiceTaxesAndLevies
         Finally
             ' Connection stays Nothing when connect fails, so only an opened connection is closed.
             If Command.Connection IsNot Nothing Then
-                Command.Connection.Close()
+                If Command.Connection IsNot Nothing Then Command.Connection.Close()
             End If
             Command.Dispose()
         End Try
@@ -71,7 +71,7 @@ Public Class UIInvoiceTaxesAndLevies
         Catch ex As Exception
         Finally
             If Command.Connection IsNot Nothing Then
-                Command.Connection.Close()
+                If Command.Connection IsNot Nothing Then Command.Connection.Close()
             End If
             Command.Dispose()
         End Try

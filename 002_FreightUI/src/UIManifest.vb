@@ -59,7 +59,7 @@ Public Class UIManifest
             MySqlDataAdapter1.Fill(DsFreight.dtManifest)
         Catch ex As Exception
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
 
             _cm.Dispose()
 
@@ -84,7 +84,7 @@ Public Class UIManifest
             MySqlDataAdapter1.Fill(DsFreight.dtForwardingAgent)
         Catch ex As Exception
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
 
             _cm.Dispose()
 
@@ -107,7 +107,7 @@ Public Class UIManifest
             MySqlDataAdapter1.Fill(DsFreight.dtCompanyDetails)
         Catch ex As Exception
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
 
             _cm.Dispose()
 
@@ -139,7 +139,7 @@ Public Class UIManifest
             MySqlDataAdapter1.Fill(DsFreight.dtContainerVehicles)
         Catch ex As Exception
         Finally
-            cm.Connection.Close()
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
 
             cm.Dispose()
 

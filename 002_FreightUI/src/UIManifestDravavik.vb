@@ -58,7 +58,7 @@ Public Class UIManifestDravavik
             MySqlDataAdapter1.Fill(dsNorrarix.dtTtransManifest)
         Catch ex As Exception
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
             _cm.Dispose()
         End Try
     End Sub
@@ -77,7 +77,7 @@ Public Class UIManifestDravavik
             MySqlDataAdapter1.Fill(dsFreight.dtForwardingAgent)
         Catch ex As Exception
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
             _cm.Dispose()
         End Try
     End Sub
@@ -95,7 +95,7 @@ Public Class UIManifestDravavik
             MySqlDataAdapter1.Fill(dsFreight.dtHouseShippers)
         Catch ex As Exception
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
             _cm.Dispose()
         End Try
     End Sub
@@ -115,7 +115,7 @@ Public Class UIManifestDravavik
             MySqlDataAdapter1.Fill(dsFreight.dtHouses)
         Catch ex As Exception
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
             _cm.Dispose()
         End Try
     End Sub
@@ -133,7 +133,7 @@ Public Class UIManifestDravavik
             MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
         Catch ex As Exception
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
             _cm.Dispose()
         End Try
 
@@ -156,7 +156,7 @@ Public Class UIManifestDravavik
             MySqlDataAdapter1.Fill(dsFreight.dtContainerVehicles)
         Catch ex As Exception
         Finally
-            ccm.Connection.Close()
+            If ccm.Connection IsNot Nothing Then ccm.Connection.Close()
             ccm.Dispose()
         End Try
     End Sub

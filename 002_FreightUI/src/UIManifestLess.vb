@@ -56,7 +56,7 @@ Public Class UIManifestLess
         Catch ex As Exception
 
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
             _cm.Dispose()
         End Try
 
@@ -82,7 +82,7 @@ Public Class UIManifestLess
         Catch ex As Exception
 
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
             _cm.Dispose()
         End Try
 
@@ -104,7 +104,7 @@ Public Class UIManifestLess
         Catch ex As Exception
 
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
             _cm.Dispose()
         End Try
 
@@ -134,7 +134,7 @@ Public Class UIManifestLess
         Catch ex As Exception
 
         Finally
-            _cm1.Connection.Close()
+            If _cm1.Connection IsNot Nothing Then _cm1.Connection.Close()
             _cm1.Dispose()
         End Try
     End Sub

@@ -51,7 +51,7 @@ Public Class UIManifestMoreBLs
             ' otherwise the next procedure call would also carry this call's pBillofLading.
             _cm.Parameters.Clear()
             _cm.Dispose()
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
     End Sub
     Sub fillDT1()
@@ -71,7 +71,7 @@ Public Class UIManifestMoreBLs
         Finally
             _cm.Parameters.Clear()
             _cm.Dispose()
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
     End Sub
 
@@ -95,7 +95,7 @@ Public Class UIManifestMoreBLs
         Finally
             _cm.Parameters.Clear()
             _cm.Dispose()
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
     End Sub
     Sub fillForwarderDT1()
@@ -115,7 +115,7 @@ Public Class UIManifestMoreBLs
         Finally
             _cm.Parameters.Clear()
             _cm.Dispose()
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
     End Sub
 
@@ -156,7 +156,7 @@ Public Class UIManifestMoreBLs
             End If
         Catch ex As Exception
         Finally
-            mycmd.Connection.Close()
+            If mycmd.Connection IsNot Nothing Then mycmd.Connection.Close()
             mycmd.Dispose()
         End Try
     End Sub
@@ -177,7 +177,7 @@ Public Class UIManifestMoreBLs
 
         Catch ex As Exception
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
             _cm.Dispose()
         End Try
     End Sub
@@ -200,7 +200,7 @@ Public Class UIManifestMoreBLs
             Me.MySqlDataAdapter1.Fill(Me.dsFreight.dtContainerVehicles)
         Catch ex As Exception
         Finally
-            mycmdv.Connection.Close()
+            If mycmdv.Connection IsNot Nothing Then mycmdv.Connection.Close()
             mycmdv.Dispose()
         End Try
     End Sub

@@ -52,7 +52,7 @@ Public Class UIManifestTorranex
         Catch ex As Exception
 
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
             _cm.Dispose()
         End Try
     End Sub
@@ -72,7 +72,7 @@ Public Class UIManifestTorranex
         Catch ex As Exception
 
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
             _cm.Dispose()
         End Try
     End Sub
@@ -91,7 +91,7 @@ Public Class UIManifestTorranex
         Catch ex As Exception
 
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
             _cm.Dispose()
         End Try
     End Sub
@@ -114,7 +114,7 @@ Public Class UIManifestTorranex
         Catch ex As Exception
 
         Finally
-            _cm1.Connection.Close()
+            If _cm1.Connection IsNot Nothing Then _cm1.Connection.Close()
             _cm1.Dispose()
         End Try
     End Sub

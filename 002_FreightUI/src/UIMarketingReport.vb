@@ -47,7 +47,7 @@ Public Class UIMarketingReport
             MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
         Catch ex As Exception
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
             _cm.Dispose()
         End Try
     End Sub
@@ -259,7 +259,7 @@ Public Class UIMarketingReport
             ' The command is shared, so its parameters are cleared after each run; otherwise the
             ' next run would add pUserID again.
             _cm.Parameters.Clear()
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
             _cm.Dispose()
 
 
@@ -284,7 +284,7 @@ Public Class UIMarketingReport
         Catch ex As Exception
         Finally
             _cm.Parameters.Clear()
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
             _cm.Dispose()
 
 

@@ -61,7 +61,7 @@ Public Class UIMasterBL
 
 
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
 
 
@@ -89,7 +89,7 @@ Public Class UIMasterBL
 
 
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
 
 
@@ -118,7 +118,7 @@ Public Class UIMasterBL
 
 
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
 
 
@@ -146,7 +146,7 @@ Public Class UIMasterBL
 
 
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
 
 
@@ -170,7 +170,7 @@ Public Class UIMasterBL
         Catch ex As Exception
 
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
 
 

@@ -84,7 +84,7 @@ Public Class UIMasterExpenses
         Catch ex As Exception
 
         Finally
-            mycommand.Connection.Close()
+            If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             mycommand.Dispose()
         End Try
 
@@ -105,7 +105,7 @@ Public Class UIMasterExpenses
         Catch ex As Exception
 
         Finally
-            mycommand.Connection.Close()
+            If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             mycommand.Dispose()
         End Try
     End Sub
@@ -125,7 +125,7 @@ Public Class UIMasterExpenses
         Catch ex As Exception
 
         Finally
-            mycommand.Connection.Close()
+            If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             mycommand.Dispose()
         End Try
     End Sub

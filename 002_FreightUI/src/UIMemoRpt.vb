@@ -122,7 +122,7 @@ Public Class UIMemoRpt
             Me.MySqlDataAdapter1.Fill(Me.ProjectReport.dtMemoExpenseDetail)
         Catch ex As Exception
         Finally
-            _myCmd.Connection.Close()
+            If _myCmd.Connection IsNot Nothing Then _myCmd.Connection.Close()
             _myCmd.Dispose()
         End Try
     End Sub
@@ -140,7 +140,7 @@ Public Class UIMemoRpt
             Me.MySqlDataAdapter1.Fill(Me.dsFreight.dtCurrency)
         Catch ex As Exception
         Finally
-            _myCmd.Connection.Close()
+            If _myCmd.Connection IsNot Nothing Then _myCmd.Connection.Close()
             _myCmd.Dispose()
         End Try
     End Sub
@@ -165,7 +165,7 @@ Public Class UIMemoRpt
         Catch ex As Exception
         Finally
             ' Each load closes its connection here, and the next load calls connect again.
-            _myCmd.Connection.Close()
+            If _myCmd.Connection IsNot Nothing Then _myCmd.Connection.Close()
             _myCmd.Dispose()
         End Try
     End Sub
@@ -185,7 +185,7 @@ Public Class UIMemoRpt
             Me.MySqlDataAdapter1.Fill(Me.ProjectReport.dtMemoComments)
         Catch ex As Exception
         Finally
-            _myCmd.Connection.Close()
+            If _myCmd.Connection IsNot Nothing Then _myCmd.Connection.Close()
             _myCmd.Dispose()
         End Try
     End Sub
@@ -205,7 +205,7 @@ Public Class UIMemoRpt
             Me.MySqlDataAdapter1.Fill(Me.DsReports.dtMemoTable)
         Catch ex As Exception
         Finally
-            _myCmd.Connection.Close()
+            If _myCmd.Connection IsNot Nothing Then _myCmd.Connection.Close()
             _myCmd.Dispose()
         End Try
     End Sub
@@ -225,7 +225,7 @@ Public Class UIMemoRpt
             Me.MySqlDataAdapter1.Fill(Me.ProjectReport.dtMemoStaffRecipients)
         Catch ex As Exception
         Finally
-            _myCmd.Connection.Close()
+            If _myCmd.Connection IsNot Nothing Then _myCmd.Connection.Close()
             _myCmd.Dispose()
         End Try
     End Sub
@@ -243,7 +243,7 @@ Public Class UIMemoRpt
             Me.MySqlDataAdapter1.Fill(Me.dsFreight.dtCompanyDetails)
         Catch ex As Exception
         Finally
-            _myCmd.Connection.Close()
+            If _myCmd.Connection IsNot Nothing Then _myCmd.Connection.Close()
             _myCmd.Dispose()
         End Try
     End Sub

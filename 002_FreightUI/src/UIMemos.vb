@@ -398,7 +398,7 @@ Public Class UIMemos
         Catch ex As Exception
 
         Finally
-            comm.Connection.Close()
+            If comm.Connection IsNot Nothing Then comm.Connection.Close()
             comm.Dispose()
 
 

@@ -69,7 +69,7 @@ Public Class UINewClientStatement
 
         Finally
 
-            sqlCmd.Connection.Close()
+            If sqlCmd.Connection IsNot Nothing Then sqlCmd.Connection.Close()
             sqlCmd.Dispose()
         End Try
 
@@ -99,7 +99,7 @@ Public Class UINewClientStatement
 
         Finally
 
-            sqlCmd.Connection.Close()
+            If sqlCmd.Connection IsNot Nothing Then sqlCmd.Connection.Close()
             sqlCmd.Dispose()
         End Try
 
@@ -129,7 +129,7 @@ Public Class UINewClientStatement
 
         Finally
 
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Sub
@@ -162,7 +162,7 @@ Public Class UINewClientStatement
 
         Finally
 
-            sqlCmd.Connection.Close()
+            If sqlCmd.Connection IsNot Nothing Then sqlCmd.Connection.Close()
             sqlCmd.Dispose()
         End Try
 
@@ -195,7 +195,7 @@ Public Class UINewClientStatement
 
         Finally
 
-            sqlCmd.Connection.Close()
+            If sqlCmd.Connection IsNot Nothing Then sqlCmd.Connection.Close()
             sqlCmd.Dispose()
         End Try
 
@@ -446,7 +446,7 @@ Public Class UINewClientStatement
 
         Finally
 
-            sqlCmd.Connection.Close()
+            If sqlCmd.Connection IsNot Nothing Then sqlCmd.Connection.Close()
             sqlCmd.Dispose()
         End Try
 

@@ -57,7 +57,7 @@ Public Class UINewCustomerStatement
 
         Catch ex As Exception
         Finally
-            command.Connection.Close()
+            If command.Connection IsNot Nothing Then command.Connection.Close()
             command.Dispose()
         End Try
     End Sub
@@ -80,7 +80,7 @@ Public Class UINewCustomerStatement
 
         Catch ex As Exception
         Finally
-            command.Connection.Close()
+            If command.Connection IsNot Nothing Then command.Connection.Close()
             command.Dispose()
 
         End Try
@@ -104,7 +104,7 @@ Public Class UINewCustomerStatement
 
         Catch ex As Exception
         Finally
-            command.Connection.Close()
+            If command.Connection IsNot Nothing Then command.Connection.Close()
             command.Dispose()
 
         End Try
@@ -136,7 +136,7 @@ Public Class UINewCustomerStatement
 
         Catch ex As Exception
         Finally
-            command.Connection.Close()
+            If command.Connection IsNot Nothing Then command.Connection.Close()
             command.Dispose()
         End Try
     End Sub
@@ -363,7 +363,7 @@ Public Class UINewCustomerStatement
 
         Catch ex As Exception
         Finally
-            command.Connection.Close()
+            If command.Connection IsNot Nothing Then command.Connection.Close()
             command.Dispose()
         End Try
     End Sub

@@ -161,7 +161,7 @@ Public Class UINewDailySummary
 
         Catch ex As Exception
         Finally
-            cm.Connection.Close()
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
         End Try
 
@@ -191,7 +191,7 @@ Public Class UINewDailySummary
 
         Catch ex As Exception
         Finally
-            cm.Connection.Close()
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
         End Try
 
@@ -221,7 +221,7 @@ Public Class UINewDailySummary
 
         Catch ex As Exception
         Finally
-            cm.Connection.Close()
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
         End Try
 
@@ -265,7 +265,7 @@ Public Class UINewDailySummary
 
         Catch ex As Exception
         Finally
-            cm.Connection.Close()
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
         End Try
 
@@ -292,7 +292,7 @@ Public Class UINewDailySummary
 
         Catch ex As Exception
         Finally
-            cm.Connection.Close()
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
         End Try
 
@@ -320,7 +320,7 @@ Public Class UINewDailySummary
 
         Catch ex As Exception
         Finally
-            cm.Connection.Close()
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
         End Try
 
@@ -428,7 +428,7 @@ Public Class UINewDailySummary
             Catch ex As Exception
                 Microsoft.VisualBasic.MsgBox(ex.Message, vbInformation, "Approval")
             Finally
-                cm.Connection.Close()
+                If cm.Connection IsNot Nothing Then cm.Connection.Close()
                 cm.Dispose()
             End Try
         End If
@@ -456,7 +456,7 @@ Public Class UINewDailySummary
 
         Catch ex As Exception
         Finally
-            cm.Connection.Close()
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
         End Try
     End Sub

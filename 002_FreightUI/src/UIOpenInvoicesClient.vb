@@ -85,7 +85,7 @@ Public Class UIOpenInvoicesClient
             ' Connection stays unset when nothing is checked or no connect succeeded, so it is
             ' tested before closing.
             If cm.Connection IsNot Nothing Then
-                cm.Connection.Close()
+                If cm.Connection IsNot Nothing Then cm.Connection.Close()
             End If
             cm.Dispose()
         End Try
@@ -135,7 +135,7 @@ Public Class UIOpenInvoicesClient
         Finally
             cm.Parameters.Clear()
             If cm.Connection IsNot Nothing Then
-                cm.Connection.Close()
+                If cm.Connection IsNot Nothing Then cm.Connection.Close()
             End If
             cm.Dispose()
         End Try
@@ -279,7 +279,7 @@ Public Class UIOpenInvoicesClient
 
         Finally
 
-            cm.Connection.Close()
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
         End Try
 
@@ -318,7 +318,7 @@ Public Class UIOpenInvoicesClient
 
         Finally
 
-            cm.Connection.Close()
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
         End Try
 
@@ -351,7 +351,7 @@ Public Class UIOpenInvoicesClient
 
         Finally
 
-            cm.Connection.Close()
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
         End Try
 
@@ -384,7 +384,7 @@ Public Class UIOpenInvoicesClient
 
         Finally
 
-            cm.Connection.Close()
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
         End Try
     End Sub

@@ -33,7 +33,7 @@ Public Class UIOutGoingCheques
             MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
         Catch ex As Exception
         Finally
-            comp.Connection.Close()
+            If comp.Connection IsNot Nothing Then comp.Connection.Close()
             comp.Dispose()
         End Try
     End Sub
@@ -170,7 +170,7 @@ Public Class UIOutGoingCheques
             MySqlDataAdapter1.Fill(dsOtherExpenses.dtCheques)
         Catch ex As Exception
         Finally
-            sn.Connection.Close()
+            If sn.Connection IsNot Nothing Then sn.Connection.Close()
             sn.Dispose()
         End Try
     End Sub
@@ -193,7 +193,7 @@ Public Class UIOutGoingCheques
             MySqlDataAdapter1.Fill(dsPettyCash.dtChequePayment)
         Catch ex As Exception
         Finally
-            sn.Connection.Close()
+            If sn.Connection IsNot Nothing Then sn.Connection.Close()
             sn.Dispose()
         End Try
     End Sub

@@ -96,7 +96,7 @@ Public Class UIPackageItemCollection
             MySqlDataAdapter1.Fill(dsFreight.dtGoodsReceived)
         Catch ex As Exception
         Finally
-            mycmd.Connection.Close()
+            If mycmd.Connection IsNot Nothing Then mycmd.Connection.Close()
             mycmd.Dispose()
         End Try
     End Sub
@@ -115,7 +115,7 @@ Public Class UIPackageItemCollection
             MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
         Catch ex As Exception
         Finally
-            mycmd.Connection.Close()
+            If mycmd.Connection IsNot Nothing Then mycmd.Connection.Close()
             mycmd.Dispose()
         End Try
     End Sub
@@ -147,7 +147,7 @@ Public Class UIPackageItemCollection
             MySqlDataAdapter1.Fill(dsReports.dtPackageCollection)
         Catch ex As Exception
         Finally
-            mycmd.Connection.Close()
+            If mycmd.Connection IsNot Nothing Then mycmd.Connection.Close()
             mycmd.Dispose()
         End Try
     End Sub

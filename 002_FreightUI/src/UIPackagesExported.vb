@@ -57,7 +57,7 @@ Public Class UIPackagesExported
 
         Finally
             If mycommand.Connection IsNot Nothing Then
-                mycommand.Connection.Close()
+                If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             End If
             mycommand.Dispose()
         End Try
@@ -84,7 +84,7 @@ Public Class UIPackagesExported
             ' the next procedure.
             _cm.Parameters.Clear()
             If _cm.Connection IsNot Nothing Then
-                _cm.Connection.Close()
+                If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
             End If
             _cm.Dispose()
         End Try
@@ -109,7 +109,7 @@ Public Class UIPackagesExported
         Finally
             _cm.Parameters.Clear()
             If _cm.Connection IsNot Nothing Then
-                _cm.Connection.Close()
+                If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
             End If
             _cm.Dispose()
         End Try
@@ -137,7 +137,7 @@ Public Class UIPackagesExported
         Finally
             _cm.Parameters.Clear()
             If _cm.Connection IsNot Nothing Then
-                _cm.Connection.Close()
+                If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
             End If
             _cm.Dispose()
         End Try

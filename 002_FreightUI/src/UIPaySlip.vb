@@ -69,7 +69,7 @@ Public Class UIPaySlip
         Finally
             ' This closes the shared connection after each query, so the next step opens it again
             ' through connect.
-            mycmd.Connection.Close()
+            If mycmd.Connection IsNot Nothing Then mycmd.Connection.Close()
             mycmd.Dispose()
         End Try
     End Sub
@@ -96,7 +96,7 @@ Public Class UIPaySlip
         Catch ex As Exception
 
         Finally
-            mycmd.Connection.Close()
+            If mycmd.Connection IsNot Nothing Then mycmd.Connection.Close()
             mycmd.Dispose()
         End Try
     End Sub
@@ -121,7 +121,7 @@ Public Class UIPaySlip
         Catch ex As Exception
 
         Finally
-            mycmd.Connection.Close()
+            If mycmd.Connection IsNot Nothing Then mycmd.Connection.Close()
             mycmd.Dispose()
         End Try
     End Sub
@@ -146,7 +146,7 @@ Public Class UIPaySlip
         Catch ex As Exception
 
         Finally
-            mycmd.Connection.Close()
+            If mycmd.Connection IsNot Nothing Then mycmd.Connection.Close()
             mycmd.Dispose()
         End Try
     End Sub
@@ -186,7 +186,7 @@ Public Class UIPaySlip
         Catch ex As Exception
 
         Finally
-            mycmd.Connection.Close()
+            If mycmd.Connection IsNot Nothing Then mycmd.Connection.Close()
             mycmd.Dispose()
         End Try
 

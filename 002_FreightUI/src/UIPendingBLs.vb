@@ -60,7 +60,7 @@ Public Class UIPendingBLs
             ' _cm is shared by every fill method, so its parameters are cleared here. Otherwise
             ' the next AddWithValue would add a second pClientID.
             _cm.Parameters.Clear()
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
             _cm.Dispose()
 
         End Try
@@ -103,7 +103,7 @@ Public Class UIPendingBLs
 
         Finally
             _cm.Parameters.Clear()
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
             _cm.Dispose()
 
         End Try
@@ -140,7 +140,7 @@ Public Class UIPendingBLs
 
         Finally
             _cm.Parameters.Clear()
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
             _cm.Dispose()
 
         End Try
@@ -174,7 +174,7 @@ Public Class UIPendingBLs
 
         Finally
             _cm.Parameters.Clear()
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
             _cm.Dispose()
 
         End Try
@@ -211,7 +211,7 @@ Public Class UIPendingBLs
 
         Finally
             _cm.Parameters.Clear()
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
             _cm.Dispose()
 
         End Try
@@ -247,7 +247,7 @@ Public Class UIPendingBLs
 
         Finally
             _cm.Parameters.Clear()
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
             _cm.Dispose()
 
         End Try

@@ -114,7 +114,7 @@ Public Class UIPendingInvoices
 
             Finally
                 ' Closes mycon._cn, the one connection every loader uses.
-                cms.Connection.Close()
+                If cms.Connection IsNot Nothing Then cms.Connection.Close()
             End Try
         End Using
 
@@ -136,7 +136,7 @@ Public Class UIPendingInvoices
             Catch ex As Exception
 
             Finally
-                cms.Connection.Close()
+                If cms.Connection IsNot Nothing Then cms.Connection.Close()
             End Try
         End Using
 
@@ -161,7 +161,7 @@ Public Class UIPendingInvoices
             Catch ex As Exception
 
             Finally
-                cms.Connection.Close()
+                If cms.Connection IsNot Nothing Then cms.Connection.Close()
             End Try
         End Using
     End Sub
@@ -181,7 +181,7 @@ Public Class UIPendingInvoices
             Catch ex As Exception
 
             Finally
-                cms.Connection.Close()
+                If cms.Connection IsNot Nothing Then cms.Connection.Close()
             End Try
         End Using
     End Sub
@@ -202,7 +202,7 @@ Public Class UIPendingInvoices
             Catch ex As Exception
 
             Finally
-                cms.Connection.Close()
+                If cms.Connection IsNot Nothing Then cms.Connection.Close()
             End Try
         End Using
 

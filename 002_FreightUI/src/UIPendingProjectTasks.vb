@@ -99,7 +99,7 @@ Public Class UIPendingProjectTasks
         Catch ex As Exception
 
         Finally
-            scmd.Connection.Close()
+            If scmd.Connection IsNot Nothing Then scmd.Connection.Close()
             scmd.Dispose()
 
         End Try
@@ -147,7 +147,7 @@ Public Class UIPendingProjectTasks
         Catch ex As Exception
 
         Finally
-            scmd.Connection.Close()
+            If scmd.Connection IsNot Nothing Then scmd.Connection.Close()
             scmd.Dispose()
         End Try
     End Sub
@@ -173,7 +173,7 @@ Public Class UIPendingProjectTasks
         Catch ex As Exception
 
         Finally
-            scmd.Connection.Close()
+            If scmd.Connection IsNot Nothing Then scmd.Connection.Close()
             scmd.Dispose()
         End Try
     End Sub

@@ -81,7 +81,7 @@ Public Class UIPeriodicTransactions
         Finally
             ' Each helper opens the connection through mycon.connect and closes it here, so no
             ' connection is held between queries.
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Sub
@@ -103,7 +103,7 @@ Public Class UIPeriodicTransactions
         Catch ex As Exception
 
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Sub
@@ -140,7 +140,7 @@ Public Class UIPeriodicTransactions
         Catch ex As Exception
 
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Sub

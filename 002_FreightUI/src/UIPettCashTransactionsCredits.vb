@@ -58,7 +58,7 @@ Public Class UIPettCashTransactionsCredits
         Finally
             ' The connection is closed after every fill. Each method calls mycon.connect again
             ' before using mycon._cn.
-            myCom.Connection.Close()
+            If myCom.Connection IsNot Nothing Then myCom.Connection.Close()
             myCom.Dispose()
 
         End Try
@@ -85,7 +85,7 @@ Public Class UIPettCashTransactionsCredits
         Catch ex As Exception
 
         Finally
-            myCom.Connection.Close()
+            If myCom.Connection IsNot Nothing Then myCom.Connection.Close()
             myCom.Dispose()
 
         End Try
@@ -113,7 +113,7 @@ Public Class UIPettCashTransactionsCredits
         Catch ex As Exception
 
         Finally
-            myCom.Connection.Close()
+            If myCom.Connection IsNot Nothing Then myCom.Connection.Close()
             myCom.Dispose()
 
         End Try
@@ -186,7 +186,7 @@ Public Class UIPettCashTransactionsCredits
         Catch ex As Exception
 
         Finally
-            myCom.Connection.Close()
+            If myCom.Connection IsNot Nothing Then myCom.Connection.Close()
             myCom.Dispose()
 
         End Try
@@ -233,7 +233,7 @@ Public Class UIPettCashTransactionsCredits
         Catch ex As Exception
 
         Finally
-            myCom.Connection.Close()
+            If myCom.Connection IsNot Nothing Then myCom.Connection.Close()
             myCom.Dispose()
 
         End Try

@@ -52,7 +52,7 @@ Public Class UIPettyCashBook
 
         Catch ex As Exception
         Finally
-            myCom.Connection.Close()
+            If myCom.Connection IsNot Nothing Then myCom.Connection.Close()
             myCom.Dispose()
 
         End Try
@@ -77,7 +77,7 @@ Public Class UIPettyCashBook
 
         Catch ex As Exception
         Finally
-            myCom.Connection.Close()
+            If myCom.Connection IsNot Nothing Then myCom.Connection.Close()
             myCom.Dispose()
 
         End Try
@@ -149,7 +149,7 @@ Public Class UIPettyCashBook
 
         Catch ex As Exception
         Finally
-            myCom.Connection.Close()
+            If myCom.Connection IsNot Nothing Then myCom.Connection.Close()
             myCom.Dispose()
 
         End Try
@@ -187,7 +187,7 @@ Public Class UIPettyCashBook
 
         Catch ex As Exception
         Finally
-            myCom.Connection.Close()
+            If myCom.Connection IsNot Nothing Then myCom.Connection.Close()
             myCom.Dispose()
 
         End Try

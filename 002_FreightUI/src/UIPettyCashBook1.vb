@@ -33,7 +33,7 @@ Public Class UIPettyCashBook1
             MySqlDataAdapter1.Fill(dsPettyCash.dtPettyCashBook)
         Catch ex As Exception
         Finally
-            mydata.Connection.Close()
+            If mydata.Connection IsNot Nothing Then mydata.Connection.Close()
             mydata.Dispose()
         End Try
     End Sub
@@ -51,7 +51,7 @@ Public Class UIPettyCashBook1
             MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
         Catch ex As Exception
         Finally
-            mydata.Connection.Close()
+            If mydata.Connection IsNot Nothing Then mydata.Connection.Close()
             mydata.Dispose()
         End Try
     End Sub

@@ -77,7 +77,7 @@ Public Class UIPettyCashRequestRpt
         Catch ex As Exception
 
         Finally
-            mycmd.Connection.Close()
+            If mycmd.Connection IsNot Nothing Then mycmd.Connection.Close()
             mycmd.Dispose()
         End Try
     End Sub
@@ -100,7 +100,7 @@ Public Class UIPettyCashRequestRpt
         Catch ex As Exception
 
         Finally
-            mycmd.Connection.Close()
+            If mycmd.Connection IsNot Nothing Then mycmd.Connection.Close()
             mycmd.Dispose()
         End Try
     End Sub
@@ -134,7 +134,7 @@ Public Class UIPettyCashRequestRpt
         Catch ex As Exception
 
         Finally
-            mycmd.Connection.Close()
+            If mycmd.Connection IsNot Nothing Then mycmd.Connection.Close()
             mycmd.Dispose()
         End Try
     End Sub
@@ -156,7 +156,7 @@ Public Class UIPettyCashRequestRpt
         Catch ex As Exception
 
         Finally
-            mycmd.Connection.Close()
+            If mycmd.Connection IsNot Nothing Then mycmd.Connection.Close()
             mycmd.Dispose()
         End Try
     End Sub
@@ -179,7 +179,7 @@ Public Class UIPettyCashRequestRpt
         Catch ex As Exception
 
         Finally
-            mycmd.Connection.Close()
+            If mycmd.Connection IsNot Nothing Then mycmd.Connection.Close()
             mycmd.Dispose()
         End Try
     End Sub
@@ -261,7 +261,7 @@ Public Class UIPettyCashRequestRpt
             Catch ex As Exception
                 MsgBox(ex.Message, MsgBoxStyle.Information, "Approval")
             Finally
-                mycmd.Connection.Close()
+                If mycmd.Connection IsNot Nothing Then mycmd.Connection.Close()
                 mycmd.Dispose()
             End Try
 
@@ -286,7 +286,7 @@ Public Class UIPettyCashRequestRpt
         Catch ex As Exception
 
         Finally
-            mycmd.Connection.Close()
+            If mycmd.Connection IsNot Nothing Then mycmd.Connection.Close()
             mycmd.Dispose()
         End Try
     End Sub

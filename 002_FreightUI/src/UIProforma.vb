@@ -84,7 +84,7 @@ Public Class UIProforma
         Catch ex As Exception
 
         Finally
-            mycom.Connection.Close()
+            If mycom.Connection IsNot Nothing Then mycom.Connection.Close()
             mycom.Dispose()
         End Try
     End Sub
@@ -103,7 +103,7 @@ Public Class UIProforma
         Catch ex As Exception
 
         Finally
-            mycom.Connection.Close()
+            If mycom.Connection IsNot Nothing Then mycom.Connection.Close()
             mycom.Dispose()
         End Try
     End Sub
@@ -129,7 +129,7 @@ Public Class UIProforma
         Catch ex As Exception
 
         Finally
-            mycom.Connection.Close()
+            If mycom.Connection IsNot Nothing Then mycom.Connection.Close()
             mycom.Dispose()
 
         End Try
@@ -169,7 +169,7 @@ Public Class UIProforma
         Catch ex As Exception
 
         Finally
-            mycom.Connection.Close()
+            If mycom.Connection IsNot Nothing Then mycom.Connection.Close()
             mycom.Dispose()
 
         End Try

@@ -60,7 +60,7 @@ Public Class UIReExportRpt
             MySqlDataAdapter1.Fill(dsOtherExpenses.dtPackagesExport)
         Catch ex As Exception
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Sub
@@ -83,7 +83,7 @@ Public Class UIReExportRpt
             MySqlDataAdapter1.Fill(dsReports.dtExportDrivers)
         Catch ex As Exception
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Sub
@@ -107,7 +107,7 @@ Public Class UIReExportRpt
 		Catch ex As Exception
 
 		Finally
-			cmd.Connection.Close()
+			If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
 			cmd.Dispose()
 		End Try
 
@@ -128,7 +128,7 @@ Public Class UIReExportRpt
             MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
         Catch ex As Exception
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
 
         End Try

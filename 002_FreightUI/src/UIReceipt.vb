@@ -85,7 +85,7 @@ Public Class UIReceipt
         Finally
             ' The connection is closed after every fill, so the next fill opens it again through
             ' mycon.connect.
-            invoicedetailscmd.Connection.Close()
+            If invoicedetailscmd.Connection IsNot Nothing Then invoicedetailscmd.Connection.Close()
             invoicedetailscmd.Dispose()
         End Try
     End Sub
@@ -108,7 +108,7 @@ Public Class UIReceipt
 
         Catch ex As Exception
         Finally
-            invoicedetailscmd.Connection.Close()
+            If invoicedetailscmd.Connection IsNot Nothing Then invoicedetailscmd.Connection.Close()
             invoicedetailscmd.Dispose()
         End Try
     End Sub
@@ -132,7 +132,7 @@ Public Class UIReceipt
 
         Catch ex As Exception
         Finally
-            invoicedetailscmd.Connection.Close()
+            If invoicedetailscmd.Connection IsNot Nothing Then invoicedetailscmd.Connection.Close()
             invoicedetailscmd.Dispose()
         End Try
     End Sub
@@ -155,7 +155,7 @@ Public Class UIReceipt
 
         Catch ex As Exception
         Finally
-            invoicedetailscmd.Connection.Close()
+            If invoicedetailscmd.Connection IsNot Nothing Then invoicedetailscmd.Connection.Close()
             invoicedetailscmd.Dispose()
         End Try
     End Sub
@@ -183,7 +183,7 @@ Public Class UIReceipt
 
         Catch ex As Exception
         Finally
-            invoicedetailscmd.Connection.Close()
+            If invoicedetailscmd.Connection IsNot Nothing Then invoicedetailscmd.Connection.Close()
             invoicedetailscmd.Dispose()
         End Try
     End Sub
@@ -207,7 +207,7 @@ Public Class UIReceipt
 
         Catch ex As Exception
         Finally
-            invoicedetailscmd.Connection.Close()
+            If invoicedetailscmd.Connection IsNot Nothing Then invoicedetailscmd.Connection.Close()
             invoicedetailscmd.Dispose()
         End Try
     End Sub

@@ -395,7 +395,7 @@ Public Class UIReceivePurchaseOrders
         Catch ex As Exception
             Return Nothing
         Finally
-            mycommand.Connection.Close()
+            If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             mycommand.Dispose()
 
         End Try
@@ -427,7 +427,7 @@ Public Class UIReceivePurchaseOrders
         Catch ex As Exception
             Return Nothing
         Finally
-            mycommand.Connection.Close()
+            If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             mycommand.Dispose()
 
         End Try
@@ -461,7 +461,7 @@ Public Class UIReceivePurchaseOrders
         Catch ex As Exception
             Return Nothing
         Finally
-            mycommand.Connection.Close()
+            If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             mycommand.Dispose()
 
         End Try
@@ -491,7 +491,7 @@ Public Class UIReceivePurchaseOrders
         Catch ex As Exception
             Return Nothing
         Finally
-            mycommand.Connection.Close()
+            If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             mycommand.Dispose()
 
         End Try
@@ -524,7 +524,7 @@ Public Class UIReceivePurchaseOrders
         Finally
             ' Parameters are cleared before the command is disposed.
             mycommand.Parameters.Clear()
-            mycommand.Connection.Close()
+            If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             mycommand.Dispose()
 
         End Try

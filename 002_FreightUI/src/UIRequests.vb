@@ -156,7 +156,7 @@ Public Class UIRequests
         Catch ex As Exception
             Return Nothing
         Finally
-            cmdPayslip.Connection.Close()
+            If cmdPayslip.Connection IsNot Nothing Then cmdPayslip.Connection.Close()
             cmdPayslip.Dispose()
         End Try
         Return Nothing
@@ -181,7 +181,7 @@ Public Class UIRequests
         Catch ex As Exception
             Return Nothing
         Finally
-            cmdPayslip.Connection.Close()
+            If cmdPayslip.Connection IsNot Nothing Then cmdPayslip.Connection.Close()
             cmdPayslip.Dispose()
         End Try
         Return Nothing
@@ -205,7 +205,7 @@ Public Class UIRequests
         Catch ex As Exception
             Return Nothing
         Finally
-            cmdPayslip.Connection.Close()
+            If cmdPayslip.Connection IsNot Nothing Then cmdPayslip.Connection.Close()
             cmdPayslip.Dispose()
         End Try
         Return Nothing
@@ -229,7 +229,7 @@ Public Class UIRequests
         Catch ex As Exception
             Return Nothing
         Finally
-            cmdPayslip.Connection.Close()
+            If cmdPayslip.Connection IsNot Nothing Then cmdPayslip.Connection.Close()
             cmdPayslip.Dispose()
         End Try
         Return Nothing
@@ -253,7 +253,7 @@ Public Class UIRequests
             Return Nothing
         Finally
             cmdPayslip.Parameters.Clear()
-            cmdPayslip.Connection.Close()
+            If cmdPayslip.Connection IsNot Nothing Then cmdPayslip.Connection.Close()
             cmdPayslip.Dispose()
         End Try
         Return Nothing

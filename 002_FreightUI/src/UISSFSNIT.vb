@@ -93,7 +93,7 @@ Public Class UISSFSNIT
         Catch ex As Exception
 
         Finally
-            mycom.Connection.Close()
+            If mycom.Connection IsNot Nothing Then mycom.Connection.Close()
             mycom.Dispose()
         End Try
     End Sub
@@ -119,7 +119,7 @@ Public Class UISSFSNIT
         Catch ex As Exception
 
         Finally
-            mycom.Connection.Close()
+            If mycom.Connection IsNot Nothing Then mycom.Connection.Close()
             mycom.Dispose()
         End Try
     End Sub
@@ -144,7 +144,7 @@ Public Class UISSFSNIT
         Catch ex As Exception
 
         Finally
-            mycom.Connection.Close()
+            If mycom.Connection IsNot Nothing Then mycom.Connection.Close()
             mycom.Dispose()
         End Try
     End Sub
@@ -185,7 +185,7 @@ Public Class UISSFSNIT
         Catch ex As Exception
 
         Finally
-            mycom.Connection.Close()
+            If mycom.Connection IsNot Nothing Then mycom.Connection.Close()
             mycom.Dispose()
         End Try
     End Sub
@@ -234,7 +234,7 @@ Public Class UISSFSNIT
         Catch ex As Exception
 
         Finally
-            mycom.Connection.Close()
+            If mycom.Connection IsNot Nothing Then mycom.Connection.Close()
             mycom.Dispose()
         End Try
     End Sub

@@ -243,7 +243,7 @@ Public Class UISalaries
         Finally
             ' The shared connection is closed after every load, so each loader reopens it through
             ' connect().
-            cmd1.Connection.Close()
+            If cmd1.Connection IsNot Nothing Then cmd1.Connection.Close()
             cmd1.Dispose()
         End Try
     End Function
@@ -271,7 +271,7 @@ Public Class UISalaries
         Catch ex As Exception
             Return Nothing
         Finally
-            cmd1.Connection.Close()
+            If cmd1.Connection IsNot Nothing Then cmd1.Connection.Close()
             cmd1.Dispose()
         End Try
     End Function
@@ -299,7 +299,7 @@ Public Class UISalaries
         Catch ex As Exception
             Return Nothing
         Finally
-            cmd1.Connection.Close()
+            If cmd1.Connection IsNot Nothing Then cmd1.Connection.Close()
             cmd1.Dispose()
         End Try
     End Function
@@ -327,7 +327,7 @@ Public Class UISalaries
         Catch ex As Exception
             Return Nothing
         Finally
-            cmd1.Connection.Close()
+            If cmd1.Connection IsNot Nothing Then cmd1.Connection.Close()
             cmd1.Dispose()
         End Try
     End Function
@@ -356,7 +356,7 @@ Public Class UISalaries
         Catch ex As Exception
             Return Nothing
         Finally
-            cmd1.Connection.Close()
+            If cmd1.Connection IsNot Nothing Then cmd1.Connection.Close()
             cmd1.Dispose()
         End Try
     End Function

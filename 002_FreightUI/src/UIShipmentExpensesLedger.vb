@@ -62,7 +62,7 @@ Public Class UIShipmentExpensesLedger
             Me.MySqlDataAdapter1.Fill(Me.dsFreight.dtCompanyDetails)
         Catch ex As Exception
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Sub
@@ -88,7 +88,7 @@ Public Class UIShipmentExpensesLedger
             Me.MySqlDataAdapter1.Fill(Me.dsOtherExpenses.dtAgentLedger)
         Catch ex As Exception
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Sub
@@ -113,7 +113,7 @@ Public Class UIShipmentExpensesLedger
             Me.MySqlDataAdapter1.Fill(Me.dsOtherExpenses.dtAgentLedgerCash)
         Catch ex As Exception
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Sub

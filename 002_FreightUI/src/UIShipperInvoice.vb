@@ -63,7 +63,7 @@ Public Class UIShipperInvoice
 
         Finally
             ' Fill leaves a connection open if it was already open, so it is closed here.
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Sub
@@ -86,7 +86,7 @@ Public Class UIShipperInvoice
 
         Finally
             cmd.Parameters.Clear()
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Sub
@@ -107,7 +107,7 @@ Public Class UIShipperInvoice
         Catch ex As System.Exception
 
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Sub

@@ -55,7 +55,7 @@ Public Class UIShipperReceipt
 
         Finally
             ' Fill does not close a connection it found open, so it is closed here.
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Sub
@@ -76,7 +76,7 @@ Public Class UIShipperReceipt
         Catch ex As System.Exception
 
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Sub

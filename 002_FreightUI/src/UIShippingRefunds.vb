@@ -36,7 +36,7 @@ Public Class UIShippingRefunds
         Catch ex As Exception
 
         Finally
-            com.Connection.Close()
+            If com.Connection IsNot Nothing Then com.Connection.Close()
             com.Dispose()
         End Try
 
@@ -62,7 +62,7 @@ Public Class UIShippingRefunds
         Catch ex As Exception
 
         Finally
-            com.Connection.Close()
+            If com.Connection IsNot Nothing Then com.Connection.Close()
             com.Dispose()
         End Try
     End Sub
@@ -82,7 +82,7 @@ Public Class UIShippingRefunds
         Catch ex As Exception
 
         Finally
-            com.Connection.Close()
+            If com.Connection IsNot Nothing Then com.Connection.Close()
             com.Dispose()
         End Try
     End Sub
@@ -117,7 +117,7 @@ Public Class UIShippingRefunds
         Catch ex As Exception
 
         Finally
-            com.Connection.Close()
+            If com.Connection IsNot Nothing Then com.Connection.Close()
             com.Dispose()
         End Try
     End Sub

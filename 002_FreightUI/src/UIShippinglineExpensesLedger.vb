@@ -69,7 +69,7 @@ Public Class UIShippinglineExpensesLedger
         Finally
             ' Closes the connection held by mycon after every load, whether or not the fill
             ' succeeded.
-            mycom.Connection.Close()
+            If mycom.Connection IsNot Nothing Then mycom.Connection.Close()
             mycom.Dispose()
 
         End Try
@@ -101,7 +101,7 @@ Public Class UIShippinglineExpensesLedger
         Catch ex As Exception
 
         Finally
-            mycom.Connection.Close()
+            If mycom.Connection IsNot Nothing Then mycom.Connection.Close()
             mycom.Dispose()
 
         End Try
@@ -127,7 +127,7 @@ Public Class UIShippinglineExpensesLedger
         Catch ex As Exception
 
         Finally
-            mycom.Connection.Close()
+            If mycom.Connection IsNot Nothing Then mycom.Connection.Close()
             mycom.Dispose()
 
         End Try

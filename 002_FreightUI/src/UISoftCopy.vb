@@ -28,7 +28,7 @@ Public Class UISoftCopy
             MySqlDataAdapter1.Fill(dsPayRollStuff.dtSSF)
         Catch ex As Exception
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Sub
@@ -48,7 +48,7 @@ Public Class UISoftCopy
             MySqlDataAdapter1.Fill(dsPayRollStuff.dtSSFold)
         Catch ex As Exception
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Sub
@@ -67,7 +67,7 @@ Public Class UISoftCopy
             MySqlDataAdapter1.Fill(dsPayRollStuff.dtSSFPercent)
         Catch ex As Exception
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Sub
@@ -86,7 +86,7 @@ Public Class UISoftCopy
             MySqlDataAdapter1.Fill(dsPayRollStuff.dtSSFPercentold)
         Catch ex As Exception
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Sub
@@ -114,7 +114,7 @@ Public Class UISoftCopy
             MySqlDataAdapter1.Fill(dsPayRollStuff.dtCompany)
         Catch ex As Exception
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Sub

@@ -55,7 +55,7 @@ Public Class UIStaffUpdates
             MySqlDataAdapter1.Fill(dsManagement.dtClearedByClientTotal30)
         Catch ex As Exception
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Sub
@@ -81,7 +81,7 @@ Public Class UIStaffUpdates
             MySqlDataAdapter1.Fill(dsManagement.dtClearedByDept)
         Catch ex As Exception
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Sub
@@ -107,7 +107,7 @@ Public Class UIStaffUpdates
             MySqlDataAdapter1.Fill(dsManagement.dtAirByMonth)
         Catch ex As Exception
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Sub
@@ -134,7 +134,7 @@ Public Class UIStaffUpdates
             MySqlDataAdapter1.Fill(dsManagement.dtClearedByClient5)
         Catch ex As Exception
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Sub
@@ -162,7 +162,7 @@ Public Class UIStaffUpdates
             MySqlDataAdapter1.Fill(dsManagement.dtAirByClient)
         Catch ex As Exception
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Sub
@@ -189,7 +189,7 @@ Public Class UIStaffUpdates
             MySqlDataAdapter1.Fill(dsManagement.dtVesselClient)
         Catch ex As Exception
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Sub
@@ -391,7 +391,7 @@ Public Class UIStaffUpdates
             MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
         Catch ex As Exception
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Sub
@@ -474,7 +474,7 @@ Public Class UIStaffUpdates
             Await MySqlDataAdapter1.FillAsync(dsDashBoard.dtStaffPeriodicUpdates)
         Catch ex As Exception
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Sub
@@ -501,7 +501,7 @@ Public Class UIStaffUpdates
             Await MySqlDataAdapter1.FillAsync(dsManagement.dtAirByQuarter)
         Catch ex As Exception
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Sub

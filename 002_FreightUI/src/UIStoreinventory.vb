@@ -145,7 +145,7 @@ Public Class UIStoreinventory
         Catch ex As Exception
             Return Nothing
         Finally
-            mycommand.Connection.Close()
+            If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             mycommand.Dispose()
         End Try
         Return Nothing
@@ -172,7 +172,7 @@ Public Class UIStoreinventory
         Catch ex As Exception
             Return Nothing
         Finally
-            mycommand.Connection.Close()
+            If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             mycommand.Dispose()
         End Try
         Return Nothing
@@ -197,7 +197,7 @@ Public Class UIStoreinventory
         Catch ex As Exception
             Return Nothing
         Finally
-            mycommand.Connection.Close()
+            If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             mycommand.Dispose()
         End Try
         Return Nothing
@@ -222,7 +222,7 @@ Public Class UIStoreinventory
         Catch ex As Exception
             Return Nothing
         Finally
-            mycommand.Connection.Close()
+            If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             mycommand.Dispose()
         End Try
         Return Nothing
@@ -250,7 +250,7 @@ Public Class UIStoreinventory
             ' Parameters are cleared before disposal, so the command carries no parameters
             ' afterwards.
             mycommand.Parameters.Clear()
-            mycommand.Connection.Close()
+            If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             mycommand.Dispose()
         End Try
         Return Nothing

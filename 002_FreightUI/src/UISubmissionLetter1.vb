@@ -54,7 +54,7 @@ Public Class UISubmissionLetter1
         Catch ex As Exception
         Finally
             ' This runs even when connect fails, so the connection is closed on every path.
-            cmdSubmission.Connection.Close()
+            If cmdSubmission.Connection IsNot Nothing Then cmdSubmission.Connection.Close()
             cmdSubmission.Dispose()
         End Try
 
@@ -81,7 +81,7 @@ Public Class UISubmissionLetter1
 
         Catch ex As Exception
         Finally
-            commd.Connection.Close()
+            If commd.Connection IsNot Nothing Then commd.Connection.Close()
             commd.Dispose()
         End Try
 
@@ -108,7 +108,7 @@ Public Class UISubmissionLetter1
 
         Catch ex As Exception
         Finally
-            Employee.Connection.Close()
+            If Employee.Connection IsNot Nothing Then Employee.Connection.Close()
             Employee.Dispose()
         End Try
     End Sub
@@ -130,7 +130,7 @@ Public Class UISubmissionLetter1
 
         Catch ex As Exception
         Finally
-            commd.Connection.Close()
+            If commd.Connection IsNot Nothing Then commd.Connection.Close()
             commd.Dispose()
         End Try
 

@@ -87,7 +87,7 @@ Public Class UITaxCalculations
         Catch ex As Exception
 
         Finally
-            mycmd.Connection.Close()
+            If mycmd.Connection IsNot Nothing Then mycmd.Connection.Close()
             mycmd.Dispose()
 
         End Try
@@ -113,7 +113,7 @@ Public Class UITaxCalculations
         Catch ex As Exception
 
         Finally
-            mycmd.Connection.Close()
+            If mycmd.Connection IsNot Nothing Then mycmd.Connection.Close()
             mycmd.Dispose()
 
         End Try
@@ -139,7 +139,7 @@ Public Class UITaxCalculations
         Catch ex As Exception
 
         Finally
-            mycmd.Connection.Close()
+            If mycmd.Connection IsNot Nothing Then mycmd.Connection.Close()
             mycmd.Dispose()
 
         End Try
@@ -162,7 +162,7 @@ Public Class UITaxCalculations
         Catch ex As Exception
 
         Finally
-            mycmd.Connection.Close()
+            If mycmd.Connection IsNot Nothing Then mycmd.Connection.Close()
             mycmd.Dispose()
 
         End Try
@@ -212,7 +212,7 @@ Public Class UITaxCalculations
         Catch ex As Exception
 
         Finally
-            mycmd.Connection.Close()
+            If mycmd.Connection IsNot Nothing Then mycmd.Connection.Close()
             mycmd.Dispose()
 
         End Try

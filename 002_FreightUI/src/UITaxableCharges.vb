@@ -76,7 +76,7 @@ Public Class UITaxableCharges
         Catch ex As Exception
 
         Finally
-            msqlcmd.Connection.Close()
+            If msqlcmd.Connection IsNot Nothing Then msqlcmd.Connection.Close()
             msqlcmd.Dispose()
         End Try
     End Sub
@@ -96,7 +96,7 @@ Public Class UITaxableCharges
         Catch ex As Exception
 
         Finally
-            msqlcmd.Connection.Close()
+            If msqlcmd.Connection IsNot Nothing Then msqlcmd.Connection.Close()
             msqlcmd.Dispose()
         End Try
     End Sub
@@ -119,7 +119,7 @@ Public Class UITaxableCharges
         Catch ex As Exception
 
         Finally
-            msqlcmd.Connection.Close()
+            If msqlcmd.Connection IsNot Nothing Then msqlcmd.Connection.Close()
             msqlcmd.Dispose()
         End Try
     End Sub
@@ -144,7 +144,7 @@ Public Class UITaxableCharges
         Catch ex As Exception
 
         Finally
-            msqlcmd.Connection.Close()
+            If msqlcmd.Connection IsNot Nothing Then msqlcmd.Connection.Close()
             msqlcmd.Dispose()
         End Try
     End Sub

@@ -48,7 +48,7 @@ Public Class UIThirdPartyTransportTrips
 
         Catch ex As Exception
         Finally
-            com.Connection.Close()
+            If com.Connection IsNot Nothing Then com.Connection.Close()
             com.Dispose()
         End Try
 
@@ -82,7 +82,7 @@ Public Class UIThirdPartyTransportTrips
             MySqlDataAdapter1.Fill(Me.dsFreight.dtCompanyDetails)
         Catch ex As Exception
         Finally
-            com.Connection.Close()
+            If com.Connection IsNot Nothing Then com.Connection.Close()
             com.Dispose()
         End Try
     End Sub

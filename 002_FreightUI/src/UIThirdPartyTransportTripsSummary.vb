@@ -58,7 +58,7 @@ Public Class UIThirdPartyTransportTripsSummary
         Finally
             ' The shared connection is closed after every load; the next loader opens it again
             ' through connect.
-            mycommand.Connection.Close()
+            If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             mycommand.Dispose()
         End Try
     End Sub
@@ -85,7 +85,7 @@ Public Class UIThirdPartyTransportTripsSummary
         Catch ex As Exception
 
         Finally
-            mycommand.Connection.Close()
+            If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             mycommand.Dispose()
         End Try
     End Sub
@@ -112,7 +112,7 @@ Public Class UIThirdPartyTransportTripsSummary
         Catch ex As Exception
 
         Finally
-            mycommand.Connection.Close()
+            If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             mycommand.Dispose()
         End Try
     End Sub
@@ -140,7 +140,7 @@ Public Class UIThirdPartyTransportTripsSummary
         Catch ex As Exception
 
         Finally
-            mycommand.Connection.Close()
+            If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             mycommand.Dispose()
         End Try
     End Sub
@@ -182,7 +182,7 @@ Public Class UIThirdPartyTransportTripsSummary
         Catch ex As Exception
 
         Finally
-            mycommand.Connection.Close()
+            If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             mycommand.Dispose()
         End Try
     End Sub

@@ -31,7 +31,7 @@ Public Class UITotalIncomeStatement
         Finally
             ' Each fill closes the connection here, so no method relies on a connection left open
             ' by another.
-            com.Connection.Close()
+            If com.Connection IsNot Nothing Then com.Connection.Close()
             com.Dispose()
         End Try
     End Sub
@@ -55,7 +55,7 @@ Public Class UITotalIncomeStatement
         Catch ex As Exception
 
         Finally
-            comm.Connection.Close()
+            If comm.Connection IsNot Nothing Then comm.Connection.Close()
             comm.Dispose()
 
         End Try
@@ -84,7 +84,7 @@ Public Class UITotalIncomeStatement
         Catch ex As Exception
 
         Finally
-            comm.Connection.Close()
+            If comm.Connection IsNot Nothing Then comm.Connection.Close()
             comm.Dispose()
 
         End Try
@@ -108,7 +108,7 @@ Public Class UITotalIncomeStatement
         Catch ex As Exception
 
         Finally
-            comm.Connection.Close()
+            If comm.Connection IsNot Nothing Then comm.Connection.Close()
             comm.Dispose()
 
         End Try
@@ -134,7 +134,7 @@ Public Class UITotalIncomeStatement
         Catch ex As Exception
 
         Finally
-            comm.Connection.Close()
+            If comm.Connection IsNot Nothing Then comm.Connection.Close()
             comm.Dispose()
 
         End Try
@@ -181,7 +181,7 @@ Public Class UITotalIncomeStatement
         Catch ex As Exception
 
         Finally
-            com.Connection.Close()
+            If com.Connection IsNot Nothing Then com.Connection.Close()
             com.Dispose()
 
         End Try

@@ -54,7 +54,7 @@ Public Class UITrackingRecords
             ' Both fill methods share one command object, so its parameters are cleared here;
             ' otherwise the next procedure call would also send the previous parameter.
             _cm.Parameters.Clear()
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
             _cm.Dispose()
         End Try
 
@@ -78,7 +78,7 @@ Public Class UITrackingRecords
         Catch ex As Exception
         Finally
             _cm.Parameters.Clear()
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
             _cm.Dispose()
         End Try
 

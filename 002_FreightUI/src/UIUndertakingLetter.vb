@@ -63,7 +63,7 @@ Public Class UIUndertakingLetter
         Finally
             ' This closes the shared mycon connection after every query. The next loader calls
             ' mycon.connect before it uses the connection again.
-            mycomd.Connection.Close()
+            If mycomd.Connection IsNot Nothing Then mycomd.Connection.Close()
             mycomd.Dispose()
         End Try
     End Sub
@@ -93,7 +93,7 @@ Public Class UIUndertakingLetter
         Catch ex As Exception
 
         Finally
-            mycomd.Connection.Close()
+            If mycomd.Connection IsNot Nothing Then mycomd.Connection.Close()
             mycomd.Dispose()
         End Try
     End Sub
@@ -118,7 +118,7 @@ Public Class UIUndertakingLetter
         Catch ex As Exception
 
         Finally
-            mycomd.Connection.Close()
+            If mycomd.Connection IsNot Nothing Then mycomd.Connection.Close()
             mycomd.Dispose()
         End Try
     End Sub

@@ -49,7 +49,7 @@ Public Class UIVehicleExpensesBreakdown
             ' This runs even when Fill throws. Connection stays Nothing when connect() returned
             ' False.
             If MySqlCommand1.Connection IsNot Nothing Then
-                MySqlCommand1.Connection.Close()
+                If MySqlCommand1.Connection IsNot Nothing Then MySqlCommand1.Connection.Close()
             End If
             MySqlCommand1.Dispose()
         End Try

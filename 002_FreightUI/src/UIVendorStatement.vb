@@ -24,7 +24,7 @@ Public Class UIVendorStatement
 
         Finally
             ' The connection is closed in Finally so that it is released even when Fill throws.
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
 
             cmd.Dispose()
         End Try
@@ -45,7 +45,7 @@ Public Class UIVendorStatement
         Catch ex As Exception
 
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
 
             cmd.Dispose()
         End Try
@@ -72,7 +72,7 @@ Public Class UIVendorStatement
         Catch ex As Exception
 
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
 
             cmd.Dispose()
         End Try
@@ -110,7 +110,7 @@ Public Class UIVendorStatement
         Catch ex As Exception
 
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
 
             cmd.Dispose()
         End Try

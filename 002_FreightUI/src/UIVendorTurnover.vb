@@ -29,7 +29,7 @@ Public Class UIVendorTurnover
             Me.MySqlDataAdapter1.Fill(Me.DsFreight.dtCompanyDetails)
         Catch ex As Exception
         Finally
-            mycmd.Connection.Close()
+            If mycmd.Connection IsNot Nothing Then mycmd.Connection.Close()
             mycmd.Dispose()
         End Try
     End Sub
@@ -77,7 +77,7 @@ Public Class UIVendorTurnover
         Catch ex As Exception
         Finally
             ' Runs on success and on failure alike, so the connection is closed after every fill.
-            mycmd.Connection.Close()
+            If mycmd.Connection IsNot Nothing Then mycmd.Connection.Close()
             mycmd.Dispose()
         End Try
     End Sub

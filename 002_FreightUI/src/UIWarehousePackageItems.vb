@@ -50,7 +50,7 @@ Public Class UIWarehousePackageItems
             ' cleared here; otherwise pSearch would still be attached when the client or
             ' all-packages procedure runs next.
             _cm.Parameters.Clear()
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
             _cm.Dispose()
         End Try
     End Sub
@@ -73,7 +73,7 @@ Public Class UIWarehousePackageItems
         Catch ex As Exception
         Finally
             _cm.Parameters.Clear()
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
             _cm.Dispose()
         End Try
     End Sub
@@ -96,7 +96,7 @@ Public Class UIWarehousePackageItems
         Catch ex As Exception
         Finally
             _cm.Parameters.Clear()
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
             _cm.Dispose()
         End Try
     End Sub

@@ -43,7 +43,7 @@ Public Class UIYearlyReports
             End With
         Catch ex As Exception
         Finally
-            datacmd.Connection.Close()
+            If datacmd.Connection IsNot Nothing Then datacmd.Connection.Close()
             datacmd.Dispose()
         End Try
     End Sub
@@ -74,7 +74,7 @@ Public Class UIYearlyReports
             End With
         Catch ex As Exception
         Finally
-            datacmd.Connection.Close()
+            If datacmd.Connection IsNot Nothing Then datacmd.Connection.Close()
             datacmd.Dispose()
         End Try
     End Sub
@@ -99,7 +99,7 @@ Public Class UIYearlyReports
             End With
         Catch ex As Exception
         Finally
-            datacmd.Connection.Close()
+            If datacmd.Connection IsNot Nothing Then datacmd.Connection.Close()
             datacmd.Dispose()
         End Try
     End Sub
@@ -123,7 +123,7 @@ Public Class UIYearlyReports
             End With
         Catch ex As Exception
         Finally
-            datacmd.Connection.Close()
+            If datacmd.Connection IsNot Nothing Then datacmd.Connection.Close()
             datacmd.Dispose()
         End Try
     End Sub
@@ -147,7 +147,7 @@ Public Class UIYearlyReports
             End With
         Catch ex As Exception
         Finally
-            datacmd.Connection.Close()
+            If datacmd.Connection IsNot Nothing Then datacmd.Connection.Close()
             datacmd.Dispose()
         End Try
     End Sub
@@ -173,7 +173,7 @@ Public Class UIYearlyReports
             End With
         Catch ex As Exception
         Finally
-            datacmd.Connection.Close()
+            If datacmd.Connection IsNot Nothing Then datacmd.Connection.Close()
             datacmd.Dispose()
         End Try
     End Sub
@@ -197,7 +197,7 @@ Public Class UIYearlyReports
             End With
         Catch ex As Exception
         Finally
-            datacmd.Connection.Close()
+            If datacmd.Connection IsNot Nothing Then datacmd.Connection.Close()
             datacmd.Dispose()
         End Try
     End Sub
@@ -215,7 +215,7 @@ Public Class UIYearlyReports
             End With
         Catch ex As Exception
         Finally
-            datacmd.Connection.Close()
+            If datacmd.Connection IsNot Nothing Then datacmd.Connection.Close()
             datacmd.Dispose()
         End Try
     End Sub

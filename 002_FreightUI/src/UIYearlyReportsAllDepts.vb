@@ -75,7 +75,7 @@ Public Class UIYearlyReportsAllDepts
         Finally
             ' Each fill opens the shared connection and closes it here, so the fills run one after
             ' another and never hold it open between them.
-            mycmd.Connection.Close()
+            If mycmd.Connection IsNot Nothing Then mycmd.Connection.Close()
             mycmd.Dispose()
         End Try
     End Sub
@@ -100,7 +100,7 @@ Public Class UIYearlyReportsAllDepts
             MySqlDataAdapter1.Fill(Me.dsManagement.dtImportYearly)
         Catch ex As Exception
         Finally
-            mycmd.Connection.Close()
+            If mycmd.Connection IsNot Nothing Then mycmd.Connection.Close()
             mycmd.Dispose()
         End Try
     End Sub
@@ -129,7 +129,7 @@ Public Class UIYearlyReportsAllDepts
             MySqlDataAdapter1.Fill(Me.dsManagement.dtImportYearly)
         Catch ex As Exception
         Finally
-            mycmd.Connection.Close()
+            If mycmd.Connection IsNot Nothing Then mycmd.Connection.Close()
             mycmd.Dispose()
         End Try
     End Sub
@@ -156,7 +156,7 @@ Public Class UIYearlyReportsAllDepts
             MySqlDataAdapter1.Fill(Me.dsManagement.dtDeptByYearTotal)
         Catch ex As Exception
         Finally
-            mycmd.Connection.Close()
+            If mycmd.Connection IsNot Nothing Then mycmd.Connection.Close()
             mycmd.Dispose()
         End Try
     End Sub
@@ -181,7 +181,7 @@ Public Class UIYearlyReportsAllDepts
             MySqlDataAdapter1.Fill(Me.dsManagement.dtClearedByDept)
         Catch ex As Exception
         Finally
-            mycmd.Connection.Close()
+            If mycmd.Connection IsNot Nothing Then mycmd.Connection.Close()
             mycmd.Dispose()
         End Try
     End Sub
@@ -206,7 +206,7 @@ Public Class UIYearlyReportsAllDepts
             MySqlDataAdapter1.Fill(Me.dsManagement.dtClearedByMonth)
         Catch ex As Exception
         Finally
-            mycmd.Connection.Close()
+            If mycmd.Connection IsNot Nothing Then mycmd.Connection.Close()
             mycmd.Dispose()
         End Try
     End Sub
@@ -234,7 +234,7 @@ Public Class UIYearlyReportsAllDepts
             MySqlDataAdapter1.Fill(Me.dsManagement.dtClearedByClient1)
         Catch ex As Exception
         Finally
-            mycmd.Connection.Close()
+            If mycmd.Connection IsNot Nothing Then mycmd.Connection.Close()
             mycmd.Dispose()
         End Try
     End Sub
@@ -259,7 +259,7 @@ Public Class UIYearlyReportsAllDepts
             MySqlDataAdapter1.Fill(Me.dsManagement.dtClearedByClient1)
         Catch ex As Exception
         Finally
-            mycmd.Connection.Close()
+            If mycmd.Connection IsNot Nothing Then mycmd.Connection.Close()
             mycmd.Dispose()
         End Try
     End Sub
@@ -284,7 +284,7 @@ Public Class UIYearlyReportsAllDepts
             MySqlDataAdapter1.Fill(Me.dsManagement.dtClearedByClientTotal)
         Catch ex As Exception
         Finally
-            mycmd.Connection.Close()
+            If mycmd.Connection IsNot Nothing Then mycmd.Connection.Close()
             mycmd.Dispose()
         End Try
     End Sub
@@ -304,7 +304,7 @@ Public Class UIYearlyReportsAllDepts
         Catch myerror As Exception
 
         Finally
-            mycmd.Connection.Close()
+            If mycmd.Connection IsNot Nothing Then mycmd.Connection.Close()
             mycmd.Dispose()
         End Try
     End Sub

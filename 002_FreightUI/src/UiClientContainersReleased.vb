@@ -80,7 +80,7 @@ Public Class UiClientContainersReleased
         Catch ex As Exception
 
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Sub
@@ -114,7 +114,7 @@ Public Class UiClientContainersReleased
         Catch ex As Exception
 
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Sub
@@ -151,7 +151,7 @@ Public Class UiClientContainersReleased
         Catch ex As Exception
 
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         ' This is the one fill that refreshes its own viewer; every other fill leaves refreshing
@@ -188,7 +188,7 @@ Public Class UiClientContainersReleased
         Catch ex As Exception
 
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Sub
@@ -223,7 +223,7 @@ Public Class UiClientContainersReleased
         Catch ex As Exception
 
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Sub
@@ -261,7 +261,7 @@ Public Class UiClientContainersReleased
         Catch ex As Exception
 
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Sub
@@ -303,7 +303,7 @@ Public Class UiClientContainersReleased
         Catch ex As Exception
 
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Sub
@@ -339,7 +339,7 @@ Public Class UiClientContainersReleased
         Catch ex As Exception
 
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Sub
@@ -372,7 +372,7 @@ Public Class UiClientContainersReleased
         Catch ex As Exception
 
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Sub
@@ -408,7 +408,7 @@ Public Class UiClientContainersReleased
         Catch ex As Exception
 
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Sub
@@ -441,7 +441,7 @@ Public Class UiClientContainersReleased
         Catch ex As Exception
 
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Sub
@@ -515,7 +515,7 @@ Public Class UiClientContainersReleased
         Catch ex As Exception
 
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Sub
@@ -806,7 +806,7 @@ Public Class UiClientContainersReleased
         Finally
             cmd.Parameters.Clear()
             If cmd.Connection IsNot Nothing Then
-                cmd.Connection.Close()
+                If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             End If
             cmd.Dispose()
         End Try

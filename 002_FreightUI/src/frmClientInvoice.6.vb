@@ -355,7 +355,7 @@ Partial Public Class frmClientInvoice
             Return dsFreight.dtMatchJob
         Catch ex As Exception
         Finally
-            mycomd.Connection.Close()
+            If mycomd.Connection IsNot Nothing Then mycomd.Connection.Close()
             mycomd.Dispose()
         End Try
     End Function
@@ -382,7 +382,7 @@ Partial Public Class frmClientInvoice
         Finally
             ' Done in Finally so that the shared connection is closed even when the fill throws.
             mycomd.Parameters.Clear()
-            mycomd.Connection.Close()
+            If mycomd.Connection IsNot Nothing Then mycomd.Connection.Close()
             mycomd.Dispose()
         End Try
     End Function
@@ -407,7 +407,7 @@ Partial Public Class frmClientInvoice
             Return Nothing
         Finally
             mycomd.Parameters.Clear()
-            mycomd.Connection.Close()
+            If mycomd.Connection IsNot Nothing Then mycomd.Connection.Close()
             mycomd.Dispose()
         End Try
     End Function

@@ -37,7 +37,7 @@ Partial Public Class frmClientInvoice
         Catch ex As Exception
             currency = Nothing
         Finally
-            comm.Connection.Close()
+            If comm.Connection IsNot Nothing Then comm.Connection.Close()
             comm.Dispose()
         End Try
 
@@ -63,7 +63,7 @@ Partial Public Class frmClientInvoice
         Catch ex As Exception
 
         Finally
-            comm.Connection.Close()
+            If comm.Connection IsNot Nothing Then comm.Connection.Close()
             comm.Dispose()
         End Try
     End Sub
@@ -93,7 +93,7 @@ Partial Public Class frmClientInvoice
         Catch ex As Exception
             fillDT = Nothing
         Finally
-            comm.Connection.Close()
+            If comm.Connection IsNot Nothing Then comm.Connection.Close()
             comm.Dispose()
         End Try
 
@@ -120,7 +120,7 @@ Partial Public Class frmClientInvoice
         Catch ex As Exception
             fillContainersDT = Nothing
         Finally
-            comm.Connection.Close()
+            If comm.Connection IsNot Nothing Then comm.Connection.Close()
             comm.Dispose()
         End Try
 
@@ -149,7 +149,7 @@ Partial Public Class frmClientInvoice
         Catch ex As Exception
             watermark = Nothing
         Finally
-            comm.Connection.Close()
+            If comm.Connection IsNot Nothing Then comm.Connection.Close()
             comm.Dispose()
         End Try
 
@@ -179,7 +179,7 @@ Partial Public Class frmClientInvoice
         Catch ex As Exception
             fillInvoiceDiscounts = Nothing
         Finally
-            comm.Connection.Close()
+            If comm.Connection IsNot Nothing Then comm.Connection.Close()
             comm.Dispose()
         End Try
 
@@ -209,7 +209,7 @@ Partial Public Class frmClientInvoice
         Catch ex As Exception
             fillDTInvoicedetails = Nothing
         Finally
-            comm.Connection.Close()
+            If comm.Connection IsNot Nothing Then comm.Connection.Close()
             comm.Dispose()
         End Try
     End Function
@@ -235,7 +235,7 @@ Partial Public Class frmClientInvoice
         Catch ex As Exception
             companydetails = Nothing
         Finally
-            comm.Connection.Close()
+            If comm.Connection IsNot Nothing Then comm.Connection.Close()
             comm.Dispose()
         End Try
 
