@@ -348,6 +348,7 @@ Public Class LogBook
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "AddDayLog"
 
+                    .Parameters.Clear()
                     ' Connector/NET binds stored-procedure arguments by name, so each name must
                     ' match a parameter of the procedure.
                     .Parameters.AddWithValue("PemployeeID", myemployee.employeeid)
@@ -402,6 +403,7 @@ Public Class LogBook
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "AddDayLogClient"
 
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("PemployeeID", myemployee.employeeid)
                     .Parameters.AddWithValue("PcarID", companycar.vehicleid)
                     .Parameters.AddWithValue("PlogDate", Me.LogDate)
@@ -519,6 +521,7 @@ Public Class LogBook
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "SelectDayLogAll"
 
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("plogdate1", pdate1)
                     .Parameters.AddWithValue("plogdate2", pdate2)
                     .Parameters.AddWithValue("pActType", Me.logactivity.logactivitytype)
@@ -584,6 +587,7 @@ Public Class LogBook
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "SearchDayLogAll"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pBL", BL)
                     _Rd = .ExecuteReader
 
@@ -753,6 +757,7 @@ Public Class LogBook
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "SelectLogByRefNo"
 
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pRefNo", refNo)
 
                     _Rd = .ExecuteReader
@@ -835,6 +840,7 @@ Public Class LogBook
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "SelectDayLog"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("PcarID", vehid)
                     .Parameters.AddWithValue("Plogdate1", d1)
                     .Parameters.AddWithValue("Plogdate2", d2)
@@ -901,6 +907,7 @@ Public Class LogBook
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "SelectClientLogs"
 
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pClientID", Customer.clientid)
                     _Rd = .ExecuteReader
 
@@ -952,6 +959,7 @@ Public Class LogBook
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "selectInvoiceSubClientTransactions"
 
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pClientID", Customer.clientid)
                     _Rd = .ExecuteReader
 
@@ -1007,6 +1015,7 @@ Public Class LogBook
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "SelectClientLog"
 
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pClientID", Customer.clientid)
                     .Parameters.AddWithValue("pLogID", Me.LogID)
                     _Rd = .ExecuteReader
@@ -1060,6 +1069,7 @@ Public Class LogBook
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "DeleteDayLog"
 
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("PLogID", Me.LogID)
                     .ExecuteNonQuery()
                     Return 1
@@ -1090,6 +1100,7 @@ Public Class LogBook
                     ' The @ names in the SQL must match the parameter names added below.
                     .CommandType = CommandType.Text
                     .CommandText = "Update logbook set LogStatus = @pLogStatus where logID = @pLogID"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("@pLogStatus", Me.LogStatus)
                     .Parameters.AddWithValue("@pLogID", Me.LogID)
                     result = .ExecuteNonQuery()
@@ -1118,6 +1129,7 @@ Public Class LogBook
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "selectDayLog"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("PemployeeID", _employee.employeeid)
                     _Rd = .ExecuteReader
                 End With
@@ -1157,6 +1169,7 @@ Public Class LogBook
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "EditClientLog"
 
+                    .Parameters.Clear()
                     ' LogID picks the row to update. myemployee, companycar, logactivity, both
                     ' locations and User must be non-Nothing.
                     .Parameters.AddWithValue("PlogID", Me.LogID)
@@ -1203,6 +1216,7 @@ Public Class LogBook
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "EditDayLogNew"
 
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("PlogID", Me.LogID)
                     .Parameters.AddWithValue("PemployeeID", Me.myemployee.employeeid)
                     .Parameters.AddWithValue("PcarID", Me.companycar.vehicleid)

@@ -39,6 +39,7 @@ Public Class usergroup
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "addusergroup"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pprevilege", previlege)
                     .ExecuteNonQuery()
                 End With
@@ -153,6 +154,7 @@ Public Class usergroup
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "editusergroup"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pusergroupid", usergroupid)
                     .Parameters.AddWithValue("pprevilege", previlege)
                     .ExecuteNonQuery()
@@ -177,6 +179,7 @@ Public Class usergroup
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "deleteusergroup"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pusergroupid", usergroupid)
                     .ExecuteNonQuery()
                 End With

@@ -156,6 +156,7 @@ Imports System.Globalization
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "addbill"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pbillamount", Billamount)
                     .Parameters.AddWithValue("pvendorid", shippingagent.shippingagentid)
                     .Parameters.AddWithValue("puserid", user.userid)
@@ -402,6 +403,7 @@ Imports System.Globalization
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "VendorOpeningBalance"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pAmt", billbalance)
                     .Parameters.AddWithValue("pvendorid", shippingagent.shippingagentid)
                     .Parameters.AddWithValue("puserid", user.userid)
@@ -476,6 +478,7 @@ Imports System.Globalization
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "selectunpaidbills"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pvendorid", shippingagent.shippingagentid)
                     .Parameters.AddWithValue("pCurrencyId", Currency.freightcurrencyid)
                     dr = .ExecuteReader
@@ -516,6 +519,7 @@ Imports System.Globalization
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "selectunpaidbills"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pvendorid", shippingagent.shippingagentid)
                     .Parameters.AddWithValue("pCurrencyId", curId)
                     dr = .ExecuteReader
@@ -558,6 +562,7 @@ Imports System.Globalization
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "selectunpaidbills"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pvendorid", shippingagent.shippingagentid)
                     .Parameters.AddWithValue("pCurrencyId", curId)
                     dr = .ExecuteReader
@@ -605,6 +610,7 @@ Imports System.Globalization
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "selectbillList"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pdatefrom", adate1)
                     .Parameters.AddWithValue("pdateto", adate2)
                     Dim dr = .ExecuteReader
@@ -795,6 +801,7 @@ Imports System.Globalization
                     .Connection = _cn
                     .CommandText = "selectvendorbill"
                     .CommandType = CommandType.StoredProcedure
+                    .Parameters.Clear()
                     With .Parameters
                         .AddWithValue("pvendor", myvendor)
                         .AddWithValue("pprojectid", omid)
@@ -831,6 +838,7 @@ Imports System.Globalization
                     .Connection = _cn
                     .CommandText = "selectPettyCashBill"
                     .CommandType = CommandType.StoredProcedure
+                    .Parameters.Clear()
                     With .Parameters
                         .AddWithValue("pexpenseid", Billchargetype.chargeid)
                     End With
@@ -864,6 +872,7 @@ Imports System.Globalization
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "deletebill"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pbillid", Billid)
                     .ExecuteNonQuery()
                     Return 1
@@ -925,6 +934,7 @@ Imports System.Globalization
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "editbill"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pbillid", Billid)
                     .Parameters.AddWithValue("pInvoicenumber", BillInvoicenumber)
                     .Parameters.AddWithValue("pbillDate", BillDate)
@@ -961,6 +971,7 @@ Imports System.Globalization
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "billanalysis"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pagentid", agentid)
                     .Parameters.AddWithValue("phouseid", hseid)
                     .Parameters.Add("billtotalamountpaid", MySqlDbType.Decimal)

@@ -58,6 +58,7 @@ Imports MySql.Data.MySqlClient
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "addcurrency"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pcurrencyname", currencyname)
                     .ExecuteNonQuery()
                     Return True
@@ -116,6 +117,7 @@ Imports MySql.Data.MySqlClient
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "editcurrency"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pcurrencyid", currencyid)
                     .Parameters.AddWithValue("pcurrencyname", currencyname)
                     .ExecuteNonQuery()
@@ -141,6 +143,7 @@ Imports MySql.Data.MySqlClient
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "deletecurrency"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pcurrencyid", currencyid)
                     ' Returns the row count reported for the procedure, or 0 when an exception
                     ' occurs or connect() fails.

@@ -115,6 +115,7 @@ Public Class dailyreport
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "adddailyreport"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pamountgiven", amountgiven)
                     .Parameters.AddWithValue("puserid", user.userid)
                     .Parameters.AddWithValue("pdailyreport", dailyreport)
@@ -200,6 +201,7 @@ Public Class dailyreport
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "selectdailyreportList"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pdatefrom", adate1)
                     .Parameters.AddWithValue("pdateto", adate2)
                     Dim odr As MySqlDataReader = .ExecuteReader
@@ -231,6 +233,7 @@ Public Class dailyreport
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "editdailyreport"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pdailyreportid", dailyreportid)
                     .Parameters.AddWithValue("pamountgiven", amountgiven)
                     .Parameters.AddWithValue("puserid", user.userid)
@@ -261,6 +264,7 @@ Public Class dailyreport
                     .Connection = _cn
                     .CommandText = "selectuserdailyreport"
                     .CommandType = CommandType.StoredProcedure
+                    .Parameters.Clear()
                     'parameters
                     With .Parameters
                         .AddWithValue("puserid", user.userid)
@@ -400,6 +404,7 @@ Public Class dailyreport
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "deletedailyreport"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pdailyreportid", dailyreportid)
                     .ExecuteNonQuery()
                     Return 1

@@ -75,6 +75,7 @@ Public Class destination
 					.Connection = _cn
 					.CommandType = CommandType.StoredProcedure
 					.CommandText = "adddestinationDetails"
+					.Parameters.Clear()
 					.Parameters.AddWithValue("pDestination40Rate", destination40Rate)
 					.Parameters.AddWithValue("pDestinationRate", destinationRate)
 					.Parameters.AddWithValue("pdestinationName", destinationName)
@@ -198,6 +199,7 @@ Public Class destination
 					.Connection = _cn
 					.CommandType = CommandType.StoredProcedure
 					.CommandText = "editdestinationDetails"
+					.Parameters.Clear()
 					.Parameters.AddWithValue("pdestinationID", destinationID)
 					.Parameters.AddWithValue("pdestinationName", destinationName)
 					.Parameters.AddWithValue("pdestinationRate", destinationRate)
@@ -223,6 +225,7 @@ Public Class destination
 					.Connection = _cn
 					.CommandType = CommandType.StoredProcedure
 					.CommandText = "deletedestination"
+					.Parameters.Clear()
 					.Parameters.AddWithValue("pdestinationID", destinationID)
 					.ExecuteNonQuery()
 					Return 1

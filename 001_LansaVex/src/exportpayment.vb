@@ -99,6 +99,7 @@ Public Class exportpaymentmade
                     .CommandType = CommandType.StoredProcedure
 
                     .CommandText = "addpayment"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pcontainer", container)
 
                     .ExecuteNonQuery()
@@ -202,6 +203,7 @@ Public Class exportpaymentmade
                     .CommandType = CommandType.StoredProcedure
 
                     .CommandText = "editpayment"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("ppaymentid", Me.Paymentid)
                     .Parameters.AddWithValue("pcontainer", container)
 
@@ -231,6 +233,7 @@ Public Class exportpaymentmade
 
                     .CommandText = "deleteexportpayment"
 
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("ppaymentid", Me.Paymentid)
 
                     .ExecuteNonQuery()
@@ -290,6 +293,7 @@ Public Class payment
 
                     .CommandText = "addpayment"
 
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("ppaymentname", Me.paymentname)
 
                     .ExecuteNonQuery()
@@ -403,6 +407,7 @@ Public Class payment
                     .CommandType = CommandType.StoredProcedure
 
                     .CommandText = "editpayment"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("ppaymentid", Me.paymentid)
                     .Parameters.AddWithValue("ppaymentname", Me.paymentname)
 
@@ -432,6 +437,7 @@ Public Class payment
 
                     .CommandText = "deletepayment"
 
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("ppaymentid", Me.paymentid)
 
                     .ExecuteNonQuery()

@@ -226,6 +226,7 @@ Public Class exportpermit
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "addexportpermits"
+                    .Parameters.Clear()
                     ' Stored procedure parameters are bound by name, so each name must match the
                     ' procedure's parameter, not the order of these calls.
                     .Parameters.AddWithValue("pNoOfContainers", Me.NoOfContainers)
@@ -282,6 +283,7 @@ Public Class exportpermit
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "addimportpermits"
+                    .Parameters.Clear()
                     ' ImportShipment, Permit and user must all be set before this call, or a
                     ' NullReferenceException is caught and reported as a message.
                     .Parameters.AddWithValue("pNorrarixID", ImportShipment.norrarixid)
@@ -322,6 +324,7 @@ Public Class exportpermit
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "editimportpermits"
+                    .Parameters.Clear()
                     ' ImportShipment, Permit and user must all be set before this call, or a
                     ' NullReferenceException is caught and reported as a message.
                     .Parameters.AddWithValue("pNorrarixID", ImportShipment.norrarixid)
@@ -360,6 +363,7 @@ Public Class exportpermit
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "editexportpermits"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pexportPermitID", Me.exportPermitID)
                     .Parameters.AddWithValue("pNoOfContainers", Me.NoOfContainers)
                     .Parameters.AddWithValue("pPermitDate", Me.permitDate)
@@ -567,6 +571,7 @@ Public Class exportpermit
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "selectExportPermitList"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pdatefrom", adate1)
                     .Parameters.AddWithValue("pdateto", adate2)
 
@@ -684,6 +689,7 @@ Public Class exportpermit
                     .Connection = _cn
                     .CommandText = "SelectExportPermitByPermitNumber"
                     .CommandType = CommandType.StoredProcedure
+                    .Parameters.Clear()
                     With .Parameters
                         ' The lookup uses the upper-cased value held by permitNumber, not the text
                         ' as typed.
@@ -811,6 +817,7 @@ Public Class exportpermit
                     .Connection = _cn
                     .CommandText = "SelectImportPermitByHouseID"
                     .CommandType = CommandType.StoredProcedure
+                    .Parameters.Clear()
                     ' ImportShipment must be set before this call; only its norrarixid is sent.
                     .Parameters.AddWithValue("pNorrarixID", Me.ImportShipment.norrarixid)
                     Dim arrayL As New ArrayList
@@ -863,6 +870,7 @@ Public Class exportpermit
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "deleteImportPermit"
+                    .Parameters.Clear()
                     ' exportPermitID is sent here as the import permit's ID, matching how
                     ' SelectImportPermitByHouseID fills it.
                     .Parameters.AddWithValue("pImportPermitID", exportPermitID)
@@ -887,6 +895,7 @@ Public Class exportpermit
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "deleteExportPermit"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pexportPermitID", exportPermitID)
                     .ExecuteNonQuery()
                     ' Returns 1 on success and 0 after a reported error. If connect fails, no

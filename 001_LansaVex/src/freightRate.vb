@@ -43,6 +43,7 @@ Imports MySql.Data.MySqlClient
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "addfreightrate"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pfreightrate", freightrate)
                     .ExecuteNonQuery()
                 End With
@@ -94,6 +95,7 @@ Imports MySql.Data.MySqlClient
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "editfreightrate"
 
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pfreightrateid", freightrateid)
                     .Parameters.AddWithValue("pfreightrate", freightrate)
                     .ExecuteNonQuery()
@@ -117,6 +119,7 @@ Imports MySql.Data.MySqlClient
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "deletefreightrate"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pfreightrateid", freightrateid)
                     .ExecuteNonQuery()
                 End With

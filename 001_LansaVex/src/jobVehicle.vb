@@ -57,6 +57,7 @@ Public Class jobVehicle
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "addlogvehicle"
+                    .Parameters.Clear()
                     ' Each name here must match a parameter of the stored procedure. AddWithValue
                     ' infers the MySQL type from the value.
                     .Parameters.AddWithValue("pclientID", Myclient.clientid)
@@ -103,6 +104,7 @@ Public Class jobVehicle
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "addlogvehicleToShipyard"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pclientID", Myclient.clientid)
                     .Parameters.AddWithValue("pvehicleID", vehicle.vehicleid)
                     .Parameters.AddWithValue("pDriverID", driver.employeeid)
@@ -199,6 +201,7 @@ Public Class jobVehicle
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "selectjobVehicleList"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pdatefrom", adate1)
                     .Parameters.AddWithValue("pdateto", adate2)
                     Dim dr As MySqlDataReader = .ExecuteReader
@@ -260,6 +263,7 @@ Public Class jobVehicle
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "editlogvehicle"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pclientID", Myclient.clientid)
                     .Parameters.AddWithValue("pvehicleID", vehicle.vehicleid)
                     .Parameters.AddWithValue("pvehicle", vehicle.VehicleReg)
@@ -302,6 +306,7 @@ Public Class jobVehicle
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "editlogvehicleJobDone"
 
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pVehicleJobID", jobVehicleid)
                     .Parameters.AddWithValue("pJobDone", JobDone)
                     .ExecuteNonQuery()
@@ -323,6 +328,7 @@ Public Class jobVehicle
                     .Connection = _cn
                     .CommandText = "selectJobTransportVehicles"
                     .CommandType = CommandType.StoredProcedure
+                    .Parameters.Clear()
                     With .Parameters
                         .AddWithValue("pLogID", logBook.LogID)
 
@@ -361,6 +367,7 @@ Public Class jobVehicle
                     .Connection = _cn
                     .CommandText = "selectJobTransportVehiclebyContainerID"
                     .CommandType = CommandType.StoredProcedure
+                    .Parameters.Clear()
                     With .Parameters
                         ' This filters by both the log and the container, so logBook and Container
                         ' must both be set.
@@ -399,6 +406,7 @@ Public Class jobVehicle
                     .Connection = _cn
                     .CommandText = "SelectjobVehiclebyBookedClientID"
                     .CommandType = CommandType.StoredProcedure
+                    .Parameters.Clear()
                     With .Parameters
                         ' Only Myclient is read. The result is keyed on the booked client, which
                         ' is carried separately inside each Booking.
@@ -439,6 +447,7 @@ Public Class jobVehicle
                     .Connection = _cn
                     .CommandText = "LoadExportjobContainers"
                     .CommandType = CommandType.StoredProcedure
+                    .Parameters.Clear()
                     With .Parameters
                         .AddWithValue("pLogID", logBook.LogID)
 
@@ -480,6 +489,7 @@ Public Class jobVehicle
                     .Connection = _cn
                     .CommandText = "selectPettyCashjobVehicle"
                     .CommandType = CommandType.StoredProcedure
+                    .Parameters.Clear()
                     With .Parameters
                         .AddWithValue("pexpenseid", logBook.LogID)
                     End With
@@ -513,6 +523,7 @@ Public Class jobVehicle
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "deletejobVehicle"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pVehicleJobID", jobVehicleid)
                     .Parameters.AddWithValue("pContainerID", Container.shipmentcontainerid)
                     

@@ -57,6 +57,7 @@ Imports MySql
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "addlogactivity"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pactivity", logactivityname)
                     .Parameters.AddWithValue("pactivitytype", logactivitytype)
 
@@ -173,6 +174,7 @@ Imports MySql
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "editlogactivity"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pactivityid", logactivityid)
                     .Parameters.AddWithValue("pactivity", logactivityname)
                     .Parameters.AddWithValue("pactivitytype", logactivitytype)
@@ -200,6 +202,7 @@ Imports MySql
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "deletelogactivity"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("plogactivityid", logactivityid)
                     .ExecuteNonQuery()
                     Return 1

@@ -206,6 +206,7 @@ Public Class norrarixvehicle
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "addnorrarixvehicles"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pItemId", pkgitem.Itemid)
                     .Parameters.AddWithValue("pHouseID", House.norrarixid)
                     ' Chassis number and condition are stored upper-case here;
@@ -304,6 +305,7 @@ Public Class norrarixvehicle
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "selectPackageVehiclesBL"
+                    .Parameters.Clear()
                     ' The value sent as pHouseID is a bill of lading reached through pkgitem, so
                     ' pkgitem and the objects behind it must be filled before the call.
                     .Parameters.AddWithValue("pHouseID", pkgitem.package.norrarix.oceanmaster.billoflading)
@@ -339,6 +341,7 @@ Public Class norrarixvehicle
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "selectVehiclesByHouseID"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pHouseID", House.norrarixid)
                     Dim dr As MySqlDataReader = .ExecuteReader
                     Dim array As New ArrayList
@@ -372,6 +375,7 @@ Public Class norrarixvehicle
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "editnorrarixvehicles"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pnorrarixvehicleid", norrarixvehicleid)
                     .Parameters.AddWithValue("pitemid", pkgitem.Itemid)
                     .Parameters.AddWithValue("pHouseID", House.norrarixid)
@@ -407,6 +411,7 @@ Public Class norrarixvehicle
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "UpdateHouseVehiclesValues"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pAssessedFOB", AssessedFOB)
                     .Parameters.AddWithValue("pDutyAmount", DutyAmount)
                     .Parameters.AddWithValue("pHouseVehicleId", norrarixvehicleid)
@@ -479,6 +484,7 @@ Public Class norrarixvehicle
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "deletenorrarixvehicles"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pnorrarixvehicleid", norrarixvehicleid)
                     .ExecuteNonQuery()
                     Return 1

@@ -14,6 +14,7 @@ Public Class notification
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "selectAccountingNotification"
+                    .Parameters.Clear()
                     .Parameters.Add("blNotInvoiced", MySqlDbType.Int16)
                     .Parameters("blNotInvoiced").Direction = ParameterDirection.Output
                     .Parameters.Add("BLPending", MySqlDbType.Int16)

@@ -48,6 +48,7 @@ Public Class packageCategory
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "addpackageCategory"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("ppackageCategoryname", packageCategoryname)
                     .ExecuteNonQuery()
                     Return True
@@ -160,6 +161,7 @@ Public Class packageCategory
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "editpackageCategory"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("ppackageCategoryid", packageCategoryid)
                     .Parameters.AddWithValue("ppackageCategoryname", packageCategoryname)
                     .ExecuteNonQuery()
@@ -185,6 +187,7 @@ Public Class packageCategory
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "deletepackageCategory"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("ppackageCategoryid", packageCategoryid)
                     .ExecuteNonQuery()
                     Return 1

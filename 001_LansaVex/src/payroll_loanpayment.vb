@@ -130,6 +130,7 @@ Public Class payroll_loanpayment
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "addemployeeloanpayment"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pamountpaid", amountpaid)
                     .Parameters.AddWithValue("pemployeeid", myemployee.employeeid)
                     .Parameters.AddWithValue("pChequenumber", cheque.Number)
@@ -342,6 +343,7 @@ Public Class payroll_loanpayment
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "editamountpaidloan"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("ploanpaymentid", loanpaymentid)
                     .Parameters.AddWithValue("pamountpaid", amountpaid)
                     .Parameters.AddWithValue("ppaymentmode", paymentmode)
@@ -404,6 +406,7 @@ Public Class payroll_loanpayment
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "deleteloanpayment"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("ploanpaymentid", loanpaymentid)
                     .ExecuteNonQuery()
                     Return 1
@@ -428,6 +431,7 @@ Public Class payroll_loanpayment
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "selectInvoices"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pyear", year)
                     Dim oReader As MySqlDataReader = .ExecuteReader
                     Dim _summary As New ArrayList
@@ -459,6 +463,7 @@ Public Class payroll_loanpayment
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "selectloanList"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pdatefrom", adate1)
                     .Parameters.AddWithValue("pdateto", adate2)
                     Dim oReader As MySqlDataReader = .ExecuteReader
@@ -491,6 +496,7 @@ Public Class payroll_loanpayment
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "selectPaymentList"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pmonth", month)
                     .Parameters.AddWithValue("pyear", year)
                     Dim oReader As MySqlDataReader = .ExecuteReader

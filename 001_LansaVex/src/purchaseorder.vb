@@ -453,6 +453,7 @@ Public Class purchaseorder
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "addbill"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pbillamount", Me.Billamount)
                     .Parameters.AddWithValue("pSupplierID", Me.Supplier.supplierid)
                     .Parameters.AddWithValue("puserid", Me.user.userid)
@@ -695,6 +696,7 @@ Public Class purchaseorder
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "addbill1"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pSupplierID", Me.Supplier.supplierid)
                     .Parameters.AddWithValue("puserid", Me.user.userid)
                     .Parameters.AddWithValue("pInvoicenumber", Me.BillInvoicenumber)
@@ -727,6 +729,7 @@ Public Class purchaseorder
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "ConvertOrderToBill"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pUserID", Me.user.userid)
                     .Parameters.AddWithValue("pOrderID", Me.Billid)
 
@@ -756,6 +759,7 @@ Public Class purchaseorder
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "addOrder"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pSupplierID", Me.Supplier.supplierid)
                     .Parameters.AddWithValue("puserid", Me.user.userid)
                     .Parameters.AddWithValue("pInvoicenumber", Me.BillInvoicenumber)
@@ -980,6 +984,7 @@ Public Class purchaseorder
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "AddItemIssueDetail"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pQty", Me.BillQty)
                     .Parameters.AddWithValue("puserid", Me.user.userid)
                     .Parameters.AddWithValue("pIssueID", Me.Billid)
@@ -1018,6 +1023,7 @@ Public Class purchaseorder
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "selectAllunpaidOrdersByOrderID"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pOrderID", Me.Billid)
                     Dim dr As MySqlDataReader
                     dr = .ExecuteReader
@@ -1060,6 +1066,7 @@ Public Class purchaseorder
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "selectAllunpaidOrdersByOrderID"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pOrderID", Me.Billid)
                     Dim dr As MySqlDataReader
                     dr = .ExecuteReader
@@ -1100,6 +1107,7 @@ Public Class purchaseorder
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "selectOrdersBySupplier"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pSupplierID", Me.Supplier.supplierid)
                     .Parameters.AddWithValue("pDateFrom", datefrm)
                     .Parameters.AddWithValue("pDateTo", dateto)
@@ -1141,6 +1149,7 @@ Public Class purchaseorder
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "selectOrderStatusByDate"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pStatus", BillStatus)
                     .Parameters.AddWithValue("pDateFrom", datefrm)
                     .Parameters.AddWithValue("pDateTo", dateto)
@@ -1178,6 +1187,7 @@ Public Class purchaseorder
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "selectOrdersByDate"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pDateFrom", datefrm)
                     .Parameters.AddWithValue("pDateTo", dateto)
                     Dim dr As MySqlDataReader
@@ -1219,6 +1229,7 @@ Public Class purchaseorder
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "selectApprovedOrdersByDate"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pDateFrom", datefrm)
                     .Parameters.AddWithValue("pDateTo", dateto)
                     Dim dr As MySqlDataReader
@@ -1303,6 +1314,7 @@ Public Class purchaseorder
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "SelectApprovedOrdersByOption"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pOption", pOption)
                     Dim dr As MySqlDataReader
                     dr = .ExecuteReader
@@ -1346,6 +1358,7 @@ Public Class purchaseorder
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "SelectOrdersByOption"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pOption", pOption)
                     Dim dr As MySqlDataReader
                     dr = .ExecuteReader
@@ -1434,6 +1447,7 @@ Public Class purchaseorder
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "SelectReceivedOrdersByDate"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pDateFrom", pfrm)
                     .Parameters.AddWithValue("pDateTo", pTo)
                     Dim dr As MySqlDataReader
@@ -1479,6 +1493,7 @@ Public Class purchaseorder
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "selectStockIssuesBySIV"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pSIV", BillInvoicenumber)
                     Dim dr As MySqlDataReader
                     dr = .ExecuteReader
@@ -1515,6 +1530,7 @@ Public Class purchaseorder
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "selectStockIssuesBySIV"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pSIV", BillInvoicenumber)
                     Dim dr As MySqlDataReader
                     dr = .ExecuteReader
@@ -1664,6 +1680,7 @@ Public Class purchaseorder
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "selectunpaidbills"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pSupplierID", Me.Supplier.supplierid)
                     Dim dr As MySqlDataReader
                     dr = .ExecuteReader
@@ -1731,6 +1748,7 @@ Public Class purchaseorder
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "selectpaidunpaidbills"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pSupplierID", Me.Supplier.supplierid)
                     .Parameters.AddWithValue("pCurID", Me.BillCurrency.freightcurrencyid)
                     Dim dr As MySqlDataReader
@@ -1772,6 +1790,7 @@ Public Class purchaseorder
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "selectPurchaseOrders"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pSupplierID", Me.Supplier.supplierid)
                     .Parameters.AddWithValue("pCurID", Me.BillCurrency.freightcurrencyid)
                     Dim dr As MySqlDataReader
@@ -1811,6 +1830,7 @@ Public Class purchaseorder
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "selectPurchaseOrdersByDate"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pDate1", dat1)
                     .Parameters.AddWithValue("pDate2", dat2)
 
@@ -1850,6 +1870,7 @@ Public Class purchaseorder
                     .CommandText = "selectbillList"
 
 
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pdatefrom", adate1)
                     .Parameters.AddWithValue("pdateto", adate2)
 
@@ -1925,6 +1946,7 @@ Public Class purchaseorder
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "editbill"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pbillid", Me.Billid)
                     .Parameters.AddWithValue("pbillamount", Me.Billamount)
                     .Parameters.AddWithValue("pSupplierID", Me.Supplier.supplierid)
@@ -1978,6 +2000,7 @@ Public Class purchaseorder
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "AddPurchaseOrderExcel"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pOldOrderID", Me.Billid)
                     .Parameters.AddWithValue("pTotalDiscount", Me.BillTotalDiscount)
                     .Parameters.AddWithValue("pSupplierID", Me.Supplier.supplierid)
@@ -2179,6 +2202,7 @@ Public Class purchaseorder
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "billanalysis"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pagentid", agentid)
                     .Parameters.AddWithValue("phouseid", hseid)
                     .Parameters.Add("billtotalamountpaid", MySqlDbType.Decimal)
@@ -2212,6 +2236,7 @@ Public Class purchaseorder
                     .CommandText = "selectSupplierbill"
                     .CommandType = CommandType.StoredProcedure
 
+                    .Parameters.Clear()
                     With .Parameters
                         .AddWithValue("pSupplier", mySupplier)
                         .AddWithValue("pprojectid", omid)
@@ -2248,6 +2273,7 @@ Public Class purchaseorder
                     .CommandText = "selectPettyCashBill"
                     .CommandType = CommandType.StoredProcedure
 
+                    .Parameters.Clear()
                     With .Parameters
                         .AddWithValue("pbillid", Billchargetype.chargeid)
                     End With
@@ -2285,6 +2311,7 @@ Public Class purchaseorder
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "deletePurchaseOrder"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pOrderID", Me.Billid)
                     .ExecuteNonQuery()
                     Return 1
@@ -2307,6 +2334,7 @@ Public Class purchaseorder
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "deletePurchaseOrder"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pOrderid", Me.Billid)
                     .ExecuteNonQuery()
                     Return 1
@@ -2332,6 +2360,7 @@ Public Class purchaseorder
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "selectPendingPurchaseOrdersBills"
+                    .Parameters.Clear()
                     .Parameters.Add("approvedOrders", MySqlDbType.Int32)
                     .Parameters("approvedOrders").Direction = ParameterDirection.Output
                     .Parameters.Add("pendingOrders", MySqlDbType.Int32)

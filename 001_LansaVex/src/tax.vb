@@ -65,6 +65,7 @@ Public Class tax
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "addtax"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("ptaxname", Me.taxname)
                     .Parameters.AddWithValue("ptaxrate", Me.taxrate)
                     .ExecuteNonQuery()
@@ -93,6 +94,7 @@ Public Class tax
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "addWithHoldingTaxPercent"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pAccountID", AccID)
                     .Parameters.AddWithValue("pAccountItemID", AccItemID)
                     ' Percent is given as a whole percentage and sent as a fraction: 5 becomes
@@ -125,6 +127,7 @@ Public Class tax
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "addbankchargePercent"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pAccountID", AccID)
                     .Parameters.AddWithValue("pAccountItemID", AccItemID)
                     ' Same scaling as the withholding percent: 1.5 becomes 0.015.
@@ -313,6 +316,7 @@ Public Class tax
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "edittax"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("ptaxid", Me.taxid)
                     .Parameters.AddWithValue("ptaxname", Me.taxname)
                     .Parameters.AddWithValue("ptaxrate", Me.taxrate)
@@ -340,6 +344,7 @@ Public Class tax
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "deletetax"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("ptaxid", Me.taxid)
                     .ExecuteNonQuery()
                 End With

@@ -53,6 +53,7 @@ Public Class taxtable
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "addtaxTable"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("ptaxTablename", taxTableName)
                     ' Currency must be set before calling. If it is Nothing, the exception is
                     ' caught, shown in a message box, and the call returns False.
@@ -253,6 +254,7 @@ Public Class taxtable
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "edittaxTable"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("ptaxTableID", taxTableID)
                     .Parameters.AddWithValue("ptaxTablename", taxTableName)
                     .Parameters.AddWithValue("pCurrencyId", Currency.freightcurrencyid)
@@ -277,6 +279,7 @@ Public Class taxtable
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "deletetaxTable"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("ptaxTableID", taxTableID)
                     .ExecuteNonQuery()
                     ' Reports success as 1 and failure as 0 rather than as a Boolean.

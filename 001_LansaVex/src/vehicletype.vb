@@ -49,6 +49,7 @@ Imports MySql.Data.MySqlClient
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "addvehicletype"
+                    .Parameters.Clear()
                     ' vehicletype is already upper case, and ToTitleCase leaves words that are all capitals
                     ' unchanged, so "PICK UP" is sent as "PICK UP".
                     .Parameters.AddWithValue("pvehicletype", textInfo.ToTitleCase(vehicletype))
@@ -211,6 +212,7 @@ Imports MySql.Data.MySqlClient
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "editvehicletype"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pvehicletypeid", vehicletypeid)
                     .Parameters.AddWithValue("pvehicletype", vehicletype)
                     .ExecuteNonQuery()
@@ -238,6 +240,7 @@ Imports MySql.Data.MySqlClient
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "deletevehicletype"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pvehicletypeid", vehicletypeid)
 
                     .ExecuteNonQuery()

@@ -99,6 +99,7 @@ Public Class warehouse
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "addwarehouse"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pname", name)
                     .Parameters.AddWithValue("pAddress", Address)
                     .Parameters.AddWithValue("pCity", City)
@@ -211,6 +212,7 @@ Public Class warehouse
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "editwarehouse"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pwarehouseid", warehouseid)
                     .Parameters.AddWithValue("pname", name)
                     .Parameters.AddWithValue("pAddress", Address)
@@ -236,6 +238,7 @@ Public Class warehouse
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "deletewarehouse"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pwarehouseid", warehouseid)
                     .ExecuteNonQuery()
                     Return 1
@@ -260,6 +263,7 @@ Public Class warehouse
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "addwarehouseNumber"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pnumber", numb)
                     .ExecuteNonQuery()
                     Return True
@@ -321,6 +325,7 @@ Public Class warehouse
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "addWaiverShippingline"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pShipline", Shipline)
                     .ExecuteNonQuery()
                     Return True

@@ -200,6 +200,7 @@ Public Class yardContainer
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "addyardContainer"
+                    .Parameters.Clear()
                     ' AddWithValue takes its MySQL type from the runtime type of each value. The
                     ' names must match the stored procedure's parameter names, not the property
                     ' names.
@@ -316,6 +317,7 @@ Public Class yardContainer
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "selectShipYardContainersbyNumber"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pNumber", num)
                     Dim posting As MySqlDataReader
                     posting = .ExecuteReader
@@ -384,6 +386,7 @@ Public Class yardContainer
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "selectYardContainersByClientID"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pClientID", myClient.clientid)
                     Dim posting As MySqlDataReader
                     posting = .ExecuteReader
@@ -415,6 +418,7 @@ Public Class yardContainer
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "selectShipYardContainersByClientID"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pClientID", myClient.clientid)
                     Dim posting As MySqlDataReader
                     posting = .ExecuteReader
@@ -453,6 +457,7 @@ Public Class yardContainer
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "selectContainersForBookingByClientID"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pClientID", myClient.clientid)
                     Dim posting As MySqlDataReader
                     posting = .ExecuteReader
@@ -592,6 +597,7 @@ Public Class yardContainer
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "selectYardContainersbyBookID"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pBookID", BkID)
                     Dim posting As MySqlDataReader
                     posting = .ExecuteReader
@@ -628,6 +634,7 @@ Public Class yardContainer
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "selectYardContainersbyPermitID"
+                    .Parameters.Clear()
                     ' The permit ID travels in the parameter named pBookID.
                     .Parameters.AddWithValue("pBookID", BkID)
                     Dim posting As MySqlDataReader
@@ -691,6 +698,7 @@ Public Class yardContainer
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "selectYardContainersbyYardID"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pYardID", Yard.yardid)
                     Dim posting As MySqlDataReader
                     posting = .ExecuteReader
@@ -728,6 +736,7 @@ Public Class yardContainer
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "selectunpaidbookings"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pcontainerid", Container.shipmentcontainerid)
                     Dim posting As MySqlDataReader
                     posting = .ExecuteReader
@@ -756,6 +765,7 @@ Public Class yardContainer
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "selectpaidunpaidbookings"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pcontainerid", Container.shipmentcontainerid)
                     Dim posting As MySqlDataReader
                     posting = .ExecuteReader
@@ -790,6 +800,7 @@ Public Class yardContainer
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "selectbookingList"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pdatefrom", adate1)
                     .Parameters.AddWithValue("pdateto", adate2)
                     Dim posting As MySqlDataReader
@@ -822,6 +833,7 @@ Public Class yardContainer
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "editYardContainer"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pyardContainerID", yardContainerID)
                     .Parameters.AddWithValue("pDetails", YardContainerDetails)
                     .Parameters.AddWithValue("pContainerStatus", Container.containerStatus)
@@ -852,6 +864,7 @@ Public Class yardContainer
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "editShipYardContainer"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pyardContainerID", yardContainerID)
                     .Parameters.AddWithValue("pDetails", YardContainerDetails)
                     .Parameters.AddWithValue("pContainerStatus", Container.containerStatus)
@@ -883,6 +896,7 @@ Public Class yardContainer
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "editYardBookedContainer"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pyardContainerID", yardContainerID)
                     ' Yard.ShippingAgent.name is sent as the yard type. Only items from the
                     ' booking, permit and ship-yard lists hold YardType in this slot.
@@ -916,6 +930,7 @@ Public Class yardContainer
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "addBookedContainerDetails"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pBookID", bkID)
                     .Parameters.AddWithValue("pContainerID", Container.shipmentcontainerid)
                     .ExecuteNonQuery()
@@ -945,6 +960,7 @@ Public Class yardContainer
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "AddPermitContainer"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pyardContainerID", yardContainerID)
                     .Parameters.AddWithValue("pYardType", Yard.ShippingAgent.name)
                     .Parameters.AddWithValue("pExportPermitID", ExportPermit.exportPermitID)
@@ -978,6 +994,7 @@ Public Class yardContainer
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "RemoveYardBookedContainer"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pyardContainerID", yardContainerID)
                     ' The container's current status is sent as it stands. Set
                     ' Container.containerStatus to the status wanted after removal before calling.
@@ -1008,6 +1025,7 @@ Public Class yardContainer
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "RemovePermitContainer"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pyardContainerID", yardContainerID)
                     ' As in RemoveYardBookedContainer, the status sent is whatever
                     ' Container.containerStatus holds at call time.
@@ -1036,6 +1054,7 @@ Public Class yardContainer
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "bookinganalysis"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pagentid", agentid)
                     .Parameters.AddWithValue("phouseid", hseid)
                     .Parameters.Add("bookingtotalamountpaid", MySqlDbType.Decimal)
@@ -1076,6 +1095,7 @@ Public Class yardContainer
                     .CommandText = "selectcontainerbooking"
                     .CommandType = CommandType.StoredProcedure
 
+                    .Parameters.Clear()
                     With .Parameters
                         .AddWithValue("pcontainer", mycontainer)
                         .AddWithValue("poceanmasterid", omid)
@@ -1116,6 +1136,7 @@ Public Class yardContainer
                     .CommandText = "selectPettyCashbooking"
                     .CommandType = CommandType.StoredProcedure
 
+                    .Parameters.Clear()
                     With .Parameters
                         ' The log ID is sent under the name pexpenseid.
                         .AddWithValue("pexpenseid", LogBook.LogID)
@@ -1155,6 +1176,7 @@ Public Class yardContainer
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "deleteYardContainer"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pyardContainerID", yardContainerID)
                     .ExecuteNonQuery()
                 End With
