@@ -440,7 +440,7 @@ Public Class clientemailaudit
                 Return True
             End If
         Catch ex As Exception
-            MsgBox(ex.InnerException)
+            MsgBox(ex.Message)
             Return False
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()

@@ -540,8 +540,7 @@ Public Class itemrequest
                 End With
             End If
         Catch ex As Exception
-            ' This shows the inner exception, not ex.Message as the other methods do.
-            MsgBox(ex.InnerException)
+            MsgBox(ex.Message)
             Return False
         Finally
             _cm.Parameters.Clear()

@@ -123,7 +123,7 @@ Public Class otherexpense
                 End With
             End If
         Catch ex As Exception
-            MsgBox(ex.InnerException)
+            MsgBox(ex.Message)
             Return False
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()

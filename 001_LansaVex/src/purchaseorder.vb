@@ -711,7 +711,7 @@ Public Class purchaseorder
                 End With
             End If
         Catch ex As Exception
-            MsgBox(ex.InnerException)
+            MsgBox(ex.Message)
             Return Nothing
         Finally
             If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
@@ -738,7 +738,7 @@ Public Class purchaseorder
                 End With
             End If
         Catch ex As Exception
-            MsgBox(ex.InnerException)
+            MsgBox(ex.Message)
             Return False
         Finally
             ' Clearing here means the next method that uses _cm starts without this call's two
