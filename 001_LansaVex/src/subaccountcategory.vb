@@ -86,7 +86,7 @@ Public Class subaccountcategory
                         separator = ") or ("
                     Next
 
-                    part = "select * from accountcategorys where ((" & part & "))"
+                    part = "select * from acc_accountcategories where ((" & part & "))"
                     .CommandText = part
                     .CommandType = CommandType.Text
                     Dim ar As New ArrayList
@@ -218,7 +218,7 @@ Public Class subaccountcategory
                 With cm
                     .Connection = _cn
                     .CommandType = CommandType.Text
-                    .CommandText = "delete from acc_accountcategories where accountcategoryid = @accountcategoryid"
+                    .CommandText = "delete from acc_subaccountcategories where SubaccountCategoryId = @accountcategoryid"
                     .Parameters.AddWithValue("@accountcategoryid", Me.SubAccountcategoryId)
                     ' Returns 1 whenever the statement runs, even if no row matched, and 0 after
                     ' an exception.
