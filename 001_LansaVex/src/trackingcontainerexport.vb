@@ -535,6 +535,7 @@ Public Class trackingcontainerexport
         Catch ex As Exception
 
         Finally
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         ' Nothing means connect() failed or a row could not be mapped; an empty list means no

@@ -284,6 +284,7 @@ Imports System.Globalization
         Catch ex As Exception
 
         Finally
+            If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             mycommand.Dispose()
         End Try
 
