@@ -133,8 +133,8 @@ Public Class conn
                 .ConnectionString = "Persist Security Info=False;Server=" & Host & ";Database=" & Database & ";User Id=" & Username & ";Password=" & Password & ";Port=" & Port & ";Connection Timeout=3600;Pooling=true;"
                 Try
                     .Open()
-                    ' Check if the host is a remote IP address.
-                    If Regex.IsMatch(Host, "^\d{1,3}(\.\d{1,3}){3}$") AndAlso Not Host.StartsWith("192.168.") Then
+                    ' Check if the host is a remote IP address: one outside the private and loopback ranges.
+                    If Regex.IsMatch(Host, "^\d{1,3}(\.\d{1,3}){3}$") AndAlso Not Regex.IsMatch(Host, "^(10\.|127\.|192\.168\.|172\.(1[6-9]|2\d|3[01])\.)") Then
                         DatabaseInUse = "Remote"
                         DatabaseConn = "Remote Connection"
                     Else
@@ -158,9 +158,9 @@ Public Class conn
                             If .State = ConnectionState.Open Then
                                 CanConnect = True
                                 ' This branch classifies the host by a different rule from the
-                                ' first attempt: anything other than 192.168. or localhost,
-                                ' including a host name, is reported as Remote here.
-                                DatabaseConn = If(Host.StartsWith("192.168.") OrElse Host = "localhost", "Local Connection", "Remote Connection")
+                                ' first attempt: anything other than a private or loopback address
+                                ' or localhost, including a host name, is reported as Remote here.
+                                DatabaseConn = If(Regex.IsMatch(Host, "^(10\.|127\.|192\.168\.|172\.(1[6-9]|2\d|3[01])\.)") OrElse Host = "localhost", "Local Connection", "Remote Connection")
 
                                 result = MsgBox("Connection Available" & vbCrLf & "Do you want to connect to it?",
                                 MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Database Reconnected")
@@ -172,7 +172,10 @@ Public Class conn
                                 End If
                             End If
                         Catch reconnectEx As Exception
-                            ' Ignore and retry.
+                            ' Retry, or stop when the user chooses Cancel.
+                            If MsgBox("Connection failed: " & reconnectEx.Message & vbCrLf & "Click RETRY to try again or CANCEL to stop.", MsgBoxStyle.RetryCancel + MsgBoxStyle.Exclamation, "Connection Error") = MsgBoxResult.Cancel Then
+                                Return False
+                            End If
                         End Try
                     Loop
                     Return False
