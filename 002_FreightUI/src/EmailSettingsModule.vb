@@ -6,7 +6,7 @@ Imports LansaVex
 
 Module EmailSettingsModule
     ' Connection string to your MySQL database
-    Private connectionString As String = GetConnectionString()
+    Private connectionString As String = LoadConnectionString()
 
     ' Save email settings to the database
     Public Sub SaveEmailSettings(smtpServer As String, smtpPort As Integer, smtpSSL As Boolean, imapServer As String, imapPort As Integer, imapSSL As Boolean, emailUsername As String, emailPassword As String, emailAddress As String)
@@ -32,9 +32,9 @@ Module EmailSettingsModule
             End Using
             Console.WriteLine("Email settings saved successfully.")
         Catch ex As Exception
-            ' Failures are only written to the console and nothing is returned, so the caller
-            ' cannot tell whether the save happened.
+            ' Failures are written to the console and passed on, so the caller shows them.
             Console.WriteLine("Error saving settings: " & ex.Message)
+            Throw
         End Try
     End Sub
 
@@ -115,10 +115,10 @@ Module EmailSettingsModule
             Using smtpClient As New MailKit.Net.Smtp.SmtpClient()
                 ' Connect to the SMTP server
                 Dim secureSocketOption As MailKit.Security.SecureSocketOptions
-                ' The stored SSL flag selects STARTTLS, which upgrades a plain connection, not TLS
-                ' from the first byte, and False sends without any encryption.
+                ' The stored SSL flag selects TLS from the first byte on port 465 and STARTTLS, which
+                ' upgrades a plain connection, on any other port; False sends without any encryption.
                 If smtpSSL Then
-                    secureSocketOption = MailKit.Security.SecureSocketOptions.StartTls
+                    secureSocketOption = If(smtpPort = 465, MailKit.Security.SecureSocketOptions.SslOnConnect, MailKit.Security.SecureSocketOptions.StartTls)
                 Else
                     secureSocketOption = MailKit.Security.SecureSocketOptions.None
                 End If
@@ -137,8 +137,9 @@ Module EmailSettingsModule
 
             Console.WriteLine("Email sent successfully.")
         Catch ex As Exception
-            ' Errors from connecting, authenticating or sending all end here and are not rethrown.
+            ' Errors from connecting, authenticating or sending all end here and are shown, not rethrown.
             Console.WriteLine("Error sending email: " & ex.Message)
+            MsgBox("Error sending email: " & ex.Message, MsgBoxStyle.Exclamation, "Send Email")
         End Try
     End Sub
 

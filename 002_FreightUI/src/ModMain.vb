@@ -1331,8 +1331,8 @@ Module ModMain
 
     ''' <summary>
     ''' Rewrites datasource.mgf with a new Database value, keeping host, port, user name and
-    ''' password from the current file. If that read fails, those stay empty and the file is still
-    ''' rewritten with them empty. Returns False, after a message box, only when writing fails.
+    ''' password from the current file. If that read or the writing fails, it returns False after a
+    ''' message box; a failed read leaves the file as it was.
     ''' </summary>
     Public Function SaveUserXmlconn(ByVal Database As String) As Boolean
         Dim NodeName As Object = ""
@@ -1366,7 +1366,8 @@ Module ModMain
             ' stored password will not read back.
             dbPassword = regAccess.Decrypt(nd1.Item("Password").InnerText)
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Information, "Saving XML Settings")
+            Return False
         End Try
 
         Try
