@@ -1,5 +1,6 @@
 Imports System.Xml
-' The first-run connection screen: Save writes the program's settings file with the password encrypted.
+' The first-run connection screen: Save writes the program's settings file with the password encrypted; the
+' connection it names is counted as local or remote, and a server that is down can be given up on.
 Public Class DataConnectionFormTests
 
     <Fact>
@@ -30,6 +31,66 @@ Public Class DataConnectionFormTests
         Finally
             appDir.SetValue(Nothing, before)
             Directory.Delete(dir, True)
+        End Try
+    End Sub
+
+    ' Rewrites the test settings file to point at this host and port.
+    Private Shared Sub PointAt(host As String, port As Integer)
+        Dim file As String = Path.Combine(MainModule.AppDir, "SFO", "datasource.mgf")
+        IO.File.WriteAllText(file, IO.File.ReadAllText(file).Replace("<Host>localhost</Host>", "<Host>" & host & "</Host>").Replace("<Port>3306</Port>", "<Port>" & port & "</Port>"))
+    End Sub
+
+    <Fact>
+    Public Sub Connect_CountsALoopbackAddressAsTheLocalDatabase()
+        TestDatabase.Use()
+        PointAt("127.0.0.1", 3306)
+        Assert.Equal({"Local", "Local"}, ConnectedAs())
+    End Sub
+
+    ' What the screens' connect and then the data classes' connect count the database as. Apart from the test,
+    ' since Mono runs MainModule's initializer when it compiles a method using it.
+    <Runtime.CompilerServices.MethodImpl(Runtime.CompilerServices.MethodImplOptions.NoInlining)>
+    Private Shared Function ConnectedAs() As String()
+        Assert.True(New conn().connect())
+        Dim screens As String = MainModule.DatabaseInUse
+        MainModule.DatabaseInUse = "None"
+        Assert.True(MainModule.connect())
+        Return {screens, MainModule.DatabaseInUse}
+    End Function
+
+    <Fact>
+    Public Sub Connect_WithTheServerDownAsksToRetryAndStopsOnCancel()
+        TestDatabase.Use()
+        Dim probe As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        probe.Start()
+        Dim port As Integer = CType(probe.LocalEndpoint, Net.IPEndPoint).Port
+        probe.Stop()
+        PointAt("localhost", port)
+        ' The server answers on that port from the 12th second on, so a loop that only waits for it ends too.
+        Dim listener As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, port)
+        Dim stopped As New Threading.ManualResetEvent(False)
+        Dim back As New Threading.Thread(Sub()
+                                             If stopped.WaitOne(12000) Then Return
+                                             listener.Start()
+                                             Try
+                                                 Do
+                                                     Dim client As Net.Sockets.TcpClient = listener.AcceptTcpClient()
+                                                     Dim server As New Net.Sockets.TcpClient("127.0.0.1", 3306)
+                                                     Threading.Tasks.Task.Run(Sub() client.GetStream().CopyTo(server.GetStream()))
+                                                     Threading.Tasks.Task.Run(Sub() server.GetStream().CopyTo(client.GetStream()))
+                                                 Loop
+                                             Catch ex As Exception
+                                             End Try
+                                         End Sub) With {.IsBackground = True}
+        back.Start()
+        Try
+            Dim result As Boolean = True
+            Dim shown As List(Of String) = Answering(Sub() result = New conn().connect())
+            Assert.False(result)
+            Assert.Contains(shown, Function(s) s.StartsWith("Connection Error: Connection failed: ") AndAlso s.EndsWith("Click RETRY to try again or CANCEL to stop."))
+        Finally
+            stopped.Set()
+            listener.Stop()
         End Try
     End Sub
 

@@ -61,6 +61,7 @@ Public Class StartPageTests
             Pick(f, "cboChargeDescription", charge)
             Ctl(Of TextBox)(f, "txtQty").Text = "2"
             Assert.Empty(Answering(Sub() Click(f, "btnAdd")))
+            Ctl(Of TextBox)(f, "txtNotes").Text = "DEMURRAGE INCLUDED"
             Assert.Empty(Answering(Sub() Click(f, "btnFinalOK")))
             Return number
         End Using
@@ -129,6 +130,7 @@ Public Class StartPageTests
             Pick(f, "cboShipper", shipper)
             Raise(f, "cboshippingagent_SelectionChangeCommitted")
             Assert.Equal({number}, Texts(f, "lvInvoices", 0))
+            Assert.Equal({"DEMURRAGE INCLUDED"}, Texts(f, "lvInvoices", 9))
             Ctl(Of TextBox)(f, "txtAmountPaid").Text = "120"
             Assert.Equal({"Check Amount: Please check amount entered, continue?"}, Answering(Sub() Click(f, "btnAdd"), yes:=True))
             Assert.Equal({"180.00"}, Texts(f, "lvInvoices", 3))
