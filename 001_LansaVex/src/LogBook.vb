@@ -348,6 +348,7 @@ Public Class LogBook
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "AddDayLog"
 
+                    .Parameters.Clear()
                     ' Connector/NET binds stored-procedure arguments by name, so each name must
                     ' match a parameter of the procedure.
                     .Parameters.AddWithValue("PemployeeID", myemployee.employeeid)
@@ -378,7 +379,7 @@ Public Class LogBook
             MsgBox(ex.Message)
             Return 0
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
             _cm.Dispose()
         End Try
 
@@ -402,6 +403,7 @@ Public Class LogBook
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "AddDayLogClient"
 
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("PemployeeID", myemployee.employeeid)
                     .Parameters.AddWithValue("PcarID", companycar.vehicleid)
                     .Parameters.AddWithValue("PlogDate", Me.LogDate)
@@ -446,7 +448,7 @@ Public Class LogBook
             MsgBox(ex.Message)
             Return 0
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
             _cm.Dispose()
         End Try
 
@@ -497,7 +499,7 @@ Public Class LogBook
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
 
         Return Nothing
@@ -519,6 +521,7 @@ Public Class LogBook
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "SelectDayLogAll"
 
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("plogdate1", pdate1)
                     .Parameters.AddWithValue("plogdate2", pdate2)
                     .Parameters.AddWithValue("pActType", Me.logactivity.logactivitytype)
@@ -564,7 +567,7 @@ Public Class LogBook
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
 
         Return Nothing
@@ -584,6 +587,7 @@ Public Class LogBook
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "SearchDayLogAll"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pBL", BL)
                     _Rd = .ExecuteReader
 
@@ -622,7 +626,7 @@ Public Class LogBook
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
 
         Return Nothing
@@ -685,7 +689,7 @@ Public Class LogBook
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
 
         Return Nothing
@@ -730,7 +734,7 @@ Public Class LogBook
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
             _cm.Dispose()
         End Try
 
@@ -753,6 +757,7 @@ Public Class LogBook
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "SelectLogByRefNo"
 
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pRefNo", refNo)
 
                     _Rd = .ExecuteReader
@@ -772,7 +777,7 @@ Public Class LogBook
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
 
         Return Nothing
@@ -813,7 +818,7 @@ Public Class LogBook
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
             _cm.Dispose()
         End Try
 
@@ -835,6 +840,7 @@ Public Class LogBook
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "SelectDayLog"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("PcarID", vehid)
                     .Parameters.AddWithValue("Plogdate1", d1)
                     .Parameters.AddWithValue("Plogdate2", d2)
@@ -881,7 +887,7 @@ Public Class LogBook
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
 
         Return Nothing
@@ -901,6 +907,7 @@ Public Class LogBook
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "SelectClientLogs"
 
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pClientID", Customer.clientid)
                     _Rd = .ExecuteReader
 
@@ -931,7 +938,7 @@ Public Class LogBook
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
 
         Return Nothing
@@ -952,6 +959,7 @@ Public Class LogBook
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "selectInvoiceSubClientTransactions"
 
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pClientID", Customer.clientid)
                     _Rd = .ExecuteReader
 
@@ -986,7 +994,7 @@ Public Class LogBook
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
 
         Return Nothing
@@ -1007,6 +1015,7 @@ Public Class LogBook
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "SelectClientLog"
 
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pClientID", Customer.clientid)
                     .Parameters.AddWithValue("pLogID", Me.LogID)
                     _Rd = .ExecuteReader
@@ -1038,7 +1047,7 @@ Public Class LogBook
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
 
         Return Nothing
@@ -1060,6 +1069,7 @@ Public Class LogBook
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "DeleteDayLog"
 
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("PLogID", Me.LogID)
                     .ExecuteNonQuery()
                     Return 1
@@ -1069,7 +1079,7 @@ Public Class LogBook
             MsgBox(ex.Message)
             Return 0
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
 
         Return 0
@@ -1090,6 +1100,7 @@ Public Class LogBook
                     ' The @ names in the SQL must match the parameter names added below.
                     .CommandType = CommandType.Text
                     .CommandText = "Update logbook set LogStatus = @pLogStatus where logID = @pLogID"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("@pLogStatus", Me.LogStatus)
                     .Parameters.AddWithValue("@pLogID", Me.LogID)
                     result = .ExecuteNonQuery()
@@ -1101,7 +1112,7 @@ Public Class LogBook
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
 
         Return 0
@@ -1118,6 +1129,7 @@ Public Class LogBook
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "selectDayLog"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("PemployeeID", _employee.employeeid)
                     _Rd = .ExecuteReader
                 End With
@@ -1136,7 +1148,7 @@ Public Class LogBook
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
 
         Return Nothing
@@ -1157,6 +1169,7 @@ Public Class LogBook
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "EditClientLog"
 
+                    .Parameters.Clear()
                     ' LogID picks the row to update. myemployee, companycar, logactivity, both
                     ' locations and User must be non-Nothing.
                     .Parameters.AddWithValue("PlogID", Me.LogID)
@@ -1182,7 +1195,7 @@ Public Class LogBook
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
             _cm.Dispose()
         End Try
 
@@ -1203,6 +1216,7 @@ Public Class LogBook
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "EditDayLogNew"
 
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("PlogID", Me.LogID)
                     .Parameters.AddWithValue("PemployeeID", Me.myemployee.employeeid)
                     .Parameters.AddWithValue("PcarID", Me.companycar.vehicleid)
@@ -1235,7 +1249,7 @@ Public Class LogBook
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
             _cm.Dispose()
         End Try
 

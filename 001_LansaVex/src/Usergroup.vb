@@ -39,6 +39,7 @@ Public Class usergroup
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "addusergroup"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pprevilege", previlege)
                     .ExecuteNonQuery()
                 End With
@@ -48,7 +49,7 @@ Public Class usergroup
             MsgBox(ex.Message)
             Return False
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return False
     End Function
@@ -110,7 +111,7 @@ Public Class usergroup
             End If
         Catch ex As Exception
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -138,7 +139,7 @@ Public Class usergroup
             End If
         Catch ex As Exception
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -153,6 +154,7 @@ Public Class usergroup
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "editusergroup"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pusergroupid", usergroupid)
                     .Parameters.AddWithValue("pprevilege", previlege)
                     .ExecuteNonQuery()
@@ -163,7 +165,7 @@ Public Class usergroup
             MsgBox(ex.Message)
             Return False
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
     End Function
     ''' <summary>
@@ -177,6 +179,7 @@ Public Class usergroup
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "deleteusergroup"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pusergroupid", usergroupid)
                     .ExecuteNonQuery()
                 End With
@@ -186,7 +189,7 @@ Public Class usergroup
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
             Return 0
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
     End Function
 End Class

@@ -96,7 +96,7 @@ Imports System.Globalization
         Finally
             ' Runs on every path, including after Return True, so each call leaves the shared _cn
             ' closed.
-            cm.Connection.Close()
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
         End Try
     End Function
@@ -136,7 +136,7 @@ Imports System.Globalization
             MsgBox(ex.Message)
             Return False
         Finally
-            cm.Connection.Close()
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
         End Try
     End Function
@@ -156,6 +156,7 @@ Imports System.Globalization
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "addbill"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pbillamount", Billamount)
                     .Parameters.AddWithValue("pvendorid", shippingagent.shippingagentid)
                     .Parameters.AddWithValue("puserid", user.userid)
@@ -211,7 +212,7 @@ Imports System.Globalization
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         ' Reached only when connect() fails or an exception has been caught and shown.
         Return Nothing
@@ -270,7 +271,7 @@ Imports System.Globalization
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -307,7 +308,7 @@ Imports System.Globalization
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -349,7 +350,7 @@ Imports System.Globalization
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            cm.Connection.Close()
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
         End Try
         Return Nothing
@@ -384,7 +385,7 @@ Imports System.Globalization
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            cm.Connection.Close()
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
         End Try
         Return Nothing
@@ -402,6 +403,7 @@ Imports System.Globalization
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "VendorOpeningBalance"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pAmt", billbalance)
                     .Parameters.AddWithValue("pvendorid", shippingagent.shippingagentid)
                     .Parameters.AddWithValue("puserid", user.userid)
@@ -416,7 +418,7 @@ Imports System.Globalization
             MsgBox(ex.Message)
             Return False
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return False
     End Function
@@ -460,7 +462,7 @@ Imports System.Globalization
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -476,6 +478,7 @@ Imports System.Globalization
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "selectunpaidbills"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pvendorid", shippingagent.shippingagentid)
                     .Parameters.AddWithValue("pCurrencyId", Currency.freightcurrencyid)
                     dr = .ExecuteReader
@@ -499,7 +502,7 @@ Imports System.Globalization
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -516,6 +519,7 @@ Imports System.Globalization
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "selectunpaidbills"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pvendorid", shippingagent.shippingagentid)
                     .Parameters.AddWithValue("pCurrencyId", curId)
                     dr = .ExecuteReader
@@ -540,7 +544,7 @@ Imports System.Globalization
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -558,6 +562,7 @@ Imports System.Globalization
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "selectunpaidbills"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pvendorid", shippingagent.shippingagentid)
                     .Parameters.AddWithValue("pCurrencyId", curId)
                     dr = .ExecuteReader
@@ -589,7 +594,7 @@ Imports System.Globalization
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -605,6 +610,7 @@ Imports System.Globalization
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "selectbillList"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pdatefrom", adate1)
                     .Parameters.AddWithValue("pdateto", adate2)
                     Dim dr = .ExecuteReader
@@ -630,7 +636,7 @@ Imports System.Globalization
             ' Titled "Bill List" so the message can be told apart from the other methods' boxes.
             MsgBox(ex.Message, , "Bill List")
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -795,6 +801,7 @@ Imports System.Globalization
                     .Connection = _cn
                     .CommandText = "selectvendorbill"
                     .CommandType = CommandType.StoredProcedure
+                    .Parameters.Clear()
                     With .Parameters
                         .AddWithValue("pvendor", myvendor)
                         .AddWithValue("pprojectid", omid)
@@ -815,7 +822,7 @@ Imports System.Globalization
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -831,6 +838,7 @@ Imports System.Globalization
                     .Connection = _cn
                     .CommandText = "selectPettyCashBill"
                     .CommandType = CommandType.StoredProcedure
+                    .Parameters.Clear()
                     With .Parameters
                         .AddWithValue("pexpenseid", Billchargetype.chargeid)
                     End With
@@ -849,7 +857,7 @@ Imports System.Globalization
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -864,6 +872,7 @@ Imports System.Globalization
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "deletebill"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pbillid", Billid)
                     .ExecuteNonQuery()
                     Return 1
@@ -875,7 +884,7 @@ Imports System.Globalization
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
             Return 0
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
     End Function
     ''' <summary>
@@ -907,7 +916,7 @@ Imports System.Globalization
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -925,6 +934,7 @@ Imports System.Globalization
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "editbill"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pbillid", Billid)
                     .Parameters.AddWithValue("pInvoicenumber", BillInvoicenumber)
                     .Parameters.AddWithValue("pbillDate", BillDate)
@@ -946,7 +956,7 @@ Imports System.Globalization
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -961,6 +971,7 @@ Imports System.Globalization
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "billanalysis"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pagentid", agentid)
                     .Parameters.AddWithValue("phouseid", hseid)
                     .Parameters.Add("billtotalamountpaid", MySqlDbType.Decimal)
@@ -980,7 +991,7 @@ Imports System.Globalization
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return Nothing
     End Function

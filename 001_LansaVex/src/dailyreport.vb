@@ -115,6 +115,7 @@ Public Class dailyreport
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "adddailyreport"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pamountgiven", amountgiven)
                     .Parameters.AddWithValue("puserid", user.userid)
                     .Parameters.AddWithValue("pdailyreport", dailyreport)
@@ -137,7 +138,7 @@ Public Class dailyreport
         Finally
             ' The Finally block runs on every path, including the Return inside Try, so the
             ' connection is closed after each call.
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -189,7 +190,7 @@ Public Class dailyreport
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -200,6 +201,7 @@ Public Class dailyreport
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "selectdailyreportList"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pdatefrom", adate1)
                     .Parameters.AddWithValue("pdateto", adate2)
                     Dim odr As MySqlDataReader = .ExecuteReader
@@ -217,7 +219,7 @@ Public Class dailyreport
         Catch ex As Exception
             MsgBox(ex.Message, , "dailyreport List")
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -231,6 +233,7 @@ Public Class dailyreport
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "editdailyreport"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pdailyreportid", dailyreportid)
                     .Parameters.AddWithValue("pamountgiven", amountgiven)
                     .Parameters.AddWithValue("puserid", user.userid)
@@ -246,7 +249,7 @@ Public Class dailyreport
             MsgBox(ex.Message)
             Return False
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return False
     End Function
@@ -261,6 +264,7 @@ Public Class dailyreport
                     .Connection = _cn
                     .CommandText = "selectuserdailyreport"
                     .CommandType = CommandType.StoredProcedure
+                    .Parameters.Clear()
                     'parameters
                     With .Parameters
                         .AddWithValue("puserid", user.userid)
@@ -283,7 +287,7 @@ Public Class dailyreport
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -317,7 +321,7 @@ Public Class dailyreport
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -350,7 +354,7 @@ Public Class dailyreport
             MsgBox(ex.Message)
             Return 0
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return 0
     End Function
@@ -385,7 +389,7 @@ Public Class dailyreport
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -400,6 +404,7 @@ Public Class dailyreport
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "deletedailyreport"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pdailyreportid", dailyreportid)
                     .ExecuteNonQuery()
                     Return 1
@@ -410,7 +415,7 @@ Public Class dailyreport
             MsgBox(ex.Message, vbExclamation, "")
             Return 0
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
     End Function
 

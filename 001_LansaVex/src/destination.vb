@@ -75,6 +75,7 @@ Public Class destination
 					.Connection = _cn
 					.CommandType = CommandType.StoredProcedure
 					.CommandText = "adddestinationDetails"
+					.Parameters.Clear()
 					.Parameters.AddWithValue("pDestination40Rate", destination40Rate)
 					.Parameters.AddWithValue("pDestinationRate", destinationRate)
 					.Parameters.AddWithValue("pdestinationName", destinationName)
@@ -86,7 +87,7 @@ Public Class destination
 			MsgBox(ex.Message)
 			Return False
 		Finally
-			_cm.Connection.Close()
+			If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
 		End Try
 		Return False
 	End Function
@@ -135,7 +136,7 @@ Public Class destination
 			End If
 		Catch ex As Exception
 		Finally
-			_cm.Connection.Close()
+			If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
 		End Try
 		Return Nothing
 	End Function
@@ -158,7 +159,7 @@ Public Class destination
 			End If
 		Catch ex As Exception
 		Finally
-			_cm.Connection.Close()
+			If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
 		End Try
 		Return Nothing
 	End Function
@@ -187,7 +188,7 @@ Public Class destination
 		Catch ex As Exception
 			Return Nothing
 		Finally
-			Cmd.Connection.Close()
+			If Cmd.Connection IsNot Nothing Then Cmd.Connection.Close()
 		End Try
 		Return Nothing
 	End Function
@@ -198,6 +199,7 @@ Public Class destination
 					.Connection = _cn
 					.CommandType = CommandType.StoredProcedure
 					.CommandText = "editdestinationDetails"
+					.Parameters.Clear()
 					.Parameters.AddWithValue("pdestinationID", destinationID)
 					.Parameters.AddWithValue("pdestinationName", destinationName)
 					.Parameters.AddWithValue("pdestinationRate", destinationRate)
@@ -209,7 +211,7 @@ Public Class destination
 		Catch ex As Exception
 			Return False
 		Finally
-			_cm.Connection.Close()
+			If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
 		End Try
 		Return False
 	End Function
@@ -223,6 +225,7 @@ Public Class destination
 					.Connection = _cn
 					.CommandType = CommandType.StoredProcedure
 					.CommandText = "deletedestination"
+					.Parameters.Clear()
 					.Parameters.AddWithValue("pdestinationID", destinationID)
 					.ExecuteNonQuery()
 					Return 1
@@ -232,7 +235,7 @@ Public Class destination
 			MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
 			Return 0
 		Finally
-			_cm.Connection.Close()
+			If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
 		End Try
 		Return 0
 	End Function

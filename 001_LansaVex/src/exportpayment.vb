@@ -99,6 +99,7 @@ Public Class exportpaymentmade
                     .CommandType = CommandType.StoredProcedure
 
                     .CommandText = "addpayment"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pcontainer", container)
 
                     .ExecuteNonQuery()
@@ -109,7 +110,7 @@ Public Class exportpaymentmade
             MsgBox(ex.Message)
             Return False
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
     End Function
     ''' <summary>
@@ -144,7 +145,7 @@ Public Class exportpaymentmade
             MsgBox(ex.Message)
             Return False
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
             _cm.Dispose()
         End Try
     End Function
@@ -202,6 +203,7 @@ Public Class exportpaymentmade
                     .CommandType = CommandType.StoredProcedure
 
                     .CommandText = "editpayment"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("ppaymentid", Me.Paymentid)
                     .Parameters.AddWithValue("pcontainer", container)
 
@@ -213,7 +215,7 @@ Public Class exportpaymentmade
             MsgBox(ex.Message)
             Return False
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return False
     End Function
@@ -231,6 +233,7 @@ Public Class exportpaymentmade
 
                     .CommandText = "deleteexportpayment"
 
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("ppaymentid", Me.Paymentid)
 
                     .ExecuteNonQuery()
@@ -241,7 +244,7 @@ Public Class exportpaymentmade
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
             Return False
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return False
     End Function
@@ -290,6 +293,7 @@ Public Class payment
 
                     .CommandText = "addpayment"
 
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("ppaymentname", Me.paymentname)
 
                     .ExecuteNonQuery()
@@ -300,7 +304,7 @@ Public Class payment
             MsgBox(ex.Message)
             Return False
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
     End Function
     ''' <summary>
@@ -359,7 +363,7 @@ Public Class payment
             End If
         Catch ex As Exception
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -390,7 +394,7 @@ Public Class payment
         Catch ex As Exception
 
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -403,6 +407,7 @@ Public Class payment
                     .CommandType = CommandType.StoredProcedure
 
                     .CommandText = "editpayment"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("ppaymentid", Me.paymentid)
                     .Parameters.AddWithValue("ppaymentname", Me.paymentname)
 
@@ -414,7 +419,7 @@ Public Class payment
             MsgBox(ex.Message)
             Return False
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return False
     End Function
@@ -432,6 +437,7 @@ Public Class payment
 
                     .CommandText = "deletepayment"
 
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("ppaymentid", Me.paymentid)
 
                     .ExecuteNonQuery()
@@ -442,7 +448,7 @@ Public Class payment
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
             Return 0
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return 0
     End Function

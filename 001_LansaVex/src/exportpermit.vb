@@ -226,6 +226,7 @@ Public Class exportpermit
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "addexportpermits"
+                    .Parameters.Clear()
                     ' Stored procedure parameters are bound by name, so each name must match the
                     ' procedure's parameter, not the order of these calls.
                     .Parameters.AddWithValue("pNoOfContainers", Me.NoOfContainers)
@@ -267,7 +268,7 @@ Public Class exportpermit
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -282,6 +283,7 @@ Public Class exportpermit
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "addimportpermits"
+                    .Parameters.Clear()
                     ' ImportShipment, Permit and user must all be set before this call, or a
                     ' NullReferenceException is caught and reported as a message.
                     .Parameters.AddWithValue("pNorrarixID", ImportShipment.norrarixid)
@@ -304,7 +306,7 @@ Public Class exportpermit
             MsgBox(ex.Message)
             Return False
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
             ' The parameters are cleared and the command disposed after each call, so none of them
             ' carry over to a later call.
             _cm.Parameters.Clear()
@@ -322,6 +324,7 @@ Public Class exportpermit
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "editimportpermits"
+                    .Parameters.Clear()
                     ' ImportShipment, Permit and user must all be set before this call, or a
                     ' NullReferenceException is caught and reported as a message.
                     .Parameters.AddWithValue("pNorrarixID", ImportShipment.norrarixid)
@@ -347,7 +350,7 @@ Public Class exportpermit
         Finally
             ' The parameters are cleared so a later call on this instance starts without them.
             _cm.Parameters.Clear()
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return False
     End Function
@@ -360,6 +363,7 @@ Public Class exportpermit
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "editexportpermits"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pexportPermitID", Me.exportPermitID)
                     .Parameters.AddWithValue("pNoOfContainers", Me.NoOfContainers)
                     .Parameters.AddWithValue("pPermitDate", Me.permitDate)
@@ -398,7 +402,7 @@ Public Class exportpermit
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -457,7 +461,7 @@ Public Class exportpermit
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -490,7 +494,7 @@ Public Class exportpermit
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -523,7 +527,7 @@ Public Class exportpermit
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -555,7 +559,7 @@ Public Class exportpermit
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -567,6 +571,7 @@ Public Class exportpermit
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "selectExportPermitList"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pdatefrom", adate1)
                     .Parameters.AddWithValue("pdateto", adate2)
 
@@ -596,7 +601,7 @@ Public Class exportpermit
             MsgBox(ex.Message, MsgBoxStyle.OkOnly, "ExportPermit List")
 
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -629,7 +634,7 @@ Public Class exportpermit
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -670,7 +675,7 @@ Public Class exportpermit
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -684,6 +689,7 @@ Public Class exportpermit
                     .Connection = _cn
                     .CommandText = "SelectExportPermitByPermitNumber"
                     .CommandType = CommandType.StoredProcedure
+                    .Parameters.Clear()
                     With .Parameters
                         ' The lookup uses the upper-cased value held by permitNumber, not the text
                         ' as typed.
@@ -713,7 +719,7 @@ Public Class exportpermit
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
 
         End Try
         Return Nothing
@@ -751,7 +757,7 @@ Public Class exportpermit
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
 
         End Try
         Return Nothing
@@ -797,7 +803,7 @@ Public Class exportpermit
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
 
         End Try
         Return Nothing
@@ -811,6 +817,7 @@ Public Class exportpermit
                     .Connection = _cn
                     .CommandText = "SelectImportPermitByHouseID"
                     .CommandType = CommandType.StoredProcedure
+                    .Parameters.Clear()
                     ' ImportShipment must be set before this call; only its norrarixid is sent.
                     .Parameters.AddWithValue("pNorrarixID", Me.ImportShipment.norrarixid)
                     Dim arrayL As New ArrayList
@@ -851,7 +858,7 @@ Public Class exportpermit
             ' The parameters are cleared and the command disposed after the read, so the house ID
             ' does not carry over to a later call.
             _cm.Parameters.Clear()
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
             _cm.Dispose()
         End Try
         Return Nothing
@@ -863,6 +870,7 @@ Public Class exportpermit
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "deleteImportPermit"
+                    .Parameters.Clear()
                     ' exportPermitID is sent here as the import permit's ID, matching how
                     ' SelectImportPermitByHouseID fills it.
                     .Parameters.AddWithValue("pImportPermitID", exportPermitID)
@@ -876,7 +884,7 @@ Public Class exportpermit
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
             Return 0
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
     End Function
 
@@ -887,6 +895,7 @@ Public Class exportpermit
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "deleteExportPermit"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pexportPermitID", exportPermitID)
                     .ExecuteNonQuery()
                     ' Returns 1 on success and 0 after a reported error. If connect fails, no
@@ -898,7 +907,7 @@ Public Class exportpermit
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
             Return 0
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
     End Function
 

@@ -43,6 +43,7 @@ Imports MySql.Data.MySqlClient
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "addfreightrate"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pfreightrate", freightrate)
                     .ExecuteNonQuery()
                 End With
@@ -53,7 +54,7 @@ Imports MySql.Data.MySqlClient
             Return False
         Finally
             ' Finally also runs after Return, so the connection is closed on every path.
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
     End Function
     ''' <summary>
@@ -79,7 +80,7 @@ Imports MySql.Data.MySqlClient
             End If
         Catch ex As Exception
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -94,6 +95,7 @@ Imports MySql.Data.MySqlClient
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "editfreightrate"
 
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pfreightrateid", freightrateid)
                     .Parameters.AddWithValue("pfreightrate", freightrate)
                     .ExecuteNonQuery()
@@ -103,7 +105,7 @@ Imports MySql.Data.MySqlClient
         Catch ex As Exception
             Return False
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return False
     End Function
@@ -117,6 +119,7 @@ Imports MySql.Data.MySqlClient
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "deletefreightrate"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pfreightrateid", freightrateid)
                     .ExecuteNonQuery()
                 End With
@@ -126,7 +129,7 @@ Imports MySql.Data.MySqlClient
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
             Return 0
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return 0
     End Function

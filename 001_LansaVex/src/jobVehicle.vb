@@ -57,6 +57,7 @@ Public Class jobVehicle
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "addlogvehicle"
+                    .Parameters.Clear()
                     ' Each name here must match a parameter of the stored procedure. AddWithValue
                     ' infers the MySQL type from the value.
                     .Parameters.AddWithValue("pclientID", Myclient.clientid)
@@ -103,6 +104,7 @@ Public Class jobVehicle
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "addlogvehicleToShipyard"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pclientID", Myclient.clientid)
                     .Parameters.AddWithValue("pvehicleID", vehicle.vehicleid)
                     .Parameters.AddWithValue("pDriverID", driver.employeeid)
@@ -158,7 +160,7 @@ Public Class jobVehicle
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -183,7 +185,7 @@ Public Class jobVehicle
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -199,6 +201,7 @@ Public Class jobVehicle
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "selectjobVehicleList"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pdatefrom", adate1)
                     .Parameters.AddWithValue("pdateto", adate2)
                     Dim dr As MySqlDataReader = .ExecuteReader
@@ -216,7 +219,7 @@ Public Class jobVehicle
             ' Return Nothing after the Try.
             MsgBox(ex.Message, MsgBoxStyle.OkOnly, "jobVehicle List")
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -244,7 +247,7 @@ Public Class jobVehicle
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -260,6 +263,7 @@ Public Class jobVehicle
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "editlogvehicle"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pclientID", Myclient.clientid)
                     .Parameters.AddWithValue("pvehicleID", vehicle.vehicleid)
                     .Parameters.AddWithValue("pvehicle", vehicle.VehicleReg)
@@ -282,7 +286,7 @@ Public Class jobVehicle
             Return False
         Finally
 
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return False
     End Function
@@ -302,6 +306,7 @@ Public Class jobVehicle
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "editlogvehicleJobDone"
 
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pVehicleJobID", jobVehicleid)
                     .Parameters.AddWithValue("pJobDone", JobDone)
                     .ExecuteNonQuery()
@@ -312,7 +317,7 @@ Public Class jobVehicle
             Return False
         Finally
 
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return False
     End Function
@@ -323,6 +328,7 @@ Public Class jobVehicle
                     .Connection = _cn
                     .CommandText = "selectJobTransportVehicles"
                     .CommandType = CommandType.StoredProcedure
+                    .Parameters.Clear()
                     With .Parameters
                         .AddWithValue("pLogID", logBook.LogID)
 
@@ -349,7 +355,7 @@ Public Class jobVehicle
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -361,6 +367,7 @@ Public Class jobVehicle
                     .Connection = _cn
                     .CommandText = "selectJobTransportVehiclebyContainerID"
                     .CommandType = CommandType.StoredProcedure
+                    .Parameters.Clear()
                     With .Parameters
                         ' This filters by both the log and the container, so logBook and Container
                         ' must both be set.
@@ -387,7 +394,7 @@ Public Class jobVehicle
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -399,6 +406,7 @@ Public Class jobVehicle
                     .Connection = _cn
                     .CommandText = "SelectjobVehiclebyBookedClientID"
                     .CommandType = CommandType.StoredProcedure
+                    .Parameters.Clear()
                     With .Parameters
                         ' Only Myclient is read. The result is keyed on the booked client, which
                         ' is carried separately inside each Booking.
@@ -428,7 +436,7 @@ Public Class jobVehicle
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -439,6 +447,7 @@ Public Class jobVehicle
                     .Connection = _cn
                     .CommandText = "LoadExportjobContainers"
                     .CommandType = CommandType.StoredProcedure
+                    .Parameters.Clear()
                     With .Parameters
                         .AddWithValue("pLogID", logBook.LogID)
 
@@ -466,7 +475,7 @@ Public Class jobVehicle
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -480,6 +489,7 @@ Public Class jobVehicle
                     .Connection = _cn
                     .CommandText = "selectPettyCashjobVehicle"
                     .CommandType = CommandType.StoredProcedure
+                    .Parameters.Clear()
                     With .Parameters
                         .AddWithValue("pexpenseid", logBook.LogID)
                     End With
@@ -497,7 +507,7 @@ Public Class jobVehicle
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -513,6 +523,7 @@ Public Class jobVehicle
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "deletejobVehicle"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pVehicleJobID", jobVehicleid)
                     .Parameters.AddWithValue("pContainerID", Container.shipmentcontainerid)
                     
@@ -525,7 +536,7 @@ Public Class jobVehicle
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
             Return False
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
     End Function
 

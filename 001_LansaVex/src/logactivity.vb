@@ -57,6 +57,7 @@ Imports MySql
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "addlogactivity"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pactivity", logactivityname)
                     .Parameters.AddWithValue("pactivitytype", logactivitytype)
 
@@ -69,7 +70,7 @@ Imports MySql
             Return False
         Finally
             ' Runs after the return value is set, so the connection is closed on every path.
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return False
     End Function
@@ -129,7 +130,7 @@ Imports MySql
             End If
         Catch ex As Exception
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -161,7 +162,7 @@ Imports MySql
             End If
         Catch ex As Exception
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -173,6 +174,7 @@ Imports MySql
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "editlogactivity"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pactivityid", logactivityid)
                     .Parameters.AddWithValue("pactivity", logactivityname)
                     .Parameters.AddWithValue("pactivitytype", logactivitytype)
@@ -185,7 +187,7 @@ Imports MySql
             MsgBox(ex.Message)
             Return False
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return False
     End Function
@@ -200,6 +202,7 @@ Imports MySql
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "deletelogactivity"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("plogactivityid", logactivityid)
                     .ExecuteNonQuery()
                     Return 1
@@ -209,7 +212,7 @@ Imports MySql
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
             Return 0
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return 0
     End Function

@@ -206,6 +206,7 @@ Public Class norrarixvehicle
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "addnorrarixvehicles"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pItemId", pkgitem.Itemid)
                     .Parameters.AddWithValue("pHouseID", House.norrarixid)
                     ' Chassis number and condition are stored upper-case here;
@@ -230,7 +231,7 @@ Public Class norrarixvehicle
             MsgBox(ex.Message)
             Return False
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
 
         End Try
     End Function
@@ -286,7 +287,7 @@ Public Class norrarixvehicle
             End If
         Catch ex As Exception
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
 
         End Try
 
@@ -304,6 +305,7 @@ Public Class norrarixvehicle
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "selectPackageVehiclesBL"
+                    .Parameters.Clear()
                     ' The value sent as pHouseID is a bill of lading reached through pkgitem, so
                     ' pkgitem and the objects behind it must be filled before the call.
                     .Parameters.AddWithValue("pHouseID", pkgitem.package.norrarix.oceanmaster.billoflading)
@@ -323,7 +325,7 @@ Public Class norrarixvehicle
             End If
         Catch ex As Exception
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
 
         End Try
         Return Nothing
@@ -339,6 +341,7 @@ Public Class norrarixvehicle
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "selectVehiclesByHouseID"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pHouseID", House.norrarixid)
                     Dim dr As MySqlDataReader = .ExecuteReader
                     Dim array As New ArrayList
@@ -355,7 +358,7 @@ Public Class norrarixvehicle
             End If
         Catch ex As Exception
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
 
         End Try
         Return Nothing
@@ -372,6 +375,7 @@ Public Class norrarixvehicle
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "editnorrarixvehicles"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pnorrarixvehicleid", norrarixvehicleid)
                     .Parameters.AddWithValue("pitemid", pkgitem.Itemid)
                     .Parameters.AddWithValue("pHouseID", House.norrarixid)
@@ -392,7 +396,7 @@ Public Class norrarixvehicle
             MsgBox(ex.Message)
             Return False
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
 
         End Try
 
@@ -407,6 +411,7 @@ Public Class norrarixvehicle
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "UpdateHouseVehiclesValues"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pAssessedFOB", AssessedFOB)
                     .Parameters.AddWithValue("pDutyAmount", DutyAmount)
                     .Parameters.AddWithValue("pHouseVehicleId", norrarixvehicleid)
@@ -425,7 +430,7 @@ Public Class norrarixvehicle
             ' Clearing here lets the same instance send another update without carrying these
             ' parameters over.
             _cm.Parameters.Clear()
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
 
         End Try
 
@@ -462,7 +467,7 @@ Public Class norrarixvehicle
         Catch ex As Exception
             Return Nothing
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
 
         End Try
         Return Nothing
@@ -479,6 +484,7 @@ Public Class norrarixvehicle
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "deletenorrarixvehicles"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pnorrarixvehicleid", norrarixvehicleid)
                     .ExecuteNonQuery()
                     Return 1
@@ -490,7 +496,7 @@ Public Class norrarixvehicle
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
             Return Nothing
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
 
 
         End Try

@@ -14,6 +14,7 @@ Public Class notification
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "selectAccountingNotification"
+                    .Parameters.Clear()
                     .Parameters.Add("blNotInvoiced", MySqlDbType.Int16)
                     .Parameters("blNotInvoiced").Direction = ParameterDirection.Output
                     .Parameters.Add("BLPending", MySqlDbType.Int16)
@@ -36,7 +37,7 @@ Public Class notification
         Finally
             ' This Finally block runs after the Return in the Try as well, so the connection is
             ' closed on every path that gets this far.
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
             _cm.Dispose()
         End Try
         Return Nothing

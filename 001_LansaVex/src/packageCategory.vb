@@ -48,6 +48,7 @@ Public Class packageCategory
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "addpackageCategory"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("ppackageCategoryname", packageCategoryname)
                     .ExecuteNonQuery()
                     Return True
@@ -58,7 +59,7 @@ Public Class packageCategory
             MsgBox(ex.Message)
             Return False
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
 
         End Try
     End Function
@@ -108,7 +109,7 @@ Public Class packageCategory
             End If
         Catch ex As Exception
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
 
         End Try
 
@@ -144,7 +145,7 @@ Public Class packageCategory
             End If
         Catch ex As Exception
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
 
         End Try
         Return Nothing
@@ -160,6 +161,7 @@ Public Class packageCategory
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "editpackageCategory"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("ppackageCategoryid", packageCategoryid)
                     .Parameters.AddWithValue("ppackageCategoryname", packageCategoryname)
                     .ExecuteNonQuery()
@@ -170,7 +172,7 @@ Public Class packageCategory
             MsgBox(ex.Message)
             Return False
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
 
         End Try
         Return False
@@ -185,6 +187,7 @@ Public Class packageCategory
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "deletepackageCategory"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("ppackageCategoryid", packageCategoryid)
                     .ExecuteNonQuery()
                     Return 1
@@ -196,7 +199,7 @@ Public Class packageCategory
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
             Return Nothing
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
 
 
         End Try

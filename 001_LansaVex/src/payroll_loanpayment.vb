@@ -130,6 +130,7 @@ Public Class payroll_loanpayment
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "addemployeeloanpayment"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pamountpaid", amountpaid)
                     .Parameters.AddWithValue("pemployeeid", myemployee.employeeid)
                     .Parameters.AddWithValue("pChequenumber", cheque.Number)
@@ -153,7 +154,7 @@ Public Class payroll_loanpayment
         Finally
             ' Runs on every path, including the Return True inside the Try, so the connection
             ' is closed whenever the call ends.
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return False
     End Function
@@ -215,7 +216,7 @@ Public Class payroll_loanpayment
         Catch ex As Exception
 
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -246,7 +247,7 @@ Public Class payroll_loanpayment
         Catch ex As Exception
 
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -273,7 +274,7 @@ Public Class payroll_loanpayment
         Catch ex As Exception
 
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -302,7 +303,7 @@ Public Class payroll_loanpayment
         Catch ex As Exception
 
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -327,7 +328,7 @@ Public Class payroll_loanpayment
         Catch ex As Exception
 
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -342,6 +343,7 @@ Public Class payroll_loanpayment
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "editamountpaidloan"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("ploanpaymentid", loanpaymentid)
                     .Parameters.AddWithValue("pamountpaid", amountpaid)
                     .Parameters.AddWithValue("ppaymentmode", paymentmode)
@@ -354,7 +356,7 @@ Public Class payroll_loanpayment
             MsgBox(ex.Message)
             Return False
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         ' Reached only when connect() fails. Nothing in a Boolean function converts to False.
         Return Nothing
@@ -389,7 +391,7 @@ Public Class payroll_loanpayment
         Catch ex As Exception
             Return Nothing
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -404,6 +406,7 @@ Public Class payroll_loanpayment
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "deleteloanpayment"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("ploanpaymentid", loanpaymentid)
                     .ExecuteNonQuery()
                     Return 1
@@ -413,7 +416,7 @@ Public Class payroll_loanpayment
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
             Return 0
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return 0
     End Function
@@ -428,6 +431,7 @@ Public Class payroll_loanpayment
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "selectInvoices"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pyear", year)
                     Dim oReader As MySqlDataReader = .ExecuteReader
                     Dim _summary As New ArrayList
@@ -443,7 +447,7 @@ Public Class payroll_loanpayment
         Catch ex As Exception
 
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -459,6 +463,7 @@ Public Class payroll_loanpayment
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "selectloanList"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pdatefrom", adate1)
                     .Parameters.AddWithValue("pdateto", adate2)
                     Dim oReader As MySqlDataReader = .ExecuteReader
@@ -475,7 +480,7 @@ Public Class payroll_loanpayment
         Catch ex As Exception
 
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -491,6 +496,7 @@ Public Class payroll_loanpayment
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "selectPaymentList"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pmonth", month)
                     .Parameters.AddWithValue("pyear", year)
                     Dim oReader As MySqlDataReader = .ExecuteReader
@@ -506,7 +512,7 @@ Public Class payroll_loanpayment
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return Nothing
     End Function

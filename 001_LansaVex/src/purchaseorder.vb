@@ -453,6 +453,7 @@ Public Class purchaseorder
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "addbill"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pbillamount", Me.Billamount)
                     .Parameters.AddWithValue("pSupplierID", Me.Supplier.supplierid)
                     .Parameters.AddWithValue("puserid", Me.user.userid)
@@ -510,7 +511,7 @@ Public Class purchaseorder
             ' After the message the method falls through to the final Return Nothing.
             MsgBox(ex.Message)
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -539,7 +540,7 @@ Public Class purchaseorder
             MsgBox(ex.Message)
             Return False
         Finally
-            cm.Connection.Close()
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
         End Try
         Return False
@@ -567,7 +568,7 @@ Public Class purchaseorder
             MsgBox(ex.Message)
             Return False
         Finally
-            cm.Connection.Close()
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
         End Try
         Return False
@@ -596,7 +597,7 @@ Public Class purchaseorder
             MsgBox(ex.Message)
             Return False
         Finally
-            cm.Connection.Close()
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
         End Try
         Return False
@@ -623,7 +624,7 @@ Public Class purchaseorder
             MsgBox(ex.Message)
             Return False
         Finally
-            cm.Connection.Close()
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
         End Try
         Return False
@@ -650,7 +651,7 @@ Public Class purchaseorder
             MsgBox(ex.Message)
             Return False
         Finally
-            cm.Connection.Close()
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
         End Try
         Return False
@@ -677,7 +678,7 @@ Public Class purchaseorder
             MsgBox(ex.Message)
             Return False
         Finally
-            cm.Connection.Close()
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
         End Try
         Return False
@@ -695,6 +696,7 @@ Public Class purchaseorder
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "addbill1"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pSupplierID", Me.Supplier.supplierid)
                     .Parameters.AddWithValue("puserid", Me.user.userid)
                     .Parameters.AddWithValue("pInvoicenumber", Me.BillInvoicenumber)
@@ -709,10 +711,10 @@ Public Class purchaseorder
                 End With
             End If
         Catch ex As Exception
-            MsgBox(ex.InnerException)
+            MsgBox(ex.Message)
             Return Nothing
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -727,6 +729,7 @@ Public Class purchaseorder
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "ConvertOrderToBill"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pUserID", Me.user.userid)
                     .Parameters.AddWithValue("pOrderID", Me.Billid)
 
@@ -735,13 +738,13 @@ Public Class purchaseorder
                 End With
             End If
         Catch ex As Exception
-            MsgBox(ex.InnerException)
+            MsgBox(ex.Message)
             Return False
         Finally
             ' Clearing here means the next method that uses _cm starts without this call's two
             ' parameters.
             _cm.Parameters.Clear()
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return False
     End Function
@@ -756,6 +759,7 @@ Public Class purchaseorder
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "addOrder"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pSupplierID", Me.Supplier.supplierid)
                     .Parameters.AddWithValue("puserid", Me.user.userid)
                     .Parameters.AddWithValue("pInvoicenumber", Me.BillInvoicenumber)
@@ -776,7 +780,7 @@ Public Class purchaseorder
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -848,7 +852,7 @@ Public Class purchaseorder
             Return Nothing
         Finally
             _cm.Parameters.Clear()
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
 
         Return Nothing
@@ -885,7 +889,7 @@ Public Class purchaseorder
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -923,7 +927,7 @@ Public Class purchaseorder
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -963,7 +967,7 @@ Public Class purchaseorder
             Return Nothing
         Finally
             _cm.Parameters.Clear()
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -980,6 +984,7 @@ Public Class purchaseorder
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "AddItemIssueDetail"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pQty", Me.BillQty)
                     .Parameters.AddWithValue("puserid", Me.user.userid)
                     .Parameters.AddWithValue("pIssueID", Me.Billid)
@@ -1001,7 +1006,7 @@ Public Class purchaseorder
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -1018,6 +1023,7 @@ Public Class purchaseorder
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "selectAllunpaidOrdersByOrderID"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pOrderID", Me.Billid)
                     Dim dr As MySqlDataReader
                     dr = .ExecuteReader
@@ -1043,7 +1049,7 @@ Public Class purchaseorder
             Return Nothing
         Finally
             _cm.Parameters.Clear()
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -1060,6 +1066,7 @@ Public Class purchaseorder
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "selectAllunpaidOrdersByOrderID"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pOrderID", Me.Billid)
                     Dim dr As MySqlDataReader
                     dr = .ExecuteReader
@@ -1085,7 +1092,7 @@ Public Class purchaseorder
             Return Nothing
         Finally
             _cm.Parameters.Clear()
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -1100,6 +1107,7 @@ Public Class purchaseorder
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "selectOrdersBySupplier"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pSupplierID", Me.Supplier.supplierid)
                     .Parameters.AddWithValue("pDateFrom", datefrm)
                     .Parameters.AddWithValue("pDateTo", dateto)
@@ -1125,7 +1133,7 @@ Public Class purchaseorder
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -1141,6 +1149,7 @@ Public Class purchaseorder
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "selectOrderStatusByDate"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pStatus", BillStatus)
                     .Parameters.AddWithValue("pDateFrom", datefrm)
                     .Parameters.AddWithValue("pDateTo", dateto)
@@ -1166,7 +1175,7 @@ Public Class purchaseorder
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -1178,6 +1187,7 @@ Public Class purchaseorder
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "selectOrdersByDate"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pDateFrom", datefrm)
                     .Parameters.AddWithValue("pDateTo", dateto)
                     Dim dr As MySqlDataReader
@@ -1202,7 +1212,7 @@ Public Class purchaseorder
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -1219,6 +1229,7 @@ Public Class purchaseorder
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "selectApprovedOrdersByDate"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pDateFrom", datefrm)
                     .Parameters.AddWithValue("pDateTo", dateto)
                     Dim dr As MySqlDataReader
@@ -1246,7 +1257,7 @@ Public Class purchaseorder
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -1284,7 +1295,7 @@ Public Class purchaseorder
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -1303,6 +1314,7 @@ Public Class purchaseorder
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "SelectApprovedOrdersByOption"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pOption", pOption)
                     Dim dr As MySqlDataReader
                     dr = .ExecuteReader
@@ -1330,7 +1342,7 @@ Public Class purchaseorder
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -1346,6 +1358,7 @@ Public Class purchaseorder
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "SelectOrdersByOption"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pOption", pOption)
                     Dim dr As MySqlDataReader
                     dr = .ExecuteReader
@@ -1373,7 +1386,7 @@ Public Class purchaseorder
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -1418,7 +1431,7 @@ Public Class purchaseorder
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -1434,6 +1447,7 @@ Public Class purchaseorder
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "SelectReceivedOrdersByDate"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pDateFrom", pfrm)
                     .Parameters.AddWithValue("pDateTo", pTo)
                     Dim dr As MySqlDataReader
@@ -1462,7 +1476,7 @@ Public Class purchaseorder
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -1479,6 +1493,7 @@ Public Class purchaseorder
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "selectStockIssuesBySIV"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pSIV", BillInvoicenumber)
                     Dim dr As MySqlDataReader
                     dr = .ExecuteReader
@@ -1497,7 +1512,7 @@ Public Class purchaseorder
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -1515,6 +1530,7 @@ Public Class purchaseorder
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "selectStockIssuesBySIV"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pSIV", BillInvoicenumber)
                     Dim dr As MySqlDataReader
                     dr = .ExecuteReader
@@ -1551,7 +1567,7 @@ Public Class purchaseorder
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -1587,7 +1603,7 @@ Public Class purchaseorder
             Return False
         Finally
             cm.Parameters.Clear()
-            cm.Connection.Close()
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
         End Try
         Return False
@@ -1619,7 +1635,7 @@ Public Class purchaseorder
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -1648,7 +1664,7 @@ Public Class purchaseorder
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -1664,6 +1680,7 @@ Public Class purchaseorder
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "selectunpaidbills"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pSupplierID", Me.Supplier.supplierid)
                     Dim dr As MySqlDataReader
                     dr = .ExecuteReader
@@ -1688,7 +1705,7 @@ Public Class purchaseorder
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -1714,7 +1731,7 @@ Public Class purchaseorder
             MsgBox(ex.Message)
             Return False
         Finally
-            cm.Connection.Close()
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
         End Try
         Return False
@@ -1731,6 +1748,7 @@ Public Class purchaseorder
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "selectpaidunpaidbills"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pSupplierID", Me.Supplier.supplierid)
                     .Parameters.AddWithValue("pCurID", Me.BillCurrency.freightcurrencyid)
                     Dim dr As MySqlDataReader
@@ -1756,7 +1774,7 @@ Public Class purchaseorder
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -1772,6 +1790,7 @@ Public Class purchaseorder
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "selectPurchaseOrders"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pSupplierID", Me.Supplier.supplierid)
                     .Parameters.AddWithValue("pCurID", Me.BillCurrency.freightcurrencyid)
                     Dim dr As MySqlDataReader
@@ -1796,7 +1815,7 @@ Public Class purchaseorder
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -1811,6 +1830,7 @@ Public Class purchaseorder
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "selectPurchaseOrdersByDate"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pDate1", dat1)
                     .Parameters.AddWithValue("pDate2", dat2)
 
@@ -1837,7 +1857,7 @@ Public Class purchaseorder
             Return Nothing
         Finally
             _cm.Parameters.Clear()
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -1850,6 +1870,7 @@ Public Class purchaseorder
                     .CommandText = "selectbillList"
 
 
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pdatefrom", adate1)
                     .Parameters.AddWithValue("pdateto", adate2)
 
@@ -1875,7 +1896,7 @@ Public Class purchaseorder
             MsgBox(ex.Message, , "purchaseorder List")
 
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -1909,7 +1930,7 @@ Public Class purchaseorder
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -1925,6 +1946,7 @@ Public Class purchaseorder
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "editbill"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pbillid", Me.Billid)
                     .Parameters.AddWithValue("pbillamount", Me.Billamount)
                     .Parameters.AddWithValue("pSupplierID", Me.Supplier.supplierid)
@@ -1961,7 +1983,7 @@ Public Class purchaseorder
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -1978,6 +2000,7 @@ Public Class purchaseorder
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "AddPurchaseOrderExcel"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pOldOrderID", Me.Billid)
                     .Parameters.AddWithValue("pTotalDiscount", Me.BillTotalDiscount)
                     .Parameters.AddWithValue("pSupplierID", Me.Supplier.supplierid)
@@ -2012,7 +2035,7 @@ Public Class purchaseorder
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -2050,7 +2073,7 @@ Public Class purchaseorder
 
         Finally
             cm.Parameters.Clear()
-            cm.Connection.Close()
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
         End Try
         Return False
@@ -2089,7 +2112,7 @@ Public Class purchaseorder
 
         Finally
             cm.Parameters.Clear()
-            cm.Connection.Close()
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
         End Try
 
@@ -2123,7 +2146,7 @@ Public Class purchaseorder
 
         Finally
             cm.Parameters.Clear()
-            cm.Connection.Close()
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
         End Try
 
@@ -2166,7 +2189,7 @@ Public Class purchaseorder
 
         Finally
             cm.Parameters.Clear()
-            cm.Connection.Close()
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
         End Try
 
@@ -2179,6 +2202,7 @@ Public Class purchaseorder
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "billanalysis"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pagentid", agentid)
                     .Parameters.AddWithValue("phouseid", hseid)
                     .Parameters.Add("billtotalamountpaid", MySqlDbType.Decimal)
@@ -2199,7 +2223,7 @@ Public Class purchaseorder
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
 
         Return Nothing
@@ -2212,6 +2236,7 @@ Public Class purchaseorder
                     .CommandText = "selectSupplierbill"
                     .CommandType = CommandType.StoredProcedure
 
+                    .Parameters.Clear()
                     With .Parameters
                         .AddWithValue("pSupplier", mySupplier)
                         .AddWithValue("pprojectid", omid)
@@ -2235,7 +2260,7 @@ Public Class purchaseorder
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -2248,6 +2273,7 @@ Public Class purchaseorder
                     .CommandText = "selectPettyCashBill"
                     .CommandType = CommandType.StoredProcedure
 
+                    .Parameters.Clear()
                     With .Parameters
                         .AddWithValue("pbillid", Billchargetype.chargeid)
                     End With
@@ -2270,7 +2296,7 @@ Public Class purchaseorder
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -2285,6 +2311,7 @@ Public Class purchaseorder
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "deletePurchaseOrder"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pOrderID", Me.Billid)
                     .ExecuteNonQuery()
                     Return 1
@@ -2294,7 +2321,7 @@ Public Class purchaseorder
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
             Return 0
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
     End Function
     ''' <summary>
@@ -2307,6 +2334,7 @@ Public Class purchaseorder
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "deletePurchaseOrder"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pOrderid", Me.Billid)
                     .ExecuteNonQuery()
                     Return 1
@@ -2316,7 +2344,7 @@ Public Class purchaseorder
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
             Return 0
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
     End Function
     ''' <summary>
@@ -2332,6 +2360,7 @@ Public Class purchaseorder
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "selectPendingPurchaseOrdersBills"
+                    .Parameters.Clear()
                     .Parameters.Add("approvedOrders", MySqlDbType.Int32)
                     .Parameters("approvedOrders").Direction = ParameterDirection.Output
                     .Parameters.Add("pendingOrders", MySqlDbType.Int32)
@@ -2353,7 +2382,7 @@ Public Class purchaseorder
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return Nothing
     End Function

@@ -42,7 +42,7 @@ Public Class subaccountcategory
             MsgBox(ex.Message)
             Return False
         Finally
-            cm.Connection.Close()
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
         End Try
         Return False
@@ -86,7 +86,7 @@ Public Class subaccountcategory
                         separator = ") or ("
                     Next
 
-                    part = "select * from accountcategorys where ((" & part & "))"
+                    part = "select * from acc_accountcategories where ((" & part & "))"
                     .CommandText = part
                     .CommandType = CommandType.Text
                     Dim ar As New ArrayList
@@ -103,7 +103,7 @@ Public Class subaccountcategory
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            cm.Connection.Close()
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
         End Try
         Return Nothing
@@ -142,7 +142,7 @@ Public Class subaccountcategory
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            cm.Connection.Close()
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
         End Try
 
@@ -180,7 +180,7 @@ Public Class subaccountcategory
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            cm.Connection.Close()
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
         End Try
 
@@ -205,7 +205,7 @@ Public Class subaccountcategory
             MsgBox(ex.Message)
             Return False
         Finally
-            cm.Connection.Close()
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
         End Try
         Return False
@@ -218,7 +218,7 @@ Public Class subaccountcategory
                 With cm
                     .Connection = _cn
                     .CommandType = CommandType.Text
-                    .CommandText = "delete from acc_accountcategories where accountcategoryid = @accountcategoryid"
+                    .CommandText = "delete from acc_subaccountcategories where SubaccountCategoryId = @accountcategoryid"
                     .Parameters.AddWithValue("@accountcategoryid", Me.SubAccountcategoryId)
                     ' Returns 1 whenever the statement runs, even if no row matched, and 0 after
                     ' an exception.
@@ -230,7 +230,7 @@ Public Class subaccountcategory
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
             Return 0
         Finally
-            cm.Connection.Close()
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
         End Try
 

@@ -65,6 +65,7 @@ Public Class tax
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "addtax"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("ptaxname", Me.taxname)
                     .Parameters.AddWithValue("ptaxrate", Me.taxrate)
                     .ExecuteNonQuery()
@@ -79,7 +80,7 @@ Public Class tax
             MsgBox(ex.Message)
             Return False
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
 
         End Try
 
@@ -93,6 +94,7 @@ Public Class tax
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "addWithHoldingTaxPercent"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pAccountID", AccID)
                     .Parameters.AddWithValue("pAccountItemID", AccItemID)
                     ' Percent is given as a whole percentage and sent as a fraction: 5 becomes
@@ -111,7 +113,7 @@ Public Class tax
             MsgBox(ex.Message)
             Return False
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
 
         End Try
 
@@ -125,6 +127,7 @@ Public Class tax
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "addbankchargePercent"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pAccountID", AccID)
                     .Parameters.AddWithValue("pAccountItemID", AccItemID)
                     ' Same scaling as the withholding percent: 1.5 becomes 0.015.
@@ -141,7 +144,7 @@ Public Class tax
             MsgBox(ex.Message)
             Return False
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
 
         End Try
 
@@ -207,7 +210,7 @@ Public Class tax
 
         Catch ex As Exception
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
 
         End Try
         ' Errors here are swallowed without a message. Nothing means a failed query, while an
@@ -242,7 +245,7 @@ Public Class tax
 
         Catch ex As Exception
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -271,7 +274,7 @@ Public Class tax
 
         Catch ex As Exception
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -301,7 +304,7 @@ Public Class tax
 
         Catch ex As Exception
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -313,6 +316,7 @@ Public Class tax
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "edittax"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("ptaxid", Me.taxid)
                     .Parameters.AddWithValue("ptaxname", Me.taxname)
                     .Parameters.AddWithValue("ptaxrate", Me.taxrate)
@@ -328,7 +332,7 @@ Public Class tax
             MsgBox(ex.Message)
             Return False
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return False
     End Function
@@ -340,6 +344,7 @@ Public Class tax
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "deletetax"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("ptaxid", Me.taxid)
                     .ExecuteNonQuery()
                 End With
@@ -353,7 +358,7 @@ Public Class tax
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return 0
     End Function

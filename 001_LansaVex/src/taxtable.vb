@@ -53,6 +53,7 @@ Public Class taxtable
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "addtaxTable"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("ptaxTablename", taxTableName)
                     ' Currency must be set before calling. If it is Nothing, the exception is
                     ' caught, shown in a message box, and the call returns False.
@@ -67,7 +68,7 @@ Public Class taxtable
         Finally
             ' Runs on every path, including after the Return inside Try, so the shared connection
             ' is closed before the caller gets the result.
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return False
     End Function
@@ -125,7 +126,7 @@ Public Class taxtable
         Catch ex As Exception
 
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         ' Errors here are swallowed without a message, so callers must treat Nothing as a failure
         ' and an empty list as no match.
@@ -156,7 +157,7 @@ Public Class taxtable
         Catch ex As Exception
 
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -184,7 +185,7 @@ Public Class taxtable
         Catch ex As Exception
 
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -210,7 +211,7 @@ Public Class taxtable
         Catch ex As Exception
 
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -240,7 +241,7 @@ Public Class taxtable
         Catch ex As Exception
 
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -253,6 +254,7 @@ Public Class taxtable
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "edittaxTable"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("ptaxTableID", taxTableID)
                     .Parameters.AddWithValue("ptaxTablename", taxTableName)
                     .Parameters.AddWithValue("pCurrencyId", Currency.freightcurrencyid)
@@ -263,7 +265,7 @@ Public Class taxtable
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return False
     End Function
@@ -277,6 +279,7 @@ Public Class taxtable
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "deletetaxTable"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("ptaxTableID", taxTableID)
                     .ExecuteNonQuery()
                     ' Reports success as 1 and failure as 0 rather than as a Boolean.
@@ -287,7 +290,7 @@ Public Class taxtable
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
             Return 0
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return 0
     End Function
@@ -313,7 +316,7 @@ Public Class taxtable
         Catch ex As Exception
 
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return Nothing
     End Function

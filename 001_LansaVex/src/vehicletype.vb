@@ -49,6 +49,7 @@ Imports MySql.Data.MySqlClient
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "addvehicletype"
+                    .Parameters.Clear()
                     ' vehicletype is already upper case, and ToTitleCase leaves words that are all capitals
                     ' unchanged, so "PICK UP" is sent as "PICK UP".
                     .Parameters.AddWithValue("pvehicletype", textInfo.ToTitleCase(vehicletype))
@@ -60,7 +61,7 @@ Imports MySql.Data.MySqlClient
             MsgBox(ex.Message, MsgBoxStyle.OkOnly)
             Return False
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return False
     End Function
@@ -125,7 +126,7 @@ Imports MySql.Data.MySqlClient
             End If
         Catch ex As Exception
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -162,7 +163,7 @@ Imports MySql.Data.MySqlClient
             End If
         Catch ex As Exception
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -199,7 +200,7 @@ Imports MySql.Data.MySqlClient
             End If
         Catch ex As Exception
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -211,6 +212,7 @@ Imports MySql.Data.MySqlClient
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "editvehicletype"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pvehicletypeid", vehicletypeid)
                     .Parameters.AddWithValue("pvehicletype", vehicletype)
                     .ExecuteNonQuery()
@@ -221,7 +223,7 @@ Imports MySql.Data.MySqlClient
             MsgBox(ex.Message, MsgBoxStyle.OkOnly)
             Return False
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return False
     End Function
@@ -238,6 +240,7 @@ Imports MySql.Data.MySqlClient
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "deletevehicletype"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pvehicletypeid", vehicletypeid)
 
                     .ExecuteNonQuery()
@@ -247,7 +250,7 @@ Imports MySql.Data.MySqlClient
         Catch ex As Exception
             MsgBox(ex.Message, vbExclamation + vbOKOnly, "")
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return 0
     End Function

@@ -99,6 +99,7 @@ Public Class warehouse
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "addwarehouse"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pname", name)
                     .Parameters.AddWithValue("pAddress", Address)
                     .Parameters.AddWithValue("pCity", City)
@@ -113,7 +114,7 @@ Public Class warehouse
         Finally
             ' Only the connection is closed. _cm is kept for later calls on this instance, so it
             ' is not disposed.
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return False
     End Function
@@ -169,7 +170,7 @@ Public Class warehouse
 
         Catch ex As Exception
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -199,7 +200,7 @@ Public Class warehouse
 
         Catch ex As Exception
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -211,6 +212,7 @@ Public Class warehouse
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "editwarehouse"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pwarehouseid", warehouseid)
                     .Parameters.AddWithValue("pname", name)
                     .Parameters.AddWithValue("pAddress", Address)
@@ -224,7 +226,7 @@ Public Class warehouse
             MsgBox(ex.Message)
             Return False
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return False
     End Function
@@ -236,6 +238,7 @@ Public Class warehouse
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "deletewarehouse"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pwarehouseid", warehouseid)
                     .ExecuteNonQuery()
                     Return 1
@@ -245,7 +248,7 @@ Public Class warehouse
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
             Return 0
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return 0
     End Function
@@ -260,6 +263,7 @@ Public Class warehouse
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "addwarehouseNumber"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pnumber", numb)
                     .ExecuteNonQuery()
                     Return True
@@ -269,7 +273,7 @@ Public Class warehouse
             MsgBox(ex.Message)
             Return False
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
 
         End Try
         Return False
@@ -304,7 +308,7 @@ Public Class warehouse
             Return Nothing
 
         Finally
-            cm.Connection.Close()
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -321,6 +325,7 @@ Public Class warehouse
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "addWaiverShippingline"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pShipline", Shipline)
                     .ExecuteNonQuery()
                     Return True
@@ -330,7 +335,7 @@ Public Class warehouse
             MsgBox(ex.Message)
             Return False
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
 
         End Try
         Return False
@@ -362,7 +367,7 @@ Public Class warehouse
             Return Nothing
 
         Finally
-            cm.Connection.Close()
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
         End Try
         Return Nothing
     End Function

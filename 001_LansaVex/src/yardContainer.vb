@@ -200,6 +200,7 @@ Public Class yardContainer
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "addyardContainer"
+                    .Parameters.Clear()
                     ' AddWithValue takes its MySQL type from the runtime type of each value. The
                     ' names must match the stored procedure's parameter names, not the property
                     ' names.
@@ -225,7 +226,7 @@ Public Class yardContainer
             _cm.Parameters.Clear()
             ' This closes the shared _cn connection. Every method calls connect() before it uses
             ' the command again.
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
 
         Return False
@@ -264,7 +265,7 @@ Public Class yardContainer
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
 
         Return Nothing
@@ -301,7 +302,7 @@ Public Class yardContainer
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
 
         Return Nothing
@@ -316,6 +317,7 @@ Public Class yardContainer
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "selectShipYardContainersbyNumber"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pNumber", num)
                     Dim posting As MySqlDataReader
                     posting = .ExecuteReader
@@ -335,7 +337,7 @@ Public Class yardContainer
             Return Nothing
         Finally
             _cm.Parameters.Clear()
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
 
         Return Nothing
@@ -369,7 +371,7 @@ Public Class yardContainer
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
 
         Return Nothing
@@ -384,6 +386,7 @@ Public Class yardContainer
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "selectYardContainersByClientID"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pClientID", myClient.clientid)
                     Dim posting As MySqlDataReader
                     posting = .ExecuteReader
@@ -402,7 +405,7 @@ Public Class yardContainer
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
 
         Return Nothing
@@ -415,6 +418,7 @@ Public Class yardContainer
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "selectShipYardContainersByClientID"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pClientID", myClient.clientid)
                     Dim posting As MySqlDataReader
                     posting = .ExecuteReader
@@ -435,7 +439,7 @@ Public Class yardContainer
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
 
         Return Nothing
@@ -453,6 +457,7 @@ Public Class yardContainer
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "selectContainersForBookingByClientID"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pClientID", myClient.clientid)
                     Dim posting As MySqlDataReader
                     posting = .ExecuteReader
@@ -477,7 +482,7 @@ Public Class yardContainer
             ' The parameters are emptied here even though none were added, so the command starts
             ' the next call clean.
             _cm.Parameters.Clear()
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
 
         Return Nothing
@@ -509,7 +514,7 @@ Public Class yardContainer
             Return Nothing
         Finally
             _cm.Parameters.Clear()
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
 
         Return Nothing
@@ -542,7 +547,7 @@ Public Class yardContainer
             Return Nothing
         Finally
             _cm.Parameters.Clear()
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
 
         Return Nothing
@@ -575,7 +580,7 @@ Public Class yardContainer
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
 
         Return Nothing
@@ -592,6 +597,7 @@ Public Class yardContainer
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "selectYardContainersbyBookID"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pBookID", BkID)
                     Dim posting As MySqlDataReader
                     posting = .ExecuteReader
@@ -616,7 +622,7 @@ Public Class yardContainer
             Return Nothing
         Finally
             _cm.Parameters.Clear()
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
 
         Return Nothing
@@ -628,6 +634,7 @@ Public Class yardContainer
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "selectYardContainersbyPermitID"
+                    .Parameters.Clear()
                     ' The permit ID travels in the parameter named pBookID.
                     .Parameters.AddWithValue("pBookID", BkID)
                     Dim posting As MySqlDataReader
@@ -648,7 +655,7 @@ Public Class yardContainer
             Return Nothing
         Finally
             _cm.Parameters.Clear()
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
 
         Return Nothing
@@ -678,7 +685,7 @@ Public Class yardContainer
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
 
         Return Nothing
@@ -691,6 +698,7 @@ Public Class yardContainer
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "selectYardContainersbyYardID"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pYardID", Yard.yardid)
                     Dim posting As MySqlDataReader
                     posting = .ExecuteReader
@@ -711,7 +719,7 @@ Public Class yardContainer
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
 
         Return Nothing
@@ -728,6 +736,7 @@ Public Class yardContainer
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "selectunpaidbookings"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pcontainerid", Container.shipmentcontainerid)
                     Dim posting As MySqlDataReader
                     posting = .ExecuteReader
@@ -744,7 +753,7 @@ Public Class yardContainer
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
 
         Return Nothing
@@ -756,6 +765,7 @@ Public Class yardContainer
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "selectpaidunpaidbookings"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pcontainerid", Container.shipmentcontainerid)
                     Dim posting As MySqlDataReader
                     posting = .ExecuteReader
@@ -772,7 +782,7 @@ Public Class yardContainer
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
 
         Return Nothing
@@ -790,6 +800,7 @@ Public Class yardContainer
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "selectbookingList"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pdatefrom", adate1)
                     .Parameters.AddWithValue("pdateto", adate2)
                     Dim posting As MySqlDataReader
@@ -806,7 +817,7 @@ Public Class yardContainer
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.OkOnly, "booking List")
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -822,6 +833,7 @@ Public Class yardContainer
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "editYardContainer"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pyardContainerID", yardContainerID)
                     .Parameters.AddWithValue("pDetails", YardContainerDetails)
                     .Parameters.AddWithValue("pContainerStatus", Container.containerStatus)
@@ -835,7 +847,7 @@ Public Class yardContainer
             MsgBox(ex.Message)
             Return False
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
 
         Return False
@@ -852,6 +864,7 @@ Public Class yardContainer
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "editShipYardContainer"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pyardContainerID", yardContainerID)
                     .Parameters.AddWithValue("pDetails", YardContainerDetails)
                     .Parameters.AddWithValue("pContainerStatus", Container.containerStatus)
@@ -865,7 +878,7 @@ Public Class yardContainer
             MsgBox(ex.Message)
             Return False
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
 
         Return False
@@ -883,6 +896,7 @@ Public Class yardContainer
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "editYardBookedContainer"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pyardContainerID", yardContainerID)
                     ' Yard.ShippingAgent.name is sent as the yard type. Only items from the
                     ' booking, permit and ship-yard lists hold YardType in this slot.
@@ -899,7 +913,7 @@ Public Class yardContainer
             Return False
         Finally
             _cm.Parameters.Clear()
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
 
         Return False
@@ -916,6 +930,7 @@ Public Class yardContainer
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "addBookedContainerDetails"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pBookID", bkID)
                     .Parameters.AddWithValue("pContainerID", Container.shipmentcontainerid)
                     .ExecuteNonQuery()
@@ -927,7 +942,7 @@ Public Class yardContainer
             Return False
         Finally
             _cm.Parameters.Clear()
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
 
         Return False
@@ -945,6 +960,7 @@ Public Class yardContainer
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "AddPermitContainer"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pyardContainerID", yardContainerID)
                     .Parameters.AddWithValue("pYardType", Yard.ShippingAgent.name)
                     .Parameters.AddWithValue("pExportPermitID", ExportPermit.exportPermitID)
@@ -960,7 +976,7 @@ Public Class yardContainer
             Return False
         Finally
             _cm.Parameters.Clear()
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
 
         Return False
@@ -978,6 +994,7 @@ Public Class yardContainer
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "RemoveYardBookedContainer"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pyardContainerID", yardContainerID)
                     ' The container's current status is sent as it stands. Set
                     ' Container.containerStatus to the status wanted after removal before calling.
@@ -994,7 +1011,7 @@ Public Class yardContainer
             Return False
         Finally
             _cm.Parameters.Clear()
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
 
         Return False
@@ -1008,6 +1025,7 @@ Public Class yardContainer
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "RemovePermitContainer"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pyardContainerID", yardContainerID)
                     ' As in RemoveYardBookedContainer, the status sent is whatever
                     ' Container.containerStatus holds at call time.
@@ -1023,7 +1041,7 @@ Public Class yardContainer
             Return False
         Finally
             _cm.Parameters.Clear()
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
 
         Return False
@@ -1036,6 +1054,7 @@ Public Class yardContainer
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "bookinganalysis"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pagentid", agentid)
                     .Parameters.AddWithValue("phouseid", hseid)
                     .Parameters.Add("bookingtotalamountpaid", MySqlDbType.Decimal)
@@ -1057,7 +1076,7 @@ Public Class yardContainer
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
 
         Return Nothing
@@ -1076,6 +1095,7 @@ Public Class yardContainer
                     .CommandText = "selectcontainerbooking"
                     .CommandType = CommandType.StoredProcedure
 
+                    .Parameters.Clear()
                     With .Parameters
                         .AddWithValue("pcontainer", mycontainer)
                         .AddWithValue("poceanmasterid", omid)
@@ -1099,7 +1119,7 @@ Public Class yardContainer
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -1116,6 +1136,7 @@ Public Class yardContainer
                     .CommandText = "selectPettyCashbooking"
                     .CommandType = CommandType.StoredProcedure
 
+                    .Parameters.Clear()
                     With .Parameters
                         ' The log ID is sent under the name pexpenseid.
                         .AddWithValue("pexpenseid", LogBook.LogID)
@@ -1139,7 +1160,7 @@ Public Class yardContainer
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return Nothing
     End Function
@@ -1155,6 +1176,7 @@ Public Class yardContainer
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "deleteYardContainer"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pyardContainerID", yardContainerID)
                     .ExecuteNonQuery()
                 End With
@@ -1164,7 +1186,7 @@ Public Class yardContainer
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
             Return 0
         Finally
-            _cm.Connection.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
 
     End Function
