@@ -74,6 +74,13 @@ Public Module MainModule
             Return String.Empty
         End Try
     End Function
+    ''' <summary>
+    ''' True for a loopback or private-network address (127.x, 10.x, 172.16-31.x, 192.168.x), which
+    ''' the connect functions count as a Local database.
+    ''' </summary>
+    Friend Function IsPrivateAddress(ByVal host As String) As Boolean
+        Return System.Text.RegularExpressions.Regex.IsMatch(host, "^(10\.|127\.|192\.168\.|172\.(1[6-9]|2\d|3[01])\.)")
+    End Function
     Public Function ConnSource() As String
         Try
             Dim conString As String
@@ -257,7 +264,7 @@ Public Module MainModule
             Dim Password As String = regAccess.Decrypt(node("Password")?.InnerText)
 
             ' Build connection string
-            If System.Text.RegularExpressions.Regex.IsMatch(Host, "^\d{1,3}(\.\d{1,3}){3}$") AndAlso Not System.Text.RegularExpressions.Regex.IsMatch(Host, "^(10\.|127\.|192\.168\.|172\.(1[6-9]|2\d|3[01])\.)") Then
+            If System.Text.RegularExpressions.Regex.IsMatch(Host, "^\d{1,3}(\.\d{1,3}){3}$") AndAlso Not IsPrivateAddress(Host) Then
 
                 DatabaseInUse = "Remote"
                 DatabaseConn = "Remote Connection"
@@ -322,7 +329,7 @@ Public Module MainModule
                 _cn.Open()
 
                 ' Check if the IP is remote by trying to match it to a private network
-                If System.Text.RegularExpressions.Regex.IsMatch(serverloc, "^\d{1,3}(\.\d{1,3}){3}$") AndAlso Not System.Text.RegularExpressions.Regex.IsMatch(serverloc, "^(10\.|127\.|192\.168\.|172\.(1[6-9]|2\d|3[01])\.)") Then
+                If System.Text.RegularExpressions.Regex.IsMatch(serverloc, "^\d{1,3}(\.\d{1,3}){3}$") AndAlso Not IsPrivateAddress(serverloc) Then
 
                     ' Same rule as in GetConnectionString: a dotted four-number host outside
                     ' the private and loopback ranges is Remote, and everything else is Local.
@@ -361,7 +368,7 @@ Public Module MainModule
                             ' After a retry the label follows a different rule. Only a private
                             ' or loopback address prefix or exactly "localhost" is Local, so any
                             ' other host name is labelled Remote.
-                            DatabaseConn = If(System.Text.RegularExpressions.Regex.IsMatch(serverloc, "^(10\.|127\.|192\.168\.|172\.(1[6-9]|2\d|3[01])\.)") OrElse serverloc = "localhost", "Local Connection", "Remote Connection")
+                            DatabaseConn = If(IsPrivateAddress(serverloc) OrElse serverloc = "localhost", "Local Connection", "Remote Connection")
                             If MsgBox("Connection Available" & vbCrLf & "Do you want to connect to it?", vbQuestion + vbYesNo, "Database Reconnected") = MsgBoxResult.Yes Then
 
                                 Return True
@@ -528,7 +535,7 @@ Public Module MainModule
                         conn.CanConnect = True
                         ' Same rule as in connect: only a private or loopback address prefix or
                         ' "localhost" is labelled Local. DatabaseInUse is not updated here.
-                        DatabaseConn = If(System.Text.RegularExpressions.Regex.IsMatch(Host, "^(10\.|127\.|192\.168\.|172\.(1[6-9]|2\d|3[01])\.)") OrElse Host = "localhost", "Local Connection", "Remote Connection")
+                        DatabaseConn = If(IsPrivateAddress(Host) OrElse Host = "localhost", "Local Connection", "Remote Connection")
                         If MsgBox("Connection Available" & vbCrLf & "Do you want to connect to it?", vbQuestion + vbYesNo, "Database Reconnected") = MsgBoxResult.Yes Then
 
                             Return True

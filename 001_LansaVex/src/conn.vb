@@ -134,7 +134,7 @@ Public Class conn
                 Try
                     .Open()
                     ' Check if the host is a remote IP address: one outside the private and loopback ranges.
-                    If Regex.IsMatch(Host, "^\d{1,3}(\.\d{1,3}){3}$") AndAlso Not Regex.IsMatch(Host, "^(10\.|127\.|192\.168\.|172\.(1[6-9]|2\d|3[01])\.)") Then
+                    If Regex.IsMatch(Host, "^\d{1,3}(\.\d{1,3}){3}$") AndAlso Not IsPrivateAddress(Host) Then
                         DatabaseInUse = "Remote"
                         DatabaseConn = "Remote Connection"
                     Else
@@ -160,7 +160,7 @@ Public Class conn
                                 ' This branch classifies the host by a different rule from the
                                 ' first attempt: anything other than a private or loopback address
                                 ' or localhost, including a host name, is reported as Remote here.
-                                DatabaseConn = If(Regex.IsMatch(Host, "^(10\.|127\.|192\.168\.|172\.(1[6-9]|2\d|3[01])\.)") OrElse Host = "localhost", "Local Connection", "Remote Connection")
+                                DatabaseConn = If(IsPrivateAddress(Host) OrElse Host = "localhost", "Local Connection", "Remote Connection")
 
                                 result = MsgBox("Connection Available" & vbCrLf & "Do you want to connect to it?",
                                 MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Database Reconnected")
