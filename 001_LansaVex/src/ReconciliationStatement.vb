@@ -243,7 +243,6 @@ Public Class ReconciliationStatement
                     End With
                 End If
             Catch myerror As MySql.Data.MySqlClient.MySqlException
-                If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
                 ' 1451 is MySQL's foreign-key error for a row that other rows still reference.
                 ' Other MySqlExceptions show nothing. Both cases fall through and return 0, the
                 ' Integer default.
@@ -252,9 +251,10 @@ Public Class ReconciliationStatement
                 End If
 
             Catch ex As Exception
-                If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
                 MsgBox(ex.Message(), MsgBoxStyle.Exclamation, "")
                 Return 0
+            Finally
+                If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             End Try
         End Using
     End Function
