@@ -44,19 +44,12 @@ Public Class DataConnectionFormTests
     Public Sub Connect_CountsALoopbackAddressAsTheLocalDatabase()
         TestDatabase.Use()
         PointAt("127.0.0.1", 3306)
-        Assert.Equal({"Local", "Local"}, ConnectedAs())
-    End Sub
-
-    ' What the screens' connect and then the data classes' connect count the database as. Apart from the test,
-    ' since Mono runs MainModule's initializer when it compiles a method using it.
-    <Runtime.CompilerServices.MethodImpl(Runtime.CompilerServices.MethodImplOptions.NoInlining)>
-    Private Shared Function ConnectedAs() As String()
         Assert.True(New conn().connect())
-        Dim screens As String = MainModule.DatabaseInUse
+        Assert.Equal("Local", MainModule.DatabaseInUse)
         MainModule.DatabaseInUse = "None"
         Assert.True(MainModule.connect())
-        Return {screens, MainModule.DatabaseInUse}
-    End Function
+        Assert.Equal("Local", MainModule.DatabaseInUse)
+    End Sub
 
     <Fact>
     Public Sub Connect_WithTheServerDownAsksToRetryAndStopsOnCancel()

@@ -16,18 +16,6 @@ Public Module TestDatabase
             "<Datasource><Host>localhost</Host><Database>" & Name & "</Database><Port>3306</Port>" &
             "<Username>freight</Username><Password>" & regAccess.Encrypt("freight") & "</Password>" &
             "<ConnectionSource>XMLFile</ConnectionSource></Datasource>")
-        ' MainModule reads the file from its default AppDir when first touched, before AppDir can
-        ' be changed; where none is there, the same file is put there for that moment only.
-        Dim first As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.CommonApplicationData), "SFO")
-        Dim placed As Boolean = Not File.Exists(Path.Combine(first, "datasource.mgf"))
-        If placed Then Directory.CreateDirectory(first) : File.Copy(Path.Combine(dir, "SFO", "datasource.mgf"), Path.Combine(first, "datasource.mgf"))
-        PointAt(dir)
-        If placed Then File.Delete(Path.Combine(first, "datasource.mgf"))
-    End Sub
-
-    ' Apart from Use, since Mono runs MainModule's initializer when it compiles a method using it.
-    <Runtime.CompilerServices.MethodImpl(Runtime.CompilerServices.MethodImplOptions.NoInlining)>
-    Private Sub PointAt(dir As String)
         MainModule.AppDir = dir
     End Sub
 End Module
