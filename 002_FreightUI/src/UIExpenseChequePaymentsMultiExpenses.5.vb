@@ -11,8 +11,8 @@ Partial Public Class UIExpenseChequePaymentsMultiExpenses
             ' showing the last one processed.
             For Each company As companyexpenses In lvAccountsCur.SelectedObjects
                 btnPayVoucher.Enabled = True
-                ' A failure on one expense drops only its remaining assignments; fields already
-                ' set stay, and the loop moves on.
+                ' A failure on one expense stops the load, reports the error and disables paying,
+                ' deleting and editing until an expense loads completely.
                 Try
                     txtAmount.Visible = True
                     With company
@@ -67,10 +67,15 @@ Partial Public Class UIExpenseChequePaymentsMultiExpenses
                         pnlCarNumbers.Visible = False
                     End If
                     btnDelete.Enabled = True
+                    btnAdd.Enabled = True
                     btnAdd.Text = "&Edit"
                     btnExit.Text = "&Cancel"
                 Catch ex As Exception
-
+                    btnPayVoucher.Enabled = False
+                    btnDelete.Enabled = False
+                    btnAdd.Enabled = False
+                    MsgBox("Unable to load the selected expense: " & ex.Message)
+                    Return "OK"
                 End Try
             Next
             ' This runs even with nothing selected, so the form still locks and switches to edit
