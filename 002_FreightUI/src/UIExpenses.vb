@@ -41,14 +41,14 @@ Public Class UIExpenses
                 ' The one adapter serves both queries, so each call puts its own command in
                 ' SelectCommand before filling.
                 Me.MySqlDataAdapter1.SelectCommand = cmd
+                Me.MySqlDataAdapter1.Fill(DsFreight.dtCurrency)
             End If
-            Me.MySqlDataAdapter1.Fill(DsFreight.dtCurrency)
 
 
 
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
@@ -75,12 +75,12 @@ Public Class UIExpenses
 
                 End With
                 Me.MySqlDataAdapter1.SelectCommand = cmd
+                Me.MySqlDataAdapter1.Fill(Me.DsOtherExpenses.dtExpenses)
             End If
-            Me.MySqlDataAdapter1.Fill(Me.DsOtherExpenses.dtExpenses)
 
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             ' Connection is only assigned after a successful connect, so it is checked for Nothing
             ' before closing.
@@ -249,7 +249,7 @@ Public Class UIExpenses
 
                 datestart = New Date(Now.Year - 1, 1, 1)
 
-                dateend = System.DateTime.Today
+                dateend = System.DateTime.Today.AddYears(-1)
 
                 dtpfrom.Value = datestart
                 dtpto.Value = dateend
