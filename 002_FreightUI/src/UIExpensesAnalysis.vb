@@ -54,9 +54,10 @@ Public Class UIExpensesAnalysis
                     .Parameters.AddWithValue("pdate2", dtpFdateto.Value.Date)
                 End With
                 MySqlDataAdapter1.SelectCommand = mycom
+                MySqlDataAdapter1.Fill(dsPettyCash.dtExpensesDescription)
             End If
-            MySqlDataAdapter1.Fill(dsPettyCash.dtExpensesDescription)
         Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
             If mycom.Connection IsNot Nothing Then mycom.Connection.Close()
             mycom.Dispose()
@@ -76,9 +77,10 @@ Public Class UIExpensesAnalysis
                     .Parameters.AddWithValue("pdate2", dtpFdateto.Value.Date)
                 End With
                 MySqlDataAdapter2.SelectCommand = mycom
+                MySqlDataAdapter2.Fill(dsPettyCash.dtNonTransportExpenses)
             End If
-            MySqlDataAdapter2.Fill(dsPettyCash.dtNonTransportExpenses)
         Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
             If mycom.Connection IsNot Nothing Then mycom.Connection.Close()
             mycom.Dispose()
@@ -100,9 +102,10 @@ Public Class UIExpensesAnalysis
                 ' MySqlDataAdapter1 is shared with fillDT, so SelectCommand has to be reassigned
                 ' here before Fill.
                 MySqlDataAdapter1.SelectCommand = mycom
+                MySqlDataAdapter1.Fill(dsPettyCash.dtExpensesCarNumbers)
             End If
-            MySqlDataAdapter1.Fill(dsPettyCash.dtExpensesCarNumbers)
         Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
             If mycom.Connection IsNot Nothing Then mycom.Connection.Close()
             mycom.Dispose()
@@ -229,7 +232,7 @@ Public Class UIExpensesAnalysis
                 Else
                     yr = Now.Year
                 End If
-                datefrom = New DateTime(yr, mnth, 1)
+                datefrom = New DateTime(Now.Year, Now.Month, 1).AddMonths(1)
                 numdays = System.DateTime.DaysInMonth(yr, mnth)
 
                 dateto = New DateTime(yr, mnth, numdays)
