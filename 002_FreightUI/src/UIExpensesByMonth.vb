@@ -25,6 +25,7 @@ Public Class UIExpensesByMonth
             End If
             MySqlDataAdapter1.Fill(DAccounting.dtExpensesByMonths)
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
 
         Finally
             If mysqlcomd.Connection IsNot Nothing Then
