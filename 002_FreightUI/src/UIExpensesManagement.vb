@@ -23,6 +23,7 @@ Public Class UIExpensesManagement
 
             MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
 
         Finally
             ' Closes the mycon connection, which all three loaders share.
@@ -45,6 +46,7 @@ Public Class UIExpensesManagement
 
             MySqlDataAdapter1.Fill(dsFreight.dtCurrency)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
 
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
@@ -95,6 +97,7 @@ Public Class UIExpensesManagement
             End If
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
 
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
