@@ -58,6 +58,9 @@ Public Class UIExpensesSummary
             End If
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
+            cmd.Dispose()
         End Try
     End Sub
     Public Sub fillDT()
@@ -74,10 +77,11 @@ Public Class UIExpensesSummary
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
             End If
-            ' Any error is swallowed. The table stays cleared and the report still renders without
+            ' Any error is shown. The table stays cleared and the report still renders without
             ' those rows.
             MySqlDataAdapter1.Fill(DAccounting.dtDailySummary)
         Catch ex As Exception
+            MsgBox(ex.Message)
 
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
@@ -100,6 +104,7 @@ Public Class UIExpensesSummary
             End If
             MySqlDataAdapter1.Fill(DAccounting.dtTransportExpenses)
         Catch ex As Exception
+            MsgBox(ex.Message)
 
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
@@ -126,6 +131,7 @@ Public Class UIExpensesSummary
     Public Sub currency()
         Dim cmd As New MySqlCommand
         Try
+            dsFreight.dtCurrency.Clear()
             If mycon.connect = True Then
                 With cmd
                     .Connection = mycon._cn
@@ -136,6 +142,7 @@ Public Class UIExpensesSummary
             End If
             MySqlDataAdapter1.Fill(dsFreight.dtCurrency)
         Catch ex As Exception
+            MsgBox(ex.Message)
 
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
@@ -159,6 +166,7 @@ Public Class UIExpensesSummary
             End If
             MySqlDataAdapter1.Fill(DAccounting.dtDriverAccDetails)
         Catch ex As Exception
+            MsgBox(ex.Message)
 
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
@@ -260,6 +268,7 @@ Public Class UIExpensesSummary
             End If
             MySqlDataAdapter1.Fill(DAccounting.dtApproveSummary)
         Catch ex As Exception
+            MsgBox(ex.Message)
 
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
