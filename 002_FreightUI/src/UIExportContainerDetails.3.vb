@@ -50,7 +50,7 @@ Partial Public Class UIExportContainerDetails
             lvPermits.Enabled = True
             btnDeleteMDA.Enabled = False
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "Save Unsuccessful")
         End Try
 
     End Sub
@@ -92,7 +92,7 @@ Partial Public Class UIExportContainerDetails
             lvPermits.Enabled = True
             btnDeleteMDA.Enabled = False
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "Save Unsuccessful")
         End Try
 
 
@@ -208,7 +208,7 @@ Partial Public Class UIExportContainerDetails
     End Sub
     ''' <summary>
     ''' Counts calendar days inclusive of both ends, then subtracts the Sunday boundaries and the
-    ''' Monday boundaries crossed. Example: Monday 1st to Monday 8th gives 8 - 1 - 1 = 6. On an
+    ''' Saturday boundaries crossed. Example: Monday 1st to Monday 8th gives 8 - 1 - 1 = 6. On an
     ''' exception the function returns 0.
     ''' </summary>
     Public Function getWorkingDaysBetween(ByVal startDate As Date, ByVal endDate As Date) As Integer
@@ -219,7 +219,7 @@ Partial Public Class UIExportContainerDetails
             Dim daysMinusDoubleCountedSundays As Integer
             'gets the number of Sundays between the dates
             weekends = DateDiff(DateInterval.WeekOfYear, startDate, endDate, FirstDayOfWeek.Sunday)
-            daysMinusWeekends = DateDiff(DateInterval.WeekOfYear, startDate, endDate, FirstDayOfWeek.Monday)
+            daysMinusWeekends = DateDiff(DateInterval.WeekOfYear, startDate, endDate, FirstDayOfWeek.Saturday)
 
             daysMinusDoubleCountedSundays = days - weekends - daysMinusWeekends
 
@@ -351,17 +351,18 @@ Partial Public Class UIExportContainerDetails
                 lblCompanyCode.Text = objBooking.BookingCode
                 ' A container that is both selected and checked is passed to both loops, so it is
                 ' linked twice.
+                Dim linked As Boolean = True
                 If (lvTerminal.SelectedItems.Count > 0) Then
-                    addBookedContainerDetails()
+                    linked = addBookedContainerDetails()
 
                 End If
 
-                ' The return values of both link functions are ignored, so a partial link still
-                ' reports "Save Successful".
+                ' A partial link is reported instead of "Save Successful".
                 If (lvTerminal.CheckedItems.Count > 0) Then
-                    addBookedContainerDetailsChecked()
+                    linked = addBookedContainerDetailsChecked() AndAlso linked
 
                 End If
+                If Not linked Then lblBookingSaveResults.Text = "Save Successful, but some containers were not linked"
                 Call loadTerminalShipment()
             Else
                 lblBookingSaveResults.Text = "Save Unsuccessful"
@@ -375,7 +376,7 @@ Partial Public Class UIExportContainerDetails
             lvBookingResults.Enabled = True
             btnDeleteBooking.Enabled = False
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "Save Unsuccessful")
         End Try
 
     End Sub
@@ -440,15 +441,17 @@ Partial Public Class UIExportContainerDetails
         objBooking.GateCloseDate = dtpGateClose.Value.Date
         If objBooking.EditLoadingBooking Then
             lblBookingSaveResults.Text = "Update Successful"
+            Dim linked As Boolean = True
             If (lvTerminal.SelectedItems.Count > 0) Then
-                addBookedContainerDetails()
+                linked = addBookedContainerDetails()
 
             End If
 
             If (lvTerminal.CheckedItems.Count > 0) Then
-                addBookedContainerDetailsChecked()
+                linked = addBookedContainerDetailsChecked() AndAlso linked
 
             End If
+            If Not linked Then lblBookingSaveResults.Text = "Update Successful, but some containers were not linked"
             Call loadTerminalShipment()
         Else
             lblBookingSaveResults.Text = "Update Unsuccessful"
