@@ -10,13 +10,14 @@ Partial Public Class UIExportContainerDetails
    ''' Fills the booking list from _ar, one row per booking. The subitem order below is fixed: the
    ''' single-result block further down reads the fields back by index (1 number, 3 client, 10
    ''' booking id, 14 destination, 19 ETD). Inserting or removing a subitem shifts every index
-   ''' after it. If any booking throws, for example because of a missing related object, the catch
-   ''' stops the fill and keeps the rows already added.
+   ''' after it. If a booking throws, for example because of a missing related object, that
+   ''' booking is skipped and the fill goes on with the rest.
    ''' </summary>
    Private Sub fillMainList()
        Try
            Dim cnt As Integer = 0
            For Each myBK As booking In _ar
+               Try
                Dim lvi As New ListViewItem(CStr(myBK.bookingDate))
                lvi.SubItems.Add(myBK.BookingNumber)
                lvi.SubItems.Add(myBK.ShippingLine.name)
@@ -41,6 +42,8 @@ Partial Public Class UIExportContainerDetails
                lvi.Tag = myBK
                lvBookingResults.Items.Add(lvi)
                cnt = cnt + 1
+               Catch rowEx As Exception
+               End Try
            Next
 
            ' The edit fields are filled only when the list holds exactly one row. The count
@@ -83,6 +86,7 @@ Partial Public Class UIExportContainerDetails
    Private Sub BookingCleaner()
        txtBookingNo.Text = ""
        lblCompanyCode.Text = "."
+       lblCompanyCodeBooking.Text = "."
        shipLineID = 0
        BookingLoadcombos()
    End Sub
@@ -263,19 +267,23 @@ Partial Public Class UIExportContainerDetails
    ''' <summary>
    ''' Works on the checked rows. The single shipmentcontainer is reused, and every field it sends
    ''' is reassigned on each pass before EvacuateToShipYard runs. An exception on one container
-   ''' skips all the rest, and nothing is reported.
+   ''' is reported, and the rest are still evacuated.
    ''' </summary>
    Private Sub EvacuateToShipSide()
        Try
            Dim shpContainer As New shipmentcontainer
 
            For Each tc As package In lvTerminal.CheckedObjects
+               Try
                shpContainer.YardContainer = New yardContainer(0, 0, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, New yard(shipYardID))
                shpContainer.LogBook = New LogBook(tc.norrarix.oceanmaster.ShipmentContainer.LogBook.LogID, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, "", "", New client(tc.norrarix.consignee.clientid))
                shpContainer.shipmentcontainerid = tc.norrarix.oceanmaster.ShipmentContainer.shipmentcontainerid
                shpContainer.Booking = New booking(tc.norrarix.oceanmaster.ShipmentContainer.Booking.bookingid)
                ' .Date strips the time, so only the calendar day is sent.
                shpContainer.EvacuateToShipYard(dtpEvacDate.Value.Date, tc.norrarix.oceanmaster.eta)
+               Catch rowEx As Exception
+                   MsgBox(rowEx.Message)
+               End Try
            Next
 
        Catch ex As Exception
@@ -292,11 +300,15 @@ Partial Public Class UIExportContainerDetails
            Dim shpContainer As New shipmentcontainer
 
            For Each tc As package In lvTerminal.SelectedObjects
+               Try
                shpContainer.YardContainer = New yardContainer(0, 0, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, New yard(shipYardID))
                shpContainer.LogBook = New LogBook(tc.norrarix.oceanmaster.ShipmentContainer.LogBook.LogID, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, "", "", New client(tc.norrarix.consignee.clientid))
                shpContainer.shipmentcontainerid = tc.norrarix.oceanmaster.ShipmentContainer.shipmentcontainerid
                shpContainer.Booking = New booking(tc.norrarix.oceanmaster.ShipmentContainer.Booking.bookingid)
                shpContainer.EvacuateToShipYard(dtpEvacDate.Value.Date, tc.norrarix.oceanmaster.eta)
+               Catch rowEx As Exception
+                   MsgBox(rowEx.Message)
+               End Try
            Next
 
        Catch ex As Exception
@@ -345,6 +357,7 @@ Partial Public Class UIExportContainerDetails
            If NorrarixID = 0 And lvShipside.CheckedItems.Count = 0 Then Exit Sub
 
            For Each tc As package In lvShipside.CheckedObjects
+               Try
                ' The status cannot change inside the loop, so an empty status stops on the first
                ' row before anything is saved.
                If cboShipSideStatus.Text = "" Then
@@ -407,6 +420,10 @@ Partial Public Class UIExportContainerDetails
                    lblShipsideSaveResults.Text = "Not Updated"
 
                End If
+               Catch rowEx As Exception
+                   lblShipsideSaveResults.Text = "Not Updated"
+                   MsgBox(rowEx.Message)
+               End Try
                ' Restarted on every row; the tick handler stops it after one tick.
                worker.Start()
 
@@ -423,6 +440,7 @@ Partial Public Class UIExportContainerDetails
            If NorrarixID = 0 Or lvShipside.SelectedItems.Count = 0 Then Exit Sub
 
            For Each tc As package In lvShipside.SelectedObjects
+               Try
                If cboShipSideStatus.Text = "" Then
                    MsgBox("Put in the Status")
                    Exit Sub
@@ -480,6 +498,10 @@ Partial Public Class UIExportContainerDetails
                    lblShipsideSaveResults.Text = "Not Updated"
 
                End If
+               Catch rowEx As Exception
+                   lblShipsideSaveResults.Text = "Not Updated"
+                   MsgBox(rowEx.Message)
+               End Try
                worker.Start()
 
            Next
