@@ -27,7 +27,7 @@ Partial Public Class UIExportContainerDetails
                 bk.deletebooking()
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -68,7 +68,7 @@ Partial Public Class UIExportContainerDetails
             shippedlist = norrarix.selectExportShipsideContainersByDate(dt1, dt2)
             lvShipped.SetObjects(shippedlist)
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
     Private Sub lvShipside_ItemChecked(sender As Object, e As ItemCheckedEventArgs) Handles lvShipside.ItemChecked
@@ -82,7 +82,7 @@ Partial Public Class UIExportContainerDetails
             Dim sle As New LogBookEntry(BookedRef)
             sle.ShowDialog()
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -177,7 +177,7 @@ Partial Public Class UIExportContainerDetails
             lvTerminal.SetObjects(shipments)
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 
