@@ -139,13 +139,17 @@ Partial Public Class UIExportContainerDetails
             btnAddMDA.Text = "&Edit"
             btnExitMDA.Text = "&Cancel"
         Catch ex As Exception
+            MsgBox(ex.Message)
+            Return "error"
         End Try
         Return "OK"
     End Function
     Private Async Sub lvPermits_Click(sender As Object, e As EventArgs) Handles lvPermits.Click
         ' Awaited first so the date pickers hold the selected permit's dates before the label is
         ' worked out.
-        Await GetLvPermitObjects()
+        If Await GetLvPermitObjects() <> "OK" Then
+            Exit Sub
+        End If
         ' When the permit date equals this value, the count runs from the application date to
         ' today; any other date ends the count at the permit date.
         If dtpPermitDate.Value = "01-01-2001" Then
