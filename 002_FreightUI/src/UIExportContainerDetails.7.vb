@@ -12,8 +12,9 @@ Partial Public Class UIExportContainerDetails
 
     Private Async Sub lvTerminal_Click(sender As Object, e As EventArgs) Handles lvTerminal.Click
         Try
-            ' Enabled first, so it stays enabled even if a load below fails.
-            btnTerminalUpdate.Enabled = True
+            ' Enabled again once the loads below finish; an error that reaches the Catch leaves it
+            ' disabled.
+            btnTerminalUpdate.Enabled = False
 
             ' Awaited so the terminal status is filled only after the terminal records finish
             ' reloading.
@@ -21,7 +22,10 @@ Partial Public Class UIExportContainerDetails
             fillTerminalStatus()
 
             LoadClientBookings()
+            btnTerminalUpdate.Enabled = True
         Catch ex As Exception
+            btnTerminalUpdate.Enabled = False
+            MsgBox(ex.Message)
         End Try
     End Sub
 #Region "Form, lists and pending / terminal updates"
@@ -70,7 +74,7 @@ Partial Public Class UIExportContainerDetails
             Dim lg As New LogBook
             lvBookedContainers.SetObjects(lg.SelectBookings())
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -79,7 +83,7 @@ Partial Public Class UIExportContainerDetails
             Dim pkg As New package
             lvPending.SetObjects(pkg.selectExportPendingContainers())
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -88,7 +92,7 @@ Partial Public Class UIExportContainerDetails
             Dim pkg As New package
             lvShipside.SetObjects(pkg.selectExportShipsideContainers())
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -167,7 +171,7 @@ Partial Public Class UIExportContainerDetails
                 txtTerminalContainerRemarks.Text = tce.ContainerRemarks
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 
