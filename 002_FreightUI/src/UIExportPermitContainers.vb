@@ -109,7 +109,7 @@ Public Class UIExportPermitContainers
     End Sub
 
     ''' <summary>
-    ''' Any exception here is swallowed, so the form stays in Save mode with no message.
+    ''' Any exception here is reported as Save Unsuccessful, and the form stays in Save mode.
     ''' </summary>
     Private Sub saveInfo()
         Try
@@ -146,7 +146,8 @@ Public Class UIExportPermitContainers
             btnDeletePermit.Enabled = False
 
         Catch ex As Exception
-
+            lblSaveResultsPermit.Text = "Save Unsuccessful"
+            worker.Start()
         End Try
 
     End Sub
@@ -451,7 +452,7 @@ Public Class UIExportPermitContainers
                             ' Index 9 is the shipment container ID and index 11 the yard container
                             ' ID in the permit container list layout.
                             .Container = New shipmentcontainer(lvBookedContainers.CheckedItems(t).SubItems(9).Text, Nothing, "", "", 0, Nothing, "", contStatus)
-                            .LogBook = New LogBook(lvBookedContainers.CheckedItems(t).SubItems(6).Text)
+                            .LogBook = New LogBook(lvBookedContainers.CheckedItems(t).SubItems(13).Text)
                             .yardContainerID = lvBookedContainers.CheckedItems(t).SubItems(11).Text
                             If yardCon.RemovePermitContainer = False Then
                                 lblSaveResultsPermit.Text = "Removal Unsuccessful"
@@ -549,7 +550,7 @@ Public Class UIExportPermitContainers
                     For Each lis As ListViewItem In Me.lvBookedContainers.CheckedItems
                         With yardCon
                             .Container = New shipmentcontainer(lvBookedContainers.CheckedItems(t).SubItems(9).Text, Nothing, "", "", 0, Nothing, "", contStatus)
-                            .LogBook = New LogBook(lvBookedContainers.CheckedItems(t).SubItems(6).Text)
+                            .LogBook = New LogBook(lvBookedContainers.CheckedItems(t).SubItems(13).Text)
                             .yardContainerID = lvBookedContainers.CheckedItems(t).SubItems(11).Text
                             If yardCon.RemoveYardBookedContainer(ExportPermitID) = False Then
                                 lblSaveResultsPermit.Text = "Removal Unsuccessful"
