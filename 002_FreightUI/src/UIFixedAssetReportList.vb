@@ -26,7 +26,7 @@ Public Class UIFixedAssetReportList
             MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "Company Details", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             If com.Connection IsNot Nothing Then com.Connection.Close()
             com.Dispose()
@@ -45,8 +45,8 @@ Public Class UIFixedAssetReportList
     Sub FixedAssets()
         Dim com As New MySqlCommand
         Try
-            ' Cleared first so a refresh replaces the rows. Errors are swallowed, so a failed load
-            ' leaves the table empty.
+            ' Cleared first so a refresh replaces the rows. A failed load is reported to the user
+            ' and leaves the table empty.
             DsReports.dtFixedAssets.Clear()
             If mycon.connect = True Then
                 With com
@@ -62,7 +62,7 @@ Public Class UIFixedAssetReportList
             MySqlDataAdapter1.Fill(DsReports.dtFixedAssets)
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "Fixed Assets", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             ' Each loader closes the connection, so the next one reconnects through mycon.connect.
             If com.Connection IsNot Nothing Then com.Connection.Close()
