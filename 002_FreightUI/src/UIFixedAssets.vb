@@ -82,7 +82,7 @@ Public Class UIFixedAssets
             worker.Start()
 
         Catch exp As Exception
-
+            MsgBox(exp.Message, vbExclamation, "Error")
         End Try
     End Sub
    
@@ -152,7 +152,7 @@ Public Class UIFixedAssets
             End If
 
         Catch ex As Exception
-
+            MsgBox(ex.Message, vbExclamation, "Error")
         End Try
     End Sub
 
@@ -201,7 +201,7 @@ Public Class UIFixedAssets
 
 
         Catch ex As Exception
-
+            MsgBox(ex.Message, vbExclamation, "Error")
         End Try
     End Sub
 
@@ -266,7 +266,7 @@ Public Class UIFixedAssets
             worker.Start()
 
         Catch exp As Exception
-
+            MsgBox(exp.Message, vbExclamation, "Error")
         End Try
     End Sub
 
@@ -291,10 +291,11 @@ Public Class UIFixedAssets
             End If
 
             worker.Start()
-            Cursor.Current = Cursors.Default
 
         Catch exp As Exception
-
+            MsgBox(exp.Message, vbExclamation, "Error")
+        Finally
+            Cursor.Current = Cursors.Default
         End Try
     End Sub
 
