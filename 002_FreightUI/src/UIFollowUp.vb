@@ -171,6 +171,10 @@ Public Class UIFollowUp
         If contactID = Nothing Or 0 Then
             saveContact()
         End If
+        If contactID <= 0 Then
+            lblResults.Text = "Save Unsuccessful"
+            Exit Sub
+        End If
         Dim myContact As New Clientfollowup(Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, "", Nothing, "")
         myContact.ContactDate = dtpStartDate.Value.Date
         myContact.ContactPersonId = New clientcontactperson(contactID, "", "", "", Nothing, False)
@@ -204,6 +208,10 @@ Public Class UIFollowUp
         If contactID = Nothing Or 0 Then
             saveContact()
         End If
+        If contactID <= 0 And cboContactPerson.Text <> "" Then
+            lblResults.Text = "Save Unsuccessful"
+            Exit Sub
+        End If
         Dim myContact As New Clientfollowup(Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, "", Nothing, "")
         myContact.FollowId = followID
         myContact.ContactDate = dtpStartDate.Value.Date
@@ -228,7 +236,7 @@ Public Class UIFollowUp
 
         worker.Start()
         pnlMain.Enabled = False
-        btnAdd.Text = "&New Schedule"
+        btnAdd.Text = "&Edit"
 
 
     End Sub
@@ -280,11 +288,12 @@ Public Class UIFollowUp
 
     Private Sub cboContactPerson_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cboContactPerson.SelectedIndexChanged
         Try
-            ' Typed text that selects no list item throws here, and that leaves contactID
-            ' unchanged.
+            ' Typed text that selects no list item throws here, and that resets contactID
+            ' to zero.
             contactID = DirectCast(cboContactPerson.SelectedItem, clientcontactperson).contactpersonid
 
         Catch ex As Exception
+            contactID = 0
 
         End Try
     End Sub
@@ -325,6 +334,7 @@ Public Class UIFollowUp
 
     Private Sub cbonorrarix_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboNorrarix.SelectedIndexChanged
         ' Changing the client reloads the employee and contact lists for that client.
+        If cboNorrarix.SelectedItem Is Nothing Then Exit Sub
         clID = DirectCast(cboNorrarix.SelectedItem, client).clientid
         loadcombos()
     End Sub
