@@ -23,6 +23,7 @@ Public Class UIFreightAdminFeeReport
                     MySqlDataAdapter1.SelectCommand = sqlcmd
                 End If
             End With
+            DsFreight.dtCurrency.Clear()
             MySqlDataAdapter1.Fill(DsFreight.dtCurrency)
         Catch ex As Exception
         Finally
@@ -213,6 +214,7 @@ Public Class UIFreightAdminFeeReport
                     MySqlDataAdapter1.SelectCommand = sqlcmd
                 End If
             End With
+            DsFreight.dtCompanyDetails.Clear()
             MySqlDataAdapter1.Fill(DsFreight.dtCompanyDetails)
         Catch ex As Exception
         Finally
