@@ -79,7 +79,7 @@ Public Class UIFreightAdminPaymentList
             tsStatuslblOrigin.Text = originTotal
 
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Load Payments")
         End Try
 
     End Sub
@@ -280,7 +280,7 @@ Public Class UIFreightAdminPaymentList
 
 
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Search Payments")
         End Try
 
     End Sub
