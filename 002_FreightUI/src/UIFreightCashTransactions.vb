@@ -37,10 +37,11 @@ Public Class UIFreightCashTransactions
                     MySqlDataAdapter1.SelectCommand = coma
                 End With
             End If
-            ' Any error here is caught and ignored, and the report renders with whatever the
-            ' tables hold.
+            ' Any error here is caught and shown to the user, and the report renders with whatever
+            ' the tables hold.
             MySqlDataAdapter1.Fill(Me.dsReports.dtBankTransactions)
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation)
 
         Finally
             If coma.Connection IsNot Nothing Then coma.Connection.Close()
@@ -66,6 +67,7 @@ Public Class UIFreightCashTransactions
             End If
             MySqlDataAdapter1.Fill(Me.dsReports.dtCompanyDetails)
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation)
 
         Finally
             If coma.Connection IsNot Nothing Then coma.Connection.Close()
