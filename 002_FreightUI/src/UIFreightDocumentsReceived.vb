@@ -148,14 +148,14 @@ Public Class UIFreightDocumentsReceived
                     ' The adapter is shared by every fill on this form, and each fill replaces its
                     ' SelectCommand, so fills must run one after another.
                     Me.MySqlDataAdapter1.SelectCommand = cmd
+                    MySqlDataAdapter1.Fill(Me.DsFreight.dtFreightPayments1)
 
                 End If
-                MySqlDataAdapter1.Fill(Me.DsFreight.dtFreightPayments1)
 
             End With
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             ' The connection from mycon is closed after every fill, whether it succeeded or not.
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
@@ -200,10 +200,11 @@ Public Class UIFreightDocumentsReceived
                     .CommandText = "select * from companydetails"
                     .CommandType = CommandType.Text
                     MySqlDataAdapter1.SelectCommand = cmd
+                    MySqlDataAdapter1.Fill(Me.DsFreight.dtCompanyDetails)
                 End If
-                MySqlDataAdapter1.Fill(Me.DsFreight.dtCompanyDetails)
             End With
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
