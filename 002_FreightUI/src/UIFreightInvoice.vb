@@ -53,11 +53,10 @@ Public Class UIFreightInvoice
                 ' Each method points the one shared adapter at its own command, so these queries
                 ' run one after another.
                 MySqlDataAdapter1.SelectCommand = myCommand
-
+                MySqlDataAdapter1.Fill(Me.dsFreight.dtCurrency)
             End If
-            MySqlDataAdapter1.Fill(Me.dsFreight.dtCurrency)
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             ' This closes the shared mycon connection after every query, so the next method relies
             ' on mycon.connect to open it again.
@@ -81,11 +80,10 @@ Public Class UIFreightInvoice
 
                 End With
                 MySqlDataAdapter1.SelectCommand = myCommand
-
+                MySqlDataAdapter1.Fill(Me.dsFreight.dtFreightCurrencyRate)
             End If
-            MySqlDataAdapter1.Fill(Me.dsFreight.dtFreightCurrencyRate)
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             If myCommand.Connection IsNot Nothing Then
                 If myCommand.Connection IsNot Nothing Then myCommand.Connection.Close()
@@ -115,7 +113,7 @@ Public Class UIFreightInvoice
             End If
             MySqlDataAdapter1.Fill(Me.dsFreight.dtFreightInvoice)
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             If myCommand.Connection IsNot Nothing Then
                 If myCommand.Connection IsNot Nothing Then myCommand.Connection.Close()
@@ -138,11 +136,10 @@ Public Class UIFreightInvoice
 
                 End With
                 MySqlDataAdapter1.SelectCommand = myCommand
-
+                MySqlDataAdapter1.Fill(Me.dsFreight.dtCompanyDetails)
             End If
-            MySqlDataAdapter1.Fill(Me.dsFreight.dtCompanyDetails)
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             If myCommand.Connection IsNot Nothing Then
                 If myCommand.Connection IsNot Nothing Then myCommand.Connection.Close()
