@@ -30,6 +30,7 @@ Public Class UIFreightLinePayments
     Dim currID As Short
     Dim LocalCurrency As String
     Dim eRate As Decimal
+    Dim accountsCurr As String
 
     ''' <summary>
     ''' loadCur sets Curr, and loadCashTransferFrom filters accounts by it. loadCashTransferFrom
@@ -83,6 +84,8 @@ Public Class UIFreightLinePayments
     End Sub
     Private Sub loadCashTransferFrom()
         Dim l As New loadsticombos
+        accountsCurr = Curr
+        CrAccountID = 0
         l.loadFreightAssets(cboCashTransfer, Curr)
     End Sub
     Private Sub loadfreightinvoices()
@@ -230,9 +233,9 @@ Public Class UIFreightLinePayments
         lvi = Nothing
         pnlMain.Enabled = True
 
-        ' The account list is loaded only while nothing is chosen, so the chosen account stays
-        ' when the user moves to another row.
-        If cboCashTransfer.Text = "" Then
+        ' The account list is loaded while nothing is chosen or the row's currency differs from
+        ' the list's, so the chosen account stays when the user moves to a row of the same currency.
+        If cboCashTransfer.Text = "" Or accountsCurr <> Curr Then
             loadCashTransferFrom()
         End If
 
@@ -370,7 +373,7 @@ Public Class UIFreightLinePayments
 
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "")
         End Try
 
     End Sub
@@ -613,10 +616,19 @@ Public Class UIFreightLinePayments
     End Sub
 
     Private Sub LinkLabel1_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
+        Dim keepCurr As String = Curr
+        Dim keepID As Short = currID
         UIManageCurrency.ShowDialog()
-        ' Re-reads the rate after the dialog closes. This also resets Curr and the currency labels
-        ' to the default freight currency, even when a row is selected.
+        ' Re-reads the rate after the dialog closes. A selected row keeps its own currency and
+        ' currency labels.
         loadCur()
+        If pnlMain.Enabled AndAlso FreightID <> 0 Then
+            Curr = keepCurr
+            currID = keepID
+            lblCurrency.Text = Curr
+            lblCurr1.Text = Curr
+            lblCurr2.Text = Curr
+        End If
 
     End Sub
 
