@@ -14,6 +14,7 @@ Public Class UIFreightLinePaymentsRpt
             Dim load As New loadsticombos
             load.loadfreightSetupCurrencies(cboCurrencies)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
 
         End Try
     End Sub
@@ -35,9 +36,10 @@ Public Class UIFreightLinePaymentsRpt
                     .Parameters.AddWithValue("pdateto", dtpto.Value.Date)
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(DsFreight.dtFreight1)
             End If
-            MySqlDataAdapter1.Fill(DsFreight.dtFreight1)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
 
         Finally
             ' Runs whether or not the fill succeeded.
@@ -60,9 +62,10 @@ Public Class UIFreightLinePaymentsRpt
 
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(DsFreight.dtMonthlyCommision)
             End If
-            MySqlDataAdapter1.Fill(DsFreight.dtMonthlyCommision)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
 
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
@@ -88,9 +91,10 @@ Public Class UIFreightLinePaymentsRpt
 
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(DsFreight.dtMonthlyDocFee)
             End If
-            MySqlDataAdapter1.Fill(DsFreight.dtMonthlyDocFee)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
 
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
@@ -100,6 +104,7 @@ Public Class UIFreightLinePaymentsRpt
     Private Sub companydetails()
         Dim cmd As New MySqlCommand
         Try
+            DsFreight.dtCompanyDetails.Clear()
             If mycon.connect Then
                 With cmd
                     .Connection = mycon._cn
@@ -107,9 +112,10 @@ Public Class UIFreightLinePaymentsRpt
                     .CommandType = CommandType.Text
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(DsFreight.dtCompanyDetails)
             End If
-            MySqlDataAdapter1.Fill(DsFreight.dtCompanyDetails)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
