@@ -53,11 +53,11 @@ Public Class UIFreightOpenInvoices
                 ' The one adapter serves every query, so its SelectCommand is replaced before each
                 ' Fill.
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(dsInvoice.dtOpenInvoices)
             End If
 
-            MySqlDataAdapter1.Fill(dsInvoice.dtOpenInvoices)
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             ' Connection is set only when connect succeeded, so this check skips the close when it
             ' failed.
@@ -87,11 +87,11 @@ Public Class UIFreightOpenInvoices
                     .CommandType = CommandType.StoredProcedure
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(dsInvoice.dtOpenInvoices)
             End If
 
-            MySqlDataAdapter1.Fill(dsInvoice.dtOpenInvoices)
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
@@ -128,6 +128,7 @@ Public Class UIFreightOpenInvoices
         Dim cmd As New MySqlCommand
 
         Try
+            dsFreight.dtCompanyDetails.Clear()
             If mycon.connect = True Then
                 With cmd
                     .Connection = mycon._cn
@@ -137,9 +138,10 @@ Public Class UIFreightOpenInvoices
                     .CommandType = CommandType.Text
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
             End If
-            MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
 
         Finally
             'close connection
