@@ -9,6 +9,7 @@ Imports LansaVex
 Public Class UIFreightOutstandingInvoices
 
     Dim mycon As New conn
+    Dim isRefreshing As Boolean
 
     Private Sub UIFreightOutstandingInvoices_Load(sender As Object, e As EventArgs) Handles Me.Load
         fillDT()
@@ -28,10 +29,10 @@ Public Class UIFreightOutstandingInvoices
                     .CommandType = CommandType.StoredProcedure
                 End With
                 MySqlDataAdapter1.SelectCommand = mycmd
+                MySqlDataAdapter1.Fill(DsFreight.dtFreightInvoice)
             End If
-            MySqlDataAdapter1.Fill(DsFreight.dtFreightInvoice)
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             If mycmd.Connection IsNot Nothing Then
                 If mycmd.Connection IsNot Nothing Then mycmd.Connection.Close()
@@ -45,7 +46,13 @@ Public Class UIFreightOutstandingInvoices
     ''' The viewer's own refresh reloads the table first, so it shows current data.
     ''' </summary>
     Private Sub rptvInvoice_ReportRefresh(sender As Object, e As CancelEventArgs) Handles rptvInvoice.ReportRefresh
-        fillDT()
-        rptvInvoice.RefreshReport()
+        If isRefreshing Then Return
+        isRefreshing = True
+        Try
+            fillDT()
+            rptvInvoice.RefreshReport()
+        Finally
+            isRefreshing = False
+        End Try
     End Sub
 End Class
