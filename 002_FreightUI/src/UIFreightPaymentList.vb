@@ -7,7 +7,8 @@ Public Class UIFreightPaymentList
         fill_Listview1(dtpFrom.Value.Date, dtpTo.Value.Date)
     End Sub
     ''' <summary>
-    ''' Set by clicking a row and used by printing and deleting; it stays 0 until a row is clicked.
+    ''' Set by clicking a row, and read again from the selected row when printing or deleting; each
+    ''' list load resets it to 0.
     ''' </summary>
     Dim paymentID As Integer
     Private Sub fill_Listview1(ByVal fromdate As Date, ByVal todate As Date)
@@ -17,8 +18,13 @@ Public Class UIFreightPaymentList
             Dim payment As New freightpayment(0, 0D, 0D, 0D, Date.MinValue, Nothing, "", Nothing, Nothing, Nothing, "")
             ' The list is cleared before the query, so an empty result shows no rows.
             lvPaymentList.Items.Clear()
+            paymentID = 0
+            tsReceipt.Enabled = False
             Dim c As ArrayList = payment.selectPaymentList(fromdate, todate)
-            If c.Count = 0 Or c Is Nothing Then Exit Sub
+            If c Is Nothing OrElse c.Count = 0 Then
+                tsLblNumber.Text = 0 & " Records Found"
+                Exit Sub
+            End If
             For Each X As freightpayment In c
                 Dim it As New ListViewItem(X.invoice.Freight.myfreightcurrency.currencysymbol)
                 With it.SubItems
@@ -48,6 +54,7 @@ Public Class UIFreightPaymentList
                 tsLblNumber.Text = count & " Records Found"
             End If
         Catch ex As Exception
+            MsgBox(ex.Message)
 
         End Try
     End Sub
@@ -160,6 +167,7 @@ Public Class UIFreightPaymentList
     End Sub
 
     Private Sub tsReceipt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsReceipt.Click
+        If lvPaymentList.SelectedItems.Count > 0 Then paymentID = lvPaymentList.SelectedItems(0).SubItems(10).Text
         Dim f As UIFreightReceipt = New UIFreightReceipt(paymentID)
         f.Show()
     End Sub
@@ -191,6 +199,7 @@ Public Class UIFreightPaymentList
 
     Private Sub cmnuDeletePayment_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmnuDeletePayment.Click
 
+        If lvPaymentList.SelectedItems.Count > 0 Then paymentID = lvPaymentList.SelectedItems(0).SubItems(10).Text
         Dim a As New freightpayment(paymentID, 0D, 0D, 0D, Date.MinValue, Nothing, "", Nothing, Nothing, Nothing, "")
         Dim con As Integer
         con = MsgBox("This payment will be deleted", MsgBoxStyle.OkCancel, "Delete Payment")
