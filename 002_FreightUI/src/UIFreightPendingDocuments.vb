@@ -34,10 +34,12 @@ Public Class UIFreightPendingDocuments
                     .CommandType = CommandType.StoredProcedure
                 End With
                 MySqlDataAdapter1.SelectCommand = mycmd
+                MySqlDataAdapter1.Fill(DsFreight.dtPendingDocuments)
+            Else
+                MessageBox.Show("Could not connect to the database. Pending documents were not loaded.")
             End If
-            MySqlDataAdapter1.Fill(DsFreight.dtPendingDocuments)
         Catch ex As Exception
-
+            MessageBox.Show("Pending documents could not be loaded: " & ex.Message)
         Finally
             If mycmd.Connection IsNot Nothing Then
                 If mycmd.Connection IsNot Nothing Then mycmd.Connection.Close()
@@ -60,10 +62,12 @@ Public Class UIFreightPendingDocuments
                     .Parameters.AddWithValue("pClientID", ClID)
                 End With
                 MySqlDataAdapter1.SelectCommand = mycmd
+                MySqlDataAdapter1.Fill(DsFreight.dtPendingDocuments)
+            Else
+                MessageBox.Show("Could not connect to the database. Pending documents were not loaded.")
             End If
-            MySqlDataAdapter1.Fill(DsFreight.dtPendingDocuments)
         Catch ex As Exception
-
+            MessageBox.Show("Pending documents could not be loaded: " & ex.Message)
         Finally
             If mycmd.Connection IsNot Nothing Then
                 If mycmd.Connection IsNot Nothing Then mycmd.Connection.Close()
