@@ -35,9 +35,10 @@ Public Class UIFreightReceipt
                 ' All three loaders share this one adapter, so each sets its own SelectCommand
                 ' before filling.
                 MySqlDataAdapter1.SelectCommand = sqlCmd
+                MySqlDataAdapter1.Fill(dsFreight.dtCurrency)
             End If
-            MySqlDataAdapter1.Fill(dsFreight.dtCurrency)
         Catch ex As Exception
+            MessageBox.Show(ex.Message, "Currency", MessageBoxButtons.OK, MessageBoxIcon.Error)
 
         Finally
             ' Connection is set only after a successful connect, so this skips closing when
@@ -59,9 +60,10 @@ Public Class UIFreightReceipt
                     .Parameters.AddWithValue("ppaymentid", paymentid)
                 End With
                 MySqlDataAdapter1.SelectCommand = sqlCmd
+                MySqlDataAdapter1.Fill(dsFreight.dtFreightReceipt)
             End If
-            MySqlDataAdapter1.Fill(dsFreight.dtFreightReceipt)
         Catch ex As Exception
+            MessageBox.Show(ex.Message, "Receipt", MessageBoxButtons.OK, MessageBoxIcon.Error)
 
         Finally
             If sqlCmd.Connection IsNot Nothing Then sqlCmd.Connection.Close()
@@ -80,9 +82,10 @@ Public Class UIFreightReceipt
                     .CommandType = CommandType.Text
                 End With
                 MySqlDataAdapter1.SelectCommand = sqlCmd
+                MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
             End If
-            MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
         Catch ex As Exception
+            MessageBox.Show(ex.Message, "Company Details", MessageBoxButtons.OK, MessageBoxIcon.Error)
 
         Finally
             If sqlCmd.Connection IsNot Nothing Then sqlCmd.Connection.Close()
