@@ -28,9 +28,10 @@ Public Class UIFreightReceiptsInHouse
                 ' The one adapter is shared by every fill, so each fill sets its own select
                 ' command before filling.
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(DsFreight.dtFreight)
             End If
-            MySqlDataAdapter1.Fill(DsFreight.dtFreight)
         Catch e As Exception
+            MessageBox.Show(e.Message)
         Finally
             ' The connection is closed after each fill; the next fill opens it again through
             ' mycon.connect.
@@ -52,9 +53,10 @@ Public Class UIFreightReceiptsInHouse
                     .Parameters.AddWithValue("pdateto", dtpto.Value.Date)
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(DsFreight.dtFreight1)
             End If
-            MySqlDataAdapter1.Fill(DsFreight.dtFreight1)
         Catch e As Exception
+            MessageBox.Show(e.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
@@ -63,6 +65,7 @@ Public Class UIFreightReceiptsInHouse
     Private Sub companydetails()
         Dim cmd As New MySql.Data.MySqlClient.MySqlCommand
         Try
+            DsFreight.dtCompanyDetails.Clear()
             If mycon.connect Then
                 With cmd
                     .Connection = mycon._cn
@@ -70,9 +73,10 @@ Public Class UIFreightReceiptsInHouse
                     .CommandType = CommandType.Text
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(DsFreight.dtCompanyDetails)
             End If
-            MySqlDataAdapter1.Fill(DsFreight.dtCompanyDetails)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
 
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
