@@ -196,10 +196,11 @@ Public Class UIFreightReport
                     .Parameters.AddWithValue("pdateto", dtpto.Value.Date)
                 End With
                 MySqlDataAdapter1.SelectCommand = dd
+                MySqlDataAdapter1.Fill(DsFreight.dtFreightPayments1)
             End If
 
-            MySqlDataAdapter1.Fill(DsFreight.dtFreightPayments1)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             ' Closes the shared connection after each fill; every fill calls connect again before
             ' using it.
@@ -225,10 +226,11 @@ Public Class UIFreightReport
                     .Parameters.AddWithValue("pdateto", dtpto.Value.Date)
                 End With
                 MySqlDataAdapter1.SelectCommand = dd
+                MySqlDataAdapter1.Fill(DsFreight.dtFreightPayments)
             End If
 
-            MySqlDataAdapter1.Fill(DsFreight.dtFreightPayments)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             If dd.Connection IsNot Nothing Then dd.Connection.Close()
             dd.Dispose()
@@ -238,6 +240,7 @@ Public Class UIFreightReport
 
         Dim dd As New MySqlCommand
         Try
+            DsFreight.dtCompanyDetails.Clear()
             If mycon.connect = True Then
                 With dd
                     .Connection = mycon._cn
@@ -246,10 +249,11 @@ Public Class UIFreightReport
                     .CommandType = CommandType.Text
                 End With
                 MySqlDataAdapter1.SelectCommand = dd
+                MySqlDataAdapter1.Fill(DsFreight.dtCompanyDetails)
             End If
 
-            MySqlDataAdapter1.Fill(DsFreight.dtCompanyDetails)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             If dd.Connection IsNot Nothing Then dd.Connection.Close()
             dd.Dispose()
