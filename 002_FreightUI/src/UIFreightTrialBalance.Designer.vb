@@ -41,7 +41,7 @@ Partial Class UIFreightTrialBalance
         ReportDataSource1.Name = "dsReports_dtTrialBalance"
         ReportDataSource1.Value = Me.dsReportsBindingSource
         ReportDataSource2.Name = "dsReports_dtAccountingPeriod"
-        ReportDataSource2.Value = Me.dsReportsBindingSource
+        ReportDataSource2.Value = Me.DtAccountingPeriodBindingSource
         Me.ReportViewer1.LocalReport.DataSources.Add(ReportDataSource1)
         Me.ReportViewer1.LocalReport.DataSources.Add(ReportDataSource2)
         Me.ReportViewer1.LocalReport.ReportEmbeddedResource = "FreightUI.rptTrialBalance.rdlc"
