@@ -91,9 +91,9 @@ Partial Class UIFreightUKAdminInvoice
         ReportDataSource2.Name = "dsFreight_dtCompanyDetails"
         ReportDataSource2.Value = Me.DtCompanyDetailsBindingSource1
         ReportDataSource3.Name = "dsFreight_dtCurrency"
-        ReportDataSource3.Value = Me.dsFreightBindingSource
+        ReportDataSource3.Value = Me.DtCurrencyBindingSource1
         ReportDataSource4.Name = "dtfreightCurrencyRate"
-        ReportDataSource4.Value = Me.dsFreightBindingSource
+        ReportDataSource4.Value = Me.DtFreightCurrencyRateBindingSource
         Me.rptvInvoice.LocalReport.DataSources.Add(ReportDataSource1)
         Me.rptvInvoice.LocalReport.DataSources.Add(ReportDataSource2)
         Me.rptvInvoice.LocalReport.DataSources.Add(ReportDataSource3)
