@@ -50,7 +50,7 @@ Public Class UIFumigationRpt
             End If
             Me.MySqlDataAdapter1.Fill(Me.DsFreight.dtManifestShippers)
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "Shippers", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             If Scom.Connection IsNot Nothing Then Scom.Connection.Close()
             Scom.Dispose()
