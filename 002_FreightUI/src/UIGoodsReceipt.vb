@@ -57,7 +57,7 @@ Public Class UIGoodsReceipt
                         .Add(mypackage.Description)
 
                         ' Delivered packages are marked by a red background and a "(Delivered)"
-                        ' suffix. Other handlers recognise them by "ver" in the description or by
+                        ' suffix. Other handlers recognise them by that suffix or by
                         ' the red colour, so both markers must stay.
                         If mypackage.packagestatus = "Delivered" Or mypackage.packagestatus.ToLower = "Rececived by client".ToLower Then
                             lvitem.BackColor = Color.Red
@@ -76,6 +76,7 @@ Public Class UIGoodsReceipt
                 End If
             End If
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Packages")
         End Try
 
     End Sub
@@ -97,7 +98,7 @@ Public Class UIGoodsReceipt
             ' selected. SelectedItems(0) then throws, and the Catch ends that call.
             With lvPackages.SelectedItems(0)
                 _packageid = .Text
-                If .SubItems.Item(1).Text.Contains("ver") Then
+                If .SubItems.Item(1).Text.EndsWith("(Delivered)") Then
                     MsgBox("Package has been delivered!", MsgBoxStyle.Information, "Delivered")
                     .Checked = False
                     .Selected = False
@@ -148,10 +149,10 @@ Public Class UIGoodsReceipt
             TotDel += myitems.Qtycollected
 
             lvItems.Items.Add(lvitem)
-
-            lblTotDel.Text = TotDel
-            lblTotQty.Text = pkgQty
         Next
+
+        lblTotDel.Text = TotDel
+        lblTotQty.Text = pkgQty
 
         ' With every item collected, and also with no items at all (0 = 0), the package can only
         ' be cleared, so the button switches mode.
@@ -167,7 +168,7 @@ Public Class UIGoodsReceipt
                     End With
                     btnSave.Text = "&Clear Package"
                 Else
-                    With lvPackages.Items(k)
+                    With lvPackages.SelectedItems(k)
                         .Checked = False
                         txtComments.Enabled = True
                     End With
@@ -181,6 +182,17 @@ Public Class UIGoodsReceipt
         End If
 
     End Sub
+
+    Private Function allCollected(ByVal pkgid As Integer) As Boolean
+        Dim myitem As New item
+        Dim qty As Integer = 0
+        Dim collected As Integer = 0
+        For Each myitems As item In myitem.selectitembypkgid(pkgid)
+            qty += myitems.Quantity
+            collected += myitems.Qtycollected
+        Next
+        Return qty = collected
+    End Function
 
     Private Sub companydetails()
         Dim cmd3 As New MySqlCommand
@@ -242,7 +254,7 @@ Public Class UIGoodsReceipt
 
             ' A delivered package that is the only one checked is unchecked at once.
             If lvPackages.CheckedItems.Count = 1 Then
-                If lvPackages.CheckedItems(0).SubItems(1).Text.Contains("ver") Then
+                If lvPackages.CheckedItems(0).SubItems(1).Text.EndsWith("(Delivered)") Then
                     lvPackages.CheckedItems(0).Checked = False
                 End If
             End If
@@ -302,6 +314,7 @@ Public Class UIGoodsReceipt
                     listItems()
                 End If
             Catch ex As Exception
+                MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Item Delivery")
             End Try
 
         ElseIf btnSave.Text = "&Clear Package" Then
@@ -316,9 +329,10 @@ Public Class UIGoodsReceipt
                 Dim i As Int16 = 0
                 Do
                     For Each checkedpackage As ListViewItem In lvPackages.CheckedItems
-                        ' Red packages are already delivered and are skipped. i still advances, so
+                        ' Red packages are already delivered and are skipped, as are packages with
+                        ' items still to collect. i still advances, so
                         ' it keeps indexing CheckedItems in step with the For Each.
-                        If checkedpackage.BackColor <> Color.Red Then
+                        If checkedpackage.BackColor <> Color.Red AndAlso allCollected(checkedpackage.Text) Then
                             With mypackage
                                 .packageid = lvPackages.CheckedItems.Item(i).Text
                                 .Description = lvPackages.CheckedItems.Item(i).SubItems(1).Text.ToUpper
@@ -342,7 +356,7 @@ Public Class UIGoodsReceipt
                 btnSave.Enabled = False
 
             Catch ex As Exception
-
+                MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Clear Package")
             End Try
 
         End If
