@@ -160,9 +160,10 @@ Public Class UIGroupExpensesByMonth
                     .CommandType = CommandType.Text
                 End With
                 MySqlDataAdapter1.SelectCommand = _command
+                MySqlDataAdapter1.Fill(DsFreight.dtCompanyDetails)
             End If
-            MySqlDataAdapter1.Fill(DsFreight.dtCompanyDetails)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             ' The shared connection is closed after each fill, so every loader reconnects through
             ' connect.
@@ -184,10 +185,11 @@ Public Class UIGroupExpensesByMonth
                     .CommandType = CommandType.StoredProcedure
                 End With
                 MySqlDataAdapter1.SelectCommand = _command
+                MySqlDataAdapter1.Fill(DsReports.dtProfitAndLossByMonth)
             End If
 
-            MySqlDataAdapter1.Fill(DsReports.dtProfitAndLossByMonth)
-        Catch
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
 
             If _command.Connection IsNot Nothing Then _command.Connection.Close()
