@@ -49,9 +49,9 @@ Public Class UIHREmployeeReports1
     End Sub
 
     Private Sub NextWeekDate()
-        ' Adds the day-of-week number, so a Wednesday (3) gives today plus 3 days.
-        dateNextLeave = Date.Today.AddDays(+CInt(Date.Today.DayOfWeek))
-        dateNextLeaveEnd = dateLeave.AddDays(6)
+        ' Goes to the next Sunday, so a Wednesday (3) gives today plus 4 days.
+        dateNextLeave = Date.Today.AddDays(7 - CInt(Date.Today.DayOfWeek))
+        dateNextLeaveEnd = dateNextLeave.AddDays(6)
 
     End Sub
 
@@ -63,7 +63,7 @@ Public Class UIHREmployeeReports1
         Dim cmd As New MySqlCommand()
         Try
             ' Cleared before Fill so rows are replaced, not appended. If anything below throws,
-            ' the exception is swallowed and the table stays empty.
+            ' the error is shown and the table stays empty.
             dsHr.dtEmployeeDetails.Clear()
            
             If (mycon.connect()) Then
@@ -75,11 +75,11 @@ Public Class UIHREmployeeReports1
                     .Parameters.AddWithValue("pEmployeeID", EmployeeID)
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(dsHr.dtEmployeeDetails)
             End If
 
-            MySqlDataAdapter1.Fill(dsHr.dtEmployeeDetails)
-
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
 
         Finally
             cmd.Dispose()
@@ -100,11 +100,11 @@ Public Class UIHREmployeeReports1
                     .Parameters.AddWithValue("@EmployeeID", EmployeeID)
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(dsHr.dtProfessionalQualifications)
             End If
 
-            MySqlDataAdapter1.Fill(dsHr.dtProfessionalQualifications)
-
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
 
         Finally
             cmd.Dispose()
@@ -128,11 +128,11 @@ Public Class UIHREmployeeReports1
                     .Parameters.AddWithValue("pdateto", dtpDateTo.Value.Date)
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(dsHr.dtEmployeesOnLeave)
             End If
 
-            MySqlDataAdapter1.Fill(dsHr.dtEmployeesOnLeave)
-
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
 
         Finally
             cmd.Dispose()
@@ -147,6 +147,7 @@ Public Class UIHREmployeeReports1
     Private Sub LeaveEmployees()
 
         Dates()
+        NextWeekDate()
         loadEmployeesGoingOnLeave()
         loadEmployeesOnLeave()
         ReportViewer5.RefreshReport()
@@ -167,11 +168,11 @@ Public Class UIHREmployeeReports1
                     .Parameters.AddWithValue("pdateto", dateNextLeaveEnd)
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(dsHr.dtEmployeesGoingOnLeave)
             End If
 
-            MySqlDataAdapter1.Fill(dsHr.dtEmployeesGoingOnLeave)
-
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
 
         Finally
             cmd.Dispose()
@@ -218,11 +219,11 @@ Public Class UIHREmployeeReports1
                     .Parameters.AddWithValue("pYear", yr)
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(dsHr.dtLeaveTaken)
             End If
 
-            MySqlDataAdapter1.Fill(dsHr.dtLeaveTaken)
-
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
 
         Finally
             cmd.Dispose()
@@ -242,11 +243,11 @@ Public Class UIHREmployeeReports1
                     .Parameters.AddWithValue("pYear", yr)
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(dsHr.dtLeaveNotTaken)
             End If
 
-            MySqlDataAdapter1.Fill(dsHr.dtLeaveNotTaken)
-
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
 
         Finally
             cmd.Dispose()
@@ -264,11 +265,11 @@ Public Class UIHREmployeeReports1
                     .CommandText = "SelectEmployees"
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(dsReports.dtEmployee)
             End If
 
-            MySqlDataAdapter1.Fill(dsReports.dtEmployee)
-
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
 
         Finally
             cmd.Dispose()
@@ -292,11 +293,11 @@ Public Class UIHREmployeeReports1
                     .CommandText = "selectEmployeesAndQualification"
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(dsHr.dtEmployeeDetails)
             End If
 
-            MySqlDataAdapter1.Fill(dsHr.dtEmployeeDetails)
-
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
 
         Finally
             cmd.Dispose()
