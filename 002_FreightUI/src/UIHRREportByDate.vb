@@ -38,10 +38,10 @@ Public Class UIHRREportByDate
                     .Parameters.AddWithValue("pDateTo", Me.dtpDateTo.Value.Date)
                 End With
                 MySqlDataAdapter1.SelectCommand = com
+                MySqlDataAdapter1.Fill(dsHr.dtEmployeesOnLeave)
             End If
-            MySqlDataAdapter1.Fill(dsHr.dtEmployeesOnLeave)
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             ' This runs even when Fill throws. The connection is set only when connect succeeded.
             If com.Connection IsNot Nothing Then com.Connection.Close()
