@@ -38,7 +38,8 @@ Public Class UIHrReminderTypes
             End If
             worker.Start()
         Catch ex As Exception
-
+            lblSaveResults.Text = "Save Unsuccessful"
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Save Error")
         End Try
     End Sub
     ''' <summary>
@@ -70,7 +71,7 @@ Public Class UIHrReminderTypes
             End If
             worker.Start()
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Load Error")
         End Try
     End Sub
 
@@ -94,13 +95,14 @@ Public Class UIHrReminderTypes
                 btnAdd.Text = "&Add"
                 btnExit.Text = "E&xit"
                 btnDelete.Enabled = False
+                lvResults.Enabled = True
             Else
                 lblSaveResults.Text = "Update Unsuccessful"
             End If
-            lvResults.Enabled = True
             worker.Start()
         Catch ex As Exception
-
+            lblSaveResults.Text = "Update Unsuccessful"
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Update Error")
         End Try
     End Sub
     Private Sub deleteInfo()
@@ -123,7 +125,8 @@ Public Class UIHrReminderTypes
 
             worker.Start()
         Catch ex As Exception
-
+            lblSaveResults.Text = "Delete Unsuccessful"
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Delete Error")
         End Try
     End Sub
     Private Sub cleaner()
@@ -234,7 +237,6 @@ Public Class UIHrReminderTypes
 
     Private Sub Addhr_remindertype_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         Try
-            MyBase.Dispose()
             components.Dispose()
         Catch ex As Exception
 
