@@ -85,7 +85,8 @@ Public Class UIImportContainerNumbers
                 btnSaveContainers.Enabled = True
             End If
         Catch ex As Exception
-
+            If MyConnection IsNot Nothing Then MyConnection.Close()
+            MessageBox.Show(ex.Message, "Something went wrong.", MessageBoxButtons.OK)
         End Try
     End Sub
 
@@ -158,7 +159,7 @@ Public Class UIImportContainerNumbers
                     volume = DataGridView1("volume", i).Value
                     packageDescription = DataGridView1("packageDescription", i).Value.ToString
                     PackageQty = DataGridView1("PackageQty", i).Value
-                    PackageType = DataGridView1("PackageType", i).Value
+                    PackageType = DataGridView1("PackageType", i).Value.ToString
                     ' The first row with a blank container number ends the import, so any rows
                     ' below it are not saved.
                     If containernumber = "" Then
@@ -170,6 +171,7 @@ Public Class UIImportContainerNumbers
                         .Connection = con._cn
                         .CommandType = CommandType.StoredProcedure
                         .CommandText = "addshipmentcontainers"
+                        .Parameters.Clear()
                         ' These names must match the parameters of the addshipmentcontainers
                         ' procedure.
                         .Parameters.AddWithValue("ppmasterid", masterid)
@@ -194,6 +196,7 @@ Public Class UIImportContainerNumbers
 
             End If
         Catch ex As Exception
+            If con._cn IsNot Nothing Then con._cn.Close()
             MessageBox.Show(ex.Message, "Something went wrong.", MessageBoxButtons.OK)
         End Try
     End Sub
@@ -216,6 +219,7 @@ Public Class UIImportContainerNumbers
                         .Connection = con._cn
                         .CommandType = CommandType.StoredProcedure
                         .CommandText = "addshipmentcontainersOnly"
+                        .Parameters.Clear()
                         .Parameters.AddWithValue("pmasterid", masterid)
                         ' Container numbers are stored in upper case, while the type is passed as
                         ' read.
@@ -236,6 +240,7 @@ Public Class UIImportContainerNumbers
 
             End If
         Catch ex As Exception
+            If con._cn IsNot Nothing Then con._cn.Close()
             MessageBox.Show(ex.Message, "Something went wrong.", MessageBoxButtons.OK)
         End Try
     End Sub
