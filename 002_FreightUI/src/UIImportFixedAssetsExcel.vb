@@ -60,7 +60,9 @@ Public Class UIImportFixedAssetsExcel
                 btnSelectFile.Enabled = False
             End If
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "Something went wrong.", MessageBoxButtons.OK)
+        Finally
+            If MyConnection IsNot Nothing Then MyConnection.Close()
         End Try
     End Sub
 
@@ -74,9 +76,10 @@ Public Class UIImportFixedAssetsExcel
                 For i = 0 To DataGridView1.RowCount - 2
                     Dept = DataGridView1.Item("DEPARTMENT", i).Value.ToString
                     AssetCode = DataGridView1.Item("ASSETNUMBER", i).Value.ToString
-                    AssetType = DataGridView1.Item("ASSETTYPE", i).Value
-                    AssetDescription = DataGridView1.Item("ASSETDESCRIPTION", i).Value
+                    AssetType = DataGridView1.Item("ASSETTYPE", i).Value.ToString
+                    AssetDescription = DataGridView1.Item("ASSETDESCRIPTION", i).Value.ToString
                     With cmd
+                        .Parameters.Clear()
                         .Connection = con._cn
                         .CommandType = CommandType.StoredProcedure
                         .CommandText = "addAssetsExcel"
