@@ -93,6 +93,10 @@ Public Class UIImportPackageItems
 
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical, "Sheet Load Error")
+        Finally
+            If MyConnection IsNot Nothing Then
+                MyConnection.Close()
+            End If
         End Try
     End Sub
 
@@ -103,7 +107,7 @@ Public Class UIImportPackageItems
                 ' new-row placeholder while AllowUserToAddRows keeps its default of True.
                 For i = 0 To DataGridView1.RowCount - 2
                     Try
-                        If i > 0 And DataGridView1.Item("COMPOSITION", i).Value.ToString() Is Nothing Then
+                        If i > 0 And String.IsNullOrEmpty(Convert.ToString(DataGridView1.Item("COMPOSITION", i).Value)) Then
                             Exit For
                         End If
 
@@ -122,6 +126,7 @@ Public Class UIImportPackageItems
                         .Connection = con._cn
                         .CommandType = CommandType.StoredProcedure
                         .CommandText = "AddExcelItems"
+                        .Parameters.Clear()
                         .Parameters.AddWithValue("pPackageID", packageID)
                         .Parameters.AddWithValue("pdescription", description)
                         .Parameters.AddWithValue("pcomposition", composition)
