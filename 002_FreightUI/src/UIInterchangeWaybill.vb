@@ -20,6 +20,10 @@ Public Class UIInterchangeWaybill
 
             Dim myNorraRix As New norrarix
             myNorraRix = myNorraRix.selectHouseByHseLading(txtBLNo.Text)
+            ' Reset first: a bill that is not found comes back without an ocean master, and the
+            ' line below then throws before the ids are set.
+            omid = 0
+            ohid = 0
             If Not myNorraRix Is Nothing Then
                 omid = myNorraRix.oceanmaster.oceanmasterid
                 ohid = myNorraRix.norrarixid
@@ -61,7 +65,7 @@ Public Class UIInterchangeWaybill
             If listcontainer.Count > 0 Then
                 DeleteContainerFlag = False
                 ' The 20FT/40FT counts come from the saved record. Turning this off keeps the
-                ' ticking below from adding to them. Cleaner turns it back on.
+                ' ticking below from adding to them. It is turned back on once the ticking is done.
                 ContAddFlag = False
                 For a = 0 To lvContainers.Items.Count - 1
                     For Each ship As shipmentcontainer In listcontainer
@@ -78,6 +82,7 @@ Public Class UIInterchangeWaybill
                 Next
             End If
             DeleteContainerFlag = True
+            ContAddFlag = True
         Catch ex As Exception
 
         End Try
@@ -173,7 +178,7 @@ Public Class UIInterchangeWaybill
             ' saveContainers must run before Cleaner, which clears lvContainers and resets
             ' IntWBId.
             If .addinterchangewaybill(InTruck) = True Then
-                saveContainers()
+                If IntWBId = 0 Then saveContainers()
                 SelectInterchanges()
                 ohid = 0
                 Cleaner()
@@ -590,7 +595,7 @@ Public Class UIInterchangeWaybill
                 Next
             Loop While startnumber <> lvContainers.CheckedItems.Count
         Catch ex As Exception
-
+            MsgBox("Containers could not be saved: " & ex.Message)
         End Try
     End Sub
 
