@@ -21,12 +21,12 @@ Public Class UIInvoiceAgeReport
                     .CommandType = CommandType.StoredProcedure
                 End With
                 Me.MySqlDataAdapter1.SelectCommand = cmd
+                Me.MySqlDataAdapter1.Fill(dsReports.dtInvoiceAge)
             End If
-            ' On a failed connect or query, the error is swallowed and the report shows the
+            ' On a failed connect or query, the error is shown and the report shows the
             ' cleared table.
-            Me.MySqlDataAdapter1.Fill(dsReports.dtInvoiceAge)
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "Invoice Age Report", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
@@ -44,10 +44,10 @@ Public Class UIInvoiceAgeReport
                     .CommandType = CommandType.StoredProcedure
                 End With
                 Me.MySqlDataAdapter1.SelectCommand = cmd
+                Me.MySqlDataAdapter1.Fill(dsReports.dtInvoiceAgeByBL)
             End If
-            Me.MySqlDataAdapter1.Fill(dsReports.dtInvoiceAgeByBL)
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "Invoice Age Report", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
