@@ -233,7 +233,7 @@ Partial Class UIInvoiceCustom
         ReportDataSource3.Name = "dsFreight_dtInvoiceDetails"
         ReportDataSource3.Value = Me.dtInvoiceDetailsBindingSource
         ReportDataSource4.Name = "dsFreight_dtCurrency"
-        ReportDataSource4.Value = Me.dsFreightBindingSource
+        ReportDataSource4.Value = Me.dtCurrencyBindingSource
         ReportDataSource5.Name = "dsInvoice_Taxes"
         ReportDataSource5.Value = Me.dtTaxes1BindingSource
         ReportDataSource6.Name = "dsInvoice_dtcredits"
@@ -249,7 +249,7 @@ Partial Class UIInvoiceCustom
         ReportDataSource11.Name = "DAccounting_dtBankName"
         ReportDataSource11.Value = Me.DtBankNameBindingSource1
         ReportDataSource12.Name = "dsContainers"
-        ReportDataSource12.Value = Me.dsReportsBindingSource
+        ReportDataSource12.Value = Me.DtContainersBindingSource
         ReportDataSource13.Name = "dsInvoice_dtLevies"
         ReportDataSource13.Value = Me.DtLeviesBindingSource
         ReportDataSource14.Name = "dtMatchJob"
