@@ -12,10 +12,11 @@ Partial Public Class UIInvoiceList
 
         Try
             pclntduecol = tdinv.selectInvoiceListClient(pdate1, pdate2, vClid)
-            ' SetObjects replaces the whole list; if the query throws, the previous rows stay.
+            ' SetObjects replaces the whole list; if the query throws, the list is emptied.
             lvInvoiceList.SetObjects(pclntduecol)
         Catch ex As Exception
-
+            lvInvoiceList.SetObjects(New ArrayList())
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Invoice List")
         End Try
 
     End Sub
@@ -69,11 +70,13 @@ Partial Public Class UIInvoiceList
             End If
         Catch Ex As Exception
             ' With no active child, ActiveMdiChild is Nothing and reading its Name throws; this
-            ' branch then shows the form as the first child. Any other exception leaves the form
-            ' unshown.
+            ' branch then shows the form as the first child. Any other exception is shown and
+            ' leaves the form unshown.
             If TypeOf Ex Is NullReferenceException Then
                 formname.MdiParent = MainForm1
                 formname.Show()
+            Else
+                MsgBox(Ex.Message)
             End If
 
         Finally
@@ -109,7 +112,7 @@ Partial Public Class UIInvoiceList
             Dim vClientInvoiceForm As New frmClientInvoice(_ohseid, _housebilloflading, _invoiceid, _client, _invdate, _invoice, _clientid, False)
             vClientInvoiceForm.ShowDialog()
         Catch Ex As Exception
-
+            MsgBox(Ex.Message, MsgBoxStyle.Exclamation, "Invoice")
         End Try
     End Sub
 
