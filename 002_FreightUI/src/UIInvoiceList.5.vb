@@ -71,7 +71,8 @@ Partial Public Class UIInvoiceList
             lvInvoiceList.SetObjects(data)
 
         Catch ex As Exception
-
+            lvInvoiceList.SetObjects(New ArrayList())
+            MessageBox.Show(ex.Message, "Invoice List", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
     End Function
