@@ -509,7 +509,7 @@ Partial Class UIInvoiceListCurrency
         '
         'OlvColumn6
         '
-        Me.OlvColumn6.AspectName = " invoiceamount"
+        Me.OlvColumn6.AspectName = "invoiceamount"
         Me.OlvColumn6.AspectToStringFormat = "{0:N}"
         Me.OlvColumn6.Text = " Invoice Amount"
         Me.OlvColumn6.Width = 100
