@@ -43,9 +43,10 @@ Public Class UIInvoiceTaxesAndLevies
                 ' The adapter is shared with companydetails, so its SelectCommand is set again
                 ' before every Fill.
                 MySqlDataAdapter1.SelectCommand = Command
+                MySqlDataAdapter1.Fill(dsInvoice.dtInvoiceTaxesLevies)
             End If
-            MySqlDataAdapter1.Fill(dsInvoice.dtInvoiceTaxesLevies)
         Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
             ' Connection stays Nothing when connect fails, so only an opened connection is closed.
             If Command.Connection IsNot Nothing Then
@@ -66,9 +67,10 @@ Public Class UIInvoiceTaxesAndLevies
                 End With
 
                 MySqlDataAdapter1.SelectCommand = Command
+                MySqlDataAdapter1.Fill(dsReports.dtCompanyDetails)
             End If
-            MySqlDataAdapter1.Fill(dsReports.dtCompanyDetails)
         Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
             If Command.Connection IsNot Nothing Then
                 If Command.Connection IsNot Nothing Then Command.Connection.Close()
