@@ -14,6 +14,8 @@ Public Class UIIssueType
         testobj.name = txtissuetype.Text
         If testobj.addissuetype = True Then
             lblSaveResults.Text = "Save Successful"
+        Else
+            lblSaveResults.Text = "Save Unsuccessful"
         End If
         worker.Start()
         cleaner()
@@ -47,6 +49,14 @@ Public Class UIIssueType
     End Sub
 
     Private Sub updateInfo()
+
+        If txtissuetype.Text = "" Then
+            lblSaveResults.Text = "Please enter issue type"
+            worker.Start()
+            ErrorProvider1.SetError(txtissuetype, "Please enter issue type")
+            Return
+        End If
+        ErrorProvider1.SetError(txtissuetype, "")
 
         Dim testobj As New LansaVex.issuetype(0, "")
         testobj.issuetypeid = lblId.Text
@@ -201,6 +211,7 @@ Public Class UIIssueType
         Try
             select_issuetype()
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Load Error")
 
         End Try
     End Sub
@@ -222,6 +233,7 @@ Public Class UIIssueType
         Try
             select_issuetype()
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Load Error")
 
         End Try
 
