@@ -18,8 +18,8 @@ Public Class UIIssuedItemsNotDispatched
 
         Try
 
-            ' If a call throws, rows already processed stay dispatched, the list is not reloaded
-            ' and no message appears.
+            ' If a call throws, rows already processed stay dispatched; the error is shown
+            ' and the list is reloaded.
             Dim issueItemDispatch As New purchaseorderdetail
             For Each item As purchaseorderdetail In Me.lvReceivedItems.CheckedObjects
                 ' One object serves every checked row and only billdetailid is reset per pass, so
@@ -35,7 +35,8 @@ Public Class UIIssuedItemsNotDispatched
             btnDispatched.Enabled = False
 
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Item Dispatch")
+            loadIssued()
         End Try
 
     End Sub
@@ -56,7 +57,8 @@ Public Class UIIssuedItemsNotDispatched
             btnDeleteItem.Enabled = False
 
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Delete Item")
+            loadIssued()
         End Try
 
     End Sub
@@ -102,7 +104,7 @@ Public Class UIIssuedItemsNotDispatched
             lvReceivedItems.SetObjects(items)
 
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Search")
         End Try
     End Sub
 End Class
