@@ -71,7 +71,7 @@ Public Class UIIssues
 
         ' Unlike a new entry, an update also requires a project.
         If cboProject.Text = "" Or txtDetails.Text = "" Then
-            lblsaveresults.Text = "Details required"
+            lblsaveresults.Text = "Project and details required"
             Exit Sub
         End If
 
@@ -214,7 +214,7 @@ Public Class UIIssues
             Call (New loadsticombos).loadEmployeeProjects(cboProject, myEmployeeID)
 
         Catch ex As Exception
-
+            lblresults.Text = "Projects could not be loaded: " & ex.Message
         End Try
     End Sub
 
