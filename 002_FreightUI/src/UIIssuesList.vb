@@ -11,6 +11,7 @@ Public Class UIIssuesList
     Dim clBy As String
 
     Dim persnl As Boolean = False
+    Dim lastFillError As String = ""
 
     Private Sub UIIssuesList_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         loadProjects()
@@ -67,8 +68,14 @@ Public Class UIIssuesList
                 lvResults.Items.Add(lv)
             Next
             Cursor.Current = Cursors.Default
+            lastFillError = ""
         Catch ex As Exception
-
+            Cursor.Current = Cursors.Default
+            ' Activated reloads the list after the message box closes, so the same error is shown once.
+            If ex.Message <> lastFillError Then
+                lastFillError = ex.Message
+                MsgBox(ex.Message, MsgBoxStyle.OkOnly, "Issues")
+            End If
         End Try
 
     End Sub
@@ -111,7 +118,8 @@ Public Class UIIssuesList
             Next
             Cursor.Current = Cursors.Default
         Catch ex As Exception
-
+            Cursor.Current = Cursors.Default
+            MsgBox(ex.Message, MsgBoxStyle.OkOnly, "Issues")
         End Try
 
     End Sub
@@ -181,6 +189,10 @@ Public Class UIIssuesList
         Try
             ' This acts on issueID from the last row clicked. The row itself stays as it is until
             ' the list reloads.
+            If clBy.ToUpper <> "Open".ToUpper Then
+                MsgBox("Closed", MsgBoxStyle.OkOnly, "Issue Closed")
+                Exit Sub
+            End If
             Dim iss As New Issue(issueID, Nothing, "", Nothing, Nothing, Nothing, Nothing, Nothing,
                                  New employee(myEmployeeID), Now.Date)
             If iss.ResolveIssue() Then
@@ -188,6 +200,7 @@ Public Class UIIssuesList
                 tsEdit.Enabled = False
             End If
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.OkOnly, "Issue Close")
         End Try
     End Sub
 
