@@ -49,6 +49,7 @@ Public Class UIIssuesListRpt
             End If
             MySqlDataAdapter1.Fill(DsFreight.dtCompanyDetails)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
 
         Finally
             If command.Connection IsNot Nothing Then command.Connection.Close()
@@ -95,6 +96,7 @@ Public Class UIIssuesListRpt
 
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
 
         Finally
             If command.Connection IsNot Nothing Then command.Connection.Close()
