@@ -10,8 +10,8 @@ Public Class UIExpensesOnContainer
     Private Sub UIExpensesOnContainer_Load(sender As Object, e As EventArgs) Handles MyBase.Load
     End Sub
     ''' <summary>
-    ''' Loads standard expenses for the entered bill. Errors are caught and dropped, so a failed
-    ''' load leaves the table empty and the report still renders.
+    ''' Loads standard expenses for the entered bill. Errors are caught and shown to the user; a
+    ''' failed load leaves the table empty and the report still renders.
     ''' </summary>
     Private Sub ExpensesSummaryContainer()
         Dim mycommand As New MySqlCommand
@@ -32,9 +32,10 @@ Public Class UIExpensesOnContainer
                 End With
                 ' Every loader points the shared adapter at its own command before Fill.
                 MySqlDataAdapter1.SelectCommand = mycommand
+                MySqlDataAdapter1.Fill(Me.dsOtherExpenses.dtMasterExpensesSA)
             End If
-            MySqlDataAdapter1.Fill(Me.dsOtherExpenses.dtMasterExpensesSA)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
 
         Finally
             ' Connection is set only when connect() succeeded; closing it here lets the next
@@ -62,14 +63,13 @@ Public Class UIExpensesOnContainer
                     .Parameters.AddWithValue("pcontainer", txtContainer.Text)
                 End With
                 MySqlDataAdapter1.SelectCommand = mycommand
+                MySqlDataAdapter1.Fill(Me.dsOtherExpenses.dtContainerPettyCashExp)
             End If
-            MySqlDataAdapter1.Fill(Me.dsOtherExpenses.dtContainerPettyCashExp)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
 
         Finally
-            If mycommand.Connection IsNot Nothing Then
-                If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
-            End If
+            If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             mycommand.Dispose()
 
         End Try
@@ -88,14 +88,13 @@ Public Class UIExpensesOnContainer
 
                 End With
                 MySqlDataAdapter1.SelectCommand = mycommand
+                MySqlDataAdapter1.Fill(Me.dsOtherExpenses.dtCompanyDetails)
             End If
-            MySqlDataAdapter1.Fill(Me.dsOtherExpenses.dtCompanyDetails)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
 
         Finally
-            If mycommand.Connection IsNot Nothing Then
-                If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
-            End If
+            If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             mycommand.Dispose()
 
         End Try
@@ -116,14 +115,13 @@ Public Class UIExpensesOnContainer
 
                 End With
                 MySqlDataAdapter1.SelectCommand = mycommand
+                MySqlDataAdapter1.Fill(Me.dsOtherExpenses.dtMasterDetails)
             End If
-            MySqlDataAdapter1.Fill(Me.dsOtherExpenses.dtMasterDetails)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
 
         Finally
-            If mycommand.Connection IsNot Nothing Then
-                If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
-            End If
+            If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             mycommand.Dispose()
 
         End Try
@@ -144,14 +142,13 @@ Public Class UIExpensesOnContainer
                     .Parameters.AddWithValue("pcontainer", txtContainer.Text)
                 End With
                 MySqlDataAdapter1.SelectCommand = mycommand
+                MySqlDataAdapter1.Fill(Me.dsOtherExpenses.dtMasterExpensesSL)
             End If
-            MySqlDataAdapter1.Fill(Me.dsOtherExpenses.dtMasterExpensesSL)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
 
         Finally
-            If mycommand.Connection IsNot Nothing Then
-                If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
-            End If
+            If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             mycommand.Dispose()
 
         End Try
