@@ -110,7 +110,7 @@ Public Class UIExportPending
     End Sub
 
     ''' <summary>
-    ''' Clear runs before the query. If Fill fails, the error is swallowed and the table stays
+    ''' Clear runs before the query. If Fill fails, the error is shown and the table stays
     ''' empty.
     ''' </summary>
     Sub fillDT()
@@ -129,7 +129,7 @@ Public Class UIExportPending
             Me.MySqlDataAdapter1.Fill(Me.dsNorrarix.dtPendingExport)
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             Me._cm.Parameters.Clear()
             If Me._cm.Connection IsNot Nothing Then Me._cm.Connection.Close()
@@ -151,7 +151,7 @@ Public Class UIExportPending
             Me.MySqlDataAdapter1.Fill(Me.dsNorrarix.dtPendingExportSummary)
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             Me._cm.Parameters.Clear()
             If Me._cm.Connection IsNot Nothing Then Me._cm.Connection.Close()
@@ -177,7 +177,7 @@ Public Class UIExportPending
             Me.MySqlDataAdapter1.Fill(Me.dsNorrarix.dtConsoReports)
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             Me._cm.Parameters.Clear()
             If Me._cm.Connection IsNot Nothing Then Me._cm.Connection.Close()
@@ -204,7 +204,7 @@ Public Class UIExportPending
             Me.MySqlDataAdapter1.Fill(Me.dsNorrarix.dtExportShipped)
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             Me._cm.Parameters.Clear()
             If Me._cm.Connection IsNot Nothing Then Me._cm.Connection.Close()
@@ -234,7 +234,7 @@ Public Class UIExportPending
             Me.MySqlDataAdapter1.Fill(Me.dsNorrarix.dtPendingExport)
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             Me._cm.Parameters.Clear()
             If Me._cm.Connection IsNot Nothing Then Me._cm.Connection.Close()
@@ -259,7 +259,7 @@ Public Class UIExportPending
             Me.MySqlDataAdapter1.Fill(Me.dsNorrarix.dtExportByLogDate)
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             Me._cm.Parameters.Clear()
             If Me._cm.Connection IsNot Nothing Then Me._cm.Connection.Close()
@@ -285,7 +285,7 @@ Public Class UIExportPending
             Me.MySqlDataAdapter1.Fill(Me.dsNorrarix.dtShippedSummary)
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             Me._cm.Parameters.Clear()
             If Me._cm.Connection IsNot Nothing Then Me._cm.Connection.Close()
@@ -315,7 +315,7 @@ Public Class UIExportPending
             Me.MySqlDataAdapter1.Fill(Me.dsNorrarix.dtPendingExportSummary)
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             Me._cm.Parameters.Clear()
             If Me._cm.Connection IsNot Nothing Then Me._cm.Connection.Close()
@@ -340,7 +340,7 @@ Public Class UIExportPending
             Me.MySqlDataAdapter1.Fill(Me.dsNorrarix.dtExportLogDateSummary)
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             Me._cm.Parameters.Clear()
             If Me._cm.Connection IsNot Nothing Then Me._cm.Connection.Close()
@@ -365,7 +365,7 @@ Public Class UIExportPending
             Me.MySqlDataAdapter1.Fill(Me.dsNorrarix.dtExportLogDateSummaryClient)
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             Me._cm.Parameters.Clear()
             If Me._cm.Connection IsNot Nothing Then Me._cm.Connection.Close()
