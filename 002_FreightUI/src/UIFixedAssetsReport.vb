@@ -26,8 +26,10 @@ Public Class UIFixedAssetsReport
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
             End If
+            Me.dsFreight.dtCompanyDetails.Clear()
             MySqlDataAdapter1.Fill(Me.dsFreight.dtCompanyDetails)
         Catch ex2 As Exception
+            MessageBox.Show(ex2.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
@@ -96,6 +98,7 @@ Public Class UIFixedAssetsReport
             End If
             Me.MySqlDataAdapter1.Fill(Me.DsReports.dtFixedAssets)
         Catch ex2 As Exception
+            MessageBox.Show(ex2.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
@@ -121,6 +124,7 @@ Public Class UIFixedAssetsReport
             End If
             Me.MySqlDataAdapter1.Fill(Me.DsReports.dtFixedAssets)
         Catch ex2 As Exception
+            MessageBox.Show(ex2.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
