@@ -56,6 +56,7 @@ Public Class UIForwarderShipmentInfo
             End If
             MySqlDataAdapter1.Fill(DsReports.dtTotalContainers)
         Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
             If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             mycommand.Dispose()
@@ -229,6 +230,7 @@ Public Class UIForwarderShipmentInfo
             End If
             MySqlDataAdapter1.Fill(DsReports.dtTotalContainers)
         Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
             If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             mycommand.Dispose()
@@ -339,6 +341,7 @@ Public Class UIForwarderShipmentInfo
             End If
             MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
         Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
             If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             mycommand.Dispose()
