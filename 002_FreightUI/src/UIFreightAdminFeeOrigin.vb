@@ -48,7 +48,7 @@ Public Class UIFreightAdminFeeOrigin
             End If
             MySqlDataAdapter1.Fill(DsFreight.dtCurrency)
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             If MycmTemp.Connection IsNot Nothing Then MycmTemp.Connection.Close()
             MycmTemp.Dispose()
@@ -203,7 +203,7 @@ Public Class UIFreightAdminFeeOrigin
             End If
             MySqlDataAdapter1.Fill(DsFreight.dtFreightPayments1)
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             If MyCmTemp.Connection IsNot Nothing Then MyCmTemp.Connection.Close()
             MyCmTemp.Dispose()
@@ -223,7 +223,7 @@ Public Class UIFreightAdminFeeOrigin
             End If
             MySqlDataAdapter1.Fill(DsFreight.dtCompanyDetails)
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             If MycmTemp.Connection IsNot Nothing Then MycmTemp.Connection.Close()
             MycmTemp.Dispose()
