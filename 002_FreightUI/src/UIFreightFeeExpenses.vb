@@ -28,11 +28,12 @@ Public Class UIFreightFeeExpenses
                 ' The same adapter also loads company details, so SelectCommand is set again
                 ' before every Fill.
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(Me.DsFreight.dtFreightExpenses)
             End If
 
 
-            MySqlDataAdapter1.Fill(Me.DsFreight.dtFreightExpenses)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             ' This runs even when Fill throws, so the connection is always closed after each load.
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
@@ -51,11 +52,12 @@ Public Class UIFreightFeeExpenses
                     .CommandType = CommandType.Text
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(Me.DsFreight.dtCompanyDetails)
             End If
 
 
-            MySqlDataAdapter1.Fill(Me.DsFreight.dtCompanyDetails)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
@@ -186,7 +188,7 @@ Public Class UIFreightFeeExpenses
                 btnRefresh.PerformClick()
             End If
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
 
     End Sub
