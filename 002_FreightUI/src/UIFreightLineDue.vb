@@ -22,9 +22,10 @@ Public Class UIFreightLineDue
                     .CommandType = CommandType.StoredProcedure
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(DsFreight.dtFreight1)
             End If
-            MySqlDataAdapter1.Fill(DsFreight.dtFreight1)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
@@ -44,9 +45,10 @@ Public Class UIFreightLineDue
                     .Parameters.AddWithValue("pdateto", dtpto.Value.Date)
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(DsFreight.dtFreight1)
             End If
-            MySqlDataAdapter1.Fill(DsFreight.dtFreight1)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
@@ -77,6 +79,7 @@ Public Class UIFreightLineDue
     Private Sub companydetails()
         Dim cmd As New MySql.Data.MySqlClient.MySqlCommand
         Try
+            DsFreight.dtCompanyDetails.Clear()
             If mycon.connect = True Then
                 With cmd
                     .Connection = mycon._cn
@@ -84,9 +87,10 @@ Public Class UIFreightLineDue
                     .CommandType = CommandType.Text
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(DsFreight.dtCompanyDetails)
             End If
-            MySqlDataAdapter1.Fill(DsFreight.dtCompanyDetails)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
