@@ -149,11 +149,12 @@ Public Class UIFreightReceiptsOrigin
 
                 End With
                 MySqlDataAdapter1.SelectCommand = cm
+                MySqlDataAdapter1.Fill(DsFreight.dtFreightPayments1)
 
             End If
-            MySqlDataAdapter1.Fill(DsFreight.dtFreightPayments1)
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
@@ -166,6 +167,7 @@ Public Class UIFreightReceiptsOrigin
         Dim cm As New MySqlCommand
 
         Try
+            DsFreight.dtCompanyDetails.Clear()
             If mycon.connect Then
                 With cm
                     .Connection = mycon._cn
@@ -173,11 +175,12 @@ Public Class UIFreightReceiptsOrigin
                     .CommandType = CommandType.Text
                 End With
                 MySqlDataAdapter1.SelectCommand = cm
+                MySqlDataAdapter1.Fill(DsFreight.dtCompanyDetails)
 
             End If
-            MySqlDataAdapter1.Fill(DsFreight.dtCompanyDetails)
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
