@@ -71,7 +71,7 @@ Public Class UIFreightUKAdminInvoice
             End If
             MySqlDataAdapter1.Fill(Me.dsFreight.dtCurrency) 'fill dataset
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
@@ -92,7 +92,7 @@ Public Class UIFreightUKAdminInvoice
             End If
             MySqlDataAdapter1.Fill(Me.dsFreight.dtFreightCurrencyRate) 'fill dataset
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
@@ -118,7 +118,7 @@ Public Class UIFreightUKAdminInvoice
             End If
             MySqlDataAdapter1.Fill(Me.dsFreight.dtFreightInvoice) 'fill dataset
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
@@ -140,7 +140,7 @@ Public Class UIFreightUKAdminInvoice
             MySqlDataAdapter1.Fill(Me.dsFreight.dtCompanyDetails) 'fill dataset
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
@@ -257,7 +257,7 @@ Public Class UIFreightUKAdminInvoice
 
 
                 Catch ex As Exception
-
+                    MsgBox(ex.Message)
                 End Try
 
             Catch ex As Exception
