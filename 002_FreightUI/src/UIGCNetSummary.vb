@@ -55,7 +55,7 @@ Public Class UIGCNetSummary
             End With
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             ' The connection is closed after every fill, so each routine opens its own through
             ' mycon.connect.
@@ -127,7 +127,7 @@ Public Class UIGCNetSummary
             End With
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             If sqlcomm.Connection IsNot Nothing Then sqlcomm.Connection.Close()
             sqlcomm.Dispose()
@@ -330,7 +330,7 @@ Public Class UIGCNetSummary
                 End If
 
 
-                Date1 = New Date(Year, Month, 1)
+                Date1 = New Date(Now.Year, Now.Month, 1).AddMonths(1)
                 DaysInMonth = Date.DaysInMonth(Year, Month)
                 Date2 = New Date(Year, Month, DaysInMonth)
                 Me.dtpCFromDate.Value = Date1
@@ -416,7 +416,7 @@ Public Class UIGCNetSummary
             End With
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             If sqlcomm.Connection IsNot Nothing Then sqlcomm.Connection.Close()
             sqlcomm.Dispose()
@@ -511,11 +511,12 @@ Public Class UIGCNetSummary
                     Me.MySqlDataAdapter1.SelectCommand = sqlcomm
                 End If
                 Await MySqlDataAdapter1.FillAsync(Me.dsManagement.dtGCNetQtr)
+                ReportViewer3.RefreshReport()
 
             End With
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             If sqlcomm.Connection IsNot Nothing Then sqlcomm.Connection.Close()
             sqlcomm.Dispose()
