@@ -13,6 +13,7 @@ Public Class UIHouseIncomeExpenses
     End Sub
     Public Sub currency()
         dim mycmd As New mysqlcommand
+        Me.dsFreight.dtCurrency.Clear()
         Try
             if mycon.connect = True then 
                 With mycmd
@@ -24,6 +25,7 @@ Public Class UIHouseIncomeExpenses
             End If
             Me.MySqlDataAdapter1.Fill(Me.dsFreight.dtCurrency)
         Catch ex As Exception
+            MsgBox(ex.Message)
         Finally 
             If mycmd.Connection IsNot Nothing Then mycmd.Connection.Close()
             mycmd.Dispose()
@@ -51,6 +53,7 @@ Public Class UIHouseIncomeExpenses
             End If
             Me.MySqlDataAdapter1.Fill(Me.dsInvoice.dtExpensesSummary)
         Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
             If mycmd.Connection IsNot Nothing Then mycmd.Connection.Close()
             mycmd.Dispose()
@@ -58,6 +61,7 @@ Public Class UIHouseIncomeExpenses
     End Sub
     Public Sub mastershipmentexpenses()
         Dim mycmd As New MySqlCommand
+        Me.dsInvoice.dtContainerExpensesSum.Clear()
         Try
             If mycon.connect = True Then
                 With mycmd
@@ -78,7 +82,7 @@ Public Class UIHouseIncomeExpenses
                 End With
             End If
         Catch ex As Exception
-            ' Unlike the other loaders, this one shows its error to the user.
+            ' This loader shows its error to the user.
             MsgBox(ex.Message)
         Finally
             If mycmd.Connection IsNot Nothing Then mycmd.Connection.Close()
@@ -101,6 +105,7 @@ Public Class UIHouseIncomeExpenses
             End If
             Me.MySqlDataAdapter1.Fill(Me.dsInvoiceDetail.dtHouseIncomeExpenses)
         Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
             If mycmd.Connection IsNot Nothing Then mycmd.Connection.Close()
             mycmd.Dispose()
@@ -108,6 +113,7 @@ Public Class UIHouseIncomeExpenses
     End Sub
     Private Sub companydetails()
         Dim mycmd As New MySqlCommand
+        Me.dsFreight.dtCompanyDetails.Clear()
         Try
             If mycon.connect = True Then
                 With mycmd
@@ -119,6 +125,7 @@ Public Class UIHouseIncomeExpenses
             End If
             Me.MySqlDataAdapter1.Fill(Me.dsFreight.dtCompanyDetails)
         Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
             If mycmd.Connection IsNot Nothing Then mycmd.Connection.Close()
             mycmd.Dispose()
@@ -131,6 +138,7 @@ Public Class UIHouseIncomeExpenses
     Private Sub btnRefresh_Click(sender As Object, e As EventArgs) Handles btnRefresh.Click
         Essentials()
         mastershipmentexpenses()
+        ExpensesSummaryContainer()
         IncomeExpenses()
         Me.ReportViewer1.RefreshReport()
     End Sub
