@@ -226,7 +226,8 @@ Public Class UIIDF
         Else
             pType = "Consignee"
             ' Expects the selected item to be an LansaVex.client, as loaded by loadAllclients;
-            ' with no selection, the .clientid read throws.
+            ' with no selection, nothing is reported.
+            If cboBOL.SelectedItem Is Nothing Then Exit Sub
             clientid = CType(cboBOL.SelectedItem, LansaVex.client).clientid
         End If
         report()
