@@ -11,6 +11,7 @@ Public Class UIImportTally
     ''' Holds "CON" or "BOL". It is set on every Report click before any query reads it.
     ''' </summary>
     Dim type As String
+    Dim refreshing As Boolean
     Private Sub UIImportTally_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         
     End Sub
@@ -24,9 +25,10 @@ Public Class UIImportTally
                     .CommandType = CommandType.Text
                 End With
                 MySqlDataAdapter1.SelectCommand = mycommand
+                MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
             End If
-            MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
 
         Finally
             ' The shared connection is closed after every query, so each method opens it again
@@ -58,14 +60,13 @@ Public Class UIImportTally
                     .Parameters.AddWithValue("pbilloflading", txtBillofLading.Text)
                 End With
                 MySqlDataAdapter1.SelectCommand = mycommand
+                MySqlDataAdapter1.Fill(dsOtherExpenses.dtImportTally)
             End If
-            MySqlDataAdapter1.Fill(dsOtherExpenses.dtImportTally)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
 
         Finally
-            If mycommand.Connection IsNot Nothing Then
-                If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
-            End If
+            If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             mycommand.Dispose()
 
 
@@ -88,14 +89,13 @@ Public Class UIImportTally
                     .Parameters.AddWithValue("pbilloflading", txtBillofLading.Text)
                 End With
                 MySqlDataAdapter1.SelectCommand = mycommand
+                MySqlDataAdapter1.Fill(dsOtherExpenses.dtImportTallyContainer)
             End If
-            MySqlDataAdapter1.Fill(dsOtherExpenses.dtImportTallyContainer)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
 
         Finally
-            If mycommand.Connection IsNot Nothing Then
-                If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
-            End If
+            If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             mycommand.Dispose()
 
         End Try
@@ -116,14 +116,13 @@ Public Class UIImportTally
                     .Parameters.AddWithValue("pbilloflading", txtBillofLading.Text)
                 End With
                 MySqlDataAdapter1.SelectCommand = mycommand
+                MySqlDataAdapter1.Fill(dsOtherExpenses.dtPackageRemarks)
             End If
-            MySqlDataAdapter1.Fill(dsOtherExpenses.dtPackageRemarks)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
 
         Finally
-            If mycommand.Connection IsNot Nothing Then
-                If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
-            End If
+            If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             mycommand.Dispose()
 
         End Try
@@ -143,7 +142,12 @@ Public Class UIImportTally
         companydetails()
         ImportItems()
         ImportPackageRemarks()
-        ReportViewer1.RefreshReport()
+        refreshing = True
+        Try
+            ReportViewer1.RefreshReport()
+        Finally
+            refreshing = False
+        End Try
     End Sub
 
     ''' <summary>
@@ -167,6 +171,8 @@ Public Class UIImportTally
     ''' A refresh started from the viewer reloads all four tables from the current input boxes.
     ''' </summary>
     Private Sub ReportViewer1_ReportRefresh(sender As Object, e As CancelEventArgs) Handles ReportViewer1.ReportRefresh
-        btnRefresh.PerformClick()
+        If Not refreshing Then
+            btnRefresh.PerformClick()
+        End If
     End Sub
 End Class
