@@ -41,6 +41,7 @@ Public Class UIIncomeStatement
     Sub currency()
         Dim cmd As New MySqlCommand
         Try
+            dsFreight.dtCurrency.Clear()
             If mycon.connect = True Then
                 With cmd
                     .Connection = mycon._cn
@@ -48,10 +49,10 @@ Public Class UIIncomeStatement
                     .CommandType = CommandType.Text
                 End With
                 Me.MySqlDataAdapter1.SelectCommand = cmd
+                Me.MySqlDataAdapter1.Fill(dsFreight.dtCurrency)
             End If
-            Me.MySqlDataAdapter1.Fill(dsFreight.dtCurrency)
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
@@ -63,6 +64,7 @@ Public Class UIIncomeStatement
     Private Sub companydetails()
         Dim cmd As New MySqlCommand
         Try
+            dsFreight.dtCompanyDetails.Clear()
             If mycon.connect Then
                 With cmd
                     .Connection = mycon._cn
@@ -70,9 +72,10 @@ Public Class UIIncomeStatement
                     .CommandType = CommandType.Text
                 End With
                 Me.MySqlDataAdapter1.SelectCommand = cmd
+                Me.MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
             End If
-            Me.MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
@@ -228,10 +231,10 @@ Public Class UIIncomeStatement
                 ' SelectCommand right before its own Fill, so the calls must stay sequential on
                 ' the UI thread.
                 Me.MySqlDataAdapter1.SelectCommand = cmd
+                Me.MySqlDataAdapter1.Fill(DAccounting.dtIncomeStatementBills)
             End If
-            Me.MySqlDataAdapter1.Fill(DAccounting.dtIncomeStatementBills)
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             ' This closes mycon._cn after each fill. The next method connects again through
             ' mycon.connect.
@@ -255,10 +258,10 @@ Public Class UIIncomeStatement
                     .Parameters.AddWithValue("pdateto", dtpto.Value.Date)
                 End With
                 Me.MySqlDataAdapter1.SelectCommand = cmd
+                Me.MySqlDataAdapter1.Fill(DAccounting.dtIncomeStatementExpenses)
             End If
-            Me.MySqlDataAdapter1.Fill(DAccounting.dtIncomeStatementExpenses)
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
@@ -277,10 +280,10 @@ Public Class UIIncomeStatement
                     .Parameters.AddWithValue("pdateto", dtpto.Value.Date)
                 End With
                 Me.MySqlDataAdapter1.SelectCommand = cmd
+                Me.MySqlDataAdapter1.Fill(DAccounting.dtSSFExpense)
             End If
-            Me.MySqlDataAdapter1.Fill(DAccounting.dtSSFExpense)
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
@@ -304,10 +307,10 @@ Public Class UIIncomeStatement
                     .Parameters.AddWithValue("pdateto", dtpto.Value.Date)
                 End With
                 Me.MySqlDataAdapter1.SelectCommand = cmd
+                Me.MySqlDataAdapter1.Fill(dsPayRollStuff.dtSSF)
             End If
-            Me.MySqlDataAdapter1.Fill(dsPayRollStuff.dtSSF)
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
@@ -329,10 +332,10 @@ Public Class UIIncomeStatement
                     .Parameters.AddWithValue("pdateto", dtpto.Value.Date)
                 End With
                 Me.MySqlDataAdapter1.SelectCommand = cmd
+                Me.MySqlDataAdapter1.Fill(DAccounting.dtIncomeTaxExpense)
             End If
-            Me.MySqlDataAdapter1.Fill(DAccounting.dtIncomeTaxExpense)
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
@@ -354,10 +357,10 @@ Public Class UIIncomeStatement
                     .Parameters.AddWithValue("pdateto", dtpto.Value.Date)
                 End With
                 Me.MySqlDataAdapter1.SelectCommand = cmd
+                Me.MySqlDataAdapter1.Fill(DAccounting.dtBankCharges)
             End If
-            Me.MySqlDataAdapter1.Fill(DAccounting.dtBankCharges)
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
@@ -379,10 +382,10 @@ Public Class UIIncomeStatement
                     .Parameters.AddWithValue("pdateto", dtpto.Value.Date)
                 End With
                 Me.MySqlDataAdapter1.SelectCommand = cmd
+                Me.MySqlDataAdapter1.Fill(DAccounting.dtInterestIncome)
             End If
-            Me.MySqlDataAdapter1.Fill(DAccounting.dtInterestIncome)
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
@@ -404,10 +407,10 @@ Public Class UIIncomeStatement
                     .Parameters.AddWithValue("pdateto", dtpto.Value.Date)
                 End With
                 Me.MySqlDataAdapter1.SelectCommand = cmd
+                Me.MySqlDataAdapter1.Fill(DAccounting.dtIncomeStatementServiceCharges)
             End If
-            Me.MySqlDataAdapter1.Fill(DAccounting.dtIncomeStatementServiceCharges)
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
@@ -426,10 +429,10 @@ Public Class UIIncomeStatement
                     .Parameters.AddWithValue("pdateto", dtpto.Value.Date)
                 End With
                 Me.MySqlDataAdapter1.SelectCommand = cmd
+                Me.MySqlDataAdapter1.Fill(DAccounting.dtIncomeStatementShipCharges)
             End If
-            Me.MySqlDataAdapter1.Fill(DAccounting.dtIncomeStatementShipCharges)
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
@@ -451,10 +454,10 @@ Public Class UIIncomeStatement
                     .Parameters.AddWithValue("pdateto", dtpto.Value.Date)
                 End With
                 Me.MySqlDataAdapter1.SelectCommand = cmd
+                Me.MySqlDataAdapter1.Fill(DAccounting.dtIncomeStatementWHT)
             End If
-            Me.MySqlDataAdapter1.Fill(DAccounting.dtIncomeStatementWHT)
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
@@ -477,10 +480,10 @@ Public Class UIIncomeStatement
                     .Parameters.AddWithValue("pdateto", dtpto.Value.Date)
                 End With
                 Me.MySqlDataAdapter1.SelectCommand = cmd
+                Me.MySqlDataAdapter1.Fill(DAccounting.dtCompanyRefund)
             End If
-            Me.MySqlDataAdapter1.Fill(DAccounting.dtCompanyRefund)
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
@@ -502,10 +505,10 @@ Public Class UIIncomeStatement
                     .Parameters.AddWithValue("pdateto", dtpto.Value.Date)
                 End With
                 Me.MySqlDataAdapter1.SelectCommand = cmd
+                Me.MySqlDataAdapter1.Fill(DAccounting.dtClientRefund)
             End If
-            Me.MySqlDataAdapter1.Fill(DAccounting.dtClientRefund)
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
@@ -527,10 +530,10 @@ Public Class UIIncomeStatement
                     .Parameters.AddWithValue("pdateto", dtpto.Value.Date)
                 End With
                 Me.MySqlDataAdapter1.SelectCommand = cmd
+                Me.MySqlDataAdapter1.Fill(DAccounting.dtIncomeStatementPettyCash)
             End If
-            Me.MySqlDataAdapter1.Fill(DAccounting.dtIncomeStatementPettyCash)
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
@@ -552,10 +555,10 @@ Public Class UIIncomeStatement
                     .Parameters.AddWithValue("pdateto", dtpto.Value.Date)
                 End With
                 Me.MySqlDataAdapter1.SelectCommand = cmd
+                Me.MySqlDataAdapter1.Fill(DAccounting.dtDiscount)
             End If
-            Me.MySqlDataAdapter1.Fill(DAccounting.dtDiscount)
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
