@@ -29,9 +29,10 @@ Public Class UIIncomeTaxPaid
                 ' One adapter serves every query and its select command is replaced before each
                 ' fill, so these loads must run one at a time.
                 Me.MySqlDataAdapter1.SelectCommand = sqlcomm
+                Me.MySqlDataAdapter1.Fill(Me.dsPayRollStuff.dtIncomeTaxPaid)
             End If
-            Me.MySqlDataAdapter1.Fill(Me.dsPayRollStuff.dtIncomeTaxPaid)
         Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
             If sqlcomm.Connection IsNot Nothing Then sqlcomm.Connection.Close()
             sqlcomm.Dispose()
@@ -43,6 +44,7 @@ Public Class UIIncomeTaxPaid
             Dim col As DataColumn
             Dim row As DataRow
             col = Me.dsPayRollStuff.Tables("dtSalaryDate").Columns(0)
+            Me.dsPayRollStuff.dtSalaryDate.Clear()
             row = Me.dsPayRollStuff.Tables("dtSalaryDate").NewRow()
             row("salarydate") = Me.dtpSalaryDate.Value.Date
             Me.dsPayRollStuff.dtSalaryDate.Rows.Add(row)
@@ -55,6 +57,7 @@ Public Class UIIncomeTaxPaid
         Dim sqlcomm As New MySqlCommand
         Try
 
+            Me.dsPayRollStuff.dtCompany.Clear()
             If mycon.connect Then
                 With sqlcomm
                     .Connection = mycon._cn
@@ -62,9 +65,10 @@ Public Class UIIncomeTaxPaid
                     .CommandType = CommandType.Text
                 End With
                 Me.MySqlDataAdapter1.SelectCommand = sqlcomm
+                Me.MySqlDataAdapter1.Fill(Me.dsPayRollStuff.dtCompany)
             End If
-            Me.MySqlDataAdapter1.Fill(Me.dsPayRollStuff.dtCompany)
         Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
             If sqlcomm.Connection IsNot Nothing Then sqlcomm.Connection.Close()
             sqlcomm.Dispose()
@@ -105,9 +109,10 @@ Public Class UIIncomeTaxPaid
                     .CommandType = CommandType.StoredProcedure
                 End With
                 Me.MySqlDataAdapter1.SelectCommand = sqlcomm
+                Me.MySqlDataAdapter1.Fill(Me.dsPayRollStuff.dtCurrency)
             End If
-            Me.MySqlDataAdapter1.Fill(Me.dsPayRollStuff.dtCurrency)
         Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
             If sqlcomm.Connection IsNot Nothing Then sqlcomm.Connection.Close()
             sqlcomm.Dispose()
