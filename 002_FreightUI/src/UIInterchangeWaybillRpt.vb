@@ -27,11 +27,12 @@ Public Class UIInterchangeWaybillRpt
 
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(DsFreight.dtCompanyDetails)
 
             End If
 
-            MySqlDataAdapter1.Fill(DsFreight.dtCompanyDetails)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
@@ -61,11 +62,12 @@ Public Class UIInterchangeWaybillRpt
 
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(dsReports.dtInterchangeWaybill)
 
             End If
 
-            MySqlDataAdapter1.Fill(dsReports.dtInterchangeWaybill)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
