@@ -40,9 +40,10 @@ Public Class UIInternalDeliveryNoteLX300
                     .Parameters.AddWithValue("puserid", myuserid)
                 End With
                 Me.MySqlDataAdapter1.SelectCommand = mycommand
+                Me.MySqlDataAdapter1.Fill(Me.dsFreight.dtDeliveryNote)
             End If
-            Me.MySqlDataAdapter1.Fill(Me.dsFreight.dtDeliveryNote)
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Delivery Note")
         Finally
             If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             mycommand.Dispose()
@@ -87,6 +88,8 @@ Public Class UIInternalDeliveryNoteLX300
     Private Sub companydetails()
 
         Dim mycommand As New MySqlCommand
+
+        Me.dsFreight.dtCompanyDetails.Clear()
         Try
             If mycon.connect = True Then
                 With mycommand
@@ -95,9 +98,10 @@ Public Class UIInternalDeliveryNoteLX300
                     .CommandType = CommandType.Text
                 End With
                 Me.MySqlDataAdapter1.SelectCommand = mycommand
+                Me.MySqlDataAdapter1.Fill(Me.dsFreight.dtCompanyDetails)
             End If
-            Me.MySqlDataAdapter1.Fill(Me.dsFreight.dtCompanyDetails)
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Delivery Note")
         Finally
             If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             mycommand.Dispose()
@@ -141,6 +145,8 @@ Public Class UIInternalDeliveryNoteLX300
             cboHseBL.ValueMember = "norrarixid"
             Me.Cursor = Cursors.Default
         Catch ex As Exception
+            Me.Cursor = Cursors.Default
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "House Bill")
         End Try
     End Sub
 
@@ -165,6 +171,11 @@ Public Class UIInternalDeliveryNoteLX300
     ''' container text and company.
     ''' </summary>
     Private Sub ReportViewer1_ReportRefresh(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles ReportViewer1.ReportRefresh
+        checkCustomerPayment()
+        If amtDue <> 0 Then
+            e.Cancel = True
+            Exit Sub
+        End If
         DeliveryNoteDetails()
         companydetails()
         DeclarationCompany()
@@ -226,6 +237,8 @@ Public Class UIInternalDeliveryNoteLX300
             End If
 
         Catch ex As Exception
+            e.Cancel = True
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Delivery Note")
         Finally
             If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             mycommand.Dispose()
