@@ -75,6 +75,7 @@ Public Class UIInvoice
     Private Sub loadclientcredits()
         Dim tcmd As New MySql.Data.MySqlClient.MySqlCommand
         Try
+            Me.dsInvoice.dtcredits.Clear()
             If mycon.connect Then
                 With tcmd
                     .Connection = mycon._cn
