@@ -71,11 +71,11 @@ Public Class UIInvoiceCover1
                 ' All loaders share MySqlDataAdapter1, so each one must assign its own
                 ' SelectCommand before calling Fill.
                 MySqlDataAdapter1.SelectCommand = mySqlCommand
+                MySqlDataAdapter1.Fill(DsReports.dtInvoiceCurrency)
             End If
-            MySqlDataAdapter1.Fill(DsReports.dtInvoiceCurrency)
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             If mySqlCommand.Connection IsNot Nothing Then mySqlCommand.Connection.Close()
             mySqlCommand.Dispose()
@@ -91,9 +91,10 @@ Public Class UIInvoiceCover1
                     .CommandType = CommandType.Text
                 End With
                 MySqlDataAdapter1.SelectCommand = mysqlCommand
+                MySqlDataAdapter1.Fill(DsFreight.dtCurrency)
             End If
-            MySqlDataAdapter1.Fill(DsFreight.dtCurrency)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             If mysqlCommand.Connection IsNot Nothing Then mysqlCommand.Connection.Close()
             mysqlCommand.Dispose()
@@ -113,11 +114,11 @@ Public Class UIInvoiceCover1
                     .Parameters.AddWithValue("pinvoiceid", pinvoiceid)
                 End With
                 MySqlDataAdapter1.SelectCommand = mySqlCommand
+                MySqlDataAdapter1.Fill(DsReports.dtInvoiceDetailsCurrency)
             End If
-            MySqlDataAdapter1.Fill(DsReports.dtInvoiceDetailsCurrency)
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             mySqlCommand.Parameters.Clear()
             If mySqlCommand.Connection IsNot Nothing Then mySqlCommand.Connection.Close()
@@ -136,11 +137,11 @@ Public Class UIInvoiceCover1
                     .Parameters.AddWithValue("pinvoiceid", pinvoiceid)
                 End With
                 MySqlDataAdapter1.SelectCommand = mySqlCommand
+                MySqlDataAdapter1.Fill(DsInvoice.dtTaxes1)
             End If
-            MySqlDataAdapter1.Fill(DsInvoice.dtTaxes1)
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             mySqlCommand.Parameters.Clear()
             If mySqlCommand.Connection IsNot Nothing Then mySqlCommand.Connection.Close()
@@ -160,11 +161,11 @@ Public Class UIInvoiceCover1
                     .Parameters.AddWithValue("pinvoiceid", pinvoiceid)
                 End With
                 MySqlDataAdapter1.SelectCommand = mySqlCommand
+                MySqlDataAdapter1.Fill(DsInvoice.dtTaxes1)
             End If
-            MySqlDataAdapter1.Fill(DsInvoice.dtTaxes1)
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             mySqlCommand.Parameters.Clear()
             If mySqlCommand.Connection IsNot Nothing Then mySqlCommand.Connection.Close()
@@ -181,9 +182,10 @@ Public Class UIInvoiceCover1
                     .CommandType = CommandType.Text
                 End With
                 MySqlDataAdapter1.SelectCommand = mySqlCommand
+                MySqlDataAdapter1.Fill(DsInvoice.dtTaxes1)
             End If
-            MySqlDataAdapter1.Fill(DsInvoice.dtTaxes1)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             If mySqlCommand.Connection IsNot Nothing Then mySqlCommand.Connection.Close()
             mySqlCommand.Dispose()
@@ -199,9 +201,10 @@ Public Class UIInvoiceCover1
                     .CommandType = CommandType.Text
                 End With
                 MySqlDataAdapter1.SelectCommand = mysqlCommand
+                MySqlDataAdapter1.Fill(DsReports.dtCompanyDetails)
             End If
-            MySqlDataAdapter1.Fill(DsReports.dtCompanyDetails)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             If mysqlCommand.Connection IsNot Nothing Then mysqlCommand.Connection.Close()
             mysqlCommand.Dispose()
