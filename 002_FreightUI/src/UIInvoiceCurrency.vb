@@ -67,10 +67,10 @@ Public Class UIInvoiceCurrency
                     .Parameters.AddWithValue("pinvoiceid", pinvoiceid)
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(Me.dsInvoice.dtLevies)
             End If
-            MySqlDataAdapter1.Fill(Me.dsInvoice.dtLevies)
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         Finally
             cmd.Parameters.Clear()
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
@@ -95,12 +95,11 @@ Public Class UIInvoiceCurrency
                     .Parameters.AddWithValue("pinvoiceid1", _invoiceid)
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(Me.dsInvoice.dtInvoiceCurrency)
             End If
-            MySqlDataAdapter1.Fill(Me.dsInvoice.dtInvoiceCurrency)
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         Finally
-
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
@@ -119,10 +118,10 @@ Public Class UIInvoiceCurrency
                     .Parameters.AddWithValue("pinvoiceid", pinvoiceid)
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(Me.dsInvoice.dtTaxes1)
             End If
-            MySqlDataAdapter1.Fill(Me.dsInvoice.dtTaxes1)
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         Finally
             cmd.Parameters.Clear()
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
@@ -142,10 +141,10 @@ Public Class UIInvoiceCurrency
                     .Parameters.AddWithValue("pinvoiceid", pinvoiceid)
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(Me.dsInvoice.dtLevies)
             End If
-            MySqlDataAdapter1.Fill(Me.dsInvoice.dtLevies)
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         Finally
             cmd.Parameters.Clear()
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
@@ -165,10 +164,10 @@ Public Class UIInvoiceCurrency
                     .Parameters.AddWithValue("pinvoiceid", _invoiceid)
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(Me.dsFreight.dtPackageItems)
             End If
-            MySqlDataAdapter1.Fill(Me.dsFreight.dtPackageItems)
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         Finally
             cmd.Parameters.Clear()
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
@@ -188,10 +187,10 @@ Public Class UIInvoiceCurrency
                     .Parameters.AddWithValue("pinvoiceid", pinvoiceid)
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(Me.dsInvoiceDetail.dtInvoiceDetailsCurrency)
             End If
-            MySqlDataAdapter1.Fill(Me.dsInvoiceDetail.dtInvoiceDetailsCurrency)
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         Finally
             cmd.Parameters.Clear()
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
@@ -211,10 +210,10 @@ Public Class UIInvoiceCurrency
                     .CommandType = CommandType.Text
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(Me.dsFreight.dtCompanyDetails)
             End If
-            MySqlDataAdapter1.Fill(Me.dsFreight.dtCompanyDetails)
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
@@ -234,11 +233,12 @@ Public Class UIInvoiceCurrency
                     .Parameters.AddWithValue("@houseid", _HseID)
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(Me.dsInvoice.dtcredits)
             End If
-            MySqlDataAdapter1.Fill(Me.dsInvoice.dtcredits)
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         Finally
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Sub
@@ -291,10 +291,10 @@ Public Class UIInvoiceCurrency
                     .Parameters.AddWithValue("pinvoiceid", _invoiceid)
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(Me.DAccounting.dtDiscount)
             End If
-            MySqlDataAdapter1.Fill(Me.DAccounting.dtDiscount)
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
@@ -315,9 +315,10 @@ Public Class UIInvoiceCurrency
                     .Parameters.AddWithValue("pinvoiceid", _invoiceid)
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(DsReports.dtContainers)
             End If
-            MySqlDataAdapter1.Fill(DsReports.dtContainers)
         Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
@@ -346,9 +347,10 @@ Public Class UIInvoiceCurrency
                     .Parameters.AddWithValue("pInvoiceid", _invoiceid)
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(Me.dsFreight.dtCurrency)
             End If
-            MySqlDataAdapter1.Fill(Me.dsFreight.dtCurrency)
         Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
@@ -368,10 +370,12 @@ Public Class UIInvoiceCurrency
                     .Parameters.AddWithValue("pInvoiceid", _invoiceid)
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(Me.DAccounting.dtBankName)
             End If
-            MySqlDataAdapter1.Fill(Me.DAccounting.dtBankName)
         Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Sub
