@@ -64,8 +64,8 @@ Public Class UIInvoiceCurrencyNoQty
                 ' Every loader shares this one adapter and replaces its SelectCommand, so the
                 ' loaders must run one after another, never at the same time.
                 Me.MySqlDataAdapter1.SelectCommand = myCmd
+                Me.MySqlDataAdapter1.Fill(Me.dsInvoice.dtLevies)
             End If
-            Me.MySqlDataAdapter1.Fill(Me.dsInvoice.dtLevies)
         Catch ex As Exception
 
 
@@ -98,8 +98,8 @@ Public Class UIInvoiceCurrencyNoQty
 
                 End With
                 Me.MySqlDataAdapter1.SelectCommand = myCmd
+                Me.MySqlDataAdapter1.Fill(Me.dsInvoice.dtInvoiceCurrency)
             End If
-            Me.MySqlDataAdapter1.Fill(Me.dsInvoice.dtInvoiceCurrency)
         Catch ex As Exception
 
 
@@ -127,8 +127,8 @@ Public Class UIInvoiceCurrencyNoQty
 
                 End With
                 Me.MySqlDataAdapter1.SelectCommand = myCmd
+                Me.MySqlDataAdapter1.Fill(Me.dsInvoice.dtTaxes1)
             End If
-            Me.MySqlDataAdapter1.Fill(Me.dsInvoice.dtTaxes1)
         Catch ex As Exception
 
 
@@ -158,8 +158,8 @@ Public Class UIInvoiceCurrencyNoQty
 
                 End With
                 Me.MySqlDataAdapter1.SelectCommand = myCmd
+                Me.MySqlDataAdapter1.Fill(Me.dsFreight.dtPackageItems)
             End If
-            Me.MySqlDataAdapter1.Fill(Me.dsFreight.dtPackageItems)
         Catch ex As Exception
 
 
@@ -186,8 +186,8 @@ Public Class UIInvoiceCurrencyNoQty
                     .Parameters.AddWithValue("pinvoiceid", pinvoiceid)
                 End With
                 Me.MySqlDataAdapter1.SelectCommand = myCmd
+                Me.MySqlDataAdapter1.Fill(Me.dsInvoiceDetail.dtInvoiceDetailsCurrency)
             End If
-            Me.MySqlDataAdapter1.Fill(Me.dsInvoiceDetail.dtInvoiceDetailsCurrency)
         Catch ex As Exception
 
 
@@ -213,8 +213,8 @@ Public Class UIInvoiceCurrencyNoQty
 
                 End With
                 Me.MySqlDataAdapter1.SelectCommand = myCmd
+                Me.MySqlDataAdapter1.Fill(Me.dsFreight.dtCompanyDetails)
             End If
-            Me.MySqlDataAdapter1.Fill(Me.dsFreight.dtCompanyDetails)
         Catch ex As Exception
 
 
@@ -245,12 +245,13 @@ Public Class UIInvoiceCurrencyNoQty
 
                 End With
                 Me.MySqlDataAdapter1.SelectCommand = myCmd
+                Me.MySqlDataAdapter1.Fill(Me.dsInvoice.dtcredits)
             End If
-            Me.MySqlDataAdapter1.Fill(Me.dsInvoice.dtcredits)
         Catch ex As Exception
 
 
         Finally
+            If myCmd.Connection IsNot Nothing Then myCmd.Connection.Close()
             myCmd.Dispose()
 
         End Try
@@ -302,8 +303,8 @@ Public Class UIInvoiceCurrencyNoQty
                     .Parameters.AddWithValue("pinvoiceid", _invoiceid)
                 End With
                 Me.MySqlDataAdapter1.SelectCommand = myCmd
+                Me.MySqlDataAdapter1.Fill(Me.DAccounting.dtDiscount)
             End If
-            Me.MySqlDataAdapter1.Fill(Me.DAccounting.dtDiscount)
         Catch ex As Exception
 
 
@@ -330,8 +331,8 @@ Public Class UIInvoiceCurrencyNoQty
                     .Parameters.AddWithValue("pinvoiceid", _invoiceid)
                 End With
                 Me.MySqlDataAdapter1.SelectCommand = myCmd
+                Me.MySqlDataAdapter1.Fill(DsReports.dtContainers)
             End If
-            Me.MySqlDataAdapter1.Fill(DsReports.dtContainers)
         Catch ex As Exception
 
 
@@ -365,8 +366,8 @@ Public Class UIInvoiceCurrencyNoQty
 
                 End With
                 Me.MySqlDataAdapter1.SelectCommand = myCmd
+                Me.MySqlDataAdapter1.Fill(Me.dsFreight.dtCurrency)
             End If
-            Me.MySqlDataAdapter1.Fill(Me.dsFreight.dtCurrency)
         Catch ex As Exception
 
 
@@ -398,12 +399,13 @@ Public Class UIInvoiceCurrencyNoQty
                     .CommandText = "selectbankInvoice"
                 End With
                 MySqlDataAdapter1.SelectCommand = myCmd
+                MySqlDataAdapter1.Fill(Me.DAccounting.dtBankName)
             End If
-            MySqlDataAdapter1.Fill(Me.DAccounting.dtBankName)
         Catch ex As Exception
 
         Finally
 
+            If myCmd.Connection IsNot Nothing Then myCmd.Connection.Close()
             myCmd.Dispose()
 
         End Try
