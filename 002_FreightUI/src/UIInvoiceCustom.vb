@@ -63,6 +63,7 @@ Public Class UIInvoiceCustom
     Private Sub loadclientcredits()
         Dim cmd As New MySqlCommand
         Try
+            dsInvoice.dtcredits.Clear()
             If mycon.connect Then
                 With cmd
                     .Connection = mycon._cn
@@ -76,11 +77,13 @@ Public Class UIInvoiceCustom
                 ' MySqlDataAdapter1 is shared by nearly every loader. Each one must assign its own
                 ' SelectCommand before Fill, or it reruns the previous loader's query.
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(dsInvoice.dtcredits)
             End If
-            MySqlDataAdapter1.Fill(dsInvoice.dtcredits)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
 
         Finally
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Sub
@@ -97,11 +100,12 @@ Public Class UIInvoiceCustom
 
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(DAccounting.dtBankName)
             End If
-            MySqlDataAdapter1.Fill(DAccounting.dtBankName)
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Sub
@@ -136,10 +140,10 @@ Public Class UIInvoiceCustom
                     .CommandType = CommandType.StoredProcedure
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(DsFreight.dtCurrency)
             End If
-            MySqlDataAdapter1.Fill(DsFreight.dtCurrency)
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
@@ -155,10 +159,10 @@ Public Class UIInvoiceCustom
                     .CommandType = CommandType.Text
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(dsInvoice.Taxes)
             End If
-            MySqlDataAdapter1.Fill(dsInvoice.Taxes)
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
@@ -178,10 +182,10 @@ Public Class UIInvoiceCustom
                     .Parameters.AddWithValue("pinvoiceid1", _invoiceid)
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(DsFreight.dtInvoice)
             End If
-            MySqlDataAdapter1.Fill(DsFreight.dtInvoice)
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
@@ -200,10 +204,10 @@ Public Class UIInvoiceCustom
 
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(DsFreight.dtMatchJob)
             End If
-            MySqlDataAdapter1.Fill(DsFreight.dtMatchJob)
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
@@ -221,10 +225,10 @@ Public Class UIInvoiceCustom
                     .Parameters.AddWithValue("pinvoiceid", _invoiceid)
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(DsReports.dtContainers)
             End If
-            MySqlDataAdapter1.Fill(DsReports.dtContainers)
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
@@ -242,10 +246,10 @@ Public Class UIInvoiceCustom
                     .CommandType = CommandType.Text
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(dsInvoice.dtwaterMark)
             End If
-            MySqlDataAdapter1.Fill(dsInvoice.dtwaterMark)
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
@@ -263,10 +267,10 @@ Public Class UIInvoiceCustom
                     .Parameters.AddWithValue("pinvoiceid", _invoiceid)
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(DAccounting.dtDiscount)
             End If
-            MySqlDataAdapter1.Fill(DAccounting.dtDiscount)
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
@@ -286,10 +290,10 @@ Public Class UIInvoiceCustom
                 ' This is the only loader that uses the second adapter. It replaces the
                 ' SelectCommand the designer assigned to that adapter.
                 MySqlDataAdapter2.SelectCommand = cmd
+                MySqlDataAdapter2.Fill(DsFreight.dtInvoiceDetails)
             End If
-            MySqlDataAdapter2.Fill(DsFreight.dtInvoiceDetails)
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
@@ -307,10 +311,10 @@ Public Class UIInvoiceCustom
                     .CommandType = System.Data.CommandType.Text
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(DsFreight.dtCompanyDetails)
             End If
-            MySqlDataAdapter1.Fill(DsFreight.dtCompanyDetails)
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
@@ -329,11 +333,12 @@ Public Class UIInvoiceCustom
                     .Parameters.AddWithValue("pnorrarixid", _HseID)
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(dsInvoice.dtPackageDescription)
             End If
-            MySqlDataAdapter1.Fill(dsInvoice.dtPackageDescription)
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Sub
@@ -350,11 +355,12 @@ Public Class UIInvoiceCustom
                     .Parameters.AddWithValue("phouseid", _HseID)
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(DsFreight.dtTransitPort)
             End If
-            MySqlDataAdapter1.Fill(DsFreight.dtTransitPort)
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Sub
@@ -385,10 +391,10 @@ Public Class UIInvoiceCustom
                     .Parameters.AddWithValue("pinvoiceid", pinvoiceid)
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(dsInvoice.dtTaxes1)
             End If
-            MySqlDataAdapter1.Fill(dsInvoice.dtTaxes1)
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             ' Clearing the parameters before disposal leaves nothing attached to the command.
             cmd.Parameters.Clear()
@@ -408,10 +414,10 @@ Public Class UIInvoiceCustom
                     .Parameters.AddWithValue("pinvoiceid", pinvoiceid)
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(dsInvoice.dtLevies)
             End If
-            MySqlDataAdapter1.Fill(dsInvoice.dtLevies)
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             cmd.Parameters.Clear()
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
