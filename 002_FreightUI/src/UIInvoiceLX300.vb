@@ -33,20 +33,23 @@ Public Class UIInvoiceLX300
 #Region "FORM EVENTS"
     ''' <summary>
     ''' This and UIInvoiceLX300_Load both handle MyBase.Load. Any exception from the loaders ends
-    ''' here silently, and the RefreshReport below is then skipped.
+    ''' here and is shown to the user, and the RefreshReport below is then skipped.
     ''' </summary>
     Private Sub UIInvoice_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             companydetails()
             showreport()
             currency()
+            taxes()
             rptvInvoice.RefreshReport()
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
     Private Sub loadclientcredits()
         Using cmd As New MySqlCommand
             Try
+                Me.dsInvoice.dtcredits.Clear()
                 If mycon.connect Then
                     cmd.Connection = mycon._cn
                     cmd.CommandType = CommandType.Text
@@ -56,23 +59,26 @@ Public Class UIInvoiceLX300
                     cmd.Parameters.AddWithValue("@clientid", _clientid)
                     cmd.Parameters.AddWithValue("@houseid", _HseID)
                     Me.MySqlDataAdapter1.SelectCommand = cmd
+                    Me.MySqlDataAdapter1.Fill(Me.dsInvoice.dtcredits)
                 End If
-                Me.MySqlDataAdapter1.Fill(Me.dsInvoice.dtcredits)
             Catch ex As Exception
+                MsgBox(ex.Message)
             End Try
         End Using
     End Sub
     Private Sub loadBanks()
         Using cmd As New MySqlCommand
             Try
+                Me.DAccounting.dtBankName.Clear()
                 If mycon.connect Then
                     cmd.Connection = mycon._cn
                     cmd.CommandType = CommandType.StoredProcedure
                     cmd.CommandText = "selectBank"
                     Me.MySqlDataAdapter1.SelectCommand = cmd
+                    Me.MySqlDataAdapter1.Fill(Me.DAccounting.dtBankName)
                 End If
-                Me.MySqlDataAdapter1.Fill(Me.DAccounting.dtBankName)
             Catch ex As Exception
+                MsgBox(ex.Message)
             End Try
         End Using
     End Sub
@@ -101,9 +107,10 @@ Public Class UIInvoiceLX300
                     cmd.CommandText = "select currencyname from currency"
                     cmd.CommandType = CommandType.Text
                     Me.MySqlDataAdapter1.SelectCommand = cmd
+                    Me.MySqlDataAdapter1.Fill(Me.dsFreight.dtCurrency)
                 End If
-                Me.MySqlDataAdapter1.Fill(Me.dsFreight.dtCurrency)
             Catch ex As Exception
+                MsgBox(ex.Message)
             Finally
                 If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
                 cmd.Dispose()
@@ -113,14 +120,16 @@ Public Class UIInvoiceLX300
     Public Sub taxes()
         Using cmd As New MySqlCommand
             Try
+                Me.dsInvoice.Taxes.Clear()
                 If mycon.connect Then
                     cmd.Connection = mycon._cn
                     cmd.CommandText = "select * from taxes"
                     cmd.CommandType = CommandType.Text
                     Me.MySqlDataAdapter1.SelectCommand = cmd
+                    Me.MySqlDataAdapter1.Fill(Me.dsInvoice.Taxes)
                 End If
-                Me.MySqlDataAdapter1.Fill(Me.dsInvoice.Taxes)
             Catch ex As Exception
+                MsgBox(ex.Message)
             Finally
                 If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
                 cmd.Dispose()
@@ -146,12 +155,12 @@ Public Class UIInvoiceLX300
                     ' pinvoiceid1, while the other invoice procedures take pinvoiceid.
                     cmd.Parameters.AddWithValue("pinvoiceid1", _invoiceid)
                     Me.MySqlDataAdapter1.SelectCommand = cmd
-
+                    ' Fill runs only when connect succeeds, so a previous loader's SelectCommand
+                    ' is never used here.
+                    Me.MySqlDataAdapter1.Fill(Me.dsFreight.dtInvoice)
                 End If
-                ' Fill runs even when connect returns False. The adapter then still holds the
-                ' previous loader's SelectCommand, or Nothing, and the error is swallowed below.
-                Me.MySqlDataAdapter1.Fill(Me.dsFreight.dtInvoice)
             Catch ex As Exception
+                MsgBox(ex.Message)
             Finally
                 ' Closing here closes mycon._cn itself, the connection every query on this form
                 ' shares, so each loader must call mycon.connect before using it.
@@ -169,9 +178,10 @@ Public Class UIInvoiceLX300
                     cmd.CommandText = "select watermark from watermark"
                     cmd.CommandType = CommandType.Text
                     Me.MySqlDataAdapter1.SelectCommand = cmd
+                    Me.MySqlDataAdapter1.Fill(Me.dsInvoice.dtwaterMark)
                 End If
-                Me.MySqlDataAdapter1.Fill(Me.dsInvoice.dtwaterMark)
             Catch ex As Exception
+                MsgBox(ex.Message)
             Finally
                 If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
                 cmd.Dispose()
@@ -192,10 +202,11 @@ Public Class UIInvoiceLX300
                     cmd.CommandType = CommandType.StoredProcedure
                     cmd.Parameters.AddWithValue("pinvoiceid", _invoiceid)
                     Me.MySqlDataAdapter1.SelectCommand = cmd
+                    Me.MySqlDataAdapter1.Fill(Me.DAccounting.dtDiscount)
 
                 End If
-                Me.MySqlDataAdapter1.Fill(Me.DAccounting.dtDiscount)
             Catch ex As Exception
+                MsgBox(ex.Message)
             Finally
                 If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
                 cmd.Dispose()
@@ -215,9 +226,10 @@ Public Class UIInvoiceLX300
                     ' MySqlDataAdapter1. Each loader overwrites its adapter's SelectCommand before
                     ' filling.
                     Me.MySqlDataAdapter2.SelectCommand = cmd
+                    Me.MySqlDataAdapter2.Fill(Me.dsFreight.dtInvoiceDetails)
                 End If
-                Me.MySqlDataAdapter2.Fill(Me.dsFreight.dtInvoiceDetails)
             Catch ex As Exception
+                MsgBox(ex.Message)
             Finally
                 If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
                 cmd.Dispose()
@@ -234,9 +246,10 @@ Public Class UIInvoiceLX300
                     cmd.CommandType = CommandType.StoredProcedure
                     cmd.Parameters.AddWithValue("pinvoiceid", pinvoiceid)
                     Me.MySqlDataAdapter2.SelectCommand = cmd
+                    Me.MySqlDataAdapter2.Fill(Me.dsOtherExpenses.dtTaxes)
                 End If
-                Me.MySqlDataAdapter2.Fill(Me.dsOtherExpenses.dtTaxes)
             Catch ex As Exception
+                MsgBox(ex.Message)
             Finally
                 If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
                 cmd.Dispose()
@@ -253,10 +266,11 @@ Public Class UIInvoiceLX300
                     cmd.CommandType = CommandType.StoredProcedure
                     cmd.Parameters.AddWithValue("pinvoiceid", pinvoiceid)
                     Me.MySqlDataAdapter1.SelectCommand = cmd
+                    Me.MySqlDataAdapter1.Fill(Me.dsInvoice.dtTaxes1)
                 End If
-                Me.MySqlDataAdapter1.Fill(Me.dsInvoice.dtTaxes1)
 
             Catch ex As Exception
+                MsgBox(ex.Message)
             Finally
                 cmd.Parameters.Clear()
                 If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
@@ -273,9 +287,10 @@ Public Class UIInvoiceLX300
                     cmd.CommandText = "select * from companydetails"
                     cmd.CommandType = CommandType.Text
                     Me.MySqlDataAdapter1.SelectCommand = cmd
+                    Me.MySqlDataAdapter1.Fill(Me.dsFreight.dtCompanyDetails)
                 End If
-                Me.MySqlDataAdapter1.Fill(Me.dsFreight.dtCompanyDetails)
             Catch ex As Exception
+                MsgBox(ex.Message)
             Finally
                 If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
                 cmd.Dispose()
@@ -293,9 +308,10 @@ Public Class UIInvoiceLX300
                     cmd.CommandText = "selectpackagedescription"
                     cmd.Parameters.AddWithValue("pnorrarixid", _HseID)
                     Me.MySqlDataAdapter1.SelectCommand = cmd
+                    Me.MySqlDataAdapter1.Fill(Me.dsInvoice.dtPackageDescription)
                 End If
-                Me.MySqlDataAdapter1.Fill(Me.dsInvoice.dtPackageDescription)
             Catch ex As Exception
+                MsgBox(ex.Message)
             Finally
                 ' The command is disposed but mycon._cn is not closed here, so the connection
                 ' stays open until a later loader closes it.
@@ -313,9 +329,10 @@ Public Class UIInvoiceLX300
                     cmd.CommandText = "selectShipTransitPort"
                     cmd.Parameters.AddWithValue("phouseid", _HseID)
                     Me.MySqlDataAdapter1.SelectCommand = cmd
+                    Me.MySqlDataAdapter1.Fill(Me.dsFreight.dtTransitPort)
                 End If
-                Me.MySqlDataAdapter1.Fill(Me.dsFreight.dtTransitPort)
             Catch ex As Exception
+                MsgBox(ex.Message)
             Finally
                 ' The command is disposed but mycon._cn is not closed here, so the connection
                 ' stays open until a later loader closes it.
@@ -337,8 +354,7 @@ Public Class UIInvoiceLX300
         companydetails()
         showreport()
         currency()
-        ' taxes() is called only on refresh, so dsInvoice.Taxes, bound as dsInvoice_Taxes, stays
-        ' empty after the first load.
+        ' taxes() reloads dsInvoice.Taxes, bound as dsInvoice_Taxes, on load and on refresh.
         taxes()
         rptvInvoice.RefreshReport()
     End Sub
