@@ -92,6 +92,7 @@ Public Class UIInvoiceLess
                 ' before filling, so these methods must run one after another.
                 MySqlDataAdapter1.SelectCommand = cmd
             End If
+            dsInvoice.dtcredits.Clear()
             MySqlDataAdapter1.Fill(dsInvoice.dtcredits)
         Catch ex As Exception
 
@@ -141,6 +142,7 @@ Public Class UIInvoiceLess
     Public Sub taxes()
         Dim scmd As New MySqlCommand
         Try
+            dsInvoice.Taxes.Clear()
             If mycon.connect = True Then
                 With scmd
                     .Connection = mycon._cn
