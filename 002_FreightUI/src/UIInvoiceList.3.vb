@@ -74,6 +74,8 @@ Partial Public Class UIInvoiceList
             End If
 
         Catch ex As Exception
+            Cursor.Current = Cursors.Default
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -96,6 +98,8 @@ Partial Public Class UIInvoiceList
                 Cursor.Current = Cursors.Default
             End If
         Catch ex As Exception
+            Cursor.Current = Cursors.Default
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -163,6 +167,8 @@ Partial Public Class UIInvoiceList
                 Cursor.Current = Cursors.Default
             End If
         Catch ex As Exception
+            Cursor.Current = Cursors.Default
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -179,6 +185,8 @@ Partial Public Class UIInvoiceList
                 Cursor.Current = Cursors.Default
             End If
         Catch ex As Exception
+            Cursor.Current = Cursors.Default
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -198,6 +206,8 @@ Partial Public Class UIInvoiceList
                 Cursor.Current = Cursors.Default
             End If
         Catch ex As Exception
+            Cursor.Current = Cursors.Default
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -224,7 +234,7 @@ Partial Public Class UIInvoiceList
 
 
             Catch ex As Exception
-
+                MsgBox(ex.Message)
             End Try
         End If
 
@@ -240,6 +250,8 @@ Partial Public Class UIInvoiceList
             frm = fm
             Cursor.Current = Cursors.Default
         Catch ex As Exception
+            Cursor.Current = Cursors.Default
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -318,8 +330,8 @@ Partial Public Class UIInvoiceList
             Try
                 report.Render("Image", deviceInfo, AddressOf CreateStream, warnings)
             Catch ex As Exception
-                ' Only the inner exception chain is shown, one message box per level.
-                Dim myinnerException As Exception = ex.InnerException
+                ' The exception and its inner exception chain are shown, one message box per level.
+                Dim myinnerException As Exception = ex
                 While myinnerException IsNot Nothing
                     MsgBox(myinnerException.Message)
                     myinnerException = myinnerException.InnerException
@@ -351,6 +363,7 @@ Partial Public Class UIInvoiceList
 
         ' Draw the report content
         ev.Graphics.DrawImage(pageImage, adjustedRect)
+        pageImage.Dispose()
 
         ' Prepare for the next page. Make sure we haven't hit the end.
         m_currentPageIndex += 1
@@ -377,7 +390,7 @@ Partial Public Class UIInvoiceList
                 printDoc.Print()
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
     Private Sub PrintForEldatix(ByVal invoID As Integer, ByVal houseID As Integer, ByVal clientID As Integer)
@@ -472,6 +485,7 @@ Partial Public Class UIInvoiceList
         Catch ex As Exception
             Return Nothing
         Finally
+            If mysqlCmd.Connection IsNot Nothing Then mysqlCmd.Connection.Close()
             mysqlCmd.Dispose()
         End Try
 
@@ -502,6 +516,7 @@ Partial Public Class UIInvoiceList
 
             Return Nothing
         Finally
+            If mysqlCmd.Connection IsNot Nothing Then mysqlCmd.Connection.Close()
             mysqlCmd.Dispose()
         End Try
 
