@@ -115,6 +115,7 @@ Partial Public Class UIInvoiceList
         Catch ex As Exception
             Return Nothing
         Finally
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
         End Try
     End Function
@@ -138,6 +139,7 @@ Partial Public Class UIInvoiceList
         Catch ex As Exception
             Return Nothing
         Finally
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
         End Try
     End Function
@@ -172,7 +174,7 @@ Partial Public Class UIInvoiceList
 
 
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Printing")
         End Try
     End Sub
 
@@ -258,7 +260,7 @@ Partial Public Class UIInvoiceList
             x.ShowDialog()
 
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Invoice")
         End Try
     End Sub
 
@@ -280,7 +282,7 @@ Partial Public Class UIInvoiceList
                 End If
 
             Catch ex As Exception
-
+                MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Invoice Delete")
             End Try
 
             End If
@@ -303,7 +305,8 @@ Partial Public Class UIInvoiceList
             Cursor.Current = Cursors.Default
 
         Catch ex As Exception
-
+            Cursor.Current = Cursors.Default
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Invoice")
         End Try
     End Sub
     Private Sub lvInvoiceList_SelectedIndexChanged(sender As Object, e As EventArgs) Handles lvInvoiceList.SelectedIndexChanged
@@ -314,7 +317,7 @@ Partial Public Class UIInvoiceList
         Try
             frmClientInvoice.ShowDialog()
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Invoice")
         End Try
     End Sub
 
@@ -322,13 +325,13 @@ Partial Public Class UIInvoiceList
         Try
             frmClientInvoiceMCurrency.ShowDialog()
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Invoice")
         End Try
     End Sub
 
     ''' <summary>
-    ''' Async Sub, so callers cannot await it. If the load fails, the error is swallowed and the
-    ''' list keeps its previous rows.
+    ''' Async Sub, so callers cannot await it. If the load fails, the error is shown and the list is
+    ''' emptied.
     ''' </summary>
     Private Async Sub fill_Listview1(pdate1 As Date, pdate2 As Date)
 
@@ -345,13 +348,14 @@ Partial Public Class UIInvoiceList
             lvInvoiceList.SetObjects(myData)
 
         Catch ex As Exception
-
+            lvInvoiceList.SetObjects(New ArrayList())
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Invoice List")
         End Try
     End Sub
 
     ''' <summary>
-    ''' Async Sub, so callers cannot await it. If the load fails, the error is swallowed and the
-    ''' list keeps its previous rows.
+    ''' Async Sub, so callers cannot await it. If the load fails, the error is shown and the list is
+    ''' emptied.
     ''' </summary>
     Private Async Sub fill_PendingInvoices()
 
@@ -369,7 +373,8 @@ Partial Public Class UIInvoiceList
             lvInvoiceList.SetObjects(myData)
 
         Catch ex As Exception
-
+            lvInvoiceList.SetObjects(New ArrayList())
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Invoice List")
         End Try
     End Sub
 
