@@ -64,7 +64,7 @@ Public Class UIInvoicePayment
             End If
             MySqlDataAdapter1.Fill(Me.dsFreight.dtCurrency)
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             ' The connection is closed after every query. The next loader reopens it through
             ' connect.
@@ -93,7 +93,7 @@ Public Class UIInvoicePayment
             End If
             MySqlDataAdapter1.Fill(Me.dsInvoice.dtClientPayment)
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             If myCmd.Connection IsNot Nothing Then myCmd.Connection.Close()
             myCmd.Dispose()
@@ -112,7 +112,7 @@ Public Class UIInvoicePayment
             End If
             MySqlDataAdapter1.Fill(Me.dsFreight.dtCompanyDetails)
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             If myCmd.Connection IsNot Nothing Then myCmd.Connection.Close()
             myCmd.Dispose()
@@ -137,7 +137,7 @@ Public Class UIInvoicePayment
             End If
             MySqlDataAdapter1.Fill(Me.dsInvoice.dtcredits)
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             If myCmd.Connection IsNot Nothing Then myCmd.Connection.Close()
             myCmd.Dispose()
@@ -159,7 +159,7 @@ Public Class UIInvoicePayment
             End If
             MySqlDataAdapter1.Fill(Me.dsFreight.dtPackageItems)
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             If myCmd.Connection IsNot Nothing Then myCmd.Connection.Close()
             myCmd.Dispose()
