@@ -74,7 +74,7 @@ Public Class UIInvoicePaymentCurrency
             End If
             MySqlDataAdapter1.Fill(Me.dsFreight.dtCurrency)
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             If sqlcmd.Connection IsNot Nothing Then sqlcmd.Connection.Close()
             sqlcmd.Dispose()
@@ -98,7 +98,7 @@ Public Class UIInvoicePaymentCurrency
             End If
             MySqlDataAdapter1.Fill(Me.dsInvoice.dtClientPayment)
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             ' Closing here means each loader opens and releases its own connection rather than
             ' holding it between fills.
@@ -120,7 +120,7 @@ Public Class UIInvoicePaymentCurrency
             End If
             MySqlDataAdapter1.Fill(Me.dsFreight.dtCompanyDetails)
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             If sqlcmd.Connection IsNot Nothing Then sqlcmd.Connection.Close()
             sqlcmd.Dispose()
@@ -144,7 +144,7 @@ Public Class UIInvoicePaymentCurrency
             End If
             MySqlDataAdapter1.Fill(Me.dsInvoice.dtcredits)
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             If sqlcmd.Connection IsNot Nothing Then sqlcmd.Connection.Close()
             sqlcmd.Dispose()
@@ -165,7 +165,7 @@ Public Class UIInvoicePaymentCurrency
             End If
             MySqlDataAdapter1.Fill(Me.dsFreight.dtPackageItems)
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             If sqlcmd.Connection IsNot Nothing Then sqlcmd.Connection.Close()
             sqlcmd.Dispose()
