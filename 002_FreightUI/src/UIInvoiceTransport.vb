@@ -66,9 +66,8 @@ Public Class UIInvoiceTransport
                     .Parameters.AddWithValue("pinvoiceid", pinvoiceid)
                 End With
                 Me.MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(Me.DsInvoice.dtTaxes1)
             End If
-
-            MySqlDataAdapter1.Fill(Me.DsInvoice.dtTaxes1)
         Catch ex As Exception
 
         Finally
@@ -91,9 +90,8 @@ Public Class UIInvoiceTransport
                     .Parameters.AddWithValue("pinvoiceid", pinvoiceid)
                 End With
                 Me.MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(Me.DsInvoice.dtLevies)
             End If
-
-            MySqlDataAdapter1.Fill(Me.DsInvoice.dtLevies)
         Catch ex As Exception
 
         Finally
@@ -121,10 +119,9 @@ Public Class UIInvoiceTransport
 
                 End With
                 Me.MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(Me.dsReports.dtInvoiceCurrency)
 
             End If
-
-            MySqlDataAdapter1.Fill(Me.dsReports.dtInvoiceCurrency)
         Catch ex As Exception
 
         Finally
@@ -149,10 +146,9 @@ Public Class UIInvoiceTransport
 
                 End With
                 Me.MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(Me.dsReports.dtCurrency1)
 
             End If
-
-            MySqlDataAdapter1.Fill(Me.dsReports.dtCurrency1)
         Catch ex As Exception
 
         Finally
@@ -177,10 +173,9 @@ Public Class UIInvoiceTransport
 
                 End With
                 Me.MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(Me.dsReports.dtInvoiceDetailsCurrency)
 
             End If
-
-            MySqlDataAdapter1.Fill(Me.dsReports.dtInvoiceDetailsCurrency)
         Catch ex As Exception
 
         Finally
@@ -210,10 +205,9 @@ Public Class UIInvoiceTransport
 
                 End With
                 Me.MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(Me.DsInvoice.dtTaxes1)
 
             End If
-
-            MySqlDataAdapter1.Fill(Me.DsInvoice.dtTaxes1)
         Catch ex As Exception
 
         Finally
@@ -238,10 +232,9 @@ Public Class UIInvoiceTransport
 
                 End With
                 Me.MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(Me.dsReports.dtInvoiceTerms)
 
             End If
-
-            MySqlDataAdapter1.Fill(Me.dsReports.dtInvoiceTerms)
         Catch ex As Exception
         Finally
             cmd.Parameters.Clear()
@@ -264,10 +257,9 @@ Public Class UIInvoiceTransport
 
                 End With
                 Me.MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(Me.dsReports.dtCompanyDetails)
 
             End If
-
-            MySqlDataAdapter1.Fill(Me.dsReports.dtCompanyDetails)
         Catch ex As Exception
 
         Finally
@@ -293,13 +285,12 @@ Public Class UIInvoiceTransport
                 End With
 
                 Me.MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(Me.DsInvoice.dtcredits)
             End If
-
-
-            MySqlDataAdapter1.Fill(Me.DsInvoice.dtcredits)
         Catch ex As Exception
 
         Finally
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Sub
@@ -353,10 +344,9 @@ Public Class UIInvoiceTransport
                     .Parameters.AddWithValue("pinvoiceid", _invoiceid)
                 End With
                 Me.MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(Me.dsReports.dtDiscount)
 
             End If
-
-            MySqlDataAdapter1.Fill(Me.dsReports.dtDiscount)
         Catch ex As Exception
 
         Finally
@@ -384,12 +374,12 @@ Public Class UIInvoiceTransport
                     .CommandText = "selectbankInvoice"
                 End With
                 Me.MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(Me.DAccounting.dtBankName)
             End If
-
-            MySqlDataAdapter1.Fill(Me.DAccounting.dtBankName)
         Catch ex As Exception
 
         Finally
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
 
