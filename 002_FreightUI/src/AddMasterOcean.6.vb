@@ -195,7 +195,7 @@ Partial Public Class AddMasterOcean
                 btnRefresh.PerformClick()
             ElseIf cboDate.Text = "Last year to date" Then
                 startDate = New Date(Now.Year - 1, 1, 1)
-                endDate = Date.Today
+                endDate = Date.Today.AddYears(-1)
                 dtpFrom.Value = startDate
                 dtpTo.Value = endDate
                 btnRefresh.PerformClick()

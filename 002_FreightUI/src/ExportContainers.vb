@@ -426,7 +426,7 @@ Public Class ExportContainers
             ElseIf cboClientDate.Text = "Last year to date" Then
                 'last year to date
                 begdate = New Date(Now.Year - 1, 1, 1)
-                enddate = Date.Today
+                enddate = Date.Today.AddYears(-1)
                 dtpCFromDate.Value = begdate
                 dtpCToDate.Value = enddate
 

@@ -486,7 +486,7 @@ Partial Public Class FullLoad
                 Dim FirstDayOfMonth As Date
                 Dim EndDayOfMonth As Date
                 FirstDayOfMonth = New Date(Now.Year - 1, 1, 1)
-                EndDayOfMonth = Date.Today
+                EndDayOfMonth = Date.Today.AddYears(-1)
 
                 dtpFrom.Value = FirstDayOfMonth
                 dtpTo.Value = EndDayOfMonth

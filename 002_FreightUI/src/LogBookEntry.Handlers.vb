@@ -175,7 +175,7 @@ Partial Public Class LogBookEntry
                 Case "Last year"
                     dtpFrom.Value = New Date(d.Year - 1, 1, 1) : dtpTo.Value = New Date(d.Year - 1, 12, 31)
                 Case "Last year to date"
-                    dtpFrom.Value = New Date(d.Year - 1, 1, 1) : dtpTo.Value = d
+                    dtpFrom.Value = New Date(d.Year - 1, 1, 1) : dtpTo.Value = d.AddYears(-1)
                 Case Else
                     Exit Sub
             End Select

@@ -479,10 +479,8 @@ Public Class UIAcceptProcessingFee
                 Dim oDate As Date
                 Dim nDate As Date
 
-                ' The range runs from 1 January of last year up to today, so it spans more than
-                ' twelve months.
                 oDate = New Date(Now.Year - 1, 1, 1)
-                nDate = Date.Today
+                nDate = Date.Today.AddYears(-1)
                 dtpFrom.Value = oDate
                 dtpTo.Value = nDate
                 btnRefresh.PerformClick()

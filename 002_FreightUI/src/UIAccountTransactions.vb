@@ -556,7 +556,7 @@ Public Class UIAccountTransactions
             dtpto.Value = dateto
         ElseIf cboDate.Text = "Last year to date" Then
             Dim datefrom As New Date(Now.Year - 1, 1, 1)
-            Dim dateto As Date = Date.Today
+            Dim dateto As Date = Date.Today.AddYears(-1)
             dtpfrom.Value = datefrom
             dtpto.Value = dateto
         End If
@@ -695,7 +695,7 @@ Public Class UIAccountTransactions
             dtpClientto.Value = dateto
         ElseIf cboClientDate.Text = "Last year to date" Then
             Dim datefrom As New Date(Now.Year - 1, 1, 1)
-            Dim dateto As Date = Date.Today
+            Dim dateto As Date = Date.Today.AddYears(-1)
             dtpClientfrom.Value = datefrom
             dtpClientto.Value = dateto
         End If

@@ -379,7 +379,7 @@ Public Class UIAirShipment
                 dtpCToDate.Value = endDate
             ElseIf (cboClientDate.Text = "Last year to date") Then
                 startDate = New Date(Now.Year - 1, 1, 1)
-                endDate = System.DateTime.Today
+                endDate = System.DateTime.Today.AddYears(-1)
                 dtpCFromDate.Value = startDate
                 dtpCToDate.Value = endDate
             ElseIf (cboClientDate.Text = "First Quarter") Then

@@ -230,7 +230,7 @@ Public Class UIAirShipmentList
                 dtpCToDate.Value = lastDayOfThisYear
             ElseIf cboClientDate.Text = "Last year to date" Then
                 Dim firstDayOfThisYear As New DateTime(Now.Year - 1, 1, 1)
-                Dim lastDayOfThisYear As Date = Date.Today
+                Dim lastDayOfThisYear As Date = Date.Today.AddYears(-1)
                 dtpCFromDate.Value = firstDayOfThisYear
                 dtpCToDate.Value = lastDayOfThisYear
             ElseIf cboClientDate.Text = "First Quarter" Then

@@ -368,9 +368,8 @@ dsReports.Tables("dtTitle").Columns(0)
             dtpfrom.Value = dateValueFirstOfMonth
             dtpto.Value = dateValueEndOfMonth
         ElseIf cboDate.Text = "Last year to date" Then
-            ' Runs from 1 January of last year up to today, so it covers more than twelve months.
             Dim dateValueFirstOfMonth As New Date(Now.Year - 1, 1, 1)
-            Dim dateValueEndOfMonth As Date = Date.Today
+            Dim dateValueEndOfMonth As Date = Date.Today.AddYears(-1)
             dtpfrom.Value = dateValueFirstOfMonth
             dtpto.Value = dateValueEndOfMonth
         End If
@@ -483,7 +482,7 @@ dsReports.Tables("dtTitle").Columns(0)
             dtpClientto.Value = dateValueEndOfMonth
         ElseIf cboClientDate.Text = "Last year to date" Then
             Dim dateValueFirstOfMonth As New Date(Now.Year - 1, 1, 1)
-            Dim dateValueEndOfMonth As Date = Date.Today
+            Dim dateValueEndOfMonth As Date = Date.Today.AddYears(-1)
             dtpClientfrom.Value = dateValueFirstOfMonth
             dtpClientto.Value = dateValueEndOfMonth
         End If

@@ -79,7 +79,7 @@ Public Class UIAuditTrail
             ElseIf cboDate.Text = "Last year to date" Then
                 Dim startDate, endDate As DateTime
                 startDate = New DateTime(Now.Year - 1, 01, 1)
-                endDate = System.DateTime.Today
+                endDate = System.DateTime.Today.AddYears(-1)
                 dtpFrom.Value = startDate
                 dtpTo.Value = endDate
             End If

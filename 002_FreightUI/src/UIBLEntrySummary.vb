@@ -541,7 +541,7 @@ Public Class UIBLEntrySummary
             ElseIf cboDate.Text = "Last year to date" Then
 
                 datefrom = New Date(Now.Year - 1, 1, 1)
-                dateto = Date.Today
+                dateto = Date.Today.AddYears(-1)
                 dtpfrom.Value = datefrom
                 dtpto.Value = dateto
                 btnRefresh.PerformClick()

@@ -418,7 +418,7 @@ Public Class UIBLSummaries
                 btnRefresh.PerformClick()
             ElseIf cboDate.Text = "Last year to date" Then
                 Dim ms As Date = New Date(Now.Year - 1, 1, 1)
-                Dim mx As Date = Date.Today
+                Dim mx As Date = Date.Today.AddYears(-1)
                 dtpfrom.Value = ms
                 dtpto.Value = mx
                 btnRefresh.PerformClick()

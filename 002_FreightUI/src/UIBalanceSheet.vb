@@ -274,10 +274,9 @@ Public Class UIBalanceSheet
             dtpto.Value = _endtDate
             btnReport.PerformClick()
         ElseIf cboDate.Text = "Last year to date" Then
-            ' The range ends today, so it covers all of last year plus this year so far.
             Dim _startDate As New DateTime(Now.Year - 1, 1, 1)
             Dim _endtDate As New DateTime
-            _endtDate = Date.Today
+            _endtDate = Date.Today.AddYears(-1)
             dtpfrom.Value = _startDate
             dtpto.Value = _endtDate
             btnReport.PerformClick()

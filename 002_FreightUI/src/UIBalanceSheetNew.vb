@@ -265,10 +265,8 @@ Public Class UIBalanceSheetNew
             dtpTo.Value = dtLastDay
             btnReport.PerformClick()
         ElseIf cboDate.Text = "Last year to date" Then
-            ' This runs from 1 January of last year through today, so it spans more than twelve
-            ' months.
             dtFirstDay = New Date(Now.Year - 1, 1, 1)
-            dtLastDay = Date.Today
+            dtLastDay = Date.Today.AddYears(-1)
             dtpFrom.Value = dtFirstDay
             dtpTo.Value = dtLastDay
             btnReport.PerformClick()

@@ -205,7 +205,7 @@ Public Class UIBankAccount
             btnReport.PerformClick()
         ElseIf cboDate.Text = "Last year to date" Then
             dat1 = New Date(Now.Year - 1, 1, 1)
-            dat2 = Date.Today
+            dat2 = Date.Today.AddYears(-1)
             dtpfrom.Value = dat1
             dtpto.Value = dat2
             btnReport.PerformClick()

@@ -173,10 +173,8 @@ Public Class UIBankStatement
             dtpto.Value = lastdayofmonth
             btnReport.PerformClick()
         ElseIf cboDate.Text = "Last year to date" Then
-            ' This range starts on 1 January of last year and runs to today, so it spans more than
-            ' twelve months.
             firstdayofmonth = New Date(Now.Year - 1, 1, 1)
-            lastdayofmonth = Date.Today()
+            lastdayofmonth = Date.Today.AddYears(-1)
             dtpfrom.Value = firstdayofmonth
             dtpto.Value = lastdayofmonth
             btnReport.PerformClick()

@@ -223,10 +223,8 @@ Public Class UIBankTransactions
             Me.btnReport.PerformClick()
         ElseIf cboDate.Text = "Last year to date" Then
 
-            ' The range starts on 1 January of last year and runs through today, so it spans more
-            ' than twelve months.
             Dim Start As Date = New Date(Now.Year - 1, 1, 1)
-            Dim End_Renamed As Date = Date.Today
+            Dim End_Renamed As Date = Date.Today.AddYears(-1)
 
             dtpfrom.Value = Start
             dtpto.Value = End_Renamed

@@ -503,10 +503,8 @@ Public Class UIBillInvoiceTracking
                 dtpto.Value = dateEnd
                 btnRefresh.PerformClick()
             ElseIf cboDate.Text = "Last year to date" Then
-                ' This range runs from 1 January of last year up to today, so it covers all of
-                ' last year plus this year so far.
                 Dim dateStart As New Date(Now.Year - 1, 1, 1)
-                Dim dateEnd As Date = Date.Today
+                Dim dateEnd As Date = Date.Today.AddYears(-1)
                 dtpfrom.Value = dateStart
                 dtpto.Value = dateEnd
                 btnRefresh.PerformClick()

@@ -127,7 +127,7 @@ Public Class UIBillOfEntryReports
 
             a = New DateTime(Now.Year - 1, 1, 1)
 
-            b = Date.Today
+            b = Date.Today.AddYears(-1)
 
             dtpfrom.Value = a
             dtpto.Value = b

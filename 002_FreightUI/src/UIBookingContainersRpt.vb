@@ -183,7 +183,7 @@ Public Class UIBookingContainersRpt
 
             ElseIf cboFDates.Text = "Last year to date" Then
                 start = New Date(Now.Year - 1, 1, 1)
-                ending = Date.Today
+                ending = Date.Today.AddYears(-1)
                 dtpFdatefrom.Value = start
                 dtpFdateto.Value = ending
             End If

@@ -212,7 +212,7 @@ Public Class UICashAccount
 
         ElseIf cboDate.Text = "Last year to date" Then
             Dim startdate As DateTime = New DateTime(Now.Year - 1, 1, 1)
-            Dim enddate As DateTime = DateTime.Today
+            Dim enddate As DateTime = DateTime.Today.AddYears(-1)
             dtpfrom.Value = startdate
             dtpto.Value = enddate
             btnReport.PerformClick()

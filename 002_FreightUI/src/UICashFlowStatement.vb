@@ -429,9 +429,7 @@ Public Class UICashFlowStatement
         ElseIf Me.cboDate.Text = "Last year to date" Then
 
             Dim firstDay As New Date(Now.Year - 1, 1, 1)
-            ' This starts on 1 January of last year and ends today, so the range covers more than
-            ' twelve months.
-            Dim lastDay As Date = Date.Today
+            Dim lastDay As Date = Date.Today.AddYears(-1)
 
             Me.dtpfrom.Value = firstDay
             Me.dtpto.Value = lastDay

@@ -168,10 +168,8 @@ Public Class UICashTrans
             btnReport.PerformClick()
             Exit Sub
         ElseIf cboDate.Text = "Last year to date" Then
-            ' This runs from 1 January of last year through today, so it covers more than twelve
-            ' months.
             Datev = New DateTime(Now.Year - 1, 1, 1)
-            today = Date.Today
+            today = Date.Today.AddYears(-1)
             dtpfrom.Value = Datev
             dtpto.Value = today
             btnReport.PerformClick()

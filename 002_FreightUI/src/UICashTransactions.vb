@@ -243,10 +243,8 @@ Public Class UICashTransactions
             dtpto.Value = datto
             btnReport.PerformClick()
         ElseIf cboDate.Text = "Last year to date" Then
-            ' The range runs from 1 January of the previous year up to today, so it spans more
-            ' than twelve months.
             Dim datFrom As DateTime = New DateTime(Now.Year - 1, 1, 1)
-            Dim datto As DateTime = Today
+            Dim datto As DateTime = Today.AddYears(-1)
 
             dtpfrom.Value = datFrom
             dtpto.Value = datto

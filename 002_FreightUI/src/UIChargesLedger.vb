@@ -295,9 +295,7 @@ Public Class UIChargesLedger
                 Dim datStartOfYear As Date
                 Dim datEndOfYear As Date
                 datStartOfYear = New Date(Now.Year - 1, 1, 1)
-                ' Runs from 1 Jan of the prior year through today, so the range covers more than
-                ' twelve months.
-                datEndOfYear = Date.Today
+                datEndOfYear = Date.Today.AddYears(-1)
                 dtpfrom.Value = datStartOfYear
                 dtpto.Value = datEndOfYear
             End If

@@ -151,7 +151,7 @@ Public Class UIChartAccountTransactions
 
             ElseIf cboDate.Text = "Last year to date" Then
                 tdfr = New Date(Now.Year - 1, 1, 1)
-                tdto = Date.Today
+                tdto = Date.Today.AddYears(-1)
 
                 dtpFrom.Value = tdfr
                 dtpTo.Value = tdto

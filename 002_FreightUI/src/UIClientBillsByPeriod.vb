@@ -138,10 +138,8 @@ Public Class UIClientBillsByPeriod
 
             ElseIf cboDate.Text = "Last year to date" Then
                 Dim fdate, ldate As Date
-                ' This runs from the start of last year up to today, not to the same day last
-                ' year.
                 fdate = New Date(Now.Year - 1, 1, 1)
-                ldate = Date.Today
+                ldate = Date.Today.AddYears(-1)
                 dtpfrom.Value = fdate
                 dtpto.Value = ldate
                 btnRefresh.PerformClick()

@@ -111,9 +111,8 @@ Public Class UIClientBillsByPeriodTotals
                 btnRefresh.PerformClick()
 
             ElseIf cboDate.Text = "Last year to date" Then
-                ' Runs from January 1 of last year up to today, so it spans more than one year.
                 firstOfMonth = New DateTime(Now.Year - 1, 1, 1)
-                lastOfMonth = Today
+                lastOfMonth = Today.AddYears(-1)
                 dtpfrom.Value = firstOfMonth
                 dtpto.Value = lastOfMonth
                 btnRefresh.PerformClick()

@@ -124,7 +124,7 @@ Public Class UIClientEmailAuditList
                 Dim mtdatef, mtdatet As Date
 
                 mtdatef = New Date(Now.Year - 1, 1, 1)
-                mtdatet = Date.Today
+                mtdatet = Date.Today.AddYears(-1)
                 dtpfrom.Value = mtdatef
                 dtpto.Value = mtdatet
 

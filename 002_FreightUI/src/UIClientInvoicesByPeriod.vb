@@ -122,10 +122,8 @@ Public Class UIClientInvoicesByPeriod
                 btnRefresh.PerformClick()
             ElseIf cboDate.Text = "Last year to date" Then
 
-                ' This spans from the first day of last year up to today, so it can cover more
-                ' than twelve months.
                 mydatefrom = New Date(Now.Year - 1, 1, 1)
-                mydateto = Date.Today
+                mydateto = Date.Today.AddYears(-1)
                 dtpfrom.Value = mydatefrom
                 dtpto.Value = mydateto
                 btnRefresh.PerformClick()

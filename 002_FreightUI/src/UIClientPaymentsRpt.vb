@@ -236,10 +236,8 @@ Public Class UIClientPaymentsRpt
 
         ElseIf cboDate.Text = "Last year to date" Then
 
-            ' This range runs from 1 January of the previous year through today, so it covers more
-            ' than twelve months.
             firstDayOfMonth = New Date(Now.Year - 1, 1, 1)
-            lastDayOfMonth = Date.Today
+            lastDayOfMonth = Date.Today.AddYears(-1)
             dtpfrom.Value = firstDayOfMonth
             dtpto.Value = lastDayOfMonth
         End If

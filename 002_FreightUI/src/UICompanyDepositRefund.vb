@@ -195,7 +195,7 @@ Public Class UICompanyDepositRefund
             btnReport.PerformClick()
         ElseIf cboDate.Text = "Last year to date" Then
             Dim dtFirst As New DateTime(Now.Year - 1, 1, 1)
-            Dim dtLast As Date = Date.Today
+            Dim dtLast As Date = Date.Today.AddYears(-1)
 
             dtpfrom.Value = dtFirst
             dtpto.Value = dtLast

@@ -183,7 +183,7 @@ Public Class UICompanyExpensesReport
             dtpto.Value = dateto
         ElseIf cboDate.Text = "Last year to date" Then
             dateFrom = New Date(Now.Year - 1, 1, 1)
-            dateto = Date.Today
+            dateto = Date.Today.AddYears(-1)
             dtpfrom.Value = dateFrom
             dtpto.Value = dateto
         End If
@@ -294,7 +294,7 @@ Public Class UICompanyExpensesReport
             dtpClientto.Value = dateto
         ElseIf cboClientDate.Text = "Last year to date" Then
             dateFrom = New Date(Now.Year - 1, 1, 1)
-            dateto = Date.Today
+            dateto = Date.Today.AddYears(-1)
             dtpClientfrom.Value = dateFrom
             dtpClientto.Value = dateto
         End If

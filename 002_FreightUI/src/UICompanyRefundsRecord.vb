@@ -498,9 +498,8 @@ Public Class UICompanyRefundsRecord
                 btnList.PerformClick()
 
             ElseIf cboDate.Text = "Last year to date" Then
-                ' Spans from 1 January of last year to today, which is more than twelve months.
                 nDate = New Date(Now.Year - 1, 1, 1)
-                nDate2 = DateTime.Today
+                nDate2 = DateTime.Today.AddYears(-1)
                 dtpFrom.Value = nDate
                 dtpTo.Value = nDate2
                 btnList.PerformClick()

@@ -361,7 +361,7 @@ Public Class UIConsolSummary
             ElseIf cboClientDate.Text = "Last year to date" Then
                 firstDay = New DateTime(Now.Year - 1, 1, 1)
 
-                lastDay = Date.Today
+                lastDay = Date.Today.AddYears(-1)
 
                 Me.dtpCFromDate.Value = firstDay
                 Me.dtpCToDate.Value = lastDay

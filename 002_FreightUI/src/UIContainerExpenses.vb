@@ -265,7 +265,7 @@ Public Class UIContainerExpenses
                 Dim datefrom As Date
                 Dim dateto As Date
                 datefrom = New System.DateTime(Now.Year - 1, 1, 1)
-                dateto = DateTime.Today
+                dateto = DateTime.Today.AddYears(-1)
                 dtpFrom.Value = datefrom
                 dtpTo.Value = dateto
                 btnRefresh.PerformClick()

@@ -184,10 +184,8 @@ Public Class UIContainerInvoiceSummary
                 btnRefresh.PerformClick()
 
             ElseIf cboDate.Text = "Last year to date" Then
-                ' Runs from 1 January of last year through today, so the range spans more than a
-                ' year.
                 fromdate = New Date(Now().Year - 1, 1, 1)
-                todate = Date.Today
+                todate = Date.Today.AddYears(-1)
                 dtpFrom.Value = fromdate
                 dtpTo.Value = todate
                 btnRefresh.PerformClick()

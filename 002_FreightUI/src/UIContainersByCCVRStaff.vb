@@ -316,7 +316,7 @@ Public Class UIContainersByCCVRStaff
                 dtpCToDate.Value = t5
             ElseIf cboClientDate.Text = "Last year to date" Then
                 t4 = New DateTime(Now.Year - 1, 1, 1)
-                t5 = DateTime.Today
+                t5 = DateTime.Today.AddYears(-1)
                 dtpCFromDate.Value = t4
                 dtpCToDate.Value = t5
             ElseIf cboClientDate.Text = "First Quarter" Then

@@ -350,7 +350,7 @@ Public Class UIContainersByClient
 
             ElseIf cboClientDate.Text = "Last year to date" Then
                 dtpCFromDate.Value = New DateTime(Now.Year - 1, 1, 1)
-                dtpCToDate.Value = Date.Today
+                dtpCToDate.Value = Date.Today.AddYears(-1)
 
             ElseIf cboClientDate.Text = "First Quarter" Then
                 dtpCFromDate.Value = New DateTime(Now.Year, 1, 1)

@@ -418,7 +418,7 @@ Public Class UIContainersByDepartment
             ElseIf cboClientDate.Text = "Last year to date" Then
 
                 fdate = New DateTime(Now.Year - 1, 1, 1)
-                tdate = Date.Today
+                tdate = Date.Today.AddYears(-1)
 
                 dtpCFromDate.Value = fdate
                 dtpCToDate.Value = tdate

@@ -587,7 +587,7 @@ Public Class UICurrentClearingUpdate
                 btnRefresh.PerformClick()
             ElseIf cboDate.Text = "Last year to date" Then
                 Dim firstDayOfMonth = New DateTime(Now.Year - 1, 1, 1)
-                Dim lastDayOfMonth = Date.Today
+                Dim lastDayOfMonth = Date.Today.AddYears(-1)
 
                 dtpfrom.Value = firstDayOfMonth
                 dtpto.Value = lastDayOfMonth

@@ -265,7 +265,7 @@ Public Class UICustomerStatement
             btnReport.PerformClick()
         ElseIf cboDate.Text = "Last year to date" Then
             firstDay = New Date(Now.Year - 1, 1, 1)
-            lastDay = Date.Today
+            lastDay = Date.Today.AddYears(-1)
             dtpfrom.Value = firstDay
             dtpto.Value = lastDay
             btnReport.PerformClick()

@@ -128,9 +128,8 @@ Public Class UIDailyReportList
                 dtpTo.Value = datebtn1
                 btnRefresh.PerformClick()
             ElseIf cboDate.Text = "Last year to date" Then
-                ' The range ends today, so it covers all of last year plus this year so far.
                 datebtn = New DateTime(Now.Year - 1, 1, 1)
-                Dim datebtn1 = Date.Today
+                Dim datebtn1 = Date.Today.AddYears(-1)
                 dtpFrom.Value = datebtn
                 dtpTo.Value = datebtn1
                 btnRefresh.PerformClick()

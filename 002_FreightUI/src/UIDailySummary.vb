@@ -343,11 +343,9 @@ Public Class UIDailySummary
                 Dim StartDate As Date ' Sets a variable to see when the year starts
                 Dim EndDate As Date  ' Sets a variable to see when the year ends
 
-                ' This range runs from 1 January of last year up to today, not to the same day
-                ' last year.
                 StartDate = New DateTime(Now.Year - 1, 1, 1)
                 ' This is a date value starting with the first day of the year
-                EndDate = Date.Today
+                EndDate = Date.Today.AddYears(-1)
 
                 dtpfrom.Value = StartDate
                 dtpto.Value = EndDate

@@ -143,7 +143,7 @@ Public Class UIDayTruckTrips1
 
             ElseIf cboDate.Text = "Last year to date" Then
                 Dim refstartDate As Date = New Date(Now.Year - 1, 1, 1)
-                Dim refendDate As Date = Date.Today
+                Dim refendDate As Date = Date.Today.AddYears(-1)
                 dtpfrom.Value = refstartDate
                 dtpto.Value = refendDate
                 btnRefresh.PerformClick()
@@ -221,7 +221,7 @@ Public Class UIDayTruckTrips1
 
             ElseIf cboMonthDate.Text = "Last year to date" Then
                 Dim refstartDate As Date = New Date(Now.Year - 1, 1, 1)
-                Dim refendDate As Date = Date.Today
+                Dim refendDate As Date = Date.Today.AddYears(-1)
                 dtpMonthDateFrom.Value = refstartDate
                 dtpMonthDateTo.Value = refendDate
                 btnMonthTrip.PerformClick()

@@ -169,10 +169,8 @@ Public Class UIDepartmentBLTotalsMgt
                 dtpCFromDate.Value = d1
                 dtpCToDate.Value = d2
             ElseIf cboClientDate.Text = "Last year to date" Then
-                ' The range starts on 1 January of last year and runs to today, so it also
-                ' includes all of this year so far.
                 d1 = New Date(Now.Year - 1, 1, 1)
-                d2 = Date.Today
+                d2 = Date.Today.AddYears(-1)
                 dtpCFromDate.Value = d1
                 dtpCToDate.Value = d2
             ElseIf cboClientDate.Text = "First Quarter" Then

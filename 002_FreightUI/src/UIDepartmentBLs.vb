@@ -180,7 +180,7 @@ Public Class UIDepartmentBLs
 
             ElseIf cboDate.Text = "Last year to date" Then
                 StartDate = New Date(Now.Year - 1, 1, 1)
-                EndDate = Date.Today
+                EndDate = Date.Today.AddYears(-1)
                 dtpfrom.Value = StartDate
                 dtpto.Value = EndDate
                 btnRefresh.PerformClick()

@@ -162,10 +162,8 @@ Public Class UIDepartmentInitiatedBLs
             ElseIf cboClientDate.Text = "Last year to date" Then
                 Dim dtfirstdaythisyear As Date
                 Dim dtlastdaythisyear As Date
-                ' The range runs from 1 January of the previous year through today, which spans
-                ' more than twelve months.
                 dtfirstdaythisyear = New Date(Now.Year - 1, 1, 1)
-                dtlastdaythisyear = Date.Today
+                dtlastdaythisyear = Date.Today.AddYears(-1)
                 dtpCFromDate.Value = dtfirstdaythisyear
                 dtpCToDate.Value = dtlastdaythisyear
             ElseIf cboClientDate.Text = "First Quarter" Then

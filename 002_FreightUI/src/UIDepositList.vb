@@ -244,9 +244,8 @@ Public Class UIDepositList
                 Dim startdate As Date
                 Dim enddate As Date
 
-                ' This spans more than a year, from 1 January of last year through today.
                 startdate = New Date(vb.DateAndTime.Now.Year - 1, 1, 1)
-                enddate = Date.Today
+                enddate = Date.Today.AddYears(-1)
                 dtpFrom.Value = startdate
                 dtpTo.Value = enddate
                 btnRefresh.PerformClick()

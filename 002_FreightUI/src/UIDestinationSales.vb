@@ -129,10 +129,8 @@ Public Class UIDestinationSales
 
             'last year to date 
         ElseIf cboDate.Text = "Last year to date" Then
-            ' Runs from 1 January of the previous year through today, so it covers all of last
-            ' year plus this year so far.
             mfrom = New DateTime(Now.Year - 1, 1, 1)
-            mto = Date.Today
+            mto = Date.Today.AddYears(-1)
             dtpfrom.Value = mfrom
             dtpto.Value = mto
             btnReport.PerformClick()

@@ -307,7 +307,7 @@ Public Class UIDisbursements
             Dim date1, date2 As Date
 
             date1 = New Date(Now.Year - 1, 1, 1)
-            date2 = DateTime.Today()
+            date2 = DateTime.Today.AddYears(-1)
             dtpfrom.Value = date1
             dtpto.Value = date2
 

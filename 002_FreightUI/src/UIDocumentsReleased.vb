@@ -119,7 +119,7 @@ Public Class UIDocumentsReleased
 
             ElseIf cboDate.Text = "Last year to date" Then
                 d1 = New Date(Now.Year - 1, 1, 1)
-                d2 = Date.Today
+                d2 = Date.Today.AddYears(-1)
                 dtpfrom.Value = d1
                 dtpto.Value = d2
                 btnRefresh.PerformClick()

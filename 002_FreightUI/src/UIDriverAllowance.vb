@@ -115,7 +115,7 @@ Public Class UIDriverAllowance
                 Me.btnRefresh.PerformClick()
             ElseIf Me.cboDate.Text = "Last year to date" Then
                 Fromdate = New DateTime(Now.Year - 1, 1, 1)
-                todate = Date.Today
+                todate = Date.Today.AddYears(-1)
                 Me.dtpfrom.Value = Fromdate
                 Me.dtpto.Value = todate
                 Me.btnRefresh.PerformClick()

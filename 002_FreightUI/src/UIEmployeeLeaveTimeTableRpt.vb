@@ -435,7 +435,7 @@ Public Class UIEmployeeLeaveTimeTableRpt
                 btnOK.PerformClick()
             ElseIf cboDate1.Text = "Last year to date" Then
                 Dim newFDate As New Date(Now.Year - 1, 1, 1)
-                Dim newTDate As Date = Date.Today
+                Dim newTDate As Date = Date.Today.AddYears(-1)
                 dtpDateFrom.Value = newFDate
                 dtpDateTo.Value = newTDate
                 btnOK.PerformClick()

@@ -305,10 +305,8 @@ Public Class UIEmplyeeLoanAccount
             dtpto.Value = db
             btnReport.PerformClick()
         ElseIf cboDate.Text = "Last year to date" Then
-            ' This range runs from the first day of last year through today, so it spans two
-            ' calendar years.
             da = New Date(Now.Year - 1, 1, 1)
-            db = Date.Today
+            db = Date.Today.AddYears(-1)
             dtpfrom.Value = da
             dtpto.Value = db
             btnReport.PerformClick()

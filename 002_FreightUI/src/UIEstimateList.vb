@@ -269,10 +269,8 @@ Public Class UIEstimateList
                 btnRefresh.PerformClick()
 
             ElseIf cboDate.Text = "Last year to date" Then
-                ' This range starts on 1 January of last year, not on today's date last year. Run
-                ' in March, it covers roughly fourteen months.
                 d1 = New Date(Now.Year - 1, 1, 1)
-                d2 = Date.Today
+                d2 = Date.Today.AddYears(-1)
 
                 dtpFrom.Value = d1
                 dtpTo.Value = d2

@@ -269,10 +269,8 @@ Public Class UIExpensesAnalysis
                 Dim datefrom As New DateTime
                 Dim dateto As New DateTime
 
-                ' This range starts on 1 Jan of the previous year and runs to today, so it covers
-                ' more than twelve months.
                 datefrom = New DateTime(Now.Year - 1, 1, 1)
-                dateto = Date.Today()
+                dateto = Date.Today.AddYears(-1)
 
                 dtpFdatefrom.Value = datefrom
                 dtpFdateto.Value = dateto

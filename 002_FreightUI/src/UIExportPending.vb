@@ -475,10 +475,8 @@ Public Class UIExportPending
                 Me.btnRefresh.PerformClick()
             ElseIf cboDate.Text = "Last year to date" Then
 
-                ' Runs from 1 January of last year through today, so the range spans more than
-                ' twelve months.
                 Dim start As New DateTime(Now.Year - 1, 1, 1)
-                Dim [end] As DateTime = DateTime.Today
+                Dim [end] As DateTime = DateTime.Today.AddYears(-1)
                 Me.dtpfrom.Value = start
                 Me.dtpto.Value = [end]
                 Me.btnRefresh.PerformClick()

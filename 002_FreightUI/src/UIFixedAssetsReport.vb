@@ -240,7 +240,7 @@ Public Class UIFixedAssetsReport
             Me.btnReport.PerformClick()
         ElseIf cboDate.Text = "Last year to date" Then
             d1 = New DateTime(DateAndTime.Now.Year - 1, 1, 1)
-            d2 = DateTime.Today
+            d2 = DateTime.Today.AddYears(-1)
             Me.dtpfrom.Value = d1
             Me.dtpto.Value = d2
             Me.btnReport.PerformClick()

@@ -196,7 +196,7 @@ Public Class UIForwarderShipmentInfo
             ElseIf cboFDates.Text = "Last year to date" Then
 
                 firstdayofthemonth = New Date(Now.Year - 1, 1, 1)
-                lastdayofthemonth = Date.Today()
+                lastdayofthemonth = Date.Today.AddYears(-1)
                 dtpFdatefrom.Value = firstdayofthemonth
                 dtpFdateto.Value = lastdayofthemonth
 
@@ -511,7 +511,7 @@ Public Class UIForwarderShipmentInfo
             ElseIf cboClientDate.Text = "Last year to date" Then
 
                 firstdayofthemonth = New Date(Now.Year - 1, 1, 1)
-                lastdayofthemonth = Date.Today()
+                lastdayofthemonth = Date.Today.AddYears(-1)
                 dtpCFromDate.Value = firstdayofthemonth
                 dtpCToDate.Value = lastdayofthemonth
 

@@ -289,10 +289,8 @@ Public Class UIFreehandReport
                 dtpto.Value = Date.Today()
                 btnRefresh.PerformClick()
             ElseIf cboDate.Text = "Last year to date" Then
-                ' This range starts on 1 January of last year and runs to today. It spans more
-                ' than a year and does not stop at today's date last year.
                 dtpfrom.Value = New DateTime((Now.Year - 1), 1, 1)
-                dtpto.Value = Date.Today()
+                dtpto.Value = Date.Today.AddYears(-1)
                 btnRefresh.PerformClick()
             End If
         Catch ex As Exception

@@ -164,11 +164,9 @@ Public Class UIFreightAdminFeeOrigin
             ElseIf cboDate.Text = "Last year to date" Then
 
 
-                ' Runs from 1 January of the previous year through today, so it spans all of last
-                ' year plus this year so far.
                 startday = New Date(Now.Year - 1, 1, 1)
 
-                lastdayofmonth = DateTime.Today.Date
+                lastdayofmonth = DateTime.Today.Date.AddYears(-1)
 
 
                 dtpfrom.Value = startday

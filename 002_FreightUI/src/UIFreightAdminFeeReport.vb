@@ -132,7 +132,7 @@ Public Class UIFreightAdminFeeReport
                 btnRefresh.PerformClick()
             ElseIf cboDate.Text = "Last year to date" Then
                 dtfrom = New Date(Now.Year - 1, 1, 1)
-                dtto = Date.Today
+                dtto = Date.Today.AddYears(-1)
                 dtpfrom.Value = dtfrom
                 dtpto.Value = dtto
                 btnRefresh.PerformClick()

@@ -173,9 +173,8 @@ Public Class UIFreightAdminPaymentList
 
             ElseIf cboDate.Text = "Last year to date" Then
 
-                ' This spans all of the previous year plus this year up to today.
                 datFrom = New Date(Date.Now.Year - 1, 1, 1)
-                datTo = Date.Today
+                datTo = Date.Today.AddYears(-1)
                 Me.dtpFrom.Value = datFrom
                 Me.dtpTo.Value = datTo
                 Call Me.btnRefresh.PerformClick()

@@ -216,10 +216,8 @@ Public Class UIFreightCashTransactions
         ElseIf cboDate.Text = "Last year to date" Then
             Dim datefrom As DateTime
             Dim dateto As DateTime
-            ' This range runs from 1 January of last year through today, so it spans more than a
-            ' year.
             datefrom = New DateTime(Now.Year - 1, 1, 1)
-            dateto = DateTime.Today
+            dateto = DateTime.Today.AddYears(-1)
             dtpfrom.Value = datefrom
             dtpto.Value = dateto
             btnReport.PerformClick()

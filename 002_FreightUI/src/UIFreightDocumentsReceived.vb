@@ -118,10 +118,8 @@ Public Class UIFreightDocumentsReceived
 
                 btnRefresh.PerformClick()
             ElseIf (cboDate.Text = "Last year to date") Then
-                ' This range starts on 1 January of the previous year and runs to today, so it
-                ' always covers more than twelve months.
                 firstOfDate = New Date(Now.Year - 1, 1, 1)
-                lastofDate = Date.Today
+                lastofDate = Date.Today.AddYears(-1)
                 dtpfrom.Value = firstOfDate
                 dtpto.Value = lastofDate
 

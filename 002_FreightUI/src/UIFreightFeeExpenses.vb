@@ -180,9 +180,8 @@ Public Class UIFreightFeeExpenses
                 btnRefresh.PerformClick()
 
             ElseIf cboDate.Text = "Last year to date" Then
-                ' This range spans two years, from 1 January of last year through today.
                 Dim startDate = New Date(Now.Year - 1, 1, 1)
-                Dim lastDate As Date = Date.Today
+                Dim lastDate As Date = Date.Today.AddYears(-1)
                 dtpfrom.Value = startDate
                 dtpto.Value = lastDate
                 btnRefresh.PerformClick()

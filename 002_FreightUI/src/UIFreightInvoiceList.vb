@@ -268,10 +268,8 @@ Public Class UIFreightInvoiceList
             btnRefresh.PerformClick()
         ElseIf cboDate.Text = "Last year to date" Then
             Dim minDate, maxDate As Date
-            ' This spans from 1 January of last year through today, so it covers more than twelve
-            ' months.
             minDate = New System.DateTime(Now.Year - 1, 1, 1)
-            maxDate = System.DateTime.Today
+            maxDate = System.DateTime.Today.AddYears(-1)
             dtpFrom.Value = minDate
             dtpTo.Value = maxDate
             btnRefresh.PerformClick()

@@ -205,10 +205,8 @@ Public Class UIFreightLineDue
                 dtpto.Value = toD
                 btnRefresh.PerformClick()
             ElseIf cboDate.Text = "Last year to date" Then
-                ' This range starts on 1 January of last year and runs to today. It covers more
-                ' than a year, not the same part of last year.
                 currentD = New Date(Now.Year - 1, 1, 1)
-                toD = Date.Today
+                toD = Date.Today.AddYears(-1)
                 dtpfrom.Value = currentD
                 dtpto.Value = toD
                 btnRefresh.PerformClick()

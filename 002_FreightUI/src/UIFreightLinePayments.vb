@@ -561,7 +561,7 @@ Public Class UIFreightLinePayments
             ElseIf cboDate.Text = "Last year to date" Then
 
                 Dim MyDate3 As New DateTime(Now.Year - 1, 1, 1)
-                Dim MyDate4 As Date = Date.Today
+                Dim MyDate4 As Date = Date.Today.AddYears(-1)
                 dtpFrom.Value = MyDate3
                 dtpTo.Value = MyDate4
 

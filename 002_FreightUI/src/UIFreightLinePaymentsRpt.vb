@@ -233,7 +233,7 @@ Public Class UIFreightLinePaymentsRpt
                 btnRefresh.PerformClick()
             ElseIf (cboDate.Text = "Last year to date") Then
                 start = New DateTime(Now.Year - 1, 1, 1)
-                end1 = Date.Today
+                end1 = Date.Today.AddYears(-1)
                 dtpfrom.Value = start
                 dtpto.Value = end1
                 btnRefresh.PerformClick()

@@ -132,7 +132,7 @@ Public Class UIFreightPaymentList
                 btnRefresh.PerformClick()
             ElseIf cboDate.Text = "Last year to date" Then
                 dtStartDate = New DateTime(Now.Year - 1, 1, 1)
-                dtEndDate = System.DateTime.Today
+                dtEndDate = System.DateTime.Today.AddYears(-1)
                 dtpFrom.Value = dtStartDate
                 dtpTo.Value = dtEndDate
                 btnRefresh.PerformClick()

@@ -210,9 +210,7 @@ Public Class UIFreightReceiptsInHouse
             ElseIf cboDate.Text = "Last year to date" Then
                 'Last year to date
                 start = New Date(Now.Year - 1, 1, 1)
-                ' Runs from 1 January of last year up to today, so it covers more than twelve
-                ' months.
-                ending = Date.Today
+                ending = Date.Today.AddYears(-1)
                 dtpfrom.Value = start
                 dtpto.Value = ending
                 btnRefresh.PerformClick()

@@ -121,10 +121,8 @@ Public Class UIFreightReceiptsOrigin
                 dtpto.Value = endDt
                 btnRefresh.PerformClick()
             ElseIf cboDate.Text = "Last year to date" Then
-                ' This range spans more than a year. For example, on 10 Mar 2025 it runs from 1
-                ' Jan 2024 to 10 Mar 2025.
                 Dim startDt As New DateTime((Date.Now.Year - 1), 1, 1)
-                Dim endDt As DateTime = Date.Today
+                Dim endDt As DateTime = Date.Today.AddYears(-1)
                 dtpfrom.Value = startDt
                 dtpto.Value = endDt
                 btnRefresh.PerformClick()

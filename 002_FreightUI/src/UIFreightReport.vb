@@ -162,10 +162,8 @@ Public Class UIFreightReport
             ElseIf cboDate.Text = "Last year to date" Then
 
 
-                ' Runs from 1 January of last year through today, so the range spans more than
-                ' twelve months.
                 startDate = New DateTime(Now.Year - 1, 1, 1)
-                enddate = DateTime.Today
+                enddate = DateTime.Today.AddYears(-1)
 
                 dtpfrom.Value = startDate
                 dtpto.Value = enddate

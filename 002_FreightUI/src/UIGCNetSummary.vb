@@ -360,7 +360,7 @@ Public Class UIGCNetSummary
                 Me.dtpCToDate.Value = Date2
             ElseIf Me.cboClientDate.Text = "Last year to date" Then
                 Date1 = New Date(Now.Year - 1, 1, 1)
-                Date2 = Date.Today
+                Date2 = Date.Today.AddYears(-1)
 
                 Me.dtpCFromDate.Value = Date1
                 Me.dtpCToDate.Value = Date2

@@ -108,7 +108,7 @@ Public Class UIGeneralLedger
             btnReport.PerformClick()
         ElseIf cboDate.Text = "Last year to date" Then
             dte_start = New Date(Now.Year - 1, 1, 1)
-            dte_end = Date.Today
+            dte_end = Date.Today.AddYears(-1)
             dtpfrom.Value = dte_start
             dtpto.Value = dte_end
             btnReport.PerformClick()

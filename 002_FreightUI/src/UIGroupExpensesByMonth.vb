@@ -139,9 +139,8 @@ Public Class UIGroupExpensesByMonth
             btnReport.PerformClick()
 
         ElseIf cboDate.Text = "Last year to date" Then
-            ' Spans from the first of last year through today, so it covers both years.
             Dim fDay As Date = New Date(Now.Year - 1, 1, 1)
-            Dim lDay As Date = DateTime.Today
+            Dim lDay As Date = DateTime.Today.AddYears(-1)
             dtpfrom.Value = fDay
             dtpto.Value = lDay
             btnReport.PerformClick()

@@ -440,7 +440,7 @@ Public Class UIHREmployeeReports1
 
             ElseIf cboDate1.Text = "Last year to date" Then
                 tdatefrom = New Date(Now.Year - 1, 1, 1)
-                tdateto = Date.Today
+                tdateto = Date.Today.AddYears(-1)
                 dtpDateFrom.Value = tdatefrom
                 dtpDateTo.Value = tdateto
 

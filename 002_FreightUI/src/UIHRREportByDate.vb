@@ -150,7 +150,7 @@ Public Class UIHRREportByDate
                 btnOK.PerformClick()
             ElseIf Me.cboDate1.Text = "Last year to date" Then
                 ThisStartDate = New Date(Now.Year - 1, 1, 1)
-                ThisEndDate = Date.Today
+                ThisEndDate = Date.Today.AddYears(-1)
                 Me.dtpDateFrom.Value = ThisStartDate
                 Me.dtpDateTo.Value = ThisEndDate
                 btnOK.PerformClick()

@@ -119,7 +119,7 @@ Public Class UIIDF
                 dtpto.Value = strend
             ElseIf cboDate.Text = "Last year to date" Then
                 strstart = New Date(Now.Year - 1, 1, 1)
-                strend = Date.Today
+                strend = Date.Today.AddYears(-1)
                 dtpfrom.Value = strstart
                 dtpto.Value = strend
             End If

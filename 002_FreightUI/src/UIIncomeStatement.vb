@@ -167,7 +167,7 @@ Public Class UIIncomeStatement
                 btnRefresh.PerformClick()
             ElseIf cboDate.Text = "Last year to date" Then
                 start = New DateTime(Now.Year - 1, 1, 1)
-                finish = Date.Today
+                finish = Date.Today.AddYears(-1)
                 dtpfrom.Value = start
                 dtpto.Value = finish
                 btnRefresh.PerformClick()

@@ -387,7 +387,7 @@ Public Class UIInterchangeWaybill
                 Dim From_Date, To_Date As Date
 
                 From_Date = New Date(Now.Year - 1, 1, 1)
-                To_Date = Date.Today
+                To_Date = Date.Today.AddYears(-1)
 
                 dtpFrom.Value = From_Date
                 dtpTo.Value = To_Date

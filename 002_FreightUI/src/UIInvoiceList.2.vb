@@ -268,10 +268,8 @@ Partial Public Class UIInvoiceList
                 btnRefresh.PerformClick()
             ElseIf cboDate.Text = "Last year to date" Then
 
-                ' Last year to date runs from January 1 of the previous year up to today, spanning
-                ' more than twelve months.
                 vDate1 = New DateTime(Now.Year - 1, 1, 1)
-                vDate2 = Date.Today()
+                vDate2 = Date.Today.AddYears(-1)
                 dtpFrom.Value = vDate1
                 dtpTo.Value = vDate2
                 btnRefresh.PerformClick()

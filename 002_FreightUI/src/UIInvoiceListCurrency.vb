@@ -244,7 +244,7 @@ Public Class UIInvoiceListCurrency
                 btnRefresh.PerformClick()
             ElseIf cboDate.Text = "Last year to date" Then
                 Dim firstDayOfMonth As Date = New Date(Now.Year - 1, 1, 1)
-                Dim lastDayOfMonth As Date = Date.Today
+                Dim lastDayOfMonth As Date = Date.Today.AddYears(-1)
                 dtpFrom.Value = firstDayOfMonth
                 dtpTo.Value = lastDayOfMonth
                 btnRefresh.PerformClick()

@@ -164,8 +164,7 @@ Public Class UIInvoiceTaxesAndLevies
             btnReport.PerformClick()
         ElseIf cboDate.Text = "Last year to date" Then
             startdate = New DateTime(Now.Year - 1, 1, 1)
-            ' Runs from 1 January of last year through today, so it also covers this year so far.
-            enddate = DateTime.Today
+            enddate = DateTime.Today.AddYears(-1)
             dtpfrom.Value = startdate
             dtpto.Value = enddate
             btnReport.PerformClick()

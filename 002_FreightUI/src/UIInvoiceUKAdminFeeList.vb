@@ -203,7 +203,7 @@ Public Class UIInvoiceUKAdminFeeList
                 btnRefresh.PerformClick()
             ElseIf cboDate.Text = "Last year to date" Then
                 firstdate = New Date(Now.Year - 1, 1, 1)
-                lastdate = System.DateTime.Today
+                lastdate = System.DateTime.Today.AddYears(-1)
 
                 dtpFrom.Value = firstdate
                 dtpTo.Value = lastdate

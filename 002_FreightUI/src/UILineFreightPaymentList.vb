@@ -176,7 +176,7 @@ Public Class UILineFreightPaymentList
             ElseIf Me.cboDate.Text = "Last year to date" Then
 
                 mydate = New DateTime(Now.Year - 1, 1, 1)
-                tod = Date.Today
+                tod = Date.Today.AddYears(-1)
 
                 dtpFrom.Value = mydate
                 dtpTo.Value = tod

@@ -177,7 +177,7 @@ Public Class UIManagePurchaseOrders
 
             ElseIf cboDate.Text = "Last year to date" Then
                 FirstDOY = New Date(Now.Year - 1, 1, 1)
-                LastDOY = Date.Today
+                LastDOY = Date.Today.AddYears(-1)
                 dtpFrom.Value = FirstDOY
                 dtpTo.Value = LastDOY
                 btnRefresh.PerformClick()

@@ -224,7 +224,7 @@ Public Class UIManifestList
                 btnRefresh.PerformClick()
             ElseIf cboDate.Text = "Last year to date" Then
                 Dim firstDate As New Date(Now.Year - 1, 1, 1)
-                Dim secondDate As Date = Date.Today
+                Dim secondDate As Date = Date.Today.AddYears(-1)
                 dtpFrom.Value = firstDate
                 dtpTo.Value = secondDate
                 btnRefresh.PerformClick()

@@ -364,10 +364,8 @@ Public Class UIMarketing
                 dtpTo.Value = enddate
                 btnRefresh.PerformClick()
             ElseIf cboDate.Text = "Last year to date" Then
-                ' This range runs from 1 January of last year through today, so it covers more
-                ' than twelve months.
                 startdate = New Date(Now.Year - 1, 1, 1)
-                enddate = Date.Today
+                enddate = Date.Today.AddYears(-1)
                 dtpFrom.Value = startdate
                 dtpTo.Value = enddate
                 btnRefresh.PerformClick()

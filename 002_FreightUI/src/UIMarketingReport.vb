@@ -190,10 +190,8 @@ Public Class UIMarketingReport
                 dtpTo.Value = datto
 
             ElseIf cboDate.Text = "Last year to date" Then
-                ' This range runs from 1 January of last year up to today, so it covers more than
-                ' twelve months.
                 Dim datefrom As New Date(Now.Year - 1, 1, 1)
-                Dim datto As Date = Date.Today
+                Dim datto As Date = Date.Today.AddYears(-1)
                 dtpFrom.Value = datefrom
                 dtpTo.Value = datto
 

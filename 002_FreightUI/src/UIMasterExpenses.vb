@@ -232,10 +232,8 @@ Public Class UIMasterExpenses
 
 
             ElseIf cboDate.Text = "Last year to date" Then
-                ' This spans from 1 January of last year up to today, not the same point in last
-                ' year.
                 Dim datest As Date = New Date(Now.Year - 1, 1, 1)
-                Dim dateend As Date = Date.Today
+                Dim dateend As Date = Date.Today.AddYears(-1)
                 dtpfrom.Value = datest
                 dtpto.Value = dateend
                 btnRefresh.PerformClick()

@@ -946,7 +946,7 @@ Public Class UIMemos
                 dtpMemoDateTo.Value = lastdate
             ElseIf cboDateRefresh.Text = "Last year to date" Then
                 start = New DateTime(Now.Year - 1, 1, 1)
-                lastdate = Date.Today
+                lastdate = Date.Today.AddYears(-1)
                 dtpMemoDateFrom.Value = start
                 dtpMemoDateTo.Value = lastdate
             End If

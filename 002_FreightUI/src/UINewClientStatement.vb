@@ -346,7 +346,7 @@ Public Class UINewClientStatement
         ElseIf cboDate.Text = "Last year to date" Then
 
             FirstofMonth = New DateTime(Now.Year - 1, 1, 1)
-            lastofMonth = System.DateTime.Today
+            lastofMonth = System.DateTime.Today.AddYears(-1)
             Me.dtpfrom.Value = FirstofMonth
             Me.dtpto.Value = lastofMonth
             btnReport.PerformClick()

@@ -269,7 +269,7 @@ Public Class UINewCustomerStatement
 
 
             Dim newdatefrom As Date = New Date(Now.Year - 1, 1, 1)
-            Dim newdateto As Date = Date.Today
+            Dim newdateto As Date = Date.Today.AddYears(-1)
             dtpfrom.Value = newdatefrom
             dtpto.Value = newdateto
             btnReport.PerformClick()

@@ -381,7 +381,7 @@ Partial Public Class UINewFreight
             ElseIf cboDate.Text = "Last year to date" Then
                 Dim dtime1 As New DateTime(Now.Year - 1, 1, 1)
                 Dim dtime2 As New DateTime()
-                dtime2 = Date.Today
+                dtime2 = Date.Today.AddYears(-1)
                 dtpFrom.Value = dtime1
                 dtpTo.Value = dtime2
                 Call btnRefresh.PerformClick()

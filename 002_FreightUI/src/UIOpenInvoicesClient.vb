@@ -507,7 +507,7 @@ Public Class UIOpenInvoicesClient
             ElseIf cboDate.Text = "Last year to date" Then
                 Dim firstlastyear, lastlastyear As New Date
                 firstlastyear = New Date(Now.Year - 1, 1, 1)
-                lastlastyear = Date.Today
+                lastlastyear = Date.Today.AddYears(-1)
                 dtpfrom.Value = firstlastyear
                 dtpto.Value = lastlastyear
                 btnRefresh.PerformClick()

@@ -173,7 +173,7 @@ Public Class UIOperationsLineStaff
                 dtpCToDate.Value = dto
             ElseIf cboClientDate.Text = "Last year to date" Then
                 dfrom = New DateTime((Now.Year - 1), 1, 1)
-                dto = Date.Today
+                dto = Date.Today.AddYears(-1)
                 dtpCFromDate.Value = dfrom
                 dtpCToDate.Value = dto
             ElseIf cboClientDate.Text = "First Quarter" Then

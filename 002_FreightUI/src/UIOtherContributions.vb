@@ -89,10 +89,8 @@ Public Class UIOtherContributions
                 dtpto.Value = lastthisyear
                 btnRefresh.PerformClick()
             ElseIf cboDate.Text = "Last year to date" Then
-                ' This range starts on 1 January of last year and runs through today, so it spans
-                ' more than twelve months.
                 Dim firstthisyear As New DateTime(Now.Year - 1, 1, 1)
-                Dim lastthisyear As DateTime = DateTime.Today
+                Dim lastthisyear As DateTime = DateTime.Today.AddYears(-1)
                 dtpfrom.Value = firstthisyear
                 dtpto.Value = lastthisyear
                 btnRefresh.PerformClick()

@@ -177,7 +177,7 @@ Public Class UIOtherExpensesList
             Dim lastdayofThisYear As New Date
 
             firstDayofthisYear = New Date(Now.Year - 1, 1, 1)
-            lastdayofThisYear = Date.Today
+            lastdayofThisYear = Date.Today.AddYears(-1)
             dtpFrom.Value = firstDayofthisYear
             dtpTo.Value = lastdayofThisYear
             btnRefresh.PerformClick()

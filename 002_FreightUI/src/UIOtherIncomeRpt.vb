@@ -98,7 +98,7 @@ Public Class UIOtherIncomeRpt
                 dtpto.Value = dtto
             ElseIf cboDate.Text = "Last year to date" Then
                 dfrom = New Date(Now.Year - 1, 1, 1)
-                dtto = DateTime.Today
+                dtto = DateTime.Today.AddYears(-1)
                 dtpfrom.Value = dfrom
                 dtpto.Value = dtto
             End If

@@ -124,10 +124,8 @@ Public Class UIOutGoingCheques
 
             ElseIf cboDate.Text = "Last year to date" Then
 
-                ' Runs from 1 January of the previous year through today, so the span is 12 to 24
-                ' months long.
                 Dim dfrom As New Date(Now.Year - 1, 1, 1)
-                Dim dTo As Date = Date.Today
+                Dim dTo As Date = Date.Today.AddYears(-1)
                 dtpFrom.Value = dfrom
                 dtpTo.Value = dTo
                 btnRefresh.PerformClick()

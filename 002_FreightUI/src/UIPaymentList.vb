@@ -178,7 +178,7 @@ Public Class UIPaymentList
                 btnRefresh.PerformClick()
             ElseIf cboDate.Text = "Last year to date" Then
                 Dim dfrom As New Date(Now.Year - 1, 1, 1)
-                Dim dto As Date = Date.Today
+                Dim dto As Date = Date.Today.AddYears(-1)
                 dtpFrom.Value = dfrom
                 dtpTo.Value = dto
                 btnRefresh.PerformClick()

@@ -391,9 +391,7 @@ Public Class UIPendingBLs
 
         ElseIf cboDate.Text = "Last year to date" Then
             startDate = New DateTime(Now.Year - 1, 1, 1)
-            ' Runs from 1 January of last year through today, so it covers more than twelve
-            ' months.
-            endDate = Date.Today
+            endDate = Date.Today.AddYears(-1)
 
             dtpfrom.Value = startDate
             dtpto.Value = endDate

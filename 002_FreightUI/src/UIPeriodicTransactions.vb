@@ -247,10 +247,8 @@ Public Class UIPeriodicTransactions
 
                 btnRefresh.PerformClick()
             ElseIf Me.cboDate.Text = "Last year to date" Then
-                ' This range starts on 1 January of last year and runs to today, so it covers more
-                ' than twelve months.
                 StartDateThisYear = New Date(Now.Year - 1, 1, 1)
-                EndDateThisYear = Date.Today
+                EndDateThisYear = Date.Today.AddYears(-1)
                 Me.dtpfrom.Value = StartDateThisYear
                 Me.dtpto.Value = EndDateThisYear
 

@@ -323,9 +323,7 @@ Public Class UIPettCashTransactionsCredits
             ElseIf cboDate.Text = "Last year to date" Then
                 'Last year to date
                 start_date = New Date(Now.Year - 1, 1, 1)
-                ' This range starts on 1 January of last year and runs through today, so it covers
-                ' more than twelve months.
-                end_date = Date.Today
+                end_date = Date.Today.AddYears(-1)
                 dtpfrom.Value = start_date
                 dtpto.Value = end_date
                 btnRefresh.PerformClick()

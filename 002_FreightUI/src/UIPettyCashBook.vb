@@ -261,7 +261,7 @@ Public Class UIPettyCashBook
             ElseIf cboDate.Text = "Last year to date" Then
                 Dim myStartDate As New Date(Now.Year - 1, 1, 1)
                 Dim myEndDate As New Date
-                myEndDate = Date.Today
+                myEndDate = Date.Today.AddYears(-1)
 
                 dtpfrom.Value = myStartDate
                 dtpto.Value = myEndDate

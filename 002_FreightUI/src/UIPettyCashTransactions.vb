@@ -188,7 +188,7 @@ Public Class UIPettyCashTransactions
             Dim firstday As Date
             Dim lastday As Date
             firstday = New Date(Now.Year - 1, 1, 1)
-            lastday = Date.Today
+            lastday = Date.Today.AddYears(-1)
 
             dtpfrom.Value = firstday
             dtpto.Value = lastday

@@ -179,7 +179,7 @@ Public Class UIPettyCashTransactionsTotal
         ElseIf cboDate.Text = "Last year to date" Then
 
             fromdte = New Date(Now.Year - 1, 1, 1)
-            todte = Date.Today
+            todte = Date.Today.AddYears(-1)
 
             dtpfrom.Value = fromdte
             dtpto.Value = todte

@@ -136,10 +136,8 @@ Public Class UIProfitAndLossByPeriod
             dtpto.Value = dateTo
             btnReport.PerformClick()
         ElseIf cboDate.Text = "Last year to date" Then
-            ' The range starts on 1 January of last year and ends today. On 15 Mar 2024 this gives
-            ' 1 Jan 2023 to 15 Mar 2024.
             dateFrom = New Date(Now.Year - 1, 1, 1)
-            dateTo = Date.Today()
+            dateTo = Date.Today.AddYears(-1)
 
             dtpfrom.Value = dateFrom
             dtpto.Value = dateTo

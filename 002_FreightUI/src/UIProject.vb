@@ -1001,7 +1001,7 @@ Public Class UIProject
                 Dim firstdate As Date
                 Dim lastday As Date
                 firstdate = New Date(Now.Year - 1, 1, 1)
-                lastday = Date.Today
+                lastday = Date.Today.AddYears(-1)
                 dtpFrom.Value = firstdate
                 dtpTo.Value = lastday
                 btnRefresh.PerformClick()

@@ -187,9 +187,8 @@ Public Class UIPurchaseOrderReceived
 
             ElseIf cboDate.Text = "Last year to date" Then
 
-                ' Runs from 1 January of last year through today, not to the same day last year.
                 dat1 = New Date(Now.Year - 1, 1, 1)
-                dat2 = Date.Today
+                dat2 = Date.Today.AddYears(-1)
                 dtpFrom.Value = dat1
                 dtpTo.Value = dat2
                 btnRefresh.PerformClick()

@@ -225,7 +225,7 @@ Public Class UIReceivePurchaseOrders
                 btnRefresh.PerformClick()
             ElseIf cboDate.Text = "Last year to date" Then
                 Dim dte As DateTime = New DateTime(Now.Year - 1, 1, 1)
-                Dim dte2 As DateTime = DateTime.Today
+                Dim dte2 As DateTime = DateTime.Today.AddYears(-1)
                 dtpFrom.Value = dte
                 dtpTo.Value = dte2
                 btnRefresh.PerformClick()

@@ -370,10 +370,8 @@ Partial Public Class UIResourceCenter
                 dtpTo.Value = dbDateEnd
 
             ElseIf cboDate.Text = "Last year to date" Then
-                ' The range runs from 1 January of last year up to today, so it spans more than
-                ' twelve months.
                 Dim dbDateStart As Date = New Date(Now.Year - 1, 1, 1)
-                Dim dbDateEnd As Date = Date.Today
+                Dim dbDateEnd As Date = Date.Today.AddYears(-1)
                 dtpFrom.Value = dbDateStart
                 dtpTo.Value = dbDateEnd
 

@@ -318,9 +318,8 @@ Partial Public Class UIResourceCenter
             dtpFdateto.Value = lastdate
 
         ElseIf cboFDates.Text = "Last year to date" Then
-            ' This runs from 1 January of last year to today, which is more than twelve months.
             Dim firstdate As Date = New Date(Now.Year - 1, 1, 1)
-            Dim lastdate As Date = Date.Today
+            Dim lastdate As Date = Date.Today.AddYears(-1)
             dtpFdatefrom.Value = firstdate
             dtpFdateto.Value = lastdate
 

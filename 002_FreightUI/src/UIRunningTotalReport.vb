@@ -286,7 +286,7 @@ Public Class UIRunningTotalReport
             ElseIf cboDate.Text = "Last year to date" Then
 
                 startDate = New Date(Now.Year - 1, 1, 1)
-                enddate = Date.Today
+                enddate = Date.Today.AddYears(-1)
 
 
                 dtpFrom.Value = startDate

@@ -136,7 +136,7 @@ Public Class UISaleList
                 btnList.PerformClick()
             ElseIf cboDate.Text = "Last year to date" Then
                 fromDate = New Date(Now.Year - 1, 1, 1)
-                toDate = Date.Today
+                toDate = Date.Today.AddYears(-1)
                 dtpFrom.Value = fromDate
                 dtpTo.Value = toDate
                 btnList.PerformClick()

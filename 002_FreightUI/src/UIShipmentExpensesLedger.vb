@@ -241,10 +241,8 @@ Public Class UIShipmentExpensesLedger
         ElseIf cboDate.Text = "Last year to date" Then
             Dim StartDate As Date
             Dim EndDate As Date
-            ' This spans from 1 January of last year through today, which is more than a year. It
-            ' is not the same stretch of last year.
             StartDate = New Date(Now.Year - 1, 1, 1)
-            EndDate = Today
+            EndDate = Today.AddYears(-1)
             dtpfrom.Value = StartDate
             dtpto.Value = EndDate
             btnReport.PerformClick()

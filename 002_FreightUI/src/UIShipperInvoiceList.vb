@@ -272,7 +272,7 @@ Public Class UIShipperInvoiceList
                 Dim dt, df As Date
 
                 df = New Date(Now.Year - 1, 1, 1)
-                dt = Date.Today
+                dt = Date.Today.AddYears(-1)
 
                 dtpFrom.Value = df
                 dtpTo.Value = dt

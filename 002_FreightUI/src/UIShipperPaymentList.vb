@@ -191,10 +191,8 @@ Public Class UIShipperPaymentList
                 btnRefresh.PerformClick()
             ElseIf cboDate.Text = "Last year to date" Then
 
-                ' Runs from 1 January of last year up to today, so it spans more than twelve
-                ' months.
                 Dim firstDay As DateTime = New DateTime(Now.Year - 1, 1, 1)
-                Dim lastDay As DateTime = System.DateTime.Today
+                Dim lastDay As DateTime = System.DateTime.Today.AddYears(-1)
 
 
                 dtpFrom.Value = firstDay

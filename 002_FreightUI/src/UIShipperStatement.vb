@@ -249,7 +249,7 @@ Public Class UIShipperStatement
             Dim cm As System.DateTime
             Dim dm As System.DateTime
             cm = New System.DateTime(DateAndTime.Now.Year - 1, 1, 1)
-            dm = System.DateTime.Today
+            dm = System.DateTime.Today.AddYears(-1)
             Me.dtpfrom.Value = cm
             Me.dtpto.Value = dm
             btnReport.PerformClick()

@@ -271,11 +271,9 @@ Public Class UIShippingDisbursementLedger
             dtpto.Value = edate
             btnReport.PerformClick()
         ElseIf cboDate.Text = "Last year to date" Then
-            ' This range runs from 1 January of last year through today, so it covers all of last
-            ' year plus this year so far.
             sdate = New Date(Now.Year - 1, 1, 1)
 
-            edate = System.DateTime.Today
+            edate = System.DateTime.Today.AddYears(-1)
             dtpfrom.Value = sdate
             dtpto.Value = edate
             btnReport.PerformClick()

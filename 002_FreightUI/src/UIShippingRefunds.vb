@@ -206,10 +206,8 @@ Public Class UIShippingRefunds
                 dtpto.Value = endDate
                 btnRefresh.PerformClick()
             ElseIf cboDate.Text = "Last year to date" Then
-                ' Runs from 1 Jan of the previous year through today, spanning more than twelve
-                ' months.
                 startDate = New Date(Now.Year - 1, 1, 1)
-                endDate = Date.Today
+                endDate = Date.Today.AddYears(-1)
                 dtpfrom.Value = startDate
                 dtpto.Value = endDate
                 btnRefresh.PerformClick()

@@ -257,7 +257,7 @@ Public Class UIShippinglineExpensesLedger
                 Dim s As DateTime
                 Dim t As DateTime
                 s = New DateTime(Now.Year - 1, 1, 1)
-                t = Date.Today
+                t = Date.Today.AddYears(-1)
                 dtpfrom.Value = s
                 dtpto.Value = t
                 btnReport.PerformClick()

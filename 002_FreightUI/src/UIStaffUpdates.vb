@@ -330,7 +330,7 @@ Public Class UIStaffUpdates
                 Dim sdate As Date
                 Dim edate As Date
                 sdate = New Date(Now.Year - 1, 1, 1)
-                edate = Date.Today
+                edate = Date.Today.AddYears(-1)
                 dtpCFromDate.Value = sdate
                 dtpCToDate.Value = edate
 

@@ -200,7 +200,7 @@ Public Class UIStockIssues
 
             ElseIf cboDate.Text = "Last year to date" Then
                 sd = New Date(Now.Year - 1, 1, 1)
-                ed = Today
+                ed = Today.AddYears(-1)
                 dtpFrom.Value = sd
                 dtpTo.Value = ed
                 btnRefresh.PerformClick()

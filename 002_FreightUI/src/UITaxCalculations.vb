@@ -329,7 +329,7 @@ Public Class UITaxCalculations
 
             ElseIf cboDate.Text = "Last year to date" Then
                 fromdate = New DateTime(Now.Year - 1, 1, 1)
-                todate = DateTime.Today
+                todate = DateTime.Today.AddYears(-1)
 
                 dtpfrom.Value = fromdate
                 dtpto.Value = todate

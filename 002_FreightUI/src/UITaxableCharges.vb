@@ -263,7 +263,7 @@ Public Class UITaxableCharges
             ElseIf cboDate.Text = "Last year to date" Then
                 Dim first, last As Date
                 first = New Date(Now.Year - 1, 1, 1)
-                last = Date.Today
+                last = Date.Today.AddYears(-1)
                 dtpfrom.Value = first
                 dtpto.Value = last
             End If

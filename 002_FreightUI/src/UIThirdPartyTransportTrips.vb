@@ -198,10 +198,8 @@ Public Class UIThirdPartyTransportTrips
                 dtpCToDate.Value = eend
 
             ElseIf cboClientDate.Text = "Last year to date" Then
-                ' The range runs from 1 January of last year up to today, so it covers more than
-                ' twelve months.
                 start = New DateTime(Now.Year - 1, 1, 1)
-                eend = Date.Today
+                eend = Date.Today.AddYears(-1)
                 dtpCFromDate.Value = start
                 dtpCToDate.Value = eend
             ElseIf cboClientDate.Text = "First Quarter" Then

@@ -311,11 +311,9 @@ Public Class UIThirdPartyTransportTripsSummary
                 dtpCFromDate.Value = startDate
                 dtpCToDate.Value = endDate
             ElseIf cboClientDate.Text = "Last year to date" Then
-                ' This range starts on 1 January of last year and runs to today, so it spans more
-                ' than twelve months.
                 startDate = New Date(Now.Year - 1, 1, 1)
 
-                endDate = Date.Today
+                endDate = Date.Today.AddYears(-1)
                 dtpCFromDate.Value = startDate
                 dtpCToDate.Value = endDate
             ElseIf cboClientDate.Text = "First Quarter" Then

@@ -288,9 +288,7 @@ Public Class UITotalIncomeStatement
             Me.btnReport.PerformClick()
         ElseIf cboDate.Text = "Last year to date" Then
             Dim startdate As New DateTime(Now.Year - 1, 1, 1)
-            ' This runs from 1 January of last year to today, so it covers more than twelve
-            ' months.
-            Dim enddate As Date = DateTime.Today
+            Dim enddate As Date = DateTime.Today.AddYears(-1)
             dtpfrom.Value = startdate
             dtpto.Value = enddate
             Me.btnReport.PerformClick()

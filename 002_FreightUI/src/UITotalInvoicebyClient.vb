@@ -201,11 +201,9 @@ Public Class UITotalInvoicebyClient
 
 
             ElseIf cboDate.Text = "Last year to date" Then
-                ' Runs from the first day of last year up to today, so it also includes this year
-                ' so far.
                 Datestartprompt = New Date(Now.Year - 1, 1, 1)
 
-                Dateendprompt = System.DateTime.Today
+                Dateendprompt = System.DateTime.Today.AddYears(-1)
                 dtpfrom.Value = Datestartprompt
                 dtpto.Value = Dateendprompt
                 btnRefresh.PerformClick()

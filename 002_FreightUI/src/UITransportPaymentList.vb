@@ -156,7 +156,7 @@ Public Class UITransportPaymentList
                 btnRefresh.PerformClick()
             ElseIf cboDate.Text = "Last year to date" Then
                 Dim mondayBeforeWednesday As Date = New Date(Now.Year - 1, 1, 1)
-                Dim ayer As Date = Date.Today
+                Dim ayer As Date = Date.Today.AddYears(-1)
                 Me.dtpFrom.Value = mondayBeforeWednesday
                 Me.dtpTo.Value = ayer
                 btnRefresh.PerformClick()

@@ -361,10 +361,8 @@ Public Class UITransportPaymentRequestRpt
                 dtpCFromDate.Value = dcFrom
                 dtpCToDate.Value = dcTo
             ElseIf cboClientDate.Text = "Last year to date" Then
-                ' This range starts on 1 January of last year and runs to today. In March 2025 it
-                ' covers 1 January 2024 up to that day in March 2025.
                 Dim dcFrom As New DateTime(Now.Year - 1, 1, 1)
-                Dim dcTo As DateTime = Today
+                Dim dcTo As DateTime = Today.AddYears(-1)
 
                 dtpCFromDate.Value = dcFrom
                 dtpCToDate.Value = dcTo

@@ -135,7 +135,7 @@ Public Class UITrialBalance
             btnReport.PerformClick()
         ElseIf cboDate.Text = "Last year to date" Then
             SDate = New Date(Now.Year - 1, 1, 1)
-            EDate = Date.Today
+            EDate = Date.Today.AddYears(-1)
             dtpfrom.Value = SDate
             dtpto.Value = EDate
             btnReport.PerformClick()

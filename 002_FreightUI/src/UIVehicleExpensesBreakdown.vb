@@ -167,10 +167,8 @@ Public Class UIVehicleExpensesBreakdown
                 dtpFdatefrom.Value = firstDay
                 dtpFdateto.Value = lastDay
             ElseIf cboFDates.Text = "Last year to date" Then
-                ' This range starts on 1 January of last year and ends today, so it spans more
-                ' than twelve months.
                 firstDay = New Date(Now.Year - 1, 1, 1)
-                lastDay = Date.Today
+                lastDay = Date.Today.AddYears(-1)
                 dtpFdatefrom.Value = firstDay
                 dtpFdateto.Value = lastDay
             End If

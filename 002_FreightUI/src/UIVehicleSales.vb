@@ -326,10 +326,8 @@ Public Class UIVehicleSales
             dtpto.Value = endDate
             btnReport.PerformClick()
         ElseIf cboDate.Text = "Last year to date" Then
-            ' This range runs from 1 January of last year through today, so it covers between one
-            ' and two years.
             startDate = New Date(Now.Year - 1, 1, 1)
-            endDate = Date.Today
+            endDate = Date.Today.AddYears(-1)
             dtpfrom.Value = startDate
             dtpto.Value = endDate
             btnReport.PerformClick()

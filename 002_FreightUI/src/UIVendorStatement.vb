@@ -245,10 +245,8 @@ Public Class UIVendorStatement
             dtpto.Value = enddate
             btnReport.PerformClick()
         ElseIf cboDate.Text = "Last year to date" Then
-            ' This range starts on 1 January of last year and runs through today, so it covers
-            ' more than twelve months.
             startdate = New DateTime(Now.Year - 1, 1, 1)
-            enddate = DateTime.Today
+            enddate = DateTime.Today.AddYears(-1)
             dtpfrom.Value = startdate
             dtpto.Value = enddate
             btnReport.PerformClick()

@@ -191,7 +191,7 @@ Public Class UIVendorTurnover
             btnReport.PerformClick()
         ElseIf cboDate.Text = "Last year to date" Then
             Dim stDate As New Date((Now.Year - 1), 1, 1)
-            Dim eDate As Date = Date.Today
+            Dim eDate As Date = Date.Today.AddYears(-1)
             dtpfrom.Value = stDate
             dtpto.Value = eDate
             btnReport.PerformClick()

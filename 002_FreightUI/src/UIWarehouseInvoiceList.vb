@@ -142,7 +142,7 @@ Public Class UIWarehouseInvoiceList
                 Return
             ElseIf cboDate.Text = "Last year to date" Then
                 ldstartdate = New Date(Now.Year - 1, 1, 1)
-                ldenddate = DateTime.Today
+                ldenddate = DateTime.Today.AddYears(-1)
                 dtpFrom.Value = ldstartdate
                 dtpTo.Value = ldenddate
                 btnRefresh.PerformClick()

@@ -279,9 +279,7 @@ Public Class UIYearlyCustomerTurnover
             btnRefreshTurnover.PerformClick()
         ElseIf cboDateTurnover.Text = "Last year to date" Then
             Dim StartDate As New DateTime(Now.Year - 1, 1, 1)
-            ' The range starts on 1 January of last year and runs to today, so it spans more than
-            ' twelve months.
-            Dim EndDate As Date = Date.Today
+            Dim EndDate As Date = Date.Today.AddYears(-1)
             Me.dtpDateFromTurnover.Value = StartDate
             Me.dtpDateToTurnover.Value = EndDate
             btnRefreshTurnover.PerformClick()

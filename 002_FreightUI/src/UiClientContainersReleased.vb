@@ -693,7 +693,7 @@ Public Class UiClientContainersReleased
                 dtpCToDate.Value = lastdaytwo
             ElseIf cboClientDate.Text = "Last year to date" Then
                 FirstDayTwo = New DateTime(Now.Year - 1, 1, 1)
-                lastdaytwo = System.DateTime.Today
+                lastdaytwo = System.DateTime.Today.AddYears(-1)
                 dtpCFromDate.Value = FirstDayTwo
                 dtpCToDate.Value = lastdaytwo
 

@@ -229,10 +229,8 @@ Public Class frmMasterExpenseList
                 dtpTo.Value = mydateto
                 btnRefresh.PerformClick()
             ElseIf cboDate.Text = "Last year to date" Then
-                ' This range starts on 1 January of last year and ends today, so it covers more
-                ' than twelve months.
                 mydatefrom = New Date(Now.Year - 1, 1, 1)
-                mydateto = Date.Today
+                mydateto = Date.Today.AddYears(-1)
                 dtpFrom.Value = mydatefrom
                 dtpTo.Value = mydateto
                 btnRefresh.PerformClick()

@@ -444,9 +444,7 @@ Partial Public Class frmMasterExpenses
 
 			ElseIf cboDate.Text = "Last year to date" Then
 				start = New Date(Now.Year - 1, 1, 1)
-				' The range runs from the start of last year up to today, so it spans more than
-				' twelve months.
-				finish = Date.Today
+				finish = Date.Today.AddYears(-1)
 				dtpFrom.Value = start
 				dtpTo.Value = finish
 				btnRefresh.PerformClick()

@@ -190,7 +190,7 @@ Public Class UIInvoiceListTransport
                 Me.btnRefresh.PerformClick()
             ElseIf cboDate.Text = "Last year to date" Then
                 Dim start_date As Date = New Date(Now.Year - 1, 1, 1)
-                Dim end_date As Date = Date.Today
+                Dim end_date As Date = Date.Today.AddYears(-1)
                 dtpFrom.Value = start_date
                 dtpTo.Value = end_date
                 Me.btnRefresh.PerformClick()
