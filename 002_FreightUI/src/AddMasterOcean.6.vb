@@ -169,7 +169,7 @@ Partial Public Class AddMasterOcean
                 Else
                     year = Now.Year
                 End If
-                startDate = New Date(year, month, 1)
+                startDate = New Date(Now.Year, Now.Month, 1).AddMonths(1)
                 daysInMonth = Date.DaysInMonth(year, month)
                 endDate = New Date(year, month, daysInMonth)
                 dtpFrom.Value = startDate

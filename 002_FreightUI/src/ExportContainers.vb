@@ -387,8 +387,6 @@ Public Class ExportContainers
 
             ElseIf cboClientDate.Text = "Next two months" Then
                 Dim day As Integer = 1
-                ' In November, 11 + 2 = 13 gives January of the next year, and in December 14
-                ' gives February. Only the second month is covered, from its 1st to its last day.
                 month = Now.Month + 2
                 If month > 12 Then
                     month = month - 12
@@ -396,7 +394,7 @@ Public Class ExportContainers
                 Else
                     year = Now.Year
                 End If
-                begdate = New Date(year, month, 1)
+                begdate = New Date(Now.Year, Now.Month, 1).AddMonths(1)
                 days = Date.DaysInMonth(year, month)
                 enddate = New Date(year, month, days)
                 dtpCFromDate.Value = begdate

@@ -433,7 +433,7 @@ Partial Public Class FullLoad
                 End If
 
 
-                FirstDayOfMonth = New Date(Year, LastMonth, 1)
+                FirstDayOfMonth = New Date(Now.Year, Now.Month, 1).AddMonths(1)
                 Days = System.DateTime.DaysInMonth(Year, LastMonth)
                 EndDayOfMonth = New Date(Year, LastMonth, Days)
 

@@ -343,15 +343,13 @@ Public Class UIAirShipment
                 monthCalc = 1
                 Dim nextMonth = Now.Month + 2
                 Dim yr As Integer
-                ' When run in November, 13 becomes January of next year; in December, 14 becomes
-                ' February. The range covers only that single month.
                 If nextMonth > 12 Then
                     nextMonth = nextMonth - 12
                     yr = Now.Year + 1
                 Else
                     yr = Now.Year
                 End If
-                startDate = New Date(yr, nextMonth, 1)
+                startDate = New Date(Now.Year, Now.Month, 1).AddMonths(1)
 
                 daysInMonth = System.DateTime.DaysInMonth(yr, nextMonth)
                 endDate = New Date(yr, nextMonth, daysInMonth)

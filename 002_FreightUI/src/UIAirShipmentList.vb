@@ -198,8 +198,6 @@ Public Class UIAirShipmentList
                 dtpCToDate.Value = lastDayOfNextMonth
             ElseIf cboClientDate.Text = "Next two months" Then
                 Dim firstDay As Integer = 1
-                ' The range covers only the single month two ahead. For example, month 11 + 2
-                ' gives 13, which becomes month 1 of the next year, and month 12 gives month 2.
                 Dim lastMonth As Integer = Now.Month + 2
                 Dim year As Integer
                 If lastMonth > 12 Then
@@ -208,7 +206,7 @@ Public Class UIAirShipmentList
                 Else
                     year = Now.Year
                 End If
-                Dim firstDayOfNextMonth As New DateTime(year, lastMonth, 1)
+                Dim firstDayOfNextMonth As DateTime = New DateTime(Now.Year, Now.Month, 1).AddMonths(1)
                 Dim numberOfDaysInThisMonth As Integer = System.DateTime.DaysInMonth(year, lastMonth)
                 Dim lastDayOfNextMonth As New DateTime(year, lastMonth, numberOfDaysInThisMonth)
                 dtpCFromDate.Value = firstDayOfNextMonth

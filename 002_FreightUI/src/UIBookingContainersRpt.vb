@@ -159,7 +159,7 @@ Public Class UIBookingContainersRpt
                 Else
                     cyear = Now.Year
                 End If
-                start = New Date(cyear, cmonth, 1)
+                start = New Date(Now.Year, Now.Month, 1).AddMonths(1)
                 Dim daysinmonth As Integer = DateTime.DaysInMonth(cyear, cmonth)
                 ending = New Date(cyear, cmonth, daysinmonth)
                 dtpFdatefrom.Value = start

@@ -265,7 +265,7 @@ Public Class UIChargesLedger
                 Else
                     intYear = Now.Year
                 End If
-                datStartOfMonth = New Date(intYear, intMonth, 1)
+                datStartOfMonth = New Date(Now.Year, Now.Month, 1).AddMonths(1)
                 intNumberOfdays = Date.DaysInMonth(intYear, intMonth)
                 datEndOfMonth = New Date(intYear, intMonth, intNumberOfdays)
                 dtpfrom.Value = datStartOfMonth

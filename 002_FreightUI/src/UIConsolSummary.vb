@@ -321,7 +321,7 @@ Public Class UIConsolSummary
                 Else
                     yr = Now.Year
                 End If
-                firstDay = New DateTime(yr, month, 1)
+                firstDay = New DateTime(Now.Year, Now.Month, 1).AddMonths(1)
 
                 days = System.DateTime.DaysInMonth(yr, month)
 

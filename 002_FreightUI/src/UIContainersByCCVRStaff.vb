@@ -291,9 +291,7 @@ Public Class UIContainersByCCVRStaff
                 Else
                     year = Now.Year
                 End If
-                ' The range covers only the single month two ahead, from its first day to its
-                ' last.
-                t4 = New DateTime(year, month, 1)
+                t4 = New DateTime(Now.Year, Now.Month, 1).AddMonths(1)
                 days = DateTime.DaysInMonth(year, month)
                 t5 = New DateTime(year, month, days)
                 dtpCFromDate.Value = t4

@@ -308,9 +308,6 @@ Public Class UIContainersByClient
             ElseIf cboClientDate.Text = "Next two months" Then
                 '//first day of the month
                 day = 1
-                ' The range is the single month two months ahead, not both months. For example, in
-                ' November month becomes 13, which wraps to 1, giving 1 Jan to 31 Jan of next
-                ' year. In December it becomes 14, which gives February.
                 month = Now.Month + 2  '  set to the month after next
                 If month > 12 Then ' change to next year
                     month = month - 12
@@ -318,7 +315,7 @@ Public Class UIContainersByClient
                 Else
                     year = Now.Year
                 End If
-                startMonthDate = New DateTime(year, month, 1)
+                startMonthDate = New DateTime(Now.Year, Now.Month, 1).AddMonths(1)
                 daysinmonth = System.DateTime.DaysInMonth(year, month)
                 endMonthDate = New DateTime(year, month, daysinmonth)
                 dtpCFromDate.Value = startMonthDate

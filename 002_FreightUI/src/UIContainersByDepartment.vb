@@ -361,7 +361,7 @@ Public Class UIContainersByDepartment
                 Else
                     yr = Now.Year
                 End If
-                fdate = New DateTime(yr, mths, 1)
+                fdate = New DateTime(Now.Year, Now.Month, 1).AddMonths(1)
                 mtdDay = Date.DaysInMonth(yr, mths)
                 tdate = New DateTime(yr, mths, mtdDay)
                 dtpCFromDate.Value = fdate

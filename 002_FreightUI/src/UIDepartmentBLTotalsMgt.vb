@@ -120,8 +120,6 @@ Public Class UIDepartmentBLTotalsMgt
                 dtpCToDate.Value = d2
             ElseIf cboClientDate.Text = "Next two months" Then
                 firstDay = 1
-                ' Only the month two ahead is selected, not both months. For example, month 11
-                ' gives 13, which wraps to January of next year, and month 12 wraps to February.
                 cm = Now.Month + 2
                 Dim yr As Integer
                 If cm > 12 Then
@@ -131,7 +129,7 @@ Public Class UIDepartmentBLTotalsMgt
                     yr = Now.Year
                 End If
 
-                d1 = New Date(yr, cm, 1)
+                d1 = New Date(Now.Year, Now.Month, 1).AddMonths(1)
                 days = Date.DaysInMonth(yr, cm)
                 d2 = New Date(yr, cm, days)
                 dtpCFromDate.Value = d1

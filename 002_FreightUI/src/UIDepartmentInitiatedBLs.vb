@@ -123,8 +123,6 @@ Public Class UIDepartmentInitiatedBLs
                 Dim nextmonth As Integer
                 Dim lmyear As Integer
                 dThisMonth = 1
-                ' Month 11 gives 13, which wraps to 1, and month 12 gives 14, which wraps to 2,
-                ' both in the next year. From and To both fall in that single month two ahead.
                 nextmonth = Now.Month + 2
                 If nextmonth > 12 Then
                     nextmonth -= 12
@@ -132,7 +130,7 @@ Public Class UIDepartmentInitiatedBLs
                 Else
                     lmyear = Now.Year
                 End If
-                dtfirstdaythismonth = New Date(lmyear, nextmonth, 1)
+                dtfirstdaythismonth = New Date(Now.Year, Now.Month, 1).AddMonths(1)
                 daysthismonth = Date.DaysInMonth(lmyear, nextmonth)
                 dtlastdaythismonth = New Date(lmyear, nextmonth, daysthismonth)
                 dtpCFromDate.Value = dtfirstdaythismonth

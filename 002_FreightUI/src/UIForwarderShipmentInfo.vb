@@ -147,9 +147,6 @@ Public Class UIForwarderShipmentInfo
             ElseIf cboFDates.Text = "Next two months" Then
 
                 Dim nextmonthdate As Date
-                ' The range covers only the single month two ahead, not both months. For example,
-                ' in November month_date is 13, so the range runs from 1 Jan to 31 Jan of the next
-                ' year.
                 month_date = Now.Month() + 2
                 If month_date > 12 Then
                     month_date = month_date - 12
@@ -159,7 +156,7 @@ Public Class UIForwarderShipmentInfo
                 End If
                 month_startdate = 1
 
-                nextmonthdate = New Date(year_date, month_date, 1)
+                nextmonthdate = New Date(Now.Year, Now.Month, 1).AddMonths(1)
                 getlastdayofmonth = DateTime.DaysInMonth(year_date, month_date)
                 lastdayofthemonth = New Date(year_date, month_date, getlastdayofmonth)
 
@@ -474,7 +471,7 @@ Public Class UIForwarderShipmentInfo
                 End If
                 month_startdate = 1
 
-                nextmonthdate = New Date(year_date, month_date, 1)
+                nextmonthdate = New Date(Now.Year, Now.Month, 1).AddMonths(1)
                 getlastdayofmonth = DateTime.DaysInMonth(year_date, month_date)
                 lastdayofthemonth = New Date(year_date, month_date, getlastdayofmonth)
 

@@ -327,8 +327,6 @@ Public Class UIInterchangeWaybill
                 Dim From_Date, To_Date As Date
 
                 a = 1
-                ' This covers only the single month two ahead, not both months. Example: November
-                ' gives 1 to 31 January of the next year.
                 c = Now.Month + 2
 
                 If c > 12 Then
@@ -338,7 +336,7 @@ Public Class UIInterchangeWaybill
                     b = Now.Year
                 End If
 
-                From_Date = New Date(b, c, 1)
+                From_Date = New Date(Now.Year, Now.Month, 1).AddMonths(1)
                 Number_Of_Days = Date.DaysInMonth(b, c)
 
                 To_Date = New Date(b, c, Number_Of_Days)

@@ -232,8 +232,6 @@ Public Class UIInterchangeWaybillRpt
                 Dim NumberOfDays As Integer
 
                 toRemain = 1
-                ' The range is the single month two ahead, e.g. November gives January and
-                ' December gives February of the next year.
                 WorkingMonth = Now.Month + 2
                 If WorkingMonth > 12 Then
                     WorkingMonth = WorkingMonth - 12
@@ -242,7 +240,7 @@ Public Class UIInterchangeWaybillRpt
                     WorkingYear = Now.Year
                 End If
 
-                fromDate = New Date(WorkingYear, WorkingMonth, 1)
+                fromDate = New Date(Now.Year, Now.Month, 1).AddMonths(1)
                 NumberOfDays = DateTime.DaysInMonth(WorkingYear, WorkingMonth)
                 toDate = New Date(WorkingYear, WorkingMonth, NumberOfDays)
                 dtpFrom.Value = fromDate

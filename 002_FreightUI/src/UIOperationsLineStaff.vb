@@ -151,7 +151,7 @@ Public Class UIOperationsLineStaff
                 Else
                     yr = Now.Year
                 End If
-                dfrom = New DateTime(yr, monty, 1)
+                dfrom = New DateTime(Now.Year, Now.Month, 1).AddMonths(1)
                 numdays = Date.DaysInMonth(yr, monty)
                 dto = New DateTime(yr, monty, numdays)
                 dtpCFromDate.Value = dfrom

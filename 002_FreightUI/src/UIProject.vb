@@ -958,8 +958,6 @@ Public Class UIProject
                 Dim thisYear As Integer
                 Dim lastday As Date
                 days = 1
-                ' The range is the single month two ahead, not both months. From November, 11 + 2
-                ' = 13 wraps to month 1 of the next year, covering 1 to 31 January.
                 nmonth = Now.Month() + 2
                 If nmonth > 12 Then
                     nmonth = nmonth - 12
@@ -967,7 +965,7 @@ Public Class UIProject
                 Else
                     thisYear = Now.Year
                 End If
-                firstdate = New Date(thisYear, nmonth, 1)
+                firstdate = New Date(Now.Year, Now.Month, 1).AddMonths(1)
                 days = Date.DaysInMonth(thisYear, nmonth)
                 lastday = New Date(thisYear, nmonth, days)
                 dtpFrom.Value = firstdate

@@ -333,8 +333,6 @@ Partial Public Class UIResourceCenter
 
             ElseIf cboDate.Text = "Next two months" Then
                 Dim nextmonth As Integer
-                ' Only the single month two ahead is covered. For example, in November this gives
-                ' January 1–31 of the next year, and in December it gives February.
                 nextmonth = Now.Month + 2
                 Dim Nextyear As Integer
                 If nextmonth > 12 Then
@@ -343,7 +341,7 @@ Partial Public Class UIResourceCenter
                 Else
                     Nextyear = Now.Year
                 End If
-                Dim dbDateStart As Date = New Date(Nextyear, nextmonth, 1)
+                Dim dbDateStart As Date = New Date(Now.Year, Now.Month, 1).AddMonths(1)
                 Dim daystart As Integer = 1
                 Dim dayend As Integer = Date.DaysInMonth(Nextyear, nextmonth)
                 Dim dbDateEnd As Date = New Date(Nextyear, nextmonth, dayend)

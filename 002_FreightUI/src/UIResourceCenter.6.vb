@@ -288,11 +288,9 @@ Partial Public Class UIResourceCenter
 
         ElseIf cboFDates.Text = "Next two months" Then
             Dim month As Integer = 1
-            ' Only the month two ahead is covered, not the coming two months together. In January
-            ' this gives 1 to 31 March.
             Dim lastmonth As Date = Now.Date.AddMonths(2)
 
-            Dim firstdate As Date = New Date(lastmonth.Year, lastmonth.Month, 1)
+            Dim firstdate As Date = New Date(Now.Year, Now.Month, 1).AddMonths(1)
             Dim totaldays As Integer = DateTime.DaysInMonth(lastmonth.Year, lastmonth.Month)
             Dim lastdate As Date = New Date(lastmonth.Year, lastmonth.Month, totaldays)
             dtpFdatefrom.Value = firstdate

@@ -286,8 +286,6 @@ Public Class UIStaffUpdates
                 Dim yr As Integer
                 Dim mn As Integer
                 sd = 1
-                ' Start and end both fall in the single month two ahead. From March this gives 1
-                ' to 31 May; from November, mn is 13, which becomes January of next year.
                 mn = Now.Month + 2
                 If (mn > 12) Then
                     mn = mn - 12
@@ -295,7 +293,7 @@ Public Class UIStaffUpdates
                 Else
                     yr = Now.Year
                 End If
-                sdate = New DateTime(yr, mn, sd)
+                sdate = New DateTime(Now.Year, Now.Month, sd).AddMonths(1)
                 ed = DateTime.DaysInMonth(yr, mn)
                 edate = New DateTime(yr, mn, ed)
                 dtpCFromDate.Value = sdate

@@ -237,7 +237,7 @@ Public Class UITaxableCharges
                 Else
                     year = Now.Year
                 End If
-                first = New Date(year, month, 1)
+                first = New Date(Now.Year, Now.Month, 1).AddMonths(1)
                 Dim days_in_month = Date.DaysInMonth(year, month)
                 last = New Date(year, month, days_in_month)
                 dtpfrom.Value = first

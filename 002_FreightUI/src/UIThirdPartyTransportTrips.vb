@@ -163,8 +163,6 @@ Public Class UIThirdPartyTransportTrips
             ElseIf cboClientDate.Text = "Next two months" Then
 
                 nextm = 1
-                ' This picks only the single month two ahead, not a two-month span. For example,
-                ' November gives 1 to 31 January of the next year.
                 month = Now.Month + 2
                 Dim year As Integer
                 If month > 12 Then
@@ -173,7 +171,7 @@ Public Class UIThirdPartyTransportTrips
                 Else
                     year = Now.Year
                 End If
-                start = New DateTime(year, month, 1)
+                start = New DateTime(Now.Year, Now.Month, 1).AddMonths(1)
                 days = Date.DaysInMonth(year, month)
                 eend = New DateTime(year, month, days)
                 dtpCFromDate.Value = start

@@ -274,8 +274,6 @@ Public Class UIThirdPartyTransportTripsSummary
 
                 varday = 1
 
-                ' This picks only the single month two ahead, with start and end in the same
-                ' month, e.g. in November it gives 1 to 31 January of next year.
                 varmonth = Now.Month + 2
                 Dim vyear As Integer
                 If varmonth > 12 Then
@@ -285,7 +283,7 @@ Public Class UIThirdPartyTransportTripsSummary
                 Else
                     vyear = Now.Year
                 End If
-                startDate = New Date(vyear, varmonth, 1)
+                startDate = New Date(Now.Year, Now.Month, 1).AddMonths(1)
                 daysInMonth = Date.DaysInMonth(vyear, varmonth)
                 endDate = New Date(vyear, varmonth, daysInMonth)
                 dtpCFromDate.Value = startDate

@@ -320,8 +320,6 @@ Public Class UITransportPaymentRequestRpt
                 dtpCToDate.Value = dcTo
             ElseIf cboClientDate.Text = "Next two months" Then
                 Dim dDays As Integer = 1
-                ' This range is the single month two ahead of the current one. In November dMonth
-                ' is 13, giving 1 to 31 January of the next year.
                 Dim dMonth As Integer = Now.Month + 2
                 Dim dYear As Integer
 
@@ -332,7 +330,7 @@ Public Class UITransportPaymentRequestRpt
                     dYear = Now.Year
                 End If
 
-                Dim dcFrom As New DateTime(dYear, dMonth, 1)
+                Dim dcFrom As DateTime = New DateTime(Now.Year, Now.Month, 1).AddMonths(1)
 
                 Dim numberOfDays As Integer = DateTime.DaysInMonth(dYear, dMonth)
 

@@ -146,7 +146,7 @@ Public Class UIVehicleExpensesBreakdown
                 Else
                     year = Now.Year
                 End If
-                firstDay = New Date(year, month, selDate)
+                firstDay = New Date(Now.Year, Now.Month, selDate).AddMonths(1)
                 numberOfDays = Date.DaysInMonth(year, month)
                 lastDay = New Date(year, month, numberOfDays)
                 dtpFdatefrom.Value = firstDay

@@ -660,9 +660,6 @@ Public Class UiClientContainersReleased
                 dtpCToDate.Value = lastdaytwo
             ElseIf cboClientDate.Text = "Next two months" Then
                 NumDays = 1
-                ' This gives only the single month two ahead, not a two-month span. In November,
-                ' 11 + 2 = 13 wraps to month 1 of next year, and the range covers that January
-                ' alone.
                 MonthNum = Microsoft.VisualBasic.DateAndTime.Now.Month + 2
                 Dim yearx As Integer
                 If MonthNum > 12 Then
@@ -671,7 +668,7 @@ Public Class UiClientContainersReleased
                 Else
                     yearx = Now.Year
                 End If
-                FirstDayTwo = New DateTime(yearx, MonthNum, 1)
+                FirstDayTwo = New DateTime(Now.Year, Now.Month, 1).AddMonths(1)
                 days = System.DateTime.DaysInMonth(yearx, MonthNum)
                 lastdaytwo = New DateTime(yearx, MonthNum, days)
                 dtpCFromDate.Value = FirstDayTwo

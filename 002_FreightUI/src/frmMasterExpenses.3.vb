@@ -403,9 +403,6 @@ Partial Public Class frmMasterExpenses
 
 			ElseIf cboDate.Text = "Next two months" Then
 				Dim day As Integer = 1
-				' The range is the single month two ahead, from its first to its last day. In
-				' November, 13 becomes January of next year. In December, 14 becomes February of
-				' next year.
 				month = Now.Month + 2
 				If month > 12 Then
 					month = month - 12
@@ -413,7 +410,7 @@ Partial Public Class frmMasterExpenses
 				Else
 					year = Now.Year
 				End If
-				start = New Date(year, month, 1)
+				start = New Date(Now.Year, Now.Month, 1).AddMonths(1)
 				DaysInMonth = Date.DaysInMonth(year, month)
 				finish = New Date(year, month, DaysInMonth)
 				dtpFrom.Value = start
