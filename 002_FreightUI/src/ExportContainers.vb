@@ -480,6 +480,7 @@ Public Class ExportContainers
                 MySqlDataAdapter1.SelectCommand = cmd
             End If
 
+            dsFreight.dtCompanyDetails.Clear()
             MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
 
         Catch ex As Exception

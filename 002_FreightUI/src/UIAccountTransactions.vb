@@ -426,6 +426,7 @@ Public Class UIAccountTransactions
                 MySqlDataAdapter1.SelectCommand = s
             End If
 
+            dsReports.dtCompanyDetails.Clear()
             MySqlDataAdapter1.Fill(dsReports.dtCompanyDetails)
 
         Catch ex As Exception

@@ -422,6 +422,7 @@ Public Class UIAirShipment
                 MySqlDataAdapter1.SelectCommand = cmd
 
             End If
+            dsFreight.dtCompanyDetails.Clear()
             MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
 
         Catch ex As Exception

@@ -115,6 +115,7 @@ Public Class UIArrivalNotice
                 End With
                 MySqlDataAdapter1.SelectCommand = sqlcmd
             End If
+            dsFreight.dtCompanyDetails.Clear()
             MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
         Catch ex As Exception
 

@@ -78,6 +78,7 @@ Public Class UIBLEntrySummary
 
             ' The adapter uses whatever SelectCommand it last held, which here is the company
             ' query.
+            Me.dsFreight.dtCompanyDetails.Clear()
             Me.MySqlDataAdapter1.Fill(Me.dsFreight.dtCompanyDetails)
 
 

@@ -82,6 +82,7 @@ Public Class UIBLSummaries
               
             End If
 
+            dsFreight.dtCompanyDetails.Clear()
             MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
 
         Catch ex As Exception

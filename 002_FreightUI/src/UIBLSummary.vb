@@ -34,6 +34,7 @@ Public Class UIBLSummary
                 MySqlDataAdapter1.SelectCommand = _cm
             End If
 
+            Me.dsFreight.dtCompanyDetails.Clear()
             MySqlDataAdapter1.Fill(Me.dsFreight.dtCompanyDetails)
         Catch ex As Exception
         Finally

@@ -165,6 +165,7 @@ Public Class UIBalanceSheet
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
             End If
+            dsReports.dtCompanyDetails.Clear()
             MySqlDataAdapter1.Fill(dsReports.dtCompanyDetails)
         Catch ex As Exception
 

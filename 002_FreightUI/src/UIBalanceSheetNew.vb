@@ -57,6 +57,7 @@ Public Class UIBalanceSheetNew
                 End With
                 MySqlDataAdapter1.SelectCommand = cmdCompany
             End If
+            dsReports.dtCompanyDetails.Clear()
             MySqlDataAdapter1.Fill(dsReports.dtCompanyDetails)
         Catch ex As Exception
         Finally

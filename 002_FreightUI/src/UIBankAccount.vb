@@ -27,6 +27,7 @@ Public Class UIBankAccount
                 End With
                 MySqlDataAdapter1.SelectCommand = sqlcmd
             End If
+            Me.dsReports.dtCompanyDetails.Clear()
             Me.MySqlDataAdapter1.Fill(Me.dsReports.dtCompanyDetails)
         Catch ex As Exception
         Finally

@@ -35,6 +35,7 @@ Public Class UIBankStatement
             End If
 
 
+            dsReports.dtCompanyDetails.Clear()
             MySqlDataAdapter1.Fill(dsReports.dtCompanyDetails)
         Catch ex As Exception
 

@@ -90,6 +90,7 @@ Public Class UIBankTransactions
 
             End If
 
+            Me.dsReports.dtCompanyDetails.Clear()
             Me.MySqlDataAdapter1.Fill(Me.dsReports.dtCompanyDetails)
 
         Catch ex As Exception

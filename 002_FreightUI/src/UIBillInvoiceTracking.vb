@@ -64,6 +64,7 @@ Public Class UIBillInvoiceTracking
                 End With
                 MySqlDataAdapter1.SelectCommand = cm
             End If
+            dsFreight.dtCompanyDetails.Clear()
             MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
         Catch ex As Exception
         Finally

@@ -117,6 +117,7 @@ Public Class UIBillofLading
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
             End If
+            dsFreight.dtCompanyDetails.Clear()
             MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
         Catch ex As Exception
         Finally

@@ -220,6 +220,7 @@ Public Class UIBillofLadingJalritra
                 Me.MySqlDataAdapter1.SelectCommand = mycom
             End If
 
+            Me.dsFreight.dtCompanyDetails.Clear()
             Me.MySqlDataAdapter1.Fill(Me.dsFreight.dtCompanyDetails)
 
         Catch ex As Exception

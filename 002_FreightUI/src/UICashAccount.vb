@@ -41,6 +41,7 @@ Public Class UICashAccount
                 ' before its own Fill.
                 Me.MySqlDataAdapter1.SelectCommand = cmd
             End If
+            Me.dsFreight.dtCompanyDetails.Clear()
             Me.MySqlDataAdapter1.Fill(Me.dsFreight.dtCompanyDetails)
 
         Catch ex As Exception

@@ -58,6 +58,7 @@ Public Class UICashTrans
 
                 MySqlDataAdapter1.SelectCommand = mycommand
             End If
+            Me.dsReports.dtCompanyDetails.Clear()
             Me.MySqlDataAdapter1.Fill(Me.dsReports.dtCompanyDetails)
         Catch ex As Exception
 

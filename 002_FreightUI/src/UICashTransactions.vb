@@ -99,6 +99,7 @@ Public Class UICashTransactions
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
             End If
+            dsReports.dtCompanyDetails.Clear()
             MySqlDataAdapter1.Fill(dsReports.dtCompanyDetails)
         Catch ex As Exception
 

@@ -153,6 +153,7 @@ Public Class UIChargesLedger
                 End With
                 MySqlDataAdapter1.SelectCommand = mycmd
             End If
+            dsFreight.dtCompanyDetails.Clear()
             MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
         Catch ex As Exception
         Finally

@@ -269,6 +269,7 @@ Public Class UIClientBillsByPeriod
                 End With
                 MySqlDataAdapter1.SelectCommand = sqlcomm
             End If
+            dsFreight.dtCompanyDetails.Clear()
             MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
         Catch ex As Exception
         Finally

@@ -256,6 +256,7 @@ Public Class UIClientBillsByPeriodTotals
                 End With
                 MySqlDataAdapter1.SelectCommand = MySqlSelectCom
             End If
+            dsFreight.dtCompanyDetails.Clear()
             MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
         Catch ex As Exception
 

@@ -117,6 +117,7 @@ Public Class UIClientDebitNote
 
                 MySqlDataAdapter1.SelectCommand = cmt
             End If
+            dsFreight.dtCompanyDetails.Clear()
             MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
         Catch ex As Exception
 

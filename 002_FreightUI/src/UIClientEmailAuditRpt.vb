@@ -47,6 +47,7 @@ Public Class UIClientEmailAuditRpt
                 MySqlDataAdapter1.SelectCommand = com
             End If
 
+            DsFreight.dtCompanyDetails.Clear()
             MySqlDataAdapter1.Fill(DsFreight.dtCompanyDetails)
         Catch ex As Exception
         Finally

@@ -271,6 +271,7 @@ Public Class UIClientInvoicesByPeriod
                 End With
                 MySqlDataAdapter1.SelectCommand = command
             End If
+            dsFreight.dtCompanyDetails.Clear()
             MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
 
         Catch ex As Exception

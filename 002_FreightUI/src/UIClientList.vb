@@ -26,6 +26,7 @@ Public Class UIClientList
                 End With
                 MySqlDataAdapter1.SelectCommand = cmm
             End If
+            DsFreight.dtCompanyDetails.Clear()
             MySqlDataAdapter1.Fill(DsFreight.dtCompanyDetails)
         Catch ex As Exception
 

@@ -23,6 +23,7 @@ Public Class UIClientListLastDateCleared
 
                 MySqlDataAdapter1.SelectCommand = cmd
             End If
+            DsFreight.dtCompanyDetails.Clear()
             MySqlDataAdapter1.Fill(DsFreight.dtCompanyDetails)
         Catch ex As Exception
             'failed to load data

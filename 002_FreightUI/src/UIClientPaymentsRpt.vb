@@ -132,6 +132,7 @@ Public Class UIClientPaymentsRpt
                 End With
                 MySqlDataAdapter1.SelectCommand = mysqlcmd
             End If
+            dsFreight.dtCompanyDetails.Clear()
             MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
         Catch ex As Exception
 

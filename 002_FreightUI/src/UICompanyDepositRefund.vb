@@ -82,6 +82,7 @@ Public Class UICompanyDepositRefund
                 End With
                 Me.MySqlDataAdapter1.SelectCommand = mycomm
             End If
+            Me.dsFreight.dtCompanyDetails.Clear()
             Me.MySqlDataAdapter1.Fill(Me.dsFreight.dtCompanyDetails)
         Catch ex As Exception
 

@@ -64,6 +64,7 @@ Public Class UICompanyExpensesReport
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
             End If
+            dsReports.dtCompanyDetails.Clear()
             MySqlDataAdapter1.Fill(dsReports.dtCompanyDetails)
         Catch ex As Exception
 

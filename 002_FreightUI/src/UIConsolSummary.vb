@@ -423,6 +423,7 @@ Public Class UIConsolSummary
                 End With
                 Me.MySqlDataAdapter1.SelectCommand = cmd
             End If
+            Me.dsFreight.dtCompanyDetails.Clear()
             MySqlDataAdapter1.Fill(Me.dsFreight.dtCompanyDetails)
         Catch ex As Exception
         Finally

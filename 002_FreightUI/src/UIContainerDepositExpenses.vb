@@ -49,6 +49,7 @@ Public Class UIContainerDepositExpenses
                 End With
                 MySqlDataAdapter1.SelectCommand = mycom
             End If
+            dsFreight.dtCompanyDetails.Clear()
             MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
         Catch ex As Exception
 

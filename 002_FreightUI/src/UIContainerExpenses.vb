@@ -161,6 +161,7 @@ Public Class UIContainerExpenses
                 End With
                 MySqlDataAdapter1.SelectCommand = mycmd
             End If
+            Me.dsFreight.dtCompanyDetails.Clear()
             MySqlDataAdapter1.Fill(Me.dsFreight.dtCompanyDetails)
         Catch ex As Exception
 

@@ -212,6 +212,7 @@ Public Class UIContainerExpensesDetails
                 MySqlDataAdapter1.SelectCommand = cmd
 
             End If
+            dsFreight.dtCompanyDetails.Clear()
             MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
         Catch ex As Exception
 

@@ -63,6 +63,7 @@ Public Class UIContainerInvoiceSummary
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
             End If
+            dsFreight.dtCompanyDetails.Clear()
             MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
         Catch ex As Exception
 

@@ -357,6 +357,7 @@ Public Class UIContainersByCCVRStaff
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
             End If
+            dsFreight.dtCompanyDetails.Clear()
             MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
         Catch ex As Exception
         Finally

@@ -385,6 +385,7 @@ Public Class UIContainersByClient
                 End With
                 Me.MySqlDataAdapter1.SelectCommand = cmd
             End If
+            Me.dsFreight.dtCompanyDetails.Clear()
             Me.MySqlDataAdapter1.Fill(Me.dsFreight.dtCompanyDetails)
 
         Catch ex As Exception

@@ -474,6 +474,7 @@ Public Class UIContainersByDepartment
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
             End If
+            dsFreight.dtCompanyDetails.Clear()
             MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
 
         Catch ex As Exception

@@ -78,6 +78,7 @@ Public Class UICreditors
                 Me.MySqlDataAdapter1.SelectCommand = cmm
 
             End If
+            Me.dsFreight.dtCompanyDetails.Clear()
             Me.MySqlDataAdapter1.Fill(Me.dsFreight.dtCompanyDetails)
         Catch ex As Exception
 

@@ -89,6 +89,7 @@ Public Class UICurrentClearingUpdate
 
             ' Fill runs outside the connect check, so it uses whatever SelectCommand the adapter
             ' last held.
+            Me.dsFreight.dtCompanyDetails.Clear()
             MySqlDataAdapter1.Fill(Me.dsFreight.dtCompanyDetails)
 
         Catch ex As Exception

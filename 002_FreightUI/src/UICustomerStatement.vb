@@ -35,6 +35,7 @@ Public Class UICustomerStatement
                 End With
                 MySqlDataAdapter1.SelectCommand = myCmd
             End If
+            Me.dsFreight.dtCompanyDetails.Clear()
             MySqlDataAdapter1.Fill(Me.dsFreight.dtCompanyDetails)
         Catch ex As Exception
         Finally

@@ -207,6 +207,7 @@ Public Class UIDailySummary
                 End With
                 MySqlDataAdapter1.SelectCommand = mycmd
             End If
+            dsFreight.dtCompanyDetails.Clear()
             MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
 
 

@@ -33,6 +33,7 @@ Public Class UIDayBook1
                 Me.MySqlDataAdapter1.SelectCommand = mycmd
             End If
 
+            Me.dsFreight.dtCompanyDetails.Clear()
             Me.MySqlDataAdapter1.Fill(Me.dsFreight.dtCompanyDetails)
         Catch ex As Exception
 

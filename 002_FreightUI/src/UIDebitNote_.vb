@@ -283,6 +283,7 @@ Public Class UIDebitNote_
                 MySqlDataAdapter1.SelectCommand = mycom
 
             End If
+            dsFreight.dtCompanyDetails.Clear()
             MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
 
         Catch ex As Exception

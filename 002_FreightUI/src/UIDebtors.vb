@@ -105,6 +105,7 @@ Public Class UIDebtors
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
             End If
+            Me.dsReports.dtCompanyDetails.Clear()
             MySqlDataAdapter1.Fill(Me.dsReports.dtCompanyDetails)
         Catch ex As Exception
         Finally

@@ -100,6 +100,7 @@ Public Class UIDebtorsNew
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
             End If
+            Me.dsReports.dtCompanyDetails.Clear()
             Me.MySqlDataAdapter1.Fill(Me.dsReports.dtCompanyDetails)
         Catch ex As Exception
         Finally

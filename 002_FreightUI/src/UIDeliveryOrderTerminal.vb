@@ -60,6 +60,7 @@ Public Class UIDeliveryOrderTerminal
             End With
             MySqlDataAdapter1.SelectCommand = cmd
         End If
+        dsFreight.dtCompanyDetails.Clear()
         MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
     Catch ex As Exception
     Finally

@@ -104,6 +104,7 @@ Public Class UIDepositSlip
                     .CommandType = CommandType.Text
                     MySqlDataAdapter1.SelectCommand = cmd
                 End If
+                dsFreight.dtCompanyDetails.Clear()
                 MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
             End With
         Catch ex As Exception

@@ -65,6 +65,7 @@ Public Class UIDisbursements
                 End With
                 MySqlDataAdapter1.SelectCommand = oCommand
             End If
+            dsFreight.dtCompanyDetails.Clear()
             MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
         Catch ex As Exception
 

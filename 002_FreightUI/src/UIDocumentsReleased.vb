@@ -189,6 +189,7 @@ Public Class UIDocumentsReleased
                 End With
                 MySqlDataAdapter1.SelectCommand = comm
             End If
+            DsFreight.dtCompanyDetails.Clear()
             MySqlDataAdapter1.Fill(DsFreight.dtCompanyDetails)
         Catch ex As Exception
 

@@ -308,6 +308,7 @@ Public Class UIDriverAllowance
                 End With
                 MySqlDataAdapter1.SelectCommand = sqlcmd
             End If
+            Me.dsFreight.dtCompanyDetails.Clear()
             Me.MySqlDataAdapter1.Fill(Me.dsFreight.dtCompanyDetails)
         Catch ex As Exception
         Finally

@@ -26,6 +26,7 @@ Public Class UIEmplyeeLoanAccount
                 End With
                 MySqlDataAdapter1.SelectCommand = mysql
             End If
+            dsFreight.dtCompanyDetails.Clear()
             MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
         Catch ex As Exception
 

@@ -250,6 +250,7 @@ Public Class UIEstimate
                 End With
                 MySqlDataAdapter1.SelectCommand = cmdcompany
             End If
+            Me.dsFreight.dtCompanyDetails.Clear()
             MySqlDataAdapter1.Fill(Me.dsFreight.dtCompanyDetails)
         Catch ex As Exception
 

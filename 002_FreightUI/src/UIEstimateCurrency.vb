@@ -169,6 +169,7 @@ Public Class UIEstimateCurrency
                 End With
                 MySqlDataAdapter1.SelectCommand = mc
             End If
+            DsFreight.dtCompanyDetails.Clear()
             MySqlDataAdapter1.Fill(DsFreight.dtCompanyDetails)
         Catch ex As Exception
         Finally

@@ -195,6 +195,7 @@ Public Class UIEstimateCurrencyBulk
                 End With
                 Me.MySqlDataAdapter1.SelectCommand = cmd
             End If
+            DsFreight.dtCompanyDetails.Clear()
             Me.MySqlDataAdapter1.Fill(DsFreight.dtCompanyDetails)
         Catch ex As Exception
         Finally

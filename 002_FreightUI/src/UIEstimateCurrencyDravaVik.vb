@@ -222,6 +222,7 @@ Public Class UIEstimateCurrencyDravaVik
                 Me.MySqlDataAdapter1.SelectCommand = cmd
             End If
 
+            Me.DsFreight.dtCompanyDetails.Clear()
             Me.MySqlDataAdapter1.Fill(Me.DsFreight.dtCompanyDetails)
 
         Catch ex As Exception

@@ -217,6 +217,7 @@ Public Class UIEstimateCurrencyQuotation
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
             End If
+            DsFreight.dtCompanyDetails.Clear()
             MySqlDataAdapter1.Fill(DsFreight.dtCompanyDetails)
         Catch ex As Exception
 

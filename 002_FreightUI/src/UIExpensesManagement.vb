@@ -21,6 +21,7 @@ Public Class UIExpensesManagement
                 MySqlDataAdapter1.SelectCommand = cmd
             End If
 
+            dsFreight.dtCompanyDetails.Clear()
             MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
         Catch ex As Exception
             MessageBox.Show(ex.Message)

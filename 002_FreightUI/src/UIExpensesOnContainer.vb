@@ -88,6 +88,7 @@ Public Class UIExpensesOnContainer
 
                 End With
                 MySqlDataAdapter1.SelectCommand = mycommand
+                Me.dsOtherExpenses.dtCompanyDetails.Clear()
                 MySqlDataAdapter1.Fill(Me.dsOtherExpenses.dtCompanyDetails)
             End If
         Catch ex As Exception

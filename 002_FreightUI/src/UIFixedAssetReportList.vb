@@ -23,6 +23,7 @@ Public Class UIFixedAssetReportList
                 MySqlDataAdapter1.SelectCommand = com
             End If
 
+            dsFreight.dtCompanyDetails.Clear()
             MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
 
         Catch ex As Exception

@@ -336,6 +336,7 @@ Public Class UIForwarderShipmentInfo
 
                 MySqlDataAdapter1.SelectCommand = mycommand
             End If
+            dsFreight.dtCompanyDetails.Clear()
             MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
         Catch ex As Exception
             MsgBox(ex.Message)

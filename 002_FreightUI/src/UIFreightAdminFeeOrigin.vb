@@ -219,6 +219,7 @@ Public Class UIFreightAdminFeeOrigin
                 End With
                 MySqlDataAdapter1.SelectCommand = MycmTemp
             End If
+            DsFreight.dtCompanyDetails.Clear()
             MySqlDataAdapter1.Fill(DsFreight.dtCompanyDetails)
         Catch ex As Exception
             MessageBox.Show(ex.Message)

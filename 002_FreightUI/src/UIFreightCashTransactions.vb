@@ -65,6 +65,7 @@ Public Class UIFreightCashTransactions
                     MySqlDataAdapter1.SelectCommand = coma
                 End With
             End If
+            Me.dsReports.dtCompanyDetails.Clear()
             MySqlDataAdapter1.Fill(Me.dsReports.dtCompanyDetails)
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation)

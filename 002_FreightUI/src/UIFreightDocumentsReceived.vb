@@ -198,6 +198,7 @@ Public Class UIFreightDocumentsReceived
                     .CommandText = "select * from companydetails"
                     .CommandType = CommandType.Text
                     MySqlDataAdapter1.SelectCommand = cmd
+                    Me.DsFreight.dtCompanyDetails.Clear()
                     MySqlDataAdapter1.Fill(Me.DsFreight.dtCompanyDetails)
                 End If
             End With

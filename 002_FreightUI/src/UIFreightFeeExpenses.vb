@@ -52,6 +52,7 @@ Public Class UIFreightFeeExpenses
                     .CommandType = CommandType.Text
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                Me.DsFreight.dtCompanyDetails.Clear()
                 MySqlDataAdapter1.Fill(Me.DsFreight.dtCompanyDetails)
             End If
 

@@ -82,6 +82,7 @@ Public Class UIFreightReceipt
                     .CommandType = CommandType.Text
                 End With
                 MySqlDataAdapter1.SelectCommand = sqlCmd
+                dsFreight.dtCompanyDetails.Clear()
                 MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
             End If
         Catch ex As Exception

@@ -137,6 +137,7 @@ Public Class UIFreightUKAdminInvoice
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
             End If
+            Me.dsFreight.dtCompanyDetails.Clear()
             MySqlDataAdapter1.Fill(Me.dsFreight.dtCompanyDetails) 'fill dataset
 
         Catch ex As Exception

@@ -411,6 +411,7 @@ Public Class UIGCNetSummary
                     Me.MySqlDataAdapter1.SelectCommand = sqlcomm
 
                 End If
+                Me.dsFreight.dtCompanyDetails.Clear()
                 MySqlDataAdapter1.Fill(Me.dsFreight.dtCompanyDetails)
 
             End With

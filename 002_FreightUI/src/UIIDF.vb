@@ -45,6 +45,7 @@ Public Class UIIDF
             End If
 
 
+            dsFreight.dtCompanyDetails.Clear()
             MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
 
         Catch ex As Exception

@@ -25,6 +25,7 @@ Public Class UIImportTally
                     .CommandType = CommandType.Text
                 End With
                 MySqlDataAdapter1.SelectCommand = mycommand
+                dsFreight.dtCompanyDetails.Clear()
                 MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
             End If
         Catch ex As Exception

@@ -27,6 +27,7 @@ Public Class UIInterchangeWaybillRpt
 
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                DsFreight.dtCompanyDetails.Clear()
                 MySqlDataAdapter1.Fill(DsFreight.dtCompanyDetails)
 
             End If

@@ -201,6 +201,7 @@ Public Class UIInvoiceCover1
                     .CommandType = CommandType.Text
                 End With
                 MySqlDataAdapter1.SelectCommand = mysqlCommand
+                DsReports.dtCompanyDetails.Clear()
                 MySqlDataAdapter1.Fill(DsReports.dtCompanyDetails)
             End If
         Catch ex As Exception

@@ -210,6 +210,7 @@ Public Class UIInvoiceCurrency
                     .CommandType = CommandType.Text
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                Me.dsFreight.dtCompanyDetails.Clear()
                 MySqlDataAdapter1.Fill(Me.dsFreight.dtCompanyDetails)
             End If
         Catch ex As Exception

@@ -213,6 +213,7 @@ Public Class UIInvoiceCurrencyNoQty
 
                 End With
                 Me.MySqlDataAdapter1.SelectCommand = myCmd
+                Me.dsFreight.dtCompanyDetails.Clear()
                 Me.MySqlDataAdapter1.Fill(Me.dsFreight.dtCompanyDetails)
             End If
         Catch ex As Exception

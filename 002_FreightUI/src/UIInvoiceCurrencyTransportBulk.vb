@@ -192,6 +192,7 @@ Public Class UIInvoiceCurrencyTransportBulk
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
             End If
+            Me.dsFreight.dtCompanyDetails.Clear()
             Me.MySqlDataAdapter1.Fill(Me.dsFreight.dtCompanyDetails)
         Catch ex As Exception
         Finally

@@ -110,6 +110,7 @@ Public Class UIInvoicePayment
                 End With
                 MySqlDataAdapter1.SelectCommand = myCmd
             End If
+            Me.dsFreight.dtCompanyDetails.Clear()
             MySqlDataAdapter1.Fill(Me.dsFreight.dtCompanyDetails)
         Catch ex As Exception
             MessageBox.Show(ex.Message)

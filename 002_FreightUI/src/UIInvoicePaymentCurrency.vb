@@ -118,6 +118,7 @@ Public Class UIInvoicePaymentCurrency
                 MySqlDataAdapter1.SelectCommand = sqlcmd
 
             End If
+            Me.dsFreight.dtCompanyDetails.Clear()
             MySqlDataAdapter1.Fill(Me.dsFreight.dtCompanyDetails)
         Catch ex As Exception
             MessageBox.Show(ex.Message)

@@ -67,6 +67,7 @@ Public Class UIInvoiceTaxesAndLevies
                 End With
 
                 MySqlDataAdapter1.SelectCommand = Command
+                dsReports.dtCompanyDetails.Clear()
                 MySqlDataAdapter1.Fill(dsReports.dtCompanyDetails)
             End If
         Catch ex As Exception

@@ -257,6 +257,7 @@ Public Class UIInvoiceTransport
 
                 End With
                 Me.MySqlDataAdapter1.SelectCommand = cmd
+                Me.dsReports.dtCompanyDetails.Clear()
                 MySqlDataAdapter1.Fill(Me.dsReports.dtCompanyDetails)
 
             End If

@@ -47,6 +47,7 @@ Public Class UIIssuesListRpt
 
                 MySqlDataAdapter1.SelectCommand = command
             End If
+            DsFreight.dtCompanyDetails.Clear()
             MySqlDataAdapter1.Fill(DsFreight.dtCompanyDetails)
         Catch ex As Exception
             MessageBox.Show(ex.Message)

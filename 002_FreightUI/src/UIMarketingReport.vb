@@ -44,6 +44,7 @@ Public Class UIMarketingReport
                 End With
                 MySqlDataAdapter1.SelectCommand = _cm
             End If
+            dsFreight.dtCompanyDetails.Clear()
             MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
         Catch ex As Exception
         Finally

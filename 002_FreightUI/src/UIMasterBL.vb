@@ -165,6 +165,7 @@ Public Class UIMasterBL
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
             End If
+            DsFreight.dtCompanyDetails.Clear()
             MySqlDataAdapter1.Fill(DsFreight.dtCompanyDetails)
 
         Catch ex As Exception

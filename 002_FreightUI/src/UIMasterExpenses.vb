@@ -121,6 +121,7 @@ Public Class UIMasterExpenses
                 End With
                 MySqlDataAdapter1.SelectCommand = mycommand
             End If
+            DsFreight.dtCompanyDetails.Clear()
             MySqlDataAdapter1.Fill(DsFreight.dtCompanyDetails)
         Catch ex As Exception
 

@@ -240,6 +240,7 @@ Public Class UIMemoRpt
                 End With
                 Me.MySqlDataAdapter1.SelectCommand = _myCmd
             End If
+            Me.dsFreight.dtCompanyDetails.Clear()
             Me.MySqlDataAdapter1.Fill(Me.dsFreight.dtCompanyDetails)
         Catch ex As Exception
         Finally

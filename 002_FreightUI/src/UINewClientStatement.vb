@@ -93,6 +93,7 @@ Public Class UINewClientStatement
                 MySqlDataAdapter1.SelectCommand = sqlCmd
             End If
 
+            Me.dsFreight.dtCompanyDetails.Clear()
             MySqlDataAdapter1.Fill(Me.dsFreight.dtCompanyDetails)
 
         Catch ex As Exception

@@ -76,6 +76,7 @@ Public Class UINewCustomerStatement
 
             End If
 
+            dsFreight.dtCompanyDetails.Clear()
             MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
 
         Catch ex As Exception

@@ -378,6 +378,7 @@ Public Class UIOpenInvoicesClient
 
 
                 End If
+                Me.dsFreight.dtCompanyDetails.Clear()
                 MySqlDataAdapter1.Fill(Me.dsFreight.dtCompanyDetails)
             Catch ex As Exception
             End Try

@@ -30,6 +30,7 @@ Public Class UIOutGoingCheques
                 MySqlDataAdapter1.SelectCommand = comp
             End If
 
+            dsFreight.dtCompanyDetails.Clear()
             MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
         Catch ex As Exception
         Finally

@@ -52,6 +52,7 @@ Public Class UIPackagesExported
                 End With
                 MySqlDataAdapter1.SelectCommand = mycommand
             End If
+            dsFreight.dtCompanyDetails.Clear()
             MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
         Catch ex As Exception
 

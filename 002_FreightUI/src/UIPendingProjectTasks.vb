@@ -95,6 +95,7 @@ Public Class UIPendingProjectTasks
                 End With
                 MySqlDataAdapter1.SelectCommand = scmd
             End If
+            Me.DsFreight.dtCompanyDetails.Clear()
             MySqlDataAdapter1.Fill(Me.DsFreight.dtCompanyDetails)
         Catch ex As Exception
 

@@ -136,6 +136,7 @@ Public Class UIPeriodicTransactions
                 End With
                 Me.MySqlDataAdapter1.SelectCommand = cmd
             End If
+            dsFreight.dtCompanyDetails.Clear()
             MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
         Catch ex As Exception
 

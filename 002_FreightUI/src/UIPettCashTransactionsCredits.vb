@@ -228,6 +228,7 @@ Public Class UIPettCashTransactionsCredits
 
                 MySqlDataAdapter1.SelectCommand = myCom
             End If
+            dsFreight.dtCompanyDetails.Clear()
             MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
 
         Catch ex As Exception

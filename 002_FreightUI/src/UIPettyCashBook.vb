@@ -183,6 +183,7 @@ Public Class UIPettyCashBook
                 MySqlDataAdapter1.SelectCommand = myCom
 
             End If
+            Me.dsFreight.dtCompanyDetails.Clear()
             MySqlDataAdapter1.Fill(Me.dsFreight.dtCompanyDetails)
 
         Catch ex As Exception

@@ -48,6 +48,7 @@ Public Class UIPettyCashBook1
                 End With
                 MySqlDataAdapter1.SelectCommand = mydata
             End If
+            dsFreight.dtCompanyDetails.Clear()
             MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
         Catch ex As Exception
         Finally

@@ -125,6 +125,7 @@ Public Class UIReExportRpt
                 MySqlDataAdapter1.SelectCommand = cmd
 
             End If
+            dsFreight.dtCompanyDetails.Clear()
             MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
         Catch ex As Exception
         Finally

@@ -49,6 +49,7 @@ Public Class UISaturdayReports
             End If
             ' This table backs the report's "dsFreight_dtCompanyDetails" data source, which
             ' supplies the company header.
+            dsFreight.dtCompanyDetails.Clear()
             MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
         Catch ex As Exception
         Finally

@@ -59,6 +59,7 @@ Public Class UIShipmentExpensesLedger
                 Me.MySqlDataAdapter1.SelectCommand = cmd
             End If
 
+            Me.dsFreight.dtCompanyDetails.Clear()
             Me.MySqlDataAdapter1.Fill(Me.dsFreight.dtCompanyDetails)
         Catch ex As Exception
         Finally

@@ -113,6 +113,7 @@ Public Class UIShippingRefunds
                 End With
                 Me.MySqlDataAdapter1.SelectCommand = com
             End If
+            Me.dsFreight.dtCompanyDetails.Clear()
             Me.MySqlDataAdapter1.Fill(Me.dsFreight.dtCompanyDetails)
         Catch ex As Exception
 

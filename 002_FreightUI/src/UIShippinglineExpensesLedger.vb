@@ -62,6 +62,7 @@ Public Class UIShippinglineExpensesLedger
                 End With
                 MySqlDataAdapter1.SelectCommand = mycom
             End If
+            Me.dsFreight.dtCompanyDetails.Clear()
             MySqlDataAdapter1.Fill(Me.dsFreight.dtCompanyDetails)
 
         Catch ex As Exception

@@ -386,6 +386,7 @@ Public Class UIStaffUpdates
                 MySqlDataAdapter1.SelectCommand = cmd
 
             End If
+            dsFreight.dtCompanyDetails.Clear()
             MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
         Catch ex As Exception
         Finally

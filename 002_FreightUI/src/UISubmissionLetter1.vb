@@ -126,6 +126,7 @@ Public Class UISubmissionLetter1
                 MySqlDataAdapter1.SelectCommand = commd
             End If
 
+            dsFreight.dtCompanyDetails.Clear()
             MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
 
         Catch ex As Exception

@@ -27,6 +27,7 @@ Public Class UISundryDebtors
                 MySqlDataAdapter1.SelectCommand = cmd
             End If
             ' Fill sits outside the If, so it runs even when connect returns False.
+            dsFreight.dtCompanyDetails.Clear()
             MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
         Catch ex As Exception
         Finally

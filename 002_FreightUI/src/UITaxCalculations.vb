@@ -207,6 +207,7 @@ Public Class UITaxCalculations
                 MySqlDataAdapter1.SelectCommand = mycmd
             End If
 
+            Me.dsFreight.dtCompanyDetails.Clear()
             MySqlDataAdapter1.Fill(Me.dsFreight.dtCompanyDetails)
 
         Catch ex As Exception

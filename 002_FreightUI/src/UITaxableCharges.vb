@@ -92,6 +92,7 @@ Public Class UITaxableCharges
                 End With
                 MySqlDataAdapter1.SelectCommand = msqlcmd
             End If
+            dsFreight.dtCompanyDetails.Clear()
             MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
         Catch ex As Exception
 

@@ -79,6 +79,7 @@ Public Class UIThirdPartyTransportTrips
                 End With
                 MySqlDataAdapter1.SelectCommand = com
             End If
+            Me.dsFreight.dtCompanyDetails.Clear()
             MySqlDataAdapter1.Fill(Me.dsFreight.dtCompanyDetails)
         Catch ex As Exception
         Finally

@@ -178,6 +178,7 @@ Public Class UIThirdPartyTransportTripsSummary
                 MySqlDataAdapter1.SelectCommand = mycommand
 
             End If
+            dsFreight.dtCompanyDetails.Clear()
             MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
         Catch ex As Exception
 

@@ -55,6 +55,7 @@ Public Class UITransportPaymentRequestRpt
                 ' calling Fill.
                 MySqlDataAdapter1.SelectCommand = cmd
             End If
+            dsFreight.dtCompanyDetails.Clear()
             MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
         Catch ex As Exception
 

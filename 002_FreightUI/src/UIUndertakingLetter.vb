@@ -113,6 +113,7 @@ Public Class UIUndertakingLetter
 
             End If
 
+            dsFreight.dtCompanyDetails.Clear()
             MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
 
         Catch ex As Exception

@@ -26,6 +26,7 @@ Public Class UIVendorTurnover
                 End With
                 MySqlDataAdapter1.SelectCommand = mycmd
             End If
+            Me.DsFreight.dtCompanyDetails.Clear()
             Me.MySqlDataAdapter1.Fill(Me.DsFreight.dtCompanyDetails)
         Catch ex As Exception
         Finally

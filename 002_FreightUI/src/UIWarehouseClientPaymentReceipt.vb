@@ -110,6 +110,7 @@ Public Class UIWarehouseClientPaymentReceipt
                     MySqlDataAdapter1.SelectCommand = cmd
                 End With
             End If
+            Me.dsFreight.dtCompanyDetails.Clear()
             MySqlDataAdapter1.Fill(Me.dsFreight.dtCompanyDetails)
         Catch ex As Exception
         Finally

@@ -70,6 +70,7 @@ Public Class UIWarehouseReceipt
                 End With
                 MySqlDataAdapter1.SelectCommand = SQLCmd
             End If
+            Me.dsFreight.dtCompanyDetails.Clear()
             MySqlDataAdapter1.Fill(Me.dsFreight.dtCompanyDetails)
 
         Catch ex As Exception

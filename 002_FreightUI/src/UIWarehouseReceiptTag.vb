@@ -98,6 +98,7 @@ Public Class UIWarehouseReceiptTag
                 'fill the command
                 MySqlDataAdapter1.SelectCommand = mySelect
             End If
+            Me.dsFreight.dtCompanyDetails.Clear()
             MySqlDataAdapter1.Fill(Me.dsFreight.dtCompanyDetails)
 
         Catch myerror As Exception

@@ -97,6 +97,7 @@ Public Class UIWarehouseWaybillReport
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
             End If
+            DsFreight.dtCompanyDetails.Clear()
             MySqlDataAdapter1.Fill(DsFreight.dtCompanyDetails)
         Catch ex As Exception
 

@@ -82,6 +82,7 @@ Public Class UIWaybillRpt
                 End With
                 MySqlDataAdapter1.SelectCommand = mycom
             End If
+            dsFreight.dtCompanyDetails.Clear()
             MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
         Catch ex As Exception
         Finally

@@ -46,6 +46,7 @@ Public Class UIYearlyCustomerTurnover
 
             End If
 
+            DsFreight.dtCompanyDetails.Clear()
             MySqlDataAdapter1.Fill(DsFreight.dtCompanyDetails)
 
 

@@ -211,6 +211,7 @@ Public Class UIYearlyReports
                     .CommandType = CommandType.Text
                     MySqlDataAdapter1.SelectCommand = datacmd
                 End If
+                dsFreight.dtCompanyDetails.Clear()
                 MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
             End With
         Catch ex As Exception
