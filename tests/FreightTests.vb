@@ -229,6 +229,31 @@ Public Class FreightTests
     End Sub
 
     <Fact>
+    Public Sub UIFreightLinePayments_PaysARowOfAnotherCurrencyFromThatCurrencysAccount()
+        TestDatabase.Use()
+        Dim docs As New List(Of String), accounts As New List(Of Integer)
+        For Each prefix As String In {"A", "B"}
+            Dim doc As String = FreightDocument(Unique("ASANTE " & prefix & " "))
+            Dim cur As String = Unique(prefix).Substring(0, 6)
+            TestData.Currency(cur)
+            Freights(doc, cur)
+            docs.Add(doc) : accounts.Add(CashAccount(cur))
+        Next
+        Using f As New FreightUI.UIFreightLinePayments
+            Answering(Sub() f.Show())
+            Dim lv As ListView = Ctl(Of ListView)(f, "lvFreight")
+            For Each doc As String In docs
+                lv.SelectedItems.Clear()
+                lv.Items.Cast(Of ListViewItem)().Single(Function(i) i.SubItems(2).Text = "BL" & doc AndAlso CDec(i.SubItems(5).Text) = 600).Selected = True
+                Raise(lv, "OnClick", EventArgs.Empty)
+                If doc = docs(0) Then Ctl(Of ComboBox)(f, "cboCashTransfer").SelectedIndex = 0
+            Next
+            PayFrom(f, "600", "btnRecord")
+        End Using
+        Assert.Equal({0D, -600D}, accounts.Select(Function(a) QueryValue("SELECT accountBalance FROM accounts WHERE accountid = @p0", a)).ToArray())
+    End Sub
+
+    <Fact>
     Public Sub UIPayFreightPrincipal_PaysThePrincipalsFromTheDefaultCurrencysAccount()
         TestDatabase.Use()
         Dim doc As String = FreightDocument(Unique("BLUE SKIES "))
@@ -282,6 +307,8 @@ Public Class FreightTests
         Using f As New FreightUI.UIFreightReceiptsInHouse
             Answering(Sub() f.Show())
             Click(f, "btnRefresh")
+            Click(f, "btnRefresh")
+            Assert.Equal(1, DataOf(f, "DsFreight").Tables("dtCompanyDetails").Rows.Count)
             Assert.Equal({"200/350", "200/350"}, ReportRows(f, "DsFreight", "dtFreight", "BookingNumber", doc).Select(Function(r) CDec(r("customerTotalPaid")).ToString("0") & "/" & CDec(r("customerAmtDue")).ToString("0")).ToArray())
         End Using
         Using f As New FreightUI.UIFreightLinePaymentsRpt

@@ -33,6 +33,13 @@ Public Class ShippingReportTests
         Ctl(Of DateTimePicker)(f, toName).Value = CDate([to])
     End Sub
 
+    ' Picks a date preset as a user does (the item, then the commit of the choice).
+    Private Shared Sub Preset(f As Form, combo As String, text As String)
+        Dim c As ComboBox = Ctl(Of ComboBox)(f, combo)
+        c.SelectedIndex = c.FindStringExact(text)
+        Assert.Empty(Answering(Sub() c.GetType().GetMethod("OnSelectionChangeCommitted", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, {EventArgs.Empty})))
+    End Sub
+
     <Fact>
     Public Sub Imports_TotalsEachClientsContainersClearedInThePeriod()
         TestDatabase.Use()
@@ -49,6 +56,9 @@ Public Class ShippingReportTests
             Dim totals As DataRow() = Rows(Table(f, "dsManagement", "dtClearedByClientTotal"), "ClientName", a, b)
             Assert.Equal({a, "1", "3", "7", b, "2", "0", "2"},
                          totals.SelectMany(Function(r) {CStr(r("ClientName")), CStr(r("T20FT")), CStr(r("F40FT")), CStr(r("TUEs"))}).ToArray())
+            Preset(f, "cboClientDate", "Next two months")
+            Dim nextMonth As Date = New Date(Date.Today.Year, Date.Today.Month, 1).AddMonths(1)
+            Assert.Equal({nextMonth, nextMonth.AddMonths(2).AddDays(-1)}, {Ctl(Of DateTimePicker)(f, "dtpCFromDate").Value.Date, Ctl(Of DateTimePicker)(f, "dtpCToDate").Value.Date})
         End Using
     End Sub
 
@@ -88,6 +98,8 @@ Public Class ShippingReportTests
             Assert.Empty(Answering(Sub() Click(f, "btnRefresh")))
             Dim found As DataRow = Assert.Single(Rows(Table(f, "dsFreight", "dtBLJobSummaryInitial"), "BillOfLading", inside, later))
             Assert.Equal({inside & "H", "GENERATORS"}, {CStr(found("housebilloflading")), CStr(found("Description"))})
+            Preset(f, "cboDate", "Last year to date")
+            Assert.Equal({New Date(Date.Today.Year - 1, 1, 1), Date.Today.AddYears(-1)}, {Ctl(Of DateTimePicker)(f, "dtpfrom").Value.Date, Ctl(Of DateTimePicker)(f, "dtpto").Value.Date})
         End Using
     End Sub
 
