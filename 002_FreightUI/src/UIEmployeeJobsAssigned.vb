@@ -158,9 +158,9 @@ Public Class UIEmployeeJobsAssigned
     End Sub
     ''' <summary>
     ''' Counts working days inclusive of both ends, Monday to Friday. DateDiff with WeekOfYear
-    ''' counts the week starts crossed, so the Sunday-based count and the Monday-based count each
+    ''' counts the week starts crossed, so the Sunday-based count and the Saturday-based count each
     ''' remove one weekend day per weekend. Example: Monday to the Friday of the next week gives 11
-    ''' + 1 = 12 days, minus one Sunday boundary and one Monday boundary, which is 10. If DateDiff
+    ''' + 1 = 12 days, minus one Sunday boundary and one Saturday boundary, which is 10. If DateDiff
     ''' throws, the empty catch falls through and the function returns 0.
     ''' </summary>
     Function getWorkingDaysBetween(ByVal startDate As DateTime, ByVal endDate As DateTime) As Integer
@@ -170,7 +170,7 @@ Public Class UIEmployeeJobsAssigned
 
             Dim totalDays As Integer = DateDiff(DateInterval.Day, startDate, endDate, FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1) + 1
             Dim totalWeekendDays As Integer = DateDiff(DateInterval.WeekOfYear, startDate, endDate, FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1)
-            Dim totalSundays As Integer = DateDiff(DateInterval.WeekOfYear, startDate, endDate, FirstDayOfWeek.Monday, FirstWeekOfYear.Jan1)
+            Dim totalSundays As Integer = DateDiff(DateInterval.WeekOfYear, startDate, endDate, FirstDayOfWeek.Saturday, FirstWeekOfYear.Jan1)
 
             result = totalDays - totalWeekendDays - totalSundays
 
