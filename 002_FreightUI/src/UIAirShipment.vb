@@ -343,15 +343,13 @@ Public Class UIAirShipment
                 monthCalc = 1
                 Dim nextMonth = Now.Month + 2
                 Dim yr As Integer
-                ' When run in November, 13 becomes January of next year; in December, 14 becomes
-                ' February. The range covers only that single month.
                 If nextMonth > 12 Then
                     nextMonth = nextMonth - 12
                     yr = Now.Year + 1
                 Else
                     yr = Now.Year
                 End If
-                startDate = New Date(yr, nextMonth, 1)
+                startDate = New Date(Now.Year, Now.Month, 1).AddMonths(1)
 
                 daysInMonth = System.DateTime.DaysInMonth(yr, nextMonth)
                 endDate = New Date(yr, nextMonth, daysInMonth)
@@ -379,7 +377,7 @@ Public Class UIAirShipment
                 dtpCToDate.Value = endDate
             ElseIf (cboClientDate.Text = "Last year to date") Then
                 startDate = New Date(Now.Year - 1, 1, 1)
-                endDate = System.DateTime.Today
+                endDate = System.DateTime.Today.AddYears(-1)
                 dtpCFromDate.Value = startDate
                 dtpCToDate.Value = endDate
             ElseIf (cboClientDate.Text = "First Quarter") Then
@@ -424,6 +422,7 @@ Public Class UIAirShipment
                 MySqlDataAdapter1.SelectCommand = cmd
 
             End If
+            dsFreight.dtCompanyDetails.Clear()
             MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
 
         Catch ex As Exception

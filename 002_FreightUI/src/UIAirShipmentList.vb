@@ -198,8 +198,6 @@ Public Class UIAirShipmentList
                 dtpCToDate.Value = lastDayOfNextMonth
             ElseIf cboClientDate.Text = "Next two months" Then
                 Dim firstDay As Integer = 1
-                ' The range covers only the single month two ahead. For example, month 11 + 2
-                ' gives 13, which becomes month 1 of the next year, and month 12 gives month 2.
                 Dim lastMonth As Integer = Now.Month + 2
                 Dim year As Integer
                 If lastMonth > 12 Then
@@ -208,7 +206,7 @@ Public Class UIAirShipmentList
                 Else
                     year = Now.Year
                 End If
-                Dim firstDayOfNextMonth As New DateTime(year, lastMonth, 1)
+                Dim firstDayOfNextMonth As DateTime = New DateTime(Now.Year, Now.Month, 1).AddMonths(1)
                 Dim numberOfDaysInThisMonth As Integer = System.DateTime.DaysInMonth(year, lastMonth)
                 Dim lastDayOfNextMonth As New DateTime(year, lastMonth, numberOfDaysInThisMonth)
                 dtpCFromDate.Value = firstDayOfNextMonth
@@ -230,7 +228,7 @@ Public Class UIAirShipmentList
                 dtpCToDate.Value = lastDayOfThisYear
             ElseIf cboClientDate.Text = "Last year to date" Then
                 Dim firstDayOfThisYear As New DateTime(Now.Year - 1, 1, 1)
-                Dim lastDayOfThisYear As Date = Date.Today
+                Dim lastDayOfThisYear As Date = Date.Today.AddYears(-1)
                 dtpCFromDate.Value = firstDayOfThisYear
                 dtpCToDate.Value = lastDayOfThisYear
             ElseIf cboClientDate.Text = "First Quarter" Then
@@ -273,6 +271,7 @@ Public Class UIAirShipmentList
                 End With
                 Me.MySqlDataAdapter1.SelectCommand = com
             End If
+            Me.dsFreight.dtCompanyDetails.Clear()
             Me.MySqlDataAdapter1.Fill(Me.dsFreight.dtCompanyDetails)
         Catch ex As Exception
         Finally

@@ -78,6 +78,7 @@ Public Class UIBLEntrySummary
 
             ' The adapter uses whatever SelectCommand it last held, which here is the company
             ' query.
+            Me.dsFreight.dtCompanyDetails.Clear()
             Me.MySqlDataAdapter1.Fill(Me.dsFreight.dtCompanyDetails)
 
 
@@ -541,7 +542,7 @@ Public Class UIBLEntrySummary
             ElseIf cboDate.Text = "Last year to date" Then
 
                 datefrom = New Date(Now.Year - 1, 1, 1)
-                dateto = Date.Today
+                dateto = Date.Today.AddYears(-1)
                 dtpfrom.Value = datefrom
                 dtpto.Value = dateto
                 btnRefresh.PerformClick()

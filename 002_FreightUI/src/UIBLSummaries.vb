@@ -82,6 +82,7 @@ Public Class UIBLSummaries
               
             End If
 
+            dsFreight.dtCompanyDetails.Clear()
             MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
 
         Catch ex As Exception
@@ -418,7 +419,7 @@ Public Class UIBLSummaries
                 btnRefresh.PerformClick()
             ElseIf cboDate.Text = "Last year to date" Then
                 Dim ms As Date = New Date(Now.Year - 1, 1, 1)
-                Dim mx As Date = Date.Today
+                Dim mx As Date = Date.Today.AddYears(-1)
                 dtpfrom.Value = ms
                 dtpto.Value = mx
                 btnRefresh.PerformClick()

@@ -27,6 +27,7 @@ Public Class UIBankAccount
                 End With
                 MySqlDataAdapter1.SelectCommand = sqlcmd
             End If
+            Me.dsReports.dtCompanyDetails.Clear()
             Me.MySqlDataAdapter1.Fill(Me.dsReports.dtCompanyDetails)
         Catch ex As Exception
         Finally
@@ -205,7 +206,7 @@ Public Class UIBankAccount
             btnReport.PerformClick()
         ElseIf cboDate.Text = "Last year to date" Then
             dat1 = New Date(Now.Year - 1, 1, 1)
-            dat2 = Date.Today
+            dat2 = Date.Today.AddYears(-1)
             dtpfrom.Value = dat1
             dtpto.Value = dat2
             btnReport.PerformClick()

@@ -90,6 +90,7 @@ Public Class UIBankTransactions
 
             End If
 
+            Me.dsReports.dtCompanyDetails.Clear()
             Me.MySqlDataAdapter1.Fill(Me.dsReports.dtCompanyDetails)
 
         Catch ex As Exception
@@ -223,10 +224,8 @@ Public Class UIBankTransactions
             Me.btnReport.PerformClick()
         ElseIf cboDate.Text = "Last year to date" Then
 
-            ' The range starts on 1 January of last year and runs through today, so it spans more
-            ' than twelve months.
             Dim Start As Date = New Date(Now.Year - 1, 1, 1)
-            Dim End_Renamed As Date = Date.Today
+            Dim End_Renamed As Date = Date.Today.AddYears(-1)
 
             dtpfrom.Value = Start
             dtpto.Value = End_Renamed

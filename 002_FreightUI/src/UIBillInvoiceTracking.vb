@@ -64,6 +64,7 @@ Public Class UIBillInvoiceTracking
                 End With
                 MySqlDataAdapter1.SelectCommand = cm
             End If
+            dsFreight.dtCompanyDetails.Clear()
             MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
         Catch ex As Exception
         Finally
@@ -503,10 +504,8 @@ Public Class UIBillInvoiceTracking
                 dtpto.Value = dateEnd
                 btnRefresh.PerformClick()
             ElseIf cboDate.Text = "Last year to date" Then
-                ' This range runs from 1 January of last year up to today, so it covers all of
-                ' last year plus this year so far.
                 Dim dateStart As New Date(Now.Year - 1, 1, 1)
-                Dim dateEnd As Date = Date.Today
+                Dim dateEnd As Date = Date.Today.AddYears(-1)
                 dtpfrom.Value = dateStart
                 dtpto.Value = dateEnd
                 btnRefresh.PerformClick()

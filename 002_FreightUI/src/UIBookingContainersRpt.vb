@@ -159,7 +159,7 @@ Public Class UIBookingContainersRpt
                 Else
                     cyear = Now.Year
                 End If
-                start = New Date(cyear, cmonth, 1)
+                start = New Date(Now.Year, Now.Month, 1).AddMonths(1)
                 Dim daysinmonth As Integer = DateTime.DaysInMonth(cyear, cmonth)
                 ending = New Date(cyear, cmonth, daysinmonth)
                 dtpFdatefrom.Value = start
@@ -183,7 +183,7 @@ Public Class UIBookingContainersRpt
 
             ElseIf cboFDates.Text = "Last year to date" Then
                 start = New Date(Now.Year - 1, 1, 1)
-                ending = Date.Today
+                ending = Date.Today.AddYears(-1)
                 dtpFdatefrom.Value = start
                 dtpFdateto.Value = ending
             End If

@@ -41,6 +41,7 @@ Public Class UICashAccount
                 ' before its own Fill.
                 Me.MySqlDataAdapter1.SelectCommand = cmd
             End If
+            Me.dsFreight.dtCompanyDetails.Clear()
             Me.MySqlDataAdapter1.Fill(Me.dsFreight.dtCompanyDetails)
 
         Catch ex As Exception
@@ -212,7 +213,7 @@ Public Class UICashAccount
 
         ElseIf cboDate.Text = "Last year to date" Then
             Dim startdate As DateTime = New DateTime(Now.Year - 1, 1, 1)
-            Dim enddate As DateTime = DateTime.Today
+            Dim enddate As DateTime = DateTime.Today.AddYears(-1)
             dtpfrom.Value = startdate
             dtpto.Value = enddate
             btnReport.PerformClick()

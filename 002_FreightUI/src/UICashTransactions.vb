@@ -99,6 +99,7 @@ Public Class UICashTransactions
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
             End If
+            dsReports.dtCompanyDetails.Clear()
             MySqlDataAdapter1.Fill(dsReports.dtCompanyDetails)
         Catch ex As Exception
 
@@ -243,10 +244,8 @@ Public Class UICashTransactions
             dtpto.Value = datto
             btnReport.PerformClick()
         ElseIf cboDate.Text = "Last year to date" Then
-            ' The range runs from 1 January of the previous year up to today, so it spans more
-            ' than twelve months.
             Dim datFrom As DateTime = New DateTime(Now.Year - 1, 1, 1)
-            Dim datto As DateTime = Today
+            Dim datto As DateTime = Today.AddYears(-1)
 
             dtpfrom.Value = datFrom
             dtpto.Value = datto

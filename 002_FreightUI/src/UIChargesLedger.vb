@@ -153,6 +153,7 @@ Public Class UIChargesLedger
                 End With
                 MySqlDataAdapter1.SelectCommand = mycmd
             End If
+            dsFreight.dtCompanyDetails.Clear()
             MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
         Catch ex As Exception
         Finally
@@ -265,7 +266,7 @@ Public Class UIChargesLedger
                 Else
                     intYear = Now.Year
                 End If
-                datStartOfMonth = New Date(intYear, intMonth, 1)
+                datStartOfMonth = New Date(Now.Year, Now.Month, 1).AddMonths(1)
                 intNumberOfdays = Date.DaysInMonth(intYear, intMonth)
                 datEndOfMonth = New Date(intYear, intMonth, intNumberOfdays)
                 dtpfrom.Value = datStartOfMonth
@@ -295,9 +296,7 @@ Public Class UIChargesLedger
                 Dim datStartOfYear As Date
                 Dim datEndOfYear As Date
                 datStartOfYear = New Date(Now.Year - 1, 1, 1)
-                ' Runs from 1 Jan of the prior year through today, so the range covers more than
-                ' twelve months.
-                datEndOfYear = Date.Today
+                datEndOfYear = Date.Today.AddYears(-1)
                 dtpfrom.Value = datStartOfYear
                 dtpto.Value = datEndOfYear
             End If

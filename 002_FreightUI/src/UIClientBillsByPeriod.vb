@@ -138,10 +138,8 @@ Public Class UIClientBillsByPeriod
 
             ElseIf cboDate.Text = "Last year to date" Then
                 Dim fdate, ldate As Date
-                ' This runs from the start of last year up to today, not to the same day last
-                ' year.
                 fdate = New Date(Now.Year - 1, 1, 1)
-                ldate = Date.Today
+                ldate = Date.Today.AddYears(-1)
                 dtpfrom.Value = fdate
                 dtpto.Value = ldate
                 btnRefresh.PerformClick()
@@ -271,6 +269,7 @@ Public Class UIClientBillsByPeriod
                 End With
                 MySqlDataAdapter1.SelectCommand = sqlcomm
             End If
+            dsFreight.dtCompanyDetails.Clear()
             MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
         Catch ex As Exception
         Finally

@@ -321,7 +321,7 @@ Public Class UIConsolSummary
                 Else
                     yr = Now.Year
                 End If
-                firstDay = New DateTime(yr, month, 1)
+                firstDay = New DateTime(Now.Year, Now.Month, 1).AddMonths(1)
 
                 days = System.DateTime.DaysInMonth(yr, month)
 
@@ -361,7 +361,7 @@ Public Class UIConsolSummary
             ElseIf cboClientDate.Text = "Last year to date" Then
                 firstDay = New DateTime(Now.Year - 1, 1, 1)
 
-                lastDay = Date.Today
+                lastDay = Date.Today.AddYears(-1)
 
                 Me.dtpCFromDate.Value = firstDay
                 Me.dtpCToDate.Value = lastDay
@@ -423,6 +423,7 @@ Public Class UIConsolSummary
                 End With
                 Me.MySqlDataAdapter1.SelectCommand = cmd
             End If
+            Me.dsFreight.dtCompanyDetails.Clear()
             MySqlDataAdapter1.Fill(Me.dsFreight.dtCompanyDetails)
         Catch ex As Exception
         Finally

@@ -161,6 +161,7 @@ Public Class UIContainerExpenses
                 End With
                 MySqlDataAdapter1.SelectCommand = mycmd
             End If
+            Me.dsFreight.dtCompanyDetails.Clear()
             MySqlDataAdapter1.Fill(Me.dsFreight.dtCompanyDetails)
         Catch ex As Exception
 
@@ -265,7 +266,7 @@ Public Class UIContainerExpenses
                 Dim datefrom As Date
                 Dim dateto As Date
                 datefrom = New System.DateTime(Now.Year - 1, 1, 1)
-                dateto = DateTime.Today
+                dateto = DateTime.Today.AddYears(-1)
                 dtpFrom.Value = datefrom
                 dtpTo.Value = dateto
                 btnRefresh.PerformClick()

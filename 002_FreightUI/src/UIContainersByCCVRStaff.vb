@@ -291,9 +291,7 @@ Public Class UIContainersByCCVRStaff
                 Else
                     year = Now.Year
                 End If
-                ' The range covers only the single month two ahead, from its first day to its
-                ' last.
-                t4 = New DateTime(year, month, 1)
+                t4 = New DateTime(Now.Year, Now.Month, 1).AddMonths(1)
                 days = DateTime.DaysInMonth(year, month)
                 t5 = New DateTime(year, month, days)
                 dtpCFromDate.Value = t4
@@ -316,7 +314,7 @@ Public Class UIContainersByCCVRStaff
                 dtpCToDate.Value = t5
             ElseIf cboClientDate.Text = "Last year to date" Then
                 t4 = New DateTime(Now.Year - 1, 1, 1)
-                t5 = DateTime.Today
+                t5 = DateTime.Today.AddYears(-1)
                 dtpCFromDate.Value = t4
                 dtpCToDate.Value = t5
             ElseIf cboClientDate.Text = "First Quarter" Then
@@ -359,6 +357,7 @@ Public Class UIContainersByCCVRStaff
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
             End If
+            dsFreight.dtCompanyDetails.Clear()
             MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
         Catch ex As Exception
         Finally

@@ -361,7 +361,7 @@ Public Class UIContainersByDepartment
                 Else
                     yr = Now.Year
                 End If
-                fdate = New DateTime(yr, mths, 1)
+                fdate = New DateTime(Now.Year, Now.Month, 1).AddMonths(1)
                 mtdDay = Date.DaysInMonth(yr, mths)
                 tdate = New DateTime(yr, mths, mtdDay)
                 dtpCFromDate.Value = fdate
@@ -418,7 +418,7 @@ Public Class UIContainersByDepartment
             ElseIf cboClientDate.Text = "Last year to date" Then
 
                 fdate = New DateTime(Now.Year - 1, 1, 1)
-                tdate = Date.Today
+                tdate = Date.Today.AddYears(-1)
 
                 dtpCFromDate.Value = fdate
                 dtpCToDate.Value = tdate
@@ -474,6 +474,7 @@ Public Class UIContainersByDepartment
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
             End If
+            dsFreight.dtCompanyDetails.Clear()
             MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
 
         Catch ex As Exception

@@ -89,6 +89,7 @@ Public Class UICurrentClearingUpdate
 
             ' Fill runs outside the connect check, so it uses whatever SelectCommand the adapter
             ' last held.
+            Me.dsFreight.dtCompanyDetails.Clear()
             MySqlDataAdapter1.Fill(Me.dsFreight.dtCompanyDetails)
 
         Catch ex As Exception
@@ -587,7 +588,7 @@ Public Class UICurrentClearingUpdate
                 btnRefresh.PerformClick()
             ElseIf cboDate.Text = "Last year to date" Then
                 Dim firstDayOfMonth = New DateTime(Now.Year - 1, 1, 1)
-                Dim lastDayOfMonth = Date.Today
+                Dim lastDayOfMonth = Date.Today.AddYears(-1)
 
                 dtpfrom.Value = firstDayOfMonth
                 dtpto.Value = lastDayOfMonth

@@ -35,6 +35,7 @@ Public Class UICustomerStatement
                 End With
                 MySqlDataAdapter1.SelectCommand = myCmd
             End If
+            Me.dsFreight.dtCompanyDetails.Clear()
             MySqlDataAdapter1.Fill(Me.dsFreight.dtCompanyDetails)
         Catch ex As Exception
         Finally
@@ -265,7 +266,7 @@ Public Class UICustomerStatement
             btnReport.PerformClick()
         ElseIf cboDate.Text = "Last year to date" Then
             firstDay = New Date(Now.Year - 1, 1, 1)
-            lastDay = Date.Today
+            lastDay = Date.Today.AddYears(-1)
             dtpfrom.Value = firstDay
             dtpto.Value = lastDay
             btnReport.PerformClick()

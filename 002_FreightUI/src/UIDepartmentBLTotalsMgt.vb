@@ -120,8 +120,6 @@ Public Class UIDepartmentBLTotalsMgt
                 dtpCToDate.Value = d2
             ElseIf cboClientDate.Text = "Next two months" Then
                 firstDay = 1
-                ' Only the month two ahead is selected, not both months. For example, month 11
-                ' gives 13, which wraps to January of next year, and month 12 wraps to February.
                 cm = Now.Month + 2
                 Dim yr As Integer
                 If cm > 12 Then
@@ -131,7 +129,7 @@ Public Class UIDepartmentBLTotalsMgt
                     yr = Now.Year
                 End If
 
-                d1 = New Date(yr, cm, 1)
+                d1 = New Date(Now.Year, Now.Month, 1).AddMonths(1)
                 days = Date.DaysInMonth(yr, cm)
                 d2 = New Date(yr, cm, days)
                 dtpCFromDate.Value = d1
@@ -169,10 +167,8 @@ Public Class UIDepartmentBLTotalsMgt
                 dtpCFromDate.Value = d1
                 dtpCToDate.Value = d2
             ElseIf cboClientDate.Text = "Last year to date" Then
-                ' The range starts on 1 January of last year and runs to today, so it also
-                ' includes all of this year so far.
                 d1 = New Date(Now.Year - 1, 1, 1)
-                d2 = Date.Today
+                d2 = Date.Today.AddYears(-1)
                 dtpCFromDate.Value = d1
                 dtpCToDate.Value = d2
             ElseIf cboClientDate.Text = "First Quarter" Then

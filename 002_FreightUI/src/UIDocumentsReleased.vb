@@ -119,7 +119,7 @@ Public Class UIDocumentsReleased
 
             ElseIf cboDate.Text = "Last year to date" Then
                 d1 = New Date(Now.Year - 1, 1, 1)
-                d2 = Date.Today
+                d2 = Date.Today.AddYears(-1)
                 dtpfrom.Value = d1
                 dtpto.Value = d2
                 btnRefresh.PerformClick()
@@ -189,6 +189,7 @@ Public Class UIDocumentsReleased
                 End With
                 MySqlDataAdapter1.SelectCommand = comm
             End If
+            DsFreight.dtCompanyDetails.Clear()
             MySqlDataAdapter1.Fill(DsFreight.dtCompanyDetails)
         Catch ex As Exception
 

@@ -21,8 +21,10 @@ Public Class UIExpensesManagement
                 MySqlDataAdapter1.SelectCommand = cmd
             End If
 
+            dsFreight.dtCompanyDetails.Clear()
             MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
 
         Finally
             ' Closes the mycon connection, which all three loaders share.
@@ -45,6 +47,7 @@ Public Class UIExpensesManagement
 
             MySqlDataAdapter1.Fill(dsFreight.dtCurrency)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
 
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
@@ -95,6 +98,7 @@ Public Class UIExpensesManagement
             End If
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
 
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()

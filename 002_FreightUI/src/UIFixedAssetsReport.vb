@@ -26,8 +26,10 @@ Public Class UIFixedAssetsReport
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
             End If
+            Me.dsFreight.dtCompanyDetails.Clear()
             MySqlDataAdapter1.Fill(Me.dsFreight.dtCompanyDetails)
         Catch ex2 As Exception
+            MessageBox.Show(ex2.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
@@ -96,6 +98,7 @@ Public Class UIFixedAssetsReport
             End If
             Me.MySqlDataAdapter1.Fill(Me.DsReports.dtFixedAssets)
         Catch ex2 As Exception
+            MessageBox.Show(ex2.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
@@ -121,6 +124,7 @@ Public Class UIFixedAssetsReport
             End If
             Me.MySqlDataAdapter1.Fill(Me.DsReports.dtFixedAssets)
         Catch ex2 As Exception
+            MessageBox.Show(ex2.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
@@ -236,7 +240,7 @@ Public Class UIFixedAssetsReport
             Me.btnReport.PerformClick()
         ElseIf cboDate.Text = "Last year to date" Then
             d1 = New DateTime(DateAndTime.Now.Year - 1, 1, 1)
-            d2 = DateTime.Today
+            d2 = DateTime.Today.AddYears(-1)
             Me.dtpfrom.Value = d1
             Me.dtpto.Value = d2
             Me.btnReport.PerformClick()

@@ -56,6 +56,7 @@ Public Class UIForwarderShipmentInfo
             End If
             MySqlDataAdapter1.Fill(DsReports.dtTotalContainers)
         Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
             If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             mycommand.Dispose()
@@ -146,9 +147,6 @@ Public Class UIForwarderShipmentInfo
             ElseIf cboFDates.Text = "Next two months" Then
 
                 Dim nextmonthdate As Date
-                ' The range covers only the single month two ahead, not both months. For example,
-                ' in November month_date is 13, so the range runs from 1 Jan to 31 Jan of the next
-                ' year.
                 month_date = Now.Month() + 2
                 If month_date > 12 Then
                     month_date = month_date - 12
@@ -158,7 +156,7 @@ Public Class UIForwarderShipmentInfo
                 End If
                 month_startdate = 1
 
-                nextmonthdate = New Date(year_date, month_date, 1)
+                nextmonthdate = New Date(Now.Year, Now.Month, 1).AddMonths(1)
                 getlastdayofmonth = DateTime.DaysInMonth(year_date, month_date)
                 lastdayofthemonth = New Date(year_date, month_date, getlastdayofmonth)
 
@@ -195,7 +193,7 @@ Public Class UIForwarderShipmentInfo
             ElseIf cboFDates.Text = "Last year to date" Then
 
                 firstdayofthemonth = New Date(Now.Year - 1, 1, 1)
-                lastdayofthemonth = Date.Today()
+                lastdayofthemonth = Date.Today.AddYears(-1)
                 dtpFdatefrom.Value = firstdayofthemonth
                 dtpFdateto.Value = lastdayofthemonth
 
@@ -229,6 +227,7 @@ Public Class UIForwarderShipmentInfo
             End If
             MySqlDataAdapter1.Fill(DsReports.dtTotalContainers)
         Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
             If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             mycommand.Dispose()
@@ -337,8 +336,10 @@ Public Class UIForwarderShipmentInfo
 
                 MySqlDataAdapter1.SelectCommand = mycommand
             End If
+            dsFreight.dtCompanyDetails.Clear()
             MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
         Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
             If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             mycommand.Dispose()
@@ -471,7 +472,7 @@ Public Class UIForwarderShipmentInfo
                 End If
                 month_startdate = 1
 
-                nextmonthdate = New Date(year_date, month_date, 1)
+                nextmonthdate = New Date(Now.Year, Now.Month, 1).AddMonths(1)
                 getlastdayofmonth = DateTime.DaysInMonth(year_date, month_date)
                 lastdayofthemonth = New Date(year_date, month_date, getlastdayofmonth)
 
@@ -508,7 +509,7 @@ Public Class UIForwarderShipmentInfo
             ElseIf cboClientDate.Text = "Last year to date" Then
 
                 firstdayofthemonth = New Date(Now.Year - 1, 1, 1)
-                lastdayofthemonth = Date.Today()
+                lastdayofthemonth = Date.Today.AddYears(-1)
                 dtpCFromDate.Value = firstdayofthemonth
                 dtpCToDate.Value = lastdayofthemonth
 

@@ -48,7 +48,7 @@ Public Class UIFreightAdminFeeOrigin
             End If
             MySqlDataAdapter1.Fill(DsFreight.dtCurrency)
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             If MycmTemp.Connection IsNot Nothing Then MycmTemp.Connection.Close()
             MycmTemp.Dispose()
@@ -164,11 +164,9 @@ Public Class UIFreightAdminFeeOrigin
             ElseIf cboDate.Text = "Last year to date" Then
 
 
-                ' Runs from 1 January of the previous year through today, so it spans all of last
-                ' year plus this year so far.
                 startday = New Date(Now.Year - 1, 1, 1)
 
-                lastdayofmonth = DateTime.Today.Date
+                lastdayofmonth = DateTime.Today.Date.AddYears(-1)
 
 
                 dtpfrom.Value = startday
@@ -203,7 +201,7 @@ Public Class UIFreightAdminFeeOrigin
             End If
             MySqlDataAdapter1.Fill(DsFreight.dtFreightPayments1)
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             If MyCmTemp.Connection IsNot Nothing Then MyCmTemp.Connection.Close()
             MyCmTemp.Dispose()
@@ -221,9 +219,10 @@ Public Class UIFreightAdminFeeOrigin
                 End With
                 MySqlDataAdapter1.SelectCommand = MycmTemp
             End If
+            DsFreight.dtCompanyDetails.Clear()
             MySqlDataAdapter1.Fill(DsFreight.dtCompanyDetails)
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             If MycmTemp.Connection IsNot Nothing Then MycmTemp.Connection.Close()
             MycmTemp.Dispose()

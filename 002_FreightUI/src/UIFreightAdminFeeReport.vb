@@ -23,6 +23,7 @@ Public Class UIFreightAdminFeeReport
                     MySqlDataAdapter1.SelectCommand = sqlcmd
                 End If
             End With
+            DsFreight.dtCurrency.Clear()
             MySqlDataAdapter1.Fill(DsFreight.dtCurrency)
         Catch ex As Exception
         Finally
@@ -131,7 +132,7 @@ Public Class UIFreightAdminFeeReport
                 btnRefresh.PerformClick()
             ElseIf cboDate.Text = "Last year to date" Then
                 dtfrom = New Date(Now.Year - 1, 1, 1)
-                dtto = Date.Today
+                dtto = Date.Today.AddYears(-1)
                 dtpfrom.Value = dtfrom
                 dtpto.Value = dtto
                 btnRefresh.PerformClick()
@@ -213,6 +214,7 @@ Public Class UIFreightAdminFeeReport
                     MySqlDataAdapter1.SelectCommand = sqlcmd
                 End If
             End With
+            DsFreight.dtCompanyDetails.Clear()
             MySqlDataAdapter1.Fill(DsFreight.dtCompanyDetails)
         Catch ex As Exception
         Finally

@@ -37,10 +37,11 @@ Public Class UIFreightCashTransactions
                     MySqlDataAdapter1.SelectCommand = coma
                 End With
             End If
-            ' Any error here is caught and ignored, and the report renders with whatever the
-            ' tables hold.
+            ' Any error here is caught and shown to the user, and the report renders with whatever
+            ' the tables hold.
             MySqlDataAdapter1.Fill(Me.dsReports.dtBankTransactions)
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation)
 
         Finally
             If coma.Connection IsNot Nothing Then coma.Connection.Close()
@@ -64,8 +65,10 @@ Public Class UIFreightCashTransactions
                     MySqlDataAdapter1.SelectCommand = coma
                 End With
             End If
+            Me.dsReports.dtCompanyDetails.Clear()
             MySqlDataAdapter1.Fill(Me.dsReports.dtCompanyDetails)
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation)
 
         Finally
             If coma.Connection IsNot Nothing Then coma.Connection.Close()
@@ -214,10 +217,8 @@ Public Class UIFreightCashTransactions
         ElseIf cboDate.Text = "Last year to date" Then
             Dim datefrom As DateTime
             Dim dateto As DateTime
-            ' This range runs from 1 January of last year through today, so it spans more than a
-            ' year.
             datefrom = New DateTime(Now.Year - 1, 1, 1)
-            dateto = DateTime.Today
+            dateto = DateTime.Today.AddYears(-1)
             dtpfrom.Value = datefrom
             dtpto.Value = dateto
             btnReport.PerformClick()

@@ -118,10 +118,8 @@ Public Class UIFreightDocumentsReceived
 
                 btnRefresh.PerformClick()
             ElseIf (cboDate.Text = "Last year to date") Then
-                ' This range starts on 1 January of the previous year and runs to today, so it
-                ' always covers more than twelve months.
                 firstOfDate = New Date(Now.Year - 1, 1, 1)
-                lastofDate = Date.Today
+                lastofDate = Date.Today.AddYears(-1)
                 dtpfrom.Value = firstOfDate
                 dtpto.Value = lastofDate
 
@@ -148,14 +146,14 @@ Public Class UIFreightDocumentsReceived
                     ' The adapter is shared by every fill on this form, and each fill replaces its
                     ' SelectCommand, so fills must run one after another.
                     Me.MySqlDataAdapter1.SelectCommand = cmd
+                    MySqlDataAdapter1.Fill(Me.DsFreight.dtFreightPayments1)
 
                 End If
-                MySqlDataAdapter1.Fill(Me.DsFreight.dtFreightPayments1)
 
             End With
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             ' The connection from mycon is closed after every fill, whether it succeeded or not.
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
@@ -200,10 +198,12 @@ Public Class UIFreightDocumentsReceived
                     .CommandText = "select * from companydetails"
                     .CommandType = CommandType.Text
                     MySqlDataAdapter1.SelectCommand = cmd
+                    Me.DsFreight.dtCompanyDetails.Clear()
+                    MySqlDataAdapter1.Fill(Me.DsFreight.dtCompanyDetails)
                 End If
-                MySqlDataAdapter1.Fill(Me.DsFreight.dtCompanyDetails)
             End With
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()

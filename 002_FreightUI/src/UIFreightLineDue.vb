@@ -22,9 +22,10 @@ Public Class UIFreightLineDue
                     .CommandType = CommandType.StoredProcedure
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(DsFreight.dtFreight1)
             End If
-            MySqlDataAdapter1.Fill(DsFreight.dtFreight1)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
@@ -44,9 +45,10 @@ Public Class UIFreightLineDue
                     .Parameters.AddWithValue("pdateto", dtpto.Value.Date)
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(DsFreight.dtFreight1)
             End If
-            MySqlDataAdapter1.Fill(DsFreight.dtFreight1)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
@@ -77,6 +79,7 @@ Public Class UIFreightLineDue
     Private Sub companydetails()
         Dim cmd As New MySql.Data.MySqlClient.MySqlCommand
         Try
+            DsFreight.dtCompanyDetails.Clear()
             If mycon.connect = True Then
                 With cmd
                     .Connection = mycon._cn
@@ -84,9 +87,10 @@ Public Class UIFreightLineDue
                     .CommandType = CommandType.Text
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(DsFreight.dtCompanyDetails)
             End If
-            MySqlDataAdapter1.Fill(DsFreight.dtCompanyDetails)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
@@ -201,10 +205,8 @@ Public Class UIFreightLineDue
                 dtpto.Value = toD
                 btnRefresh.PerformClick()
             ElseIf cboDate.Text = "Last year to date" Then
-                ' This range starts on 1 January of last year and runs to today. It covers more
-                ' than a year, not the same part of last year.
                 currentD = New Date(Now.Year - 1, 1, 1)
-                toD = Date.Today
+                toD = Date.Today.AddYears(-1)
                 dtpfrom.Value = currentD
                 dtpto.Value = toD
                 btnRefresh.PerformClick()

@@ -121,10 +121,8 @@ Public Class UIFreightReceiptsOrigin
                 dtpto.Value = endDt
                 btnRefresh.PerformClick()
             ElseIf cboDate.Text = "Last year to date" Then
-                ' This range spans more than a year. For example, on 10 Mar 2025 it runs from 1
-                ' Jan 2024 to 10 Mar 2025.
                 Dim startDt As New DateTime((Date.Now.Year - 1), 1, 1)
-                Dim endDt As DateTime = Date.Today
+                Dim endDt As DateTime = Date.Today.AddYears(-1)
                 dtpfrom.Value = startDt
                 dtpto.Value = endDt
                 btnRefresh.PerformClick()
@@ -149,11 +147,12 @@ Public Class UIFreightReceiptsOrigin
 
                 End With
                 MySqlDataAdapter1.SelectCommand = cm
+                MySqlDataAdapter1.Fill(DsFreight.dtFreightPayments1)
 
             End If
-            MySqlDataAdapter1.Fill(DsFreight.dtFreightPayments1)
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
@@ -166,6 +165,7 @@ Public Class UIFreightReceiptsOrigin
         Dim cm As New MySqlCommand
 
         Try
+            DsFreight.dtCompanyDetails.Clear()
             If mycon.connect Then
                 With cm
                     .Connection = mycon._cn
@@ -173,11 +173,12 @@ Public Class UIFreightReceiptsOrigin
                     .CommandType = CommandType.Text
                 End With
                 MySqlDataAdapter1.SelectCommand = cm
+                MySqlDataAdapter1.Fill(DsFreight.dtCompanyDetails)
 
             End If
-            MySqlDataAdapter1.Fill(DsFreight.dtCompanyDetails)
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()

@@ -162,10 +162,8 @@ Public Class UIFreightReport
             ElseIf cboDate.Text = "Last year to date" Then
 
 
-                ' Runs from 1 January of last year through today, so the range spans more than
-                ' twelve months.
                 startDate = New DateTime(Now.Year - 1, 1, 1)
-                enddate = DateTime.Today
+                enddate = DateTime.Today.AddYears(-1)
 
                 dtpfrom.Value = startDate
                 dtpto.Value = enddate
@@ -196,10 +194,11 @@ Public Class UIFreightReport
                     .Parameters.AddWithValue("pdateto", dtpto.Value.Date)
                 End With
                 MySqlDataAdapter1.SelectCommand = dd
+                MySqlDataAdapter1.Fill(DsFreight.dtFreightPayments1)
             End If
 
-            MySqlDataAdapter1.Fill(DsFreight.dtFreightPayments1)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             ' Closes the shared connection after each fill; every fill calls connect again before
             ' using it.
@@ -225,10 +224,11 @@ Public Class UIFreightReport
                     .Parameters.AddWithValue("pdateto", dtpto.Value.Date)
                 End With
                 MySqlDataAdapter1.SelectCommand = dd
+                MySqlDataAdapter1.Fill(DsFreight.dtFreightPayments)
             End If
 
-            MySqlDataAdapter1.Fill(DsFreight.dtFreightPayments)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             If dd.Connection IsNot Nothing Then dd.Connection.Close()
             dd.Dispose()
@@ -238,6 +238,7 @@ Public Class UIFreightReport
 
         Dim dd As New MySqlCommand
         Try
+            DsFreight.dtCompanyDetails.Clear()
             If mycon.connect = True Then
                 With dd
                     .Connection = mycon._cn
@@ -246,10 +247,11 @@ Public Class UIFreightReport
                     .CommandType = CommandType.Text
                 End With
                 MySqlDataAdapter1.SelectCommand = dd
+                MySqlDataAdapter1.Fill(DsFreight.dtCompanyDetails)
             End If
 
-            MySqlDataAdapter1.Fill(DsFreight.dtCompanyDetails)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             If dd.Connection IsNot Nothing Then dd.Connection.Close()
             dd.Dispose()

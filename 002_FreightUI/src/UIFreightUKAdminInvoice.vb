@@ -71,7 +71,7 @@ Public Class UIFreightUKAdminInvoice
             End If
             MySqlDataAdapter1.Fill(Me.dsFreight.dtCurrency) 'fill dataset
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
@@ -92,7 +92,7 @@ Public Class UIFreightUKAdminInvoice
             End If
             MySqlDataAdapter1.Fill(Me.dsFreight.dtFreightCurrencyRate) 'fill dataset
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
@@ -118,7 +118,7 @@ Public Class UIFreightUKAdminInvoice
             End If
             MySqlDataAdapter1.Fill(Me.dsFreight.dtFreightInvoice) 'fill dataset
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
@@ -137,10 +137,11 @@ Public Class UIFreightUKAdminInvoice
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
             End If
+            Me.dsFreight.dtCompanyDetails.Clear()
             MySqlDataAdapter1.Fill(Me.dsFreight.dtCompanyDetails) 'fill dataset
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
@@ -257,7 +258,7 @@ Public Class UIFreightUKAdminInvoice
 
 
                 Catch ex As Exception
-
+                    MsgBox(ex.Message)
                 End Try
 
             Catch ex As Exception

@@ -55,7 +55,7 @@ Public Class UIGCNetSummary
             End With
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             ' The connection is closed after every fill, so each routine opens its own through
             ' mycon.connect.
@@ -127,7 +127,7 @@ Public Class UIGCNetSummary
             End With
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             If sqlcomm.Connection IsNot Nothing Then sqlcomm.Connection.Close()
             sqlcomm.Dispose()
@@ -330,7 +330,7 @@ Public Class UIGCNetSummary
                 End If
 
 
-                Date1 = New Date(Year, Month, 1)
+                Date1 = New Date(Now.Year, Now.Month, 1).AddMonths(1)
                 DaysInMonth = Date.DaysInMonth(Year, Month)
                 Date2 = New Date(Year, Month, DaysInMonth)
                 Me.dtpCFromDate.Value = Date1
@@ -360,7 +360,7 @@ Public Class UIGCNetSummary
                 Me.dtpCToDate.Value = Date2
             ElseIf Me.cboClientDate.Text = "Last year to date" Then
                 Date1 = New Date(Now.Year - 1, 1, 1)
-                Date2 = Date.Today
+                Date2 = Date.Today.AddYears(-1)
 
                 Me.dtpCFromDate.Value = Date1
                 Me.dtpCToDate.Value = Date2
@@ -411,12 +411,13 @@ Public Class UIGCNetSummary
                     Me.MySqlDataAdapter1.SelectCommand = sqlcomm
 
                 End If
+                Me.dsFreight.dtCompanyDetails.Clear()
                 MySqlDataAdapter1.Fill(Me.dsFreight.dtCompanyDetails)
 
             End With
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             If sqlcomm.Connection IsNot Nothing Then sqlcomm.Connection.Close()
             sqlcomm.Dispose()
@@ -511,11 +512,12 @@ Public Class UIGCNetSummary
                     Me.MySqlDataAdapter1.SelectCommand = sqlcomm
                 End If
                 Await MySqlDataAdapter1.FillAsync(Me.dsManagement.dtGCNetQtr)
+                ReportViewer3.RefreshReport()
 
             End With
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             If sqlcomm.Connection IsNot Nothing Then sqlcomm.Connection.Close()
             sqlcomm.Dispose()

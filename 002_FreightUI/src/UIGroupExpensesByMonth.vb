@@ -139,9 +139,8 @@ Public Class UIGroupExpensesByMonth
             btnReport.PerformClick()
 
         ElseIf cboDate.Text = "Last year to date" Then
-            ' Spans from the first of last year through today, so it covers both years.
             Dim fDay As Date = New Date(Now.Year - 1, 1, 1)
-            Dim lDay As Date = DateTime.Today
+            Dim lDay As Date = DateTime.Today.AddYears(-1)
             dtpfrom.Value = fDay
             dtpto.Value = lDay
             btnReport.PerformClick()
@@ -160,9 +159,10 @@ Public Class UIGroupExpensesByMonth
                     .CommandType = CommandType.Text
                 End With
                 MySqlDataAdapter1.SelectCommand = _command
+                MySqlDataAdapter1.Fill(DsFreight.dtCompanyDetails)
             End If
-            MySqlDataAdapter1.Fill(DsFreight.dtCompanyDetails)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             ' The shared connection is closed after each fill, so every loader reconnects through
             ' connect.
@@ -184,10 +184,11 @@ Public Class UIGroupExpensesByMonth
                     .CommandType = CommandType.StoredProcedure
                 End With
                 MySqlDataAdapter1.SelectCommand = _command
+                MySqlDataAdapter1.Fill(DsReports.dtProfitAndLossByMonth)
             End If
 
-            MySqlDataAdapter1.Fill(DsReports.dtProfitAndLossByMonth)
-        Catch
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
 
             If _command.Connection IsNot Nothing Then _command.Connection.Close()

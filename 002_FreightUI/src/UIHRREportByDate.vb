@@ -38,10 +38,10 @@ Public Class UIHRREportByDate
                     .Parameters.AddWithValue("pDateTo", Me.dtpDateTo.Value.Date)
                 End With
                 MySqlDataAdapter1.SelectCommand = com
+                MySqlDataAdapter1.Fill(dsHr.dtEmployeesOnLeave)
             End If
-            MySqlDataAdapter1.Fill(dsHr.dtEmployeesOnLeave)
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             ' This runs even when Fill throws. The connection is set only when connect succeeded.
             If com.Connection IsNot Nothing Then com.Connection.Close()
@@ -150,7 +150,7 @@ Public Class UIHRREportByDate
                 btnOK.PerformClick()
             ElseIf Me.cboDate1.Text = "Last year to date" Then
                 ThisStartDate = New Date(Now.Year - 1, 1, 1)
-                ThisEndDate = Date.Today
+                ThisEndDate = Date.Today.AddYears(-1)
                 Me.dtpDateFrom.Value = ThisStartDate
                 Me.dtpDateTo.Value = ThisEndDate
                 btnOK.PerformClick()

@@ -45,6 +45,7 @@ Public Class UIIDF
             End If
 
 
+            dsFreight.dtCompanyDetails.Clear()
             MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
 
         Catch ex As Exception
@@ -119,7 +120,7 @@ Public Class UIIDF
                 dtpto.Value = strend
             ElseIf cboDate.Text = "Last year to date" Then
                 strstart = New Date(Now.Year - 1, 1, 1)
-                strend = Date.Today
+                strend = Date.Today.AddYears(-1)
                 dtpfrom.Value = strstart
                 dtpto.Value = strend
             End If
@@ -226,7 +227,8 @@ Public Class UIIDF
         Else
             pType = "Consignee"
             ' Expects the selected item to be an LansaVex.client, as loaded by loadAllclients;
-            ' with no selection, the .clientid read throws.
+            ' with no selection, nothing is reported.
+            If cboBOL.SelectedItem Is Nothing Then Exit Sub
             clientid = CType(cboBOL.SelectedItem, LansaVex.client).clientid
         End If
         report()

@@ -20,6 +20,10 @@ Public Class UIInterchangeWaybill
 
             Dim myNorraRix As New norrarix
             myNorraRix = myNorraRix.selectHouseByHseLading(txtBLNo.Text)
+            ' Reset first: a bill that is not found comes back without an ocean master, and the
+            ' line below then throws before the ids are set.
+            omid = 0
+            ohid = 0
             If Not myNorraRix Is Nothing Then
                 omid = myNorraRix.oceanmaster.oceanmasterid
                 ohid = myNorraRix.norrarixid
@@ -61,7 +65,7 @@ Public Class UIInterchangeWaybill
             If listcontainer.Count > 0 Then
                 DeleteContainerFlag = False
                 ' The 20FT/40FT counts come from the saved record. Turning this off keeps the
-                ' ticking below from adding to them. Cleaner turns it back on.
+                ' ticking below from adding to them. It is turned back on once the ticking is done.
                 ContAddFlag = False
                 For a = 0 To lvContainers.Items.Count - 1
                     For Each ship As shipmentcontainer In listcontainer
@@ -78,6 +82,7 @@ Public Class UIInterchangeWaybill
                 Next
             End If
             DeleteContainerFlag = True
+            ContAddFlag = True
         Catch ex As Exception
 
         End Try
@@ -173,7 +178,7 @@ Public Class UIInterchangeWaybill
             ' saveContainers must run before Cleaner, which clears lvContainers and resets
             ' IntWBId.
             If .addinterchangewaybill(InTruck) = True Then
-                saveContainers()
+                If IntWBId = 0 Then saveContainers()
                 SelectInterchanges()
                 ohid = 0
                 Cleaner()
@@ -322,8 +327,6 @@ Public Class UIInterchangeWaybill
                 Dim From_Date, To_Date As Date
 
                 a = 1
-                ' This covers only the single month two ahead, not both months. Example: November
-                ' gives 1 to 31 January of the next year.
                 c = Now.Month + 2
 
                 If c > 12 Then
@@ -333,7 +336,7 @@ Public Class UIInterchangeWaybill
                     b = Now.Year
                 End If
 
-                From_Date = New Date(b, c, 1)
+                From_Date = New Date(Now.Year, Now.Month, 1).AddMonths(1)
                 Number_Of_Days = Date.DaysInMonth(b, c)
 
                 To_Date = New Date(b, c, Number_Of_Days)
@@ -382,7 +385,7 @@ Public Class UIInterchangeWaybill
                 Dim From_Date, To_Date As Date
 
                 From_Date = New Date(Now.Year - 1, 1, 1)
-                To_Date = Date.Today
+                To_Date = Date.Today.AddYears(-1)
 
                 dtpFrom.Value = From_Date
                 dtpTo.Value = To_Date
@@ -590,7 +593,7 @@ Public Class UIInterchangeWaybill
                 Next
             Loop While startnumber <> lvContainers.CheckedItems.Count
         Catch ex As Exception
-
+            MsgBox("Containers could not be saved: " & ex.Message)
         End Try
     End Sub
 

@@ -27,11 +27,13 @@ Public Class UIInterchangeWaybillRpt
 
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                DsFreight.dtCompanyDetails.Clear()
+                MySqlDataAdapter1.Fill(DsFreight.dtCompanyDetails)
 
             End If
 
-            MySqlDataAdapter1.Fill(DsFreight.dtCompanyDetails)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
@@ -61,11 +63,12 @@ Public Class UIInterchangeWaybillRpt
 
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(dsReports.dtInterchangeWaybill)
 
             End If
 
-            MySqlDataAdapter1.Fill(dsReports.dtInterchangeWaybill)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
@@ -230,8 +233,6 @@ Public Class UIInterchangeWaybillRpt
                 Dim NumberOfDays As Integer
 
                 toRemain = 1
-                ' The range is the single month two ahead, e.g. November gives January and
-                ' December gives February of the next year.
                 WorkingMonth = Now.Month + 2
                 If WorkingMonth > 12 Then
                     WorkingMonth = WorkingMonth - 12
@@ -240,7 +241,7 @@ Public Class UIInterchangeWaybillRpt
                     WorkingYear = Now.Year
                 End If
 
-                fromDate = New Date(WorkingYear, WorkingMonth, 1)
+                fromDate = New Date(Now.Year, Now.Month, 1).AddMonths(1)
                 NumberOfDays = DateTime.DaysInMonth(WorkingYear, WorkingMonth)
                 toDate = New Date(WorkingYear, WorkingMonth, NumberOfDays)
                 dtpFrom.Value = fromDate
@@ -266,7 +267,7 @@ Public Class UIInterchangeWaybillRpt
 
             ElseIf cboDate.Text = "Last year to date" Then
                 fromDate = New Date(Now.Year - 1, 1, 1)
-                toDate = Date.Today
+                toDate = Date.Today.AddYears(-1)
                 dtpFrom.Value = fromDate
                 dtpTo.Value = toDate
 

@@ -64,7 +64,7 @@ Public Class UIInvoicePayment
             End If
             MySqlDataAdapter1.Fill(Me.dsFreight.dtCurrency)
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             ' The connection is closed after every query. The next loader reopens it through
             ' connect.
@@ -93,7 +93,7 @@ Public Class UIInvoicePayment
             End If
             MySqlDataAdapter1.Fill(Me.dsInvoice.dtClientPayment)
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             If myCmd.Connection IsNot Nothing Then myCmd.Connection.Close()
             myCmd.Dispose()
@@ -110,9 +110,10 @@ Public Class UIInvoicePayment
                 End With
                 MySqlDataAdapter1.SelectCommand = myCmd
             End If
+            Me.dsFreight.dtCompanyDetails.Clear()
             MySqlDataAdapter1.Fill(Me.dsFreight.dtCompanyDetails)
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             If myCmd.Connection IsNot Nothing Then myCmd.Connection.Close()
             myCmd.Dispose()
@@ -137,7 +138,7 @@ Public Class UIInvoicePayment
             End If
             MySqlDataAdapter1.Fill(Me.dsInvoice.dtcredits)
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             If myCmd.Connection IsNot Nothing Then myCmd.Connection.Close()
             myCmd.Dispose()
@@ -159,7 +160,7 @@ Public Class UIInvoicePayment
             End If
             MySqlDataAdapter1.Fill(Me.dsFreight.dtPackageItems)
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             If myCmd.Connection IsNot Nothing Then myCmd.Connection.Close()
             myCmd.Dispose()

@@ -43,9 +43,10 @@ Public Class UIInvoiceTaxesAndLevies
                 ' The adapter is shared with companydetails, so its SelectCommand is set again
                 ' before every Fill.
                 MySqlDataAdapter1.SelectCommand = Command
+                MySqlDataAdapter1.Fill(dsInvoice.dtInvoiceTaxesLevies)
             End If
-            MySqlDataAdapter1.Fill(dsInvoice.dtInvoiceTaxesLevies)
         Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
             ' Connection stays Nothing when connect fails, so only an opened connection is closed.
             If Command.Connection IsNot Nothing Then
@@ -66,9 +67,11 @@ Public Class UIInvoiceTaxesAndLevies
                 End With
 
                 MySqlDataAdapter1.SelectCommand = Command
+                dsReports.dtCompanyDetails.Clear()
+                MySqlDataAdapter1.Fill(dsReports.dtCompanyDetails)
             End If
-            MySqlDataAdapter1.Fill(dsReports.dtCompanyDetails)
         Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
             If Command.Connection IsNot Nothing Then
                 If Command.Connection IsNot Nothing Then Command.Connection.Close()
@@ -162,8 +165,7 @@ Public Class UIInvoiceTaxesAndLevies
             btnReport.PerformClick()
         ElseIf cboDate.Text = "Last year to date" Then
             startdate = New DateTime(Now.Year - 1, 1, 1)
-            ' Runs from 1 January of last year through today, so it also covers this year so far.
-            enddate = DateTime.Today
+            enddate = DateTime.Today.AddYears(-1)
             dtpfrom.Value = startdate
             dtpto.Value = enddate
             btnReport.PerformClick()

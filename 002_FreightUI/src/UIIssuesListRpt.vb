@@ -47,8 +47,10 @@ Public Class UIIssuesListRpt
 
                 MySqlDataAdapter1.SelectCommand = command
             End If
+            DsFreight.dtCompanyDetails.Clear()
             MySqlDataAdapter1.Fill(DsFreight.dtCompanyDetails)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
 
         Finally
             If command.Connection IsNot Nothing Then command.Connection.Close()
@@ -95,6 +97,7 @@ Public Class UIIssuesListRpt
 
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
 
         Finally
             If command.Connection IsNot Nothing Then command.Connection.Close()

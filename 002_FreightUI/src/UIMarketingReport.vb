@@ -44,6 +44,7 @@ Public Class UIMarketingReport
                 End With
                 MySqlDataAdapter1.SelectCommand = _cm
             End If
+            dsFreight.dtCompanyDetails.Clear()
             MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
         Catch ex As Exception
         Finally
@@ -190,10 +191,8 @@ Public Class UIMarketingReport
                 dtpTo.Value = datto
 
             ElseIf cboDate.Text = "Last year to date" Then
-                ' This range runs from 1 January of last year up to today, so it covers more than
-                ' twelve months.
                 Dim datefrom As New Date(Now.Year - 1, 1, 1)
-                Dim datto As Date = Date.Today
+                Dim datto As Date = Date.Today.AddYears(-1)
                 dtpFrom.Value = datefrom
                 dtpTo.Value = datto
 

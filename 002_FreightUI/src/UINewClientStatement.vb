@@ -93,6 +93,7 @@ Public Class UINewClientStatement
                 MySqlDataAdapter1.SelectCommand = sqlCmd
             End If
 
+            Me.dsFreight.dtCompanyDetails.Clear()
             MySqlDataAdapter1.Fill(Me.dsFreight.dtCompanyDetails)
 
         Catch ex As Exception
@@ -346,7 +347,7 @@ Public Class UINewClientStatement
         ElseIf cboDate.Text = "Last year to date" Then
 
             FirstofMonth = New DateTime(Now.Year - 1, 1, 1)
-            lastofMonth = System.DateTime.Today
+            lastofMonth = System.DateTime.Today.AddYears(-1)
             Me.dtpfrom.Value = FirstofMonth
             Me.dtpto.Value = lastofMonth
             btnReport.PerformClick()

@@ -76,6 +76,7 @@ Public Class UINewCustomerStatement
 
             End If
 
+            dsFreight.dtCompanyDetails.Clear()
             MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
 
         Catch ex As Exception
@@ -269,7 +270,7 @@ Public Class UINewCustomerStatement
 
 
             Dim newdatefrom As Date = New Date(Now.Year - 1, 1, 1)
-            Dim newdateto As Date = Date.Today
+            Dim newdateto As Date = Date.Today.AddYears(-1)
             dtpfrom.Value = newdatefrom
             dtpto.Value = newdateto
             btnReport.PerformClick()

@@ -151,7 +151,7 @@ Public Class UIOperationsLineStaff
                 Else
                     yr = Now.Year
                 End If
-                dfrom = New DateTime(yr, monty, 1)
+                dfrom = New DateTime(Now.Year, Now.Month, 1).AddMonths(1)
                 numdays = Date.DaysInMonth(yr, monty)
                 dto = New DateTime(yr, monty, numdays)
                 dtpCFromDate.Value = dfrom
@@ -173,7 +173,7 @@ Public Class UIOperationsLineStaff
                 dtpCToDate.Value = dto
             ElseIf cboClientDate.Text = "Last year to date" Then
                 dfrom = New DateTime((Now.Year - 1), 1, 1)
-                dto = Date.Today
+                dto = Date.Today.AddYears(-1)
                 dtpCFromDate.Value = dfrom
                 dtpCToDate.Value = dto
             ElseIf cboClientDate.Text = "First Quarter" Then

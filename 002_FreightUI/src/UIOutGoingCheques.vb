@@ -30,6 +30,7 @@ Public Class UIOutGoingCheques
                 MySqlDataAdapter1.SelectCommand = comp
             End If
 
+            dsFreight.dtCompanyDetails.Clear()
             MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
         Catch ex As Exception
         Finally
@@ -124,10 +125,8 @@ Public Class UIOutGoingCheques
 
             ElseIf cboDate.Text = "Last year to date" Then
 
-                ' Runs from 1 January of the previous year through today, so the span is 12 to 24
-                ' months long.
                 Dim dfrom As New Date(Now.Year - 1, 1, 1)
-                Dim dTo As Date = Date.Today
+                Dim dTo As Date = Date.Today.AddYears(-1)
                 dtpFrom.Value = dfrom
                 dtpTo.Value = dTo
                 btnRefresh.PerformClick()

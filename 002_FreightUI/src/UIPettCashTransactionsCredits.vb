@@ -228,6 +228,7 @@ Public Class UIPettCashTransactionsCredits
 
                 MySqlDataAdapter1.SelectCommand = myCom
             End If
+            dsFreight.dtCompanyDetails.Clear()
             MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
 
         Catch ex As Exception
@@ -323,9 +324,7 @@ Public Class UIPettCashTransactionsCredits
             ElseIf cboDate.Text = "Last year to date" Then
                 'Last year to date
                 start_date = New Date(Now.Year - 1, 1, 1)
-                ' This range starts on 1 January of last year and runs through today, so it covers
-                ' more than twelve months.
-                end_date = Date.Today
+                end_date = Date.Today.AddYears(-1)
                 dtpfrom.Value = start_date
                 dtpto.Value = end_date
                 btnRefresh.PerformClick()

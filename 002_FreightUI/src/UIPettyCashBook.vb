@@ -183,6 +183,7 @@ Public Class UIPettyCashBook
                 MySqlDataAdapter1.SelectCommand = myCom
 
             End If
+            Me.dsFreight.dtCompanyDetails.Clear()
             MySqlDataAdapter1.Fill(Me.dsFreight.dtCompanyDetails)
 
         Catch ex As Exception
@@ -261,7 +262,7 @@ Public Class UIPettyCashBook
             ElseIf cboDate.Text = "Last year to date" Then
                 Dim myStartDate As New Date(Now.Year - 1, 1, 1)
                 Dim myEndDate As New Date
-                myEndDate = Date.Today
+                myEndDate = Date.Today.AddYears(-1)
 
                 dtpfrom.Value = myStartDate
                 dtpto.Value = myEndDate

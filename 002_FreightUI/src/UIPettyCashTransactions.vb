@@ -54,6 +54,7 @@ Public Class UIPettyCashTransactions
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
             End If
+            Me.dsReports.dtCompanyDetails.Clear()
             Me.MySqlDataAdapter1.Fill(Me.dsReports.dtCompanyDetails)
         Catch ex As Exception
         Finally
@@ -188,7 +189,7 @@ Public Class UIPettyCashTransactions
             Dim firstday As Date
             Dim lastday As Date
             firstday = New Date(Now.Year - 1, 1, 1)
-            lastday = Date.Today
+            lastday = Date.Today.AddYears(-1)
 
             dtpfrom.Value = firstday
             dtpto.Value = lastday

@@ -64,6 +64,7 @@ Public Class UIShipperStatement
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
             End If
+            dsFreight.dtCompanyDetails.Clear()
             MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
 
 
@@ -249,7 +250,7 @@ Public Class UIShipperStatement
             Dim cm As System.DateTime
             Dim dm As System.DateTime
             cm = New System.DateTime(DateAndTime.Now.Year - 1, 1, 1)
-            dm = System.DateTime.Today
+            dm = System.DateTime.Today.AddYears(-1)
             Me.dtpfrom.Value = cm
             Me.dtpto.Value = dm
             btnReport.PerformClick()

@@ -113,6 +113,7 @@ Public Class UIShippingRefunds
                 End With
                 Me.MySqlDataAdapter1.SelectCommand = com
             End If
+            Me.dsFreight.dtCompanyDetails.Clear()
             Me.MySqlDataAdapter1.Fill(Me.dsFreight.dtCompanyDetails)
         Catch ex As Exception
 
@@ -206,10 +207,8 @@ Public Class UIShippingRefunds
                 dtpto.Value = endDate
                 btnRefresh.PerformClick()
             ElseIf cboDate.Text = "Last year to date" Then
-                ' Runs from 1 Jan of the previous year through today, spanning more than twelve
-                ' months.
                 startDate = New Date(Now.Year - 1, 1, 1)
-                endDate = Date.Today
+                endDate = Date.Today.AddYears(-1)
                 dtpfrom.Value = startDate
                 dtpto.Value = endDate
                 btnRefresh.PerformClick()

@@ -62,6 +62,7 @@ Public Class UIShippinglineExpensesLedger
                 End With
                 MySqlDataAdapter1.SelectCommand = mycom
             End If
+            Me.dsFreight.dtCompanyDetails.Clear()
             MySqlDataAdapter1.Fill(Me.dsFreight.dtCompanyDetails)
 
         Catch ex As Exception
@@ -257,7 +258,7 @@ Public Class UIShippinglineExpensesLedger
                 Dim s As DateTime
                 Dim t As DateTime
                 s = New DateTime(Now.Year - 1, 1, 1)
-                t = Date.Today
+                t = Date.Today.AddYears(-1)
                 dtpfrom.Value = s
                 dtpto.Value = t
                 btnReport.PerformClick()

@@ -207,6 +207,7 @@ Public Class UITaxCalculations
                 MySqlDataAdapter1.SelectCommand = mycmd
             End If
 
+            Me.dsFreight.dtCompanyDetails.Clear()
             MySqlDataAdapter1.Fill(Me.dsFreight.dtCompanyDetails)
 
         Catch ex As Exception
@@ -329,7 +330,7 @@ Public Class UITaxCalculations
 
             ElseIf cboDate.Text = "Last year to date" Then
                 fromdate = New DateTime(Now.Year - 1, 1, 1)
-                todate = DateTime.Today
+                todate = DateTime.Today.AddYears(-1)
 
                 dtpfrom.Value = fromdate
                 dtpto.Value = todate

@@ -92,6 +92,7 @@ Public Class UITaxableCharges
                 End With
                 MySqlDataAdapter1.SelectCommand = msqlcmd
             End If
+            dsFreight.dtCompanyDetails.Clear()
             MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
         Catch ex As Exception
 
@@ -237,7 +238,7 @@ Public Class UITaxableCharges
                 Else
                     year = Now.Year
                 End If
-                first = New Date(year, month, 1)
+                first = New Date(Now.Year, Now.Month, 1).AddMonths(1)
                 Dim days_in_month = Date.DaysInMonth(year, month)
                 last = New Date(year, month, days_in_month)
                 dtpfrom.Value = first
@@ -263,7 +264,7 @@ Public Class UITaxableCharges
             ElseIf cboDate.Text = "Last year to date" Then
                 Dim first, last As Date
                 first = New Date(Now.Year - 1, 1, 1)
-                last = Date.Today
+                last = Date.Today.AddYears(-1)
                 dtpfrom.Value = first
                 dtpto.Value = last
             End If

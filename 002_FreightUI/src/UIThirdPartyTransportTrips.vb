@@ -79,6 +79,7 @@ Public Class UIThirdPartyTransportTrips
                 End With
                 MySqlDataAdapter1.SelectCommand = com
             End If
+            Me.dsFreight.dtCompanyDetails.Clear()
             MySqlDataAdapter1.Fill(Me.dsFreight.dtCompanyDetails)
         Catch ex As Exception
         Finally
@@ -163,8 +164,6 @@ Public Class UIThirdPartyTransportTrips
             ElseIf cboClientDate.Text = "Next two months" Then
 
                 nextm = 1
-                ' This picks only the single month two ahead, not a two-month span. For example,
-                ' November gives 1 to 31 January of the next year.
                 month = Now.Month + 2
                 Dim year As Integer
                 If month > 12 Then
@@ -173,7 +172,7 @@ Public Class UIThirdPartyTransportTrips
                 Else
                     year = Now.Year
                 End If
-                start = New DateTime(year, month, 1)
+                start = New DateTime(Now.Year, Now.Month, 1).AddMonths(1)
                 days = Date.DaysInMonth(year, month)
                 eend = New DateTime(year, month, days)
                 dtpCFromDate.Value = start
@@ -198,10 +197,8 @@ Public Class UIThirdPartyTransportTrips
                 dtpCToDate.Value = eend
 
             ElseIf cboClientDate.Text = "Last year to date" Then
-                ' The range runs from 1 January of last year up to today, so it covers more than
-                ' twelve months.
                 start = New DateTime(Now.Year - 1, 1, 1)
-                eend = Date.Today
+                eend = Date.Today.AddYears(-1)
                 dtpCFromDate.Value = start
                 dtpCToDate.Value = eend
             ElseIf cboClientDate.Text = "First Quarter" Then

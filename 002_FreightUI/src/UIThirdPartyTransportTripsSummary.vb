@@ -178,6 +178,7 @@ Public Class UIThirdPartyTransportTripsSummary
                 MySqlDataAdapter1.SelectCommand = mycommand
 
             End If
+            dsFreight.dtCompanyDetails.Clear()
             MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
         Catch ex As Exception
 
@@ -274,8 +275,6 @@ Public Class UIThirdPartyTransportTripsSummary
 
                 varday = 1
 
-                ' This picks only the single month two ahead, with start and end in the same
-                ' month, e.g. in November it gives 1 to 31 January of next year.
                 varmonth = Now.Month + 2
                 Dim vyear As Integer
                 If varmonth > 12 Then
@@ -285,7 +284,7 @@ Public Class UIThirdPartyTransportTripsSummary
                 Else
                     vyear = Now.Year
                 End If
-                startDate = New Date(vyear, varmonth, 1)
+                startDate = New Date(Now.Year, Now.Month, 1).AddMonths(1)
                 daysInMonth = Date.DaysInMonth(vyear, varmonth)
                 endDate = New Date(vyear, varmonth, daysInMonth)
                 dtpCFromDate.Value = startDate
@@ -311,11 +310,9 @@ Public Class UIThirdPartyTransportTripsSummary
                 dtpCFromDate.Value = startDate
                 dtpCToDate.Value = endDate
             ElseIf cboClientDate.Text = "Last year to date" Then
-                ' This range starts on 1 January of last year and runs to today, so it spans more
-                ' than twelve months.
                 startDate = New Date(Now.Year - 1, 1, 1)
 
-                endDate = Date.Today
+                endDate = Date.Today.AddYears(-1)
                 dtpCFromDate.Value = startDate
                 dtpCToDate.Value = endDate
             ElseIf cboClientDate.Text = "First Quarter" Then

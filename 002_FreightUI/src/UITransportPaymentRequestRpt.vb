@@ -55,6 +55,7 @@ Public Class UITransportPaymentRequestRpt
                 ' calling Fill.
                 MySqlDataAdapter1.SelectCommand = cmd
             End If
+            dsFreight.dtCompanyDetails.Clear()
             MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
         Catch ex As Exception
 
@@ -320,8 +321,6 @@ Public Class UITransportPaymentRequestRpt
                 dtpCToDate.Value = dcTo
             ElseIf cboClientDate.Text = "Next two months" Then
                 Dim dDays As Integer = 1
-                ' This range is the single month two ahead of the current one. In November dMonth
-                ' is 13, giving 1 to 31 January of the next year.
                 Dim dMonth As Integer = Now.Month + 2
                 Dim dYear As Integer
 
@@ -332,7 +331,7 @@ Public Class UITransportPaymentRequestRpt
                     dYear = Now.Year
                 End If
 
-                Dim dcFrom As New DateTime(dYear, dMonth, 1)
+                Dim dcFrom As DateTime = New DateTime(Now.Year, Now.Month, 1).AddMonths(1)
 
                 Dim numberOfDays As Integer = DateTime.DaysInMonth(dYear, dMonth)
 
@@ -361,10 +360,8 @@ Public Class UITransportPaymentRequestRpt
                 dtpCFromDate.Value = dcFrom
                 dtpCToDate.Value = dcTo
             ElseIf cboClientDate.Text = "Last year to date" Then
-                ' This range starts on 1 January of last year and runs to today. In March 2025 it
-                ' covers 1 January 2024 up to that day in March 2025.
                 Dim dcFrom As New DateTime(Now.Year - 1, 1, 1)
-                Dim dcTo As DateTime = Today
+                Dim dcTo As DateTime = Today.AddYears(-1)
 
                 dtpCFromDate.Value = dcFrom
                 dtpCToDate.Value = dcTo

@@ -19,6 +19,7 @@ Public Class UIVendorStatement
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
             End If
+            dsFreight.dtCompanyDetails.Clear()
             MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
         Catch ex As Exception
 
@@ -245,10 +246,8 @@ Public Class UIVendorStatement
             dtpto.Value = enddate
             btnReport.PerformClick()
         ElseIf cboDate.Text = "Last year to date" Then
-            ' This range starts on 1 January of last year and runs through today, so it covers
-            ' more than twelve months.
             startdate = New DateTime(Now.Year - 1, 1, 1)
-            enddate = DateTime.Today
+            enddate = DateTime.Today.AddYears(-1)
             dtpfrom.Value = startdate
             dtpto.Value = enddate
             btnReport.PerformClick()

@@ -26,6 +26,7 @@ Public Class UIVendorTurnover
                 End With
                 MySqlDataAdapter1.SelectCommand = mycmd
             End If
+            Me.DsFreight.dtCompanyDetails.Clear()
             Me.MySqlDataAdapter1.Fill(Me.DsFreight.dtCompanyDetails)
         Catch ex As Exception
         Finally
@@ -191,7 +192,7 @@ Public Class UIVendorTurnover
             btnReport.PerformClick()
         ElseIf cboDate.Text = "Last year to date" Then
             Dim stDate As New Date((Now.Year - 1), 1, 1)
-            Dim eDate As Date = Date.Today
+            Dim eDate As Date = Date.Today.AddYears(-1)
             dtpfrom.Value = stDate
             dtpto.Value = eDate
             btnReport.PerformClick()
