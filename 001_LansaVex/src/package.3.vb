@@ -80,7 +80,7 @@ Partial Public Class package
             ' The connection is closed on every exit, including success. That is why each method
             ' calls connect() before using _cn.
             If mycmd.Connection IsNot Nothing Then
-                If mycmd.Connection IsNot Nothing Then mycmd.Connection.Close()
+                mycmd.Connection.Close()
             End If
             mycmd.Dispose()
         End Try
@@ -156,7 +156,7 @@ Partial Public Class package
 
         Finally
             If mycmd.Connection IsNot Nothing Then
-                If mycmd.Connection IsNot Nothing Then mycmd.Connection.Close()
+                mycmd.Connection.Close()
             End If
             mycmd.Dispose()
         End Try
@@ -226,7 +226,7 @@ Partial Public Class package
 
         Finally
             If mycmd.Connection IsNot Nothing Then
-                If mycmd.Connection IsNot Nothing Then mycmd.Connection.Close()
+                mycmd.Connection.Close()
             End If
             mycmd.Dispose()
         End Try
@@ -298,7 +298,7 @@ Partial Public Class package
 
         Finally
             If mycmd.Connection IsNot Nothing Then
-                If mycmd.Connection IsNot Nothing Then mycmd.Connection.Close()
+                mycmd.Connection.Close()
             End If
             mycmd.Dispose()
         End Try

@@ -129,7 +129,7 @@ Public Class reminder
             ' reader has been read.
             myCommand.Parameters.Clear()
             If myCommand.Connection IsNot Nothing Then
-                If myCommand.Connection IsNot Nothing Then myCommand.Connection.Close()
+                myCommand.Connection.Close()
             End If
             myCommand.Dispose()
         End Try
@@ -317,7 +317,7 @@ Public Class reminder
             ' The connection is closed here, not in Try, so it is closed on the error path as
             ' well.
             If myCommand.Connection IsNot Nothing Then
-                If myCommand.Connection IsNot Nothing Then myCommand.Connection.Close()
+                myCommand.Connection.Close()
             End If
             myCommand.Dispose()
         End Try
@@ -347,7 +347,7 @@ Public Class reminder
             Return (Nothing)
         Finally
             If myCommand.Connection IsNot Nothing Then
-                If myCommand.Connection IsNot Nothing Then myCommand.Connection.Close()
+                myCommand.Connection.Close()
             End If
             myCommand.Dispose()
         End Try

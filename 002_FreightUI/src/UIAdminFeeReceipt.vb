@@ -56,7 +56,7 @@ Public Class UIAdminFeeReceipt
             ' Fill leaves an already open connection open, so it is closed here even when Fill
             ' throws.
             If mycom.Connection IsNot Nothing Then
-                If mycom.Connection IsNot Nothing Then mycom.Connection.Close()
+                mycom.Connection.Close()
             End If
             mycom.Dispose()
         End Try
@@ -79,7 +79,7 @@ Public Class UIAdminFeeReceipt
         Catch ex As Exception
         Finally
             If mycom.Connection IsNot Nothing Then
-                If mycom.Connection IsNot Nothing Then mycom.Connection.Close()
+                mycom.Connection.Close()
             End If
             mycom.Dispose()
         End Try
@@ -100,7 +100,7 @@ Public Class UIAdminFeeReceipt
         Catch ex As Exception
         Finally
             If mycom.Connection IsNot Nothing Then
-                If mycom.Connection IsNot Nothing Then mycom.Connection.Close()
+                mycom.Connection.Close()
             End If
             mycom.Dispose()
         End Try

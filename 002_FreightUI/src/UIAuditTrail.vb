@@ -114,7 +114,7 @@ Public Class UIAuditTrail
         Finally
             ' Closes the connection even when Fill throws.
             If myCommand.Connection IsNot Nothing Then
-                If myCommand.Connection IsNot Nothing Then myCommand.Connection.Close()
+                myCommand.Connection.Close()
             End If
             myCommand.Dispose()
         End Try

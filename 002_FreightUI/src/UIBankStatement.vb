@@ -43,7 +43,7 @@ Public Class UIBankStatement
             ' The connection is closed after every fill, and each query calls mycon.connect again
             ' first.
             If dtcomp.Connection IsNot Nothing Then
-                If dtcomp.Connection IsNot Nothing Then dtcomp.Connection.Close()
+                dtcomp.Connection.Close()
             End If
             dtcomp.Dispose()
         End Try
@@ -92,7 +92,7 @@ Public Class UIBankStatement
 
         Finally
             If dt.Connection IsNot Nothing Then
-                If dt.Connection IsNot Nothing Then dt.Connection.Close()
+                dt.Connection.Close()
             End If
             dt.Dispose()
         End Try

@@ -29,7 +29,7 @@ Public Class UIContainersAtTerminal
             _cm.Parameters.Clear()
             ' Closed after every load, so no connection stays open between refreshes.
             If _cm.Connection IsNot Nothing Then
-                If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
+                _cm.Connection.Close()
             End If
             _cm.Dispose()
         End Try

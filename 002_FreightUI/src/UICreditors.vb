@@ -34,7 +34,7 @@ Public Class UICreditors
 
         Finally
             If cmm.Connection IsNot Nothing Then
-                If cmm.Connection IsNot Nothing Then cmm.Connection.Close()
+                cmm.Connection.Close()
             End If
             cmm.Dispose()
         End Try
@@ -60,7 +60,7 @@ Public Class UICreditors
         Finally
             ' Closes the shared connection, so every loader reconnects through connect.
             If cmm.Connection IsNot Nothing Then
-                If cmm.Connection IsNot Nothing Then cmm.Connection.Close()
+                cmm.Connection.Close()
             End If
             cmm.Dispose()
         End Try
@@ -84,7 +84,7 @@ Public Class UICreditors
 
         Finally
             If cmm.Connection IsNot Nothing Then
-                If cmm.Connection IsNot Nothing Then cmm.Connection.Close()
+                cmm.Connection.Close()
             End If
             cmm.Dispose()
         End Try

@@ -38,7 +38,7 @@ Public Class UIDayBook
             ' The shared connection closes after every fill, so each call must reconnect through
             ' mycon.connect.
             If sqlComm.Connection IsNot Nothing Then
-                If sqlComm.Connection IsNot Nothing Then sqlComm.Connection.Close()
+                sqlComm.Connection.Close()
             End If
             sqlComm.Dispose()
         End Try
@@ -62,7 +62,7 @@ Public Class UIDayBook
         Catch ex As Exception
         Finally
             If sqlComm.Connection IsNot Nothing Then
-                If sqlComm.Connection IsNot Nothing Then sqlComm.Connection.Close()
+                sqlComm.Connection.Close()
             End If
             sqlComm.Dispose()
         End Try

@@ -51,7 +51,7 @@ Public Class UIDelayedTerminalReleaseBLs
             ' Closes the connection even when Fill throws; the next fill reconnects through
             ' mycon.connect.
             If oledbAdapter.Connection IsNot Nothing Then
-                If oledbAdapter.Connection IsNot Nothing Then oledbAdapter.Connection.Close()
+                oledbAdapter.Connection.Close()
             End If
             oledbAdapter.Dispose()
         End Try
@@ -78,7 +78,7 @@ Public Class UIDelayedTerminalReleaseBLs
 
         Finally
             If oledbAdapter.Connection IsNot Nothing Then
-                If oledbAdapter.Connection IsNot Nothing Then oledbAdapter.Connection.Close()
+                oledbAdapter.Connection.Close()
             End If
             oledbAdapter.Dispose()
         End Try
@@ -105,7 +105,7 @@ Public Class UIDelayedTerminalReleaseBLs
 
         Finally
             If oledbAdapter.Connection IsNot Nothing Then
-                If oledbAdapter.Connection IsNot Nothing Then oledbAdapter.Connection.Close()
+                oledbAdapter.Connection.Close()
             End If
             oledbAdapter.Dispose()
         End Try
@@ -132,7 +132,7 @@ Public Class UIDelayedTerminalReleaseBLs
 
         Finally
             If oledbAdapter.Connection IsNot Nothing Then
-                If oledbAdapter.Connection IsNot Nothing Then oledbAdapter.Connection.Close()
+                oledbAdapter.Connection.Close()
             End If
             oledbAdapter.Dispose()
         End Try

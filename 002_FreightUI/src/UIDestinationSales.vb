@@ -35,7 +35,7 @@ Public Class UIDestinationSales
         Finally
             ' Runs even when Fill throws, so the connection is closed every time.
             If mycmd.Connection IsNot Nothing Then
-                If mycmd.Connection IsNot Nothing Then mycmd.Connection.Close()
+                mycmd.Connection.Close()
             End If
             mycmd.Dispose()
         End Try

@@ -30,7 +30,7 @@ ReportViewer1.RefreshReport()
 
         Finally
             If xcm.Connection IsNot Nothing Then
-                If xcm.Connection IsNot Nothing Then xcm.Connection.Close()
+                xcm.Connection.Close()
             End If
             xcm.Dispose()
         End Try

@@ -29,7 +29,7 @@ Public Class UIExpensesByMonth
 
         Finally
             If mysqlcomd.Connection IsNot Nothing Then
-                If mysqlcomd.Connection IsNot Nothing Then mysqlcomd.Connection.Close()
+                mysqlcomd.Connection.Close()
             End If
             mysqlcomd.Dispose()
         End Try

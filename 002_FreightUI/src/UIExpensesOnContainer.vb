@@ -41,7 +41,7 @@ Public Class UIExpensesOnContainer
             ' Connection is set only when connect() succeeded; closing it here lets the next
             ' loader connect again.
             If mycommand.Connection IsNot Nothing Then
-                If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
+                mycommand.Connection.Close()
             End If
             mycommand.Dispose()
 

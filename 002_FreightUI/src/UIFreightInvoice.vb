@@ -61,7 +61,7 @@ Public Class UIFreightInvoice
             ' This closes the shared mycon connection after every query, so the next method relies
             ' on mycon.connect to open it again.
             If myCommand.Connection IsNot Nothing Then
-                If myCommand.Connection IsNot Nothing Then myCommand.Connection.Close()
+                myCommand.Connection.Close()
             End If
             myCommand.Dispose()
         End Try
@@ -86,7 +86,7 @@ Public Class UIFreightInvoice
             MessageBox.Show(ex.Message)
         Finally
             If myCommand.Connection IsNot Nothing Then
-                If myCommand.Connection IsNot Nothing Then myCommand.Connection.Close()
+                myCommand.Connection.Close()
             End If
             myCommand.Dispose()
         End Try
@@ -116,7 +116,7 @@ Public Class UIFreightInvoice
             MessageBox.Show(ex.Message)
         Finally
             If myCommand.Connection IsNot Nothing Then
-                If myCommand.Connection IsNot Nothing Then myCommand.Connection.Close()
+                myCommand.Connection.Close()
             End If
             myCommand.Dispose()
         End Try
@@ -142,7 +142,7 @@ Public Class UIFreightInvoice
             MessageBox.Show(ex.Message)
         Finally
             If myCommand.Connection IsNot Nothing Then
-                If myCommand.Connection IsNot Nothing Then myCommand.Connection.Close()
+                myCommand.Connection.Close()
             End If
             myCommand.Dispose()
         End Try

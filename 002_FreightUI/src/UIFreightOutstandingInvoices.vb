@@ -35,7 +35,7 @@ Public Class UIFreightOutstandingInvoices
             MessageBox.Show(ex.Message)
         Finally
             If mycmd.Connection IsNot Nothing Then
-                If mycmd.Connection IsNot Nothing Then mycmd.Connection.Close()
+                mycmd.Connection.Close()
             End If
             mycmd.Dispose()
         End Try

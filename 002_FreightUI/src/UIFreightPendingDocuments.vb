@@ -42,7 +42,7 @@ Public Class UIFreightPendingDocuments
             MessageBox.Show("Pending documents could not be loaded: " & ex.Message)
         Finally
             If mycmd.Connection IsNot Nothing Then
-                If mycmd.Connection IsNot Nothing Then mycmd.Connection.Close()
+                mycmd.Connection.Close()
             End If
             mycmd.Dispose()
         End Try
@@ -70,7 +70,7 @@ Public Class UIFreightPendingDocuments
             MessageBox.Show("Pending documents could not be loaded: " & ex.Message)
         Finally
             If mycmd.Connection IsNot Nothing Then
-                If mycmd.Connection IsNot Nothing Then mycmd.Connection.Close()
+                mycmd.Connection.Close()
             End If
             mycmd.Dispose()
         End Try

@@ -35,7 +35,7 @@ Public Class UIImportTally
             ' The shared connection is closed after every query, so each method opens it again
             ' through mycon.connect.
             If mycommand.Connection IsNot Nothing Then
-                If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
+                mycommand.Connection.Close()
             End If
             mycommand.Dispose()
 

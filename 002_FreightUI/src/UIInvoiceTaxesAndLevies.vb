@@ -50,7 +50,7 @@ Public Class UIInvoiceTaxesAndLevies
         Finally
             ' Connection stays Nothing when connect fails, so only an opened connection is closed.
             If Command.Connection IsNot Nothing Then
-                If Command.Connection IsNot Nothing Then Command.Connection.Close()
+                Command.Connection.Close()
             End If
             Command.Dispose()
         End Try
@@ -74,7 +74,7 @@ Public Class UIInvoiceTaxesAndLevies
             MsgBox(ex.Message)
         Finally
             If Command.Connection IsNot Nothing Then
-                If Command.Connection IsNot Nothing Then Command.Connection.Close()
+                Command.Connection.Close()
             End If
             Command.Dispose()
         End Try

@@ -85,7 +85,7 @@ Public Class UIOpenInvoicesClient
             ' Connection stays unset when nothing is checked or no connect succeeded, so it is
             ' tested before closing.
             If cm.Connection IsNot Nothing Then
-                If cm.Connection IsNot Nothing Then cm.Connection.Close()
+                cm.Connection.Close()
             End If
             cm.Dispose()
         End Try
@@ -135,7 +135,7 @@ Public Class UIOpenInvoicesClient
         Finally
             cm.Parameters.Clear()
             If cm.Connection IsNot Nothing Then
-                If cm.Connection IsNot Nothing Then cm.Connection.Close()
+                cm.Connection.Close()
             End If
             cm.Dispose()
         End Try

@@ -230,7 +230,7 @@ Public Class UIOperationsLineStaff
         Catch ex As Exception
         Finally
             If sc.Connection IsNot Nothing Then
-                If sc.Connection IsNot Nothing Then sc.Connection.Close()
+                sc.Connection.Close()
             End If
             sc.Dispose()
         End Try
@@ -258,7 +258,7 @@ Public Class UIOperationsLineStaff
         Catch ex As Exception
         Finally
             If sc.Connection IsNot Nothing Then
-                If sc.Connection IsNot Nothing Then sc.Connection.Close()
+                sc.Connection.Close()
             End If
             sc.Dispose()
         End Try
@@ -282,7 +282,7 @@ Public Class UIOperationsLineStaff
         Catch ex As Exception
         Finally
             If sc.Connection IsNot Nothing Then
-                If sc.Connection IsNot Nothing Then sc.Connection.Close()
+                sc.Connection.Close()
             End If
             sc.Dispose()
         End Try
@@ -304,7 +304,7 @@ Public Class UIOperationsLineStaff
         Catch ex As Exception
         Finally
             If sc.Connection IsNot Nothing Then
-                If sc.Connection IsNot Nothing Then sc.Connection.Close()
+                sc.Connection.Close()
             End If
             sc.Dispose()
         End Try
@@ -326,7 +326,7 @@ Public Class UIOperationsLineStaff
         Catch ex As Exception
         Finally
             If sc.Connection IsNot Nothing Then
-                If sc.Connection IsNot Nothing Then sc.Connection.Close()
+                sc.Connection.Close()
             End If
             sc.Dispose()
         End Try
@@ -348,7 +348,7 @@ Public Class UIOperationsLineStaff
         Catch ex As Exception
         Finally
             If sc.Connection IsNot Nothing Then
-                If sc.Connection IsNot Nothing Then sc.Connection.Close()
+                sc.Connection.Close()
             End If
             sc.Dispose()
         End Try
@@ -378,7 +378,7 @@ Public Class UIOperationsLineStaff
         Catch ex As Exception
         Finally
             If sc.Connection IsNot Nothing Then
-                If sc.Connection IsNot Nothing Then sc.Connection.Close()
+                sc.Connection.Close()
             End If
             sc.Dispose()
         End Try
@@ -406,7 +406,7 @@ Public Class UIOperationsLineStaff
         Catch ex As Exception
         Finally
             If sc.Connection IsNot Nothing Then
-                If sc.Connection IsNot Nothing Then sc.Connection.Close()
+                sc.Connection.Close()
             End If
             sc.Dispose()
         End Try
@@ -434,7 +434,7 @@ Public Class UIOperationsLineStaff
         Catch ex As Exception
         Finally
             If sc.Connection IsNot Nothing Then
-                If sc.Connection IsNot Nothing Then sc.Connection.Close()
+                sc.Connection.Close()
             End If
             sc.Dispose()
         End Try
@@ -462,7 +462,7 @@ Public Class UIOperationsLineStaff
         Catch ex As Exception
         Finally
             If sc.Connection IsNot Nothing Then
-                If sc.Connection IsNot Nothing Then sc.Connection.Close()
+                sc.Connection.Close()
             End If
             sc.Dispose()
         End Try
@@ -484,7 +484,7 @@ Public Class UIOperationsLineStaff
         Catch ex As Exception
         Finally
             If sc.Connection IsNot Nothing Then
-                If sc.Connection IsNot Nothing Then sc.Connection.Close()
+                sc.Connection.Close()
             End If
             sc.Dispose()
         End Try
@@ -506,7 +506,7 @@ Public Class UIOperationsLineStaff
         Catch ex As Exception
         Finally
             If sc.Connection IsNot Nothing Then
-                If sc.Connection IsNot Nothing Then sc.Connection.Close()
+                sc.Connection.Close()
             End If
             sc.Dispose()
         End Try
@@ -532,7 +532,7 @@ Public Class UIOperationsLineStaff
         Catch ex As Exception
         Finally
             If sc.Connection IsNot Nothing Then
-                If sc.Connection IsNot Nothing Then sc.Connection.Close()
+                sc.Connection.Close()
             End If
             sc.Dispose()
         End Try

@@ -180,7 +180,7 @@ Public Class UIOtherIncomeRpt
             ' This runs even when Fill throws. The check is needed because Connection is set only
             ' after connect succeeds.
             If fillcmd.Connection IsNot Nothing Then
-                If fillcmd.Connection IsNot Nothing Then fillcmd.Connection.Close()
+                fillcmd.Connection.Close()
             End If
             fillcmd.Dispose()
         End Try

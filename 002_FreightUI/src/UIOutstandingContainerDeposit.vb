@@ -28,7 +28,7 @@ Public Class UIOutstandingContainerDeposit
         Finally
             ' Fill leaves an already open connection open, so it is closed here.
             If _cm.Connection IsNot Nothing Then
-                If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
+                _cm.Connection.Close()
             End If
             _cm.Dispose()
         End Try

@@ -58,7 +58,7 @@ Public Class UIPackagesExported
 
         Finally
             If mycommand.Connection IsNot Nothing Then
-                If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
+                mycommand.Connection.Close()
             End If
             mycommand.Dispose()
         End Try
@@ -85,7 +85,7 @@ Public Class UIPackagesExported
             ' the next procedure.
             _cm.Parameters.Clear()
             If _cm.Connection IsNot Nothing Then
-                If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
+                _cm.Connection.Close()
             End If
             _cm.Dispose()
         End Try
@@ -110,7 +110,7 @@ Public Class UIPackagesExported
         Finally
             _cm.Parameters.Clear()
             If _cm.Connection IsNot Nothing Then
-                If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
+                _cm.Connection.Close()
             End If
             _cm.Dispose()
         End Try
@@ -138,7 +138,7 @@ Public Class UIPackagesExported
         Finally
             _cm.Parameters.Clear()
             If _cm.Connection IsNot Nothing Then
-                If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
+                _cm.Connection.Close()
             End If
             _cm.Dispose()
         End Try

@@ -25,7 +25,7 @@ Public Class UIPayrollLiabilities
         Finally
             ' Connection is Nothing when connect failed.
             If cmd.Connection IsNot Nothing Then
-                If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
+                cmd.Connection.Close()
             End If
             cmd.Dispose()
         End Try

@@ -36,7 +36,7 @@ Public Class UIPettyCashTransactions
         Finally
             ' The connection is closed after every fill, including when the fill fails.
             If cmd.Connection IsNot Nothing Then
-                If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
+                cmd.Connection.Close()
             End If
             cmd.Dispose()
         End Try
@@ -59,7 +59,7 @@ Public Class UIPettyCashTransactions
         Catch ex As Exception
         Finally
             If cmd.Connection IsNot Nothing Then
-                If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
+                cmd.Connection.Close()
             End If
             cmd.Dispose()
         End Try

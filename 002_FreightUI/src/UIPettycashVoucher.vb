@@ -30,7 +30,7 @@ Public Class UIPettycashVoucher
         Finally
             ' The shared connection is closed after every load, even when the fill throws.
             If mycmd.Connection IsNot Nothing Then
-                If mycmd.Connection IsNot Nothing Then mycmd.Connection.Close()
+                mycmd.Connection.Close()
             End If
             mycmd.Dispose()
         End Try

@@ -287,7 +287,7 @@ Public Class UIReconciliationStatement
             ' The connection belongs to mycon and is opened again on every refresh, so it is
             ' closed here whether or not the fill succeeded.
             If cmd.Connection IsNot Nothing Then
-                If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
+                cmd.Connection.Close()
             End If
             cmd.Dispose()
         End Try

@@ -46,7 +46,7 @@ Public Class UISMSReport
         Finally
             ' Connection is only assigned when connect succeeds, so it is checked before closing.
             If cmd.Connection IsNot Nothing Then
-                If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
+                cmd.Connection.Close()
             End If
             cmd.Dispose()
 

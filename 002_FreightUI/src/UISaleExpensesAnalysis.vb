@@ -43,7 +43,7 @@ Public Class UISaleExpensesAnalysis
             ' Closes the connection from mycon after each fill. The next fill calls mycon.connect
             ' again before using it.
             If mycmd.Connection IsNot Nothing Then
-                If mycmd.Connection IsNot Nothing Then mycmd.Connection.Close()
+                mycmd.Connection.Close()
             End If
             mycmd.Dispose()
  
@@ -72,7 +72,7 @@ Public Class UISaleExpensesAnalysis
         Finally
 
             If mycmd.Connection IsNot Nothing Then
-                If mycmd.Connection IsNot Nothing Then mycmd.Connection.Close()
+                mycmd.Connection.Close()
             End If
             mycmd.Dispose()
 

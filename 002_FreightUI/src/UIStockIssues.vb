@@ -78,7 +78,7 @@ Public Class UIStockIssues
         Finally
             ' This closes the connection taken from mycon, so each fill needs a fresh connect.
             If dtcmd.Connection IsNot Nothing Then
-                If dtcmd.Connection IsNot Nothing Then dtcmd.Connection.Close()
+                dtcmd.Connection.Close()
             End If
             dtcmd.Dispose()
         End Try
@@ -267,7 +267,7 @@ Public Class UIStockIssues
 
         Finally
             If dtcmd.Connection IsNot Nothing Then
-                If dtcmd.Connection IsNot Nothing Then dtcmd.Connection.Close()
+                dtcmd.Connection.Close()
             End If
             dtcmd.Dispose()
         End Try

@@ -31,7 +31,7 @@ Public Class UITemporaryJobs
         Finally
             ' Fill leaves an already open connection open, so it is closed here.
             If sqlcmd.Connection IsNot Nothing Then
-                If sqlcmd.Connection IsNot Nothing Then sqlcmd.Connection.Close()
+                sqlcmd.Connection.Close()
             End If
             sqlcmd.Dispose()
         End Try

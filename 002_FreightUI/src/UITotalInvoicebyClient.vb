@@ -52,7 +52,7 @@ Public Class UITotalInvoicebyClient
             ' The connection is closed after each query; the next loader reopens it through
             ' connect.
             If cmd.Connection IsNot Nothing Then
-                If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
+                cmd.Connection.Close()
             End If
             cmd.Dispose()
 
@@ -74,7 +74,7 @@ Public Class UITotalInvoicebyClient
         Catch ex As Exception
         Finally
             If cmd.Connection IsNot Nothing Then
-                If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
+                cmd.Connection.Close()
             End If
             cmd.Dispose()
         End Try
@@ -113,7 +113,7 @@ Public Class UITotalInvoicebyClient
 
         Finally
             If cmd.Connection IsNot Nothing Then
-                If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
+                cmd.Connection.Close()
             End If
             cmd.Dispose()
         End Try

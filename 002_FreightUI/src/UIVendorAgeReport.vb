@@ -31,7 +31,7 @@ Public Class UIVendorAgeReport
         Finally
             ' Closes the connection held by mycon after each fill.
             If sqlComm.Connection IsNot Nothing Then
-                If sqlComm.Connection IsNot Nothing Then sqlComm.Connection.Close()
+                sqlComm.Connection.Close()
             End If
             sqlComm.Dispose()
         End Try
@@ -56,7 +56,7 @@ Public Class UIVendorAgeReport
         Catch ex As Exception
         Finally
             If sqlComm.Connection IsNot Nothing Then
-                If sqlComm.Connection IsNot Nothing Then sqlComm.Connection.Close()
+                sqlComm.Connection.Close()
             End If
             sqlComm.Dispose()
         End Try

@@ -34,7 +34,7 @@ Public Class UIWarehouseOutGoingPackagesRpt
         Finally
             ' This runs even when Fill throws, so the connection is closed on every path.
             If mcom.Connection IsNot Nothing Then
-                If mcom.Connection IsNot Nothing Then mcom.Connection.Close()
+                mcom.Connection.Close()
             End If
             mcom.Dispose()
         End Try
@@ -58,7 +58,7 @@ Public Class UIWarehouseOutGoingPackagesRpt
         Catch ex As Exception
         Finally
             If mcom.Connection IsNot Nothing Then
-                If mcom.Connection IsNot Nothing Then mcom.Connection.Close()
+                mcom.Connection.Close()
             End If
             mcom.Dispose()
         End Try

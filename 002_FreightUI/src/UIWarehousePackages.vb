@@ -31,7 +31,7 @@ Public Class UIWarehousePackages
         Catch ex As Exception
         Finally
             If sqlcmd.Connection IsNot Nothing Then
-                If sqlcmd.Connection IsNot Nothing Then sqlcmd.Connection.Close()
+                sqlcmd.Connection.Close()
             End If
             sqlcmd.Dispose()
         End Try
@@ -58,7 +58,7 @@ Public Class UIWarehousePackages
         Catch ex As Exception
         Finally
             If sqlcmd.Connection IsNot Nothing Then
-                If sqlcmd.Connection IsNot Nothing Then sqlcmd.Connection.Close()
+                sqlcmd.Connection.Close()
             End If
             sqlcmd.Dispose()
         End Try

@@ -51,7 +51,7 @@ Public Class UIWarehouseReceipt
             ' Connection is set only when connect succeeded, so otherwise there is nothing to
             ' close.
             If SQLCmd.Connection IsNot Nothing Then
-                If SQLCmd.Connection IsNot Nothing Then SQLCmd.Connection.Close()
+                SQLCmd.Connection.Close()
             End If
             SQLCmd.Dispose()
         End Try
@@ -76,7 +76,7 @@ Public Class UIWarehouseReceipt
         Catch ex As Exception
         Finally
             If SQLCmd.Connection IsNot Nothing Then
-                If SQLCmd.Connection IsNot Nothing Then SQLCmd.Connection.Close()
+                SQLCmd.Connection.Close()
             End If
             SQLCmd.Dispose()
         End Try

@@ -48,7 +48,7 @@ Public Class UIWarehouseReceiptTag
             ' Connection stays Nothing when connect fails, so only an assigned connection is
             ' closed.
             If mySelect.Connection IsNot Nothing Then
-                If mySelect.Connection IsNot Nothing Then mySelect.Connection.Close()
+                mySelect.Connection.Close()
             End If
             mySelect.Dispose()
         End Try
@@ -76,7 +76,7 @@ Public Class UIWarehouseReceiptTag
 
         Finally
             If mySelect.Connection IsNot Nothing Then
-                If mySelect.Connection IsNot Nothing Then mySelect.Connection.Close()
+                mySelect.Connection.Close()
             End If
             mySelect.Dispose()
         End Try
@@ -105,7 +105,7 @@ Public Class UIWarehouseReceiptTag
             'you might need to display error message here but its much better if you just leave it
         Finally
             If mySelect.Connection IsNot Nothing Then
-                If mySelect.Connection IsNot Nothing Then mySelect.Connection.Close()
+                mySelect.Connection.Close()
             End If
 
             'dispose all resources

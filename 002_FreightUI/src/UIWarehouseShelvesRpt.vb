@@ -29,7 +29,7 @@ Public Class UIWarehouseShelvesRpt
         Finally
             ' Connection stays Nothing when connect fails, so check it before closing.
             If mysqlcom.Connection IsNot Nothing Then
-                If mysqlcom.Connection IsNot Nothing Then mysqlcom.Connection.Close()
+                mysqlcom.Connection.Close()
             End If
             mysqlcom.Dispose()
         End Try

@@ -57,7 +57,7 @@ Public Class UIWarehouseWaybillReport
             ' Closes the shared connection after each load. The next step reopens it through
             ' connect.
             If cmd.Connection IsNot Nothing Then
-                If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
+                cmd.Connection.Close()
             End If
             cmd.Dispose()
         End Try
@@ -81,7 +81,7 @@ Public Class UIWarehouseWaybillReport
 
         Finally
             If cmd.Connection IsNot Nothing Then
-                If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
+                cmd.Connection.Close()
             End If
             cmd.Dispose()
         End Try
@@ -103,7 +103,7 @@ Public Class UIWarehouseWaybillReport
 
         Finally
             If cmd.Connection IsNot Nothing Then
-                If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
+                cmd.Connection.Close()
             End If
             cmd.Dispose()
         End Try
@@ -149,7 +149,7 @@ Public Class UIWarehouseWaybillReport
 
         Finally
             If cmd.Connection IsNot Nothing Then
-                If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
+                cmd.Connection.Close()
             End If
             cmd.Dispose()
         End Try

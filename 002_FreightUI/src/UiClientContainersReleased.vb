@@ -804,7 +804,7 @@ Public Class UiClientContainersReleased
         Finally
             cmd.Parameters.Clear()
             If cmd.Connection IsNot Nothing Then
-                If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
+                cmd.Connection.Close()
             End If
             cmd.Dispose()
         End Try
