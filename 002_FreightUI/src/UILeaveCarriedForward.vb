@@ -60,6 +60,11 @@ Public Class UILeaveCarriedForward
                 Exit Sub
             End If
 
+            If employeeID = 0 Then
+                lblSaveResults.Text = "Please select an employee"
+                Exit Sub
+            End If
+
             Dim objleavecarriedforward As New LeaveDaysCarriedForward
             objleavecarriedforward.Days = txtNoOfDays.Text
             objleavecarriedforward.Employee = New employee(employeeID)
@@ -83,6 +88,7 @@ Public Class UILeaveCarriedForward
             ' Starts the 2000 ms timer whether the save succeeded or not.
             worker.Start()
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Save Unsuccessful")
 
         End Try
     End Sub
@@ -118,6 +124,7 @@ Public Class UILeaveCarriedForward
 
             worker.Start()
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Update Unsuccessful")
 
         End Try
     End Sub
@@ -178,6 +185,7 @@ Public Class UILeaveCarriedForward
 
             worker.Start()
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Delete Unsuccessful")
 
         End Try
     End Sub
@@ -221,6 +229,7 @@ Public Class UILeaveCarriedForward
 
             End With
             btnAdd.Text = "&Edit"
+            btnDelete.Enabled = True
         Next
         Return "OK"
     End Function
