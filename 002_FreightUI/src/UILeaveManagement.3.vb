@@ -256,6 +256,7 @@ Partial Public Class UILeaveManagement
             selectLeave()
             selectPendingLeave1()
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
     Private Sub GetEmailAndSendMail()
@@ -287,17 +288,17 @@ Partial Public Class UILeaveManagement
             vLeave.LeaveEnd = dtpLeaveEndDate.Value.Date
             vLeave.Notes = txtLeaveNotes.Text
             vLeave.employee = New employee(employeeID)
-            ' This reads as (myEmployeeID = empDeptHeadID) Or (GM And employeeID =
-            ' leaveApproverID). If the user is the department head, or a GM filing for themselves,
+            ' This reads as (employeeID = empDeptHeadID) Or (GM And employeeID =
+            ' leaveApproverID). If the employee is the department head, or a GM filing for themselves,
             ' approvedBy is employee 0 and no approver is recorded.
-            If myEmployeeID = empDeptHeadID Or GM = True And employeeID = leaveApproverID Then
+            If employeeID = empDeptHeadID Or GM = True And employeeID = leaveApproverID Then
                 vLeave.approvedBy = New employee(0)
             Else
                 vLeave.approvedBy = New employee(leaveApproverID)
             End If
             vLeave.EmployeeReliever = New employee(RelieverID)
-            ' A non-numeric label makes CInt throw. The empty Catch then drops the save without a
-            ' message.
+            ' A non-numeric label makes CInt throw. The Catch then passes the error on to the
+            ' caller.
             vLeave.noOfDays = CInt(lblDays.Text)
             vLeave.ExcuseType = cboExcuseType.Text
             vLeave.userdetail = New User(myuserid)
@@ -307,9 +308,11 @@ Partial Public Class UILeaveManagement
                 selectLeave()
                 ' After a successful save the link stays disabled until something re-enables it.
                 lnkAddLeave.Enabled = False
+            Else
+                Throw New Exception("Leave not saved")
             End If
         Catch ex As Exception
-
+            Throw
         End Try
     End Sub
     Private Sub addPermission()
@@ -325,7 +328,7 @@ Partial Public Class UILeaveManagement
                 selectPermissions()
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -337,8 +340,8 @@ Partial Public Class UILeaveManagement
             vLeave.LeaveEnd = dtpLeaveEndDate.Value.Date
             vLeave.Notes = txtLeaveNotes.Text
             vLeave.employee = New employee(employeeID)
-            ' Same precedence as in addLeave, except this tests the selected employeeID against
-            ' the department head, not the logged-in user.
+            ' Same precedence as in addLeave, testing the selected employeeID against the
+            ' department head.
             If employeeID = empDeptHeadID Or GM = True And employeeID = leaveApproverID Then
                 vLeave.approvedBy = New employee(0)
             Else
@@ -357,9 +360,11 @@ Partial Public Class UILeaveManagement
                 selectLeave()
                 lnkAddLeave.Enabled = False
                 lnkAddLeave.Text = "Save"
+            Else
+                Throw New Exception("Leave not updated")
             End If
         Catch ex As Exception
-
+            Throw
         End Try
     End Sub
 
