@@ -12,13 +12,14 @@ Partial Public Class UILeaveManagement
             leave.userdetail = New User(myuserid)
             leave.ExcuseType = cboPermissions.Text
             leave.EmployeeLeaveID = PermissionID
-            ' The button goes back to "Save" only on a successful edit. Failures are swallowed and
+            ' The button goes back to "Save" only on a successful edit. Failures show a message and
             ' leave the form unchanged.
             If leave.editemployeePermissions Then
                 selectPermissions()
                 btnSavePermission.Text = "Save"
             End If
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
     Private Sub selectLeave()
@@ -155,15 +156,14 @@ Partial Public Class UILeaveManagement
             If lvOnLeave.Items.Count = 1 Then
                 Dim myItem As ListViewItem = lvOnLeave.Items(0)
 
-                ' Reads back by subitem index: 1 start, 2 end, 4 and 8 excuse type, 6 leave ID, 7
+                ' Reads back by subitem index: 1 start, 2 end, 8 excuse type, 6 leave ID, 7
                 ' employee ID. Changing the subitem order above shifts these.
                 OnLeaveID = CInt(myItem.SubItems.Item(6).Text)
                 OnLeaveType = myItem.SubItems.Item(8).Text
                 OnLeaveEmployeeID = CInt(myItem.SubItems.Item(7).Text)
-                LType = CDate(myItem.SubItems.Item(4).Text)
                 StartDate = CDate(myItem.SubItems.Item(1).Text)
                 EndDate = CDate(myItem.SubItems.Item(2).Text)
-                If LType = "MATERNITY LEAVE" Or LType = "SICK LEAVE" Then
+                If OnLeaveType = "MATERNITY LEAVE" Or OnLeaveType = "SICK LEAVE" Then
                     DaysSpent = ld.WorkDaysMaternity(StartDate, EndDate, 0, False, "PAID ANNUAL LEAVE", 0)
                 Else
                     DaysSpent = ld.WorkDays(StartDate, EndDate, 0, False, "PAID ANNUAL LEAVE", 0)
@@ -299,7 +299,7 @@ Partial Public Class UILeaveManagement
 
     Private Sub lvPending_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles lvPending.Click
         ' Subitem indices follow selectPendingLeave: 1 start date, 6 status, 8 leave ID. There is
-        ' no Try here, so a missing selection raises out of the handler.
+        ' no Try here; the KeyUp handler calls this only when a row is selected.
         Dim objView As ListViewItem = lvPending.SelectedItems(0)
         pendingLeaveID = CInt(objView.SubItems(8).Text)
         pendingStatus = objView.SubItems(6).Text
@@ -358,7 +358,7 @@ Partial Public Class UILeaveManagement
 
     End Sub
     Private Sub lvPending_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles lvPending.KeyUp
-        If e.KeyData = Keys.Up Or e.KeyData = Keys.Down Then
+        If (e.KeyData = Keys.Up Or e.KeyData = Keys.Down) AndAlso lvPending.SelectedItems.Count > 0 Then
             lvPending_Click(sender, e)
         End If
     End Sub
@@ -376,18 +376,18 @@ Partial Public Class UILeaveManagement
                 Exit Sub
             End If
         End If
-        If leave.ApproveLeave Then
+        Dim approved As Boolean = leave.ApproveLeave
+        If approved Then
             MsgBox("Approved")
         End If
         ' Absences go straight through approval, authorization, calendar entry and leave taken in
         ' one click.
-        If PendingLeaveType = "ABSENT" Then
+        If approved And PendingLeaveType = "ABSENT" Then
             If leave.AuthorizeLeave Then
-                ' The calendar entry is made only when authorization succeeds. LeaveTaken below is
-                ' called either way.
+                ' The calendar entry and LeaveTaken are made only when authorization succeeds.
                 ld.WorkDays(pLeaveDate.Date, pLeaveEndDate.Date, PendingEmployeeID, False, PendingLeaveType, pendingLeaveID)
+                leave.LeaveTaken()
             End If
-            leave.LeaveTaken()
         End If
         btnApprove.Enabled = False
         selectPendingLeave1()
