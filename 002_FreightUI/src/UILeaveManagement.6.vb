@@ -16,10 +16,10 @@ Partial Public Class UILeaveManagement
         ' none selected, nothing changes and earlier values stay.
         For Each p In lvPermissions.SelectedObjects
             temppunch = p
-            PermissionID = p.EmployeeLeaveID
-            dtpPermissionDate.Value = p.LeaveDate
             PermissionEmployeeID = p.employee.employeeid
             PermissionEmployeeDeptID = p.employee.Dept.deptid
+            PermissionID = p.EmployeeLeaveID
+            dtpPermissionDate.Value = p.LeaveDate
             cboPermissionsEmployees.Text = p.employee.CompleteName
             txtPermisionNote.Text = p.Notes
             cboPermissions.Text = p.ExcuseType
@@ -53,8 +53,9 @@ Partial Public Class UILeaveManagement
             PendingLeaveType = p.ExcuseType
             temppunch = Nothing
 
-            ' If the lookup throws, mydeptHeading keeps its earlier value and the department-head
-            ' check below uses that.
+            ' If the lookup throws or finds nothing, mydeptHeading stays empty and the department-head
+            ' check below matches no named department.
+            mydeptHeading = ""
             Try
                 mydept = mydept.selectdeptByDeptHead(myEmployeeID, PendingEmployeeDeptID)
                 mydeptHeading = mydept.name
@@ -212,14 +213,16 @@ Partial Public Class UILeaveManagement
 
     Private Async Sub lvPending1_Click(sender As Object, e As EventArgs) Handles lvPending1.Click
 
-        ' An exception in the loop ends it, leaving the buttons as set so far.
+        ' An exception in the loop ends it; the action buttons are then hidden.
         Try
 
 
             Dim func1 = Await GetPendingObjects()
 
         Catch ex As Exception
-
+            btnApprove.Visible = False : btnUnApprove.Visible = False : btnAuthorize.Visible = False
+            btnUnAuthorize.Visible = False : btnLeaveTaken.Visible = False
+            MsgBox(ex.Message)
         End Try
 
     End Sub
@@ -230,7 +233,8 @@ Partial Public Class UILeaveManagement
             Dim func1 = Await GetPermisiongObjects()
 
         Catch ex As Exception
-
+            PermisionCleaner()
+            MsgBox(ex.Message)
         End Try
     End Sub
 End Class
