@@ -47,7 +47,7 @@ Public Class UILineFreightPaymentList
             Next
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
 
     End Sub
@@ -227,9 +227,11 @@ Public Class UILineFreightPaymentList
         Dim freightpayble As New freightpayment(0, 0, 0, 0, Nothing, Nothing, "", Nothing, Nothing, Nothing, "")
 
 
-        ' The values come from the last row click, not the current selection. If no row was
-        ' clicked, all three are zero.
+        ' The values are read from the current selection. If no row is selected, nothing is deleted.
+        If lvFreight.SelectedItems.Count = 0 Then Exit Sub
+        lvFreight_Click(lvFreight, e)
         freightpayble.deleteLinefreightpayment(paymentID, amtPaid, FreightID)
+        selectFreightByPeriod()
 
     End Sub
 
