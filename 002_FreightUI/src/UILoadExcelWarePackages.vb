@@ -78,12 +78,15 @@ Public Class UILoadExcelWarePackages
                 btnSelectFile.Enabled = False
             End If
         Catch ex As Exception
+            MessageBox.Show(ex.Message, "Something went wrong.", MessageBoxButtons.OK)
+        Finally
+            If MyConnection IsNot Nothing Then MyConnection.Close()
         End Try
     End Sub
     Private Sub btnSaveInDB_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSaveInDB.Click
+        Dim reader As MySql.Data.MySqlClient.MySqlDataReader = Nothing
         Try
             If con.connect Then
-                Dim reader As MySql.Data.MySqlClient.MySqlDataReader
                 ' The grid's last row is the blank new-row entry, so the loop stops one row before
                 ' RowCount - 1.
                 For i = 0 To DataGridView1.RowCount - 2
@@ -133,6 +136,8 @@ Public Class UILoadExcelWarePackages
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Something went wrong.", MessageBoxButtons.OK)
         Finally
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
+            If con._cn IsNot Nothing Then con._cn.Close()
             cmd.Parameters.Clear()
         End Try
     End Sub
@@ -185,14 +190,16 @@ Public Class UILoadExcelWarePackages
             Dim generator As New BarCodeGenerator(settings)
 
 
-            Dim Image1 As Drawing.Image = generator.GenerateImage()
             Dim Imagems1 As New System.IO.MemoryStream
-            Image1.Save(Imagems1, System.Drawing.Imaging.ImageFormat.Jpeg)
+            Using Image1 As Drawing.Image = generator.GenerateImage()
+                Image1.Save(Imagems1, System.Drawing.Imaging.ImageFormat.Jpeg)
+            End Using
 
             FileSize = CUInt(Imagems1.Length)
             ' GetBuffer returns the whole internal buffer, which can be longer than the image.
             ' FileSize keeps the real byte count.
             arrImage = Imagems1.GetBuffer
+            Imagems1.Dispose()
 
             Dim package As New package(packageID, Nothing, Nothing, "", "", "", 0, "", "", 0D, "", Date.MinValue, "", Nothing, Nothing, Nothing, Nothing, Nothing, 0, "", Nothing, Nothing, arrImage, Nothing, Date.MinValue, Nothing, 0, 0, 0, 0, 0D, 0D, 0D, 0D, 0, 0, 0, Nothing, "", 0)
             package.AddBarcode()
