@@ -85,9 +85,10 @@ Public Class UILoanPayment
 
             ' With exactly one loan, it is chosen automatically and the amount defaults to its
             ' full balance.
+            loanid = 0 : loanBal = 0
             If lvResults.Items.Count = 1 Then
                 With lvResults.Items(0)
-                    accountItemName = .SubItems(7).Text
+                    If Me.cboCashTransfer.SelectedItem Is Nothing Then accountItemName = .SubItems(7).Text
                     loanid = CInt(.SubItems(9).Text)
                     txtAmountPaid.Text = .SubItems(4).Text
                     Me.cboMyemployee.Text = .SubItems(10).Text 'employee
@@ -164,7 +165,7 @@ Public Class UILoanPayment
         ' This only sets error icons; the checks below decide whether saving goes ahead.
         myerrors()
 
-        If Me.cboMyemployee.Text = "" Or accountItemName = "" Or Me.txtAmountPaid.Text = "" Then
+        If Me.cboMyemployee.Text = "" Or accountItemName = "" Or Me.txtAmountPaid.Text = "" Or loanid = 0 Then
             Me.lblMessage.Text = "Please check payment details"
             Exit Sub
         End If
@@ -206,7 +207,7 @@ Public Class UILoanPayment
 
 
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Payment not saved")
         End Try
     End Sub
     Private Sub EmployeeLoan()
@@ -244,8 +245,13 @@ Public Class UILoanPayment
     End Sub
 
     Private Sub btnAdd_Click_1(sender As Object, e As EventArgs) Handles btnAdd.Click
-        ' IIf evaluates both branches, so CDec throws on non-numeric text. Empty text counts as 0.
-        If CDec(IIf(Me.txtAmountPaid.Text.Trim = "", 0, Me.txtAmountPaid.Text)) > loanBal Then
+        ' Non-numeric text is rejected here. Empty text counts as 0.
+        Dim amount As Decimal = 0
+        If Me.txtAmountPaid.Text.Trim <> "" AndAlso Not Decimal.TryParse(Me.txtAmountPaid.Text.Trim, amount) Then
+            Me.lblMessage.Text = "Please enter a valid amount"
+            Exit Sub
+        End If
+        If amount > loanBal Then
             ' MsgBoxStyle.Information shows only an OK button, so this prompt returns Ok and exits
             ' without saving.
             If MsgBox("Amount More than Loan Amount?", MsgBoxStyle.Information, "Check Amount") = MsgBoxResult.Ok Then
@@ -327,9 +333,8 @@ Public Class UILoanPayment
         ' This requires a selected row; with none, SelectedItems(0) throws and there is no Try
         ' here.
         With lvResults.SelectedItems(0)
-            ' This replaces any accountItemName set from cboCashTransfer with the loan's pay mode
-            ' column.
-            accountItemName = .SubItems(7).Text
+            ' The loan's pay mode column is used only when no account is chosen in cboCashTransfer.
+            If Me.cboCashTransfer.SelectedItem Is Nothing Then accountItemName = .SubItems(7).Text
             loanid = CInt(.SubItems(9).Text)
             loanBal = CDec(.SubItems(4).Text)
             Me.cboMyemployee.Text = .SubItems(10).Text 'employee
