@@ -46,6 +46,7 @@ Public Class UILocation
                 worker.Start()
             End If
         Catch ex As Exception
+            MsgBox(ex.Message, vbCritical + vbOKOnly, "Save")
 
         End Try
     End Sub
@@ -75,6 +76,7 @@ Public Class UILocation
             End If
             worker.Start()
         Catch ex As Exception
+            MsgBox(ex.Message, vbCritical + vbOKOnly, "Load")
 
         End Try
     End Sub
@@ -114,6 +116,7 @@ Public Class UILocation
                 worker.Start()
             End If
         Catch ex As Exception
+            MsgBox(ex.Message, vbCritical + vbOKOnly, "Update")
 
         End Try
     End Sub
@@ -137,6 +140,7 @@ Public Class UILocation
             End If
             worker.Start()
         Catch ex As Exception
+            MsgBox(ex.Message, vbCritical + vbOKOnly, "Delete")
 
         End Try
     End Sub
@@ -225,9 +229,13 @@ Public Class UILocation
         End Try
     End Sub
     Private Sub btnDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDelete.Click
-        ' The fixed status location is found by its name in the text box, not by id, and the
-        ' comparison ignores case.
-        If txtLocation.Text.ToUpper = "RECEIVED BY CLIENT".ToUpper Then
+        ' The fixed status location is found by its name in the text box and by the stored name of
+        ' the row with the chosen id, and the comparison ignores case.
+        Dim storedName As String = txtLocation.Text
+        For Each rowItem As ListViewItem In lvResults.Items
+            If rowItem.SubItems.Item(2).Text = lblId.Text Then storedName = rowItem.Text
+        Next
+        If txtLocation.Text.ToUpper = "RECEIVED BY CLIENT".ToUpper OrElse storedName.ToUpper = "RECEIVED BY CLIENT".ToUpper Then
             MsgBox("Cannot be deleted", vbCritical + vbOKOnly, "Delete")
         Else
             Dim intsal As Integer = MsgBox("Are you sure you want to delete the selected record", vbYesNo + vbQuestion, "Deleteion Confirmation")
@@ -252,16 +260,6 @@ Public Class UILocation
         Catch ex As Exception
 
         End Try
-    End Sub
-    Private Sub Addlocation_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        Try
-            Me.Dispose()
-            components.Dispose()
-
-        Catch ex As Exception
-
-        End Try
-
     End Sub
     Private Sub UIlocation_Load(sender As Object, e As System.EventArgs) Handles MyBase.Load
         Try
