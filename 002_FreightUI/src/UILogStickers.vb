@@ -36,7 +36,8 @@ Public Class UILogStickers
             ' seconds later.
             worker.Start()
         Catch ex As Exception
-
+            lblSaveResults.Text = "Save Unsuccessful"
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Save Unsuccessful")
         End Try
     End Sub
 
@@ -63,6 +64,7 @@ Public Class UILogStickers
             End If
             worker.Start()
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Load Unsuccessful")
         End Try
     End Sub
 
@@ -90,6 +92,8 @@ Public Class UILogStickers
             Me.lvResults.Enabled = True
             worker.Start()
         Catch ex As Exception
+            lblSaveResults.Text = "Update Unsuccessful"
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Update Unsuccessful")
         End Try
     End Sub
 
@@ -113,6 +117,8 @@ Public Class UILogStickers
             End If
             worker.Start()
         Catch ex As Exception
+            lblSaveResults.Text = "Delete Unsuccessful"
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Delete Unsuccessful")
         End Try
     End Sub
 
@@ -223,19 +229,6 @@ Public Class UILogStickers
             Me.lvResults.Enabled = False
         Catch ex As Exception
         End Try
-    End Sub
-
-    Private Sub AddLogSticker_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-
-        Try
-
-            MyBase.Dispose()
-            components.Dispose()
-
-        Catch ex As Exception
-
-        End Try
-
     End Sub
 
     Private Sub UILogSticker_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
