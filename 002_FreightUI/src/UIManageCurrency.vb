@@ -103,7 +103,7 @@ Public Class UIManageCurrency
             End If
             Dim clsFreightCurrency As New freightcurrency(0, "", 0, "")
             clsFreightCurrency.freightcurrency = txtCurrencyName.Text
-            ' A non-numeric rate makes CDec throw. The empty Catch then ends the save with no
+            ' A non-numeric rate makes CDec throw. The Catch then ends the save with a
             ' message and the form stays in Save mode.
             clsFreightCurrency.exchangerate = CDec(txtExchangeRate.Text)
             clsFreightCurrency.currencysymbol = txtSymbol.Text
@@ -128,7 +128,7 @@ Public Class UIManageCurrency
             lvResults.Enabled = True
             btnDelete.Enabled = False
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Save Unsuccessful")
         End Try
     End Sub
 
@@ -143,7 +143,13 @@ Public Class UIManageCurrency
 
         clsFreightCurrency.freightcurrencyid = CurrencyID
         clsFreightCurrency.freightcurrency = txtCurrencyName.Text
-        clsFreightCurrency.exchangerate = CDec(txtExchangeRate.Text)
+        Try
+            clsFreightCurrency.exchangerate = CDec(txtExchangeRate.Text)
+        Catch ex As Exception
+            lblSaveResults.Text = "Invalid exchange rate"
+            worker.Start()
+            Exit Sub
+        End Try
         clsFreightCurrency.currencysymbol = txtSymbol.Text
         clsFreightCurrency.freightcurrencyuser = New User(myuserid)
         clsFreightCurrency.CurrencyUnit = txtCurrencyUnit.Text
@@ -194,7 +200,7 @@ Public Class UIManageCurrency
 
             Next
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Load Error")
         End Try
     End Sub
     Private Sub deleteInfo()
@@ -212,7 +218,7 @@ Public Class UIManageCurrency
         btnExit.Text = "E&xit"
 
         btnDelete.Enabled = False
-        lvResults.Items.Clear()
+        fill_Listview()
 
     End Sub
     ''' <summary>
