@@ -93,7 +93,7 @@ Public Class UIManifestList
             ' Both pickers start at the current date, so the first list covers only today's bills.
             fill_Listview_interval(dtpFrom.Value.Date, dtpTo.Value.Date)
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Manifest List")
         End Try
     End Sub
     ''' <summary>
@@ -147,7 +147,7 @@ Public Class UIManifestList
         Try
             fill_Listview_interval(dtpFrom.Value.Date, dtpTo.Value.Date)
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Manifest List")
         End Try
     End Sub
 
@@ -271,13 +271,13 @@ Public Class UIManifestList
                 Dim l As ListViewItem
                 l = lvManifest.SelectedItems.Item(i)
                 ar.Add(l.Text)
-                _container = l.SubItems(2).Text
+                _container = l.SubItems(5).Text
                 l = Nothing
             Next
             Dim arr As ArrayList = ar
-            ' Only exactly two bills reach the combined form. More are refused with a message.
-            ' Fewer make ar(1) throw, and the empty Catch then opens nothing.
-            If ar.Count > 2 Then
+            ' Only exactly two bills reach the combined form. Any other count is refused with a
+            ' message.
+            If ar.Count <> 2 Then
                 MsgBox("Can only comine 2 BLs", MsgBoxStyle.Information, "No. of BLs")
                 Exit Sub
             End If
@@ -323,6 +323,7 @@ Public Class UIManifestList
         ' The typed bill becomes the print target as soon as it is typed, before OK reloads the
         ' list.
         _billofLading = txtHseBillofLading.Text
+        _container = ""
         If txtHseBillofLading.TextLength > 0 Then
             btnOK.Enabled = True
         Else
