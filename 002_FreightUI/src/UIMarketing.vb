@@ -29,10 +29,10 @@ Public Class UIMarketing
                 btnAdd.Text = "&Update Campaign"
                 btnExit.Text = "&Cancel"
             Case "&Update Campaign"
-                ' myerrors only marks empty fields and does not stop the update. Updateinfo has no
-                ' early return for an empty client or contact mode.
+                ' myerrors only marks empty fields. The update runs only when client and contact
+                ' mode are filled.
                 myerrors()
-                Updateinfo()
+                If cboClient.Text <> "" And cboContactMode.Text <> "" Then Updateinfo()
             Case "&Save New Campaign"
                 ' saveinfo returns without saving when client or contact mode is empty, so these
                 ' error marks are the only feedback.
@@ -62,8 +62,7 @@ Public Class UIMarketing
             campaign.NextContactDate = dtpNextFollowupDate.Value.Date
 
             ' The form is reset and the list reloaded only on success. On failure the entered
-            ' values stay for another try. Any exception is swallowed before the message timer
-            ' starts.
+            ' values stay for another try. An exception is reported as not saved.
             If campaign.addmarketingcampaign() = True Then
                 lblSaveResults.Text = "Save Successful"
                 cleaner()
@@ -76,7 +75,8 @@ Public Class UIMarketing
             End If
             worker.Start()
         Catch ex As Exception
-
+            lblSaveResults.Text = "Not Saved"
+            worker.Start()
         End Try
     End Sub
 
@@ -156,7 +156,8 @@ Public Class UIMarketing
             End If
             worker.Start()
         Catch ex As Exception
-
+            lblSaveResults.Text = "Save Unsuccessful"
+            worker.Start()
         End Try
     End Sub
 
@@ -220,7 +221,7 @@ Public Class UIMarketing
             ' The count shown is the number of rows after SetObjects.
             lblNoOfCampaigns.Text = lvCampaigns.Items.Count
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
     Private Sub loadCampaignsByStatus()
@@ -231,7 +232,7 @@ Public Class UIMarketing
             lvCampaigns.SetObjects(ar)
             lblNoOfCampaigns.Text = lvCampaigns.Items.Count
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
 
     End Sub
@@ -244,7 +245,7 @@ Public Class UIMarketing
             lvCampaigns.SetObjects(ar)
             lblNoOfCampaigns.Text = lvCampaigns.Items.Count
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
 
     End Sub
