@@ -19,8 +19,9 @@ Public Class UIMarketingDailyFollowUps
     End Sub
 
     Private Sub btnNewClient_Click(sender As Object, e As EventArgs) Handles btnNewClient.Click
-        Dim newclientstusimus As New AddClientsMarketing
-        newclientstusimus.ShowDialog()
+        Using newclientstusimus As New AddClientsMarketing
+            newclientstusimus.ShowDialog()
+        End Using
         ' Reloads after the dialog closes so a client added there shows up in the list.
         loadAllClients()
     End Sub
