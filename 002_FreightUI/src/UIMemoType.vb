@@ -66,7 +66,8 @@ Public Class UIMemoType
       lvResults.Enabled = True
       btnDelete.Enabled = False
     Catch ex As Exception
-
+      lblsaveresults.Text = "Save Unsuccessful"
+      MsgBox(ex.Message)
     End Try
   End Sub
   Private Sub worker_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles worker.Tick
@@ -94,6 +95,7 @@ Public Class UIMemoType
       Next
       worker.Start()
     Catch ex As Exception
+      MsgBox(ex.Message)
     End Try
 
   End Sub
@@ -131,6 +133,9 @@ Public Class UIMemoType
       worker.Start()
 
     Catch ex As Exception
+      lblsaveresults.Text = "Update Unsuccessful"
+      lvResults.Enabled = True
+      MsgBox(ex.Message)
     End Try
   End Sub
 
@@ -184,7 +189,7 @@ Public Class UIMemoType
     btnAdd.Text = "&Add"
     lvResults.Enabled = True
     btnDelete.Enabled = False
-    If btnExit.Text = "E&xit" Then Me.Close()
+    If btnExit.Text = "E&xit" Then Me.Close() Else btnExit.Text = "E&xit"
   End Sub
   Private Sub UITerms_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
     fill_Listview()
