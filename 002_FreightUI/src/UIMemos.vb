@@ -470,8 +470,8 @@ Public Class UIMemos
             ' staff only appear after a department is ticked.
             If lvDepts.CheckedItems.Count > 0 Then
                 saveMemo()
-                ' memoID comes from addmemo inside saveMemo. If saveMemo throws before addmemo,
-                ' memoID keeps whatever value it held before this save.
+                ' memoID comes from addmemo inside saveMemo. If saveMemo fails, it rethrows and
+                ' the steps below are skipped.
                 If memoID > 0 Then
                     ' Department rows are stored only when no individual staff are ticked.
                     ' Otherwise only the ticked staff, with their Copy flags, are stored.
@@ -541,6 +541,10 @@ Public Class UIMemos
         txtAmount.Text = 0
         txtMemoNotes.Text = ""
         txtSubject.Text = ""
+        txtPayee.Text = ""
+        txtChequeNo.Text = ""
+        txtPurpose.Text = ""
+        lvTable.Items.Clear()
         With lvDepts
             For n = 0 To .Items.Count - 1
 
@@ -580,8 +584,8 @@ Public Class UIMemos
                 .memotype = New memotype(memoTypeID, "", "", "", Nothing, False)
                 .user = New User(myuserid, "", "", "", "", Nothing, "", True, True, True, True, True, True, False, False, False, False, False, False, False, False, False, False, False, False, False, False, False, False, False, False, True, True, False, True, True, False, False, False, False, False, False, False, False, False, False, False, False)
                 .Notes = txtMemoNotes.Text
-                ' CDec throws on an empty or non-numeric amount. The surrounding Try swallows it
-                ' and no memo is added.
+                ' CDec throws on an empty or non-numeric amount. The surrounding Try reports it and
+                ' rethrows, and no memo is added.
                 .memoamount = CDec(txtAmount.Text)
                 .RequestApproval = requestApproval
                 .ChequeNo = txtChequeNo.Text
@@ -602,7 +606,8 @@ Public Class UIMemos
                 memoID = .addmemo
             End With
         Catch ex As Exception
-
+            MsgBox("Memo could not be saved: " & ex.Message)
+            Throw
         End Try
     End Sub
     Private Sub UpdateMemo()
@@ -635,7 +640,8 @@ Public Class UIMemos
                 .Updatememo()
             End With
         Catch ex As Exception
-
+            MsgBox("Memo could not be updated: " & ex.Message)
+            Throw
         End Try
     End Sub
 
@@ -1138,9 +1144,11 @@ Public Class UIMemos
                     lvTable.Items.Add(item0)
                 Next
             End If
-            ' Runs even when the memo has no table rows, so loading a memo without rows resets the
-            ' amount to 0.
-            calc_total_amounttax()
+            ' Runs only when the memo has table rows, so a memo without rows keeps its stored
+            ' amount.
+            If lvTable.Items.Count > 0 Then
+                calc_total_amounttax()
+            End If
 
         Catch ex As Exception
 
@@ -1204,10 +1212,10 @@ Public Class UIMemos
                     Catch ex As Exception
 
                     End Try
+                    lvTable.SelectedItems.Item(0).Remove()
+                    calc_total_amounttax()
+                    btnDelete.Enabled = False
                 End If
-                lvTable.SelectedItems.Item(0).Remove()
-                calc_total_amounttax()
-                btnDelete.Enabled = False
 
             End If
 
