@@ -52,7 +52,7 @@ Public Class UIMergeCharges
                 lvKeep.Items.Add(listviewIt)
             Next
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Merge Charges")
         End Try
     End Sub
 
@@ -92,7 +92,7 @@ Public Class UIMergeCharges
                 lvMerge.Items.Add(listviewIt)
             Next
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Merge Charges")
         End Try
     End Sub
 
@@ -161,6 +161,11 @@ Public Class UIMergeCharges
                 If lvMerge.CheckedItems.Count = 0 Then
                     Exit Sub
                 End If
+                If lvKeep.CheckedItems.Count <> 1 Then
+                    MsgBox("Tick one charge to keep.", MsgBoxStyle.Exclamation, "Merge Charges")
+                    Exit Sub
+                End If
+                ClKeepID = CInt(lvKeep.CheckedItems(0).SubItems(1).Text)
                 Dim charge As New LansaVex.charge(0, "", "", 0, 0, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, "", "", Nothing, Nothing, Nothing, "", False, Nothing)
                 Dim success As Boolean
                 Do
@@ -168,10 +173,12 @@ Public Class UIMergeCharges
                         With charge
                             ClMergeID = CInt(lvMerge.CheckedItems(i).SubItems(1).Text)
                             ' Each ticked charge is merged into ClKeepID in list order. The first
-                            ' failure exits with no message, and earlier merges are not undone.
+                            ' failure (MergeCharges shows it) stops here, earlier merges are not
+                            ' undone, and the lists are rebuilt.
                             success = charge.MergeCharges(ClKeepID, ClMergeID)
                             If success = True Then
                             Else
+                                loadLists()
                                 Exit Sub
                             End If
 
@@ -185,7 +192,8 @@ Public Class UIMergeCharges
                 loadLists()
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Merge Charges")
+            loadLists()
         End Try
     End Sub
 
