@@ -43,6 +43,7 @@ Public Class UIMergeClients
             ' The rows are client objects. The columns bind to their name and TIN by AspectName.
             lvKeepClient.SetObjects(_ar)
         Catch ex As Exception
+            MsgBox("Clients could not be loaded: " & ex.Message, MsgBoxStyle.Exclamation, "Merge clients")
         End Try
 
     End Sub
@@ -107,6 +108,7 @@ Public Class UIMergeClients
             Next
 
         Catch ex As Exception
+            MsgBox("Clients could not be loaded: " & ex.Message, MsgBoxStyle.Exclamation, "Merge clients")
         End Try
 
     End Sub
@@ -187,17 +189,22 @@ Public Class UIMergeClients
                 ' This check comes after the confirmation. With no duplicate ticked, nothing is
                 ' merged.
                 If lvMerge.CheckedItems.Count = 0 Then Exit Sub
+                If ClKeepID = 0 OrElse lvKeepClient.CheckedObjects.Count <> 1 OrElse CType(lvKeepClient.CheckedObjects(0), client).clientid <> ClKeepID Then
+                    MsgBox("Select one client to keep.", MsgBoxStyle.Exclamation, "Merge clients")
+                    Exit Sub
+                End If
 
                 numMergeItems = 0
                 cl = New client(0, "", "", "", "", "", "", "", "", "", 0.0, 1, "", Nothing, "", 0.0, False, "", "", Nothing, 0.0)
-                ' Each ticked row's id is read by its index. The first merge that fails stops the
-                ' rest, with no message and no reload. Merges already done stay done.
+                ' Each ticked row's id is read by its index. The first merge that fails (MergeClients
+                ' shows it) stops the rest and reloads the lists. Merges already done stay done.
                 Do
                     For Each lvI As ListViewItem In lvMerge.CheckedItems
                         With cl
                             ClMergeID = lvMerge.CheckedItems(numMergeItems).SubItems(1).Text
                             If cl.MergeClients(ClKeepID, ClMergeID) Then
                             Else
+                                Call loadLists()
                                 Exit Sub
                             End If
                         End With
@@ -211,7 +218,8 @@ Public Class UIMergeClients
             End If
 
         Catch ex As Exception
-
+            MsgBox("Merging stopped: " & ex.Message, MsgBoxStyle.Exclamation, "Merge clients")
+            Call loadLists()
         End Try
     End Sub
 
@@ -287,6 +295,7 @@ Public Class UIMergeClients
             Else
                 ' This leaves the id of the last checked client. If more than one is checked, all
                 ' are cleared below.
+                ClKeepID = Nothing
                 For Each cl As client In lvKeepClient.CheckedObjects
                     keepClID = cl.clientid
                     ClKeepID = cl.clientid
@@ -338,7 +347,8 @@ Public Class UIMergeClients
         cl.TIN = e.NewValue
         If cl.updateClientTIN Then
         Else
-
+            MsgBox("TIN could not be saved.", MsgBoxStyle.Exclamation, "Merge clients")
+            e.Cancel = True
         End If
     End Sub
 End Class
