@@ -28,7 +28,7 @@ Public Class UIMergePorts
         Dim Ac As New port(0, "", "", "", "")
         Dim p As port
         lvKeep.Items.Clear()
-        ' Any error here leaves the list cleared or part filled, with no message.
+        ' Any error here leaves the list cleared or part filled, and its message is shown.
         Try
             _ar = Ac.selectport
             For Each p In _ar
@@ -39,6 +39,7 @@ Public Class UIMergePorts
                 lvKeep.Items.Add(li)
             Next
         Catch ex As Exception
+            MsgBox(ex.Message)
 
         End Try
     End Sub
@@ -58,6 +59,7 @@ Public Class UIMergePorts
                 lvMerge.Items.Add(li)
             Next
         Catch ex As Exception
+            MsgBox(ex.Message)
 
         End Try
     End Sub
@@ -73,6 +75,15 @@ Public Class UIMergePorts
             ' Subitem 1 holds the port id added by the fill methods, so these handlers depend on
             ' that column order.
             clid = CInt(e.Item.SubItems(1).Text)
+            If Not e.Item.Checked Then
+                If ClKeepID = clid Then ClKeepID = 0
+                Dim found As Boolean = False
+                For Each item As ListViewItem In lvMerge.Items
+                    If item.SubItems(1).Text = e.Item.SubItems(1).Text Then found = True
+                Next
+                If Not found Then lvMerge.Items.Add(New ListViewItem(New String() {clName, e.Item.SubItems(1).Text}))
+                Exit Sub
+            End If
             ClKeepID = CInt(e.Item.SubItems(1).Text)
 
             ' The kept port is removed from the merge list so a port cannot be merged into itself.
@@ -112,6 +123,10 @@ Public Class UIMergePorts
                 ' This is checked only after the confirmation, so answering Yes with nothing
                 ' ticked does nothing.
                 If lvMerge.CheckedItems.Count = 0 Then Exit Sub
+                If ClKeepID = 0 Then
+                    MsgBox("Tick one port to keep.")
+                    Exit Sub
+                End If
                 i = 0
                 y = New port(0, "", "", "", "")
                 Do
@@ -119,9 +134,11 @@ Public Class UIMergePorts
                         With y
                             ClMergeID = lvMerge.CheckedItems(i).SubItems(1).Text
                             ' A False result stops the remaining merges at once. Merges already
-                            ' done stay, and no message or refresh follows.
+                            ' done stay; a message is shown and the lists are reloaded.
                             If .Mergeports(ClKeepID, ClMergeID) Then
                             Else
+                                MsgBox("Merge failed")
+                                loadLists()
                                 Exit Sub
                             End If
 
@@ -136,6 +153,8 @@ Public Class UIMergePorts
                 loadLists()
             End If
         Catch ex As Exception
+            MsgBox(ex.Message)
+            loadLists()
 
         End Try
     End Sub
