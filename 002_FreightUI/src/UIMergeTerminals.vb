@@ -40,6 +40,7 @@ Public Class UIMergeTerminals
                 lvKeep.Items.Add(lvKeepItem)
             Next
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -59,6 +60,7 @@ Public Class UIMergeTerminals
 
             Next
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -66,10 +68,17 @@ Public Class UIMergeTerminals
         Try
             Dim name As String = e.Item.Text
             Dim id As Integer = e.Item.SubItems(1).Text
+            If Not e.Item.Checked Then
+                ClKeepID = 0
+                Dim backItem As New ListViewItem(name)
+                backItem.SubItems.Add(id.ToString)
+                lvMerge.Items.Add(backItem)
+                Exit Sub
+            End If
             ClKeepID = e.Item.SubItems(1).Text
 
             ' Drops the kept terminal from the merge list so it cannot be merged into itself; it
-            ' comes back only when the lists are reloaded.
+            ' comes back when it is unticked or the lists are reloaded.
             For Each item As ListViewItem In lvMerge.Items
                 If item.SubItems(1).Text = id Then
                     item.Remove()
@@ -99,18 +108,22 @@ Public Class UIMergeTerminals
                 ' Nothing is merged unless the user confirms and at least one merge row is ticked.
                 If lvMerge.CheckedItems.Count = 0 Then
                     Exit Sub
+                ElseIf ClKeepID = 0 Then
+                    MsgBox("Tick one terminal to keep.")
                 Else
                     Dim k As Integer = 0
                     Dim f As New terminal(0, "", Nothing, "")
                     Do
-                        ' k indexes CheckedItems. The first failed merge stops the rest, and
-                        ' terminals merged before it stay merged without a reload.
+                        ' k indexes CheckedItems. The first failed merge (MergeTerminals shows it)
+                        ' stops the rest, terminals merged before it stay merged, and the lists
+                        ' are reloaded.
                         For Each item As ListViewItem In lvMerge.CheckedItems
                             With f
                                 ClMergeID = lvMerge.CheckedItems.Item(k).SubItems(1).Text
 
                                 If f.MergeTerminals(ClKeepID, ClMergeID) = True Then
                                 Else
+                                    loadLists()
                                     Exit Sub
                                 End If
                             End With
@@ -125,7 +138,8 @@ Public Class UIMergeTerminals
                 End If
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message)
+            loadLists()
         End Try
 
     End Sub
