@@ -13,7 +13,7 @@ Public Class UIMonitoringBLs
             ' each item.
             Me.lvDeliveryPending.SetObjects(myarray)
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 
