@@ -17,8 +17,8 @@ Public Class UIMyReminders
         tsmnuEdit.Enabled = True
         tsViewDetails.Enabled = True
         Try
-            ' Throws when no row is selected; the catch then leaves the values from the previous
-            ' selection in place.
+            ' Throws when no row is selected; the catch then disables the menu items so the values
+            ' from the previous selection are not acted on.
             Dim lvo As ListViewItem = lvReminders.SelectedItems(0)
             ' Index 5 is the reminder id that fill_Listview adds last; there are only five
             ' columns, so it is stored but never shown. Keep this index in step with the order of
@@ -30,7 +30,9 @@ Public Class UIMyReminders
             remdate = lvo.SubItems(1).Text
             remby = lvo.SubItems(3).Text
         Catch ex As Exception
-
+            tsmnuCompleted.Enabled = False
+            tsmnuEdit.Enabled = False
+            tsViewDetails.Enabled = False
         End Try
 
     End Sub
@@ -123,12 +125,12 @@ Public Class UIMyReminders
         Dim nrem As Integer = 0
         Dim myRem As New reminder(Nothing, "", "", Nothing, Nothing, Nothing, False)
 
-        lvReminders.Items.Clear()
         Cursor.Current = Cursors.WaitCursor
 
         Try
 
             Dim lstReminders As ArrayList = Await myRem.selectUserreminder(myuserid)
+            lvReminders.Items.Clear()
 
             For Each drem As reminder In lstReminders
                 Dim lvItem As New ListViewItem(drem.reminderDetails)
@@ -170,7 +172,9 @@ Public Class UIMyReminders
             Cursor.Current = Cursors.Default
 
         Catch ex As Exception
-
+            Cursor.Current = Cursors.Default
+            lvReminders.Items.Clear()
+            lvReminders.Items.Add(New ListViewItem("Reminders could not be loaded: " & ex.Message))
         End Try
 
     End Sub
