@@ -4,11 +4,11 @@ Public Class UINewAssets
     Dim auser As New LansaVex.User(myuserid, "", "", "", "", Nothing, "", True, True, True, True, True, True, False, False, False, False, False, False, False, False, False, False, False, False, False, False, False, False, False, False, True, True, False, True, True, False, False, False, False, False, False, False, False, False, False, False, False)
     Dim assetID As Integer = 0
     ''' <summary>
-    ''' Int16 only holds ids up to 32767. A larger account id throws on assignment in
-    ''' cboCashTransfer_SelectedIndexChanged, and the catch leaves both ids at 0.
+    ''' Ids of the paying account chosen in cboCashTransfer_SelectedIndexChanged. If that
+    ''' handler throws, the catch leaves both ids at 0.
     ''' </summary>
-    Private CrAccID As Int16 = 0
-    Private CrAccItemID As Int16 = 0
+    Private CrAccID As Integer = 0
+    Private CrAccItemID As Integer = 0
     Private bankid As Integer = 0
     Dim AccountName As String = ""
     Private accountItemName As String = ""
@@ -204,7 +204,9 @@ Public Class UINewAssets
             End If
             pnlMain.Enabled = False
         Catch ex As Exception
-
+            lblSaveResults.Text = "Save Unsuccessfull"
+            worker.Start()
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Fixed Asset")
         End Try
     End Sub
     Private Sub updateInfo()
@@ -279,7 +281,9 @@ Public Class UINewAssets
             btnExit.Text = "E&xit"
             btnDelete.Enabled = False
         Catch ex As Exception
-
+            lblSaveResults.Text = "Update Unsuccessful"
+            worker.Start()
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Fixed Asset")
         End Try
     End Sub
     ''' <summary>
@@ -468,6 +472,7 @@ resetting:
                 lio.loadCheckingbanks(cboCashBank, CurrencyId, CrAccID, CrAccItemID)
                 bankid = CType(cboCashBank.SelectedItem, bank).bankid
                 pnlBank.Visible = True
+                cboCashBank.Visible = True
             Else
                 cboCashBank.DataSource = Nothing
                 cboCashBank.Items.Clear()
