@@ -71,7 +71,8 @@ Public Class UINewCompany
             lvResults.Enabled = True
             btnDelete.Enabled = False
         Catch ex As Exception
-
+            lblSaveResults.Text = "Save Unsuccessfull"
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Save Error")
         End Try
 
     End Sub
