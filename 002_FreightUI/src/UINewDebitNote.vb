@@ -7,6 +7,7 @@ Public Class UINewDebitNote
     ''' Set by addDebitNote and read by addInvoices for every linked invoice.
     ''' </summary>
     Dim dbNoteId As Integer
+    Private dbNoteSaved As Boolean
     Dim auser As New LansaVex.User(ModMain.myuserid)
 
     Private Sub UINewDebitNote_Load(sender As Object, e As EventArgs) Handles MyBase.Load
@@ -43,6 +44,7 @@ Public Class UINewDebitNote
                 Next
             End With
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
 
         End Try
 
@@ -79,10 +81,12 @@ Public Class UINewDebitNote
                 Next
             End With
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
 
         End Try
     End Sub
     Private Sub addDebitNote()
+        dbNoteSaved = False
         Try
             Dim debitnote As LansaVex.debitnote
             Dim debit As New LansaVex.debitnote
@@ -96,8 +100,10 @@ Public Class UINewDebitNote
                 .user = auser
                 debitnote = .adddebitnote
                 dbNoteId = debitnote.debitnoteid
+                dbNoteSaved = True
             End With
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
 
         End Try
     End Sub
@@ -119,6 +125,7 @@ Public Class UINewDebitNote
                 End If
             Next
             lblTotalAmount.Text = totalAmount
+            btnDebitNote.Enabled = lvInvoices.CheckedItems.Count > 0
 
         Catch ex As Exception
 
@@ -131,6 +138,7 @@ Public Class UINewDebitNote
     ''' </summary>
     Private Sub btnDebitNote_Click(sender As Object, e As EventArgs) Handles btnDebitNote.Click
         addDebitNote()
+        If Not dbNoteSaved Then Exit Sub
         addInvoices()
         fill_Listview()
     End Sub
