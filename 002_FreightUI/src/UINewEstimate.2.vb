@@ -87,7 +87,7 @@ Partial Public Class UINewEstimate
             ' Totals are recalculated once, after every row has been added.
             calc_total_amounttax()
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "")
         End Try
     End Sub
     Private Sub loadcharges()
@@ -145,7 +145,7 @@ Partial Public Class UINewEstimate
 
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "")
         End Try
     End Sub
     Private Sub selectBillLadingbyETAPeriod()
@@ -171,7 +171,7 @@ Partial Public Class UINewEstimate
 
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "")
         End Try
     End Sub
 
@@ -227,6 +227,7 @@ Partial Public Class UINewEstimate
             ' The wait cursor is reset on every path, including failure, so it is never left
             ' showing.
             Me.Cursor = Cursors.Default
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "")
         End Try
     End Sub
     Private Sub PortCallEstimate()
