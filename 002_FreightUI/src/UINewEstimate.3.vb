@@ -41,7 +41,8 @@ Partial Public Class UINewEstimate
 
             Cursor = Cursors.Default
         Catch ex As Exception
-
+            Cursor = Cursors.Default
+            MsgBox(ex.Message, , "Container")
         End Try
     End Sub
     Private Sub myerrors()
@@ -123,7 +124,8 @@ Partial Public Class UINewEstimate
 
             End If
         Catch ex As Exception
-
+            Cursor.Current = Cursors.Default
+            MsgBox(ex.Message, , "House Bill of Lading")
         End Try
 
 
@@ -320,10 +322,16 @@ Partial Public Class UINewEstimate
                 dtpETA.Enabled = False
             Case "&Update"
 
-                updatedetail()
+                Try
+                    updatedetail()
+                Catch ex As Exception
+                    MsgBox(ex.Message, , "Charge Amount")
+                    Exit Sub
+                End Try
                 btnAdd.Text = "&Add"
                 txtAmount.Text = ""
                 pnlCharges.Enabled = False
+                lvResults.Enabled = True
                 btnDelete.Enabled = True
                 btnDelete.Text = "&Cancel"
                 btnFinalOK.Enabled = True
@@ -334,7 +342,12 @@ Partial Public Class UINewEstimate
                     MsgBox("Please enter charge amount", , "Charge Amount")
                     Exit Sub
                 End If
-                addestimatedetails()
+                Try
+                    addestimatedetails()
+                Catch ex As Exception
+                    MsgBox(ex.Message, , "Charge Amount")
+                    Exit Sub
+                End Try
                 pnlCharges.Enabled = False
                 btnAdd.Text = "&Add"
                 lvResults.Enabled = True
