@@ -43,11 +43,16 @@ Partial Public Class UINewEstimate
         'check if it is what is being edited
         If ItemExist(FindListView) Then
             'if it is the same item update it
-            FindListView.SubItems(1).Text = CStr(CDec(txtAmount.Text))
+            If chkbxIncl.Checked = True Then
+                calc_Inclusive_Amt(txtAmount.Text)
+                FindListView.SubItems(1).Text = CStr(Math.Round(TotalInclusiveAmount, 2))
+            Else
+                FindListView.SubItems(1).Text = CStr(CDec(txtAmount.Text))
+            End If
             'recalculate tax
             If chkbxIncl.Checked = True Then
-                inc_calc_Levy(FindListView.SubItems(1).Text)
-                inc_calc_tax(CDec(FindListView.SubItems(1).Text) + totLevy)
+                calc_Levy(TotalInclusiveAmount)
+                calc_tax(TotalInclusiveAmount + totLevy)
             Else
                 calc_Levy(FindListView.SubItems(1).Text)
                 calc_tax(CDec(FindListView.SubItems(1).Text) + totLevy)
@@ -58,7 +63,9 @@ Partial Public Class UINewEstimate
             FindListView.SubItems(3).Text = CStr(tottax)
             FindListView.SubItems(7).Text = lblChargeId.Text
             FindListView.SubItems(9).Text = taxTableID
-            FindListView.SubItems(10).Text = lblestimatedetailID.Text
+            If CDbl(lblChargeId.Text) = oldChargeID Then
+                FindListView.SubItems(10).Text = lblestimatedetailID.Text
+            End If
             FindListView.SubItems(11).Text = txtDetails.Text
 
 
@@ -100,8 +107,7 @@ Partial Public Class UINewEstimate
     Private Sub calc_Inclusive_Amt(ByVal amt As Decimal)
         Try
             ' Assigning Nothing to these numeric fields sets them to zero. Any failure below,
-            ' including no charge being selected, is swallowed and leaves TotalInclusiveAmount at
-            ' 0.
+            ' including no charge being selected, is passed on to the caller.
             tottax = Nothing
             totLevy = Nothing
             TotalInclusiveAmount = Nothing
@@ -132,6 +138,7 @@ Partial Public Class UINewEstimate
             TotalInclusiveAmount = Math.Round(amt / (1 + charge + levy * charge + levy), 3)
 
         Catch ex As Exception
+            Throw
         End Try
     End Sub
     ''' <summary>
@@ -189,18 +196,14 @@ Partial Public Class UINewEstimate
             'if it is the same item then dont bother just update totals
 
             If MessageBox.Show(FindListView.SubItems(0).Text & " Aready Exist" & vbCrLf & "Do you wish to add to it", "Item Exist", MessageBoxButtons.YesNo) = System.Windows.Forms.DialogResult.Yes Then
-                ' The typed amount is added to the row's current amount, and levy and tax are
-                ' worked out again on the sum. Answering No leaves the row as it was.
-                FindListView.SubItems(1).Text = CDec(txtAmount.Text) + CDec(FindListView.SubItems(1).Text)
+                ' The typed amount (its net in tax-inclusive mode) is added to the row's current
+                ' amount, and levy and tax are worked out again on the sum. Answering No leaves the
+                ' row as it was.
+                FindListView.SubItems(1).Text = expAmount + CDec(FindListView.SubItems(1).Text)
 
                 'recalculate tax
-                If chkbxIncl.Checked = True Then
-                    inc_calc_Levy(FindListView.SubItems(1).Text)
-                    inc_calc_tax(CDec(FindListView.SubItems(1).Text) + totLevy)
-                Else
-                    calc_Levy(FindListView.SubItems(1).Text)
-                    calc_tax(CDec(FindListView.SubItems(1).Text) + totLevy)
-                End If
+                calc_Levy(FindListView.SubItems(1).Text)
+                calc_tax(CDec(FindListView.SubItems(1).Text) + totLevy)
 
                 FindListView.SubItems(2).Text = CStr(totLevy)
                 FindListView.SubItems(4).Text = CStr(CDbl(CDec(FindListView.SubItems(1).Text) + tottax) + totLevy)
@@ -260,8 +263,8 @@ Partial Public Class UINewEstimate
                 lvResults.Enabled = True
                 btnAdd.Text = "&Add"
             ElseIf btnDelete.Text = "&Delete" Then
-                ' Only an edited row has a stored estimate detail to delete. A failure while
-                ' deleting it is swallowed.
+                ' Only an edited row has a stored estimate detail to delete. If deleting it fails,
+                ' the row is kept in the list.
                 If edit = True Then
                     If MsgBox("Are you sure you want to delete the selected record", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Deletion Confirmation") = vbYes Then
 
@@ -269,10 +272,15 @@ Partial Public Class UINewEstimate
                             Dim myestdetail As New estimatedetail(lblestimatedetailID.Text, 0, 0, 0, Nothing, Nothing, 1, "", 0, Nothing)
                             If myestdetail.deleteestimatedetail() = 1 Then
                                 MsgBox("Deleted", MsgBoxStyle.Information, "")
+                            Else
+                                Exit Sub
                             End If
                         Catch ex As Exception
+                            MsgBox(ex.Message, MsgBoxStyle.Critical, "Deletion Failed")
+                            Exit Sub
                         End Try
-
+                    Else
+                        Exit Sub
                     End If
                 End If
                 ' With no row selected this throws, and the outer Catch ends the handler silently.
@@ -288,6 +296,7 @@ Partial Public Class UINewEstimate
         End Try
     End Sub
     Private Sub lvResults_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles lvResults.Click
+        If lvResults.SelectedItems.Count = 0 Then Exit Sub
         btnDelete.Text = "&Delete"
         btnAdd.Text = "&Edit"
         With lvResults.SelectedItems(0)
@@ -304,8 +313,8 @@ Partial Public Class UINewEstimate
         End With
     End Sub
     Private Sub btnFinalOK_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnFinalOK.Click
-        ' Any exception ends the handler silently. Rows already written stay written and the form
-        ' stays open.
+        ' Any exception ends the handler with a message. Rows already written stay written and the
+        ' form stays open.
         Try
             ' The caption decides between saving and updating. Both write the estimate header with
             ' editestimate for EstimateID.
@@ -389,6 +398,7 @@ Partial Public Class UINewEstimate
                 Me.Close()
             End If
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Save Failed")
         End Try
     End Sub
     Private Sub lvResults_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles lvResults.KeyUp
@@ -542,6 +552,7 @@ Partial Public Class UINewEstimate
             Cursor.Current = Cursors.Default
         Catch ex As Exception
             Cursor.Current = Cursors.Default
+            MsgBox(ex.Message, , "House Bill of Lading")
         End Try
     End Sub
 
