@@ -249,7 +249,7 @@ Partial Public Class UINewFreight
 				btnAdd.Text = "&Add"
 			End If
 		Catch ex As Exception
-
+			MsgBox(ex.Message.ToString, MsgBoxStyle.Information, "Search Master")
 		End Try
 	End Sub
 	''' <summary>
@@ -343,7 +343,7 @@ Partial Public Class UINewFreight
 				btnAdd.Text = "&Add"
 			End If
 		Catch ex As Exception
-
+			MsgBox(ex.Message.ToString, MsgBoxStyle.Information, "List Master")
 		End Try
 	End Sub
 	''' <summary>
@@ -399,7 +399,7 @@ Partial Public Class UINewFreight
 			End If
 			Worker.Start()
 		Catch ex As Exception
-
+			MsgBox(ex.Message.ToString, MsgBoxStyle.Information, "List Master")
 		End Try
 	End Sub
 End Class
