@@ -91,8 +91,8 @@ Partial Public Class UINewFreight
                     Me.txtBillLading.Text = lvi.Text
                     cboPortOfLoading.Text = lvi.SubItems(2).Text
                     ' The ETA text is converted to a Date here. If it does not parse, the
-                    ' exception goes to the empty Catch and every field below keeps its old value,
-                    ' with no message.
+                    ' exception goes to the Catch, which shows its message, and every field below
+                    ' keeps its old value.
                     dtpETA.Value = lvi.SubItems(3).Text
                     txtBookNo.Text = lvi.SubItems(4).Text
                     txtGrossWeight.Text = lvi.SubItems(7).Text
@@ -117,8 +117,8 @@ Partial Public Class UINewFreight
                     cboContainerType.Text = lvi.SubItems(19).Text
 
                     ' Filled from column 28, the master's stamp. The text is converted to a Date
-                    ' on assignment, and a value that does not convert throws into the empty
-                    ' Catch, leaving the box file number unset.
+                    ' on assignment, and a value that does not convert throws into the Catch,
+                    ' leaving the box file number unset.
                     dtpDateReceived.Value = lvi.SubItems(28).Text
                     txtBoxFileNo.Text = lvi.SubItems(29).Text
 
@@ -132,7 +132,7 @@ Partial Public Class UINewFreight
             End If
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
 
     End Sub
@@ -145,7 +145,7 @@ Partial Public Class UINewFreight
 
         lvResults.Items.Clear()
         ' _ar must already hold a date search's results. When it is Nothing the loop throws, and
-        ' the empty Catch leaves the list cleared and lblResults unchanged.
+        ' the Catch shows the error with the list cleared.
         Try
             'do this for all contiainer  
             For Each master In _ar
@@ -242,6 +242,8 @@ Partial Public Class UINewFreight
             End If
 
         Catch ex As Exception
+            lblResults.Text = lvResults.Items.Count & " Records Found"
+            MessageBox.Show(ex.Message)
         End Try
 
     End Sub
@@ -293,11 +295,6 @@ Partial Public Class UINewFreight
                     .Add(master.stamp)
                     .Add(master.BoxFileNo)
 
-                    ' This runs once for each result, inside the row build and before the row is
-                    ' added to lvResults, with whatever ohid holds at that moment.
-                    fill_HouseListview()
-
-                    fillPackage(ohid)
                 End With
 
                 lvi.Tag = master
@@ -347,6 +344,9 @@ Partial Public Class UINewFreight
                     dtpDateReceived.Value = lvi.SubItems(28).Text
                     txtBoxFileNo.Text = lvi.SubItems(29).Text
 
+                    fill_HouseListview()
+                    fillPackage(ohid)
+
                 End With
 
                 btnAdd.Enabled = True
@@ -358,6 +358,7 @@ Partial Public Class UINewFreight
             End If
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
 
     End Sub
@@ -422,7 +423,7 @@ Partial Public Class UINewFreight
             ' cleaner.
             Dim masterp As New OceanMaster(omid, Nothing, "", 0, "", "", Nothing, Nothing, Nothing, Nothing, Nothing, 0, 0, Nothing, Nothing, "Expected", Nothing, Nothing, "", Nothing, Nothing, "", "", Nothing, "", Nothing, Nothing, Nothing, "", "", "", Nothing, "", "", 0, 0, 0, False, 0, 0, False, 0, 0, Nothing, False, Nothing, "", 7)
             ' SelectedItem must be a client. If the typed consignee selects no item, this throws
-            ' and the empty Catch ends the save with no message. Only the client id is carried
+            ' and the Catch ends the save with a message. Only the client id is carried
             ' over.
             _cons = New client(DirectCast(cboConsignee.SelectedItem, client).clientid, "", "", "", "", "", "", "", "", "", 0, 1, "", Nothing, "", 0, False, "", "", Nothing, 0)
             Dim currentUser As New User(ModMain.myuserid, "", "", "", "", Nothing, "", True, True, True, True, True, True, False, False, False, False, False, False, False, False, False, False, False, False, False, False, False, False, False, False, True, True, False, True, True, False, False, False, False, False, False, False, False, False, False, False, False)
@@ -464,6 +465,8 @@ Partial Public Class UINewFreight
                 Exit Sub
             End If
         Catch ex As Exception
+            lblMessage.Text = "Consignee saving unsuccessful: " & ex.Message
+            Worker.Start()
         End Try
     End Sub
 
