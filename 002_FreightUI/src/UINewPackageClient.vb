@@ -24,7 +24,7 @@ Public Class UINewPackageClient
 
     End Sub
     ''' <summary>
-    ''' Any load error is swallowed and leaves the lists empty.
+    ''' Any load error is shown in a message box and leaves the lists empty.
     ''' </summary>
     Private Sub loadcombos()
         Dim cb As New loadsticombos
@@ -34,7 +34,7 @@ Public Class UINewPackageClient
             cb.loadpackagetypes1(cboPackageType)
             cb.loadpackageCategories(cboCategories)
         Catch ex As Exception
-
+            MsgBox(ex.Message.ToString, vbInformation + vbOKOnly, "Load Lists")
         End Try
     End Sub
 
