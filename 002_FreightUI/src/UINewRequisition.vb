@@ -139,7 +139,7 @@ Public Class UINewRequisition
             loadItemRequests()
         ElseIf ItemRequestID > 0 And NewRequest = "New" Then
             loadItemRequestsNew()
-            btnAdd.PerformClick()
+            btnAdd_Click(btnAdd, EventArgs.Empty)
         End If
 
         ' The "Create Products" link is shown only when purchaseorder is set.
@@ -346,14 +346,14 @@ Public Class UINewRequisition
                     For cc As Short = 0 To dgvOrderDetails.RowCount - 2
                         With itemrequestdetail
                             .itemrequest = newItemRequest
-                            ' DBNull cells get defaults: product 0, qty 1, empty works order, and
-                            ' detail id 0.
-                            If dgvOrderDetails.Item("cboDescription", cc).Value Is DBNull.Value Then
+                            ' Empty and DBNull cells get defaults: product 0, qty 1, empty works
+                            ' order, and detail id 0.
+                            If dgvOrderDetails.Item("cboDescription", cc).Value Is Nothing OrElse dgvOrderDetails.Item("cboDescription", cc).Value Is DBNull.Value Then
                                 .mycharge = New productItem(0, "", "", Nothing, 0.0, Nothing, 0.0, Nothing, Nothing, Nothing, "", Nothing, False, Nothing, "", Nothing)
                             Else
                                 .mycharge = New productItem(dgvOrderDetails.Item("cboDescription", cc).Value, "", "", Nothing, 0.0, Nothing, 0.0, Nothing, Nothing, Nothing, "", Nothing, False, Nothing, "", Nothing)
                             End If
-                            If dgvOrderDetails.Item("txtQty", cc).Value Is DBNull.Value Then
+                            If dgvOrderDetails.Item("txtQty", cc).Value Is Nothing OrElse dgvOrderDetails.Item("txtQty", cc).Value Is DBNull.Value Then
                                 .Qty = 1
                             Else
                                 .Qty = dgvOrderDetails.Item("txtQty", cc).Value
@@ -380,6 +380,7 @@ Public Class UINewRequisition
                 End If
             End With
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -526,14 +527,14 @@ Public Class UINewRequisition
     End Sub
 
     ''' <summary>
-    ''' The check uses the detail id of the current row. Only lines with id 0 can be removed, and
+    ''' The check uses the detail id of each selected row. Only lines with id 0 can be removed, and
     ''' saved lines stay.
     ''' </summary>
     Private Sub btnRemove_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRemove.Click
         Try
             Dim selectedDetailID As Object = dgvOrderDetails.Item(4, dgvOrderDetails.CurrentRow.Index).Value
             For Each row As DataGridViewRow In dgvOrderDetails.SelectedRows
-                If selectedDetailID = 0 Then
+                If row.Cells(4).Value = 0 Then
                     dgvOrderDetails.Rows.Remove(row)
                 Else
                     MsgBox("Item Already Saved")
@@ -580,9 +581,13 @@ Public Class UINewRequisition
     ''' list item, DeptID and StationID are updated through those combos.
     ''' </summary>
     Private Sub cboEmployee_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cboEmployee.SelectedIndexChanged
-        EmpID = CType(cboEmployee.SelectedItem, employee).employeeid
-        cboDept.Text = CType(cboEmployee.SelectedItem, employee).Dept.name
-        cboLocation.Text = CType(cboEmployee.SelectedItem, employee).Location.name
+        Try
+            EmpID = CType(cboEmployee.SelectedItem, employee).employeeid
+            cboDept.Text = CType(cboEmployee.SelectedItem, employee).Dept.name
+            cboLocation.Text = CType(cboEmployee.SelectedItem, employee).Location.name
+        Catch ex As Exception
+
+        End Try
     End Sub
 
     Private Sub cboEmployee_SelectionChangeCommitted(sender As Object, e As EventArgs) Handles cboEmployee.SelectionChangeCommitted
