@@ -58,7 +58,7 @@ Public Class UINorrarixTeamMembers
     End Sub
     Private Sub saveInfo()
         ' Only the member is checked here. If cboRole.SelectedItem is not a Roles, the cast below
-        ' throws and the empty Catch ends the save with no message.
+        ' throws and the Catch ends the save with a message.
         If cboEmployee.Text = "" Then
             lblMessage.Text = "Employee Value Required"
             Return
@@ -113,11 +113,14 @@ Public Class UINorrarixTeamMembers
                 pnlMain.Enabled = False
                 lvResults.Enabled = True
                 btnDelete.Enabled = False
+                btnAdd.Text = "&Add"
+                btnExit.Text = "E&xit"
                 fill_Listview()
 
 
             End If
         Catch ex As Exception
+            lblMessage.Text = "Save Unsuccessful: " & ex.Message
         End Try
     End Sub
     Private Sub updateInfo()
@@ -171,6 +174,7 @@ Public Class UINorrarixTeamMembers
                 btnDelete.Enabled = False
             End If
         Catch ex As Exception
+            lblSaveResults.Text = "Update Unsuccessful: " & ex.Message
         End Try
     End Sub
     Private Sub fill_Listview()
@@ -516,7 +520,9 @@ Public Class UINorrarixTeamMembers
             ' The lookup runs again inside norrarixDetails when the text has more than 2
             ' characters. With 1 or 2 characters that method searches by projID instead.
             lnInfo = lnInfo.selectHouseByHseLading(txtNorrarixNo.Text)
-            If txtNorrarixNo.Text.Length > 0 Then
+            If lnInfo Is Nothing OrElse lnInfo.norrarixid = 0 Then
+                lblNotFound.Text = "Not found"
+            ElseIf txtNorrarixNo.Text.Length > 0 Then
                 HseID = lnInfo.norrarixid
                 JobType = lnInfo.oceanmaster.JobType
                 Direction = lnInfo.oceanmaster.direction
@@ -657,7 +663,11 @@ Public Class UINorrarixTeamMembers
         If rbCompany.Checked Then
             pnlClient.Visible = False
             empID = 0
-            cb.loademployees(cboEmployee)
+            If DeptHead Then
+                cb.loademployeesByDeptID(cboEmployee, myDeptId)
+            Else
+                cb.loademployees(cboEmployee)
+            End If
 
         Else
 
