@@ -72,7 +72,7 @@ Public Class UIOfficersOnStandBy
     ''' </summary>
     Private Sub lvEmployees_CellEditFinishing(sender As Object, e As CellEditEventArgs) Handles lvEmployees.CellEditFinishing
         Dim employeeid As Integer = 0
-        If TypeOf e.Control Is Stimulsoft.Controls.StiComboBox Then
+        If Not e.Cancel AndAlso TypeOf e.Control Is Stimulsoft.Controls.StiComboBox Then
             e.NewValue = CType(e.Control, Stimulsoft.Controls.StiComboBox).Text
             If e.NewValue = "--SELECT--" Then e.NewValue = ""
             e.Column.PutValue(e.RowObject, CType(e.Control, Stimulsoft.Controls.StiComboBox).Text)
