@@ -2,6 +2,7 @@ Imports LansaVex
 Imports BrightIdeasSoftware
 Public Class UIOpenBalances
     Dim StoreID As Integer
+    Dim LoadedStoreID As Integer
     Private Sub UIOpenBalances_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Day and month are both 1, so the start-of-year date parses the same whichever of them
         ' the culture reads first.
@@ -15,6 +16,7 @@ Public Class UIOpenBalances
         ' StoreID stays 0 until cboStore raises SelectedIndexChanged, and changing the store does
         ' not reload this list; only Refresh does.
         Dim invn As New inventory(0, 0, 0, Nothing, Nothing, Nothing, "", 1, False, Nothing, 0, Nothing, New location(StoreID, "", False, False), Nothing, Date.MinValue, 0, 0)
+        LoadedStoreID = StoreID
         lvProducts.SetObjects(invn.selectProductStock(dtpOpeningBalanceYear.Value))
     End Sub
 
@@ -25,8 +27,8 @@ Public Class UIOpenBalances
             Dim var As Decimal = 0
             count = lvProducts.Items.Count
             ' The step is per listed row, so 8 rows give 12.5, and Step becomes 12 after rounding.
-            ' With no rows this division throws.
-            Dim increment As Decimal = 100 / count
+            ' With no rows the step is 0.
+            Dim increment As Decimal = If(count = 0, 0, 100 / count)
             prbarBal.Step = Convert.ToInt32(increment)
             prbarBal.Value = 1
             For Each r As inventory In lvProducts.Objects
@@ -35,9 +37,9 @@ Public Class UIOpenBalances
                     prbarBal.Value = Convert.ToInt32(var)
                     With prd
                         .ProductItemid = r.ProductItem.ProductItemid
-                        ' The store comes from StoreID at click time, not the store the list was
-                        ' loaded for.
-                        .Inventory = New inventory(0, 0, r.Qty, Nothing, Nothing, Nothing, "", 1, False, Nothing, 0, Nothing, New location(StoreID, "", False, False), Nothing, Date.MinValue, 0, 0)
+                        ' The store is the one the list was loaded for, not the current
+                        ' selection.
+                        .Inventory = New inventory(0, 0, r.Qty, Nothing, Nothing, Nothing, "", 1, False, Nothing, 0, Nothing, New location(LoadedStoreID, "", False, False), Nothing, Date.MinValue, 0, 0)
                         If .AddProductOpeningBalance(dtpOpeningBalanceYear.Value.Date, MyuserId) Then
                         Else
                             ' Stops at the first failed save; rows already saved are not undone
