@@ -34,9 +34,10 @@ Public Class UIOpenInvoices
 
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(dsInvoice.dtOpenInvoices)
             End If
-            MySqlDataAdapter1.Fill(dsInvoice.dtOpenInvoices)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             ' The command borrows mycon._cn, so the connection is closed whether or not the fill
             ' succeeded.
@@ -56,9 +57,10 @@ Public Class UIOpenInvoices
 
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(dsFreight.dtCurrency)
             End If
-            MySqlDataAdapter1.Fill(dsFreight.dtCurrency)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
@@ -76,10 +78,11 @@ Public Class UIOpenInvoices
 
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                dsFreight.dtCompanyDetails.Clear()
+                MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
             End If
-            dsFreight.dtCompanyDetails.Clear()
-            MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
