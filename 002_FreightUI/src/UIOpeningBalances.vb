@@ -31,7 +31,7 @@ Public Class UIOpeningBalances
                 lvResults.Items.Add(lvi)
             Next
         Catch ex As Exception
-
+            MessageBox.Show("Could not load debtor balances: " & ex.Message, "Opening Balances", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
     ''' <summary>
@@ -57,7 +57,7 @@ Public Class UIOpeningBalances
                 lvCreditors.Items.Add(lvi)
             Next
         Catch ex As Exception
-
+            MessageBox.Show("Could not load creditor balances: " & ex.Message, "Opening Balances", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
     Private Sub lvCreditors_Click(sender As Object, e As EventArgs) Handles lvCreditors.Click
