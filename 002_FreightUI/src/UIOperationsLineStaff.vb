@@ -35,15 +35,17 @@ Public Class UIOperationsLineStaff
         fillDTLineReleaseStaffBLs()
 
         fillDAirportStaffYear()
-        fillDAirportStaffPeriod()
         fillDTOpStaffTUEsByDate()
         fillDAirportStaffYearByDate()
+        fillDAirportStaffPeriod()
 
         ReportViewer3.RefreshReport()
         ReportViewer1.RefreshReport()
     End Sub
 
     Sub ClientDates()
+        datefrom = dtpCFromDate.Value.Date
+        dateto = dtpCToDate.Value.Date
         ' Clearing first keeps dtDates at a single row. Both reports bind this table through their
         ' own binding source.
         Me.dsInvoice.dtDates.Clear()
