@@ -141,6 +141,7 @@ Public Class UIOtherContributions
             End If
             MySqlDataAdapter1.Fill(Me.dsPayRollStuff.dtOtherrContributions)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
@@ -159,6 +160,7 @@ Public Class UIOtherContributions
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
             End If
+            Me.dsPayRollStuff.dtCompany.Clear()
             MySqlDataAdapter1.Fill(Me.dsPayRollStuff.dtCompany)
         Catch ex As Exception
         Finally
@@ -183,6 +185,7 @@ Public Class UIOtherContributions
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
             End If
+            Me.dsPayRollStuff.dtCurrency.Clear()
             MySqlDataAdapter1.Fill(Me.dsPayRollStuff.dtCurrency)
         Catch ex As Exception
         Finally
@@ -193,7 +196,8 @@ Public Class UIOtherContributions
     Sub Dates()
         Try
             Dim item As DataColumn = Me.dsPayRollStuff.Tables("dtDates").Columns(0)
-            ' Adds one row holding the chosen range for the report's dtDates source.
+            ' Replaces any earlier row with one holding the chosen range for the report's dtDates source.
+            Me.dsPayRollStuff.dtDates.Clear()
             Dim itm As DataRow = Me.dsPayRollStuff.Tables("dtDates").NewRow
             itm("datefrom") = dtpfrom.Value.Date
             itm("dateto") = dtpto.Value.Date
