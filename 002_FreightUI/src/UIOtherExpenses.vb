@@ -43,6 +43,7 @@ Public Class UIOtherExpenses
             End If
             MySqlDataAdapter1.Fill(dsOtherExpenses.dtOtherExpenses)
         Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
@@ -61,6 +62,7 @@ Public Class UIOtherExpenses
             dr("dateto") = dateto.ToString
             dsOtherExpenses.dtDates.Rows.Add(dr)
         Catch ex As Exception
+            MsgBox(ex.Message)
 
         Finally
 
@@ -81,6 +83,7 @@ Public Class UIOtherExpenses
             End If
             MySqlDataAdapter1.Fill(dsOtherExpenses.dtCompanyDetails)
         Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
