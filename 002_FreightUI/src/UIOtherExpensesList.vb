@@ -15,13 +15,13 @@ Public Class UIOtherExpensesList
 
     Private Sub UIOtherExpensesList_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
-            fill_Listview(dtpFrom.Value.Date, dtpTo.Value.Date)
-            ' Set only after the fill succeeds, so a failed load leaves the stored range
-            ' unchanged.
+            ' Set before the fill, as Refresh does, so the stored range matches the pickers
+            ' even if the load fails.
             _datefrom = dtpFrom.Value.Date
             _dateto = dtpTo.Value.Date
+            fill_Listview(dtpFrom.Value.Date, dtpTo.Value.Date)
         Catch ex As Exception
-
+            MsgBox("The expense list could not be loaded: " & ex.Message, vbCritical, "Other expenses")
         End Try
     End Sub
 
