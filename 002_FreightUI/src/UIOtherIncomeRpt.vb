@@ -172,10 +172,12 @@ Public Class UIOtherIncomeRpt
                     .Parameters.AddWithValue("pdateto", dateto)
                 End With
                 Me.MySqlDataAdapter1.SelectCommand = fillcmd
+                Me.MySqlDataAdapter1.Fill(Me.dsOtherExpenses.dtOtherIncome)
+            Else
+                MessageBox.Show("Could not connect to the database. The report could not be loaded.", "Other Income", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End If
-            Me.MySqlDataAdapter1.Fill(Me.dsOtherExpenses.dtOtherIncome)
         Catch ex As Exception
-
+            MessageBox.Show("The report could not be loaded: " & ex.Message, "Other Income", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             ' This runs even when Fill throws. The check is needed because Connection is set only
             ' after connect succeeds.
