@@ -49,6 +49,7 @@ Public Class UIOutGoingPackageTag
 
 
         Catch ex As Exception
+            MsgBox("Unable to load company details: " & ex.Message, MsgBoxStyle.Exclamation)
         Finally
             ' Runs on error too, so the connection is not left open.
             If mySQl.Connection IsNot Nothing Then mySQl.Connection.Close()
@@ -75,6 +76,7 @@ Public Class UIOutGoingPackageTag
 
 
         Catch ex As Exception
+            MsgBox("Unable to load package details: " & ex.Message, MsgBoxStyle.Exclamation)
         Finally
             If mySQl.Connection IsNot Nothing Then mySQl.Connection.Close()
             mySQl.Dispose()
