@@ -30,7 +30,8 @@ Public Class UIOutsideTrucks
                     lvTrucks.Items.Add(lvi)
                 Next
             End If
-        Catch
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Information, "Error")
         End Try
     End Sub
     Private Sub saveInfo()
@@ -51,6 +52,7 @@ Public Class UIOutsideTrucks
                 MsgBox("Error Saving", MsgBoxStyle.Information, "Error")
             End If
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Information, "Error")
         End Try
     End Sub
     Private Sub updateInfo()
@@ -72,6 +74,7 @@ Public Class UIOutsideTrucks
                 MsgBox("Error Saving", MsgBoxStyle.Information, "Error")
             End If
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Information, "Error")
         End Try
     End Sub
 
@@ -88,6 +91,8 @@ Public Class UIOutsideTrucks
         ' saved because the registration number was empty.
         fillidf()
         cleaner()
+        btnSave.Text = "&Save"
+        btnDelete.Enabled = False
     End Sub
     Private Sub cleaner()
         txtRegNo.Text = ""
