@@ -24,7 +24,7 @@ Public Class UIOutstandingContainerDeposit
             End If
             MySqlDataAdapter1.Fill(Me.DsFreight.dtOutStandingDeposits)
         Catch ex As Exception
-
+            MsgBox("The outstanding container deposits could not be loaded." & vbCrLf & ex.Message, MsgBoxStyle.Exclamation)
         Finally
             ' Fill leaves an already open connection open, so it is closed here.
             If _cm.Connection IsNot Nothing Then
