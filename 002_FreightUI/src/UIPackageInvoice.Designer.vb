@@ -195,13 +195,13 @@ Partial Class UIPackageInvoice
         ReportDataSource7.Name = "dsTaxes"
         ReportDataSource7.Value = Me.DtTaxes1BindingSource2
         ReportDataSource8.Name = "dsInvoicedetail_dtcurate"
-        ReportDataSource8.Value = Me.dsInvoiceDetailBindingSource
+        ReportDataSource8.Value = Me.DtCurRateBindingSource1
         ReportDataSource9.Name = "DAccounting_dtBankName"
         ReportDataSource9.Value = Me.DtBankNameBindingSource1
         ReportDataSource10.Name = "dsFreight_dtCurrency"
-        ReportDataSource10.Value = Me.dsFreightBindingSource
+        ReportDataSource10.Value = Me.DtCurrencyBindingSource
         ReportDataSource11.Name = "dsFreight_dtPackageItems"
-        ReportDataSource11.Value = Me.dsFreightBindingSource
+        ReportDataSource11.Value = Me.DtPackageItemsBindingSource
         Me.ReportViewer1.LocalReport.DataSources.Add(ReportDataSource1)
         Me.ReportViewer1.LocalReport.DataSources.Add(ReportDataSource2)
         Me.ReportViewer1.LocalReport.DataSources.Add(ReportDataSource3)
