@@ -55,6 +55,7 @@ Public Class UIPackagesExported
             dsFreight.dtCompanyDetails.Clear()
             MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
 
         Finally
             If mycommand.Connection IsNot Nothing Then
@@ -79,7 +80,7 @@ Public Class UIPackagesExported
 
             MySqlDataAdapter1.Fill(dsFreight.dtBLJobSummary)
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             ' _cm is reused, so without this a pClientID added by fillDTClient would be sent to
             ' the next procedure.
@@ -88,6 +89,7 @@ Public Class UIPackagesExported
                 _cm.Connection.Close()
             End If
             _cm.Dispose()
+            _cm = New MySql.Data.MySqlClient.MySqlCommand
         End Try
 
     End Sub
@@ -106,13 +108,14 @@ Public Class UIPackagesExported
 
             MySqlDataAdapter1.Fill(dsFreight.dtBLJobSummary)
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             _cm.Parameters.Clear()
             If _cm.Connection IsNot Nothing Then
                 _cm.Connection.Close()
             End If
             _cm.Dispose()
+            _cm = New MySql.Data.MySqlClient.MySqlCommand
         End Try
 
     End Sub
@@ -134,13 +137,14 @@ Public Class UIPackagesExported
 
             MySqlDataAdapter1.Fill(dsFreight.dtBLJobSummary)
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             _cm.Parameters.Clear()
             If _cm.Connection IsNot Nothing Then
                 _cm.Connection.Close()
             End If
             _cm.Dispose()
+            _cm = New MySql.Data.MySqlClient.MySqlCommand
         End Try
 
     End Sub
