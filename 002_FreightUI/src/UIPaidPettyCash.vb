@@ -33,6 +33,7 @@ Public Class UIPaidPettyCash
 
             fill_Listview()
         Catch ex As Exception
+            MessageBox.Show(ex.Message, "Paid Petty Cash", MessageBoxButtons.OK, MessageBoxIcon.Error)
 
         End Try
 
