@@ -111,8 +111,7 @@ Public Class UIPayBills
 
         'Load Withholding Tax Account
         loadWithholdingTaxAccount()
-        ' These lists are filtered by currencyId but are not reloaded when the currency changes.
-        ' Only the transfer-from list is reloaded.
+        ' These lists are filtered by currencyId and are reloaded when the currency changes.
         loadAccountsPayable()
         'Load cash transfer Combobox based on Bill Currency
         loadCashTransferFrom()
@@ -211,8 +210,8 @@ Public Class UIPayBills
 
 #Region "ACTUAL PAYMENT SAVING"
     ''' <summary>
-    ''' Validates the entry, then posts one payment against the selected bill. Every failure returns
-    ''' or is swallowed, so nothing is saved and no error is shown.
+    ''' Validates the entry, then posts one payment against the selected bill. A validation failure
+    ''' returns without saving; an error while posting is shown to the user.
     ''' </summary>
     Private Sub saveinfo()
         myerrors()
@@ -266,6 +265,7 @@ Public Class UIPayBills
                 End If
 
             Catch ex As Exception
+                MsgBox(ex.Message)
             End Try
 
         End If
@@ -317,7 +317,11 @@ Public Class UIPayBills
             End If
         End If
         'Check overpayment
-        Dim aAmount As Decimal = IIf(txtAmountPaid.Text.Trim = "", 0, txtAmountPaid.Text)
+        Dim aAmount As Decimal = 0
+        If txtAmountPaid.Text.Trim <> "" AndAlso Not Decimal.TryParse(txtAmountPaid.Text.Trim, aAmount) Then
+            lblMessage.Text = "Please enter a valid amount paid"
+            Return
+        End If
         ' A negative difference means an overpayment. For example, due 300 and entered 350 gives
         ' -50 and triggers the prompt.
         Dim difference As Decimal = CDec(lblAmountDue.Text) - aAmount
@@ -362,9 +366,9 @@ Public Class UIPayBills
             End If
 
             Dim cb As New loadsticombos
-            ' The first matching branch wins. Any name containing "account" or "bank" takes the
-            ' cheque path, even if it also contains "cash".
-            If accountItemName.ToUpper.Contains("CHECKING") Or AccountName.ToUpper.Contains("BANK") Or CraccType.ToLower.Contains("bank") Or accountItemName.ToLower.Contains("bank") Or accountItemName.ToLower.Contains("account") Then
+            ' The first matching branch wins. Any name other than the savings account containing
+            ' "account" or "bank" takes the cheque path, even if it also contains "cash".
+            If accountItemName.ToLower <> "Savings Account".ToLower And (accountItemName.ToUpper.Contains("CHECKING") Or AccountName.ToUpper.Contains("BANK") Or CraccType.ToLower.Contains("bank") Or accountItemName.ToLower.Contains("bank") Or accountItemName.ToLower.Contains("account")) Then
                 cb.loadCheckingbanks(Me.cboCashBank, currencyId, CrAccountID, CrAccountItemID)
                 Try
                     ' bankid only changes when the bank list has items. Otherwise the previous
@@ -388,7 +392,7 @@ Public Class UIPayBills
                 pnlCheque.Visible = True
                 pnlCashInHand.Visible = False
                 pnlPettyCash.Visible = False
-            ElseIf accountItemName.ToLower = "Cash".ToLower Or accountItemName.ToLower.Contains("cash") Then
+            ElseIf accountItemName.ToLower <> "Petty Cash".ToLower And (accountItemName.ToLower = "Cash".ToLower Or accountItemName.ToLower.Contains("cash")) Then
                 ' bankid is not cleared on the cash path, so it keeps the last bank chosen.
                 pnlCheque.Visible = False
                 pnlPettyCash.Visible = False
@@ -470,6 +474,11 @@ Public Class UIPayBills
         CurrencySymbol = DirectCast(cboCurrency.SelectedItem, LansaVex.freightcurrency).currencysymbol
         txtBillCurRate.Text = DirectCast(cboCurrency.SelectedItem, LansaVex.freightcurrency).exchangerate
         loadCashTransferFrom()
+        loadWithholdingTaxAccount()
+        ' The reloaded payable list has nothing picked, so WHT debits the bill's own payable.
+        DrAccountID = 0
+        DrAccountItemID = 0
+        loadAccountsPayable()
     End Sub
 
 #Region "CASH IN HAND FOR SELECTED USERS"
@@ -502,6 +511,9 @@ Public Class UIPayBills
 #End Region
 
     Private Sub cboWitholdingTaxAccount_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cboWitholdingTaxAccount.SelectedIndexChanged
+        If cboWitholdingTaxAccount.SelectedItem Is Nothing Then
+            Return
+        End If
         CraccType_WHT = DirectCast(cboWitholdingTaxAccount.SelectedItem, LansaVex.accountItem).Account.accountType
         CrAccountID_WHT = DirectCast(cboWitholdingTaxAccount.SelectedItem, LansaVex.accountItem).Account.accountId
         CrAccountItemID_WHT = DirectCast(cboWitholdingTaxAccount.SelectedItem, LansaVex.accountItem).AccountItemId
@@ -606,8 +618,11 @@ Public Class UIPayBills
     Private Async Function GetLvBillObject() As Task(Of String)
         Await Threading.Tasks.Task.Delay(10)
 
-        ' If several bills are selected, the last one wins. If none is selected, the fields and
-        ' billid keep their previous values, but pnlMain is still enabled below.
+        ' If several bills are selected, the last one wins. If none is selected, nothing is
+        ' changed and pnlMain is not enabled.
+        If lvBills.SelectedObjects.Count = 0 Then
+            Return "OK"
+        End If
         For Each mybill As LansaVex.bill In lvBills.SelectedObjects
             Dim newbill = mybill
             vendorid = newbill.shippingagent.shippingagentid
@@ -619,7 +634,7 @@ Public Class UIPayBills
             billid = newbill.Billid
             ' Setting the currency text can raise cboCurrency_SelectedIndexChanged. That
             ' overwrites txtBillCurRate with the currency's stored rate and reloads the
-            ' transfer-from list.
+            ' transfer-from, withholding tax and payable lists.
             cboCurrency.Text = newbill.Currency.currencysymbol
             txtWHTAmount.Text = newbill.WithholdingTax
             _whtAmt = newbill.WithholdingTax
