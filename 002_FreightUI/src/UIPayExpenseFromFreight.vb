@@ -169,6 +169,7 @@ Public Class UIPayExpenseFromFreight
                 End If
             End If
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -184,7 +185,7 @@ Public Class UIPayExpenseFromFreight
         pnlCheque.Visible = False
     End Sub
 
-    Private Sub lvFreight_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles lblResults.KeyUp
+    Private Sub lvFreight_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles lvResults.KeyUp
         Try
             If e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down Then
                 lvResults_Click(sender, e)
@@ -445,7 +446,9 @@ Public Class UIPayExpenseFromFreight
         If CraccType = "Freight Local Assets" Then
             pnlLocalConvert.Visible = True
             ''convert to local currency
-            lblConvertedAmtDue.Text = (IIf(txtAmount.Text = "", 0, txtAmount.Text) * eRate)
+            Dim amt As Decimal = 0
+            Decimal.TryParse(txtAmount.Text, amt)
+            lblConvertedAmtDue.Text = (amt * eRate).ToString()
 
         Else
             pnlLocalConvert.Visible = False
