@@ -64,6 +64,7 @@ Public Class UIPayFreightPrincipal
             lblRate.Text = eRate
 
         Catch ex As Exception
+            MsgBox(ex.Message)
 
         End Try
     End Sub
@@ -128,6 +129,7 @@ Public Class UIPayFreightPrincipal
             If CraccType = "Freight Local Assets" Then
                 Me.lblCurrency.Text = Curr
 
+                loadLocalCurrency()
                 Me.lblLocalCurrency.Text = LocalCurrency
 
                 Me.pnlCheque.Visible = False
@@ -180,7 +182,7 @@ Public Class UIPayFreightPrincipal
             fp.userdetail = New User(ModMain.myuserid)
             fp.Amountdue = Me.lnkTotalFreightLiability.Text
             fp.datepaid = Me.dtpDatePaid.Value.Date
-            If accountItemName.ToLower = "Freight Dollar Cash".ToLower Or AccountName.ToLower = "Freight Sterling Cash".ToLower Then
+            If accountItemName.ToLower = "Freight Dollar Cash".ToLower Or AccountName.ToLower = "Freight Sterling Cash".ToLower Or accountItemName.ToLower = "Freight Sterling Cash".ToLower Or accountItemName.ToLower = "Freight Local Cash".ToLower Then
                 fp.paymentmode = "CASH"
 
             ElseIf accountItemName.ToLower = "Sterling Bank Account".ToLower Or accountItemName.ToLower = "Freight Local Account".ToLower Then
@@ -198,6 +200,7 @@ Public Class UIPayFreightPrincipal
                 Me.txtAmountPaid.Enabled = False
             End If
         Catch ex As Exception
+            MsgBox(ex.Message)
 
         End Try
     End Sub
@@ -230,6 +233,7 @@ Public Class UIPayFreightPrincipal
             End If
 
         Catch ex As Exception
+            MsgBox(ex.Message)
 
         End Try
     End Sub
@@ -244,7 +248,9 @@ Public Class UIPayFreightPrincipal
             Me.pnlLocalConvert.Visible = True
             ' Shows the payment in local currency as amount times rate, for example 100 at a rate
             ' of 1.5 shows 150. An empty box counts as 0.
-            Me.lblConvertedAmtDue.Text = IIf(txtAmountPaid.Text = "", 0, txtAmountPaid.Text) * eRate
+            Dim enteredAmt As Decimal = 0
+            Decimal.TryParse(txtAmountPaid.Text, enteredAmt)
+            Me.lblConvertedAmtDue.Text = enteredAmt * eRate
 
         Else
 
