@@ -37,6 +37,7 @@ Public Class UIPayVoucher
             MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
 
         Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
             If mycom.Connection IsNot Nothing Then mycom.Connection.Close()
             mycom.Dispose()
@@ -70,6 +71,7 @@ Public Class UIPayVoucher
             MySqlDataAdapter1.Fill(dsPettyCash.dtPayVoucher)
 
         Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
             If mycom.Connection IsNot Nothing Then mycom.Connection.Close()
             mycom.Dispose()
