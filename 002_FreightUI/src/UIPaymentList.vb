@@ -22,7 +22,7 @@ Public Class UIPaymentList
             End If
 
         Catch ex As Exception
-
+            MsgBox(ex.Message, vbOKOnly, "Error")
         End Try
     End Sub
     Private Sub fill_ListviewSearch(srh As String)
@@ -40,7 +40,7 @@ Public Class UIPaymentList
             End If
 
         Catch ex As Exception
-
+            MsgBox(ex.Message, vbOKOnly, "Error")
         End Try
     End Sub
     Private Sub UIPaymentList_Load(sender As Object, e As EventArgs) Handles MyBase.Load
@@ -253,7 +253,10 @@ Public Class UIPaymentList
             Dim newpay As New clientpaymentmade(payID, 0D, 0D, 0D, Date.MinValue, Nothing, "", Nothing, Nothing, 0D, "", "", 0D, "", Nothing, "", Nothing, Nothing, "")
             ' The picker value may carry a time of day, and it is passed on without .Date.
             newpay.datepaid = dtpNewDate.Value
-            newpay.editclientpaymentDate()
+            If Not newpay.editclientpaymentDate() Then
+                MsgBox("The payment date was not changed", vbOKOnly, "Error")
+                Exit Sub
+            End If
             pnlDate.Visible = False
             ' Moves the filter onto the new date so the edited payment still shows in the reloaded
             ' list.
@@ -262,7 +265,7 @@ Public Class UIPaymentList
             btnRefresh.PerformClick()
 
         Catch ex As Exception
-
+            MsgBox(ex.Message, vbOKOnly, "Error")
         End Try
     End Sub
 
@@ -305,7 +308,6 @@ Public Class UIPaymentList
             Else
                 tsDeletePayment.Enabled = True
             End If
-            tsDeletePayment.Enabled = True
             tsWarehouseReceipt.Enabled = True
 
         Next
