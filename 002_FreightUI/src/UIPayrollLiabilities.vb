@@ -22,6 +22,7 @@ Public Class UIPayrollLiabilities
             End If
             MySqlDataAdapter1.Fill(DAccounting.dtTransLiabilities)
         Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
             ' Connection is Nothing when connect failed.
             If cmd.Connection IsNot Nothing Then
