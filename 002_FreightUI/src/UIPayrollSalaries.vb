@@ -28,6 +28,7 @@ Public Class UIPayrollSalaries
             MySqlDataAdapter1.Fill(dsOtherExpenses.dtSalaries)
 
         Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
             If mycom.Connection IsNot Nothing Then mycom.Connection.Close()
             mycom.Dispose()
