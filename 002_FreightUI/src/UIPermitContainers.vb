@@ -46,6 +46,7 @@ Public Class UIPermitContainers
             End If
             MySqlDataAdapter1.Fill(DsContainers.dtPermitContainers)
         Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
             ' Each load opens its own connection and closes it here, so the next load must connect
             ' again.
@@ -66,6 +67,7 @@ Public Class UIPermitContainers
             End If
             MySqlDataAdapter1.Fill(DsContainers.dtCompanyDetails)
         Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
             If prcCMD.Connection IsNot Nothing Then prcCMD.Connection.Close()
             prcCMD.Dispose()
