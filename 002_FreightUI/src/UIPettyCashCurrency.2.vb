@@ -120,7 +120,7 @@ Partial Public Class UIPettyCashCurrency
                         .pettycashtransid = transid
                         ' Reads the row by position in CheckedItems rather than through lvItem.
                         ' Column 1 must hold a numeric container id, because CInt throws on
-                        ' anything else and the outer Catch then ends the save silently.
+                        ' anything else and the outer Catch then ends the save with a message.
                         .Container = New shipmentcontainer(CInt(lvContainers.CheckedItems(index).SubItems(1).Text), Nothing, "", "", Nothing, Nothing, "", "", Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing)
                         ' A failed insert stops the remaining rows, and the containers already
                         ' added stay added.
@@ -135,6 +135,7 @@ Partial Public Class UIPettyCashCurrency
                 Next
             Loop Until index = lvContainers.CheckedItems.Count
         Catch ex As Exception
+            MsgBox("Container could not be saved: " & ex.Message, MsgBoxStyle.Exclamation, "Container Expense")
 
         End Try
     End Sub
@@ -159,19 +160,19 @@ Partial Public Class UIPettyCashCurrency
 
             End If
             ' An empty or non-numeric amount makes CDec throw here, before the empty check below,
-            ' and the outer Catch ends the save with no message. An amount exactly equal to the
+            ' and the outer Catch ends the save with a message. An amount exactly equal to the
             ' balance is accepted.
             If CDec(lblCurrentBalance.Text) = 0 Or CDec(txtAmount.Text) > CDec(lblCurrentBalance.Text) Then
                 MsgBox("No petty cash or not enough", MsgBoxStyle.Information, "Petty Cash")
                 Exit Sub
             End If
-            If txtAmount.Text = "" Or cboExpDescription.Text = "" Or cboExpDescription.Text = "" Then
+            If txtAmount.Text = "" Or cboExpDescription.Text = "" Or cboRecipient.Text = "" Then
                 MessageBox.Show("Please enter value", "Value Required")
             Else
                 If pnlCustomerAccount.Visible = True And txtHouseBL.Text = "" Then
                     lblResultsText.Text = "Please enter House B/L"
                 Else
-                    If pnlYard.Visible = True Then
+                    If pnlYard.Visible = True And (txtBLYard.Text = "" Or cboContainer.Text = "" Or cboYard.Text = "") Then
                         If txtBLYard.Text = "" Then
                             MsgBox("Please enter or select BL", MsgBoxStyle.Information, "BL")
                         ElseIf cboContainer.Text = "" Then
@@ -186,7 +187,7 @@ Partial Public Class UIPettyCashCurrency
                     myerrors()
                     Dim exp As New pettycashtransaction
                     ' If nothing is selected in the list, SelectedItem is Nothing and reading
-                    ' chargeid throws, which the outer Catch swallows. The same applies to the
+                    ' chargeid throws, which the outer Catch reports. The same applies to the
                     ' recipient on the next line.
                     Dim myAccItem As New charge(CType(cboExpDescription.SelectedItem, charge).chargeid, "", "", 0, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, "", "", Nothing, Nothing, Nothing, "", False, Nothing)
                     Dim myVoucherEmployee As New employee(CType(cboRecipient.SelectedItem, employee).employeeid, "", "", "", "", "", "", Nothing, Nothing, "", "", "", "", "", "", "", "", "", Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, "", "ON DUTY", Nothing, Nothing, "", Nothing, Nothing, "", Nothing, "", False, False, "", "", "", "", "", False, False)
@@ -321,6 +322,7 @@ Partial Public Class UIPettyCashCurrency
 
 
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Petty Cash")
 
         End Try
     End Sub
