@@ -12,7 +12,7 @@ Partial Public Class UIPettyCashCurrency
         Dim mydriver As employee = Nothing
         Try
             Call myerrors()
-            If txtAmount.Text = "" Or cboExpDescription.Text = "" Or cboExpDescription.Text = "" Then
+            If txtAmount.Text = "" Or cboExpDescription.Text = "" Or cboRecipient.Text = "" Then
                 MessageBox.Show("Please enter value", "Value Required")
                 Exit Sub
             End If
@@ -26,7 +26,7 @@ Partial Public Class UIPettyCashCurrency
             Dim chargedetail As charge 'charge detail
             Dim recipientdetail As employee 'recepiment detail for imprest
             ' Only the selected charge id is carried over. With no item selected the cast yields
-            ' Nothing, so the member access throws and the outer Catch ends the update without a
+            ' Nothing, so the member access throws and the outer Catch ends the update with a
             ' message.
             chargedetail = New charge(CType(cboExpDescription.SelectedItem, charge).chargeid, "", "", 0, 0, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, "", "", Nothing)
             recipientdetail = New employee(CType(cboRecipient.SelectedItem, employee).employeeid, "", "", "", "", "", "", Nothing, Nothing, "", "", "", "", "", "", "", "", "", Nothing, Nothing)
@@ -108,6 +108,13 @@ Partial Public Class UIPettyCashCurrency
             txtHouseBL.Text = ""
 
         Catch ex As Exception
+            lblSaveResults.Text = "Update Unsuccessful"
+            MessageBox.Show(ex.Message, "Update Unsuccessful")
+            pnlMain.Enabled = False
+            btnAdd.Text = "&Add"
+            btnExit.Text = "E&xit"
+            btnDelete.Enabled = False
+            Call cleaner()
         End Try
     End Sub
 
@@ -295,6 +302,7 @@ Partial Public Class UIPettyCashCurrency
         Call loadshippinglines()
         Call fill_Listview()
         omid = 0
+        depositPromptItem = Nothing
         txtBLNo.Text = ""
         pnlCarNumbers.Visible = False
         pnlCustomerAccount.Visible = False
@@ -373,7 +381,7 @@ Partial Public Class UIPettyCashCurrency
                     cboExpDescription.Focus()
                     btnExit.Text = "&Cancel"
                     lvResults.Enabled = False
-                    If customerAcc = "Transport Expense" Then
+                    If customerAcc.ToLower = "Transport Expense".ToLower Then
                         pnlCarNumbers.Visible = True
                         DeleteContainerFlag = True
                     Else
