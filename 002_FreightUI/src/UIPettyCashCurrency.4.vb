@@ -6,12 +6,12 @@ Partial Public Class UIPettyCashCurrency
         If MsgBox("Are you sure you want to delete the selected record", MsgBoxStyle.YesNo + MsgBoxStyle.Question, "Deletion Confirmation") = MsgBoxResult.Yes Then
             Try
                 ' The amount is read before deleteInfo runs. A non-numeric amount throws here, so
-                ' nothing is deleted and no message is shown.
+                ' nothing is deleted and the error is shown.
                 oldamount = CDec(txtAmount.Text)
                 Call deleteInfo()
                 worker.Start()
             Catch ex As Exception
-
+                MsgBox(ex.Message)
             End Try
         End If
     End Sub
@@ -207,7 +207,7 @@ Partial Public Class UIPettyCashCurrency
                 CrAccountName = AccountName
             End If
 
-            If AccountItemName.ToUpper <> "Checking Account".ToUpper Or AccountItemName.ToUpper = "Savings Account".ToUpper Then
+            If AccountItemName.ToUpper <> "Checking Account".ToUpper And AccountItemName.ToUpper <> "Savings Account".ToUpper Then
                 Call increasePettyCash()
             End If
         Catch ex As Exception
@@ -284,6 +284,8 @@ Partial Public Class UIPettyCashCurrency
         End If
     End Sub
 
+    Private depositPromptItem As Object
+
     ''' <summary>
     ''' Both events are handled, so one user selection runs this body twice. Binding a new list also
     ''' runs it with no selected item, and the cast failure is swallowed. Anything added here must
@@ -352,8 +354,13 @@ Partial Public Class UIPettyCashCurrency
             ' This is a case-insensitive substring match, so any charge whose name contains the
             ' phrase opens the deposit dialog.
             If cboExpDescription.Text.ToLower.Contains("container deposit") Then
-                Dim compDeposit As New UICompanyDeposit("PettyCash")
-                compDeposit.ShowDialog()
+                If Not cboExpDescription.SelectedItem Is depositPromptItem Then
+                    depositPromptItem = cboExpDescription.SelectedItem
+                    Dim compDeposit As New UICompanyDeposit("PettyCash")
+                    compDeposit.ShowDialog()
+                End If
+            Else
+                depositPromptItem = Nothing
             End If
         Catch ex As Exception
 
