@@ -42,7 +42,7 @@ Partial Public Class UIPettyCashCurrency
     Private Sub cboTransClient_TextChanged(sender As Object, e As EventArgs) Handles cboTransClient.TextChanged
         If cboTransClient.Text = "" Then
             Dim cl As New loadsticombos
-            cl.loadAllclients(cboDestination)
+            cl.loadAllclients(cboTransClient)
 
             cboDestination.Text = ""
             transCustID = 0
@@ -88,6 +88,8 @@ Partial Public Class UIPettyCashCurrency
                 bl = bl.selectHouseByHseLading(txtHouseBL.Text)
 
                 If bl.oceanmaster Is Nothing Then
+                    ohid = 0
+                    myomid = 0
                     pnlHouseNotFound.Visible = True
                     txtHouseBL.Focus()
                     pnlClientname.Visible = False
@@ -168,10 +170,12 @@ Partial Public Class UIPettyCashCurrency
             ' Cleared before the list is rebuilt so that check events raised meanwhile write
             ' nothing.
             DeleteContainerFlag = False
+            omid = 0
+            lvContainers.Items.Clear()
             Dim bl As New norrarix(0, Nothing, "", Nothing, "", 0, 0, "", "", Nothing, Nothing, False, False, "", Nothing, Nothing, Nothing, Nothing, Nothing, True, Nothing, "", Nothing, 1, 0, 0, 0, 0, "", "", "", False, Nothing, Nothing, Nothing, "PREPAID", Nothing, Nothing, Nothing, "", "", "", Nothing, "", "", "", "", "", Nothing)
             bl = bl.selectHouseByHseLading(txtBLNo.Text)
-            ' When no master matches, this line throws. The handler then exits with omid and the
-            ' container list left as before.
+            ' When no master matches, this line throws. The handler then exits with omid at 0 and
+            ' the container list empty.
             omid = bl.oceanmaster.oceanmasterid
 
             If bl.consignee.name.Length > 0 Then
@@ -284,6 +288,7 @@ Partial Public Class UIPettyCashCurrency
                 bl = bl.selectHouseByHseLading(txtBLYard.Text)
 
                 If bl.oceanmaster Is Nothing Then
+                    myomid = 0
                     txtBLYard.Focus()
                     pnlYardClient.Visible = False
                 Else
@@ -299,7 +304,7 @@ Partial Public Class UIPettyCashCurrency
 
                 End If
                 ' This runs whether or not the BL was found. On no match, the container list is
-                ' reloaded using myomid from the previous lookup.
+                ' reloaded with myomid reset to 0.
                 loadMasterContainers()
             End If
         Catch ex As Exception
