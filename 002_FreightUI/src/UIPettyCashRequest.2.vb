@@ -15,7 +15,7 @@ Partial Public Class UIPettyCashRequest
         Dim managerid As Integer = 0
         Try
             myerrors()
-            If txtAmount.Text = "" Or cboExpDescription.Text = "" Or cboExpDescription.Text = "" Then
+            If txtAmount.Text = "" Or cboExpDescription.Text = "" Or cboRecipient.Text = "" Then
                 MessageBox.Show("Please enter value", "Value Required")
                 Exit Sub
             End If
@@ -28,7 +28,7 @@ Partial Public Class UIPettyCashRequest
             Dim mycharge As New charge
             Dim myclient As New client
             ' A charge and a recipient must be picked from their lists. Typed text alone leaves
-            ' SelectedItem empty and the update ends in the catch with no message.
+            ' SelectedItem empty and the update ends in the catch with a message.
             mycharge.chargeid = DirectCast(cboExpDescription.SelectedItem, charge).chargeid
             Dim myrecipent As New employee
             myrecipent.employeeid = DirectCast(cboRecipient.SelectedItem, employee).employeeid
@@ -95,6 +95,7 @@ Partial Public Class UIPettyCashRequest
             btnDelete.Enabled = False
             txtHouseBL.Text = ""
         Catch ex As Exception
+            MessageBox.Show(ex.Message, "Update Unsuccessful")
             Return
         End Try
     End Sub
@@ -152,6 +153,7 @@ Partial Public Class UIPettyCashRequest
             btnPayVoucher.Enabled = False
             loadTransferFrom()
         Catch ex As Exception
+            MessageBox.Show(ex.Message, "Error")
             Return
         End Try
     End Sub
@@ -327,6 +329,7 @@ Partial Public Class UIPettyCashRequest
                 Next
             Loop Until containercount = lvContainers.CheckedItems.Count
         Catch ex As Exception
+            MessageBox.Show(ex.Message, "Container link unsuccessful")
             Return
         End Try
     End Sub
@@ -343,6 +346,7 @@ Partial Public Class UIPettyCashRequest
                 End If
             End With
         Catch ex As Exception
+            MessageBox.Show(ex.Message, "Container link unsuccessful")
             Return
         End Try
     End Sub
