@@ -40,8 +40,8 @@ Partial Public Class UIPettyCashRequest
 
     Private Sub deleteInfo()
         Try
-            ' With no recipient selected, the cast gives Nothing and the exception is swallowed.
-            ' The delete then never runs and no message is shown.
+            ' With no recipient selected, the cast gives Nothing and the exception is caught.
+            ' The delete then never runs and a failure message is shown.
             Dim mydriver As New employee(CType(cboRecipient.SelectedItem, employee).employeeid, "", "", "", "", "", "", Nothing, Nothing, "", "", "", "", "", "", "", "", "", Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, "", "ON DUTY", Nothing, Nothing, "", Nothing, Nothing, "", Nothing, "", False, False, "", "", "", "", "", False, False)
 
             Dim mypettycash As New pettycashtransaction(0, Nothing, 0, Nothing, Nothing, "", "", Nothing, Nothing, Nothing, Nothing, "", "", "", "Pending", Nothing, "", Nothing, "", Nothing, "", 0, Nothing, Nothing, Nothing)
@@ -69,7 +69,7 @@ Partial Public Class UIPettyCashRequest
             btnDelete.Enabled = False
 
         Catch ex As Exception
-
+            MsgBox("Delete Unsuccessful", MsgBoxStyle.Exclamation, "Delete")
         End Try
     End Sub
 
@@ -241,7 +241,7 @@ Partial Public Class UIPettyCashRequest
                 ' The timer clears the result labels on its first tick and then stops itself.
                 worker.Start()
             Catch ex As Exception
-
+                MsgBox(ex.Message)
             End Try
         End If
     End Sub
