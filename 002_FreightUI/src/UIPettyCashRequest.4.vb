@@ -20,8 +20,7 @@ Partial Public Class UIPettyCashRequest
                                         Date.MinValue, Date.MinValue, Nothing, "PREPAID", Nothing, Nothing, Date.MinValue, "", "", "", Nothing, "", "", "", "", "", Nothing)
                 oh = oh.selectHouseByHseLading(txtHouseBL.Text)
                 ' A house without an ocean master counts as not found. Focus is pulled back to the
-                ' bill box and txtAmount is disabled; the other lookup handlers do not re-enable
-                ' it on a later match.
+                ' bill box and txtAmount is disabled until a later match here re-enables it.
                 If oh.oceanmaster Is Nothing Then
                     pnlHouseNotFound.Visible = True
                     txtHouseBL.Focus()
@@ -31,6 +30,7 @@ Partial Public Class UIPettyCashRequest
                     txtClientName.Text = oh.consignee.name + " [" + oh.consignee.clientnumber + " ]"
                     clientid = oh.consignee.clientid
                     ohid = oh.norrarixid
+                    txtAmount.Enabled = True
                     pnlClientname.Visible = True
                     pnlHouseNotFound.Visible = False
                 End If
