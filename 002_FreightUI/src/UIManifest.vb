@@ -76,6 +76,7 @@ Public Class UIManifest
                     .Connection = mycon._cn
                     .CommandText = "selectmanifestforwarder"
                     .CommandType = CommandType.StoredProcedure
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pBillofLading1", BOL)
                 End With
 
