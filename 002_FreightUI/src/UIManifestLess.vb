@@ -72,6 +72,7 @@ Public Class UIManifestLess
                         .CommandText = "selectmanifestforwarder"
                         .CommandType = CommandType.StoredProcedure
                         ' This name must match selectmanifestforwarder's own argument name.
+                        .Parameters.Clear()
                         .Parameters.AddWithValue("pBillofLading1", BOL)
 
                     End With
