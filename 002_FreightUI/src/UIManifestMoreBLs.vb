@@ -46,12 +46,14 @@ Public Class UIManifestMoreBLs
 
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             ' _cm is shared by every fill on this form, so its parameters are cleared here;
             ' otherwise the next procedure call would also carry this call's pBillofLading.
             _cm.Parameters.Clear()
             _cm.Dispose()
             If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
+            _cm = New MySqlCommand
         End Try
     End Sub
     Sub fillDT1()
@@ -68,10 +70,12 @@ Public Class UIManifestMoreBLs
             Me.MySqlDataAdapter1.Fill(Me.dsFreight.dtManifest1)
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             _cm.Parameters.Clear()
             _cm.Dispose()
             If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
+            _cm = New MySqlCommand
         End Try
     End Sub
 
@@ -92,10 +96,12 @@ Public Class UIManifestMoreBLs
             Me.MySqlDataAdapter1.Fill(Me.dsFreight.dtForwardingAgent)
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             _cm.Parameters.Clear()
             _cm.Dispose()
             If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
+            _cm = New MySqlCommand
         End Try
     End Sub
     Sub fillForwarderDT1()
@@ -112,10 +118,12 @@ Public Class UIManifestMoreBLs
             Me.MySqlDataAdapter1.Fill(Me.dsFreight.dtForwardingAgent1)
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             _cm.Parameters.Clear()
             _cm.Dispose()
             If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
+            _cm = New MySqlCommand
         End Try
     End Sub
 
@@ -155,6 +163,7 @@ Public Class UIManifestMoreBLs
                 End With
             End If
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             If mycmd.Connection IsNot Nothing Then mycmd.Connection.Close()
             mycmd.Dispose()
@@ -176,9 +185,11 @@ Public Class UIManifestMoreBLs
             Me.MySqlDataAdapter1.Fill(Me.dsFreight.dtCompanyDetails)
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
             _cm.Dispose()
+            _cm = New MySqlCommand
         End Try
     End Sub
 
