@@ -52,6 +52,7 @@ Public Class UIManifestShipper
         Finally
             If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
             _cm.Dispose()
+            _cm = New MySqlCommand
         End Try
     End Sub
     Sub fillForwarderDT()
@@ -73,6 +74,7 @@ Public Class UIManifestShipper
         Finally
             If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
             _cm.Dispose()
+            _cm = New MySqlCommand
         End Try
     End Sub
     Sub fillShippers()
@@ -94,6 +96,7 @@ Public Class UIManifestShipper
         Finally
             If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
             _cm.Dispose()
+            _cm = New MySqlCommand
         End Try
     End Sub
     Sub Nohouses()
@@ -118,6 +121,7 @@ Public Class UIManifestShipper
         Finally
             If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
             _cm.Dispose()
+            _cm = New MySqlCommand
         End Try
     End Sub
     Private Sub companydetails()
@@ -139,6 +143,7 @@ Public Class UIManifestShipper
         Finally
             If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
             _cm.Dispose()
+            _cm = New MySqlCommand
         End Try
     End Sub
     Sub Containervehicles()
