@@ -31,11 +31,11 @@ Public Class UIManifestTorranex
         fillDT()
         fillForwarderDT()
         ' Refresh runs after all three fills so the report renders with their rows. Each fill
-        ' catches its own errors silently, so the report shows whatever was loaded.
+        ' catches and reports its own errors, so the report shows whatever was loaded.
         ReportViewer1.RefreshReport()
     End Sub
     Public Sub fillDT()
-
+        _cm = New MySql.Data.MySqlClient.MySqlCommand
         Try
             If mycon.connect Then
                 With _cm
@@ -50,14 +50,14 @@ Public Class UIManifestTorranex
             End If
             MySqlDataAdapter1.Fill(dsFreight.dtManifest)
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
             _cm.Dispose()
         End Try
     End Sub
     Public Sub fillForwarderDT()
-
+        _cm = New MySql.Data.MySqlClient.MySqlCommand
         Try
             If mycon.connect Then
                 With _cm
@@ -70,7 +70,7 @@ Public Class UIManifestTorranex
             End If
             MySqlDataAdapter1.Fill(dsFreight.dtForwardingAgent)
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
             _cm.Dispose()
@@ -89,7 +89,7 @@ Public Class UIManifestTorranex
             End If
             MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
             _cm.Dispose()
