@@ -47,6 +47,7 @@ Public Class UIMarketingReport
             dsFreight.dtCompanyDetails.Clear()
             MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
             _cm.Dispose()
@@ -250,10 +251,11 @@ Public Class UIMarketingReport
                 End With
                 MySqlDataAdapter1.SelectCommand = _cm
             End If
-            ' Any error is caught and dropped, and the report then shows whatever rows the table
+            ' Any error is shown to the user, and the report then shows whatever rows the table
             ' holds.
             MySqlDataAdapter1.Fill(dsReports.dtMarketingCampaign)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             ' The command is shared, so its parameters are cleared after each run; otherwise the
             ' next run would add pUserID again.
@@ -281,6 +283,7 @@ Public Class UIMarketingReport
             End If
             MySqlDataAdapter1.Fill(dsReports.dtMarketingCampaign)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             _cm.Parameters.Clear()
             If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
