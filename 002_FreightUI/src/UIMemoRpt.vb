@@ -61,18 +61,23 @@ Public Class UIMemoRpt
             End If
 
             'Check if user is allowed to Authorize
-            If UserGroup = "Boss" And reqApproval = True And memStatus = "PENDING" Or UserGroup = "Operations Manager" And reqApproval = True And memStatus = "PENDING" Then
+            If (UserGroup = "Boss" Or UserGroup = "Operations Manager") And reqApproval = True And (memStatus = "PENDING" Or memStatus = "AUTHORIZED") Then
                 btnAuthorize.Visible = True
                 If memStatus = "AUTHORIZED" Then
                     btnAuthorize.Visible = True
                     btnAuthorize.Text = "UNAU&THORIZE"
+                Else
+                    btnAuthorize.Text = "A&UTHORIZE"
                 End If
             Else
                 btnAuthorize.Visible = False
             End If
 
         Catch ex As Exception
-
+            btnApprove.Visible = False
+            btnAuthorize.Visible = False
+            btnPaid.Visible = False
+            MsgBox(ex.Message)
         End Try
     End Sub
     Private Sub UIReceipt_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
@@ -80,6 +85,7 @@ Public Class UIMemoRpt
         ' memo's status, so these lines only set the starting state.
         If Approver = True Then btnApprove.Visible = True Else btnApprove.Visible = False
         If Authorizer = True Then btnAuthorize.Visible = True Else btnAuthorize.Visible = False
+        loadMemoComments()
 
         Try
             Report()
@@ -128,6 +134,7 @@ Public Class UIMemoRpt
     End Sub
     Public Sub currency()
         Dim _myCmd As New MySqlCommand
+        Me.dsFreight.dtCurrency.Clear()
         Try
             If mycon.connect Then
                 With _myCmd
@@ -294,7 +301,7 @@ Public Class UIMemoRpt
             End If
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
     Private Sub btnApprove_Click(sender As System.Object, e As System.EventArgs) Handles btnApprove.Click
@@ -371,6 +378,7 @@ Public Class UIMemoRpt
             btnComment.Text = "Update Comment"
         Else
             txtMemoComments.Enabled = False
+            btnComment.Text = "Save Comment"
         End If
     End Sub
 
