@@ -66,7 +66,7 @@ Public Class UINewClientStatement
             MySqlDataAdapter1.Fill(Me.dsInvoice.dtClient)
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         Finally
 
             If sqlCmd.Connection IsNot Nothing Then sqlCmd.Connection.Close()
@@ -97,7 +97,7 @@ Public Class UINewClientStatement
             MySqlDataAdapter1.Fill(Me.dsFreight.dtCompanyDetails)
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         Finally
 
             If sqlCmd.Connection IsNot Nothing Then sqlCmd.Connection.Close()
@@ -127,7 +127,7 @@ Public Class UINewClientStatement
             MySqlDataAdapter1.Fill(Me.dsFreight.dtCurrency)
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         Finally
 
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
@@ -160,7 +160,7 @@ Public Class UINewClientStatement
             MySqlDataAdapter1.Fill(Me.dsInvoice.dtCustomerStatement)
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         Finally
 
             If sqlCmd.Connection IsNot Nothing Then sqlCmd.Connection.Close()
@@ -193,7 +193,7 @@ Public Class UINewClientStatement
             MySqlDataAdapter1.Fill(Me.dsInvoice.dtCustomerWHTStatement)
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         Finally
 
             If sqlCmd.Connection IsNot Nothing Then sqlCmd.Connection.Close()
@@ -226,7 +226,7 @@ Public Class UINewClientStatement
 
             Cursor.Current = Cursors.Default
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
 
     End Sub
@@ -246,6 +246,7 @@ Public Class UINewClientStatement
             .dtCustomerBalance.Clear()
 
         End With
+        Me.dsFreight.dtCurrency.Clear()
 
         loadclient()
         Dates()
@@ -444,7 +445,7 @@ Public Class UINewClientStatement
             End If
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         Finally
 
             If sqlCmd.Connection IsNot Nothing Then sqlCmd.Connection.Close()
