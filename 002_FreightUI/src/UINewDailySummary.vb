@@ -129,7 +129,6 @@ Public Class UINewDailySummary
                 End With
             End If
         Catch ex As Exception
-            ' Unlike the other loaders, a failure here is shown to the user.
             MsgBox(ex.Message)
         End Try
 
@@ -160,6 +159,7 @@ Public Class UINewDailySummary
             MySqlDataAdapter1.Fill(Me.DAccounting.dtDailySummary)
 
         Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
             If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
@@ -190,6 +190,7 @@ Public Class UINewDailySummary
             MySqlDataAdapter1.Fill(Me.DAccounting.dtPettyCashPayments)
 
         Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
             If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
@@ -220,6 +221,7 @@ Public Class UINewDailySummary
             MySqlDataAdapter1.Fill(Me.dsOtherExpenses.dtDailySummaryEmpAcc)
 
         Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
             If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
@@ -250,6 +252,7 @@ Public Class UINewDailySummary
     Sub currency()
         Dim cm As New MySqlCommand
         Try
+            Me.dsFreight.dtCurrency.Clear()
 
             If mycon.connect Then
 
@@ -264,6 +267,7 @@ Public Class UINewDailySummary
             MySqlDataAdapter1.Fill(Me.dsFreight.dtCurrency)
 
         Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
             If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
@@ -291,6 +295,7 @@ Public Class UINewDailySummary
             MySqlDataAdapter1.Fill(Me.DAccounting.dtCustomerAccDetails)
 
         Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
             If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
@@ -319,6 +324,7 @@ Public Class UINewDailySummary
             MySqlDataAdapter1.Fill(Me.DAccounting.dtDriverAccDetails)
 
         Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
             If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
@@ -455,6 +461,7 @@ Public Class UINewDailySummary
             MySqlDataAdapter1.Fill(Me.DAccounting.dtApproveSummary)
 
         Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
             If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
