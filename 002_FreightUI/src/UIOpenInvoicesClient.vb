@@ -12,6 +12,8 @@ Public Class UIOpenInvoicesClient
     Dim clid As Integer
     Dim TotalCredits As Decimal = 0
     Dim TotalBalance As Decimal = 0
+    ' Set by the single-client reports so the next total uses clid instead of the checked clients.
+    Dim singleClientTotals As Boolean = False
     ''' <summary>
     ''' Used as the default until Load sets the currency returned by selectcurrency.
     ''' </summary>
@@ -44,8 +46,8 @@ Public Class UIOpenInvoicesClient
 
             Dim myclient As LansaVex.client
 
-            ' An exception here ends the loop quietly; rows already filled for earlier clients
-            ' stay in the table.
+            ' An exception here ends the loop with a message; rows already filled for earlier
+            ' clients stay in the table.
             Try
                 ' Cleared once before the loop so each checked client's Fill appends its rows to
                 ' the same table.
@@ -78,6 +80,7 @@ Public Class UIOpenInvoicesClient
 
 
             Catch ex As Exception
+                MessageBox.Show(ex.Message)
             End Try
 
         Finally
@@ -130,6 +133,7 @@ Public Class UIOpenInvoicesClient
 
 
             Catch ex As Exception
+                MessageBox.Show(ex.Message)
             End Try
 
         Finally
@@ -193,9 +197,11 @@ Public Class UIOpenInvoicesClient
         TotalCredits = 0
         TotalBalance = 0
 
-        ' With nothing checked the total falls back to the single client in clid, which is 0 after
-        ' All Clients Outstanding.
-        If lvClients.CheckedObjects.Count > 0 Then
+        ' For the single-client reports, or with nothing checked, the total uses the single client
+        ' in clid, which is 0 after All Clients Outstanding.
+        Dim useChecked As Boolean = Not singleClientTotals
+        singleClientTotals = False
+        If useChecked AndAlso lvClients.CheckedObjects.Count > 0 Then
             For Each clientbalance As LansaVex.client In lvClients.CheckedObjects
 
                 Dim myclient As New LansaVex.client(clientbalance.clientid, "", "", "", "", "", "", "", "", "", Nothing, 1, "", Nothing, "", Nothing, Nothing, "", "", Nothing, Nothing)
@@ -275,6 +281,7 @@ Public Class UIOpenInvoicesClient
                 End If
                 MySqlDataAdapter1.Fill(Me.dsInvoice.dtOpenInvoices)
             Catch ex As Exception
+                MessageBox.Show(ex.Message)
             End Try
 
         Finally
@@ -314,6 +321,7 @@ Public Class UIOpenInvoicesClient
                 End If
                 MySqlDataAdapter1.Fill(Me.dsInvoice.dtOpenInvoices)
             Catch ex As Exception
+                MessageBox.Show(ex.Message)
             End Try
 
         Finally
@@ -399,6 +407,7 @@ Public Class UIOpenInvoicesClient
         companydetails()
         Dates()
         fillDT()
+        singleClientTotals = True
         FillTotalCredits()
         loadBanks()
 
@@ -412,6 +421,7 @@ Public Class UIOpenInvoicesClient
         companydetails()
         Dates()
         fillDTAllInvoices()
+        singleClientTotals = True
         FillTotalCredits()
         loadBanks()
 
