@@ -168,6 +168,7 @@ Public Class UIOutGoingCheques
 
             MySqlDataAdapter1.Fill(dsOtherExpenses.dtCheques)
         Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
             If sn.Connection IsNot Nothing Then sn.Connection.Close()
             sn.Dispose()
@@ -191,6 +192,7 @@ Public Class UIOutGoingCheques
 
             MySqlDataAdapter1.Fill(dsPettyCash.dtChequePayment)
         Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
             If sn.Connection IsNot Nothing Then sn.Connection.Close()
             sn.Dispose()
@@ -220,7 +222,9 @@ Public Class UIOutGoingCheques
         If pettycash.deleteChequetransaction(vtransNo) = 1 Then
             loadstatement()
             loadCheques()
+            loadBankstatement()
             ReportViewer1.RefreshReport()
+            ReportViewer2.RefreshReport()
         End If
     End Sub
     ''' <summary>
