@@ -43,6 +43,7 @@ Public Class UIPackageInvoice
         selectInvoiceTaxes(_invoiceid)
         fillDTInvoicedetails(_invoiceid)
         fillInvoiceDiscounts(_invoiceid)
+        selectPackages()
         currency()
         loadBanks()
     End Sub
@@ -74,7 +75,7 @@ Public Class UIPackageInvoice
             MySqlDataAdapter1.Fill(dsInvoice.dtOutgoingPackagesInvoice)
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
@@ -99,6 +100,7 @@ Public Class UIPackageInvoice
             MySqlDataAdapter1.Fill(dsInvoice.dtTaxes1)
 
         Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
             cmd.Parameters.Clear()
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
@@ -124,6 +126,7 @@ Public Class UIPackageInvoice
             MySqlDataAdapter1.Fill(dsFreight.dtPackageItems)
 
         Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
             cmd.Parameters.Clear()
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
@@ -147,6 +150,7 @@ Public Class UIPackageInvoice
             End If
             MySqlDataAdapter1.Fill(dsInvoiceDetail.dtCurrencyInvoiceDetail)
         Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
             cmd.Parameters.Clear()
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
@@ -170,7 +174,7 @@ Public Class UIPackageInvoice
             dsFreight.dtCompanyDetails.Clear()
             MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
@@ -193,9 +197,9 @@ Public Class UIPackageInvoice
             End If
             MySqlDataAdapter1.Fill(dsInvoice.dtcredits)
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         Finally
-
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Sub
@@ -249,6 +253,7 @@ Public Class UIPackageInvoice
             End If
             MySqlDataAdapter1.Fill(DAccounting.dtDiscount)
         Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
@@ -270,7 +275,7 @@ Public Class UIPackageInvoice
             MySqlDataAdapter1.Fill(DsReports.dtContainers)
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
@@ -303,6 +308,7 @@ Public Class UIPackageInvoice
             End If
             MySqlDataAdapter1.Fill(dsFreight.dtCurrency)
         Catch ex As Exception
+            MsgBox(ex.Message)
 
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
@@ -325,8 +331,9 @@ Public Class UIPackageInvoice
             End If
             MySqlDataAdapter1.Fill(DAccounting.dtBankName)
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         Finally
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Sub
