@@ -30,6 +30,7 @@ Public Class UIPackageItemCollection
     Sub user()
         Try
             Dim drtUser As DataRow
+            Me.dsFreight.dtUser.Clear()
             drtUser = Me.dsFreight.Tables("dtUser").NewRow()
             drtUser("username") = myUserFullName
             Me.dsFreight.dtUser.Rows.Add(drtUser)
@@ -74,6 +75,8 @@ Public Class UIPackageItemCollection
             cboHseBL.ValueMember = "norrarixid"
             Me.Cursor = Cursors.Default
         Catch ex As Exception
+            Me.Cursor = Cursors.Default
+            MessageBox.Show(ex.Message)
         End Try
 
     End Sub
@@ -92,8 +95,8 @@ Public Class UIPackageItemCollection
                 ' All three loaders share this one adapter, and each assigns its own SelectCommand
                 ' before filling.
                 MySqlDataAdapter1.SelectCommand = mycmd
+                MySqlDataAdapter1.Fill(dsFreight.dtGoodsReceived)
             End If
-            MySqlDataAdapter1.Fill(dsFreight.dtGoodsReceived)
         Catch ex As Exception
         Finally
             If mycmd.Connection IsNot Nothing Then mycmd.Connection.Close()
@@ -111,8 +114,8 @@ Public Class UIPackageItemCollection
                     .CommandType = CommandType.Text
                 End With
                 MySqlDataAdapter1.SelectCommand = mycmd
+                MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
             End If
-            MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
         Catch ex As Exception
         Finally
             If mycmd.Connection IsNot Nothing Then mycmd.Connection.Close()
@@ -143,8 +146,8 @@ Public Class UIPackageItemCollection
                     .Parameters.AddWithValue("phouseid", hseid)
                 End With
                 MySqlDataAdapter1.SelectCommand = mycmd
+                MySqlDataAdapter1.Fill(dsReports.dtPackageCollection)
             End If
-            MySqlDataAdapter1.Fill(dsReports.dtPackageCollection)
         Catch ex As Exception
         Finally
             If mycmd.Connection IsNot Nothing Then mycmd.Connection.Close()
