@@ -62,10 +62,10 @@ Public Class UIPaySlip
 
                 End With
                 MySqlDataAdapter1.SelectCommand = mycmd
+                MySqlDataAdapter1.Fill(dsPayRollStuff.dtEmployeeDetails)
             End If
-            MySqlDataAdapter1.Fill(dsPayRollStuff.dtEmployeeDetails)
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         Finally
             ' This closes the shared connection after each query, so the next step opens it again
             ' through connect.
@@ -91,10 +91,10 @@ Public Class UIPaySlip
 
                 End With
                 MySqlDataAdapter1.SelectCommand = mycmd
+                MySqlDataAdapter1.Fill(dsPayRollStuff.dtAllowances)
             End If
-            MySqlDataAdapter1.Fill(dsPayRollStuff.dtAllowances)
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         Finally
             If mycmd.Connection IsNot Nothing Then mycmd.Connection.Close()
             mycmd.Dispose()
@@ -116,10 +116,10 @@ Public Class UIPaySlip
 
                 End With
                 MySqlDataAdapter1.SelectCommand = mycmd
+                MySqlDataAdapter1.Fill(dsPayRollStuff.dtDeduction)
             End If
-            MySqlDataAdapter1.Fill(dsPayRollStuff.dtDeduction)
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         Finally
             If mycmd.Connection IsNot Nothing Then mycmd.Connection.Close()
             mycmd.Dispose()
@@ -141,10 +141,10 @@ Public Class UIPaySlip
 
                 End With
                 MySqlDataAdapter1.SelectCommand = mycmd
+                MySqlDataAdapter1.Fill(dsPayRollStuff.dtSalaries)
             End If
-            MySqlDataAdapter1.Fill(dsPayRollStuff.dtSalaries)
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         Finally
             If mycmd.Connection IsNot Nothing Then mycmd.Connection.Close()
             mycmd.Dispose()
@@ -181,10 +181,10 @@ Public Class UIPaySlip
 
                 End With
                 MySqlDataAdapter1.SelectCommand = mycmd
+                MySqlDataAdapter1.Fill(dsPayRollStuff.dtCompany)
             End If
-            MySqlDataAdapter1.Fill(dsPayRollStuff.dtCompany)
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         Finally
             If mycmd.Connection IsNot Nothing Then mycmd.Connection.Close()
             mycmd.Dispose()
