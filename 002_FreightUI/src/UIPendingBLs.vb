@@ -55,7 +55,7 @@ Public Class UIPendingBLs
             End With
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         Finally
             ' _cm is shared by every fill method, so its parameters are cleared here. Otherwise
             ' the next AddWithValue would add a second pClientID.
@@ -100,6 +100,7 @@ Public Class UIPendingBLs
             End With
 
         Catch ex As Exception
+            MsgBox(ex.Message)
 
         Finally
             _cm.Parameters.Clear()
@@ -137,7 +138,7 @@ Public Class UIPendingBLs
             End With
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         Finally
             _cm.Parameters.Clear()
             If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
@@ -171,7 +172,7 @@ Public Class UIPendingBLs
             End With
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         Finally
             _cm.Parameters.Clear()
             If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
@@ -208,7 +209,7 @@ Public Class UIPendingBLs
             End With
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         Finally
             _cm.Parameters.Clear()
             If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
@@ -244,7 +245,7 @@ Public Class UIPendingBLs
             End With
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         Finally
             _cm.Parameters.Clear()
             If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
