@@ -60,6 +60,7 @@ Public Class UIPendingInvoices
     Private Sub loadclientcredits()
         Using cms As New MySqlCommand
             Try
+                Me.dsInvoice.dtcredits.Clear()
                 If mycon.connect() Then
                     With cms
                         .Connection = mycon._cn
@@ -72,8 +73,8 @@ Public Class UIPendingInvoices
                     ' before its own Fill.
                     MySqlDataAdapter1.SelectCommand = cms
 
+                    MySqlDataAdapter1.Fill(Me.dsInvoice.dtcredits)
                 End If
-                MySqlDataAdapter1.Fill(Me.dsInvoice.dtcredits)
             Catch ex As Exception
 
             End Try
@@ -108,8 +109,8 @@ Public Class UIPendingInvoices
                     End With
                     MySqlDataAdapter1.SelectCommand = cms
 
+                    MySqlDataAdapter1.Fill(Me.dsFreight.dtCurrency)
                 End If
-                MySqlDataAdapter1.Fill(Me.dsFreight.dtCurrency)
             Catch ex As Exception
 
             Finally
@@ -123,6 +124,7 @@ Public Class UIPendingInvoices
     Public Sub taxes()
         Using cms As New MySqlCommand
             Try
+                Me.dsInvoice.Taxes.Clear()
                 If mycon.connect() Then
                     With cms
                         .Connection = mycon._cn
@@ -131,8 +133,8 @@ Public Class UIPendingInvoices
                     End With
                     MySqlDataAdapter1.SelectCommand = cms
 
+                    MySqlDataAdapter1.Fill(Me.dsInvoice.Taxes)
                 End If
-                MySqlDataAdapter1.Fill(Me.dsInvoice.Taxes)
             Catch ex As Exception
 
             Finally
@@ -156,8 +158,8 @@ Public Class UIPendingInvoices
                     End With
                     MySqlDataAdapter1.SelectCommand = cms
 
+                    MySqlDataAdapter1.Fill(Me.dsInvoice.dtPendingInvoice)
                 End If
-                MySqlDataAdapter1.Fill(Me.dsInvoice.dtPendingInvoice)
             Catch ex As Exception
 
             Finally
@@ -176,8 +178,8 @@ Public Class UIPendingInvoices
                         .CommandType = CommandType.Text
                     End With
                     MySqlDataAdapter1.SelectCommand = cms
+                    MySqlDataAdapter1.Fill(Me.dsInvoice.dtwaterMark)
                 End If
-                MySqlDataAdapter1.Fill(Me.dsInvoice.dtwaterMark)
             Catch ex As Exception
 
             Finally
@@ -197,8 +199,8 @@ Public Class UIPendingInvoices
                         .CommandType = CommandType.Text
                     End With
                     MySqlDataAdapter1.SelectCommand = cms
+                    MySqlDataAdapter1.Fill(Me.dsFreight.dtCompanyDetails)
                 End If
-                MySqlDataAdapter1.Fill(Me.dsFreight.dtCompanyDetails)
             Catch ex As Exception
 
             Finally
@@ -223,8 +225,8 @@ Public Class UIPendingInvoices
                     End With
                     MySqlDataAdapter1.SelectCommand = cms
 
+                    MySqlDataAdapter1.Fill(Me.dsInvoice.dtPackageDescription)
                 End If
-                MySqlDataAdapter1.Fill(Me.dsInvoice.dtPackageDescription)
             Catch ex As Exception
 
             End Try
@@ -244,8 +246,8 @@ Public Class UIPendingInvoices
                     End With
                     MySqlDataAdapter1.SelectCommand = cms
 
+                    MySqlDataAdapter1.Fill(Me.dsFreight.dtTransitPort)
                 End If
-                MySqlDataAdapter1.Fill(Me.dsFreight.dtTransitPort)
             Catch ex As Exception
 
             End Try
