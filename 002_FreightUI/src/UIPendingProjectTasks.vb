@@ -74,12 +74,13 @@ Public Class UIPendingProjectTasks
             If lvProjects.Items.Count = 1 Then
                 With Me.lvProjects.Items(0)
                     prjID = CInt(.SubItems(3).Text)
+                    prjtit = .SubItems(0).Text
                 End With
             Else
 
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
 
     End Sub
@@ -98,7 +99,7 @@ Public Class UIPendingProjectTasks
             Me.DsFreight.dtCompanyDetails.Clear()
             MySqlDataAdapter1.Fill(Me.DsFreight.dtCompanyDetails)
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         Finally
             If scmd.Connection IsNot Nothing Then scmd.Connection.Close()
             scmd.Dispose()
@@ -146,7 +147,7 @@ Public Class UIPendingProjectTasks
             MySqlDataAdapter1.Fill(Me.DsReports.dtProjectTasks)
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         Finally
             If scmd.Connection IsNot Nothing Then scmd.Connection.Close()
             scmd.Dispose()
@@ -172,7 +173,7 @@ Public Class UIPendingProjectTasks
             MySqlDataAdapter1.Fill(Me.DsReports.dtProjectTasks)
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         Finally
             If scmd.Connection IsNot Nothing Then scmd.Connection.Close()
             scmd.Dispose()
