@@ -24,6 +24,9 @@ Public Class UIPettCashTransactionsCredits
         ' This call is required by the designer.
         InitializeComponent()
         datefrom = fromdate.Date
+        dateto = todate.Date
+        dtpfrom.Value = datefrom
+        dtpto.Value = dateto
         ' Add any initialization after the InitializeComponent() call.
 
     End Sub
@@ -54,7 +57,7 @@ Public Class UIPettCashTransactionsCredits
             MySqlDataAdapter1.Fill(dsOtherExpenses.dtPettyCashBook)
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         Finally
             ' The connection is closed after every fill. Each method calls mycon.connect again
             ' before using mycon._cn.
@@ -83,7 +86,7 @@ Public Class UIPettCashTransactionsCredits
             MySqlDataAdapter1.Fill(dsOtherExpenses.dtPettyCashBookSum)
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         Finally
             If myCom.Connection IsNot Nothing Then myCom.Connection.Close()
             myCom.Dispose()
@@ -164,6 +167,9 @@ Public Class UIPettCashTransactionsCredits
 
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            If myCom.Connection IsNot Nothing Then myCom.Connection.Close()
+            myCom.Dispose()
         End Try
     End Sub
 
@@ -184,7 +190,7 @@ Public Class UIPettCashTransactionsCredits
             MySqlDataAdapter1.Fill(dsFreight.dtCurrency)
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         Finally
             If myCom.Connection IsNot Nothing Then myCom.Connection.Close()
             myCom.Dispose()
@@ -232,7 +238,7 @@ Public Class UIPettCashTransactionsCredits
             MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         Finally
             If myCom.Connection IsNot Nothing Then myCom.Connection.Close()
             myCom.Dispose()
