@@ -51,6 +51,7 @@ Public Class UIPettyCashBook
             MySqlDataAdapter1.Fill(Me.dsOtherExpenses.dtPettyCashBook)
 
         Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
             If myCom.Connection IsNot Nothing Then myCom.Connection.Close()
             myCom.Dispose()
@@ -148,6 +149,7 @@ Public Class UIPettyCashBook
             MySqlDataAdapter1.Fill(Me.dsFreight.dtCurrency)
 
         Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
             If myCom.Connection IsNot Nothing Then myCom.Connection.Close()
             myCom.Dispose()
@@ -187,6 +189,7 @@ Public Class UIPettyCashBook
             MySqlDataAdapter1.Fill(Me.dsFreight.dtCompanyDetails)
 
         Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
             If myCom.Connection IsNot Nothing Then myCom.Connection.Close()
             myCom.Dispose()
@@ -228,10 +231,11 @@ Public Class UIPettyCashBook
                 btnRefresh.PerformClick()
             ElseIf cboDate.Text = "Last month" Then
                 Dim mynumber As Integer = 1
-                Dim myPrevMonth As Integer = Now.Month - 1
-                Dim myStartDate As New Date(Now.Year, myPrevMonth, 1)
-                Dim myLastDay As Integer = Date.DaysInMonth(Now.Year, myPrevMonth)
-                Dim myEndDate As New Date(Now.Year, myPrevMonth, myLastDay)
+                Dim myPrevMonth As Integer = Now.AddMonths(-1).Month
+                Dim myPrevYear As Integer = Now.AddMonths(-1).Year
+                Dim myStartDate As New Date(myPrevYear, myPrevMonth, 1)
+                Dim myLastDay As Integer = Date.DaysInMonth(myPrevYear, myPrevMonth)
+                Dim myEndDate As New Date(myPrevYear, myPrevMonth, myLastDay)
 
                 dtpfrom.Value = myStartDate
                 dtpto.Value = myEndDate
@@ -303,7 +307,7 @@ Public Class UIPettyCashBook
             ' This runs last so the viewer reads the tables after every load above has finished.
             ReportViewer1.RefreshReport()
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 
