@@ -32,6 +32,7 @@ Public Class UIPettyCashBook1
             End If
             MySqlDataAdapter1.Fill(dsPettyCash.dtPettyCashBook)
         Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
             If mydata.Connection IsNot Nothing Then mydata.Connection.Close()
             mydata.Dispose()
@@ -51,6 +52,7 @@ Public Class UIPettyCashBook1
             dsFreight.dtCompanyDetails.Clear()
             MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
         Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
             If mydata.Connection IsNot Nothing Then mydata.Connection.Close()
             mydata.Dispose()
@@ -87,7 +89,7 @@ Public Class UIPettyCashBook1
                 End With
             End If
         Catch ex As Exception
-            ' Unlike the other loaders, this one shows its errors to the user.
+            ' Like the other loaders, this one shows its errors to the user.
             MsgBox(ex.Message)
         End Try
       
