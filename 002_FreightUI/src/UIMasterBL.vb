@@ -58,7 +58,7 @@ Public Class UIMasterBL
             MySqlDataAdapter1.Fill(DsOtherExpenses.dtBillofLading)
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
 
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
@@ -86,6 +86,7 @@ Public Class UIMasterBL
             MySqlDataAdapter1.Fill(DsOtherExpenses.dthouseBOL)
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
 
 
         Finally
@@ -115,6 +116,7 @@ Public Class UIMasterBL
             MySqlDataAdapter1.Fill(DsReports.dtTrackingEvents)
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
 
 
         Finally
@@ -143,6 +145,7 @@ Public Class UIMasterBL
             MySqlDataAdapter1.Fill(DsReports.dtContainers)
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
 
 
         Finally
@@ -169,6 +172,7 @@ Public Class UIMasterBL
             MySqlDataAdapter1.Fill(DsFreight.dtCompanyDetails)
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
 
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
