@@ -78,8 +78,8 @@ Public Class UIMasterExpenses
                 ' MySqlDataAdapter1 is shared by every query here, so each one sets its own
                 ' SelectCommand right before its Fill.
                 MySqlDataAdapter1.SelectCommand = mycommand
+                MySqlDataAdapter1.Fill(DsInvoiceDetail.dtMasterExpenses)
             End If
-            MySqlDataAdapter1.Fill(DsInvoiceDetail.dtMasterExpenses)
 
         Catch ex As Exception
 
@@ -100,8 +100,8 @@ Public Class UIMasterExpenses
                     .CommandType = CommandType.Text
                 End With
                 MySqlDataAdapter1.SelectCommand = mycommand
+                MySqlDataAdapter1.Fill(DsFreight.dtCurrency)
             End If
-            MySqlDataAdapter1.Fill(DsFreight.dtCurrency)
         Catch ex As Exception
 
         Finally
@@ -120,9 +120,9 @@ Public Class UIMasterExpenses
                     .CommandType = CommandType.Text
                 End With
                 MySqlDataAdapter1.SelectCommand = mycommand
+                DsFreight.dtCompanyDetails.Clear()
+                MySqlDataAdapter1.Fill(DsFreight.dtCompanyDetails)
             End If
-            DsFreight.dtCompanyDetails.Clear()
-            MySqlDataAdapter1.Fill(DsFreight.dtCompanyDetails)
         Catch ex As Exception
 
         Finally
