@@ -51,11 +51,11 @@ Public Class UINewCustomerStatement
                 ' Fill, so they must run one after another.
                 MySqlDataAdapter1.SelectCommand = command
 
+                MySqlDataAdapter1.Fill(dsInvoice.dtClient)
             End If
 
-            MySqlDataAdapter1.Fill(dsInvoice.dtClient)
-
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             If command.Connection IsNot Nothing Then command.Connection.Close()
             command.Dispose()
@@ -74,12 +74,12 @@ Public Class UINewCustomerStatement
                 End With
                 MySqlDataAdapter1.SelectCommand = command
 
+                dsFreight.dtCompanyDetails.Clear()
+                MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
             End If
 
-            dsFreight.dtCompanyDetails.Clear()
-            MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
-
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             If command.Connection IsNot Nothing Then command.Connection.Close()
             command.Dispose()
@@ -89,6 +89,7 @@ Public Class UINewCustomerStatement
     Sub currency()
         Dim command As New MySqlCommand
         Try
+            dsFreight.dtCurrency.Clear()
             If mycon.connect Then
                 With command
                     .Connection = mycon._cn
@@ -99,11 +100,11 @@ Public Class UINewCustomerStatement
                 End With
                 MySqlDataAdapter1.SelectCommand = command
 
+                MySqlDataAdapter1.Fill(dsFreight.dtCurrency)
             End If
 
-            MySqlDataAdapter1.Fill(dsFreight.dtCurrency)
-
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             If command.Connection IsNot Nothing Then command.Connection.Close()
             command.Dispose()
@@ -131,11 +132,11 @@ Public Class UINewCustomerStatement
                 End With
                 MySqlDataAdapter1.SelectCommand = command
 
+                MySqlDataAdapter1.Fill(dsInvoice.dtCustomerStatement)
             End If
 
-            MySqlDataAdapter1.Fill(dsInvoice.dtCustomerStatement)
-
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             If command.Connection IsNot Nothing Then command.Connection.Close()
             command.Dispose()
@@ -165,7 +166,7 @@ Public Class UINewCustomerStatement
 
     End Sub
     ''' <summary>
-    ''' Clears the dsInvoice tables, then reloads them. The dsFreight tables are not cleared here.
+    ''' Clears the dsInvoice tables, then reloads them. The dsFreight tables are cleared by their loaders.
     ''' The client id and both pickers must be set before this runs.
     ''' </summary>
     Private Sub reportdata()
@@ -363,6 +364,7 @@ Public Class UINewCustomerStatement
             End If
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             If command.Connection IsNot Nothing Then command.Connection.Close()
             command.Dispose()
