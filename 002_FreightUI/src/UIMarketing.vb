@@ -277,8 +277,9 @@ Public Class UIMarketing
         End Try
     End Sub
     Private Sub btnNewClient_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNewClient.Click
-        Dim newclient As New AddClientsMarketing
-        newclient.ShowDialog()
+        Using newclient As New AddClientsMarketing
+            newclient.ShowDialog()
+        End Using
         loadAllClients()
         ' loadAllClients must run first, because cboClient is a drop-down list and the text only
         ' takes if a matching item exists. The value is read from ModMain.NewBillofLading and
