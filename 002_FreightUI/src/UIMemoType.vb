@@ -146,9 +146,9 @@ Public Class UIMemoType
     End If
   End Sub
   Private Sub deleteInfo()
-    Dim adtax As New tax(0, "", 0.0)
-    adtax.taxid = tID
-    If adtax.deletetax = 0 Then
+    Dim admemotype As New memotype
+    admemotype.memotypeid = tID
+    If admemotype.deletememotype = 0 Then
       lblsaveresults.Text = "Delete Unsuccessful"
     Else
       lblsaveresults.Text = "Delete Successful"
