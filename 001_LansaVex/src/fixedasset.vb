@@ -353,10 +353,10 @@ Public Class fixedasset
     Dim _Rd As MySqlDataReader
     Dim ArrList As New ArrayList
     ''' <summary>
-    ''' Adds this asset through the AddFixedAsset procedure and returns the new id. CrAccID and
-    ''' crAccItemID are Short, so ids above 32767 can't be passed. chrgID is sent only on add.
+    ''' Adds this asset through the AddFixedAsset procedure and returns the new id. chrgID is sent
+    ''' only on add.
     ''' </summary>
-    Function AddFixedAsset(ByVal CrAccID As Short, ByVal crAccItemID As Short, ByVal chrgID As Integer) As Integer
+    Function AddFixedAsset(ByVal CrAccID As Integer, ByVal crAccItemID As Integer, ByVal chrgID As Integer) As Integer
         Dim newAssetID As Integer
         Try
             If connect() Then
@@ -811,7 +811,7 @@ Public Class fixedasset
     ''' Each name must match the procedure's own parameter. True means only that no exception was
     ''' raised.
     ''' </summary>
-    Function EditFixedAsset(ByVal CrAccID As Short, ByVal crAccItemID As Short) As Boolean
+    Function EditFixedAsset(ByVal CrAccID As Integer, ByVal crAccItemID As Integer) As Boolean
         Try
             If connect() Then
                 With _cm
