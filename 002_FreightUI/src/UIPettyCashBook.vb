@@ -128,6 +128,9 @@ Public Class UIPettyCashBook
             End If
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            If myCom.Connection IsNot Nothing Then myCom.Connection.Close()
+            myCom.Dispose()
         End Try
     End Sub
     Public Sub currency()

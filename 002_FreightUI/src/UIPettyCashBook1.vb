@@ -91,6 +91,9 @@ Public Class UIPettyCashBook1
         Catch ex As Exception
             ' Like the other loaders, this one shows its errors to the user.
             MsgBox(ex.Message)
+        Finally
+            If mydata.Connection IsNot Nothing Then mydata.Connection.Close()
+            mydata.Dispose()
         End Try
       
     End Sub

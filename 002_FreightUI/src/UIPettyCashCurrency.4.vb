@@ -376,14 +376,15 @@ Partial Public Class UIPettyCashCurrency
                     Me.pnlHouseNotFound.Visible = True
                     txtHouseBL.Focus()
                     pnlClientname.Visible = False
-                    ' The amount stays disabled until a house BL that resolves to a master is
-                    ' entered, or until another expense is picked.
+                    ' The amount stays disabled until a later match here re-enables it, or until
+                    ' another expense is picked.
                     txtAmount.Enabled = False
                 Else
                     txtClientName.Text = oh.consignee.name + " [" + oh.consignee.clientnumber + " ]"
 
                     clientid = oh.consignee.clientid
                     ohid = oh.norrarixid
+                    txtAmount.Enabled = True
                     pnlClientname.Visible = True
                     pnlHouseNotFound.Visible = False
                 End If

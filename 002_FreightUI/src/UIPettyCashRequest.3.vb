@@ -90,6 +90,7 @@ Partial Public Class UIPettyCashRequest
         cb.myshippinglines(cboVendor, myuserid)
         loadshippinglines()
         fill_Listview()
+        depositPromptItem = Nothing
     End Sub
 
     Private Sub paybill()
@@ -470,6 +471,8 @@ Partial Public Class UIPettyCashRequest
         End Try
     End Sub
 
+    Private depositPromptItem As Object
+
     ''' <summary>
     ''' This runs for both user and code selection changes, including list reloads. A missing
     ''' selection throws and is swallowed.
@@ -515,8 +518,13 @@ Partial Public Class UIPettyCashRequest
 
             ' This matches anywhere in the name and ignores case.
             If cboExpDescription.Text.ToLower.Contains("container deposit") Then
-                Dim containerdeposit As New UICompanyDeposit("PettyCash")
-                containerdeposit.ShowDialog()
+                If Not cboExpDescription.SelectedItem Is depositPromptItem Then
+                    depositPromptItem = cboExpDescription.SelectedItem
+                    Dim containerdeposit As New UICompanyDeposit("PettyCash")
+                    containerdeposit.ShowDialog()
+                End If
+            Else
+                depositPromptItem = Nothing
             End If
             txtInterchange.Text = ""
         Catch ex As Exception

@@ -278,11 +278,11 @@ Partial Public Class UIPettyCashRequest
     End Sub
 
     Private Sub cboTransClient_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboTransClient.TextChanged
-        ' A cleared client resets transCustID to 0 and refills the destination list with all
+        ' A cleared client resets transCustID to 0 and refills the client list with all
         ' clients.
         If cboTransClient.Text = "" Then
             Dim cb As New loadsticombos
-            cb.loadAllclients(cboDestination)
+            cb.loadAllclients(cboTransClient)
             cboDestination.Text = ""
             transCustID = 0
         End If

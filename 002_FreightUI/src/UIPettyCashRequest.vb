@@ -93,7 +93,7 @@ Partial Public Class UIPettyCashRequest
         Dim driverEmployeeID As Integer = 0
         Try
             myerrors()
-            If txtAmount.Text = "" Or cboExpDescription.Text = "" Then
+            If txtAmount.Text = "" Or cboExpDescription.Text = "" Or cboRecipient.Text = "" Then
                 MessageBox.Show("Please enter value", "Value Required")
                 Exit Sub
             End If
@@ -153,6 +153,7 @@ Partial Public Class UIPettyCashRequest
             btnDelete.Enabled = False
             txtHouseBL.Text = ""
         Catch ex As Exception
+            MessageBox.Show(ex.Message, "Save Unsuccessful")
             Return
         End Try
     End Sub
