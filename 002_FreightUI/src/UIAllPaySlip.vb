@@ -103,6 +103,7 @@ Public Class UIAllPaySlip
                 End With
                 Me.MySqlDataAdapter1.SelectCommand = mycmd
             End If
+            Me.dsPayRollStuff.dtCompany.Clear()
             Me.MySqlDataAdapter1.Fill(Me.dsPayRollStuff.dtCompany)
         Catch ex As Exception
         Finally

@@ -50,6 +50,7 @@ Public Class UIBankLetters
     Sub Dates()
         Try
             Me.dsPayRollStuff.dtSalaryDate.Clear()
+            Me.dsPayRollStuff.dtDates.Clear()
             Dim cola As DataColumn = dsPayRollStuff.Tables("dtDates").Columns(0)
             Dim row1 As DataRow
 
@@ -227,6 +228,7 @@ Public Class UIBankLetters
                     Me.MySqlDataAdapter1.SelectCommand = mcmd
                 End With
             End If
+            Me.dsPayRollStuff.dtCompany.Clear()
             MySqlDataAdapter1.Fill(Me.dsPayRollStuff.dtCompany)
 
         Catch ex As Exception

@@ -200,6 +200,7 @@ Public Class UIProccessedSalaries
                 End With
                 Me.MySqlDataAdapter1.SelectCommand = cmd
             End If
+            Me.dsPayRollStuff.dtCompany.Clear()
             Me.MySqlDataAdapter1.Fill(Me.dsPayRollStuff.dtCompany)
 
         Catch ex As Exception

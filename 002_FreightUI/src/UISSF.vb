@@ -134,6 +134,7 @@ Public Class UISSF
         Try
             Dim col As DataColumn = dsPayRollStuff.Tables("dtSalaryDate").Columns(0)
 
+            dsPayRollStuff.dtSalaryDate.Clear() 'clear dataset
             Dim dr As DataRow = dsPayRollStuff.Tables("dtSalaryDate").NewRow
             ' The column name must match the dtSalaryDate schema, or the error is caught and no
             ' row is added.
@@ -158,6 +159,7 @@ Public Class UISSF
                 End With
                 MySqlDataAdapter1.SelectCommand = command 'select command 
             End If
+            dsPayRollStuff.dtCompany.Clear() 'clear dataset
             MySqlDataAdapter1.Fill(dsPayRollStuff.dtCompany) 'fill dataset from dataadapter
         Catch fillcomerr As Exception 'catch error
         Finally 'close connection

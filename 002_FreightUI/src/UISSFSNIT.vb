@@ -152,6 +152,7 @@ Public Class UISSFSNIT
 
         Try
             Dim Col1 As DataColumn = Me.dsPayRollStuff.Tables("dtSalaryDate").Columns.Item(0)
+            Me.dsPayRollStuff.dtSalaryDate.Clear()
             Dim NewRow As DataRow = Me.dsPayRollStuff.Tables("dtSalaryDate").NewRow()
 
             NewRow.Item("SalaryDate") = dtpSalaryDate.Value.Date
@@ -180,6 +181,7 @@ Public Class UISSFSNIT
                 MySqlDataAdapter1.SelectCommand = mycom
             End If
 
+            Me.dsPayRollStuff.dtCompany.Clear()
             MySqlDataAdapter1.Fill(Me.dsPayRollStuff.dtCompany)
 
         Catch ex As Exception

@@ -91,8 +91,9 @@ Public Class UISSFSSNIT2
     Sub Dates()
         Try
             Dim column As DataColumn = dsPayRollStuff.Tables("dtSalaryDate").Columns(0)
+            dsPayRollStuff.dtSalaryDate.Clear()
             Dim newRow As DataRow = dsPayRollStuff.Tables("dtSalaryDate").NewRow()
-            ' The reports read the salary month from this row. Each call adds one more row.
+            ' The reports read the salary month from this row. Each call replaces the earlier row.
             newRow.Item("SalaryDate") = dtpSalaryDate.Value.Date
             dsPayRollStuff.dtSalaryDate.Rows.Add(newRow)
 
@@ -117,6 +118,7 @@ Public Class UISSFSSNIT2
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
             End If
+            dsPayRollStuff.dtCompany.Clear()
             MySqlDataAdapter1.Fill(dsPayRollStuff.dtCompany)
 
         Catch ex As Exception

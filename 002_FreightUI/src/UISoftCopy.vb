@@ -93,6 +93,7 @@ Public Class UISoftCopy
     Sub Dates()
         Try
             Dim DC As DataColumn = dsPayRollStuff.Tables("dtSalaryDate").Columns(0)
+            dsPayRollStuff.dtSalaryDate.Clear()
             Dim dr As DataRow = dsPayRollStuff.Tables("dtSalaryDate").NewRow()
             dr("SalaryDate") = dtpSalaryDate.Value.Date
             dsPayRollStuff.dtSalaryDate.Rows.Add(dr)
@@ -111,6 +112,7 @@ Public Class UISoftCopy
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
             End If
+            dsPayRollStuff.dtCompany.Clear()
             MySqlDataAdapter1.Fill(dsPayRollStuff.dtCompany)
         Catch ex As Exception
         Finally
