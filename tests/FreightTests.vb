@@ -270,6 +270,8 @@ Public Class FreightTests
             Assert.Equal(owed - 100, CDec(Ctl(Of Control)(f, "lnkTotalFreightLiability").Text))
         End Using
         Assert.Equal(-100D, QueryValue("SELECT accountBalance FROM accounts WHERE accountid = @p0", acc))
+        ' Paid from the 'Freight Local Cash' item, so the payment is a cash one.
+        Assert.Equal(1D, QueryValue("SELECT COUNT(*) FROM freightpayments WHERE PaymentType = 'PRINCIPAL' AND CrAccountID = @p0 AND paymentmode = 'CASH'", acc))
     End Sub
 
     Private Shared Function DataOf(f As Form, name As String) As DataSet

@@ -93,6 +93,11 @@ Public Class LeftoverJobsTests
         Using f As New FreightUI.UIMarketing
             Quietly(Sub() f.Show())
             ClickRow(f, "lvCampaigns", Function(o) CType(o, LansaVex.marketingcampaign).client.name = client)
+            ' An update with the contact mode cleared is refused: the stored mode stays.
+            Quietly(Sub() Click(f, "btnAdd"))
+            Ctl(Of ComboBox)(f, "cboContactMode").SelectedIndex = 0
+            Quietly(Sub() Click(f, "btnAdd"))
+            Assert.Equal("EMAIL", Scalar("SELECT ContactMode FROM marketingcampaigns WHERE clientid = (SELECT clientid FROM clients WHERE clientname = @p0)", client))
             Quietly(Sub() Click(f, "btnDelete"))
             Assert.DoesNotContain(Ctl(Of BrightIdeasSoftware.ObjectListView)(f, "lvCampaigns").Objects.Cast(Of LansaVex.marketingcampaign), Function(c) c.client.name = client)
         End Using

@@ -34,6 +34,7 @@ Public Class MemoFormTests
             types.SelectedIndex = types.FindStringExact("GENERAL" & tag)
             Ctl(Of Control)(f, "txtSubject").Text = "Stock count " & tag
             Ctl(Of Control)(f, "txtMemoNotes").Text = "Count the shed on Friday."
+            Ctl(Of Control)(f, "txtAmount").Text = "500"
             Dim depts As ListView = Ctl(Of ListView)(f, "lvDepts")
             For Each item As ListViewItem In depts.Items
                 If item.Text = "OPS" & tag Then item.Checked = True
@@ -51,6 +52,12 @@ Public Class MemoFormTests
             Click(f, "btnRefresh")
             Dim list As ListView = Ctl(Of ListView)(f, "lvResults")
             Assert.Equal(1, list.Items.Cast(Of ListViewItem).Count(Function(i) i.SubItems(4).Text = "STOCK COUNT " & tag))
+        End Using
+
+        ' Opened again, the memo (which has no table rows) keeps its amount.
+        Using f As New FreightUI.UIMemos(memoID)
+            f.Show()
+            Assert.Equal(500D, CDec(Ctl(Of Control)(f, "txtAmount").Text))
         End Using
 
         Using r As New FreightUI.UIMemoRpt(memoID)
@@ -77,6 +84,24 @@ Public Class MemoFormTests
             types.SelectedIndex = types.FindStringExact("GENERAL" & tag)
             Ctl(Of Control)(f, "txtMemoNotes").Text = "Count the shed on Friday."
             Assert.Equal({"Approve memo: This will save as a new memo.", "FreightUI: Please input Memo Subject"}, Answering(Sub() Click(f, "btnSaveMemo"), yes:=True))
+        End Using
+    End Sub
+
+    ' A memo type picked in Memo Types (UIMemoType, opened from the memo screen) is deleted.
+    <Fact>
+    Public Sub UIMemoType_DeletesThePickedMemoType()
+        TestDatabase.Use()
+        Dim tag As String = "D" & DateTime.Now.Ticks Mod 100000
+        Dim dept As Integer = TestData.Insert("INSERT INTO payrolldepts (deptname) VALUES (@p0)", "OPS" & tag)
+        TestData.Insert("INSERT INTO memotypes (memotype, MemoText, MemoText1, DeptID) VALUES (@p0, '', '', @p1)", "GENERAL" & tag, dept)
+        GetType(FreightUI.UIMemos).Assembly.GetType("FreightUI.ModMain").GetField("myDeptId").SetValue(Nothing, dept)
+        Using f As New FreightUI.UIMemoType
+            f.Show()
+            Dim list As ListView = Ctl(Of ListView)(f, "lvResults")
+            list.Items.Cast(Of ListViewItem).Single(Function(i) i.Text = "GENERAL" & tag).Selected = True
+            GetType(Control).GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(list, {EventArgs.Empty})
+            Answering(Sub() Click(f, "btnDelete"), yes:=True)
+            Assert.DoesNotContain("GENERAL" & tag, list.Items.Cast(Of ListViewItem).Select(Function(i) i.Text))
         End Using
     End Sub
 

@@ -249,6 +249,12 @@ Public Class SalesTests
         Dim keep As Integer = TestData.Insert("INSERT INTO clients (clientname, TIN) VALUES (@p0, 'TM987654321')", "KEEP" & t)
         Using f As New FreightUI.UIMergeClients
             Answering(Sub() f.Show())
+            ' A keep ticked and unticked again leaves no client to merge into.
+            Row(f, "lvKeepClient", 0, "KEEP" & t).Checked = True
+            Row(f, "lvKeepClient", 0, "KEEP" & t).Checked = False
+            Row(f, "lvMerge", 0, "DUPE" & t).Checked = True
+            Assert.Contains("Merge clients: Select one client to keep.", Answering(Sub() Click(f, "Button1"), yes:=True))
+            Assert.Equal(dupe, CInt(Scalar("SELECT clientid FROM norrarix WHERE norrarixid = @p0", hse)))
             Row(f, "lvKeepClient", 0, "KEEP" & t).Checked = True
             Row(f, "lvMerge", 0, "DUPE" & t).Checked = True
             Assert.Equal(2, Answering(Sub() Click(f, "Button1"), yes:=True).Count)
@@ -271,6 +277,11 @@ Public Class SalesTests
             Pick(f, "cboClient", "DEBTOR" & t)
             Dim invoices As ListView = Ctl(Of ListView)(f, "lvInvoices")
             Assert.Equal(2, invoices.Items.Count)
+            ' An invoice ticked and unticked again leaves nothing to put on a debit note.
+            invoices.Items(0).Checked = True
+            invoices.Items(0).Checked = False
+            Answering(Sub() Click(f, "btnDebitNote"))
+            Assert.Equal(0L, CLng(Scalar("SELECT COUNT(*) FROM debitnotes d JOIN norrarix n ON n.clientid = d.clientid WHERE n.norrarixid = @p0", hse)))
             For Each i As ListViewItem In invoices.Items
                 i.Checked = True
             Next

@@ -263,7 +263,14 @@ Public Class ShipmentJobsTests
             Quietly(Sub() f.Show())
             Quietly(Sub() Click(f, "btnAdd"))
             PickItem(f, "cboExpDescription", charge)
+            ' A mistyped house BL left, then the right one: the amount can be typed again.
+            Dim houseBL As Control = Ctl(Of Control)(f, "txtHouseBL")
+            Dim leave As Action = Sub() GetType(Control).GetMethod("OnLostFocus", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(houseBL, {EventArgs.Empty})
+            houseBL.Text = "XX" & bl
+            Quietly(leave)
             Ctl(Of Control)(f, "txtHouseBL").Text = bl
+            Quietly(leave)
+            Assert.True(Ctl(Of Control)(f, "txtAmount").Enabled, "txtAmount stays disabled after the right house BL")
             Assert.Equal(box, Ctl(Of ListView)(f, "lvContainers").Items(0).Text)
             Ctl(Of RadioButton)(f, "rbAgent").Checked = True
             PickItem(f, "cboVendor", agent)

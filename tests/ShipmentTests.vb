@@ -218,6 +218,37 @@ Public Class ShipmentTests
         End Using
     End Sub
 
+    ' A tax-inclusive line edited with the same gross keeps the gross as the total (net plus its 16% tax).
+    <Fact>
+    Public Sub UINewEstimate_EditsATaxInclusiveLineAndTheTotalStaysTheTypedGross()
+        TestDatabase.Use()
+        Dim bl As String = Unique("INC")
+        House(bl, Unique("KASAPREKO "))
+        Dim vat As String = Unique("VAT ")
+        ' Charges without tax use tax table 1, so the VAT table must be another one.
+        TestData.Insert("INSERT IGNORE INTO taxtables (TaxTableID, TaxTableName) VALUES (1, 'NO TAX')")
+        Dim table As Integer = TestData.Insert("INSERT INTO taxtables (TaxTableName) VALUES (@p0)", vat)
+        TestData.Insert("INSERT INTO taxTableEntrys (taxName, taxValue, taxTableID) VALUES (@p0, 0.16, @p1)", vat, table)
+        Dim handling As String = Unique("HANDLING ")
+        TestData.Insert("INSERT INTO charges (chargename, Billable, taxable, TaxtableID) VALUES (@p0, 1, 1, @p1)", handling, table)
+        Using f As New FreightUI.UINewEstimate
+            Quietly(Sub() f.Show())
+            Ctl(Of Control)(f, "txtMasterBillofLading").Text = bl
+            Quietly(Sub() Click(f, "btnOK"))
+            Commit(f, "cboHseBL", bl)
+            Ctl(Of CheckBox)(f, "chkbxIncl").Checked = True
+            AddLine(f, handling, "116")
+            Assert.Equal(116D, CDec(Ctl(Of Control)(f, "txtTotalInvoiceAmount").Text))
+            Dim lv As ListView = Ctl(Of ListView)(f, "lvResults")
+            lv.Items(0).Selected = True
+            GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(lv, {EventArgs.Empty})
+            Quietly(Sub() Click(f, "btnAdd"))
+            Ctl(Of Control)(f, "txtAmount").Text = "116"
+            Quietly(Sub() Click(f, "btnAdd"))
+            Assert.Equal(116D, CDec(Ctl(Of Control)(f, "txtTotalInvoiceAmount").Text))
+        End Using
+    End Sub
+
     <Fact>
     Public Sub UIAddEstimateCurrencyOnly_MakesAQuotationWithTwoLinesAndListsIt()
         TestDatabase.Use()

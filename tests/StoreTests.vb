@@ -170,6 +170,7 @@ Public Class StoreTests
         TestDatabase.Use()
         Dim tag As String = Unique("")
         Dim x = Fixture(tag)
+        Dim other As Integer = TestData.Insert("INSERT INTO payrolllocations (locationname, Store) VALUES (@p0, 1)", "TEMA STORE " & tag)
         For Each round As Integer In {1, 2}
             Using f As New FreightUI.UIOpenBalances
                 Assert.Empty(Confirming(Sub() f.Show()))
@@ -178,10 +179,13 @@ Public Class StoreTests
                 Dim line As inventory = Models(Of inventory)(f, "lvProducts").Single(Function(i) i.ProductItem.ProductItemid = x.Product)
                 Assert.Equal(If(round = 1, 0, 40), line.Qty)
                 line.Qty = 40
+                ' Saving again with another store picked but not listed still sets the listed store.
+                If round = 2 Then Pick(f, "cboStore", "TEMA STORE " & tag)
                 Assert.Equal({"Is the date and values correct?", "Done"}, Confirming(Sub() Click(f, "Button1")))
             End Using
             Assert.Equal(40D, Stock(x.Product, x.Store))
         Next
+        Assert.Equal(0D, Stock(x.Product, other))
     End Sub
 
     <Fact>
@@ -190,6 +194,7 @@ Public Class StoreTests
         Dim tag As String = Unique("")
         Dim x = Fixture(tag)
         TestData.Insert("INSERT INTO productitems (chargename, CostPrice) VALUES (@p0, 150)", "TONER " & tag)
+        TestData.Insert("INSERT INTO productitems (chargename, CostPrice) VALUES (@p0, 20)", "STAPLER " & tag)
         TestData.Insert("INSERT INTO inventory (ProductItemID, StoreID, Qty, costPrice) VALUES (@p0, @p1, 40, 12.5)", x.Product, x.Store)
         SetGlobal("POApprover", True)
         Dim number As String
@@ -200,13 +205,15 @@ Public Class StoreTests
             Pick(f, "cboLocation", "MAIN STORE " & tag)
             TypeLine(Ctl(Of DataGridView)(f, "dgvOrderDetails"), "cboDescription", "A4 PAPER " & tag, "txtQty", "6", "txtWordsOrderNo", "WO1")
             TypeLine(Ctl(Of DataGridView)(f, "dgvOrderDetails"), "cboDescription", "TONER " & tag, "txtQty", "2")
+            ' A line whose quantity is left blank asks for one.
+            TypeLine(Ctl(Of DataGridView)(f, "dgvOrderDetails"), "cboDescription", "STAPLER " & tag)
             Assert.Empty(Confirming(Sub() Click(f, "btnFinalOK")))
         End Using
         Using f As New FreightUI.UIRequests
             Assert.Empty(Confirming(Sub() f.Show()))
             Dim list As ListView = Ctl(Of ListView)(f, "lvRequisitions")
             ClickRow(list, RowOf(list, 2, number))
-            Assert.Equal({"A4 PAPER " & tag & " 6 40 6", "TONER " & tag & " 2 0 0"},
+            Assert.Equal({"A4 PAPER " & tag & " 6 40 6", "TONER " & tag & " 2 0 0", "STAPLER " & tag & " 1 0 0"},
                          Models(Of itemrequestdetail)(f, "lvBillDetails").Select(Function(l) l.mycharge.chargename & " " & l.Qty & " " & l.mycharge.Inventory.Qty & " " & l.QtyToIssue))
             Click(f, "btnApprove")
             Raise(Ctl(Of LinkLabel)(f, "lnkRefresh"), "OnLinkClicked", New LinkLabelLinkClickedEventArgs(Nothing))
