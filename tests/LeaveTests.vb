@@ -101,6 +101,35 @@ Public Class LeaveTests
         End Using
     End Sub
 
+    ' A department head files a leave for an employee of his department: he is kept as its approver.
+    <Fact>
+    Public Sub UILeaveManagement_KeepsTheHeadAsApproverOfALeaveHeFilesForHisStaff()
+        TestDatabase.Use()
+        Dim name As String = "L" & DateTime.Now.Ticks Mod 100000
+        Dim head As Integer = TestData.Insert("INSERT INTO employees (employeename, employeelastname) VALUES (@p0, 'MENSAH')", "H" & name)
+        Dim dept As Integer = TestData.Insert("INSERT INTO payrolldepts (deptname, DeptHeadID) VALUES (@p0, @p1)", name, head)
+        Dim emp As Integer = TestData.Insert("INSERT INTO employees (employeename, employeelastname, deptid) VALUES (@p0, 'OWUSU', @p1)", name, dept)
+        Dim modMain As Type = GetType(FreightUI.UILeaveManagement).Assembly.GetType("FreightUI.ModMain")
+        Dim before As Object() = {modMain.GetField("myEmployeeID").GetValue(Nothing), modMain.GetField("myDeptId").GetValue(Nothing)}
+        modMain.GetField("myEmployeeID").SetValue(Nothing, head)
+        modMain.GetField("myDeptId").SetValue(Nothing, dept)
+        modMain.GetField("DeptHead").SetValue(Nothing, True)
+        Try
+            Using f As New FreightUI.UILeaveManagement
+                Answering(Sub() f.Show())
+                PickEmployee(f, name)
+                Dim link As LinkLabel = Ctl(Of LinkLabel)(f, "lnkAddLeave")
+                Answering(Sub() GetType(LinkLabel).GetMethod("OnLinkClicked", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(link, {New LinkLabelLinkClickedEventArgs(Nothing)}), yes:=True)
+            End Using
+        Finally
+            modMain.GetField("myEmployeeID").SetValue(Nothing, before(0))
+            modMain.GetField("myDeptId").SetValue(Nothing, before(1))
+            modMain.GetField("DeptHead").SetValue(Nothing, False)
+        End Try
+        Dim saved As employeeLeave = New employeeLeave(0, New employee(emp)).selectemployeeLeave().Cast(Of employeeLeave).Single()
+        Assert.Equal(head, saved.approvedBy.employeeid)
+    End Sub
+
     ' Picks OWUSU, name on the leave screen as a user does: the allowance of a new leave of that employee is looked up.
     Private Shared Sub PickEmployee(f As Form, name As String)
         Dim employees As ComboBox = Ctl(Of ComboBox)(f, "cboEmployees")

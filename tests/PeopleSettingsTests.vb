@@ -171,6 +171,25 @@ Public Class PeopleSettingsTests
         End Using
         ' The books: 1200 paid out of cash and 300 received back.
         Assert.Equal(-900D, CDec(Scalar("SELECT ai.accountItemBalance FROM accountitems ai JOIN accounts a ON a.accountid = ai.accountid JOIN currency c ON c.currencyid = a.CurrencyID WHERE ai.accountItemName = 'Cash'")))
+        ' Another employee with two loans given by cheque, picked after the first: saved with no row clicked, the
+        ' first employee's loan is not paid; the row then clicked is paid in the cash picked.
+        Dim other As String = Tag("AMA")
+        Dim otherEmp As Integer = Employee(other)
+        TestData.Insert("INSERT INTO payroll_loans (employeeid, loanamount, loandate, paymode) VALUES (@p0, 500, CURDATE(), 'Checking Account'), (@p0, 700, CURDATE(), 'Checking Account')", otherEmp)
+        Using f As New FreightUI.UILoanPayment
+            f.Show()
+            Pick(f, "cboMyemployee", name & " OWUSU")
+            Pick(f, "cboMyemployee", other & " OWUSU")
+            Pick(f, "cboCashTransfer", "Current Assets : Current Assets : Cash")
+            Ctl(Of Control)(f, "txtAmountPaid").Text = "100"
+            Answering(Sub() Click(f, "btnAdd"))
+            Assert.Equal(300D, CDec(Scalar("SELECT SUM(p.amountpaid) FROM payroll_loanpayments p JOIN payroll_loans l ON l.loanid = p.LoanID WHERE l.employeeid = " & emp)))
+            Dim loans As ListView = Ctl(Of ListView)(f, "lvResults")
+            loans.Items(0).Selected = True
+            GetType(Control).GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(loans, {EventArgs.Empty})
+            Assert.Empty(Answering(Sub() Click(f, "btnAdd")))
+        End Using
+        Assert.Equal("100.00 Cash", CStr(Scalar("SELECT IFNULL(GROUP_CONCAT(CONCAT(amountpaid, ' ', paymentmode)), '') FROM payroll_loanpayments WHERE employeeid = " & otherEmp)))
     End Sub
 
     <Fact>

@@ -18,6 +18,8 @@ Public Class SetupSweepTests
     <InlineData("AddPositionClassification")>
     <InlineData("AddTerminationReason")>
     <InlineData("UIAssetTypes")>
+    <InlineData("UILogStickers")>
+    <InlineData("UILocation")>
     Public Sub SetupDialog_ExitClosesIt(screen As String)
         TestDatabase.Use()
         Using f As Form = CType(Activator.CreateInstance(GetType(FreightUI.MainForm1).Assembly.GetType("FreightUI." & screen)), Form)
