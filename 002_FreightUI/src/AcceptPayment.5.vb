@@ -279,16 +279,6 @@ Partial Public Class AcceptPayment
         End If
     End Sub
 
-    Private Sub AcceptPayment_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        Try
-            MyBase.Dispose()
-            Me.components.Dispose()
-
-        Catch ex As Exception
-
-        End Try
-    End Sub
-
     Private Sub btnClear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         cleaner()
     End Sub

@@ -248,15 +248,6 @@ Partial Public Class AcceptPaymentMulti
         End If
 
     End Sub
-    Private Sub AcceptPayment_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        Try
-            Me.Dispose()
-            components.Dispose()
-        Catch ex As Exception
-
-        End Try
-
-    End Sub
 
     Private Sub btnClear_Click(ByVal sender As Object, ByVal e As System.EventArgs)
         cleaner()

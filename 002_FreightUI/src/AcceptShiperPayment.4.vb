@@ -292,15 +292,6 @@ Partial Public Class AcceptShiperPayment
 
         End Try
     End Sub
-    Private Sub AcceptPayment_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
-        Try
-            Me.Dispose()
-            components.Dispose()
-        Catch ex As Exception
-
-        End Try
-
-    End Sub
     Private Sub btnClear_Click(sender As Object, e As EventArgs)
         cleaner()
 

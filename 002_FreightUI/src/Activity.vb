@@ -236,13 +236,6 @@ Public Class Activity
         End If
     End Sub
 
-    Private Sub Activity_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
-        Try
-            MyBase.Dispose()
-            components.Dispose()
-        Catch ex As Exception
-        End Try
-    End Sub
     Private Sub lblLoadall_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles lblLoadall.LinkClicked
         LoadAll()
     End Sub

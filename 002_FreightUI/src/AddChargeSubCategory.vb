@@ -250,16 +250,6 @@ Public Class AddChargeSubCategory
         End Select
     End Sub
 
-    Private Sub AddChargeSubCategory_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        Try
-            MyBase.Dispose()
-            Me.components.Dispose()
-        Catch ex As Exception
-
-        End Try
-
-    End Sub
-
     Private Sub AddChargeSubCategory_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         'Here i add items to the combo boxes before the form loads
         Dim reg As New loadsticombos

@@ -615,15 +615,6 @@ Public Class AddClients
         End Try
     End Sub
 
-    Private Sub AddClients_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
-        Try
-            Me.Dispose()
-            components.Dispose()
-        Catch ex As Exception
-
-        End Try
-    End Sub
-
     Private Sub AddClients_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         cboCountry.Text = "GHANA"
         Dim lcombo As New loadsticombos

@@ -594,15 +594,6 @@ Public Class AddClientsMarketing
         End Try
     End Sub
 
-    Private Sub AddClients_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
-        Try
-
-            Me.Dispose()
-            Me.components.Dispose()
-        Catch ex As Exception
-        End Try
-    End Sub
-
     Private Sub AddClients_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         cboCountry.Text = "GHANA"
         Dim sti As New loadsticombos

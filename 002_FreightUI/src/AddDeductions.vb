@@ -256,14 +256,6 @@ Public Class AddDeductions
 
     End Sub
 
-    Private Sub AddDeduction_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
-        Try
-            Dispose()
-            components.Dispose()
-        Catch ex As Exception
-        End Try
-    End Sub
-
     Private Sub UIDeduction_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
             Call select_Deduction()

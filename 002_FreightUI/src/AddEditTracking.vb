@@ -294,12 +294,6 @@ Public Class AddEditTracking
         ' Pushes the last event chosen on this form to the house screen's status label.
         AddHouseOcean.lblStatus.Text = trackingEvent
         AddHouseOcean.Refresh()
-        Try
-            MyBase.Dispose()
-            Me.components.Dispose()
-        Catch ex As Exception
-
-        End Try
     End Sub
 
     ''' <summary>

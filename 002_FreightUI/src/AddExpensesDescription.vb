@@ -281,15 +281,6 @@ Public Class AddExpensesDescription
         select_expensesdescription()
     End Sub
 
-    Private Sub AddExpensesDescription_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
-        Try
-            MyBase.Dispose()
-            components.Dispose()
-        Catch ex As Exception
-
-        End Try
-    End Sub
-
     Private Sub lnkLoadAll_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles lnkLoadAll.LinkClicked
         Try
             select_expensesdescription()

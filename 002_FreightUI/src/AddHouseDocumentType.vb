@@ -240,15 +240,6 @@ Public Class AddHouseDocumentType
         End Try
     End Sub
 
-    Private Sub AddHousedocumenttype_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
-        Try
-            Me.Dispose()
-            components.Dispose()
-
-        Catch ex As Exception
-        End Try
-    End Sub
-
     Private Sub lnkLoadAll_LinkClicked(sender As System.Object, e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkLoadAll.LinkClicked
         Try
             select_Housedocumenttype()

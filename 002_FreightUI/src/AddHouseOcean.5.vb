@@ -2,15 +2,6 @@ Imports LansaVex
 Partial Public Class AddHouseOcean
     Inherits System.Windows.Forms.Form
 
-    Private Sub AddHouseOcean_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
-        Try
-
-            Me.Dispose()
-            Me.components.Dispose()
-        Catch ex As Exception
-
-        End Try
-    End Sub
     Private Sub loadclients()
         cb.loadAllclients(cboConsignee)
         cb.loadAllclients(cboNotify)

@@ -37,15 +37,6 @@ Public Class AddItems
         pnlMain.Enabled = True
         pnlCategory.Visible = True
     End Sub
-    Private Sub AddItems_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
-        Try
-            MyBase.Dispose()
-            components.Dispose()
-        Catch ex As Exception
-
-        End Try
-
-    End Sub
     Private Sub loadCategories()
 
         Dim loadango As New loadsticombos

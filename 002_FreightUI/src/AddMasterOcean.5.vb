@@ -264,15 +264,6 @@ Partial Public Class AddMasterOcean
 #End Region
 
 #Region "AddMasterBL_LOAD"
-    Private Sub AddMasterOcean_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
-        Try
-            Me.Dispose()
-            components.Dispose()
-        Catch ex As Exception
-
-        End Try
-
-    End Sub
     Private Sub AddMasterOcean_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         Try
             Dim mc As New company(0, "", "", "", "", "", "", "", Nothing, "", "", "", "", "", "", "", "", "", "", "", "", "", False, False)

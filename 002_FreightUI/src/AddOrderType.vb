@@ -200,15 +200,6 @@ Public Class AddOrderType
         lvResults.Enabled = False
     End Sub
 
-    Private Sub addordertype_FormClosing(sender As Object, e As FormClosingEventArgs) Handles MyBase.FormClosing
-        Try
-            Me.Dispose()
-            components.Dispose()
-        Catch ex As Exception
-
-        End Try
-    End Sub
-
     ''' <summary>
     ''' The form opens straight in Save mode, so a name can be typed and saved without pressing Add.
     ''' </summary>

@@ -199,15 +199,6 @@ Public Class AddPackageCategory
         End Try
     End Sub
 
-    Private Sub AddpackageCategory_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        Try
-            Me.Dispose()
-            components.Dispose()
-        Catch ex As Exception
-
-        End Try
-    End Sub
-
     Private Sub UIpackageCategory_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             Me.select_packageCategory()

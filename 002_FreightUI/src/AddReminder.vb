@@ -358,12 +358,4 @@ Public Class AddReminder
     End Sub
 
 
-    Private Sub AddReminder_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
-        Try
-            Me.Dispose()
-            Me.components.Dispose()
-        Catch ex As Exception
-
-        End Try
-    End Sub
 End Class

@@ -178,15 +178,6 @@ Public Class AddSuppliers
         txtSearcher.Enabled = False
     End Sub
 
-    Private Sub AddClients_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
-        Try
-            Dispose()
-            components.Dispose()
-        Catch ex As Exception
-
-        End Try
-    End Sub
-
     Private Sub loadContacts(supid As String)
         Try
             Dim spp As New LansaVex.supplier

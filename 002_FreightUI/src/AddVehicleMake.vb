@@ -195,15 +195,6 @@ Public Class AddVehicleMake
         End Try
     End Sub
 
-    Private Sub AddVehicleMake_FormClosing(sender As System.Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        Try
-            Me.Dispose()
-            components.Dispose()
-        Catch ex As Exception
-
-        End Try
-    End Sub
-
     Private Sub UIvehiclename_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         Try
             Call select_vehiclename()

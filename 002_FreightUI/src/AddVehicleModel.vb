@@ -222,15 +222,6 @@ Public Class AddVehicleModel
         End Select
     End Sub
 
-    Private Sub AddVehicleModel_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        Try
-            Me.Dispose()
-            Me.components.Dispose()
-        Catch ex As Exception
-
-        End Try
-    End Sub
-
     Private Sub AddVehicleModel_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Dim loadstimulsoftcombo As loadsticombos = New loadsticombos
 

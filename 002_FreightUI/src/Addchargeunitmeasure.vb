@@ -217,15 +217,6 @@ Public Class Addchargeunitmeasure
     End Sub
 
 
-    Private Sub Addchargeunitmeasure_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
-        Try
-            Me.Dispose()
-            Me.components.Dispose()
-        Catch ex As Exception
-
-        End Try
-    End Sub
-
     Private Sub UIchargeunitmeasure_Load(sender As Object, e As EventArgs) Handles Me.Load
         Try
             select_chargeunitmeasure()

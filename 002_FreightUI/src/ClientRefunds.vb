@@ -107,11 +107,6 @@ Public Class ClientRefunds
             btnAdd.Enabled = True
         End If
     End Sub
-    Private Sub ClientRefunds_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        Me.Dispose()
-        components.Dispose()
-
-    End Sub
 
     Private Sub creditList()
         Dim total As Decimal = 0

@@ -377,17 +377,6 @@ Partial Public Class FullLoad
     Private Sub cboFreightPayAt_GotFocus(sender As Object, e As EventArgs)
     End Sub
 
-    Private Sub AddMasterOcean_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
-
-        Try
-            Me.Dispose()
-            components.Dispose()
-
-        Catch ex As Exception
-
-        End Try
-    End Sub
-
     Private Sub loadCategories()
         cb.loadpackageCategories(cboCategories)
 

@@ -148,11 +148,6 @@ Public Class ShipperRefunds
         End If
     End Sub
 
-    Private Sub ClientRefunds_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
-        Me.Dispose()
-        Me.components.Dispose()
-    End Sub
-
     Private Sub cboPayMode_SelectionChangeCommitted(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboPayMode.SelectionChangeCommitted
         If Me.cboPayMode.Text = "Cheque" Then
             Me.pnlCheque.Visible = True

@@ -180,14 +180,6 @@ Public Class UIAccountCategorySetup
         lvResults.Enabled = False
     End Sub
 
-    Private Sub addaccountcategory_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
-        Try
-            MyBase.Dispose()
-            components.Dispose()
-        Catch ex As Exception
-        End Try
-    End Sub
-
     Private Sub UIaccountcategory_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             select_accountcategory()

@@ -242,13 +242,6 @@ Public Class UIAddMDAPermitName
         ' Sends the last saved agency text back to the shipment screen.
         AddHouseOcean.lblStatus.Text = trackingEvent
         AddHouseOcean.Refresh()
-
-        Try
-            MyBase.Dispose()
-            Me.components.Dispose()
-        Catch ex As Exception
-
-        End Try
     End Sub
 
     Private Sub btnDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDelete.Click

@@ -194,15 +194,6 @@ Public Class UIAddProducts
         lvResults.Enabled = False
     End Sub
 
-    Private Sub addproduct_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
-        Try
-            MyBase.Dispose()
-            Me.components.Dispose()
-        Catch ex As Exception
-
-        End Try
-    End Sub
-
     Private Sub UIproduct_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             select_product()

@@ -201,15 +201,6 @@ Public Class UIChargeCategory
         lvResults.Enabled = False
     End Sub
 
-    Private Sub addChargeCategory_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
-        Try
-            MyBase.Dispose()
-            components.Dispose()
-        Catch ex As Exception
-
-        End Try
-    End Sub
-
     Private Sub UIChargeCategory_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             select_ChargeCategory()

@@ -243,15 +243,6 @@ Public Class UIChargeExtraDescription
         End Try
     End Sub
 
-    Private Sub AddChargeExtraDescription_FormClosing(ByVal sender As Object, ByVal e As FormClosingEventArgs) Handles Me.FormClosing
-        Try
-            Me.Dispose()
-            components.Dispose()
-        Catch ex As Exception
-
-        End Try
-    End Sub
-
     Private Sub UIChargeExtraDescription_Load(sender As Object, e As EventArgs) Handles Me.Load
         Try
             select_ChargeExtraDescription()

@@ -357,14 +357,6 @@ Public Class UIClientDiscounts
         End If
     End Sub
 
-    Private Sub AcceptPayment_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        Try
-            Me.Dispose()
-            Me.components.Dispose()
-        Catch ex As Exception
-
-        End Try
-    End Sub
     Private Sub btnClear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         cleaner()
     End Sub

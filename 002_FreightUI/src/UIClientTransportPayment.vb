@@ -610,14 +610,6 @@ Public Class UIClientTransportPayment
         Catch ex As Exception
         End Try
     End Sub
-    Sub AcceptPayment_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        Try
-
-            MyBase.Dispose()
-            Me.components.Dispose()
-        Catch ex As Exception
-        End Try
-    End Sub
     Private Sub btnClear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         cleaner()
     End Sub

@@ -335,16 +335,6 @@ Partial Public Class UICommodityInvoice
 
         End Try
     End Sub
-    Private Sub frmClientInvoice_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-
-        Try
-            Me.Dispose()
-            Me.components.Dispose()
-
-        Catch ex As Exception
-
-        End Try
-    End Sub
 
     Private Sub btnCharges_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCharges.Click
         Try

@@ -371,14 +371,6 @@ Public Class UICompanyDeposit
     Private Sub cleaner()
         Me.txtAmountPaid.Text = ""
     End Sub
-    Private Sub UICompanyDeposit_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
-        Try
-            MyBase.Dispose()
-            Me.components.Dispose()
-        Catch ex As Exception
-
-        End Try
-    End Sub
     Private Sub btnSelectBL_Click(sender As System.Object, e As System.EventArgs) Handles btnSelectBL.Click
         UICurrentShipment.ShowDialog()
     End Sub

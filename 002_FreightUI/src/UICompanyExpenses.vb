@@ -462,16 +462,6 @@ Public Class UICompanyExpenses
         End If
     End Sub
 
-    Private Sub frmotherexpenses_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
-        Try
-            MyBase.Dispose()
-            components.Dispose()
-
-        Catch mye As Exception
-
-        End Try
-    End Sub
-
     Private Sub loadcurrencies()
 
         cb.loadfreightcurrencies(cboCurrency)

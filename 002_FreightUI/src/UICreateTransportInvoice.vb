@@ -833,16 +833,6 @@ Public Class UICreateTransportInvoice
         End Try
     End Sub
 
-    Private Sub frmClientInvoice_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        Try
-
-            MyBase.Dispose()
-            components.Dispose()
-        Catch ex As Exception
-
-        End Try
-    End Sub
-
     Private Sub btnCharges_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCharges.Click
         Try
             Dim frm As New UIAddcharges

@@ -240,11 +240,6 @@ Public Class UICurrency1
         loadsticombos.loadfreightcurrencies(Me.cboCurrency)
     End Sub
 
-    Private Sub UICurrency_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
-        MyBase.Dispose()
-        components.Dispose()
-    End Sub
-
     Private Sub cboCurrency_SelectionChangeCommitted(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboCurrency.SelectionChangeCommitted
         ' SelectedItem must be a freightcurrency, as loaded by loadcurrencies, because a plain
         ' string item fails this cast. Until a selection is committed, curID stays 0 and updating

@@ -250,10 +250,6 @@ Public Class UIDayStartAmount
         End If
     End Sub
 
-    Private Sub UIDayStartAmount_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        Me.Dispose()
-    End Sub
-
     ''' <summary>
     ''' Opens on the day after the last petty cash day, or on today if that day is today. This
     ''' replaces any date given to New(fdate).

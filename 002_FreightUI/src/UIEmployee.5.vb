@@ -24,14 +24,6 @@ Partial Public Class UIEmployee
         End Try
     End Sub
 
-    Private Sub Addemployees_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
-        Try
-            Me.Dispose()
-            Me.components.Dispose()
-        Catch ex As Exception
-        End Try
-    End Sub
-
     Private Sub Addemployees_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         fillEmployees()
         loadcombos()

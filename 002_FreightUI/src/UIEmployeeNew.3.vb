@@ -449,15 +449,6 @@ Partial Public Class UIEmployeeNew
 
         End Try
     End Sub
-    Private Sub Addemployees_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
-        Try
-            MyBase.Dispose()
-            components.Dispose()
-
-        Catch ex As Exception
-
-        End Try
-    End Sub
     Private Sub Addemployees_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' The payroll page is shown only when Payroll is True. Otherwise it keeps its designer
         ' visibility.

@@ -273,17 +273,6 @@ Public Class UIEmployeePosition
         Me.btnExit.Text = "&Cancel"
         Me.lvResults.Enabled = False
     End Sub
-    Private Sub addEmployeePosition_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        '==============================================================================================
-        'disposes all initialised objects on document window close
-        '==============================================================================================
-        Try
-            MyBase.Dispose()
-            components.Dispose()
-        Catch ex As Exception
-            '// No specific action for handled exception
-        End Try
-    End Sub
     Private Sub UIEmployeePosition_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         '==============================================================================================
         'loads all variables initialization

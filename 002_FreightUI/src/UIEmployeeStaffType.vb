@@ -234,17 +234,6 @@ Public Class UIEmployeeStaffType
         Me.lvResults.Enabled = False
     End Sub
 
-    Private Sub addemployeeStaffType_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        Try
-            MyBase.Dispose()
-
-            components.Dispose()
-        Catch ex As Exception
-
-        End Try
-
-    End Sub
-
     ''' <summary>
     ''' The form opens ready to type and save a new type without pressing Add first.
     ''' </summary>

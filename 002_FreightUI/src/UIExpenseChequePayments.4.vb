@@ -56,14 +56,6 @@ Partial Public Class UIExpenseChequePayments
         End Try
     End Sub
 
-    Private Sub frmotherexpenses_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
-        Try
-            Me.Dispose()
-            Me.components.Dispose()
-        Catch ex As Exception
-
-        End Try
-    End Sub
     Private Sub loadcurrencies()
         cb.loadfreightcurrencies(cboCurrency)
     End Sub

@@ -198,15 +198,6 @@ Public Class UIIssueType
         lvResults.Enabled = False
     End Sub
 
-    Private Sub addissuetype_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
-        Try
-            Me.Dispose()
-            components.Dispose()
-        Catch ex As Exception
-
-        End Try
-    End Sub
-
     Private Sub UIissuetype_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             select_issuetype()

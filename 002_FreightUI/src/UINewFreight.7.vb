@@ -29,15 +29,4 @@ Partial Public Class UINewFreight
         End If
     End Sub
 
-    Private Sub UINewFreight_FormClosing(sender As Object, e As FormClosingEventArgs) Handles MyBase.FormClosing
-        ' Any exception raised while disposing is discarded, so closing the form goes ahead.
-        Try
-            Me.Dispose()
-            Me.components.Dispose()
-        Catch ex As Exception
-
-        End Try
-
-
-    End Sub
 End Class

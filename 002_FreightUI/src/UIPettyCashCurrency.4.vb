@@ -33,14 +33,6 @@ Partial Public Class UIPettyCashCurrency
     End Sub
 
 
-    Private Sub frmotherexpenses_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
-        Try
-            Me.Dispose()
-            Me.components.Dispose()
-        Catch ex As Exception
-
-        End Try
-    End Sub
     ''' <summary>
     ''' The balance is reread after every change that can move it. Its cashtransid is kept as the
     ''' petty cash account item id.

@@ -258,15 +258,6 @@ Partial Public Class UIPettyCashRequest
         End If
     End Sub
 
-    Private Sub frmotherexpenses_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
-        Try
-            Dispose()
-            components.Dispose()
-        Catch ex As Exception
-
-        End Try
-    End Sub
-
     Private Sub selectLastDay()
         Dim mypettycash As New daystartamount(0, Nothing, Nothing, "", "", "", Nothing, 0, 0, 0, Nothing)
         da = mypettycash.selectpettycashLastDay(CurrencyId).pettycashday

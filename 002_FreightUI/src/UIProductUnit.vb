@@ -239,16 +239,6 @@ Public Class UIProductUnit
 
     End Sub
 
-    Private Sub Addproductunit_FormClosing(sender As System.Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        Try
-            MyBase.Dispose()
-            components.Dispose()
-        Catch ex As Exception
-
-        End Try
-
-    End Sub
-
     ''' <summary>
     ''' All combos are filled before the list, so the first row click can match its text against
     ''' loaded items.

@@ -723,16 +723,6 @@ Public Class UIProject
 
     End Sub
 
-    Private Sub AddprojectOcean_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-
-        Try
-
-            Call MyBase.Dispose()
-            Call components.Dispose()
-        Catch ex As Exception
-        End Try
-    End Sub
-
     Private Sub AddprojectOcean_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim objstigen As New loadsticombos
         Try

@@ -52,16 +52,6 @@ Partial Public Class UIResourceCenter
 
     End Sub
 
-    Private Sub UIResourceCenter_FormClosing(sender As Object, e As FormClosingEventArgs) Handles MyBase.FormClosing
-        Try
-
-            Me.Dispose()
-            components.Dispose()
-        Catch ex As Exception
-
-        End Try
-    End Sub
-
     ''' <summary>
     ''' Labels read "Airway bill:" and "Carrier:" only when CompanyDefault is exactly "AIR FREIGHT";
     ''' any other value gets the sea freight labels.

@@ -256,15 +256,6 @@ Public Class UITransferAdminCommisionFee
 
         End Try
     End Sub
-    Private Sub AcceptPayment_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        Try
-            MyBase.Dispose()
-            components.Dispose()
-
-        Catch ex As Exception
-
-        End Try
-    End Sub
     Private Sub btnClear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         cleaner()
 

@@ -378,13 +378,6 @@ Public Class UITransportCompanyExpenses
         End If
 
     End Sub
-    Private Sub frmotherexpenses_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
-        Try
-            Me.Dispose()
-            components.Dispose()
-        Catch ex As Exception
-        End Try
-    End Sub
     Private Sub Addotherexpenses_Load(sender As Object, e As EventArgs) Handles Me.Load
         Try
             Dim currency As New LansaVex.currency(0, "")

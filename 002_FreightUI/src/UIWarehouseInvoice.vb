@@ -711,14 +711,6 @@ Public Class UIWarehouseInvoice
 
         End Try
     End Sub
-    Private Sub frmClientInvoice_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
-        Try
-            MyBase.Dispose()
-            components.Dispose()
-        Catch ex As Exception
-
-        End Try
-    End Sub
 
     Private Sub btnCharges_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCharges.Click
         Try

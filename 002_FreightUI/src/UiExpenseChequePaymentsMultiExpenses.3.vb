@@ -218,17 +218,6 @@ Partial Public Class UIExpenseChequePaymentsMultiExpenses
         End Try
     End Sub
 
-    Private Sub frmotherexpenses_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        Try
-            Me.Dispose()
-            Me.components.Dispose()
-
-
-        Catch ex As Exception
-
-        End Try
-    End Sub
-
     Private Sub loadcurrencies()
         cb.loadfreightcurrencies(cboCurrency)
 

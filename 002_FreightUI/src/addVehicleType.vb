@@ -206,14 +206,6 @@ Public Class addVehicleType
 
     End Sub
 
-    Private Sub addvehicletype_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        Try
-            Me.Dispose()
-            components.Dispose()
-        Catch ex As Exception
-        End Try
-    End Sub
-
     Private Sub UIvehicletype_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Try

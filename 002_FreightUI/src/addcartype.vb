@@ -169,14 +169,6 @@ Public Class addcartype
         btnExit.Text = "&Cancel"
         lvResults.Enabled = False
     End Sub
-    Private Sub addcartype_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        Try
-            Me.Dispose()
-            components.Dispose()
-
-        Catch ex As Exception
-        End Try
-    End Sub
     Private Sub UIcartype_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             select_cartype()

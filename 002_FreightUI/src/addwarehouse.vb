@@ -186,14 +186,6 @@ Public Class addwarehouse
         lvResults.Enabled = False
     End Sub
 
-    Private Sub addwarehouse_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        Try
-            MyBase.Dispose()
-            components.Dispose()
-        Catch ex As Exception
-        End Try
-    End Sub
-
     Private Sub UIWarehouse_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         Try
             ' If this throws, the employee list is not loaded, but the form still opens.

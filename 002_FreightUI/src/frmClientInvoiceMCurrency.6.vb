@@ -35,14 +35,6 @@ Partial Public Class frmClientInvoiceMCurrency
         Call LoadPortCallDischarge()
     End Sub
 
-    Private Sub frmClientInvoiceMCurrency_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        Try
-            MyBase.Dispose()
-            components.Dispose()
-        Catch ex As Exception
-        End Try
-    End Sub
-
     Private Sub btnCharges_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCharges.Click
         Try
             Dim frmCharges As New UIAddcharges

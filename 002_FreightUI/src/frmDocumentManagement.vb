@@ -224,18 +224,6 @@ Public Class frmDocumentManagement
 
     End Sub
 
-    Private Sub frmDocumentManagement_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        Try
-            Dispose()
-            components.Dispose()
-
-        Catch ex As Exception
-
-        End Try
-
-
-    End Sub
-
     Private Sub frmDocumentManagement_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         CenterImage()
     End Sub

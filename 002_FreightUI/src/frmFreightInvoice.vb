@@ -408,16 +408,6 @@ Public Class frmFreightInvoice
         End Try
     End Sub
 
-    Private Sub frmfreightinvoice_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
-        Try
-            MyBase.Dispose()
-            components.Dispose()
-
-        Catch ex As Exception
-
-        End Try
-    End Sub
-
 
     ''' <summary>
     ''' dtpFrom and dtpTo are hidden. They only hold the range picked here. Every branch sets both

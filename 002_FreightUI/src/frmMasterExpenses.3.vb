@@ -451,12 +451,4 @@ Partial Public Class frmMasterExpenses
 		End Try
 	End Sub
 
-	Private Sub frmMasterExpenses_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-		Try
-			MyBase.Dispose()
-			components.Dispose()
-		Catch ex As Exception
-		End Try
-	End Sub
-
 End Class

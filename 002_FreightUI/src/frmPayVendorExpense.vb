@@ -273,8 +273,4 @@ Public Class frmPayVendorExpense
         End Try
     End Sub
 
-    Private Sub frmPayVendorExpense_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        Me.Dispose()
-        components.Dispose()
-    End Sub
 End Class

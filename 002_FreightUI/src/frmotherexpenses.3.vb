@@ -269,17 +269,6 @@ Partial Public Class frmotherexpenses
     End Sub
 #End Region
 
-    Private Sub frmotherexpenses_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        Try
-            MyBase.Dispose()
-            components.Dispose()
-        Catch ex As Exception
-
-        End Try
-
-
-    End Sub
-
     Private Sub PettyCashAccounts()
         Dim c As New loadsticombos
         c.loadPettyCashAccounts(cboPettyCashAccounts, CurrencyId)

@@ -305,14 +305,6 @@ Partial Public Class frmotherexpensesMulti
         End Try
     End Sub
 
-    Private Sub frmotherexpenses_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        Try
-            Me.Dispose()
-            components.Dispose()
-        Catch ex As Exception
-
-        End Try
-    End Sub
     Private Sub PettyCashBalance()
         Dim mybalance As New cashtransactions
         mybalance = mybalance.selectPettyCashbalance(1)
