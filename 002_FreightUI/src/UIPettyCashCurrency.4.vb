@@ -6,12 +6,12 @@ Partial Public Class UIPettyCashCurrency
         If MsgBox("Are you sure you want to delete the selected record", MsgBoxStyle.YesNo + MsgBoxStyle.Question, "Deletion Confirmation") = MsgBoxResult.Yes Then
             Try
                 ' The amount is read before deleteInfo runs. A non-numeric amount throws here, so
-                ' nothing is deleted and no message is shown.
+                ' nothing is deleted and the error is shown.
                 oldamount = CDec(txtAmount.Text)
                 Call deleteInfo()
                 worker.Start()
             Catch ex As Exception
-
+                MsgBox(ex.Message)
             End Try
         End If
     End Sub
@@ -33,14 +33,6 @@ Partial Public Class UIPettyCashCurrency
     End Sub
 
 
-    Private Sub frmotherexpenses_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
-        Try
-            Me.Dispose()
-            Me.components.Dispose()
-        Catch ex As Exception
-
-        End Try
-    End Sub
     ''' <summary>
     ''' The balance is reread after every change that can move it. Its cashtransid is kept as the
     ''' petty cash account item id.
@@ -207,7 +199,7 @@ Partial Public Class UIPettyCashCurrency
                 CrAccountName = AccountName
             End If
 
-            If AccountItemName.ToUpper <> "Checking Account".ToUpper Or AccountItemName.ToUpper = "Savings Account".ToUpper Then
+            If AccountItemName.ToUpper <> "Checking Account".ToUpper And AccountItemName.ToUpper <> "Savings Account".ToUpper Then
                 Call increasePettyCash()
             End If
         Catch ex As Exception
@@ -284,6 +276,8 @@ Partial Public Class UIPettyCashCurrency
         End If
     End Sub
 
+    Private depositPromptItem As Object
+
     ''' <summary>
     ''' Both events are handled, so one user selection runs this body twice. Binding a new list also
     ''' runs it with no selected item, and the cast failure is swallowed. Anything added here must
@@ -352,8 +346,13 @@ Partial Public Class UIPettyCashCurrency
             ' This is a case-insensitive substring match, so any charge whose name contains the
             ' phrase opens the deposit dialog.
             If cboExpDescription.Text.ToLower.Contains("container deposit") Then
-                Dim compDeposit As New UICompanyDeposit("PettyCash")
-                compDeposit.ShowDialog()
+                If Not cboExpDescription.SelectedItem Is depositPromptItem Then
+                    depositPromptItem = cboExpDescription.SelectedItem
+                    Dim compDeposit As New UICompanyDeposit("PettyCash")
+                    compDeposit.ShowDialog()
+                End If
+            Else
+                depositPromptItem = Nothing
             End If
         Catch ex As Exception
 
@@ -369,14 +368,15 @@ Partial Public Class UIPettyCashCurrency
                     Me.pnlHouseNotFound.Visible = True
                     txtHouseBL.Focus()
                     pnlClientname.Visible = False
-                    ' The amount stays disabled until a house BL that resolves to a master is
-                    ' entered, or until another expense is picked.
+                    ' The amount stays disabled until a later match here re-enables it, or until
+                    ' another expense is picked.
                     txtAmount.Enabled = False
                 Else
                     txtClientName.Text = oh.consignee.name + " [" + oh.consignee.clientnumber + " ]"
 
                     clientid = oh.consignee.clientid
                     ohid = oh.norrarixid
+                    txtAmount.Enabled = True
                     pnlClientname.Visible = True
                     pnlHouseNotFound.Visible = False
                 End If

@@ -40,8 +40,8 @@ Partial Public Class UIPettyCashRequest
 
     Private Sub deleteInfo()
         Try
-            ' With no recipient selected, the cast gives Nothing and the exception is swallowed.
-            ' The delete then never runs and no message is shown.
+            ' With no recipient selected, the cast gives Nothing and the exception is caught.
+            ' The delete then never runs and a failure message is shown.
             Dim mydriver As New employee(CType(cboRecipient.SelectedItem, employee).employeeid, "", "", "", "", "", "", Nothing, Nothing, "", "", "", "", "", "", "", "", "", Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, "", "ON DUTY", Nothing, Nothing, "", Nothing, Nothing, "", Nothing, "", False, False, "", "", "", "", "", False, False)
 
             Dim mypettycash As New pettycashtransaction(0, Nothing, 0, Nothing, Nothing, "", "", Nothing, Nothing, Nothing, Nothing, "", "", "", "Pending", Nothing, "", Nothing, "", Nothing, "", 0, Nothing, Nothing, Nothing)
@@ -69,7 +69,7 @@ Partial Public Class UIPettyCashRequest
             btnDelete.Enabled = False
 
         Catch ex As Exception
-
+            MsgBox("Delete Unsuccessful", MsgBoxStyle.Exclamation, "Delete")
         End Try
     End Sub
 
@@ -90,6 +90,7 @@ Partial Public Class UIPettyCashRequest
         cb.myshippinglines(cboVendor, myuserid)
         loadshippinglines()
         fill_Listview()
+        depositPromptItem = Nothing
     End Sub
 
     Private Sub paybill()
@@ -241,7 +242,7 @@ Partial Public Class UIPettyCashRequest
                 ' The timer clears the result labels on its first tick and then stops itself.
                 worker.Start()
             Catch ex As Exception
-
+                MsgBox(ex.Message)
             End Try
         End If
     End Sub
@@ -255,15 +256,6 @@ Partial Public Class UIPettyCashRequest
             txtAmount.Text = CType(transAmount, String)
             transAmount = 0
         End If
-    End Sub
-
-    Private Sub frmotherexpenses_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
-        Try
-            Dispose()
-            components.Dispose()
-        Catch ex As Exception
-
-        End Try
     End Sub
 
     Private Sub selectLastDay()
@@ -470,6 +462,8 @@ Partial Public Class UIPettyCashRequest
         End Try
     End Sub
 
+    Private depositPromptItem As Object
+
     ''' <summary>
     ''' This runs for both user and code selection changes, including list reloads. A missing
     ''' selection throws and is swallowed.
@@ -515,8 +509,13 @@ Partial Public Class UIPettyCashRequest
 
             ' This matches anywhere in the name and ignores case.
             If cboExpDescription.Text.ToLower.Contains("container deposit") Then
-                Dim containerdeposit As New UICompanyDeposit("PettyCash")
-                containerdeposit.ShowDialog()
+                If Not cboExpDescription.SelectedItem Is depositPromptItem Then
+                    depositPromptItem = cboExpDescription.SelectedItem
+                    Dim containerdeposit As New UICompanyDeposit("PettyCash")
+                    containerdeposit.ShowDialog()
+                End If
+            Else
+                depositPromptItem = Nothing
             End If
             txtInterchange.Text = ""
         Catch ex As Exception

@@ -20,8 +20,7 @@ Partial Public Class UIPettyCashRequest
                                         Date.MinValue, Date.MinValue, Nothing, "PREPAID", Nothing, Nothing, Date.MinValue, "", "", "", Nothing, "", "", "", "", "", Nothing)
                 oh = oh.selectHouseByHseLading(txtHouseBL.Text)
                 ' A house without an ocean master counts as not found. Focus is pulled back to the
-                ' bill box and txtAmount is disabled; the other lookup handlers do not re-enable
-                ' it on a later match.
+                ' bill box and txtAmount is disabled until a later match here re-enables it.
                 If oh.oceanmaster Is Nothing Then
                     pnlHouseNotFound.Visible = True
                     txtHouseBL.Focus()
@@ -31,6 +30,7 @@ Partial Public Class UIPettyCashRequest
                     txtClientName.Text = oh.consignee.name + " [" + oh.consignee.clientnumber + " ]"
                     clientid = oh.consignee.clientid
                     ohid = oh.norrarixid
+                    txtAmount.Enabled = True
                     pnlClientname.Visible = True
                     pnlHouseNotFound.Visible = False
                 End If
@@ -278,11 +278,11 @@ Partial Public Class UIPettyCashRequest
     End Sub
 
     Private Sub cboTransClient_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboTransClient.TextChanged
-        ' A cleared client resets transCustID to 0 and refills the destination list with all
+        ' A cleared client resets transCustID to 0 and refills the client list with all
         ' clients.
         If cboTransClient.Text = "" Then
             Dim cb As New loadsticombos
-            cb.loadAllclients(cboDestination)
+            cb.loadAllclients(cboTransClient)
             cboDestination.Text = ""
             transCustID = 0
         End If
