@@ -7,7 +7,6 @@ Public Class UINewDebitNote
     ''' Set by addDebitNote and read by addInvoices for every linked invoice.
     ''' </summary>
     Dim dbNoteId As Integer
-    Private dbNoteSaved As Boolean
     Dim auser As New LansaVex.User(ModMain.myuserid)
 
     Private Sub UINewDebitNote_Load(sender As Object, e As EventArgs) Handles MyBase.Load
@@ -85,8 +84,7 @@ Public Class UINewDebitNote
 
         End Try
     End Sub
-    Private Sub addDebitNote()
-        dbNoteSaved = False
+    Private Function addDebitNote() As Boolean
         Try
             Dim debitnote As LansaVex.debitnote
             Dim debit As New LansaVex.debitnote
@@ -100,13 +98,13 @@ Public Class UINewDebitNote
                 .user = auser
                 debitnote = .adddebitnote
                 dbNoteId = debitnote.debitnoteid
-                dbNoteSaved = True
             End With
+            Return True
         Catch ex As Exception
             MessageBox.Show(ex.Message)
-
+            Return False
         End Try
-    End Sub
+    End Function
     Private Sub lvInvoices_ItemChecked(sender As Object, e As ItemCheckedEventArgs) Handles lvInvoices.ItemChecked
         Try
             Dim i As Int16 = 0
@@ -137,8 +135,7 @@ Public Class UINewDebitNote
     ''' invoice.
     ''' </summary>
     Private Sub btnDebitNote_Click(sender As Object, e As EventArgs) Handles btnDebitNote.Click
-        addDebitNote()
-        If Not dbNoteSaved Then Exit Sub
+        If Not addDebitNote() Then Exit Sub
         addInvoices()
         fill_Listview()
     End Sub

@@ -12,8 +12,6 @@ Public Class UIOpenInvoicesClient
     Dim clid As Integer
     Dim TotalCredits As Decimal = 0
     Dim TotalBalance As Decimal = 0
-    ' Set by the single-client reports so the next total uses clid instead of the checked clients.
-    Dim singleClientTotals As Boolean = False
     ''' <summary>
     ''' Used as the default until Load sets the currency returned by selectcurrency.
     ''' </summary>
@@ -192,16 +190,14 @@ Public Class UIOpenInvoicesClient
 
         ClBalance = myclient.selectClientACBalance(CurrencyId)
     End Function
-    Private Sub MultiClientBalance()
+    Private Sub MultiClientBalance(ByVal singleClient As Boolean)
         ' Reset on every call so totals from an earlier report do not carry over.
         TotalCredits = 0
         TotalBalance = 0
 
         ' For the single-client reports, or with nothing checked, the total uses the single client
         ' in clid, which is 0 after All Clients Outstanding.
-        Dim useChecked As Boolean = Not singleClientTotals
-        singleClientTotals = False
-        If useChecked AndAlso lvClients.CheckedObjects.Count > 0 Then
+        If Not singleClient AndAlso lvClients.CheckedObjects.Count > 0 Then
             For Each clientbalance As LansaVex.client In lvClients.CheckedObjects
 
                 Dim myclient As New LansaVex.client(clientbalance.clientid, "", "", "", "", "", "", "", "", "", Nothing, 1, "", Nothing, "", Nothing, Nothing, "", "", Nothing, Nothing)
@@ -234,10 +230,10 @@ Public Class UIOpenInvoicesClient
 
         End Try
     End Sub
-    Public Sub FillTotalCredits()
+    Public Sub FillTotalCredits(Optional ByVal singleClient As Boolean = False)
         ' MultiClientBalance must run first; only TotalCredits goes into the single
         ' dtClientAmounts row.
-        MultiClientBalance()
+        MultiClientBalance(singleClient)
         Try
             Me.dsInvoice.dtClientAmounts.Clear()
             Dim myco As DataColumn = Me.dsInvoice.Tables("dtClientAmounts").Columns(0)
@@ -407,8 +403,7 @@ Public Class UIOpenInvoicesClient
         companydetails()
         Dates()
         fillDT()
-        singleClientTotals = True
-        FillTotalCredits()
+        FillTotalCredits(True)
         loadBanks()
 
         Me.ReportViewer1.RefreshReport()
@@ -421,8 +416,7 @@ Public Class UIOpenInvoicesClient
         companydetails()
         Dates()
         fillDTAllInvoices()
-        singleClientTotals = True
-        FillTotalCredits()
+        FillTotalCredits(True)
         loadBanks()
 
         Me.ReportViewer1.RefreshReport()

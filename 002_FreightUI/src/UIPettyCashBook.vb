@@ -234,11 +234,10 @@ Public Class UIPettyCashBook
                 btnRefresh.PerformClick()
             ElseIf cboDate.Text = "Last month" Then
                 Dim mynumber As Integer = 1
-                Dim myPrevMonth As Integer = Now.AddMonths(-1).Month
-                Dim myPrevYear As Integer = Now.AddMonths(-1).Year
-                Dim myStartDate As New Date(myPrevYear, myPrevMonth, 1)
-                Dim myLastDay As Integer = Date.DaysInMonth(myPrevYear, myPrevMonth)
-                Dim myEndDate As New Date(myPrevYear, myPrevMonth, myLastDay)
+                Dim myPrev As Date = Now.AddMonths(-1)
+                Dim myStartDate As New Date(myPrev.Year, myPrev.Month, 1)
+                Dim myLastDay As Integer = Date.DaysInMonth(myPrev.Year, myPrev.Month)
+                Dim myEndDate As New Date(myPrev.Year, myPrev.Month, myLastDay)
 
                 dtpfrom.Value = myStartDate
                 dtpto.Value = myEndDate
