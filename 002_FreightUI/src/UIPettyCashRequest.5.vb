@@ -16,20 +16,20 @@ Partial Public Class UIPettyCashRequest
         If answer = MsgBoxResult.Yes Then
             ' VB's And binds tighter than Or, so this reads (balance = 0 And petty) Or (total >
             ' balance And petty), and the balance check applies only when CrAccountName contains
-            ' "Petty" (case-sensitive). Neither And nor Or short-circuits, so every part is
+            ' "Petty" in any letter case. Neither And nor Or short-circuits, so every part is
             ' evaluated. With a balance of 500 and a total of 750 on a petty cash account, payment
             ' is blocked; on a bank account it proceeds.
-            If CDec(lblCurrentBalance.Text) = 0 And CrAccountName.Contains("Petty") Or CDec(lblTotalToPay.Text) > CDec(lblCurrentBalance.Text) And CrAccountName.Contains("Petty") Then
+            If CDec(lblCurrentBalance.Text) = 0 And CrAccountName.ToLower.Contains("petty") Or CDec(lblTotalToPay.Text) > CDec(lblCurrentBalance.Text) And CrAccountName.ToLower.Contains("petty") Then
                 MsgBox("No petty cash or not enough", MsgBoxStyle.Information, "Petty Cash")
                 Exit Sub
             End If
-            ' Any exception from MakePayment is discarded without a message. The checkbox is reset
+            ' Any exception from MakePayment is shown to the user. The checkbox is reset
             ' only when MakePayment returns normally.
             Try
                 MakePayment()
                 chkbxAll.Checked = False
             Catch ex As Exception
-
+                MsgBox(ex.Message, MsgBoxStyle.Critical, "Payment")
             End Try
         End If
     End Sub
@@ -71,7 +71,10 @@ Partial Public Class UIPettyCashRequest
                 End If
             End If
         Catch ex As Exception
-
+            clientid = 0
+            ohid = 0
+            pnlOPExpClient.Visible = False
+            MsgBox(ex.Message, MsgBoxStyle.Information, "Bill of Lading")
         End Try
     End Sub
 
