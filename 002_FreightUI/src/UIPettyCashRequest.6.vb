@@ -29,6 +29,9 @@ Partial Public Class UIPettyCashRequest
                         If ohid > 0 Then
                             Me.chkbxBillable.Checked = True
                             Me.txtHouseBL.Text = .Norrarix.billoflading
+                        Else
+                            Me.chkbxBillable.Checked = False
+                            Me.txtHouseBL.Text = ""
                         End If
                         Me.txtPettycashDescription.Text = .PettyCashDescription
                         Me.txtVoucherNo.Text = .PVNumber
@@ -91,6 +94,10 @@ Partial Public Class UIPettyCashRequest
                     Me.btnAdd.Text = "&Edit"
                     Me.btnExit.Text = "&Cancel"
                 Catch ex As Exception
+                    MessageBox.Show(ex.Message, "Petty Cash Request", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                    Me.btnAdd.Text = "&Add"
+                    Me.btnExit.Text = "E&xit"
+                    Return "ERROR"
                 End Try
             Next
             ' The form is read-only after a selection is loaded.
