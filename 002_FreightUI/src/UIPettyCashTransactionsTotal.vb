@@ -45,11 +45,11 @@ Public Class UIPettyCashTransactionsTotal
                     .Parameters.AddWithValue("pAccItemID", pAccId)
                 End With
                 Me.MySqlDataAdapter1.SelectCommand = cmd
+                Me.MySqlDataAdapter1.Fill(Me.dsReports.dtBankTransactions)
             End If
 
-            Me.MySqlDataAdapter1.Fill(Me.dsReports.dtBankTransactions)
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             ' Each load closes its connection here, so every call relies on mycon.connect to open
             ' it again.
@@ -67,10 +67,11 @@ Public Class UIPettyCashTransactionsTotal
                     .CommandType = CommandType.Text
                 End With
                 Me.MySqlDataAdapter1.SelectCommand = cmd
+                Me.dsReports.dtCompanyDetails.Clear()
+                Me.MySqlDataAdapter1.Fill(Me.dsReports.dtCompanyDetails)
             End If
-            Me.MySqlDataAdapter1.Fill(Me.dsReports.dtCompanyDetails)
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
