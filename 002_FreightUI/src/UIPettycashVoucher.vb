@@ -23,10 +23,10 @@ Public Class UIPettycashVoucher
                     .Parameters.AddWithValue("pdateto", dtpto.Value.Date)
                 End With
                 MySqlDataAdapter1.SelectCommand = mycmd
+                Me.MySqlDataAdapter1.Fill(dsReports.dtPettyCashVoucher)
             End If
-            Me.MySqlDataAdapter1.Fill(dsReports.dtPettyCashVoucher)
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "Petty Cash Voucher", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             ' The shared connection is closed after every load, even when the fill throws.
             If mycmd.Connection IsNot Nothing Then
