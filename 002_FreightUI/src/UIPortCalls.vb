@@ -18,15 +18,21 @@ Public Class UIPortCalls
         Try
             Dim myhouse As New norrarix
             myhouse = myhouse.selectHouseByHseLading(txtBLNo.Text)
-            If myhouse IsNot Nothing Then
+            If myhouse IsNot Nothing AndAlso myhouse.oceanmaster IsNot Nothing Then
                 omid = myhouse.oceanmaster.oceanmasterid
                 OceaanMasterBL = myhouse.oceanmaster.billoflading
                 dtpDateOfArrival.Value = myhouse.oceanmaster.eta
                 ohid = myhouse.norrarixid
                 lblTerminal.Text = myhouse.oceanmaster.dischargeterminal.name
                 lblVoyage.Text = myhouse.oceanmaster.voyage
+            Else
+                omid = 0
+                ohid = 0
+                CallID = 0
+                cboClient.Text = ""
+                cboVessel.Text = ""
             End If
-            If myhouse.consignee.name.Length > 0 Then
+            If myhouse IsNot Nothing AndAlso myhouse.consignee IsNot Nothing AndAlso myhouse.consignee.name.Length > 0 Then
                 ' Writing the BL back raises TextChanged again only when the text differs from
                 ' what was typed.
                 txtBLNo.Text = myhouse.billoflading
@@ -133,7 +139,8 @@ Public Class UIPortCalls
             ' The 2000 ms worker timer starts after both success and failure.
             worker.Start()
         Catch ex As Exception
-
+            Me.lblResults.Text = "Not updated"
+            MsgBox(ex.Message)
         End Try
     End Sub
 #End Region
@@ -284,12 +291,14 @@ Public Class UIPortCalls
             ' bottom. For example, 3 entered rows plus the new row give RowCount 4, so counter
             ' runs 0 to 2. With no entered rows the loop is skipped and "Inserted!" still shows.
             For counter = 0 To dgvDischarges.RowCount - 2
-                ' An empty (Nothing) cell also equals 0 here. The check stops the whole save, but
-                ' rows before this one were already written by editPortCallDischarge.
+                ' An empty (Nothing) cell also equals 0 here. The check stops the whole save
+                ' before any row is written by editPortCallDischarge.
                 If dgvDischarges.Item("colQuantityDischarged", counter).Value = 0 Then
                     MsgBox("Please enter Quantity discharged")
                     Return
                 End If
+            Next
+            For counter = 0 To dgvDischarges.RowCount - 2
                 Dim mypackage As New package
                 Try
                     If dgvDischarges.Item("colDescription", counter).Value Is System.DBNull.Value Then
@@ -338,7 +347,7 @@ Public Class UIPortCalls
             ' This shows after the loop no matter what editPortCallDischarge returned.
             MsgBox("Inserted!")
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 #End Region
