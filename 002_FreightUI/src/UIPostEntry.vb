@@ -69,7 +69,7 @@ Public Class UIPostEntry
 
 
         Catch ex As Exception
-
+            MessageBox.Show("Post entries could not be loaded: " & ex.Message)
         End Try
     End Sub
     Private Sub SavePostEntry()
@@ -116,7 +116,7 @@ Public Class UIPostEntry
 
                         .EntryNumber = Me.dgvOrderDetails.Item("txtEntryNo", h).Value
                     End If
-                    If Me.dgvOrderDetails.Item("dtpPostEntryDate", h).Value Is DBNull.Value Then
+                    If Me.dgvOrderDetails.Item("dtpPostEntryDate", h).Value Is DBNull.Value OrElse Me.dgvOrderDetails.Item("dtpPostEntryDate", h).Value Is Nothing Then
                         ' A blank date is saved as the fixed value 01-01-2001.
                         .postentryDate = "01-01-2001"
                     Else
@@ -154,7 +154,7 @@ Public Class UIPostEntry
             ' The grid is reloaded so it shows the rows as stored.
             LoadPostEntries()
         Catch ex As Exception
-
+            MessageBox.Show("Post entries could not be saved: " & ex.Message)
         End Try
     End Sub
 
@@ -171,7 +171,7 @@ Public Class UIPostEntry
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSavePostEntry.Click
         Try
-            ' Errors from saving are caught and no message is shown.
+            ' Errors from saving are reported by SavePostEntry.
             SavePostEntry()
         Catch ex As Exception
 
