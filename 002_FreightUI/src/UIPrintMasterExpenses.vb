@@ -56,9 +56,10 @@ Public Class UIPrintMasterExpenses
                 ' One adapter serves every fill method; each one sets its own SelectCommand just
                 ' before calling Fill.
                 Me.MySqlDataAdapter1.SelectCommand = cm
+                Me.MySqlDataAdapter1.Fill(Me.dsInvoice.dtMasterExpenses)
             End If
-            Me.MySqlDataAdapter1.Fill(Me.dsInvoice.dtMasterExpenses)
         Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
             ' Connection stays Nothing when connect fails, so only a connection that was assigned
             ' is closed.
@@ -79,9 +80,10 @@ Public Class UIPrintMasterExpenses
                     .Parameters.AddWithValue("pcontainernumber", _containerNumber)
                 End With
                 Me.MySqlDataAdapter1.SelectCommand = cm
+                Me.MySqlDataAdapter1.Fill(Me.dsInvoice.dtMasterExpenseClients)
             End If
-            Me.MySqlDataAdapter1.Fill(Me.dsInvoice.dtMasterExpenseClients)
         Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
             If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
@@ -98,10 +100,11 @@ Public Class UIPrintMasterExpenses
                     .CommandType = CommandType.Text
                 End With
                 Me.MySqlDataAdapter1.SelectCommand = cm
+                Me.MySqlDataAdapter1.Fill(Me.dsFreight.dtCompanyDetails)
             End If
-            Me.MySqlDataAdapter1.Fill(Me.dsFreight.dtCompanyDetails)
 
         Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
             If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
@@ -118,10 +121,11 @@ Public Class UIPrintMasterExpenses
                     .CommandType = CommandType.Text
                 End With
                 Me.MySqlDataAdapter1.SelectCommand = cm
+                Me.MySqlDataAdapter1.Fill(Me.dsFreight.dtCurrency)
             End If
-            Me.MySqlDataAdapter1.Fill(Me.dsFreight.dtCurrency)
 
         Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
             If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
