@@ -393,7 +393,7 @@ Partial Class UIProccessedSalaries
         '
         Me.ReportViewer3.Dock = System.Windows.Forms.DockStyle.Fill
         ReportDataSource13.Name = "dsPayRollStuff_dtProcessedSalaries"
-        ReportDataSource13.Value = Me.dsPayRollStuffBindingSource
+        ReportDataSource13.Value = Me.dtProcessedSalariesBindingSource
         ReportDataSource14.Name = "dsPayRollStuff_dtSalaryDate"
         ReportDataSource14.Value = Me.dtSalaryDateBindingSource
         ReportDataSource15.Name = "dsPayRollStuff_dtCompany"
