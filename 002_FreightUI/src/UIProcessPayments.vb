@@ -32,6 +32,7 @@ Public Class UIProcessPayments
             End If
 
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Information, "Employees")
         End Try
     End Sub
 
@@ -59,7 +60,7 @@ Public Class UIProcessPayments
                     Dim myitem As New ListViewItem
                     With lvResults
                         For i = 0 To .Items.Count - 1
-                            If .BackColor <> Color.Red Then
+                            If .Items(i).BackColor <> Color.Red Then
                                 .Items(i).Checked = True
                             Else
                                 .Items(i).Checked = False
@@ -138,11 +139,10 @@ Public Class UIProcessPayments
                         With lvResults
                             If accountItemName = "Cash" Then
                                 ' In Cash mode, rows of other departments keep their current check
-                                ' state. Only matching rows are checked and added to the totals.
+                                ' state. Only matching rows are checked.
                                 If mydept = lvResults.Items(ctr).SubItems(2).Text Then
                                     ' Setting Checked raises lvResults_ItemChecked for this row,
-                                    ' which recomputes the totals over every checked row. The
-                                    ' label writes after this loop overwrite those totals.
+                                    ' which recomputes the totals over every checked row.
                                     .Items(ctr).Checked = True
                                     ' Subitem text is converted to Decimal implicitly, so it must
                                     ' parse as a number in the current culture. It parses because
@@ -169,6 +169,14 @@ Public Class UIProcessPayments
                     Next
                 End With
             End If
+            totalnetpay = 0
+            totalbalance = 0
+            totalpaid = 0
+            For Each chkdItem As ListViewItem In lvResults.CheckedItems
+                totalnetpay += chkdItem.SubItems(3).Text
+                totalpaid += chkdItem.SubItems(4).Text
+                totalbalance += chkdItem.SubItems(5).Text
+            Next
             lblTotalNetPay.Text = totalnetpay
             lblTotalBalance.Text = totalbalance
             ' totcashPay always mirrors the Balance total, because Process pays the balance, not
@@ -426,6 +434,8 @@ Public Class UIProcessPayments
 
                 Call Process()
             Catch ex As Exception
+                MsgBox(ex.Message, MsgBoxStyle.Information, "Payment Processing")
+                emplist()
             End Try
         End If
 
