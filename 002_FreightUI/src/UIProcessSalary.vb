@@ -9,6 +9,7 @@ Public Class UIProcessSalary
     Dim processNumber As Integer
     Dim AllProcessed As Boolean = False
     Dim myLoanID As Integer = 0
+    Dim processing As Boolean = False
     ''' <summary>
     ''' Departments are loaded first so both department boxes are filled before the lists appear.
     ''' </summary>
@@ -44,7 +45,9 @@ Public Class UIProcessSalary
             ' Kept for ProcessSalary, which compares it with the number of selected rows.
             NoOfEmployees = lvEmpToProcess.Items.Count
         Catch ex As Exception
-
+            lvEmpToProcess.ClearObjects()
+            NoOfEmployees = 0
+            MsgBox(ex.Message, vbOKOnly + vbExclamation, "Salary Processing")
         End Try
 
     End Sub
@@ -78,7 +81,7 @@ Public Class UIProcessSalary
                 chkSelectAllProccessed.Checked = True
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message, vbOKOnly + vbExclamation, "Salary Processing")
         End Try
 
     End Sub
@@ -113,7 +116,7 @@ Public Class UIProcessSalary
                 Next
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message, vbOKOnly + vbExclamation, "Salary Processing")
         End Try
 
     End Sub
@@ -306,7 +309,11 @@ Public Class UIProcessSalary
                 btnRollBack.Enabled = False
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message, vbOKOnly + vbExclamation, "Salary Processing")
+            emplistObject()
+            empProcessedlist()
+            empLoans()
+            SalaryAdvanceToProcess()
         End Try
     End Sub
 
@@ -354,9 +361,10 @@ Public Class UIProcessSalary
     End Sub
     ''' <summary>
     ''' Processes every checked employee under one process number, stopping at the first save that
-    ''' fails. The lists are reloaded only when every save succeeds.
+    ''' fails. The lists are reloaded when the run ends, also when a save fails.
     ''' </summary>
     Private Async Sub ProcessSalary()
+        If processing Then Exit Sub
         ' The button is enabled only while at least one row is checked, so Maximum is at least 1
         ' and never below Minimum.
         Me.prgbarProcess.Minimum = 1
@@ -374,10 +382,11 @@ Public Class UIProcessSalary
         ' Fetched once before the loop so that every employee saved in this run shares the same
         ' process number.
         processNumber = s.ProcesNumber
+        processing = True
         Try
             If MsgBox("Please confirm salary processing", vbOKCancel + vbInformation, "Salary Processing Confirmation") = MsgBoxResult.Ok Then
                 Dim x As Integer = 0
-                For Each empSal As payrollprocesssalary In lvEmpToProcess.CheckedObjects
+                For Each empSal As payrollprocesssalary In New ArrayList(lvEmpToProcess.CheckedObjects)
                     With s
                         .salarydate = dtpSalaryDate.Value.Date
                         .auser = auser
@@ -404,8 +413,12 @@ Public Class UIProcessSalary
                             End If
                         Next
                         ' On a failed save the remaining checked employees are not processed, and
-                        ' the lists and progress bar stay where they stopped.
+                        ' the lists are reloaded to show who was saved.
                         If Not Await s.AddEmplyeeSalary(Me.processNumber) Then
+                            emplistObject()
+                            empProcessedlist()
+                            empLoans()
+                            SalaryAdvanceToProcess()
                             Exit Sub
                         End If
                     End With
@@ -420,7 +433,13 @@ Public Class UIProcessSalary
                 prgbarProcess.Refresh()
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message, vbOKOnly + vbExclamation, "Salary Processing")
+            emplistObject()
+            empProcessedlist()
+            empLoans()
+            SalaryAdvanceToProcess()
+        Finally
+            processing = False
         End Try
     End Sub
 End Class
