@@ -284,15 +284,20 @@ Public Class UIProductUnit
     End Sub
     Dim ProductUnitId, ProductId As Integer
     ''' <summary>
-    ''' A store must be selected and txtTransferQty must hold an integer before this runs.
+    ''' Nothing is transferred unless a store is selected and txtTransferQty holds an integer.
     ''' </summary>
     Private Sub btnTransfer_Click(sender As System.Object, e As System.EventArgs) Handles btnTransfer.Click
+        Dim qty As Integer
+        If cboStores.SelectedItem Is Nothing OrElse Not Integer.TryParse(txtTransferQty.Text, qty) Then
+            MessageBox.Show("Select a store and enter a transfer quantity")
+            Exit Sub
+        End If
         Dim p As New ProductUnit(Nothing, Nothing, 0)
         p.Product = New productItem(ProductId, "", "", Nothing, 0D, Nothing, 0D, Nothing, Nothing, Nothing, "", Nothing, False, Nothing, "", Nothing)
         p.Unit = New productItem(ProductUnitId, "", "", Nothing, 0D, Nothing, 0D, Nothing, Nothing, Nothing, "", Nothing, False, Nothing, "", Nothing)
         ' Value.Date drops the time of day, so the transfer is recorded at midnight of the chosen
         ' date.
-        p.TransferItemDetail(dtpDateDispatched.Value.Date, CType(txtTransferQty.Text, Integer), myuserid, CType(cboStores.SelectedItem, location).locationid, "Product Transfer")
+        p.TransferItemDetail(dtpDateDispatched.Value.Date, qty, myuserid, CType(cboStores.SelectedItem, location).locationid, "Product Transfer")
 
     End Sub
 End Class
