@@ -74,9 +74,10 @@ Public Class UIProject
 
                     lblResults.Text = "Save Successful"
                     Worker.Start()
-                    ' The reload must use txtjobNumber before cleaner() blanks it.
-                    fill_Listview3(txtjobNumber.Text)
+                    ' The job number is kept before cleaner() blanks it, and the reload runs after.
+                    Dim savedJobNo As String = txtjobNumber.Text
                     Call cleaner()
+                    fill_Listview3(savedJobNo)
                     ' The list still holds the reload result, so a single match offers Edit on the
                     ' saved project.
                     If lvResults.Items.Count = 1 Then
@@ -100,6 +101,8 @@ Public Class UIProject
                     btnDelete.Enabled = False
                 End If
             Catch ex As Exception
+                lblResults.Text = "Save Unsuccessful"
+                Worker.Start()
             End Try
         End If
 
@@ -111,7 +114,7 @@ Public Class UIProject
         Call ErrorMessages()
         ' Update also needs a customer. Product and order type are cast straight from
         ' SelectedItem, so a missing selection throws, and the Catch leaves the form unchanged
-        ' with no message.
+        ' and reports the update as unsuccessful.
         If txtjobNumber.Text = "" Or txtprojectTitle.Text = "" Or cboCustomer.Text = "" Then
             lblResults.Text = "project Value(s) Required"
             Worker.Start()
@@ -155,6 +158,7 @@ Public Class UIProject
                 btnDelete.Enabled = False
 
             Catch ex As Exception
+                lblResults.Text = "Update Unsuccessful"
             End Try
         End If
 
@@ -729,8 +733,11 @@ Public Class UIProject
             Call loadcombos()
             ' These defaults must match the designer items exactly, since both combos are
             ' DropDownList.
-            cboPriority.Text = "Medium"
-            cboStatus.Text = "Open"
+            ' A project already loaded by the constructor keeps its own values.
+            If prjID = 0 Then
+                cboPriority.Text = "Medium"
+                cboStatus.Text = "Open"
+            End If
         Catch ex As Exception
         End Try
 
@@ -764,10 +771,10 @@ Public Class UIProject
 
         Else
 
-            ' Picker values include the time of day, and Days truncates. A start of 1 Mar 14:00
-            ' and an end of 4 Mar 09:00 is 2 days 19 hours, giving 2. Writing the duration then
-            ' sets the end date to the start date's midnight plus 2 days.
-            txtDuration.Text = dtpendDate.Value.Subtract(dtpStartDate.Value).Days
+            ' Picker values include the time of day, so only the date parts are compared. A start
+            ' of 1 Mar 14:00 and an end of 4 Mar 09:00 give 3. Writing the duration then sets the
+            ' end date to the start date's midnight plus 3 days.
+            txtDuration.Text = dtpendDate.Value.Date.Subtract(dtpStartDate.Value.Date).Days
         End If
     End Sub
 
