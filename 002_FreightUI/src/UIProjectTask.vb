@@ -128,8 +128,8 @@ Public Class UIProjectTask
             End If
             ' The house id is taken from the combo only when none is set yet. A house already in
             ' OHseID is kept even if the combo shows another. If the combo text matches no item,
-            ' SelectedItem is Nothing and the exception lands in the empty Catch, so nothing is
-            ' sent and no result text is set.
+            ' SelectedItem is Nothing and the exception lands in the Catch, so nothing is
+            ' sent and the result shows Update Unsuccessful.
             If OHseID = 0 And cboHseBL.Text = "" Then
                 OHseID = 0
             ElseIf OHseID = 0 Then
@@ -159,6 +159,7 @@ Public Class UIProjectTask
             End If
             lvresults.Enabled = True
         Catch ex As Exception
+            lblsaveresults.Text = "Update Unsuccessful"
 
         End Try
         ' This is outside the Try, so the status labels are cleared two seconds later whether or
@@ -198,6 +199,8 @@ Public Class UIProjectTask
             End If
             worker.Start()
         Catch ex As Exception
+            lblsaveresults.Text = "Save Unsuccessful"
+            worker.Start()
 
         End Try
     End Sub
@@ -572,11 +575,11 @@ Public Class UIProjectTask
             If dtpEndDate.Value < dtpStartDate.Value Then
                 dtpStartDate.Value = dtpEndDate.Value
             End If
-            ' This counts whole days between the two values, time of day included. A start of 3
-            ' June 09:00 and an end of 10 June 08:00 give 6. Setting the text raises
-            ' txtDuration1_TextChanged, which then moves the end to the start date at midnight
-            ' plus those days, here 9 June.
-            txtDuration1.Text = CType((dtpEndDate.Value - dtpStartDate.Value).Days, String)
+            ' This counts calendar days between the two dates, ignoring time of day. A start of 3
+            ' June 09:00 and an end of 10 June 08:00 give 7. Setting the text raises
+            ' txtDuration1_TextChanged, which then sets the end to the start date at midnight
+            ' plus those days, here 10 June.
+            txtDuration1.Text = CType((dtpEndDate.Value.Date - dtpStartDate.Value.Date).Days, String)
             If dtpEndDate.Value.Date < dtpStartDate.Value.Date Then
                 MsgBox("Please check start date")
                 dtpEndDate.Value = dtpStartDate.Value.Date
@@ -684,7 +687,7 @@ Public Class UIProjectTask
                                                                              Nothing, Nothing, Nothing, "PREPAID", Nothing, Nothing, Nothing, "", "", "", Nothing, "", "", "", "", "", Nothing)
 
             q.billoflading = txtProjectNo.Text
-            q.selectHouseByHseLading(txtProjectNo.Text)
+            q = q.selectHouseByHseLading(txtProjectNo.Text)
             ' An empty project number leaves OHseID and the list unchanged.
             If txtProjectNo.Text.Length > 0 Then
                 OHseID = q.norrarixid
@@ -780,6 +783,9 @@ Public Class UIProjectTask
     End Function
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         Dim dbTable As DataTable = CType(bndsrcMyData.DataSource, DataTable)
+        If DataAdapter Is Nothing OrElse dbTable Is Nothing Then
+            Return
+        End If
         ' Writes every added, changed and deleted row through the commands built in myDataset.
         ' DataAdapter is Nothing until loadsubtasksDataset has run.
         DataAdapter.Update(dbTable)
@@ -869,10 +875,10 @@ Public Class UIProjectTask
     End Sub
     Private Sub StiComboBox1_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs) Handles cboTeammemberPnl.SelectionChangeCommitted
         Try
-            tEmpID = CType(cboTeammemberPnl.SelectedItem, LansaVex.employee).employeeid
             ' If the box was ticked, unticking it raises chkbxAddtoAll_CheckedChanged, which sets
-            ' tEmpID to 0 after the assignment above.
+            ' tEmpID to 0 before the assignment below.
             chkbxAddtoAll.Checked = False
+            tEmpID = CType(cboTeammemberPnl.SelectedItem, LansaVex.employee).employeeid
             ' With All Employees ticked, a pick registers that employee on the house at once
             ' through RegisterTeamMember.
             If chkbxAllEmployees.Checked = True Then
