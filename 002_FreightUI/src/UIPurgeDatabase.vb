@@ -66,8 +66,8 @@ Public Class UIPurgeDatabase
 
     Private Sub btnPurge_Click(sender As Object, e As EventArgs) Handles btnPurge.Click
 
-        ' Compares years only, so any To date in the year three before the current one passes.
-        If dtpTo.Value.Year > Now.Year - 3 Then
+        ' Compares whole days, so any To date after the day three years ago is refused.
+        If dtpTo.Value.Date > Now.Date.AddYears(-3) Then
             MsgBox("Cannot delete records less than 3 years", MsgBoxStyle.Information, "Cannot delete")
             Exit Sub
         End If
@@ -120,7 +120,7 @@ Public Class UIPurgeDatabase
 
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Information, "Purging")
         End Try
         ' Runs even after an exception because the Catch swallows it.
         Cursor.Current = Cursors.Default
