@@ -19,7 +19,7 @@ Public Class UIReExport
     Dim QtyLeft As Integer = 0
     Dim clID As Integer = 0
     ''' <summary>
-    ''' Holds the first-cell value of the current declaration row across reloads. -1 means none has
+    ''' Holds the index of the current declaration row across reloads. -1 means none has
     ''' been remembered.
     ''' </summary>
     Dim CurrentMarker As Integer = -1
@@ -207,7 +207,7 @@ Public Class UIReExport
             ' The removal cap counts what is already exported for this package. With 10 packages
             ' and 7 already removed, entering 4 gives 11 > 10 and is refused. totalexp is only
             ' current after fill_Listview has run for the present pkgid. A non-numeric quantity
-            ' makes CDec throw, and the Catch below swallows it.
+            ' makes CDec throw, and the Catch below reports it.
             If CDec(txtQuantity.Text) + totalexp > NoOfPkgs Then
                 MsgBox("Not enough packages")
                 Exit Sub
@@ -227,9 +227,9 @@ Public Class UIReExport
                 If apkgexp.addpkgexport Then
                     Dim acv As New logcompanyvehicle(0, "", Nothing, "", "", Date.MinValue, "", "", "", "", Nothing, "", "", 0, "", Decimal.Zero, Decimal.Zero, Decimal.Zero, 0S, 0S, Decimal.Zero, Decimal.Zero, Decimal.Zero, Decimal.Zero, Decimal.Zero, Decimal.Zero, Decimal.Zero, Decimal.Zero, Decimal.Zero, 0S, "", "", Decimal.Zero, "", "", "", Nothing, False, Nothing, 1S, "", Nothing)
                     acv.addExportDestination(cboDestination.Text.ToUpper)
-                    lblSaveResults.Text = "Save Successful"
                     fill_Listview()
                     cleaner()
+                    lblSaveResults.Text = "Save Successful"
                     loaddest()
                     btnAddDrivers.Enabled = True
                 Else
@@ -248,6 +248,7 @@ Public Class UIReExport
 
 
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
     Private Sub updateInfo()
@@ -255,6 +256,10 @@ Public Class UIReExport
             If txtQuantity.Text = "" Or txtDeclarationNumber.Text = "" Then
                 lblSaveResults.Text = "Value required"
                 worker.Start()
+                Exit Sub
+            End If
+            If CDec(txtQuantity.Text) + totalexp - CDec(lblOutgoingQty.Text) > NoOfPkgs Then
+                MsgBox("Not enough packages")
                 Exit Sub
             End If
             Dim apkgexp As New pkgExport(0, Nothing, 0, "", Date.MinValue, Nothing, "", Nothing)
@@ -270,10 +275,10 @@ Public Class UIReExport
             If apkgexp.editpkgexport Then
                 Dim acv As New logcompanyvehicle(0, "", Nothing, "", "", Date.MinValue, "", "", "", "", Nothing, "", "", 0, "", Decimal.Zero, Decimal.Zero, Decimal.Zero, 0S, 0S, Decimal.Zero, Decimal.Zero, Decimal.Zero, Decimal.Zero, Decimal.Zero, Decimal.Zero, Decimal.Zero, Decimal.Zero, Decimal.Zero, 0S, "", "", Decimal.Zero, "", "", "", Nothing, False, Nothing, 1S, "", Nothing)
                 acv.addExportDestination(cboDestination.Text.ToUpper)
-                lblSaveResults.Text = "Update Successful"
                 fill_Listview()
                 loaddest()
                 cleaner()
+                lblSaveResults.Text = "Update Successful"
                 pnlMain.Enabled = False
                 btnAdd.Text = "&Add"
                 btnExit.Text = "E&xit"
@@ -287,6 +292,7 @@ Public Class UIReExport
             worker.Start()
 
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
     Private Sub fill_Listview()
@@ -350,7 +356,7 @@ Public Class UIReExport
             ' on.
             lblOutgoingQty.Text = lvitem.Text
             lvitem = Nothing
-            txtQuantity.Text = NoLeft
+            txtQuantity.Text = lblOutgoingQty.Text
             btnDelete.Enabled = True
             btnAddDrivers.Enabled = True
             btnAdd.Text = "&Edit"
@@ -366,16 +372,15 @@ Public Class UIReExport
             lblSaveResults.Text = "Delete Unsuccessful"
             worker.Start()
         Else
-            lblSaveResults.Text = "Delete Successful"
             fill_Listview()
             lvExports.Enabled = True
             cleaner()
+            lblSaveResults.Text = "Delete Successful"
             worker.Start()
             pnlMain.Enabled = False
             btnAdd.Text = "&Add"
             btnExit.Text = "E&xit"
             btnDelete.Enabled = False
-            lvExports.Items.Clear()
 
         End If
     End Sub
@@ -524,7 +529,7 @@ Public Class UIReExport
         End If
         ' OrElse matters here: an empty string is never compared with 0, a conversion that would
         ' throw.
-        If txtItemQty.Text = "" OrElse txtItemQty.Text = 0 Then
+        If txtItemQty.Text = "" OrElse Not IsNumeric(txtItemQty.Text) OrElse txtItemQty.Text = 0 Then
             Exit Sub
         End If
         If ItemID = 0 Then
@@ -544,7 +549,7 @@ Public Class UIReExport
         QtyLeft = 0
     End Sub
     ''' <summary>
-    ''' ItemID and QtyLeft keep their old values after the list reloads, until a row is clicked
+    ''' ItemID and QtyLeft are reset after a successful collection, until a row is clicked
     ''' again.
     ''' </summary>
     Private Sub updateItemsRemoved()
@@ -558,6 +563,7 @@ Public Class UIReExport
             If itm.editItemCollected Then
                 MsgBox("Item Updated", MsgBoxStyle.Information, "Item Collection")
                 fill_ListviewItems()
+                resetItems()
             Else
                 MsgBox("Item Not Updated", MsgBoxStyle.Information, "Item Collection")
             End If
@@ -682,7 +688,7 @@ Public Class UIReExport
         Try
             Try
                 If dgvDeclarationItems.Rows.Count > 0 Then
-                    CurrentMarker = dgvDeclarationItems.CurrentRow.Cells(0).Value
+                    CurrentMarker = dgvDeclarationItems.CurrentRow.Index
                 End If
             Catch ex As Exception
 
@@ -744,9 +750,9 @@ Public Class UIReExport
             ' default position. If the remembered value no longer matches any row, the first cell
             ' becomes current.
             If CurrentMarker <> -1 Then
-                Dim currentrow = dgvDeclarationItems.Rows.Cast(Of DataGridViewRow).Where(Function(r) CInt(r.Cells(0).Value) = CurrentMarker).FirstOrDefault()
+                Dim currentrow = dgvDeclarationItems.Rows.Cast(Of DataGridViewRow).Where(Function(r) r.Index = CurrentMarker).FirstOrDefault()
                 If Not currentrow Is Nothing Then
-                    dgvDeclarationItems.CurrentCell = dgvDeclarationItems(0, CurrentMarker)
+                    dgvDeclarationItems.CurrentCell = currentrow.Cells(0)
                 Else
                     dgvDeclarationItems.CurrentCell = dgvDeclarationItems(0, 0)
                 End If
