@@ -81,17 +81,21 @@ Public Class UIReExportVehicles
                     worker.Start()
                 End If
             Catch ex As Exception
-
+                lblMessage.Text = "Save Unsuccessful"
             End Try
         End If
     End Sub
     Private Sub updateInfo()
+        If txtVehicleNo.Text = "" Or txtChasisNumber.Text = "" Or cboVehicleType.Text = "" Then
+            lblMessage.Text = "House Value Required"
+            Exit Sub
+        End If
         Try
             Dim objDriver As LansaVex.pkgReExportDriver
             objDriver = New LansaVex.pkgReExportDriver(0, "", "", "", Nothing, "", Nothing)
 
-            objDriver.vehiclenumber = txtVehicleNo.Text.Trim
-            objDriver.chasisnumber = txtChasisNumber.Text
+            objDriver.vehiclenumber = txtVehicleNo.Text.Trim.ToUpper
+            objDriver.chasisnumber = txtChasisNumber.Text.Trim.ToUpper
             objDriver.vehiclename = New LansaVex.vehiclename(vehNameID, "")
 
             ' vehTID is the id read from the fifth subitem of the clicked row.
@@ -112,6 +116,7 @@ Public Class UIReExportVehicles
             btnExit.Text = "E&xit"
             btnDelete.Enabled = False
         Catch ex As Exception
+            lblSaveResults.Text = "Update Unsuccessful"
         End Try
     End Sub
     Private Sub fillListview()
