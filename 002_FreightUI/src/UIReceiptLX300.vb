@@ -52,7 +52,7 @@ Public Class UIReceiptLX300
         ReportViewer1.RefreshReport()
     End Sub
     ''' <summary>
-    ''' Any exception is caught and dropped, so dtDiscount keeps whatever rows it had and the report
+    ''' Any exception is caught and shown, so dtDiscount keeps whatever rows it had and the report
     ''' still renders.
     ''' </summary>
     Sub fillInvoiceDiscounts(_invoiceid As Integer)
@@ -68,10 +68,10 @@ Public Class UIReceiptLX300
                     .Parameters.AddWithValue("pinvoiceid", _invoiceid)
                 End With
                 MySqlDataAdapter1.SelectCommand = mycom
+                MySqlDataAdapter1.Fill(Me.DAccounting.dtDiscount)
             End If
-            MySqlDataAdapter1.Fill(Me.DAccounting.dtDiscount)
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             ' The shared connection is closed after each fill, so the next loader reopens it
             ' through mycon.connect.
@@ -92,10 +92,10 @@ Public Class UIReceiptLX300
                     .CommandType = CommandType.Text
                 End With
                 MySqlDataAdapter1.SelectCommand = mycom
+                MySqlDataAdapter1.Fill(Me.dsFreight.dtCurrency)
             End If
-            MySqlDataAdapter1.Fill(Me.dsFreight.dtCurrency)
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             If mycom.Connection IsNot Nothing Then mycom.Connection.Close()
             mycom.Dispose()
@@ -115,10 +115,10 @@ Public Class UIReceiptLX300
                     .Parameters.AddWithValue("ppaymentid", paymentid)
                 End With
                 MySqlDataAdapter1.SelectCommand = mycom
+                MySqlDataAdapter1.Fill(Me.dsFreight.dtReceipt)
             End If
-            MySqlDataAdapter1.Fill(Me.dsFreight.dtReceipt)
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             If mycom.Connection IsNot Nothing Then mycom.Connection.Close()
             mycom.Dispose()
@@ -136,10 +136,10 @@ Public Class UIReceiptLX300
                     .CommandType = CommandType.Text
                 End With
                 MySqlDataAdapter1.SelectCommand = mycom
+                MySqlDataAdapter1.Fill(Me.dsFreight.dtCompanyDetails)
             End If
-            MySqlDataAdapter1.Fill(Me.dsFreight.dtCompanyDetails)
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             If mycom.Connection IsNot Nothing Then mycom.Connection.Close()
             mycom.Dispose()
