@@ -192,7 +192,7 @@ Public Class UIReconciliationStatement
             month = Now.Month + 2
             Dim yer As Integer
             If month > 12 Then
-                month = 1
+                month = month - 12
                 yer = Now.Year + 1
             Else
                 yer = Now.Year
@@ -208,7 +208,7 @@ Public Class UIReconciliationStatement
             month = Now.Month + 3
             Dim yer As Integer
             If month > 12 Then
-                month = 1
+                month = month - 12
                 yer = Now.Year + 1
             Else
                 yer = Now.Year
@@ -280,9 +280,10 @@ Public Class UIReconciliationStatement
                     .Parameters.AddWithValue("pBankId", reconBankID)
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(DAccounting.dtReconciliationStatement)
             End If
-            MySqlDataAdapter1.Fill(DAccounting.dtReconciliationStatement)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             ' The connection belongs to mycon and is opened again on every refresh, so it is
             ' closed here whether or not the fill succeeded.
