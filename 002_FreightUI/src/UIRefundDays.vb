@@ -19,6 +19,7 @@ Public Class UIRefundDays
                 lblReport.Text = "Not Updated"
             End If
         Catch ex As Exception
+            lblReport.Text = "Not Updated"
         End Try
     End Sub
 
