@@ -36,14 +36,14 @@ Public Class UIResetDatabase
             ' Nothing is reset unless the user answers Yes.
             If MsgBox("Are you sure you want to reset the selected record", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Data Reset") = MsgBoxResult.Yes Then
                 Dim obj As New LansaVex.OceanMaster(0, DateTime.MinValue, "", 0, "", "", DateTime.MinValue, Nothing, Nothing, Nothing, Nothing, 0D, 0D, Nothing, Nothing, "Expected", Nothing, Nothing, "", Nothing, DateTime.MinValue, "", "", Nothing, "", Nothing, Nothing, DateTime.MinValue, "", "", "", Nothing, "", "", 0, 0, 0, False, 0, 0, False, 0, 0, Nothing, False, Nothing, "", 7)
-                ' Only a return of 1 shows the confirmation; any other value, or an exception,
-                ' ends with no message.
+                ' Only a return of 1 shows the confirmation; any other value ends with no message,
+                ' and an exception shows its error.
                 If obj.ResetDatabase(vship, vAcc, vClient) = 1 Then
                     MsgBox("Database reset")
                 End If
             End If
         Catch ex As Exception
-
+            MsgBox("Database reset failed: " & ex.Message, MsgBoxStyle.Critical, "Data Reset")
         End Try
     End Sub
 End Class
