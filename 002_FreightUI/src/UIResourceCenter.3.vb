@@ -60,6 +60,7 @@ Partial Public Class UIResourceCenter
             Worker.Start()
             Cursor.Current = Cursors.Default
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
     Private Sub fill_ListviewHBL(ByVal housebl As String)
@@ -108,6 +109,7 @@ Partial Public Class UIResourceCenter
             Worker.Start()
             Cursor.Current = Cursors.Default
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
     Private Sub fill_Listview2()
@@ -160,6 +162,7 @@ Partial Public Class UIResourceCenter
             Worker.Start()
             Cursor.Current = Cursors.Default
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
     Private Sub fill_Listview_startpage(ByVal datefrom As Date, ByVal dateto As Date)
@@ -209,6 +212,7 @@ Partial Public Class UIResourceCenter
             Worker.Start()
             Cursor.Current = Cursors.Default
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
     ''' <summary>
@@ -224,7 +228,7 @@ Partial Public Class UIResourceCenter
             ' are passed.
             Dim list As ArrayList = obj.forwarderinfo(dtpFdatefrom.Value.Date, dtpFdateto.Value.Date)
             ' Labels are set one at a time. If an entry is missing or CInt cannot convert it, the
-            ' exception is swallowed. Labels already set keep their new values and the rest keep
+            ' error message is shown. Labels already set keep their new values and the rest keep
             ' their old ones.
             lblNoShipment.Text = list(0)
             ' Each container label is the sum of two entries of the returned list, while the
@@ -243,6 +247,7 @@ Partial Public Class UIResourceCenter
             lblShipmentTransitExports.Text = list(10)
             lblContainersTransitExports.Text = CInt(list(11)) + CInt(list(10))
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
     ''' <summary>
@@ -272,6 +277,7 @@ Partial Public Class UIResourceCenter
             lblShipmentTransitExports.Text = list(10)
             lblContainersTransitExports.Text = CInt(list(11)) + CInt(list(10))
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
     ''' <summary>
