@@ -50,7 +50,7 @@ Partial Public Class UIResourceCenter
             ' refund and the master discount, all read back from the label texts. For example,
             ' 1000 + 0 - 400 - 50 - 100 - 30 - 20 gives 400. Every label used here must already
             ' hold a number.
-            lblProfit.Text = Decimal.Subtract(Decimal.Subtract(Decimal.Add(Decimal.Subtract(Decimal.Subtract(Decimal.Add(CDec(lblTotalIncome.Text), CDec(lblCompanyRefund.Text)), CDec(lblTotalExpenses.Text)), CDec(lblTotalInvoiceTax.Text)), CDec(lblForwarderdeposit.Text)), CDec(lblClientRefund.Text)), totalMasterDiscount)
+            lblProfit.Text = Decimal.Subtract(Decimal.Subtract(Decimal.Subtract(Decimal.Subtract(Decimal.Subtract(Decimal.Add(CDec(lblTotalIncome.Text), CDec(lblCompanyRefund.Text)), CDec(lblTotalExpenses.Text)), CDec(lblTotalInvoiceTax.Text)), CDec(lblForwarderdeposit.Text)), CDec(lblClientRefund.Text)), totalMasterDiscount)
 
             ' NoOfHouses is set by fill_HouseListview and stays zero until the house list is
             ' filled.
@@ -95,9 +95,8 @@ Partial Public Class UIResourceCenter
                 ' house.
                 newstatus.norrarix = New norrarix(0, Nothing, "", New OceanMaster(masterID))
                 If CBool(newstatus.addomastertracking()) = True Then
-                    ' Setting lblStatus also raises lblStatus_TextChanged. That handler matches
-                    ' "Discharged", not "Discharged / Loaded", so the next link text is set
-                    ' explicitly here.
+                    ' Setting lblStatus also raises lblStatus_TextChanged. The next link text is
+                    ' also set explicitly here.
                     If lblStatus.Text = "Expected" Then
                         lblStatus.Text = "Discharged / Loaded"
                         lnkChangeStatus.Text = "Change status to transferred"
@@ -160,7 +159,7 @@ Partial Public Class UIResourceCenter
 
             fill_TrackingListView()
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Information, "Unstuff status")
         Finally
 
         End Try
@@ -174,7 +173,7 @@ Partial Public Class UIResourceCenter
             If lblStatus.Text = "Expected" Then
                 lnkChangeStatus.Text = "Change status to discharged"
 
-            ElseIf lblStatus.Text = "Discharged" Then
+            ElseIf lblStatus.Text = "Discharged" OrElse lblStatus.Text = "Discharged / Loaded" Then
                 lnkChangeStatus.Text = "Change status to transferred"
             ElseIf lblStatus.Text = "Transferred" Then
                 lnkChangeStatus.Text = "Change status to unstuffed"
@@ -260,7 +259,7 @@ Partial Public Class UIResourceCenter
             End If
 
         Catch ex As Exception
-            ' Unlike the other methods here, a failure in this method is shown to the user.
+            ' A failure in this method is shown to the user.
             MsgBox(ex.Message, MsgBoxStyle.Information, "Fill house listview")
         End Try
     End Sub
