@@ -114,6 +114,7 @@ Partial Public Class UIResourceCenter
                     lblJobNumber.Text = .JobNumber
                     lblDateReceived.Text = .stamp
                     If .JobType = "CONSOLIDATION" Then
+                        btnEditHouse.Visible = softUse <> 2 AndAlso UserGroup <> "Frontdesk"
                         btnEditHouse.Enabled = True
                     Else
                         btnEditHouse.Visible = False
@@ -164,7 +165,8 @@ Partial Public Class UIResourceCenter
             Return "OK"
         Catch ex As Exception
             ' Any exception stops the fill partway, leaving some panels updated and others
-            ' cleared, and is reported only through this return value.
+            ' cleared, and is shown to the user as well as reported through this return value.
+            MessageBox.Show(ex.Message)
             Return "Error"
         End Try
     End Function
@@ -204,8 +206,12 @@ Partial Public Class UIResourceCenter
                     ' Every PDF is written to the same path with append set to False, so each one
                     ' replaces the previous file before it is opened. Non-PDF attachments are
                     ' skipped.
-                    My.Computer.FileSystem.WriteAllBytes(AppDir & "\2084\sendoc.pdf", doc.docimage, False)
-                    Process.Start(AppDir & "\2084\sendoc.pdf")
+                    Try
+                        My.Computer.FileSystem.WriteAllBytes(AppDir & "\2084\sendoc.pdf", doc.docimage, False)
+                        Process.Start(AppDir & "\2084\sendoc.pdf")
+                    Catch docEx As Exception
+                        MessageBox.Show(docEx.Message)
+                    End Try
                 End If
             Next
         Catch ex As Exception
