@@ -38,10 +38,11 @@ Public Class UISMSReport
                     .Parameters.AddWithValue("pUserID", ModMain.myuserid)
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(dsReports.dtSMS)
             End If
-            MySqlDataAdapter1.Fill(dsReports.dtSMS)
 
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
 
         Finally
             ' Connection is only assigned when connect succeeds, so it is checked before closing.
