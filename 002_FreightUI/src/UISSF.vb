@@ -45,11 +45,11 @@ Public Class UISSF
                 ' MySqlDataAdapter1 is shared by every procedure, so each one must set its own
                 ' SelectCommand before calling Fill.
                 MySqlDataAdapter1.SelectCommand = command 'select command 
+                MySqlDataAdapter1.Fill(dsPayRollStuff.dtSSF) 'fill dataset from dataadapter
             End If
-            MySqlDataAdapter1.Fill(dsPayRollStuff.dtSSF) 'fill dataset from dataadapter
         Catch SSFerr As Exception 'catch error
         Finally 'close connection
-            command.Connection.Close() 'close connection
+            If command.Connection IsNot Nothing Then command.Connection.Close() 'close connection
             command.Dispose()
         End Try 'end statement 
     End Sub 'end sub
@@ -71,11 +71,11 @@ Public Class UISSF
                     .Parameters.AddWithValue("psalarydate", dtpSalaryDate.Value.Date) 'add parameters
                 End With
                 MySqlDataAdapter1.SelectCommand = command 'select command 
+                MySqlDataAdapter1.Fill(dsPayRollStuff.dtSSFold) 'fill dataset from dataadapter
             End If
-            MySqlDataAdapter1.Fill(dsPayRollStuff.dtSSFold) 'fill dataset from dataadapter
         Catch Pold As Exception 'catch error
         Finally 'close connection
-            command.Connection.Close() 'close connection
+            If command.Connection IsNot Nothing Then command.Connection.Close() 'close connection
             command.Dispose()
         End Try 'end statement 
     End Sub 'end sub
@@ -94,11 +94,11 @@ Public Class UISSF
                     .CommandType = CommandType.Text 'specify command type as text
                 End With
                 MySqlDataAdapter1.SelectCommand = command 'select command 
+                MySqlDataAdapter1.Fill(dsPayRollStuff.dtSSFPercent) 'fill dataset from dataadapter
             End If
-            MySqlDataAdapter1.Fill(dsPayRollStuff.dtSSFPercent) 'fill dataset from dataadapter
         Catch SSFPERR As Exception 'catch error
         Finally 'close connection
-            command.Connection.Close() 'close connection
+            If command.Connection IsNot Nothing Then command.Connection.Close() 'close connection
             command.Dispose()
         End Try 'end statement
     End Sub 'end sub
@@ -115,11 +115,11 @@ Public Class UISSF
                     .CommandType = CommandType.Text 'specify command type as text
                 End With
                 MySqlDataAdapter1.SelectCommand = command 'select command 
+                MySqlDataAdapter1.Fill(dsPayRollStuff.dtSSFPercentold) 'fill dataset from dataadapter
             End If
-            MySqlDataAdapter1.Fill(dsPayRollStuff.dtSSFPercentold) 'fill dataset from dataadapter
         Catch SSFPERR As Exception 'catch error
         Finally 'close connection
-            command.Connection.Close() 'close connection
+            If command.Connection IsNot Nothing Then command.Connection.Close() 'close connection
             command.Dispose()
         End Try 'end statement
     End Sub 'end sub
@@ -151,6 +151,7 @@ Public Class UISSF
     Private Sub companydetails() 'companydetails procedure
         Dim command As New MySql.Data.MySqlClient.MySqlCommand 'declare command object 
         Try 'try block
+            dsPayRollStuff.dtCompany.Clear() 'clear dataset
             If mycon.connect = True Then 'establish connection
                 With command 'with command object
                     .Connection = mycon._cn 'set connection
@@ -158,12 +159,11 @@ Public Class UISSF
                     .CommandType = CommandType.Text 'specify command type as text
                 End With
                 MySqlDataAdapter1.SelectCommand = command 'select command 
+                MySqlDataAdapter1.Fill(dsPayRollStuff.dtCompany) 'fill dataset from dataadapter
             End If
-            dsPayRollStuff.dtCompany.Clear() 'clear dataset
-            MySqlDataAdapter1.Fill(dsPayRollStuff.dtCompany) 'fill dataset from dataadapter
         Catch fillcomerr As Exception 'catch error
         Finally 'close connection
-            command.Connection.Close() 'close connection
+            If command.Connection IsNot Nothing Then command.Connection.Close() 'close connection
             command.Dispose()
         End Try 'end statement 
     End Sub 'end sub
@@ -222,11 +222,11 @@ Public Class UISSF
                     .Parameters.AddWithValue("psalarydate", dtpSalaryDate.Value.Date) 'add parameters
                 End With
                 MySqlDataAdapter1.SelectCommand = command 'select command 
+                MySqlDataAdapter1.Fill(dsPayRollStuff.dtSSFTier2) 'fill dataset from dataadapter
             End If
-            MySqlDataAdapter1.Fill(dsPayRollStuff.dtSSFTier2) 'fill dataset from dataadapter
         Catch SSFerr As Exception 'catch error
         Finally 'close connection
-            command.Connection.Close() 'close connection
+            If command.Connection IsNot Nothing Then command.Connection.Close() 'close connection
             command.Dispose()
         End Try 'end statement
     End Sub 'end sub
@@ -249,11 +249,11 @@ Public Class UISSF
                     .Parameters.AddWithValue("psalarydate", dtpSalaryDate.Value.Date) 'add parameters
                 End With
                 MySqlDataAdapter1.SelectCommand = command 'select command 
+                MySqlDataAdapter1.Fill(dsPayRollStuff.dtSSFTier2) 'fill dataset from dataadapter
             End If
-            MySqlDataAdapter1.Fill(dsPayRollStuff.dtSSFTier2) 'fill dataset from dataadapter
         Catch SSFerr As Exception 'catch error
         Finally 'close connection
-            command.Connection.Close() 'close connection
+            If command.Connection IsNot Nothing Then command.Connection.Close() 'close connection
             command.Dispose()
         End Try 'end statement 
     End Sub 'end sub
