@@ -152,12 +152,13 @@ Public Class UISalaryAdvance
             lblTotalSalaryAdvance.Text = mon
 
             ' SubItem 0 is the employee text, so the indexes read here follow the Add order above:
-            ' 4 Balance, 6 Notes, 7 Paymode, 9 SalaryAdvanceID, 10 Fullname, 11 TransID. Keep the
-            ' two in step when adding or moving a column.
+            ' 4 Balance, 6 Notes, 7 Paymode, 8 employee id, 9 SalaryAdvanceID, 10 Fullname,
+            ' 11 TransID. Keep the two in step when adding or moving a column.
             If lvExaminationPending.Items.Count = 1 Then
                 With lvExaminationPending.Items(0)
                     accountItemName = .SubItems.Item(7).Text
                     SalaryAdvanceid = CInt(.SubItems.Item(9).Text)
+                    empid = CInt(.SubItems.Item(8).Text)
                     SalaryAdvanceBal = CDec(.SubItems.Item(4).Text)
                     txtNotes.Text = .SubItems.Item(6).Text
                     cboEmployee.Text = .SubItems.Item(10).Text
@@ -229,6 +230,10 @@ Public Class UISalaryAdvance
        False, False, False, False, False, False, False, False, False, False, _
        False, False, False, False, False, False, False, True, True, False, True, True, _
        False, False, False, False, False, False, False, False, False, False, False, False)
+        If Not IsNumeric(txtAmount.Text) Then
+            lblSaveResults.Text = "Value is required"
+            Exit Sub
+        End If
         mySalaryAdvance.SalaryAdvanceAmount = CDec(txtAmount.Text)
 
         ' The reversal posts to the Dr account chosen after lnkCancelSalaryAdvance set
@@ -261,6 +266,7 @@ Public Class UISalaryAdvance
     Private Sub cleaner_add()
         txtAmount.Text = ""
         accountItemName = ""
+        cboCashTransfer.SelectedIndex = -1
         txtChequeNumber.Text = ""
         txtNotes.Text = ""
         worker.Start()
@@ -325,10 +331,14 @@ Public Class UISalaryAdvance
 
             loadcombos()
 
-            AllEmployeeSalaryAdvance()
+            If mySalaryAdvanceID <> 0 Then
+                EmployeeSalaryAdvanceBySalaryAdvanceID()
+            Else
+                AllEmployeeSalaryAdvance()
+            End If
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
     Private Sub EmployeeSalaryAdvanceBySalaryAdvanceID()
@@ -341,7 +351,7 @@ Public Class UISalaryAdvance
             cleaner_add()
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
     Private Sub deductAmount()
@@ -441,7 +451,7 @@ Public Class UISalaryAdvance
             lvExaminationPending.SetObjects(ar)
             cleaner_add()
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -459,7 +469,7 @@ Public Class UISalaryAdvance
             cleaner_add()
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
 
     End Sub
@@ -497,7 +507,7 @@ Public Class UISalaryAdvance
                 AccountName = DirectCast(cboCashTransfer.SelectedItem, accountItem).Account.accountName
 
                 Dim myloadsticombos As New loadsticombos
-                If accountItemName.ToLower = "Checking Account".ToLower Or CraccType.Contains("Bank") Or DraccType.Contains("Bank") Then
+                If accountItemName.ToLower = "Checking Account".ToLower Or CraccType.Contains("Bank") Then
                     myloadsticombos.loadCheckingbanks(cboCashBank, CurrencyId, CrAccountID, CrAccountItemID)
                     ' An empty bank list makes this cast throw. The outer Catch swallows it,
                     ' leaving the Cr fields above already set and the panels unchanged.
@@ -537,7 +547,7 @@ Public Class UISalaryAdvance
 
                 Dim myloadsticombos As New loadsticombos
 
-                If accountItemName.ToLower = "Checking Account".ToLower Or CraccType.Contains("Bank") Or DraccType.Contains("Bank") Then
+                If accountItemName.ToLower = "Checking Account".ToLower Or DraccType.Contains("Bank") Then
                     myloadsticombos.loadCheckingbanks(cboCashBank, CurrencyId, DrAccountID, DrAccountItemID)
                     bankid = DirectCast(cboCashBank.SelectedItem, bank).bankid
                     pnlCheque.Visible = True
@@ -670,6 +680,7 @@ Public Class UISalaryAdvance
                 SalaryAdvanceBal = myPayrollSalaryAdvance.Balance
                 SalaryAdvanceid = myPayrollSalaryAdvance.SalaryAdvanceID
                 cboEmployee.Text = myPayrollSalaryAdvance.MyEmployee.Fullname
+                empid = myPayrollSalaryAdvance.MyEmployee.employeeid
             Next
 
             ' The await resumes on the UI thread, so these control updates run where WinForms
