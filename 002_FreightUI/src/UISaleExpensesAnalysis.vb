@@ -20,7 +20,7 @@ Public Class UISaleExpensesAnalysis
         Dim mycmd As New MySql.Data.MySqlClient.MySqlCommand
         Try
 
-            ' Cleared first so rows from an earlier period never mix in. Any failure is swallowed,
+            ' Cleared first so rows from an earlier period never mix in. Any failure is reported,
             ' leaving the table empty.
             dsPettyCash.dtPettyCashBook.Clear()
             If mycon.connect = True Then 'check connection before proceeding
@@ -35,9 +35,10 @@ Public Class UISaleExpensesAnalysis
 
                 End With
                 MySqlDataAdapter1.SelectCommand = mycmd
+                MySqlDataAdapter1.Fill(dsPettyCash.dtPettyCashBook)
             End If
-            MySqlDataAdapter1.Fill(dsPettyCash.dtPettyCashBook)
         Catch ex As Exception
+            MessageBox.Show("Unable to load expenses: " & ex.Message, "Sales and Expenses Analysis", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
 
             ' Closes the connection from mycon after each fill. The next fill calls mycon.connect
@@ -66,9 +67,10 @@ Public Class UISaleExpensesAnalysis
 
                 End With
                 MySqlDataAdapter1.SelectCommand = mycmd
+                MySqlDataAdapter1.Fill(dsPettyCash.dtVehicleSales)
             End If
-            MySqlDataAdapter1.Fill(dsPettyCash.dtVehicleSales)
         Catch ex As Exception
+            MessageBox.Show("Unable to load sales: " & ex.Message, "Sales and Expenses Analysis", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
 
             If mycmd.Connection IsNot Nothing Then
