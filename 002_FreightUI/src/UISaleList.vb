@@ -14,6 +14,7 @@ Public Class UISaleList
             sales = s.selectsale(dtpFrom.Value.Date, dtpTo.Value.Date)
             If sales Is Nothing Then
                 lblTotProfit.Text = 0
+                MsgBox("The sales could not be loaded")
                 Exit Sub
             End If
             For Each sl As sale In sales
@@ -38,6 +39,7 @@ Public Class UISaleList
             lblTotProfit.Text = TotSale
             worker.Start()
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
     Private saleid As Integer
@@ -197,6 +199,7 @@ Public Class UISaleList
                 End If
             End If
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
 
