@@ -18,6 +18,7 @@ Public Class UISaturdayReports
         Try
             ' Cleared first so each refresh replaces the pending jobs instead of adding to them.
             dsTracking.dtSaturdayJobs.Clear()
+            _cm = New MySqlCommand
             If mycon.connect Then
                 With _cm
                     .Connection = mycon._cn
@@ -27,9 +28,10 @@ Public Class UISaturdayReports
                     .CommandType = CommandType.StoredProcedure
                 End With
                 MySqlDataAdapter1.SelectCommand = _cm
+                MySqlDataAdapter1.Fill(dsTracking.dtSaturdayJobs)
             End If
-            MySqlDataAdapter1.Fill(dsTracking.dtSaturdayJobs)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
             _cm.Dispose()
@@ -39,6 +41,7 @@ Public Class UISaturdayReports
 
     Private Sub companydetails()
         Try
+            _cm = New MySqlCommand
             If mycon.connect Then
                 With _cm
                     .Connection = mycon._cn
@@ -46,12 +49,13 @@ Public Class UISaturdayReports
                     .CommandType = CommandType.Text
                 End With
                 MySqlDataAdapter1.SelectCommand = _cm
+                ' This table backs the report's "dsFreight_dtCompanyDetails" data source, which
+                ' supplies the company header.
+                dsFreight.dtCompanyDetails.Clear()
+                MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
             End If
-            ' This table backs the report's "dsFreight_dtCompanyDetails" data source, which
-            ' supplies the company header.
-            dsFreight.dtCompanyDetails.Clear()
-            MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
             _cm.Dispose()
