@@ -9,6 +9,7 @@ Public Class UISetPettyCashCurrency
     Private Sub UISetPettyCashCurrency_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Call loadcurrencies()
         Call loadTransferTo()
+        Call fillist()
     End Sub
     Private Sub loadcurrencies()
         Dim lcbs As New loadsticombos
@@ -44,7 +45,7 @@ Public Class UISetPettyCashCurrency
                 lvPettyCash.Items.Add(cur)
             Next
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
     Private Sub btnSet_Click(sender As Object, e As EventArgs) Handles btnSet.Click
@@ -97,6 +98,8 @@ Public Class UISetPettyCashCurrency
         Dim itm As ListViewItem = lvPettyCash.SelectedItems(0)
         cboCurrency.Text = itm.SubItems(2).Text
         curID = itm.SubItems(3).Text
+        CrAccountItemID = itm.SubItems(4).Text
+        CrAccountID = itm.SubItems(5).Text
         bal = itm.SubItems(6).Text
         itm = Nothing
         ' Only a row that already has a currency switches the dialog into update mode.
