@@ -29,8 +29,8 @@ Public Class UIShipYardContainers
         sc.loadclients(Me.cboCustomers)
     End Sub
     ''' <summary>
-    ''' Exceptions are caught and ignored, so on failure the list stays cleared and no message is
-    ''' shown.
+    ''' Exceptions are caught and shown in a message, so on failure the list may stay cleared or
+    ''' partly filled.
     ''' </summary>
     Public Sub loadAll()
         Try
@@ -40,6 +40,7 @@ Public Class UIShipYardContainers
             fill_list()
 
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
 
         End Try
     End Sub
@@ -51,6 +52,7 @@ Public Class UIShipYardContainers
             fill_list()
 
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
 
         End Try
     End Sub
@@ -62,6 +64,7 @@ Public Class UIShipYardContainers
             fill_list()
 
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
 
         End Try
     End Sub
@@ -155,6 +158,7 @@ Public Class UIShipYardContainers
             loadAll()
 
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
 
         End Try
     End Sub
@@ -179,6 +183,7 @@ Public Class UIShipYardContainers
                 End If
             End If
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
 
         End Try
     End Sub
@@ -199,6 +204,7 @@ Public Class UIShipYardContainers
         ' Enabled only after a row click, so these IDs come from the selected row.
         Dim uitv As UITransportVehicles = New UITransportVehicles(LogID, yardID, clientID, containerID, bookID, 0, "")
         uitv.ShowDialog()
+        uitv.Dispose()
     End Sub
 
     Private Sub cboContainerStatus_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboContainerStatus.SelectedIndexChanged
