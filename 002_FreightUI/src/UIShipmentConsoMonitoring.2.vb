@@ -73,9 +73,8 @@ Partial Public Class UIShipmentConsoMonitoring
                     If chkbxIntDelOrder.Checked = True Then
                         .InternalDORelease = True
                         dtpIntDelOrder.Enabled = True
-                        ' The release date saved is always today. The value shown in
-                        ' dtpIntDelOrder is not read.
-                        .InternalDOReleaseDate = Now.Date
+                        ' The release date is the value of dtpIntDelOrder.
+                        .InternalDOReleaseDate = dtpIntDelOrder.Value.Date
                     Else
                         .InternalDORelease = False
                         dtpIntDelOrder.Enabled = False
@@ -118,7 +117,8 @@ Partial Public Class UIShipmentConsoMonitoring
                 worker.Start()
             End If
         Catch ex As Exception
-
+            lblRelExamSaveInfo.Text = "Not saved"
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
     Private Sub RelUpdateInfo()
@@ -167,9 +167,8 @@ Partial Public Class UIShipmentConsoMonitoring
                 If chkbxIntDelOrder.Checked = True Then
                     .InternalDORelease = True
                     dtpIntDelOrder.Enabled = True
-                    ' The release date is reset to today on every update while the box stays
-                    ' checked.
-                    .InternalDOReleaseDate = Now.Date
+                    ' The release date is the value of dtpIntDelOrder.
+                    .InternalDOReleaseDate = dtpIntDelOrder.Value.Date
                 Else
                     .InternalDORelease = False
                     dtpIntDelOrder.Enabled = False
@@ -207,7 +206,8 @@ Partial Public Class UIShipmentConsoMonitoring
             End If
             worker.Start()
         Catch ex As Exception
-
+            lblRelExamSaveInfo.Text = "Not Updated"
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
     ''' <summary>
@@ -404,7 +404,7 @@ Partial Public Class UIShipmentConsoMonitoring
                 Next
             End If
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 End Class
