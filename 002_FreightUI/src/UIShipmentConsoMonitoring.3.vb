@@ -12,8 +12,8 @@ Partial Public Class UIShipmentConsoMonitoring
 #Region "Group age"
 
     ''' <summary>
-    ''' Builds a pickup record from the form and inserts it. Any exception is swallowed, so nothing
-    ''' is saved, the result label keeps its old text, and the inputs are not cleared.
+    ''' Builds a pickup record from the form and inserts it. On an exception nothing is saved, the
+    ''' result label and a message report the failure, and the inputs are not cleared.
     ''' </summary>
     Private Sub Pickupsaveinfo()
         Try
@@ -67,8 +67,8 @@ Partial Public Class UIShipmentConsoMonitoring
             If chkbxPickupDORelease.Checked Then
                 myHseShip.InternalDORelease = True
                 dtpPickUpIntDelOrder.Enabled = True
-                ' The release date is always today, not the value of dtpPickUpIntDelOrder.
-                myHseShip.InternalDOReleaseDate = Now.Date
+                ' The release date is the value of dtpPickUpIntDelOrder.
+                myHseShip.InternalDOReleaseDate = dtpPickUpIntDelOrder.Value.Date
             Else
                 myHseShip.InternalDORelease = False
                 dtpPickUpIntDelOrder.Enabled = False
@@ -132,19 +132,18 @@ Partial Public Class UIShipmentConsoMonitoring
             myHseShip.ETD = dtpPickupETD.Value.Date
 
             ' Only the return value decides the label text. A False result still goes on to start
-            ' the timer and clear the inputs.
+            ' the timer, but only a successful save clears the inputs.
             If myHseShip.addPickupShipment Then
                 lblPickupSaveResults.Text = "Save successful"
+                Pickupcleaner()
             Else
                 lblPickupSaveResults.Text = "Not saved"
             End If
 
             worker.Start()
-
-            ' This clears the inputs after both a successful and a failed save.
-            Pickupcleaner()
         Catch ex As Exception
-
+            lblPickupSaveResults.Text = "Not saved"
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -223,7 +222,7 @@ Partial Public Class UIShipmentConsoMonitoring
             If chkbxPickupDORelease.Checked Then
                 myHseShip.InternalDORelease = True
                 dtpPickUpIntDelOrder.Enabled = True
-                myHseShip.InternalDOReleaseDate = Now.Date
+                myHseShip.InternalDOReleaseDate = dtpPickUpIntDelOrder.Value.Date
             Else
                 myHseShip.InternalDORelease = False
                 dtpPickUpIntDelOrder.Enabled = False
@@ -288,7 +287,8 @@ Partial Public Class UIShipmentConsoMonitoring
 
 
         Catch ex As Exception
-
+            lblPickupSaveResults.Text = "Not updated"
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
