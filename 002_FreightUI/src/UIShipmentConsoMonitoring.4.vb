@@ -51,7 +51,6 @@ Partial Public Class UIShipmentConsoMonitoring
             Dim ListGroupage = (From pkggp As package In shipmentPacklist Where pkggp.norrarix.oceanmaster.JobType = "CONSOLIDATION" Or pkggp.norrarix.container_status = "CONSOLIDATION" Select pkggp)
             If ListGroupage IsNot Nothing Then
                 lvGroupage.SetObjects(ListGroupage)
-                lvFreeHandPending.SetObjects(ListGroupage)
                 krNavShipment.SelectedPage = krPageGroupage
                 If lvGroupage.GetItemCount > 0 Then
                     Return
@@ -101,6 +100,7 @@ Partial Public Class UIShipmentConsoMonitoring
         If e.Column.AspectName = "NoOfPackagesTaken" Then
             If e.NewValue.ToString = String.Empty Then
                 e.Cancel = True
+                Exit Sub
             End If
         End If
 
@@ -175,11 +175,16 @@ Partial Public Class UIShipmentConsoMonitoring
                 ' Only the container id, OceanMasterID_PickUp and the new status vary here. Every
                 ' other argument is a fixed constant.
                 Dim shipCon As New shipmentcontainer(id, New OceanMaster(OceanMasterID_PickUp, Nothing, "", 0, "", "", Nothing, Nothing, Nothing, Nothing, Nothing, 0, 0, Nothing, Nothing, "Expected", Nothing, Nothing, "", Nothing, Nothing, "", "", Nothing, "", Nothing, Nothing, Nothing, "", "", "", Nothing, "", "", 0, 0, 0, False, 0, 0, False, 0, 0, Nothing, False, Nothing, "", 7), "", "", 0, Nothing, "", e.NewValue, 0, Nothing, Nothing, Nothing, False, 0, Nothing)
-                shipCon.editContainerStatus()
+                If Not shipCon.editContainerStatus() Then
+                    e.Column.PutValue(e.RowObject, e.Value)
+                    e.Cancel = True
+                End If
 
             End If
         Catch ex As Exception
-
+            e.Column.PutValue(e.RowObject, e.Value)
+            e.Cancel = True
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -198,7 +203,7 @@ Partial Public Class UIShipmentConsoMonitoring
             End If
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 
