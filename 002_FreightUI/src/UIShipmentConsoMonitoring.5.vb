@@ -10,15 +10,17 @@ Partial Public Class UIShipmentConsoMonitoring
         Try
             ' The ID comes from the last row picked in the conso lead list and is 0 if none has
             ' been picked. Of the constructor arguments, only that ID and the chosen date change
-            ' with the screen. The list reloads only when the update returns True, and any
-            ' exception is swallowed, so a failed save leaves the list as it was.
+            ' with the screen. The list reloads only when the update returns True; a failed save
+            ' is reported and leaves the list as it was.
             Dim o As New norrarix(NorrarixID_CL, Nothing, "", Nothing, "", 0D, 0D, "", "", Nothing, Nothing, False, False, "", Nothing, Nothing, Nothing, Nothing, Nothing, True, Nothing, "", Nothing, 1, 0, 0, 0, 0, "", "", "", False, Nothing, dtpConsoLeadDateReceived.Value.Date, Nothing, "PREPAID", Nothing, Nothing, Nothing, "", "", "", Nothing, "", "", "", "", "", Nothing)
             If o.UpdateDateDocsReceived Then
                 loadShipmentConsoLeadShipment()
+            Else
+                MessageBox.Show("Date documents received not saved")
             End If
 
         Catch ex As Exception
-            'do nothing
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
     Private Sub chkbxFreehandPaid_CheckedChanged(sender As Object, e As EventArgs) Handles chkbxFreehandPaid.CheckedChanged
@@ -40,7 +42,7 @@ Partial Public Class UIShipmentConsoMonitoring
     Private Sub lnlTrackUpdates_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles lnlTrackUpdates.LinkClicked
         ' NorrarixID_Common follows the last row picked in any of the lists, while
         ' BillOfLadingNo_FHS is set only from the freehand and groupage lists.
-        Dim nForm As New UITrackingRecords(NorrarixID_Common, BillOfLadingNo_FHS)
+        Dim nForm As New UITrackingRecords(NorrarixID_Common, If(NorrarixID_Common = NorrarixID_CL, BillOfLadingNo_CL, BillOfLadingNo_FHS))
         nForm.ShowDialog()
 
     End Sub
@@ -58,9 +60,9 @@ Partial Public Class UIShipmentConsoMonitoring
     End Sub
 
     Private Sub cmuNewInvoice_Click(sender As Object, e As EventArgs)
-        ' ClientID_FHS and ClientName_FHS are set only from the freehand and groupage lists, so a
-        ' conso lead pick does not change the client passed here.
-        Dim Invoicing As New frmClientInvoice(NorrarixID_Common, ClientID_FHS, ClientName_FHS, MasterBLID)
+        ' ClientID_FHS and ClientName_FHS are set only from the freehand and groupage lists, so the
+        ' conso lead client is passed when a conso lead row was picked last.
+        Dim Invoicing As New frmClientInvoice(NorrarixID_Common, If(NorrarixID_Common = NorrarixID_CL, ClientID_CL, ClientID_FHS), If(NorrarixID_Common = NorrarixID_CL, ClientName_CL, ClientName_FHS), MasterBLID)
         Invoicing.ShowDialog()
 
     End Sub
@@ -136,6 +138,7 @@ Partial Public Class UIShipmentConsoMonitoring
         Catch ex As Exception
             ' Failures also return "OK", so the caller cannot tell them apart, and Relcleaner and
             ' fillRel are skipped.
+            MessageBox.Show(ex.Message)
             Return "OK"
         End Try
 
@@ -159,6 +162,7 @@ Partial Public Class UIShipmentConsoMonitoring
             fillRel()
             Return "OK"
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
             Return "OK"
         End Try
 
@@ -188,6 +192,7 @@ Partial Public Class UIShipmentConsoMonitoring
             Next
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
             Return "OK"
         End Try
         Return "OK"
