@@ -40,7 +40,8 @@ Partial Public Class UIShipmentConsoMonitoring
 
             Return "OK"
         Catch ex As Exception
-            Return "OK"
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Pickup")
+            Return ex.Message
         End Try
     End Function
     Private Async Function GetLvPickupObjects() As Task(Of String)
@@ -106,7 +107,8 @@ Partial Public Class UIShipmentConsoMonitoring
             Return "OK"
 
         Catch ex As Exception
-            Return "OK"
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Move")
+            Return ex.Message
         End Try
     End Function
 
