@@ -37,10 +37,10 @@ Partial Public Class UIShipmentMonitoring
         ' so the stored date is midnight of the picked day.
         Dim UpdateETA As New OceanMaster(oceanmasterID_All, Nothing, "", 0, "", "", Nothing, Nothing, Nothing, Nothing, Nothing, 0, 0, Nothing, Nothing, "Expected", Nothing, Nothing, "", Nothing, dtpDateNewBLReceived.Value.Date, "", "", Nothing, "", Nothing, Nothing, Nothing, "", "", "", Nothing, "", "", 0, 0, 0, False, 0, 0, False, 0, 0, Nothing, False, Nothing, "", 7)
         Try
-            ' If the update fails or returns False, no message is shown.
+            ' If the update returns False, no message is shown.
             If UpdateETA.EditDateReceived = True Then MsgBox("Date Received Updated for BL: " & OceaanMasterBL)
         Catch ex As Exception
-
+            MsgBox("Date Received not updated for BL: " & OceaanMasterBL & vbCrLf & ex.Message)
         End Try
     End Sub
 
@@ -124,9 +124,9 @@ Partial Public Class UIShipmentMonitoring
     End Sub
 
     Private Sub chkbxIncompleteIDF_CheckedChanged(sender As Object, e As EventArgs) Handles chkbxIncompleteIDF.CheckedChanged
-        ' The suffix is appended every time the box is checked. Unchecking does not remove it, so
-        ' checking twice gives the text two copies.
-        If chkbxIncompleteIDF.Checked = True Then txtIDFRemarks.Text = txtIDFRemarks.Text & " - IDF DOCUMENTS INCOMPLETE"
+        ' The suffix is appended when the box is checked and the text does not already hold it.
+        ' Unchecking does not remove it.
+        If chkbxIncompleteIDF.Checked = True AndAlso Not txtIDFRemarks.Text.Contains(" - IDF DOCUMENTS INCOMPLETE") Then txtIDFRemarks.Text = txtIDFRemarks.Text & " - IDF DOCUMENTS INCOMPLETE"
     End Sub
 
     Private Sub txtCoreOffence_TextChanged(sender As Object, e As EventArgs) Handles txtCoreOffence.TextChanged
@@ -157,7 +157,7 @@ Partial Public Class UIShipmentMonitoring
             Else
                 Select Case e.Column.AspectName
                     Case "norrarix.ClientBLReference"
-                        UpdateBL.UpdateBLReferenceNo()
+                        If Not UpdateBL.UpdateBLReferenceNo() Then MsgBox("Client BL reference not updated")
                         loadCCVRPendingShipment()
 
                 End Select
@@ -165,7 +165,7 @@ Partial Public Class UIShipmentMonitoring
             End If
 
         Catch ex As Exception
-
+            MsgBox("Client BL reference not updated: " & ex.Message)
         End Try
     End Sub
 
@@ -211,6 +211,7 @@ Partial Public Class UIShipmentMonitoring
     Private Sub lblPostEntry_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles lblPostEntry.LinkClicked
         Dim postEntryModal As New UIPostEntry(NorrarixID_Common, BillOfLadingNo_Common)
         postEntryModal.ShowDialog()
+        postEntryModal.Dispose()
     End Sub
 
 
@@ -228,9 +229,9 @@ Partial Public Class UIShipmentMonitoring
     Private Sub PaymentSaveinfo()
         Try
             Dim countpackage As Integer = 0
-            ' The label ends up showing the result of the last package only, with the count of
-            ' packages tried so far. With three checked bills where the second fails and the third
-            ' succeeds, it reads "3 Cleared successful".
+            Dim anyFailed As Boolean = False
+            ' The label shows the count of packages tried so far while every package succeeds,
+            ' and stays on "Error" once any package fails.
             For Each onepackage As package In lvNewBL.CheckedObjects
                 With onepackage
                     Dim InsertBL As New trackingBLBill(New norrarix(NorrarixID_NewBL, Nothing, "", Nothing, "", Nothing, Nothing, "", "", Nothing, Nothing, False, False, "", Nothing, Nothing, Nothing, Nothing, Nothing, True, Nothing, "", Nothing, 1, Nothing, Nothing, Nothing, Nothing, "", "", "", False, Nothing, Nothing, Nothing, "PREPAID", Nothing, Nothing, Nothing, "", "", "", Nothing, "", "", "", "", "", Nothing), Nothing, "", Nothing, "", False, Nothing, Nothing, Nothing, False, "", Nothing, False, Nothing, False, Nothing, "", False, Nothing, False, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, "", "", "", "", "")
@@ -241,8 +242,9 @@ Partial Public Class UIShipmentMonitoring
                         .User = New User(myuserid, "", "", "", "", Nothing, "", True, True, True, True, True, True, False, False, False, False, False, False, False, False, False, False, False, False, False, False, False, False, False, False, True, True, False, True, True, False, False, False, False, False, False, False, False, False, False, False, False)
                         countpackage = countpackage + 1
                         If .EdittrackingBLCleared() = True Then
-                            lblNewBLsUpdateText.Text = countpackage & " Cleared successful"
+                            If Not anyFailed Then lblNewBLsUpdateText.Text = countpackage & " Cleared successful"
                         Else
+                            anyFailed = True
                             lblNewBLsUpdateText.Text = "Error"
                         End If
                     End With
@@ -253,7 +255,9 @@ Partial Public Class UIShipmentMonitoring
             worker.Start()
 
         Catch ex As Exception
-
+            lblNewBLsUpdateText.Text = "Error"
+            MsgBox("Clearing stopped: " & ex.Message)
+            loadNewBLs()
         End Try
     End Sub
 
