@@ -97,11 +97,13 @@ Partial Public Class UIShipmentMonitoring
             btnExitMDA.Text = "&Cancel"
         Catch ex As Exception
             Dim e As Exception = ex
+            MessageBox.Show(ex.Message)
+            Return "Error"
         End Try
         Return "OK"
     End Function
     Private Async Sub lvPermits_Click(sender As Object, e As EventArgs) Handles lvPermits.Click
-        Await GetLvPermitObjects()
+        If Await GetLvPermitObjects() <> "OK" Then Exit Sub
 
         ' 01-01-2001 marks a permit date that has not been set. The string reads the same in
         ' day-first and month-first cultures, so CDate gives the same date either way.
