@@ -141,10 +141,15 @@ Partial Public Class UIShipmentMonitoring
             ElseIf e.ClickedItem.Text = "Billed" Then
                 housestatus = "bilD"
             End If
-            ' The returned "OK" or "Error" is not checked, and the check boxes are cleared either
-            ' way.
-            Await MoveCCVRPendingLVObjects()
-            chkbxCCVRListViewBoxes.Checked = False
+            ' On "Error" the list is reloaded to show the moves that stood and the user is told;
+            ' the check boxes are cleared only on "OK".
+            Dim moveResult As String = Await MoveCCVRPendingLVObjects()
+            If moveResult = "Error" Then
+                loadCCVRPendingShipment()
+                MsgBox("Some items could not be moved to " & e.ClickedItem.Text & ". Please check the list and try again.", vbOKOnly Or vbExclamation, "Move Items")
+            Else
+                chkbxCCVRListViewBoxes.Checked = False
+            End If
         End If
     End Sub
 End Class
