@@ -98,7 +98,7 @@ Partial Public Class UIShipmentMonitoring
             Call fillBOE()
 
         Catch ex As Exception
-
+            System.Windows.Forms.MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -111,7 +111,7 @@ Partial Public Class UIShipmentMonitoring
 
 
         Catch ex As Exception
-
+            System.Windows.Forms.MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -189,7 +189,7 @@ Partial Public Class UIShipmentMonitoring
 
 
         Catch ex As Exception
-
+            System.Windows.Forms.MessageBox.Show(ex.Message)
         End Try
     End Sub
 
