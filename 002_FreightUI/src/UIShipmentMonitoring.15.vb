@@ -173,10 +173,14 @@ Partial Public Class UIShipmentMonitoring
 
             ' Awaited first, so the container calls below run only after this selection's IDs and
             ' fields are set.
-            Await GetLvDeliveryShipmentObjects()
+            If Await GetLvDeliveryShipmentObjects() <> "OK" Then
+                MsgBox("The selected delivery could not be loaded", vbExclamation)
+                Return
+            End If
             loadContainers()
             selectContainersDelivered()
         Catch ex As Exception
+            MsgBox(ex.Message, vbExclamation)
         End Try
 
     End Sub
@@ -234,6 +238,8 @@ Partial Public Class UIShipmentMonitoring
             ShipLineCleaner()
             Await GetLvShippingLineObjects()
         Catch ex As Exception
+            ShipLineCleaner()
+            MsgBox(ex.Message, vbExclamation)
         End Try
 
     End Sub
