@@ -116,12 +116,13 @@ Partial Public Class UIShipmentMonitoring
         Try
             Dim myPackage As New package()
             Dim mypackages As ArrayList = myPackage.selectNewBLItems
+            If mypackages Is Nothing Then MsgBox("New BLs could not be loaded")
             Me.lvNewBL.SetObjects(mypackages)
             ' The count is read from the list after SetObjects, so it reflects the rows just
             ' loaded.
             Me.lblNoOfNewFiles.Text = CStr(Me.lvNewBL.Items.Count) & " BLs"
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
 
     End Sub
@@ -161,12 +162,14 @@ Partial Public Class UIShipmentMonitoring
                     SaveNewBLDocuments()
 
                     loadNewBLs()
+                Else
+                    MsgBox("Tracking not saved")
                 End If
             End With
             ' The status list is reloaded whether or not the save succeeded.
             mystisubs.loadNewBLStatus(Me.cboNewBLStatus)
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -341,9 +344,8 @@ Partial Public Class UIShipmentMonitoring
             If Me.dtpIDFReceived.Value.Date = "01-01-2001" Then
                 Me.dtpIDFReceived.Value = Now.Date
             End If
-            ' The suffix is appended every time the box becomes checked, so toggling it twice adds
-            ' it twice.
-            Me.txtIDFRemarks.Text &= " - IDF SUBMITTED"
+            ' The suffix is appended when the box becomes checked and the remarks do not hold it yet.
+            If Not Me.txtIDFRemarks.Text.Contains(" - IDF SUBMITTED") Then Me.txtIDFRemarks.Text &= " - IDF SUBMITTED"
             If Me.txtIDF.Text = "" Then
                 Me.txtIDF.Text = "NIL"
             End If
@@ -361,11 +363,11 @@ Partial Public Class UIShipmentMonitoring
         Try
             Dim myPackage As New package()
             Dim mypackages As ArrayList = myPackage.selectNewHouseToWorkOn
-
+            If mypackages Is Nothing Then MsgBox("Pending BLs could not be loaded")
             Me.lvPending.SetObjects(mypackages)
             Me.lblIDFBLs.Text = CStr(Me.lvPending.Items.Count) & " BLs"
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
 
     End Sub
@@ -447,6 +449,7 @@ Partial Public Class UIShipmentMonitoring
             End If
 
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
 
 
