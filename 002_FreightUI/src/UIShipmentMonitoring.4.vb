@@ -65,15 +65,16 @@ Partial Public Class UIShipmentMonitoring
     Private Sub lnkPersonnel_LinkClicked(ByVal sender As Object, ByVal e As LinkLabelLinkClickedEventArgs) Handles lnkCCVRPersonnel.LinkClicked
         Dim newuiPersonnel As New UIProjectTask(norrarixID_CCVR, myEmployeeID, "", taskID_CCVR, "trackingfcvr")
         newuiPersonnel.ShowDialog()
+        newuiPersonnel.Dispose()
     End Sub
 
     Private Sub chkbxPetitionResolved_CheckedChanged(sender As Object, e As EventArgs) Handles chkbxPetitionResolved.CheckedChanged
         If chkbxPetitionResolved.Checked Then
             pnlPetitionResolved.Visible = True
             dtpCCVRDateResolved.Value = Now.Date
-            ' The note is appended on each check and is not removed on uncheck, so toggling
-            ' repeats it in the remarks.
-            txtCCVRRemarks.Text += " PETITION RESOLVED ON " + dtpCCVRDateResolved.Value.ToString("dd - MM - yyyy")
+            ' The note is appended on a check unless the remarks already hold it, and is not removed
+            ' on uncheck.
+            If Not txtCCVRRemarks.Text.Contains(" PETITION RESOLVED ON " + dtpCCVRDateResolved.Value.ToString("dd - MM - yyyy")) Then txtCCVRRemarks.Text += " PETITION RESOLVED ON " + dtpCCVRDateResolved.Value.ToString("dd - MM - yyyy")
         Else
             pnlPetitionResolved.Visible = False
             dtpCCVRDateResolved.Value = "01-01-2001"
@@ -91,9 +92,11 @@ Partial Public Class UIShipmentMonitoring
         End If
 
         If cboCCVRStatus.Text = "ASSESSMENT ACCEPTED" Or cboCCVRStatus.Text = "ASSESSMENT RECEIVED" Then
-            ' The checkbox handler overwrites the status text with ASSESSMENT RECEIVED, so
-            ' ASSESSMENT ACCEPTED can be replaced when the box was unchecked.
+            ' The checkbox handler overwrites the status text with ASSESSMENT RECEIVED, so the
+            ' selected status is kept and restored after checking the box.
+            Dim selectedStatus As String = cboCCVRStatus.Text
             chkbxCCVRReceived.Checked = True
+            cboCCVRStatus.Text = selectedStatus
         End If
     End Sub
 
@@ -118,11 +121,13 @@ Partial Public Class UIShipmentMonitoring
         Try
             Dim pkg As New package
             Dim pkgArray As ArrayList = pkg.selectClientPackagesBOE
+            If pkgArray Is Nothing Then MsgBox("BOE BLs could not be loaded")
             lvBOEStatus.SetObjects(pkgArray)
             ' The count label is updated only after the list loads. On an exception, the previous
             ' list and count remain.
             lblBOEBLs.Text = lvBOEStatus.Items.Count & " BLs"
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -185,7 +190,7 @@ Partial Public Class UIShipmentMonitoring
                 End With
             Next
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Vehicle Details")
         End Try
     End Sub
 
@@ -233,7 +238,7 @@ Partial Public Class UIShipmentMonitoring
 
             ' The form is filled only when exactly one bill of entry exists; with none or several,
             ' the inputs keep whatever they held before. Any conversion failure below jumps to the
-            ' empty Catch, so the fields after it are left unchanged.
+            ' Catch, which shows it, and the fields after it are left unchanged.
             If lvBOE.Items.Count = 1 Then
                 With lvBOE.Items(0)
                     txtBOE.Text = .Text
@@ -269,7 +274,7 @@ Partial Public Class UIShipmentMonitoring
                 End With
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -310,9 +315,9 @@ Partial Public Class UIShipmentMonitoring
                 If chkbxBOESendEmail.Checked Then
                     If ModMain.IsValidEMailAddress(txtBOEConsigneeEmail.Text) Then
                         If ld.SendMailOneAttachment(txtBOEConsigneeEmail.Text, _emailSubject, txtBOERemarks.Text, "") Then
-                            lblSaveResults.Text = "Email Sent"
+                            lblBOESaveResults.Text = "Email Sent"
                         Else
-                            lblSaveResults.Text = "Email not Sent"
+                            lblBOESaveResults.Text = "Email not Sent"
                         End If
                     Else
                         MessageBox.Show("Email not valid")
@@ -326,7 +331,7 @@ Partial Public Class UIShipmentMonitoring
             worker.Start()
             BOEcleaner()
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Bill of Entry")
         End Try
     End Sub
 
