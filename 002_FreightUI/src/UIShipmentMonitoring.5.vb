@@ -84,8 +84,8 @@ Partial Public Class UIShipmentMonitoring
                 ' always shows.
                 txtDeliveryReason.Text = itemsel.SubItems(5).Text
 
-                ' CBool needs the text "True" or "False". Any failed conversion ends in the empty
-                ' Catch, leaving the remaining controls unfilled.
+                ' CBool needs the text "True" or "False". Any failed conversion ends in the Catch,
+                ' which reports it, leaving the remaining controls unfilled.
                 Dim BOErisk = CBool(itemsel.SubItems(11).Text)
                 If BOErisk = True Then
                     rbLowRiskBOE.Checked = True
@@ -123,7 +123,7 @@ Partial Public Class UIShipmentMonitoring
 
             End If
         Catch ex As Exception
-
+            MsgBox("Could not load compliance record: " & ex.Message)
         End Try
 
     End Sub
@@ -203,6 +203,8 @@ Partial Public Class UIShipmentMonitoring
             ' Runs after both a successful and a failed save, but not after an exception.
             worker.Start()
         Catch ex As Exception
+            lblcomplianceSaveResults.Text = "Not saved"
+            MsgBox("Not saved: " & ex.Message)
         End Try
     End Sub
 
@@ -324,7 +326,8 @@ Partial Public Class UIShipmentMonitoring
             End If
             worker.Start()
         Catch ex As Exception
-
+            lblcomplianceSaveResults.Text = "Not updated"
+            MsgBox("Not updated: " & ex.Message)
         End Try
     End Sub
     Private Sub lvCompliancePending_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles lvCompliancePending.KeyUp
@@ -382,13 +385,14 @@ Partial Public Class UIShipmentMonitoring
 
             ''get the packages pending examination
             Packages = myPackage.selectClientPackagesExamination
-
+            If Packages Is Nothing Then MsgBox("Could not load examination list")
             lvExaminationPending.SetObjects(Packages)
 
             ' The count comes from the list after SetObjects. If an exception occurs, the label
             ' keeps the previous count.
             lblExamBLs.Text = lvExaminationPending.Items.Count & " BLs"
         Catch ex As Exception
+            MsgBox("Could not load examination list: " & ex.Message)
         End Try
 
     End Sub
