@@ -114,7 +114,9 @@ Partial Public Class UIShipmentMonitoring
                     dtpDateDelivered.Value = item.datedelivered
                     dtpDeliveryDateUpdated.Value = item.DateUpdated
 
-                    dtpDateClosed.Value = item.dateClosed
+                    ' selecttrackingrelease does not read the closed date, so it comes back as
+                    ' Date.MinValue, which the picker rejects.
+                    If item.dateClosed <> Date.MinValue Then dtpDateClosed.Value = item.dateClosed
                     txtDemmurageDeliveryCharges.Text = result.DelDemurrageAmount
                     txtDemurrageDeliveryPaidByCompany.Text = item.DelDemurragePaidByCompany
                     txtDemurrageDeliveryPaidByConsignee.Text = item.DelDemurragePaidByConsignee
@@ -122,7 +124,8 @@ Partial Public Class UIShipmentMonitoring
                 Next
             End If
         Catch ex As Exception
-
+            Call Releasecleaner()
+            MsgBox(ex.Message, vbExclamation, "Release")
         End Try
 
     End Sub
@@ -204,6 +207,7 @@ Partial Public Class UIShipmentMonitoring
             worker.Start()
             Call Releasecleaner()
         Catch ex As Exception
+            MsgBox(ex.Message, vbExclamation, "Release")
         End Try
 
 
@@ -349,6 +353,7 @@ Partial Public Class UIShipmentMonitoring
             ' Runs whether or not the update succeeded.
             worker.Start()
         Catch ex As Exception
+            MsgBox(ex.Message, vbExclamation, "Release")
         End Try
 
     End Sub
@@ -364,7 +369,7 @@ Partial Public Class UIShipmentMonitoring
 
             ' Resets to Now and stops here, so the gate-out and preventive adjustments below are
             ' skipped for a future date.
-            If dtpDateDelivered.Value > Now.Date Then
+            If dtpDateDelivered.Value.Date > Now.Date Then
                 MsgBox("Delivery date cannot be in the future", vbInformation, "Delivery Date")
                 dtpDateDelivered.Value = Now
                 Exit Sub
@@ -559,6 +564,7 @@ Partial Public Class UIShipmentMonitoring
         ' Opened modally, so this screen waits until the package window closes.
         Dim frmwarehouse As New AddPackage(BillOfLadingNo_Delivery, NorrarixID_Delivery, New client(ClientID_Delivery, ClientName_Delivery, "", "", "", "", "", "", "", "", Nothing, 1, "", Nothing, "", Nothing, False, "", "", Nothing, Nothing), 0D)
         frmwarehouse.ShowDialog()
+        frmwarehouse.Dispose()
     End Sub
 
     Private Sub lvCCVRPending_FormatCell(sender As Object, e As BrightIdeasSoftware.FormatCellEventArgs) Handles lvCCVRPending.FormatCell
