@@ -29,7 +29,7 @@ Partial Public Class UIShipmentMonitoring
                     ' One package object is reused for every row, and each pass overwrites its
                     ' fields before the edit call.
                     With mypackage
-                        .packageid = Me.lvPackages.Items(i).SubItems(3).Text
+                        .packageid = CType(Me.lvPackages.GetModelObject(i), package).packageid
                         .NoOfPackagesTaken = Me.lvPackages.Items(i).SubItems(3).Text
 
                         .norrarix = New norrarix(Me.NorrarixID_Delivery)
@@ -38,7 +38,7 @@ Partial Public Class UIShipmentMonitoring
                         .deliverycomment = Me.txtDeliveryRemarks.Text
                         .MyUser = New User(ModMain.myuserid)
                         ' An exception on any row ends the save there. Later rows are skipped and
-                        ' no error is shown.
+                        ' the error is shown.
                         If .editpackageQty(pkgReceipt, Me.txtDeliveryReceivedBy.Text) Then
 
                         End If
@@ -48,7 +48,7 @@ Partial Public Class UIShipmentMonitoring
                 Next
             Loop Until i = Me.lvPackages.Items.Count
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -76,7 +76,7 @@ Partial Public Class UIShipmentMonitoring
             Next
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -109,7 +109,7 @@ Partial Public Class UIShipmentMonitoring
     Private Sub cboCompliancePersonnel_SelectionChangeCommitted(sender As Object, e As EventArgs) Handles cboCompliancePersonnel.SelectionChangeCommitted
         Try
 
-            ' SelectedItem must be an employee. Any failure in this handler is swallowed and no
+            ' SelectedItem must be an employee. Any failure in this handler is reported and no
             ' assignment is made.
             complEmployeeID = CType(Me.cboCompliancePersonnel.SelectedItem, employee).employeeid
             Dim newteamMember As New teammember(0, New employee(Me.complEmployeeID), Nothing, New norrarix(Me.NorrarixID_Compliance), New User(ModMain.myuserid))
@@ -118,7 +118,8 @@ Partial Public Class UIShipmentMonitoring
             End If
 
         Catch ex As Exception
-
+            Me.cboCompliancePersonnel.SelectedIndex = -1
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -198,10 +199,15 @@ Partial Public Class UIShipmentMonitoring
                 ' Only the container ID, the delivery master and the new status carry values here.
                 ' The other arguments are blanks.
                 Dim mycontainer As New shipmentcontainer(ContainerID, New OceanMaster(Me.OceanMasterID_delivery), "", "", 0, Nothing, "", CType(e.NewValue, String))
-                mycontainer.editContainerStatus()
+                If Not mycontainer.editContainerStatus() Then
+                    e.Column.PutValue(e.RowObject, e.Value)
+                    e.Cancel = True
+                End If
             End If
         Catch ex As Exception
-
+            e.Column.PutValue(e.RowObject, e.Value)
+            e.Cancel = True
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
