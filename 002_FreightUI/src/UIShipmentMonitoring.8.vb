@@ -32,16 +32,17 @@ Partial Public Class UIShipmentMonitoring
             ' arguments are fixed blank or default values.
             Dim i As New norrarix(NorrarixID_IDF, Nothing, "", Nothing, "", Nothing, Nothing, "", "", Nothing, Nothing, False, False, "", Nothing, Nothing, Nothing, Nothing, Nothing, True, Nothing, "", Nothing, 1, 0, 0, 0, 0, "", "", "", False, Nothing, Nothing, Nothing, "PREPAID", Nothing, Nothing, Nothing, "", "", "", Nothing, "", "", "", "", "", Nothing)
             i.DateDocReceived = dtpDateDocumentReceived.Value.Date
-            i.UpdateDateDocsReceived()
+            If Not i.UpdateDateDocsReceived() Then MsgBox("Date not saved")
         Catch ex As Exception
+            MsgBox("Date not saved: " & ex.Message)
 
         End Try
     End Sub
     Private Sub StiComboBox1_SelectionChangeCommitted(sender As Object, e As EventArgs) Handles cboBOEStatus.SelectionChangeCommitted
         Try
-            ' Committing "DUTY PAID" ticks the duty-paid box when it is unticked. Every other case
+            ' Committing "DUTY PAID" ticks the duty-paid box. Every other status
             ' clears the box.
-            If cboBOEStatus.Text = "DUTY PAID" And chkbxDutyPaid.Checked = False Then
+            If cboBOEStatus.Text = "DUTY PAID" Then
                 chkbxDutyPaid.Checked = True
             Else
                 chkbxDutyPaid.Checked = False
@@ -90,6 +91,7 @@ Partial Public Class UIShipmentMonitoring
         If e.Column.AspectName = "ContainersDelivered" Then
             If e.NewValue.ToString = String.Empty Then
                 e.Cancel = True
+                Exit Sub
             End If
         End If
         Dim ft = CType(e.RowObject, OceanMaster)
@@ -139,9 +141,10 @@ Partial Public Class UIShipmentMonitoring
 
     Private Sub btnAddTerminal_Click(sender As System.Object, e As System.EventArgs) Handles btnAddTerminal.Click
         Dim frm As New AddTerminal(dischargePortName_Exam)
-        ' Show returns at once, so the terminal list below is reloaded before the new form is
-        ' used. A terminal added there appears only when the list is loaded again.
-        frm.Show()
+        ' ShowDialog waits until the new form is closed, so the terminal list below is reloaded
+        ' after it is used and a terminal added there appears in the list.
+        frm.ShowDialog()
+        frm.Dispose()
         ld.loadterminal(cboDischargeTerminal, dischargePortID_Exam)
     End Sub
     Private Sub cboDischargeTerminal_SelectionChangeCommitted(sender As Object, e As EventArgs) Handles cboDischargeTerminal.SelectionChangeCommitted
@@ -163,11 +166,12 @@ Partial Public Class UIShipmentMonitoring
             Dim lm As New package
             Dim llst As ArrayList
             llst = lm.selectClientShippingLineRelease
+            If llst Is Nothing Then MsgBox("Shipping line BLs could not be loaded")
             lvShippingLine.SetObjects(llst)
             ' On any failure the label keeps its previous count.
             lblShippingLineBLs.Text = lvShippingLine.Items.Count & " BLs"
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
     Private Sub lvShippingLine_KeyUp(sender As Object, e As KeyEventArgs) Handles lvShippingLine.KeyUp
@@ -215,6 +219,13 @@ Partial Public Class UIShipmentMonitoring
 
                         txtShippingLineCharges.Text = .ShippinglineCharges
                         cboShippingLineChargesCurrency.Text = .ShippingLineCurrency.currencysymbol
+                        ' D.O. release is set first, because its handler ticks charges paid and
+                        ' sets the status. The stored values set below then win.
+                        If .DORelease Then
+                            chkbxDORelease.Checked = True
+                        Else
+                            chkbxDORelease.Checked = False
+                        End If
                         If .ShipLineChargesPaid Then
                             ' The checkbox is set before the date because ticking it stamps
                             ' today's date through its handler. Setting the date afterwards lets
@@ -229,11 +240,6 @@ Partial Public Class UIShipmentMonitoring
                         End If
                         cboShipingLineStatus.Text = .ShippinglineStatus
                         txtShippingLineRemarks.Text = .ShippinglineRemarks
-                        If .DORelease Then
-                            chkbxDORelease.Checked = True
-                        Else
-                            chkbxDORelease.Checked = False
-                        End If
                         dtpDateShippiglineUpdated.Value = .DateUpdated
                         'demmurage
                         txtDemmurageCharges.Text = CType(.DemurrageAmount, String)
@@ -245,7 +251,7 @@ Partial Public Class UIShipmentMonitoring
                 Next
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
     Private Sub ShippingLineSaveinfo()
@@ -371,7 +377,7 @@ Partial Public Class UIShipmentMonitoring
                 .Employee = New employee(shipLineEmployeeID, "", "", "", "", "", "", Nothing, Nothing, "", "", "", "", "", "", "", "", "", Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, "", "ON DUTY", Nothing, Nothing, "", Nothing, Nothing, "", Nothing, "", False, False, "", "", "", "", "", False, False)
 
                 ' The update also sends the demurrage paid date and the company/consignee split.
-                ' Each CDec throws on empty or non-numeric text, ending the update without a
+                ' Each CDec throws on empty or non-numeric text, ending the update with a
                 ' message.
                 .DateDemurragePaid = dtpDateDemurragePaid.Value.Date
                 .DemurragePaidByonsignee = CDec(txtDemurragePaidByConsignee.Text)
@@ -385,9 +391,9 @@ Partial Public Class UIShipmentMonitoring
 
                     If IsValidEMailAddress(txtShipLineConsigneeEmail.Text) Then
                         If ld.SendMailOneAttachment(txtShipLineConsigneeEmail.Text, _emailSubject, txtIDFRemarks.Text, "") Then
-                            lblSaveResults.Text = "Email Sent"
+                            lblShipLineSaveInfo.Text = "Email Sent"
                         Else
-                            lblSaveResults.Text = "Email not Sent"
+                            lblShipLineSaveInfo.Text = "Email not Sent"
                         End If
                     Else
                         MessageBox.Show("Email not valid")
@@ -400,7 +406,8 @@ Partial Public Class UIShipmentMonitoring
             ' threw.
             worker.Start()
         Catch ex As Exception
-
+            lblShipLineSaveInfo.Text = "Not updated"
+            MsgBox(ex.Message)
         End Try
     End Sub
     Private Sub chkbxShippingLineChargesPaid_CheckedChanged(sender As Object, e As EventArgs) Handles chkbxShippingLineChargesPaid.CheckedChanged
