@@ -39,6 +39,7 @@ Partial Public Class UIShipmentMonitoring
 
         uii = New UITrackingRecords(NorrarixID_Common, BillOfLadingNo_Common)
         uii.ShowDialog()
+        uii.Dispose()
 
     End Sub
 
@@ -73,6 +74,7 @@ Partial Public Class UIShipmentMonitoring
         ' All three demurrage links open the same dialog for the master BL.
         uii = New UIDemmurage(OceaanMasterBL)
         uii.ShowDialog()
+        uii.Dispose()
 
     End Sub
 
@@ -81,6 +83,7 @@ Partial Public Class UIShipmentMonitoring
         Dim uii As UIDemmurage
         uii = New UIDemmurage(OceaanMasterBL)
         uii.ShowDialog()
+        uii.Dispose()
 
     End Sub
 
@@ -89,6 +92,7 @@ Partial Public Class UIShipmentMonitoring
         Dim uii As UIDemmurage
         uii = New UIDemmurage(OceaanMasterBL)
         uii.ShowDialog()
+        uii.Dispose()
 
     End Sub
 
@@ -144,7 +148,7 @@ Partial Public Class UIShipmentMonitoring
                     End If
             End Select
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
 
     End Sub
@@ -187,12 +191,17 @@ Partial Public Class UIShipmentMonitoring
                 e.Column.PutValue(e.RowObject, CType(e.Control, DateTimePicker).Value)
                 Dim opm As New OceanMaster(oceanmasterID_All, e.NewValue, "", 0, "", "", Date.MinValue, Nothing, Nothing, Nothing, Nothing, 0, 0, Nothing, Nothing, "Expected", Nothing, Nothing, "", Nothing, Date.MinValue, "", "", Nothing, "", Nothing, Nothing, Date.MinValue, "", "", "", Nothing, "", "", 0, 0, 0, False, 0, 0, False, 0, 0, Nothing, False, Nothing, "", 7)
 
-                opm.EditETA(myuserid)
+                If Not opm.EditETA(myuserid) Then
+                    e.Column.PutValue(e.RowObject, e.Value)
+                    e.Cancel = True
+                End If
 
             End If
 
         Catch ex As Exception
-
+            e.Column.PutValue(e.RowObject, e.Value)
+            e.Cancel = True
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -356,7 +365,7 @@ Partial Public Class UIShipmentMonitoring
 
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
 
     End Sub
@@ -369,6 +378,7 @@ Partial Public Class UIShipmentMonitoring
         Dim uii As UIContainers
         uii = New UIContainers(oceanmasterID_All, OceaanMasterBL)
         uii.ShowDialog()
+        uii.Dispose()
     End Sub
 
     Private Sub lnkExchangeRate_LinkClicked(sender As Object, e As EventArgs) Handles lnkExchangeRate.LinkClicked
@@ -387,6 +397,7 @@ Partial Public Class UIShipmentMonitoring
         Dim uii As AddNorraRixVehicles
         uii = New AddNorraRixVehicles(0, 0, norrarixID_BOE)
         uii.ShowDialog()
+        uii.Dispose()
         ' Vehicle details are reloaded after the dialog closes, so that changes made in it show
         ' here.
         LoadVehicleDetails()
@@ -424,6 +435,8 @@ Partial Public Class UIShipmentMonitoring
         If Now.Date.DayOfWeek = DayOfWeek.Friday Then
             If chkbxSaturday.Checked = True Then
                 trex.SetForSaturday(DateAdd(DateInterval.Day, 1, Now.Date))
+            ElseIf NorrarixID_Exam > 0 Then
+                trex.RemoveFromSaturday()
             End If
         Else
             If chkbxSaturday.Checked = False And NorrarixID_Exam > 0 Then
