@@ -116,7 +116,9 @@ Partial Public Class UIShipmentReadyForBilling
             fillRelease()
             Return "OK"
         Catch ex As Exception
-            Return "OK"
+            lblSaveResults.Text = "Error"
+            MessageBox.Show(ex.Message)
+            Return ex.Message
         End Try
     End Function
     Private Async Function MoveLvClearingShipmentFilesReceivedObjects() As Task(Of String)
@@ -162,7 +164,9 @@ Partial Public Class UIShipmentReadyForBilling
             fillReleaseFilesReceived()
             Return "OK"
         Catch ex As Exception
-            Return "OK"
+            lblSaveResultsFilesReceived.Text = "Error"
+            MessageBox.Show(ex.Message)
+            Return ex.Message
         End Try
     End Function
 End Class
