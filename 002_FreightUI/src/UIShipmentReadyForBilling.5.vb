@@ -12,8 +12,8 @@ Partial Public Class UIShipmentReadyForBilling
 
     ''' <summary>
     ''' Marks each checked shipment's bill as dispatched and stamps it with the current user, then
-    ''' clears the selection and reloads the lists. It returns "OK" even when an exception is
-    ''' caught.
+    ''' clears the selection and reloads the lists. It returns the exception message when an
+    ''' exception is caught.
     ''' </summary>
     Private Async Function MoveLvClearingShipmentBilledObjects() As Task(Of String)
         Try
@@ -52,7 +52,9 @@ Partial Public Class UIShipmentReadyForBilling
             fillReleaseBilled()
             Return "OK"
         Catch ex As Exception
-            Return "OK"
+            lblSaveResultsBilled.Text = "Error"
+            MsgBox(ex.Message)
+            Return ex.Message
         End Try
     End Function
     Private Async Function MoveLvClearingShipmentDispatchedObjects() As Task(Of String)
@@ -88,7 +90,9 @@ Partial Public Class UIShipmentReadyForBilling
             fillReleaseDispatched()
             Return "OK"
         Catch ex As Exception
-            Return "OK"
+            lblSaveResultsDispatched.Text = "Error"
+            MsgBox(ex.Message)
+            Return ex.Message
         End Try
     End Function
     ''' <summary>
@@ -99,6 +103,7 @@ Partial Public Class UIShipmentReadyForBilling
         Try
             Await Threading.Tasks.Task.Delay(10)
 
+            Dim saveFailed As Boolean = False
             For Each pck As package In lvPaymentShipmentList.CheckedObjects()
 
                 With pck
@@ -125,6 +130,7 @@ Partial Public Class UIShipmentReadyForBilling
 
                     If cb.edittrackingBLBillPayment = True Then
                     Else
+                        saveFailed = True
                         lblSaveResults1.Text = "Error"
                     End If
                 End With
@@ -133,14 +139,16 @@ Partial Public Class UIShipmentReadyForBilling
             lvPaymentShipmentList.CheckBoxes = False
             chkbxPayment.Checked = False
             flagMulti = False
-            lblSaveResults1.Text = "Save successful"
+            If Not saveFailed Then lblSaveResults1.Text = "Save successful"
             Paymentcleaner()
             loadPaymentPendingShipment()
             fillpayment()
             worker.Start()
             Return "OK"
         Catch ex As Exception
-            Return "OK"
+            lblSaveResults1.Text = "Error"
+            MsgBox(ex.Message)
+            Return ex.Message
         End Try
     End Function
     Private Async Function GetLvPendingFreightObjects() As Task(Of String)
