@@ -44,7 +44,8 @@ Partial Public Class UIShipmentReadyForBilling
 
         Catch ex As Exception
 
-            Return "OK"
+            MsgBox(ex.Message)
+            Return ex.Message
 
         End Try
 
@@ -90,7 +91,8 @@ Partial Public Class UIShipmentReadyForBilling
 
         Catch ex As Exception
 
-            Return "OK"
+            MsgBox(ex.Message)
+            Return ex.Message
 
         End Try
 
