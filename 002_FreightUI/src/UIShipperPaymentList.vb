@@ -6,6 +6,7 @@ Public Class UIShipperPaymentList
         lvPaymentList.Items.Clear()
         Dim pyslst As ArrayList = shippingagentOld.selectPaymentList(fromdate, todate)
         If pyslst.Count = 0 Or pyslst Is Nothing Then
+            tsLblNumber.Text = count & " Records Found"
             Exit Sub
         Else
             For Each py As shipperpaymentmade In pyslst
@@ -214,6 +215,10 @@ Public Class UIShipperPaymentList
     End Sub
 
     Private Sub lvPaymentList_KeyUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles lvPaymentList.KeyUp
+        Select Case e.KeyCode
+            Case Keys.Up, Keys.Down, Keys.PageUp, Keys.PageDown, Keys.Home, Keys.End
+                Exit Sub
+        End Select
         Try
             Dim item As ListViewItem = lvPaymentList.FindItemWithText(TextBox1.Text, True, 0)
             item.Selected = True
