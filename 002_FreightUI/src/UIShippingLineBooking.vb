@@ -36,18 +36,22 @@ Public Class UIShippingLineBooking
 
         BookID = BkID
 
-        ' This runs in the constructor, before the Load handler. Load then reloads the combos and
-        ' sets the status to "BOOKING PENDING" after the booking has been filled in.
-        loadBookingByID()
+        ' The booking is filled in by the Load handler, after it has loaded the combos and set
+        ' the status to "BOOKING PENDING".
     End Sub
 
     Private Sub UIShippingLineBooking_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Dim bkID As Integer = BookID
 
         ' The booking number field starts with the booking date as day-month-year with dashes.
         txtBookingNo.Text = dtpDateBooked.Value.Date.ToString("dd-MM-yyyy")
         BookingLoadcombos()
         cb.loadclients(cboMainClient)
         cboStatus.Text = "BOOKING PENDING"
+        If bkID <> 0 Then
+            BookID = bkID
+            loadBookingByID()
+        End If
 
     End Sub
 
@@ -171,7 +175,7 @@ Public Class UIShippingLineBooking
                 btnDeleteShiplineBooking.Enabled = False
             End If
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "Error")
         End Try
 
     End Sub
@@ -668,7 +672,7 @@ Public Class UIShippingLineBooking
                             ' Index 9 is the shipment container id in the loadBookedContainers
                             ' layout. contStatus is set by the menu handler that called this.
                             .Container = New shipmentcontainer(CInt(lvBookedContainers.CheckedItems(ctr).SubItems(9).Text), Nothing, "", "", 0, Nothing, "", contStatus, 0, Nothing, Nothing, Nothing, False, 0, Nothing)
-                            .LogBook = New LogBook(CInt(lvBookedContainers.CheckedItems(ctr).SubItems(6).Text), Nothing, Nothing, #12:00:00 AM#, Nothing, #12:00:00 AM#, Nothing, Nothing, Nothing, "", "", Nothing, True, "", 0, "", False, Nothing, 0, 0, 0, "", 1, Nothing)
+                            .LogBook = New LogBook(CInt(lvBookedContainers.CheckedItems(ctr).SubItems(13).Text), Nothing, Nothing, #12:00:00 AM#, Nothing, #12:00:00 AM#, Nothing, Nothing, Nothing, "", "", Nothing, True, "", 0, "", False, Nothing, 0, 0, 0, "", 1, Nothing)
                             ' Index 11 is the yard container id.
                             .yardContainerID = CInt(lvBookedContainers.CheckedItems(ctr).SubItems(11).Text)
 
