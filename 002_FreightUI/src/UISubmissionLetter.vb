@@ -44,10 +44,11 @@ Public Class UISubmissionLetter
                 ' Each loader replaces the shared adapter's SelectCommand, so the loaders must run
                 ' one after another.
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(dsReports.dtSubmissionLetter)
             End If
-            MySqlDataAdapter1.Fill(dsReports.dtSubmissionLetter)
 
         Catch ex As Exception
+            MsgBox(ex.Message)
 
         Finally
             ' Each loader closes the shared connection, and the next one reopens it through
@@ -72,10 +73,11 @@ Public Class UISubmissionLetter
                     .Parameters.AddWithValue("pname", Signed)
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(dsReports.dtLetterUser)
             End If
-            MySqlDataAdapter1.Fill(dsReports.dtLetterUser)
 
         Catch ex As Exception
+            MsgBox(ex.Message)
 
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
@@ -94,11 +96,12 @@ Public Class UISubmissionLetter
                     .CommandType = CommandType.Text
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                dsFreight.dtCompanyDetails.Clear()
+                MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
             End If
-            dsFreight.dtCompanyDetails.Clear()
-            MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
 
         Catch ex As Exception
+            MsgBox(ex.Message)
 
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
