@@ -5,8 +5,8 @@ Imports Microsoft.Reporting.WinForms
 Imports System.ComponentModel
 
 ''' <summary>
-''' Report window whose viewer binds five tables, but Report fills only company details and
-''' dtSundryDebtors1.
+''' Report window whose viewer binds five tables; Report fills company details, dtSundryDebtors1,
+''' shippers and creditors.
 ''' </summary>
 Public Class UISundryDebtors
     Dim mycon As New conn
@@ -25,11 +25,11 @@ Public Class UISundryDebtors
                 ' All loaders share this adapter and replace its SelectCommand, so fills must run
                 ' one after another.
                 MySqlDataAdapter1.SelectCommand = cmd
+                dsFreight.dtCompanyDetails.Clear()
+                MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
             End If
-            ' Fill sits outside the If, so it runs even when connect returns False.
-            dsFreight.dtCompanyDetails.Clear()
-            MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             ' Closes the shared mycon._cn after each fill, so the next loader must connect again.
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
@@ -48,9 +48,10 @@ Public Class UISundryDebtors
                     .CommandType = CommandType.StoredProcedure
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(dsOtherExpenses.dtSundryDebtors1)
             End If
-            MySqlDataAdapter1.Fill(dsOtherExpenses.dtSundryDebtors1)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
@@ -67,9 +68,10 @@ Public Class UISundryDebtors
                     .CommandType = CommandType.StoredProcedure
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(dsOtherExpenses.dtSundryDebtorsShippers)
             End If
-            MySqlDataAdapter1.Fill(dsOtherExpenses.dtSundryDebtorsShippers)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
@@ -87,9 +89,10 @@ Public Class UISundryDebtors
                     .CommandType = CommandType.StoredProcedure
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(dsOtherExpenses.dtSundryCreditors)
             End If
-            MySqlDataAdapter1.Fill(dsOtherExpenses.dtSundryCreditors)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
@@ -98,7 +101,9 @@ Public Class UISundryDebtors
     Private Sub Report()
         companydetails()
         loadDebtors()
-        ' Runs only after both fills, so the report renders the loaded tables.
+        loadDebtorsShippers()
+        loadCreditors()
+        ' Runs only after all fills, so the report renders the loaded tables.
         ReportViewer1.RefreshReport()
     End Sub
 
