@@ -3,6 +3,7 @@ Imports LansaVex
 
 Public Class UITemporaryJobs
     Dim mycon As New conn
+    Private isRefreshing As Boolean = False
 
     Private Sub UITemporaryJobs_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         fillDT()
@@ -28,6 +29,7 @@ Public Class UITemporaryJobs
             End If
             MySqlDataAdapter1.Fill(DsFreight.dtFreight)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             ' Fill leaves an already open connection open, so it is closed here.
             If sqlcmd.Connection IsNot Nothing Then
@@ -38,7 +40,13 @@ Public Class UITemporaryJobs
     End Sub
 
     Private Sub ReportViewer1_ReportRefresh(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles ReportViewer1.ReportRefresh
-        fillDT()
-        ReportViewer1.RefreshReport()
+        If isRefreshing Then Return
+        isRefreshing = True
+        Try
+            fillDT()
+            ReportViewer1.RefreshReport()
+        Finally
+            isRefreshing = False
+        End Try
     End Sub
 End Class
