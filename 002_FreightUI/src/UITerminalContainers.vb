@@ -37,7 +37,7 @@ Public Class UITerminalContainers
             arrlst = cont.selectterminalContainers
             fill_list()
         Catch ex As Exception
-
+            MsgBox("Containers could not be loaded: " & ex.Message)
         End Try
     End Sub
     Sub loadByClients()
@@ -48,7 +48,7 @@ Public Class UITerminalContainers
             arrlst = cont.selectterminalContainersByClientID
             fill_list()
         Catch ex As Exception
-
+            MsgBox("Containers could not be loaded: " & ex.Message)
         End Try
     End Sub
     Sub loadByterminal()
@@ -59,7 +59,7 @@ Public Class UITerminalContainers
             arrlst = cont.selectterminalContainersbyterminalID
             fill_list()
         Catch ex As Exception
-
+            MsgBox("Containers could not be loaded: " & ex.Message)
         End Try
     End Sub
     ''' <summary>
@@ -70,8 +70,9 @@ Public Class UITerminalContainers
     ''' </summary>
     Private Sub fill_list()
         Dim li As ListViewItem
-        Try
+        Dim skipped As Integer = 0
             For Each cont As terminalContainer In arrlst
+            Try
                 li = New ListViewItem(cont.terminal.name)
                 li.SubItems.Add(cont.Container.containerNumber)
                 li.SubItems.Add(cont.Container.containerStatus)
@@ -101,10 +102,13 @@ Public Class UITerminalContainers
                 li.SubItems.Add(cont.Booking.bookingid)
                 li.SubItems.Add(cont.Booking.client.clientid)
                 lvResults.Items.Add(li)
+            Catch ex As Exception
+                skipped = skipped + 1
+            End Try
             Next
-        Catch ex As Exception
-
-        End Try
+        If skipped > 0 Then
+            MsgBox(skipped & " container(s) could not be listed")
+        End If
     End Sub
 
     Private Sub lvResults_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lvResults.Click
@@ -113,12 +117,12 @@ Public Class UITerminalContainers
             li = Me.lvResults.SelectedItems(0)
             txtDetails.Text = li.SubItems(12).Text
             containerterminalID = CInt(li.SubItems(11).Text())
-            cboContainerStatus.Text = CStr(li.SubItems(2).Text())
             terminalID = CInt(li.SubItems(10).Text())
             containerID = CInt(li.SubItems(9).Text())
             clientID = CInt(li.SubItems(8).Text())
             LogID = CInt(li.SubItems(13).Text())
             bookID = CInt(li.SubItems(14).Text())
+            cboContainerStatus.Text = CStr(li.SubItems(2).Text())
             BookClientID = CInt(li.SubItems(15).Text())
             cStatus = CStr(li.SubItems(2).Text())
             If li.SubItems(4).Text = "NOT LOADED" Then
@@ -236,7 +240,8 @@ Public Class UITerminalContainers
 
 
         Catch ex As Exception
-
+            MsgBox("Save failed: " & ex.Message)
+            loadAll()
         End Try
     End Sub
     Private Sub cmnuDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmnuDelete.Click
@@ -254,7 +259,7 @@ Public Class UITerminalContainers
                 End If
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -312,8 +317,10 @@ Public Class UITerminalContainers
                     btnUpdateDetails.Enabled = False
                 End If
 
+            Else
+                btnUpdateDetails.Enabled = False
             End If
-            btnVehicles.Enabled = True
+            btnVehicles.Enabled = lvResults.CheckedItems.Count > 0
         Catch ex As Exception
 
         End Try
@@ -346,8 +353,13 @@ Public Class UITerminalContainers
 
     Private Sub btnVehicles_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnVehicles.Click
         ' terminalID is set only by a row click or the terminal filter, not by checking a row.
-        Dim frm As UITransportVehicles = New UITransportVehicles(LogID, terminalID, clientID, containerID, bookID, 0, "")
+        Dim vehTerminalID As Integer = terminalID
+        If lvResults.CheckedItems.Count > 0 Then
+            vehTerminalID = CInt(lvResults.CheckedItems(0).SubItems(10).Text())
+        End If
+        Dim frm As UITransportVehicles = New UITransportVehicles(LogID, vehTerminalID, clientID, containerID, bookID, 0, "")
         frm.ShowDialog()
+        frm.Dispose()
     End Sub
 
 End Class
