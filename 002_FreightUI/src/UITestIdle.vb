@@ -20,11 +20,12 @@ Public Class UITestIdle
             If Timer1.Enabled = False Then
                 MessageBox.Show("Waking up")
             End If
+            sec = 0
             Timer1.Enabled = False
             ' Off then on restarts the 1000 ms countdown from this input.
             Timer1.Enabled = True
-            ' True swallows the message, so no control ever receives this input.
-            Return True  'This Stops The Key Or Mouse Clicks That We ARE Utilising To Reset The Timer From Doing Anything Else. So You Won'T Get Any Sounds Etc... If You Press A Key.
+            ' False passes the message on, so controls still receive this input.
+            Return False  'This Lets The Key Or Mouse Clicks That We ARE Utilising To Reset The Timer Still Reach The Controls As Normal.
         Else
             Return False  'This Will Allow Any Other Key Presses Etc... To Be Processed As Normal... So As To Avoid Complications!
         End If
