@@ -14,6 +14,8 @@ Public Class UITotalInvoicebyClient
         InitializeComponent()
         datefrom = fromdate.Date
         dateto = todate.Date
+        dtpfrom.Value = datefrom
+        dtpto.Value = dateto
     End Sub
 
     Private Sub UITotalInvoicebyClient_Load(sender As Object, e As EventArgs) Handles Me.Load
@@ -30,7 +32,7 @@ Public Class UITotalInvoicebyClient
     End Sub
     Sub fillDT()
         Dim cmd As New MySqlCommand
-        ' Errors are ignored here; the report then shows whatever rows the table already holds.
+        ' An error is shown in a message; the report then shows whatever rows the table already holds.
         Try
             If mycon.connect = True Then
                 With cmd
@@ -42,12 +44,12 @@ Public Class UITotalInvoicebyClient
                     .Parameters.AddWithValue("pdateto", dateto)
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                ' The adapter is shared by every loader, so each one must set its own SelectCommand
+                ' before calling Fill.
+                MySqlDataAdapter1.Fill(dsInvoice.dtTotalSalesbyCustomer)
             End If
-            ' The adapter is shared by every loader, so each one must set its own SelectCommand
-            ' before calling Fill.
-            MySqlDataAdapter1.Fill(dsInvoice.dtTotalSalesbyCustomer)
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             ' The connection is closed after each query; the next loader reopens it through
             ' connect.
@@ -69,9 +71,10 @@ Public Class UITotalInvoicebyClient
                     .CommandType = CommandType.Text
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(dsFreight.dtCurrency)
             End If
-            MySqlDataAdapter1.Fill(dsFreight.dtCurrency)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then
                 cmd.Connection.Close()
@@ -106,10 +109,11 @@ Public Class UITotalInvoicebyClient
                     .CommandType = CommandType.Text
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
             End If
-            MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
 
         Finally
             If cmd.Connection IsNot Nothing Then
@@ -222,6 +226,8 @@ Public Class UITotalInvoicebyClient
         ' earlier refreshes.
         dsInvoice.dtTotalSalesbyCustomer.Clear()
         dsInvoice.dtDates.Clear()
+        dsFreight.dtCurrency.Clear()
+        dsFreight.dtCompanyDetails.Clear()
         ' Dates reads the pickers and fillDT reads datefrom and dateto, so both must be set before
         ' these calls.
         currency()
