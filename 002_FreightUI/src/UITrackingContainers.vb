@@ -73,7 +73,7 @@ Public Class UITrackingContainers
     ''' <summary>
     ''' Same pattern in every fill method below. Clear the table first so Fill does not append to
     ''' old rows, point the shared adapter at the procedure, fill, then close. Any exception is
-    ''' caught and dropped, so the table is left empty or partly filled and the caller is not told.
+    ''' caught and shown to the user, and the table is left empty or partly filled.
     ''' </summary>
     Public Sub fillDT()
         Dim cmd As New MySqlCommand
@@ -95,6 +95,7 @@ Public Class UITrackingContainers
             MySqlDataAdapter1.Fill(dsTracking.dtPendingBL)
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
 
 
         Finally
@@ -134,6 +135,7 @@ Public Class UITrackingContainers
             MySqlDataAdapter1.Fill(dsTracking.dtIDFToSubmit)
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
 
 
         Finally
@@ -174,6 +176,7 @@ Public Class UITrackingContainers
             MySqlDataAdapter1.Fill(dsTracking.dtIDFFCVR)
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
 
 
         Finally
@@ -185,7 +188,8 @@ Public Class UITrackingContainers
     End Sub
 
     Private Sub rptFCVR_ReportRefresh(sender As System.Object, e As System.ComponentModel.CancelEventArgs) Handles rptCombinedBOE.ReportRefresh
-        FCVRReport()
+        CombineBOEReport()
+        rptCombinedBOE.RefreshReport()
     End Sub
 
     Private Sub BOEReport()
@@ -211,6 +215,7 @@ Public Class UITrackingContainers
             MySqlDataAdapter1.Fill(dsTracking.dtBOELevel)
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
 
 
         Finally
@@ -247,6 +252,7 @@ Public Class UITrackingContainers
             MySqlDataAdapter1.Fill(dsFreight.dtBLJobSummaryDutyPaidForCompliance)
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
 
 
         Finally
@@ -295,6 +301,7 @@ Public Class UITrackingContainers
             MySqlDataAdapter1.Fill(dsTracking.dtReleaseExam)
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
 
 
         Finally
@@ -335,6 +342,7 @@ Public Class UITrackingContainers
             MySqlDataAdapter1.Fill(dsFreight.dtBLJobSummaryItemsAtTerminal)
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
 
 
         Finally
@@ -366,6 +374,7 @@ Public Class UITrackingContainers
             MySqlDataAdapter1.Fill(dsFreight.dtBLJobSummaryItemsAtTerminal)
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
 
 
         Finally
@@ -393,6 +402,7 @@ Public Class UITrackingContainers
             MySqlDataAdapter1.Fill(dsTracking.dtEmployeeOnStandBy)
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
 
 
         Finally
@@ -424,6 +434,7 @@ Public Class UITrackingContainers
             MySqlDataAdapter1.Fill(dsFreight.dtBLJobSummaryShippingLineRelease)
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
 
 
         Finally
@@ -455,6 +466,7 @@ Public Class UITrackingContainers
             MySqlDataAdapter1.Fill(dsFreight.dtBLJobSummaryShippingLineRelease)
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
 
 
         Finally
