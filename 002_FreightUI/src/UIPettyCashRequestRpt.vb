@@ -51,6 +51,9 @@ Public Class UIPettyCashRequestRpt
             End If
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            If mycmd.Connection IsNot Nothing Then mycmd.Connection.Close()
+            mycmd.Dispose()
         End Try
     End Sub
     Sub fillDT()
@@ -69,13 +72,13 @@ Public Class UIPettyCashRequestRpt
                     ' one day, whatever dtpto holds.
                     .Parameters.AddWithValue("pdateto", dtpfrom.Value.Date)
                 End With
-                ' All routines share one adapter and each swaps in its own SelectCommand, so Fill
-                ' runs whichever command was set last.
+                ' All routines share one adapter and each swaps in its own SelectCommand before
+                ' its Fill.
                 MySqlDataAdapter1.SelectCommand = (mycmd)
+                MySqlDataAdapter1.Fill(Me.dsOtherExpenses.dtPettyCashRequest)
             End If
-            MySqlDataAdapter1.Fill(Me.dsOtherExpenses.dtPettyCashRequest)
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         Finally
             If mycmd.Connection IsNot Nothing Then mycmd.Connection.Close()
             mycmd.Dispose()
