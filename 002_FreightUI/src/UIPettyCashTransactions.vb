@@ -29,10 +29,10 @@ Public Class UIPettyCashTransactions
                     .Parameters.AddWithValue("pAccItemID", 2) 'Petty Cash account
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
-
+                Me.MySqlDataAdapter1.Fill(Me.dsReports.dtBankTransactions)
             End If
-            Me.MySqlDataAdapter1.Fill(Me.dsReports.dtBankTransactions)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             ' The connection is closed after every fill, including when the fill fails.
             If cmd.Connection IsNot Nothing Then
@@ -53,10 +53,11 @@ Public Class UIPettyCashTransactions
                     .CommandType = CommandType.Text
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                Me.dsReports.dtCompanyDetails.Clear()
+                Me.MySqlDataAdapter1.Fill(Me.dsReports.dtCompanyDetails)
             End If
-            Me.dsReports.dtCompanyDetails.Clear()
-            Me.MySqlDataAdapter1.Fill(Me.dsReports.dtCompanyDetails)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then
                 cmd.Connection.Close()
