@@ -38,8 +38,8 @@ Public Class UIProccessedSalaries
     Sub fillDT()
         Dim cmd As New MySqlCommand
         Try
-            ' Errors are swallowed here. A failed load shows as an empty or partial report with no
-            ' message.
+            ' Errors are shown in a message box. A failed load still shows as an empty or partial
+            ' report.
             dsPayRollStuff.dtProcessedSalaries.Clear()
             If mycon.connect = True Then
                 With cmd
@@ -57,7 +57,7 @@ Public Class UIProccessedSalaries
             Me.MySqlDataAdapter1.Fill(Me.dsPayRollStuff.dtProcessedSalaries)
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
@@ -84,7 +84,7 @@ Public Class UIProccessedSalaries
             Me.MySqlDataAdapter1.Fill(Me.dsPayRollStuff.dtSalaries)
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
@@ -111,7 +111,7 @@ Public Class UIProccessedSalaries
             Me.MySqlDataAdapter1.Fill(Me.dsPayRollStuff.dtProcessedBy)
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
@@ -138,7 +138,7 @@ Public Class UIProccessedSalaries
             Me.MySqlDataAdapter1.Fill(Me.dsPayRollStuff.dtProcessedBankSalaries)
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
@@ -161,7 +161,7 @@ Public Class UIProccessedSalaries
             Me.MySqlDataAdapter1.Fill(Me.dsPayRollStuff.dtCurrency)
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
@@ -204,7 +204,7 @@ Public Class UIProccessedSalaries
             Me.MySqlDataAdapter1.Fill(Me.dsPayRollStuff.dtCompany)
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
