@@ -64,6 +64,7 @@ Public Class UIProforma
             End If
             MySqlDataAdapter1.Fill(Me.dsInvoice.dtPackageDescription)
         Catch ex As Exception
+            MsgBox(ex.Message)
 
         Finally
             mycom.Dispose()
@@ -82,6 +83,7 @@ Public Class UIProforma
             End If
             MySqlDataAdapter1.Fill(Me.dsFreight.dtCurrency)
         Catch ex As Exception
+            MsgBox(ex.Message)
 
         Finally
             If mycom.Connection IsNot Nothing Then mycom.Connection.Close()
@@ -101,6 +103,7 @@ Public Class UIProforma
             End If
             MySqlDataAdapter1.Fill(Me.dsInvoice.Taxes)
         Catch ex As Exception
+            MsgBox(ex.Message)
 
         Finally
             If mycom.Connection IsNot Nothing Then mycom.Connection.Close()
@@ -127,6 +130,7 @@ Public Class UIProforma
             End If
             MySqlDataAdapter1.Fill(Me.dsOtherExpenses.dtEstimate)
         Catch ex As Exception
+            MsgBox(ex.Message)
 
         Finally
             If mycom.Connection IsNot Nothing Then mycom.Connection.Close()
@@ -149,6 +153,7 @@ Public Class UIProforma
             End If
             MySqlDataAdapter1.Fill(Me.dsInvoice.dtcredits)
         Catch ex As Exception
+            MsgBox(ex.Message)
 
         Finally
             mycom.Dispose()
@@ -167,6 +172,7 @@ Public Class UIProforma
             End If
             MySqlDataAdapter1.Fill(Me.dsFreight.dtCompanyDetails)
         Catch ex As Exception
+            MsgBox(ex.Message)
 
         Finally
             If mycom.Connection IsNot Nothing Then mycom.Connection.Close()
