@@ -20,6 +20,10 @@ Public Class UIReExportRpt
         InitializeComponent()
         txtBOL.Text = bl
         loadExports()
+        exportID = v_expID
+        For Each x As LansaVex.pkgExport In cboExport.Items
+            If x.exportid = v_expID Then cboExport.SelectedItem = x
+        Next
         ' PerformClick raises Click only while btnRefresh is enabled, and the designer starts it
         ' disabled, so this loads data only if loadExports enabled it through
         ' cboExport_SelectedIndexChanged.
@@ -56,8 +60,8 @@ Public Class UIReExportRpt
                 ' and they must run one after another.
                 MySqlDataAdapter1.SelectCommand = cmd
 
+                MySqlDataAdapter1.Fill(dsOtherExpenses.dtPackagesExport)
             End If
-            MySqlDataAdapter1.Fill(dsOtherExpenses.dtPackagesExport)
         Catch ex As Exception
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
@@ -79,8 +83,8 @@ Public Class UIReExportRpt
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
 
+                MySqlDataAdapter1.Fill(dsReports.dtExportDrivers)
             End If
-            MySqlDataAdapter1.Fill(dsReports.dtExportDrivers)
         Catch ex As Exception
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
@@ -102,8 +106,8 @@ Public Class UIReExportRpt
 				End With
 				MySqlDataAdapter1.SelectCommand = cmd
 
+				MySqlDataAdapter1.Fill(dsReports.dtTotalExports)
 			End If
-			MySqlDataAdapter1.Fill(dsReports.dtTotalExports)
 		Catch ex As Exception
 
 		Finally
@@ -124,9 +128,9 @@ Public Class UIReExportRpt
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
 
+                dsFreight.dtCompanyDetails.Clear()
+                MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
             End If
-            dsFreight.dtCompanyDetails.Clear()
-            MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
         Catch ex As Exception
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
