@@ -60,7 +60,7 @@ Public Class UIReceipt
     End Sub
 
     ''' <summary>
-    ''' Each fill points the shared adapter at its own command. Any error is caught and dropped, so
+    ''' Each fill points the shared adapter at its own command. Any error is caught, so
     ''' that table stays cleared and the report shows no rows for it.
     ''' </summary>
     Sub fillInvoiceDiscounts(ByVal _invoiceid As Integer)
@@ -77,11 +77,12 @@ Public Class UIReceipt
                     .Parameters.AddWithValue("pinvoiceid", _invoiceid)
                 End With
                 MySqlDataAdapter1.SelectCommand = invoicedetailscmd
+
+                MySqlDataAdapter1.Fill(DAccounting.dtDiscount)
             End If
 
-            MySqlDataAdapter1.Fill(DAccounting.dtDiscount)
-
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             ' The connection is closed after every fill, so the next fill opens it again through
             ' mycon.connect.
@@ -102,11 +103,12 @@ Public Class UIReceipt
                     .Parameters.AddWithValue("pTransNo", transNo)
                 End With
                 MySqlDataAdapter1.SelectCommand = invoicedetailscmd
+
+                MySqlDataAdapter1.Fill(DsInvoice.dtTransactionInvoices)
             End If
 
-            MySqlDataAdapter1.Fill(DsInvoice.dtTransactionInvoices)
-
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             If invoicedetailscmd.Connection IsNot Nothing Then invoicedetailscmd.Connection.Close()
             invoicedetailscmd.Dispose()
@@ -126,11 +128,12 @@ Public Class UIReceipt
                     .CommandType = CommandType.Text
                 End With
                 MySqlDataAdapter1.SelectCommand = invoicedetailscmd
+
+                MySqlDataAdapter1.Fill(DsFreight.dtCurrency)
             End If
 
-            MySqlDataAdapter1.Fill(DsFreight.dtCurrency)
-
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             If invoicedetailscmd.Connection IsNot Nothing Then invoicedetailscmd.Connection.Close()
             invoicedetailscmd.Dispose()
@@ -149,11 +152,12 @@ Public Class UIReceipt
                     .Parameters.AddWithValue("ppaymentid", paymentid)
                 End With
                 MySqlDataAdapter1.SelectCommand = invoicedetailscmd
+
+                MySqlDataAdapter1.Fill(DsFreight.dtReceipt)
             End If
 
-            MySqlDataAdapter1.Fill(DsFreight.dtReceipt)
-
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             If invoicedetailscmd.Connection IsNot Nothing Then invoicedetailscmd.Connection.Close()
             invoicedetailscmd.Dispose()
@@ -202,10 +206,11 @@ Public Class UIReceipt
 
                 End With
                 MySqlDataAdapter1.SelectCommand = invoicedetailscmd
+                MySqlDataAdapter1.Fill(DsFreight.dtCompanyDetails)
             End If
-            MySqlDataAdapter1.Fill(DsFreight.dtCompanyDetails)
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             If invoicedetailscmd.Connection IsNot Nothing Then invoicedetailscmd.Connection.Close()
             invoicedetailscmd.Dispose()
