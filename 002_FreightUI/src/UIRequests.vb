@@ -99,8 +99,7 @@ Public Class UIRequests
             QtyIssued += amnt.QtyIssued
             ' QtyInStock is summed over every line, so stock of 0 on one line and 5 on another
             ' gives 5. That total is enough to mark the request as able to be met from stock. Each
-            ' line needs mycharge.Inventory set, or this throws into the click handler's empty
-            ' Catch.
+            ' line needs mycharge.Inventory set, or this throws into the click handler's Catch.
             QtyInStock += amnt.mycharge.Inventory.Qty
         Next
         ' IssueItem later reads this label back with CInt as the quantity being issued.
@@ -295,14 +294,16 @@ Public Class UIRequests
 
                 ' FileMode.Create overwrites an existing file. OverwritePrompt has already asked
                 ' the user before this point.
-                Dim fs As New System.IO.FileStream(SaveFileDialog1.FileName, System.IO.FileMode.Create)
-                fs.Write(vbytes, 0, vbytes.Length)
-                fs.Close()
+                Using fs As New System.IO.FileStream(SaveFileDialog1.FileName, System.IO.FileMode.Create)
+                    fs.Write(vbytes, 0, vbytes.Length)
+                    fs.Close()
+                End Using
             End If
 
         Catch ex As Exception
-            ' Only inner exception messages are shown. An exception with no inner exception shows
-            ' nothing.
+            ' Inner exception messages are shown. An exception with no inner exception shows
+            ' its own message.
+            If ex.InnerException Is Nothing Then MsgBox(ex.Message)
             Dim inner As Exception = ex.InnerException
             Do While inner IsNot Nothing
                 MsgBox(inner.Message)
@@ -461,6 +462,7 @@ Public Class UIRequests
                 End If
             End With
         Catch ex As Exception
+            MsgBox(ex.Message)
 
         End Try
     End Sub
@@ -707,6 +709,10 @@ Public Class UIRequests
             Await GetLvOrderObjects()
 
         Catch ex As Exception
+            btnUpdateRequest.Enabled = False
+            btnApprove.Enabled = False
+            btnSupply.Visible = False
+            MsgBox(ex.Message)
 
         End Try
     End Sub
