@@ -101,7 +101,10 @@ Partial Public Class UIResourceCenter
 
             End If
         Catch ex As Exception
-
+            txtInvoiceamount.Text = ""
+            txtInvoiceTax.Text = ""
+            txtTotalInvoiceAmount.Text = ""
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
         End Try
 
     End Sub
@@ -144,12 +147,15 @@ Partial Public Class UIResourceCenter
             End If
 
         Catch ex As Exception
-
+            txtInvoiceamount1.Text = ""
+            txtInvoiceTax1.Text = ""
+            txtTotalInvoiceAmount1.Text = ""
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
         End Try
     End Sub
     ''' <summary>
     ''' The cell text is converted to Decimal implicitly, so non-numeric text throws. This method
-    ''' has no Try of its own; the Catch in loadinvoicedetails absorbs it. Example: amounts 100 and
+    ''' has no Try of its own; the Catch in loadinvoicedetails reports it. Example: amounts 100 and
     ''' 50 with tax 15 and 7.5 give 150, 22.5 and a total of 172.5.
     ''' </summary>
     Private Sub calc_total_amounttax()
@@ -181,7 +187,10 @@ Partial Public Class UIResourceCenter
             txtInvoiceTax1.Text = totalcharge_tax
             txtTotalInvoiceAmount1.Text = totalcharge + totalcharge_tax
         Catch ex As Exception
-
+            txtInvoiceamount1.Text = ""
+            txtInvoiceTax1.Text = ""
+            txtTotalInvoiceAmount1.Text = ""
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
         End Try
 
 
@@ -410,8 +419,8 @@ Partial Public Class UIResourceCenter
                 Dim lvitm As New ListViewItem(a.masterinvoicenumber.ToString)
 
                 ' The vendor is cast to shippingline for "s" and to shippingagent otherwise. A
-                ' failed cast ends the loop through the Catch, and only the rows already added
-                ' stay in the list.
+                ' failed cast ends the loop through the Catch, which clears the list and reports
+                ' the error.
                 If a.vendortype = "s" Then
                     Dim shpl As New shippingline(0, "", "", "", "", "", "", "", "", "", Nothing, 12, Nothing)
                     ' The name is fetched with one lookup per expense row.
@@ -437,7 +446,8 @@ Partial Public Class UIResourceCenter
 
             Next
         Catch ex As Exception
-
+            lvMasterCharges.Items.Clear()
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
         End Try
     End Sub
 
