@@ -25,7 +25,7 @@ Public Class UIRptSalaries
             End If
             MySqlDataAdapter1.Fill(dsPayRollStuff.dtBasicSalary)
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             If mycmd.Connection IsNot Nothing Then mycmd.Connection.Close()
             mycmd.Dispose()
