@@ -35,6 +35,7 @@ Public Class UIRunningTotalReport
     End Sub
 
     Private Sub Report()
+        myHeader = "ITEM MOVEMENT LEDGER REPORT"
         company()
         Dates()
         Header()
@@ -82,8 +83,8 @@ Public Class UIRunningTotalReport
             ' The table is cleared first so only one title row is ever present.
             Me.dsPurchaseOrder.dtReportTitle.Clear()
 
-            ' Report() never sets myHeader, so the single-item report shows whatever a link
-            ' handler last set. Before any link is clicked, that is the empty string.
+            ' Each report sets myHeader before calling this, so the title matches the report
+            ' being run.
             dr("Header") = Me.myHeader
 
             Me.dsPurchaseOrder.dtReportTitle.Rows.Add(dr)
@@ -108,10 +109,11 @@ Public Class UIRunningTotalReport
                 End With
 
                 MySqlDataAdapter1.SelectCommand = cmd
-            End If
 
-            MySqlDataAdapter1.Fill(Me.dsReports.dtCompanyDetails)
+                MySqlDataAdapter1.Fill(Me.dsReports.dtCompanyDetails)
+            End If
         Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
@@ -144,10 +146,11 @@ Public Class UIRunningTotalReport
                 ' One adapter serves every query on this form. Its SelectCommand is replaced on
                 ' each call.
                 MySqlDataAdapter1.SelectCommand = cmd
-            End If
 
-            MySqlDataAdapter1.Fill(Me.dsLogistics.dtRunningTotal)
+                MySqlDataAdapter1.Fill(Me.dsLogistics.dtRunningTotal)
+            End If
         Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
@@ -388,18 +391,20 @@ Public Class UIRunningTotalReport
                     End With
 
                     MySqlDataAdapter1.SelectCommand = cmd
-                End If
 
-                ' FillAsync appends rows. Each checked item's rows add to the table, which is
-                ' cleared once before the loop.
-                Await MySqlDataAdapter1.FillAsync(Me.dsLogistics.dtRunningTotal)
+                    ' FillAsync appends rows. Each checked item's rows add to the table, which is
+                    ' cleared once before the loop.
+                    Await MySqlDataAdapter1.FillAsync(Me.dsLogistics.dtRunningTotal)
+                End If
                 ' AddWithValue adds to the collection each pass, so the parameters are cleared
                 ' before the next item reuses the command.
                 cmd.Parameters.Clear()
             Next
 
+            ReportViewer2.RefreshReport()
 
         Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
@@ -428,14 +433,16 @@ Public Class UIRunningTotalReport
                     End With
 
                     MySqlDataAdapter1.SelectCommand = cmd
-                End If
 
-                Await MySqlDataAdapter1.FillAsync(Me.dsLogistics.dtRunningTotalBalances)
+                    Await MySqlDataAdapter1.FillAsync(Me.dsLogistics.dtRunningTotalBalances)
+                End If
                 cmd.Parameters.Clear()
             Next
 
+            ReportViewer3.RefreshReport()
 
         Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
