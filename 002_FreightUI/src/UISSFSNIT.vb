@@ -91,7 +91,7 @@ Public Class UISSFSNIT
             MySqlDataAdapter1.Fill(Me.dsPayRollStuff.dtSSF1)
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         Finally
             If mycom.Connection IsNot Nothing Then mycom.Connection.Close()
             mycom.Dispose()
@@ -117,7 +117,7 @@ Public Class UISSFSNIT
             MySqlDataAdapter1.Fill(Me.dsPayRollStuff.dtSSF1old)
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         Finally
             If mycom.Connection IsNot Nothing Then mycom.Connection.Close()
             mycom.Dispose()
@@ -142,7 +142,7 @@ Public Class UISSFSNIT
             MySqlDataAdapter1.Fill(Me.dsPayRollStuff.dtSSFPercentold)
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         Finally
             If mycom.Connection IsNot Nothing Then mycom.Connection.Close()
             mycom.Dispose()
@@ -185,7 +185,7 @@ Public Class UISSFSNIT
             MySqlDataAdapter1.Fill(Me.dsPayRollStuff.dtCompany)
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         Finally
             If mycom.Connection IsNot Nothing Then mycom.Connection.Close()
             mycom.Dispose()
@@ -209,10 +209,11 @@ Public Class UISSFSNIT
             ' the old tierPcnt and tierName and skips the report.
             tierPcnt = CType(CboTierAccount.SelectedItem, LansaVex.payrollSSTiers).tierPercent
             tierName = CType(CboTierAccount.SelectedItem, LansaVex.payrollSSTiers).tierName
-            report()
 
         Catch ex As Exception
+            Exit Sub
         End Try
+        report()
     End Sub
     Public Sub SSFTier2()
         Dim mycom As New MySql.Data.MySqlClient.MySqlCommand
@@ -234,7 +235,7 @@ Public Class UISSFSNIT
             MySqlDataAdapter1.Fill(Me.dsPayRollStuff.dtSSFTier2)
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         Finally
             If mycom.Connection IsNot Nothing Then mycom.Connection.Close()
             mycom.Dispose()
@@ -242,7 +243,7 @@ Public Class UISSFSNIT
     End Sub
     ''' <summary>
     ''' Every table is loaded before any viewer refreshes, because all three viewers bind
-    ''' dtSSFPercent1 and dtSalaryDate. Each loader swallows its own errors, so a failed query
+    ''' dtSSFPercent1 and dtSalaryDate. Each loader shows its own errors, so a failed query
     ''' leaves its table unfilled and the reports still render.
     ''' </summary>
     Private Sub report()
