@@ -32,7 +32,7 @@ Public Class UISSFSSNIT2
             End If
             MySqlDataAdapter1.Fill(dsPayRollStuff.dtSSF1)
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
@@ -57,7 +57,7 @@ Public Class UISSFSSNIT2
             End If
             MySqlDataAdapter1.Fill(dsPayRollStuff.dtSSFPercent1)
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
@@ -82,7 +82,7 @@ Public Class UISSFSSNIT2
             End If
             MySqlDataAdapter1.Fill(dsPayRollStuff.dtSSFTier2)
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
@@ -122,7 +122,7 @@ Public Class UISSFSSNIT2
             MySqlDataAdapter1.Fill(dsPayRollStuff.dtCompany)
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
