@@ -57,11 +57,12 @@ Public Class UIShipmentExpensesLedger
                     .CommandType = CommandType.Text
                 End With
                 Me.MySqlDataAdapter1.SelectCommand = cmd
+                Me.dsFreight.dtCompanyDetails.Clear()
+                Me.MySqlDataAdapter1.Fill(Me.dsFreight.dtCompanyDetails)
             End If
 
-            Me.dsFreight.dtCompanyDetails.Clear()
-            Me.MySqlDataAdapter1.Fill(Me.dsFreight.dtCompanyDetails)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
@@ -84,10 +85,11 @@ Public Class UIShipmentExpensesLedger
                     .Parameters.AddWithValue("pall", all)
                 End With
                 Me.MySqlDataAdapter1.SelectCommand = cmd
+                Me.MySqlDataAdapter1.Fill(Me.dsOtherExpenses.dtAgentLedger)
             End If
 
-            Me.MySqlDataAdapter1.Fill(Me.dsOtherExpenses.dtAgentLedger)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
@@ -109,10 +111,11 @@ Public Class UIShipmentExpensesLedger
                     .Parameters.AddWithValue("pall", all)
                 End With
                 Me.MySqlDataAdapter1.SelectCommand = cmd
+                Me.MySqlDataAdapter1.Fill(Me.dsOtherExpenses.dtAgentLedgerCash)
             End If
 
-            Me.MySqlDataAdapter1.Fill(Me.dsOtherExpenses.dtAgentLedgerCash)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
@@ -131,7 +134,7 @@ Public Class UIShipmentExpensesLedger
             System.Windows.Forms.Cursor.Current = Cursors.WaitCursor
             ReportViewer1.Clear()
             ' Items loaded into cboAgency must be shippingagent instances. Any other type throws
-            ' here, and the empty Catch leaves the wait cursor set.
+            ' here, and the Catch restores the cursor and reports the error.
             clid = DirectCast(cboAgency.SelectedItem, shippingagent).shippingagentid
             lblAgencyId.Text = DirectCast(cboAgency.SelectedItem, shippingagent).shippingagentid
             pnlNumber.Visible = True
@@ -141,6 +144,8 @@ Public Class UIShipmentExpensesLedger
             System.Windows.Forms.Cursor.Current = Cursors.Default
 
         Catch ex As Exception
+            System.Windows.Forms.Cursor.Current = Cursors.Default
+            MessageBox.Show(ex.Message)
 
 
         End Try
