@@ -57,10 +57,10 @@ Public Class UIShipperInvoice
                 ' One adapter serves every fill on this form, so each method sets its own
                 ' SelectCommand just before Fill.
                 Me.MySqlDataAdapter1.SelectCommand = cmd
+                Me.MySqlDataAdapter1.Fill(Me.dsInvoice.dtShipperInvoice)
             End If
-            Me.MySqlDataAdapter1.Fill(Me.dsInvoice.dtShipperInvoice)
         Catch ex As System.Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             ' Fill leaves a connection open if it was already open, so it is closed here.
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
@@ -80,10 +80,10 @@ Public Class UIShipperInvoice
                     .Parameters.AddWithValue("pinvoiceid", pinvoiceid)
                 End With
                 Me.MySqlDataAdapter1.SelectCommand = cmd
+                Me.MySqlDataAdapter1.Fill(Me.dsInvoiceDetail.dtShipperInvoiceDetails)
             End If
-            Me.MySqlDataAdapter1.Fill(Me.dsInvoiceDetail.dtShipperInvoiceDetails)
         Catch ex As System.Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             cmd.Parameters.Clear()
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
@@ -102,11 +102,11 @@ Public Class UIShipperInvoice
 
                 End With
                 Me.MySqlDataAdapter1.SelectCommand = cmd
+                Me.dsFreight.dtCompanyDetails.Clear()
+                Me.MySqlDataAdapter1.Fill(Me.dsFreight.dtCompanyDetails)
             End If
-            Me.dsFreight.dtCompanyDetails.Clear()
-            Me.MySqlDataAdapter1.Fill(Me.dsFreight.dtCompanyDetails)
         Catch ex As System.Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
@@ -127,10 +127,10 @@ Public Class UIShipperInvoice
                     .Parameters.AddWithValue("@Masterid", _MasterID)
                 End With
                 Me.MySqlDataAdapter1.SelectCommand = cmd
+                Me.MySqlDataAdapter1.Fill(Me.dsInvoice.dtcredits)
             End If
-            Me.MySqlDataAdapter1.Fill(Me.dsInvoice.dtcredits)
         Catch ex As System.Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             cmd.Dispose()
         End Try
