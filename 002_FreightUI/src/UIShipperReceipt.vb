@@ -49,10 +49,10 @@ Public Class UIShipperReceipt
                     .Parameters.AddWithValue("ppaymentid", paymentid)
                 End With
                 Me.MySqlDataAdapter1.SelectCommand = cmd
+                Me.MySqlDataAdapter1.Fill(Me.dsFreight.dtShipperReceipt)
             End If
-            Me.MySqlDataAdapter1.Fill(Me.dsFreight.dtShipperReceipt)
         Catch ex As System.Exception
-
+            MsgBox(ex.Message)
         Finally
             ' Fill does not close a connection it found open, so it is closed here.
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
@@ -71,10 +71,10 @@ Public Class UIShipperReceipt
 
                 End With
                 Me.MySqlDataAdapter1.SelectCommand = cmd
+                Me.MySqlDataAdapter1.Fill(Me.dsFreight.dtCompanyDetails)
             End If
-            Me.MySqlDataAdapter1.Fill(Me.dsFreight.dtCompanyDetails)
         Catch ex As System.Exception
-
+            MsgBox(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
