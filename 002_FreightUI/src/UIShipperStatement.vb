@@ -42,12 +42,12 @@ Public Class UIShipperStatement
                     .Parameters.AddWithValue("@shippingagentid", clid)
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(dsFreight.dtHouseShippers)
             End If
-            MySqlDataAdapter1.Fill(dsFreight.dtHouseShippers)
 
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
@@ -63,13 +63,13 @@ Public Class UIShipperStatement
                     .CommandType = CommandType.Text
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                dsFreight.dtCompanyDetails.Clear()
+                MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
             End If
-            dsFreight.dtCompanyDetails.Clear()
-            MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
 
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
@@ -78,6 +78,7 @@ Public Class UIShipperStatement
     Sub currency()
         Dim cmd As New MySqlCommand
         Try
+            dsFreight.dtCurrency.Clear()
             If mycon.connect() Then
                 With cmd
                     .Connection = mycon._cn
@@ -85,12 +86,12 @@ Public Class UIShipperStatement
                     .CommandType = CommandType.Text
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(dsFreight.dtCurrency)
             End If
-            MySqlDataAdapter1.Fill(dsFreight.dtCurrency)
 
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
@@ -116,10 +117,10 @@ Public Class UIShipperStatement
                     .Parameters.AddWithValue("pshippingagentid", clid)
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(dsInvoice.dtShipperStatement)
             End If
-            MySqlDataAdapter1.Fill(dsInvoice.dtShipperStatement)
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
@@ -139,7 +140,8 @@ Public Class UIShipperStatement
             btnReport.Enabled = True
             Cursor.Current = Cursors.Default
         Catch ex As Exception
-
+            Cursor.Current = Cursors.Default
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
     ''' <summary>
@@ -335,7 +337,7 @@ Public Class UIShipperStatement
 
             End If
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
