@@ -63,11 +63,11 @@ Public Class UIShippingDisbursementLedger
                     .CommandType = CommandType.Text
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                dsFreight.dtCompanyDetails.Clear()
+                MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
             End If
-            dsFreight.dtCompanyDetails.Clear()
-            MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
@@ -88,9 +88,10 @@ Public Class UIShippingDisbursementLedger
                     .Parameters.AddWithValue("pall", allShiplines)
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(dsOtherExpenses.dtShippinglineLedger)
             End If
-            MySqlDataAdapter1.Fill(dsOtherExpenses.dtShippinglineLedger)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
 
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
@@ -112,10 +113,10 @@ Public Class UIShippingDisbursementLedger
                     .Parameters.AddWithValue("pall", allAgents)
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(dsOtherExpenses.dtAgentLedger)
             End If
-            MySqlDataAdapter1.Fill(dsOtherExpenses.dtAgentLedger)
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
@@ -136,8 +137,8 @@ Public Class UIShippingDisbursementLedger
         Try
             Cursor.Current = Cursors.WaitCursor
             ReportViewer1.Clear()
-            ' The selected item is cast to shippingline. A cast failure jumps to the empty Catch,
-            ' so reportdata is skipped and the wait cursor is not reset.
+            ' The selected item is cast to shippingline. A cast failure jumps to the Catch, so
+            ' reportdata is skipped; the Catch restores the cursor and reports the error.
             shiplineid = CType(cboShippingline.SelectedItem, shippingline).shippinglineid
             lblshippinglineid.Text = CStr(CType(cboShippingline.SelectedItem, shippingline).shippinglineid)
             pnlShiplineId.Visible = True
@@ -149,7 +150,8 @@ Public Class UIShippingDisbursementLedger
             btnReport.Enabled = True
             Cursor.Current = Cursors.Default
         Catch ex As Exception
-
+            Cursor.Current = Cursors.Default
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
     Private Sub cboAgency_SelectionChangeCommitted(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboAgency.SelectionChangeCommitted
@@ -174,7 +176,8 @@ Public Class UIShippingDisbursementLedger
             btnReport.Enabled = True
             Cursor.Current = Cursors.Default
         Catch ex As Exception
-
+            Cursor.Current = Cursors.Default
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
     ''' <summary>
