@@ -31,10 +31,10 @@ Public Class UIShippingRefunds
                 ' The adapter is shared by every fill, so its SelectCommand is replaced on each
                 ' call and the fills run one after another.
                 Me.MySqlDataAdapter1.SelectCommand = com
+                Me.MySqlDataAdapter1.Fill(Me.dsReports.dtShippingLineRefunds)
             End If
-            Me.MySqlDataAdapter1.Fill(Me.dsReports.dtShippingLineRefunds)
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             If com.Connection IsNot Nothing Then com.Connection.Close()
             com.Dispose()
@@ -57,10 +57,10 @@ Public Class UIShippingRefunds
                     .Parameters.AddWithValue("pdateto", dateto)
                 End With
                 Me.MySqlDataAdapter1.SelectCommand = com
+                Me.MySqlDataAdapter1.Fill(Me.dsReports.dtAgentRefunds)
             End If
-            Me.MySqlDataAdapter1.Fill(Me.dsReports.dtAgentRefunds)
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             If com.Connection IsNot Nothing Then com.Connection.Close()
             com.Dispose()
@@ -70,6 +70,7 @@ Public Class UIShippingRefunds
     Public Sub currency()
         Dim com As New MySqlCommand
         Try
+            Me.dsFreight.dtCurrency.Clear()
             If mycon.connect Then
                 With com
                     .Connection = mycon._cn
@@ -77,10 +78,10 @@ Public Class UIShippingRefunds
                     .CommandType = CommandType.Text
                 End With
                 Me.MySqlDataAdapter1.SelectCommand = com
+                Me.MySqlDataAdapter1.Fill(Me.dsFreight.dtCurrency)
             End If
-            Me.MySqlDataAdapter1.Fill(Me.dsFreight.dtCurrency)
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             If com.Connection IsNot Nothing Then com.Connection.Close()
             com.Dispose()
@@ -112,11 +113,11 @@ Public Class UIShippingRefunds
                     .CommandType = CommandType.Text
                 End With
                 Me.MySqlDataAdapter1.SelectCommand = com
+                Me.dsFreight.dtCompanyDetails.Clear()
+                Me.MySqlDataAdapter1.Fill(Me.dsFreight.dtCompanyDetails)
             End If
-            Me.dsFreight.dtCompanyDetails.Clear()
-            Me.MySqlDataAdapter1.Fill(Me.dsFreight.dtCompanyDetails)
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             If com.Connection IsNot Nothing Then com.Connection.Close()
             com.Dispose()
