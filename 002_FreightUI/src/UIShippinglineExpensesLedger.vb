@@ -61,12 +61,12 @@ Public Class UIShippinglineExpensesLedger
 
                 End With
                 MySqlDataAdapter1.SelectCommand = mycom
+                Me.dsFreight.dtCompanyDetails.Clear()
+                MySqlDataAdapter1.Fill(Me.dsFreight.dtCompanyDetails)
             End If
-            Me.dsFreight.dtCompanyDetails.Clear()
-            MySqlDataAdapter1.Fill(Me.dsFreight.dtCompanyDetails)
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             ' Closes the connection held by mycon after every load, whether or not the fill
             ' succeeded.
@@ -96,11 +96,11 @@ Public Class UIShippinglineExpensesLedger
                     .Parameters.AddWithValue("pall", all)
                 End With
                 MySqlDataAdapter1.SelectCommand = mycom
+                MySqlDataAdapter1.Fill(Me.dsOtherExpenses.dtShippinglineLedger)
             End If
-            MySqlDataAdapter1.Fill(Me.dsOtherExpenses.dtShippinglineLedger)
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             If mycom.Connection IsNot Nothing Then mycom.Connection.Close()
             mycom.Dispose()
@@ -122,11 +122,11 @@ Public Class UIShippinglineExpensesLedger
                     .Parameters.AddWithValue("pall", all)
                 End With
                 MySqlDataAdapter1.SelectCommand = mycom
+                MySqlDataAdapter1.Fill(Me.dsOtherExpenses.dtAgentLedgerCash)
             End If
-            MySqlDataAdapter1.Fill(Me.dsOtherExpenses.dtAgentLedgerCash)
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             If mycom.Connection IsNot Nothing Then mycom.Connection.Close()
             mycom.Dispose()
@@ -157,7 +157,8 @@ Public Class UIShippinglineExpensesLedger
 
             Windows.Forms.Cursor.Current = Cursors.Default
         Catch ex As Exception
-
+            Windows.Forms.Cursor.Current = Cursors.Default
+            MessageBox.Show(ex.Message)
 
         End Try
     End Sub
