@@ -24,8 +24,8 @@ Public Class UISoftCopy
                 ' The adapter is shared by every loader, so each one sets its own SelectCommand
                 ' just before filling.
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(dsPayRollStuff.dtSSF)
             End If
-            MySqlDataAdapter1.Fill(dsPayRollStuff.dtSSF)
         Catch ex As Exception
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
@@ -44,8 +44,8 @@ Public Class UISoftCopy
                     .Parameters.AddWithValue("psalarydate", dtpSalaryDate.Value.Date)
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(dsPayRollStuff.dtSSFold)
             End If
-            MySqlDataAdapter1.Fill(dsPayRollStuff.dtSSFold)
         Catch ex As Exception
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
@@ -63,8 +63,8 @@ Public Class UISoftCopy
                     .CommandType = CommandType.Text
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(dsPayRollStuff.dtSSFPercent)
             End If
-            MySqlDataAdapter1.Fill(dsPayRollStuff.dtSSFPercent)
         Catch ex As Exception
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
@@ -82,8 +82,8 @@ Public Class UISoftCopy
                     .CommandType = CommandType.Text
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(dsPayRollStuff.dtSSFPercentold)
             End If
-            MySqlDataAdapter1.Fill(dsPayRollStuff.dtSSFPercentold)
         Catch ex As Exception
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
@@ -104,6 +104,7 @@ Public Class UISoftCopy
     Private Sub companydetails()
         Dim cmd As New MySqlCommand
         Try
+            dsPayRollStuff.dtCompany.Clear()
             If mycon.connect = True Then
                 With cmd
                     .Connection = mycon._cn
@@ -111,9 +112,8 @@ Public Class UISoftCopy
                     .CommandType = CommandType.Text
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(dsPayRollStuff.dtCompany)
             End If
-            dsPayRollStuff.dtCompany.Clear()
-            MySqlDataAdapter1.Fill(dsPayRollStuff.dtCompany)
         Catch ex As Exception
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
