@@ -16,8 +16,12 @@ Public Class UIStaffUpdates
     ''' it writes.
     ''' </summary>
     Private Sub btnReport_Click(sender As Object, e As EventArgs) Handles btnReport.Click
+        btnReport.Enabled = False
         companydetails()
         ClientDates()
+        fillDT30()
+        fillDT5()
+        fillDTClientVessel()
         fillDTUpdates()
         ReportViewer3.RefreshReport()
         ReportViewer1.RefreshReport()
@@ -54,6 +58,7 @@ Public Class UIStaffUpdates
             End If
             MySqlDataAdapter1.Fill(dsManagement.dtClearedByClientTotal30)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
@@ -133,6 +138,7 @@ Public Class UIStaffUpdates
             End If
             MySqlDataAdapter1.Fill(dsManagement.dtClearedByClient5)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
@@ -188,6 +194,7 @@ Public Class UIStaffUpdates
             End If
             MySqlDataAdapter1.Fill(dsManagement.dtVesselClient)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
@@ -389,6 +396,7 @@ Public Class UIStaffUpdates
             dsFreight.dtCompanyDetails.Clear()
             MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
@@ -471,10 +479,14 @@ Public Class UIStaffUpdates
 
             End If
             Await MySqlDataAdapter1.FillAsync(dsDashBoard.dtStaffPeriodicUpdates)
+            ReportViewer3.RefreshReport()
+            ReportViewer1.RefreshReport()
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
+            btnReport.Enabled = True
         End Try
     End Sub
 
