@@ -47,11 +47,11 @@ Public Class UISubmissionLetter1
 
                 End With
                 MySqlDataAdapter1.SelectCommand = cmdSubmission
+                MySqlDataAdapter1.Fill(dsReports.dtSubmissionLetter)
             End If
 
-            MySqlDataAdapter1.Fill(dsReports.dtSubmissionLetter)
-
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             ' This runs even when connect fails, so the connection is closed on every path.
             If cmdSubmission.Connection IsNot Nothing Then cmdSubmission.Connection.Close()
@@ -75,11 +75,11 @@ Public Class UISubmissionLetter1
 
                 End With
                 MySqlDataAdapter1.SelectCommand = commd
+                MySqlDataAdapter1.Fill(dsReports.dtUnstuffingLetter)
             End If
 
-            MySqlDataAdapter1.Fill(dsReports.dtUnstuffingLetter)
-
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             If commd.Connection IsNot Nothing Then commd.Connection.Close()
             commd.Dispose()
@@ -102,11 +102,11 @@ Public Class UISubmissionLetter1
 
                 End With
                 MySqlDataAdapter1.SelectCommand = Employee
+                MySqlDataAdapter1.Fill(dsReports.dtLetterUser)
             End If
 
-            MySqlDataAdapter1.Fill(dsReports.dtLetterUser)
-
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             If Employee.Connection IsNot Nothing Then Employee.Connection.Close()
             Employee.Dispose()
@@ -124,12 +124,12 @@ Public Class UISubmissionLetter1
 
                 End With
                 MySqlDataAdapter1.SelectCommand = commd
+                dsFreight.dtCompanyDetails.Clear()
+                MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
             End If
 
-            dsFreight.dtCompanyDetails.Clear()
-            MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
-
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             If commd.Connection IsNot Nothing Then commd.Connection.Close()
             commd.Dispose()
@@ -145,6 +145,7 @@ Public Class UISubmissionLetter1
             If txtBillofLading.Text = "" Then Exit Sub
             report()
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
     Public Sub Dates()
