@@ -36,13 +36,17 @@ Public Class UITask
             nameTrans = txtTaskName.Text.ToUpper
             newTask.TaskType = cbotaskType.Text
 
-            ' When the add fails no message is set here, but the timer and the reset below still
-            ' run.
+            ' When the add fails a message is shown and the typed entry is kept.
             If newTask.addtask() = True Then
                 lblSaveResults.Text = "Save Successful"
                 If closeForm Then
                     Me.Close()
+                    Exit Sub
                 End If
+            Else
+                lblSaveResults.Text = "Save Unsuccessful"
+                worker.Start()
+                Exit Sub
             End If
             ' The worker timer (2000 ms) clears both status labels on its first tick and then
             ' stops itself.
@@ -62,6 +66,7 @@ Public Class UITask
         lvResults.Items.Clear()
 
         taskColl = (newtask.selecttask())
+        If taskColl Is Nothing Then Exit Sub
         For Each task As LansaVex.task In taskColl
 
             Dim itm As New ListViewItem((task.name).ToString, 173)
@@ -85,11 +90,18 @@ Public Class UITask
         worker.Start()
     End Sub
     Private Sub updateInfo()
+        If txtTaskName.Text = "" Then
+            lblSaveResults.Text = "Please enter car make"
+            worker.Start()
+            ErrorProvider1.SetError(txtTaskName, "Please enter car make")
+            Exit Sub
+        End If
+        ErrorProvider1.SetError(txtTaskName, "")
         Dim newTask As New LansaVex.task(0, "", "")
 
         ' lblId is hidden and holds the id of the row last clicked; it starts as "0".
         newTask.taskid = CInt(lblId.Text)
-        newTask.name = txtTaskName.Text
+        newTask.name = txtTaskName.Text.ToUpper
         newTask.TaskType = cbotaskType.Text
 
         If newTask.edittask = True Then
@@ -164,6 +176,7 @@ Public Class UITask
             Case "&Save"
 
                 saveInfo()
+                If Me.IsDisposed Then Exit Sub
 
 
         End Select
@@ -259,6 +272,7 @@ Public Class UITask
             sti.loadTrackingTables(cbotaskType)
 
         Catch ex As Exception
+            MsgBox(ex.Message)
 
         End Try
     End Sub
@@ -279,6 +293,7 @@ Public Class UITask
         Try
             select_task()
         Catch ex As Exception
+            MsgBox(ex.Message)
 
         End Try
     End Sub
