@@ -33,9 +33,11 @@ Public Class UITaxCalculations
 
         ' Add any initialization after the InitializeComponent() call.
         datefrom = fromdate.Date
-        ' Both Load handlers take the range from the pickers, so these two values only hold until
-        ' the form loads.
+        ' Both Load handlers take the range from the pickers, so the pickers are set to these
+        ' two values as well.
         dateto = todate.Date
+        dtpfrom.Value = datefrom
+        dtpto.Value = dateto
 
     End Sub
 
@@ -149,6 +151,7 @@ Public Class UITaxCalculations
     Sub currency()
         Dim mycmd As New MySqlCommand
         Try
+            Me.dsFreight.dtCurrency.Clear()
             If mycon.connect Then
                 With mycmd
                     .Connection = mycon._cn
