@@ -12,6 +12,7 @@ Public Class UITaxableCharges
     Public Sub Dates()
         Try
             With dsInvoice.Tables("dtDates")
+                .Clear()
                 Dim col As DataColumn = .Columns(0)
                 Dim row As DataRow = .NewRow
                 row("datefrom") = dtpfrom.Value.Date.ToString
@@ -70,9 +71,9 @@ Public Class UITaxableCharges
                 ' MySqlDataAdapter1 is shared by every query on this form, so each loader must set
                 ' its own SelectCommand before calling Fill.
                 MySqlDataAdapter1.SelectCommand = msqlcmd
+                MySqlDataAdapter1.Fill(dsInvoice.dtTaxableCharges)
 
             End If
-            MySqlDataAdapter1.Fill(dsInvoice.dtTaxableCharges)
         Catch ex As Exception
 
         Finally
@@ -91,9 +92,9 @@ Public Class UITaxableCharges
                     .CommandType = CommandType.Text
                 End With
                 MySqlDataAdapter1.SelectCommand = msqlcmd
+                dsFreight.dtCompanyDetails.Clear()
+                MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
             End If
-            dsFreight.dtCompanyDetails.Clear()
-            MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
         Catch ex As Exception
 
         Finally
@@ -114,9 +115,10 @@ Public Class UITaxableCharges
                     .CommandType = CommandType.Text
                 End With
                 MySqlDataAdapter1.SelectCommand = msqlcmd
+                dsInvoice.Taxes.Clear()
+                MySqlDataAdapter1.Fill(dsInvoice.Taxes)
 
             End If
-            MySqlDataAdapter1.Fill(dsInvoice.Taxes)
         Catch ex As Exception
 
         Finally
@@ -139,9 +141,10 @@ Public Class UITaxableCharges
                     .CommandType = CommandType.Text
                 End With
                 MySqlDataAdapter1.SelectCommand = msqlcmd
+                dsInvoice.dtTotalTax.Clear()
+                MySqlDataAdapter1.Fill(dsInvoice.dtTotalTax)
 
             End If
-            MySqlDataAdapter1.Fill(dsInvoice.dtTotalTax)
         Catch ex As Exception
 
         Finally
