@@ -43,10 +43,11 @@ Public Class UIThirdPartyTransportTrips
                 ' MySqlDataAdapter1 is shared with companydetails, so SelectCommand is reassigned
                 ' before every Fill.
                 MySqlDataAdapter1.SelectCommand = com
+                MySqlDataAdapter1.Fill(Me.dsReports.dtContainersReleasedAirport)
             End If
-            MySqlDataAdapter1.Fill(Me.dsReports.dtContainersReleasedAirport)
 
         Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
             If com.Connection IsNot Nothing Then com.Connection.Close()
             com.Dispose()
@@ -78,10 +79,11 @@ Public Class UIThirdPartyTransportTrips
                     .CommandType = CommandType.Text
                 End With
                 MySqlDataAdapter1.SelectCommand = com
+                Me.dsFreight.dtCompanyDetails.Clear()
+                MySqlDataAdapter1.Fill(Me.dsFreight.dtCompanyDetails)
             End If
-            Me.dsFreight.dtCompanyDetails.Clear()
-            MySqlDataAdapter1.Fill(Me.dsFreight.dtCompanyDetails)
         Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
             If com.Connection IsNot Nothing Then com.Connection.Close()
             com.Dispose()
