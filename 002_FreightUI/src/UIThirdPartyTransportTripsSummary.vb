@@ -49,12 +49,11 @@ Public Class UIThirdPartyTransportTripsSummary
                 ' All loaders share one adapter and replace its SelectCommand before each Fill, so
                 ' they must run one after another, never at the same time.
                 MySqlDataAdapter1.SelectCommand = mycommand
-
+                MySqlDataAdapter1.Fill(dsManagement.dtThirdPartyTrips)
             End If
-            MySqlDataAdapter1.Fill(dsManagement.dtThirdPartyTrips)
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             ' The shared connection is closed after every load; the next loader opens it again
             ' through connect.
@@ -78,12 +77,11 @@ Public Class UIThirdPartyTransportTripsSummary
                     .Parameters.AddWithValue("pdateto", dateto)
                 End With
                 MySqlDataAdapter1.SelectCommand = mycommand
-
+                MySqlDataAdapter1.Fill(dsManagement.dtThirdPartyTripsInSideByMonth)
             End If
-            MySqlDataAdapter1.Fill(dsManagement.dtThirdPartyTripsInSideByMonth)
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             mycommand.Dispose()
@@ -105,12 +103,11 @@ Public Class UIThirdPartyTransportTripsSummary
                     .Parameters.AddWithValue("pdateto", dateto)
                 End With
                 MySqlDataAdapter1.SelectCommand = mycommand
-
+                MySqlDataAdapter1.Fill(dsManagement.dtThirdPartyTripsOutside)
             End If
-            MySqlDataAdapter1.Fill(dsManagement.dtThirdPartyTripsOutside)
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             mycommand.Dispose()
@@ -133,12 +130,11 @@ Public Class UIThirdPartyTransportTripsSummary
                 End With
 
                 MySqlDataAdapter1.SelectCommand = mycommand
-
+                MySqlDataAdapter1.Fill(dsManagement.dtThirdPartyTripsOutside10)
             End If
-            MySqlDataAdapter1.Fill(dsManagement.dtThirdPartyTripsOutside10)
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             mycommand.Dispose()
@@ -176,12 +172,11 @@ Public Class UIThirdPartyTransportTripsSummary
                     .CommandType = CommandType.Text
                 End With
                 MySqlDataAdapter1.SelectCommand = mycommand
-
+                dsFreight.dtCompanyDetails.Clear()
+                MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
             End If
-            dsFreight.dtCompanyDetails.Clear()
-            MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             mycommand.Dispose()
