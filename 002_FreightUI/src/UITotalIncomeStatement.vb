@@ -23,11 +23,11 @@ Public Class UITotalIncomeStatement
                 ' MySqlDataAdapter1 is shared, so every fill sets its own SelectCommand just
                 ' before Fill.
                 MySqlDataAdapter1.SelectCommand = com
+                MySqlDataAdapter1.Fill(DsReports.dtCompanyDetails)
             End If
-            MySqlDataAdapter1.Fill(DsReports.dtCompanyDetails)
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             ' Each fill closes the connection here, so no method relies on a connection left open
             ' by another.
@@ -78,11 +78,11 @@ Public Class UITotalIncomeStatement
 
                 End With
                 MySqlDataAdapter1.SelectCommand = comm
+                MySqlDataAdapter1.Fill(DsReports.dtBalanceSheetAssets)
             End If
-            MySqlDataAdapter1.Fill(DsReports.dtBalanceSheetAssets)
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             If comm.Connection IsNot Nothing Then comm.Connection.Close()
             comm.Dispose()
@@ -128,11 +128,11 @@ Public Class UITotalIncomeStatement
                     .Parameters.AddWithValue("pdate2", dtpto.Value.Date)
                 End With
                 MySqlDataAdapter1.SelectCommand = comm
+                MySqlDataAdapter1.Fill(DsReports.dtBalanceSheetLiability)
             End If
-            MySqlDataAdapter1.Fill(DsReports.dtBalanceSheetLiability)
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             If comm.Connection IsNot Nothing Then comm.Connection.Close()
             comm.Dispose()
@@ -200,7 +200,7 @@ Public Class UITotalIncomeStatement
             fillRevenueStatementByDate()
             ReportViewer1.RefreshReport()
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
     ''' <summary>
