@@ -37,6 +37,10 @@ Partial Public Class UIPettyCashRequest
             End If
 
         Catch ex As Exception
+            clientid = 0
+            ohid = 0
+            pnlClientname.Visible = False
+            MsgBox(ex.Message, MsgBoxStyle.Information, "Bill of Lading")
         End Try
 
 
@@ -160,7 +164,10 @@ Partial Public Class UIPettyCashRequest
                 End If
             End If
         Catch ex As Exception
-
+            clientid = 0
+            ohid = 0
+            pnlClientname.Visible = False
+            MsgBox(ex.Message, MsgBoxStyle.Information, "Bill of Lading")
         End Try
     End Sub
 
@@ -349,6 +356,10 @@ Partial Public Class UIPettyCashRequest
                 End If
             End If
         Catch ex As Exception
+            clientid = 0
+            ohid = 0
+            pnlClientname.Visible = False
+            MsgBox(ex.Message, MsgBoxStyle.Information, "Bill of Lading")
         End Try
 
     End Sub
