@@ -89,9 +89,8 @@ Public Class UIAddEmployeeLoan
                 btnExit.Text = "E&xit"
                 pnlMain.Enabled = False
                 lvResults.Enabled = True
-                ' accountItemName is cleared but cboCashTransfer keeps its selection. Picking the
-                ' same account again raises no SelectedIndexChanged, so the next save stops at
-                ' "Value is required" until a different account is chosen.
+                ' accountItemName and the cboCashTransfer selection are cleared, so the next save
+                ' needs an account picked again.
                 Call cleaner_add()
             Else
                 lblSaveResults.Text = "Save unsuccessful"
@@ -247,6 +246,7 @@ Public Class UIAddEmployeeLoan
     Private Sub cleaner_add()
         txtAmount.Text = ""
         accountItemName = ""
+        cboCashTransfer.SelectedIndex = -1
         txtChequeNumber.Text = ""
         txtNotes.Text = ""
         worker.Start()
