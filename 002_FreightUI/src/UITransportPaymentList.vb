@@ -179,9 +179,13 @@ Public Class UITransportPaymentList
     End Sub
 
     Private Sub lvPaymentList_KeyUp(sender As Object, e As KeyEventArgs) Handles lvPayList.KeyUp
+        Select Case e.KeyCode
+            Case Keys.Up, Keys.Down, Keys.PageUp, Keys.PageDown, Keys.Home, Keys.End
+                Exit Sub
+        End Select
         Try
-            ' Pressing a key in the list re-runs the TextBox1 search, which moves the selection
-            ' back to the first match.
+            ' Pressing any other key in the list re-runs the TextBox1 search, which moves the
+            ' selection back to the first match.
             Dim item As ListViewItem = Me.lvPayList.FindItemWithText(Me.TextBox1.Text, True, 0)
             ' Select the item and scroll it into view
             item.Selected = True
