@@ -581,7 +581,7 @@ Public Class UIExWarehousing
         Try
             Try
                 If dgvDeclarationItems.Rows.Count > 0 Then
-                    CurrentMarker = dgvDeclarationItems.CurrentRow.Cells(0).Value
+                    CurrentMarker = dgvDeclarationItems.CurrentRow.Index
                 End If
             Catch
 
@@ -676,7 +676,7 @@ Public Class UIExWarehousing
             If Not CurrentMarker = -1 Then
 
                 Dim rw = dgvDeclarationItems.Rows.Cast(Of DataGridViewRow)() _
-                        .Where(Function(r) CType(r.Cells(0).Value, Integer) = CurrentMarker) _
+                        .Where(Function(r) r.Index = CurrentMarker) _
                         .FirstOrDefault()
 
                 If Not rw Is Nothing Then
