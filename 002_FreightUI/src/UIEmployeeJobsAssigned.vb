@@ -135,7 +135,7 @@ Public Class UIEmployeeJobsAssigned
                         txtDeliveryRemarks.Text = .DeliveryRemarks
                         dtpDateDelivered.Value = rel.datedelivered
                         dtpDeliveryDateUpdated.Value = rel.DateUpdated
-                        dtpDateClosed.Value = rel.dateClosed
+                        If rel.dateClosed <> Date.MinValue Then dtpDateClosed.Value = rel.dateClosed
                         txtDemmurageDeliveryCharges.Text = .DelDemurrageAmount
 
                         txtDemurrageDeliveryPaidByCompany.Text = rel.DelDemurragePaidByCompany
