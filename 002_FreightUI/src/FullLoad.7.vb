@@ -493,8 +493,9 @@ Partial Public Class FullLoad
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles btnAddTerminal.Click
         Dim portName As String = cboPortOfLoading.Text
         Dim add As New AddTerminal(portName)
-        ' Show returns at once. The reload below runs before the new terminal form is closed.
-        add.Show()
+        ' ShowDialog waits until the new terminal form is closed, so the reload below shows it.
+        add.ShowDialog()
+        add.Dispose()
         Try
             cb.loadterminal(Me.cboDischargeTerminal, CType(cboPortOfLoading.SelectedItem, port).portid)
         Catch ex As Exception

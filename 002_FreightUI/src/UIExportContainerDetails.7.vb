@@ -327,6 +327,7 @@ Partial Public Class UIExportContainerDetails
     Private Sub btnVehicles_Click(sender As Object, e As EventArgs) Handles btnVehicles.Click
         Dim uitv As New UITransportVehicles(LogID, yardID, ClientID, containerID, BookID, 0, "")
         uitv.ShowDialog()
+        uitv.Dispose()
         loadPendingShipment()
     End Sub
 

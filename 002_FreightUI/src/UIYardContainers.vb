@@ -132,5 +132,6 @@ Public Class UIYardContainers
         If r.Booking IsNot Nothing Then bookID = r.Booking.bookingid
         Dim uitv As New UITransportVehicles(r.LogBook.LogID, r.Yard.yardid, r.myClient.clientid, r.Container.shipmentcontainerid, bookID, 0, "")
         uitv.ShowDialog()
+        uitv.Dispose()
     End Sub
 End Class
