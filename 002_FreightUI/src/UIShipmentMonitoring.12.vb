@@ -93,7 +93,7 @@ Partial Public Class UIShipmentMonitoring
     Private Async Sub lvCCVRPetitions_Click(sender As Object, e As EventArgs) Handles lvCCVRPetitionItems.Click
         Try
             fcvrPetitioncleaner()
-            Await GetCCVRPetitionLVObjects()
+            If Await GetCCVRPetitionLVObjects() <> "OK" Then MsgBox("The selected petition could not be loaded", vbExclamation)
         Catch ex As Exception
         End Try
     End Sub

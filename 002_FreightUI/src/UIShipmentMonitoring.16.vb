@@ -28,9 +28,14 @@ Partial Public Class UIShipmentMonitoring
                     housestatus = "ccvr"
                 End If
                 ' Awaited so the select-all box is cleared only after the checked rows are moved
-                ' and the list reloaded.
-                Await MoveLvPendingShipmentObjects()
-                chkbxIDFCheckboxes.Checked = False
+                ' and the list reloaded. On "Error" the list is reloaded, the user is told and the
+                ' box stays as it is.
+                If Await MoveLvPendingShipmentObjects() = "Error" Then
+                    loadPendingShipment()
+                    MsgBox("Some items could not be moved to " & e.ClickedItem.Text & ". Please check the list and try again.", vbOKOnly Or vbExclamation, "Move Items")
+                Else
+                    chkbxIDFCheckboxes.Checked = False
+                End If
             End If
         End If
     End Sub

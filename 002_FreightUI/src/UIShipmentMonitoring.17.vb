@@ -54,8 +54,14 @@ Partial Public Class UIShipmentMonitoring
             If e.ClickedItem.Text = "CCVR" Then
                 housestatus = "ccvr"
             End If
-            Await MoveCCVRPetitionsLVObjects()
-            chkbxCCVRPetitionListViewBoxes.Checked = False
+            ' On "Error" the list is reloaded to show the moves that stood and the user is told;
+            ' the check boxes are cleared only on "OK".
+            If Await MoveCCVRPetitionsLVObjects() = "Error" Then
+                loadCCVRPendingShipmentPetition()
+                MsgBox("Some items could not be moved to " & e.ClickedItem.Text & ". Please check the list and try again.", vbOKOnly Or vbExclamation, "Move Items")
+            Else
+                chkbxCCVRPetitionListViewBoxes.Checked = False
+            End If
         End If
 
     End Sub
@@ -66,7 +72,7 @@ Partial Public Class UIShipmentMonitoring
     ''' selection.
     ''' </summary>
     Private Async Sub lvTrack_Click(sender As Object, e As System.EventArgs) Handles lvTrack.Click
-        Await GetTrackLVObjects()
+        If Await GetTrackLVObjects() <> "OK" Then MsgBox("The selected BL could not be loaded", vbExclamation)
     End Sub
 
 End Class

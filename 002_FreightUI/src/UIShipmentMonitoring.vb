@@ -154,52 +154,70 @@ Partial Public Class UIShipmentMonitoring
     Private Sub loadCCVRPendingShipment()
         Try
             Dim pkg As New package
-            lvCCVRPending.SetObjects(pkg.selectClientPackagesCCVR)
+            Dim pkgArray As ArrayList = pkg.selectClientPackagesCCVR
+            If pkgArray Is Nothing Then MsgBox("CCVR BLs could not be loaded")
+            lvCCVRPending.SetObjects(pkgArray)
             lblCCVRBLs.Text = lvCCVRPending.Items.Count & " BLs"
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
 
     Private Sub loadCCVRPendingShipmentPetition()
         Try
             Dim pkg As New package
-            lvCCVRPetitionItems.SetObjects(pkg.selectCCVRPetitionItems)
+            Dim pkgArray As ArrayList = pkg.selectCCVRPetitionItems
+            If pkgArray Is Nothing Then MsgBox("CCVR petition BLs could not be loaded")
+            lvCCVRPetitionItems.SetObjects(pkgArray)
             lblCCVRPetitionBLs.Text = lvCCVRPetitionItems.Items.Count & " BLs"
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
 
     Private Sub loadHouseTrackingETA()
         Try
             Dim pkg As New package
-            lvTrack.SetObjects(pkg.selectHouseTrackingETA)
+            Dim pkgArray As ArrayList = pkg.selectHouseTrackingETA
+            If pkgArray Is Nothing Then MsgBox("Tracking BLs could not be loaded")
+            lvTrack.SetObjects(pkgArray)
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
 
     Private Sub loadShipmentAtComplianc()
         Try
             Dim pkg As New package
-            lvCompliancePending.SetObjects(pkg.selectClientPackagesCompliance)
+            Dim pkgArray As ArrayList = pkg.selectClientPackagesCompliance
+            If pkgArray Is Nothing Then MsgBox("Compliance BLs could not be loaded")
+            lvCompliancePending.SetObjects(pkgArray)
             lblComplianceBLs.Text = lvCompliancePending.Items.Count & " BLs"
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
 
     Private Sub loadDeliveryPendingShipment()
         Try
             Dim pkg As New package
-            lvDeliveryPending.SetObjects(pkg.selectClientPackagesDelivery)
+            Dim pkgArray As ArrayList = pkg.selectClientPackagesDelivery
+            If pkgArray Is Nothing Then MsgBox("Delivery BLs could not be loaded")
+            lvDeliveryPending.SetObjects(pkgArray)
             lblBLsReleased.Text = lvDeliveryPending.Items.Count & " BLs"
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
 
     Private Sub loadShipmentNotDeliveredMDA()
         Try
             Dim pkg As New package
-            lvMDA.SetObjects(pkg.selectClientPackagesNotDelivered)
+            Dim pkgArray As ArrayList = pkg.selectClientPackagesNotDelivered
+            If pkgArray Is Nothing Then MsgBox("MDA BLs could not be loaded")
+            lvMDA.SetObjects(pkgArray)
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -464,6 +482,7 @@ Partial Public Class UIShipmentMonitoring
             loadShipmentBOE()
             worker.Start()
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Bill of Entry")
         End Try
     End Sub
 
@@ -1106,12 +1125,14 @@ Partial Public Class UIShipmentMonitoring
     Private Sub btnTrackTerminal_Click(sender As Object, e As EventArgs) Handles btnTrackTerminal.Click
         Dim frm As New AddTerminal(dischargePortName_Exam)
         frm.ShowDialog()
+        frm.Dispose()
         ld.loadterminal(cboTrackTerminal, dischargePortID_Exam)
     End Sub
 
     Private Sub btnVessel_Click(sender As Object, e As EventArgs) Handles btnVessel.Click
         Dim frm As New AddVessel("Sea", cboVessel.Text, cboShippingLine.Text)
         frm.ShowDialog()
+        frm.Dispose()
         If _shipLineID <> 0 Then ld.loadvessels(cboVessel, _shipLineID)
     End Sub
 
