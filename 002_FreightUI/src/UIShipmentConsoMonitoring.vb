@@ -152,6 +152,8 @@ Partial Public Class UIShipmentConsoMonitoring
             lvFHS.SetObjects(conso.selecttrackingConsolidation(NorrarixID_FHS))
             If lvFHS.GetItemCount = 1 Then
                 Dim one As trackingconsolidation = lvFHS.GetModelObject(0)
+                ' The D.O. box is set first, because its handler overwrites the status and remarks.
+                chkbxIntDelOrder.Checked = one.InternalDORelease
                 cboFreeHandStatus.Text = one.TrackingStatus
                 txtFreehandRemarks.Text = one.ShippingRemarks
                 chkbxFreehandPaid.Checked = one.AdminChargesPaid
@@ -159,8 +161,10 @@ Partial Public Class UIShipmentConsoMonitoring
                 chkbxReadyForBilling.Checked = one.Readyforbilling
                 chkbxToBeClearedByCompany.Checked = one.ClearingByCompany
                 If one.DocsReceived Then dtpDateFileReceived.Value = one.DateDocsReceived
+                If one.InternalDORelease Then dtpIntDelOrder.Value = one.InternalDOReleaseDate
             End If
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
     Private Sub btnFHSAdd_Click(sender As Object, e As EventArgs) Handles btnFHSAdd.Click
