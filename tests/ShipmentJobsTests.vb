@@ -202,6 +202,23 @@ Public Class ShipmentJobsTests
         Assert.Equal("SHIPPING LINE", CStr(Scalar("SELECT trackingstatus FROM norrarix WHERE norrarixid = @p0", houseId)))
     End Sub
     <Fact>
+    Public Sub UIShipmentConsoMonitoring_UpdatesAPickupAndKeepsItsInternalReleaseDate()
+        TestDatabase.Use()
+        Rights(True)
+        Dim bl As String = Unique("PU")
+        Dim master As Integer = TestData.Insert("INSERT INTO oceanmasters (BillOfLading, ETA, JobNumber, JobType) VALUES (@p0, CURDATE(), @p0, 'PICKUP')", bl)
+        Dim houseId As Integer = TestData.Insert("INSERT INTO norrarix (oceanmasterid, clientid, HouseBillOfLading, trackingstatus) VALUES (@p0, @p1, @p2, 'EXPECTED')", master, TestData.Insert("INSERT INTO clients (clientname) VALUES (@p0)", Unique("MELCOM ")), bl)
+        TestData.Insert("INSERT INTO trackingpickup (NorrarixID, InternalDORelease, InternalDOReleaseDate) VALUES (@p0, 1, '2024-03-15')", houseId)
+        Using f As New FreightUI.UIShipmentConsoMonitoring
+            Quietly(Sub() f.Show())
+            Ctl(Of ComponentFactory.Krypton.Navigator.KryptonNavigator)(f, "krNavShipment").SelectedPage = Ctl(Of ComponentFactory.Krypton.Navigator.KryptonPage)(f, "krPagePickup")
+            Settling()
+            ClickRow(f, "lvPickUpPending1", Function(o) CType(o, package).norrarix.norrarixid = houseId)
+            Quietly(Sub() Click(f, "btnPickupAdd"))
+        End Using
+        Assert.Equal(#3/15/2024#, CDate(Scalar("SELECT InternalDOReleaseDate FROM trackingpickup WHERE NorrarixID = @p0", houseId)))
+    End Sub
+    <Fact>
     Public Sub UIDeliveryOrderLetter_KeepsTheCollectorAndShowsTheHouseOnTheLetter()
         TestDatabase.Use()
         Rights(True)
@@ -286,6 +303,24 @@ Public Class ShipmentJobsTests
             Assert.True(Ctl(Of ListView)(f, "lvContainers").Items(0).Checked)
         End Using
         Assert.Equal(houseId, CInt(Scalar("SELECT norrarixid FROM pettycashrequests WHERE ContainerNumber = @p0", box)))
+    End Sub
+    <Fact>
+    Public Sub UIPettyCashRequest_ShowsARequestOnNoHouseAfterOneOnAHouse()
+        TestDatabase.Use()
+        Rights(True)
+        Dim bl As String = Unique("HB")
+        Dim master As Integer = TestData.Insert("INSERT INTO oceanmasters (BillOfLading, ETA, JobNumber) VALUES (@p0, CURDATE(), @p0)", bl)
+        Dim houseId As Integer = TestData.Insert("INSERT INTO norrarix (oceanmasterid, clientid, HouseBillOfLading) VALUES (@p0, @p1, @p2)", master, TestData.Insert("INSERT INTO clients (clientname) VALUES (@p0)", Unique("FANMILK ")), bl)
+        ' Two taxi fares: one billed to the house, one not.
+        Dim taxi As Integer = TestData.Insert("INSERT INTO charges (chargename, chargetype) VALUES (@p0, 'e')", Unique("TAXI FARE "))
+        Dim billed As Integer = TestData.Insert("INSERT INTO pettycashrequests (descriptionid, expenseamount, expenseuserid, oceanmasterid, norrarixid) VALUES (@p0, 40, 1, @p1, @p2)", taxi, master, houseId)
+        Dim other As Integer = TestData.Insert("INSERT INTO pettycashrequests (descriptionid, expenseamount, expenseuserid) VALUES (@p0, 25, 1)", taxi)
+        Using f As New FreightUI.UIPettyCashRequest
+            Quietly(Sub() f.Show())
+            ClickRow(f, "lvAccountsCur", Function(o) CType(o, pettycashtransaction).pettycashtransid = billed)
+            ClickRow(f, "lvAccountsCur", Function(o) CType(o, pettycashtransaction).pettycashtransid = other)
+            Assert.Equal({"False", ""}, {CStr(Ctl(Of CheckBox)(f, "chkbxBillable").Checked), Ctl(Of Control)(f, "txtHouseBL").Text})
+        End Using
     End Sub
     <Fact>
     Public Sub UIAddEstimateCurrencyOnly_OpensAQuotationWithItsLinesAndDeletesOne()

@@ -362,10 +362,14 @@ Public Class ShipmentTests
             Quietly(Sub() Click(f, "btnRelAdd"))
             Assert.Equal(1, Ctl(Of ListView)(f, "lvRel").Items.Count)
             Move(f, "krPageExamination", "lvExaminationPending", "chkbxExaminationCheckboxes", "ToolStripMenuItem23", houseId)
+            ' The delivery record already holds demurrage amounts: an update that leaves their boxes alone keeps them.
+            TestData.Insert("INSERT INTO trackingrelease (norrarixid, DemurrageAmount, DemurragePaidByCompany, DemurragePaidByConsignee) VALUES (@p0, 500, 200, 300)", houseId)
             Show(f, "krPageDelivery")
             Pick(f, "lvDeliveryPending", houseId)
             Quietly(Sub() Click(f, "btnReleaseAdd"))
             Assert.Equal(1, Ctl(Of ListView)(f, "lvRelease1").Items.Count)
+            Dim rel As LansaVex.trackingrelease = Ctl(Of BrightIdeasSoftware.ObjectListView)(f, "lvRelease1").Objects.Cast(Of LansaVex.trackingrelease).Single()
+            Assert.Equal({500D, 200D, 300D}, {rel.DelDemurrageAmount, rel.DelDemurragePaidByCompany, rel.DelDemurragePaidByConsignee})
             Move(f, "krPageDelivery", "lvDeliveryPending", "chkbxDeliveryCheckboxes", "ToolStripMenuItem26", houseId)
             Assert.DoesNotContain(Ctl(Of ListView)(f, "lvDeliveryPending").Items.Cast(Of BrightIdeasSoftware.OLVListItem), Function(r) CType(r.RowObject, LansaVex.package).norrarix.norrarixid = houseId)
         End Using
@@ -502,8 +506,13 @@ Public Class ShipmentTests
         House(bl, Unique("GHACEM "))
         Using f As New FreightUI.UIPortCalls
             Quietly(Sub() f.Show())
+            ' A found BL corrected to one that matches no house: Add saves no call for the house first typed.
             Ctl(Of Control)(f, "txtBLNo").Text = bl
+            Ctl(Of Control)(f, "txtBLNo").Text = bl & "X"
             Ctl(Of Control)(f, "txtCallNumber").Text = "CALL-" & bl
+            Quietly(Sub() Click(f, "btnAdd"))
+            Assert.DoesNotContain("CALL-" & bl, Ctl(Of BrightIdeasSoftware.ObjectListView)(f, "lvStevedore").Objects.Cast(Of LansaVex.portcall).Select(Function(c) c.PortCallNumber))
+            Ctl(Of Control)(f, "txtBLNo").Text = bl
             Quietly(Sub() Click(f, "btnAdd"))
             Assert.Contains("CALL-" & bl, Ctl(Of BrightIdeasSoftware.ObjectListView)(f, "lvStevedore").Objects.Cast(Of LansaVex.portcall).Select(Function(c) c.PortCallNumber))
         End Using

@@ -264,6 +264,19 @@ Public Class StartPageTests
             Next
             Assert.Equal({"DEC" & t & "A", "DEC" & t & "B"}, Texts(f, "lvExports", 1))
             Assert.Equal({"BURKINA FASO", "MALI"}, Texts(f, "lvExports", 4))
+            ' The export of 4 updated unchanged keeps 4; raised to 8 it would take 11 of the 10 packages and is refused.
+            Ctl(Of ListView)(f, "lvExports").Items(0).Selected = True
+            Raise(f, "lvExports_Click")
+            Click(f, "btnAdd")
+            Assert.Empty(Answering(Sub() Click(f, "btnAdd")))
+            Assert.Equal({"4", "3"}, Texts(f, "lvExports", 0))
+            Ctl(Of ListView)(f, "lvExports").Items(0).Selected = True
+            Raise(f, "lvExports_Click")
+            Click(f, "btnAdd")
+            Ctl(Of TextBox)(f, "txtQuantity").Text = "8"
+            Assert.Equal({"Not enough packages"}, Answering(Sub() Click(f, "btnAdd")).Select(Function(m2) m2.Split(":"c)(1).Trim()).ToArray())
+            Click(f, "btnExit")
+            Assert.Equal({"4", "3"}, Texts(f, "lvExports", 0))
             Ctl(Of ListView)(f, "lvItems").Items(0).Selected = True
             Raise(f, "lvItems_Click")
             Pick(f, "cboAuthorisedBy", "STOREMAN" & t)
@@ -540,8 +553,15 @@ Public Class StartPageTests
         TestData.Insert("INSERT INTO packages (norrarixid, description) VALUES (@p0, 'OLD CRATE')", h)
         TestData.Insert("INSERT INTO oceanmasters (ETA, BillOfLading) VALUES (CURDATE(), @p0)", "NEW" & t)
         TestData.Insert("INSERT INTO expensestransactions (expenseamount, expensedate, DescribeExpense) VALUES (10, '2001-03-04', @p0), (20, CURDATE(), @p0)", "PURGE " & t)
+        Dim young As Date = Now.Date.AddYears(-3).AddDays(1)
+        TestData.Insert("INSERT INTO oceanmasters (ETA, BillOfLading) VALUES (@p0, @p1)", young, "YOUNG" & t)
         Using f As New FreightUI.UIPurgeDatabase
             Assert.Empty(Answering(Sub() f.Show()))
+            Ctl(Of DateTimePicker)(f, "dtpFrom").Value = young
+            Ctl(Of DateTimePicker)(f, "dtpTo").Value = young
+            Ctl(Of CheckBox)(f, "chkMaster").Checked = True
+            Assert.Equal({"Cannot delete: Cannot delete records less than 3 years"}, Answering(Sub() Click(f, "btnPurge"), yes:=True))
+            Assert.Equal(1L, CLng(Scalar("SELECT COUNT(*) FROM oceanmasters WHERE BillOfLading = @p0", "YOUNG" & t)))
             Ctl(Of DateTimePicker)(f, "dtpFrom").Value = #1/1/2001#
             Ctl(Of DateTimePicker)(f, "dtpTo").Value = #12/31/2001#
             Ctl(Of CheckBox)(f, "chkMaster").Checked = True
