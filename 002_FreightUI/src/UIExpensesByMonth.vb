@@ -22,8 +22,8 @@ Public Class UIExpensesByMonth
                     .Parameters.AddWithValue("pdate1", dtpto.Value.Date)
                 End With
                 MySqlDataAdapter1.SelectCommand = mysqlcomd
+                MySqlDataAdapter1.Fill(DAccounting.dtExpensesByMonths)
             End If
-            MySqlDataAdapter1.Fill(DAccounting.dtExpensesByMonths)
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical)
 

@@ -10,6 +10,7 @@ Public Class UIExpensesManagement
     Private Sub companydetails()
         Dim cmd As New MySqlCommand
         Try
+            dsFreight.dtCompanyDetails.Clear()
             If mycon.connect Then
                 With cmd
                     .Connection = mycon._cn
@@ -19,10 +20,9 @@ Public Class UIExpensesManagement
                 ' All three loaders share this adapter, so each one points it at its own command
                 ' before filling.
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
             End If
 
-            dsFreight.dtCompanyDetails.Clear()
-            MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
         Catch ex As Exception
             MessageBox.Show(ex.Message)
 
@@ -43,9 +43,9 @@ Public Class UIExpensesManagement
                     .CommandType = CommandType.Text
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(dsFreight.dtCurrency)
             End If
 
-            MySqlDataAdapter1.Fill(dsFreight.dtCurrency)
         Catch ex As Exception
             MessageBox.Show(ex.Message)
 

@@ -76,10 +76,10 @@ Public Class UIExpensesSummary
                     .Parameters.AddWithValue("pdate1", dtpto.Value.Date)
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                ' Any error is shown. The table stays cleared and the report still renders without
+                ' those rows.
+                MySqlDataAdapter1.Fill(DAccounting.dtDailySummary)
             End If
-            ' Any error is shown. The table stays cleared and the report still renders without
-            ' those rows.
-            MySqlDataAdapter1.Fill(DAccounting.dtDailySummary)
         Catch ex As Exception
             MsgBox(ex.Message)
 
@@ -101,8 +101,8 @@ Public Class UIExpensesSummary
                     .Parameters.AddWithValue("pdate1", dtpto.Value.Date)
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(DAccounting.dtTransportExpenses)
             End If
-            MySqlDataAdapter1.Fill(DAccounting.dtTransportExpenses)
         Catch ex As Exception
             MsgBox(ex.Message)
 
@@ -139,8 +139,8 @@ Public Class UIExpensesSummary
                     .CommandType = CommandType.Text
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(dsFreight.dtCurrency)
             End If
-            MySqlDataAdapter1.Fill(dsFreight.dtCurrency)
         Catch ex As Exception
             MsgBox(ex.Message)
 
@@ -163,8 +163,8 @@ Public Class UIExpensesSummary
 
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(DAccounting.dtDriverAccDetails)
             End If
-            MySqlDataAdapter1.Fill(DAccounting.dtDriverAccDetails)
         Catch ex As Exception
             MsgBox(ex.Message)
 
@@ -265,8 +265,8 @@ Public Class UIExpensesSummary
 
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(DAccounting.dtApproveSummary)
             End If
-            MySqlDataAdapter1.Fill(DAccounting.dtApproveSummary)
         Catch ex As Exception
             MsgBox(ex.Message)
 

@@ -125,8 +125,8 @@ Public Class UIExportPending
                     .CommandType = CommandType.StoredProcedure
                 End With
                 MySqlDataAdapter1.SelectCommand = _cm
+                Me.MySqlDataAdapter1.Fill(Me.dsNorrarix.dtPendingExport)
             End If
-            Me.MySqlDataAdapter1.Fill(Me.dsNorrarix.dtPendingExport)
 
         Catch ex As Exception
             MessageBox.Show(ex.Message)
@@ -147,8 +147,8 @@ Public Class UIExportPending
                     .CommandType = CommandType.StoredProcedure
                 End With
                 MySqlDataAdapter1.SelectCommand = _cm
+                Me.MySqlDataAdapter1.Fill(Me.dsNorrarix.dtPendingExportSummary)
             End If
-            Me.MySqlDataAdapter1.Fill(Me.dsNorrarix.dtPendingExportSummary)
 
         Catch ex As Exception
             MessageBox.Show(ex.Message)
@@ -173,8 +173,8 @@ Public Class UIExportPending
                     .Parameters.AddWithValue("pdateto", Me.dtpto.Value.Date)
                 End With
                 MySqlDataAdapter1.SelectCommand = _cm
+                Me.MySqlDataAdapter1.Fill(Me.dsNorrarix.dtConsoReports)
             End If
-            Me.MySqlDataAdapter1.Fill(Me.dsNorrarix.dtConsoReports)
 
         Catch ex As Exception
             MessageBox.Show(ex.Message)
@@ -200,8 +200,8 @@ Public Class UIExportPending
                     .Parameters.AddWithValue("pClientID", clientID)
                 End With
                 MySqlDataAdapter1.SelectCommand = _cm
+                Me.MySqlDataAdapter1.Fill(Me.dsNorrarix.dtExportShipped)
             End If
-            Me.MySqlDataAdapter1.Fill(Me.dsNorrarix.dtExportShipped)
 
         Catch ex As Exception
             MessageBox.Show(ex.Message)
@@ -230,8 +230,8 @@ Public Class UIExportPending
                     .Parameters.AddWithValue("pClientID", clientID)
                 End With
                 MySqlDataAdapter1.SelectCommand = _cm
+                Me.MySqlDataAdapter1.Fill(Me.dsNorrarix.dtPendingExport)
             End If
-            Me.MySqlDataAdapter1.Fill(Me.dsNorrarix.dtPendingExport)
 
         Catch ex As Exception
             MessageBox.Show(ex.Message)
@@ -255,8 +255,8 @@ Public Class UIExportPending
                     .Parameters.AddWithValue("pClientID", clientID)
                 End With
                 MySqlDataAdapter1.SelectCommand = _cm
+                Me.MySqlDataAdapter1.Fill(Me.dsNorrarix.dtExportByLogDate)
             End If
-            Me.MySqlDataAdapter1.Fill(Me.dsNorrarix.dtExportByLogDate)
 
         Catch ex As Exception
             MessageBox.Show(ex.Message)
@@ -281,8 +281,8 @@ Public Class UIExportPending
                     .Parameters.AddWithValue("pClientID", clientID)
                 End With
                 MySqlDataAdapter1.SelectCommand = _cm
+                Me.MySqlDataAdapter1.Fill(Me.dsNorrarix.dtShippedSummary)
             End If
-            Me.MySqlDataAdapter1.Fill(Me.dsNorrarix.dtShippedSummary)
 
         Catch ex As Exception
             MessageBox.Show(ex.Message)
@@ -311,8 +311,8 @@ Public Class UIExportPending
                     .Parameters.AddWithValue("pClientID", clientID)
                 End With
                 MySqlDataAdapter1.SelectCommand = _cm
+                Me.MySqlDataAdapter1.Fill(Me.dsNorrarix.dtPendingExportSummary)
             End If
-            Me.MySqlDataAdapter1.Fill(Me.dsNorrarix.dtPendingExportSummary)
 
         Catch ex As Exception
             MessageBox.Show(ex.Message)
@@ -336,8 +336,8 @@ Public Class UIExportPending
                     .Parameters.AddWithValue("pClientID", clientID)
                 End With
                 MySqlDataAdapter1.SelectCommand = _cm
+                Me.MySqlDataAdapter1.Fill(Me.dsNorrarix.dtExportLogDateSummary)
             End If
-            Me.MySqlDataAdapter1.Fill(Me.dsNorrarix.dtExportLogDateSummary)
 
         Catch ex As Exception
             MessageBox.Show(ex.Message)
@@ -361,8 +361,8 @@ Public Class UIExportPending
                     .Parameters.AddWithValue("pClientID", clientID)
                 End With
                 MySqlDataAdapter1.SelectCommand = _cm
+                Me.MySqlDataAdapter1.Fill(Me.dsNorrarix.dtExportLogDateSummaryClient)
             End If
-            Me.MySqlDataAdapter1.Fill(Me.dsNorrarix.dtExportLogDateSummaryClient)
 
         Catch ex As Exception
             MessageBox.Show(ex.Message)

@@ -14,6 +14,7 @@ Public Class UIFixedAssetReportList
     Private Sub companydetails()
         Dim com As New MySqlCommand
         Try
+            dsFreight.dtCompanyDetails.Clear()
             If mycon.connect = True Then
                 With com
                     .Connection = mycon._cn
@@ -21,10 +22,9 @@ Public Class UIFixedAssetReportList
                     .CommandType = CommandType.Text
                 End With
                 MySqlDataAdapter1.SelectCommand = com
+                MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
             End If
 
-            dsFreight.dtCompanyDetails.Clear()
-            MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
 
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Company Details", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -58,9 +58,9 @@ Public Class UIFixedAssetReportList
                 ' The adapter is shared by every loader, so its SelectCommand is replaced before
                 ' each Fill.
                 MySqlDataAdapter1.SelectCommand = com
+                MySqlDataAdapter1.Fill(DsReports.dtFixedAssets)
             End If
 
-            MySqlDataAdapter1.Fill(DsReports.dtFixedAssets)
 
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Fixed Assets", MessageBoxButtons.OK, MessageBoxIcon.Error)

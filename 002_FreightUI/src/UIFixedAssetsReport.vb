@@ -18,6 +18,7 @@ Public Class UIFixedAssetsReport
     Private Sub companydetails()
         Dim cmd As New MySqlCommand
         Try
+            Me.dsFreight.dtCompanyDetails.Clear()
             If mycon.connect Then
                 With cmd
                     .Connection = mycon._cn
@@ -25,9 +26,8 @@ Public Class UIFixedAssetsReport
                     .CommandType = CommandType.Text
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(Me.dsFreight.dtCompanyDetails)
             End If
-            Me.dsFreight.dtCompanyDetails.Clear()
-            MySqlDataAdapter1.Fill(Me.dsFreight.dtCompanyDetails)
         Catch ex2 As Exception
             MessageBox.Show(ex2.Message)
         Finally
@@ -95,8 +95,8 @@ Public Class UIFixedAssetsReport
                     .CommandType = CommandType.StoredProcedure
                 End With
                 Me.MySqlDataAdapter1.SelectCommand = cmd
+                Me.MySqlDataAdapter1.Fill(Me.DsReports.dtFixedAssets)
             End If
-            Me.MySqlDataAdapter1.Fill(Me.DsReports.dtFixedAssets)
         Catch ex2 As Exception
             MessageBox.Show(ex2.Message)
         Finally
@@ -121,8 +121,8 @@ Public Class UIFixedAssetsReport
                     .ExecuteNonQuery()
                 End With
                 Me.MySqlDataAdapter1.SelectCommand = cmd
+                Me.MySqlDataAdapter1.Fill(Me.DsReports.dtFixedAssets)
             End If
-            Me.MySqlDataAdapter1.Fill(Me.DsReports.dtFixedAssets)
         Catch ex2 As Exception
             MessageBox.Show(ex2.Message)
         Finally

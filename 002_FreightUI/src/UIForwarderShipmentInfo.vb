@@ -53,8 +53,8 @@ Public Class UIForwarderShipmentInfo
                 ' The adapter is shared by every query on the form, so its SelectCommand is
                 ' replaced before each Fill.
                 MySqlDataAdapter1.SelectCommand = mycommand
+                MySqlDataAdapter1.Fill(DsReports.dtTotalContainers)
             End If
-            MySqlDataAdapter1.Fill(DsReports.dtTotalContainers)
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
@@ -224,8 +224,8 @@ Public Class UIForwarderShipmentInfo
                     .Parameters.AddWithValue("pdateto", dateto)
                 End With
                 MySqlDataAdapter1.SelectCommand = mycommand
+                MySqlDataAdapter1.Fill(DsReports.dtTotalContainers)
             End If
-            MySqlDataAdapter1.Fill(DsReports.dtTotalContainers)
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
@@ -327,6 +327,7 @@ Public Class UIForwarderShipmentInfo
         Dim mycommand As New MySql.Data.MySqlClient.MySqlCommand
         Try
 
+            dsFreight.dtCompanyDetails.Clear()
             If mycon.connect = True Then
                 With mycommand
                     .Connection = mycon._cn
@@ -335,9 +336,8 @@ Public Class UIForwarderShipmentInfo
                 End With
 
                 MySqlDataAdapter1.SelectCommand = mycommand
+                MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
             End If
-            dsFreight.dtCompanyDetails.Clear()
-            MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally

@@ -45,8 +45,8 @@ Public Class UIFreightAdminFeeOrigin
                     .CommandType = CommandType.Text
                 End With
                 MySqlDataAdapter1.SelectCommand = MycmTemp
+                MySqlDataAdapter1.Fill(DsFreight.dtCurrency)
             End If
-            MySqlDataAdapter1.Fill(DsFreight.dtCurrency)
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         Finally
@@ -198,8 +198,8 @@ Public Class UIFreightAdminFeeOrigin
                     .Parameters.AddWithValue("pdateto", dtpto.Value.Date)
                 End With
                 MySqlDataAdapter1.SelectCommand = MyCmTemp
+                MySqlDataAdapter1.Fill(DsFreight.dtFreightPayments1)
             End If
-            MySqlDataAdapter1.Fill(DsFreight.dtFreightPayments1)
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         Finally
@@ -211,6 +211,7 @@ Public Class UIFreightAdminFeeOrigin
     Private Sub companydetails()
         Dim MycmTemp As New MySqlCommand
         Try
+            DsFreight.dtCompanyDetails.Clear()
             If mycon.connect = True Then
                 With MycmTemp
                     .Connection = mycon._cn
@@ -218,9 +219,8 @@ Public Class UIFreightAdminFeeOrigin
                     .CommandType = CommandType.Text
                 End With
                 MySqlDataAdapter1.SelectCommand = MycmTemp
+                MySqlDataAdapter1.Fill(DsFreight.dtCompanyDetails)
             End If
-            DsFreight.dtCompanyDetails.Clear()
-            MySqlDataAdapter1.Fill(DsFreight.dtCompanyDetails)
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         Finally

@@ -36,10 +36,10 @@ Public Class UIFreightCashTransactions
                     .CommandType = CommandType.StoredProcedure
                     MySqlDataAdapter1.SelectCommand = coma
                 End With
+                ' Any error here is caught and shown to the user, and the report renders with whatever
+                ' the tables hold.
+                MySqlDataAdapter1.Fill(Me.dsReports.dtBankTransactions)
             End If
-            ' Any error here is caught and shown to the user, and the report renders with whatever
-            ' the tables hold.
-            MySqlDataAdapter1.Fill(Me.dsReports.dtBankTransactions)
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation)
 
@@ -57,6 +57,7 @@ Public Class UIFreightCashTransactions
         Try
 
 
+            Me.dsReports.dtCompanyDetails.Clear()
             If mycon.connect Then
                 With coma
                     .Connection = mycon._cn
@@ -64,9 +65,8 @@ Public Class UIFreightCashTransactions
                     .CommandType = CommandType.Text
                     MySqlDataAdapter1.SelectCommand = coma
                 End With
+                MySqlDataAdapter1.Fill(Me.dsReports.dtCompanyDetails)
             End If
-            Me.dsReports.dtCompanyDetails.Clear()
-            MySqlDataAdapter1.Fill(Me.dsReports.dtCompanyDetails)
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation)
 

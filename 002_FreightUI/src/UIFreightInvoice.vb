@@ -110,8 +110,8 @@ Public Class UIFreightInvoice
                 End With
                 MySqlDataAdapter1.SelectCommand = myCommand
 
+                MySqlDataAdapter1.Fill(Me.dsFreight.dtFreightInvoice)
             End If
-            MySqlDataAdapter1.Fill(Me.dsFreight.dtFreightInvoice)
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         Finally

@@ -68,8 +68,8 @@ Public Class UIFreightUKAdminInvoice
                 ' The shared adapter gets a new SelectCommand in each fill method, so the command
                 ' must be assigned before every Fill.
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(Me.dsFreight.dtCurrency) 'fill dataset
             End If
-            MySqlDataAdapter1.Fill(Me.dsFreight.dtCurrency) 'fill dataset
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
@@ -89,8 +89,8 @@ Public Class UIFreightUKAdminInvoice
                     .CommandType = CommandType.Text
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(Me.dsFreight.dtFreightCurrencyRate) 'fill dataset
             End If
-            MySqlDataAdapter1.Fill(Me.dsFreight.dtFreightCurrencyRate) 'fill dataset
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
@@ -115,8 +115,8 @@ Public Class UIFreightUKAdminInvoice
                     .Parameters.AddWithValue("pDate", date1)
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(Me.dsFreight.dtFreightInvoice) 'fill dataset
             End If
-            MySqlDataAdapter1.Fill(Me.dsFreight.dtFreightInvoice) 'fill dataset
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
@@ -128,6 +128,7 @@ Public Class UIFreightUKAdminInvoice
     Private Sub companydetails()
         Dim cmd As New MySqlClient.MySqlCommand
         Try
+            Me.dsFreight.dtCompanyDetails.Clear()
             If mycon.connect() Then
 
                 With cmd
@@ -136,9 +137,8 @@ Public Class UIFreightUKAdminInvoice
                     .CommandType = CommandType.Text
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(Me.dsFreight.dtCompanyDetails) 'fill dataset
             End If
-            Me.dsFreight.dtCompanyDetails.Clear()
-            MySqlDataAdapter1.Fill(Me.dsFreight.dtCompanyDetails) 'fill dataset
 
         Catch ex As Exception
             MsgBox(ex.Message)

@@ -47,8 +47,8 @@ Public Class UIFumigationRpt
                     .Parameters.AddWithValue("pBOL", BL)
                 End With
                 MySqlDataAdapter1.SelectCommand = Scom
+                Me.MySqlDataAdapter1.Fill(Me.DsFreight.dtManifestShippers)
             End If
-            Me.MySqlDataAdapter1.Fill(Me.DsFreight.dtManifestShippers)
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Shippers", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally

@@ -49,8 +49,8 @@ Public Class UIGCNetSummary
                     ' MySqlDataAdapter1 is shared by every fill routine, and each one swaps in its
                     ' own SelectCommand. Two fills must not use the adapter at the same time.
                     Me.MySqlDataAdapter1.SelectCommand = sqlcomm
+                    MySqlDataAdapter1.Fill(Me.dsManagement.dtGCNet)
                 End If
-                MySqlDataAdapter1.Fill(Me.dsManagement.dtGCNet)
 
             End With
 
@@ -121,8 +121,8 @@ Public Class UIGCNetSummary
 
 
                     Me.MySqlDataAdapter1.SelectCommand = sqlcomm
+                    MySqlDataAdapter1.Fill(Me.dsManagement.dtGCNet1)
                 End If
-                MySqlDataAdapter1.Fill(Me.dsManagement.dtGCNet1)
 
             End With
 
@@ -404,15 +404,15 @@ Public Class UIGCNetSummary
 
 
             With sqlcomm
+                Me.dsFreight.dtCompanyDetails.Clear()
                 If mycon.connect Then
                     .Connection = mycon._cn
                     .CommandText = "select * from companydetails"
                     .CommandType = CommandType.Text
                     Me.MySqlDataAdapter1.SelectCommand = sqlcomm
 
+                    MySqlDataAdapter1.Fill(Me.dsFreight.dtCompanyDetails)
                 End If
-                Me.dsFreight.dtCompanyDetails.Clear()
-                MySqlDataAdapter1.Fill(Me.dsFreight.dtCompanyDetails)
 
             End With
 
@@ -510,9 +510,8 @@ Public Class UIGCNetSummary
                     .Parameters.AddWithValue("pdateto", dateto)
 
                     Me.MySqlDataAdapter1.SelectCommand = sqlcomm
+                    Await MySqlDataAdapter1.FillAsync(Me.dsManagement.dtGCNetQtr)
                 End If
-                Await MySqlDataAdapter1.FillAsync(Me.dsManagement.dtGCNetQtr)
-                ReportViewer3.RefreshReport()
 
             End With
 

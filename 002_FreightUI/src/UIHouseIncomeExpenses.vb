@@ -22,8 +22,8 @@ Public Class UIHouseIncomeExpenses
                     .commandtype = CommandType.Text
                 End With 
                 Me.MySqlDataAdapter1.SelectCommand = mycmd 
+                Me.MySqlDataAdapter1.Fill(Me.dsFreight.dtCurrency)
             End If
-            Me.MySqlDataAdapter1.Fill(Me.dsFreight.dtCurrency)
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally 
@@ -50,8 +50,8 @@ Public Class UIHouseIncomeExpenses
                 ' All loaders share one adapter, so each must set SelectCommand just before its
                 ' own Fill.
                 Me.MySqlDataAdapter1.SelectCommand = mycmd
+                Me.MySqlDataAdapter1.Fill(Me.dsInvoice.dtExpensesSummary)
             End If
-            Me.MySqlDataAdapter1.Fill(Me.dsInvoice.dtExpensesSummary)
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
@@ -102,8 +102,8 @@ Public Class UIHouseIncomeExpenses
                     .Parameters.AddWithValue("pcontainernumber", txtContainer.Text)
                 End With
                 Me.MySqlDataAdapter1.SelectCommand = mycmd
+                Me.MySqlDataAdapter1.Fill(Me.dsInvoiceDetail.dtHouseIncomeExpenses)
             End If
-            Me.MySqlDataAdapter1.Fill(Me.dsInvoiceDetail.dtHouseIncomeExpenses)
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
@@ -122,8 +122,8 @@ Public Class UIHouseIncomeExpenses
                     .CommandType = CommandType.Text
                 End With
                 Me.MySqlDataAdapter1.SelectCommand = mycmd
+                Me.MySqlDataAdapter1.Fill(Me.dsFreight.dtCompanyDetails)
             End If
-            Me.MySqlDataAdapter1.Fill(Me.dsFreight.dtCompanyDetails)
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally

@@ -61,8 +61,8 @@ Public Class UIInvoicePayment
                     .CommandType = CommandType.Text
                 End With
                 MySqlDataAdapter1.SelectCommand = myCmd
+                MySqlDataAdapter1.Fill(Me.dsFreight.dtCurrency)
             End If
-            MySqlDataAdapter1.Fill(Me.dsFreight.dtCurrency)
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         Finally
@@ -90,8 +90,8 @@ Public Class UIInvoicePayment
                     .Parameters.AddWithValue("pinvoiceid", vinvoiceid)
                 End With
                 MySqlDataAdapter1.SelectCommand = myCmd
+                MySqlDataAdapter1.Fill(Me.dsInvoice.dtClientPayment)
             End If
-            MySqlDataAdapter1.Fill(Me.dsInvoice.dtClientPayment)
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         Finally
@@ -102,6 +102,7 @@ Public Class UIInvoicePayment
     Private Sub companydetails()
         Dim myCmd As New MySqlCommand
         Try
+            Me.dsFreight.dtCompanyDetails.Clear()
             If mycon.connect = True Then
                 With myCmd
                     .Connection = mycon._cn
@@ -109,9 +110,8 @@ Public Class UIInvoicePayment
                     .CommandType = CommandType.Text
                 End With
                 MySqlDataAdapter1.SelectCommand = myCmd
+                MySqlDataAdapter1.Fill(Me.dsFreight.dtCompanyDetails)
             End If
-            Me.dsFreight.dtCompanyDetails.Clear()
-            MySqlDataAdapter1.Fill(Me.dsFreight.dtCompanyDetails)
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         Finally
@@ -135,8 +135,8 @@ Public Class UIInvoicePayment
                     .Parameters.AddWithValue("@clid", _clid)
                 End With
                 MySqlDataAdapter1.SelectCommand = myCmd
+                MySqlDataAdapter1.Fill(Me.dsInvoice.dtcredits)
             End If
-            MySqlDataAdapter1.Fill(Me.dsInvoice.dtcredits)
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         Finally
@@ -157,8 +157,8 @@ Public Class UIInvoicePayment
                     .Parameters.AddWithValue("pnorrarixid", _hse)
                 End With
                 MySqlDataAdapter1.SelectCommand = myCmd
+                MySqlDataAdapter1.Fill(Me.dsFreight.dtPackageItems)
             End If
-            MySqlDataAdapter1.Fill(Me.dsFreight.dtPackageItems)
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         Finally

@@ -71,8 +71,8 @@ Public Class UIInvoicePaymentCurrency
                 End With
                 MySqlDataAdapter1.SelectCommand = sqlcmd
 
+                MySqlDataAdapter1.Fill(Me.dsFreight.dtCurrency)
             End If
-            MySqlDataAdapter1.Fill(Me.dsFreight.dtCurrency)
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         Finally
@@ -95,8 +95,8 @@ Public Class UIInvoicePaymentCurrency
                     .Parameters.AddWithValue("pinvoiceid", vinvoiceid)
                 End With
                 MySqlDataAdapter1.SelectCommand = sqlcmd
+                MySqlDataAdapter1.Fill(Me.dsInvoice.dtClientPayment)
             End If
-            MySqlDataAdapter1.Fill(Me.dsInvoice.dtClientPayment)
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         Finally
@@ -109,6 +109,7 @@ Public Class UIInvoicePaymentCurrency
     Private Sub companydetails()
         Dim sqlcmd As New MySqlCommand
         Try
+            Me.dsFreight.dtCompanyDetails.Clear()
             If mycon.connect = True Then
                 With sqlcmd
                     .Connection = mycon._cn
@@ -117,9 +118,8 @@ Public Class UIInvoicePaymentCurrency
                 End With
                 MySqlDataAdapter1.SelectCommand = sqlcmd
 
+                MySqlDataAdapter1.Fill(Me.dsFreight.dtCompanyDetails)
             End If
-            Me.dsFreight.dtCompanyDetails.Clear()
-            MySqlDataAdapter1.Fill(Me.dsFreight.dtCompanyDetails)
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         Finally
@@ -142,8 +142,8 @@ Public Class UIInvoicePaymentCurrency
                 End With
                 MySqlDataAdapter1.SelectCommand = sqlcmd
 
+                MySqlDataAdapter1.Fill(Me.dsInvoice.dtcredits)
             End If
-            MySqlDataAdapter1.Fill(Me.dsInvoice.dtcredits)
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         Finally
@@ -163,8 +163,8 @@ Public Class UIInvoicePaymentCurrency
                     .Parameters.AddWithValue("pnorrarixid", _hse)
                 End With
                 MySqlDataAdapter1.SelectCommand = sqlcmd
+                MySqlDataAdapter1.Fill(Me.dsFreight.dtPackageItems)
             End If
-            MySqlDataAdapter1.Fill(Me.dsFreight.dtPackageItems)
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         Finally

@@ -38,6 +38,7 @@ Public Class UIIssuesListRpt
         Dim command As New MySqlCommand
 
         Try
+            DsFreight.dtCompanyDetails.Clear()
             If mycon.connect() = True Then
                 With command
                     .Connection = mycon._cn
@@ -46,9 +47,8 @@ Public Class UIIssuesListRpt
                 End With
 
                 MySqlDataAdapter1.SelectCommand = command
+                MySqlDataAdapter1.Fill(DsFreight.dtCompanyDetails)
             End If
-            DsFreight.dtCompanyDetails.Clear()
-            MySqlDataAdapter1.Fill(DsFreight.dtCompanyDetails)
         Catch ex As Exception
             MessageBox.Show(ex.Message)
 
@@ -92,8 +92,8 @@ Public Class UIIssuesListRpt
                 ' The adapter is shared with companydetails, so its SelectCommand is replaced on
                 ' every call.
                 MySqlDataAdapter1.SelectCommand = command
+                MySqlDataAdapter1.Fill(DsReports.dtIssues)
             End If
-            MySqlDataAdapter1.Fill(DsReports.dtIssues)
 
 
         Catch ex As Exception

@@ -41,8 +41,8 @@ Public Class UIManifestMoreBLs
                     .Parameters.AddWithValue("pBillofLading", BOL)
                 End With
                 Me.MySqlDataAdapter1.SelectCommand = _cm
+                Me.MySqlDataAdapter1.Fill(Me.dsFreight.dtManifest)
             End If
-            Me.MySqlDataAdapter1.Fill(Me.dsFreight.dtManifest)
 
 
         Catch ex As Exception
@@ -66,8 +66,8 @@ Public Class UIManifestMoreBLs
                     .Parameters.AddWithValue("pBillofLading", BOL1)
                 End With
                 Me.MySqlDataAdapter1.SelectCommand = _cm
+                Me.MySqlDataAdapter1.Fill(Me.dsFreight.dtManifest1)
             End If
-            Me.MySqlDataAdapter1.Fill(Me.dsFreight.dtManifest1)
 
         Catch ex As Exception
             MessageBox.Show(ex.Message)
@@ -92,8 +92,8 @@ Public Class UIManifestMoreBLs
                     .Parameters.AddWithValue("pBillofLading1", BOL)
                 End With
                 Me.MySqlDataAdapter1.SelectCommand = _cm
+                Me.MySqlDataAdapter1.Fill(Me.dsFreight.dtForwardingAgent)
             End If
-            Me.MySqlDataAdapter1.Fill(Me.dsFreight.dtForwardingAgent)
 
         Catch ex As Exception
             MessageBox.Show(ex.Message)
@@ -114,8 +114,8 @@ Public Class UIManifestMoreBLs
                     .Parameters.AddWithValue("pBillofLading1", BOL1)
                 End With
                 Me.MySqlDataAdapter1.SelectCommand = _cm
+                Me.MySqlDataAdapter1.Fill(Me.dsFreight.dtForwardingAgent1)
             End If
-            Me.MySqlDataAdapter1.Fill(Me.dsFreight.dtForwardingAgent1)
 
         Catch ex As Exception
             MessageBox.Show(ex.Message)
@@ -181,8 +181,8 @@ Public Class UIManifestMoreBLs
                     .CommandType = CommandType.Text
                 End With
                 Me.MySqlDataAdapter1.SelectCommand = _cm
+                Me.MySqlDataAdapter1.Fill(Me.dsFreight.dtCompanyDetails)
             End If
-            Me.MySqlDataAdapter1.Fill(Me.dsFreight.dtCompanyDetails)
 
         Catch ex As Exception
             MessageBox.Show(ex.Message)

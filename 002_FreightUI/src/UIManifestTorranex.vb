@@ -47,8 +47,8 @@ Public Class UIManifestTorranex
                     .Parameters.AddWithValue("pBillofLading", BOL)
                 End With
                 MySqlDataAdapter1.SelectCommand = _cm
+                MySqlDataAdapter1.Fill(dsFreight.dtManifest)
             End If
-            MySqlDataAdapter1.Fill(dsFreight.dtManifest)
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         Finally
@@ -67,8 +67,8 @@ Public Class UIManifestTorranex
                     .Parameters.AddWithValue("pBillofLading1", BOL)
                 End With
                 MySqlDataAdapter1.SelectCommand = _cm
+                MySqlDataAdapter1.Fill(dsFreight.dtForwardingAgent)
             End If
-            MySqlDataAdapter1.Fill(dsFreight.dtForwardingAgent)
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         Finally
@@ -86,8 +86,8 @@ Public Class UIManifestTorranex
 
                 End With
                 MySqlDataAdapter1.SelectCommand = _cm
+                MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
             End If
-            MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         Finally

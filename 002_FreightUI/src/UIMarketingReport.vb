@@ -36,6 +36,7 @@ Public Class UIMarketingReport
     ''' </summary>
     Private Sub companydetails()
         Try
+            dsFreight.dtCompanyDetails.Clear()
             If mycon.connect() = True Then
                 With _cm
                     .Connection = mycon._cn
@@ -43,9 +44,8 @@ Public Class UIMarketingReport
                     .CommandType = CommandType.Text
                 End With
                 MySqlDataAdapter1.SelectCommand = _cm
+                MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
             End If
-            dsFreight.dtCompanyDetails.Clear()
-            MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         Finally
@@ -250,10 +250,10 @@ Public Class UIMarketingReport
                     .Parameters.AddWithValue("pdateto", dtpTo.Value.Date)
                 End With
                 MySqlDataAdapter1.SelectCommand = _cm
+                ' Any error is shown to the user, and the report then shows whatever rows the table
+                ' holds.
+                MySqlDataAdapter1.Fill(dsReports.dtMarketingCampaign)
             End If
-            ' Any error is shown to the user, and the report then shows whatever rows the table
-            ' holds.
-            MySqlDataAdapter1.Fill(dsReports.dtMarketingCampaign)
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         Finally
@@ -280,8 +280,8 @@ Public Class UIMarketingReport
                     .Parameters.AddWithValue("pUserID", myuserid)
                 End With
                 MySqlDataAdapter1.SelectCommand = _cm
+                MySqlDataAdapter1.Fill(dsReports.dtMarketingCampaign)
             End If
-            MySqlDataAdapter1.Fill(dsReports.dtMarketingCampaign)
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         Finally

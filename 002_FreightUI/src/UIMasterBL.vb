@@ -53,9 +53,9 @@ Public Class UIMasterBL
                 ' The shared adapter keeps whichever command was set last, so each fill must set
                 ' its own before calling Fill.
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(DsOtherExpenses.dtBillofLading)
             End If
 
-            MySqlDataAdapter1.Fill(DsOtherExpenses.dtBillofLading)
 
         Catch ex As Exception
             MessageBox.Show(ex.Message)
@@ -81,9 +81,9 @@ Public Class UIMasterBL
                     .Parameters.AddWithValue("pBillOfLading1", BL)
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(DsOtherExpenses.dthouseBOL)
             End If
 
-            MySqlDataAdapter1.Fill(DsOtherExpenses.dthouseBOL)
 
         Catch ex As Exception
             MessageBox.Show(ex.Message)
@@ -111,9 +111,9 @@ Public Class UIMasterBL
                     .Parameters.AddWithValue("pBillOfLading2", BL)
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(DsReports.dtTrackingEvents)
             End If
 
-            MySqlDataAdapter1.Fill(DsReports.dtTrackingEvents)
 
         Catch ex As Exception
             MessageBox.Show(ex.Message)
@@ -140,9 +140,9 @@ Public Class UIMasterBL
                     .Parameters.AddWithValue("pBillOfLading", BL)
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(DsReports.dtContainers)
             End If
 
-            MySqlDataAdapter1.Fill(DsReports.dtContainers)
 
         Catch ex As Exception
             MessageBox.Show(ex.Message)
@@ -159,6 +159,7 @@ Public Class UIMasterBL
     Private Sub companydetails()
         Dim cmd As New MySqlCommand
         Try
+            DsFreight.dtCompanyDetails.Clear()
             If mycon.connect Then
                 With cmd
                     .Connection = mycon._cn
@@ -167,9 +168,8 @@ Public Class UIMasterBL
 
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(DsFreight.dtCompanyDetails)
             End If
-            DsFreight.dtCompanyDetails.Clear()
-            MySqlDataAdapter1.Fill(DsFreight.dtCompanyDetails)
 
         Catch ex As Exception
             MessageBox.Show(ex.Message)

@@ -61,9 +61,9 @@ Public Class UINewClientStatement
                 ' MySqlDataAdapter1 is shared by all the loaders. Each one replaces SelectCommand
                 ' just before its Fill, so the loaders must run one after another.
                 MySqlDataAdapter1.SelectCommand = sqlCmd
+                MySqlDataAdapter1.Fill(Me.dsInvoice.dtClient)
             End If
 
-            MySqlDataAdapter1.Fill(Me.dsInvoice.dtClient)
 
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -81,6 +81,7 @@ Public Class UINewClientStatement
 
         Try
 
+            Me.dsFreight.dtCompanyDetails.Clear()
             If mycon.connect Then
 
                 With sqlCmd
@@ -91,10 +92,9 @@ Public Class UINewClientStatement
                 End With
 
                 MySqlDataAdapter1.SelectCommand = sqlCmd
+                MySqlDataAdapter1.Fill(Me.dsFreight.dtCompanyDetails)
             End If
 
-            Me.dsFreight.dtCompanyDetails.Clear()
-            MySqlDataAdapter1.Fill(Me.dsFreight.dtCompanyDetails)
 
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -122,9 +122,9 @@ Public Class UINewClientStatement
                 End With
 
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(Me.dsFreight.dtCurrency)
             End If
 
-            MySqlDataAdapter1.Fill(Me.dsFreight.dtCurrency)
 
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -155,9 +155,9 @@ Public Class UINewClientStatement
                 End With
 
                 MySqlDataAdapter1.SelectCommand = sqlCmd
+                MySqlDataAdapter1.Fill(Me.dsInvoice.dtCustomerStatement)
             End If
 
-            MySqlDataAdapter1.Fill(Me.dsInvoice.dtCustomerStatement)
 
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -188,9 +188,9 @@ Public Class UINewClientStatement
                 End With
 
                 MySqlDataAdapter1.SelectCommand = sqlCmd
+                MySqlDataAdapter1.Fill(Me.dsInvoice.dtCustomerWHTStatement)
             End If
 
-            MySqlDataAdapter1.Fill(Me.dsInvoice.dtCustomerWHTStatement)
 
         Catch ex As Exception
             MsgBox(ex.Message)

@@ -155,8 +155,8 @@ Public Class UINewDailySummary
                 ' All loaders share one adapter and swap its SelectCommand, so they must run one
                 ' after another.
                 MySqlDataAdapter1.SelectCommand = cm
+                MySqlDataAdapter1.Fill(Me.DAccounting.dtDailySummary)
             End If
-            MySqlDataAdapter1.Fill(Me.DAccounting.dtDailySummary)
 
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -186,8 +186,8 @@ Public Class UINewDailySummary
 
                 End With
                 MySqlDataAdapter1.SelectCommand = cm
+                MySqlDataAdapter1.Fill(Me.DAccounting.dtPettyCashPayments)
             End If
-            MySqlDataAdapter1.Fill(Me.DAccounting.dtPettyCashPayments)
 
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -217,8 +217,8 @@ Public Class UINewDailySummary
 
                 End With
                 MySqlDataAdapter1.SelectCommand = cm
+                MySqlDataAdapter1.Fill(Me.dsOtherExpenses.dtDailySummaryEmpAcc)
             End If
-            MySqlDataAdapter1.Fill(Me.dsOtherExpenses.dtDailySummaryEmpAcc)
 
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -263,8 +263,8 @@ Public Class UINewDailySummary
 
                 End With
                 MySqlDataAdapter1.SelectCommand = cm
+                MySqlDataAdapter1.Fill(Me.dsFreight.dtCurrency)
             End If
-            MySqlDataAdapter1.Fill(Me.dsFreight.dtCurrency)
 
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -291,8 +291,8 @@ Public Class UINewDailySummary
                     .Parameters.AddWithValue("pdate1", Me.dtpto.Value.Date)
                 End With
                 MySqlDataAdapter1.SelectCommand = cm
+                MySqlDataAdapter1.Fill(Me.DAccounting.dtCustomerAccDetails)
             End If
-            MySqlDataAdapter1.Fill(Me.DAccounting.dtCustomerAccDetails)
 
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -320,8 +320,8 @@ Public Class UINewDailySummary
                     .Parameters.AddWithValue("pdate1", Me.dtpto.Value.Date)
                 End With
                 MySqlDataAdapter1.SelectCommand = cm
+                MySqlDataAdapter1.Fill(Me.DAccounting.dtDriverAccDetails)
             End If
-            MySqlDataAdapter1.Fill(Me.DAccounting.dtDriverAccDetails)
 
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -426,8 +426,8 @@ Public Class UINewDailySummary
                         .Parameters.AddWithValue("papproved", 1)
                     End With
                     MySqlDataAdapter1.SelectCommand = cm
+                    MySqlDataAdapter1.Fill(Me.DAccounting.dtApproveSummary)
                 End If
-                MySqlDataAdapter1.Fill(Me.DAccounting.dtApproveSummary)
                 ' report() clears dtApproveSummary and reloads it through seeApproved, so the
                 ' approval state shown comes from that reread.
                 Call report()
@@ -457,8 +457,8 @@ Public Class UINewDailySummary
                     .Parameters.AddWithValue("pdate", Me.dtpfrom.Value.Date)
                 End With
                 MySqlDataAdapter1.SelectCommand = cm
+                MySqlDataAdapter1.Fill(Me.DAccounting.dtApproveSummary)
             End If
-            MySqlDataAdapter1.Fill(Me.DAccounting.dtApproveSummary)
 
         Catch ex As Exception
             MsgBox(ex.Message)

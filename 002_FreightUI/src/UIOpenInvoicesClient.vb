@@ -69,8 +69,8 @@ Public Class UIOpenInvoicesClient
                         End With
 
 
+                        MySqlDataAdapter1.Fill(Me.dsInvoice.dtOpenInvoices)
                     End If
-                    MySqlDataAdapter1.Fill(Me.dsInvoice.dtOpenInvoices)
                     ' AddWithValue adds to the collection, so the parameters must be cleared
                     ' before the next client or the names would repeat.
                     cm.Parameters.Clear()
@@ -124,8 +124,8 @@ Public Class UIOpenInvoicesClient
                         End With
 
 
+                        MySqlDataAdapter1.Fill(Me.dsInvoice.dtOpenInvoices)
                     End If
-                    MySqlDataAdapter1.Fill(Me.dsInvoice.dtOpenInvoices)
                     cm.Parameters.Clear()
                 Next
 
@@ -274,8 +274,8 @@ Public Class UIOpenInvoicesClient
                     End With
 
 
+                    MySqlDataAdapter1.Fill(Me.dsInvoice.dtOpenInvoices)
                 End If
-                MySqlDataAdapter1.Fill(Me.dsInvoice.dtOpenInvoices)
             Catch ex As Exception
                 MessageBox.Show(ex.Message)
             End Try
@@ -314,8 +314,8 @@ Public Class UIOpenInvoicesClient
                     End With
 
 
+                    MySqlDataAdapter1.Fill(Me.dsInvoice.dtOpenInvoices)
                 End If
-                MySqlDataAdapter1.Fill(Me.dsInvoice.dtOpenInvoices)
             Catch ex As Exception
                 MessageBox.Show(ex.Message)
             End Try

@@ -138,8 +138,8 @@ Public Class UIOtherContributions
                 ' The one adapter is shared by every loader, so each loader must set its own
                 ' SelectCommand before calling Fill.
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(Me.dsPayRollStuff.dtOtherrContributions)
             End If
-            MySqlDataAdapter1.Fill(Me.dsPayRollStuff.dtOtherrContributions)
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         Finally

@@ -40,8 +40,8 @@ Public Class UIOtherExpenses
                 End With
 
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(dsOtherExpenses.dtOtherExpenses)
             End If
-            MySqlDataAdapter1.Fill(dsOtherExpenses.dtOtherExpenses)
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
@@ -80,8 +80,8 @@ Public Class UIOtherExpenses
 
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(dsOtherExpenses.dtCompanyDetails)
             End If
-            MySqlDataAdapter1.Fill(dsOtherExpenses.dtCompanyDetails)
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally

@@ -164,9 +164,9 @@ Public Class UIOutGoingCheques
                 ' MySqlDataAdapter1 is shared by every loader, so each one sets its own
                 ' SelectCommand just before calling Fill.
                 MySqlDataAdapter1.SelectCommand = sn
+                MySqlDataAdapter1.Fill(dsOtherExpenses.dtCheques)
             End If
 
-            MySqlDataAdapter1.Fill(dsOtherExpenses.dtCheques)
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
@@ -188,9 +188,9 @@ Public Class UIOutGoingCheques
                     .Parameters.AddWithValue("pdateto", dtpTo.Value.Date)
                 End With
                 MySqlDataAdapter1.SelectCommand = sn
+                MySqlDataAdapter1.Fill(dsPettyCash.dtChequePayment)
             End If
 
-            MySqlDataAdapter1.Fill(dsPettyCash.dtChequePayment)
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally

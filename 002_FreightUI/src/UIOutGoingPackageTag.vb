@@ -44,8 +44,8 @@ Public Class UIOutGoingPackageTag
                     .CommandType = CommandType.Text
                 End With
                 Me.MySqlDataAdapter1.SelectCommand = mySQl
+                Me.MySqlDataAdapter1.Fill(Me.dsFreight.dtCompanyDetails)
             End If
-            Me.MySqlDataAdapter1.Fill(Me.dsFreight.dtCompanyDetails)
 
 
         Catch ex As Exception
@@ -71,8 +71,8 @@ Public Class UIOutGoingPackageTag
                     .Parameters.AddWithValue("pClientID", pClientID)
                 End With
                 Me.MySqlDataAdapter1.SelectCommand = mySQl
+                Me.MySqlDataAdapter1.Fill(Me.dsWarehouse.dtOutGoingPackageTag)
             End If
-            Me.MySqlDataAdapter1.Fill(Me.dsWarehouse.dtOutGoingPackageTag)
 
 
         Catch ex As Exception

@@ -21,8 +21,8 @@ Public Class UIOutstandingContainerDeposit
                     .CommandType = CommandType.StoredProcedure
                 End With
                 MySqlDataAdapter1.SelectCommand = _cm
+                MySqlDataAdapter1.Fill(Me.DsFreight.dtOutStandingDeposits)
             End If
-            MySqlDataAdapter1.Fill(Me.DsFreight.dtOutStandingDeposits)
         Catch ex As Exception
             MsgBox("The outstanding container deposits could not be loaded." & vbCrLf & ex.Message, MsgBoxStyle.Exclamation)
         Finally

@@ -69,10 +69,8 @@ Public Class UIPackageInvoice
 
                 MySqlDataAdapter1.SelectCommand = cmd
 
+                MySqlDataAdapter1.Fill(dsInvoice.dtOutgoingPackagesInvoice)
             End If
-            ' This runs after the If, so it uses whatever SelectCommand the adapter holds at that
-            ' moment.
-            MySqlDataAdapter1.Fill(dsInvoice.dtOutgoingPackagesInvoice)
 
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -96,8 +94,8 @@ Public Class UIPackageInvoice
 
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(dsInvoice.dtTaxes1)
             End If
-            MySqlDataAdapter1.Fill(dsInvoice.dtTaxes1)
 
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -122,8 +120,8 @@ Public Class UIPackageInvoice
 
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(dsFreight.dtPackageItems)
             End If
-            MySqlDataAdapter1.Fill(dsFreight.dtPackageItems)
 
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -147,8 +145,8 @@ Public Class UIPackageInvoice
 
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(dsInvoiceDetail.dtCurrencyInvoiceDetail)
             End If
-            MySqlDataAdapter1.Fill(dsInvoiceDetail.dtCurrencyInvoiceDetail)
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
@@ -163,6 +161,7 @@ Public Class UIPackageInvoice
         Dim cmd As New MySql.Data.MySqlClient.MySqlCommand
         Try
             ' No parameter is used, so every row in companydetails goes into the report.
+            dsFreight.dtCompanyDetails.Clear()
             If mycon.connect Then
                 With cmd
                     .Connection = mycon._cn
@@ -170,9 +169,8 @@ Public Class UIPackageInvoice
                     .CommandType = CommandType.Text
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
             End If
-            dsFreight.dtCompanyDetails.Clear()
-            MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
@@ -194,8 +192,8 @@ Public Class UIPackageInvoice
                     .Parameters.AddWithValue("@houseid", _HseID)
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(dsInvoice.dtcredits)
             End If
-            MySqlDataAdapter1.Fill(dsInvoice.dtcredits)
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
@@ -250,8 +248,8 @@ Public Class UIPackageInvoice
 
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(DAccounting.dtDiscount)
             End If
-            MySqlDataAdapter1.Fill(DAccounting.dtDiscount)
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
@@ -271,8 +269,8 @@ Public Class UIPackageInvoice
                     .Parameters.AddWithValue("pinvoiceid", _invoiceid)
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(DsReports.dtContainers)
             End If
-            MySqlDataAdapter1.Fill(DsReports.dtContainers)
 
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -305,8 +303,8 @@ Public Class UIPackageInvoice
                     .Parameters.AddWithValue("pInvoiceid", _invoiceid)
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(dsFreight.dtCurrency)
             End If
-            MySqlDataAdapter1.Fill(dsFreight.dtCurrency)
         Catch ex As Exception
             MsgBox(ex.Message)
 
@@ -328,8 +326,8 @@ Public Class UIPackageInvoice
                     .CommandText = "selectbankInvoice"
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(DAccounting.dtBankName)
             End If
-            MySqlDataAdapter1.Fill(DAccounting.dtBankName)
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally

@@ -44,6 +44,7 @@ Public Class UIPackagesExported
         Dim mycommand As New MySql.Data.MySqlClient.MySqlCommand
         Try
 
+            dsFreight.dtCompanyDetails.Clear()
             If mycon.connect = True Then
                 With mycommand
                     .Connection = mycon._cn
@@ -51,9 +52,8 @@ Public Class UIPackagesExported
                     .CommandType = CommandType.Text
                 End With
                 MySqlDataAdapter1.SelectCommand = mycommand
+                MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
             End If
-            dsFreight.dtCompanyDetails.Clear()
-            MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
         Catch ex As Exception
             MessageBox.Show(ex.Message)
 
@@ -76,9 +76,9 @@ Public Class UIPackagesExported
                     .CommandType = CommandType.StoredProcedure
                 End With
                 MySqlDataAdapter1.SelectCommand = _cm
+                MySqlDataAdapter1.Fill(dsFreight.dtBLJobSummary)
             End If
 
-            MySqlDataAdapter1.Fill(dsFreight.dtBLJobSummary)
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         Finally
@@ -104,9 +104,9 @@ Public Class UIPackagesExported
                     .CommandType = CommandType.StoredProcedure
                 End With
                 MySqlDataAdapter1.SelectCommand = _cm
+                MySqlDataAdapter1.Fill(dsFreight.dtBLJobSummary)
             End If
 
-            MySqlDataAdapter1.Fill(dsFreight.dtBLJobSummary)
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         Finally
@@ -133,9 +133,9 @@ Public Class UIPackagesExported
                     .Parameters.AddWithValue("pClientID", clientID)
                 End With
                 MySqlDataAdapter1.SelectCommand = _cm
+                MySqlDataAdapter1.Fill(dsFreight.dtBLJobSummary)
             End If
 
-            MySqlDataAdapter1.Fill(dsFreight.dtBLJobSummary)
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         Finally

@@ -33,8 +33,8 @@ Public Class UIPayVoucher
                 End With
 
                 MySqlDataAdapter1.SelectCommand = mycom
+                MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
             End If
-            MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
 
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -67,8 +67,8 @@ Public Class UIPayVoucher
                 End With
 
                 MySqlDataAdapter1.SelectCommand = mycom
+                MySqlDataAdapter1.Fill(dsPettyCash.dtPayVoucher)
             End If
-            MySqlDataAdapter1.Fill(dsPettyCash.dtPayVoucher)
 
         Catch ex As Exception
             MsgBox(ex.Message)

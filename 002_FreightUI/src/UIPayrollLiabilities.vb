@@ -19,8 +19,8 @@ Public Class UIPayrollLiabilities
                     .CommandType = CommandType.StoredProcedure
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(DAccounting.dtTransLiabilities)
             End If
-            MySqlDataAdapter1.Fill(DAccounting.dtTransLiabilities)
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally

@@ -24,8 +24,8 @@ Public Class UIPayrollSalaries
                 End With
 
                 MySqlDataAdapter1.SelectCommand = mycom
+                MySqlDataAdapter1.Fill(dsOtherExpenses.dtSalaries)
             End If
-            MySqlDataAdapter1.Fill(dsOtherExpenses.dtSalaries)
 
         Catch ex As Exception
             MsgBox(ex.Message)

@@ -48,9 +48,9 @@ Public Class UIPendingBLs
                     End With
                     MySqlDataAdapter1.SelectCommand = _cm
 
+                    MySqlDataAdapter1.Fill(.dtPendingBLTracking)
                 End If
 
-                MySqlDataAdapter1.Fill(.dtPendingBLTracking)
 
             End With
 
@@ -87,11 +87,11 @@ Public Class UIPendingBLs
                         End With
                         MySqlDataAdapter1.SelectCommand = _cm
 
+                        ' Each pass appends to the same table, so the report shows the rows of all
+                        ' ticked clients together.
+                        MySqlDataAdapter1.Fill(.dtPendingBLTracking)
                     End If
 
-                    ' Each pass appends to the same table, so the report shows the rows of all
-                    ' ticked clients together.
-                    MySqlDataAdapter1.Fill(.dtPendingBLTracking)
                     ' Cleared on every pass because the same command is rebuilt for the next
                     ' client.
                     _cm.Parameters.Clear()
@@ -129,9 +129,9 @@ Public Class UIPendingBLs
                         End With
                         MySqlDataAdapter1.SelectCommand = _cm
 
+                        MySqlDataAdapter1.Fill(.dtPendingBLTracking)
                     End If
 
-                    MySqlDataAdapter1.Fill(.dtPendingBLTracking)
                     _cm.Parameters.Clear()
                 Next
 
@@ -165,9 +165,9 @@ Public Class UIPendingBLs
                     End With
                     MySqlDataAdapter1.SelectCommand = _cm
 
+                    MySqlDataAdapter1.Fill(.dtPendingBLTracking)
                 End If
 
-                MySqlDataAdapter1.Fill(.dtPendingBLTracking)
 
             End With
 
@@ -202,9 +202,9 @@ Public Class UIPendingBLs
                     End With
                     MySqlDataAdapter1.SelectCommand = _cm
 
+                    MySqlDataAdapter1.Fill(.dtPendingBLTracking)
                 End If
 
-                MySqlDataAdapter1.Fill(.dtPendingBLTracking)
 
             End With
 
@@ -238,9 +238,9 @@ Public Class UIPendingBLs
                     End With
                     MySqlDataAdapter1.SelectCommand = _cm
 
+                    MySqlDataAdapter1.Fill(.dtPendingBLTracking)
                 End If
 
-                MySqlDataAdapter1.Fill(.dtPendingBLTracking)
 
             End With
 

@@ -88,6 +88,7 @@ Public Class UIPendingProjectTasks
 
         Dim scmd As New MySqlCommand
         Try
+            Me.DsFreight.dtCompanyDetails.Clear()
             If mycon.connect Then
                 With scmd
                     .Connection = mycon._cn
@@ -95,9 +96,8 @@ Public Class UIPendingProjectTasks
                     .CommandType = CommandType.Text
                 End With
                 MySqlDataAdapter1.SelectCommand = scmd
+                MySqlDataAdapter1.Fill(Me.DsFreight.dtCompanyDetails)
             End If
-            Me.DsFreight.dtCompanyDetails.Clear()
-            MySqlDataAdapter1.Fill(Me.DsFreight.dtCompanyDetails)
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
@@ -143,8 +143,8 @@ Public Class UIPendingProjectTasks
 
                 End With
                 MySqlDataAdapter1.SelectCommand = scmd
+                MySqlDataAdapter1.Fill(Me.DsReports.dtProjectTasks)
             End If
-            MySqlDataAdapter1.Fill(Me.DsReports.dtProjectTasks)
 
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -169,8 +169,8 @@ Public Class UIPendingProjectTasks
                     .Parameters.AddWithValue("pNorrarixID", prjID)
                 End With
                 MySqlDataAdapter1.SelectCommand = scmd
+                MySqlDataAdapter1.Fill(Me.DsReports.dtProjectTasks)
             End If
-            MySqlDataAdapter1.Fill(Me.DsReports.dtProjectTasks)
 
         Catch ex As Exception
             MsgBox(ex.Message)

@@ -43,8 +43,8 @@ Public Class UIPermitContainers
                 ' companydetails shares this adapter, so each call replaces its select command
                 ' before filling.
                 MySqlDataAdapter1.SelectCommand = prcCMD
+                MySqlDataAdapter1.Fill(DsContainers.dtPermitContainers)
             End If
-            MySqlDataAdapter1.Fill(DsContainers.dtPermitContainers)
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
@@ -64,8 +64,8 @@ Public Class UIPermitContainers
                     .CommandType = CommandType.Text
                 End With
                 MySqlDataAdapter1.SelectCommand = prcCMD
+                MySqlDataAdapter1.Fill(DsContainers.dtCompanyDetails)
             End If
-            MySqlDataAdapter1.Fill(DsContainers.dtCompanyDetails)
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally

@@ -53,8 +53,8 @@ Public Class UIPettCashTransactionsCredits
                 ' each call. Calls run one after another, so each Fill uses the command set just
                 ' before it.
                 MySqlDataAdapter1.SelectCommand = myCom
+                MySqlDataAdapter1.Fill(dsOtherExpenses.dtPettyCashBook)
             End If
-            MySqlDataAdapter1.Fill(dsOtherExpenses.dtPettyCashBook)
 
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -82,8 +82,8 @@ Public Class UIPettCashTransactionsCredits
 
                 End With
                 MySqlDataAdapter1.SelectCommand = myCom
+                MySqlDataAdapter1.Fill(dsOtherExpenses.dtPettyCashBookSum)
             End If
-            MySqlDataAdapter1.Fill(dsOtherExpenses.dtPettyCashBookSum)
 
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -186,8 +186,8 @@ Public Class UIPettCashTransactionsCredits
                 End With
 
                 MySqlDataAdapter1.SelectCommand = myCom
+                MySqlDataAdapter1.Fill(dsFreight.dtCurrency)
             End If
-            MySqlDataAdapter1.Fill(dsFreight.dtCurrency)
 
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -224,6 +224,7 @@ Public Class UIPettCashTransactionsCredits
 
         Dim myCom As New MySqlCommand
         Try
+            dsFreight.dtCompanyDetails.Clear()
             If mycon.connect = True Then
                 With myCom
 
@@ -233,9 +234,8 @@ Public Class UIPettCashTransactionsCredits
                 End With
 
                 MySqlDataAdapter1.SelectCommand = myCom
+                MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
             End If
-            dsFreight.dtCompanyDetails.Clear()
-            MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
 
         Catch ex As Exception
             MsgBox(ex.Message)

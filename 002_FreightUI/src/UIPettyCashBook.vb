@@ -47,8 +47,8 @@ Public Class UIPettyCashBook
                 End With
                 MySqlDataAdapter1.SelectCommand = myCom
 
+                MySqlDataAdapter1.Fill(Me.dsOtherExpenses.dtPettyCashBook)
             End If
-            MySqlDataAdapter1.Fill(Me.dsOtherExpenses.dtPettyCashBook)
 
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -148,8 +148,8 @@ Public Class UIPettyCashBook
                 End With
                 MySqlDataAdapter1.SelectCommand = myCom
 
+                MySqlDataAdapter1.Fill(Me.dsFreight.dtCurrency)
             End If
-            MySqlDataAdapter1.Fill(Me.dsFreight.dtCurrency)
 
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -177,6 +177,7 @@ Public Class UIPettyCashBook
 
         Try
 
+            Me.dsFreight.dtCompanyDetails.Clear()
             If mycon.connect = True Then
                 With myCom
                     .Connection = mycon._cn
@@ -187,9 +188,8 @@ Public Class UIPettyCashBook
                 End With
                 MySqlDataAdapter1.SelectCommand = myCom
 
+                MySqlDataAdapter1.Fill(Me.dsFreight.dtCompanyDetails)
             End If
-            Me.dsFreight.dtCompanyDetails.Clear()
-            MySqlDataAdapter1.Fill(Me.dsFreight.dtCompanyDetails)
 
         Catch ex As Exception
             MsgBox(ex.Message)

@@ -29,8 +29,8 @@ Public Class UIPettyCashBook1
                 ' The one adapter serves all three loaders, so its SelectCommand is set again
                 ' before each fill.
                 MySqlDataAdapter1.SelectCommand = mydata
+                MySqlDataAdapter1.Fill(dsPettyCash.dtPettyCashBook)
             End If
-            MySqlDataAdapter1.Fill(dsPettyCash.dtPettyCashBook)
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
@@ -41,6 +41,7 @@ Public Class UIPettyCashBook1
     Private Sub companydetails()
         Dim mydata As MySqlCommand = New MySqlCommand
         Try
+            dsFreight.dtCompanyDetails.Clear()
             If mycon.connect = True Then
                 With mydata
                     .Connection = mycon._cn
@@ -48,9 +49,8 @@ Public Class UIPettyCashBook1
                     .CommandType = CommandType.Text
                 End With
                 MySqlDataAdapter1.SelectCommand = mydata
+                MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
             End If
-            dsFreight.dtCompanyDetails.Clear()
-            MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally

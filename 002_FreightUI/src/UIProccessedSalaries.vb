@@ -53,8 +53,8 @@ Public Class UIProccessedSalaries
                 ' The one shared adapter gets a new SelectCommand for each load. The loaders
                 ' therefore have to run one after another.
                 Me.MySqlDataAdapter1.SelectCommand = cmd
+                Me.MySqlDataAdapter1.Fill(Me.dsPayRollStuff.dtProcessedSalaries)
             End If
-            Me.MySqlDataAdapter1.Fill(Me.dsPayRollStuff.dtProcessedSalaries)
 
         Catch ex As Exception
             MessageBox.Show(ex.Message)
@@ -80,8 +80,8 @@ Public Class UIProccessedSalaries
                     .Parameters.AddWithValue("pSalaryDate", Me.dtpDate.Value.Date)
                 End With
                 Me.MySqlDataAdapter1.SelectCommand = cmd
+                Me.MySqlDataAdapter1.Fill(Me.dsPayRollStuff.dtSalaries)
             End If
-            Me.MySqlDataAdapter1.Fill(Me.dsPayRollStuff.dtSalaries)
 
         Catch ex As Exception
             MessageBox.Show(ex.Message)
@@ -107,8 +107,8 @@ Public Class UIProccessedSalaries
                     .Parameters.AddWithValue("@pYear", Me.dtpDate.Value.Year)
                 End With
                 Me.MySqlDataAdapter1.SelectCommand = cmd
+                Me.MySqlDataAdapter1.Fill(Me.dsPayRollStuff.dtProcessedBy)
             End If
-            Me.MySqlDataAdapter1.Fill(Me.dsPayRollStuff.dtProcessedBy)
 
         Catch ex As Exception
             MessageBox.Show(ex.Message)
@@ -134,8 +134,8 @@ Public Class UIProccessedSalaries
                     .Parameters.AddWithValue("pSalaryDate", Me.dtpDate.Value.Date)
                 End With
                 Me.MySqlDataAdapter1.SelectCommand = cmd
+                Me.MySqlDataAdapter1.Fill(Me.dsPayRollStuff.dtProcessedBankSalaries)
             End If
-            Me.MySqlDataAdapter1.Fill(Me.dsPayRollStuff.dtProcessedBankSalaries)
 
         Catch ex As Exception
             MessageBox.Show(ex.Message)
@@ -157,8 +157,8 @@ Public Class UIProccessedSalaries
                     .CommandType = CommandType.Text
                 End With
                 Me.MySqlDataAdapter1.SelectCommand = cmd
+                Me.MySqlDataAdapter1.Fill(Me.dsPayRollStuff.dtCurrency)
             End If
-            Me.MySqlDataAdapter1.Fill(Me.dsPayRollStuff.dtCurrency)
 
         Catch ex As Exception
             MessageBox.Show(ex.Message)
@@ -192,6 +192,7 @@ Public Class UIProccessedSalaries
         Dim cmd As New MySqlCommand
         Try
 
+            Me.dsPayRollStuff.dtCompany.Clear()
             If mycon.connect = True Then
                 With cmd
                     .Connection = mycon._cn
@@ -199,9 +200,8 @@ Public Class UIProccessedSalaries
                     .CommandType = CommandType.Text
                 End With
                 Me.MySqlDataAdapter1.SelectCommand = cmd
+                Me.MySqlDataAdapter1.Fill(Me.dsPayRollStuff.dtCompany)
             End If
-            Me.dsPayRollStuff.dtCompany.Clear()
-            Me.MySqlDataAdapter1.Fill(Me.dsPayRollStuff.dtCompany)
 
         Catch ex As Exception
             MessageBox.Show(ex.Message)

@@ -61,8 +61,8 @@ Public Class UIProforma
                 ' Every loader shares MySqlDataAdapter1, so each one must set SelectCommand itself
                 ' before calling Fill.
                 MySqlDataAdapter1.SelectCommand = mycom
+                MySqlDataAdapter1.Fill(Me.dsInvoice.dtPackageDescription)
             End If
-            MySqlDataAdapter1.Fill(Me.dsInvoice.dtPackageDescription)
         Catch ex As Exception
             MsgBox(ex.Message)
 
@@ -80,8 +80,8 @@ Public Class UIProforma
                     .CommandType = CommandType.Text
                 End With
                 MySqlDataAdapter1.SelectCommand = mycom
+                MySqlDataAdapter1.Fill(Me.dsFreight.dtCurrency)
             End If
-            MySqlDataAdapter1.Fill(Me.dsFreight.dtCurrency)
         Catch ex As Exception
             MsgBox(ex.Message)
 
@@ -100,8 +100,8 @@ Public Class UIProforma
                     .CommandType = CommandType.Text
                 End With
                 MySqlDataAdapter1.SelectCommand = mycom
+                MySqlDataAdapter1.Fill(Me.dsInvoice.Taxes)
             End If
-            MySqlDataAdapter1.Fill(Me.dsInvoice.Taxes)
         Catch ex As Exception
             MsgBox(ex.Message)
 
@@ -127,8 +127,8 @@ Public Class UIProforma
                     .Parameters.AddWithValue("pestimateid", _Estimateid)
                 End With
                 MySqlDataAdapter1.SelectCommand = mycom
+                MySqlDataAdapter1.Fill(Me.dsOtherExpenses.dtEstimate)
             End If
-            MySqlDataAdapter1.Fill(Me.dsOtherExpenses.dtEstimate)
         Catch ex As Exception
             MsgBox(ex.Message)
 
@@ -150,8 +150,8 @@ Public Class UIProforma
                     .Parameters.AddWithValue("@houseid", _hseID)
                 End With
                 MySqlDataAdapter1.SelectCommand = mycom
+                MySqlDataAdapter1.Fill(Me.dsInvoice.dtcredits)
             End If
-            MySqlDataAdapter1.Fill(Me.dsInvoice.dtcredits)
         Catch ex As Exception
             MsgBox(ex.Message)
 
@@ -169,8 +169,8 @@ Public Class UIProforma
                     .CommandType = CommandType.Text
                 End With
                 MySqlDataAdapter1.SelectCommand = mycom
+                MySqlDataAdapter1.Fill(Me.dsFreight.dtCompanyDetails)
             End If
-            MySqlDataAdapter1.Fill(Me.dsFreight.dtCompanyDetails)
         Catch ex As Exception
             MsgBox(ex.Message)
 

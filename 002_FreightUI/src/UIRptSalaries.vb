@@ -22,8 +22,8 @@ Public Class UIRptSalaries
 
                 End With
                 MySqlDataAdapter1.SelectCommand = mycmd
+                MySqlDataAdapter1.Fill(dsPayRollStuff.dtBasicSalary)
             End If
-            MySqlDataAdapter1.Fill(dsPayRollStuff.dtBasicSalary)
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         Finally

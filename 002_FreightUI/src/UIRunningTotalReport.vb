@@ -401,7 +401,6 @@ Public Class UIRunningTotalReport
                 cmd.Parameters.Clear()
             Next
 
-            ReportViewer2.RefreshReport()
 
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -439,7 +438,6 @@ Public Class UIRunningTotalReport
                 cmd.Parameters.Clear()
             Next
 
-            ReportViewer3.RefreshReport()
 
         Catch ex As Exception
             MsgBox(ex.Message)

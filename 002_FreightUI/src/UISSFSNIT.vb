@@ -86,9 +86,9 @@ Public Class UISSFSNIT
                 ' One adapter serves every loader, and each call replaces its SelectCommand before
                 ' Fill.
                 MySqlDataAdapter1.SelectCommand = mycom
+                MySqlDataAdapter1.Fill(Me.dsPayRollStuff.dtSSF1)
             End If
 
-            MySqlDataAdapter1.Fill(Me.dsPayRollStuff.dtSSF1)
 
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -112,9 +112,9 @@ Public Class UISSFSNIT
                     .Parameters.AddWithValue("psalarydate", dtpSalaryDate.Value.Date)
                 End With
                 MySqlDataAdapter1.SelectCommand = mycom
+                MySqlDataAdapter1.Fill(Me.dsPayRollStuff.dtSSF1old)
             End If
 
-            MySqlDataAdapter1.Fill(Me.dsPayRollStuff.dtSSF1old)
 
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -137,9 +137,9 @@ Public Class UISSFSNIT
                     .CommandType = CommandType.Text
                 End With
                 MySqlDataAdapter1.SelectCommand = mycom
+                MySqlDataAdapter1.Fill(Me.dsPayRollStuff.dtSSFPercentold)
             End If
 
-            MySqlDataAdapter1.Fill(Me.dsPayRollStuff.dtSSFPercentold)
 
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -171,6 +171,7 @@ Public Class UISSFSNIT
         Try
 
 
+            Me.dsPayRollStuff.dtCompany.Clear()
             If mycon.connect() = True Then
                 With mycom
 
@@ -179,10 +180,9 @@ Public Class UISSFSNIT
                     .CommandType = CommandType.Text
                 End With
                 MySqlDataAdapter1.SelectCommand = mycom
+                MySqlDataAdapter1.Fill(Me.dsPayRollStuff.dtCompany)
             End If
 
-            Me.dsPayRollStuff.dtCompany.Clear()
-            MySqlDataAdapter1.Fill(Me.dsPayRollStuff.dtCompany)
 
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -230,9 +230,9 @@ Public Class UISSFSNIT
                     .Parameters.AddWithValue("psalarydate", dtpSalaryDate.Value.Date)
                 End With
                 MySqlDataAdapter1.SelectCommand = mycom
+                MySqlDataAdapter1.Fill(Me.dsPayRollStuff.dtSSFTier2)
             End If
 
-            MySqlDataAdapter1.Fill(Me.dsPayRollStuff.dtSSFTier2)
 
         Catch ex As Exception
             MsgBox(ex.Message)

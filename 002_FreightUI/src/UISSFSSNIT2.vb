@@ -29,8 +29,8 @@ Public Class UISSFSSNIT2
                 ' MySqlDataAdapter1 is shared by every loader, so each one sets its own
                 ' SelectCommand before Fill. The loaders must run one after another.
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(dsPayRollStuff.dtSSF1)
             End If
-            MySqlDataAdapter1.Fill(dsPayRollStuff.dtSSF1)
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         Finally
@@ -54,8 +54,8 @@ Public Class UISSFSSNIT2
 
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(dsPayRollStuff.dtSSFPercent1)
             End If
-            MySqlDataAdapter1.Fill(dsPayRollStuff.dtSSFPercent1)
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         Finally
@@ -79,8 +79,8 @@ Public Class UISSFSSNIT2
 
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(dsPayRollStuff.dtSSFTier2)
             End If
-            MySqlDataAdapter1.Fill(dsPayRollStuff.dtSSFTier2)
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         Finally
@@ -107,6 +107,7 @@ Public Class UISSFSSNIT2
     Private Sub companydetails()
         Dim cmd As New MySqlCommand()
         Try
+            dsPayRollStuff.dtCompany.Clear()
             If mycon.connect Then
 
                 With cmd
@@ -117,9 +118,8 @@ Public Class UISSFSSNIT2
 
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(dsPayRollStuff.dtCompany)
             End If
-            dsPayRollStuff.dtCompany.Clear()
-            MySqlDataAdapter1.Fill(dsPayRollStuff.dtCompany)
 
         Catch ex As Exception
             MessageBox.Show(ex.Message)

@@ -55,8 +55,8 @@ Public Class UIStaffUpdates
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
 
+                MySqlDataAdapter1.Fill(dsManagement.dtClearedByClientTotal30)
             End If
-            MySqlDataAdapter1.Fill(dsManagement.dtClearedByClientTotal30)
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         Finally
@@ -135,8 +135,8 @@ Public Class UIStaffUpdates
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
 
+                MySqlDataAdapter1.Fill(dsManagement.dtClearedByClient5)
             End If
-            MySqlDataAdapter1.Fill(dsManagement.dtClearedByClient5)
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         Finally
@@ -191,8 +191,8 @@ Public Class UIStaffUpdates
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
 
+                MySqlDataAdapter1.Fill(dsManagement.dtVesselClient)
             End If
-            MySqlDataAdapter1.Fill(dsManagement.dtVesselClient)
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         Finally
@@ -384,6 +384,7 @@ Public Class UIStaffUpdates
         Dim cmd As New MySqlCommand
         Try
 
+            dsFreight.dtCompanyDetails.Clear()
             If mycon.connect Then
                 With cmd
                     .Connection = mycon._cn
@@ -392,9 +393,8 @@ Public Class UIStaffUpdates
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
 
+                MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
             End If
-            dsFreight.dtCompanyDetails.Clear()
-            MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         Finally
@@ -477,10 +477,8 @@ Public Class UIStaffUpdates
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
 
+                Await MySqlDataAdapter1.FillAsync(dsDashBoard.dtStaffPeriodicUpdates)
             End If
-            Await MySqlDataAdapter1.FillAsync(dsDashBoard.dtStaffPeriodicUpdates)
-            ReportViewer3.RefreshReport()
-            ReportViewer1.RefreshReport()
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         Finally

@@ -26,8 +26,8 @@ Public Class UITemporaryJobs
                     .CommandType = CommandType.StoredProcedure
                 End With
                 MySqlDataAdapter1.SelectCommand = sqlcmd
+                MySqlDataAdapter1.Fill(DsFreight.dtFreight)
             End If
-            MySqlDataAdapter1.Fill(DsFreight.dtFreight)
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         Finally

@@ -90,9 +90,9 @@ Public Class UITrackingContainers
                     .CommandType = CommandType.StoredProcedure
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(dsTracking.dtPendingBL)
             End If
 
-            MySqlDataAdapter1.Fill(dsTracking.dtPendingBL)
 
         Catch ex As Exception
             MessageBox.Show(ex.Message)
@@ -130,9 +130,9 @@ Public Class UITrackingContainers
                     .CommandType = CommandType.StoredProcedure
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(dsTracking.dtIDFToSubmit)
             End If
 
-            MySqlDataAdapter1.Fill(dsTracking.dtIDFToSubmit)
 
         Catch ex As Exception
             MessageBox.Show(ex.Message)
@@ -171,9 +171,9 @@ Public Class UITrackingContainers
                     .CommandType = CommandType.StoredProcedure
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(dsTracking.dtIDFFCVR)
             End If
 
-            MySqlDataAdapter1.Fill(dsTracking.dtIDFFCVR)
 
         Catch ex As Exception
             MessageBox.Show(ex.Message)
@@ -210,9 +210,9 @@ Public Class UITrackingContainers
                     .CommandType = CommandType.StoredProcedure
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(dsTracking.dtBOELevel)
             End If
 
-            MySqlDataAdapter1.Fill(dsTracking.dtBOELevel)
 
         Catch ex As Exception
             MessageBox.Show(ex.Message)
@@ -247,9 +247,9 @@ Public Class UITrackingContainers
                     .CommandType = CommandType.StoredProcedure
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(dsFreight.dtBLJobSummaryDutyPaidForCompliance)
             End If
 
-            MySqlDataAdapter1.Fill(dsFreight.dtBLJobSummaryDutyPaidForCompliance)
 
         Catch ex As Exception
             MessageBox.Show(ex.Message)
@@ -296,9 +296,9 @@ Public Class UITrackingContainers
                     .CommandType = CommandType.StoredProcedure
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(dsTracking.dtReleaseExam)
             End If
 
-            MySqlDataAdapter1.Fill(dsTracking.dtReleaseExam)
 
         Catch ex As Exception
             MessageBox.Show(ex.Message)
@@ -337,9 +337,9 @@ Public Class UITrackingContainers
                     .CommandType = CommandType.StoredProcedure
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(dsFreight.dtBLJobSummaryItemsAtTerminal)
             End If
 
-            MySqlDataAdapter1.Fill(dsFreight.dtBLJobSummaryItemsAtTerminal)
 
         Catch ex As Exception
             MessageBox.Show(ex.Message)
@@ -369,9 +369,9 @@ Public Class UITrackingContainers
                     .CommandType = CommandType.StoredProcedure
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(dsFreight.dtBLJobSummaryItemsAtTerminal)
             End If
 
-            MySqlDataAdapter1.Fill(dsFreight.dtBLJobSummaryItemsAtTerminal)
 
         Catch ex As Exception
             MessageBox.Show(ex.Message)
@@ -397,9 +397,9 @@ Public Class UITrackingContainers
                     .CommandType = CommandType.StoredProcedure
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(dsTracking.dtEmployeeOnStandBy)
             End If
 
-            MySqlDataAdapter1.Fill(dsTracking.dtEmployeeOnStandBy)
 
         Catch ex As Exception
             MessageBox.Show(ex.Message)
@@ -429,9 +429,9 @@ Public Class UITrackingContainers
                     .CommandType = CommandType.StoredProcedure
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(dsFreight.dtBLJobSummaryShippingLineRelease)
             End If
 
-            MySqlDataAdapter1.Fill(dsFreight.dtBLJobSummaryShippingLineRelease)
 
         Catch ex As Exception
             MessageBox.Show(ex.Message)
@@ -461,9 +461,9 @@ Public Class UITrackingContainers
                     .CommandType = CommandType.StoredProcedure
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(dsFreight.dtBLJobSummaryShippingLineRelease)
             End If
 
-            MySqlDataAdapter1.Fill(dsFreight.dtBLJobSummaryShippingLineRelease)
 
         Catch ex As Exception
             MessageBox.Show(ex.Message)
