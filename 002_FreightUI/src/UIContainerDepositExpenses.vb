@@ -34,8 +34,7 @@ Public Class UIContainerDepositExpenses
         End Try
     End Sub
     ''' <summary>
-    ''' Unlike the container loads, this does not clear dtCompanyDetails before filling; currency
-    ''' does the same with dtCurrency.
+    ''' Clears dtCompanyDetails before filling. currency, below, does not clear dtCurrency.
     ''' </summary>
     private sub companydetails()
         Dim mycom As New MySqlCommand

@@ -351,8 +351,6 @@ Public Class UIContainersByDepartment
             ElseIf cboClientDate.Text = "Next two months" Then
 
                 ones = 1
-                ' This sets the whole of the month two ahead; in November, 13 wraps to January,
-                ' giving 1 to 31 January of the next year.
                 mths = Now.Month + 2
                 Dim yr As Integer
                 If mths > 12 Then

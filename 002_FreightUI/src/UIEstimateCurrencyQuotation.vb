@@ -207,8 +207,6 @@ Public Class UIEstimateCurrencyQuotation
         Dim cmd As New MySqlCommand
         Try
 
-            ' dtCompanyDetails is not cleared first, so each call adds the fetched rows to any
-            ' rows it already holds.
             If mycon.connect Then
                 With cmd
                     .Connection = mycon._cn
@@ -230,7 +228,7 @@ Public Class UIEstimateCurrencyQuotation
 
         Dim cmd As New MySqlCommand
         Try
-            ' dtcredits is not cleared first either, so repeated calls add to its rows.
+            ' dtcredits is not cleared first, so repeated calls add to its rows.
             If mycon.connect Then
                 With cmd
                     .Connection = mycon._cn

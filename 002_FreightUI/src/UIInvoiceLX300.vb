@@ -32,8 +32,8 @@ Public Class UIInvoiceLX300
     End Sub
 #Region "FORM EVENTS"
     ''' <summary>
-    ''' This and UIInvoiceLX300_Load both handle MyBase.Load. Any exception from the loaders ends
-    ''' here and is shown to the user, and the RefreshReport below is then skipped.
+    ''' This and UIInvoiceLX300_Load both handle MyBase.Load. Each loader shows its own errors;
+    ''' only an exception from RefreshReport ends here and is shown to the user.
     ''' </summary>
     Private Sub UIInvoice_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try

@@ -1,14 +1,7 @@
 Public Class UIIssueType
     Private Sub saveInfo()
 
-        If txtissuetype.Text = "" Then
-            lblSaveResults.Text = "Please enter issue type"
-            worker.Start()
-            ErrorProvider1.SetError(txtissuetype, "Please enter issue type")
-            Return
-        End If
-        ' Clears an error icon left from an earlier empty attempt.
-        ErrorProvider1.SetError(txtissuetype, "")
+        If Not issueTypeEntered() Then Return
 
         Dim testobj As New LansaVex.issuetype(0, "")
         testobj.name = txtissuetype.Text
@@ -50,13 +43,7 @@ Public Class UIIssueType
 
     Private Sub updateInfo()
 
-        If txtissuetype.Text = "" Then
-            lblSaveResults.Text = "Please enter issue type"
-            worker.Start()
-            ErrorProvider1.SetError(txtissuetype, "Please enter issue type")
-            Return
-        End If
-        ErrorProvider1.SetError(txtissuetype, "")
+        If Not issueTypeEntered() Then Return
 
         Dim testobj As New LansaVex.issuetype(0, "")
         testobj.issuetypeid = lblId.Text
@@ -77,6 +64,17 @@ Public Class UIIssueType
         btnDelete.Enabled = False
 
     End Sub
+    Private Function issueTypeEntered() As Boolean
+        If txtissuetype.Text = "" Then
+            lblSaveResults.Text = "Please enter issue type"
+            worker.Start()
+            ErrorProvider1.SetError(txtissuetype, "Please enter issue type")
+            Return False
+        End If
+        ' Clears an error icon left from an earlier empty attempt.
+        ErrorProvider1.SetError(txtissuetype, "")
+        Return True
+    End Function
     Private Sub deleteInfo()
 
         Dim testobj As New LansaVex.issuetype(0, "")

@@ -488,6 +488,13 @@ Public Class UINorrarixTeamMembers
     End Sub
     Private Sub loademployees()
 
+        loadEmployeeList()
+
+        cb.loadroles(cboRole)
+
+    End Sub
+    Private Sub loadEmployeeList()
+
         If rbCompany.Checked Then
             ' Department heads see only their own department's employees.
             If DeptHead Then
@@ -499,8 +506,6 @@ Public Class UINorrarixTeamMembers
         Else
             cb.loadagents(cboEmployee)
         End If
-
-        cb.loadroles(cboRole)
 
     End Sub
     Private Sub loadroles()
@@ -663,20 +668,11 @@ Public Class UINorrarixTeamMembers
         If rbCompany.Checked Then
             pnlClient.Visible = False
             empID = 0
-            If DeptHead Then
-                cb.loademployeesByDeptID(cboEmployee, myDeptId)
-            Else
-                cb.loademployees(cboEmployee)
-            End If
-
         Else
-
             pnlClient.Visible = True
             clID = 0
-            cb.loadagents(cboEmployee)
-
-
         End If
+        loadEmployeeList()
     End Sub
     Private Sub loadClients()
         cb.loadclients(cboEmployee)

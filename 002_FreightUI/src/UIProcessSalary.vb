@@ -15,10 +15,7 @@ Public Class UIProcessSalary
     ''' </summary>
     Private Sub UIProcessSalary_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         loadDepts()
-        emplistObject()
-        empProcessedlist()
-        empLoans()
-        SalaryAdvanceToProcess()
+        reloadLists()
     End Sub
 
     Private Sub loadDepts()
@@ -26,6 +23,15 @@ Public Class UIProcessSalary
         s.loaddepts(cboDept)
         s.loaddepts(cboDeptProccessed)
 
+    End Sub
+    ''' <summary>
+    ''' Reloads the four lists: employees to process, processed salaries, loans and salary advances.
+    ''' </summary>
+    Private Sub reloadLists()
+        emplistObject()
+        empProcessedlist()
+        empLoans()
+        SalaryAdvanceToProcess()
     End Sub
     Private Sub SalaryAdvanceToProcess()
         Dim sa As New payrollSalaryAdvance
@@ -198,10 +204,7 @@ Public Class UIProcessSalary
         s.auser = auser
         s.salarydate = dtpSalaryDate.Value.Date
         s.ProcessEmployeeSalary()
-        emplistObject()
-        empProcessedlist()
-        empLoans()
-        SalaryAdvanceToProcess()
+        reloadLists()
     End Sub
     ''' <summary>
     ''' Processing is allowed only while at least one employee is checked.
@@ -233,10 +236,7 @@ Public Class UIProcessSalary
         s.auser = auser
         s.salarydate = dtpSalaryDate.Value.Date
         s.ProcessEmployeeSalary()
-        emplistObject()
-        empProcessedlist()
-        empLoans()
-        SalaryAdvanceToProcess()
+        reloadLists()
     End Sub
 
     Private Sub chkSelectAllProccessed_CheckedChanged(sender As Object, e As EventArgs) Handles chkSelectAllProccessed.CheckedChanged
@@ -302,18 +302,12 @@ Public Class UIProcessSalary
                 Loop Until x = lvProccessed.CheckedItems.Count
                 ' All four lists are reloaded because a rollback changes who is left to process
                 ' and what is deducted.
-                emplistObject()
-                empProcessedlist()
-                empLoans()
-                SalaryAdvanceToProcess()
+                reloadLists()
                 btnRollBack.Enabled = False
             End If
         Catch ex As Exception
             MsgBox(ex.Message, vbOKOnly + vbExclamation, "Salary Processing")
-            emplistObject()
-            empProcessedlist()
-            empLoans()
-            SalaryAdvanceToProcess()
+            reloadLists()
         End Try
     End Sub
 
@@ -415,10 +409,7 @@ Public Class UIProcessSalary
                         ' On a failed save the remaining checked employees are not processed, and
                         ' the lists are reloaded to show who was saved.
                         If Not Await s.AddEmplyeeSalary(Me.processNumber) Then
-                            emplistObject()
-                            empProcessedlist()
-                            empLoans()
-                            SalaryAdvanceToProcess()
+                            reloadLists()
                             Exit Sub
                         End If
                     End With
@@ -426,18 +417,12 @@ Public Class UIProcessSalary
                     Me.prgbarProcess.PerformStep()
                 Next
                 btnProcess.Enabled = False
-                emplistObject()
-                empProcessedlist()
-                empLoans()
-                SalaryAdvanceToProcess()
+                reloadLists()
                 prgbarProcess.Refresh()
             End If
         Catch ex As Exception
             MsgBox(ex.Message, vbOKOnly + vbExclamation, "Salary Processing")
-            emplistObject()
-            empProcessedlist()
-            empLoans()
-            SalaryAdvanceToProcess()
+            reloadLists()
         Finally
             processing = False
         End Try

@@ -23,13 +23,19 @@ Public Class UITask
 
     End Sub
 
-    Private Sub saveInfo()
+    Private Function TaskNameMissing() As Boolean
         If txtTaskName.Text = "" Then
             lblSaveResults.Text = "Please enter car make"
             worker.Start()
             ErrorProvider1.SetError(txtTaskName, "Please enter car make")
-        Else
-            ErrorProvider1.SetError(txtTaskName, "")
+            Return True
+        End If
+        ErrorProvider1.SetError(txtTaskName, "")
+        Return False
+    End Function
+
+    Private Sub saveInfo()
+        If Not TaskNameMissing() Then
             Dim newTask As New LansaVex.task(0, "", "")
 
             newTask.name = txtTaskName.Text.ToUpper
@@ -90,13 +96,7 @@ Public Class UITask
         worker.Start()
     End Sub
     Private Sub updateInfo()
-        If txtTaskName.Text = "" Then
-            lblSaveResults.Text = "Please enter car make"
-            worker.Start()
-            ErrorProvider1.SetError(txtTaskName, "Please enter car make")
-            Exit Sub
-        End If
-        ErrorProvider1.SetError(txtTaskName, "")
+        If TaskNameMissing() Then Exit Sub
         Dim newTask As New LansaVex.task(0, "", "")
 
         ' lblId is hidden and holds the id of the row last clicked; it starts as "0".

@@ -299,7 +299,6 @@ Public Class UIYearlyReportsAllDepts
                 End With
                 MySqlDataAdapter1.SelectCommand = mycmd
             End If
-            ' The table is not cleared before this fill, unlike the other fills.
             Me.dsFreight.dtCompanyDetails.Clear()
             MySqlDataAdapter1.Fill(Me.dsFreight.dtCompanyDetails)
         Catch myerror As Exception
