@@ -60,7 +60,6 @@ Public Class UIDeliveryOrderTerminal
             End With
             MySqlDataAdapter1.SelectCommand = cmd
         End If
-        dsFreight.dtCompanyDetails.Clear()
         MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
     Catch ex As Exception
     Finally

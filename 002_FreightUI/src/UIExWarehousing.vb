@@ -675,11 +675,7 @@ Public Class UIExWarehousing
             Next
             If Not CurrentMarker = -1 Then
 
-                Dim rw = dgvDeclarationItems.Rows.Cast(Of DataGridViewRow)() _
-                        .Where(Function(r) r.Index = CurrentMarker) _
-                        .FirstOrDefault()
-
-                If Not rw Is Nothing Then
+                If CurrentMarker < dgvDeclarationItems.Rows.Count Then
                     dgvDeclarationItems.CurrentCell = dgvDeclarationItems.Item(0, CurrentMarker)
                 Else
                     dgvDeclarationItems.CurrentCell = dgvDeclarationItems.Item(0, 0)

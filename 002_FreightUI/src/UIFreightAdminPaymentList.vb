@@ -40,6 +40,7 @@ Public Class UIFreightAdminPaymentList
 
             ' Clearing first means each refresh replaces the rows instead of appending to them.
             lvFreight.Items.Clear()
+            If paymentList Is Nothing Then Exit Sub
 
 
             For Each item As freightadminpayment In paymentList
@@ -248,6 +249,7 @@ Public Class UIFreightAdminPaymentList
             Dim paymentList As ArrayList = freightAdminPayment.selectFreightProcessingFeesPaid(txtSearch.Text)
 
             lvFreight.Items.Clear()
+            If paymentList Is Nothing Then Exit Sub
 
 
             For Each item As freightadminpayment In paymentList

@@ -14,7 +14,6 @@ Public Class UIFreightLinePaymentsRpt
             Dim load As New loadsticombos
             load.loadfreightSetupCurrencies(cboCurrencies)
         Catch ex As Exception
-            MessageBox.Show(ex.Message)
 
         End Try
     End Sub

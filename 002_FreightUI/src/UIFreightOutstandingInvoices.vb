@@ -9,7 +9,6 @@ Imports LansaVex
 Public Class UIFreightOutstandingInvoices
 
     Dim mycon As New conn
-    Dim isRefreshing As Boolean
 
     Private Sub UIFreightOutstandingInvoices_Load(sender As Object, e As EventArgs) Handles Me.Load
         fillDT()
@@ -46,13 +45,7 @@ Public Class UIFreightOutstandingInvoices
     ''' The viewer's own refresh reloads the table first, so it shows current data.
     ''' </summary>
     Private Sub rptvInvoice_ReportRefresh(sender As Object, e As CancelEventArgs) Handles rptvInvoice.ReportRefresh
-        If isRefreshing Then Return
-        isRefreshing = True
-        Try
-            fillDT()
-            rptvInvoice.RefreshReport()
-        Finally
-            isRefreshing = False
-        End Try
+        fillDT()
+        rptvInvoice.RefreshReport()
     End Sub
 End Class

@@ -35,8 +35,6 @@ Public Class UIFreightPendingDocuments
                 End With
                 MySqlDataAdapter1.SelectCommand = mycmd
                 MySqlDataAdapter1.Fill(DsFreight.dtPendingDocuments)
-            Else
-                MessageBox.Show("Could not connect to the database. Pending documents were not loaded.")
             End If
         Catch ex As Exception
             MessageBox.Show("Pending documents could not be loaded: " & ex.Message)
@@ -63,8 +61,6 @@ Public Class UIFreightPendingDocuments
                 End With
                 MySqlDataAdapter1.SelectCommand = mycmd
                 MySqlDataAdapter1.Fill(DsFreight.dtPendingDocuments)
-            Else
-                MessageBox.Show("Could not connect to the database. Pending documents were not loaded.")
             End If
         Catch ex As Exception
             MessageBox.Show("Pending documents could not be loaded: " & ex.Message)

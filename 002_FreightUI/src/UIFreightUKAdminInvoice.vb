@@ -258,7 +258,7 @@ Public Class UIFreightUKAdminInvoice
 
 
                 Catch ex As Exception
-                    MsgBox(ex.Message)
+
                 End Try
 
             Catch ex As Exception

@@ -53,6 +53,7 @@ Public Class UIHrReminderTypes
             Dim hrremindertype As New LansaVex.hr_remindertype(0, "", "")
             lvResults.Items.Clear()
             Dim ReminderType As ArrayList = hrremindertype.selecthr_remindertype
+            If ReminderType Is Nothing Then Exit Sub
             For Each reminderItem As LansaVex.hr_remindertype In ReminderType
                 Dim lvitem As ListViewItem
                 lvitem = New ListViewItem(reminderItem.Name.ToString, 173)

@@ -11,7 +11,6 @@ Public Class UIImportTally
     ''' Holds "CON" or "BOL". It is set on every Report click before any query reads it.
     ''' </summary>
     Dim type As String
-    Dim refreshing As Boolean
     Private Sub UIImportTally_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         
     End Sub
@@ -143,12 +142,7 @@ Public Class UIImportTally
         companydetails()
         ImportItems()
         ImportPackageRemarks()
-        refreshing = True
-        Try
-            ReportViewer1.RefreshReport()
-        Finally
-            refreshing = False
-        End Try
+        ReportViewer1.RefreshReport()
     End Sub
 
     ''' <summary>
@@ -172,8 +166,6 @@ Public Class UIImportTally
     ''' A refresh started from the viewer reloads all four tables from the current input boxes.
     ''' </summary>
     Private Sub ReportViewer1_ReportRefresh(sender As Object, e As CancelEventArgs) Handles ReportViewer1.ReportRefresh
-        If Not refreshing Then
-            btnRefresh.PerformClick()
-        End If
+        btnRefresh.PerformClick()
     End Sub
 End Class

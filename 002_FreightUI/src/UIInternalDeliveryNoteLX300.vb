@@ -133,7 +133,7 @@ Public Class UIInternalDeliveryNoteLX300
 
             Dim containername = txtContainer.Text.Trim
             Dim myArrayList = myhse.selectClientBillContainer(containername)
-            If myArrayList.Count = 0 Then
+            If myArrayList Is Nothing OrElse myArrayList.Count = 0 Then
                 Me.Cursor = Cursors.Default
                 Exit Sub
             End If

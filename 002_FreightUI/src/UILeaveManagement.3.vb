@@ -232,7 +232,7 @@ Partial Public Class UILeaveManagement
             End If
             If lnkAddLeave.Text = "Save" Then
                 If MsgBox("SAVING EXCUSE FROM DUTY AS " & cboExcuseType.Text, vbQuestion + vbYesNo, "NEW EXCUSE FROM DUTY") = vbYes Then
-                    addLeave()
+                    If Not addLeave() Then Exit Sub
                     ' Mail goes to the head only when the user is neither the department head nor
                     ' acting as head.
                     If SendEmailAlerts And Not myEmployeeID = empDeptHeadID And Not DeptHead Then GetEmailAndSendMail()
@@ -246,7 +246,7 @@ Partial Public Class UILeaveManagement
                     Exit Sub
                 End If
 
-                updateLeave()
+                If Not updateLeave() Then Exit Sub
                 selectLeave()
                 lnkAddLeave.Text = "Save"
                 clearLeave()
@@ -280,8 +280,7 @@ Partial Public Class UILeaveManagement
 
     End Sub
 
-    Private Sub addLeave()
-        Try
+    Private Function addLeave() As Boolean
 
             Dim vLeave = New employeeLeave()
             vLeave.LeaveDate = dtpLeaveDate.Value.Date
@@ -297,8 +296,7 @@ Partial Public Class UILeaveManagement
                 vLeave.approvedBy = New employee(leaveApproverID)
             End If
             vLeave.EmployeeReliever = New employee(RelieverID)
-            ' A non-numeric label makes CInt throw. The Catch then passes the error on to the
-            ' caller.
+            ' A non-numeric label makes CInt throw, and the error reaches the caller.
             vLeave.noOfDays = CInt(lblDays.Text)
             vLeave.ExcuseType = cboExcuseType.Text
             vLeave.userdetail = New User(myuserid)
@@ -308,13 +306,10 @@ Partial Public Class UILeaveManagement
                 selectLeave()
                 ' After a successful save the link stays disabled until something re-enables it.
                 lnkAddLeave.Enabled = False
-            Else
-                Throw New Exception("Leave not saved")
+                Return True
             End If
-        Catch ex As Exception
-            Throw
-        End Try
-    End Sub
+            Return False
+    End Function
     Private Sub addPermission()
         Try
 
@@ -332,8 +327,7 @@ Partial Public Class UILeaveManagement
         End Try
     End Sub
 
-    Private Sub updateLeave()
-        Try
+    Private Function updateLeave() As Boolean
 
             Dim vLeave = New employeeLeave()
             vLeave.LeaveDate = dtpLeaveDate.Value.Date
@@ -360,12 +354,9 @@ Partial Public Class UILeaveManagement
                 selectLeave()
                 lnkAddLeave.Enabled = False
                 lnkAddLeave.Text = "Save"
-            Else
-                Throw New Exception("Leave not updated")
+                Return True
             End If
-        Catch ex As Exception
-            Throw
-        End Try
-    End Sub
+            Return False
+    End Function
 
 End Class

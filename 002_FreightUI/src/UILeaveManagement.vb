@@ -34,7 +34,6 @@ Partial Public Class UILeaveManagement
     Dim StartDate As Date
     Dim EndDate As Date
     Dim PendingDeptHeadID As Integer
-    Dim LType As Date
     Dim PendingLeaveType As String
     Dim dysUsed As Integer
     Dim PermissionEmployeeDeptID As Integer

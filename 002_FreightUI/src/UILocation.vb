@@ -56,6 +56,7 @@ Public Class UILocation
             Dim objlocation As New location(0, "", False, False)
             lvResults.Items.Clear()
             Dim arrResults As ArrayList = objlocation.selectlocation
+            If arrResults Is Nothing Then Exit Sub
             For Each objlocation In arrResults
                 ' The column order set here is relied on by lvResults_Click: subitem 1 is
                 ' OutStation, 2 is the id and 3 is Store.

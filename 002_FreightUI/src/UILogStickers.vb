@@ -49,6 +49,7 @@ Public Class UILogStickers
             lvResults.Items.Clear()
 
             Dim lista As ArrayList = logsticker.selectsticker
+            If lista Is Nothing Then Exit Sub
             For Each d As logsticker In lista
                 Dim itmx As New ListViewItem(d.stickerName.ToString, 173)
                 itmx.SubItems.Add(d.stickerid.ToString)

@@ -183,7 +183,7 @@ Public Class UIManageCurrency
 
             lvResults.Items.Clear()
 
-            For Each mCurrency As freightcurrency In mpCurrency.seelectfreightcurrency
+            For Each mCurrency As freightcurrency In If(mpCurrency.seelectfreightcurrency, New ArrayList)
                 mpItem = New ListViewItem(mCurrency.freightcurrency.ToString)
                 mpItem.SubItems.Add(mCurrency.exchangerate)
                 mpItem.SubItems.Add(mCurrency.currencysymbol)

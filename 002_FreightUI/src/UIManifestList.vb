@@ -41,6 +41,7 @@ Public Class UIManifestList
         Dim ar As ArrayList
         lvManifest.Items.Clear()
         ar = om.selectmasterManifest_interval(fromdate, todate)
+        If ar Is Nothing Then Exit Sub
         For Each om In ar
             Dim l As ListViewItem
             l = New ListViewItem(om.billoflading.ToString)

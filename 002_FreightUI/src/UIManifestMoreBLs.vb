@@ -53,7 +53,6 @@ Public Class UIManifestMoreBLs
             _cm.Parameters.Clear()
             _cm.Dispose()
             If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
-            _cm = New MySqlCommand
         End Try
     End Sub
     Sub fillDT1()
@@ -75,7 +74,6 @@ Public Class UIManifestMoreBLs
             _cm.Parameters.Clear()
             _cm.Dispose()
             If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
-            _cm = New MySqlCommand
         End Try
     End Sub
 
@@ -101,7 +99,6 @@ Public Class UIManifestMoreBLs
             _cm.Parameters.Clear()
             _cm.Dispose()
             If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
-            _cm = New MySqlCommand
         End Try
     End Sub
     Sub fillForwarderDT1()
@@ -123,7 +120,6 @@ Public Class UIManifestMoreBLs
             _cm.Parameters.Clear()
             _cm.Dispose()
             If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
-            _cm = New MySqlCommand
         End Try
     End Sub
 
@@ -189,7 +185,6 @@ Public Class UIManifestMoreBLs
         Finally
             If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
             _cm.Dispose()
-            _cm = New MySqlCommand
         End Try
     End Sub
 

@@ -84,6 +84,7 @@ Public Class UIMemoType
       lvResults.Items.Clear()
       adpos.memotypeid = tID
       Dim pos As ArrayList = adpos.selectmemotypeByDept(myDeptId)
+      If pos Is Nothing Then Exit Sub
       For Each post As memotype In pos
         Dim lvI As New ListViewItem(post.Name)
         lvI.SubItems.Add(post.memoText)

@@ -1143,10 +1143,8 @@ Public Class UIMemos
                     End With
                     lvTable.Items.Add(item0)
                 Next
-            End If
-            ' Runs only when the memo has table rows, so a memo without rows keeps its stored
-            ' amount.
-            If lvTable.Items.Count > 0 Then
+                ' Runs only when the memo has table rows, so a memo without rows keeps its stored
+                ' amount.
                 calc_total_amounttax()
             End If
 

@@ -42,6 +42,7 @@ Public Class UIMergeCharges
         lvKeep.Items.Clear()
         Try
             _ar = charge.selectAllcharges(CurrencyId)
+            If _ar Is Nothing Then Exit Sub
             ' Each row keeps the charge id as text in SubItems(1); the check and merge handlers
             ' read it back with CInt.
             For Each tempcharge As LansaVex.charge In _ar
@@ -81,6 +82,7 @@ Public Class UIMergeCharges
         lvMerge.Items.Clear()
         Try
             _ar = charge.selectAllcharges(CurrencyId)
+            If _ar Is Nothing Then Exit Sub
             Dim counter As Integer
             counter = 0
             For Each tempcharge As LansaVex.charge In _ar
@@ -127,22 +129,20 @@ Public Class UIMergeCharges
             Dim a As String = e.Item.Text
             Dim aCode As Integer
             aCode = CInt(e.Item.SubItems(1).Text)
-            ClKeepID = CInt(e.Item.SubItems(1).Text)
             ' Removing the kept charge from lvMerge stops a charge from being merged into itself.
             For Each lv As ListViewItem In lvMerge.Items
                 If lv.SubItems(1).Text = aCode Then
                     lv.Remove()
                 End If
             Next
-            ' Only one charge may be kept: checking a second clears every check, resets ClKeepID
-            ' to 0 and disables Merge.
+            ' Only one charge may be kept: checking a second clears every check and disables
+            ' Merge.
             If lvKeep.CheckedItems.Count > 1 Then
                 With lvKeep
                     For i = 0 To .Items.Count - 1
                         .Items(i).Checked = False
                     Next
                 End With
-                ClKeepID = 0
                 Button1.Enabled = False
             End If
         Catch ex As Exception

@@ -133,11 +133,10 @@ Public Class UIMergePorts
                     For Each item As ListViewItem In lvMerge.CheckedItems
                         With y
                             ClMergeID = lvMerge.CheckedItems(i).SubItems(1).Text
-                            ' A False result stops the remaining merges at once. Merges already
-                            ' done stay; a message is shown and the lists are reloaded.
+                            ' A False result (Mergeports shows it) stops the remaining merges at once.
+                            ' Merges already done stay, and the lists are reloaded.
                             If .Mergeports(ClKeepID, ClMergeID) Then
                             Else
-                                MsgBox("Merge failed")
                                 loadLists()
                                 Exit Sub
                             End If

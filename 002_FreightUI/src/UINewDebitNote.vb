@@ -27,7 +27,7 @@ Public Class UINewDebitNote
                 newin_list = .selectNewClientInvoice()
                 ' The list is already cleared, so a client with no new invoices shows an empty
                 ' list.
-                If newin_list.Count = 0 Then Exit Sub
+                If newin_list Is Nothing OrElse newin_list.Count = 0 Then Exit Sub
                 Dim item As ListViewItem
 
                 For Each ninvoice As LansaVex.clientinvoice In newin_list
@@ -97,6 +97,7 @@ Public Class UINewDebitNote
                 .client = New LansaVex.client(CLid)
                 .user = auser
                 debitnote = .adddebitnote
+                If debitnote Is Nothing Then Return False
                 dbNoteId = debitnote.debitnoteid
             End With
             Return True
@@ -118,8 +119,6 @@ Public Class UINewDebitNote
                     ' SubItems(4) holds invoiceamount.ToString, parsed back with CDec; e.g. ticks
                     ' on 100.50 and 20 give 120.50.
                     totalAmount = totalAmount + CDec(itm.SubItems.Item(4).Text)
-                    btnDebitNote.Enabled = True
-                Else : btnDebitNote.Enabled = False
                 End If
             Next
             lblTotalAmount.Text = totalAmount

@@ -63,6 +63,7 @@ Partial Public Class UINewEstimate
             myestimatedetail = New estimatedetail(0, 0, 0, 0, New estimate(EstimateID, Nothing, Nothing, Nothing, Nothing, Nothing, "", Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, "", Nothing, Nothing, False, "", "", False), Nothing, 1, "", 0, Nothing)
             Dim alist As ArrayList
             alist = myestimatedetail.selectestimatedetail()
+            If alist Is Nothing Then Exit Sub
             For Each myest As estimatedetail In alist
                 ' The first column joins charge name and type with "  |  ", for example "Handling
                 ' |  Local".
@@ -127,6 +128,7 @@ Partial Public Class UINewEstimate
             ' lookup.
             myETA = dtpETA.Value.Date
             alist = mynorrarix.selectETABillLading(myETA)
+            If alist Is Nothing Then Exit Sub
 
             If alist.Count = 0 Then
                 MsgBox("No House found for this ETA", MsgBoxStyle.Information, "")
@@ -155,6 +157,7 @@ Partial Public Class UINewEstimate
             Dim mynorrarix As New norrarix(0, Nothing, "", Nothing, "", 0, 0, "", "", Nothing, Nothing, False, False, "", Nothing, Nothing, Nothing, Nothing, Nothing, True, Nothing, "", Nothing, 1, 0, 0, 0, 0, "", "", "", False, Nothing, Nothing, Nothing, "PREPAID", Nothing, Nothing, Nothing, "", "", "", Nothing, "", "", "", "", "", Nothing)
             Dim alist As ArrayList
             alist = mynorrarix.selectETAPeriodBOL(dtpFrom.Value.Date, dtpTo.Value.Date)
+            If alist Is Nothing Then Exit Sub
 
             If alist.Count = 0 Then
                 MsgBox("No House found for this Period", MsgBoxStyle.Information, "")
@@ -208,7 +211,7 @@ Partial Public Class UINewEstimate
 
             alist = mynorrarix.selectClientBillMBL(mymbl)
             ' Unlike the ETA searches, no message is shown here when nothing is found.
-            If alist.Count = 0 Then
+            If alist Is Nothing OrElse alist.Count = 0 Then
                 Me.Cursor = Cursors.Default
                 Exit Sub
 

@@ -26,7 +26,7 @@ Partial Public Class UINewEstimate
             Dim listContainers As ArrayList = ahse.selectClientBillContainer(containerNumber)
             ' With no matches the combo is left empty and PictureBox1 keeps its current
             ' visibility.
-            If listContainers.Count = 0 Then
+            If listContainers Is Nothing OrElse listContainers.Count = 0 Then
                 Cursor = Cursors.Default
                 Exit Sub
             End If

@@ -105,7 +105,6 @@ Partial Public Class UINewEstimate
     ''' taxTableID. The result is left in TotalInclusiveAmount.
     ''' </summary>
     Private Sub calc_Inclusive_Amt(ByVal amt As Decimal)
-        Try
             ' Assigning Nothing to these numeric fields sets them to zero. Any failure below,
             ' including no charge being selected, is passed on to the caller.
             tottax = Nothing
@@ -137,9 +136,6 @@ Partial Public Class UINewEstimate
             'calculate the total inclusive amount
             TotalInclusiveAmount = Math.Round(amt / (1 + charge + levy * charge + levy), 3)
 
-        Catch ex As Exception
-            Throw
-        End Try
     End Sub
     ''' <summary>
     ''' Finds the row first selected for editing by its original charge id. Through ByRef, lstT

@@ -163,6 +163,7 @@ Partial Public Class UINewFreight
 		End If
 		Try
 			ar = obj.searchoceanmaster(value, direction)
+			If ar Is Nothing Then Exit Sub
 			For Each po As OceanMaster In ar
 				Dim roww As New ListViewItem(po.JobNumber.ToString)
 				With roww.SubItems
@@ -261,6 +262,7 @@ Partial Public Class UINewFreight
 		Dim i As Integer = 0
 		lvResults.Items.Clear()
 		Try
+			If _ar Is Nothing Then Exit Sub
 			For Each po As OceanMaster In _ar
 				Dim roww As New ListViewItem(po.bookingnumber)
 				With roww.SubItems
@@ -353,6 +355,7 @@ Partial Public Class UINewFreight
 		Dim i As Integer = 0
 		lvResults.Items.Clear()
 		Try
+			If _ar Is Nothing Then Exit Sub
 			For Each po As OceanMaster In _ar
 				Dim roww As New ListViewItem(po.bookingnumber)
 				With roww.SubItems

@@ -25,6 +25,8 @@ Partial Public Class UINewFreight
             Else
                 _ar = m.selectmasterbysailingdate(mdate1, mdate2, direction)
             End If
+            ' The select method has already shown its error.
+            If _ar Is Nothing Then Exit Sub
 
             For Each m In _ar
                 Dim lvi As New ListViewItem(m.billoflading.ToString())
@@ -260,6 +262,8 @@ Partial Public Class UINewFreight
         Try
             ' Results stay in the local ar, so _ar keeps the last date search for fill_Listview2.
             ar = master.selectmasterbycontainernumber(txtSearchContainerNo.Text, direction, ModMain.myuserid)
+            ' selectmasterbycontainernumber has already shown its error.
+            If ar Is Nothing Then Exit Sub
             'do this for all contiainer  
             For Each master In ar
 

@@ -532,7 +532,6 @@ Public Class UINewRequisition
     ''' </summary>
     Private Sub btnRemove_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRemove.Click
         Try
-            Dim selectedDetailID As Object = dgvOrderDetails.Item(4, dgvOrderDetails.CurrentRow.Index).Value
             For Each row As DataGridViewRow In dgvOrderDetails.SelectedRows
                 If row.Cells(4).Value = 0 Then
                     dgvOrderDetails.Rows.Remove(row)

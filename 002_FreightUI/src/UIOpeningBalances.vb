@@ -20,6 +20,8 @@ Public Class UIOpeningBalances
             Dim inv As New clientinvoice(0, 0, Nothing, Nothing, Nothing, "", Nothing, "", "", 0, 0, "", 0, 0, Nothing, Nothing, Nothing, Nothing, 0, Nothing, Nothing, 0, 0, Nothing, Nothing, 0, Nothing, "", 0, False, Nothing)
             Dim rs As ArrayList = inv.SelectInvoiceBalances
             lvResults.Items.Clear()
+            ' SelectInvoiceBalances has already shown its error.
+            If rs Is Nothing Then Exit Sub
             For Each itm As clientinvoice In rs
                 Dim lvi As New ListViewItem(itm.norrarix.consignee.name)
                 With lvi.SubItems
@@ -44,6 +46,8 @@ Public Class UIOpeningBalances
             Dim bil As New bill(0, 0, 0, 0, Nothing, Nothing, Nothing, "", Nothing, "", Nothing, 0, Nothing, 0, 0, Nothing, Nothing, 0)
             Dim bills As ArrayList = bil.selectCreditorBalances
             lvCreditors.Items.Clear()
+            ' selectCreditorBalances has already shown its error.
+            If bills Is Nothing Then Exit Sub
             For Each itm As bill In bills
                 Dim lvi As New ListViewItem(itm.billbalance)
                 With lvi.SubItems

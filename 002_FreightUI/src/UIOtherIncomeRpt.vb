@@ -173,8 +173,6 @@ Public Class UIOtherIncomeRpt
                 End With
                 Me.MySqlDataAdapter1.SelectCommand = fillcmd
                 Me.MySqlDataAdapter1.Fill(Me.dsOtherExpenses.dtOtherIncome)
-            Else
-                MessageBox.Show("Could not connect to the database. The report could not be loaded.", "Other Income", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End If
         Catch ex As Exception
             MessageBox.Show("The report could not be loaded: " & ex.Message, "Other Income", MessageBoxButtons.OK, MessageBoxIcon.Error)

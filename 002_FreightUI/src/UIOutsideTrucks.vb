@@ -69,7 +69,6 @@ Public Class UIOutsideTrucks
                 ot.Inuse = False
             End If
             If ot.editoutsidetruck Then
-                btnSave.Text = "&Save"
             Else
                 MsgBox("Error Saving", MsgBoxStyle.Information, "Error")
             End If

@@ -64,7 +64,7 @@ Public Class UIPackageItemCollection
             Dim oclsClients As LansaVex.norrarix = New LansaVex.norrarix
             Dim container As String = txtContainer.Text.Trim()
             Dim oclsNorrarix As ArrayList = oclsClients.selectClientBillMBL(container)
-            If oclsNorrarix.Count = 0 Then
+            If oclsNorrarix Is Nothing OrElse oclsNorrarix.Count = 0 Then
                 Me.Cursor = Cursors.Default
                 Exit Sub
             End If

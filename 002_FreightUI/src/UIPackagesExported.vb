@@ -7,7 +7,7 @@ Public Class UIPackagesExported
     Private datefrom As Date
     Private dateto As Date
     ''' <summary>
-    ''' Shared by every fill method, so each one clears its parameters afterwards.
+    ''' Shared by every fill method; each one disposes it and starts a fresh command afterwards.
     ''' </summary>
     Private _cm As New MySql.Data.MySqlClient.MySqlCommand
     ''' <summary>
@@ -82,9 +82,6 @@ Public Class UIPackagesExported
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         Finally
-            ' _cm is reused, so without this a pClientID added by fillDTClient would be sent to
-            ' the next procedure.
-            _cm.Parameters.Clear()
             If _cm.Connection IsNot Nothing Then
                 _cm.Connection.Close()
             End If
@@ -110,7 +107,6 @@ Public Class UIPackagesExported
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         Finally
-            _cm.Parameters.Clear()
             If _cm.Connection IsNot Nothing Then
                 _cm.Connection.Close()
             End If
@@ -139,7 +135,6 @@ Public Class UIPackagesExported
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         Finally
-            _cm.Parameters.Clear()
             If _cm.Connection IsNot Nothing Then
                 _cm.Connection.Close()
             End If

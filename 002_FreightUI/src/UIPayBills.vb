@@ -106,15 +106,19 @@ Public Class UIPayBills
         mycurrency = mycurrency.selectcurrency()
         currencyId = mycurrency.currencyid
         ' Setting the text may raise cboCurrency_SelectedIndexChanged. That replaces currencyId
-        ' with the item's freightcurrencyid before the account lists below are loaded.
+        ' with the item's freightcurrencyid and loads the account lists below for it.
         cboCurrency.Text = mycurrency.currencyname
 
-        'Load Withholding Tax Account
-        loadWithholdingTaxAccount()
-        ' These lists are filtered by currencyId and are reloaded when the currency changes.
-        loadAccountsPayable()
-        'Load cash transfer Combobox based on Bill Currency
-        loadCashTransferFrom()
+        ' When the text selected a currency, cboCurrency_SelectedIndexChanged has already loaded
+        ' these lists for it.
+        If cboCurrency.SelectedItem Is Nothing Then
+            'Load Withholding Tax Account
+            loadWithholdingTaxAccount()
+            ' These lists are filtered by currencyId and are reloaded when the currency changes.
+            loadAccountsPayable()
+            'Load cash transfer Combobox based on Bill Currency
+            loadCashTransferFrom()
+        End If
     End Sub
     Private Sub loadAccountsPayable()
         cb.loadAccountsPayable(cboAccountsPayable, currencyId)

@@ -53,6 +53,8 @@ Public Class UIPendingProjectTasks
         lvProjects.Items.Clear()
         Try
             searchlist = searchedprojects.selectHousebyClienID
+            ' selectHousebyClienID has already shown its error.
+            If searchlist Is Nothing Then Exit Sub
             For Each A As Object In searchlist
                 Dim i As LansaVex.norrarix
                 i = CType(A, LansaVex.norrarix)

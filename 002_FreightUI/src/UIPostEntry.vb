@@ -50,7 +50,7 @@ Public Class UIPostEntry
 
             End Try
 
-            If entries.Count > 0 Then
+            If entries IsNot Nothing AndAlso entries.Count > 0 Then
 
                 For Each pitem As postentry In entries
                     With pitem

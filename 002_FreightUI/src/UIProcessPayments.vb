@@ -144,20 +144,11 @@ Public Class UIProcessPayments
                                     ' Setting Checked raises lvResults_ItemChecked for this row,
                                     ' which recomputes the totals over every checked row.
                                     .Items(ctr).Checked = True
-                                    ' Subitem text is converted to Decimal implicitly, so it must
-                                    ' parse as a number in the current culture. It parses because
-                                    ' emplist wrote these columns from Decimal values.
-                                    totalnetpay += lvResults.Items(ctr).SubItems(3).Text 'salaryamountdue
-                                    totalpaid += lvResults.Items(ctr).SubItems(4).Text 'salaryamountpaid
-                                    totalbalance += lvResults.Items(ctr).SubItems(5).Text 'salarybalance
                                 End If
                             End If
                             If accountItemName = "Checking Account" Then
                                 If mybankid = lvResults.Items(ctr).SubItems(6).Text And mydept = lvResults.Items(ctr).SubItems(2).Text Then
                                     .Items(ctr).Checked = True
-                                    totalnetpay += lvResults.Items(ctr).SubItems(3).Text 'salaryamountdue
-                                    totalpaid += lvResults.Items(ctr).SubItems(4).Text 'salaryamountpaid
-                                    totalbalance += lvResults.Items(ctr).SubItems(5).Text 'salarybalance
                                 Else
                                     .Items(ctr).Checked = False
 
@@ -169,9 +160,8 @@ Public Class UIProcessPayments
                     Next
                 End With
             End If
-            totalnetpay = 0
-            totalbalance = 0
-            totalpaid = 0
+            ' Subitem text is converted to Decimal implicitly, so it must parse as a number in the
+            ' current culture. It parses because emplist wrote these columns from Decimal values.
             For Each chkdItem As ListViewItem In lvResults.CheckedItems
                 totalnetpay += chkdItem.SubItems(3).Text
                 totalpaid += chkdItem.SubItems(4).Text

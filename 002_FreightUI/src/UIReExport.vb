@@ -356,7 +356,6 @@ Public Class UIReExport
             ' on.
             lblOutgoingQty.Text = lvitem.Text
             lvitem = Nothing
-            txtQuantity.Text = lblOutgoingQty.Text
             btnDelete.Enabled = True
             btnAddDrivers.Enabled = True
             btnAdd.Text = "&Edit"
@@ -747,12 +746,11 @@ Public Class UIReExport
             Next
 
             ' CurrentMarker stays -1 until a row has been remembered, and then the grid keeps its
-            ' default position. If the remembered value no longer matches any row, the first cell
+            ' default position. If the remembered row index is past the last row, the first cell
             ' becomes current.
             If CurrentMarker <> -1 Then
-                Dim currentrow = dgvDeclarationItems.Rows.Cast(Of DataGridViewRow).Where(Function(r) r.Index = CurrentMarker).FirstOrDefault()
-                If Not currentrow Is Nothing Then
-                    dgvDeclarationItems.CurrentCell = currentrow.Cells(0)
+                If CurrentMarker < dgvDeclarationItems.Rows.Count Then
+                    dgvDeclarationItems.CurrentCell = dgvDeclarationItems(0, CurrentMarker)
                 Else
                     dgvDeclarationItems.CurrentCell = dgvDeclarationItems(0, 0)
                 End If

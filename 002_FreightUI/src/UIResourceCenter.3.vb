@@ -227,6 +227,7 @@ Partial Public Class UIResourceCenter
             ' The .Date calls drop the time part of the pickers, so the whole from-day and to-day
             ' are passed.
             Dim list As ArrayList = obj.forwarderinfo(dtpFdatefrom.Value.Date, dtpFdateto.Value.Date)
+            If list Is Nothing Then Exit Sub
             ' Labels are set one at a time. If an entry is missing or CInt cannot convert it, the
             ' error message is shown. Labels already set keep their new values and the rest keep
             ' their old ones.
@@ -257,6 +258,7 @@ Partial Public Class UIResourceCenter
         Dim obj As New OceanMaster(0, Date.MinValue, "", 0, "", "", Date.MinValue, Nothing, Nothing, Nothing, Nothing, 0D, 0D, Nothing, Nothing, "Expected", Nothing, Nothing, "", Nothing, Date.MinValue, "", "", Nothing, "", Nothing, Nothing, Date.MinValue, "", "", "", Nothing, "", "", 0, 0, 0, False, 0, 0, False, 0, 0, Nothing, False, Nothing, "", 7)
         Try
             Dim list As ArrayList = obj.AllAgentsShippingInfo(dtpFdatefrom.Value.Date, dtpFdateto.Value.Date)
+            If list Is Nothing Then Exit Sub
             ' The index layout and label pairing here must match forwarderinfo, because both
             ' methods write to the same labels. The pairs are 0+1, 2+3, 4+6, 5+7, 8+9 and 10+11.
             lblNoShipment.Text = list(0)

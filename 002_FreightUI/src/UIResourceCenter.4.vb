@@ -68,7 +68,7 @@ Partial Public Class UIResourceCenter
             Dim decision As MsgBoxResult = MsgBox("Are you sure you want to change consolidation status", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Status Confirmation")
             If decision = MsgBoxResult.Yes Then
                 ' The next step is chosen by the exact link text, which must match the strings set
-                ' in lblStatus_TextChanged and below.
+                ' in lblStatus_TextChanged.
                 If lnkChangeStatus.Text = "Change status to discharged" Then
                     ' The ETA of the master selected in the BL list. Only dates after today block
                     ' discharge, so an arrival today is allowed. With no selected row, the
@@ -95,14 +95,11 @@ Partial Public Class UIResourceCenter
                 ' house.
                 newstatus.norrarix = New norrarix(0, Nothing, "", New OceanMaster(masterID))
                 If CBool(newstatus.addomastertracking()) = True Then
-                    ' Setting lblStatus also raises lblStatus_TextChanged. The next link text is
-                    ' also set explicitly here.
+                    ' Setting lblStatus raises lblStatus_TextChanged, which sets the next link text.
                     If lblStatus.Text = "Expected" Then
                         lblStatus.Text = "Discharged / Loaded"
-                        lnkChangeStatus.Text = "Change status to transferred"
                     ElseIf lblStatus.Text = "Discharged / Loaded" Then
                         lblStatus.Text = "Transferred"
-                        lnkChangeStatus.Text = "Change status to unstuffed"
                     End If
                 End If
                 ' The lists are reloaded whether or not the save succeeded.

@@ -69,6 +69,7 @@ Public Class UIShipYardContainers
         End Try
     End Sub
     Private Sub fill_list()
+        If arrlst Is Nothing Then Exit Sub
         For Each yc As yardContainer In arrlst
             Dim lvi As New ListViewItem(yc.Yard.name)
             lvi.SubItems.Add(yc.Container.containerNumber)

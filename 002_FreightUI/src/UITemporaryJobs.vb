@@ -3,7 +3,6 @@ Imports LansaVex
 
 Public Class UITemporaryJobs
     Dim mycon As New conn
-    Private isRefreshing As Boolean = False
 
     Private Sub UITemporaryJobs_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         fillDT()
@@ -40,13 +39,7 @@ Public Class UITemporaryJobs
     End Sub
 
     Private Sub ReportViewer1_ReportRefresh(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles ReportViewer1.ReportRefresh
-        If isRefreshing Then Return
-        isRefreshing = True
-        Try
-            fillDT()
-            ReportViewer1.RefreshReport()
-        Finally
-            isRefreshing = False
-        End Try
+        fillDT()
+        ReportViewer1.RefreshReport()
     End Sub
 End Class

@@ -71,7 +71,8 @@ Public Class UITerminalContainers
     Private Sub fill_list()
         Dim li As ListViewItem
         Dim skipped As Integer = 0
-            For Each cont As terminalContainer In arrlst
+        If arrlst Is Nothing Then Exit Sub
+        For Each cont As terminalContainer In arrlst
             Try
                 li = New ListViewItem(cont.terminal.name)
                 li.SubItems.Add(cont.Container.containerNumber)
@@ -105,7 +106,7 @@ Public Class UITerminalContainers
             Catch ex As Exception
                 skipped = skipped + 1
             End Try
-            Next
+        Next
         If skipped > 0 Then
             MsgBox(skipped & " container(s) could not be listed")
         End If
@@ -311,15 +312,8 @@ Public Class UITerminalContainers
                 cStatus = CStr(li.SubItems(2).Text())
                 containerID = CInt(li.SubItems(9).Text())
                 li = Nothing
-                If lvResults.CheckedItems.Count > 0 Then
-                    btnUpdateDetails.Enabled = True
-                Else
-                    btnUpdateDetails.Enabled = False
-                End If
-
-            Else
-                btnUpdateDetails.Enabled = False
             End If
+            btnUpdateDetails.Enabled = lvResults.CheckedItems.Count > 0
             btnVehicles.Enabled = lvResults.CheckedItems.Count > 0
         Catch ex As Exception
 

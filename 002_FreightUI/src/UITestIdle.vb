@@ -24,11 +24,9 @@ Public Class UITestIdle
             Timer1.Enabled = False
             ' Off then on restarts the 1000 ms countdown from this input.
             Timer1.Enabled = True
-            ' False passes the message on, so controls still receive this input.
-            Return False  'This Lets The Key Or Mouse Clicks That We ARE Utilising To Reset The Timer Still Reach The Controls As Normal.
-        Else
-            Return False  'This Will Allow Any Other Key Presses Etc... To Be Processed As Normal... So As To Avoid Complications!
         End If
+        ' False passes every message on, so controls still receive the input that reset the timer.
+        Return False
     End Function
 
 
