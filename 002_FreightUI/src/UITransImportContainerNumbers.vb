@@ -105,7 +105,11 @@ Public Class UITransImportContainerNumbers
             End If
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "Something went wrong.", MessageBoxButtons.OK)
+        Finally
+            If MyConnection IsNot Nothing Then
+                MyConnection.Close()
+            End If
         End Try
 
     End Sub
@@ -144,6 +148,7 @@ Public Class UITransImportContainerNumbers
                         .CommandType = CommandType.StoredProcedure
                         .CommandText = "addshipmentcontainersOnly"
 
+                        .Parameters.Clear()
                         .Parameters.AddWithValue("pmasterid", Me.masterid)
                         .Parameters.AddWithValue("pcontainernumber", Me.containernumber)
                         .Parameters.AddWithValue("pcontainertype", Me.containertype)
