@@ -114,7 +114,8 @@ Public Class UITransactionInvoices
         Try
             Await GetLvInvoiceObjects()
         Catch ex As Exception
-
+            lvInvoiceDetails.ClearObjects()
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
