@@ -59,9 +59,14 @@ Public Class UITransferAdminCommisionFee
     End Sub
     Public Sub New(ByVal pclientid As Integer, ByVal _clientname As String, ByVal pAmt As Decimal, ByVal AmtDue As Decimal, ByVal AmtPaid As Decimal, ByVal invID As Integer)
         InitializeComponent()
-        ' Only the client id and name are kept from the arguments.
+        ' The client, the invoice id and the amounts are kept from the arguments.
         cID = pclientid
         cName = _clientname
+        Me.invID = invID
+        lblInvoiceAmount.Text = pAmt
+        lblAmountPaid.Text = AmtPaid
+        lblAmountDue.Text = AmtDue
+        lblOldAmountdue.Text = AmtDue
 
     End Sub
 
@@ -153,7 +158,8 @@ Public Class UITransferAdminCommisionFee
                 ' handlers, because they go straight into the posting.
                 _p = _freightpayment.addfreightpayment(bankID, DrAccountID, DrAccountItemID, DraccType, accountItemName)
                 ' On success the payment id is kept for the receipt, and the form is cleared and
-                ' locked. A Nothing result leaves every entry in place.
+                ' locked. A Nothing result, whose error addfreightpayment has already shown,
+                ' leaves every entry in place.
                 If _p IsNot Nothing Then
                     paymentid = _p.freightpaymentid
                     cleaner()
@@ -166,7 +172,7 @@ Public Class UITransferAdminCommisionFee
             End If
 
         Catch ex As Exception
-
+            MsgBox("The payment was not saved", MsgBoxStyle.Information, "Payment")
         End Try
 
     End Sub
@@ -281,6 +287,7 @@ Public Class UITransferAdminCommisionFee
     End Sub
     Private Sub loadExchangeRates()
         Me.pnlExchangeRate.Visible = True
+        Me.lvExchangeRate.Items.Clear()
         Dim _currency As New LansaVex.freightcurrency(0, "", 0, "", Nothing, Nothing, "", "")
         Dim ar As ArrayList = _currency.seelectfreightcurrency
         Dim _rate As LansaVex.freightcurrency
@@ -451,10 +458,11 @@ Public Class UITransferAdminCommisionFee
 
     Private Sub LinkLabel1_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkChangeExchange.LinkClicked
         UIManageCurrency.ShowDialog()
-        ' After the currency maintenance dialog, both the rate list and the local currency are
-        ' reloaded from storage.
+        ' After the currency maintenance dialog, the rate list, the local currency and the
+        ' default rate are reloaded from storage.
         loadExchangeRates()
         loadLocalCurr()
+        defaultFreightCurrency()
     End Sub
 
     Private Sub pnlLocalBank_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles pnlLocalBank.Paint
@@ -470,6 +478,7 @@ Public Class UITransferAdminCommisionFee
             ' bankCurrID is set only here. With a cash source it keeps the last bank's currency,
             ' or 0, and that value still picks the cap branch in btnAdd_Click.
             bankID = CType(Me.cboCashBank.SelectedItem, LansaVex.bank).bankid
+            frCurrency = CType(Me.cboCashBank.SelectedItem, LansaVex.bank).Currency.currencysymbol
             Me.lblCurrency.Text = frCurrency
             bankCurrID = CType(Me.cboCashBank.SelectedItem, LansaVex.bank).Currency.freightcurrencyid
             If DraccType = "Freight Local Assets" Then
