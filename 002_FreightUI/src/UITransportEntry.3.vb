@@ -219,6 +219,7 @@ Partial Public Class UITransportEntry
 
 		Try
 			col = mywaybill.selectwaybillByBillofLading()
+			If col Is Nothing Then Exit Sub
 
 			For Each mywaybill In col
 				' The column order set here is read back by index further down, so keep the two in
@@ -297,6 +298,7 @@ Partial Public Class UITransportEntry
 			End If
 
 		Catch ex As Exception
+			MsgBox(ex.Message.ToString, MsgBoxStyle.Information, "Load Waybills")
 		End Try
 	End Sub
 	''' <summary>
@@ -318,6 +320,7 @@ Partial Public Class UITransportEntry
 			ElseIf rbEntryDate.Checked = True Then
 				col = myoceanmaster.selectmasterbyEntryDate(mdate1, mdate2, direction)
 			End If
+			If col Is Nothing Then Exit Sub
 			For Each myoceanmaster In col
 				Dim lvi As New ListViewItem(myoceanmaster.billoflading.ToString)
 				With lvi.SubItems
@@ -393,6 +396,7 @@ Partial Public Class UITransportEntry
 			End If
 
 		Catch ex As Exception
+			MsgBox(ex.Message.ToString, MsgBoxStyle.Information, "Load Masters")
 		End Try
 	End Sub
 End Class
