@@ -101,6 +101,7 @@ Partial Public Class UITransportEntry
         lvResults.Items.Clear()
         Try
             Dim mywbills = wbill.selectwaybillByBillofLading()
+            If mywbills Is Nothing Then Exit Sub
             Dim listitem As ListViewItem
             For Each rp As waybill In mywbills
                 listitem = New ListViewItem(rp.oceanmaster.billoflading)
@@ -181,6 +182,7 @@ Partial Public Class UITransportEntry
             End If
 
         Catch ex As Exception
+            MsgBox(ex.Message.ToString, MsgBoxStyle.Information, "Bill of lading search")
         End Try
     End Sub
     Private Sub fill_Listview3()
@@ -191,6 +193,7 @@ Partial Public Class UITransportEntry
         lvResults.Items.Clear()
         Try
             Dim mywbills = wbill.selectwaybillByContainerNo()
+            If mywbills Is Nothing Then Exit Sub
             Dim listitem As ListViewItem
             For Each rp As waybill In mywbills
                 listitem = New ListViewItem(rp.oceanmaster.billoflading)
@@ -262,6 +265,7 @@ Partial Public Class UITransportEntry
             End If
 
         Catch ex As Exception
+            MsgBox(ex.Message.ToString, MsgBoxStyle.Information, "Container number search")
         End Try
 
     End Sub
@@ -311,7 +315,7 @@ Partial Public Class UITransportEntry
                 house.billoflading = txtBillLading.Text.Trim.ToUpper
                 house.consignee = _cons
                 ' This needs a client selected in cboNotify. With none, SelectedItem is Nothing,
-                ' reading .name throws, and the empty Catch leaves lblMessage unchanged.
+                ' reading .name throws, and the Catch reports the save as unsuccessful.
                 house.notify = DirectCast(cboNotify.SelectedItem, client).name
                 house.oceanmaster = mastr
                 house.weight = 0.0
@@ -337,6 +341,9 @@ Partial Public Class UITransportEntry
                 End If
 
             Catch ex As Exception
+                lblMessage.Text = "Consignee saving unsuccessful"
+                MsgBox(ex.Message.ToString, MsgBoxStyle.Information, "Save consignee")
+                Worker.Start()
             End Try
 
         End If
@@ -352,7 +359,8 @@ Partial Public Class UITransportEntry
             houses = myhouse.selectnorrarixs
             ' With no house for the master, the consignee and package combos are reloaded empty of
             ' selection and noHouse records that this shipment has no consignee yet.
-            If (houses Is Nothing) Or (houses.Count = 0) Then
+            If houses Is Nothing Then Exit Sub
+            If houses.Count = 0 Then
                 loadclients()
                 loadpackages()
                 txtDescription.Text = ""
@@ -413,7 +421,7 @@ Partial Public Class UITransportEntry
             Worker.Start()
 
         Catch ex As Exception
-            ' Unlike the search fills, failures here are shown to the user.
+            ' As in the search fills, failures here are shown to the user.
             MsgBox(ex.Message.ToString, MsgBoxStyle.Information, "Fill house lv")
         End Try
     End Sub
