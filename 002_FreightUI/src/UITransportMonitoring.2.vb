@@ -36,10 +36,13 @@ Partial Public Class UITransportMonitoring
             Releasecleaner()
             ' Runs after the release details are cleared; containers load only once this await
             ' completes.
-            Await GetLvDeliveryShipmentObjects()
+            If Await GetLvDeliveryShipmentObjects() <> "OK" Then
+                MsgBox("The selected delivery could not be loaded", vbExclamation)
+                Return
+            End If
             loadContainers()
         Catch es As Exception
-
+            MsgBox(es.Message, vbExclamation)
         End Try
 
     End Sub
