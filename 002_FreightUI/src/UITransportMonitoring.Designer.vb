@@ -489,7 +489,7 @@ Partial Class UITransportMonitoring
         '
         'OlvColumn69
         '
-        Me.OlvColumn69.AspectName = "Departure Date"
+        Me.OlvColumn69.AspectName = "DepartureDate"
         Me.OlvColumn69.Text = "Departure"
         Me.OlvColumn69.Width = 150
         '
