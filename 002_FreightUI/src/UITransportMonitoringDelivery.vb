@@ -46,9 +46,11 @@ Partial Public Class UITransportMonitoring
             Dim hh As New LansaVex.norrarix
             hseBL = txtBL.Text
             hh = hh.selectHouseByHseLading(txtBL.Text)
+            If hh Is Nothing Then Exit Sub
             UnifiedHouseID = hh.norrarixid
             LoadAllListsByHouseID()
         Catch ex As Exception
+            MessageBox.Show("The house could not be loaded for this bill of lading: " & ex.Message)
             Exit Sub
         End Try
     End Sub
@@ -98,7 +100,7 @@ Partial Public Class UITransportMonitoring
                 For Each itm As ListViewItem In lvPackages.Items
 
                     With pkk
-                        .packageid = lvPackages.Items(rowindex).SubItems(3).Text
+                        .packageid = CType(lvPackages.GetModelObject(rowindex), package).packageid
                         .NoOfPackagesTaken = lvPackages.Items(rowindex).SubItems(3).Text
                         .norrarix = New norrarix(NorrarixID_Delivery)
                         .deliverydate = dtpDateDelivered.Value.Date
@@ -137,6 +139,7 @@ Partial Public Class UITransportMonitoring
                 End With
             Next
         Catch ex As Exception
+            MessageBox.Show("The shortages could not all be saved: " & ex.Message)
             Exit Sub
         End Try
     End Sub
@@ -190,12 +193,17 @@ Partial Public Class UITransportMonitoring
                 e.Column.PutValue(e.RowObject, CType(e.Control, ComboBox).Text)
                 ShipcontainerId = CType(e.RowObject, shipmentcontainer).shipmentcontainerid
                 Dim shpcont As New shipmentcontainer(ShipcontainerId, New OceanMaster(OceanMasterID_delivery), , , , , , e.NewValue)
-                shpcont.editContainerStatus()
+                If Not shpcont.editContainerStatus() Then
+                    e.Column.PutValue(e.RowObject, e.Value)
+                    e.Cancel = True
+                End If
 
             End If
 
         Catch ex As Exception
-
+            e.Column.PutValue(e.RowObject, e.Value)
+            e.Cancel = True
+            MessageBox.Show("The container status could not be saved: " & ex.Message)
         End Try
     End Sub
     Private Sub ChangeContainerStatus()
