@@ -375,7 +375,7 @@ Partial Class UITransportPaymentList
         'OlvColumn135
         '
         Me.OlvColumn135.AspectName = "invoice.amoundue"
-        Me.OlvColumn135.AspectToStringFormat = "{0:d . MM . yyyy}"
+        Me.OlvColumn135.AspectToStringFormat = ""
         Me.OlvColumn135.IsEditable = False
         Me.OlvColumn135.Text = "Amount Due"
         Me.OlvColumn135.Width = 94
