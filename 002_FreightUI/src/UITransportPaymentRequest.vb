@@ -10,6 +10,7 @@ Public Class UITransportPaymentRequest
     Private flagNew As Boolean = False
     Private DeleteOutsideTruckFlag As Boolean = True
     Private DeleteInsideTruckFlag As Boolean = True
+    Private flagSaveFailed As Boolean = False
 
     Private Sub UITransportPaymentRequest_Activated(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Activated
         ' The chosen bill arrives through NewBillofLading. It is cleared after copying so a later
@@ -148,6 +149,14 @@ Public Class UITransportPaymentRequest
                 flagNew = False
             Else
                 flagNew = True
+                payID = 0
+                txtAmount.Text = ""
+                txtChequeNo.Text = ""
+                txtRemarks.Text = ""
+                txtThirdPartyAmount.Text = ""
+                txtThirdPartyChequeNo.Text = ""
+                btnSave.Text = "&Save"
+                btnPRINT.Enabled = False
             End If
 
         Catch ex As Exception
@@ -193,6 +202,8 @@ Public Class UITransportPaymentRequest
     End Sub
 
     Private Sub lnkOutsideTrucks_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkOutsideTrucks.LinkClicked
+        Dim outsideFlag As Boolean = DeleteOutsideTruckFlag
+        Dim insideFlag As Boolean = DeleteInsideTruckFlag
         UIOutsideTrucks.ShowDialog()
         DeleteOutsideTruckFlag = False
         DeleteInsideTruckFlag = False
@@ -200,6 +211,8 @@ Public Class UITransportPaymentRequest
         ' after the dialog.
         fill_OutsideTrucks()
         loadOutsideList()
+        DeleteOutsideTruckFlag = outsideFlag
+        DeleteInsideTruckFlag = insideFlag
     End Sub
 
     Private Sub btnSelectBL_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSelectBL.Click
@@ -223,7 +236,11 @@ Public Class UITransportPaymentRequest
         Try
             Dim oh As New norrarix()
             hseBL = txtBL.Text
+            ohid = Nothing
+            btnSave.Enabled = False
             oh = oh.selectHouseByHseLading(txtBL.Text)
+            ' An unknown BL gives a house without a master, and the line below throws.
+            If oh IsNot Nothing AndAlso oh.oceanmaster Is Nothing Then MsgBox("BL not found")
             omid = oh.oceanmaster.oceanmasterid
             ohid = oh.norrarixid
             lblShipDetails.Text = oh.billoflading & " - " & oh.consignee.name
@@ -237,8 +254,8 @@ Public Class UITransportPaymentRequest
             fill_Listview()
             btnSave.Enabled = True
             ' The delete flags are switched on last, so only user unticks from here on delete
-            ' stored trucks. Save and the link labels switch them off again through the list
-            ' refills.
+            ' stored trucks. Save switches them off again through the list refills; the truck
+            ' links put back the state they found.
             DeleteOutsideTruckFlag = True
             DeleteInsideTruckFlag = True
         Catch ex As Exception
@@ -253,15 +270,21 @@ Public Class UITransportPaymentRequest
             saveInfo()
         ElseIf btnSave.Text = "&Update" Then
             UpdateInfo()
-            btnSave.Text = "&Save"
+            If Not flagSaveFailed Then btnSave.Text = "&Save"
         End If
-        ' cleaner sets ohid to 0, so the fillRequests call that follows looks up house id 0.
-        cleaner()
+        If flagSaveFailed Then
+            flagSaveFailed = False
+            Exit Sub
+        End If
+        ' Emptying txtBL runs cleaner through txtBL_TextChanged. cleaner sets ohid to 0, so the
+        ' fillRequests call that follows looks up house id 0.
+        txtBL.Text = ""
         fillRequests()
     End Sub
 
     Private Sub cleaner()
         ohid = Nothing
+        btnSave.Enabled = False
         txtAmount.Text = ""
         txtChequeNo.Text = ""
         txtThirdPartyAmount.Text = ""
@@ -291,15 +314,19 @@ Public Class UITransportPaymentRequest
             tpr.Remarks = txtRemarks.Text
             tpr.User = New User(myuserid)
 
-            ' Trucks are written only after the payment row is added. A failed add saves no trucks
-            ' and shows no message.
+            ' Trucks are written only after the payment row is added. A failed add saves no trucks;
+            ' AddTransportrequestpayment has shown the error and the form is kept.
             If tpr.AddTransportrequestpayment Then
                 saveTrucks()
                 saveInsideTrucks()
-                MsgBox("Saved")
+                ' The payment is stored even when a truck failed, so switch to Update for it.
+                If flagSaveFailed Then fillRequests() Else MsgBox("Saved")
+            Else
+                flagSaveFailed = True
             End If
         Catch ex As Exception
-
+            flagSaveFailed = True
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -307,23 +334,29 @@ Public Class UITransportPaymentRequest
         If txtBL.Text = "" Or txtAmount.Text = "" Or txtChequeNo.Text = "" Then Exit Sub
 
         Dim tpr As New transportrequestpayment()
-        tpr.TransportPayID = payID
-        tpr.norrarix = New norrarix(ohid)
-        tpr.PaymentAmount = txtAmount.Text
-        tpr.ChequeNo = txtChequeNo.Text
-        tpr.DepositDate = dtpDepositDate.Value.Date
-        tpr.ThirdPartyPayment = txtThirdPartyAmount.Text
-        tpr.ThirdPartyChequeNo = txtThirdPartyChequeNo.Text
-        tpr.DatePaid = dtpDatePaid.Value.Date
-        tpr.Remarks = txtRemarks.Text
-        tpr.User = New User(myuserid)
+        Try
+            tpr.TransportPayID = payID
+            tpr.norrarix = New norrarix(ohid)
+            tpr.PaymentAmount = txtAmount.Text
+            tpr.ChequeNo = txtChequeNo.Text
+            tpr.DepositDate = dtpDepositDate.Value.Date
+            tpr.ThirdPartyPayment = IIf(txtThirdPartyAmount.Text = "", 0, txtThirdPartyAmount.Text)
+            tpr.ThirdPartyChequeNo = txtThirdPartyChequeNo.Text
+            tpr.DatePaid = dtpDatePaid.Value.Date
+            tpr.Remarks = txtRemarks.Text
+            tpr.User = New User(myuserid)
 
-        If tpr.EditIssue Then
-            saveTrucks()
-            saveInsideTrucks()
-            MsgBox("Edited")
-        End If
-
+            If tpr.EditIssue Then
+                saveTrucks()
+                saveInsideTrucks()
+                If Not flagSaveFailed Then MsgBox("Edited")
+            Else
+                flagSaveFailed = True
+            End If
+        Catch ex As Exception
+            flagSaveFailed = True
+            MsgBox(ex.Message)
+        End Try
     End Sub
 
     Private Sub saveTrucks()
@@ -343,6 +376,7 @@ Public Class UITransportPaymentRequest
                         Else
                             ' The first failed add stops the loop, leaving the remaining ticked
                             ' trucks unsaved.
+                            flagSaveFailed = True
                             Exit Sub
                         End If
                     End With
@@ -350,7 +384,8 @@ Public Class UITransportPaymentRequest
                 Next
             Loop Until i = lvOutsideTrucks.CheckedItems.Count
         Catch ex As Exception
-
+            flagSaveFailed = True
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -365,6 +400,7 @@ Public Class UITransportPaymentRequest
                         .Trips = CInt(lvInsideTrucks.CheckedItems(i).SubItems(0).Text)
                         If tpr.AddOutsidePaymentInsideTrucks(lvInsideTrucks.CheckedItems(i).SubItems(2).Text) Then
                         Else
+                            flagSaveFailed = True
                             Exit Sub
                         End If
                     End With
@@ -372,7 +408,8 @@ Public Class UITransportPaymentRequest
                 Next
             Loop Until i = lvInsideTrucks.CheckedItems.Count
         Catch ex As Exception
-
+            flagSaveFailed = True
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -388,7 +425,8 @@ Public Class UITransportPaymentRequest
             Exit Sub
         Else
             ' The flag is off after any list rebuild, so clearing or reloading the list never
-            ' deletes stored trucks. Only btnSearch turns it back on.
+            ' deletes stored trucks. Only btnSearch, or a truck link restoring its earlier state,
+            ' turns it back on.
             If DeleteOutsideTruckFlag Then
                 outsidetruck = e.Item.SubItems(2).Text
                 tpr.DeletePaymentTrucks(outsidetruck)
@@ -461,10 +499,12 @@ Public Class UITransportPaymentRequest
     End Sub
 
     Private Sub LinkLabel1_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
+        Dim insideFlag As Boolean = DeleteInsideTruckFlag
         AddCompanyVehicle.ShowDialog()
         ' Refilling and reloading discards ticks not yet saved, in the same way as the
         ' outside-truck link.
         fill_InsidesideTrucks()
         loadInsideList()
+        DeleteInsideTruckFlag = insideFlag
     End Sub
 End Class
