@@ -48,7 +48,8 @@ Partial Public Class UITransportPaymentRequestContainers
                 btnSave.Text = "&Save"
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message)
+            btnSave.Text = ""
         End Try
     End Sub
     Private Sub fillAmountPaid()
@@ -116,19 +117,22 @@ Partial Public Class UITransportPaymentRequestContainers
             Dim ocean As New norrarix
             hseBL = txtBL.Text
             ocean = ocean.selectHouseByHseLading(txtBL.Text)
-
+            ' An unknown BL gives a house without a master; a failed lookup gives Nothing after its
+            ' own message. Either way the line below throws and Save is switched off.
+            If ocean IsNot Nothing AndAlso ocean.oceanmaster Is Nothing Then MsgBox("BL not found")
             omid = ocean.oceanmaster.oceanmasterid
             ohid = ocean.norrarixid
             lblShipDetails.Text = ocean.billoflading & " - " & ocean.consignee.name
             ' The payment is loaded before the lists, and ohid must already be set because every
             ' loader queries by it.
             fillRequests()
-            fill_ListviewInsideTruckContainers()
             fill_ListviewOutsideTruckContainers()
+            fill_ListviewInsideTruckContainers()
             btnSave.Enabled = True
             DeleteOutsideTruckFlag = True
             DeleteInsideTruckFlag = True
         Catch ex As Exception
+            btnSave.Enabled = False
         End Try
     End Sub
     Private Sub btnSave_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnSave.Click
@@ -182,13 +186,14 @@ Partial Public Class UITransportPaymentRequestContainers
                 saveOutSideTrucks()
                 saveInsideTrucks()
                 fillRequests()
-                fill_ListviewInsideTruckContainers()
                 fill_ListviewOutsideTruckContainers()
+                fill_ListviewInsideTruckContainers()
 
             End If
 
 
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -200,24 +205,28 @@ Partial Public Class UITransportPaymentRequestContainers
         End If
 
         Dim transport As New transportrequestpayment
-        ' payID comes from the last fillRequests call and identifies the row being edited.
-        transport.TransportPayID = payID
-        transport.norrarix = New norrarix(ohid)
-        transport.PaymentAmount = txtAmount.Text
-        transport.ChequeNo = txtChequeNo.Text
-        transport.DepositDate = dtpDepositDate.Value.Date
-        transport.ThirdPartyPayment = txtThirdPartyAmount.Text
-        transport.ThirdPartyChequeNo = txtThirdPartyChequeNo.Text
-        transport.DatePaid = dtpDatePaid.Value.Date
-        transport.Remarks = txtRemarks.Text
-        transport.User = New User(myuserid)
-        If transport.EditIssue() Then
-            saveOutSideTrucks()
-            saveInsideTrucks()
-            fillRequests()
-            fill_ListviewOutsideTruckContainers()
-            fill_ListviewInsideTruckContainers()
-        End If
+        Try
+            ' payID comes from the last fillRequests call and identifies the row being edited.
+            transport.TransportPayID = payID
+            transport.norrarix = New norrarix(ohid)
+            transport.PaymentAmount = txtAmount.Text
+            transport.ChequeNo = txtChequeNo.Text
+            transport.DepositDate = dtpDepositDate.Value.Date
+            transport.ThirdPartyPayment = IIf(txtThirdPartyAmount.Text = "", 0, txtThirdPartyAmount.Text)
+            transport.ThirdPartyChequeNo = txtThirdPartyChequeNo.Text
+            transport.DatePaid = dtpDatePaid.Value.Date
+            transport.Remarks = txtRemarks.Text
+            transport.User = New User(myuserid)
+            If transport.EditIssue() Then
+                saveOutSideTrucks()
+                saveInsideTrucks()
+                fillRequests()
+                fill_ListviewOutsideTruckContainers()
+                fill_ListviewInsideTruckContainers()
+            End If
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
     End Sub
     Private Sub saveOutSideTrucks()
         Try
@@ -242,7 +251,7 @@ Partial Public Class UITransportPaymentRequestContainers
                 x += 1
             Next
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
     Private Sub saveInsideTrucks()
@@ -269,7 +278,7 @@ Partial Public Class UITransportPaymentRequestContainers
                 x += 1
             Next
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -311,8 +320,8 @@ Partial Public Class UITransportPaymentRequestContainers
                 If stdRecord.InsideTruck.VehicleReg <> "" And stdRecord.Container.containerNumber <> "" Then
                     For Each aContainer As transportContainerTruck In allConts2
                         If aContainer.Container.containerNumber = stdRecord.Container.containerNumber Then
-                            xCont = aContainer
-                            lvOutsideTruckContainers.RemoveObject(xCont)
+                            ' allConts2 holds other instances than the list, so remove by number.
+                            RemoveOutSideContainer(aContainer.Container.containerNumber)
                         End If
                     Next
                 End If
