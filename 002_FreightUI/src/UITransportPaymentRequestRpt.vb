@@ -54,10 +54,11 @@ Public Class UITransportPaymentRequestRpt
                 ' All loaders share MySqlDataAdapter1, so each one must set SelectCommand before
                 ' calling Fill.
                 MySqlDataAdapter1.SelectCommand = cmd
+                dsFreight.dtCompanyDetails.Clear()
+                MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
             End If
-            dsFreight.dtCompanyDetails.Clear()
-            MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
 
         Finally
             ' cmd.Connection is set only when connect returned True, hence the Nothing check
@@ -81,9 +82,10 @@ Public Class UITransportPaymentRequestRpt
                     .Parameters.AddWithValue("pnorrarixID", ohid)
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(dsReports.dtTransportPaymentRequest)
             End If
-            MySqlDataAdapter1.Fill(dsReports.dtTransportPaymentRequest)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
 
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
@@ -103,9 +105,10 @@ Public Class UITransportPaymentRequestRpt
                     .Parameters.AddWithValue("pNorrarixid", ohid)
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(dsReports.dtTransportInsideTrucks)
             End If
-            MySqlDataAdapter1.Fill(dsReports.dtTransportInsideTrucks)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
 
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
@@ -125,9 +128,10 @@ Public Class UITransportPaymentRequestRpt
                     .Parameters.AddWithValue("pNorrarixID", ohid)
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(dsReports.dtTransportOutsideTrucks)
             End If
-            MySqlDataAdapter1.Fill(dsReports.dtTransportOutsideTrucks)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
 
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
@@ -147,9 +151,10 @@ Public Class UITransportPaymentRequestRpt
                     .Parameters.AddWithValue("pNorrarixid", ohid)
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(dsReports.dtTransportInsideTrucks1)
             End If
-            MySqlDataAdapter1.Fill(dsReports.dtTransportInsideTrucks1)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
 
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
@@ -169,9 +174,10 @@ Public Class UITransportPaymentRequestRpt
                     .Parameters.AddWithValue("pNorrarixID", ohid)
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(dsReports.dtTransportOutsideTrucks1)
             End If
-            MySqlDataAdapter1.Fill(dsReports.dtTransportOutsideTrucks1)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
 
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
@@ -191,9 +197,10 @@ Public Class UITransportPaymentRequestRpt
                     .Parameters.AddWithValue("pNorrarixID", ohid)
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(dsReports.dtTransportPaymentContainers)
             End If
-            MySqlDataAdapter1.Fill(dsReports.dtTransportPaymentContainers)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
 
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
@@ -213,11 +220,13 @@ Public Class UITransportPaymentRequestRpt
                     .Parameters.AddWithValue("pUserID", myuserid)
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(dsReports.dtEmployee)
             End If
-            MySqlDataAdapter1.Fill(dsReports.dtEmployee)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
 
         Finally
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Sub
