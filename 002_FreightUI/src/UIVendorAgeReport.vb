@@ -14,7 +14,7 @@ Public Class UIVendorAgeReport
         Dim sqlComm As New MySql.Data.MySqlClient.MySqlCommand
         Try
             With sqlComm
-                ' Cleared before connecting, and errors are caught silently, so a failed load
+                ' Cleared before connecting, and errors are caught and shown, so a failed load
                 ' leaves the report empty rather than stale.
                 dsReports.dtVendorAge.Clear()
                 If mycon.connect Then
@@ -24,10 +24,11 @@ Public Class UIVendorAgeReport
                         .CommandType = CommandType.StoredProcedure
                     End With
                     MySqlDataAdapter1.SelectCommand = sqlComm
+                    MySqlDataAdapter1.Fill(dsReports.dtVendorAge)
                 End If
-                MySqlDataAdapter1.Fill(dsReports.dtVendorAge)
             End With
         Catch ex As Exception
+            MessageBox.Show(ex.Message, "Vendor Age Report", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             ' Closes the connection held by mycon after each fill.
             If sqlComm.Connection IsNot Nothing Then
@@ -50,10 +51,11 @@ Public Class UIVendorAgeReport
                         .CommandType = CommandType.StoredProcedure
                     End With
                     MySqlDataAdapter1.SelectCommand = sqlComm
+                    MySqlDataAdapter1.Fill(dsReports.dtInvoiceAgeByBL)
                 End If
-                MySqlDataAdapter1.Fill(dsReports.dtInvoiceAgeByBL)
             End With
         Catch ex As Exception
+            MessageBox.Show(ex.Message, "Vendor Age Report", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             If sqlComm.Connection IsNot Nothing Then
                 sqlComm.Connection.Close()
