@@ -24,9 +24,8 @@ Public Class UIVendorCenter
     Private Sub SearchVendor()
         Dim ClientTrans As New bill
         Dim x = ClientTrans.selectVendorBalances()
-        ' The search text sits inside a Like pattern, so ?, # and [ in it act as pattern
-        ' characters.
-        Dim v = From pkg As bill In x Where pkg.shippingagent.name Like "*" & txtSearchClient.Text & "*"
+        ' The search text is matched literally as a substring of the vendor name.
+        Dim v = From pkg As bill In x Where InStr(pkg.shippingagent.name, txtSearchClient.Text) > 0
         Dim c = From pkg As bill In v
         lvVendorList.SetObjects(c)
     End Sub
@@ -79,6 +78,7 @@ Public Class UIVendorCenter
             Next
             Return "OK"
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
             Return "Error"
         End Try
     End Function
