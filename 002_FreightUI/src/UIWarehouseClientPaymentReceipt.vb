@@ -29,13 +29,15 @@ Public Class UIWarehouseClientPaymentReceipt
         ReportViewer1.RefreshReport()
     End Sub
     ''' <summary>
-    ''' Fills company details, receipt and currency in turn. Each query assigns its own command to
+    ''' Fills company details, receipt, currency and, when an invoice id is given, invoice details in
+    ''' turn. Each query assigns its own command to
     ''' the shared adapter, so they run one after another.
     ''' </summary>
     Private Sub Report()
         companydetails()
         fillReceiptdetails(paymentid)
         currency()
+        If invid <> 0 Then fillInvoiceDetails(invid)
     End Sub
     Public Sub fillInvoiceDetails(inID As Integer)
         Dim cmd As New MySqlCommand
@@ -49,9 +51,11 @@ Public Class UIWarehouseClientPaymentReceipt
                     .Parameters.AddWithValue("pinvoiceid1", inID)
                     MySqlDataAdapter1.SelectCommand = cmd
                 End With
+                MySqlDataAdapter1.Fill(Me.dsInvoice.dtInvoiceCurrency)
             End If
-            MySqlDataAdapter1.Fill(Me.dsInvoice.dtInvoiceCurrency)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
@@ -69,8 +73,8 @@ Public Class UIWarehouseClientPaymentReceipt
                     .CommandType = CommandType.Text
                     MySqlDataAdapter1.SelectCommand = cmd
                 End With
+                MySqlDataAdapter1.Fill(Me.dsFreight.dtCurrency)
             End If
-            MySqlDataAdapter1.Fill(Me.dsFreight.dtCurrency)
         Catch ex As Exception
         Finally
             ' This closes the shared connection, so every query must connect again through
@@ -91,9 +95,10 @@ Public Class UIWarehouseClientPaymentReceipt
                     .Parameters.AddWithValue("ppaymentid", PID)
                     MySqlDataAdapter1.SelectCommand = cmd
                 End With
+                MySqlDataAdapter1.Fill(Me.dsFreight.dtReceipt)
             End If
-            MySqlDataAdapter1.Fill(Me.dsFreight.dtReceipt)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
@@ -109,10 +114,11 @@ Public Class UIWarehouseClientPaymentReceipt
                     .CommandType = CommandType.Text
                     MySqlDataAdapter1.SelectCommand = cmd
                 End With
+                Me.dsFreight.dtCompanyDetails.Clear()
+                MySqlDataAdapter1.Fill(Me.dsFreight.dtCompanyDetails)
             End If
-            Me.dsFreight.dtCompanyDetails.Clear()
-            MySqlDataAdapter1.Fill(Me.dsFreight.dtCompanyDetails)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
