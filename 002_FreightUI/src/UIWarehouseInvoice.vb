@@ -180,6 +180,11 @@ Public Class UIWarehouseInvoice
                 lst.SubItems.Add(Estmt.mycharge.chargeid)
                 lst.SubItems.Add(Estmt.mycharge.type)
                 lst.SubItems.Add(Estmt.mycharge.taxTable.taxTableID)
+                lst.SubItems.Add(Estmt.ChargeDescription)
+                'outgoing item
+                lst.SubItems.Add(1)
+                lst.SubItems.Add(0)
+                lst.SubItems.Add(0)
                 If Estmt.mycharge.type = "c" Then
                     Dim ch As New charge(Estmt.mycharge.chargeid)
                     ch = ch.selectwhtPercent
@@ -323,13 +328,18 @@ Public Class UIWarehouseInvoice
                 btnDelete.Text = "&Cancel"
                 lvResults.Enabled = False
             Case "&Update"
+                If Not IsNumeric(txtAmount.Text) Then
+                    MsgBox("Please enter charge amount", , "Charge Amount")
+                    Exit Sub
+                End If
                 updatedetail()
+                lvResults.Enabled = True
                 btnAdd.Text = "&Add"
                 txtAmount.Text = ""
                 pnlCharges.Enabled = False
             Case "&Save"
                 ' A line needs an amount. Rate and qty can be left to the TextChanged handlers.
-                If txtAmount.Text = "" Then
+                If Not IsNumeric(txtAmount.Text) Then
                     MsgBox("Please enter charge amount", , "Charge Amount")
                     Exit Sub
                 End If
@@ -397,6 +407,7 @@ Public Class UIWarehouseInvoice
                 lst.SubItems(8).Text = lblChargeId.Text
                 lst.SubItems(2).Text = CDec(txtQty.Text)
                 lst.SubItems(1).Text = txtChargeRate.Text
+                lst.SubItems(11).Text = txtDescription.Text
 
 
             End If
@@ -669,13 +680,16 @@ Public Class UIWarehouseInvoice
                             .chargeamount = lvResults.Items(n).SubItems(3).Text
                             .chargetax = lvResults.Items(n).SubItems(4).Text
                             .mycharge = New charge(lvResults.Items(n).SubItems(8).Text, lvResults.Items(n).SubItems(0).Text, lvResults.Items(n).SubItems(9).Text, , lvResults.Items(n).SubItems(1).Text, , , New taxtable(lvResults.Items(n).SubItems(10).Text))
-                            .DetailDescription = txtDescription.Text
+                            .DetailDescription = lvResults.Items(n).SubItems(11).Text
                             .AddclientinvoicedetailWarehouse(lvResults.Items(n).SubItems(2).Text, lvResults.Items(n).SubItems(8).Text, lvResults.Items(n).SubItems(14).Text, lvResults.Items(n).SubItems(13).Text)
                         End With
                     Next
+                Else
+                    MsgBox("The invoice could not be saved.", MsgBoxStyle.Information, "Saving Invoice...")
+                    Exit Sub
                 End If
             End With
-            ' The supplementary flag is added even when the header update returned false.
+            ' The supplementary flag is added only after the header update succeeded.
             If chkbxSupplementary.Checked Then
                 cinvoice.addSupplementaryinvoice(True)
             End If
@@ -936,7 +950,7 @@ Public Class UIWarehouseInvoice
         End If
         For Each itm As ListViewItem In lvPackages.Items
             If itm.SubItems(0).Text = comp Then
-                If lvPackages.Items(e.Item.Index).Checked = False Then itm.Checked = True
+                If lvPackages.Items(e.Item.Index).Checked = True Then itm.Checked = True
             Else
                 If lvPackages.Items(e.Item.Index).Checked = True Then itm.Checked = False
             End If
