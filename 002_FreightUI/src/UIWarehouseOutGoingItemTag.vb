@@ -42,11 +42,12 @@ Public Class UIWarehouseOutGoingItemTag
                     .CommandType = CommandType.Text
                 End With
                 Me.MySqlDataAdapter1.SelectCommand = mySQl
+                Me.MySqlDataAdapter1.Fill(Me.DsFreight.dtCompanyDetails)
             End If
-            Me.MySqlDataAdapter1.Fill(Me.DsFreight.dtCompanyDetails)
 
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             ' Runs on error too, so the connection is not left open.
             If mySQl.Connection IsNot Nothing Then mySQl.Connection.Close()
@@ -68,11 +69,12 @@ Public Class UIWarehouseOutGoingItemTag
                     .Parameters.AddWithValue("pClientID", pClientID)
                 End With
                 Me.MySqlDataAdapter1.SelectCommand = mySQl
+                Me.MySqlDataAdapter1.Fill(Me.DsWarehouse.dtOutGoingItemTag)
             End If
-            Me.MySqlDataAdapter1.Fill(Me.DsWarehouse.dtOutGoingItemTag)
 
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             If mySQl.Connection IsNot Nothing Then mySQl.Connection.Close()
             mySQl.Dispose()
