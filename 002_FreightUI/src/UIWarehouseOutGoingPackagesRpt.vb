@@ -28,9 +28,10 @@ Public Class UIWarehouseOutGoingPackagesRpt
                     .Parameters.AddWithValue("pClientID", pClientID)
                 End With
                 MySqlDataAdapter1.SelectCommand = mcom
+                MySqlDataAdapter1.Fill(dsWarehouse.dtOutGoingPackageTag)
             End If
-            MySqlDataAdapter1.Fill(dsWarehouse.dtOutGoingPackageTag)
         Catch ex As Exception
+            Throw
         Finally
             ' This runs even when Fill throws, so the connection is closed on every path.
             If mcom.Connection IsNot Nothing Then
@@ -53,9 +54,10 @@ Public Class UIWarehouseOutGoingPackagesRpt
 
                 End With
                 MySqlDataAdapter1.SelectCommand = mcom
+                MySqlDataAdapter1.Fill(dsWarehouse.dtOutGoingPackageTag)
             End If
-            MySqlDataAdapter1.Fill(dsWarehouse.dtOutGoingPackageTag)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             If mcom.Connection IsNot Nothing Then
                 mcom.Connection.Close()
