@@ -26,9 +26,10 @@ Public Class UIWarehousePackages
                     .CommandType = CommandType.Text
                 End With
                 MySqlDataAdapter1.SelectCommand = sqlcmd
+                MySqlDataAdapter1.Fill(DsWarehouse.dtWarehousePackages)
             End If
-            MySqlDataAdapter1.Fill(DsWarehouse.dtWarehousePackages)
         Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
             If sqlcmd.Connection IsNot Nothing Then
                 sqlcmd.Connection.Close()
@@ -53,9 +54,10 @@ Public Class UIWarehousePackages
                 ' The adapter is shared with TotalExports, so each loader sets its own
                 ' SelectCommand before filling.
                 MySqlDataAdapter1.SelectCommand = sqlcmd
+                MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
             End If
-            MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
         Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
             If sqlcmd.Connection IsNot Nothing Then
                 sqlcmd.Connection.Close()
