@@ -44,9 +44,10 @@ Public Class UIWarehouseReceipt
                 ' The adapter is shared with companydetails, so each call sets its own
                 ' SelectCommand before filling.
                 MySqlDataAdapter1.SelectCommand = SQLCmd
+                MySqlDataAdapter1.Fill(Me.dsWarehouse.dtWarehouseReceipt)
             End If
-            MySqlDataAdapter1.Fill(Me.dsWarehouse.dtWarehouseReceipt)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             ' Connection is set only when connect succeeded, so otherwise there is nothing to
             ' close.
@@ -69,11 +70,12 @@ Public Class UIWarehouseReceipt
                     .CommandType = CommandType.Text
                 End With
                 MySqlDataAdapter1.SelectCommand = SQLCmd
+                Me.dsFreight.dtCompanyDetails.Clear()
+                MySqlDataAdapter1.Fill(Me.dsFreight.dtCompanyDetails)
             End If
-            Me.dsFreight.dtCompanyDetails.Clear()
-            MySqlDataAdapter1.Fill(Me.dsFreight.dtCompanyDetails)
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             If SQLCmd.Connection IsNot Nothing Then
                 SQLCmd.Connection.Close()
