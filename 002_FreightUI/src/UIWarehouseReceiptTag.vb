@@ -39,11 +39,11 @@ Public Class UIWarehouseReceiptTag
                 ' All three loaders share this adapter, so each sets SelectCommand again before
                 ' filling.
                 MySqlDataAdapter1.SelectCommand = mySelect
+                MySqlDataAdapter1.Fill(Me.dsWarehouse.dtWarehouseReceipt)
             End If
-            MySqlDataAdapter1.Fill(Me.dsWarehouse.dtWarehouseReceipt)
 
         Catch myerror As Exception
-
+            MessageBox.Show("Could not load the package details: " & myerror.Message)
         Finally
             ' Connection stays Nothing when connect fails, so only an assigned connection is
             ' closed.
@@ -69,11 +69,11 @@ Public Class UIWarehouseReceiptTag
                     .Parameters.AddWithValue("pDateReceived", dtpDateReceived.Value.Date)
                 End With
                 MySqlDataAdapter1.SelectCommand = mySelect
+                MySqlDataAdapter1.Fill(Me.dsWarehouse.dtWarehouseReceipt)
             End If
-            MySqlDataAdapter1.Fill(Me.dsWarehouse.dtWarehouseReceipt)
 
         Catch myerror As Exception
-
+            MessageBox.Show("Could not load the packages for the received date: " & myerror.Message)
         Finally
             If mySelect.Connection IsNot Nothing Then
                 mySelect.Connection.Close()
@@ -97,12 +97,13 @@ Public Class UIWarehouseReceiptTag
                 End With
                 'fill the command
                 MySqlDataAdapter1.SelectCommand = mySelect
+                Me.dsFreight.dtCompanyDetails.Clear()
+                MySqlDataAdapter1.Fill(Me.dsFreight.dtCompanyDetails)
             End If
-            Me.dsFreight.dtCompanyDetails.Clear()
-            MySqlDataAdapter1.Fill(Me.dsFreight.dtCompanyDetails)
 
         Catch myerror As Exception
-            'you might need to display error message here but its much better if you just leave it
+            'tell the user the company details could not be loaded
+            MessageBox.Show("Could not load the company details: " & myerror.Message)
         Finally
             If mySelect.Connection IsNot Nothing Then
                 mySelect.Connection.Close()
