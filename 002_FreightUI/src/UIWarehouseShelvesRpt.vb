@@ -22,10 +22,10 @@ Public Class UIWarehouseShelvesRpt
                     .CommandType = CommandType.StoredProcedure
                 End With
                 MySqlDataAdapter1.SelectCommand = mysqlcom
+                MySqlDataAdapter1.Fill(dsWarehouse.dtShelves)
             End If
-            MySqlDataAdapter1.Fill(dsWarehouse.dtShelves)
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "Warehouse Shelves", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             ' Connection stays Nothing when connect fails, so check it before closing.
             If mysqlcom.Connection IsNot Nothing Then
