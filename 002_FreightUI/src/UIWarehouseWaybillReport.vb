@@ -49,9 +49,10 @@ Public Class UIWarehouseWaybillReport
                 ' The one adapter is shared by every loader, and each replaces its SelectCommand,
                 ' so the loads must run one after another.
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(DsWarehouse.dtWarehouseWaybill)
             End If
-            MySqlDataAdapter1.Fill(DsWarehouse.dtWarehouseWaybill)
         Catch ex As Exception
+            MsgBox("Unable to load the waybill: " & ex.Message, MsgBoxStyle.Exclamation)
 
         Finally
             ' Closes the shared connection after each load. The next step reopens it through
@@ -75,9 +76,10 @@ Public Class UIWarehouseWaybillReport
                     .Parameters.AddWithValue("pWaybillID", wybillID)
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(DsWarehouse.dtOutGoingItemTag)
             End If
-            MySqlDataAdapter1.Fill(DsWarehouse.dtOutGoingItemTag)
         Catch ex As Exception
+            MsgBox("Unable to load the waybill packages: " & ex.Message, MsgBoxStyle.Exclamation)
 
         Finally
             If cmd.Connection IsNot Nothing Then
@@ -96,10 +98,11 @@ Public Class UIWarehouseWaybillReport
                     .CommandType = CommandType.Text
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                DsFreight.dtCompanyDetails.Clear()
+                MySqlDataAdapter1.Fill(DsFreight.dtCompanyDetails)
             End If
-            DsFreight.dtCompanyDetails.Clear()
-            MySqlDataAdapter1.Fill(DsFreight.dtCompanyDetails)
         Catch ex As Exception
+            MsgBox("Unable to load the company details: " & ex.Message, MsgBoxStyle.Exclamation)
 
         Finally
             If cmd.Connection IsNot Nothing Then
@@ -146,6 +149,7 @@ Public Class UIWarehouseWaybillReport
             End If
 
         Catch ex As Exception
+            MsgBox("Unable to record the waybill print: " & ex.Message, MsgBoxStyle.Exclamation)
 
         Finally
             If cmd.Connection IsNot Nothing Then
