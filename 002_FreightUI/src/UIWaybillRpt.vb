@@ -42,9 +42,10 @@ Public Class UIWaybillRpt
                 ' The adapter is shared by all three loads, so SelectCommand must be set right
                 ' before each Fill.
                 MySqlDataAdapter1.SelectCommand = mycommand
+                MySqlDataAdapter1.Fill(dsReports.dtWayBill)
             End If
-            MySqlDataAdapter1.Fill(dsReports.dtWayBill)
         Catch ex As Exception
+            MessageBox.Show(ex.Message, "Waybill Report", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             mycommand.Dispose()
@@ -62,8 +63,8 @@ Public Class UIWaybillRpt
                     .Parameters.AddWithValue("pname", myUserFullName)
                 End With
                 MySqlDataAdapter1.SelectCommand = mycom
+                MySqlDataAdapter1.Fill(dsReports.dtLetterUser)
             End If
-            MySqlDataAdapter1.Fill(dsReports.dtLetterUser)
         Catch ex As Exception
         Finally
             If mycom.Connection IsNot Nothing Then mycom.Connection.Close()
@@ -81,9 +82,9 @@ Public Class UIWaybillRpt
                     .CommandType = CommandType.Text
                 End With
                 MySqlDataAdapter1.SelectCommand = mycom
+                dsFreight.dtCompanyDetails.Clear()
+                MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
             End If
-            dsFreight.dtCompanyDetails.Clear()
-            MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
         Catch ex As Exception
         Finally
             If mycom.Connection IsNot Nothing Then mycom.Connection.Close()
