@@ -18,8 +18,10 @@ Public Class UIWebsiteURL
                 .Close()
             End With
         Catch ex As Exception
+            System.Windows.Forms.MessageBox.Show(ex.Message, Me.Text, System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Error)
+            Exit Sub
         End Try
-        ' Outside the Try, so the dialog closes whether or not writing succeeded.
+        ' Outside the Try, and reached only when writing succeeded.
         Me.Close()
     End Sub
 End Class
