@@ -20,7 +20,10 @@ Public Class UIPriority
 
                 If .addpriority Then
                     lblSaveResults.Text = "Save Successful"
-
+                Else
+                    lblSaveResults.Text = "Save Unsuccessful"
+                    worker.Start()
+                    Exit Sub
                 End If
                 worker.Start()
                 cleaner()
@@ -40,6 +43,8 @@ Public Class UIPriority
 
         lvResults.Items.Clear()
         list = x.selectpriority
+        ' selectpriority shows its own message and returns Nothing when loading fails.
+        If list Is Nothing Then Exit Sub
 
         For Each i As priority In list
 
