@@ -162,9 +162,11 @@ Partial Public Class AcceptPayment
         chkboxDeposit.Checked = False
         chkbxWithholdingInvoices.Checked = False
         If lvClients.CheckedItems.Count = 0 Then
-            MsgBox("Please Select Clients")
-            ' Resetting the box raises this handler again, this time in the unchecked state.
-            chkbxAccount.Checked = False
+            If chkbxAccount.Checked Then
+                MsgBox("Please Select Clients")
+                ' Resetting the box raises this handler again, this time in the unchecked state.
+                chkbxAccount.Checked = False
+            End If
             Exit Sub
         End If
 
@@ -506,10 +508,11 @@ Partial Public Class AcceptPayment
                 sticombos.loadCheckingbanks(cboCashBank, CurrencyId, DrAccountID, DrAccountItemID)
 
                 Try
-                    ' With no bank selected the cast fails and bankID keeps its previous value.
+                    ' With no bank selected the cast fails, bankID is cleared and the failure is passed on.
                     bankID = CType(cboCashBank.SelectedItem, bank).bankid
                 Catch ex As Exception
-
+                    bankID = 0
+                    Throw
                 End Try
                 pnlCheque.Visible = True
                 pnlCashInHand.Visible = False
