@@ -33,7 +33,8 @@ Partial Public Class addBankDeposit
             End If
             Return True
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Petty Cash Balance")
+            Return False
         End Try
     End Function
 
@@ -95,7 +96,8 @@ Partial Public Class addBankDeposit
             End If
             Return True
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Petty Cash Balance")
+            Return False
         End Try
     End Function
 
@@ -148,7 +150,7 @@ Partial Public Class addBankDeposit
                     Try
 
                         ' updateinfo returns no result, so the bank list refresh, the petty cash
-                        ' refresh and the log entry all run after it whatever its outcome.
+                        ' refresh and the log entry run after it unless it throws.
                         updateinfo()
                         newBalance()
                         PettyCashBalance()
@@ -165,7 +167,7 @@ Partial Public Class addBankDeposit
                         cleaner()
 
                     Catch ex As Exception
-
+                        MsgBox(ex.Message, MsgBoxStyle.Critical, "Update Bank Balance")
                     End Try
                 End If
             End If
@@ -254,11 +256,11 @@ Partial Public Class addBankDeposit
                 txtNewBalance.Enabled = False
                 CashAccounts()
             Else
-                MsgBox("Error Updating")
+                Throw New Exception("Error Updating")
             End If
 
         Catch ex As Exception
-
+            Throw
         End Try
     End Sub
 
@@ -556,7 +558,10 @@ Partial Public Class addBankDeposit
             txtNewBalance.Enabled = True
 
         Catch ex As Exception
-
+            ' A bank account whose bank list loads empty leaves no bank: none is kept from an
+            ' earlier pick.
+            crBankID = 0
+            drBankID = 0
         End Try
     End Sub
 
@@ -600,13 +605,13 @@ Partial Public Class addBankDeposit
                 btnCashTransfer.Enabled = False
             Else
 
-                MsgBox("Error Updating")
+                Throw New Exception("Error Updating")
 
             End If
 
 
         Catch ex As Exception
-
+            Throw
         End Try
     End Sub
 
@@ -633,7 +638,7 @@ Partial Public Class addBankDeposit
                 MsgBox("Error Updating")
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Transaction Update")
         End Try
 
     End Sub
