@@ -103,8 +103,7 @@ Partial Public Class addBankDeposit
 
     ''' <summary>
     ''' Returns True when saving may go ahead. It returns False when the day is closed or the user
-    ''' declines the carry forward. Any exception also returns False, because the function then ends
-    ''' without a Return.
+    ''' declines the carry forward. Any exception shows its message and also returns False.
     ''' </summary>
     Private Function checkPettyCashBank() As Boolean
         Try
@@ -139,7 +138,8 @@ Partial Public Class addBankDeposit
             End If
 
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Petty Cash Balance")
+            Return False
 
         End Try
     End Function

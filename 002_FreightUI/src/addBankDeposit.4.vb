@@ -8,8 +8,8 @@ Partial Public Class addBankDeposit
 
     ''' <summary>
     ''' The confirmation comes first, and the checks after it exit without any message. If
-    ''' updateCashinfo or PettyCashBalance throws, the log entry is not written and nothing is
-    ''' shown.
+    ''' updateCashinfo or PettyCashBalance throws, the log entry is not written and the error
+    ''' message is shown.
     ''' </summary>
     Private Sub btnCashTransfer_Click(sender As Object, e As EventArgs) Handles btnCashTransfer.Click
         Dim answer As MsgBoxResult = MsgBox("Is the date correct? Are you sure you want commit the cash transaction?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Update Cash Balance")
@@ -44,6 +44,7 @@ Partial Public Class addBankDeposit
                     .Log()
                 End With
             Catch ex As Exception
+                MsgBox(ex.Message)
 
             End Try
         End If
@@ -126,8 +127,8 @@ Partial Public Class addBankDeposit
                         accType.Contains("Bank") Then
                     crSTI.loadCheckingbanks(cboCashBank, CurrencyId, CrAccountID, CrAccountItemID)
                     ' If the bank list comes back empty, SelectedItem is Nothing and this line
-                    ' throws. The catch then skips enabling the amount box and setting
-                    ' transferAccount.
+                    ' throws. The catch then clears the IDs, the bank and transferAccount and
+                    ' disables the amount box.
                     checkBankID = CType(cboCashBank.SelectedItem, bank).bankid
                     cboCashBank.Enabled = True
                 Else
@@ -170,6 +171,14 @@ Partial Public Class addBankDeposit
             transferAccount = accountItemName
             txtCashTransferAmt.Enabled = True
         Catch exp As Exception
+            CrAccountID = Nothing
+            CrAccountItemID = Nothing
+            DrAccountID = Nothing
+            DrAccountItemID = Nothing
+            checkBankID = 0
+            transferAccount = ""
+            txtCashTransferAmt.Enabled = False
+            btnCashTransfer.Enabled = False
 
         End Try
 
@@ -281,9 +290,8 @@ Partial Public Class addBankDeposit
     End Sub
 
     ''' <summary>
-    ''' updatePettyCashinfo catches its own exceptions, so PettycashCleaner runs after every Yes,
-    ''' even after "Error Updating", and the entered amount and chosen accounts are cleared either
-    ''' way.
+    ''' updatePettyCashinfo shows and rethrows its failures, "Error Updating" included, so
+    ''' PettycashCleaner runs only after a successful update and a failed one keeps the entries.
     ''' </summary>
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles btnPettyCashTransfer.Click
 
@@ -337,11 +345,13 @@ Partial Public Class addBankDeposit
                 btnPettyCashTransfer.Enabled = False
 
             Else
-                MsgBox("Error Updating")
+                Throw New Exception("Error Updating")
             End If
 
 
         Catch exc As Exception
+            MsgBox(exc.Message)
+            Throw
 
 
         End Try
@@ -370,9 +380,12 @@ Partial Public Class addBankDeposit
     End Sub
 
     Private Sub CboCrTransaction_SelectedIndexChanged(sender As Object, e As EventArgs) Handles CboCrTransaction.SelectedIndexChanged
-        ' Picking the same entry on both sides is refused by returning focus. The credit IDs keep
-        ' their earlier values and the ledger button is not enabled by this pass.
+        ' Picking the same entry on both sides is refused by returning focus. The credit IDs are
+        ' cleared and the ledger button is disabled by this pass.
         If CboCrTransaction.Text = CboDrTransaction.Text Then
+            CrAccountID = Nothing
+            CrAccountItemID = Nothing
+            btnLedgerTransaction.Enabled = False
             CboCrTransaction.Focus()
             Exit Sub
         End If
