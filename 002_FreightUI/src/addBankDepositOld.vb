@@ -105,9 +105,11 @@ Public Class addBankDepositOld
                 ' The amount stays locked until another bank row is clicked.
                 txtNewBalance.Enabled = False
             Else
-                MsgBox("Error Updating")
+                Throw New Exception("Error Updating")
             End If
         Catch ex As Exception
+            MsgBox(ex.Message, vbExclamation, "Bank Balance")
+            Throw
         End Try
 
     End Sub
@@ -122,6 +124,8 @@ Public Class addBankDepositOld
     Private Sub cashBalance()
         Dim accitem As New LansaVex.accountItem(0, "", "", 0, Nothing, "")
         accitem = accitem.selectcashbalance(1)
+        ' selectcashbalance shows its own message and returns Nothing when it fails.
+        If accitem Is Nothing Then Exit Sub
         txtCashInHand.Text = CStr(accitem.AccountItemBalance)
     End Sub
     Private Sub loadbanks()
@@ -139,19 +143,20 @@ Public Class addBankDepositOld
                 Exit Sub
             Else
                 For Each Banks In checkresult
-                    li = New ListViewItem(CType(Banks, LansaVex.banktransactions).mybank.Name)
+                    li = New ListViewItem(CType(Banks, LansaVex.bank).Name)
                     Dim sub_li As ListViewItem.ListViewSubItemCollection = li.SubItems
                     ' The balance is shown grouped to two decimals, for example 1234.5 becomes
                     ' "1,234.50". lvBank_Click reads this text back with CDec.
-                    sub_li.Add(CType(Banks, LansaVex.banktransactions).bankbalance.ToString("#,##0.00"))
-                    sub_li.Add(CType(Banks, LansaVex.banktransactions).mybank.Accounttype)
-                    sub_li.Add(CStr(CType(Banks, LansaVex.banktransactions).mybank.bankid))
+                    sub_li.Add(CType(Banks, LansaVex.bank).AccountBalance.ToString("#,##0.00"))
+                    sub_li.Add(CType(Banks, LansaVex.bank).Accounttype)
+                    sub_li.Add(CStr(CType(Banks, LansaVex.bank).bankid))
                     li.Tag = Banks
                     lvBank.Items.Add(li)
 
                 Next
             End If
         Catch ex As Exception
+            MsgBox(ex.Message, vbExclamation, "Bank Balance")
         End Try
     End Sub
 
@@ -226,6 +231,10 @@ Public Class addBankDepositOld
             Else
                 ' EmID is set only when an employee is committed in cboEmployee. It stays 0 until
                 ' then.
+                If EmID = 0 Then
+                    MsgBox("Please select an employee")
+                    Exit Sub
+                End If
                 If ObjCashTransaction.EmployeeCashTransfer(CDec(txtTransferAmount.Text), CShort(auser.userid), EmID) = True Then
                     txtTransferAmount.Text = ""
                 End If
@@ -240,6 +249,7 @@ Public Class addBankDepositOld
             ' This also clears the cheque number and the Update-side inputs.
             cleaner()
         Catch ex As Exception
+            MsgBox(ex.Message, vbExclamation, "Cash Transfer")
         End Try
 
 
