@@ -144,10 +144,11 @@ Partial Public Class AddMasterOcean
 
 
         Try
+            If lvResults.SelectedItems.Count = 0 Then Exit Sub
             Dim items = lvResults.SelectedItems(0)
             ' Columns 33, 35, 36 and 38 hold Boolean text such as "True" or "False". Any text that
-            ' can't convert throws into the empty Catch, so the fields after it are left as they
-            ' were and the buttons stay in their previous mode.
+            ' can't convert throws into the Catch, which shows the error; the fields after it are
+            ' left as they were and the buttons stay in their previous mode.
             If items.SubItems(33).Text Then
                 chkbxAirFreight.Checked = True
             Else
@@ -226,7 +227,7 @@ Partial Public Class AddMasterOcean
             btnHouseAdd.Enabled = True
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
     Private Sub btnDelete_Click(sender As System.Object, e As System.EventArgs) Handles btnDelete.Click

@@ -12,9 +12,11 @@ Partial Public Class AddMasterOcean
 
         Dim counter As Integer = 0
         lvResults.Items.Clear()
-        ' Any exception here ends the method without a message. Controls already set before the
+        ' Any exception here ends the method and shows its message. Controls already set before the
         ' failing line keep their new values.
         Try
+            ' A failed query returns Nothing after its own message.
+            If _ar Is Nothing Then Exit Sub
             For Each oc As OceanMaster In _ar
                 ' The item text is the bill of lading, at index 0. Each Add takes the next index:
                 ' JobType is 1, voyage is 32, Airfreight is 33, CARLCL is 34, LCL is 35, FCL is
@@ -186,6 +188,7 @@ Partial Public Class AddMasterOcean
                 btnExit.Text = "E&xit"
             End If
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
 
     End Sub
@@ -206,6 +209,7 @@ Partial Public Class AddMasterOcean
             Else
                 _ar = x.selectmasterbysailingdate(dtpfrom, dtpto, shipDirection)
             End If
+            If _ar Is Nothing Then Exit Sub
             For Each oc As OceanMaster In _ar
                 Dim lvi As New ListViewItem(oc.billoflading.ToString())
                 With lvi.SubItems
@@ -297,6 +301,7 @@ Partial Public Class AddMasterOcean
                 btnAdd.Text = "&Add"
             End If
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -307,7 +312,7 @@ Partial Public Class AddMasterOcean
         Dim counter As Integer = 0
         lvResults.Items.Clear()
         Try
-
+            If _ar Is Nothing Then Exit Sub
             For Each oc As OceanMaster In _ar
                 Dim lvi As New ListViewItem(oc.billoflading.ToString())
                 With lvi.SubItems
@@ -393,6 +398,7 @@ Partial Public Class AddMasterOcean
                 btnAdd.Text = "&Add"
             End If
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
     ''' <summary>
@@ -403,7 +409,7 @@ Partial Public Class AddMasterOcean
 
         lvResults.Items.Clear()
         Try
-
+            If _ar Is Nothing Then Exit Sub
             For Each oc As OceanMaster In _ar
                 Dim lvi As New ListViewItem(oc.billoflading.ToString())
                 With lvi.SubItems
@@ -492,6 +498,7 @@ Partial Public Class AddMasterOcean
                 btnAdd.Text = "&Add"
             End If
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
     ''' <summary>
