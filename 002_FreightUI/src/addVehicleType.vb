@@ -19,6 +19,10 @@ Public Class addVehicleType
 
             If vehicleinfo.addvehicletype = True Then
                 lblSaveResults.Text = "Save Successful"
+            Else
+                lblSaveResults.Text = "Save Unsuccessful"
+                worker.Start()
+                Exit Sub
             End If
 
             worker.Start()
@@ -41,6 +45,11 @@ Public Class addVehicleType
 
             lvResults.Items.Clear()
             Dim vehicleLists As ArrayList = vehicleinfo.selectvehicletype()
+            ' selectvehicletype returns Nothing when it fails (its own Catch shows nothing).
+            If vehicleLists Is Nothing Then
+                MsgBox("Unable to load vehicle types.", MsgBoxStyle.Exclamation, "Load Error")
+                Exit Sub
+            End If
             If vehicleLists.Count > 0 Then
                 For Each vehicle As vehicletype In vehicleLists
                     Dim lv As New ListViewItem((vehicle.vehicletype).ToString(), 173)
@@ -63,13 +72,21 @@ Public Class addVehicleType
                 worker.Start()
             End If
         Catch ex As Exception
-
+            MsgBox("Unable to load vehicle types: " & ex.Message, MsgBoxStyle.Exclamation, "Load Error")
         End Try
     End Sub
 
     'Edit the vehicle type information.
     Private Sub updateInfo()
         Dim vehicleinfo As New vehicletype(0, "")
+
+        If txtVehicleType.Text = "" Then
+            lblSaveResults.Text = "Please enter vehicle make"
+            worker.Start()
+            ErrorProvider1.SetError(txtVehicleType, "Please enter vehicle make")
+            Exit Sub
+        End If
+        ErrorProvider1.SetError(txtVehicleType, "")
 
         ' lblId starts at "0" and is set from the list when a row is clicked.
         vehicleinfo.vehicletypeid = CInt(lblId.Text)
