@@ -31,6 +31,11 @@ Public Class addwarehouse
         Dim selectInstance As New warehouse
         lvResults.Items.Clear()
         Dim selectArray As ArrayList = selectInstance.selectwarehouse()
+        ' selectwarehouse returns Nothing when it fails (its own Catch shows nothing).
+        If selectArray Is Nothing Then
+            MsgBox("Unable to load warehouses.", MsgBoxStyle.Critical, "Load Error")
+            Exit Sub
+        End If
         For Each selectInstance In selectArray
             Dim str As New ListViewItem(selectInstance.name.ToString, 173)
             str.SubItems.Add(selectInstance.Address)
@@ -49,6 +54,13 @@ Public Class addwarehouse
         worker.Start()
     End Sub
     Private Sub updateInfo()
+        If txtWarehouse.Text.Trim = "" Then
+            lblSaveResults.Text = "Please enter car make"
+            worker.Start()
+            ErrorProvider1.SetError(txtWarehouse, "Please enter car make")
+            Exit Sub
+        End If
+        ErrorProvider1.SetError(txtWarehouse, "")
         Dim updateInstance As New warehouse
         ' lblId holds the id that lvResults_Click copied from the selected row; it starts as "0".
         updateInstance.warehouseid = lblId.Text
@@ -192,7 +204,7 @@ Public Class addwarehouse
             Call select_Warehouse()
             cb.loademployees(cboEmployees)
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Load Error")
         End Try
     End Sub
 
