@@ -167,12 +167,12 @@ Public Class frmAcceptFreight
             End If
 
             ' An empty or zero amount stops the save.
-            If Me.txtAmountPaid.Text = "" Or Me.txtAmountPaid.Text = "0" Or CDec(txtAmountPaid.Text) = 0 Then
+            If Me.txtAmountPaid.Text = "" OrElse Me.txtAmountPaid.Text = "0" OrElse CDec(txtAmountPaid.Text) = 0 Then
                 lblMessage.Text = "Please enter amount paid"
                 Exit Sub
             End If
             'If paid amount is less than amount due
-            If CType(Me.txtAmountPaid.Text.Trim, Decimal) < CType(Me.lblAmountDue.Text, Decimal) Then
+            If CType(Me.txtAmountPaid.Text.Trim, Decimal) < CType(Me.lblOldAmountdue.Text, Decimal) Then
                 If MsgBox("Please check amount entered, continue?", MsgBoxStyle.Information + MsgBoxStyle.YesNo, "Check Amount") = MsgBoxResult.No Then
                     Exit Sub
                 Else
@@ -248,6 +248,7 @@ Public Class frmAcceptFreight
                 End If
             End If
         Catch ex As Exception
+            MsgBox("Payment was not saved: " & ex.Message, MsgBoxStyle.Critical, "Payment")
         End Try
     End Sub
     Private Sub cleaner()
@@ -623,12 +624,14 @@ Public Class frmAcceptFreight
                 Me.pnlLocalBank.Visible = False
                 ' bankID is cleared so a bank chosen earlier is not sent with a cash payment.
                 bankID = 0
+                bankCurrID = 0
             ElseIf accountItemName.ToLower = "Freight Local Cash".ToLower Then
                 FreightLocalcashBalance()
                 Me.pnlCashInHand.Visible = True
                 Me.pnlCheque.Visible = False
                 Me.pnlLocalBank.Visible = False
                 bankID = 0
+                bankCurrID = 0
 
             End If
             ' Entry of the amount opens once a debit account is chosen, since rbDestination
@@ -711,6 +714,7 @@ Public Class frmAcceptFreight
             cboCashBank.Text = ""
             cboCashTransfer.Text = ""
             bankID = 0
+            bankCurrID = 0
             DrAccountID = 0
             DrAccountItemID = 0
             txtChequeNo.Text = ""
