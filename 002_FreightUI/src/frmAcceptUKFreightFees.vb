@@ -137,7 +137,7 @@ Public Class frmAcceptUKFreightFees
 
             If lblAmountPaid.Text = "" Then lblAmountPaid.Text = 0
 
-            If txtAmountPaid.Text = "" Or txtAmountPaid.Text = "0" Or CDec(txtAmountPaid.Text) = 0 Then
+            If txtAmountPaid.Text = "" OrElse txtAmountPaid.Text = "0" OrElse CDec(txtAmountPaid.Text) = 0 Then
                 lblMessage.Text = "Please enter amount paid"
 
                 Return
@@ -217,6 +217,7 @@ Public Class frmAcceptUKFreightFees
                 End If
             End If
         Catch ex As Exception
+            MsgBox("Payment was not saved: " & ex.Message, MsgBoxStyle.Critical, "Payment")
         End Try
 
     End Sub
@@ -383,11 +384,11 @@ Public Class frmAcceptUKFreightFees
             lvFreight.Items.Clear()
 
             For Each info As LansaVex.freightinvoice In _ar
-                ' An invoice with a zero freight charge stops the loop. Later invoices are not
-                ' listed, and the single-row selection below is skipped.
+                ' An invoice with a zero freight charge is not listed. Later invoices are still
+                ' listed.
                 If CDec(info.freightcharge) = 0 Then
                     lblMessage.Text = "This client has not been invoiced"
-                    Return
+                    Continue For
                 End If
 
                 ' The row text is the currency symbol. Only the first eight values have visible
@@ -413,6 +414,7 @@ Public Class frmAcceptUKFreightFees
                 lvFreight.Items.Add(litem)
 
             Next
+            If lvFreight.Items.Count > 0 AndAlso lblMessage.Text = "This client has not been invoiced" Then lblMessage.Text = ""
 
             ' A single open invoice is loaded as if it had been clicked, so the user does not have
             ' to select it.
