@@ -15,7 +15,7 @@ Public Class frmBOEEndorsed
                     itm = New ListViewItem(idfLine.oceanmaster.containernumber)
                     With itm.SubItems
                         .Add(idfLine.boe.boenumber)
-                        .Add(idfLine.boe.dateendorsed.ToString("dd, dd MMM yyyy"))
+                        .Add(idfLine.boe.dateendorsed.ToString("ddd, dd MMM yyyy"))
                         .Add(idfLine.billoflading)
                         .Add(idfLine.consignee.name)
                         ' Both dates are truncated to midnight, so the gap is whole days: endorsed
@@ -29,8 +29,12 @@ Public Class frmBOEEndorsed
                     End With
                     lvIDF.Items.Add(itm)
                 Next
+            Else
+                ' selectBOEEndorsed returns Nothing on any error without a message of its own.
+                MessageBox.Show("The endorsed list could not be loaded.", Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
             End If
         Catch ex As Exception
+            MessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
 
         End Try
     End Sub
