@@ -12,6 +12,8 @@ Public Class frmCargoAtCompliance
             Dim companydisplaylist As ArrayList
             companydisplaylist = cp.selectcompliance
             If companydisplaylist Is Nothing Then
+                ' selectcompliance returns Nothing on any error without a message of its own.
+                MessageBox.Show("The compliance list could not be loaded.")
                 Exit Sub
             End If
             For Each cdl As LansaVex.norrarix In companydisplaylist
@@ -33,7 +35,7 @@ Public Class frmCargoAtCompliance
                 lvIDF.Items.Add(lvi)
             Next
         Catch ex As Exception
-
+            MessageBox.Show("The compliance list could not be fully loaded: " & ex.Message)
         End Try
     End Sub
 
