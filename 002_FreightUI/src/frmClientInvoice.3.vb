@@ -34,7 +34,7 @@ Partial Public Class frmClientInvoice
             Dim olist = newhouse.selectClientBillMBLID(omid)
             ' With no houses the combo stays empty and the picture and update link keep their
             ' state.
-            If olist.Count = 0 Then Exit Sub
+            If olist Is Nothing OrElse olist.Count = 0 Then Exit Sub
 
             PictureBox1.Visible = True
 
@@ -63,7 +63,8 @@ Partial Public Class frmClientInvoice
             lnkUpdateBL.Enabled = True
             Cursor.Current = Cursors.Default
         Catch ex As Exception
-
+            Cursor.Current = Cursors.Default
+            MsgBox(ex.Message, vbExclamation, "House Bills")
         End Try
     End Sub
 
@@ -100,7 +101,7 @@ Partial Public Class frmClientInvoice
                 Dim newhouse As New norrarix
                 Dim olist = newhouse.searchnorrarixBoL(CType(cboHseBL, ComboBox).Text)
 
-                If olist.Count = 1 Then
+                If olist IsNot Nothing AndAlso olist.Count = 1 Then
                     Cursor.Current = Cursors.WaitCursor
 
                     For Each hse As norrarix In olist
@@ -146,8 +147,13 @@ Partial Public Class frmClientInvoice
                     End If
 
                     ' An earlier invoice for this customer forces the supplementary flag on and
-                    ' locks it.
-                    If co.checkinvoice_exist.Count > 0 Then
+                    ' locks it. Nothing means the lookup failed and has shown its own message.
+                    Dim priorInvoices As ArrayList = co.checkinvoice_exist
+                    If priorInvoices Is Nothing Then
+                        Cursor.Current = Cursors.Default
+                        Exit Sub
+                    End If
+                    If priorInvoices.Count > 0 Then
                         MsgBox("There is an invoice for this customer,this is a supplementary invoice.", vbInformation, "Invoice Exists")
                         chkbxSupplementary.Checked = True
                         chkbxSupplementary.Enabled = False
@@ -177,7 +183,8 @@ Partial Public Class frmClientInvoice
 
             End If
         Catch ex As Exception
-
+            Cursor.Current = Cursors.Default
+            MsgBox(ex.Message, vbExclamation, "Client Invoice")
         End Try
     End Sub
     Public Sub firstSave()
@@ -203,7 +210,7 @@ Partial Public Class frmClientInvoice
             End If
 
         Catch ex As Exception
-
+            MsgBox(ex.Message, vbExclamation, "Client Balance")
         End Try
     End Sub
     ''' <summary>
@@ -242,6 +249,7 @@ Partial Public Class frmClientInvoice
             Case "&Update"
                 updatedetail()
                 btnAdd.Text = "&Add"
+                lvResults.Enabled = True
                 CType(txtAmount, TextBox).Text = ""
                 pnlCharges1.Enabled = False
 
@@ -249,7 +257,9 @@ Partial Public Class frmClientInvoice
                 If CType(txtAmount, TextBox).Text = "" Or CType(cboChargeDescription, ComboBox).Text = "" Then
                     MsgBox("Please enter charge amount", vbOKOnly, "Charge Amount")
                 Else
+                    Dim before As Integer = lvResults.Items.Count
                     addInvoiceDetails()
+                    If lvResults.Items.Count = before Then Exit Sub
                     lblWHT1.Text = whtax
                     pnlCharges1.Enabled = False
                     txtDetails.Text = ""
@@ -351,7 +361,7 @@ Partial Public Class frmClientInvoice
             lvi.SubItems(7).Text = lblChargeId.Text
             lvi.SubItems(9).Text = taxTableID
             lvi.SubItems(10).Text = txtDetails.Text
-            lvi.SubItems(11).Text = 0
+            lvi.SubItems(11).Text = If(chkbxWHT1.Checked = True And chargetype = "c", expAmount * whtaxPercent, 0)
             lvi.SubItems(12).Text = invdetailID
             lvi.SubItems(13).Text = 1
 
@@ -380,7 +390,7 @@ Partial Public Class frmClientInvoice
                 lvi.SubItems(7).Text = lblChargeId.Text
                 lvi.SubItems(9).Text = taxTableID
                 lvi.SubItems(10).Text = txtDetails.Text
-                lvi.SubItems(11).Text = 0
+                lvi.SubItems(11).Text = If(chkbxWHT1.Checked = True And chargetype = "c", expAmount * whtaxPercent, 0)
                 lvi.SubItems(12).Text = invdetailID
                 lvi.SubItems(13).Text = 1
             End If
@@ -451,7 +461,7 @@ Partial Public Class frmClientInvoice
             lvResults.Items.Add(lvi)
             calc_total_amounttax()
         Catch ex As Exception
-
+            MsgBox(ex.Message, vbExclamation, "Charge Amount")
         End Try
     End Sub
 
