@@ -194,7 +194,7 @@ ByVal e As System.EventArgs) Handles cboChargeDescription.SelectionChangeCommitt
 
             'to get charge id, commission, description, amuont and charge type
             Dim mox As New masterexpensesdetail(0, 0, New masterexpenses(0, 0, New OceanMaster(omid, Nothing, "", 0, "", "", Nothing, Nothing, Nothing, Nothing, Nothing, 0, 0, Nothing, Nothing, "Expected", Nothing, Nothing, "", Nothing, Nothing, "", "", Nothing, "", Nothing, Nothing, Nothing, "", "", "", Nothing, "", "", 0, 0, 0, False, 0, 0, False, 0, 0, Nothing, False, Nothing, "", 7), Nothing, "", Nothing, "", Nothing, Nothing, Nothing, "", "", 0, Nothing), New charge(CInt(lblChargeId.Text), "", "", Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, "", "", Nothing, Nothing, Nothing, "", False, Nothing), Nothing, "", Nothing)
-            ' Other charge types leave the checkbox and whtaxPercent as they were.
+            ' Other charge types clear the checkbox and whtaxPercent.
             If chargetype = "c" Then
                 wht = ccharge.selectwhtPercent()
                 If wht IsNot Nothing Then
@@ -205,6 +205,9 @@ ByVal e As System.EventArgs) Handles cboChargeDescription.SelectionChangeCommitt
                 Else
                     chkbxWHT1.Checked = False
                 End If
+            Else
+                chkbxWHT1.Checked = False
+                whtaxPercent = 0
             End If
 
 
@@ -227,36 +230,39 @@ ByVal e As System.EventArgs) Handles cboChargeDescription.SelectionChangeCommitt
                 Me.btnDelete.Enabled = False
             ElseIf btnDelete.Text = "&Delete" Then
                 '***Used to delete from database and stuff****
+                Dim removeRow As Boolean = Not Editing
                 If Editing = True Then
                     If MsgBox("Are you sure you want to delete the selected invoice detail", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Deletion Confirmation") = MsgBoxResult.Yes Then
                         Try
 
                             Dim invdelete As New invoicedetail(invdetailID, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, "", Nothing, Nothing, Nothing)
-                            ' The message shows only when the call returns 1. Other results and
-                            ' exceptions give no notice.
+                            ' The row is removed only when the call returns 1; on a failure the
+                            ' call shows its own message and the row stays.
                             If invdelete.deleteinvoicedetail() = 1 Then
                                 MsgBox("Deleted", MsgBoxStyle.Information, "")
-
+                                removeRow = True
                             End If
                         Catch ex As Exception
-
+                            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
                         End Try
 
 
                     End If
 
                 End If
-                ' This runs whether or not the database delete took place, including a No answer.
+                ' This runs only when the row is unsaved or its database delete took place.
                 ' If nothing is selected, it throws, the outer catch ends the handler, and the
                 ' totals are not recalculated.
-                lvResults.SelectedItems(0).Remove()
-                ' Totals are recalculated after the row is gone, so the removed line is left out.
-                calc_total_amounttax()
-                Me.lblWHT1.Text = 0
-                whtax = 0
-                Me.btnAdd.Text = "&Add"
-                Me.pnlCharges1.Enabled = False
-                Me.btnDelete.Text = "&Cancel"
+                If removeRow Then
+                    lvResults.SelectedItems(0).Remove()
+                    ' Totals are recalculated after the row is gone, so the removed line is left out.
+                    calc_total_amounttax()
+                    Me.lblWHT1.Text = 0
+                    whtax = 0
+                    Me.btnAdd.Text = "&Add"
+                    Me.pnlCharges1.Enabled = False
+                    Me.btnDelete.Text = "&Cancel"
+                End If
 
 
             End If
