@@ -221,7 +221,8 @@ Partial Public Class frmClientInvoice
 
             End If
         Catch ex As Exception
-
+            Cursor.Current = Cursors.Default
+            MsgBox("The invoice could not be saved: " & ex.Message, MsgBoxStyle.OkOnly + MsgBoxStyle.Critical, "Save Invoice")
         End Try
 
     End Sub
@@ -361,6 +362,8 @@ Partial Public Class frmClientInvoice
             ' The full house record, with its master, is looked up by bill of lading. omid comes
             ' from that record, not from the id passed in.
             ohse = hsebl.selectHouseByHseLading(hsebl.billoflading)
+            ' Nothing means the lookup failed and has shown its own message.
+            If ohse Is Nothing Then Exit Sub
 
             Dim oMaster As New OceanMaster(0, #12:00:00 AM#, "", 0, "", "", #12:00:00 AM#, Nothing, Nothing, Nothing, Nothing, 0, 0, Nothing, Nothing,
                                            "Expected", Nothing, Nothing, "", Nothing, #12:00:00 AM#, "", "", Nothing, "", Nothing, Nothing, #12:00:00 AM#,
@@ -382,7 +385,9 @@ Partial Public Class frmClientInvoice
             pnlBalance.Visible = True
             ' An existing invoice for this client and house makes this one supplementary. The box
             ' is then locked so the user cannot turn it back into a normal invoice.
-            If clinvoice.checkinvoice_exist.Count > 0 Then
+            Dim priorInvoices As ArrayList = clinvoice.checkinvoice_exist
+            If priorInvoices Is Nothing Then Exit Sub
+            If priorInvoices.Count > 0 Then
                 MsgBox("There is an invoice for this customer,this is a supplementary invoice (Debit Note).", vbInformation, "Invoice Exists")
                 CboInvoiceType.Text = "SUPPLEMENTARY INVOICE"
                 chkbxSupplementary.Checked = True
@@ -415,7 +420,8 @@ Partial Public Class frmClientInvoice
             btnExit.Text = "&Cancel Invoice"
             Cursor.Current = Cursors.Default
         Catch ex As Exception
-
+            Cursor.Current = Cursors.Default
+            MsgBox("The client could not be selected: " & ex.Message, MsgBoxStyle.OkOnly + MsgBoxStyle.Critical, "Select Client")
         End Try
 
     End Sub
