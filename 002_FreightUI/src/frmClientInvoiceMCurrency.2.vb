@@ -109,6 +109,8 @@ Partial Public Class frmClientInvoiceMCurrency
             ' The object returned here replaces clinv, and its client and house bill ids overwrite
             ' the ones given to the constructor.
             clinv = clinv.selectInvoiceByInvoiceId
+            ' Nothing means the lookup failed and has shown its own message.
+            If clinv Is Nothing Then Exit Sub
             cboTerms.Text = clinv.Term.TermName
             cboTermsOfSale.Text = clinv.TermsOfSale
             cboCurrency.Text = clinv.Currency.currencysymbol
@@ -129,6 +131,7 @@ Partial Public Class frmClientInvoiceMCurrency
             txtInvoiceNumber.Text = clinv.invoicenumber
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
 
         End Try
     End Sub
@@ -142,8 +145,8 @@ Partial Public Class frmClientInvoiceMCurrency
         lb.loadfreightcurrencies(cboCurrency)
     End Sub
     Private Sub addInvoiceDetails()
-        ' A non-numeric amount or quantity makes CDec throw. The empty Catch then adds nothing and
-        ' shows no message.
+        ' A non-numeric amount or quantity makes CDec throw. The Catch then adds nothing and
+        ' shows the error message.
         Try
             ' Levy is calculated first because tax is charged on amount plus levy. For example,
             ' amount 100 with levy 5 is taxed on 105.
@@ -171,14 +174,11 @@ Partial Public Class frmClientInvoiceMCurrency
                 .Add(txtDetails.Text)
 
                 ' Withholding applies only to charge type "c" with the box ticked. It is added to
-                ' whtax and recorded for the client before the duplicate check, so this still
-                ' happens if the user then declines the merge.
+                ' whtax and recorded for the client after the duplicate check, so this does not
+                ' happen if the user then declines the merge.
                 If chkbxWHT1.Checked = True And chargetype = "c" Then
 
                     .Add(expAmount * whtaxPercent)
-                    whtax = whtax + expAmount * whtaxPercent
-                    Dim cltr As New client(_clID, "", "", "", "", "", "", "", "", "", 0, 1, "", Nothing, "", 0, False, "", "", Nothing, 0)
-                    cltr.InsertWithholdingTaxClient()
                 Else
                     .Add(0)
                 End If
@@ -190,6 +190,7 @@ Partial Public Class frmClientInvoiceMCurrency
 
             End With
             ' When the charge already exists, answering No adds nothing to the list.
+            Dim addLine As Boolean = True
             If ItemExist(lvitem) = True Then
                 If MessageBox.Show(lvitem.SubItems(0).Text + " Aready Exist" & vbNewLine & "Do you wish to add to it", "Item Exist", MessageBoxButtons.YesNo) = Windows.Forms.DialogResult.Yes Then
                     With lvitem
@@ -204,11 +205,19 @@ Partial Public Class frmClientInvoiceMCurrency
                         .SubItems(11).Text = taxTableID
                         .SubItems(12).Text = txtDetails.Text
                     End With
+                Else
+                    addLine = False
                 End If
 
             Else
                 ' Only charges not already in the list are appended.
                 lvResults.Items.Add(lvitem)
+            End If
+
+            If addLine And chkbxWHT1.Checked = True And chargetype = "c" Then
+                whtax = whtax + expAmount * whtaxPercent
+                Dim cltr As New client(_clID, "", "", "", "", "", "", "", "", "", 0, 1, "", Nothing, "", 0, False, "", "", Nothing, 0)
+                cltr.InsertWithholdingTaxClient()
             End If
 
             ' For Transport Income a sales dialog opens modally after every add and blocks until
@@ -222,6 +231,7 @@ Partial Public Class frmClientInvoiceMCurrency
             calc_total_amounttax()
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
     Private Sub loadinvoicedetails()
@@ -229,6 +239,7 @@ Partial Public Class frmClientInvoiceMCurrency
             Dim clidet As New invoicedetail(0, 0, 0, 0, New clientinvoice(InvoiceID, 0, Nothing, Nothing, Nothing, "", Nothing, "", "", 0, 0, "", 0, 0, Nothing, Nothing, Nothing, Nothing, 0, Nothing, Nothing, 0, 0, Nothing, Nothing, 0, Nothing, "", 0, False, Nothing), Nothing, 0, "", 0, 0, Nothing)
 
             Dim clidetails As ArrayList = clidet.selectclientinvoicedetailcurrency
+            If clidetails Is Nothing Then Exit Sub
             Dim clid As invoicedetail
             For Each clid In clidetails
                 ' Loaded lines show charge name and type joined by "  |  ". Lines added on this
@@ -256,6 +267,7 @@ Partial Public Class frmClientInvoiceMCurrency
             Next
             calc_total_amounttax()
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
