@@ -4,7 +4,7 @@ Partial Public Class frmClientInvoiceMCurrency
 
     Private Sub loadestimatedetails()
         Dim lstItem As ListViewItem
-        ' Any exception ends loading silently, and rows already added stay in the list.
+        ' Any exception ends loading with a message, and rows already added stay in the list.
         Try
 
             ' The subitem order fixes the column indexes read by calc_total_amounttax, ItemExist
@@ -60,6 +60,8 @@ Partial Public Class frmClientInvoiceMCurrency
             Next
             calc_total_amounttax()
         Catch ex As Exception
+            calc_total_amounttax()
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation)
         End Try
     End Sub
     Private Sub loadcharges()
@@ -236,6 +238,7 @@ Partial Public Class frmClientInvoiceMCurrency
                 Me.btnAdd.Text = "&Add"
                 Me.txtAmount.Text = ""
                 Me.pnlCharges.Enabled = False
+                lvResults.Enabled = True
             Case "&Save"
                 ' Only an empty amount is refused here. Any other text goes on to
                 ' addInvoiceDetails.
@@ -325,7 +328,7 @@ Partial Public Class frmClientInvoiceMCurrency
                 lstitem.SubItems.Item(2).Text = CDec(Me.txtQty.Text)
                 lstitem.SubItems.Item(1).Text = Me.txtChargeRate.Text
                 lstitem.SubItems.Item(12).Text = Me.txtDetails.Text
-                lstitem.SubItems.Item(14).Text = Me.invDetailId
+                lstitem.SubItems.Item(lstitem.SubItems.Count - 1).Text = Me.invDetailId
             End If
             calc_total_amounttax()
         Catch ex As Exception
@@ -368,9 +371,9 @@ Partial Public Class frmClientInvoiceMCurrency
                 If tte.Levy = False Then
                     ' Each tax entry is used as a multiplier and the running total is rounded to 2
                     ' places after every addition. For example, entries of 0.16 and 0.02 on 1010
-                    ' give 161.60 + 20.20 = 181.80. Convert.ToSingle holds the sum at single
+                    ' give 161.60 + 20.20 = 181.80. Convert.ToDecimal keeps each product at decimal
                     ' precision.
-                    Me.tottax = Math.Round(Me.tottax + Convert.ToSingle(amt * tte.taxValue), 2)
+                    Me.tottax = Math.Round(Me.tottax + Convert.ToDecimal(amt * tte.taxValue), 2)
                 End If
             Next
 

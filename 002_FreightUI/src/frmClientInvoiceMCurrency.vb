@@ -34,11 +34,9 @@ Partial Public Class frmClientInvoiceMCurrency
 
 #Region "     Variable Declarations"
     ''' <summary>
-    ''' tottax is a Single, a binary floating-point type with about seven significant digits, unlike
-    ''' the Decimal amount fields. A value such as 0.1 is not stored exactly, so a total kept here
-    ''' can differ in its last digits from the same sum done in Decimal.
+    ''' tottax is a Decimal like the amount fields, so large taxable amounts keep their cents.
     ''' </summary>
-    Dim tottax As Single
+    Dim tottax As Decimal
     ''' <summary>
     ''' A Char holds exactly one character. Converting a longer String to it keeps only the first
     ''' character.
