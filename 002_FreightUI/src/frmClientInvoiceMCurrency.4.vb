@@ -156,12 +156,16 @@ Partial Public Class frmClientInvoiceMCurrency
                                 Dim myval As Integer = mycheckdetail.deleteinvoicedetailCurrency
                                 If myval = 1 Then
                                     MsgBox("Deleted", MsgBoxStyle.Information, "")
-
+                                Else
+                                    Exit Sub
                                 End If
                             Catch ex As Exception
-
+                                MsgBox(ex.Message, MsgBoxStyle.Information, "Deletion Confirmation")
+                                Exit Sub
                             End Try
 
+                        Case Else
+                            Exit Sub
                     End Select
                 End If
 
@@ -423,6 +427,7 @@ Partial Public Class frmClientInvoiceMCurrency
 
             End Try
         ElseIf btnFinalOK.Text = "&Update Invoice" Then
+            Try
             With myclientinvoice
                 .invoicedate = dtpInvoiceDate.Value
                 .invoicenumber = txtInvoiceNumber.Text
@@ -473,6 +478,10 @@ Partial Public Class frmClientInvoiceMCurrency
             UIInvoiceList.WindowState = FormWindowState.Maximized
 
             UIInvoiceList.Show()
+            Catch ex As Exception
+                MsgBox(ex.Message, MsgBoxStyle.Information, "Updating Invoice...")
+
+            End Try
         End If
 
 
