@@ -25,13 +25,13 @@ Partial Public Class frmClientInvoiceMCurrency
             Next
             Return "OK"
         Catch ex As Exception
-            Return "OK"
+            Return ex.Message
         End Try
     End Function
 
     Private Async Sub lvClearingBilling_Click(sender As Object, e As EventArgs) Handles lvClearingBilling.Click
         ' Awaited so the selected shipment's IDs are set before the discharge details load.
-        Await GetLvInvoiceObject()
+        If Await GetLvInvoiceObject() <> "OK" Then Exit Sub
         Call LoadPortCallDischarge()
     End Sub
 
