@@ -67,7 +67,7 @@ Public Class frmContainerDeposit
             contdeposit_.master = mymaster
             ' Only the date part of the picker value is stored.
             contdeposit_.datepaid = Me.dtpDatePaid.Value.Date
-            ' Text that CDec cannot convert ends in the Catch, with nothing saved and no message.
+            ' Text that CDec cannot convert ends in the Catch, with nothing saved and the error shown.
             contdeposit_.amountpaid = CDec(Me.txtAmountPaid.Text)
             contdeposit_.userdetail = myuser
             If contdeposit_.add_depositPayment() = True Then
@@ -76,7 +76,7 @@ Public Class frmContainerDeposit
                 Me.Close()
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "")
         End Try
     End Sub
 
