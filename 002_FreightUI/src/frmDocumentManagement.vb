@@ -89,7 +89,9 @@ Public Class frmDocumentManagement
     Private Sub DrawToScale(ByVal img As Image)
 
         ' Create a new Bitmap object
+        Dim previousImage As Image = PicDocument.Image
         PicDocument.Image = New Bitmap(img)
+        If previousImage IsNot Nothing Then previousImage.Dispose()
         FitImage()
 
     End Sub
@@ -104,6 +106,7 @@ Public Class frmDocumentManagement
     Private Sub tsRotateLeft_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsRotateLeft.Click
         ' RotateFlip changes the bitmap in place, so the PictureBox must be told to repaint. This
         ' requires an image to be loaded.
+        If PicDocument.Image Is Nothing Then Return
         PicDocument.Image.RotateFlip(RotateFlipType.Rotate270FlipNone)
         PicDocument.Refresh()
     End Sub
@@ -182,6 +185,7 @@ Public Class frmDocumentManagement
     End Sub
 
     Private Sub ToolStripButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton2.Click
+        If PicDocument.Image Is Nothing Then Return
         PicDocument.Image.RotateFlip(RotateFlipType.Rotate90FlipNone)
         PicDocument.Refresh()
     End Sub
@@ -254,6 +258,7 @@ Public Class frmDocumentManagement
     Private Sub tsPrint_Click(sender As Object, e As EventArgs) Handles tsPrint.Click
         Try
 
+            RemoveHandler PrintDocument1.PrintPage, AddressOf PrintGraphic
             AddHandler PrintDocument1.PrintPage, AddressOf PrintGraphic
 
             PrintDocument1.DocumentName = "Shipment Document"
@@ -384,11 +389,12 @@ Public Class frmDocumentManagement
 
             For Each doc As housedocument In arrHouseDocs
                 If doc.DocFileExtension = ".pdf" Then
-                    ' Every PDF is written to the same file, replacing what was there (append is
+                    ' Each PDF is written to a file named after its docid, replacing what was there (append is
                     ' False), and then opened by the program associated with .pdf. The comparison
                     ' is exact, so ".PDF" takes the image branch.
-                    My.Computer.FileSystem.WriteAllBytes(AppDir & "\2084\sendoc.pdf", CType(doc.docimage, Byte()), False)
-                    Process.Start(AppDir & "\2084\sendoc.pdf")
+                    Dim pdfPath As String = AppDir & "\2084\sendoc_" & CStr(doc.docid) & ".pdf"
+                    My.Computer.FileSystem.WriteAllBytes(pdfPath, CType(doc.docimage, Byte()), False)
+                    Process.Start(pdfPath)
                 Else
                     docBytes = CType(doc.docimage, Byte())
                     ' An empty byte array shows no image, but the detail labels below are still
@@ -396,7 +402,10 @@ Public Class frmDocumentManagement
                     If docBytes.Length > 0 Then
                         Dim ms As New MemoryStream(docBytes, True)
                         ms.Write(docBytes, 0, docBytes.Length)
-                        DrawToScale(New Bitmap(ms))
+                        ms.Position = 0
+                        Using sourceImage As New Bitmap(ms)
+                            DrawToScale(sourceImage)
+                        End Using
                         ms.Close()
                     End If
                 End If
