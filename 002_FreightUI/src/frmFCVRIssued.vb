@@ -28,8 +28,11 @@ Public Class frmFCVRIssued
                     End With
                     lvIDF.Items.Add(lvi)
                 Next
+            Else
+                MessageBox.Show("The issued list could not be loaded.", Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
             End If
         Catch ex As Exception
+            MessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
@@ -38,6 +41,7 @@ Public Class frmFCVRIssued
             Dim fcvr As New HouseTracking(bol, ohid, omid, "FCVR")
             fcvr.Show(MainForm1)
         Catch ex As Exception
+            MessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
