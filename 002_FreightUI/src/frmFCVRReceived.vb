@@ -20,7 +20,7 @@ Public Class frmFCVRReceived
                         .Add(obj.consignee.name)
                         ' Both dates are cut to the day, so the time of receipt does not change
                         ' the day count.
-                        .Add(Format(Today.Date.Subtract(obj.fcvr.datereceived.Date).ToString, ""))
+                        .Add(Today.Date.Subtract(obj.fcvr.datereceived.Date).Days.ToString)
                         ' These three subitems fall past the seven designer columns, so they stay
                         ' hidden; lvIDF_Click reads them back by index 7, 8 and 9, so keep this
                         ' order.
@@ -30,10 +30,12 @@ Public Class frmFCVRReceived
                     End With
                     lvIDF.Items.Add(lvi)
                 Next
+            Else
+                MsgBox("The received list could not be loaded.")
             End If
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 
