@@ -7,6 +7,7 @@ Public Class frmFreightInvoice
 
     Dim tottax As Decimal = 0
     Dim first_save As Boolean = True
+    Dim foreignCurrencyCaption As String = Nothing
 
     Sub New()
         InitializeComponent()
@@ -44,6 +45,8 @@ Public Class frmFreightInvoice
                 btnExit.Text = "E&xit"
                 txtInvoiceNumber.Text = ""
                 pnlCharges.Enabled = False
+                chkbxSupplementary.Checked = False
+                chkbxSupplementary.Enabled = True
             End If
         Else
             Me.Close()
@@ -160,7 +163,7 @@ Public Class frmFreightInvoice
             ' Surrounding spaces are trimmed before searching.
             bContainer = txtContainerNumber.Text.Trim
             myhsearray = myhse.selectClientBillContainer(bContainer)
-            If myhsearray.Count = 0 Then
+            If myhsearray Is Nothing OrElse myhsearray.Count = 0 Then
                 Me.Cursor = Cursors.Default
                 Exit Sub
             Else
@@ -175,6 +178,8 @@ Public Class frmFreightInvoice
             End If
             Me.Cursor = Cursors.Default
         Catch ex As Exception
+            Me.Cursor = Cursors.Default
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Container Search")
 
         End Try
     End Sub
@@ -291,7 +296,10 @@ Public Class frmFreightInvoice
             Else
                 lblFreight.Text = CType(myfreightarray(0), Freight).freight
                 lblCovertedFreight.Text = CType(myfreightarray(0), Freight).convertedfreight
-                lblForeignCurrency.Text = lblForeignCurrency.Text + " ( " + CType(myfreightarray(0), Freight).myfreightcurrency.currencysymbol + " ): "
+                If foreignCurrencyCaption Is Nothing Then
+                    foreignCurrencyCaption = lblForeignCurrency.Text
+                End If
+                lblForeignCurrency.Text = foreignCurrencyCaption + " ( " + CType(myfreightarray(0), Freight).myfreightcurrency.currencysymbol + " ): "
                 lblFreightMargin.Text = CType(myfreightarray(0), Freight).FreightCommission
                 lblTotalFreight.Text = CType(myfreightarray(0), Freight).LineFreight
                 lblNoRaised.Text = CType(myfreightarray(0), Freight).noOfInvoicesRaised
@@ -339,16 +347,17 @@ Public Class frmFreightInvoice
 
                 ' This updates the row created when the house was chosen, matched by the id in
                 ' lblInvoiceID. It does not insert a new one.
-                .editfreightinvoice()
+                If .editfreightinvoice() = False Then Exit Sub
 
             End With
-            ' The supplementary flag is applied only after the edit. The form closes only if
-            ' neither call throws.
+            ' The supplementary flag is applied only after a successful edit. The form closes only
+            ' if neither call throws.
             If chkbxSupplementary.Checked = True Then
                 freightinvoice.addSupplementaryinvoice(True)
             End If
             Me.Close()
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Freight Invoice")
 
         End Try
 
@@ -484,6 +493,7 @@ Public Class frmFreightInvoice
             If CType(lblTotalFreight.Text, Decimal) < CType(txtAmount.Text, Decimal) Then
                 MsgBox("You are invoicing an amount more than the total calculated", MsgBoxStyle.Information, "Freight Invoice")
                 txtAmount.Text = ""
+                btnFinalOK.Enabled = False
                 Exit Sub
             End If
         Catch ex As Exception
