@@ -27,8 +27,11 @@ Public Class frmIDFSubmitted
                     End With
                     Me.lvIDF.Items.Add(item)
                 Next
+            Else
+                MessageBox.Show("The submitted list could not be loaded.", Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
             End If
         Catch ex As Exception
+            MessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
 
         End Try
         
