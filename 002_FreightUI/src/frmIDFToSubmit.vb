@@ -9,7 +9,7 @@ Public Class frmIDFToSubmit
         Try
             Dim myOHouse As New norrarix(0, Nothing, "", Nothing, "", 0D, 0D, "", "", Nothing, DateTime.MinValue, False, False, "", Nothing, Nothing, Nothing, Nothing, Nothing, True, Nothing, "", Nothing, 1, 0, 0, 0, 0, "", "", "", False, DateTime.MinValue, DateTime.MinValue, Nothing, "PREPAID", Nothing, Nothing, DateTime.MinValue, "", "", "", Nothing, "", "", "", "", "", Nothing)
             Dim idfToSubmit As ArrayList = myOHouse.selectIDFsForSubmit()
-            ' A Nothing result leaves the list empty.
+            ' A Nothing result leaves the list empty and is reported below.
             If idfToSubmit IsNot Nothing Then
                 For Each myoh As norrarix In idfToSubmit
                     Dim lvi As New ListViewItem(myoh.oceanmaster.containernumber) 'Container Number
@@ -28,9 +28,11 @@ Public Class frmIDFToSubmit
                     End With
                     Me.lvIDF.Items.Add(lvi)
                 Next
+            Else
+                MessageBox.Show("The pending list could not be loaded.", Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
             End If
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
