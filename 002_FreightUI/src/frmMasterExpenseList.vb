@@ -2,7 +2,7 @@ Imports LansaVex
 Public Class frmMasterExpenseList
     ''' <summary>
     ''' Loads the expense details dated between the two dates into lvResults. Any failure is
-    ''' swallowed, so the list can end up empty or only partly filled.
+    ''' reported in a message, and the list can end up empty or only partly filled.
     ''' </summary>
     Private Sub fill_Listview(ByVal dateFrom As Date, ByVal dateTo As Date)
         Dim allinvoices As ArrayList
@@ -11,11 +11,11 @@ Public Class frmMasterExpenseList
             lvResults.Items.Clear()
             Dim myvendor As New shippingline(0, "", "", "", "", "", "", "", "", "", Nothing, 12, 0)
             allinvoices = myinvoice.selectMasterExpensesList(dateFrom, dateTo)
-            If allinvoices.Count > 0 Then
+            If allinvoices IsNot Nothing AndAlso allinvoices.Count > 0 Then
                 For Each myitem In allinvoices
                     ' The sub-item order here is a contract. lvResults_Click reads indexes 4 and 6
-                    ' to 10 by position, so inserting or reordering a sub-item shifts every value
-                    ' it saves.
+                    ' to 9, and the delete index 10, by position, so inserting or reordering a
+                    ' sub-item shifts every value they use.
                     Dim lvItem As New ListViewItem(CType(myitem, masterexpensesdetail).invoice.masterinvoicenumber.ToString)
                     lvItem.SubItems.Add(CType(myitem, masterexpensesdetail).invoice.oceanmaster.billoflading & " - " & CType(myitem, masterexpensesdetail).invoice.Norrarix.billoflading)
                     lvItem.SubItems.Add(CType(myitem, masterexpensesdetail).mycharge.chargename)
@@ -49,10 +49,11 @@ Public Class frmMasterExpenseList
                 Next
             End If
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Expenses")
         End Try
     End Sub
 
-    Private _invoice As String = "", _InvoiceDate As New Date, _billoflading As String = "", _containerno As String = "", _vendortype As Char, _vendor As String = "", _masterexpenseid As Integer, _masterexpenseDetailID As Integer = 0, _masterid As Integer
+    Private _invoice As String = "", _InvoiceDate As New Date, _billoflading As String = "", _containerno As String = "", _vendortype As Char, _vendor As String = "", _masterexpenseid As Integer, _masterid As Integer
     Private _status As String, _containernumber As String
     Private reimb As String
     ''' <summary>
@@ -69,14 +70,13 @@ Public Class frmMasterExpenseList
                 _invoice = .Text
                 _containernumber = .SubItems(2).Text
                 _billoflading = .SubItems(1).Text
-                _vendor = .SubItems(2).Text
+                _vendor = .SubItems(3).Text
                 ' The date is converted back from text written by ToString, so it relies on the
                 ' same culture for both steps.
                 _InvoiceDate = .SubItems(4).Text
                 ' Only the first character of the vendor-type text fits in the Char.
                 _vendortype = .SubItems(7).Text
                 _masterexpenseid = .SubItems(8).Text
-                _masterexpenseDetailID = .SubItems(10).Text
                 _masterid = .SubItems(9).Text
                 reimb = .SubItems(6).Text
             End With
@@ -105,10 +105,11 @@ Public Class frmMasterExpenseList
             Dim lvSearch As ListViewItem
             ' This finds the first row, searching sub-items too, whose text starts with the search
             ' text. When there is no match it returns Nothing, and the exception is swallowed.
-            ' Selecting in code does not raise Click, so the saved fields do not change.
+            ' Selecting in code does not raise Click, so the row is read here as a click would.
             lvSearch = lvResults.FindItemWithText(txtSearch.Text, True, 0)
             lvSearch.Selected = True
             lvResults.EnsureVisible(lvSearch.Index)
+            lvResults_Click(sender, e)
         Catch ex As Exception
         End Try
     End Sub
@@ -154,7 +155,9 @@ Public Class frmMasterExpenseList
                 If myaccountpayment.reimbursed Then
                     btnRefresh.PerformClick()
                 End If
-            Catch : End Try
+            Catch ex As Exception
+                MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Reimbursement")
+            End Try
         End If
     End Sub
 
@@ -244,11 +247,10 @@ Public Class frmMasterExpenseList
             ContextMenuStrip1.Enabled = True
             ' Only an explicit No cancels the delete.
             If MsgBox("Do you really want to delete?", MsgBoxStyle.Information + MsgBoxStyle.YesNo, "Delete Vendor Expense") = MsgBoxResult.No Then Return
-            ' The id comes from the last row read by lvResults_Click, and it stays 0 until a row
-            ' has been read.
-            Dim mydeal As New masterexpensesdetail(_masterexpenseDetailID, 0, Nothing, Nothing, Nothing, "", Nothing)
-            mydeal.deletemasterexpenses()
-            ' The row leaves the list only after the delete returns. If the delete throws, the row
+            ' The id comes from the hidden detail-id sub-item of the selected row.
+            Dim mydeal As New masterexpensesdetail(CInt(lvResults.SelectedItems.Item(0).SubItems(10).Text), 0, Nothing, Nothing, Nothing, "", Nothing)
+            If mydeal.deletemasterexpenses() <> 1 Then Exit Sub
+            ' The row leaves the list only after the delete returns 1. If the delete fails, the row
             ' stays.
             lvResults.SelectedItems.Item(0).Remove()
         Catch ex As Exception
