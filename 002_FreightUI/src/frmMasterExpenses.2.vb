@@ -121,7 +121,7 @@ Partial Public Class frmMasterExpenses
             End If
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "Refresh", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
     End Sub
