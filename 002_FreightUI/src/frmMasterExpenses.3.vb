@@ -13,6 +13,7 @@ Partial Public Class frmMasterExpenses
 			Dim oceanMaster As OceanMaster = New OceanMaster(0, Nothing, "", 0, "", "", Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, "Expected", Nothing, Nothing, "", Nothing, Nothing, "", "", Nothing, "", Nothing, Nothing, Nothing, "", "", "", Nothing, "", "", 0, 0, 0, False, 0, 0, False, 0, 0, Nothing, False, Nothing, "", 7)
 			lvMaster.Items.Clear()
 			Dim omList As ArrayList = oceanMaster.selectbymasterid(value)
+			If omList Is Nothing Then Exit Sub
 
 			' If a row throws, for example on a Nothing related name, the loop ends. Rows already
 			' added stay in the list, and the single-row auto-load is skipped.
@@ -58,15 +59,15 @@ Partial Public Class frmMasterExpenses
 					MasterBL = .SubItems.Item(3).Text
 					shipline = .SubItems.Item(4).Text
 					' Implicit conversion from the row text to Integer. Non-numeric text throws,
-					' and the empty Catch leaves omid with its previous value.
+					' and the Catch leaves omid with its previous value.
 					omid = .SubItems.Item(19).Text
-					txtInvoiceNumber.Text = omid
+					txtInvoiceNumber.Text = ""
 				End With
 				selectclientbillContainernumber()
 				shipment()
 			End If
 		Catch ex As Exception
-
+			MessageBox.Show(ex.Message)
 		End Try
 	End Sub
 	Private Sub fill_Listview()
@@ -75,6 +76,7 @@ Partial Public Class frmMasterExpenses
 			Dim oceanMaster As OceanMaster = New OceanMaster(0, Nothing, "", 0, "", "", Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, "Expected", Nothing, Nothing, "", Nothing, Nothing, "", "", Nothing, "", Nothing, Nothing, Nothing, "", "", "", Nothing, "", "", 0, 0, 0, False, 0, 0, False, 0, 0, Nothing, False, Nothing, "", 7)
 			lvMaster.Items.Clear()
 			Dim omList As ArrayList = oceanMaster.selectmasterbyetaResourceNoFreight(Me.dtpFrom.Value, Me.dtpTo.Value)
+			If omList Is Nothing Then Exit Sub
 
 			For Each c As OceanMaster In omList
 				Dim lvi As ListViewItem
@@ -119,6 +121,7 @@ Partial Public Class frmMasterExpenses
 				shipment()
 			End If
 		Catch ex As Exception
+			MessageBox.Show(ex.Message)
 		End Try
 	End Sub
 	Private Sub fill_ListviewEntryDate()
@@ -127,6 +130,7 @@ Partial Public Class frmMasterExpenses
 			Dim oceanMaster As OceanMaster = New OceanMaster(0, Nothing, "", 0, "", "", Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, "Expected", Nothing, Nothing, "", Nothing, Nothing, "", "", Nothing, "", Nothing, Nothing, Nothing, "", "", "", Nothing, "", "", 0, 0, 0, False, 0, 0, False, 0, 0, Nothing, False, Nothing, "", 7)
 			lvMaster.Items.Clear()
 			Dim omList As ArrayList = oceanMaster.selectmasterbyEntryDateResource(Me.dtpFrom.Value, Me.dtpTo.Value)
+			If omList Is Nothing Then Exit Sub
 
 			For Each c As OceanMaster In omList
 				Dim lvi As ListViewItem
@@ -178,6 +182,7 @@ Partial Public Class frmMasterExpenses
 				shipment()
 			End If
 		Catch ex As Exception
+			MessageBox.Show(ex.Message)
 		End Try
 	End Sub
 	Private Sub fill_Listviewbycontainer()
@@ -191,6 +196,7 @@ Partial Public Class frmMasterExpenses
 			' This looks up masters by the text in txtHseBillofLading. An empty box is passed
 			' through unchanged.
 			Dim omList As ArrayList = oceanMaster.selectmasterbyConsigneeResourceClearing(txtHseBillofLading.Text)
+			If omList Is Nothing Then Exit Sub
 			For Each c As OceanMaster In omList
 				Dim lvi As ListViewItem
 				lvi = New ListViewItem(c.containernumber.ToString)
@@ -237,6 +243,7 @@ Partial Public Class frmMasterExpenses
 				txtInvoiceNumber.Enabled = True
 			End If
 		Catch ex As Exception
+			MessageBox.Show(ex.Message)
 		End Try
 	End Sub
 	Private Sub lvMaster_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles lvMaster.Click
@@ -294,8 +301,9 @@ Partial Public Class frmMasterExpenses
 			Me.Cursor = Cursors.WaitCursor
 			Dim oh As New norrarix(0, Nothing, "", Nothing, "", Nothing, Nothing, "", "", Nothing, Nothing, False, False, "", Nothing, Nothing, Nothing, Nothing, Nothing, True, Nothing, "", Nothing, 1, 0, 0, 0, 0, "", "", "", False, Nothing, Nothing, Nothing, "PREPAID", Nothing, Nothing, Nothing, "", "", "", Nothing, "", "", "", "", "", Nothing)
 			Dim conList As ArrayList = oh.selectClientBillMBLID(omid)
-			' When no house bills are found, cboHseBL stays bound to whatever list it held before.
-			If conList.Count = 0 Then
+			' When no house bills are found, cboHseBL is unbound so no earlier list remains.
+			If conList Is Nothing OrElse conList.Count = 0 Then
+				cboHseBL.DataSource = Nothing
 				Me.Cursor = Cursors.Default
 				Exit Sub
 			End If
@@ -304,6 +312,8 @@ Partial Public Class frmMasterExpenses
 			cboHseBL.ValueMember = "norrarixid"
 			Me.Cursor = Cursors.Default
 		Catch ex As Exception
+			Me.Cursor = Cursors.Default
+			MessageBox.Show(ex.Message)
 		End Try
 
 	End Sub
@@ -313,7 +323,8 @@ Partial Public Class frmMasterExpenses
 			Dim oh As New norrarix(0, Nothing, "", Nothing, "", Nothing, Nothing, "", "", Nothing, Nothing, False, False, "", Nothing, Nothing, Nothing, Nothing, Nothing, True, Nothing, "", Nothing, 1, 0, 0, 0, 0, "", "", "", False, Nothing, Nothing, Nothing, "PREPAID", Nothing, Nothing, Nothing, "", "", "", Nothing, "", "", "", "", "", Nothing)
 			Dim consignee As String = txtHseBillofLading.Text
 			Dim conList As ArrayList = oh.selectClientBillHBL(consignee)
-			If conList.Count = 0 Then
+			If conList Is Nothing OrElse conList.Count = 0 Then
+				cboHseBL.DataSource = Nothing
 				Me.Cursor = Cursors.Default
 				Exit Sub
 			End If
@@ -322,6 +333,7 @@ Partial Public Class frmMasterExpenses
 			cboHseBL.ValueMember = "norrarixid"
 			Me.Cursor = Cursors.Default
 		Catch ex As Exception
+			Me.Cursor = Cursors.Default
 		End Try
 
 	End Sub
@@ -336,6 +348,7 @@ Partial Public Class frmMasterExpenses
 			If cboDate.Text = "Today" Then
 				dtpFrom.Value = Now().Date
 				dtpTo.Value = Now().Date
+				btnRefresh.PerformClick()
 			ElseIf cboDate.Text = "This month" Then
 				Dim day As Integer = 1
 				' Date.DaysInMonth gives the last day, so the range covers the whole month. For
