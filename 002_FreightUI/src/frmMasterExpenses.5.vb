@@ -38,11 +38,20 @@ Partial Public Class frmMasterExpenses
             ' zeros instead of the previous account's IDs.
             CrAccountID = 0
             CrAccountItemID = 0
+            checkBankID = 0
+            btnAdd.Enabled = False
             CraccType = CType(cboCashTransfer.SelectedItem, accountItem).Account.accountType
             CrAccountID = CType(cboCashTransfer.SelectedItem, accountItem).Account.accountId
             CrAccountItemID = CType(cboCashTransfer.SelectedItem, accountItem).AccountItemId
             AccountItemName = CType(cboCashTransfer.SelectedItem, accountItem).AccountItemName
             AccountName = CType(cboCashTransfer.SelectedItem, accountItem).Account.accountName
+            ' The item name is preferred as the credit account name, and the account name is used
+            ' only when the item name is empty.
+            If AccountItemName.Length > 0 Then
+                CrAccountName = AccountItemName
+            Else
+                CrAccountName = AccountName
+            End If
             Dim stiloadCombo As New loadsticombos
             ' Account item names are compared without regard to case.
             If AccountItemName.ToUpper = "Checking Account".ToUpper Then
@@ -72,14 +81,6 @@ Partial Public Class frmMasterExpenses
                 checkBankID = 0
             End If
             btnAdd.Enabled = True
-
-            ' The item name is preferred as the credit account name, and the account name is used
-            ' only when the item name is empty.
-            If AccountItemName.Length > 0 Then
-                CrAccountName = AccountItemName
-            Else
-                CrAccountName = AccountName
-            End If
         Catch ex As Exception
 
         End Try
@@ -153,6 +154,7 @@ Partial Public Class frmMasterExpenses
     ''' </summary>
     Private Sub txtAmount_TextChanged(sender As Object, e As EventArgs) Handles txtAmount.TextChanged
         Try
+            Dim typedAmount As String = txtAmount.Text
             ' A zero or empty rate becomes 1 and an empty quantity becomes 1, so the division
             ' below always has a quantity.
             If CDec(IIf(txtChargeRate.Text = "", 0, txtChargeRate.Text)) = 0 Then
@@ -163,8 +165,8 @@ Partial Public Class frmMasterExpenses
             End If
             ' The rate is only recalculated when quantity is at least 1 and the amount is
             ' positive. Otherwise the rate keeps its value.
-            If CDec(txtQty.Text) >= 1 And CDec(IIf(txtAmount.Text = "", 0, txtAmount.Text)) > 0 Then
-                txtChargeRate.Text = CDec(txtAmount.Text) / CDec(txtQty.Text)
+            If CDec(txtQty.Text) >= 1 And CDec(IIf(typedAmount = "", 0, typedAmount)) > 0 Then
+                txtChargeRate.Text = CDec(typedAmount) / CDec(txtQty.Text)
                 myCRate = txtChargeRate.Text
             End If
 
