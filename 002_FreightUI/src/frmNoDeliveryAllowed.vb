@@ -21,24 +21,28 @@ Public Class frmNoDeliveryAllowed
                         .Add(oh.billoflading)
                         .Add(oh.com.reason)
                         ' Subitems 7 to 9 have no column header, so they stay hidden; the click
-                        ' handler reads them back by index, so this order must not change.
+                        ' handler reads 5 (house BL), 8 and 9 back by index, so this order must not
+                        ' change.
                         .Add(oh.oceanmaster.billoflading)
                         .Add(oh.oceanmaster.oceanmasterid)
                         .Add(oh.norrarixid)
                     End With
                     lvCompliance.Items.Add(i)
                 Next
+            Else
+                MessageBox.Show("The list could not be loaded.", Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
             End If
 
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
 
         End Try
     End Sub
 
     Private Sub lvCompliance_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles lvCompliance.Click
         Dim item As ListViewItem = lvCompliance.SelectedItems.Item(0)
-        bol = item.SubItems(6).Text
+        bol = item.SubItems(5).Text
         omid = CType(item.SubItems(8).Text, Integer)
         ohid = CType(item.SubItems(9).Text, Integer)
         ' The button starts disabled and is enabled only here, once a row has been picked.
@@ -51,6 +55,7 @@ Public Class frmNoDeliveryAllowed
             Dim t As New HouseTracking(bol, ohid, omid, "COM")
             t.Show(MainForm1)
         Catch ex As Exception
+            MessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
 
         End Try
     End Sub
