@@ -17,12 +17,15 @@ Public Class frmPackagesCollected
                                 Nothing, "PREPAID", Nothing, Nothing, Nothing, "", "", "", Nothing, "", "", "", "", "", Nothing)
 
         Try
-            ' The lookup runs before the lists are cleared, so a failed lookup leaves the previous
+            ' The lists are cleared before the lookup, so a failed lookup leaves no previous
             ' results on screen.
-            _norrarixid = h.selecthouseid(Trim(txtHouseNumber.Text))
-
             lvPackages.Items.Clear()
             txtNotes.Text = ""
+            lvItems.Items.Clear()
+            lblTotDel.Text = ""
+            lblTotQty.Text = ""
+            _norrarixid = h.selecthouseid(Trim(txtHouseNumber.Text))
+
             Dim al As ArrayList = pkg.selectpackagebyhouseid(_norrarixid)
             If Not al Is Nothing Then
                 For Each p As package In al
@@ -45,8 +48,11 @@ Public Class frmPackagesCollected
                     _packageid = sub1.Text
                     sub1.Checked = True
                 End If
+            Else
+                MsgBox("The packages could not be loaded", MsgBoxStyle.Exclamation, "House BL")
             End If
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "House BL")
         End Try
 
     End Sub
@@ -73,7 +79,7 @@ Public Class frmPackagesCollected
             _packageid = lvr.Text
             ' Matches the "(Delivered)" suffix added when the package list is filled, so renaming
             ' that suffix breaks this check. Items are still listed after the message.
-            If lvr.SubItems(1).Text.Contains("ver") Then
+            If lvr.SubItems(1).Text.Contains("(Delivered)") Then
                 MsgBox("Package has been delivered!", MsgBoxStyle.Information, "Delivered")
                 lvr.Checked = False
                 lvr.Selected = False
@@ -82,7 +88,12 @@ Public Class frmPackagesCollected
             Dim al As ArrayList = pk.selectdeliverynotebypkgid(_packageid)
             listItems()
         Catch ex As Exception
-
+            If lvPackages.SelectedItems.Count > 0 Then
+                lvItems.Items.Clear()
+                lblTotDel.Text = ""
+                lblTotQty.Text = ""
+                MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Items")
+            End If
         End Try
 
     End Sub
@@ -97,6 +108,10 @@ Public Class frmPackagesCollected
         Dim i As New item(0, "", 0, "", Nothing, Nothing, "", 0, Nothing, "", "", "", 0)
         lvItems.Items.Clear()
         Dim ali As ArrayList = i.selectitembypkgid(_packageid)
+        If ali Is Nothing Then
+            MsgBox("The items could not be loaded", MsgBoxStyle.Exclamation, "Items")
+            ali = New ArrayList()
+        End If
         For Each i In ali
             Dim lvr As New ListViewItem(i.name)
             With lvr.SubItems
@@ -111,9 +126,9 @@ Public Class frmPackagesCollected
             pkgQty = pkgQty + i.Quantity
             TotDel = TotDel + i.Qtycollected
             lvItems.Items.Add(lvr)
-            lblTotDel.Text = TotDel
-            lblTotQty.Text = pkgQty
         Next
+        lblTotDel.Text = TotDel
+        lblTotQty.Text = pkgQty
     End Sub
 
     Private Sub lvPackages_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles lvPackages.KeyUp
