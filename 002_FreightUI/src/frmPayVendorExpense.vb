@@ -55,11 +55,12 @@ Public Class frmPayVendorExpense
             Else
                 othertype = "s"
             End If
-            ' Non-numeric vendor id text throws here; the empty Catch below then leaves the list
-            ' as it was.
+            ' Non-numeric vendor id text throws here; the Catch below then shows the error and
+            ' leaves the list as it was.
             Dim othervendorid As Integer = CType(lblVendorId.Text, Integer)
             Dim al As ArrayList = masterexpenses.selectopenmasterexpenses(othertype, othervendorid)
             lvInvoices.Items.Clear()
+            If al Is Nothing Then Exit Sub
             For Each invoice As masterexpenses In al
                 ' A zero invoice amount ends the whole load at that row, so invoices after it are
                 ' not listed.
@@ -88,21 +89,17 @@ Public Class frmPayVendorExpense
             If lvInvoices.Items.Count = 1 Then
                 Dim item As ListViewItem = lvInvoices.Items(0)
                 lblContainerNo.Text = item.SubItems(7).Text
-                lblAmountPaid.Text = item.SubItems(4).Text
-                txtNotes.Text = item.SubItems(9).Text
-                lblExpenseId.Text = item.SubItems(7).Text
-                lblMasterID.Text = item.SubItems(8).Text
+                lblAmountDue.Text = item.SubItems(2).Text
+                lblAmountPaid.Text = 0
+                txtNotes.Text = item.SubItems(6).Text
+                lblExpenseId.Text = item.SubItems(4).Text
+                lblMasterID.Text = item.SubItems(5).Text
 
-                ' The text is converted to a number for this test, so non-numeric text throws into
-                ' the Catch.
-                If lblAmountPaid.Text > 0 Then
-                    pnlAmountpaid.Visible = True
-                End If
                 pnlMain.Enabled = True
             End If
 
         Catch ex As Exception
-
+            lblMessage.Text = ex.Message
         End Try
     End Sub
 
@@ -112,15 +109,12 @@ Public Class frmPayVendorExpense
         pnlMain.Enabled = True
         Try
             Dim item As ListViewItem = lvInvoices.SelectedItems(0)
-            lblContainerNo.Text = item.SubItems(10).Text
-            lblAmountDue.Text = item.SubItems(3).Text
-            lblAmountPaid.Text = item.SubItems(4).Text
-            txtNotes.Text = item.SubItems(9).Text
-            lblExpenseId.Text = item.SubItems(7).Text
-            lblMasterID.Text = item.SubItems(8).Text
-            If lblAmountPaid.Text > 0 Then
-                pnlAmountpaid.Visible = True
-            End If
+            lblContainerNo.Text = item.SubItems(7).Text
+            lblAmountDue.Text = item.SubItems(2).Text
+            lblAmountPaid.Text = 0
+            txtNotes.Text = item.SubItems(6).Text
+            lblExpenseId.Text = item.SubItems(4).Text
+            lblMasterID.Text = item.SubItems(5).Text
         Catch ex As Exception
 
         End Try
@@ -158,9 +152,9 @@ Public Class frmPayVendorExpense
                 lblMessage.Text = "Please enter cheque number"
             Else
                 Try
-                    ' Saving goes ahead only when an expense id is set, or when the amount due is
+                    ' Saving goes ahead only when an expense id is set and the amount due is not
                     ' zero.
-                    If CType(lblExpenseId.Text, Double) <> 0 Or Convert.ToDouble(CType(lblAmountDue.Text, Decimal)) = 0 Then
+                    If CType(lblExpenseId.Text, Double) <> 0 And Convert.ToDouble(CType(lblAmountDue.Text, Decimal)) <> 0 Then
                         Dim invoice As New masterexpenses(CType(lblExpenseId.Text, Integer), Nothing, Nothing, Nothing, "", Nothing, "", Nothing, Nothing, Nothing, "", "", 0, Nothing)
                         Dim masterpayment As New masterpayment(0, Nothing, Nothing, Nothing, Nothing, Nothing, "", Nothing, Nothing)
                         ' Overpayment is capped at the amount due before saving; for example, 650
@@ -186,10 +180,12 @@ Public Class frmPayVendorExpense
                             Call cleaner()
                             pnlMain.Enabled = False
                         End If
+                    Else
+                        lblMessage.Text = "Please select an invoice"
                     End If
 
                 Catch ex As Exception
-
+                    lblMessage.Text = ex.Message
                 End Try
             End If
         End If
