@@ -273,6 +273,8 @@ Public Class frmShipperInvoiceMCurrency
             Dim billno As String = txtMasterBillofLading.Text.Trim
             Dim ocarr As ArrayList = omaster.selectmasterbybilloflading(billno, "Import")
             If ocarr.Count = 0 Then
+                Me.Cursor = Cursors.Default
+                Me.btnAdd.Enabled = False
                 Exit Sub
             Else
                 btnAdd.Enabled = True
@@ -302,6 +304,7 @@ Public Class frmShipperInvoiceMCurrency
             Dim contno As String = txtContainerNumber.Text.Trim
             Dim ocarr As ArrayList = omaster.selectmasterbycontainernumber(contno)
             If ocarr.Count = 0 Then
+                Me.Cursor = Cursors.Default
                 Me.btnAdd.Enabled = False
                 Exit Sub
             Else
@@ -379,6 +382,8 @@ Public Class frmShipperInvoiceMCurrency
 
             Case "&Update"
                 updatedetail()
+                lvResults.Enabled = True
+                btnDelete.Enabled = False
                 btnAdd.Text = "&Add"
                 txtAmount.Text = ""
                 pnlCharges.Enabled = False
@@ -437,7 +442,7 @@ Public Class frmShipperInvoiceMCurrency
                 lstitem.SubItems(5).Text = CDec(lstitem.SubItems(3).Text) + CDec(tottax)
                 lstitem.SubItems(4).Text = tottax
                 lstitem.SubItems(8).Text = lblChargeId.Text
-                lstitem.SubItems(2).Text = CDec(txtQty.Text)
+                If txtQty.Text.Length > 0 Then lstitem.SubItems(2).Text = CDec(txtQty.Text)
                 lstitem.SubItems(1).Text = txtChargeRate.Text
             End If
             Call calc_total_amounttax()
@@ -470,7 +475,7 @@ Public Class frmShipperInvoiceMCurrency
                 ' qty 3, and with one 0.15 tax, 22.5 tax and 172.5 total.
                 lstitem.SubItems(3).Text = CDec(txtAmount.Text) + CDec(lstitem.SubItems(3).Text)
                 Call calc_tax(lstitem.SubItems(3).Text)
-                lstitem.SubItems(2).Text = CDec(txtQty.Text) + CDec(lstitem.SubItems(2).Text)
+                If txtQty.Text.Length > 0 Then lstitem.SubItems(2).Text = CDec(txtQty.Text) + If(lstitem.SubItems(2).Text = "", 0D, CDec(lstitem.SubItems(2).Text))
                 lstitem.SubItems(5).Text = CDec(lstitem.SubItems(3).Text) + CDec(tottax)
                 lstitem.SubItems(4).Text = tottax
                 lstitem.SubItems(8).Text = lblChargeId.Text
@@ -611,6 +616,8 @@ Public Class frmShipperInvoiceMCurrency
                         End With
 
                     Next
+                Else
+                    Exit Sub
                 End If
             End With
 
@@ -636,7 +643,7 @@ Public Class frmShipperInvoiceMCurrency
             Me.Close()
 
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Save Invoice")
         End Try
 
     End Sub
