@@ -12,6 +12,7 @@ Public Class frmTrackingExamination
             IpColls.Show(MainForm1)
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
 
         End Try
     End Sub
@@ -22,6 +23,7 @@ Public Class frmTrackingExamination
             IpColls.Show(MainForm1)
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
 
         End Try
     End Sub
@@ -85,6 +87,7 @@ Public Class frmTrackingExamination
                 lvExam.Items.Add(lItem)
             Next
         Catch ex As Exception
+            MessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
 
         End Try
     End Sub
