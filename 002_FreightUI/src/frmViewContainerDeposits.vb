@@ -16,7 +16,8 @@ Public Class frmViewContainerDeposits
             ' Clearing first keeps a reload after a deletion from duplicating rows.
             Me.lvDeposits.Items.Clear()
             Dim lst As Collections.ArrayList = lb.selectcontainerdeposit
-
+            ' selectcontainerdeposit has already shown its error when it returns Nothing.
+            If lst Is Nothing Then Exit Sub
             For Each cd As LansaVex.containerdeposit In lst
                 Dim item As ListViewItem = New ListViewItem(cd.master.containernumber)
 
@@ -34,7 +35,7 @@ Public Class frmViewContainerDeposits
             Next
 
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Error")
         End Try
     End Sub
 
