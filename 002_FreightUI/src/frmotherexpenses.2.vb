@@ -67,7 +67,7 @@ Partial Public Class frmotherexpenses
     Private Sub loadTransactionContainerList()
         Dim i As Integer = 0
         Dim f As Integer = 0
-        ' Any failure, such as non-numeric text in subitem 1, ends the matching silently and
+        ' Any failure, such as non-numeric text in subitem 1, ends the matching with a message and
         ' leaves the rows checked so far still checked.
         Try
 
@@ -77,7 +77,7 @@ Partial Public Class frmotherexpenses
             ' Rows of lvContainers must already be loaded, with the shipment container id in
             ' subitem 1 and a subitem 2 to receive the link id. Otherwise nothing gets checked.
             lst = shp.selectPettyCashContainer(transid)
-            If lst.Count > 0 Then
+            If lst IsNot Nothing AndAlso lst.Count > 0 Then
                 ' This is set only when saved containers exist. With none, the flag keeps its
                 ' previous value.
                 DeleteContainerFlag = False
@@ -99,7 +99,7 @@ Partial Public Class frmotherexpenses
                 Next
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
 
     End Sub
@@ -141,6 +141,7 @@ Partial Public Class frmotherexpenses
                 Next
             Loop Until i = lvContainers.CheckedItems.Count
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
     Private Sub saveContainerNumber()
@@ -165,6 +166,7 @@ Partial Public Class frmotherexpenses
 
 
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
 End Class
