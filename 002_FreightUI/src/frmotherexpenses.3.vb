@@ -47,7 +47,7 @@ Partial Public Class frmotherexpenses
 
             PettyCashAccounts()
         Catch ex As Exception
-
+            lblSaveResults.Text = "Delete Unsuccessful"
         End Try
 
 
@@ -437,6 +437,10 @@ Partial Public Class frmotherexpenses
             If AccountItemName.ToUpper.Contains("CHECKING") Or AccountItemName.ToLower.Contains("bank") Or AccountName.ToLower.Contains("bank") Then
 
                 l.loadCheckingbanks(cboCashBank, CurrencyId, CrAccountID, CrAccountItemID)
+                If cboCashBank.SelectedItem Is Nothing Then
+                    MsgBox("No bank found for the selected account", MsgBoxStyle.Exclamation, "Transfer Not Made")
+                    Exit Sub
+                End If
                 checkBankID = CType(cboCashBank.SelectedItem, bank).bankid
                 cboCashBank.Enabled = True
                 pnlCheque.Visible = True
@@ -445,6 +449,10 @@ Partial Public Class frmotherexpenses
 
             ElseIf AccountItemName.ToUpper = "Savings Account".ToUpper Then
                 l.loadSavingsbanks(cboCashBank, CurrencyId)
+                If cboCashBank.SelectedItem Is Nothing Then
+                    MsgBox("No bank found for the selected account", MsgBoxStyle.Exclamation, "Transfer Not Made")
+                    Exit Sub
+                End If
                 checkBankID = CType(cboCashBank.SelectedItem, bank).bankid
                 cboCashBank.Enabled = True
                 pnlCheque.Visible = True
