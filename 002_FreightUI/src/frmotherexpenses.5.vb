@@ -69,6 +69,7 @@ Partial Public Class frmotherexpenses
         If omid > 0 Then
             Dim frmCont As New UIContainers(omid, txtBLNo.Text)
             frmCont.ShowDialog()
+            frmCont.Dispose()
             fill_ListviewContainer()
         End If
     End Sub
@@ -178,7 +179,10 @@ Partial Public Class frmotherexpenses
 
             End If
         Catch ex As Exception
-
+            omid = 0
+            ohid = 0
+            clientid = 0
+            portCallID = 0
         End Try
 
     End Sub
@@ -240,9 +244,9 @@ Partial Public Class frmotherexpenses
     Private Sub chkbxBillable_CheckedChanged(sender As Object, e As EventArgs) Handles chkbxBillable.CheckedChanged
         Try
             If cboExpDescription.Text.Length > 0 Then
-                ' The match on "transport" ignores case. Both sides of And are evaluated, so text
-                ' with no selected charge throws and leaves the panel as it was.
-                If chkbxBillable.Checked = True And Not CType(cboExpDescription.SelectedItem, charge).Account.accountName.ToLower.Contains("transport") Then
+                ' The match on "transport" ignores case. The charge is read only while checked, so
+                ' text with no selected charge throws and leaves the panel as it was only then.
+                If chkbxBillable.Checked = True AndAlso Not CType(cboExpDescription.SelectedItem, charge).Account.accountName.ToLower.Contains("transport") Then
                     pnlCustomerAccount.Visible = True
                 Else
                     pnlCustomerAccount.Visible = False
@@ -510,7 +514,7 @@ Partial Public Class frmotherexpenses
             txtHouseBL.Text = ""
             pnlCarNumbers.Visible = False
         Catch ex As Exception
-
+            If transid = 0 Then lblSaveResults.Text = "Save Unsuccessful"
         End Try
     End Sub
 
@@ -598,7 +602,7 @@ Partial Public Class frmotherexpenses
             btnDelete.Enabled = False
             txtHouseBL.Text = ""
         Catch ex As Exception
-
+            lblSaveResults.Text = "Update Unsuccessful"
         End Try
     End Sub
 
