@@ -79,7 +79,7 @@ Partial Public Class frmotherexpensesMulti
             ' With an empty list nothing is ticked and the typed container number is left as it
             ' was.
             aContainerList = bcontainerList.selectPettyCashContainer(transid)
-            If aContainerList.Count > 0 Then
+            If aContainerList IsNot Nothing AndAlso aContainerList.Count > 0 Then
                 DeleteContainerFlag = False
                 For i = 0 To lvContainers.Items.Count - 1
                     For Each aItem As shipmentcontainer In aContainerList
@@ -87,7 +87,7 @@ Partial Public Class frmotherexpensesMulti
                         ' number in the list.
                         Me.txtContainerNumber.Text = aItem.containerNumber
                         ' Column 1 must hold a numeric shipment container id. A non-numeric value
-                        ' throws, and the catch below stops the ticking silently.
+                        ' throws, and the catch below stops the ticking and passes the error on.
                         If (aItem.shipmentcontainerid = CDbl(lvContainers.Items.Item(i).SubItems(1).Text)) Then
                             Me.lvContainers.Items(i).Checked = True
                             ' Column 2 takes the link id so that row can be matched to its saved
@@ -100,6 +100,8 @@ Partial Public Class frmotherexpensesMulti
             End If
             Me.DeleteContainerFlag = True
         Catch ex As Exception
+            Me.DeleteContainerFlag = True
+            Throw
         End Try
     End Sub
 
@@ -129,6 +131,7 @@ Partial Public Class frmotherexpensesMulti
                 Next
             Loop Until i = Me.lvContainers.CheckedItems.Count
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -147,6 +150,7 @@ Partial Public Class frmotherexpensesMulti
                 End If
             End With
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
 
