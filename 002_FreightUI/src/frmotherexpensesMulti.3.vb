@@ -34,11 +34,11 @@ Partial Public Class frmotherexpensesMulti
             End If
             ' A zero balance, or an amount above the balance, stops the save. With a balance of
             ' 500, an amount of 600 is refused and 500 is allowed.
-            If CDec(lblCurrentBalance.Text) = 0 Or CDec(txtAmount.Text) > CDec(lblCurrentBalance.Text) Then
+            If CDec(lblCurrentBalance.Text) = 0 Or (txtAmount.Text <> "" AndAlso CDec(txtAmount.Text) > CDec(lblCurrentBalance.Text)) Then
                 MsgBox("No petty cash or not enough", vbInformation, "Petty Cash")
                 Exit Sub
             End If
-            If txtAmount.Text = "" Or cboExpDescription.Text = "" Or cboExpDescription.Text = "" Then
+            If txtAmount.Text = "" Or cboExpDescription.Text = "" Or cboRecipient.Text = "" Then
                 MessageBox.Show("Please enter value", "Value Required")
                 Exit Sub
             ElseIf pnlCustomerAccount.Visible = True And txtHouseBL.Text = "" Then
@@ -62,7 +62,7 @@ Partial Public Class frmotherexpensesMulti
             Dim drvemp As employee
             Dim exp As New pettycashtransaction
             ' With no item selected, SelectedItem is Nothing and reading chargeid throws. The
-            ' Catch below then ends the save with no message.
+            ' Catch below then ends the save and reports it.
             Dim exd As New charge(CType(cboExpDescription.SelectedItem, charge).chargeid)
             Dim exr As New employee(CType(cboRecipient.SelectedItem, employee).employeeid)
             exp.pettycashtransid = 0
@@ -176,12 +176,13 @@ Partial Public Class frmotherexpensesMulti
 
 
         Catch ex As Exception
-
+            If transid = 0 Then lblSaveResults.Text = "Save Unsuccessful"
+            MsgBox(ex.Message, vbExclamation, "Petty Cash")
         End Try
     End Sub
     ''' <summary>
-    ''' Edits an existing expense. Only the amount and description checks from saveInfo are repeated
-    ''' here; the balance check is not.
+    ''' Edits an existing expense. Only the amount, description and recipient checks from saveInfo
+    ''' are repeated here; the balance check is not.
     ''' </summary>
     Private Sub updateInfo()
         Dim carnumber As String = ""
@@ -189,7 +190,7 @@ Partial Public Class frmotherexpensesMulti
         Dim drvemp As employee = Nothing
         Try
             myerrors()
-            If txtAmount.Text = "" Or cboExpDescription.Text = "" Or cboExpDescription.Text = "" Then
+            If txtAmount.Text = "" Or cboExpDescription.Text = "" Or cboRecipient.Text = "" Then
                 MessageBox.Show("Please enter value", "Value Required")
                 Exit Sub
             ElseIf pnlCustomerAccount.Visible = True And txtHouseBL.Text = "" Then
@@ -246,7 +247,7 @@ Partial Public Class frmotherexpensesMulti
                 carnumber = CboCarNumber.Text.ToUpper
                 cvab.VehicleReg = carnumber
                 cvab.description = "Truck"
-                cvab.InternalVehicle = True
+                cvab.InternalVehicle = chkbxCompanytruck.Checked
                 cvab.addcarnumber(cboDriver.Text)
                 cvab.add_destination(cboDestination.Text)
             Else
@@ -269,7 +270,8 @@ Partial Public Class frmotherexpensesMulti
             txtHouseBL.Text = ""
 
         Catch ex As Exception
-
+            lblSaveResults.Text = "Update Unsuccessful"
+            MsgBox(ex.Message, vbExclamation, "Petty Cash")
         End Try
     End Sub
     ''' <summary>
@@ -285,6 +287,8 @@ Partial Public Class frmotherexpensesMulti
         lvResults.Items.Clear()
         ' The same date as start and end limits the list to one day.
         allexpenses = pct.selectexpenseList(dtpDate.Value.Date, dtpDate.Value.Date)
+        ' Nothing means the lookup failed and has already said so.
+        If allexpenses Is Nothing Then allexpenses = New ArrayList
         For Each pettyc As pettycashtransaction In allexpenses
             Dim lvitem As New ListViewItem(pettyc.myexpensedescription.chargename + "  |  " + pettyc.myexpensedescription.type)
             lvitem.SubItems.Add(pettyc.expenseamount)
