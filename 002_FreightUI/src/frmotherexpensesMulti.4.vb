@@ -41,8 +41,8 @@ Partial Public Class frmotherexpensesMulti
         Try
             txtAmount.Visible = True
             ' These sub-item indexes must match the column order of lvResults. With nothing
-            ' selected this throws and the catch ends the click, though btnPayVoucher is already
-            ' enabled.
+            ' selected this throws and the catch ends the click, disabling btnPayVoucher again;
+            ' an error on a selected row is reported.
             With lvResults.SelectedItems(0)
                 cboExpDescription.Text = .Text
                 txtAmount.Text = .SubItems(1).Text
@@ -61,7 +61,8 @@ Partial Public Class frmotherexpensesMulti
                 pnlCustomerAccount.Visible = True
                 Dim mycash As New pettycashtransaction
                 mycash = mycash.selectpettycashcustomer(transid)
-                txtClientName.Text = mycash.customer.name + " [ " + mycash.customer.clientnumber + " ]"
+                ' Nothing means the lookup failed and has already said so.
+                txtClientName.Text = If(mycash Is Nothing, "", mycash.customer.name + " [ " + mycash.customer.clientnumber + " ]")
                 pnlCarNumbers.Visible = False
                 If omid > 0 Then
                     fill_ListviewContainer()
@@ -78,7 +79,7 @@ Partial Public Class frmotherexpensesMulti
                 pnlCarNumbers.Visible = True
                 ' A non-empty result is read as ten entries in a fixed order, from car number at 0
                 ' to interchange at 9.
-                If mytransporList.Count > 0 Then
+                If mytransporList IsNot Nothing AndAlso mytransporList.Count > 0 Then
                     CboCarNumber.Text = mytransporList(0)
                     cboDriver.Text = mytransporList(1)
                     cboDestination.Text = mytransporList(2)
@@ -104,12 +105,17 @@ Partial Public Class frmotherexpensesMulti
             btnAdd.Text = "&Edit"
             btnExit.Text = "&Cancel"
         Catch ex As Exception
-
+            btnPayVoucher.Enabled = False
+            btnDelete.Enabled = False
+            btnAdd.Text = "&Add"
+            transid = 0
+            omid = 0
+            If lvResults.SelectedItems.Count > 0 Then MsgBox(ex.Message)
         End Try
 
     End Sub
     Private Sub deleteInfo()
-        ' A recipient must be selected. Without one this throws, and btnDelete_Click swallows it
+        ' A recipient must be selected. Without one this throws, and btnDelete_Click reports it
         ' before anything is deleted.
         Dim myRec As New employee(CType(cboRecipient.SelectedItem, employee).employeeid)
         Dim myPettyCash As New pettycashtransaction
@@ -247,7 +253,7 @@ Partial Public Class frmotherexpensesMulti
                     btnDelete.Enabled = False
             End Select
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
 
     End Sub
@@ -287,13 +293,15 @@ Partial Public Class frmotherexpensesMulti
                 ' The timer clears the result labels on its first tick and then stops itself.
                 worker.Start()
             Catch ex As Exception
-
+                MsgBox(ex.Message)
             End Try
         Else
             Exit Sub
         End If
     End Sub
     Private Sub lvResults_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles lvResults.DoubleClick
+        ' A row whose click failed left transid at 0, so there is nothing to update.
+        If transid = 0 Then Exit Sub
         Try
             pnlMain.Enabled = True
             btnAdd.Text = "&Update"
