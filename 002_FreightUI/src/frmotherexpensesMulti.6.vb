@@ -42,7 +42,7 @@ Partial Public Class frmotherexpensesMulti
             lblContainers.Text = TransactionCount
             loadTransactionContainerList()
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -109,6 +109,11 @@ Partial Public Class frmotherexpensesMulti
                 If ohouse.oceanmaster Is Nothing Then
                     txtBLYard.Focus()
                     pnlYardClient.Visible = False
+                    ' No house: the ids and containers of an earlier match are dropped too.
+                    clientid = 0
+                    ohid = 0
+                    myomid = 0
+                    cboContainer.Items.Clear()
                 Else
 
                     lblYardClient.Text = ohouse.consignee.name + " [" + ohouse.consignee.clientnumber + " ]"
@@ -116,10 +121,9 @@ Partial Public Class frmotherexpensesMulti
                     ohid = ohouse.norrarixid
                     pnlYardClient.Visible = True
                     myomid = ohouse.oceanmaster.oceanmasterid
+                    ' Runs only when the house matched, for that house's master.
+                    loadMasterContainers()
                 End If
-                ' Runs whether or not the house matched; with no match myomid keeps its last
-                ' value, 0 if nothing has matched yet.
-                loadMasterContainers()
             End If
         Catch ex As Exception
 
@@ -128,6 +132,7 @@ Partial Public Class frmotherexpensesMulti
     End Sub
 
     Private Sub cboYard_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboYard.SelectedIndexChanged
+        If cboYard.SelectedItem Is Nothing Then Exit Sub
         yardID = CType(cboYard.SelectedItem, yard).yardid
     End Sub
 
@@ -160,7 +165,12 @@ Partial Public Class frmotherexpensesMulti
                 If DeleteContainerFlag And transid > 0 Then
                     petycashtrans.pettycashtransid = transid
                     petycashtrans.Container = New shipmentcontainer(e.Item.SubItems(1).Text)
-                    petycashtrans.aAddPettyCashContainer()
+                    If Not petycashtrans.aAddPettyCashContainer() Then
+                        ' Not linked (the callee has said why), so the tick is taken back.
+                        DeleteContainerFlag = False
+                        e.Item.Checked = False
+                        DeleteContainerFlag = True
+                    End If
                 End If
             Else
                 ' The parse acts as a guard: if column 2 is not a number, the handler exits
@@ -174,13 +184,18 @@ Partial Public Class frmotherexpensesMulti
 
                 If DeleteContainerFlag = True Then
                     TransactionContainerID = CType(e.Item.SubItems(2).Text, Integer)
-                    container.DeleteTransactionContainer(TransactionContainerID)
+                    If Not container.DeleteTransactionContainer(TransactionContainerID) Then
+                        ' Still linked, so the tick is put back.
+                        DeleteContainerFlag = False
+                        e.Item.Checked = True
+                        DeleteContainerFlag = True
+                    End If
                 End If
                 lblSelected.Text = lvContainers.CheckedItems.Count
             End If
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
 
     End Sub
