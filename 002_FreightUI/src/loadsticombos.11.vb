@@ -38,7 +38,7 @@ Partial Public Class loadsticombos
             locationList = Await locationObj.selectcontainertypeAsync
             UpdateComboBox(cbo, locationList, "container", "containertypeid")
         Catch ex As Exception
-
+            Throw
         End Try
 
     End Function
@@ -56,7 +56,7 @@ Partial Public Class loadsticombos
             cbo.DisplayMember = "TaxTableName"
             cbo.ValueMember = "TaxTableID"
         Catch ex As Exception
-
+            Throw
         End Try
 
     End Function
