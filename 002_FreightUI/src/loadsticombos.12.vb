@@ -39,6 +39,7 @@ Partial Public Class loadsticombos
             cbo.DisplayMember = "name"
             cbo.ValueMember = "bankid"
         Catch ex As Exception
+            Throw
         End Try
     End Function
 
@@ -49,6 +50,7 @@ Partial Public Class loadsticombos
 
             UpdateComboBox(Of shippingagent)(cbo, agentList, "name", "shippingagentid")
         Catch ex As Exception
+            Throw
         End Try
     End Function
 
