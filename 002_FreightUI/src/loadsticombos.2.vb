@@ -262,6 +262,7 @@ Partial Public Class loadsticombos
             cbo.DisplayMember = "name"
             cbo.ValueMember = "bankid"
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
 
     End Sub
@@ -302,6 +303,7 @@ Partial Public Class loadsticombos
             cbo.DisplayMember = "name"
             cbo.ValueMember = "bankid"
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -447,6 +449,7 @@ Partial Public Class loadsticombos
             cbo.DisplayMember = "destinationname"
             cbo.ValueMember = "destinationid"
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
 
