@@ -13,8 +13,8 @@ Partial Public Class loadsticombos
         Dim results As ArrayList
         Dim ele As shippingagent
 
-        ' If the query or the binding throws, the exception goes no further than this method, and
-        ' the box may be left empty or only partly filled.
+        ' If the query or the binding throws, the error is shown to the user, and the box may be
+        ' left empty or only partly filled.
         Try
             ' Only the query method of this object is used here; none of its constructor values
             ' are read in this method.
@@ -31,6 +31,7 @@ Partial Public Class loadsticombos
             cbo.ValueMember = "shippingagentid"
 
         Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
 
         End Try
@@ -55,6 +56,7 @@ Partial Public Class loadsticombos
             cbo.ValueMember = "shippingagentid"
 
         Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
 
         End Try
@@ -82,6 +84,7 @@ Partial Public Class loadsticombos
             cbo.ValueMember = "clientid"
 
         Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
 
         End Try
@@ -104,6 +107,7 @@ Partial Public Class loadsticombos
             cbo.ValueMember = "clientid"
 
         Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
 
         End Try
@@ -126,6 +130,7 @@ Partial Public Class loadsticombos
             cbo.ValueMember = "clientid"
 
         Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
 
         End Try
@@ -149,6 +154,7 @@ Partial Public Class loadsticombos
             cbo.ValueMember = "DestinationID"
 
         Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
 
         End Try
@@ -174,6 +180,7 @@ Partial Public Class loadsticombos
             cbo.ValueMember = "DestinationID"
 
         Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
 
         End Try
@@ -222,6 +229,7 @@ Partial Public Class loadsticombos
             cbo.ValueMember = "employeeid"
 
         Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
 
         End Try
@@ -294,6 +302,7 @@ Partial Public Class loadsticombos
             cbo.ValueMember = "employeeid"
 
         Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
 
         End Try
@@ -317,6 +326,7 @@ Partial Public Class loadsticombos
             cbo.ValueMember = "employeeid"
 
         Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
 
         End Try
@@ -342,6 +352,7 @@ Partial Public Class loadsticombos
             cbo.ValueMember = "employeeid"
 
         Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
 
         End Try
@@ -366,6 +377,7 @@ Partial Public Class loadsticombos
             cbo.ValueMember = "employeeid"
 
         Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
 
         End Try
