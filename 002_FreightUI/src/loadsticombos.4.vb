@@ -53,7 +53,7 @@ Partial Public Class loadsticombos
         Try
             employeeObj = New employee(0, "", "", "", "", "", "", Nothing, Nothing, "", "", "", "", "", "", "", "", "", Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, "", "ON DUTY", Nothing, Nothing, "", Nothing, Nothing, "", Nothing, "", False, False, "", "", "", "", "", False, False)
             cbo.Items.Clear()
-            employees = employeeObj.selectemployeeByJobType(Direction, JobType)
+            employees = employeeObj.selectemployeeByJobType(Dxn, JType)
             For Each msg As LansaVex.employee In employees
                 cbo.Items.Add(msg)
             Next
