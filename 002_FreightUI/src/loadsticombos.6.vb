@@ -21,7 +21,7 @@ Partial Public Class loadsticombos
             UpdateComboBox(cbo, objclientscvAll, "clientcombo", "clientid")
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
 
     End Sub
@@ -47,7 +47,7 @@ Partial Public Class loadsticombos
             cbo.ValueMember = "clientid"
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
     Public Sub loadclientContacts(ByVal cbo As Stimulsoft.Controls.StiComboBox, ByVal clId As Integer)
@@ -131,7 +131,7 @@ Partial Public Class loadsticombos
             cbo.ValueMember = "clientid"
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
     Public Sub loadclients4PaymentTransport(ByVal cbo As Stimulsoft.Controls.StiComboBox)
@@ -151,7 +151,7 @@ Partial Public Class loadsticombos
             cbo.ValueMember = "clientid"
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
     Public Sub loadvendors4Payment(ByVal cbo As Stimulsoft.Controls.StiComboBox)
@@ -191,7 +191,7 @@ Partial Public Class loadsticombos
             cbo.ValueMember = "employeeid"
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
     Public Sub loadclients4FreightPayment(ByVal cbo As Stimulsoft.Controls.StiComboBox)
@@ -211,7 +211,7 @@ Partial Public Class loadsticombos
             cbo.ValueMember = "clientid"
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
     Public Sub selectClientForAdminFeePayment(ByVal cbo As Stimulsoft.Controls.StiComboBox)
@@ -231,7 +231,7 @@ Partial Public Class loadsticombos
             cbo.ValueMember = "clientid"
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
     Public Sub loadclients4Refund(ByVal cbo As Stimulsoft.Controls.StiComboBox)
@@ -251,7 +251,7 @@ Partial Public Class loadsticombos
             cbo.ValueMember = "clientid"
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
     Public Sub loadclients4PkgReceived(ByVal cbo As Stimulsoft.Controls.StiComboBox)
