@@ -51,10 +51,6 @@ Public Class UITrackingPendingBL
     Public Sub fillDT()
         Try
 
-            ' Fill appends rows, so the table is emptied first to stop earlier results from mixing
-            ' in.
-            Me.dsTracking.dtBOELevel.Clear()
-
             If mycon.connect Then
                 With _cm
                     .Connection = mycon._cn
@@ -63,13 +59,15 @@ Public Class UITrackingPendingBL
                     .Parameters.AddWithValue("pClientID", clientID)
                 End With
                 MySqlDataAdapter1.SelectCommand = _cm
+                ' Fill appends rows, so the table is emptied first to stop earlier results from mixing
+                ' in.
+                Me.dsTracking.dtBOELevel.Clear()
+                MySqlDataAdapter1.Fill(Me.dsTracking.dtBOELevel)
             End If
-
-            ' The Fill call sits outside the If block and runs even when connect returns False.
-            MySqlDataAdapter1.Fill(Me.dsTracking.dtBOELevel)
 
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             _cm.Parameters.Clear()
             If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
@@ -84,8 +82,6 @@ Public Class UITrackingPendingBL
     Public Sub fillDTClientPending()
         Try
 
-            Me.DsSolutionReport.dtBOELevelPending.Clear()
-
             If mycon.connect Then
                 With _cm
                     .Connection = mycon._cn
@@ -94,12 +90,13 @@ Public Class UITrackingPendingBL
                     .Parameters.AddWithValue("pClientID", clientID)
                 End With
                 MySqlDataAdapter1.SelectCommand = _cm
+                Me.DsSolutionReport.dtBOELevelPending.Clear()
+                MySqlDataAdapter1.Fill(Me.DsSolutionReport.dtBOELevelPending)
             End If
-
-            MySqlDataAdapter1.Fill(Me.DsSolutionReport.dtBOELevelPending)
 
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             _cm.Parameters.Clear()
             If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
@@ -124,15 +121,16 @@ Public Class UITrackingPendingBL
                         .Parameters.AddWithValue("pClientID", itm.ClientId)
                     End With
                     MySqlDataAdapter1.SelectCommand = _cm
+                    MySqlDataAdapter1.Fill(Me.dsTracking.dtBOELevel)
                 End If
 
-                MySqlDataAdapter1.Fill(Me.dsTracking.dtBOELevel)
                 ' Needed inside the loop: otherwise the next AddWithValue adds a second pClientID
                 ' to the same command.
                 _cm.Parameters.Clear()
             Next
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             _cm.Parameters.Clear()
             If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
@@ -156,13 +154,14 @@ Public Class UITrackingPendingBL
                         .Parameters.AddWithValue("pClientID", itm.ClientId)
                     End With
                     MySqlDataAdapter1.SelectCommand = _cm
+                    MySqlDataAdapter1.Fill(Me.dsTracking.dtBOELevel)
                 End If
 
-                MySqlDataAdapter1.Fill(Me.dsTracking.dtBOELevel)
                 _cm.Parameters.Clear()
             Next
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             _cm.Parameters.Clear()
             If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
@@ -189,13 +188,14 @@ Public Class UITrackingPendingBL
                         .Parameters.AddWithValue("pdateto", dtpUTo.Value.Date)
                     End With
                     MySqlDataAdapter1.SelectCommand = _cm
+                    MySqlDataAdapter1.Fill(Me.dsTracking.dtBOELevel)
                 End If
 
-                MySqlDataAdapter1.Fill(Me.dsTracking.dtBOELevel)
                 _cm.Parameters.Clear()
             Next
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             _cm.Parameters.Clear()
             If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
@@ -225,9 +225,9 @@ Public Class UITrackingPendingBL
                             .Parameters.AddWithValue("pJobType", cboJobType.Text)
                         End With
                         MySqlDataAdapter1.SelectCommand = _cm
+                        MySqlDataAdapter1.Fill(Me.dsTracking.dtBOELevel)
                     End If
 
-                    MySqlDataAdapter1.Fill(Me.dsTracking.dtBOELevel)
                     _cm.Parameters.Clear()
                 Next
             Else
@@ -242,14 +242,15 @@ Public Class UITrackingPendingBL
                         .Parameters.AddWithValue("pJobType", cboJobType.Text)
                     End With
                     MySqlDataAdapter1.SelectCommand = _cm
+                    MySqlDataAdapter1.Fill(Me.dsTracking.dtBOELevel)
                 End If
 
-                MySqlDataAdapter1.Fill(Me.dsTracking.dtBOELevel)
                 _cm.Parameters.Clear()
 
             End If
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             _cm.Parameters.Clear()
             If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
@@ -261,8 +262,6 @@ Public Class UITrackingPendingBL
     Public Sub fillDTAll()
         Try
 
-            Me.dsTracking.dtBOELevel.Clear()
-
             If mycon.connect Then
                 With _cm
                     .Connection = mycon._cn
@@ -270,12 +269,13 @@ Public Class UITrackingPendingBL
                     .CommandType = CommandType.StoredProcedure
                 End With
                 MySqlDataAdapter1.SelectCommand = _cm
+                Me.dsTracking.dtBOELevel.Clear()
+                MySqlDataAdapter1.Fill(Me.dsTracking.dtBOELevel)
             End If
-
-            MySqlDataAdapter1.Fill(Me.dsTracking.dtBOELevel)
 
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             _cm.Parameters.Clear()
             If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
@@ -287,8 +287,7 @@ Public Class UITrackingPendingBL
     End Sub
 
     Private Sub ReportViewer2_ReportRefresh(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles ReportViewer2.ReportRefresh
-        fillDTAll()
-        ReportViewer2.RefreshReport()
+
     End Sub
 
     Private Sub btnMultiClients_Click(sender As Object, e As EventArgs) Handles btnMultiClients.Click
@@ -311,7 +310,7 @@ Public Class UITrackingPendingBL
             fillMultiDTByJobType()
             ReportViewer2.RefreshReport()
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
 
     End Sub
