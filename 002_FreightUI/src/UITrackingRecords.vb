@@ -33,10 +33,6 @@ Public Class UITrackingRecords
     End Sub
     Public Sub fillDT()
         Try
-            ' Cleared first so calling this again replaces the summary rows instead of adding to
-            ' them.
-            Me.dsFreight.dtBLJobSummary.Clear()
-
             If mycon.connect Then
                 With _cm
                     .Connection = mycon._cn
@@ -46,10 +42,13 @@ Public Class UITrackingRecords
                 End With
 
                 Me.MySqlDataAdapter1.SelectCommand = _cm
+                ' Cleared first so calling this again replaces the summary rows instead of adding to
+                ' them.
+                Me.dsFreight.dtBLJobSummary.Clear()
+                MySqlDataAdapter1.Fill(Me.dsFreight.dtBLJobSummary)
             End If
-
-            MySqlDataAdapter1.Fill(Me.dsFreight.dtBLJobSummary)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             ' Both fill methods share one command object, so its parameters are cleared here;
             ' otherwise the next procedure call would also send the previous parameter.
@@ -61,8 +60,6 @@ Public Class UITrackingRecords
     End Sub
     Public Sub fillTrackingDT()
         Try
-            Me.dsTracking.BLTracking.Clear()
-
             If mycon.connect Then
                 With _cm
                     .Connection = mycon._cn
@@ -72,10 +69,11 @@ Public Class UITrackingRecords
                 End With
 
                 Me.MySqlDataAdapter1.SelectCommand = _cm
+                Me.dsTracking.BLTracking.Clear()
+                MySqlDataAdapter1.Fill(Me.dsTracking.BLTracking)
             End If
-
-            MySqlDataAdapter1.Fill(Me.dsTracking.BLTracking)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             _cm.Parameters.Clear()
             If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
