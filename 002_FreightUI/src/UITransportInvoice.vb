@@ -87,11 +87,10 @@ Public Class UITransportInvoice
                 ' MySqlDataAdapter1 is shared by most loaders, and each replaces its SelectCommand
                 ' before filling. The loaders must therefore run one after another, never at once.
                 Me.MySqlDataAdapter1.SelectCommand = cmd
+                Me.MySqlDataAdapter1.Fill(Me.dsInvoice.dtcredits)
             End If
-            ' Fill sits outside the connect check, so it runs even when mycon.connect returns
-            ' False.
-            Me.MySqlDataAdapter1.Fill(Me.dsInvoice.dtcredits)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
 
         Finally
             cmd.Dispose()
@@ -115,7 +114,6 @@ Public Class UITransportInvoice
     Public Sub currency()
         Dim cmd As New MySqlCommand
         Try
-            Me.dsFreight.dtCurrency.Clear()
             If mycon.connect Then
                 With cmd
                     .Connection = mycon._cn
@@ -123,8 +121,9 @@ Public Class UITransportInvoice
                     .CommandType = CommandType.Text
                 End With
                 Me.MySqlDataAdapter1.SelectCommand = cmd
+                Me.dsFreight.dtCurrency.Clear()
+                Me.MySqlDataAdapter1.Fill(Me.dsFreight.dtCurrency)
             End If
-            Me.MySqlDataAdapter1.Fill(Me.dsFreight.dtCurrency)
         Catch ex As Exception
 
         Finally
@@ -146,8 +145,8 @@ Public Class UITransportInvoice
                     .CommandType = CommandType.Text
                 End With
                 Me.MySqlDataAdapter1.SelectCommand = cmd
+                Me.MySqlDataAdapter1.Fill(Me.dsInvoice.Taxes)
             End If
-            Me.MySqlDataAdapter1.Fill(Me.dsInvoice.Taxes)
         Catch ex As Exception
 
         Finally
@@ -165,7 +164,6 @@ Public Class UITransportInvoice
 
         Try
 
-            Me.dsFreight.dtInvoice.Clear()
             If mycon.connect Then
                 With cmd
                     .Connection = mycon._cn
@@ -174,10 +172,11 @@ Public Class UITransportInvoice
                     .Parameters.AddWithValue("pinvoiceid1", _invoiceid)
                 End With
                 Me.MySqlDataAdapter1.SelectCommand = cmd
+                Me.dsFreight.dtInvoice.Clear()
+                Me.MySqlDataAdapter1.Fill(Me.dsFreight.dtInvoice)
             End If
-            Me.MySqlDataAdapter1.Fill(Me.dsFreight.dtInvoice)
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
@@ -187,7 +186,6 @@ Public Class UITransportInvoice
     Public Sub watermark()
         Dim cmd As New MySqlCommand
         Try
-            Me.dsInvoice.dtwaterMark.Clear()
             If mycon.connect Then
                 With cmd
                     .Connection = mycon._cn
@@ -195,8 +193,9 @@ Public Class UITransportInvoice
                     .CommandType = CommandType.Text
                 End With
                 Me.MySqlDataAdapter1.SelectCommand = cmd
+                Me.dsInvoice.dtwaterMark.Clear()
+                Me.MySqlDataAdapter1.Fill(Me.dsInvoice.dtwaterMark)
             End If
-            Me.MySqlDataAdapter1.Fill(Me.dsInvoice.dtwaterMark)
         Catch ex As Exception
 
         Finally
@@ -207,7 +206,6 @@ Public Class UITransportInvoice
     Public Sub fillInvoiceDiscounts(ByVal _invoiceid As Integer)
         Dim cmd As New MySqlCommand
         Try
-            Me.DAccounting.dtDiscount.Clear()
             If mycon.connect Then
                 With cmd
                     .Connection = mycon._cn
@@ -216,8 +214,9 @@ Public Class UITransportInvoice
                     .Parameters.AddWithValue("pinvoiceid", _invoiceid)
                 End With
                 Me.MySqlDataAdapter1.SelectCommand = cmd
+                Me.DAccounting.dtDiscount.Clear()
+                Me.MySqlDataAdapter1.Fill(Me.DAccounting.dtDiscount)
             End If
-            Me.MySqlDataAdapter1.Fill(Me.DAccounting.dtDiscount)
         Catch ex As Exception
 
         Finally
@@ -231,8 +230,6 @@ Public Class UITransportInvoice
     Sub fillDTInvoicedetails(ByVal pinvoiceid As Integer)
         Dim cmd As New MySqlCommand
 
-        ' The table is cleared outside the Try, so an exception from Clear is not caught here.
-        Me.dsFreight.dtInvoiceDetails.Clear()
         Try
 
             If mycon.connect Then
@@ -243,9 +240,10 @@ Public Class UITransportInvoice
                     .Parameters.AddWithValue("pinvoiceid", pinvoiceid)
                 End With
                 Me.MySqlDataAdapter2.SelectCommand = cmd
+                Me.dsFreight.dtInvoiceDetails.Clear()
+                Me.MySqlDataAdapter2.Fill(Me.dsFreight.dtInvoiceDetails)
             End If
 
-            Me.MySqlDataAdapter2.Fill(Me.dsFreight.dtInvoiceDetails)
         Catch ex As Exception
 
         Finally
@@ -257,7 +255,6 @@ Public Class UITransportInvoice
     Private Sub companydetails()
         Dim cmd As New MySqlCommand
 
-        Me.dsFreight.dtCompanyDetails.Clear()
         Try
             If mycon.connect Then
                 With cmd
@@ -266,8 +263,9 @@ Public Class UITransportInvoice
                     .CommandType = CommandType.Text
                 End With
                 Me.MySqlDataAdapter1.SelectCommand = cmd
+                Me.dsFreight.dtCompanyDetails.Clear()
+                Me.MySqlDataAdapter1.Fill(Me.dsFreight.dtCompanyDetails)
             End If
-            Me.MySqlDataAdapter1.Fill(Me.dsFreight.dtCompanyDetails)
 
         Catch ex As Exception
 
@@ -281,7 +279,6 @@ Public Class UITransportInvoice
         Dim cmd As New MySqlCommand
         Try
 
-            Me.dsInvoice.dtPackageDescription.Clear()
             If mycon.connect Then
                 With cmd
                     .Connection = mycon._cn
@@ -290,8 +287,9 @@ Public Class UITransportInvoice
                     .Parameters.AddWithValue("pnorrarixid", _HseID)
                 End With
                 Me.MySqlDataAdapter1.SelectCommand = cmd
+                Me.dsInvoice.dtPackageDescription.Clear()
+                Me.MySqlDataAdapter1.Fill(Me.dsInvoice.dtPackageDescription)
             End If
-            Me.MySqlDataAdapter1.Fill(Me.dsInvoice.dtPackageDescription)
 
         Catch ex As Exception
 
@@ -308,7 +306,6 @@ Public Class UITransportInvoice
         Dim cmd As New MySqlCommand
         Try
 
-            Me.dsFreight.dtTransitPort.Clear()
             If mycon.connect Then
                 With cmd
                     .Connection = mycon._cn
@@ -317,8 +314,9 @@ Public Class UITransportInvoice
                     .Parameters.AddWithValue("phouseid", _HseID)
                 End With
                 Me.MySqlDataAdapter1.SelectCommand = cmd
+                Me.dsFreight.dtTransitPort.Clear()
+                Me.MySqlDataAdapter1.Fill(Me.dsFreight.dtTransitPort)
             End If
-            Me.MySqlDataAdapter1.Fill(Me.dsFreight.dtTransitPort)
 
         Catch ex As Exception
 
