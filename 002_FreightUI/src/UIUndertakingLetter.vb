@@ -37,9 +37,6 @@ Public Class UIUndertakingLetter
     Private Sub UndertakingLetter()
         Dim mycomd As New MySqlCommand
 
-
-        dsReports.dtUndertaking.Clear()
-
         Try
             If mycon.connect Then
 
@@ -54,12 +51,12 @@ Public Class UIUndertakingLetter
                 ' just before Fill. Reordering these steps would fill a table from another query.
                 MySqlDataAdapter1.SelectCommand = mycomd
 
+                dsReports.dtUndertaking.Clear()
+                MySqlDataAdapter1.Fill(dsReports.dtUndertaking)
             End If
 
-            MySqlDataAdapter1.Fill(dsReports.dtUndertaking)
-
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         Finally
             ' This closes the shared mycon connection after every query. The next loader calls
             ' mycon.connect before it uses the connection again.
@@ -70,9 +67,6 @@ Public Class UIUndertakingLetter
 
     Private Sub sysUser()
         Dim mycomd As New MySqlCommand
-
-
-        dsReports.dtLetterUser.Clear()
 
         Try
             If mycon.connect Then
@@ -86,11 +80,12 @@ Public Class UIUndertakingLetter
 
                 MySqlDataAdapter1.SelectCommand = mycomd
 
+                dsReports.dtLetterUser.Clear()
+                MySqlDataAdapter1.Fill(dsReports.dtLetterUser)
             End If
 
-            MySqlDataAdapter1.Fill(dsReports.dtLetterUser)
-
         Catch ex As Exception
+            MsgBox(ex.Message)
 
         Finally
             If mycomd.Connection IsNot Nothing Then mycomd.Connection.Close()
@@ -111,13 +106,12 @@ Public Class UIUndertakingLetter
 
                 MySqlDataAdapter1.SelectCommand = mycomd
 
+                dsFreight.dtCompanyDetails.Clear()
+                MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
             End If
 
-            dsFreight.dtCompanyDetails.Clear()
-            MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
-
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         Finally
             If mycomd.Connection IsNot Nothing Then mycomd.Connection.Close()
             mycomd.Dispose()
@@ -145,6 +139,7 @@ Public Class UIUndertakingLetter
             ud.loadWareNumbers(cboWareHouseNo)
 
         Catch ex As Exception
+            MsgBox(ex.Message)
 
         End Try
     End Sub
