@@ -38,8 +38,8 @@ Public Class UIVehicleSales
                 End With
 
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(dsReports.dtCustomerExpenses)
             End If
-            MySqlDataAdapter1.Fill(dsReports.dtCustomerExpenses)
 
         Catch ex As Exception
 
@@ -95,8 +95,8 @@ Public Class UIVehicleSales
                 End With
 
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(dsReports.dtCustomerSales)
             End If
-            MySqlDataAdapter1.Fill(dsReports.dtCustomerSales)
 
         Catch ex As Exception
 
@@ -127,8 +127,8 @@ Public Class UIVehicleSales
                 End With
 
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(dsReports.dtTransportSales)
             End If
-            MySqlDataAdapter1.Fill(dsReports.dtTransportSales)
 
         Catch ex As Exception
 
@@ -160,8 +160,8 @@ Public Class UIVehicleSales
                 End With
 
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(dsReports.dtTransportCustomerProfit)
             End If
-            MySqlDataAdapter1.Fill(dsReports.dtTransportCustomerProfit)
 
         Catch ex As Exception
 
@@ -193,8 +193,8 @@ Public Class UIVehicleSales
                 End With
 
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(dsReports.dtVehicleExpenses)
             End If
-            MySqlDataAdapter1.Fill(dsReports.dtVehicleExpenses)
 
         Catch ex As Exception
 
@@ -226,8 +226,8 @@ Public Class UIVehicleSales
                 End With
 
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(dsReports.dtVehicleExpenseSummary)
             End If
-            MySqlDataAdapter1.Fill(dsReports.dtVehicleExpenseSummary)
 
         Catch ex As Exception
 
@@ -383,13 +383,13 @@ Public Class UIVehicleSales
         Call cb.loadCarNumbers(cboCarNumber)
     End Sub
     Private Sub txtRefNo_TextChanged(sender As Object, e As EventArgs) Handles txtRefNo.TextChanged
-        ' Any edit to the reference clears the vehicle number.
-        cboCarNumber.Text = ""
+        ' A non-empty reference clears the vehicle number.
+        If txtRefNo.Text <> "" Then cboCarNumber.Text = ""
     End Sub
     Private Sub cboCarNumber_TextChanged(sender As Object, e As EventArgs) Handles cboCarNumber.TextChanged
         ' Together with the handler above, this keeps the reference and vehicle filters from being
         ' edited together. Setting a box that is already empty raises no TextChanged, so the two
         ' handlers do not loop.
-        txtRefNo.Text = ""
+        If cboCarNumber.Text <> "" Then txtRefNo.Text = ""
     End Sub
 End Class
