@@ -25,10 +25,11 @@ Public Class UIVendorTurnover
                     .CommandType = CommandType.Text
                 End With
                 MySqlDataAdapter1.SelectCommand = mycmd
+                Me.DsFreight.dtCompanyDetails.Clear()
+                Me.MySqlDataAdapter1.Fill(Me.DsFreight.dtCompanyDetails)
             End If
-            Me.DsFreight.dtCompanyDetails.Clear()
-            Me.MySqlDataAdapter1.Fill(Me.DsFreight.dtCompanyDetails)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             If mycmd.Connection IsNot Nothing Then mycmd.Connection.Close()
             mycmd.Dispose()
@@ -72,10 +73,11 @@ Public Class UIVendorTurnover
                     .Parameters.AddWithValue("pDateTo", dtpto.Value.Date)
                 End With
                 MySqlDataAdapter1.SelectCommand = mycmd
+                Me.MySqlDataAdapter1.Fill(Me.DsReports.dtVendorTurnover)
             End If
-            Me.MySqlDataAdapter1.Fill(Me.DsReports.dtVendorTurnover)
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             ' Runs on success and on failure alike, so the connection is closed after every fill.
             If mycmd.Connection IsNot Nothing Then mycmd.Connection.Close()
