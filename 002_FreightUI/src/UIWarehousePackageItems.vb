@@ -41,10 +41,11 @@ Public Class UIWarehousePackageItems
                 End With
                 MySqlDataAdapter1.SelectCommand = _cm
 
+                MySqlDataAdapter1.Fill(DsWarehouse.dtWarehousePackages)
             End If
 
-            MySqlDataAdapter1.Fill(DsWarehouse.dtWarehousePackages)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             ' The command object is shared by all three fill methods, so its parameters are
             ' cleared here; otherwise pSearch would still be attached when the client or
@@ -67,10 +68,11 @@ Public Class UIWarehousePackageItems
                 End With
                 MySqlDataAdapter1.SelectCommand = _cm
 
+                MySqlDataAdapter1.Fill(DsWarehouse.dtWarehousePackages)
             End If
 
-            MySqlDataAdapter1.Fill(DsWarehouse.dtWarehousePackages)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             _cm.Parameters.Clear()
             If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
@@ -90,10 +92,11 @@ Public Class UIWarehousePackageItems
                 End With
                 MySqlDataAdapter1.SelectCommand = _cm
 
+                MySqlDataAdapter1.Fill(DsWarehouse.dtWarehousePackages)
             End If
 
-            MySqlDataAdapter1.Fill(DsWarehouse.dtWarehousePackages)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             _cm.Parameters.Clear()
             If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
