@@ -44,14 +44,13 @@ Public Class UIYearlyCustomerTurnover
                 ' Fill.
                 MySqlDataAdapter1.SelectCommand = cmd
 
+                DsFreight.dtCompanyDetails.Clear()
+                MySqlDataAdapter1.Fill(DsFreight.dtCompanyDetails)
             End If
-
-            DsFreight.dtCompanyDetails.Clear()
-            MySqlDataAdapter1.Fill(DsFreight.dtCompanyDetails)
 
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
@@ -97,7 +96,7 @@ Public Class UIYearlyCustomerTurnover
         Dim cmd As New MySqlCommand
         Try
             ' The table is cleared first so a refresh replaces rows instead of appending them. If
-            ' the query fails, the error is swallowed and the report shows no rows.
+            ' the query fails, the error is shown and the report shows no rows.
             DsSolutionReport.dtClientYearlyTurnover.Clear()
             If mycon.connect Then
                 With cmd
@@ -111,12 +110,11 @@ Public Class UIYearlyCustomerTurnover
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
 
+                MySqlDataAdapter1.Fill(DsSolutionReport.dtClientYearlyTurnover)
             End If
 
-            MySqlDataAdapter1.Fill(DsSolutionReport.dtClientYearlyTurnover)
-
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
@@ -141,12 +139,11 @@ Public Class UIYearlyCustomerTurnover
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
 
+                MySqlDataAdapter1.Fill(DsSolutionReport.dtClientTurnover)
             End If
 
-            MySqlDataAdapter1.Fill(DsSolutionReport.dtClientTurnover)
-
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
