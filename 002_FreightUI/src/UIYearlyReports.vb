@@ -67,12 +67,13 @@ Public Class UIYearlyReports
                     ' The one adapter is shared by every loader, so its SelectCommand is replaced
                     ' on each call. These calls run one after another on the UI thread.
                     MySqlDataAdapter1.SelectCommand = datacmd
+                    ' If Fill throws, the exception is reported and the table stays empty from the
+                    ' Clear above.
+                    MySqlDataAdapter1.Fill(dsManagement.dtImportYearly)
                 End If
-                ' If Fill throws, the exception is swallowed and the table stays empty from the
-                ' Clear above.
-                MySqlDataAdapter1.Fill(dsManagement.dtImportYearly)
             End With
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             If datacmd.Connection IsNot Nothing Then datacmd.Connection.Close()
             datacmd.Dispose()
@@ -94,10 +95,11 @@ Public Class UIYearlyReports
                     .Parameters.AddWithValue("pdatefrom", datefrom)
                     .Parameters.AddWithValue("pdateto", dateto)
                     MySqlDataAdapter1.SelectCommand = datacmd
+                    MySqlDataAdapter1.Fill(dsManagement.dtDeptByYearTotal)
                 End If
-                MySqlDataAdapter1.Fill(dsManagement.dtDeptByYearTotal)
             End With
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             If datacmd.Connection IsNot Nothing Then datacmd.Connection.Close()
             datacmd.Dispose()
@@ -168,10 +170,11 @@ Public Class UIYearlyReports
                     .Parameters.AddWithValue("pdateto", dateto)
                     .Parameters.AddWithValue("pQuery", qry)
                     MySqlDataAdapter1.SelectCommand = datacmd
+                    MySqlDataAdapter1.Fill(dsManagement.dtClearedByClient1)
                 End If
-                MySqlDataAdapter1.Fill(dsManagement.dtClearedByClient1)
             End With
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             If datacmd.Connection IsNot Nothing Then datacmd.Connection.Close()
             datacmd.Dispose()
@@ -210,11 +213,12 @@ Public Class UIYearlyReports
                     .CommandText = "select * from companydetails"
                     .CommandType = CommandType.Text
                     MySqlDataAdapter1.SelectCommand = datacmd
+                    dsFreight.dtCompanyDetails.Clear()
+                    MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
                 End If
-                dsFreight.dtCompanyDetails.Clear()
-                MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
             End With
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             If datacmd.Connection IsNot Nothing Then datacmd.Connection.Close()
             datacmd.Dispose()
@@ -251,9 +255,10 @@ Public Class UIYearlyReports
 
     Private Sub btnMarket_Click(sender As Object, e As EventArgs) Handles btnMarket.Click
         companydetails()
-        ' The marketing report reads the same company and date-range tables as the yearly report,
-        ' so both are reloaded before it refreshes.
+        ' The marketing report reads the same company, date-range and per-client tables as the
+        ' yearly report, so all are reloaded before it refreshes.
         ClientDates()
+        fillDT5()
         fillDTMarketingYear()
         ReportViewer1.RefreshReport()
     End Sub
