@@ -96,8 +96,8 @@ Public Class UIYearlyReportsAllDepts
                     .Parameters.AddWithValue("pQuery", qry)
                 End With
                 MySqlDataAdapter1.SelectCommand = mycmd
+                MySqlDataAdapter1.Fill(Me.dsManagement.dtImportYearly)
             End If
-            MySqlDataAdapter1.Fill(Me.dsManagement.dtImportYearly)
         Catch ex As Exception
         Finally
             If mycmd.Connection IsNot Nothing Then mycmd.Connection.Close()
@@ -125,8 +125,8 @@ Public Class UIYearlyReportsAllDepts
                     .Parameters.AddWithValue("pQuery", qry)
                 End With
                 MySqlDataAdapter1.SelectCommand = mycmd
+                MySqlDataAdapter1.Fill(Me.dsManagement.dtImportYearly)
             End If
-            MySqlDataAdapter1.Fill(Me.dsManagement.dtImportYearly)
         Catch ex As Exception
         Finally
             If mycmd.Connection IsNot Nothing Then mycmd.Connection.Close()
@@ -152,8 +152,8 @@ Public Class UIYearlyReportsAllDepts
                     .Parameters.AddWithValue("pdateto", dateto)
                 End With
                 MySqlDataAdapter1.SelectCommand = mycmd
+                MySqlDataAdapter1.Fill(Me.dsManagement.dtDeptByYearTotal)
             End If
-            MySqlDataAdapter1.Fill(Me.dsManagement.dtDeptByYearTotal)
         Catch ex As Exception
         Finally
             If mycmd.Connection IsNot Nothing Then mycmd.Connection.Close()
@@ -230,8 +230,8 @@ Public Class UIYearlyReportsAllDepts
                     .Parameters.AddWithValue("pQuery", qry)
                 End With
                 MySqlDataAdapter1.SelectCommand = mycmd
+                MySqlDataAdapter1.Fill(Me.dsManagement.dtClearedByClient1)
             End If
-            MySqlDataAdapter1.Fill(Me.dsManagement.dtClearedByClient1)
         Catch ex As Exception
         Finally
             If mycmd.Connection IsNot Nothing Then mycmd.Connection.Close()
@@ -255,8 +255,8 @@ Public Class UIYearlyReportsAllDepts
                     .Parameters.AddWithValue("pQuery", qry)
                 End With
                 MySqlDataAdapter1.SelectCommand = mycmd
+                MySqlDataAdapter1.Fill(Me.dsManagement.dtClearedByClient1)
             End If
-            MySqlDataAdapter1.Fill(Me.dsManagement.dtClearedByClient1)
         Catch ex As Exception
         Finally
             If mycmd.Connection IsNot Nothing Then mycmd.Connection.Close()
@@ -298,9 +298,9 @@ Public Class UIYearlyReportsAllDepts
                     .CommandType = CommandType.Text
                 End With
                 MySqlDataAdapter1.SelectCommand = mycmd
+                Me.dsFreight.dtCompanyDetails.Clear()
+                MySqlDataAdapter1.Fill(Me.dsFreight.dtCompanyDetails)
             End If
-            Me.dsFreight.dtCompanyDetails.Clear()
-            MySqlDataAdapter1.Fill(Me.dsFreight.dtCompanyDetails)
         Catch myerror As Exception
 
         Finally
