@@ -14,6 +14,7 @@ Partial Public Class frmClientInvoice
             Dim totamt As Decimal = 0
             Dim hse As New norrarix(OceanhseID, New client(ClientID, clName), "", Nothing, HBL)
             ohse = hse.selectHouseByHseLading(hseBL1)
+            If ohse Is Nothing Then Exit Sub
             Dim m_Master As New OceanMaster
             m_Master = ohse.oceanmaster
             omid = m_Master.oceanmasterid
@@ -42,6 +43,8 @@ Partial Public Class frmClientInvoice
             btnExit.Text = "&Cancel Invoice"
             Cursor.Current = Cursors.Default
         Catch ex As Exception
+            Cursor.Current = Cursors.Default
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -250,7 +253,8 @@ Partial Public Class frmClientInvoice
                 report.Render("Image", deviceInfo, AddressOf CreateStream, warnings)
             Catch ex As Exception
                 ' Render wraps the real cause, so the inner chain is walked and each message
-                ' shown; the outer message itself is not shown.
+                ' shown; the outer message is shown only when there is no inner exception.
+                If ex.InnerException Is Nothing Then MsgBox(ex.Message)
                 Dim current As Exception = ex.InnerException
                 While (current IsNot Nothing)
                     MsgBox(current.Message)
@@ -278,6 +282,7 @@ Partial Public Class frmClientInvoice
             ' paper.
             ev.Graphics.FillRectangle(Brushes.White, adjustedRect)
             ev.Graphics.DrawImage(pageImage, adjustedRect)
+            pageImage.Dispose()
             m_currentPageIndex += 1
             ' PrintDocument raises PrintPage again while this is True; it turns False after the
             ' last stream.
@@ -307,6 +312,7 @@ Partial Public Class frmClientInvoice
 
             End If
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -350,8 +356,8 @@ Partial Public Class frmClientInvoice
                     .CommandType = CommandType.Text
                 End With
                 Me.MySqlDataAdapter1.SelectCommand = mycomd
+                Me.MySqlDataAdapter1.Fill(dsFreight.dtMatchJob)
             End If
-            Me.MySqlDataAdapter1.Fill(dsFreight.dtMatchJob)
             Return dsFreight.dtMatchJob
         Catch ex As Exception
         Finally
@@ -374,8 +380,8 @@ Partial Public Class frmClientInvoice
                     .Parameters.AddWithValue("pinvoiceid", pinvoiceid)
                 End With
                 Me.MySqlDataAdapter1.SelectCommand = mycomd
+                Me.MySqlDataAdapter1.Fill(dsInvoice.dtTaxes1)
             End If
-            Me.MySqlDataAdapter1.Fill(dsInvoice.dtTaxes1)
             Return dsInvoice.dtTaxes1
         Catch ex As Exception
             Return Nothing
@@ -400,8 +406,8 @@ Partial Public Class frmClientInvoice
                     .Parameters.AddWithValue("pinvoiceid", pinvoiceid)
                 End With
                 Me.MySqlDataAdapter1.SelectCommand = mycomd
+                Me.MySqlDataAdapter1.Fill(dsInvoice.dtLevies)
             End If
-            Me.MySqlDataAdapter1.Fill(dsInvoice.dtLevies)
             Return dsInvoice.dtLevies
         Catch ex As Exception
             Return Nothing
@@ -415,6 +421,7 @@ Partial Public Class frmClientInvoice
     Private Function loadclientcredits(ByVal cltid As Integer, ByVal hseID As Integer) As DataTable
         Dim mycomd As New MySqlCommand
         Try
+            dsInvoice.dtcredits.Clear()
             If mycon.connect = True Then
                 With mycomd
                     .Connection = mycon._cn
@@ -426,8 +433,8 @@ Partial Public Class frmClientInvoice
                     .Parameters.AddWithValue("@houseid", hseID)
                 End With
                 Me.MySqlDataAdapter1.SelectCommand = mycomd
+                Me.MySqlDataAdapter1.Fill(dsInvoice.dtcredits)
             End If
-            Me.MySqlDataAdapter1.Fill(dsInvoice.dtcredits)
             Return dsInvoice.dtcredits
         Catch ex As Exception
             Return Nothing
@@ -447,8 +454,8 @@ Partial Public Class frmClientInvoice
                     .CommandText = "selectbankInvoice"
                 End With
                 Me.MySqlDataAdapter1.SelectCommand = mycomd
+                Me.MySqlDataAdapter1.Fill(DAccounting.dtBankName)
             End If
-            Me.MySqlDataAdapter1.Fill(DAccounting.dtBankName)
             Return DAccounting.dtBankName
         Catch ex As Exception
             Return Nothing

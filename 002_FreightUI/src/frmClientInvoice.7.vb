@@ -29,8 +29,8 @@ Partial Public Class frmClientInvoice
                 ' MySqlDataAdapter1 is shared by every loader, so SelectCommand is reassigned
                 ' before each Fill.
                 MySqlDataAdapter1.SelectCommand = comm
+                MySqlDataAdapter1.Fill(dsFreight.dtCurrency)
             End If
-            MySqlDataAdapter1.Fill(dsFreight.dtCurrency)
 
             currency = dsFreight.dtCurrency
 
@@ -56,9 +56,9 @@ Partial Public Class frmClientInvoice
 
                 MySqlDataAdapter1.SelectCommand = comm
 
+                MySqlDataAdapter1.Fill(dsInvoice.Taxes)
             End If
 
-            MySqlDataAdapter1.Fill(dsInvoice.Taxes)
 
         Catch ex As Exception
 
@@ -84,9 +84,9 @@ Partial Public Class frmClientInvoice
 
                 MySqlDataAdapter1.SelectCommand = comm
 
+                MySqlDataAdapter1.Fill(dsFreight.dtInvoice)
             End If
 
-            MySqlDataAdapter1.Fill(dsFreight.dtInvoice)
 
             fillDT = dsFreight.dtInvoice
 
@@ -112,8 +112,8 @@ Partial Public Class frmClientInvoice
                     .Parameters.AddWithValue("pinvoiceid", _invoiceid)
                 End With
                 MySqlDataAdapter1.SelectCommand = comm
+                MySqlDataAdapter1.Fill(DsReports.dtContainers)
             End If
-            MySqlDataAdapter1.Fill(DsReports.dtContainers)
 
             fillContainersDT = DsReports.dtContainers
 
@@ -140,9 +140,9 @@ Partial Public Class frmClientInvoice
                 End With
 
                 MySqlDataAdapter1.SelectCommand = comm
+                MySqlDataAdapter1.Fill(dsInvoice.dtwaterMark)
             End If
 
-            MySqlDataAdapter1.Fill(dsInvoice.dtwaterMark)
 
             watermark = dsInvoice.dtwaterMark
 
@@ -170,9 +170,9 @@ Partial Public Class frmClientInvoice
 
                 MySqlDataAdapter1.SelectCommand = comm
 
+                MySqlDataAdapter1.Fill(DAccounting.dtDiscount)
             End If
 
-            MySqlDataAdapter1.Fill(DAccounting.dtDiscount)
 
             fillInvoiceDiscounts = DAccounting.dtDiscount
 
@@ -202,8 +202,8 @@ Partial Public Class frmClientInvoice
                 End With
                 MySqlDataAdapter1.SelectCommand = comm
 
+                MySqlDataAdapter1.Fill(dsFreight.dtInvoiceDetails)
             End If
-            MySqlDataAdapter1.Fill(dsFreight.dtInvoiceDetails)
             fillDTInvoicedetails = dsFreight.dtInvoiceDetails
 
         Catch ex As Exception
@@ -228,9 +228,9 @@ Partial Public Class frmClientInvoice
                     .CommandType = CommandType.Text
                 End With
                 MySqlDataAdapter1.SelectCommand = comm
+                MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
             End If
 
-            MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
             companydetails = dsFreight.dtCompanyDetails
         Catch ex As Exception
             companydetails = Nothing
@@ -257,8 +257,8 @@ Partial Public Class frmClientInvoice
                     .Parameters.AddWithValue("pnorrarixid", hseID)
                 End With
                 MySqlDataAdapter1.SelectCommand = comm
+                MySqlDataAdapter1.Fill(dsInvoice.dtPackageDescription)
             End If
-            MySqlDataAdapter1.Fill(dsInvoice.dtPackageDescription)
             loadpkgDescription = dsInvoice.dtPackageDescription
         Catch ex As Exception
             loadpkgDescription = Nothing
@@ -283,8 +283,8 @@ Partial Public Class frmClientInvoice
                     .Parameters.AddWithValue("phouseid", hseID)
                 End With
                 MySqlDataAdapter1.SelectCommand = comm
+                MySqlDataAdapter1.Fill(dsFreight.dtTransitPort)
             End If
-            MySqlDataAdapter1.Fill(dsFreight.dtTransitPort)
             loadTransitPort = dsFreight.dtTransitPort
         Catch ex As Exception
             loadTransitPort = Nothing
