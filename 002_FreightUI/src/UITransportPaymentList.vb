@@ -14,10 +14,12 @@ Public Class UITransportPaymentList
             Dim interestItems As ArrayList
             Dim selectcompliance As New LansaVex.clientpaymentmade(Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, "", Nothing, Nothing, Nothing, "", "", Nothing, "", Nothing, "", Nothing, Nothing, "")
             interestItems = selectcompliance.selectPaymentListTransport(fromdate, todate)
-            ' SetObjects replaces all rows. If the query throws, the exception is swallowed and
-            ' the previous rows stay.
+            ' SetObjects replaces all rows. If the query fails, selectPaymentListTransport shows
+            ' the error and returns Nothing, so SetObjects clears the rows.
             Me.lvPayList.SetObjects(interestItems)
         Catch ex As Exception
+            Me.lvPayList.ClearObjects()
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Payment List")
         End Try
     End Sub
 
