@@ -40,8 +40,8 @@ Public Class UIVehicleExpensesBreakdown
                     .Parameters.AddWithValue("pdate2", dtpFdateto.Value.Date)
                 End With
                 MySqlDataAdapter1.SelectCommand = MySqlCommand1
+                MySqlDataAdapter1.Fill(dsPettyCash.dtExpensesCarNumbers)
             End If
-            MySqlDataAdapter1.Fill(dsPettyCash.dtExpensesCarNumbers)
 
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Vehicle Expenses")
