@@ -73,8 +73,8 @@ Public Class UiClientContainersReleased
 
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(DsReports.dtContainersReleased)
             End If
-            MySqlDataAdapter1.Fill(DsReports.dtContainersReleased)
 
 
         Catch ex As Exception
@@ -107,8 +107,8 @@ Public Class UiClientContainersReleased
 
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(DsReports.dtContainersReleasedExWarehousing)
             End If
-            MySqlDataAdapter1.Fill(DsReports.dtContainersReleasedExWarehousing)
 
 
         Catch ex As Exception
@@ -144,8 +144,8 @@ Public Class UiClientContainersReleased
 
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(dsTracking.dtShortages)
             End If
-            MySqlDataAdapter1.Fill(dsTracking.dtShortages)
 
 
         Catch ex As Exception
@@ -181,8 +181,8 @@ Public Class UiClientContainersReleased
 
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(DsReports.dtContainersReleasedAirport)
             End If
-            MySqlDataAdapter1.Fill(DsReports.dtContainersReleasedAirport)
 
 
         Catch ex As Exception
@@ -216,8 +216,8 @@ Public Class UiClientContainersReleased
 
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(dsFreight.dtClientImportSummary)
             End If
-            MySqlDataAdapter1.Fill(dsFreight.dtClientImportSummary)
 
 
         Catch ex As Exception
@@ -254,8 +254,8 @@ Public Class UiClientContainersReleased
 
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(DsReports.dtContainersReleased)
             End If
-            MySqlDataAdapter1.Fill(DsReports.dtContainersReleased)
 
 
         Catch ex As Exception
@@ -266,10 +266,9 @@ Public Class UiClientContainersReleased
         End Try
     End Sub
     ''' <summary>
-    ''' As an Async Sub it returns to its caller at the Await. Its Finally runs only after FillAsync
-    ''' completes.
+    ''' It fills synchronously, so the rows are in place before it returns to its caller.
     ''' </summary>
-    Public Async Sub fillDTDateCleared()
+    Public Sub fillDTDateCleared()
 
         Dim cmd As New MySqlCommand
         datefrom = dtpCFromDate.Value.Date
@@ -296,8 +295,8 @@ Public Class UiClientContainersReleased
 
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(DsReports.dtContainersReleased)
             End If
-            Await MySqlDataAdapter1.FillAsync(DsReports.dtContainersReleased)
 
 
         Catch ex As Exception
@@ -332,8 +331,8 @@ Public Class UiClientContainersReleased
 
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(DsReports.dtContainersReleased)
             End If
-            MySqlDataAdapter1.Fill(DsReports.dtContainersReleased)
 
 
         Catch ex As Exception
@@ -365,8 +364,8 @@ Public Class UiClientContainersReleased
 
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(DsReports.dtContainersReleased)
             End If
-            MySqlDataAdapter1.Fill(DsReports.dtContainersReleased)
 
 
         Catch ex As Exception
@@ -401,8 +400,8 @@ Public Class UiClientContainersReleased
 
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(DsReports.dtContainersReleased)
             End If
-            MySqlDataAdapter1.Fill(DsReports.dtContainersReleased)
 
 
         Catch ex As Exception
@@ -434,8 +433,8 @@ Public Class UiClientContainersReleased
 
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(DsReports.dtContainersReleased)
             End If
-            MySqlDataAdapter1.Fill(DsReports.dtContainersReleased)
 
 
         Catch ex As Exception
@@ -509,9 +508,9 @@ Public Class UiClientContainersReleased
 
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                dsFreight.dtCompanyDetails.Clear()
+                MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
             End If
-            dsFreight.dtCompanyDetails.Clear()
-            MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
 
         Catch ex As Exception
 
@@ -792,8 +791,8 @@ Public Class UiClientContainersReleased
 
                     End With
                     MySqlDataAdapter1.SelectCommand = cmd
+                    MySqlDataAdapter1.Fill(dsTracking.dtBOELevel)
                 End If
-                MySqlDataAdapter1.Fill(dsTracking.dtBOELevel)
                 ' Without this, the next client's AddWithValue calls would add a second set of
                 ' parameters with the same names.
                 cmd.Parameters.Clear()
