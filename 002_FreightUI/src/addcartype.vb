@@ -30,6 +30,8 @@ Public Class addcartype
         Dim mycartype = New LansaVex.cartype(0, "")
         lvResults.Items.Clear()
         result = mycartype.selectcartype
+        ' selectcartype has already shown its error when it returns Nothing.
+        If result Is Nothing Then Exit Sub
         For Each satff As LansaVex.cartype In result
             ' The single column header shows only the name. The id travels as a hidden sub-item.
             Dim myItem As New ListViewItem(satff.name.ToString, 173)
@@ -46,6 +48,13 @@ Public Class addcartype
         worker.Start()
     End Sub
     Private Sub updateInfo()
+        If txtCarType.Text = "" Then
+            lblSaveResults.Text = "Please enter car make"
+            worker.Start()
+            ErrorProvider1.SetError(txtCarType, "Please enter car make")
+            Exit Sub
+        End If
+        ErrorProvider1.SetError(txtCarType, "")
         Dim sataff_type As New LansaVex.cartype(0, "")
         Dim mycartypeid As Integer = CInt(lblId.Text)
         sataff_type.cartypeid = mycartypeid
