@@ -18,9 +18,9 @@ Public Class UIVendorStatement
                     .CommandType = CommandType.Text
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                dsFreight.dtCompanyDetails.Clear()
+                MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
             End If
-            dsFreight.dtCompanyDetails.Clear()
-            MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
         Catch ex As Exception
 
         Finally
@@ -41,8 +41,8 @@ Public Class UIVendorStatement
                     .CommandType = CommandType.Text
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(dsFreight.dtCurrency)
             End If
-            MySqlDataAdapter1.Fill(dsFreight.dtCurrency)
         Catch ex As Exception
 
         Finally
@@ -68,9 +68,10 @@ Public Class UIVendorStatement
                 ' All loaders share one adapter and each one swaps in its own SelectCommand, so
                 ' they must run one after another.
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(dsInvoice.dtCustomerStatement1)
             End If
-            MySqlDataAdapter1.Fill(dsInvoice.dtCustomerStatement1)
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Statement")
 
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
@@ -106,8 +107,8 @@ Public Class UIVendorStatement
                     .CommandType = CommandType.Text
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(dsFreight.dtShippingAgent)
             End If
-            MySqlDataAdapter1.Fill(dsFreight.dtShippingAgent)
         Catch ex As Exception
 
         Finally
@@ -127,6 +128,7 @@ Public Class UIVendorStatement
             reportdata()
             ReportViewer1.RefreshReport()
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Report")
 
         End Try
     End Sub
@@ -164,7 +166,7 @@ Public Class UIVendorStatement
             btnReport.Enabled = True
             System.Windows.Forms.Cursor.Current = Cursors.Default
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Report")
         End Try
 
     End Sub
