@@ -551,6 +551,7 @@ Partial Public Class frmotherexpenses
 
         Dim ad As New UIAddcharges
         ad.ShowDialog()
+        ad.Dispose()
         Dim c As New loadsticombos
         If destN.Length > 0 Then
             c.loadExpenseCharges(cboExpDescription, CurrencyId)

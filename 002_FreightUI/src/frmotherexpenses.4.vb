@@ -90,6 +90,7 @@ Partial Public Class frmotherexpenses
             If cboExpDescription.Text.ToLower.Contains("container deposit") Then
                 Dim depos As New UICompanyDeposit("PettyCash")
                 depos.ShowDialog()
+                depos.Dispose()
             End If
             ' Runs last, so the interchange text is always empty after a charge change, even when
             ' its panel is shown.
@@ -249,6 +250,7 @@ Partial Public Class frmotherexpenses
     Private Sub btnNew_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnNew.Click
         Dim newUi As New NewEntry
         newUi.ShowDialog()
+        newUi.Dispose()
     End Sub
 
     Private Sub cboRecipient_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboRecipient.Click

@@ -6,6 +6,7 @@ Partial Public Class frmotherexpenses
     Inherits System.Windows.Forms.Form
 
     Private Sub cboYard_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboYard.SelectedIndexChanged
+        If cboYard.SelectedItem Is Nothing Then Exit Sub
         yardID = (CType(cboYard.SelectedItem, yard)).yardid
     End Sub
 
@@ -49,7 +50,12 @@ Partial Public Class frmotherexpenses
                     If DeleteContainerFlag = True Then
 
                         ContainerId = e.Item.SubItems(2).Text
-                        shipcont.DeleteTransactionContainer(ContainerId)
+                        If Not shipcont.DeleteTransactionContainer(ContainerId) Then
+                            ' Still linked, so the tick is put back.
+                            DeleteContainerFlag = False
+                            e.Item.Checked = True
+                            DeleteContainerFlag = True
+                        End If
 
                     End If
 
@@ -58,7 +64,7 @@ Partial Public Class frmotherexpenses
                 End If
 
             Catch ex As Exception
-
+                MessageBox.Show(ex.Message)
             End Try
         End If
     End Sub
@@ -430,11 +436,11 @@ Partial Public Class frmotherexpenses
                     Exit Sub
                 End If
             End If
-            If CDec(lblCurrentBalance.Text) = 0 Or CDec(txtAmount.Text) > CDec(lblCurrentBalance.Text) Then
+            If CDec(lblCurrentBalance.Text) = 0 Or (txtAmount.Text <> "" AndAlso CDec(txtAmount.Text) > CDec(lblCurrentBalance.Text)) Then
                 MsgBox("No petty cash or not enough", vbInformation, "Petty Cash")
                 Exit Sub
             End If
-            If txtAmount.Text = "" Or cboExpDescription.Text = "" Then
+            If txtAmount.Text = "" Or cboExpDescription.Text = "" Or cboRecipient.Text = "" Then
                 MessageBox.Show("Please enter value", "Value Required")
                 Exit Sub
             ElseIf pnlCustomerAccount.Visible = True And txtHouseBL.Text = "" Then
@@ -581,7 +587,7 @@ Partial Public Class frmotherexpenses
                 carnumber = CboCarNumber.Text.ToUpper
                 cvab.VehicleReg = carnumber
                 cvab.description = "Truck"
-                cvab.InternalVehicle = True
+                cvab.InternalVehicle = chkbxCompanytruck.Checked
                 cvab.addcarnumber(cboDriver.Text)
                 cvab.add_destination(cboDestination.Text)
             Else

@@ -454,14 +454,22 @@ Partial Public Class frmotherexpensesMulti
             ' The first match wins. Checking or bank names come first, then savings, then cash.
             If AccountItemName.ToUpper().Contains("CHECKING") = True Or AccountItemName.ToLower().Contains("bank") = True Or AccountName.ToLower.Contains("bank") = True Then
                 myload.loadCheckingbanks(cboCashBank, 1, CrAccountID, CrAccountItemID)
-                ' The first bank loaded is preselected. If the list is empty this throws and no
+                ' The first bank loaded is preselected. If the list is empty the user is told and no
                 ' top-up happens.
+                If cboCashBank.SelectedItem Is Nothing Then
+                    MsgBox("No bank found for the selected account", MsgBoxStyle.Exclamation, "Transfer Not Made")
+                    Exit Sub
+                End If
                 checkBankID = CType(cboCashBank.SelectedItem, bank).bankid
                 cboCashBank.Enabled = True
                 pnlCheque.Visible = True
                 pnlCashInHand.Visible = False
             ElseIf AccountItemName.ToUpper = "Savings Account".ToUpper Then
                 myload.loadSavingsbanks(cboCashBank, 1)
+                If cboCashBank.SelectedItem Is Nothing Then
+                    MsgBox("No bank found for the selected account", MsgBoxStyle.Exclamation, "Transfer Not Made")
+                    Exit Sub
+                End If
                 checkBankID = CType(cboCashBank.SelectedItem, bank).bankid
                 cboCashBank.Enabled = True
                 pnlCheque.Visible = True

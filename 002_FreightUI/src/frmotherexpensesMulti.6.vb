@@ -205,6 +205,7 @@ Partial Public Class frmotherexpensesMulti
         If omid > 0 Then
             Dim AddContainer As New UIContainers(omid, txtBLNo.Text)
             AddContainer.ShowDialog()
+            AddContainer.Dispose()
             fill_ListviewContainer()
         End If
 
