@@ -158,7 +158,8 @@ Public Class UIFreightTransactions
             End If
 
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Petty Cash Balance")
+            Return False
         End Try
 
     End Function
@@ -221,7 +222,8 @@ Public Class UIFreightTransactions
             End If
 
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Petty Cash Balance")
+            Return False
         End Try
 
     End Function

@@ -14,6 +14,10 @@ Public Class addcartype
             new_carttype.name = txtCarType.Text
             If new_carttype.addcartype = True Then
                 lblSaveResults.Text = "Save Successful"
+            Else
+                lblSaveResults.Text = "Save Unsuccessful"
+                worker.Start()
+                Exit Sub
             End If
             worker.Start()
             cleaner()

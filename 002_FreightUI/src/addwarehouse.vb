@@ -17,6 +17,10 @@ Public Class addwarehouse
             addInstance.Supervisor = New employee(empID)
             If addInstance.addwarehouse Then
                 lblSaveResults.Text = "Save Successful"
+            Else
+                lblSaveResults.Text = "Save Unsuccessful"
+                worker.Start()
+                Exit Sub
             End If
             worker.Start()
             cleaner()

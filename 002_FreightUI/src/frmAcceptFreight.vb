@@ -450,11 +450,10 @@ Public Class frmAcceptFreight
             lvFreight.Items.Clear()
 
             For Each fre As freightinvoice In _ar
-                ' The loop stops at the first invoice with a zero charge, so rows after it are not
-                ' listed and the single-row auto-select below is skipped.
+                ' An invoice with a zero charge is not listed. Later invoices are still listed.
                 If fre.freightcharge = 0 Then
                     Me.lblMessage.Text = "This client has not been invoiced"
-                    Exit Sub
+                    Continue For
                 End If
                 ' Sub-item order here is a contract: 1 booking number, 2 bill of lading, 3 charge,
                 ' 4 paid, 5 due, 6 date, 7 status, 8 invoice id, 9 house id, 10 notes, 11 currency
@@ -478,6 +477,7 @@ Public Class frmAcceptFreight
                 End With
                 lvFreight.Items.Add(ls)
             Next
+            If lvFreight.Items.Count > 0 AndAlso Me.lblMessage.Text = "This client has not been invoiced" Then Me.lblMessage.Text = ""
 
             ' Only a single result is taken automatically; with several, the user must click one.
             If lvFreight.Items.Count = 1 Then

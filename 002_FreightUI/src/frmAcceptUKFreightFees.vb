@@ -142,9 +142,9 @@ Public Class frmAcceptUKFreightFees
 
                 Return
             End If
-            ' lblAmountDue already has the typed amount taken off by txtAmountPaid_TextChanged. An
-            ' amount below it needs a second confirmation before saving.
-            If CDec(txtAmountPaid.Text.Trim()) < CDec(lblAmountDue.Text) Then
+            ' lblOldAmountdue keeps the amount due as loaded from the list (lblAmountDue already has
+            ' the typed amount taken off). An amount below it needs a second confirmation before saving.
+            If CDec(txtAmountPaid.Text.Trim()) < CDec(lblOldAmountdue.Text) Then
                 If MsgBox("Please check amount entered, continue?", MsgBoxStyle.YesNo + MsgBoxStyle.Information, "Check Amount") = MsgBoxResult.No Then
 
                 Else
@@ -527,6 +527,8 @@ Public Class frmAcceptUKFreightFees
             ElseIf DraccountItemName.ToLower = "Cash".ToLower Then
 
                 cashBalance()
+                bankID = 0
+                bankCurrID = 0
 
 
                 pnlCashInHand.Visible = True
