@@ -10,30 +10,33 @@ Public Class BOEDutyPaid
         Try
             Dim housetr As New norrarix(0, Nothing, "", Nothing, "", 0.00, 0.00, "", "", Nothing, Nothing, False, False, "", Nothing, Nothing, Nothing, Nothing, Nothing, True, Nothing, "", Nothing, 1, 0, 0, 0, 0, "", "", "", False, Nothing, Nothing, Nothing, "PREPAID", Nothing, Nothing, Nothing, "", "", "", Nothing, "", "", "", "", "", Nothing)
             Dim lstncont As ArrayList = housetr.selectdutypaid()
-            ' A null list leaves the view empty.
+            ' A null list leaves the view empty and is reported below.
             If lstncont IsNot Nothing Then
                 For Each tsk As norrarix In lstncont
                     Dim item = New ListViewItem(tsk.oceanmaster.containernumber)
                     ' Keep this order: subitems 7 to 9 have no column header, so they stay hidden,
-                    ' and lvIDF_Click reads them by index.
+                    ' and lvIDF_Click reads 4 (house BL), 8 and 9 by index.
                     With item.SubItems
                         .Add(tsk.boe.boenumber)
                         .Add(tsk.boe.dateendorsed.ToString("ddd, dd MMM yyyy"))
                         .Add(tsk.boe.datedutypaid.ToString("ddd, dd MMM yyyy"))
                         .Add(tsk.billoflading)
                         .Add(tsk.consignee.name)
-                        ' TimeSpan text, so a payment three days ago shows as 3.00:00:00.
-                        .Add(Today.Date.Subtract(tsk.boe.datedutypaid.Date).ToString)
-                        .Add(tsk.oceanmaster.billoflading)  'we get billoflading so that we can create a historyentry while clicking the compliance
+                        ' Day count, so a payment three days ago shows as 3.
+                        .Add(Today.Date.Subtract(tsk.boe.datedutypaid.Date).Days.ToString)
+                        .Add(tsk.oceanmaster.billoflading)
                         .Add(tsk.oceanmaster.oceanmasterid)
                         .Add(tsk.norrarixid)
                     End With
                     lvIDF.Items.Add(item)
 
                 Next
+            Else
+                MessageBox.Show("The duty paid list could not be loaded.", Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
             End If
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
     End Sub
@@ -42,10 +45,10 @@ Public Class BOEDutyPaid
         If lvIDF.SelectedItems.Count = 0 Then Exit Sub
         Dim item As ListViewItem
         item = lvIDF.SelectedItems(0)
-        '0.containernumber, 1.boenumber, 2.dateendorsed, 3.datedutypaid, 4. billoflading house, 5. name, 6. days, 7. bol, 8. omid, 9.ohid
+        '0.containernumber, 1.boenumber, 2.dateendorsed, 3.datedutypaid, 4. billoflading house, 5. name, 6. days, 7. master bol, 8. omid, 9.ohid
 
         'extract the information we need
-        bol = item.SubItems.Item(7).Text
+        bol = item.SubItems.Item(4).Text
         omid = CInt(item.SubItems.Item(8).Text)
         ohid = CInt(item.SubItems.Item(9).Text)
         item = Nothing
@@ -70,7 +73,7 @@ Public Class BOEDutyPaid
             Dim compli As New HouseTracking(bol, ohid, omid, "COM")
             compli.Show(MainForm1)
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 

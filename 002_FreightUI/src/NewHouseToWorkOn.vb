@@ -26,11 +26,12 @@ Public Class NewHouseToWorkOn
 
                     Me.lvIDF.Items.Add(lvi)
                 Next
-
+            Else
+                MessageBox.Show("The new house list could not be loaded.", Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
             End If
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
@@ -38,7 +39,7 @@ Public Class NewHouseToWorkOn
         ' With no row selected, the previous values and button states are kept.
         If lvIDF.SelectedItems.Count = 0 Then Exit Sub
         Dim item As ListViewItem = lvIDF.SelectedItems(0)
-        bol = item.SubItems(5).Text
+        bol = item.SubItems(2).Text
         ' These indexes must match the order in which the load step adds the hidden columns, or
         ' CInt reads the wrong text.
         omid = CInt(item.SubItems(6).Text)
@@ -57,7 +58,7 @@ Public Class NewHouseToWorkOn
             Dim idff As New HouseTracking(bol, ohid, omid, "IDF")
             idff.Show(MainForm1)
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
@@ -66,7 +67,7 @@ Public Class NewHouseToWorkOn
             Dim idff As New HouseTracking(bol, ohid, omid, "BOE")
             idff.Show(MainForm1)
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 

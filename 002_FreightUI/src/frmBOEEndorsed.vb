@@ -19,10 +19,10 @@ Public Class frmBOEEndorsed
                         .Add(idfLine.billoflading)
                         .Add(idfLine.consignee.name)
                         ' Both dates are truncated to midnight, so the gap is whole days: endorsed
-                        ' three days ago shows "3.00:00:00".
-                        .Add((Today.Date - idfLine.boe.dateendorsed.Date).ToString)
-                        ' Hidden values past the six visible columns. lvIDF_Click reads them back
-                        ' by index (6, 7, 8), so their order must stay in step with it.
+                        ' three days ago shows "3".
+                        .Add((Today.Date - idfLine.boe.dateendorsed.Date).Days.ToString)
+                        ' Hidden values past the six visible columns. lvIDF_Click reads 3 (house
+                        ' BL), 7 and 8 back by index, so their order must stay in step with it.
                         .Add(idfLine.oceanmaster.billoflading)
                         .Add(idfLine.oceanmaster.oceanmasterid)
                         .Add(idfLine.norrarixid)
@@ -49,14 +49,14 @@ Public Class frmBOEEndorsed
             Dim ht As New HouseTracking(bol, ohid, omid, "DUTY")
             ht.Show(MainForm1)
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
     Private Sub lvIDF_Click(sender As Object, e As EventArgs) Handles lvIDF.Click
         If lvIDF.SelectedItems.Count = 0 Then Exit Sub
         Dim s As ListViewItem = lvIDF.SelectedItems.Item(0)
-        bol = s.SubItems(6).Text
+        bol = s.SubItems(3).Text
         omid = CInt(s.SubItems(7).Text)
         ohid = CInt(s.SubItems(8).Text)
         s = Nothing

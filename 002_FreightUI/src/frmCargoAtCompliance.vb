@@ -27,7 +27,7 @@ Public Class frmCargoAtCompliance
                     ' Any scan value other than 1 is shown as Exam.
                     .Add(IIf(cdl.com.scan = 1, "Scan", "Exam"))
                     ' Only seven columns exist, so these last three sub-items stay hidden. They
-                    ' keep the master bill of lading and both ids for the selected row.
+                    ' keep the master bill of lading and both ids; the house BL is read from 4.
                     .Add(cdl.oceanmaster.billoflading)
                     .Add(cdl.oceanmaster.oceanmasterid)
                     .Add(cdl.norrarixid)
@@ -44,9 +44,9 @@ Public Class frmCargoAtCompliance
             Exit Sub
         End If
         Dim lvi As ListViewItem = lvIDF.SelectedItems(0)
-        ' Indexes 7 to 9 must match the order of the hidden sub-items added in Load. Index 0 is
+        ' Indexes 4, 8 and 9 must match the order of the sub-items added in Load. Index 0 is
         ' the container number.
-        bol = lvi.SubItems(7).Text
+        bol = lvi.SubItems(4).Text
         ' The id text is converted back to Integer here.
         omid = lvi.SubItems(8).Text
         ohid = lvi.SubItems(9).Text
@@ -59,7 +59,7 @@ Public Class frmCargoAtCompliance
             Dim ht As New HouseTracking(bol, ohid, omid, "DEL")
             ht.Show(MainForm1)
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 

@@ -27,9 +27,11 @@ Public Class frmDelAllowed
                     End With
                     lvCompliance.Items.Add(lvitem)
                 Next
+            Else
+                MessageBox.Show("The delivery allowed list could not be loaded.", Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
             End If
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
     End Sub
@@ -51,7 +53,7 @@ Public Class frmDelAllowed
             Dim track As New HouseTracking(bol, ohid, omid, "EXAM")
             track.Show(MainForm1)
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 End Class

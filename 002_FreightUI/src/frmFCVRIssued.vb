@@ -18,10 +18,10 @@ Public Class frmFCVRIssued
                         .Add(oh.billoflading)
                         .Add(oh.consignee.name)
                         ' Both dates are cut to midnight, so this counts whole days; a certificate
-                        ' issued three days ago shows "3.00:00:00".
-                        .Add((Today.Date - oh.fcvr.dateissued.Date).ToString)
-                        ' Sub-items 6 to 8 have no column and stay hidden; lvIDF_Click reads them
-                        ' back by index, so keep this order.
+                        ' issued three days ago shows "3".
+                        .Add((Today.Date - oh.fcvr.dateissued.Date).Days.ToString)
+                        ' Sub-items 6 to 8 have no column and stay hidden; lvIDF_Click reads 3
+                        ' (house BL), 7 and 8 back by index, so keep this order.
                         .Add(oh.oceanmaster.billoflading)
                         .Add(oh.oceanmaster.oceanmasterid)
                         .Add(oh.norrarixid)
@@ -48,8 +48,8 @@ Public Class frmFCVRIssued
     Private Sub lvIDF_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles lvIDF.Click
         If lvIDF.SelectedItems.Count = 0 Then Exit Sub
         With lvIDF.SelectedItems(0)
-            ' These indexes match the hidden sub-items added in Load.
-            bol = .SubItems(6).Text
+            ' These indexes match the sub-items added in Load.
+            bol = .SubItems(3).Text
             omid = CInt(.SubItems(7).Text)
             ohid = CInt(.SubItems(8).Text)
         End With

@@ -22,8 +22,8 @@ Public Class frmFCVRReceived
                         ' the day count.
                         .Add(Today.Date.Subtract(obj.fcvr.datereceived.Date).Days.ToString)
                         ' These three subitems fall past the seven designer columns, so they stay
-                        ' hidden; lvIDF_Click reads them back by index 7, 8 and 9, so keep this
-                        ' order.
+                        ' hidden; lvIDF_Click reads 4 (house BL), 8 and 9 back by index, so keep
+                        ' this order.
                         .Add(obj.oceanmaster.billoflading)
                         .Add(obj.oceanmaster.oceanmasterid)
                         .Add(obj.norrarixid)
@@ -46,14 +46,14 @@ Public Class frmFCVRReceived
             Dim frm As New HouseTracking(bol, ohid, omid, "BOE")
             frm.Show(MainForm1)
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 
     Private Sub lvIDF_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles lvIDF.Click
         If lvIDF.SelectedItems.Count = 0 Then Exit Sub
         With lvIDF.SelectedItems(0)
-            bol = .SubItems(7).Text
+            bol = .SubItems(4).Text
             omid = .SubItems(8).Text
             ohid = .SubItems(9).Text
         End With

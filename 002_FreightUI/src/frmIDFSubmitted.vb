@@ -14,12 +14,12 @@ Public Class frmIDFSubmitted
                         .Add(oh.billoflading)
                         .Add(oh.consignee.name)
                         .Add(oh.idf.idfdatesubmitted.ToString("ddd, dd MMM yyyy"))
-                        ' Whole-day difference formatted as a TimeSpan, e.g. submitted three days
-                        ' ago shows "3.00:00:00".
-                        .Add(Today.Date.Subtract(oh.idf.idfdatesubmitted.Date).ToString())
+                        ' Whole-day difference as a day count, e.g. submitted three days ago shows
+                        ' "3".
+                        .Add(Today.Date.Subtract(oh.idf.idfdatesubmitted.Date).Days.ToString())
                         ' Subitems 7 to 9 have no column, so they stay hidden; they carry the
-                        ' master bill of lading, master id and house id that lvIDF_Click reads
-                        ' back by index, so keep this order.
+                        ' master bill of lading, master id and house id. lvIDF_Click reads 3
+                        ' (house BL), 8 and 9 back by index, so keep this order.
                         .Add(oh.oceanmaster.billoflading)
                         .Add(CStr(oh.oceanmaster.oceanmasterid))
                         .Add(CStr(oh.norrarixid))
@@ -41,8 +41,8 @@ Public Class frmIDFSubmitted
     Private Sub lvIDF_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles lvIDF.Click
         If Me.lvIDF.SelectedItems.Count = 0 Then Exit Sub
         Dim item As ListViewItem = Me.lvIDF.SelectedItems(0)
-        ' Indexes 7, 8 and 9 must match the order of the hidden subitems added in Load.
-        bol = item.SubItems(7).Text
+        ' Indexes 3, 8 and 9 must match the order of the subitems added in Load.
+        bol = item.SubItems(3).Text
         omid = CInt(item.SubItems(8).Text)
         ohid = CInt(item.SubItems(9).Text)
         ' The button starts disabled, so the ids are always set before tsSubmitted_Click runs.
@@ -54,7 +54,7 @@ Public Class frmIDFSubmitted
             Dim housetracking As New HouseTracking(bol, ohid, omid, "FCVR")
             housetracking.Show(My.Forms.MainForm1)
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
     End Sub

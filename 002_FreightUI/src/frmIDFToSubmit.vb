@@ -19,8 +19,8 @@ Public Class frmIDFToSubmit
                         .Add(myoh.billoflading) 'House BL
                         .Add(myoh.consignee.name) 'Consignee
                         .Add(myoh.oceanmaster.billoflading) 'oceanmaster BOL
-                        ' Sub-items 5 to 7 have no column, so they stay hidden but carry the keys
-                        ' read back in lvIDF_Click by index; their order here must match those
+                        ' Sub-items 5 to 7 have no column, so they stay hidden; lvIDF_Click reads
+                        ' 3 (house BL), 6 and 7 back by index, so their order here must match those
                         ' indices.
                         .Add(myoh.oceanmaster.oceanmasterid) 'oceanmaster ID
                         .Add(myoh.norrarixid) 'ocean house ID
@@ -42,7 +42,7 @@ Public Class frmIDFToSubmit
             ' With no row selected this throws, and the earlier values of bol, omid and ohid are
             ' kept.
             With lvIDF.SelectedItems(0)
-                bol = .SubItems(5).Text
+                bol = .SubItems(3).Text
                 ' The sub-item text is converted to Integer on assignment.
                 omid = .SubItems(6).Text
                 ohid = .SubItems(7).Text
@@ -57,7 +57,7 @@ Public Class frmIDFToSubmit
             Dim houseTrackingForm As New HouseTracking(bol, ohid, omid, "IDF")
             houseTrackingForm.Show(MainForm1)
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 

@@ -41,8 +41,11 @@ Public Class frmTrackingExamination
             lvExam.Items.Clear()
             'get list of all awaiting release or examination 
             arr = oHs.selectReleaseExam
-            ' On Nothing the list is left empty after the clear.
-            If arr Is Nothing Then Exit Sub
+            ' selectReleaseExam returns Nothing on any error without a message of its own.
+            If arr Is Nothing Then
+                MessageBox.Show("The examination list could not be loaded.", Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
+                Exit Sub
+            End If
             For Each sRec In arr
 
                 Dim lItem As New ListViewItem(sRec.oceanmaster.billoflading)
