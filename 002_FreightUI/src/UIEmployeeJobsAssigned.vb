@@ -494,11 +494,15 @@ Public Class UIEmployeeJobsAssigned
             ' Clearing first keeps the previous BL's values from staying on screen when the new BL
             ' has no single release row.
             Releasecleaner()
-            Dim a = Await GetLvDeliveryShipmentObjects()
+            If Await GetLvDeliveryShipmentObjects() <> "OK" Then
+                MsgBox("The selected delivery could not be loaded", vbExclamation)
+                Return
+            End If
             ' This runs after the await, so OceanMasterID_delivery already holds the newly
             ' selected master.
             selectContainersDelivered()
         Catch ex As Exception
+            MsgBox(ex.Message, vbExclamation)
         End Try
     End Sub
 End Class

@@ -203,12 +203,13 @@ Partial Public Class UIResourceCenter
             Dim bts() As Byte
             For Each doc As housedocument In attachedDocs
                 If doc.DocFileExtension = ".pdf" Then
-                    ' Every PDF is written to the same path with append set to False, so each one
-                    ' replaces the previous file before it is opened. Non-PDF attachments are
-                    ' skipped.
+                    ' Each PDF is written to a file named after its docid with append set to False,
+                    ' replacing any earlier copy of that document before it is opened. Non-PDF
+                    ' attachments are skipped.
                     Try
-                        My.Computer.FileSystem.WriteAllBytes(AppDir & "\2084\sendoc.pdf", doc.docimage, False)
-                        Process.Start(AppDir & "\2084\sendoc.pdf")
+                        Dim pdfPath As String = AppDir & "\2084\sendoc_" & CStr(doc.docid) & ".pdf"
+                        My.Computer.FileSystem.WriteAllBytes(pdfPath, doc.docimage, False)
+                        Process.Start(pdfPath)
                     Catch docEx As Exception
                         MessageBox.Show(docEx.Message)
                     End Try

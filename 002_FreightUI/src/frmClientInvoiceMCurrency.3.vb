@@ -246,7 +246,10 @@ Partial Public Class frmClientInvoiceMCurrency
                     MsgBox("Please enter charge amount", MsgBoxStyle.OkOnly, "Charge Amount")
                     Exit Sub
                 End If
+                Dim before As Integer = lvResults.Items.Count
                 addInvoiceDetails()
+                ' A merge into an existing line adds no row, so only a new charge is checked by row count.
+                If lvResults.Items.Count = before AndAlso Not ItemExist(New ListViewItem) Then Exit Sub
                 Me.pnlCharges.Enabled = False
                 Me.btnAdd.Text = "&Add"
                 lvResults.Enabled = True

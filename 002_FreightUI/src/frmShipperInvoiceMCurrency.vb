@@ -8,7 +8,7 @@ Public Class frmShipperInvoiceMCurrency
   False, False, False, False, False, False, _
   True, True, False, True, True, _
   False, False, False, False, False, False, False, False, False, False, False, False)
-    Dim tottax As Single = 0.0
+    Dim tottax As Decimal = 0.0
     Dim first_save As Boolean = True
     Dim chargetype As Char
 
