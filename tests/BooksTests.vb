@@ -332,6 +332,29 @@ Public Class BooksTests
             Assert.Equal(500D, CDec(ds.Tables("dtCashFloat").Rows(0)("cashfloat")))
             Assert.Contains(ds.Tables("dtPettyCashBook").Rows.Cast(Of DataRow), Function(r) CDec(r("expenseamount")) = 40D)
         End Using
+        ' A house BL that is not found, then a call number typed on past the port call it matched: the expense is paid for
+        ' no customer or shipment, not for those of the port call that matched on the way.
+        Dim client As Integer = TestData.Insert("INSERT INTO clients (clientname) VALUES (@p0)", Unique("CLIENT "))
+        Dim master As Integer = TestData.Insert("INSERT INTO oceanmasters (ETA, BillOfLading) VALUES (CURDATE(), @p0)", Unique("MSCU"))
+        Dim house As Integer = TestData.Insert("INSERT INTO norrarix (oceanmasterid, HouseBillOfLading, clientid) VALUES (@p0, @p1, @p2)", master, Unique("HBL"), client)
+        Dim callNo As String = Unique("PC")
+        TestData.Insert("INSERT INTO portcalls (NorrarixID, PortCallNumber) VALUES (@p0, @p1)", house, callNo)
+        Using f As New FreightUI.frmotherexpenses
+            Quietly(Sub() f.Show())
+            Click(f, "btnAdd")
+            PickItem(f, "cboPettyCashAccounts", "Assets : Current Assets : Petty Cash")
+            PickItem(f, "cboExpDescription", b.Charge)
+            PickItem(f, "cboRecipient", b.Staff)
+            Ctl(Of Control)(f, "txtAmount").Text = "25"
+            Ctl(Of CheckBox)(f, "chkbxBillable").Checked = True
+            Ctl(Of Control)(f, "txtHouseBL").Text = Unique("NOHBL")
+            Ctl(Of Control)(f, "txtCallNumberVessel").Text = callNo
+            Ctl(Of Control)(f, "txtCallNumberVessel").Text = callNo & "9"
+            Ctl(Of RadioButton)(f, "rbAgent").Checked = True
+            Quietly(Sub() Click(f, "btnAdd"))
+            Dim paid As pettycashtransaction = Rows(Of pettycashtransaction)(f, "lvAccountsCur").Single(Function(x) x.expenseamount = 25D)
+            Assert.Equal({0, 0}, {paid.customer.clientid, paid.myoceanmaster.oceanmasterid})
+        End Using
     End Sub
 
     ' On Bank/Cash Balance & Transactions: picks the bank in the list, debit (into it) or credit (out of it), the account on

@@ -124,6 +124,23 @@ Public Class FreightTests
             Dim row As ListViewItem = Ctl(Of ListView)(f, "lvInvoices").Items.Cast(Of ListViewItem)().Single(Function(i) i.SubItems(12).Text = number)
             Assert.Equal({doc, client.ToUpper, "550.00", "0.00", "550.00"}, {row.SubItems(1).Text, row.SubItems(2).Text.ToUpper, CDec(row.SubItems(6).Text).ToString("0.00"), CDec(row.SubItems(7).Text).ToString("0.00"), CDec(row.SubItems(8).Text).ToString("0.00")})
         End Using
+        ' A supplementary invoice begun on the invoiced house and cancelled leaves the next house's invoice plain.
+        Dim doc2 As String = FreightDocument(Unique("KASAPREKO "))
+        Freights(doc2, cur)
+        Using f As New FreightUI.frmFreightInvoice
+            Answering(Sub() f.Show())
+            Dim bl As ComboBox = Ctl(Of ComboBox)(f, "cboHseBL")
+            bl.Text = "BL" & doc
+            Answering(Sub() Raise(bl, "OnKeyUp", New KeyEventArgs(Keys.D0)), yes:=True)
+            Assert.Empty(Answering(Sub() Click(f, "btnExit")))
+            bl.Text = "BL" & doc2
+            Assert.Empty(Answering(Sub() Raise(bl, "OnKeyUp", New KeyEventArgs(Keys.D0))))
+            Dim second As String = Ctl(Of Control)(f, "txtInvoiceNumber").Text
+            Assert.NotEqual("", second)
+            Ctl(Of Control)(f, "txtAmount").Text = "300"
+            Assert.Empty(Answering(Sub() Click(f, "btnFinalOK")))
+            Assert.Equal(0D, QueryValue("SELECT supplementary FROM freightinvoices WHERE freightinvoiceid = @p0", second))
+        End Using
     End Sub
 
     ' A freight cash account of the currency (its one item bears the account's name); gives the account id.

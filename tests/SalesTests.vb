@@ -190,6 +190,38 @@ Public Class SalesTests
         Assert.Equal(600D, b.Net("Accounts Receivable"))
     End Sub
 
+    ' A large line on a 15% tax table keeps the cents of its tax: 3 x 411,522.63 = 1,234,567.89 is taxed 185,185.18.
+    <Fact>
+    Public Sub QtyInvoice_KeepsTheCentsOfTheTaxOfALargeLine()
+        TestDatabase.Use()
+        Dim t As String = Tag()
+        Dim hse As Integer = House("QTXCLIENT" & t, "QTX" & t)
+        Dim b As New Books
+        ' Charges without tax use tax table 1, so the VAT table must be another one.
+        TestData.Insert("INSERT IGNORE INTO taxtables (TaxTableID, TaxTableName) VALUES (1, 'NO TAX')")
+        Dim vat As Integer = TestData.Insert("INSERT INTO taxtables (TaxTableName, CurrencyId) VALUES (@p0, @p1)", "VAT " & b.Sym, b.Cur)
+        TestData.Insert("INSERT INTO taxTableEntrys (taxName, taxValue, taxTableID) VALUES ('VAT', 0.15, @p0)", vat)
+        Scalar("UPDATE charges SET taxable = 1, TaxtableID = @p0 WHERE chargename = @p1", vat, b.Charge)
+        Using f As New FreightUI.frmClientInvoiceMCurrency
+            f.Show()
+            Settling()
+            Click(f, "btnNewCustomers")
+            Row(f, "lvCustomers", 1, "QTX" & t).Selected = True
+            Raise(f, "lvCustomers_DoubleClick")
+            Pick(f, "cboCurrency", b.Sym)
+            Pick(f, "cboAccountsReceivable", "Accounts Receivable")
+            Click(f, "btnAdd")
+            Pick(f, "cboChargeDescription", b.Charge)
+            Ctl(Of Control)(f, "txtChargeRate").Text = "411522.63"
+            Ctl(Of Control)(f, "txtQty").Text = "3"
+            Click(f, "btnAdd")
+            Assert.Equal(185185.18D, CDec(Ctl(Of Control)(f, "txtInvoiceTax").Text))
+            Answering(Sub() Click(f, "btnFinalOK"))
+        End Using
+        Assert.Equal("1234567.89 185185.18 185185.18", Scalar("SELECT CONCAT(d.chargeamount, ' ', d.chargetax, ' ', i.totaltax) FROM clientinvoicedetails d INNER JOIN clientinvoices i ON i.clientinvoiceid = d.invoiceid WHERE i.houseid = @p0 AND i.freightcurrencyid = @p1", hse, b.Cur))
+        Assert.Equal(1419753.07D, b.Net("Accounts Receivable"))
+    End Sub
+
     <Fact>
     Public Sub AddClients_SavesAClientFindsItBySearchAndEditsItsNumber()
         TestDatabase.Use()
