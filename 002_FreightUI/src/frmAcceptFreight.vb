@@ -167,12 +167,12 @@ Public Class frmAcceptFreight
             End If
 
             ' An empty or zero amount stops the save.
-            If Me.txtAmountPaid.Text = "" Or Me.txtAmountPaid.Text = "0" Or CDec(txtAmountPaid.Text) = 0 Then
+            If Me.txtAmountPaid.Text = "" OrElse Me.txtAmountPaid.Text = "0" OrElse CDec(txtAmountPaid.Text) = 0 Then
                 lblMessage.Text = "Please enter amount paid"
                 Exit Sub
             End If
             'If paid amount is less than amount due
-            If CType(Me.txtAmountPaid.Text.Trim, Decimal) < CType(Me.lblAmountDue.Text, Decimal) Then
+            If CType(Me.txtAmountPaid.Text.Trim, Decimal) < CType(Me.lblOldAmountdue.Text, Decimal) Then
                 If MsgBox("Please check amount entered, continue?", MsgBoxStyle.Information + MsgBoxStyle.YesNo, "Check Amount") = MsgBoxResult.No Then
                     Exit Sub
                 Else
@@ -248,6 +248,7 @@ Public Class frmAcceptFreight
                 End If
             End If
         Catch ex As Exception
+            MsgBox("Payment was not saved: " & ex.Message, MsgBoxStyle.Critical, "Payment")
         End Try
     End Sub
     Private Sub cleaner()
@@ -449,11 +450,10 @@ Public Class frmAcceptFreight
             lvFreight.Items.Clear()
 
             For Each fre As freightinvoice In _ar
-                ' The loop stops at the first invoice with a zero charge, so rows after it are not
-                ' listed and the single-row auto-select below is skipped.
+                ' An invoice with a zero charge is not listed. Later invoices are still listed.
                 If fre.freightcharge = 0 Then
                     Me.lblMessage.Text = "This client has not been invoiced"
-                    Exit Sub
+                    Continue For
                 End If
                 ' Sub-item order here is a contract: 1 booking number, 2 bill of lading, 3 charge,
                 ' 4 paid, 5 due, 6 date, 7 status, 8 invoice id, 9 house id, 10 notes, 11 currency
@@ -477,6 +477,7 @@ Public Class frmAcceptFreight
                 End With
                 lvFreight.Items.Add(ls)
             Next
+            If lvFreight.Items.Count > 0 AndAlso Me.lblMessage.Text = "This client has not been invoiced" Then Me.lblMessage.Text = ""
 
             ' Only a single result is taken automatically; with several, the user must click one.
             If lvFreight.Items.Count = 1 Then
@@ -623,12 +624,14 @@ Public Class frmAcceptFreight
                 Me.pnlLocalBank.Visible = False
                 ' bankID is cleared so a bank chosen earlier is not sent with a cash payment.
                 bankID = 0
+                bankCurrID = 0
             ElseIf accountItemName.ToLower = "Freight Local Cash".ToLower Then
                 FreightLocalcashBalance()
                 Me.pnlCashInHand.Visible = True
                 Me.pnlCheque.Visible = False
                 Me.pnlLocalBank.Visible = False
                 bankID = 0
+                bankCurrID = 0
 
             End If
             ' Entry of the amount opens once a debit account is chosen, since rbDestination
@@ -711,6 +714,7 @@ Public Class frmAcceptFreight
             cboCashBank.Text = ""
             cboCashTransfer.Text = ""
             bankID = 0
+            bankCurrID = 0
             DrAccountID = 0
             DrAccountItemID = 0
             txtChequeNo.Text = ""

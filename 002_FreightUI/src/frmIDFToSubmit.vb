@@ -9,7 +9,7 @@ Public Class frmIDFToSubmit
         Try
             Dim myOHouse As New norrarix(0, Nothing, "", Nothing, "", 0D, 0D, "", "", Nothing, DateTime.MinValue, False, False, "", Nothing, Nothing, Nothing, Nothing, Nothing, True, Nothing, "", Nothing, 1, 0, 0, 0, 0, "", "", "", False, DateTime.MinValue, DateTime.MinValue, Nothing, "PREPAID", Nothing, Nothing, DateTime.MinValue, "", "", "", Nothing, "", "", "", "", "", Nothing)
             Dim idfToSubmit As ArrayList = myOHouse.selectIDFsForSubmit()
-            ' A Nothing result leaves the list empty.
+            ' A Nothing result leaves the list empty and is reported below.
             If idfToSubmit IsNot Nothing Then
                 For Each myoh As norrarix In idfToSubmit
                     Dim lvi As New ListViewItem(myoh.oceanmaster.containernumber) 'Container Number
@@ -19,8 +19,8 @@ Public Class frmIDFToSubmit
                         .Add(myoh.billoflading) 'House BL
                         .Add(myoh.consignee.name) 'Consignee
                         .Add(myoh.oceanmaster.billoflading) 'oceanmaster BOL
-                        ' Sub-items 5 to 7 have no column, so they stay hidden but carry the keys
-                        ' read back in lvIDF_Click by index; their order here must match those
+                        ' Sub-items 5 to 7 have no column, so they stay hidden; lvIDF_Click reads
+                        ' 3 (house BL), 6 and 7 back by index, so their order here must match those
                         ' indices.
                         .Add(myoh.oceanmaster.oceanmasterid) 'oceanmaster ID
                         .Add(myoh.norrarixid) 'ocean house ID
@@ -28,9 +28,11 @@ Public Class frmIDFToSubmit
                     End With
                     Me.lvIDF.Items.Add(lvi)
                 Next
+            Else
+                MessageBox.Show("The pending list could not be loaded.", Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
             End If
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
@@ -40,7 +42,7 @@ Public Class frmIDFToSubmit
             ' With no row selected this throws, and the earlier values of bol, omid and ohid are
             ' kept.
             With lvIDF.SelectedItems(0)
-                bol = .SubItems(5).Text
+                bol = .SubItems(3).Text
                 ' The sub-item text is converted to Integer on assignment.
                 omid = .SubItems(6).Text
                 ohid = .SubItems(7).Text
@@ -55,7 +57,7 @@ Public Class frmIDFToSubmit
             Dim houseTrackingForm As New HouseTracking(bol, ohid, omid, "IDF")
             houseTrackingForm.Show(MainForm1)
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 

@@ -6,6 +6,7 @@ Partial Public Class frmotherexpenses
     Inherits System.Windows.Forms.Form
 
     Private Sub cboYard_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboYard.SelectedIndexChanged
+        If cboYard.SelectedItem Is Nothing Then Exit Sub
         yardID = (CType(cboYard.SelectedItem, yard)).yardid
     End Sub
 
@@ -49,7 +50,12 @@ Partial Public Class frmotherexpenses
                     If DeleteContainerFlag = True Then
 
                         ContainerId = e.Item.SubItems(2).Text
-                        shipcont.DeleteTransactionContainer(ContainerId)
+                        If Not shipcont.DeleteTransactionContainer(ContainerId) Then
+                            ' Still linked, so the tick is put back.
+                            DeleteContainerFlag = False
+                            e.Item.Checked = True
+                            DeleteContainerFlag = True
+                        End If
 
                     End If
 
@@ -58,7 +64,7 @@ Partial Public Class frmotherexpenses
                 End If
 
             Catch ex As Exception
-
+                MessageBox.Show(ex.Message)
             End Try
         End If
     End Sub
@@ -69,6 +75,7 @@ Partial Public Class frmotherexpenses
         If omid > 0 Then
             Dim frmCont As New UIContainers(omid, txtBLNo.Text)
             frmCont.ShowDialog()
+            frmCont.Dispose()
             fill_ListviewContainer()
         End If
     End Sub
@@ -178,7 +185,10 @@ Partial Public Class frmotherexpenses
 
             End If
         Catch ex As Exception
-
+            omid = 0
+            ohid = 0
+            clientid = 0
+            portCallID = 0
         End Try
 
     End Sub
@@ -240,9 +250,9 @@ Partial Public Class frmotherexpenses
     Private Sub chkbxBillable_CheckedChanged(sender As Object, e As EventArgs) Handles chkbxBillable.CheckedChanged
         Try
             If cboExpDescription.Text.Length > 0 Then
-                ' The match on "transport" ignores case. Both sides of And are evaluated, so text
-                ' with no selected charge throws and leaves the panel as it was.
-                If chkbxBillable.Checked = True And Not CType(cboExpDescription.SelectedItem, charge).Account.accountName.ToLower.Contains("transport") Then
+                ' The match on "transport" ignores case. The charge is read only while checked, so
+                ' text with no selected charge throws and leaves the panel as it was only then.
+                If chkbxBillable.Checked = True AndAlso Not CType(cboExpDescription.SelectedItem, charge).Account.accountName.ToLower.Contains("transport") Then
                     pnlCustomerAccount.Visible = True
                 Else
                     pnlCustomerAccount.Visible = False
@@ -426,11 +436,11 @@ Partial Public Class frmotherexpenses
                     Exit Sub
                 End If
             End If
-            If CDec(lblCurrentBalance.Text) = 0 Or CDec(txtAmount.Text) > CDec(lblCurrentBalance.Text) Then
+            If CDec(lblCurrentBalance.Text) = 0 Or (txtAmount.Text <> "" AndAlso CDec(txtAmount.Text) > CDec(lblCurrentBalance.Text)) Then
                 MsgBox("No petty cash or not enough", vbInformation, "Petty Cash")
                 Exit Sub
             End If
-            If txtAmount.Text = "" Or cboExpDescription.Text = "" Then
+            If txtAmount.Text = "" Or cboExpDescription.Text = "" Or cboRecipient.Text = "" Then
                 MessageBox.Show("Please enter value", "Value Required")
                 Exit Sub
             ElseIf pnlCustomerAccount.Visible = True And txtHouseBL.Text = "" Then
@@ -510,7 +520,7 @@ Partial Public Class frmotherexpenses
             txtHouseBL.Text = ""
             pnlCarNumbers.Visible = False
         Catch ex As Exception
-
+            If transid = 0 Then lblSaveResults.Text = "Save Unsuccessful"
         End Try
     End Sub
 
@@ -577,7 +587,7 @@ Partial Public Class frmotherexpenses
                 carnumber = CboCarNumber.Text.ToUpper
                 cvab.VehicleReg = carnumber
                 cvab.description = "Truck"
-                cvab.InternalVehicle = True
+                cvab.InternalVehicle = chkbxCompanytruck.Checked
                 cvab.addcarnumber(cboDriver.Text)
                 cvab.add_destination(cboDestination.Text)
             Else
@@ -598,7 +608,7 @@ Partial Public Class frmotherexpenses
             btnDelete.Enabled = False
             txtHouseBL.Text = ""
         Catch ex As Exception
-
+            lblSaveResults.Text = "Update Unsuccessful"
         End Try
     End Sub
 
