@@ -37,10 +37,7 @@ Partial Public Class UIPettyCashRequest
             End If
 
         Catch ex As Exception
-            clientid = 0
-            ohid = 0
-            pnlClientname.Visible = False
-            MsgBox(ex.Message, MsgBoxStyle.Information, "Bill of Lading")
+            houseLookupFailed(ex, pnlClientname)
         End Try
 
 
@@ -56,6 +53,17 @@ Partial Public Class UIPettyCashRequest
         Catch ex As Exception
 
         End Try
+    End Sub
+
+    ''' <summary>
+    ''' A bill of lading lookup that throws forgets the client and house, hides the client panel
+    ''' and shows the error.
+    ''' </summary>
+    Private Sub houseLookupFailed(ByVal ex As Exception, ByVal pnlClient As System.Windows.Forms.Panel)
+        clientid = 0
+        ohid = 0
+        pnlClient.Visible = False
+        MsgBox(ex.Message, MsgBoxStyle.Information, "Bill of Lading")
     End Sub
 
     Private Sub saveContainerNumberRequest()
@@ -164,10 +172,7 @@ Partial Public Class UIPettyCashRequest
                 End If
             End If
         Catch ex As Exception
-            clientid = 0
-            ohid = 0
-            pnlClientname.Visible = False
-            MsgBox(ex.Message, MsgBoxStyle.Information, "Bill of Lading")
+            houseLookupFailed(ex, pnlClientname)
         End Try
     End Sub
 
@@ -356,10 +361,7 @@ Partial Public Class UIPettyCashRequest
                 End If
             End If
         Catch ex As Exception
-            clientid = 0
-            ohid = 0
-            pnlClientname.Visible = False
-            MsgBox(ex.Message, MsgBoxStyle.Information, "Bill of Lading")
+            houseLookupFailed(ex, pnlClientname)
         End Try
 
     End Sub

@@ -71,10 +71,7 @@ Partial Public Class UIPettyCashRequest
                 End If
             End If
         Catch ex As Exception
-            clientid = 0
-            ohid = 0
-            pnlOPExpClient.Visible = False
-            MsgBox(ex.Message, MsgBoxStyle.Information, "Bill of Lading")
+            houseLookupFailed(ex, pnlOPExpClient)
         End Try
     End Sub
 

@@ -296,7 +296,6 @@ Public Class UIRequests
                 ' the user before this point.
                 Using fs As New System.IO.FileStream(SaveFileDialog1.FileName, System.IO.FileMode.Create)
                     fs.Write(vbytes, 0, vbytes.Length)
-                    fs.Close()
                 End Using
             End If
 

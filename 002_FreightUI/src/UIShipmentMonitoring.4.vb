@@ -74,7 +74,8 @@ Partial Public Class UIShipmentMonitoring
             dtpCCVRDateResolved.Value = Now.Date
             ' The note is appended on a check unless the remarks already hold it, and is not removed
             ' on uncheck.
-            If Not txtCCVRRemarks.Text.Contains(" PETITION RESOLVED ON " + dtpCCVRDateResolved.Value.ToString("dd - MM - yyyy")) Then txtCCVRRemarks.Text += " PETITION RESOLVED ON " + dtpCCVRDateResolved.Value.ToString("dd - MM - yyyy")
+            Dim resolvedNote As String = " PETITION RESOLVED ON " + dtpCCVRDateResolved.Value.ToString("dd - MM - yyyy")
+            If Not txtCCVRRemarks.Text.Contains(resolvedNote) Then txtCCVRRemarks.Text += resolvedNote
         Else
             pnlPetitionResolved.Visible = False
             dtpCCVRDateResolved.Value = "01-01-2001"

@@ -430,19 +430,16 @@ Partial Public Class UIShipmentMonitoring
 
         Dim trex As New trackingRelExam(New LansaVex.norrarix(NorrarixID_Exam, Nothing, "", Nothing, "", Nothing, Nothing, "", "", Nothing, Nothing, Nothing, Nothing, "", Nothing, Nothing, Nothing, Nothing, Nothing, True, Nothing, "", Nothing, 1, 0, 0, 0, 0, "", "", "", False, Date.MinValue, Date.MinValue, Nothing, "PREPAID", Nothing, Nothing, Date.MinValue, "", "", "", Nothing, "", "", "", "", "", Nothing), Date.MinValue, Date.MinValue, Date.MinValue, Date.MinValue, Nothing, "", Nothing, False, Date.MinValue, Nothing, 0, 0, Date.MinValue, Nothing, "", 0, 0, 0, Date.MinValue, "", False, "")
 
-        ' Scheduling works only on a Friday, and the date set is Friday plus one day. On other
-        ' days, unticking still removes the job, and the Friday message is shown either way.
+        ' Unticking removes the job on any day. Scheduling works only on a Friday, and the date
+        ' set is Friday plus one day; on other days the Friday message is shown either way.
+        If chkbxSaturday.Checked = False And NorrarixID_Exam > 0 Then
+            trex.RemoveFromSaturday()
+        End If
         If Now.Date.DayOfWeek = DayOfWeek.Friday Then
             If chkbxSaturday.Checked = True Then
                 trex.SetForSaturday(DateAdd(DateInterval.Day, 1, Now.Date))
-            ElseIf NorrarixID_Exam > 0 Then
-                trex.RemoveFromSaturday()
             End If
         Else
-            If chkbxSaturday.Checked = False And NorrarixID_Exam > 0 Then
-                trex.RemoveFromSaturday()
-            End If
-
             MsgBox("Please do this on Friday", MsgBoxStyle.Information, "Saturday Jobs")
         End If
 

@@ -148,15 +148,14 @@ Public Class UITransImportContainerNumbers
                         .CommandType = CommandType.StoredProcedure
                         .CommandText = "addshipmentcontainersOnly"
 
+                        ' The same command is reused for every row, so its parameters must be
+                        ' cleared or this row would add a second set.
                         .Parameters.Clear()
                         .Parameters.AddWithValue("pmasterid", Me.masterid)
                         .Parameters.AddWithValue("pcontainernumber", Me.containernumber)
                         .Parameters.AddWithValue("pcontainertype", Me.containertype)
                         .Parameters.AddWithValue("pLogID", Me.LogId)
                         .ExecuteNonQuery()
-                        ' The same command is reused for every row, so its parameters must be
-                        ' cleared or the next row would add a second set.
-                        .Parameters.Clear()
 
                     End With
 

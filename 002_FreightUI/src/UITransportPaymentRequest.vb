@@ -203,16 +203,13 @@ Public Class UITransportPaymentRequest
 
     Private Sub lnkOutsideTrucks_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkOutsideTrucks.LinkClicked
         Dim outsideFlag As Boolean = DeleteOutsideTruckFlag
-        Dim insideFlag As Boolean = DeleteInsideTruckFlag
         UIOutsideTrucks.ShowDialog()
         DeleteOutsideTruckFlag = False
-        DeleteInsideTruckFlag = False
         ' The list is rebuilt and re-ticked from stored data, so ticks not yet saved are lost
         ' after the dialog.
         fill_OutsideTrucks()
         loadOutsideList()
         DeleteOutsideTruckFlag = outsideFlag
-        DeleteInsideTruckFlag = insideFlag
     End Sub
 
     Private Sub btnSelectBL_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSelectBL.Click

@@ -380,18 +380,16 @@ Partial Public Class addBankDeposit
     End Sub
 
     Private Sub CboCrTransaction_SelectedIndexChanged(sender As Object, e As EventArgs) Handles CboCrTransaction.SelectedIndexChanged
-        ' Picking the same entry on both sides is refused by returning focus. The credit IDs are
+        CrAccountID = Nothing
+        CrAccountItemID = Nothing
+        ' Picking the same entry on both sides is refused by returning focus. The credit IDs stay
         ' cleared and the ledger button is disabled by this pass.
         If CboCrTransaction.Text = CboDrTransaction.Text Then
-            CrAccountID = Nothing
-            CrAccountItemID = Nothing
             btnLedgerTransaction.Enabled = False
             CboCrTransaction.Focus()
             Exit Sub
         End If
 
-        CrAccountID = Nothing
-        CrAccountItemID = Nothing
         CraccType = CType(CboCrTransaction.SelectedItem, accountItem).Account.accountType
         CrAccountID = CType(CboCrTransaction.SelectedItem, accountItem).Account.accountId
         CrAccountItemID = CType(CboCrTransaction.SelectedItem, accountItem).AccountItemId

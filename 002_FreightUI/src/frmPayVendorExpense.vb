@@ -87,13 +87,7 @@ Public Class frmPayVendorExpense
             ' A lone open invoice is taken as the selection, and the entry panel is enabled
             ' without a click.
             If lvInvoices.Items.Count = 1 Then
-                Dim item As ListViewItem = lvInvoices.Items(0)
-                lblContainerNo.Text = item.SubItems(7).Text
-                lblAmountDue.Text = item.SubItems(2).Text
-                lblAmountPaid.Text = 0
-                txtNotes.Text = item.SubItems(6).Text
-                lblExpenseId.Text = item.SubItems(4).Text
-                lblMasterID.Text = item.SubItems(5).Text
+                showInvoice(lvInvoices.Items(0))
 
                 pnlMain.Enabled = True
             End If
@@ -108,16 +102,21 @@ Public Class frmPayVendorExpense
         ' and the read throws.
         pnlMain.Enabled = True
         Try
-            Dim item As ListViewItem = lvInvoices.SelectedItems(0)
-            lblContainerNo.Text = item.SubItems(7).Text
-            lblAmountDue.Text = item.SubItems(2).Text
-            lblAmountPaid.Text = 0
-            txtNotes.Text = item.SubItems(6).Text
-            lblExpenseId.Text = item.SubItems(4).Text
-            lblMasterID.Text = item.SubItems(5).Text
+            showInvoice(lvInvoices.SelectedItems(0))
         Catch ex As Exception
 
         End Try
+    End Sub
+    ''' <summary>
+    ''' Shows the invoice row in the entry fields, by the sub-item indexes set in loadinvoices.
+    ''' </summary>
+    Private Sub showInvoice(ByVal item As ListViewItem)
+        lblContainerNo.Text = item.SubItems(7).Text
+        lblAmountDue.Text = item.SubItems(2).Text
+        lblAmountPaid.Text = 0
+        txtNotes.Text = item.SubItems(6).Text
+        lblExpenseId.Text = item.SubItems(4).Text
+        lblMasterID.Text = item.SubItems(5).Text
     End Sub
     Private Sub myerrors()
         If cboVendor.Text = "" Then

@@ -87,7 +87,7 @@ Partial Public Class frmotherexpensesMulti
                         ' number in the list.
                         Me.txtContainerNumber.Text = aItem.containerNumber
                         ' Column 1 must hold a numeric shipment container id. A non-numeric value
-                        ' throws, and the catch below stops the ticking and passes the error on.
+                        ' throws, which stops the ticking and passes the error on.
                         If (aItem.shipmentcontainerid = CDbl(lvContainers.Items.Item(i).SubItems(1).Text)) Then
                             Me.lvContainers.Items(i).Checked = True
                             ' Column 2 takes the link id so that row can be matched to its saved
@@ -98,10 +98,8 @@ Partial Public Class frmotherexpensesMulti
                     Next
                 Next
             End If
+        Finally
             Me.DeleteContainerFlag = True
-        Catch ex As Exception
-            Me.DeleteContainerFlag = True
-            Throw
         End Try
     End Sub
 
