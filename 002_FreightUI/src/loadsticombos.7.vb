@@ -5,9 +5,10 @@ Partial Public Class loadsticombos
 
 #Region "Trackings"
     ''' <summary>
-    ''' Fills cbo with consolidation tracking statuses. Every loader here follows the same
-    ''' pattern: clear, select, add, then bind. Any exception inside the Try is swallowed, so the
-    ''' caller cannot tell a failed load from an empty one.
+    ''' Fills cbo with consolidation tracking statuses. Most loaders here follow the same
+    ''' pattern: clear, select, add, then bind; the two grid-column loaders select first and keep
+    ''' their items when the select fails. No loader rethrows: the Catch shows the error where the
+    ''' select method fails silently, and shows no box where that method shows its own message.
     ''' </summary>
     Public Sub loadFreeHandShipmentStatus(ByVal cbo As Stimulsoft.Controls.StiComboBox)
         Try
@@ -28,6 +29,7 @@ Partial Public Class loadsticombos
             cbo.DisplayMember = "TrackingStatus"
             cbo.ValueMember = "TrackingStatus"
         Catch ex As Exception
+            MsgBox(ex.Message)
 
         End Try
     End Sub
@@ -49,6 +51,7 @@ Partial Public Class loadsticombos
             cbo.DisplayMember = "containerStatus"
             cbo.ValueMember = "containerStatus"
         Catch ex As Exception
+            MsgBox(ex.Message)
 
         End Try
     End Sub
@@ -104,6 +107,7 @@ Partial Public Class loadsticombos
             cbo.DisplayMember = "ShippinglineStatus"
             cbo.ValueMember = "ShippinglineStatus"
         Catch ex As Exception
+            MsgBox(ex.Message)
 
         End Try
     End Sub
@@ -219,6 +223,7 @@ Partial Public Class loadsticombos
             cbo.DisplayMember = "clientcombo"
             cbo.ValueMember = "clientid"
         Catch ex As Exception
+            MsgBox(ex.Message)
 
         End Try
     End Sub
@@ -258,6 +263,7 @@ Partial Public Class loadsticombos
                 cbo.ValueMember = "shippingagentid"
             End If
         Catch ex As Exception
+            cbo.Tag = Nothing
 
         End Try
     End Sub
@@ -349,10 +355,11 @@ Partial Public Class loadsticombos
         Try
             Dim charge As LansaVex.charge = New LansaVex.charge(0, "", "", Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, "", "", Nothing, Nothing, Nothing, "", False, Nothing)
 
+            Dim mylist As ArrayList = charge.selectAllcharges(curId)
+            If mylist Is Nothing Then Exit Sub
             ' Clearing the column items affects every row that uses this column, not just a
             ' single cell.
             cbo.Items.Clear()
-            Dim mylist As ArrayList = charge.selectAllcharges(curId)
             For Each charge1 As LansaVex.charge In mylist
                 cbo.Items.Add(charge1)
             Next
@@ -387,8 +394,9 @@ Partial Public Class loadsticombos
         Try
             Dim charge As LansaVex.charge = New LansaVex.charge(0, "", "", Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, "", "", Nothing, Nothing, Nothing, "", False, Nothing)
 
-            cbo.Items.Clear()
             Dim mylist As ArrayList = charge.selectExpenseCharges(curId)
+            If mylist Is Nothing Then Exit Sub
+            cbo.Items.Clear()
             For Each charge1 As LansaVex.charge In mylist
                 cbo.Items.Add(charge1)
             Next
