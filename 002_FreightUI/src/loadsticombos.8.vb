@@ -7,8 +7,8 @@ Partial Public Class loadsticombos
 
 
     ''' <summary>
-    ''' Every load method swallows its exceptions, so a failed query leaves the list empty or partly
-    ''' filled and shows no message.
+    ''' Most load methods swallow their exceptions, so a failed query leaves the list empty or partly
+    ''' filled; the only message is the one the select method itself shows, if any.
     ''' </summary>
     Public Sub loadExportExpenseCharges(ByVal cbo As StiComboBox)
 
@@ -140,9 +140,9 @@ Partial Public Class loadsticombos
 
         Try
             Dim tft As New freightsetup(Nothing, Nothing, Nothing, Nothing, Nothing, Nothing)
-            ' Items are cleared only when some exist.
+            ' Items are cleared only when some exist and no list is bound.
             If cbo.Items.Count > 0 Then
-                cbo.Items.Clear()
+                If cbo.DataSource Is Nothing Then cbo.Items.Clear()
             End If
             Dim li As ArrayList = tft.selectFreightSetup
             ' An empty result leaves any earlier DataSource bound, so the list keeps its old
@@ -221,7 +221,7 @@ Partial Public Class loadsticombos
                 cbo.ValueMember = "Value"
             End If
         Catch ex As Exception
-            ' Unlike the other loaders, failures here are reported to the user.
+            ' Failures here are reported to the user.
             MessageBox.Show("Error updating combo box: " & ex.Message)
         End Try
     End Sub
@@ -230,7 +230,7 @@ Partial Public Class loadsticombos
 
         Try
             Dim t As New containertype(0, "", "", "")
-            cbo.Items.Clear()
+            If cbo.DataSource Is Nothing Then cbo.Items.Clear()
             Dim c As ArrayList = t.selectcontainertype
             cbo.DataSource = c
             cbo.DisplayMember = "container"
@@ -243,7 +243,7 @@ Partial Public Class loadsticombos
 
         Try
             Dim t As New containertype(0, "", "", "")
-            cbo.Items.Clear()
+            If cbo.DataSource Is Nothing Then cbo.Items.Clear()
             Dim c As ArrayList = t.selectcontainertypeNone
             cbo.DataSource = c
             cbo.DisplayMember = "container"
@@ -314,7 +314,7 @@ Partial Public Class loadsticombos
 
         Try
             Dim t As New packagetype(0, "")
-            cbo.Items.Clear()
+            If cbo.DataSource Is Nothing Then cbo.Items.Clear()
             Dim c As ArrayList = t.selectpackagetypes
             cbo.DataSource = c
             cbo.DisplayMember = "packagetypename"
@@ -327,7 +327,7 @@ Partial Public Class loadsticombos
 
         Try
             Dim t As New packagetype(0, "")
-            cbo.Items.Clear()
+            If cbo.DataSource Is Nothing Then cbo.Items.Clear()
             Dim c As ArrayList = t.selectpackagetypeNone
             cbo.DataSource = c
             cbo.DisplayMember = "packagetypename"
@@ -410,7 +410,7 @@ Partial Public Class loadsticombos
             cbo.ValueMember = "vehiclemodelid"
             cbo.DisplayMember = "Vehiclemodel"
         Catch ex As Exception
-
+            MessageBox.Show("Error loading vehicle models: " & ex.Message)
         End Try
     End Sub
 
