@@ -37,10 +37,10 @@ Partial Public Class loadsticombos
             ' default week start here is Sunday, so this is the number of Sundays in the range
             ' after startDate.
             Dim weeks As Integer = DateDiff(DateInterval.WeekOfYear, startDate, endDate)
-            ' With Monday as the week start, this is the number of Mondays after startDate.
-            ' Example: Monday to the next Monday gives 8 days, 1 Sunday and 1 Monday, so 8 - 1 - 1
+            ' With Saturday as the week start, this is the number of Saturdays after startDate.
+            ' Example: Monday to the next Monday gives 8 days, 1 Sunday and 1 Saturday, so 8 - 1 - 1
             ' = 6. If endDate is before startDate, every term goes negative.
-            Dim weekend As Integer = DateDiff(DateInterval.WeekOfYear, startDate, endDate, FirstDayOfWeek.Monday)
+            Dim weekend As Integer = DateDiff(DateInterval.WeekOfYear, startDate, endDate, FirstDayOfWeek.Saturday)
             Dim totalWorkingDays As Integer = totalDays - weeks - weekend
 
             Return totalWorkingDays
