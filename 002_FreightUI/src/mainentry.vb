@@ -99,7 +99,7 @@ abort:
             Application.SetCompatibleTextRenderingDefault(False)
 
             If Not IO.Directory.Exists(AppDir + "\2084") Then IO.Directory.CreateDirectory(AppDir + "\2084")
-            If Not IO.File.Exists(AppDir + "\2084\sendoc.pdf") Then IO.File.Create(AppDir + "\2084\sendoc.pdf")
+            If Not IO.File.Exists(AppDir + "\2084\sendoc.pdf") Then IO.File.Create(AppDir + "\2084\sendoc.pdf").Close()
             If Not IO.Directory.Exists(AppDir + "\SFO") Then IO.Directory.CreateDirectory(AppDir + "\SFO")
 
             Try
@@ -139,7 +139,7 @@ abort:
                     Application.Run(New UIInitialForm("1"))
                 End If
             Else
-                If cn.ConnSource = "Registry" Then
+                If cn.ConnSource = "Registry" AndAlso LansaVex.regAccess.GetKeyValue("AppSettings", "svr") Is Nothing Then
                     If LansaVex.regAccess.GetKeyValue("AppSettings", "svr") Is Nothing Then
                         LansaVex.regAccess.CreateApplicationRegistryKey()
                         LansaVex.regAccess.CreateKey("AppSettings")
@@ -165,6 +165,8 @@ abort:
                                 writer.Close()
                             End If
                             Application.Run(New UIInitialForm("2"))
+                        ElseIf CheckKey() = True Then
+                            Application.Run(New LoginForm)
                         End If
                     Else
                         ' Any source other than Registry goes through the fren.mgf licence check
