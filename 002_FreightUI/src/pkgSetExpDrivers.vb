@@ -264,6 +264,8 @@ Public Class pkgSetExpDrivers
             End If
         Catch ex As Exception
 
+        Finally
+            If MyConnection IsNot Nothing Then MyConnection.Close()
         End Try
     End Sub
     Dim drivername, licensenumber, vehiclenumber As String
@@ -339,6 +341,8 @@ Public Class pkgSetExpDrivers
                 Me.Close()
             End If
         Catch ex As Exception
+            cmd.Parameters.Clear()
+            If con._cn IsNot Nothing Then con._cn.Close()
             MsgBox(ex.Message, MsgBoxStyle.Information, "Error Saving")
 
         End Try
