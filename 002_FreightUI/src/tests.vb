@@ -114,7 +114,7 @@ Public Class tests
             doc.Save("c:\SFO\datasource.mgf")
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
 
 
@@ -159,6 +159,7 @@ Public Class tests
             TextBox1.Text = database & server & port & username & password
 
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
 
