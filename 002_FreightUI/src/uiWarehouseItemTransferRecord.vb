@@ -55,7 +55,7 @@ Public Class UIWarehouseItemTransferRecord
                 counter += 1
             Next
         Catch ex As Exception
-
+            MsgBox("Unable to load records: " & ex.Message)
         End Try
     End Sub
 
@@ -84,7 +84,9 @@ Public Class UIWarehouseItemTransferRecord
 
     Private Sub deleteInfo()
         Dim collect As New LansaVex.itemcollected(0, Nothing, 0, Date.MinValue, Nothing)
-        ' collectID is 0 until a row has been picked.
+        ' collectID is read again from the row now selected; it stays 0 when no row is selected.
+        collectID = 0
+        lvItems_Click(Nothing, EventArgs.Empty)
         collect.collectedID = collectID
         Dim ret As Integer = collect.deleteitemcollected
 
