@@ -110,7 +110,7 @@ Public Class UIInvoiceListTransport
             _client = row.SubItems(2).Text
             _clientid = CInt(row.SubItems(9).Text)
             _logID = CInt(row.SubItems(3).Text)
-            _invoice = (row.SubItems(2).Text)
+            _invoice = (row.SubItems(1).Text)
             _invdate = CDate(row.SubItems(4).Text)
             row = Nothing
 
@@ -243,8 +243,8 @@ Public Class UIInvoiceListTransport
                 Return
             End If
             Fill_List_Currency()
-            If lvInvoices.Items.Count = 0 Then
-                ' With an empty list there is no row to act on, so these stay disabled.
+            If lvInvoices.SelectedItems.Count = 0 Then
+                ' With no row selected there is no row to act on, so these stay disabled.
                 Me.tsBtnDeleteInvoice.Enabled = False
                 tsEditBill.Enabled = False
             End If
@@ -276,6 +276,9 @@ Public Class UIInvoiceListTransport
 
     Private Sub tsBtnDeleteInvoice_Click(sender As Object, e As EventArgs) Handles tsBtnDeleteInvoice.Click, cmsDeleteInvoice.Click
         Try
+            ' The context menu item has no enable rule of its own, so it follows the Delete
+            ' button's: user group, and a row clicked since the last refresh.
+            If Not tsBtnDeleteInvoice.Enabled Then Exit Sub
             ' Invoices with any payment cannot be deleted.
             If _amountpaid > 0 Then
                 MsgBox("Part Payment Made, cannot delete invoice", MsgBoxStyle.Information, "Cannot Delete")
@@ -288,7 +291,7 @@ Public Class UIInvoiceListTransport
                     Dim I As New clientinvoice(_invoiceid, 0D, Nothing, Nothing, Nothing, "", Date.MinValue, "", "", 0D, 0D, "", 0D, 0D, Nothing, Nothing, Nothing, Date.MinValue, 0D, Nothing, Nothing, 0D, 0D, Date.MinValue, Nothing, 0D, Nothing, "", 0, False, Nothing)
                     I.deleteclientinvoiceTransport()
                     ' Refreshing through the button runs the date check again and disables Delete
-                    ' when the list becomes empty.
+                    ' until a row is clicked again.
                     Me.btnRefresh.PerformClick()
                 End If
 
