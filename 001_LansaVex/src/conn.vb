@@ -63,7 +63,7 @@ Public Class conn
             numberOfSundayEndDays = DateDiff(DateInterval.WeekOfYear, startDate, endDate, FirstDayOfWeek.Sunday)
 
             'get the number of saturday working days between the days
-            numberOfWeekEndDays = DateDiff(DateInterval.WeekOfYear, startDate, endDate, FirstDayOfWeek.Monday)
+            numberOfWeekEndDays = DateDiff(DateInterval.WeekOfYear, startDate, endDate, FirstDayOfWeek.Saturday)
 
             'Total Days - Weekend Days = Working Days
             numberOfWorkingDays = (numberOfDays - numberOfSundayEndDays - numberOfWeekEndDays)

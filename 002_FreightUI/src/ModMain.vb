@@ -271,7 +271,7 @@ Module ModMain
 
     ''' <summary>
     ''' Counts days from startDate to endDate, both inclusive, minus the two week-start counts
-    ''' below. Monday to the Friday of the following week: 12 days, one Sunday and one Monday
+    ''' below. Monday to the Friday of the following week: 12 days, one Sunday and one Saturday
     ''' crossed, 12 - 1 - 1 = 10. endDate is expected on or after startDate. Any exception makes the
     ''' function return 0.
     ''' </summary>
@@ -281,9 +281,9 @@ Module ModMain
 
             Dim TotalDaysCount As Integer = CInt(DateDiff(DateInterval.Day, startDate, endDate) + 1)
             ' WeekOfYear counts week starts after startDate up to endDate. These are Sundays here,
-            ' the default first day, and Mondays on the next line.
+            ' the default first day, and Saturdays on the next line.
             Dim TotalWeekEndCount As Integer = CInt(DateDiff(DateInterval.WeekOfYear, startDate, endDate))
-            Dim TotalSaturdayCount As Integer = CInt(DateDiff(DateInterval.WeekOfYear, startDate, endDate, FirstDayOfWeek.Monday))
+            Dim TotalSaturdayCount As Integer = CInt(DateDiff(DateInterval.WeekOfYear, startDate, endDate, FirstDayOfWeek.Saturday))
             Dim WorkingDaysCount As Integer = TotalDaysCount - TotalWeekEndCount - TotalSaturdayCount
 
             Return WorkingDaysCount
