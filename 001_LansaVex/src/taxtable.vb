@@ -155,7 +155,7 @@ Public Class taxtable
                 End With
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         Finally
             If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
@@ -183,7 +183,7 @@ Public Class taxtable
                 End With
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         Finally
             If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
