@@ -105,8 +105,6 @@ Public Class UIContainers
         txtContainerNo.Text = ""
 
         txtSealNumber.Text = ""
-        ' The container types are cleared before loadcombos refills them.
-        cboContainerType.Items.Clear()
 
         Call loadcombos()
         cboStatus.Text = "FULL"

@@ -224,7 +224,6 @@ Public Class UITransportContainers
         txtVolume.Text = 0
         txtContainerNo.Text = ""
         txtSealNumber.Text = "NA"
-        cboContainerType.Items.Clear()
         Call loadcombos()
     End Sub
     Private Sub loadcombos()

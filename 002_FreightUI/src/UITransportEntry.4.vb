@@ -275,8 +275,6 @@ Partial Public Class UITransportEntry
         nudNoOfUnits.Text = 1
         lblId.Text = 0
         txtContainerNo.Text = ""
-        ' The container type list is emptied before loadcombos runs again.
-        cboContainerType.Items.Clear()
         loadcombos()
         txtDescription.Text = ""
         nudNoOfPkgs.Value = 1
