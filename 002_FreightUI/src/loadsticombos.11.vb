@@ -104,8 +104,9 @@ Partial Public Class loadsticombos
             Dim chagesObj As New productItem
             Dim chargeList As ArrayList = New ArrayList
 
-            cbo.Items.Clear()
             chargeList = Await chagesObj.selectProductCharges
+            If chargeList Is Nothing Then Exit Sub
+            cbo.Items.Clear()
             For Each charge As productItem In chargeList
                 cbo.Items.Add(charge)
             Next

@@ -171,8 +171,8 @@ Partial Public Class loadsticombos
 
         Try
             Dim data As New LansaVex.destination(0, "", 0, 0)
-            cbo.Items.Clear()
             results = data.selectdestination
+            If results IsNot Nothing Then cbo.Items.Clear()
             For Each ele In results
                 cbo.Items.Add(ele)
             Next
@@ -343,8 +343,8 @@ Partial Public Class loadsticombos
 
         Try
             Dim data As New LansaVex.employee(0, "", "", "", "", "", "", Nothing, Nothing, "", "", "", "", "", "", "", "", "", Nothing, Nothing, myobj, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, "", "ON DUTY", Nothing, Nothing, "", Nothing, myobj, "", Nothing, "", False, False, "", "", "", "", "", False, False)
-            cbo.Items.Clear()
             results = data.selectemployee
+            If results IsNot Nothing Then cbo.Items.Clear()
             For Each ele In results
                 cbo.Items.Add(ele)
             Next

@@ -136,8 +136,9 @@ Partial Public Class loadsticombos
         Dim employees As ArrayList
         Try
             employeeObj = New employee(0, "", "", "", "", "", "", Nothing, Nothing, "", "", "", "", "", "", "", "", "", Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, "", "ON DUTY", Nothing, Nothing, "", Nothing, Nothing, "", Nothing, "", False, False, "", "", "", "", "", False, False)
-            cbo.Items.Clear()
             employees = employeeObj.SelectGCNETEmployees()
+            If employees Is Nothing Then Exit Sub
+            cbo.Items.Clear()
             For Each msg As LansaVex.employee In employees
                 cbo.Items.Add(msg)
             Next

@@ -5,7 +5,7 @@ Partial Public Class loadsticombos
 
     ''' <summary>
     ''' Every failure in these loaders is swallowed, so a failed load shows up only as an empty or
-    ''' partly filled list.
+    ''' partly filled list, or, in the grid-column loaders, as the old items kept.
     ''' </summary>
     Sub loadEmployeesNotOnPayRoll(ByVal cbo As StiComboBox)
         Try
@@ -224,9 +224,10 @@ Partial Public Class loadsticombos
     Sub loadCarNumbers(ByVal cbo As System.Windows.Forms.DataGridViewComboBoxColumn) '--populate vehicle plate No.
         Try
             Dim data As New logcompanyvehicle
+            Dim vegetables As ArrayList = data.selectcarnumber()
+            If vegetables Is Nothing Then Exit Sub
             cbo.DataSource = Nothing
             cbo.Items.Clear()
-            Dim vegetables As ArrayList = data.selectcarnumber()
 
             For Each veggie As logcompanyvehicle In vegetables
                 cbo.Items.Add(veggie)
@@ -262,9 +263,10 @@ Partial Public Class loadsticombos
     Sub loadOutSideCarNumbers(ByVal cbo As System.Windows.Forms.DataGridViewComboBoxColumn) '--populate vehicle plate No.
         Try
             Dim data As New outsidetruck
+            Dim vegetables As ArrayList = data.selectoutsidetruck()
+            If vegetables Is Nothing Then Exit Sub
             cbo.DataSource = Nothing
             cbo.Items.Clear()
-            Dim vegetables As ArrayList = data.selectoutsidetruck()
 
             For Each veggie As outsidetruck In vegetables
                 cbo.Items.Add(veggie)

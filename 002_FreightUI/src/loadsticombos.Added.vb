@@ -33,9 +33,9 @@ Partial Public Class loadsticombos
 
     Private Sub fillColumn(ByVal col As DataGridViewComboBoxColumn, ByVal items As ArrayList, ByVal display As String, ByVal value As String)
         Try
+            If items Is Nothing Then Exit Sub
             col.DataSource = Nothing
             col.Items.Clear()
-            If items Is Nothing Then Exit Sub
             col.DataSource = items
             col.DisplayMember = display
             col.ValueMember = value
