@@ -146,7 +146,9 @@ Public Class UIFreightInvoiceList
         End If
         _ar = cat.selectFreightInvoiceList(dtpFrom.Value.Date, dtpTo.Value.Date)
         fill_Listview1()
-        If lvInvoices.Items.Count = 0 Then
+        ' The fill clears the list, so no row is selected: delete stays off until a row is
+        ' clicked again.
+        If lvInvoices.SelectedItems.Count = 0 Then
             tsBtnDeleteInvoice.Enabled = False
         End If
     End Sub
@@ -154,6 +156,10 @@ Public Class UIFreightInvoiceList
         frmFreightInvoice.ShowDialog()
     End Sub
     Private Sub tsBtnDeleteInvoice_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tsBtnDeleteInvoice.Click
+        ' Under Mono, PerformClick (the Delete key's path) raises Click even while the button is
+        ' disabled, so the handler follows the button's enable rule itself: a row clicked since
+        ' the last refresh.
+        If Not tsBtnDeleteInvoice.Enabled Then Exit Sub
         ' A nonzero paid amount blocks deletion. This relies on the fields set by the last row
         ' selection.
         If _amountpaid > 0 Then
@@ -327,5 +333,7 @@ Public Class UIFreightInvoiceList
 
         _ar = cat.selectFreightInvoiceDocNo()
         fill_Listview1()
+        ' As after a refresh, delete stays off until a row of the new list is clicked.
+        tsBtnDeleteInvoice.Enabled = False
     End Sub
 End Class

@@ -302,9 +302,10 @@ Public Class UIInvoiceListCurrency
                 MsgBox("Search from minimum date to maximum date", MsgBoxStyle.Information, "Search")
             Else
                 Fill_List_Currency()
-                ' An empty result disables only edit and delete. The print and payment buttons
-                ' keep their previous state.
-                If lvInvoices.Items.Count = 0 Then
+                ' The fill clears the list, so no row is selected: edit and delete stay disabled
+                ' until a row is clicked again. The print and payment buttons keep their previous
+                ' state.
+                If lvInvoices.SelectedItems.Count = 0 Then
                     tsBtnDeleteInvoice.Enabled = False
                     tsEditBill.Enabled = False
 
@@ -340,6 +341,10 @@ Public Class UIInvoiceListCurrency
 
     Private Sub tsBtnDeleteInvoice_Click(sender As Object, e As EventArgs) Handles tsBtnDeleteInvoice.Click
         Try
+            ' Under Mono, PerformClick (the Delete key's path) raises Click even while the button is
+            ' disabled, so the handler follows the button's enable rule itself: user group, and a row
+            ' clicked since the last refresh.
+            If Not tsBtnDeleteInvoice.Enabled Then Exit Sub
             ' The paid amount checked here is the one captured when the row was selected. It is
             ' not read again before deleting.
             If _amountpaid > 0 Then

@@ -259,8 +259,9 @@ Public Class UIInvoiceUKAdminFeeList
                 Exit Sub
             End If
             Call Fill_List_Currency()
-            If lvInvoices.Items.Count = 0 Then
-                ' No rows means no selection, so delete is switched off.
+            If lvInvoices.SelectedItems.Count = 0 Then
+                ' The fill clears the list, so no row is selected: delete stays off until a row is
+                ' clicked again.
                 tsBtnDeleteInvoice.Enabled = False
             End If
         Catch ex As Exception
@@ -289,6 +290,10 @@ Public Class UIInvoiceUKAdminFeeList
     End Sub
     Private Sub tsBtnDeleteInvoice_Click(sender As Object, e As System.EventArgs) Handles tsBtnDeleteInvoice.Click
         Try
+            ' Under Mono, PerformClick (the Delete key's path) raises Click even while the button is
+            ' disabled, so the handler follows the button's enable rule itself: user group, and a row
+            ' clicked since the last refresh.
+            If Not tsBtnDeleteInvoice.Enabled Then Exit Sub
             ' Deletion is allowed only while no payment has been recorded against the invoice.
             If _amountpaid > 0 Then
                 MsgBox("Part Payment Made, cannot delete invoice", vbInformation, "Cannot Delete")

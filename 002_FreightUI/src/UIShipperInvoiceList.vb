@@ -332,8 +332,9 @@ Public Class UIShipperInvoiceList
                 Exit Sub
             End If
             Fill_List_Currency()
-            ' With no rows there is nothing to act on.
-            If lvInvoices.Items.Count = 0 Then
+            ' The fill clears the list, so no row is selected: there is nothing to act on until a
+            ' row is clicked again.
+            If lvInvoices.SelectedItems.Count = 0 Then
                 tsBtnDeleteInvoice.Enabled = False
                 tsEditBill.Enabled = False
             End If
@@ -373,6 +374,10 @@ Public Class UIShipperInvoiceList
 
     Private Sub tsBtnDeleteInvoice_Click(sender As Object, e As EventArgs) Handles tsBtnDeleteInvoice.Click
         Try
+            ' Under Mono, PerformClick (the Delete key's path) raises Click even while the button is
+            ' disabled, so the handler follows the button's enable rule itself: user group, and a row
+            ' clicked since the last refresh.
+            If Not tsBtnDeleteInvoice.Enabled Then Exit Sub
             ' Any recorded payment blocks deletion. The amount is the one read when the row was
             ' selected.
             If (_amountpaid > 0.0) Then
