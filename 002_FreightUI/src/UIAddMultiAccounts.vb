@@ -89,6 +89,8 @@ Public Class UIAddMultiAccounts
 
         Catch ex As Exception
 
+        Finally
+            If MyConnection IsNot Nothing Then MyConnection.Close()
         End Try
 
     End Sub
@@ -247,6 +249,7 @@ Public Class UIAddMultiAccounts
                 Me.Close()
             End If
         Catch ex As Exception
+            If con._cn IsNot Nothing Then con._cn.Close()
             MessageBox.Show(ex.Message, "Something went wrong.", MessageBoxButtons.OK)
         Finally
             ' Runs even when a call fails, so the shared cmd starts the next save without a failed

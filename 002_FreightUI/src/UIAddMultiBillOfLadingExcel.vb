@@ -75,6 +75,8 @@ Public Class UIAddMultiBillOfLadingExcel
             End If
         Catch ex As Exception
 
+        Finally
+            If MyConnection IsNot Nothing Then MyConnection.Close()
         End Try
     End Sub
 
@@ -144,6 +146,8 @@ Public Class UIAddMultiBillOfLadingExcel
                 Me.Close()
             End If
         Catch myerror As MySqlException
+            cmd.Parameters.Clear()
+            If con._cn IsNot Nothing Then con._cn.Close()
             ' Only MySqlException is caught and shown here.
             MessageBox.Show(myerror.Message, "Something went wrong.", MessageBoxButtons.OK)
         End Try

@@ -54,6 +54,8 @@ Public Class UIAddMultiClients
                 btnSaveContainers.Enabled = True
             End If
         Catch ex As Exception
+        Finally
+            If MyConnection IsNot Nothing Then MyConnection.Close()
         End Try
     End Sub
 
@@ -131,6 +133,8 @@ Public Class UIAddMultiClients
                 Me.Close()
             End If
         Catch ex As Exception
+            cmd.Parameters.Clear()
+            If con._cn IsNot Nothing Then con._cn.Close()
             MessageBox.Show(ex.Message, "Something went wrong.", MessageBoxButtons.OK)
         End Try
     End Sub

@@ -95,6 +95,8 @@ Public Class UIAddMultiEmployees
 
         Catch ex As Exception
 
+        Finally
+            If MyConnection IsNot Nothing Then MyConnection.Close()
         End Try
     End Sub
 
@@ -183,6 +185,8 @@ Public Class UIAddMultiEmployees
                 Me.Close()
             End If
         Catch ex As Exception
+            cmd.Parameters.Clear()
+            If con._cn IsNot Nothing Then con._cn.Close()
             MessageBox.Show(ex.Message, "Something went wrong.", MessageBoxButtons.OK)
         End Try
     End Sub

@@ -101,6 +101,8 @@ Public Class UIImportFixedAssetsExcel
             End If
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Something went wrong.", MessageBoxButtons.OK)
+        Finally
+            If con._cn IsNot Nothing Then con._cn.Close()
         End Try
     End Sub
 

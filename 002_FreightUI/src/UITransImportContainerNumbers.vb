@@ -169,6 +169,7 @@ Public Class UITransImportContainerNumbers
 
             End If
         Catch ex As Exception
+            If con._cn IsNot Nothing Then con._cn.Close()
             MessageBox.Show(ex.Message, "Something went wrong.", MessageBoxButtons.OK)
         End Try
     End Sub
