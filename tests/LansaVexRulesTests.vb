@@ -23,6 +23,7 @@ Public Class LansaVexRulesTests
     Public Sub WorkingDays_LeaveOutTheWeekend()
         Assert.Equal(5, conn.CalculateWorkingDaysBetween(#12/14/2026#, #12/18/2026#))
         Assert.Equal(2, conn.CalculateWorkingDaysBetween(#12/18/2026#, #12/21/2026#))
+        Assert.Equal(4, conn.CalculateWorkingDaysBetween(#12/15/2026#, #12/19/2026#))
     End Sub
 
     ' Clearing stages count days leaving out Sundays and Mondays; an unset date counts from 2001.
