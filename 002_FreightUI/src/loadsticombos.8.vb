@@ -141,9 +141,7 @@ Partial Public Class loadsticombos
         Try
             Dim tft As New freightsetup(Nothing, Nothing, Nothing, Nothing, Nothing, Nothing)
             ' Items are cleared only when some exist and no list is bound.
-            If cbo.Items.Count > 0 Then
-                If cbo.DataSource Is Nothing Then cbo.Items.Clear()
-            End If
+            If cbo.Items.Count > 0 AndAlso cbo.DataSource Is Nothing Then cbo.Items.Clear()
             Dim li As ArrayList = tft.selectFreightSetup
             ' An empty result leaves any earlier DataSource bound, so the list keeps its old
             ' entries.

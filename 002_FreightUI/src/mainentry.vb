@@ -140,21 +140,19 @@ abort:
                 End If
             Else
                 If cn.ConnSource = "Registry" AndAlso LansaVex.regAccess.GetKeyValue("AppSettings", "svr") Is Nothing Then
-                    If LansaVex.regAccess.GetKeyValue("AppSettings", "svr") Is Nothing Then
-                        LansaVex.regAccess.CreateApplicationRegistryKey()
-                        LansaVex.regAccess.CreateKey("AppSettings")
-                        ' Defaults are written only when svr is missing, just before the setup
-                        ' form.
-                        LansaVex.regAccess.SetKey("AppSettings", "statusbar", 1)
-                        LansaVex.regAccess.SetKey("AppSettings", "navigationbar", 1)
-                        LansaVex.regAccess.SetKey("AppSettings", "companydetails", 0)
-                        If IO.File.Exists(AppDir + "\SFO\datasource.mgf") = False Then
-                            If IO.File.Exists(AppDir + "\SFO\datasource.mgf") = True Then IO.File.Delete(AppDir + "\SFO\datasource.mgf")
-                            Dim writer As IO.StreamWriter = New IO.StreamWriter(IO.File.Create(AppDir + "\SFO\datasource.mgf"))
-                            writer.Close()
-                        End If
-                        Application.Run(New UIInitialForm("1"))
+                    LansaVex.regAccess.CreateApplicationRegistryKey()
+                    LansaVex.regAccess.CreateKey("AppSettings")
+                    ' Defaults are written only when svr is missing, just before the setup
+                    ' form.
+                    LansaVex.regAccess.SetKey("AppSettings", "statusbar", 1)
+                    LansaVex.regAccess.SetKey("AppSettings", "navigationbar", 1)
+                    LansaVex.regAccess.SetKey("AppSettings", "companydetails", 0)
+                    If IO.File.Exists(AppDir + "\SFO\datasource.mgf") = False Then
+                        If IO.File.Exists(AppDir + "\SFO\datasource.mgf") = True Then IO.File.Delete(AppDir + "\SFO\datasource.mgf")
+                        Dim writer As IO.StreamWriter = New IO.StreamWriter(IO.File.Create(AppDir + "\SFO\datasource.mgf"))
+                        writer.Close()
                     End If
+                    Application.Run(New UIInitialForm("1"))
                 Else
                     If cn.ConnSource = "Registry" Then
                         If LansaVex.regAccess.GetKeyValue("Datasource", "svr") Is Nothing Then
