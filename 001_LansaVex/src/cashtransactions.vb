@@ -1,5 +1,6 @@
 Imports MySql.Data.MySqlClient
 Imports System.Globalization
+Imports System.Runtime.Serialization
 ''' <summary>
 ''' One instance holds the values for a single cash record, and every method opens, uses and closes
 ''' the connection itself. The class is marked serializable so its property values can be
@@ -16,9 +17,15 @@ Imports System.Globalization
     Private _cashDetails As String
     ''' <summary>
     ''' MySqlCommand cannot be serialized, so it is skipped. After binary deserialization this field
-    ''' is Nothing, because field initializers do not run then.
+    ''' would be Nothing, because field initializers do not run then, so it is rebuilt after
+    ''' deserialization.
     ''' </summary>
     <NonSerialized()> Dim _cm As New MySqlCommand
+
+    <OnDeserialized()>
+    Private Sub RebuildCommand(ByVal context As StreamingContext)
+        _cm = New MySqlCommand
+    End Sub
 
     ''' <summary>
     ''' Nothing for a value-type parameter means that type's default value. An omitted id or balance
@@ -44,6 +51,7 @@ Imports System.Globalization
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "addcashbalance"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pcashbalance", Me.cashbalance)
                     .ExecuteNonQuery()
                     Return True
@@ -131,6 +139,7 @@ Imports System.Globalization
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "ResetCashTransaction"
+                    .Parameters.Clear()
                     .ExecuteNonQuery()
                     Return True
                 End With
@@ -156,6 +165,7 @@ Imports System.Globalization
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "SelectPettyCashBalance"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pCurrencyId", curId)
                     ' Without SingleRow every row is read. The loop keeps only the last row
                     ' returned by the procedure.
@@ -191,6 +201,7 @@ Imports System.Globalization
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "cashBankTransfer"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("ptype", Type)
                     .Parameters.AddWithValue("pamount", Amount)
                     .Parameters.AddWithValue("pChequeNumber", chque)
@@ -218,6 +229,7 @@ Imports System.Globalization
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "cashFromEmployee"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pcashamount", Amount)
                     .Parameters.AddWithValue("puserid", userid)
                     .Parameters.AddWithValue("pemployeeid", empid)
@@ -410,6 +422,7 @@ Imports System.Globalization
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "editcashbalance1"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pcashbalance", Me.cashbalance)
                     .Parameters.AddWithValue("puserid", uid)
                     ' If Transdate was never set, Date.MinValue is sent as the date.
@@ -457,6 +470,7 @@ Imports System.Globalization
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "editFreightcashbalance"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pcashbalance", Me.cashbalance)
                     .Parameters.AddWithValue("puserid", uid)
                     .Parameters.AddWithValue("pdate", Transdate)
@@ -495,6 +509,7 @@ Imports System.Globalization
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "editPettyCashbalance"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pcashbalance", Me.cashbalance)
                     .Parameters.AddWithValue("puserid", uid)
                     .Parameters.AddWithValue("pdate", Transdate)
@@ -535,6 +550,7 @@ Imports System.Globalization
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "editcashbalance"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pcashtransid", Me.cashtransid)
                     .Parameters.AddWithValue("pcashbalance", Me.cashbalance)
                     .ExecuteNonQuery()
@@ -562,6 +578,7 @@ Imports System.Globalization
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "deletecashbalance"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pcashtransid", Me.cashtransid)
                     Return .ExecuteNonQuery()
                 End With
