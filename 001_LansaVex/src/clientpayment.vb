@@ -193,7 +193,7 @@ Public Class clientpayment
         Finally
             With cmd
 
-                .Connection.Close()
+                If .Connection IsNot Nothing Then .Connection.Close()
                 .Dispose()
             End With
 
@@ -230,7 +230,7 @@ Public Class clientpayment
         Finally
             With cmd
 
-                .Connection.Close()
+                If .Connection IsNot Nothing Then .Connection.Close()
                 .Dispose()
             End With
 
@@ -275,7 +275,7 @@ Public Class clientpayment
         Finally
             With cmd
 
-                .Connection.Close()
+                If .Connection IsNot Nothing Then .Connection.Close()
                 .Dispose()
             End With
         End Try
@@ -349,7 +349,7 @@ Public Class clientpayment
         Finally
             With cmd
 
-                .Connection.Close()
+                If .Connection IsNot Nothing Then .Connection.Close()
                 .Dispose()
             End With
         End Try
@@ -394,7 +394,7 @@ Public Class clientpayment
         Finally
             With cmd
 
-                .Connection.Close()
+                If .Connection IsNot Nothing Then .Connection.Close()
                 .Dispose()
             End With
         End Try
@@ -441,7 +441,7 @@ Public Class clientpayment
         Finally
             With cmd
 
-                .Connection.Close()
+                If .Connection IsNot Nothing Then .Connection.Close()
                 .Dispose()
             End With
         End Try
@@ -485,7 +485,7 @@ Public Class clientpayment
         Finally
             With cmd
 
-                .Connection.Close()
+                If .Connection IsNot Nothing Then .Connection.Close()
                 .Dispose()
             End With
         End Try
@@ -523,7 +523,7 @@ Public Class clientpayment
         Finally
             With cmd
 
-                .Connection.Close()
+                If .Connection IsNot Nothing Then .Connection.Close()
                 .Dispose()
             End With
         End Try
@@ -558,7 +558,7 @@ Public Class clientpayment
         Finally
             With cmd
 
-                .Connection.Close()
+                If .Connection IsNot Nothing Then .Connection.Close()
                 .Dispose()
             End With
         End Try
@@ -596,7 +596,7 @@ Public Class clientpayment
         Finally
             With cmd
 
-                .Connection.Close()
+                If .Connection IsNot Nothing Then .Connection.Close()
                 .Dispose()
             End With
         End Try
@@ -637,7 +637,7 @@ Public Class clientpayment
         Finally
             With cmd
 
-                .Connection.Close()
+                If .Connection IsNot Nothing Then .Connection.Close()
                 .Dispose()
             End With
         End Try
@@ -673,7 +673,7 @@ Public Class clientpayment
         Finally
             With cmd
 
-                .Connection.Close()
+                If .Connection IsNot Nothing Then .Connection.Close()
                 .Dispose()
             End With
         End Try
@@ -711,7 +711,7 @@ Public Class clientpayment
         Finally
             With cmd
 
-                .Connection.Close()
+                If .Connection IsNot Nothing Then .Connection.Close()
                 .Dispose()
             End With
         End Try
@@ -741,7 +741,7 @@ Public Class clientpayment
         Finally
             With cmd
 
-                .Connection.Close()
+                If .Connection IsNot Nothing Then .Connection.Close()
                 .Dispose()
             End With
         End Try
@@ -787,7 +787,7 @@ Public Class clientpayment
         Finally
             With cmd
 
-                .Connection.Close()
+                If .Connection IsNot Nothing Then .Connection.Close()
                 .Dispose()
             End With
         End Try
@@ -833,7 +833,7 @@ Public Class clientpayment
         Finally
             With cmd
 
-                .Connection.Close()
+                If .Connection IsNot Nothing Then .Connection.Close()
                 .Dispose()
             End With
         End Try
@@ -883,7 +883,7 @@ Public Class clientpayment
         Finally
             With cmd
 
-                .Connection.Close()
+                If .Connection IsNot Nothing Then .Connection.Close()
                 .Dispose()
             End With
         End Try
@@ -930,7 +930,7 @@ Public Class clientpayment
         Finally
             With cmd
 
-                .Connection.Close()
+                If .Connection IsNot Nothing Then .Connection.Close()
                 .Dispose()
             End With
         End Try
