@@ -263,7 +263,8 @@ Public Class commodityinvoice
         Catch exp As Exception
             MsgBox(exp.Message) : Return Nothing
         Finally
-            dbcmd.Connection.Close() : dbcmd.Dispose()
+            If dbcmd.Connection IsNot Nothing Then dbcmd.Connection.Close()
+            dbcmd.Dispose()
         End Try
         Return Nothing
     End Function
@@ -294,7 +295,8 @@ Public Class commodityinvoice
             ' connect() fails, because the function then ends without a Return.
             MsgBox(exp.Message) : Return Nothing
         Finally
-            dbcmd.Connection.Close() : dbcmd.Dispose()
+            If dbcmd.Connection IsNot Nothing Then dbcmd.Connection.Close()
+            dbcmd.Dispose()
         End Try
 
     End Function
@@ -361,7 +363,8 @@ Public Class commodityinvoice
         Catch exp As Exception
             MsgBox(exp.Message) : Return Nothing
         Finally
-            dbcmd.Connection.Close() : dbcmd.Dispose()
+            If dbcmd.Connection IsNot Nothing Then dbcmd.Connection.Close()
+            dbcmd.Dispose()
         End Try
         Return Nothing
     End Function
@@ -413,7 +416,8 @@ Public Class commodityinvoice
         Catch exp As Exception
             MsgBox(exp.Message) : Return Nothing
         Finally
-            dbcmd.Connection.Close() : dbcmd.Dispose()
+            If dbcmd.Connection IsNot Nothing Then dbcmd.Connection.Close()
+            dbcmd.Dispose()
         End Try
         Return Nothing
     End Function
@@ -443,8 +447,8 @@ Public Class commodityinvoice
                                                             IIf(reader("invoiceamount") Is DBNull.Value, 0, reader("invoiceamount")),
                                                             Nothing, Nothing, "", Nothing,
                                                              "", "",
-                                                             0, 0, IIf(reader("amountdue") Is DBNull.Value, 0, reader("amountdue")),
-                                                             0, IIf(reader("totaltax") Is DBNull.Value, 0, reader("totaltax")),
+                                                             0, IIf(reader("amountdue") Is DBNull.Value, 0, reader("amountdue")), "",
+                                                             IIf(reader("totaltax") Is DBNull.Value, 0, reader("totaltax")),
                                                              Nothing, Nothing, Nothing)
 
                         invoices.Add(invoice)
@@ -457,7 +461,8 @@ Public Class commodityinvoice
         Catch exp As Exception
             MsgBox(exp.Message) : Return Nothing
         Finally
-            dbcmd.Connection.Close() : dbcmd.Dispose()
+            If dbcmd.Connection IsNot Nothing Then dbcmd.Connection.Close()
+            dbcmd.Dispose()
         End Try
         Return Nothing
     End Function
@@ -512,7 +517,8 @@ Public Class commodityinvoice
         Catch exp As Exception
             MsgBox(exp.Message) : Return Nothing
         Finally
-            dbcmd.Connection.Close() : dbcmd.Dispose()
+            If dbcmd.Connection IsNot Nothing Then dbcmd.Connection.Close()
+            dbcmd.Dispose()
         End Try
         Return Nothing
     End Function
@@ -561,7 +567,8 @@ Public Class commodityinvoice
         Catch exp As Exception
             MsgBox(exp.Message) : Return Nothing
         Finally
-            dbcmd.Connection.Close() : dbcmd.Dispose()
+            If dbcmd.Connection IsNot Nothing Then dbcmd.Connection.Close()
+            dbcmd.Dispose()
         End Try
         Return Nothing
     End Function
@@ -587,7 +594,7 @@ Public Class commodityinvoice
                     While reader.Read
                         Dim invoice As New commodityinvoice(0, IIf(reader("invoiceamount") Is DBNull.Value, 0, reader("invoiceamount")),
                                                             Nothing, Nothing, "", Nothing,
-                                                          "", "", 0, IIf(reader("totalamountpaid") Is DBNull.Value, 0, reader("totalamountpaid")),
+                                                          "", "", IIf(reader("totalamountpaid") Is DBNull.Value, 0, reader("totalamountpaid")),
                                                             IIf(reader("amountdue") Is DBNull.Value, 0, reader("amountdue")),
                                                             Nothing, Nothing, Nothing)
 
@@ -604,7 +611,8 @@ Public Class commodityinvoice
             ' Parameters are cleared before the command is disposed; the object is not reused
             ' after this.
             dbcmd.Parameters.Clear()
-            dbcmd.Connection.Close() : dbcmd.Dispose()
+            If dbcmd.Connection IsNot Nothing Then dbcmd.Connection.Close()
+            dbcmd.Dispose()
         End Try
         Return Nothing
     End Function
@@ -676,7 +684,8 @@ Public Class commodityinvoice
         Catch exp As Exception
             MsgBox(exp.Message) : Return False
         Finally
-            dbcmd.Connection.Close() : dbcmd.Dispose()
+            If dbcmd.Connection IsNot Nothing Then dbcmd.Connection.Close()
+            dbcmd.Dispose()
         End Try
         ' Reached only when connect() fails; Nothing in a Boolean function returns False.
         Return Nothing
@@ -707,7 +716,8 @@ Public Class commodityinvoice
         Catch exp As Exception
             MsgBox(exp.Message) : Return False
         Finally
-            dbcmd.Connection.Close() : dbcmd.Dispose()
+            If dbcmd.Connection IsNot Nothing Then dbcmd.Connection.Close()
+            dbcmd.Dispose()
         End Try
         Return Nothing
     End Function
@@ -749,7 +759,8 @@ Public Class commodityinvoice
             ' On error this shows the message and falls through to Return Nothing.
             MsgBox(exp.Message)
         Finally
-            dbcmd.Connection.Close() : dbcmd.Dispose()
+            If dbcmd.Connection IsNot Nothing Then dbcmd.Connection.Close()
+            dbcmd.Dispose()
         End Try
         Return Nothing
     End Function
@@ -790,7 +801,8 @@ Public Class commodityinvoice
         Catch exp As Exception
             MsgBox(exp.Message) : Return False
         Finally
-            dbcmd.Connection.Close() : dbcmd.Dispose()
+            If dbcmd.Connection IsNot Nothing Then dbcmd.Connection.Close()
+            dbcmd.Dispose()
         End Try
         Return Nothing
     End Function
@@ -817,7 +829,8 @@ Public Class commodityinvoice
         Catch exp As Exception
             MsgBox(exp.Message) : Return False
         Finally
-            dbcmd.Connection.Close() : dbcmd.Dispose()
+            If dbcmd.Connection IsNot Nothing Then dbcmd.Connection.Close()
+            dbcmd.Dispose()
         End Try
         Return Nothing
     End Function
@@ -845,7 +858,8 @@ Public Class commodityinvoice
         Catch exp As Exception
             MsgBox(exp.Message) : Return False
         Finally
-            dbcmd.Connection.Close() : dbcmd.Dispose()
+            If dbcmd.Connection IsNot Nothing Then dbcmd.Connection.Close()
+            dbcmd.Dispose()
         End Try
         Return Nothing
     End Function
@@ -1141,7 +1155,8 @@ Public Class commodityinvoice
         Catch exp As Exception
             MsgBox(exp.Message, MsgBoxStyle.Exclamation, "")
         Finally
-            dbcmd.Connection.Close() : dbcmd.Dispose()
+            If dbcmd.Connection IsNot Nothing Then dbcmd.Connection.Close()
+            dbcmd.Dispose()
         End Try
         Return Nothing
     End Function
