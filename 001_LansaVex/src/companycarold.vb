@@ -48,8 +48,8 @@ Public Class companycarold
 
     Public Property Reg() As String
         Get
-            ' Reading before any set throws, because _reg starts as Nothing.
-            Return (_reg.ToUpper)
+            ' Reading before any set returns an empty string, because _reg starts as Nothing.
+            Return (If(_reg, String.Empty).ToUpper)
         End Get
         Set(ByVal value As String)
             ' Setting Nothing throws, since ToUpper is called on the value; casing follows the
