@@ -255,12 +255,12 @@ Imports System.Globalization
                     Dim dr As MySqlDataReader = .ExecuteReader
                     While dr.Read
                         Dim objbill As New bill(CInt(dr.Item("billid")),
-                                                CDec(dr.Item("billbalance")),
                                                 CDec(dr.Item("billamount")),
-                                                CDec(dr.Item("shippingagent")),
-                                                CType(IIf(dr.Item("billtotalpaid") Is DBNull.Value, 0.0, dr.Item("billtotalpaid")), shippingagent),
-                                                CType(dr.Item("billchargetype"), charge),
-                                                CType(dr.Item("billtotalamountpaid"), User), "")
+                                                CDec(IIf(dr.Item("billtotalpaid") Is DBNull.Value, 0.0, dr.Item("billtotalpaid"))),
+                                                CDec(dr.Item("billbalance")),
+                                                New shippingagent(CInt(dr.Item("shippingagent")), "", "", "", "", "", "", "", ""),
+                                                Nothing,
+                                                Nothing, "")
                         arybill.Add(objbill)
                     End While
                     dr.Close()
@@ -619,10 +619,10 @@ Imports System.Globalization
                     aryBill = New ArrayList
                     While dr.Read
                         objbill = New bill(CInt(dr.Item("billid")),
-                                            CDec(dr.Item("billbalance")),
                                             CDec(dr.Item("billamount")),
-                                            CDec(dr.Item("shippingagent")),
-                                            CType(dr.Item("vendortype"), shippingagent),
+                                            0,
+                                            CDec(dr.Item("billbalance")),
+                                            New shippingagent(CInt(dr.Item("shippingagent")), "", "", "", "", "", "", "", ""),
                                             Nothing,
                                             Nothing, "")
                         aryBill.Add(objbill)
@@ -811,7 +811,7 @@ Imports System.Globalization
                     Dim arybill As New ArrayList
                     rs = .ExecuteReader
                     While rs.Read
-                        objbill = New bill(CInt(rs.Item("billid")), CDec(rs.Item("billbalance")), CDec(rs.Item("billamount")), CDec(rs.Item("shippingagent")))
+                        objbill = New bill(CInt(rs.Item("billid")), CDec(rs.Item("billamount")), 0, CDec(rs.Item("billbalance")), New shippingagent(CInt(rs.Item("shippingagent")), "", "", "", "", "", "", "", ""))
                         arybill.Add(objbill)
                     End While
                     rs.Close()
