@@ -48,6 +48,7 @@ Public Class billpayment
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "addbillpayment"
+                    .Parameters.Clear()
                     ' These names must match the parameters of the addbillpayment procedure,
                     ' because a stored procedure binds them by name.
                     .Parameters.AddWithValue("pbalance", balance)
@@ -80,10 +81,11 @@ Public Class billpayment
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "addbillpayment"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pbalance", balance)
                     .Parameters.AddWithValue("pamountpaid", amountpaid)
-                    .Parameters.AddWithValue("pbillid", mybill.Billid)
-                    .Parameters.AddWithValue("pCheque", cheque)
+                    .Parameters.AddWithValue("pbillid", vbillid)
+                    .Parameters.AddWithValue("pCheque", vchequeNo)
                     .Parameters.AddWithValue("ppaymode", paymentmode)
                     .Parameters.AddWithValue("puserid", userdetail.userid)
                     .ExecuteNonQuery()
@@ -116,6 +118,7 @@ Public Class billpayment
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "addbillpaymentAmount"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pBillID", mybill.Billid)
                     .Parameters.AddWithValue("pbillamountpaid", amountpaid)
                     .Parameters.AddWithValue("pChequeNo", cheque)
@@ -163,6 +166,7 @@ Public Class billpayment
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "addbillpayment"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pbillamountpaid", amountpaid)
                     .Parameters.AddWithValue("pbillid", mybill.Billid)
                     .Parameters.AddWithValue("pChequeNo", cheque)
@@ -188,7 +192,6 @@ Public Class billpayment
             ' Clearing keeps these parameters from being sent again by a later call on this
             ' instance.
             _cm.Parameters.Clear()
-            _cm.Dispose()
             If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
         Return False
@@ -325,6 +328,7 @@ Public Class billpayment
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "selectbillamountdue"
+                    .Parameters.Clear()
                     ' mybill.shippingagent must be set. Vendors are passed by name, not by id.
                     .Parameters.AddWithValue("pvendor", mybill.shippingagent.name)
 
@@ -391,6 +395,7 @@ Public Class billpayment
                     ' The procedure recalculates from the amount due. billamountdue must therefore
                     ' hold the bill's current due value, not the remaining balance.
                     .CommandText = "editamountpaidbill"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pbillpaymentid", billpaymentid)
                     .Parameters.AddWithValue("pamountpaid", amountpaid)
                     .Parameters.AddWithValue("ppaymentmode", paymentmode)
@@ -456,6 +461,7 @@ Public Class billpayment
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "deletebillpayment"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pbillpaymentid", billpaymentid)
                     .ExecuteNonQuery()
                     Return 1
@@ -480,6 +486,7 @@ Public Class billpayment
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "selectInvoices"
+                    .Parameters.Clear()
 
                     ' The year is passed as text, so the procedure receives whatever string the
                     ' caller supplies.
@@ -514,6 +521,7 @@ Public Class billpayment
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "selectbillList"
+                    .Parameters.Clear()
 
                     ' Both dates are sent as given. Whether the range includes its end dates
                     ' depends on selectbillList.
@@ -549,6 +557,7 @@ Public Class billpayment
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "selectPaymentList"
+                    .Parameters.Clear()
 
                     .Parameters.AddWithValue("pmonth", month)
                     .Parameters.AddWithValue("pyear", year)
@@ -556,7 +565,7 @@ Public Class billpayment
                     Dim rd As MySqlDataReader = .ExecuteReader
                     Dim b As New ArrayList
                     While rd.Read
-                        Dim bill As New billpayment
+                        Dim bill As New billpayment(rd("billpaymentid"))
                         b.Add(bill)
                     End While
                     rd.Close()
