@@ -413,6 +413,7 @@ Public Class client
     ''' </summary>
     Public Function searchclient(ByVal sql As String) As ArrayList
         Dim mycommand As New MySqlCommand
+        Dim dr As MySqlDataReader = Nothing
         Try
             If connect() Then
 
@@ -442,7 +443,7 @@ Public Class client
                     .CommandType = CommandType.Text
                     .Parameters.AddWithValue("@pSearch", sql)
                     Dim clientlist As New ArrayList
-                    Dim dr As MySqlDataReader = .ExecuteReader
+                    dr = .ExecuteReader
                     Dim myclient As client
                     While dr.Read()
                         ' A NULL postcode, email or fax becomes a single space and a NULL
@@ -468,6 +469,8 @@ Public Class client
             MsgBox(ex.Message)
             Return Nothing
         Finally
+            If dr IsNot Nothing Then dr.Close()
+            If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             mycommand.Dispose()
         End Try
         Return Nothing
@@ -479,6 +482,7 @@ Public Class client
     ''' </summary>
     Public Function searchclient1(ByVal sql As String) As ArrayList
         Dim mycommand As New MySqlCommand
+        Dim dr As MySqlDataReader = Nothing
         Try
             If connect() Then
 
@@ -508,7 +512,7 @@ Public Class client
                     .CommandType = CommandType.Text
                     .Parameters.AddWithValue("@pSearch", "%" & sql & "%")
                     Dim clientlist As New ArrayList
-                    Dim dr As MySqlDataReader = .ExecuteReader
+                    dr = .ExecuteReader
                     Dim myclient As client
                     While dr.Read()
                         myclient = New client(dr("ClientId"), CStr(dr("clientname")), CStr(dr("clientaddress")),
@@ -527,6 +531,8 @@ Public Class client
             MsgBox(ex.Message)
             Return Nothing
         Finally
+            If dr IsNot Nothing Then dr.Close()
+            If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             mycommand.Dispose()
         End Try
         Return Nothing
@@ -536,6 +542,7 @@ Public Class client
     ''' </summary>
     Public Function searchclient1Marketing(ByVal sql As String) As ArrayList
         Dim mycommand As New MySqlCommand
+        Dim dr As MySqlDataReader = Nothing
         Try
             If connect() Then
 
@@ -565,7 +572,7 @@ Public Class client
                     .CommandType = CommandType.Text
                     .Parameters.AddWithValue("@pSearch", "%" & sql & "%")
                     Dim clientlist As New ArrayList
-                    Dim dr As MySqlDataReader = .ExecuteReader
+                    dr = .ExecuteReader
                     Dim myclient As client
                     While dr.Read()
                         myclient = New client(dr("ClientId"), CStr(dr("clientname")), CStr(dr("clientaddress")),
@@ -584,6 +591,8 @@ Public Class client
             MsgBox(ex.Message)
             Return Nothing
         Finally
+            If dr IsNot Nothing Then dr.Close()
+            If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             mycommand.Dispose()
         End Try
         Return Nothing
@@ -621,6 +630,9 @@ Public Class client
             End If
         Catch ex As Exception
         Finally
+            If dr IsNot Nothing Then dr.Close()
+            If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
+            mycommand.Dispose()
         End Try
         Return Nothing
     End Function
@@ -650,6 +662,9 @@ Public Class client
             End If
         Catch ex As Exception
         Finally
+            If dr IsNot Nothing Then dr.Close()
+            If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
+            mycommand.Dispose()
         End Try
         Return Nothing
     End Function
@@ -701,7 +716,7 @@ Public Class client
                     While dr.Read
                         ' The ShipTo column is carried in Activity for these rows.
                         cl = New client(dr("ClientId"), CStr(dr("clientname")), CStr(dr("clientaddress")),
-                                        "", "", CStr(dr("clientemail")), "", "", CStr(dr("clientnumber")), "", 0, CInt(dr("ShipTo")), "", Nothing, "", 0)
+                                        "", "", CStr(dr("clientemail")), "", "", "", CStr(dr("clientnumber")), 0, CInt(dr("ShipTo")), "", Nothing, "", 0)
                         AL.Add(cl)
                     End While
                     dr.Close()
@@ -743,6 +758,9 @@ Public Class client
             End If
         Catch ex As Exception
         Finally
+            If dr IsNot Nothing Then dr.Close()
+            If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
+            mycommand.Dispose()
         End Try
         Return Nothing
     End Function
@@ -772,6 +790,9 @@ Public Class client
             End If
         Catch ex As Exception
         Finally
+            If dr IsNot Nothing Then dr.Close()
+            If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
+            mycommand.Dispose()
         End Try
         Return Nothing
     End Function
@@ -806,6 +827,8 @@ Public Class client
             End If
         Catch ex As Exception
         Finally
+            If dr IsNot Nothing Then dr.Close()
+            If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             mycommand.Dispose()
         End Try
         Return Nothing
@@ -1497,6 +1520,8 @@ Public Class client
 
             Return Nothing
         Finally
+            If dr IsNot Nothing Then dr.Close()
+            If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             mycommand.Dispose()
         End Try
     End Function
@@ -1508,6 +1533,7 @@ Public Class client
     ''' </summary>
     Public Function searchclientbyHseBoL(ByVal sql As String) As ArrayList
         Dim mycommand As New MySqlCommand
+        Dim dr As MySqlDataReader = Nothing
         Try
             If connect() Then
 
@@ -1549,7 +1575,7 @@ Public Class client
                     .CommandText = wherestatement
                     .CommandType = CommandType.Text
                     Dim clientlist As New ArrayList
-                    Dim dr As MySqlDataReader = .ExecuteReader
+                    dr = .ExecuteReader
                     Dim myclient As client
                     While dr.Read()
                         myclient = New client(dr("ClientId"), CStr(dr("clientname")))
@@ -1565,6 +1591,8 @@ Public Class client
             MsgBox(ex.Message)
             Return Nothing
         Finally
+            If dr IsNot Nothing Then dr.Close()
+            If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             mycommand.Dispose()
         End Try
         Return Nothing
@@ -1606,6 +1634,8 @@ Public Class client
             MsgBox(ex.Message)
             Return Nothing
         Finally
+            If dr IsNot Nothing Then dr.Close()
+            If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             mycommand.Dispose()
         End Try
         Return Nothing
@@ -1645,6 +1675,8 @@ Public Class client
             MsgBox(ex.Message)
             Return Nothing
         Finally
+            If dr IsNot Nothing Then dr.Close()
+            If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             mycommand.Dispose()
         End Try
         Return Nothing
