@@ -392,10 +392,15 @@ Public Class clientbill
                     myreader = .ExecuteReader
                     Do While myreader.Read
                         ' IIf evaluates both branches before choosing. A DBNull client id or tax
-                        ' becomes the string " " here.
-                        Dim myclientbill As New clientbill(myreader.Item("clientbillId"), myreader.Item("clientbillchargedescription"), myreader.Item("clientbillamount"),
-                                                  myreader.Item("clientbillnorrarix.norrarixid"), IIf(myreader.Item("clientbillclientid") Is DBNull.Value, " ", myreader.Item("clientbillclientid")),
-                                              IIf(myreader.Item("clientbilltax") Is DBNull.Value, " ", myreader.Item("clientbilltax")), myreader.Item("clientbillchargetype"))
+                        ' becomes 0 here.
+                        Dim myclientbill As New clientbill(myreader.Item("clientbillId"), myreader.Item("clientbillamount"),
+                                                  New norrarix(myreader.Item("clientbillnorrarix.norrarixid"), Nothing, "", Nothing, "", 0, 0, "", "", Nothing, Nothing, False, False, "",
+                                                                 Nothing, Nothing, Nothing, Nothing, Nothing, True, Nothing, "", Nothing, 1, 0, 0, 0, 0, "", "", "", False,
+                                                                 Nothing, Nothing, Nothing, "PREPAID", Nothing, Nothing, Nothing, "", "", "", Nothing, "", "", "", "", "", Nothing),
+                                                  New client(IIf(myreader.Item("clientbillclientid") Is DBNull.Value, 0, myreader.Item("clientbillclientid")), "", "", "", "", "", "", "", "", "", 0, 1, "", Nothing, "", 0, False, "", "", Nothing, 0),
+                                              IIf(myreader.Item("clientbilltax") Is DBNull.Value, 0, myreader.Item("clientbilltax")),
+                                              pcharge:=New charge(0, myreader.Item("clientbillchargedescription"), myreader.Item("clientbillchargetype"), Nothing,
+                                                                  0, Nothing, 0, Nothing, Nothing, Nothing, Nothing, "", "", Nothing, 0, Nothing, "", False, Nothing))
                         mysearch.Add(myclientbill)
                     Loop
                     myreader.Close()
@@ -429,9 +434,14 @@ Public Class clientbill
                     myreader = .ExecuteReader
                     Dim listclientbill As New ArrayList
                     Do While myreader.Read
-                        Dim myclientbill As New clientbill(myreader.Item("clientbillId"), myreader.Item("chargedescription"), myreader.Item("amount"),
-                                                         myreader.Item("norrarix.norrarixid"), myreader.Item("clientid"),
-                                                     myreader.Item("tax"), myreader.Item("chargetype"))
+                        Dim myclientbill As New clientbill(myreader.Item("clientbillId"), myreader.Item("amount"),
+                                                         New norrarix(myreader.Item("norrarix.norrarixid"), Nothing, "", Nothing, "", 0, 0, "", "", Nothing, Nothing, False, False, "",
+                                                                        Nothing, Nothing, Nothing, Nothing, Nothing, True, Nothing, "", Nothing, 1, 0, 0, 0, 0, "", "", "", False,
+                                                                        Nothing, Nothing, Nothing, "PREPAID", Nothing, Nothing, Nothing, "", "", "", Nothing, "", "", "", "", "", Nothing),
+                                                         New client(myreader.Item("clientid"), "", "", "", "", "", "", "", "", "", 0, 1, "", Nothing, "", 0, False, "", "", Nothing, 0),
+                                                     myreader.Item("tax"),
+                                                     pcharge:=New charge(0, myreader.Item("chargedescription"), myreader.Item("chargetype"), Nothing,
+                                                                         0, Nothing, 0, Nothing, Nothing, Nothing, Nothing, "", "", Nothing, 0, Nothing, "", False, Nothing))
                         listclientbill.Add(myclientbill)
                     Loop
                     myreader.Close()
@@ -461,9 +471,14 @@ Public Class clientbill
                     myreader = .ExecuteReader
                     Dim listclientbill As New ArrayList
                     Do While myreader.Read
-                        Dim myclientbill As New clientbill(myreader.Item("clientbillId"), myreader.Item("chargedescription"), myreader.Item("amount"),
-                                                         myreader.Item("norrarix.norrarixid"), myreader.Item("clientid"),
-                                                     myreader.Item("tax"), myreader.Item("chargetype"))
+                        Dim myclientbill As New clientbill(myreader.Item("clientbillId"), myreader.Item("amount"),
+                                                         New norrarix(myreader.Item("norrarix.norrarixid"), Nothing, "", Nothing, "", 0, 0, "", "", Nothing, Nothing, False, False, "",
+                                                                        Nothing, Nothing, Nothing, Nothing, Nothing, True, Nothing, "", Nothing, 1, 0, 0, 0, 0, "", "", "", False,
+                                                                        Nothing, Nothing, Nothing, "PREPAID", Nothing, Nothing, Nothing, "", "", "", Nothing, "", "", "", "", "", Nothing),
+                                                         New client(myreader.Item("clientid"), "", "", "", "", "", "", "", "", "", 0, 1, "", Nothing, "", 0, False, "", "", Nothing, 0),
+                                                     myreader.Item("tax"),
+                                                     pcharge:=New charge(0, myreader.Item("chargedescription"), myreader.Item("chargetype"), Nothing,
+                                                                         0, Nothing, 0, Nothing, Nothing, Nothing, Nothing, "", "", Nothing, 0, Nothing, "", False, Nothing))
                         listclientbill.Add(myclientbill)
                     Loop
                     myreader.Close()
@@ -514,8 +529,8 @@ Public Class clientbill
 
     End Function
     ''' <summary>
-    ''' Only the id and the charge description columns are read. All other fields keep their
-    ''' constructor defaults.
+    ''' Only the id and the charge description columns are read; the description is held by a stub
+    ''' charge. All other fields keep their constructor defaults.
     ''' </summary>
     Public Function selectclientbillbybilloflading(ByVal hsebilloflading As String) As ArrayList
         Dim _cmd As New MySqlCommand
@@ -530,7 +545,9 @@ Public Class clientbill
                     Dim _myreader As MySqlDataReader
                     _myreader = .ExecuteReader
                     Do While _myreader.Read
-                        Dim clientbillobj As New clientbill(_myreader.Item("clientbillid"), _myreader.Item("clientbillchargedescription"))
+                        Dim clientbillobj As New clientbill(_myreader.Item("clientbillid"),
+                                                            pcharge:=New charge(0, _myreader.Item("clientbillchargedescription"), Nothing, Nothing,
+                                                                                0, Nothing, 0, Nothing, Nothing, Nothing, Nothing, "", "", Nothing, 0, Nothing, "", False, Nothing))
                         listofclientbill.Add(clientbillobj)
 
                     Loop
