@@ -277,10 +277,10 @@ Public Class clientcontactperson
                     Dim mainand As String = ""
                     Dim subor As String = ""
                     Dim headerand As String = ""
-                    Dim searchstrings() As String = {"", "", "contactname"}
+                    Dim searchstrings() As String = {"contactname"}
                     Dim paramIndex As Integer = 0
                     ' Each word adds one parameter per entry in searchstrings, numbered across all
-                    ' words. For "ann lee", "ann" takes @p0 to @p2 and "lee" takes @p3 to @p5.
+                    ' words. For "ann lee", "ann" takes @p0 and "lee" takes @p1.
                     For Each varstr As String In sql.Split(" "c)
                         headerand = headerand & mainand
                         subor = ""
@@ -307,7 +307,7 @@ Public Class clientcontactperson
 
                     ' Each returned client object carries only the client id from the row.
                     While dr.Read()
-                        Dim client As New clientcontactperson(dr("contactpersonid"), dr("contactname"), dr("contactposition"), dr("contactposition"), New client(dr("clientid")))
+                        Dim client As New clientcontactperson(dr("contactpersonid"), dr("contactname"), dr("contactposition"), dr("contactNumber"), New client(dr("clientid")))
                         clients.Add(client)
                     End While
                     dr.Close()
