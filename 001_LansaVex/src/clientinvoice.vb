@@ -565,7 +565,7 @@ Imports System.Data.Common
                     Dim invoice As clientinvoice
                     Do While rdr.Read
 
-                        invoice = New clientinvoice(rdr("clientinvoiceId"), rdr("clientinvoicechargedescription"), rdr("clientinvoiceamount"), rdr("clientinvoicenorrarix.norrarixid"), IIf(rdr("clientinvoiceclientid") Is DBNull.Value, " ", rdr("clientinvoiceclientid")), CStr(IIf(rdr("clientinvoicetax") Is DBNull.Value, " ", rdr("clientinvoicetax"))), rdr("clientinvoicechargetype"), , )
+                        invoice = New clientinvoice(rdr("clientinvoiceId"), rdr("clientinvoiceamount"), New norrarix(rdr("clientinvoicenorrarix.norrarixid")), New client(IIf(rdr("clientinvoiceclientid") Is DBNull.Value, 0, rdr("clientinvoiceclientid"))), , , , rdr("clientinvoicechargedescription"), , , , rdr("clientinvoicechargetype"), IIf(rdr("clientinvoicetax") Is DBNull.Value, 0, rdr("clientinvoicetax")))
                         invoices.Add(invoice)
                     Loop
                     rdr.Close()
@@ -675,7 +675,7 @@ Imports System.Data.Common
                     ' twice has no side effect.
                     Do While rdr.Read
                         invoice = New clientinvoice(IIf(rdr("houseinvoices") Is DBNull.Value, 0, rdr("houseinvoices")), IIf(rdr("invoiceamount") Is DBNull.Value, 0, rdr("invoiceamount")), , , ,
-                                                    , , , , IIf(rdr("amountdue") Is DBNull.Value, 0, rdr("amountdue")), , IIf(rdr("totaltax") Is DBNull.Value, 0, rdr("totaltax")))
+                                                    , , , , , IIf(rdr("amountdue") Is DBNull.Value, 0, rdr("amountdue")), , IIf(rdr("totaltax") Is DBNull.Value, 0, rdr("totaltax")))
                         invoices.Add(invoice)
                     Loop
                     rdr.Close()
@@ -1588,12 +1588,12 @@ Imports System.Data.Common
                     Dim invoice As clientinvoice
                     Do While rdr.Read
                         invoice = New clientinvoice(rdr("clientinvoiceId"),
-                                                    rdr("chargedescription"),
                                                     rdr("amount"),
-                                                    rdr("norrarix.norrarixid"),
-                                                    rdr("clientid"),
-                                                    rdr("tax"),
-                                                    rdr("chargetype"))
+                                                    New norrarix(rdr("norrarix.norrarixid")),
+                                                    New client(rdr("clientid")), , , ,
+                                                    rdr("chargedescription"), , , ,
+                                                    rdr("chargetype"),
+                                                    rdr("tax"))
                         invoices.Add(invoice)
                     Loop
                     rdr.Close()
@@ -2037,7 +2037,7 @@ Imports System.Data.Common
                     Do While rd.Read
                         invoice = New clientinvoice(rd("clientinvoiceId"), rd("amount"),
                                                      New norrarix(rd("norrarixid")),
-                                                     New client(rd("clientid")), rd("tax"), rd("totalamount"))
+                                                     New client(rd("clientid")), , , , , , , , , rd("tax"), rd("totalamount"))
                         invoices.Add(invoice)
 
                     Loop
