@@ -138,7 +138,7 @@ Imports System.Globalization
                     Dim tn As New ArrayList, dr As MySqlDataReader
                     dr = .ExecuteReader
                     While dr.Read
-                        Dim t As New clientinvoiceterm(dr("clientinvoicetermid"), dr("clientinvoicetermdescription"))
+                        Dim t As New clientinvoiceterm(dr("clientinvoicetermid"), pdescription:=dr("clientinvoicetermdescription"))
                         tn.Add(t)
                     End While
                     dr.Close()
@@ -167,7 +167,7 @@ Imports System.Globalization
                     Dim dr As MySqlDataReader = .ExecuteReader
                     Dim tn As New ArrayList
                     While dr.Read
-                        Dim t As New clientinvoiceterm(dr("termid"), dr("description"), dr("NoOfDays"))
+                        Dim t As New clientinvoiceterm(dr("termid"), dr("termName"), dr("description"), dr("NoOfDays"))
                         tn.Add(t)
                     End While
                     dr.Close()
