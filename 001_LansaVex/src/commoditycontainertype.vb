@@ -147,6 +147,7 @@ Public Class commoditycontainertype
                 End With
             End If
         Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
@@ -174,6 +175,7 @@ Public Class commoditycontainertype
                 End With
             End If
         Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
@@ -199,6 +201,7 @@ Public Class commoditycontainertype
                 End With
             End If
         Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
@@ -225,7 +228,7 @@ Public Class commoditycontainertype
                 editcontainertype = True
             End If
         Catch ex As Exception
-            ' Unlike add and delete, a failure here returns False without showing a message.
+            MsgBox(ex.Message)
             Return False
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
