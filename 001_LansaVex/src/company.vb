@@ -546,7 +546,7 @@ Imports MySql.Data.MySqlClient
         Return Nothing
     End Function
     ''' <summary>
-    ''' The row updated is the one for this instance's companyid.
+    ''' The row updated is the one for the id argument.
     ''' </summary>
     Public Function editcompanydatabase(ByVal db As String, id As Int16) As Boolean
         Dim cmd As New MySqlCommand
@@ -557,7 +557,7 @@ Imports MySql.Data.MySqlClient
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "editcompanydatabase"
-                    .Parameters.AddWithValue("pId", companyid)
+                    .Parameters.AddWithValue("pId", id)
                     .Parameters.AddWithValue("pdatabase", db)
                     .ExecuteNonQuery()
                     Return True
