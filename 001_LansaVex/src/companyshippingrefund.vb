@@ -357,7 +357,7 @@ Public Class companyshippingrefund
                     Dim ALc As ArrayList = New ArrayList
                     Dim onecompanyRefund As companyRefund
                     Do While dr.Read
-                        onecompanyRefund = New companyRefund(CType(dr("refundpaymentid"), Integer), CType(dr("amountpaid"), Decimal), CType(dr("datepaid"), Date), CType(dr("vendorname"), User), CType(dr("vendoraddress"), String), CType(dr("vendorcity"), chequenumber), Nothing, Nothing, "", Nothing)
+                        onecompanyRefund = New companyRefund(CType(dr("refundpaymentid"), Integer), CType(dr("amountpaid"), Decimal), CType(dr("datepaid"), Date), Nothing, CType(dr("vendoraddress"), String), Nothing, Nothing, Nothing, "", Nothing)
                         ALc.Add(onecompanyRefund)
                     Loop
                     dr.Close()
