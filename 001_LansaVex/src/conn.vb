@@ -168,6 +168,7 @@ Public Class conn
                                 If result = MsgBoxResult.Yes Then
                                     Return True
                                 Else
+                                    .Close()
                                     Return False
                                 End If
                             End If
@@ -313,8 +314,9 @@ Public Class conn
                 If .State = ConnectionState.Open Then
                     CanConnect = True
                     ' In Remote mode a working local server is offered to the user. If they
-                    ' decline, the result is False and DatabaseInUse stays Remote, so connectold
-                    ' goes on to XMLRemoteconnect, which assigns a new _cn.
+                    ' decline, the local connection is closed, the result is False and
+                    ' DatabaseInUse stays Remote, so connectold goes on to XMLRemoteconnect,
+                    ' which assigns a new _cn.
                     If DatabaseInUse = "Remote" Then
                         Dim Result As MsgBoxResult
                         Result = MsgBox("Local Connection Available" & vbCrLf & "Do you want to connect to it", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Local database")
@@ -326,6 +328,7 @@ Public Class conn
                         Else
                             DatabaseInUse = "Remote"
                             DatabaseConn = "Remote Connection"
+                            .Close()
                             Return False
                         End If
                     Else
