@@ -180,7 +180,7 @@ Public Class contactperson
                     Dim and1 As String = ""
                     Dim or1 As String = ""
                     Dim query As String = ""
-                    Dim fields As String() = {"", "", "contactname"}
+                    Dim fields As String() = {"contactname"}
                     Dim i As Integer = 0
                     ' Each space-separated word gets its own numbered parameter (@p0, @p1, ...),
                     ' so user text never goes into the SQL string. Splitting on a single space
@@ -208,7 +208,7 @@ Public Class contactperson
                     Dim dtsus As New ArrayList
                     Dim rd = .ExecuteReader
                     While rd.Read
-                        Dim mcontact As New contactperson(CInt(rd("contactpersonid")), CStr(rd("contactname")), CStr(rd("contactposition")), CStr(rd("contactposition")), New shippingagent(rd("shippingagentid")))
+                        Dim mcontact As New contactperson(CInt(rd("contactpersonid")), CStr(rd("contactname")), CStr(rd("contactposition")), CStr(rd("contactNumber")), New shippingagent(rd("shippingagentid")))
                         dtsus.Add(mcontact)
                     End While
                     rd.Close()
