@@ -58,6 +58,7 @@ Public Class country
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "addcountries"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pname", countryname)
                     .Parameters.AddWithValue("pcode", code)
                     .ExecuteNonQuery()
@@ -132,10 +133,11 @@ Public Class country
                 End With
             End If
         Catch exs As Exception
+            MsgBox(exs.Message)
         Finally
             If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
-        ' Errors are swallowed, so callers get Nothing rather than a message.
+        ' On an error the message is shown and callers get Nothing.
         Return Nothing
     End Function
 
@@ -159,6 +161,7 @@ Public Class country
                 End With
             End If
         Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
             If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
@@ -171,6 +174,7 @@ Public Class country
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "editcountry"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pcountryid", countryid)
                     .Parameters.AddWithValue("pcode", code)
                     .Parameters.AddWithValue("pname", countryname)
@@ -196,6 +200,7 @@ Public Class country
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "deletecountry"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pcountryid", countryid)
                     .ExecuteNonQuery()
                     Return 1
