@@ -394,7 +394,7 @@ Public Class companyRefund
 
                 While rd.Read
                     refund = New companyRefund(CInt(rd("refundpaymentid")), CDec(rd("amountpaid")), CDate(rd("datepaid")),
-                                               CType(rd("vendorname"), User), CStr(rd("vendoraddress")), CType(rd("vendorcity"), chequenumber))
+                                               Nothing, CStr(rd("vendoraddress")), Nothing)
                     al.Add(refund)
                 End While
                 rd.Close()
