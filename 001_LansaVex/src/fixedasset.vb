@@ -364,6 +364,7 @@ Public Class fixedasset
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "AddFixedAsset"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pserialNo", SerialNo)
                     .Parameters.AddWithValue("Pdescription", Description)
                     .Parameters.AddWithValue("pdateAcquired", dateAcquired)
@@ -527,6 +528,7 @@ Public Class fixedasset
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "SelectFixedAssetByCode"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pAssetCode", assetCode)
                     _Rd = .ExecuteReader
                 End With
@@ -604,6 +606,7 @@ Public Class fixedasset
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "SelectFixedAssetByID"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pAssetID", assetID)
                     _Rd = .ExecuteReader
                 End With
@@ -654,6 +657,7 @@ Public Class fixedasset
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "SelectAccFixedAssets"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pAccID", Me.CostAccountItem.Account.accountId)
                     .Parameters.AddWithValue("pAccItemID", Me.CostAccountItem.AccountItemId)
                     _Rd = .ExecuteReader
@@ -686,6 +690,7 @@ Public Class fixedasset
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "SelectCurrentFixedAsset"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pdate1", pdate1)
                     .Parameters.AddWithValue("pdate2", pdate2)
                     _Rd = .ExecuteReader
@@ -723,6 +728,7 @@ Public Class fixedasset
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "SelectFixedAsset"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("PemployeeID", empid)
                     .Parameters.AddWithValue("PdateAcquired1", d1)
                     .Parameters.AddWithValue("PdateAcquired2", d2)
@@ -762,6 +768,7 @@ Public Class fixedasset
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "DeleteFixedAsset"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pAssetID", assetID)
                     .ExecuteNonQuery()
                     Return True
@@ -781,6 +788,7 @@ Public Class fixedasset
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "selectFixedAsset"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("PemployeeID", assetID)
                 End With
                 With _Rd
@@ -818,6 +826,7 @@ Public Class fixedasset
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "EditFixedAsset"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("PassetID", assetID)
                     .Parameters.AddWithValue("pserialNo", SerialNo)
                     .Parameters.AddWithValue("Pdescription", Description)
@@ -877,6 +886,7 @@ Public Class fixedasset
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "DiscardFixedAsset"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pFixedAssetID", Me.assetID)
                     Dim RtnValue As Integer = .ExecuteNonQuery()
                     Return True

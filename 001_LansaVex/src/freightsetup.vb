@@ -101,6 +101,7 @@ Imports MySql.Data.MySqlClient
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "addFreightSetup"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pCurrencyID", freightCurrency.freightcurrencyid)
                     .Parameters.AddWithValue("pfreightDocCommission", FreightDocCommission)
                     .Parameters.AddWithValue("pfreightCommissionPercent", FreightCommissionPercent)
@@ -130,6 +131,7 @@ Imports MySql.Data.MySqlClient
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "addFreightProcessFeeSetup"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pCurrencyID", freightCurrency.freightcurrencyid)
                     .Parameters.AddWithValue("pfreightDocCommission", FreightDocCommission)
 
@@ -221,6 +223,7 @@ Imports MySql.Data.MySqlClient
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "editFreightSetup"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pFreightSetupID", FreightSetupID)
                     .Parameters.AddWithValue("pfreightCurrencyID", freightCurrency.freightcurrencyid)
                     .Parameters.AddWithValue("pfreightDocCommission", FreightDocCommission)
@@ -247,6 +250,7 @@ Imports MySql.Data.MySqlClient
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "editFreightProcessFeeSetup"
+                    .Parameters.Clear()
                     ' The fee ID travels in FreightSetupID, which is where
                     ' selectFreightProcessFeeSetup puts FeeID.
                     .Parameters.AddWithValue("pFeeID", FreightSetupID)
@@ -274,6 +278,7 @@ Imports MySql.Data.MySqlClient
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "deleteFreightSetup"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pFreightSetupID", FreightSetupID)
                     .ExecuteNonQuery()
                     Return 1

@@ -279,9 +279,8 @@ Public Class itemrequest
     Private _RequestReportByDate As Date
     ''' <summary>
     ''' Most methods below share this one command, so its parameter collection persists on the
-    ''' instance between calls. ConvertToItemRequest and searchItemRequest clear it; the other
-    ''' methods that use it leave their parameters on it after running. Methods that build their own
-    ''' local command start with an empty collection each time.
+    ''' instance between calls; each method that adds parameters clears it first. Methods that build
+    ''' their own local command start with an empty collection each time.
     ''' </summary>
     Dim _cm As New MySqlCommand
     Private _Supplier As supplier
@@ -360,6 +359,7 @@ Public Class itemrequest
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "addItemRequest"
+                    .Parameters.Clear()
 
                     .Parameters.AddWithValue("pStationID", Station.locationid)
                     .Parameters.AddWithValue("puserid", user.userid)
@@ -531,6 +531,7 @@ Public Class itemrequest
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "ConvertOrderToItemRequest"
+                    .Parameters.Clear()
 
                     .Parameters.AddWithValue("pUserID", user.userid)
                     .Parameters.AddWithValue("pRequestID", ItemRequestid)
@@ -555,6 +556,7 @@ Public Class itemrequest
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "addRequisition"
+                    .Parameters.Clear()
 
                     .Parameters.AddWithValue("puserid", user.userid)
                     .Parameters.AddWithValue("pOldRequestID", ItemRequestid)
@@ -866,6 +868,7 @@ Public Class itemrequest
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "selectItemRequestList"
+                    .Parameters.Clear()
 
                     ' Both dates are passed as given, with no check that adate1 precedes adate2.
                     .Parameters.AddWithValue("pdatefrom", adate1)
@@ -996,6 +999,7 @@ Public Class itemrequest
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "editRequest"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pItemRequestid", ItemRequestid)
 
                     .Parameters.AddWithValue("pStationID", Station.locationid)
@@ -1030,6 +1034,7 @@ Public Class itemrequest
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "editRequest"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pItemRequestid", ItemRequestid)
 
                     .Parameters.AddWithValue("pRequestStatusDate", RequestStatusDate)
@@ -1059,6 +1064,7 @@ Public Class itemrequest
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "ApproveRequest"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pItemRequestid", ItemRequestid)
 
                     .Parameters.AddWithValue("pRequestStatusDate", RequestStatusDate)
@@ -1162,6 +1168,7 @@ Public Class itemrequest
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "ItemRequestanalysis"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pagentid", agentid)
                     .Parameters.AddWithValue("phouseid", hseid)
 
@@ -1198,6 +1205,7 @@ Public Class itemrequest
                 With _cm
                     .Connection = _cn
                     .CommandText = "selectItemRequestByID"
+                    .Parameters.Clear()
                     .CommandType = CommandType.StoredProcedure
 
                     With .Parameters
@@ -1237,6 +1245,7 @@ Public Class itemrequest
                 With _cm
                     .Connection = _cn
                     .CommandText = "selectItemRequestByReqNo"
+                    .Parameters.Clear()
                     .CommandType = CommandType.StoredProcedure
 
                     With .Parameters
@@ -1282,6 +1291,7 @@ Public Class itemrequest
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "deleteItemRequest"
+                    .Parameters.Clear()
 
                     .Parameters.AddWithValue("pItemRequestid", ItemRequestid)
                     .ExecuteNonQuery()
@@ -1309,6 +1319,7 @@ Public Class itemrequest
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "deleteOrder"
+                    .Parameters.Clear()
 
                     .Parameters.AddWithValue("pRequestid", ItemRequestid)
                     .ExecuteNonQuery()
@@ -1332,6 +1343,7 @@ Public Class itemrequest
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "selectPendingPurchaseOrdersItemRequests"
+                    .Parameters.Clear()
 
                     ' These four are output parameters filled by the procedure. Their values are
                     ' read only after ExecuteNonQuery returns.

@@ -23,8 +23,8 @@ Imports System.Globalization
         End Set
     End Property
     ''' <summary>
-    ''' One command is kept per instance and shared by every method. Only searchorderType clears its
-    ''' parameters first. Because the field is NonSerialized, it is Nothing after binary
+    ''' One command is kept per instance and shared by every method. Each method that adds
+    ''' parameters clears them first. Because the field is NonSerialized, it is Nothing after binary
     ''' deserialization, since field initializers do not run then.
     ''' </summary>
     <NonSerialized()> Private _cm As New MySqlCommand
@@ -40,6 +40,7 @@ Imports System.Globalization
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "addorderType"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("porderTypename", orderType.ToUpper)
 
                     .ExecuteNonQuery()
@@ -140,6 +141,7 @@ Imports System.Globalization
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "editorderType"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("porderTypeid", orderTypeid)
                     .Parameters.AddWithValue("porderTypename", orderType.ToUpper)
                     .ExecuteNonQuery()
@@ -160,6 +162,7 @@ Imports System.Globalization
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "deleteorderType"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("porderTypeid", orderTypeid)
                     .ExecuteNonQuery()
                     Return 1

@@ -42,6 +42,7 @@ Public Class packagetype
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "addpackagetype"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("ppackagetypename", packagetypename)
                     .ExecuteNonQuery()
                     ' Returning inside Try still runs Finally, which closes the connection.
@@ -194,6 +195,7 @@ Public Class packagetype
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "editpackagetype"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("ppackagetypeid", packagetypeid)
                     .Parameters.AddWithValue("ppackagetypename", packagetypename)
                     .ExecuteNonQuery()
@@ -218,6 +220,7 @@ Public Class packagetype
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "deletepackagetype"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("ppackagetypeid", packagetypeid)
                     .ExecuteNonQuery()
                     Return 1

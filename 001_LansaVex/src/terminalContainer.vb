@@ -128,6 +128,7 @@ Public Class terminalContainer
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "addterminalContainer"
+                    .Parameters.Clear()
                     ' Parameter names must match the stored procedure's parameter names, because
                     ' AddWithValue binds by name.
                     .Parameters.AddWithValue("pNumberBooked", NumberBooked)
@@ -206,6 +207,7 @@ Public Class terminalContainer
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "selectterminalContainersByClientID"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pClientID", myClient.clientid)
                     lreader = .ExecuteReader
                 End With
@@ -238,6 +240,7 @@ Public Class terminalContainer
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "selectterminalContainersbyterminalID"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pterminalID", terminal.terminalid)
                     lreader = .ExecuteReader
                 End With
@@ -270,6 +273,7 @@ Public Class terminalContainer
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "selectunpaidbookings"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pcontainerid", Container.shipmentcontainerid)
                     lreader = .ExecuteReader
                 End With
@@ -301,6 +305,7 @@ Public Class terminalContainer
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "selectpaidunpaidbookings"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pcontainerid", Container.shipmentcontainerid)
                     lreader = .ExecuteReader
                 End With
@@ -334,6 +339,7 @@ Public Class terminalContainer
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "selectbookingList"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pdatefrom", adate1)
                     .Parameters.AddWithValue("pdateto", adate2)
                     lreader = .ExecuteReader
@@ -368,6 +374,7 @@ Public Class terminalContainer
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "editterminalContainer"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pterminalContainerID", terminalContainerID)
                     .Parameters.AddWithValue("pDetails", terminalContainerDetails)
                     .Parameters.AddWithValue("pContainerStatus", Container.containerStatus)
@@ -401,6 +408,7 @@ Public Class terminalContainer
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "AddBookingBL"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pBookingID", Booking.bookingid)
                     .Parameters.AddWithValue("pUserID", User.userid)
                     .Parameters.AddWithValue("pClientID", myClient.clientid)
@@ -427,6 +435,7 @@ Public Class terminalContainer
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "bookinganalysis"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pagentid", agentid)
                     .Parameters.AddWithValue("phouseid", hseid)
                     .Parameters.Add("bookingtotalamountpaid", MySqlDbType.Decimal)
@@ -467,6 +476,7 @@ Public Class terminalContainer
                 With _cm
                     .Connection = _cn
                     .CommandText = "selectcontainerbooking"
+                    .Parameters.Clear()
                     .CommandType = CommandType.StoredProcedure
                     With .Parameters
                         .AddWithValue("pcontainer", mycontainer)
@@ -501,6 +511,7 @@ Public Class terminalContainer
                 With _cm
                     .Connection = _cn
                     .CommandText = "selectPettyCashbooking"
+                    .Parameters.Clear()
                     .CommandType = CommandType.StoredProcedure
                     With .Parameters
                         .AddWithValue("pexpenseid", LogBook.LogID)
@@ -534,6 +545,7 @@ Public Class terminalContainer
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "deleteterminalContainer"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pterminalContainerID", terminalContainerID)
                     .ExecuteNonQuery()
                 End With

@@ -41,9 +41,7 @@ Public Class terminationreason
     End Sub
 
     ''' <summary>
-    ''' Parameters are cleared only in searchterminationreason. Any other call on the same instance
-    ''' adds its parameters beside those already on _cm. Returns False on error and, by default,
-    ''' when connect() fails.
+    ''' Returns False on error and, by default, when connect() fails.
     ''' </summary>
     Public Function addterminationreason() As Boolean
         Dim titlecase As TextInfo = New CultureInfo("en-US", False).TextInfo
@@ -54,6 +52,7 @@ Public Class terminationreason
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "addterminationreason"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pterminationreason", terminationreason)
                     .ExecuteNonQuery()
                 End With
@@ -163,6 +162,7 @@ Public Class terminationreason
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "editterminationreason"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pterminationreasonid", terminationreasonid)
                     .Parameters.AddWithValue("pterminationreason", terminationreason)
                     .ExecuteNonQuery()
@@ -190,6 +190,7 @@ Public Class terminationreason
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "deleteterminationreason"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pterminationreasonid", terminationreasonid)
                     .ExecuteNonQuery()
                     Return 1

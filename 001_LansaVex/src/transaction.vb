@@ -204,9 +204,9 @@ Public Class transaction
     End Sub
     Dim _Rd As MySqlDataReader
     ''' <summary>
-    ''' All database methods except AdjustBankCashbook reuse this one command. The write methods
-    ''' clear its parameters and dispose it in Finally. The select and delete methods only close its
-    ''' connection.
+    ''' All database methods except AdjustBankCashbook reuse this one command; each one that adds
+    ''' parameters clears them first. The write methods dispose it in Finally. The select and delete
+    ''' methods only close its connection.
     ''' </summary>
     Dim _cm As New MySqlCommand
     ''' <summary>
@@ -229,6 +229,7 @@ Public Class transaction
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "Addtransaction"
+                    .Parameters.Clear()
 
                     .Parameters.AddWithValue("ptransAmount", transAmount)
                     .Parameters.AddWithValue("ptransDate", transDate)
@@ -279,6 +280,7 @@ Public Class transaction
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "addFreighttransaction"
+                    .Parameters.Clear()
 
                     .Parameters.AddWithValue("ptransAmount", transAmount)
                     .Parameters.AddWithValue("ptransDate", transDate)
@@ -380,6 +382,7 @@ Public Class transaction
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "Addtransaction"
+                    .Parameters.Clear()
 
                     .Parameters.AddWithValue("PtransAmount", transAmount)
                     .Parameters.AddWithValue("PtransDate", transDate)
@@ -470,6 +473,7 @@ Public Class transaction
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "GeneralLedger"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pdateFrom", pdate1)
                     .Parameters.AddWithValue("pdateTo", pdate2)
 
@@ -513,6 +517,7 @@ Public Class transaction
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "selectVendorTransactionsByPeriod"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pdateFrom", pdate1)
                     .Parameters.AddWithValue("pdateTo", pdate2)
                     .Parameters.AddWithValue("pVendorId", vendId)
@@ -558,6 +563,7 @@ Public Class transaction
 
 
                     .CommandText = "GeneralLedgerBank"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pdateFrom", pdate1)
                     .Parameters.AddWithValue("pdateTo", pdate2)
 
@@ -603,6 +609,7 @@ Public Class transaction
 
 
                     .CommandText = "GeneralLedgerByBank"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pdateFrom", pdate1)
                     .Parameters.AddWithValue("pdateTo", pdate2)
                     .Parameters.AddWithValue("pBankID", BnkID)
@@ -648,6 +655,7 @@ Public Class transaction
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "Selecttransaction"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("PemployeeID", empid)
 
                     .Parameters.AddWithValue("PtransDate1", d1)
@@ -692,6 +700,7 @@ Public Class transaction
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "Deletetransactions"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("PTransactionNumber", transNumber)
 
                     .ExecuteNonQuery()
@@ -722,6 +731,7 @@ Public Class transaction
 
 
                     .CommandText = "GeneralLedgerByBankReconTrans"
+                    .Parameters.Clear()
                     .Parameters.AddWithValue("pdateFrom", pdate1)
                     .Parameters.AddWithValue("pdateTo", pdate2)
                     .Parameters.AddWithValue("pBankID", BnkID)
@@ -765,6 +775,7 @@ Public Class transaction
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "Edittransaction"
+                    .Parameters.Clear()
 
                     .Parameters.AddWithValue("PtransactionID", transactionID)
                     .Parameters.AddWithValue("PtransAmount", transAmount)
@@ -798,6 +809,7 @@ Public Class transaction
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "UpdateTransactionBank"
+                    .Parameters.Clear()
 
                     .Parameters.AddWithValue("ptransAmount", transAmount)
                     .Parameters.AddWithValue("ptransDate", transDate)
@@ -847,6 +859,7 @@ Public Class transaction
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "AddtransactionPending"
+                    .Parameters.Clear()
 
                     .Parameters.AddWithValue("ptransAmount", transAmount)
                     .Parameters.AddWithValue("ptransDate", transDate)
@@ -898,6 +911,7 @@ Public Class transaction
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "PostUncheckedToNextMonth"
+                    .Parameters.Clear()
 
                     .Parameters.AddWithValue("ptransAmount", transAmount)
                     .Parameters.AddWithValue("ptransDate", transDate)
@@ -947,6 +961,7 @@ Public Class transaction
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "PostToNextMonth"
+                    .Parameters.Clear()
 
                     .Parameters.AddWithValue("ptransAmount", transAmount)
                     .Parameters.AddWithValue("ptransDate", transDate)
@@ -996,6 +1011,7 @@ Public Class transaction
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "PostUncheckToNextMonth"
+                    .Parameters.Clear()
 
                     .Parameters.AddWithValue("ptransAmount", transAmount)
                     .Parameters.AddWithValue("ptransDate", transDate)
