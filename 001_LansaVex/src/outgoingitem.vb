@@ -441,7 +441,7 @@ Public Class outgoingitem
                     Dim LinkedOprDelimiter As String = ""
                     Dim InnerLinkedOprDelimiter As String = ""
                     Dim likexpression As String = ""
-                    Dim sqlcolumns() As String = {"", "", "CargoReleaseNo"}
+                    Dim sqlcolumns() As String = {"CargoReleaseNo"}
                     Dim terms() As String = sql.Split(New Char() {CType(" ", Char)})
                     Dim termIndex As Integer = 0
                     For Each term As String In terms

@@ -304,7 +304,7 @@ Public Class outgoingpackage
                 With cmd
                     .Connection = _cn
                     Dim sqlWhere, sqlAnd, sqlOr As String
-                    Dim sqlColumns() As String = {"", "", "CargoReleaseNo"}
+                    Dim sqlColumns() As String = {"CargoReleaseNo"}
                     sqlWhere = ""
                     sqlAnd = ""
                     sqlOr = ""

@@ -199,7 +199,7 @@ Public Class outsidetruck
                     Dim orfield As String = ""
                     Dim sqlwhere As String = ""
 
-                    Dim objstring As String() = New String() {"", "", "registrationNo"}
+                    Dim objstring As String() = New String() {"registrationNo"}
 
                     Dim mystring As String()
                     mystring = sql.Split(" ")

@@ -105,7 +105,7 @@ Public Class projecttaskTeam
                     Dim myquery As String = ""
 
                     .Connection = _cn ' Use the connection object here
-                    Dim str As String() = {"", "", "projecttask"}
+                    Dim str As String() = {"projecttask"}
 
                     Dim n As Integer = 0
                     ' Two spaces in a row give an empty word. Its pattern "%%" matches every
