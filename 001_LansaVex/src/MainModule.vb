@@ -373,6 +373,7 @@ Public Module MainModule
 
                                 Return True
                             Else
+                                _cn.Close()
                                 Return False
                             End If
                         End If
@@ -540,6 +541,7 @@ Public Module MainModule
 
                             Return True
                         Else
+                            _cn.Close()
                             Return False
                         End If
                     End If
