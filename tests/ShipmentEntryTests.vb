@@ -212,6 +212,10 @@ Public Class ShipmentEntryTests
         Dim bl As String = Unique("INF"), client As String = Unique("GOIL ")
         Dim master As Integer = TestData.Insert("INSERT INTO oceanmasters (BillOfLading, ETA, JobNumber, ContainerNumber) VALUES (@p0, CURDATE(), @p0, @p1)", bl, "CN" & bl)
         TestData.Insert("INSERT INTO norrarix (oceanmasterid, clientid, HouseBillOfLading) VALUES (@p0, @p1, @p2)", master, TestData.Insert("INSERT INTO clients (clientname) VALUES (@p0)", client), bl)
+        ' With Accounts rights the master's click also shows its invoice totals.
+        TestData.Insert("INSERT INTO clientinvoices (oceanmasterid, invoiceamount, totaltax, totalamountpaid) VALUES (@p0, 1000, 50, 400)", master)
+        Dim accounts As Reflection.FieldInfo = GetType(FreightUI.UIPettyCashRequest).Assembly.GetType("FreightUI.ModMain").GetField("Accounts")
+        accounts.SetValue(Nothing, True)
         Using f As New FreightUI.UIResourceCenter
             Answering(Sub() f.Show())
             Settling()
@@ -219,7 +223,12 @@ Public Class ShipmentEntryTests
             Dim lv As ListView = Ctl(Of ListView)(f, "lvBLList")
             Assert.Equal(bl, Assert.Single(lv.Items.Cast(Of BrightIdeasSoftware.OLVListItem)).RowObject.billoflading)
             lv.Items(0).Selected = True
-            Assert.Empty(Answering(Sub() Raise(lv, "OnClick")))
+            Try
+                Assert.Empty(Answering(Sub() Raise(lv, "OnClick")))
+            Finally
+                accounts.SetValue(Nothing, False)
+            End Try
+            Assert.Equal({600D, 50D}, {CDec(Ctl(Of Control)(f, "lblTotalUnpaidInvoices").Text), CDec(Ctl(Of Control)(f, "lblTotalInvoiceTax").Text)})
             Assert.Contains(Ctl(Of ListView)(f, "lvHouse").Items.Cast(Of ListViewItem), Function(r) r.SubItems(1).Text = client)
             Click(f, "btnUpdateNote")
             Ctl(Of Control)(f, "lblNotes").Text = "Call client on arrival"
