@@ -394,13 +394,10 @@ Public Class clientbill
                         ' IIf evaluates both branches before choosing. A DBNull client id or tax
                         ' becomes 0 here.
                         Dim myclientbill As New clientbill(myreader.Item("clientbillId"), myreader.Item("clientbillamount"),
-                                                  New norrarix(myreader.Item("clientbillnorrarix.norrarixid"), Nothing, "", Nothing, "", 0, 0, "", "", Nothing, Nothing, False, False, "",
-                                                                 Nothing, Nothing, Nothing, Nothing, Nothing, True, Nothing, "", Nothing, 1, 0, 0, 0, 0, "", "", "", False,
-                                                                 Nothing, Nothing, Nothing, "PREPAID", Nothing, Nothing, Nothing, "", "", "", Nothing, "", "", "", "", "", Nothing),
-                                                  New client(IIf(myreader.Item("clientbillclientid") Is DBNull.Value, 0, myreader.Item("clientbillclientid")), "", "", "", "", "", "", "", "", "", 0, 1, "", Nothing, "", 0, False, "", "", Nothing, 0),
+                                                  New norrarix(myreader.Item("clientbillnorrarix.norrarixid")),
+                                                  New client(IIf(myreader.Item("clientbillclientid") Is DBNull.Value, 0, myreader.Item("clientbillclientid"))),
                                               IIf(myreader.Item("clientbilltax") Is DBNull.Value, 0, myreader.Item("clientbilltax")),
-                                              pcharge:=New charge(0, myreader.Item("clientbillchargedescription"), myreader.Item("clientbillchargetype"), Nothing,
-                                                                  0, Nothing, 0, Nothing, Nothing, Nothing, Nothing, "", "", Nothing, 0, Nothing, "", False, Nothing))
+                                              pcharge:=New charge(0, myreader.Item("clientbillchargedescription"), myreader.Item("clientbillchargetype")))
                         mysearch.Add(myclientbill)
                     Loop
                     myreader.Close()
@@ -435,13 +432,10 @@ Public Class clientbill
                     Dim listclientbill As New ArrayList
                     Do While myreader.Read
                         Dim myclientbill As New clientbill(myreader.Item("clientbillId"), myreader.Item("amount"),
-                                                         New norrarix(myreader.Item("norrarix.norrarixid"), Nothing, "", Nothing, "", 0, 0, "", "", Nothing, Nothing, False, False, "",
-                                                                        Nothing, Nothing, Nothing, Nothing, Nothing, True, Nothing, "", Nothing, 1, 0, 0, 0, 0, "", "", "", False,
-                                                                        Nothing, Nothing, Nothing, "PREPAID", Nothing, Nothing, Nothing, "", "", "", Nothing, "", "", "", "", "", Nothing),
-                                                         New client(myreader.Item("clientid"), "", "", "", "", "", "", "", "", "", 0, 1, "", Nothing, "", 0, False, "", "", Nothing, 0),
+                                                         New norrarix(myreader.Item("norrarix.norrarixid")),
+                                                         New client(myreader.Item("clientid")),
                                                      myreader.Item("tax"),
-                                                     pcharge:=New charge(0, myreader.Item("chargedescription"), myreader.Item("chargetype"), Nothing,
-                                                                         0, Nothing, 0, Nothing, Nothing, Nothing, Nothing, "", "", Nothing, 0, Nothing, "", False, Nothing))
+                                                     pcharge:=New charge(0, myreader.Item("chargedescription"), myreader.Item("chargetype")))
                         listclientbill.Add(myclientbill)
                     Loop
                     myreader.Close()
@@ -472,13 +466,10 @@ Public Class clientbill
                     Dim listclientbill As New ArrayList
                     Do While myreader.Read
                         Dim myclientbill As New clientbill(myreader.Item("clientbillId"), myreader.Item("amount"),
-                                                         New norrarix(myreader.Item("norrarix.norrarixid"), Nothing, "", Nothing, "", 0, 0, "", "", Nothing, Nothing, False, False, "",
-                                                                        Nothing, Nothing, Nothing, Nothing, Nothing, True, Nothing, "", Nothing, 1, 0, 0, 0, 0, "", "", "", False,
-                                                                        Nothing, Nothing, Nothing, "PREPAID", Nothing, Nothing, Nothing, "", "", "", Nothing, "", "", "", "", "", Nothing),
-                                                         New client(myreader.Item("clientid"), "", "", "", "", "", "", "", "", "", 0, 1, "", Nothing, "", 0, False, "", "", Nothing, 0),
+                                                         New norrarix(myreader.Item("norrarix.norrarixid")),
+                                                         New client(myreader.Item("clientid")),
                                                      myreader.Item("tax"),
-                                                     pcharge:=New charge(0, myreader.Item("chargedescription"), myreader.Item("chargetype"), Nothing,
-                                                                         0, Nothing, 0, Nothing, Nothing, Nothing, Nothing, "", "", Nothing, 0, Nothing, "", False, Nothing))
+                                                     pcharge:=New charge(0, myreader.Item("chargedescription"), myreader.Item("chargetype")))
                         listclientbill.Add(myclientbill)
                     Loop
                     myreader.Close()
@@ -546,8 +537,7 @@ Public Class clientbill
                     _myreader = .ExecuteReader
                     Do While _myreader.Read
                         Dim clientbillobj As New clientbill(_myreader.Item("clientbillid"),
-                                                            pcharge:=New charge(0, _myreader.Item("clientbillchargedescription"), Nothing, Nothing,
-                                                                                0, Nothing, 0, Nothing, Nothing, Nothing, Nothing, "", "", Nothing, 0, Nothing, "", False, Nothing))
+                                                            pcharge:=New charge(0, _myreader.Item("clientbillchargedescription"), Nothing))
                         listofclientbill.Add(clientbillobj)
 
                     Loop
