@@ -142,6 +142,7 @@ Public Class daystartamount
         _paymode = ppaymode
         _chequenumber = pchequenumber
         _account = paccount
+        _client = pclient
         _paymentid = ppaymentid
         _balanceBF = pbalanceBF
         _credit = pcredit
@@ -166,7 +167,7 @@ Public Class daystartamount
                     .Parameters.AddWithValue("ppettycashamount", pettycashamount)
                     .Parameters.AddWithValue("pchequenumber", chequenumber)
                     .Parameters.AddWithValue("paccount", account)
-                    ' myclient is never set by the constructor, so it must be assigned before this
+                    ' myclient must be set, through the constructor or the property, before this
                     ' call. Otherwise the dereference throws, the message box shows the error, and
                     ' the result is False.
                     .Parameters.AddWithValue("pclientid", myclient.clientid)
@@ -179,7 +180,7 @@ Public Class daystartamount
             insert = False
         Finally
             With cmd
-                .Connection.Close()
+                If .Connection IsNot Nothing Then .Connection.Close()
                 .Dispose()
             End With
         End Try
@@ -208,7 +209,7 @@ Public Class daystartamount
             resetPettyCash = False
         Finally
             With cmd
-                .Connection.Close()
+                If .Connection IsNot Nothing Then .Connection.Close()
                 .Dispose()
             End With
         End Try
@@ -251,7 +252,7 @@ Public Class daystartamount
                 ' Parameters are cleared before disposal so the command carries no values once it
                 ' is released.
                 .Parameters.Clear()
-                .Connection.Close()
+                If .Connection IsNot Nothing Then .Connection.Close()
                 .Dispose()
             End With
         End Try
@@ -291,9 +292,10 @@ Public Class daystartamount
 
             End If
         Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
             With cmd
-                .Connection.Close()
+                If .Connection IsNot Nothing Then .Connection.Close()
                 .Dispose()
             End With
         End Try
@@ -340,7 +342,7 @@ Public Class daystartamount
         Catch ex As Exception
         Finally
             With cmd
-                .Connection.Close()
+                If .Connection IsNot Nothing Then .Connection.Close()
                 .Dispose()
             End With
         End Try
@@ -375,7 +377,7 @@ Public Class daystartamount
             Return 0
         Finally
             With cmd
-                .Connection.Close()
+                If .Connection IsNot Nothing Then .Connection.Close()
                 .Dispose()
             End With
         End Try
@@ -417,7 +419,7 @@ Public Class daystartamount
         Catch ex As Exception
         Finally
             With cmd
-                .Connection.Close()
+                If .Connection IsNot Nothing Then .Connection.Close()
                 .Dispose()
             End With
         End Try
@@ -458,9 +460,10 @@ Public Class daystartamount
 
             End If
         Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
             With cmd
-                .Connection.Close()
+                If .Connection IsNot Nothing Then .Connection.Close()
                 .Dispose()
             End With
         End Try
@@ -498,7 +501,7 @@ Public Class daystartamount
             update = False
         Finally
             With cmd
-                .Connection.Close()
+                If .Connection IsNot Nothing Then .Connection.Close()
                 .Dispose()
             End With
         End Try
@@ -539,7 +542,7 @@ Public Class daystartamount
             update = False
         Finally
             With cmd
-                .Connection.Close()
+                If .Connection IsNot Nothing Then .Connection.Close()
                 .Dispose()
             End With
         End Try
@@ -573,7 +576,7 @@ Public Class daystartamount
             delete = 0
         Finally
             With cmd
-                .Connection.Close()
+                If .Connection IsNot Nothing Then .Connection.Close()
                 .Dispose()
             End With
         End Try
@@ -611,7 +614,7 @@ Public Class daystartamount
         Catch ex As Exception
         Finally
             With cmd
-                .Connection.Close()
+                If .Connection IsNot Nothing Then .Connection.Close()
                 .Dispose()
             End With
         End Try
@@ -645,7 +648,7 @@ Public Class daystartamount
             Return False
         Finally
             With cmd
-                .Connection.Close()
+                If .Connection IsNot Nothing Then .Connection.Close()
                 .Dispose()
             End With
         End Try
@@ -679,7 +682,7 @@ Public Class daystartamount
             Return False
         Finally
             With cmd
-                .Connection.Close()
+                If .Connection IsNot Nothing Then .Connection.Close()
                 .Dispose()
             End With
         End Try
@@ -710,7 +713,7 @@ Public Class daystartamount
             Return False
         Finally
             With cmd
-                .Connection.Close()
+                If .Connection IsNot Nothing Then .Connection.Close()
                 .Dispose()
             End With
         End Try
@@ -753,7 +756,7 @@ Public Class daystartamount
         Finally
             With cmd
                 .Parameters.Clear()
-                .Connection.Close()
+                If .Connection IsNot Nothing Then .Connection.Close()
                 .Dispose()
             End With
         End Try
