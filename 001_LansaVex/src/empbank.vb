@@ -76,7 +76,7 @@ Public Class empbank
 				With cmd
 					.Connection = _cn
 					Dim sqlprep As String = "" : Dim sqlfields As String = "" : Dim stmt As String = ""
-					Dim flds() As String = {"name"}
+					Dim flds() As String = {"empbankname"}
 					Dim words() As String = sql.Split(" "c)
 					Dim critIndex As Integer = 0
 					For Each crit As String In words
@@ -92,14 +92,14 @@ Public Class empbank
 						sqlprep = ") or ("
 						critIndex += 1
 					Next
-					stmt = "select * from empbanks where ((" & stmt & "))"
+					stmt = "select * from payrollempbanks where ((" & stmt & "))"
 					.CommandText = stmt
 					.CommandType = CommandType.Text
 					Dim ar As New ArrayList
 					Dim ds As MySql.Data.MySqlClient.MySqlDataReader = .ExecuteReader
 					While ds.Read
 						' Built from id and name only, so BankCode stays 0 in search results.
-						Dim object11 As New empbank(ds("empbankid"), ds("name"))
+						Dim object11 As New empbank(ds("empbankid"), ds("empbankname"))
 						ar.Add(object11)
 					End While
 					ds.Close()
