@@ -340,6 +340,7 @@ Public Class daystartamount
 
             End If
         Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
             With cmd
                 If .Connection IsNot Nothing Then .Connection.Close()
@@ -417,6 +418,7 @@ Public Class daystartamount
 
             End If
         Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
             With cmd
                 If .Connection IsNot Nothing Then .Connection.Close()
@@ -601,8 +603,8 @@ Public Class daystartamount
 
                     Do While dr.Read
                         ' The reference column lands in chequenumber. A database null in any of
-                        ' these columns makes the conversion throw, and the empty catch then
-                        ' leaves the function returning Nothing rather than a partial list.
+                        ' these columns makes the conversion throw; the message is shown and the
+                        ' function returns Nothing rather than a partial list.
                         retval = New daystartamount(dr("pettycashamount"), dr("pettycashpayday"), dr("pettycashpaystamp"), dr("paymode"), dr("reference"), ppaymentid:=dr("pettycashpaymentsid"))
                         mylist.Add(retval)
                     Loop
@@ -612,6 +614,7 @@ Public Class daystartamount
 
             End If
         Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
             With cmd
                 If .Connection IsNot Nothing Then .Connection.Close()
