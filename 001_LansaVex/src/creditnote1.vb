@@ -209,8 +209,8 @@ Imports MySql.Data.MySqlClient
 
                     While dr.Read
                         Dim creditnote1 As creditnote1
-                        creditnote1 = New creditnote1(CInt(dr("creditnoteId")), CType(dr("creditnotechargedescription"), client), CType(dr("creditnoteamount"), Decimal),
-                                              CType(dr("creditnoteclientinvoice.clientinvoiceid"), clientinvoice), CType(IIf(dr("creditnoteclientid") Is System.DBNull.Value, " ", dr("creditnoteclientid")), User), CDate(IIf(dr("creditnotetax") Is System.DBNull.Value, " ", dr("creditnotetax"))), CDec(dr("creditnotechargetype")), 0)
+                        creditnote1 = New creditnote1(CInt(dr("creditnoteId")), Nothing, CType(dr("creditnoteamount"), Decimal),
+                                              Nothing, Nothing, Nothing, 0, 0)
                         creditnoteList.Add(creditnote1)
                     End While
                     dr.Close()
@@ -279,8 +279,8 @@ Imports MySql.Data.MySqlClient
                     While dr.Read
                         ' A DBNull in either column is replaced with 0 before conversion.
                         Dim creditnote1 As New creditnote1(CInt(IIf(dr("houseinvoices") Is DBNull.Value, 0, dr("houseinvoices"))),
-                                              CType(IIf(dr("creditnoteamount") Is DBNull.Value, 0, dr("creditnoteamount")), client),
-                                              0, Nothing, Nothing, Nothing, 0, 0)
+                                              Nothing, CDec(IIf(dr("creditnoteamount") Is DBNull.Value, 0, dr("creditnoteamount"))),
+                                              Nothing, Nothing, Nothing, 0, 0)
                         creditnote1list.Add(creditnote1)
                     End While
                     dr.Close()
@@ -310,7 +310,7 @@ Imports MySql.Data.MySqlClient
                     dr = .ExecuteReader
                     Dim creditnote1list As New ArrayList
                     While dr.Read
-                        Dim creditnote1 As New creditnote1(CInt(dr("invoiceId")), CType(dr("creditnoteamount"), client), 0, Nothing, Nothing, Nothing, 0, 0)
+                        Dim creditnote1 As New creditnote1(CInt(dr("invoiceId")), Nothing, CDec(dr("creditnoteamount")), Nothing, Nothing, Nothing, 0, 0)
                         creditnote1list.Add(creditnote1)
                     End While
                     dr.Close()
@@ -373,8 +373,8 @@ Imports MySql.Data.MySqlClient
                     dr = .ExecuteReader
                     Dim creditnote1list As New ArrayList
                     While dr.Read
-                        Dim creditnote1 As New creditnote1(CInt(dr("creditnoteId")), CType(dr("chargedescription"), client), CDec(dr("amount")),
-                                              CType(dr("clientinvoice.clientinvoiceid"), clientinvoice), CType(dr("clientid"), User), CDate(dr("tax")), CDec(dr("chargetype")), 0)
+                        Dim creditnote1 As New creditnote1(CInt(dr("creditnoteId")), Nothing, CDec(dr("amount")),
+                                              Nothing, Nothing, Nothing, 0, 0)
                         creditnote1list.Add(creditnote1)
                     End While
                     dr.Close()
@@ -576,7 +576,7 @@ Imports MySql.Data.MySqlClient
                     dr = .ExecuteReader
                     While dr.Read
                         ' Only the id and the amount column are read from each row.
-                        Dim creditnote1 As New creditnote1(CInt(dr("creditnoteId")), CType(dr("amount"), client))
+                        Dim creditnote1 As New creditnote1(CInt(dr("creditnoteId")), Nothing, CDec(dr("amount")))
                         creditnoteList.Add(creditnote1)
                     End While
                     dr.Close()
