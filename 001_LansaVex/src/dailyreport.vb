@@ -378,7 +378,7 @@ Public Class dailyreport
                     returnlist = New ArrayList
                     Dim odr As MySqlDataReader = .ExecuteReader
                     While odr.Read
-                        Dim dailyreport As New dailyreport(odr("dailyreportid"), odr("amountgiven"), 0, odr("amountspent"))
+                        Dim dailyreport As New dailyreport(odr("dailyreportid"), "", odr("amountgiven"), odr("amountspent"))
                         returnlist.Add(dailyreport)
                     End While
                     odr.Close()
