@@ -196,7 +196,7 @@ Public Class debitnote
                     Dim mylist As New ArrayList
                     Dim dr1 As MySqlDataReader = .ExecuteReader
                     While dr1.Read()
-                        Dim mship As New debitnote(dr1("debitnoteId"), dr1("debitnotechargedescription"), dr1("debitnoteamount"), dr1("debitnoteclientinvoice.clientinvoiceid"), IIf(dr1("debitnoteclientid") Is DBNull.Value, " ", dr1("debitnoteclientid")), IIf(dr1("debitnotetax") Is DBNull.Value, " ", dr1("debitnotetax")), dr1("debitnotechargetype"), 0)
+                        Dim mship As New debitnote(dr1("debitnoteId"), Nothing, dr1("debitnoteamount"), Nothing, Nothing, Nothing, 0, 0)
                         mylist.Add(mship)
                     End While
                     ' The reader is closed here, before Finally closes the connection.
@@ -261,7 +261,7 @@ Public Class debitnote
                     While dr.Read
                         ' Null columns are replaced with 0 so that no DBNull reaches the
                         ' constructor.
-                        Dim mship As New debitnote(IIf(dr("houseinvoices") Is DBNull.Value, 0, dr("houseinvoices")), IIf(dr("debitnoteamount") Is DBNull.Value, 0, dr("debitnoteamount")), 0, Nothing, Nothing, Nothing, 0, 0)
+                        Dim mship As New debitnote(IIf(dr("houseinvoices") Is DBNull.Value, 0, dr("houseinvoices")), Nothing, IIf(dr("debitnoteamount") Is DBNull.Value, 0, dr("debitnoteamount")), Nothing, Nothing, Nothing, 0, 0)
                         mylist.Add(mship)
                     End While
                     dr.Close()
@@ -292,7 +292,7 @@ Public Class debitnote
                     Dim mylist As New ArrayList
                     While dr.Read
                         ' The row's invoiceId is stored in debitnoteid.
-                        Dim mship As New debitnote(dr("invoiceId"), dr("debitnoteamount"), 0, Nothing, Nothing, Nothing, 0, 0)
+                        Dim mship As New debitnote(dr("invoiceId"), Nothing, dr("debitnoteamount"), Nothing, Nothing, Nothing, 0, 0)
                         mylist.Add(mship)
                     End While
                     dr.Close()
@@ -355,7 +355,7 @@ Public Class debitnote
                     dr = .ExecuteReader
                     Dim mylist As New ArrayList
                     While dr.Read
-                        Dim mship As New debitnote(dr("debitnoteId"), dr("chargedescription"), dr("amount"), dr("clientinvoice.clientinvoiceid"), dr("clientid"), dr("tax"), dr("chargetype"), 0)
+                        Dim mship As New debitnote(dr("debitnoteId"), Nothing, dr("amount"), Nothing, Nothing, Nothing, 0, 0)
                         mylist.Add(mship)
                     End While
                     dr.Close()
@@ -548,9 +548,8 @@ Public Class debitnote
                     Dim mylist As New ArrayList
                     Dim dr As MySqlDataReader = .ExecuteReader
                     While dr.Read
-                        ' The row's amount is passed as the second constructor argument and the
-                        ' third is fixed at 0.
-                        Dim mhse As New debitnote(dr("debitnoteId"), dr("amount"), 0, Nothing, Nothing, Nothing, 0, 0)
+                        ' The row's amount is passed as the third constructor argument.
+                        Dim mhse As New debitnote(dr("debitnoteId"), Nothing, dr("amount"), Nothing, Nothing, Nothing, 0, 0)
                         mylist.Add(mhse)
                     End While
                     dr.Close()
