@@ -313,8 +313,8 @@
 
             Return False
         Finally
-            ' Finally runs after the Return inside Try, so the connection is closed on every path,
-            ' including success.
+            ' Finally runs after the Return inside Try, so an assigned connection is closed on every
+            ' path, including success.
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
