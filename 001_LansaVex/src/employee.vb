@@ -558,9 +558,12 @@ Public Class employee
         DeliveryClerk = pDeliveryClerk
         ' Picture and Signature arrive as Object, often a raw reader cell, and a DBNull cell
         ' cannot convert to Byte(). The exception is caught here and the property stays Nothing.
-        ' If Picture fails, Signature is not assigned either.
+        ' Each is assigned in its own Try, so a failed Picture does not stop Signature.
         Try
             Picture = pPicture
+        Catch ex As Exception
+        End Try
+        Try
             Signature = pSignature
 
         Catch ex As Exception
@@ -587,8 +590,8 @@ Public Class employee
                     Dim dr As MySqlDataReader = .ExecuteReader()
                     While dr.Read()
                         ' A NULL in any of the six string columns throws on conversion, and the
-                        ' method returns Nothing. A NULL Picture only leaves Picture and Signature
-                        ' empty, because the constructor catches that failure.
+                        ' method returns Nothing. A NULL Picture only leaves Picture empty, because
+                        ' the constructor catches that failure.
                         Dim a As New employee(dr.Item("employeeId"), dr.Item("employeename"), dr.Item("employeeaddress"), dr.Item("employeecity"), dr.Item("employeeemail"), dr.Item("employeephone"), , , , , , , , , , , , , , , dr.Item("Picture"), , , , , , , , , "ON DUTY", , , , , dr.Item("Signature"))
                         lst.Add(a)
                     End While
@@ -600,6 +603,7 @@ Public Class employee
         Catch ex As Exception
 
         Finally
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -631,6 +635,7 @@ Public Class employee
         Catch ex As Exception
 
         Finally
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -1092,6 +1097,7 @@ Public Class employee
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -1157,13 +1163,15 @@ Public Class employee
             MsgBox(ex.Message)
             Return 0
         Finally
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
         End Try
     End Function
 
     ''' <summary>
     ''' Inserts the employee, then its higher-education and exam rows, using a transaction begun on
-    ''' _cn. Returns the new employeeid, or 0 when an exception is raised.
+    ''' _cn. Returns the new employeeid, or 0 when an exception is raised or an education helper
+    ''' returns False.
     ''' </summary>
     Function addemployeeNew() As Integer
         Dim cm As New MySqlCommand
@@ -1240,6 +1248,9 @@ Public Class employee
                     ' higher-education call fails. Commit runs only when both calls return True.
                     If (c.Addhighereducation(higherlst, _cn, trans) AndAlso Exam.Addexamseducation(examslst, _cn, trans)) Then
                         trans.Commit()
+                    Else
+                        ' The failing helper has already rolled trans back.
+                        Return 0
                     End If
 
                     Return e
@@ -1406,6 +1417,7 @@ Public Class employee
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -1435,7 +1447,8 @@ Public Class employee
             End If
         Catch ex As Exception
         Finally
-
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
+            cmd.Dispose()
         End Try
         Return Nothing
     End Function
@@ -1467,7 +1480,8 @@ Public Class employee
             End If
         Catch ex As Exception
         Finally
-
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
+            cmd.Dispose()
         End Try
         Return Nothing
     End Function
@@ -1504,7 +1518,8 @@ Public Class employee
             End If
         Catch ex As Exception
         Finally
-
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
+            cmd.Dispose()
         End Try
         Return Nothing
     End Function
@@ -1651,7 +1666,7 @@ Public Class employee
             If connect() = True Then
                 With cmd
                     .Connection = _cn
-                    .CommandType = CommandType.Text
+                    .CommandType = CommandType.StoredProcedure
                     .CommandText = "selectEmployeesByJobType"
                     .Parameters.AddWithValue("pJobType", vJobType)
                     .Parameters.AddWithValue("pDirection", vDirection)
@@ -1806,7 +1821,7 @@ Public Class employee
             If connect() = True Then
                 With cmd
                     .Connection = _cn
-                    .CommandType = CommandType.Text
+                    .CommandType = CommandType.StoredProcedure
                     .CommandText = "SelectEmployeeDriversByCarID"
                     dr = .ExecuteReader()
                     Dim lst As New ArrayList
@@ -1892,14 +1907,14 @@ Public Class employee
     End Function
 
     ''' <summary>
-    ''' DateDiff counts calendar boundaries crossed, not completed intervals. Months are total month
-    ''' boundaries minus twelve per year boundary. With 2 year boundaries and 29 month boundaries
-    ''' between dat and today, the result is "2Yrs 5Mths" (29 - 24 = 5). No space separates a number
+    ''' DateDiff counts calendar boundaries crossed, not completed intervals. Years are the whole
+    ''' twelves in the total month boundaries and months the remainder. With 29 month boundaries
+    ''' between dat and today, the result is "2Yrs 5Mths" (29 = 24 + 5). No space separates a number
     ''' from its unit. A dat later than today gives negative counts.
     ''' </summary>
     Public Function GetPeriod(dat As Date) As String
-        Dim yrs As Integer = DateDiff(DateInterval.Year, dat, Now.Date)
-        Dim mths As Integer = DateDiff(DateInterval.Month, dat, Now.Date) - yrs * 12
+        Dim yrs As Integer = DateDiff(DateInterval.Month, dat, Now.Date) \ 12
+        Dim mths As Integer = DateDiff(DateInterval.Month, dat, Now.Date) Mod 12
         Return yrs & "Yrs " & mths & "Mths"
     End Function
     ''' <summary>
@@ -1912,7 +1927,7 @@ Public Class employee
             If connect() = True Then
                 With cmd
                     .Connection = _cn
-                    .CommandType = CommandType.Text
+                    .CommandType = CommandType.StoredProcedure
                     .CommandText = "SelectEmployeeDrivers"
                     dr = .ExecuteReader()
                     Dim lst As New ArrayList
@@ -2080,6 +2095,7 @@ Public Class employee
             MsgBox(ex.Message)
             Return False
         Finally
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Parameters.Clear()
             cmd.Dispose()
         End Try
@@ -2094,6 +2110,7 @@ Public Class employee
         Dim trans As MySql.Data.MySqlClient.MySqlTransaction = Nothing
         Try
             If connect() = True Then
+                trans = _cn.BeginTransaction
                 With cmd
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
@@ -2152,7 +2169,10 @@ Public Class employee
 
 
                     If (c.Addhighereducation(higherlst, _cn, trans) AndAlso Exam.Addexamseducation(examslst, _cn, trans)) Then
-
+                        trans.Commit()
+                    Else
+                        ' The failing helper has already rolled trans back.
+                        Return False
                     End If
 
                     Return True
@@ -2191,6 +2211,7 @@ Public Class employee
             MsgBox(ex.Message)
             Return False
         Finally
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Parameters.Clear()
             cmd.Dispose()
         End Try
@@ -2221,6 +2242,7 @@ Public Class employee
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -2253,6 +2275,7 @@ Public Class employee
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -2278,14 +2301,17 @@ Public Class employee
             End If
         Catch ex As MySql.Data.MySqlClient.MySqlException
             ' MySQL raises error 1451 when the row is still referenced through a foreign key.
-            ' Other MySqlException numbers show no message.
+            ' Other MySqlException numbers show their own message.
             If ex.Number = 1451 Then
                 MsgBox("employee is linked to a consolidation", MsgBoxStyle.Critical, "Cannot delete")
+            Else
+                MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
             End If
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
             Return 0
         Finally
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Function
@@ -2313,6 +2339,7 @@ Public Class employee
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
             Return 0
         Finally
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Function
