@@ -197,6 +197,7 @@ Public Class employeecontribution
                 Return elements
             End If
         Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
@@ -305,12 +306,13 @@ Public Class employeecontribution
                 Return vamount
             End If
         Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
-        ' Nothing for a Decimal is 0, so an error or a failed connection looks the same as a zero
-        ' balance.
+        ' Nothing for a Decimal is 0, so a failed connection looks the same as a zero balance. An
+        ' error is shown first.
         Return Nothing
     End Function
 
@@ -370,6 +372,7 @@ Public Class employeecontribution
                 Return vamount
             End If
         Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
@@ -394,8 +397,9 @@ Public Class employeecontribution
             End If
         Catch ex As Exception
 
-            ' Unlike the add methods, errors here are not shown to the user, only reported as
+            ' As in the add methods, errors here are shown to the user and reported as
             ' False.
+            MsgBox(ex.Message)
             Return False
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
