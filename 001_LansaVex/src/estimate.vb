@@ -449,7 +449,7 @@ Public Class estimate
                     Dim arlestimate As New ArrayList
 
                     Do While rdr.Read
-                        Dim pestimate As New estimate(rdr("estimateId"), rdr("chargedescription"), rdr("amount"), rdr("norrarix.norrarixid"), rdr("clientid"), rdr("tax"), rdr("chargetype"))
+                        Dim pestimate As New estimate(rdr("estimateId"), rdr("amount"), New norrarix(rdr("norrarix.norrarixid")), New client(rdr("clientid")), , , , rdr("tax"))
                         arlestimate.Add(pestimate)
                     Loop
                     rdr.Close()
@@ -701,7 +701,7 @@ Public Class estimate
                                            New norrarix(rdr("norrarixid"), Nothing, "", Nothing,
                                                           rdr("HouseBillofLading")),
                                            New client(rdr("clientid"), rdr("ClientName")),
-                                           rdr("tax"), rdr("totalamount"))
+                                           , , , rdr("tax"))
                     Loop
                     rdr.Close()
                     Return est
