@@ -127,9 +127,8 @@ Public Class expensedriver
                     Dim arlist As New ArrayList
                     Dim dr As MySqlDataReader = .ExecuteReader()
                     While dr.Read
-                        ' IIf evaluates both branches before choosing, and a database null is
-                        ' replaced by a single space.
-                        Dim invoce As New expensedriver(dr("expensedriverId"), dr("expensedriverchargedescription"), dr("CarNumber"), dr("expensedriverdestination.destinationid"), IIf(dr("expensedriverclientid") Is DBNull.Value, " ", dr("expensedriverclientid")), IIf(dr("expensedrivertax") Is DBNull.Value, " ", dr("expensedrivertax")), dr("expensedriverchargetype"))
+                        ' Only the id and the car number are taken from each row.
+                        Dim invoce As New expensedriver(dr("expensedriverId"), Nothing, dr("CarNumber"))
                         arlist.Add(invoce)
                     End While
                     dr.Close()
@@ -158,8 +157,8 @@ Public Class expensedriver
                     dr = .ExecuteReader()
                     Dim arlist As New ArrayList
                     While dr.Read
-                        ' Null columns become 0 here, not " " as in the search.
-                        Dim expensedriver As New expensedriver(IIf(dr("houseinvoices") Is DBNull.Value, 0, dr("houseinvoices")), IIf(dr("CarNumber") Is DBNull.Value, 0, dr("CarNumber")), "", Nothing, "", #12:00:00 AM#)
+                        ' Null columns become 0 here.
+                        Dim expensedriver As New expensedriver(IIf(dr("houseinvoices") Is DBNull.Value, 0, dr("houseinvoices")), Nothing, IIf(dr("CarNumber") Is DBNull.Value, 0, dr("CarNumber")), Nothing, "", #12:00:00 AM#)
                         arlist.Add(expensedriver)
                     End While
                     dr.Close()
@@ -193,7 +192,7 @@ Public Class expensedriver
                     dr = .ExecuteReader()
                     Dim arlist As New ArrayList
                     While dr.Read
-                        Dim expensedriver As New expensedriver(dr("invoiceId"), dr("CarNumber"), "", Nothing, "", #12:00:00 AM#)
+                        Dim expensedriver As New expensedriver(dr("invoiceId"), Nothing, dr("CarNumber"), Nothing, "", #12:00:00 AM#)
                         arlist.Add(expensedriver)
                     End While
                     dr.Close()
@@ -262,7 +261,7 @@ Public Class expensedriver
                     dr = .ExecuteReader()
                     Dim arlist As New ArrayList
                     While dr.Read
-                        Dim expensedriver As New expensedriver(dr("expensedriverId"), dr("chargedescription"), dr("amount"), dr("destination.destinationid"), dr("clientid"), dr("tax"), dr("chargetype"))
+                        Dim expensedriver As New expensedriver(dr("expensedriverId"), Nothing, dr("amount"))
                         arlist.Add(expensedriver)
                     End While
                     dr.Close()
@@ -492,7 +491,7 @@ Public Class expensedriver
                     Dim arlist As New ArrayList
                     Dim dr As MySqlDataReader = .ExecuteReader()
                     While dr.Read
-                        Dim HS As New expensedriver(dr("expensedriverId"), dr("amount"), "", Nothing, "", #12:00:00 AM#)
+                        Dim HS As New expensedriver(dr("expensedriverId"), Nothing, dr("amount"), Nothing, "", #12:00:00 AM#)
                         arlist.Add(HS)
                     End While
                     dr.Close()
