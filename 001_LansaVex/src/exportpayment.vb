@@ -86,7 +86,7 @@ Public Class exportpaymentmade
 
     End Sub
     ''' <summary>
-    ''' Passes only the container, as pcontainer. When connect() fails, the function reaches its end
+    ''' Passes only the container's id, as pcontainer. When connect() fails, the function reaches its end
     ''' without a Return and yields False.
     ''' </summary>
     Public Function addpayment() As Boolean
@@ -100,7 +100,7 @@ Public Class exportpaymentmade
 
                     .CommandText = "addpayment"
                     .Parameters.Clear()
-                    .Parameters.AddWithValue("pcontainer", container)
+                    .Parameters.AddWithValue("pcontainer", container.shipmentcontainerid)
 
                     .ExecuteNonQuery()
                     Return True
@@ -154,7 +154,7 @@ Public Class exportpaymentmade
     ''' and Nothing on any error or failed connection, so callers must check for Nothing.
     ''' </summary>
     Public Function SelectContainerPaymentsMade() As ArrayList
-        Dim dbreader As MySqlDataReader
+        Dim dbreader As MySqlDataReader = Nothing
         Dim _cm As New MySqlCommand
 
         Try
@@ -186,12 +186,14 @@ Public Class exportpaymentmade
         Catch ex As Exception
 
         Finally
+            If dbreader IsNot Nothing Then dbreader.Close()
+            If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
             _cm.Dispose()
         End Try
         Return Nothing
     End Function
     ''' <summary>
-    ''' Updates the record identified by Paymentid and sends the container as pcontainer. Returns
+    ''' Updates the record identified by Paymentid and sends the container's id as pcontainer. Returns
     ''' False on error or failed connection.
     ''' </summary>
     Public Function editpayment() As Boolean
@@ -205,7 +207,7 @@ Public Class exportpaymentmade
                     .CommandText = "editpayment"
                     .Parameters.Clear()
                     .Parameters.AddWithValue("ppaymentid", Me.Paymentid)
-                    .Parameters.AddWithValue("pcontainer", container)
+                    .Parameters.AddWithValue("pcontainer", container.shipmentcontainerid)
 
                     .ExecuteNonQuery()
                     Return True
