@@ -417,9 +417,11 @@ Public Class exportpermit
                     Dim isql As String = ""
                     Dim headersql As String = ""
                     Dim fields As String() = New String() {"ExportPermitbalance", "om.ExportPermitoflading", "vendor"}
-                    ' Splitting on single spaces turns each run of two spaces into an empty word,
-                    ' whose pattern "%%" matches every non-null value in the three fields.
-                    Dim srcstr As String() = sql.Split(" ")
+                    ' Empty words from repeated or trailing spaces are dropped. A blank search
+                    ' keeps one empty word, whose pattern "%%" matches every non-null value in
+                    ' the three fields.
+                    Dim srcstr As String() = sql.Split(New Char() {" "c}, StringSplitOptions.RemoveEmptyEntries)
+                    If srcstr.Length = 0 Then srcstr = New String() {""}
                     Dim wordIndex As Integer = 0
                     ' The @w names restart at @w0 on every search, so parameters left over from an
                     ' earlier call on this instance are cleared first.
