@@ -421,7 +421,7 @@ Public Class fixedasset
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            _Rd.Close()
+            If _Rd IsNot Nothing Then _Rd.Close()
             If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
             _cm.Dispose()
         End Try
@@ -430,6 +430,7 @@ Public Class fixedasset
     Function SelectFixedAssets() As ArrayList
         Try
             If connect() Then
+                ArrList = New ArrayList
                 With _cm
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
@@ -476,6 +477,7 @@ Public Class fixedasset
     Function SelectDiscardedFixedAssets() As ArrayList
         Try
             If connect() Then
+                ArrList = New ArrayList
                 With _cm
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
@@ -524,6 +526,7 @@ Public Class fixedasset
     Function SearchFixedAssets(ByVal assetCode As String) As ArrayList
         Try
             If connect() Then
+                ArrList = New ArrayList
                 With _cm
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
@@ -569,6 +572,7 @@ Public Class fixedasset
     Function SelectFixedAssetsOnly() As ArrayList
         Try
             If connect() Then
+                ArrList = New ArrayList
                 With _cm
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
@@ -653,6 +657,7 @@ Public Class fixedasset
     Function SelectAccFixedAssets() As ArrayList
         Try
             If connect() Then
+                ArrList = New ArrayList
                 With _cm
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
@@ -686,6 +691,7 @@ Public Class fixedasset
     Function SelectFixedAssets(ByVal pdate1 As Date, ByVal pdate2 As Date) As ArrayList
         Try
             If connect() Then
+                ArrList = New ArrayList
                 With _cm
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
@@ -724,6 +730,7 @@ Public Class fixedasset
     Function SelectFixedAssets(ByVal d1 As Date, ByVal d2 As Date, ByVal empid As Integer) As ArrayList
         Try
             If connect() Then
+                ArrList = New ArrayList
                 With _cm
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
