@@ -17,6 +17,7 @@ Public Class freightClientDeposit
     Private _cheque As chequenumber
     Private _DepositNumber As String
     Private _status As String
+    Private _amountdue As Decimal
     Public Property DepositID() As Integer
         Get
             Return _DepositID
@@ -40,7 +41,7 @@ Public Class freightClientDeposit
     End Property
     Public ReadOnly Property amoundue() As Decimal
         Get
-            Return _TransNo - _Details
+            Return _amountdue
         End Get
     End Property
     Public Property amountpaid() As Decimal
@@ -135,6 +136,7 @@ Public Class freightClientDeposit
         _cheque = pcheque
         _DepositNumber = pDepositNumber
         _status = pstatus
+        _amountdue = pamountdue
     End Sub
 
     Public Function addfreightClientDeposit() As Boolean
@@ -276,7 +278,7 @@ Public Class freightClientDeposit
                     Dim results As New ArrayList
                     dr = .ExecuteReader
                     While dr.Read()
-                        fc = New freightClientDeposit(dr("DepositID"), Nothing, dr("TransNo"), dr("amountpaid"), dr("balance"), dr("datepaid"), "", "", dr("Details"), "", Nothing, "")
+                        fc = New freightClientDeposit(dr("DepositID"), Nothing, dr("TransNo"), dr("amountpaid"), dr("datepaid"), Nothing, dr("Details"), "", Nothing, "", dr("balance"), "")
                         results.Add(fc)
                     End While
                     dr.Close()
@@ -306,7 +308,7 @@ Public Class freightClientDeposit
                     While dr.Read
                         ' IIf evaluates both branches. The DBNull check still matters, because
                         ' passing DBNull to a String parameter throws InvalidCastException.
-                        fc = New freightClientDeposit(dr("DepositID"), Nothing, dr("TransNo"), dr("amountpaid"), dr("balance"), dr("datepaid"), "", "", dr("Details"), IIf(dr("paymentmode") Is DBNull.Value, "", dr("paymentmode")), Nothing, dr("invoiceno"))
+                        fc = New freightClientDeposit(dr("DepositID"), Nothing, dr("TransNo"), dr("amountpaid"), dr("datepaid"), Nothing, dr("Details"), IIf(dr("paymentmode") Is DBNull.Value, "", dr("paymentmode")), Nothing, dr("invoiceno"), dr("balance"), "")
                         results.Add(fc)
                     End While
                     dr.Close()
@@ -334,7 +336,7 @@ Public Class freightClientDeposit
                     Dim results As New ArrayList
                     dr = .ExecuteReader()
                     While dr.Read
-                        fc = New freightClientDeposit(dr("DepositID"), Nothing, Nothing, dr("Details"), IIf(dr("paymentmode") Is DBNull.Value, "", dr("paymentmode")), Nothing, dr("invoiceno"), "", Nothing, "", Nothing, "")
+                        fc = New freightClientDeposit(dr("DepositID"), Nothing, Nothing, Nothing, Nothing, Nothing, dr("Details"), IIf(dr("paymentmode") Is DBNull.Value, "", dr("paymentmode")), Nothing, dr("invoiceno"), Nothing, "")
                         results.Add(fc)
                     End While
                     dr.Close()
@@ -363,7 +365,7 @@ Public Class freightClientDeposit
                     Dim results As New ArrayList
                     dr = .ExecuteReader()
                     While dr.Read
-                        fc = New freightClientDeposit(dr("DepositID"), Nothing, dr("TransNo"), dr("amountpaid"), dr("balance"), dr("datepaid"), "", "", dr("Details"), dr("paymentmode"), Nothing, "")
+                        fc = New freightClientDeposit(dr("DepositID"), Nothing, dr("TransNo"), dr("amountpaid"), dr("datepaid"), Nothing, dr("Details"), dr("paymentmode"), Nothing, "", dr("balance"), "")
                         results.Add(fc)
                     End While
                     dr.Close()
@@ -393,7 +395,7 @@ Public Class freightClientDeposit
                     fc = New freightClientDeposit(Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, "", "", Nothing, "", Nothing, "")
                     ' Each row replaces fc, so only the last row the query returns is kept.
                     While dr.Read
-                        fc = New freightClientDeposit(Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, "", "", Nothing, "", Nothing, dr("DepositNumber"))
+                        fc = New freightClientDeposit(Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, "", "", Nothing, dr("DepositNumber"), Nothing, "")
                     End While
                     dr.Close()
                     Return fc
@@ -543,7 +545,7 @@ Public Class freightClientDeposit
                     Dim fc As freightClientDeposit
                     dr = .ExecuteReader()
                     While dr.Read
-                        fc = New freightClientDeposit(dr("DepositID"), Nothing, dr("TransNo"), dr("amountpaid"), dr("balance"), dr("datepaid"), "", "", Nothing, "", Nothing, "")
+                        fc = New freightClientDeposit(dr("DepositID"), Nothing, dr("TransNo"), dr("amountpaid"), dr("datepaid"), Nothing, "", "", Nothing, "", dr("balance"), "")
                         results.Add(fc)
                     End While
                     dr.Close()
@@ -604,7 +606,7 @@ Public Class freightClientDeposit
                         ' Only the client id comes from the row. The other client constructor
                         ' arguments are fixed fill values, so the returned client has no name
                         ' or address.
-                        fc = New freightClientDeposit(dr("DepositID"), New client(dr("clientid"), "", "", "", "", "", "", "", "", "", Nothing, 1, "", Nothing, "", Nothing, False, "", "", Nothing, Nothing), dr("TransNo"), dr("amountpaid"), dr("balance"), dr("datepaid"), "", "", dr("Details"), "", Nothing, dr("invoiceno"))
+                        fc = New freightClientDeposit(dr("DepositID"), New client(dr("clientid"), "", "", "", "", "", "", "", "", "", Nothing, 1, "", Nothing, "", Nothing, False, "", "", Nothing, Nothing), dr("TransNo"), dr("amountpaid"), dr("datepaid"), Nothing, dr("Details"), "", Nothing, dr("invoiceno"), dr("balance"), "")
                         results.Add(fc)
                     End While
                     dr.Close()
@@ -637,7 +639,7 @@ Public Class freightClientDeposit
                     Dim results As New ArrayList
                     dr = .ExecuteReader()
                     While dr.Read
-                        fc = New freightClientDeposit(dr("DepositID"), New client(dr("clientid"), "", "", "", "", "", "", "", "", "", Nothing, 1, "", Nothing, "", Nothing, False, "", "", Nothing, Nothing), dr("TransNo"), dr("amountpaid"), dr("balance"), dr("datepaid"), "", "", dr("Details"), "", Nothing, dr("invoiceno"))
+                        fc = New freightClientDeposit(dr("DepositID"), New client(dr("clientid"), "", "", "", "", "", "", "", "", "", Nothing, 1, "", Nothing, "", Nothing, False, "", "", Nothing, Nothing), dr("TransNo"), dr("amountpaid"), dr("datepaid"), Nothing, dr("Details"), "", Nothing, dr("invoiceno"), dr("balance"), "")
                         results.Add(fc)
                     End While
                     dr.Close()
@@ -670,7 +672,7 @@ Public Class freightClientDeposit
                     Dim results As New ArrayList
                     dr = .ExecuteReader()
                     While dr.Read
-                        fc = New freightClientDeposit(dr("DepositID"), New client(dr("clientid"), "", "", "", "", "", "", "", "", "", Nothing, 1, "", Nothing, "", Nothing, False, "", "", Nothing, Nothing), Nothing, Nothing, dr("TransNo"), dr("amountpaid"), dr("balance"), dr("Details"), dr("invoiceno"), "", Nothing, "")
+                        fc = New freightClientDeposit(dr("DepositID"), New client(dr("clientid"), "", "", "", "", "", "", "", "", "", Nothing, 1, "", Nothing, "", Nothing, False, "", "", Nothing, Nothing), dr("TransNo"), dr("amountpaid"), Nothing, Nothing, dr("Details"), "", Nothing, dr("invoiceno"), dr("balance"), "")
                         results.Add(fc)
                     End While
                     dr.Close()
@@ -708,7 +710,7 @@ Public Class freightClientDeposit
                     While dr.Read
                         ' consignee may be null in the row, so it is replaced with "" before
                         ' reaching the String parameter of the client constructor.
-                        fc = New freightClientDeposit(dr("DepositID"), New client(dr("clientid"), IIf(dr("consignee") Is DBNull.Value, "", dr("consignee")), "", "", dr("housebilloflading"), "", "", "", "", "", Nothing, 1, "", Nothing, "", Nothing, False, "", "", Nothing, Nothing), dr("TransNo"), dr("amountpaid"), CDate(dr("balance")), Nothing, "", "", Nothing, "", Nothing, "")
+                        fc = New freightClientDeposit(dr("DepositID"), New client(dr("clientid"), IIf(dr("consignee") Is DBNull.Value, "", dr("consignee")), "", "", dr("housebilloflading"), "", "", "", "", "", Nothing, 1, "", Nothing, "", Nothing, False, "", "", Nothing, Nothing), dr("TransNo"), dr("amountpaid"), Nothing, Nothing, "", "", Nothing, "", dr("balance"), "")
                         results.Add(fc)
                     End While
                     dr.Close()
