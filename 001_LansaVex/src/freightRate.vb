@@ -53,7 +53,7 @@ Imports MySql.Data.MySqlClient
             MsgBox(ex.Message)
             Return False
         Finally
-            ' Finally also runs after Return, so the connection is closed on every path.
+            ' Finally also runs after Return, so the connection, once set, is closed on every path.
             If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
     End Function
