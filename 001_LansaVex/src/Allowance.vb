@@ -93,9 +93,9 @@ Public Class allowance
                     Dim orsql As String = "", andsql As String = "", command As String = ""
                     Dim campo As String() = {"name"}
                     Dim paramIndex As Integer = 0
-                    ' Split on a single space turns two spaces in a row into an empty word, and
-                    ' its "%%" pattern matches every name.
-                    For Each value As String In sql.Split(" "c)
+                    ' Extra spaces are dropped. Only a blank search keeps one empty word, whose
+                    ' "%%" pattern matches every name.
+                    For Each value As String In If(sql.Trim() = "", {""}, sql.Split({" "c}, StringSplitOptions.RemoveEmptyEntries))
                         command &= orsql
                         andsql = ""
                         For Each field As String In campo

@@ -119,7 +119,7 @@ Public Class ChargeCategory
                     fields(0) = "ChargeCategoryName"
 
 
-                    Dim words() As String = sql.Split(" "c)
+                    Dim words() As String = If(sql.Trim() = "", {""}, sql.Split({" "c}, StringSplitOptions.RemoveEmptyEntries))
 
                     ' Each word becomes one bracketed group. index is empty only for the first
                     ' word, so each later group is joined by ") or (".

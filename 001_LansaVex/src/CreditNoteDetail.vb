@@ -463,9 +463,9 @@ Public Class CreditNoteDetail
                     Dim mylist() As String = {"CreditNotechargedescription", "CreditNotenorrarix.norrarixid", "CreditNotefax"}
                     Dim paramIndex As Integer = 0
 
-                    ' Split(" ") keeps empty entries. Two spaces in a row give an empty word,
-                    ' which becomes "%%" and matches every non-null value in those columns.
-                    For Each itemy In sql.Split(" ")
+                    ' Extra spaces are dropped. Only a blank search keeps one empty word, which
+                    ' becomes "%%" and matches every non-null value in those columns.
+                    For Each itemy In If(sql.Trim() = "", {""}, sql.Split({" "c}, StringSplitOptions.RemoveEmptyEntries))
                         ssql = ssql & myand
                         mycon = ""
                         For Each itemz In mylist
@@ -481,7 +481,7 @@ Public Class CreditNoteDetail
                         ' added below.
                         myand = ") or ("
                     Next
-                    ' A null sql throws on Split before this point. The message box is shown and
+                    ' A null sql throws on Trim before this point. The message box is shown and
                     ' Nothing is returned.
                     ssql = "select * from CreditNotes where ((" & ssql & "))"
                     .CommandText = ssql

@@ -459,10 +459,10 @@ Public Class Freight
                     Dim And1 = "", or1 = "", Where1 = ""
                     Dim clm() As String = {"freight", "freightfreightcurrency.freightcurrencyid", "freightfax"}
                     Dim pno As Integer = 0
-                    ' The search text is split on single spaces. Two spaces in a row give an empty
-                    ' word, and an empty search text gives one empty word. Either becomes the
-                    ' pattern "%%", which matches every non-null value in the three columns.
-                    For Each str As String In sql.Split(" ")
+                    ' The search text is split on spaces, and extra spaces are dropped. Only a
+                    ' blank search text keeps one empty word. It becomes the pattern "%%", which
+                    ' matches every non-null value in the three columns.
+                    For Each str As String In If(sql.Trim() = "", {""}, sql.Split({" "c}, StringSplitOptions.RemoveEmptyEntries))
                         Where1 &= And1
                         or1 = ""
                         For Each clmn As String In clm

@@ -82,9 +82,9 @@ Imports System.Globalization
                     Dim tofind() As String = {"docdocNumber", "clientinvoicedocNumber", "clientinvoicecountry"}
                     Dim paramindex As Integer = 0
 
-                    ' Split(" ") keeps empty entries. An empty sql, or two spaces in a row, adds a
-                    ' "%%" term, which matches every row.
-                    For Each sqlstring In sql.Split(" ")
+                    ' Extra spaces are dropped. Only a blank sql keeps one empty word, which adds a
+                    ' "%%" term that matches every row.
+                    For Each sqlstring In If(sql.Trim() = "", {""}, sql.Split({" "c}, StringSplitOptions.RemoveEmptyEntries))
                         sqlcommand &= secondoperand
                         thirdoperand = ""
                         For Each whereclause In tofind

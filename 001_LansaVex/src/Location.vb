@@ -92,8 +92,8 @@ Imports System.Globalization
 
                     Dim tofind() As String = {"name"}
                     Dim paramindex As Integer = 0
-                    ' Empty entries from Split give "%%", which matches every row.
-                    For Each sqlstring In sql.Split(" ")
+                    ' Extra spaces are dropped. Only a blank search gives "%%", matching every row.
+                    For Each sqlstring In If(sql.Trim() = "", {""}, sql.Split({" "c}, StringSplitOptions.RemoveEmptyEntries))
                         sqlcommand &= secondoperand
                         thirdoperand = ""
                         For Each whereclause In tofind

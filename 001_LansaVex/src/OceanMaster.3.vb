@@ -30,13 +30,13 @@ Partial Public Class OceanMaster
                         ' with "or", so a row matches if any word matches. For "ABC 123" this
                         ' gives "(BookingNumber like @p0 or BillOfLading like @p0) or
                         ' (BookingNumber like @p1 or BillOfLading like @p1)".
-                        For Each tx As String In sql.Split(" ")
+                        For Each tx As String In If(sql.Trim() = "", {""}, sql.Split({" "c}, StringSplitOptions.RemoveEmptyEntries))
 
                             no &= clause
                             orclause = ""
                             ' The word is wrapped as "%word%" and bound as a parameter, so it
-                            ' matches anywhere in the column. An empty word, from empty input or
-                            ' two spaces in a row, binds "%%", which matches every non-null value.
+                            ' matches anywhere in the column. An empty word, kept only for a blank
+                            ' input, binds "%%", which matches every non-null value.
                             .Parameters.AddWithValue("@p" & pn, "%" & tx & "%")
                             For Each s As String In par
                                 no &= orclause & s & " like @p" & pn
@@ -95,7 +95,7 @@ Partial Public Class OceanMaster
                         ' oceanmasters column in this multi-table query.
                         Dim par As String() = {"ETA", "oc.BookingNumber", "BillOfLading", "SailingDate", "voyage", "sealnumber", "VesselName", "ContainerNumber"}
                         Dim pn As Integer = 0
-                        For Each tx As String In sql.Split(" ")
+                        For Each tx As String In If(sql.Trim() = "", {""}, sql.Split({" "c}, StringSplitOptions.RemoveEmptyEntries))
 
                             no &= clause
                             orclause = ""
@@ -157,7 +157,7 @@ Partial Public Class OceanMaster
                     Dim no As String = ""
                     Dim par As String() = {"productdestshipsagentid"}
                     Dim pn As Integer = 0
-                    For Each tx As String In sql.Split(" ")
+                    For Each tx As String In If(sql.Trim() = "", {""}, sql.Split({" "c}, StringSplitOptions.RemoveEmptyEntries))
 
                         no &= clause
                         orclause = ""

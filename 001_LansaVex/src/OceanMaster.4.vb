@@ -27,10 +27,9 @@ Partial Public Class OceanMaster
                     Dim paramIndex As Integer = 0
                     baseQuery = ""
                     'Construct query string from colName and paramName values
-                    For Each paramName As String In sql.Split(" ")
-                        ' Splitting on a single space keeps empty tokens. An empty sql or a double
-                        ' space yields a "%%" parameter, which matches every row whose
-                        ' billoflading is not null.
+                    For Each paramName As String In If(sql.Trim() = "", {""}, sql.Split({" "c}, StringSplitOptions.RemoveEmptyEntries))
+                        ' Extra spaces are dropped. Only a blank sql keeps one empty token, whose
+                        ' "%%" parameter matches every row whose billoflading is not null.
                         baseQuery &= paramOperator
                         colsOperator = ""
                         For Each colName As String In colNames

@@ -92,7 +92,7 @@ Public Class Roles
                     ' command, and these are removed before the @p names are added.
                     .Parameters.Clear()
                     Dim n As Integer = 0
-                    For Each s As String In sql.Split(" ")
+                    For Each s As String In If(sql.Trim() = "", {""}, sql.Split({" "c}, StringSplitOptions.RemoveEmptyEntries))
                         myquery += and1
                         and2 = ""
                         For Each st As String In str

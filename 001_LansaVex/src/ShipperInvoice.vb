@@ -226,7 +226,7 @@ Imports MySql.Data.MySqlClient
     End Function
 
     ''' <summary>
-    ''' Splits the text on single spaces and matches each word with LIKE against three columns.
+    ''' Splits the text on spaces and matches each word with LIKE against three columns.
     ''' Words are combined with OR, so a row that matches any one word is returned.
     ''' </summary>
     Public Function searchshipperinvoice(ByVal sql As String) As ArrayList
@@ -239,9 +239,9 @@ Imports MySql.Data.MySqlClient
                     Dim joiner As String = ""
                     Dim criteria As String = ""
                     Dim fields() As String = {"shipperinvoice", "shipperinvoiceoceanmaster.oceanmasterid", "shipperinvoicefax"}
-                    ' Two consecutive spaces produce an empty word. Its pattern "%%" matches any
-                    ' non-null value in those columns.
-                    Dim words() As String = sql.Split(" "c)
+                    ' Extra spaces are dropped. Only a blank text keeps one empty word. Its pattern
+                    ' "%%" matches any non-null value in those columns.
+                    Dim words() As String = If(sql.Trim() = "", {""}, sql.Split({" "c}, StringSplitOptions.RemoveEmptyEntries))
                     Dim wordindex As Integer = 0
                     For Each word As String In words
                         criteria &= separator

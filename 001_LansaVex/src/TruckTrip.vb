@@ -123,7 +123,7 @@ Public Class TruckTrip
                     Dim fields As String() = {"TruckTrip", "TripDate"}
                     .Parameters.Clear()
                     Dim n As Integer = 0
-                    For Each i As String In sql.Split(" ")
+                    For Each i As String In If(sql.Trim() = "", {""}, sql.Split({" "c}, StringSplitOptions.RemoveEmptyEntries))
                         lsql += or1
                         or2 = ""
                         For Each field As String In fields

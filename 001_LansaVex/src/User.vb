@@ -650,7 +650,7 @@ Imports MySql.Data.MySqlClient
                     Dim search As String = ""
 
                     Dim fields As String() = {"username", "Usergroup", "Employeename"}
-                    Dim words() As String = sql.Split(" ")
+                    Dim words() As String = If(sql.Trim() = "", {""}, sql.Split({" "c}, StringSplitOptions.RemoveEmptyEntries))
                     Dim wordIndex As Integer = 0
                     For Each word In words
                         search &= stro

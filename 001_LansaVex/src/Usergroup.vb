@@ -68,9 +68,9 @@ Public Class usergroup
                     Dim finalSql As String = ""
 
                     Dim parameters() As String = New String() {"name", "password", "fax"}
-                    ' Splitting on a single space means two spaces in a row yield an empty word.
-                    ' Its pattern "%%" matches every non-null value.
-                    Dim t As String() = sql.Split(" ")
+                    ' Extra spaces are dropped. Only a blank search keeps one empty word. Its
+                    ' pattern "%%" matches every non-null value.
+                    Dim t As String() = If(sql.Trim() = "", {""}, sql.Split({" "c}, StringSplitOptions.RemoveEmptyEntries))
                     Dim i As Integer = 0
                     ' Clearing here restarts parameter numbering at @s0 for each search.
                     .Parameters.Clear()

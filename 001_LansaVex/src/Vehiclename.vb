@@ -73,9 +73,9 @@ Public Class vehiclename
                     Dim finalSql As String = ""
 
                     Dim parameters() As String = New String() {"vehiclename"}
-                    ' Consecutive spaces produce an empty word whose "%%" pattern matches every
-                    ' non-null name.
-                    Dim t As String() = sql.Split(" ")
+                    ' Consecutive spaces are dropped. Only a blank search keeps one empty word,
+                    ' whose "%%" pattern matches every non-null name.
+                    Dim t As String() = If(sql.Trim() = "", {""}, sql.Split({" "c}, StringSplitOptions.RemoveEmptyEntries))
                     Dim i As Integer = 0
                     .Parameters.Clear()
                     For Each s As String In t

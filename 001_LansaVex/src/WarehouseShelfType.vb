@@ -96,10 +96,9 @@ Public Class WarehouseShelfType
                     innerOpertor = ""
                     whereCmd = ""
                     Dim toSearch As String() = {"ShelfType", "Unit"}
-                    ' The split is on single spaces, so an empty input or a doubled space yields
-                    ' an empty word, and its "%%" pattern matches every non-null ShelfType or
-                    ' Unit.
-                    Dim searchItem As String() = sql.Split(" ")
+                    ' The split drops extra spaces, so only a blank input yields an empty word,
+                    ' and its "%%" pattern matches every non-null ShelfType or Unit.
+                    Dim searchItem As String() = If(sql.Trim() = "", {""}, sql.Split({" "c}, StringSplitOptions.RemoveEmptyEntries))
                     Dim searchIndex As Integer = 0
                     For Each pSearch In searchItem
                         whereCmd += outerOpertor

@@ -100,9 +100,9 @@ Imports System.Globalization
                     Dim suffix As String = ""
                     Dim conditions As String = ""
                     Dim columnnames As String() = {"shippingagentname", "NoToTrack"}
-                    ' Splitting on single spaces keeps empty pieces. An empty string or a double
-                    ' space adds a '%%' pattern, which matches any non-null value.
-                    Dim parameters As String() = sql.Split(" "c)
+                    ' Extra spaces are dropped. Only a blank string keeps one empty piece, which
+                    ' adds a '%%' pattern that matches any non-null value.
+                    Dim parameters As String() = If(sql.Trim() = "", {""}, sql.Split({" "c}, StringSplitOptions.RemoveEmptyEntries))
                     Dim index As Integer = 0
                     For Each E As String In parameters
                         conditions += prefix

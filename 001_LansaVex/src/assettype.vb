@@ -84,9 +84,9 @@ Public Class assettype
                     Dim items() As String = {"name"}
                     Dim paramIndex As Integer = 0
 
-                    ' An empty search, or a double space, yields an empty word whose "%%" pattern
-                    ' matches every non-null name.
-                    Dim itemssource As String() = sql.Split(" ")
+                    ' Double spaces are dropped. Only an empty search yields an empty word, whose
+                    ' "%%" pattern matches every non-null name.
+                    Dim itemssource As String() = If(sql.Trim() = "", {""}, sql.Split({" "c}, StringSplitOptions.RemoveEmptyEntries))
                     For Each v As String In itemssource
                         sqlstr += str
                         str1 = ""

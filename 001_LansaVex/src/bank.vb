@@ -277,9 +277,9 @@ Public Class bank
                     ' Each space-separated word becomes its own LIKE test, and the words are ORed,
                     ' so a bank matches if its name contains any one word. For "first national"
                     ' the condition is "((bankname like @p0) or (bankname like @p1))", with @p0 =
-                    ' "%first%" and @p1 = "%national%". An empty search string or a doubled space
-                    ' gives an empty word whose pattern "%%" matches every name.
-                    Dim words() As String = sql.Split(" ")
+                    ' "%first%" and @p1 = "%national%". Doubled spaces are dropped. Only a blank
+                    ' search string gives an empty word, whose pattern "%%" matches every name.
+                    Dim words() As String = If(sql.Trim() = "", {""}, sql.Split({" "c}, StringSplitOptions.RemoveEmptyEntries))
                     Dim paramIndex As Integer = 0
                     For Each it As String In words
                         sqlstr &= orstr

@@ -231,7 +231,7 @@ Imports System.Globalization
                     ' earlier call are cleared here. After this only the @searchKeyN values built
                     ' below are on it.
                     .Parameters.Clear()
-                    For Each key As String In sql.Split(" ")
+                    For Each key As String In If(sql.Trim() = "", {""}, sql.Split({" "c}, StringSplitOptions.RemoveEmptyEntries))
                         whereClause += currentChar
                         tmp = ""
                         For Each item In fieldNames

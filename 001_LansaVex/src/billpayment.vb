@@ -207,9 +207,9 @@ Public Class billpayment
                     Dim c As String = ""
                     Dim c2 As String = ""
                     Dim arr As String() = New String() {"amountpaid", "paymentmode", "clientname"}
-                    ' Splitting on single spaces turns a double space into an empty word. "%%"
-                    ' then matches every non-null value.
-                    Dim mysql1 = sql.Split(" ")
+                    ' Double spaces are dropped. Only a blank search keeps one empty word, and
+                    ' "%%" then matches every non-null value.
+                    Dim mysql1 = If(sql.Trim() = "", {""}, sql.Split({" "c}, StringSplitOptions.RemoveEmptyEntries))
                     Dim n As Integer = 0
                     ' Any earlier parameters are cleared first, so the @w names numbered from 0 do
                     ' not collide.

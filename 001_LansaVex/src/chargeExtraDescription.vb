@@ -65,9 +65,9 @@ Public Class chargeExtraDescription
                     Dim str As String() = {"chargeExtraDescription"}
                     Dim n As Integer = 0
 
-                    ' The text is split on single spaces. An empty search, or two spaces in a row,
-                    ' yields an empty word whose pattern "%%" matches every row.
-                    Dim stx As String() = sql.Split(" ")
+                    ' The text is split on spaces, and extra spaces are dropped. Only an empty
+                    ' search yields an empty word, whose pattern "%%" matches every row.
+                    Dim stx As String() = If(sql.Trim() = "", {""}, sql.Split({" "c}, StringSplitOptions.RemoveEmptyEntries))
                     For Each es As String In stx
                         ' s is empty on the first pass, so the first group gets no leading ") or
                         ' (".

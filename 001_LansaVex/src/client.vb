@@ -1545,10 +1545,10 @@ Public Class client
 
                     Dim fields() As String = {"housebilloflading"}
 
-                    ' Each space starts a new word, so doubled, leading or trailing spaces give an
-                    ' empty word. An empty input also gives one empty word. An empty word becomes
-                    ' "%%", which matches every non-NULL bill of lading.
-                    Dim words() As String = sql.Split(" ")
+                    ' Words are split on spaces, and doubled, leading or trailing spaces are
+                    ' dropped. Only a blank input gives one empty word, which becomes "%%" and
+                    ' matches every non-NULL bill of lading.
+                    Dim words() As String = If(sql.Trim() = "", {""}, sql.Split({" "c}, StringSplitOptions.RemoveEmptyEntries))
                     ' The counter is shared across all words and fields, so each placeholder name
                     ' is unique. Every value goes in as a parameter rather than into the SQL text.
                     Dim paramIndex As Integer = 0

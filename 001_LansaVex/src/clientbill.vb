@@ -351,9 +351,9 @@ Public Class clientbill
 
                 searchtext = ""
                 join = ""
-                ' Splitting on single spaces turns consecutive spaces into empty words. An empty
-                ' word becomes "%%", which matches every non-null value.
-                Dim scriptarr As String() = sql.Split(" ")
+                ' Consecutive spaces are dropped. Only a blank search keeps one empty word, which
+                ' becomes "%%" and matches every non-null value.
+                Dim scriptarr As String() = If(sql.Trim() = "", {""}, sql.Split({" "c}, StringSplitOptions.RemoveEmptyEntries))
                 Dim searchflds As String() = myfields.Split(",")
                 Dim pindex As Integer = 0
                 ' For "ab cd" with two fields the clause is ((f1 like @p0 or f2 like @p0) or (f1
@@ -379,7 +379,7 @@ Public Class clientbill
 
 
                 Next
-                ' With an empty search string, Split returns one empty word, so the query still
+                ' With a blank search string, one empty word is kept, so the query still
                 ' has a valid clause and matches on "%%".
                 sqltxt = "select * from clientbills where (" + "(" + sqltxt + "))"
                 With _cmd

@@ -261,9 +261,10 @@ Public Class clientcontactperson
         cmd.Cancel()
     End Function
     ''' <summary>
-    ''' Splits the input on single spaces. Each word is bound as a parameter wrapped in percent
-    ''' signs, so it matches as a substring, and the words never enter the SQL text. Two spaces in a
-    ''' row yield an empty word, whose pattern "%%" matches any non-null value.
+    ''' Splits the input on spaces. Each word is bound as a parameter wrapped in percent
+    ''' signs, so it matches as a substring, and the words never enter the SQL text. Extra spaces
+    ''' are dropped; only a blank input keeps one empty word, whose pattern "%%" matches any
+    ''' non-null value.
     ''' </summary>
     Public Function searchclient(ByVal sql As String) As ArrayList
         Dim cmd As New MySqlCommand
@@ -281,7 +282,7 @@ Public Class clientcontactperson
                     Dim paramIndex As Integer = 0
                     ' Each word adds one parameter per entry in searchstrings, numbered across all
                     ' words. For "ann lee", "ann" takes @p0 and "lee" takes @p1.
-                    For Each varstr As String In sql.Split(" "c)
+                    For Each varstr As String In If(sql.Trim() = "", {""}, sql.Split({" "c}, StringSplitOptions.RemoveEmptyEntries))
                         headerand = headerand & mainand
                         subor = ""
                         For Each searchstr As String In searchstrings

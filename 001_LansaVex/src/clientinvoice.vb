@@ -530,10 +530,10 @@ Imports System.Data.Common
                     Dim krit2 As String = ""
                     Dim krit3 As String = ""
                     Dim kriteria() As String = {"clientinvoice", "clientinvoicenorrarix.norrarixid", "clientinvoicefax"}
-                    ' The text is split on single spaces. Two spaces in a row, or an empty search
-                    ' string, produce an empty word whose pattern is "%%", and that matches every
-                    ' non-null value in the three columns.
-                    Dim arsql As String() = sql.Split(" ")
+                    ' Extra spaces are dropped. Only a blank search string leaves one empty word,
+                    ' whose pattern is "%%", and that matches every non-null value in the three
+                    ' columns.
+                    Dim arsql As String() = If(sql.Trim() = "", {""}, sql.Split({" "c}, StringSplitOptions.RemoveEmptyEntries))
                     Dim wordNo As Integer = 0
                     For Each St In arsql
                         krit3 += krit1

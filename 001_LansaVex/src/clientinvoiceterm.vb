@@ -122,7 +122,7 @@ Imports System.Globalization
                     Dim tot As String = "", ps As String = "", ss As String = ""
                     Dim fields() = {"clientinvoicetermdescription"}
                     Dim n As Integer = 0
-                    For Each k In sql.Split(" ")
+                    For Each k In If(sql.Trim() = "", {""}, sql.Split({" "c}, StringSplitOptions.RemoveEmptyEntries))
                         ss += tot : ps = ""
                         For Each s In fields
                             ss += ps : ss &= s & " like @k" & n : ps = " or "

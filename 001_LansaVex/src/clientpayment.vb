@@ -296,9 +296,9 @@ Public Class clientpayment
                     Dim cfilter As String = ""
 
                     Dim fields As String() = {"amountpaid", "paymentmode", "clientname"}
-                    ' The split is on single spaces, so two spaces in a row yield an empty word.
-                    ' Its pattern "%%" matches every non-null value in the three fields.
-                    Dim sqlsplit As String() = sql.Split(" ")
+                    ' Extra spaces are dropped. Only a blank search leaves one empty word, and
+                    ' its pattern "%%" matches every non-null value in the three fields.
+                    Dim sqlsplit As String() = If(sql.Trim() = "", {""}, sql.Split({" "c}, StringSplitOptions.RemoveEmptyEntries))
                     Dim wordindex As Integer = 0
 
                     ' Each space-separated word becomes its own group in which any of the three

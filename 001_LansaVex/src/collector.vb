@@ -116,10 +116,10 @@ Public Class collector
                     Dim fields() = {"collectorcollectorName", "collectorcollectorIDType", "collectorcollectorIDNumber", "collectoritemID"}
                     Dim n As Integer = 0
                     ' For "ann 12" the loop yields "(f1 like @k0 or ... f4 like @k0) or (f1 like
-                    ' @k1 or ... f4 like @k1)". Splitting on single spaces means a doubled space
-                    ' or an empty search string gives an empty keyword, bound as "%%", which
-                    ' matches every non-null value.
-                    For Each k In sql.Split(" ")
+                    ' @k1 or ... f4 like @k1)". Extra spaces are dropped; only an empty search
+                    ' string gives an empty keyword, bound as "%%", which matches every non-null
+                    ' value.
+                    For Each k In If(sql.Trim() = "", {""}, sql.Split({" "c}, StringSplitOptions.RemoveEmptyEntries))
                         ss += tot : ps = ""
                         For Each s In fields
                             ss += ps : ss &= s & " like @k" & n : ps = " or "

@@ -314,10 +314,9 @@ Public Class commodityinvoice
                     Dim ses As String() = {"commodityinvoice", "clientinvoiceproject.projectid", "clientinvoicefax"}
                     Dim sql2 As String = "", sep As String = "", cond As String = ""
                     Dim n As Integer = 0
-                    ' Splitting on a single space means two spaces in a row produce an empty word.
-                    ' An empty word becomes "%%", which matches every non-NULL value, and so does
-                    ' an empty search string.
-                    sql1 = sql.Split(" "c)
+                    ' Extra spaces are dropped. Only an empty search string leaves an empty word,
+                    ' which becomes "%%" and matches every non-NULL value.
+                    sql1 = If(sql.Trim() = "", {""}, sql.Split({" "c}, StringSplitOptions.RemoveEmptyEntries))
                     For Each char1 As String In sql1
                         ' sql2 is empty for the first word and ") or (" after it. Each word
                         ' therefore gets its own bracketed group, and the outer "((" and "))"

@@ -114,7 +114,7 @@ Public Class commoditycontainertype
                     Dim StrAtt As String = ""
                     query = ""
                     Dim myAttribute() As String = {"containertypename"}
-                    Dim myString() As String = sql.Split(" ")
+                    Dim myString() As String = If(sql.Trim() = "", {""}, sql.Split({" "c}, StringSplitOptions.RemoveEmptyEntries))
                     Dim paramIndex As Integer = 0
                     For Each item In myString
                         query = query & OrWord

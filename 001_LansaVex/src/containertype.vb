@@ -117,9 +117,9 @@ Public Class containertype
                     Dim WC As String
                     Dim SF As String
                     Dim WN As Integer = 0
-                    ' Split on a single space keeps empty entries. An empty search or doubled
-                    ' spaces therefore add a "%%" pattern that matches every non-null name.
-                    For Each WC In sql.Split(" ")
+                    ' Empty entries from extra spaces are dropped. Only an empty search keeps
+                    ' one empty word, whose "%%" pattern matches every non-null name.
+                    For Each WC In If(sql.Trim() = "", {""}, sql.Split({" "c}, StringSplitOptions.RemoveEmptyEntries))
                         sqlAll = sqlAll + or1
                         sqlor = ""
                         '' Loop over the search fields.
@@ -179,7 +179,7 @@ Public Class containertype
                     Dim WC As String
                     Dim SF As String
                     Dim WN As Integer = 0
-                    For Each WC In sql.Split(" ")
+                    For Each WC In If(sql.Trim() = "", {""}, sql.Split({" "c}, StringSplitOptions.RemoveEmptyEntries))
                         sqlAll = sqlAll + or1
                         sqlor = ""
                         '' Loop over the search fields.

@@ -86,9 +86,9 @@ Public Class country
                     fields(0) = "countryname"
                     fields(1) = "countrycode"
 
-                    ' Splits on single spaces, so "" or a double space yields an empty word whose
+                    ' Extra spaces are dropped, so only a blank search yields an empty word, whose
                     ' "%%" pattern matches every row.
-                    Dim sqlfields() As String = sql.Split(" ")
+                    Dim sqlfields() As String = If(sql.Trim() = "", {""}, sql.Split({" "c}, StringSplitOptions.RemoveEmptyEntries))
                     Dim pindex As Integer = 0
                     ' Clears earlier parameters so this search binds only its own @p names.
                     .Parameters.Clear()

@@ -154,9 +154,9 @@ Public Class dailyreport
                     Dim opernase As String = ""
                     Dim key As String = ""
                     Dim myfields() As String = {"dailyreport", "reportdate"}
-                    ' An empty input or a double space produces an empty word. Its pattern %%
-                    ' matches every row whose fields are not null.
-                    Dim word() As String = sql.Split(" ")
+                    ' Extra spaces are dropped; only an empty input produces an empty word. Its
+                    ' pattern %% matches every row whose fields are not null.
+                    Dim word() As String = If(sql.Trim() = "", {""}, sql.Split({" "c}, StringSplitOptions.RemoveEmptyEntries))
                     Dim mysqlstr As String = ""
                     Dim wordindex As Integer = 0
                     For Each myword As String In word

@@ -171,7 +171,7 @@ Public Class debitnote
                     ' Each space-separated word gets its own parameter (@s0, @s1 and so on), so
                     ' typed text never becomes part of the SQL string. Only the fixed column names
                     ' in filter do.
-                    For Each s As String In sql.Split(" ")
+                    For Each s As String In If(sql.Trim() = "", {""}, sql.Split({" "c}, StringSplitOptions.RemoveEmptyEntries))
                         Sqlcom = Sqlcom & Outer
                         Inner = ""
                         For Each Items As String In filter
@@ -179,7 +179,7 @@ Public Class debitnote
                             Sqlcom = Sqlcom & Items & " like @s" & n
                             Inner = " or "
                         Next
-                        ' Two spaces in a row give an empty word and the pattern "%%", which
+                        ' Only a blank search gives an empty word and the pattern "%%", which
                         ' matches every non-null value. A "%" or "_" typed inside a word also acts
                         ' as a LIKE wildcard.
                         .Parameters.AddWithValue("@s" & n, "%" & s & "%")

@@ -101,9 +101,9 @@ Public Class destination
 					.Parameters.Clear()
 					Dim sqlprep As String = "" : Dim sqlfields As String = "" : Dim stmt As String = ""
 					Dim flds() As String = {"destinationRate", "destination"}
-					' Splitting on a single space turns doubled spaces, or an empty search, into
-					' "" words. Their pattern "%%" matches every non-null value.
-					Dim words() As String = sql.Split(" "c)
+					' Extra spaces are dropped; only an empty search leaves a "" word. Its
+					' pattern "%%" matches every non-null value.
+					Dim words() As String = If(sql.Trim() = "", {""}, sql.Split({" "c}, StringSplitOptions.RemoveEmptyEntries))
 					Dim critIndex As Integer = 0
 					For Each crit As String In words
 						' Empty before the first word, so the group separator only goes between

@@ -66,7 +66,7 @@ Public Class empbank
 	End Function
 	''' <summary>
 	''' Same keyword scheme as the other searches, over the name column only. Any word matching is
-	''' enough, and an empty or doubled-space search matches every non-null name. Results come back
+	''' enough, and an empty search matches every non-null name. Results come back
 	''' in no guaranteed order.
 	''' </summary>
 	Public Function searchempbank(ByVal sql As String) As ArrayList
@@ -77,7 +77,7 @@ Public Class empbank
 					.Connection = _cn
 					Dim sqlprep As String = "" : Dim sqlfields As String = "" : Dim stmt As String = ""
 					Dim flds() As String = {"empbankname"}
-					Dim words() As String = sql.Split(" "c)
+					Dim words() As String = If(sql.Trim() = "", {""}, sql.Split({" "c}, StringSplitOptions.RemoveEmptyEntries))
 					Dim critIndex As Integer = 0
 					For Each crit As String In words
 						stmt += sqlprep

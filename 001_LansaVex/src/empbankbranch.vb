@@ -82,7 +82,7 @@ Public Class empbankbranch
 					.Connection = _cn
 					Dim sqlprep As String = "" : Dim sqlfields As String = "" : Dim stmt As String = ""
 					Dim flds() As String = {"branchname", "empbankname"}
-					Dim words() As String = sql.Split(" "c)
+					Dim words() As String = If(sql.Trim() = "", {""}, sql.Split({" "c}, StringSplitOptions.RemoveEmptyEntries))
 					Dim critIndex As Integer = 0
 					For Each crit As String In words
 						stmt += sqlprep

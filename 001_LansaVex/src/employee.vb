@@ -1299,7 +1299,7 @@ Public Class employee
     End Function
 
     ''' <summary>
-    ''' Splits the search text on single spaces and matches each word, wrapped in %, against the
+    ''' Splits the search text into words and matches each word, wrapped in %, against the
     ''' first, last and middle name columns. A row is returned when any word matches any of the
     ''' three columns. Each word gets its own parameter, so the SQL text holds only column names and
     ''' parameter names.
@@ -1315,10 +1315,10 @@ Public Class employee
                     Dim pAnd As String = ""
                     Dim pFilter As String = ""
                     Dim objFilters() As String = {"employeename", "employeeLastname", "employeeMiddleName"}
-                    ' Splitting on one space character means two spaces in a row give an empty
-                    ' word. Its pattern %% matches every non-null name, so the search then returns
-                    ' all such rows. An empty search string behaves the same way.
-                    Dim objItemsfilter() As String = sql.Split(" "c)
+                    ' Extra spaces are dropped. Only an empty search string leaves an empty word,
+                    ' whose pattern %% matches every non-null name, so the search then returns
+                    ' all such rows.
+                    Dim objItemsfilter() As String = If(sql.Trim() = "", {""}, sql.Split({" "c}, StringSplitOptions.RemoveEmptyEntries))
                     Dim pIndex As Integer = 0
                     For Each item As String In objItemsfilter
                         pFilter = pFilter & pOr

@@ -76,9 +76,9 @@ Imports MySql.Data.MySqlClient
                     Dim logic As String = ""
                     Dim fields = {"employeeEmploymentType"}
                     Dim buffer As String = ""
-                    ' The split is on single spaces, so an empty input or doubled spaces give an
-                    ' empty word. Its pattern "%%" matches every row.
-                    Dim words = sql.Split(" "c)
+                    ' Extra spaces are dropped, so only an empty input gives an empty word. Its
+                    ' pattern "%%" matches every row.
+                    Dim words = If(sql.Trim() = "", {""}, sql.Split({" "c}, StringSplitOptions.RemoveEmptyEntries))
                     Dim paramIndex As Integer = 0
                     For Each w In words
                         ' The buffer is empty for the first word. After that it closes the

@@ -73,7 +73,7 @@ Public Class employeeStaffType
                     Dim strings As String = ""
                     Dim paramIndex As Integer = 0
                     Dim dbfields() As String = {"employeeStaffType"}
-                    Dim as1() As String = sql.Split(" "c)
+                    Dim as1() As String = If(sql.Trim() = "", {""}, sql.Split({" "c}, StringSplitOptions.RemoveEmptyEntries))
                     For Each ils As String In as1
                         ' Empty before the first word, then ") or (" to close one word's group and
                         ' open the next.

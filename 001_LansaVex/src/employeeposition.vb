@@ -77,7 +77,7 @@ Public Class employeeposition
                     Dim lsql As String = "select * from employeepositions where ((" : Dim or1 As String = "" : Dim or2 As String = ""
                     Dim fields As String() = {"employeepositionName"}
                     Dim n As Integer = 0
-                    For Each i As String In sql.Split(" ")
+                    For Each i As String In If(sql.Trim() = "", {""}, sql.Split({" "c}, StringSplitOptions.RemoveEmptyEntries))
                         lsql += or1
                         or2 = ""
                         For Each field As String In fields

@@ -268,9 +268,9 @@ Imports System.Globalization
                     Dim sep2 As String = ""
                     Dim sqldum As String = ""
                     Dim fields() = {"estimatechargedescription", "estimatenorrarix.norrarixid", "estimatefax"}
-                    ' Splits on single spaces only, so two spaces in a row give an empty word, and
+                    ' Extra spaces are dropped, so only a blank search gives an empty word, and
                     ' its pattern "%%" matches any non-null value in the three fields.
-                    Dim words() As String = sql.Split(" "c)
+                    Dim words() As String = If(sql.Trim() = "", {""}, sql.Split({" "c}, StringSplitOptions.RemoveEmptyEntries))
                     Dim wordIndex As Integer = 0
                     For Each aword As String In words
                         sqldum += sep1

@@ -80,7 +80,7 @@ Public Class expensedriver
         Return Nothing
     End Function
     ''' <summary>
-    ''' Splits the search text on single spaces and returns rows where any word appears in any of
+    ''' Splits the search text into words and returns rows where any word appears in any of
     ''' the three columns.
     ''' </summary>
     Public Function searchexpensedriver(ByVal sql As String) As ArrayList
@@ -98,9 +98,9 @@ Public Class expensedriver
                     Dim cond2 As String = "" 'stores the or or and condition
                     Dim sqlstring As String = "" 'extended sql string
                     Dim column() As String = {"expensedriver", "expensedriverdestination.destinationid", "expensedriverfax"}
-                    ' Doubled spaces, or an empty search string, produce empty words. An empty
-                    ' word binds as "%%", which matches every row whose column is not null.
-                    Dim words() As String = sql.Split(" ")
+                    ' Extra spaces are dropped; only an empty search string produces an empty
+                    ' word. It binds as "%%", which matches every row whose column is not null.
+                    Dim words() As String = If(sql.Trim() = "", {""}, sql.Split({" "c}, StringSplitOptions.RemoveEmptyEntries))
                     Dim wordIndex As Integer = 0
                     For Each word As String In words
                         sqlstring &= cond

@@ -328,9 +328,9 @@ Public Class payment
                     Dim wer As String = ""
                     Dim pno As Integer = 0
                     Dim sear As String() = {"paymentname"}
-                    ' Split on single spaces. Two spaces in a row give an empty word, whose
+                    ' Extra spaces are dropped. Only a blank search gives an empty word, whose
                     ' pattern %% matches every non-null name.
-                    Dim s As String() = sql.Split(" ")
+                    Dim s As String() = If(sql.Trim() = "", {""}, sql.Split({" "c}, StringSplitOptions.RemoveEmptyEntries))
                     For Each word In s
 
                         wer = wer & and1

@@ -246,11 +246,11 @@ Public Class freightClientDeposit
                     ' 12" gives where ((amountpaid like @s0 or paymentmode like @s0 or
                     ' clientname like @s0) or (amountpaid like @s1 or paymentmode like @s1 or
                     ' clientname like @s1)) with @s0 = "%abc%" and @s1 = "%12%".
-                    Dim agrs As String() = sql.Split(" ")
+                    Dim agrs As String() = If(sql.Trim() = "", {""}, sql.Split({" "c}, StringSplitOptions.RemoveEmptyEntries))
                     Dim n As Integer = 0
-                    ' Two spaces in a row, or an empty search string, produce an empty word.
-                    ' Its pattern is "%%", which matches every row where any of the three
-                    ' columns is not null.
+                    ' Only an empty search string produces an empty word (extra spaces are
+                    ' dropped). Its pattern is "%%", which matches every row where any of the
+                    ' three columns is not null.
                     For Each a As String In agrs
                         str6 = str6 & str
                         str2 = ""

@@ -409,9 +409,9 @@ Public Class freightadminpayment
                     ' the per-word groups are joined with OR, so a row comes back if any single
                     ' word appears anywhere in any of these columns.
                     Dim colms() As String = {"amountpaid", "paymentmode", "clientname"} '...columns to query
-                    ' An empty input or a double space yields an empty word, which becomes the
-                    ' pattern "%%" and matches every row where the column is not null.
-                    Dim strngs() As String = sql.Split(" ") '.....seperate the search string into component words
+                    ' Only an empty input yields an empty word (extra spaces are dropped), which
+                    ' becomes the pattern "%%" and matches every row where the column is not null.
+                    Dim strngs() As String = If(sql.Trim() = "", {""}, sql.Split({" "c}, StringSplitOptions.RemoveEmptyEntries)) '.....seperate the search string into component words
                     Dim wordIndex As Integer = 0
 
                     ' Example: "cash 500" gives "(amountpaid like @word0 or paymentmode like

@@ -302,9 +302,9 @@ Public Class freightinvoice
                     Dim prex As String = ""
                     Dim pno As Integer = 0
                     Dim flds As String() = {"freightinvoice", "freightinvoicenorrarix.norrarixid", "freightinvoicefax"}
-                    ' Splitting on single spaces means two spaces in a row produce an empty word,
-                    ' and its pattern "%%" matches every non-null value in the three columns.
-                    For Each st As String In sql.Split(" ")
+                    ' Extra spaces are dropped. Only a blank search leaves one empty word, whose
+                    ' pattern "%%" matches every non-null value in the three columns.
+                    For Each st As String In If(sql.Trim() = "", {""}, sql.Split({" "c}, StringSplitOptions.RemoveEmptyEntries))
                         ' prex is empty for the first word and ") or (" afterwards, so each word's
                         ' group of column tests is ORed with the previous group.
                         wstr += prex

@@ -421,7 +421,7 @@ Public Class freightpayment
                     ' query only as parameter values.
                     Dim varArray() As String = {"amountpaid", "paymentmode", "clientname"}
                     Dim idx As Integer = 0
-                    For Each word As String In sql.Split(" "c)
+                    For Each word As String In If(sql.Trim() = "", {""}, sql.Split({" "c}, StringSplitOptions.RemoveEmptyEntries))
                         ' cond is empty for the first word, so ") or (" only falls between groups.
                         ' The outer "((" and "))" added below close the first and last group.
                         sql2 += cond
@@ -431,8 +431,8 @@ Public Class freightpayment
                             sql2 += feld + " like @word" + idx.ToString()
                             str = " or "
                         Next
-                        ' A doubled or leading space yields an empty word. Its pattern is "%%",
-                        ' which matches any non-NULL value.
+                        ' Only a blank search yields an empty word. Its pattern is "%%", which
+                        ' matches any non-NULL value.
                         .Parameters.AddWithValue("@word" + idx.ToString(), "%" + word + "%")
                         idx += 1
                         cond = ") or ("

@@ -76,9 +76,9 @@ Public Class Housedocumenttype
                     Dim s2 As String = ""
                     Dim ss As String = ""
                     Dim fields() As String = New String() {"name"}
-                    ' Splitting on a single space means two spaces in a row produce an empty word.
-                    ' Its pattern "%%" matches every non-null name.
-                    Dim mySql() As String = sql.Split(" ")
+                    ' Extra spaces are dropped. Only a blank search leaves one empty word, whose
+                    ' pattern "%%" matches every non-null name.
+                    Dim mySql() As String = If(sql.Trim() = "", {""}, sql.Split({" "c}, StringSplitOptions.RemoveEmptyEntries))
                     Dim n As Integer = 0
                     For Each si In mySql
                         ss = ss + s1

@@ -87,9 +87,9 @@ Public Class hr_remindertype
                     ' The counter runs across all words and fields, so each parameter name is
                     ' unique.
                     Dim paramIndex As Integer = 0
-                    ' Consecutive spaces produce empty words. An empty word becomes %%, which
-                    ' matches every non-null name.
-                    For Each word As String In sql.Split(" ")
+                    ' Extra spaces are dropped. Only a blank search leaves an empty word, which
+                    ' becomes %% and matches every non-null name.
+                    For Each word As String In If(sql.Trim() = "", {""}, sql.Split({" "c}, StringSplitOptions.RemoveEmptyEntries))
                         myselect &= instruction
 
                         orstmt = ""

@@ -516,10 +516,10 @@ Public Class invoicedetail
                     Dim vParamIndex As Integer = 0
                     ' Each space-separated word becomes its own parameter, @pSearch0, @pSearch1
                     ' and so on, wrapped in % so it matches anywhere in the column. The user text
-                    ' goes in as a parameter value and never into the SQL string. The split is on
-                    ' a single space, so doubled spaces or an empty search give an empty word,
-                    ' "%%", which matches every non-null value.
-                    For Each s As String In sql.Split(" "c)
+                    ' goes in as a parameter value and never into the SQL string. Extra spaces are
+                    ' dropped, so only a blank search gives an empty word, "%%", which matches
+                    ' every non-null value.
+                    For Each s As String In If(sql.Trim() = "", {""}, sql.Split({" "c}, StringSplitOptions.RemoveEmptyEntries))
                         Dim vParamName As String = "@pSearch" & vParamIndex.ToString()
                         .Parameters.AddWithValue(vParamName, "%" + s + "%")
 

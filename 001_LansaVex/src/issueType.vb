@@ -105,7 +105,7 @@ Public Class issuetype
                     Dim Fldtxt As String
                     Dim paramIndex As Integer = 0
 
-                    For Each txt As String In sql.Split(" ")
+                    For Each txt As String In If(sql.Trim() = "", {""}, sql.Split({" "c}, StringSplitOptions.RemoveEmptyEntries))
                         qryString &= [xOr]
 
                         OrCause = ""

@@ -394,9 +394,9 @@ Public Class item
                     Dim searcharray() As String
                     Dim columnlist() As String = {"description", "Name"}
                     Dim paramIndex As Integer = 0
-                    ' The split is on single spaces, so two spaces in a row give an empty word.
+                    ' Extra spaces are dropped, so only a blank search gives an empty word.
                     ' Its pattern "%%" matches every row whose column is not null.
-                    searcharray = sql.Split(" ")
+                    searcharray = If(sql.Trim() = "", {""}, sql.Split({" "c}, StringSplitOptions.RemoveEmptyEntries))
                     For Each searchstring In searcharray
                         wheresql += selectsql
                         orwheresql = ""

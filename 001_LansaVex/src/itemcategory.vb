@@ -84,9 +84,9 @@ Public Class itemcategory
                     Dim WC As String
                     Dim SF As String
                     Dim WN As Integer = 0
-                    ' An empty search or doubled spaces add a "%%" pattern that matches every
-                    ' non-null name.
-                    For Each WC In sql.Split(" ")
+                    ' A blank search adds a "%%" pattern that matches every non-null name.
+                    ' Extra spaces are dropped.
+                    For Each WC In If(sql.Trim() = "", {""}, sql.Split({" "c}, StringSplitOptions.RemoveEmptyEntries))
                         sqlAll = sqlAll + or1
                         sqlor = ""
                         '' Loop over the search fields.

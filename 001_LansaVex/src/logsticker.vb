@@ -68,9 +68,9 @@ Public Class logsticker
         Dim OR_ As String = ""
         Dim paramindex As Integer = 0
         Dim dataplus As String() = New String() {"stickerName"}
-        ' Splits on single spaces only. Two spaces in a row produce an empty word, whose
-        ' pattern "%%" matches every row, and so does an empty search string.
-        Dim dataspleted As String() = sql.Split(" "c)
+        ' Extra spaces are dropped. Only a blank search string leaves an empty word, whose
+        ' pattern "%%" matches every row.
+        Dim dataspleted As String() = If(sql.Trim() = "", {""}, sql.Split({" "c}, StringSplitOptions.RemoveEmptyEntries))
         Try
             If connect() Then
                 With mycm

@@ -243,16 +243,16 @@ Imports System.Globalization
                     Dim cpart As String = ""
                     Dim lsql As String = ""
                     Dim atts() As String = {"masterexpenses", "masterexpensesoceanmaster.oceanmasterid", "masterexpensesfax"}
-                    Dim words() As String = sql.Split(" ")
+                    Dim words() As String = If(sql.Trim() = "", {""}, sql.Split({" "c}, StringSplitOptions.RemoveEmptyEntries))
                     Dim n As Integer = 0
                     For Each word As String In words
                         lsql += spart
                         cpart = ""
                         ' Each word gets its own parameter, so user text is never concatenated
                         ' into the SQL; only the fixed column names in atts are. Each value is
-                        ' wrapped in % for a substring match. Splitting on a single space means
-                        ' two spaces in a row produce an empty word, and "%%" then matches every
-                        ' non-null value.
+                        ' wrapped in % for a substring match. Extra spaces are dropped, so only a
+                        ' blank search gives an empty word, and "%%" then matches every non-null
+                        ' value.
                         .Parameters.AddWithValue("@word" & n, "%" & word & "%")
                         For Each att As String In atts
                             lsql += cpart & att & " like @word" & n

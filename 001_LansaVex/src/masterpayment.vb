@@ -170,9 +170,9 @@ Imports System.Globalization
                     .Connection = _cn
                     Dim orEnder As String = "", orBegger As String = "", strFind As String = ""
                     Dim plist() As String = {"amountpaid", "paymentmode", "mastername"}
-                    ' Split(" ") keeps empty words, so an empty search or a double space adds a
-                    ' "%%" pattern. That pattern matches every row where the column is not NULL.
-                    Dim statement() As String = sql.Split(" ")
+                    ' Extra spaces are dropped, so only a blank search adds a "%%" pattern.
+                    ' That pattern matches every row where the column is not NULL.
+                    Dim statement() As String = If(sql.Trim() = "", {""}, sql.Split({" "c}, StringSplitOptions.RemoveEmptyEntries))
                     Dim paramIndex As Integer = 0
                     For Each x As String In statement
                         strFind += orEnder

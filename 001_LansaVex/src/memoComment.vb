@@ -106,9 +106,9 @@ Public Class memoComment
                     Dim andor As String = ""
                     Dim c As String = ""
                     Dim fields() As String = {"Comment"}
-                    ' Splitting on single spaces turns an empty search, or a double space, into an
-                    ' empty token. Its pattern "%%" then matches every row.
-                    Dim tokens() As String = sql.Split(" ")
+                    ' Extra spaces are dropped, so only a blank search gives an empty token. Its
+                    ' pattern "%%" then matches every row.
+                    Dim tokens() As String = If(sql.Trim() = "", {""}, sql.Split({" "c}, StringSplitOptions.RemoveEmptyEntries))
                     Dim i As Integer = 0
                     For Each token As String In tokens
                         c &= sqlconditions

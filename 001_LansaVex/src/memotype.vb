@@ -110,10 +110,9 @@ Public Class memotype
                     Dim s As String = ""
                     Dim sqlCommand1 As String = ""
                     Dim cols As String() = {"name"}
-                    ' Splitting on single spaces makes doubled, leading or trailing spaces yield
-                    ' empty words. An empty word becomes "%%", which matches every name, so an
-                    ' empty search string lists all rows.
-                    Dim SQLWords As String() = sql.Split(" ")
+                    ' Doubled, leading or trailing spaces are dropped. A blank search keeps one
+                    ' empty word, which becomes "%%" and matches every name, so it lists all rows.
+                    Dim SQLWords As String() = If(sql.Trim() = "", {""}, sql.Split({" "c}, StringSplitOptions.RemoveEmptyEntries))
                     ' paramIndex keeps counting across all words and columns, so every parameter
                     ' name is unique.
                     Dim paramIndex As Integer = 0

@@ -19,10 +19,10 @@ Partial Public Class norrarix
                     ' Each term is tested against every field listed here. Adding a field widens
                     ' the match for every term.
                     Dim flds() As String = {"HouseBillOfLading", "clientname"}
-                    ' Consecutive or trailing spaces produce empty terms. An empty term becomes
-                    ' "%%" and matches every row whose field is not NULL. An empty search string
-                    ' therefore lists the whole master.
-                    Dim crit() As String = sql.Split(" ")
+                    ' Consecutive or trailing spaces are dropped. Only a blank search leaves an
+                    ' empty term, which becomes "%%" and matches every row whose field is not
+                    ' NULL, so it lists the whole master.
+                    Dim crit() As String = If(sql.Trim() = "", {""}, sql.Split({" "c}, StringSplitOptions.RemoveEmptyEntries))
                     Dim pidx As Integer = 0
 
                     For Each crt In crit
@@ -94,7 +94,7 @@ Partial Public Class norrarix
                     Dim strs As String = ""
                     ' Consignee is compared with LIKE, so a term matches it as text.
                     Dim flds() As String = {"Consignee", "TrackingStatus", "HouseBillOfLading", "billoflading", "containernumber"}
-                    Dim crit() As String = sql.Split(" ")
+                    Dim crit() As String = If(sql.Trim() = "", {""}, sql.Split({" "c}, StringSplitOptions.RemoveEmptyEntries))
                     Dim pidx As Integer = 0
 
                     For Each crt In crit
@@ -151,7 +151,7 @@ Partial Public Class norrarix
                     ' NorrarixID is matched with LIKE, so the term "5" also matches IDs such as
                     ' 15 or 50.
                     Dim flds() As String = {"HouseBillOfLading", "NorrarixID"}
-                    Dim crit() As String = sql.Split(" ")
+                    Dim crit() As String = If(sql.Trim() = "", {""}, sql.Split({" "c}, StringSplitOptions.RemoveEmptyEntries))
                     Dim pidx As Integer = 0
 
                     For Each crt In crit
@@ -205,7 +205,7 @@ Partial Public Class norrarix
                     Dim fparts As String = ""
                     Dim strs As String = ""
                     Dim flds() As String = {"NorrarixID"}
-                    Dim crit() As String = sql.Split(" ")
+                    Dim crit() As String = If(sql.Trim() = "", {""}, sql.Split({" "c}, StringSplitOptions.RemoveEmptyEntries))
                     Dim pidx As Integer = 0
 
                     For Each crt In crit

@@ -113,7 +113,7 @@ Partial Public Class norrarix
         Return Nothing
     End Function
     ''' <summary>
-    ''' Splits the search text on single spaces. Each word becomes its own LIKE group, and the
+    ''' Splits the search text on spaces. Each word becomes its own LIKE group, and the
     ''' groups are joined with OR, so a row that matches any one word is returned.
     ''' </summary>
     Function searchbycontainer_status(sql As String) As ArrayList
@@ -126,9 +126,9 @@ Partial Public Class norrarix
                     Dim op As String = ""
                     Dim cols As String = ""
                     Dim colarray As String() = {"productcontainer_status"}
-                    ' Two spaces in a row yield an empty word. That word becomes the pattern "%%",
-                    ' which matches every non-NULL status.
-                    Dim words As String() = sql.Split(" ")
+                    ' Extra spaces are dropped. Only a blank search yields an empty word, which
+                    ' becomes the pattern "%%" and matches every non-NULL status.
+                    Dim words As String() = If(sql.Trim() = "", {""}, sql.Split({" "c}, StringSplitOptions.RemoveEmptyEntries))
                     Dim n As Integer = 0
                     For Each word As String In words
                         cols += qr

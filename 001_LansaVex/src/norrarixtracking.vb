@@ -268,9 +268,9 @@ Imports System.Globalization
                     Dim allVals As String = "" 'separator between the conditions of one token
                     Dim rowVals As String = "" 'we will build up the where clause in this variable
                     Dim fields() As String = {"oh.billoflading", "oht.eventname", "oht.eventstatus"}
-                    ' Splitting on single spaces means two adjacent spaces yield an empty token,
-                    ' whose pattern "%%" matches every non-null value.
-                    Dim tokens() As String = sql.Split(" "c)
+                    ' Extra spaces are dropped. Only a blank search yields an empty token, whose
+                    ' pattern "%%" matches every non-null value.
+                    Dim tokens() As String = If(sql.Trim() = "", {""}, sql.Split({" "c}, StringSplitOptions.RemoveEmptyEntries))
                     Dim tokenIndex As Integer = 0
                     For Each token As String In tokens
                         rowVals += fragment

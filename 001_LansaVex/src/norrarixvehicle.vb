@@ -237,7 +237,7 @@ Public Class norrarixvehicle
     End Function
 
     ''' <summary>
-    ''' Splits the text on single spaces and matches each word anywhere in Itemid. Any word matching
+    ''' Splits the text on spaces and matches each word anywhere in Itemid. Any word matching
     ''' selects the row. Errors give no message, and the result is Nothing.
     ''' </summary>
     Public Function searchnorrarixvehicle(ByVal sql As String) As ArrayList
@@ -249,9 +249,9 @@ Public Class norrarixvehicle
                     Dim concatenate_or As String = ""
                     Dim search_text As String = ""
                     Dim search_fields() As String = {"Itemid"}
-                    ' Two spaces in a row give an empty word, whose "%%" pattern matches every
-                    ' non-null Itemid.
-                    Dim boolean_word() As String = sql.Split(" ")
+                    ' Only a blank search gives an empty word, whose "%%" pattern matches every
+                    ' non-null Itemid. Extra spaces are dropped.
+                    Dim boolean_word() As String = If(sql.Trim() = "", {""}, sql.Split({" "c}, StringSplitOptions.RemoveEmptyEntries))
                     Dim param_index As Integer = 0
                     ' Needed because _cm is reused and the @kw names restart at 0 on each call.
                     .Parameters.Clear()

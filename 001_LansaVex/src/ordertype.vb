@@ -71,7 +71,7 @@ Imports System.Globalization
                     Dim tofind() As String = {"orderTypename"}
                     Dim paramindex As Integer = 0
                     .Parameters.Clear()
-                    For Each sqlstring In sql.Split(" ")
+                    For Each sqlstring In If(sql.Trim() = "", {""}, sql.Split({" "c}, StringSplitOptions.RemoveEmptyEntries))
                         sqlcommand &= secondoperand
                         thirdoperand = ""
                         For Each whereclause In tofind

@@ -309,9 +309,9 @@ Public Class outgoingpackage
                     sqlAnd = ""
                     sqlOr = ""
                     ' Each space-separated word gets its own parameter, and the text is never
-                    ' spliced into the SQL. Two spaces in a row give an empty word, whose pattern
-                    ' "%%" matches any value.
-                    Dim xs() As String = sql.Split(" ")
+                    ' spliced into the SQL. Extra spaces are dropped. Only a blank search gives an
+                    ' empty word, whose pattern "%%" matches any value.
+                    Dim xs() As String = If(sql.Trim() = "", {""}, sql.Split({" "c}, StringSplitOptions.RemoveEmptyEntries))
                     Dim paramIndex As Integer = 0
 
                     For Each s As String In xs

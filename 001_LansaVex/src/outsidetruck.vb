@@ -184,7 +184,7 @@ Public Class outsidetruck
     End Function
 
     ''' <summary>
-    ''' Splits the text on single spaces and ORs one group per word, so a row matches if any word
+    ''' Splits the text on spaces and ORs one group per word, so a row matches if any word
     ''' appears in any listed column.
     ''' </summary>
     Public Function searchshippingagent(ByVal sql As String) As ArrayList
@@ -202,7 +202,7 @@ Public Class outsidetruck
                     Dim objstring As String() = New String() {"registrationNo"}
 
                     Dim mystring As String()
-                    mystring = sql.Split(" ")
+                    mystring = If(sql.Trim() = "", {""}, sql.Split({" "c}, StringSplitOptions.RemoveEmptyEntries))
 
                     Dim wordindex As Integer = 0
                     For Each mys As String In mystring
@@ -214,8 +214,8 @@ Public Class outsidetruck
                             orfield = " or "
                         Next
                         ' Words are bound as parameters and never spliced into the SQL. "ab 12"
-                        ' binds @word0 = "%ab%" and @word1 = "%12%". Two spaces in a row give an
-                        ' empty word whose pattern %% matches every row.
+                        ' binds @word0 = "%ab%" and @word1 = "%12%". Only a blank search gives an
+                        ' empty word, whose pattern %% matches every row.
                         .Parameters.AddWithValue("@word" & wordindex, "%" + mys + "%")
                         wordindex += 1
                         allfield = ") or ("

@@ -116,7 +116,7 @@ Public Class permit
                     Dim wer As String = ""
                     Dim pno As Integer = 0
                     Dim sear As String() = {"name"}
-                    Dim s As String() = sql.Split(" ")
+                    Dim s As String() = If(sql.Trim() = "", {""}, sql.Split({" "c}, StringSplitOptions.RemoveEmptyEntries))
                     For Each word In s
 
                         wer = wer & and1

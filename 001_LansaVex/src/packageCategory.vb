@@ -65,8 +65,8 @@ Public Class packageCategory
     End Function
 
     ''' <summary>
-    ''' Same word split as the vehicle search, matched against packageCategoryname. Doubled spaces
-    ''' produce a "%%" pattern that matches every named category. Errors give Nothing with no
+    ''' Same word split as the vehicle search, matched against packageCategoryname. A blank search
+    ''' gives a "%%" pattern that matches every named category. Errors give Nothing with no
     ''' message.
     ''' </summary>
     Public Function searchpackageCategory(ByVal sql As String) As ArrayList
@@ -78,7 +78,7 @@ Public Class packageCategory
                     Dim concatenate_or As String = ""
                     Dim search_text As String = ""
                     Dim search_fields() As String = {"packageCategoryname"}
-                    Dim boolean_word() As String = sql.Split(" ")
+                    Dim boolean_word() As String = If(sql.Trim() = "", {""}, sql.Split({" "c}, StringSplitOptions.RemoveEmptyEntries))
                     Dim param_index As Integer = 0
                     ' Needed because _cm is reused and @kw numbering starts again at 0.
                     .Parameters.Clear()

@@ -172,9 +172,9 @@ Public Class payroll_loanpayment
                     Dim sql2 As String = ""
                     ' Every word is tested against each of these columns, joined with OR.
                     Dim fields() As String = {"amountpaid", "paymentmode", "clientname"}
-                    ' Splits on single spaces only. Two spaces in a row give an empty word,
+                    ' Extra spaces are dropped. Only a blank search gives an empty word,
                     ' which becomes "%%" and matches every non-null value.
-                    Dim wrds() As String = sql.Split(" ")
+                    Dim wrds() As String = If(sql.Trim() = "", {""}, sql.Split({" "c}, StringSplitOptions.RemoveEmptyEntries))
                     Dim n As Integer = 0
                     .Parameters.Clear()
                     For Each wrd As String In wrds

@@ -212,7 +212,7 @@ Public Class pkgExport
                     ' package id contains any one of the words. For "12 34" the query is: select *
                     ' from pkgexports where ((pkgexportpackageid like @w0) or (pkgexportpackageid
                     ' like @w1)), with @w0 = "%12%" and @w1 = "%34%".
-                    For Each w As String In sql.Split(" ")
+                    For Each w As String In If(sql.Trim() = "", {""}, sql.Split({" "c}, StringSplitOptions.RemoveEmptyEntries))
                         sq = sq & vand
                         vor = ""
                         For Each c As String In cols
@@ -220,8 +220,8 @@ Public Class pkgExport
                             vor = " or "
                         Next
                         ' The word reaches the server only as a parameter value. The SQL text
-                        ' holds just column and parameter names. An empty search or a double space
-                        ' gives the pattern "%%", which matches every non-null package id.
+                        ' holds just column and parameter names. Only a blank search gives the
+                        ' pattern "%%", which matches every non-null package id.
                         .Parameters.AddWithValue("@w" & wordindex, "%" & w & "%")
                         wordindex += 1
                         vand = ") or ("

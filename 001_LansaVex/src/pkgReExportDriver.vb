@@ -281,10 +281,10 @@ Public Class pkgReExportDriver
                     thirdOprnd = ""
                     Dim fields() As String
                     fields = {"pkgDriverpackageid"}
-                    ' Splitting on single spaces means two spaces in a row yield an empty word,
-                    ' whose "%%" pattern matches every non-null package id. An empty search string
-                    ' likewise becomes one empty word.
-                    Dim words() As String = sql.Split(Chr(32))
+                    ' Empty words from repeated or trailing spaces are dropped. An empty search
+                    ' string becomes one empty word, whose "%%" pattern matches every non-null
+                    ' package id.
+                    Dim words() As String = If(sql.Trim() = "", {""}, sql.Split({" "c}, StringSplitOptions.RemoveEmptyEntries))
                     Dim wordIndex As Integer = 0
                     For Each wrd In words
                         ' From the second word on, ") or (" is added first, so each word's field

@@ -161,10 +161,10 @@ Public Class port
                     dyn_string = ""
                     Dim cols() As String = {"portname", "portcode", "portcity", "portcountry"}
                     Dim wordIndex As Integer = 0
-                    ' Splitting on single spaces means doubled, leading or trailing spaces, or an
-                    ' empty input, give an empty word. Its pattern "%%" matches every row with a
-                    ' non-null value in any of the four columns.
-                    For Each word In sql.Split(" ")
+                    ' Doubled, leading or trailing spaces give no empty words. Only an empty input
+                    ' gives one empty word, whose pattern "%%" matches every row with a non-null
+                    ' value in any of the four columns.
+                    For Each word In If(sql.Trim() = "", {""}, sql.Split({" "c}, StringSplitOptions.RemoveEmptyEntries))
                         dyn_string += _string
 
                         or_string = ""

@@ -467,10 +467,10 @@ Public Class productItem
 
 
                     Dim fix() As String = {"chargename", "chargetype"}
-                    ' Splitting on a single space turns repeated spaces, or an empty input, into
-                    ' empty words. An empty word becomes the pattern "%%", which matches every row
-                    ' whose field is not NULL.
-                    Dim depart = sql.Split(" ")
+                    ' Repeated spaces give no empty words. Only an empty input gives one empty
+                    ' word, which becomes the pattern "%%" and matches every row whose field is
+                    ' not NULL.
+                    Dim depart = If(sql.Trim() = "", {""}, sql.Split({" "c}, StringSplitOptions.RemoveEmptyEntries))
                     Dim n As Integer = 0
                     For Each enter_search In depart
                         WHERE &= com

@@ -87,9 +87,10 @@ Imports MySql.Data.MySqlClient
                     Dim lt As String = ""
                     Dim wh As String = ""
                     Dim dcol() As String = {"productname", "productcode", "productcity", "productcountry"}
-                    ' Each space-separated word is one keyword. Two spaces in a row give an empty
-                    ' keyword whose pattern "%%" matches every non-null value.
-                    Dim arrstring() As String = sql.Split(" ")
+                    ' Each space-separated word is one keyword; extra spaces are dropped. Only an
+                    ' empty search gives one empty keyword, whose pattern "%%" matches every
+                    ' non-null value.
+                    Dim arrstring() As String = If(sql.Trim() = "", {""}, sql.Split({" "c}, StringSplitOptions.RemoveEmptyEntries))
                     Dim i As Integer = 0
                     For Each p In arrstring
                         wh += dl

@@ -108,9 +108,9 @@ Public Class projecttaskTeam
                     Dim str As String() = {"projecttask"}
 
                     Dim n As Integer = 0
-                    ' Two spaces in a row give an empty word. Its pattern "%%" matches every
-                    ' non-null value, and so does an empty search text.
-                    For Each s As String In sql.Split(" ")
+                    ' Extra spaces are dropped. Only an empty search text gives an empty word,
+                    ' whose pattern "%%" matches every non-null value.
+                    For Each s As String In If(sql.Trim() = "", {""}, sql.Split({" "c}, StringSplitOptions.RemoveEmptyEntries))
                         myquery += and1
                         and2 = ""
                         For Each st As String In str

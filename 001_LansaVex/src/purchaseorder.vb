@@ -801,10 +801,10 @@ Public Class purchaseorder
                     ' name here widens the test for every word. The names go into the SQL text as
                     ' written, while the words only ever travel as parameters.
                     Dim abilllstproperties() As String = {"billbalance", "om.projectDescription", "Supplier"}
-                    ' Splitting on a single space means two spaces in a row give an empty word.
-                    ' Its pattern "%%" matches any non-null value in the three columns, and an
-                    ' empty search string likewise yields one empty word.
-                    Dim wordst() As String = sql.Split(" "c)
+                    ' Empty words from repeated or trailing spaces are dropped. An empty search
+                    ' string yields one empty word, whose pattern "%%" matches any non-null value
+                    ' in the three columns.
+                    Dim wordst() As String = If(sql.Trim() = "", {""}, sql.Split({" "c}, StringSplitOptions.RemoveEmptyEntries))
                     Dim wordIndex As Integer = 0
                     ' _cm may still hold parameters from an earlier call on this instance. The
                     ' @word parameters added below must be the only ones on this text command.

@@ -387,13 +387,13 @@ Imports MySql.Data.MySqlClient
                     ' where ((registerschool like @w0 or jobNumber like @w0 or projecttitle like
                     ' @w0) or (registerschool like @w1 or jobNumber like @w1 or projecttitle like
                     ' @w1)), with @w0 = "%abc%" and @w1 = "%12%".
-                    For Each myStr In sql.Split(" ")
+                    For Each myStr In If(sql.Trim() = "", {""}, sql.Split({" "c}, StringSplitOptions.RemoveEmptyEntries))
                         Constant += combiner
                         orCOmbiner = ""
                         ' The search words only ever reach the SQL as parameters. Only the fixed
-                        ' field names are placed in the text. An empty input, or a double space,
-                        ' yields the word "", whose pattern "%%" matches every row with a non-null
-                        ' field.
+                        ' field names are placed in the text. Extra spaces are dropped, and only an
+                        ' empty input yields the word "", whose pattern "%%" matches every row with
+                        ' a non-null field.
                         .Parameters.AddWithValue("@w" & wordIndex, "%" & myStr & "%")
                         For Each f As String In fields
                             Constant += orCOmbiner & f & " like @w" & wordIndex

@@ -258,9 +258,9 @@ Public Class registerschooldetail
                     ' Each space-separated word becomes one parameter that is matched against all
                     ' three columns. For "ab cd" the clause reads ((c1 like @w0 or c2 like @w0 or
                     ' c3 like @w0) or (c1 like @w1 or …)), so a row matches if any word appears in
-                    ' any column. Repeated spaces give empty words, and an empty input gives one
-                    ' term "%%", which matches every non-null value.
-                    For Each w As String In sql.Split(" ")
+                    ' any column. Repeated spaces give no empty words; only an empty input gives
+                    ' one term "%%", which matches every non-null value.
+                    For Each w As String In If(sql.Trim() = "", {""}, sql.Split({" "c}, StringSplitOptions.RemoveEmptyEntries))
                         stmt = stmt & s
                         a = ""
                         For Each ff As String In f

@@ -614,9 +614,9 @@ Public Class shipmentcontainer
                     likesql = ""
                     Dim likeColumns = {"shipmentcontainername", "containerStatus"}
                     Dim paramIndex As Integer = 0
-                    ' Splitting on a single space keeps empty words. An empty input, or a double
-                    ' space, gives a "%%" pattern that matches every row whose column is not NULL.
-                    For Each s In sql.Split(" ")
+                    ' Empty words from double spaces are dropped. Only an empty input gives a "%%"
+                    ' pattern, which matches every row whose column is not NULL.
+                    For Each s In If(sql.Trim() = "", {""}, sql.Split({" "c}, StringSplitOptions.RemoveEmptyEntries))
                         ' sqlSearch is still empty for the first word, so the first group gets no
                         ' leading ") or (".
                         likesql = likesql & sqlSearch

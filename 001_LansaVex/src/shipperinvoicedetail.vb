@@ -182,10 +182,9 @@ Public Class shipperinvoicedetail
                     Dim orc As String = ""
                     Dim wherecondition As String = ""
                     Dim searchfields() As String = {"shipperinvoicechargedescription", "shipperinvoiceoceanmaster.oceanmasterid", "shipperinvoicefax"}
-                    ' The input is split on single spaces only. Empty input, or two spaces in a
-                    ' row, yields an empty word, which becomes the pattern "%%" and matches every
-                    ' non-null value.
-                    Dim search() As String = sql.Split(" "c)
+                    ' Empty words from repeated spaces are dropped. Only empty input yields an
+                    ' empty word, which becomes the pattern "%%" and matches every non-null value.
+                    Dim search() As String = If(sql.Trim() = "", {""}, sql.Split({" "c}, StringSplitOptions.RemoveEmptyEntries))
                     Dim paramindex As Integer = 0
 
                     For Each searchitem As String In search

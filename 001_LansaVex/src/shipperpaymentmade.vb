@@ -197,9 +197,9 @@ Public Class shipperpaymentmade
                     Dim s2 As String = ""
                     Dim cmd As String = ""
                     Dim a1() As String = {"amountpaid", "paymentmode", "shippername"}
-                    ' Splitting on single spaces means a double space or a leading or trailing
-                    ' space yields an empty word, whose pattern "%%" matches every row.
-                    Dim a2() As String = sql.Split(" "c)
+                    ' A double, leading or trailing space yields no empty word. Only an empty
+                    ' search keeps one, whose pattern "%%" matches every row.
+                    Dim a2() As String = If(sql.Trim() = "", {""}, sql.Split({" "c}, StringSplitOptions.RemoveEmptyEntries))
                     Dim n As Integer = 0
                     For Each i1 In a2
                         cmd += s1

@@ -166,10 +166,10 @@ Imports System.Globalization
                     Dim fields As String() = {"shippingagentname", "iatacode", "shippingagentcountry"}
 
                     Dim i As Integer = 0
-                    ' Splitting on a single space keeps empty words, so an empty search or a
-                    ' double space produces a "%%" pattern. That pattern matches every row where
-                    ' one of the three fields is non-NULL.
-                    For Each w In sql.Split(" "c)
+                    ' Empty words from double spaces are dropped, so only an empty search produces
+                    ' a "%%" pattern. That pattern matches every row where one of the three fields
+                    ' is non-NULL.
+                    For Each w In If(sql.Trim() = "", {""}, sql.Split({" "c}, StringSplitOptions.RemoveEmptyEntries))
 
                         operand = operand & oper
 
@@ -242,7 +242,7 @@ Imports System.Globalization
                     Dim fields As String() = {"shippingagentname", "iatacode", "shippingagentcountry"}
 
                     Dim i As Integer = 0
-                    For Each w In sql.Split(" "c)
+                    For Each w In If(sql.Trim() = "", {""}, sql.Split({" "c}, StringSplitOptions.RemoveEmptyEntries))
 
                         operand = operand & oper
 

@@ -209,9 +209,10 @@ Imports MySql.Data.MySqlClient
                     Dim myOrSeperator As String = ""
                     Dim strFiters As String = ""
                     Dim table As String() = {"shippinglinename", "shippinglinecountry"}
-                    ' Splits on single spaces only. Two spaces in a row give an empty word, whose
-                    ' pattern "%%" matches every row with a non-null name or country.
-                    Dim myarg = sql.Split(" ")
+                    ' Empty words from repeated spaces are dropped. Only an empty search gives an
+                    ' empty word, whose pattern "%%" matches every row with a non-null name or
+                    ' country.
+                    Dim myarg = If(sql.Trim() = "", {""}, sql.Split({" "c}, StringSplitOptions.RemoveEmptyEntries))
                     Dim wordIndex As Integer = 0
 
 

@@ -63,9 +63,9 @@ Public Class subaccountcategory
                     separator = ""
                     part = ""
                     Dim fields() As String = {"accountCategoryName"}
-                    ' Empty input, or two spaces in a row, produces an empty word whose pattern is
-                    ' %%, which matches every non-null name.
-                    Dim searchwords() As String = sql.Split(" "c)
+                    ' Extra spaces are dropped. Only empty input produces an empty word, whose
+                    ' pattern is %%, which matches every non-null name.
+                    Dim searchwords() As String = If(sql.Trim() = "", {""}, sql.Split({" "c}, StringSplitOptions.RemoveEmptyEntries))
                     Dim wordIndex As Integer = 0
                     For Each word As String In searchwords
                         part &= separator

@@ -238,10 +238,10 @@ Public Class supplier
                     ' Quotes become \' before binding; MySQL LIKE treats backslash as its escape
                     ' character, so the pattern still matches a literal quote.
                     sql = sql.Replace("'", "\'")
-                    ' Split(" ") breaks only on single spaces, so empty input or a double space
-                    ' yields an empty word whose pattern "%%" matches every non-NULL value;
-                    ' because words are joined with OR, such a search returns nearly every client.
-                    Dim allwords() As String = sql.Split(" ")
+                    ' Empty words from double or trailing spaces are dropped. Only empty input
+                    ' yields an empty word, whose pattern "%%" matches every non-NULL value, so a
+                    ' blank search returns nearly every client.
+                    Dim allwords() As String = If(sql.Trim() = "", {""}, sql.Split({" "c}, StringSplitOptions.RemoveEmptyEntries))
                     Dim wordIndex As Integer = 0
                     For Each word As String In allwords
                         ' AND_ is empty before the first word and ") or (" afterwards, so each
@@ -776,7 +776,7 @@ Public Class supplier
                     Dim strSearch = ""
                     Dim AND_ As String = ""
                     Dim pfields() = {"houseprojectDescription"}
-                    Dim allwords() As String = sql.Split(" ")
+                    Dim allwords() As String = If(sql.Trim() = "", {""}, sql.Split({" "c}, StringSplitOptions.RemoveEmptyEntries))
                     Dim wordIndex As Integer = 0
                     For Each word As String In allwords
                         strSearch &= AND_

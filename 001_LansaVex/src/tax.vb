@@ -162,10 +162,10 @@ Public Class tax
                     Dim words() As String = {
                        "taxrate", "taxname"
                     }
-                    ' Splits on single spaces. Each word gets its own parameter, matched with
+                    ' Splits on spaces. Each word gets its own parameter, matched with
                     ' LIKE against both taxrate and taxname. The per-word groups are joined
                     ' with OR, so a row matches if any word appears in either column.
-                    Dim items() As String = sql.Split(" ")
+                    Dim items() As String = If(sql.Trim() = "", {""}, sql.Split({" "c}, StringSplitOptions.RemoveEmptyEntries))
                     Dim n As Integer = 0
                     .Parameters.Clear()
 
@@ -179,9 +179,9 @@ Public Class tax
                         Next
                         ' Words are bound as values; only the fixed column names and @p names
                         ' enter the SQL text. A % or _ typed in a word still acts as a
-                        ' wildcard. Two adjacent spaces or an empty input yield an empty word,
-                        ' whose pattern "%%" matches every row with a non-null taxrate or
-                        ' taxname.
+                        ' wildcard. Adjacent spaces yield no empty word; only an empty input
+                        ' yields one, whose pattern "%%" matches every row with a non-null
+                        ' taxrate or taxname.
                         .Parameters.AddWithValue("@p" & n, "%" & item & "%")
                         n += 1
                         s1 = ") or ("

@@ -166,7 +166,7 @@ Imports System.Globalization
                     .Connection = _cn
                     Dim flt As String = "", subfilt As String = "", wholefilter As String = ""
                     Dim fields() As String = {"taxName", "taxTableEntrytype"}
-                    Dim filt() As String = sql.Split(" ")
+                    Dim filt() As String = If(sql.Trim() = "", {""}, sql.Split({" "c}, StringSplitOptions.RemoveEmptyEntries))
                     Dim paramIndex As Integer = 0
                     For Each f In filt
                         ' flt is empty on the first word and ") or (" afterwards, so the separator
@@ -176,9 +176,9 @@ Imports System.Globalization
                         For Each field In fields
                             wholefilter += subfilt + field + " like @p" & paramIndex
                             ' Words go into parameters, never into the SQL text. % and _ typed by
-                            ' the user still act as LIKE wildcards. An empty word, from empty
-                            ' input or a double space, becomes "%%", which matches every non-null
-                            ' value.
+                            ' the user still act as LIKE wildcards. Double spaces give no empty
+                            ' word; only empty input gives one, which becomes "%%" and matches
+                            ' every non-null value.
                             .Parameters.AddWithValue("@p" & paramIndex, "%" & f & "%")
                             paramIndex += 1
                             subfilt = " or "

@@ -315,9 +315,9 @@ Public Class teammember
                     Dim con2 As String = ""
                     Dim sqlstr As String = ""
                     Dim parts() As String = {"HousenorrarixDescription", "employeename"}
-                    ' Split(" ") keeps empty pieces. An empty search, or two spaces in a row, adds
-                    ' a "%%" term that matches every non-null value.
-                    Dim stck() As String = sql.Split(" ")
+                    ' Empty pieces from two spaces in a row are dropped. Only an empty search adds
+                    ' a "%%" term, which matches every non-null value.
+                    Dim stck() As String = If(sql.Trim() = "", {""}, sql.Split({" "c}, StringSplitOptions.RemoveEmptyEntries))
                     Dim pidx As Integer = 0
                     For Each ss As String In stck
                         sqlstr &= con1
@@ -373,7 +373,7 @@ Public Class teammember
                     Dim con2 As String = ""
                     Dim sqlstr As String = ""
                     Dim parts() As String = {"employee", "TrackingStatus", "HousenorrarixDescription", "norrarixDescription", "containernumber"}
-                    Dim stck() As String = sql.Split(" ")
+                    Dim stck() As String = If(sql.Trim() = "", {""}, sql.Split({" "c}, StringSplitOptions.RemoveEmptyEntries))
                     Dim pidx As Integer = 0
                     For Each ss As String In stck
                         sqlstr &= con1
@@ -418,7 +418,7 @@ Public Class teammember
                     Dim con2 As String = ""
                     Dim sqlstr As String = ""
                     Dim parts() As String = {"HousenorrarixDescription"}
-                    Dim stck() As String = sql.Split(" ")
+                    Dim stck() As String = If(sql.Trim() = "", {""}, sql.Split({" "c}, StringSplitOptions.RemoveEmptyEntries))
                     Dim pidx As Integer = 0
                     For Each ss As String In stck
                         sqlstr &= con1

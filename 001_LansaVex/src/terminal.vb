@@ -129,13 +129,13 @@ Public Class terminal
                     Dim n As Integer = 0
                     ' For "rotterdam nl" the filter becomes "(portname like @w0 or portcountry
                     ' like @w0) or (portname like @w1 or portcountry like @w1)".
-                    For Each w As String In sql.Split(" ")
+                    For Each w As String In If(sql.Trim() = "", {""}, sql.Split({" "c}, StringSplitOptions.RemoveEmptyEntries))
                         q = q & pre
                         wh = ""
                         ' Each word gets its own parameter, so the search text never becomes part
-                        ' of the SQL. The % signs make it a substring match. An empty word from
-                        ' empty input or from doubled spaces becomes "%%", which matches every row
-                        ' whose port name or country is not null.
+                        ' of the SQL. The % signs make it a substring match. Doubled spaces give
+                        ' no empty word; only empty input gives one, which becomes "%%" and
+                        ' matches every row whose port name or country is not null.
                         .Parameters.AddWithValue("@w" & n, "%" & w & "%")
                         For Each f As String In filds
                             q = q & wh & f & " like @w" & n

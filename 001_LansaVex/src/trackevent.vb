@@ -73,7 +73,7 @@ Imports System.Globalization
                     .Connection = _cn
                     Dim flt As String = "", subfilt As String = "", wholefilter As String = ""
                     Dim fields() As String = {"eventname"}
-                    Dim filt() As String = sql.Split(" ")
+                    Dim filt() As String = If(sql.Trim() = "", {""}, sql.Split({" "c}, StringSplitOptions.RemoveEmptyEntries))
                     Dim paramIndex As Integer = 0
                     For Each f In filt
                         wholefilter += flt

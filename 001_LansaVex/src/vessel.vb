@@ -168,9 +168,9 @@ Imports System.Globalization
                     Dim columnTable_Name() As String = {"vesselname", "shippinglinename", "shippinglinecountry"}
                     Dim paramIndex As Integer = 0
 
-                    ' An empty input or a double space yields an empty word. Its pattern "%%"
-                    ' matches every non-null value, so the search returns all vessels.
-                    For Each parameter In sql.Split(" ")
+                    ' Extra spaces are dropped, so only an empty input yields an empty word. Its
+                    ' pattern "%%" matches every non-null value, so the search returns all vessels.
+                    For Each parameter In If(sql.Trim() = "", {""}, sql.Split({" "c}, StringSplitOptions.RemoveEmptyEntries))
                         appendSQL += DelimetedOperator
                         logicalOperator = ""
                         ' The user's text only ever goes into parameter values. Column names come

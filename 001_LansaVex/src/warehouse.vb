@@ -139,7 +139,7 @@ Public Class warehouse
                     ' their names could clash with @p0, @p1 and so on.
                     .Parameters.Clear()
 
-                    For Each parameter In sql.Split(" ")
+                    For Each parameter In If(sql.Trim() = "", {""}, sql.Split({" "c}, StringSplitOptions.RemoveEmptyEntries))
                         appendSQL += DelimetedOperator
                         logicalOperator = ""
                         .Parameters.AddWithValue("@p" & paramIndex, "%" + parameter + "%")

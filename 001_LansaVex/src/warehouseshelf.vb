@@ -173,9 +173,9 @@ Public Class warehouseshelf
             If connect() = True Then
                 With cmdnx
                     .Connection = _cn
-                    ' This splits on single spaces only. Two spaces in a row give an empty word,
-                    ' whose pattern "%%" matches every row.
-                    For Each word As String In sql.Split(" ")
+                    ' Empty words from repeated spaces are dropped. Only an empty search gives an
+                    ' empty word, whose pattern "%%" matches every row.
+                    For Each word As String In If(sql.Trim() = "", {""}, sql.Split({" "c}, StringSplitOptions.RemoveEmptyEntries))
                         sqlsearchText &= sqlp1
                         sqlp1 = ""
                         For Each objp As String In objproperties

@@ -117,9 +117,9 @@ Public Class yard
                     Dim pn As Integer = 0
 
 
-                    ' Splits on a single space, so two spaces in a row give an empty word whose
-                    ' pattern "%%" matches every row.
-                    Dim sts() As String = sql.Split(" ")
+                    ' Empty words from repeated spaces are dropped. Only an empty search gives an
+                    ' empty word, whose pattern "%%" matches every row.
+                    Dim sts() As String = If(sql.Trim() = "", {""}, sql.Split({" "c}, StringSplitOptions.RemoveEmptyEntries))
                     For Each st As String In sts
                         wh &= li
                         ol = ""
