@@ -21,6 +21,11 @@ Public Class AddPortFormTests
             Dim list As ListView = Ctl(Of ListView)(f, "lvResults")
             Assert.Equal(1, list.Items.Count)
             Assert.Equal("TAKORADI HARBOUR", list.Items(0).Text)
+
+            ' A trailing space makes no empty word that matches every port.
+            Ctl(Of TextBox)(f, "txtSearcher").Text = code & " "
+            Click(f, "btnLoadAll")
+            Assert.Equal(1, list.Items.Count)
         End Using
     End Sub
 
