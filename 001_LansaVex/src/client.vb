@@ -413,7 +413,6 @@ Public Class client
     ''' </summary>
     Public Function searchclient(ByVal sql As String) As ArrayList
         Dim mycommand As New MySqlCommand
-        Dim dr As MySqlDataReader = Nothing
         Try
             If connect() Then
 
@@ -443,7 +442,7 @@ Public Class client
                     .CommandType = CommandType.Text
                     .Parameters.AddWithValue("@pSearch", sql)
                     Dim clientlist As New ArrayList
-                    dr = .ExecuteReader
+                    Dim dr As MySqlDataReader = .ExecuteReader
                     Dim myclient As client
                     While dr.Read()
                         ' A NULL postcode, email or fax becomes a single space and a NULL
@@ -469,7 +468,6 @@ Public Class client
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            If dr IsNot Nothing Then dr.Close()
             If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             mycommand.Dispose()
         End Try
@@ -482,7 +480,6 @@ Public Class client
     ''' </summary>
     Public Function searchclient1(ByVal sql As String) As ArrayList
         Dim mycommand As New MySqlCommand
-        Dim dr As MySqlDataReader = Nothing
         Try
             If connect() Then
 
@@ -512,7 +509,7 @@ Public Class client
                     .CommandType = CommandType.Text
                     .Parameters.AddWithValue("@pSearch", "%" & sql & "%")
                     Dim clientlist As New ArrayList
-                    dr = .ExecuteReader
+                    Dim dr As MySqlDataReader = .ExecuteReader
                     Dim myclient As client
                     While dr.Read()
                         myclient = New client(dr("ClientId"), CStr(dr("clientname")), CStr(dr("clientaddress")),
@@ -531,7 +528,6 @@ Public Class client
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            If dr IsNot Nothing Then dr.Close()
             If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             mycommand.Dispose()
         End Try
@@ -542,7 +538,6 @@ Public Class client
     ''' </summary>
     Public Function searchclient1Marketing(ByVal sql As String) As ArrayList
         Dim mycommand As New MySqlCommand
-        Dim dr As MySqlDataReader = Nothing
         Try
             If connect() Then
 
@@ -572,7 +567,7 @@ Public Class client
                     .CommandType = CommandType.Text
                     .Parameters.AddWithValue("@pSearch", "%" & sql & "%")
                     Dim clientlist As New ArrayList
-                    dr = .ExecuteReader
+                    Dim dr As MySqlDataReader = .ExecuteReader
                     Dim myclient As client
                     While dr.Read()
                         myclient = New client(dr("ClientId"), CStr(dr("clientname")), CStr(dr("clientaddress")),
@@ -591,7 +586,6 @@ Public Class client
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            If dr IsNot Nothing Then dr.Close()
             If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             mycommand.Dispose()
         End Try
@@ -630,7 +624,6 @@ Public Class client
             End If
         Catch ex As Exception
         Finally
-            If dr IsNot Nothing Then dr.Close()
             If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             mycommand.Dispose()
         End Try
@@ -662,7 +655,6 @@ Public Class client
             End If
         Catch ex As Exception
         Finally
-            If dr IsNot Nothing Then dr.Close()
             If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             mycommand.Dispose()
         End Try
@@ -758,7 +750,6 @@ Public Class client
             End If
         Catch ex As Exception
         Finally
-            If dr IsNot Nothing Then dr.Close()
             If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             mycommand.Dispose()
         End Try
@@ -790,7 +781,6 @@ Public Class client
             End If
         Catch ex As Exception
         Finally
-            If dr IsNot Nothing Then dr.Close()
             If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             mycommand.Dispose()
         End Try
@@ -827,7 +817,6 @@ Public Class client
             End If
         Catch ex As Exception
         Finally
-            If dr IsNot Nothing Then dr.Close()
             If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             mycommand.Dispose()
         End Try
@@ -1520,7 +1509,6 @@ Public Class client
 
             Return Nothing
         Finally
-            If dr IsNot Nothing Then dr.Close()
             If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             mycommand.Dispose()
         End Try
@@ -1533,7 +1521,6 @@ Public Class client
     ''' </summary>
     Public Function searchclientbyHseBoL(ByVal sql As String) As ArrayList
         Dim mycommand As New MySqlCommand
-        Dim dr As MySqlDataReader = Nothing
         Try
             If connect() Then
 
@@ -1575,7 +1562,7 @@ Public Class client
                     .CommandText = wherestatement
                     .CommandType = CommandType.Text
                     Dim clientlist As New ArrayList
-                    dr = .ExecuteReader
+                    Dim dr As MySqlDataReader = .ExecuteReader
                     Dim myclient As client
                     While dr.Read()
                         myclient = New client(dr("ClientId"), CStr(dr("clientname")))
@@ -1591,7 +1578,6 @@ Public Class client
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            If dr IsNot Nothing Then dr.Close()
             If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             mycommand.Dispose()
         End Try
@@ -1634,7 +1620,6 @@ Public Class client
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            If dr IsNot Nothing Then dr.Close()
             If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             mycommand.Dispose()
         End Try
@@ -1675,7 +1660,6 @@ Public Class client
             MsgBox(ex.Message)
             Return Nothing
         Finally
-            If dr IsNot Nothing Then dr.Close()
             If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             mycommand.Dispose()
         End Try

@@ -1913,9 +1913,8 @@ Public Class employee
     ''' from its unit. A dat later than today gives negative counts.
     ''' </summary>
     Public Function GetPeriod(dat As Date) As String
-        Dim yrs As Integer = DateDiff(DateInterval.Month, dat, Now.Date) \ 12
-        Dim mths As Integer = DateDiff(DateInterval.Month, dat, Now.Date) Mod 12
-        Return yrs & "Yrs " & mths & "Mths"
+        Dim months As Integer = DateDiff(DateInterval.Month, dat, Now.Date)
+        Return (months \ 12) & "Yrs " & (months Mod 12) & "Mths"
     End Function
     ''' <summary>
     ''' Same mapping as selectDriverEmployeeByCar.
