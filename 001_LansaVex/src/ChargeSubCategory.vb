@@ -90,7 +90,7 @@ Public Class ChargeSubCategory
                     ' "tax bonus" gives ((ChargeSubCategoryname like @word0 or ChargeCategoryname
                     ' like @word0) or (ChargeSubCategoryname like @word1 or ChargeCategoryname
                     ' like @word1)).
-                    For Each word As String In sql.Split(CChar(" "))
+                    For Each word As String In If(sql.Trim() = "", {""}, sql.Split({" "c}, StringSplitOptions.RemoveEmptyEntries))
                         stCon += bID
                         j = ""
                         For Each item As String In searchList
@@ -99,8 +99,8 @@ Public Class ChargeSubCategory
                             j = " or "
                         Next
                         ' The word is passed as a parameter wrapped in % for a contains-match; an
-                        ' empty word, from empty input or a double space, becomes "%%" and matches
-                        ' every row.
+                        ' empty word, kept only for an empty input, becomes "%%" and matches every
+                        ' row.
                         .Parameters.AddWithValue("@word" & n, "%" & word & "%")
                         n += 1
                         bID = ") or ("

@@ -183,10 +183,10 @@ Public Class contactperson
                     Dim fields As String() = {"contactname"}
                     Dim i As Integer = 0
                     ' Each space-separated word gets its own numbered parameter (@p0, @p1, ...),
-                    ' so user text never goes into the SQL string. Splitting on a single space
-                    ' means two spaces in a row give an empty word, and its pattern "%%" matches
-                    ' any non-null value.
-                    For Each x In sql.Split(CChar(" "))
+                    ' so user text never goes into the SQL string. Extra spaces are dropped;
+                    ' only a blank search keeps one empty word, and its pattern "%%" matches any
+                    ' non-null value.
+                    For Each x In If(sql.Trim() = "", {""}, sql.Split({" "c}, StringSplitOptions.RemoveEmptyEntries))
                         query = query + and1
                         or1 = ""
                         For Each y In fields

@@ -180,7 +180,7 @@ Imports MySql.Data.MySqlClient
                     ' any one word is returned. For "abc 12" the clause reads ((creditnote like
                     ' @word0 or ... or creditnotefax like @word0) or (creditnote like @word1 or
                     ' ...)).
-                    For Each word In sql.Split(CChar(" "))
+                    For Each word In If(sql.Trim() = "", {""}, sql.Split({" "c}, StringSplitOptions.RemoveEmptyEntries))
                         strsql += innerjoin
                         tempjoin = ""
                         For Each column In arycolumn
@@ -188,9 +188,9 @@ Imports MySql.Data.MySqlClient
                             tempjoin = " or "
                         Next
                         ' The word reaches the query only as a parameter value wrapped in %
-                        ' wildcards; the SQL text holds just the @wordN names. Two adjacent
-                        ' spaces, or an empty search string, produce an empty word whose value is
-                        ' "%%", which matches every non-null value in those columns.
+                        ' wildcards; the SQL text holds just the @wordN names. Only an empty
+                        ' search string produces an empty word, whose value is "%%", which matches
+                        ' every non-null value in those columns.
                         .Parameters.AddWithValue("@word" + CStr(wordindex), "%" + word + "%")
                         wordindex += 1
                         ' Set after the first pass so the first group gets no leading separator;

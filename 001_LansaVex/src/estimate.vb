@@ -238,10 +238,9 @@ Public Class estimate
                     ' the server only as parameter values.
                     Dim fields() As String = {"estimate", "estimatenorrarix.norrarixid", "estimatefax"}
                     Dim wordIndex As Integer = 0
-                    ' Splitting on a single space means two spaces in a row, or an empty search
-                    ' string, give an empty word, and "%%" then matches every row whose field is
-                    ' not null.
-                    For Each wrd In sql.Split(CChar(" "))
+                    ' Extra spaces are dropped. Only an empty search string gives an empty word,
+                    ' and "%%" then matches every row whose field is not null.
+                    For Each wrd In If(sql.Trim() = "", {""}, sql.Split({" "c}, StringSplitOptions.RemoveEmptyEntries))
                         ' On the first word strsql is still empty, so no ") or (" is put before
                         ' the first group; from then on it joins the groups.
                         f_wrote &= strsql

@@ -87,9 +87,9 @@ Imports MySql.Data.MySqlClient
                     Dim Listofobjects() As String = {"vehicletype"}
                     Dim paramIndex As Integer = 0
                     .Parameters.Clear()
-                    ' Splitting on single spaces keeps empty words. An empty search or a double
-                    ' space adds "%%", which matches every row.
-                    criteriaObj = sql.Split(CChar(" "))
+                    ' Extra spaces are dropped. Only an empty search adds "%%", which matches
+                    ' every row.
+                    criteriaObj = If(sql.Trim() = "", {""}, sql.Split({" "c}, StringSplitOptions.RemoveEmptyEntries))
                     For Each x In criteriaObj
                         criteria = criteria & mte
                         lte = ""
