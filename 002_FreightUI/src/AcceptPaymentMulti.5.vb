@@ -292,14 +292,10 @@ Partial Public Class AcceptPaymentMulti
 
                 'For bank accounts (everything that has BANK), meaning that a cheque accont is being used for payment, the credit account name would be selected from the bank combo 
                 cb.loadCheckingbanks(cboCashBank, CurrencyId, DrAccountID, DrAccountItemID)
-                ' bankID takes the bank that loads first into the combo. If nothing loads, bankID
-                ' is cleared and the failure is passed on to the warnings below.
-                Try
-                    bankID = DirectCast(cboCashBank.SelectedItem, LansaVex.bank).bankid
-                Catch ex As Exception
-                    bankID = 0
-                    Throw
-                End Try
+                ' bankID takes the bank that loads first into the combo. It is cleared first, so if
+                ' nothing loads, bankID stays 0 and the failure is passed on to the warnings below.
+                bankID = 0
+                bankID = DirectCast(cboCashBank.SelectedItem, LansaVex.bank).bankid
 
                 pnlCheque.Visible = True ' if the accou item or account name used is a bank loadin cash account etc, the cheque panel would be made visible
 

@@ -30,8 +30,6 @@ Public Class UIWarehouseOutGoingPackagesRpt
                 MySqlDataAdapter1.SelectCommand = mcom
                 MySqlDataAdapter1.Fill(dsWarehouse.dtOutGoingPackageTag)
             End If
-        Catch ex As Exception
-            Throw
         Finally
             ' This runs even when Fill throws, so the connection is closed on every path.
             If mcom.Connection IsNot Nothing Then

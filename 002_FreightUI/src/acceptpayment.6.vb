@@ -507,13 +507,9 @@ Partial Public Class AcceptPayment
             If accountItemName.ToUpper.Contains("CHECKING") = True Or AccountName.ToUpper.Contains("BANK") = True Or DraccType.ToLower.Contains("bank") = True Or accountItemName.ToLower.Contains("bank") = True Then
                 sticombos.loadCheckingbanks(cboCashBank, CurrencyId, DrAccountID, DrAccountItemID)
 
-                Try
-                    ' With no bank selected the cast fails, bankID is cleared and the failure is passed on.
-                    bankID = CType(cboCashBank.SelectedItem, bank).bankid
-                Catch ex As Exception
-                    bankID = 0
-                    Throw
-                End Try
+                ' Cleared first, so with no bank selected the failed cast leaves 0 for the Catch below.
+                bankID = 0
+                bankID = CType(cboCashBank.SelectedItem, bank).bankid
                 pnlCheque.Visible = True
                 pnlCashInHand.Visible = False
 

@@ -218,7 +218,6 @@ Partial Public Class addBankDeposit
     End Sub
 
     Private Sub updateinfo()
-        Try
             Dim astatisticstring As String = ""
             Dim ev As New banktransactions()
             Dim bk As New bank(bankid)
@@ -259,9 +258,6 @@ Partial Public Class addBankDeposit
                 Throw New Exception("Error Updating")
             End If
 
-        Catch ex As Exception
-            Throw
-        End Try
     End Sub
 
     ''' <summary>
@@ -575,7 +571,6 @@ Partial Public Class addBankDeposit
         End If
     End Sub
     Private Sub updateCashinfo()
-        Try
 
             Dim ev As New cashtransactions()
             ev.cashbalance = Me.txtCashTransferAmt.Text
@@ -610,9 +605,6 @@ Partial Public Class addBankDeposit
             End If
 
 
-        Catch ex As Exception
-            Throw
-        End Try
     End Sub
 
     Private Sub LedgerTransaction()

@@ -78,7 +78,6 @@ Partial Public Class frmMasterExpenses
                 cboCashBank.DataSource = Nothing
                 cboCashBank.Items.Clear()
                 cboCashBank.Enabled = False
-                checkBankID = 0
             End If
             btnAdd.Enabled = True
         Catch ex As Exception

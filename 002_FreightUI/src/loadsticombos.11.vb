@@ -31,20 +31,15 @@ Partial Public Class loadsticombos
 
 
     Async Function loadcontainertypes1(ByVal cbo As StiComboBox) As Threading.Tasks.Task
-        Try
             Dim locationObj As New containertype
             Dim locationList As List(Of containertype)
 
             locationList = Await locationObj.selectcontainertypeAsync
             UpdateComboBox(cbo, locationList, "container", "containertypeid")
-        Catch ex As Exception
-            Throw
-        End Try
 
     End Function
 
     Async Function loadTaxTablesAsync(ByVal cbo As StiComboBox, ByVal curId As Integer) As Threading.Tasks.Task
-        Try
             Dim TaxTableObj As New taxtable
             Dim TaxTableList As ArrayList
             ' The binding is dropped before Items.Clear, because a bound combo box does not let
@@ -55,9 +50,6 @@ Partial Public Class loadsticombos
             cbo.DataSource = TaxTableList
             cbo.DisplayMember = "TaxTableName"
             cbo.ValueMember = "TaxTableID"
-        Catch ex As Exception
-            Throw
-        End Try
 
     End Function
 

@@ -24,7 +24,6 @@ Partial Public Class loadsticombos
     End Sub
 
     Public Async Function loadbanksByCurrencyAsync(cbo As StiComboBox, curId As Integer) As Threading.Tasks.Task
-        Try
             ' Cleared before loading, so a failed load leaves the combo empty rather than showing
             ' old banks.
             cbo.Items.Clear()
@@ -38,20 +37,13 @@ Partial Public Class loadsticombos
             ' These strings must match bank property names; renaming a property still compiles.
             cbo.DisplayMember = "name"
             cbo.ValueMember = "bankid"
-        Catch ex As Exception
-            Throw
-        End Try
     End Function
 
     Public Async Function loadagentsList(ByVal cbo As StiComboBox) As Threading.Tasks.Task
-        Try
             Dim agent As New shippingagent(0, "", "", "", "", "", "", "", "")
             Dim agentList As List(Of shippingagent) = Await agent.selectshippingagentListAsync()
 
             UpdateComboBox(Of shippingagent)(cbo, agentList, "name", "shippingagentid")
-        Catch ex As Exception
-            Throw
-        End Try
     End Function
 
 End Class
