@@ -79,7 +79,6 @@ Public Class UIAddMultiAccounts
             ExcelDataSet = New DataSet
             ExcelAdapter.Fill(ExcelDataSet)
             DataGridView1.DataSource = ExcelDataSet.Tables(0)
-            MyConnection.Close()
             If DataGridView1.RowCount > 0 Then
                 btnSaveInDB.Enabled = True
                 ' After a successful load no other file can be picked on this form.
@@ -242,19 +241,18 @@ Public Class UIAddMultiAccounts
                     End With
                 Next
                 MessageBox.Show("Record has been saved.", "Success", MessageBoxButtons.OK)
-                con._cn.Close()
                 btnSaveInDB.Enabled = False
                 btnLoadFile.Enabled = True
                 DataGridView1.DataSource = Nothing
                 Me.Close()
             End If
         Catch ex As Exception
-            If con._cn IsNot Nothing Then con._cn.Close()
             MessageBox.Show(ex.Message, "Something went wrong.", MessageBoxButtons.OK)
         Finally
             ' Runs even when a call fails, so the shared cmd starts the next save without a failed
             ' row's parameters.
             cmd.Parameters.Clear()
+            If con._cn IsNot Nothing Then con._cn.Close()
         End Try
     End Sub
 

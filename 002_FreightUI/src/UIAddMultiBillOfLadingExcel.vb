@@ -65,7 +65,6 @@ Public Class UIAddMultiBillOfLadingExcel
             ' returns the rows below it.
             ExcelAdapter.Fill(ExcelDataSet)
             DataGridView1.DataSource = ExcelDataSet.Tables(0)
-            MyConnection.Close()
             If DataGridView1.RowCount > 0 Then
                 btnSaveInDB.Enabled = True
                 ' Selecting another file is turned off once rows are loaded, so the grid and the

@@ -44,7 +44,6 @@ Public Class UIAddMultiClients
             ExcelDataSet = New DataSet
             ExcelAdapter.Fill(ExcelDataSet)
             Me.DataGridView1.DataSource = ExcelDataSet.Tables(0)
-            MyConnection.Close()
 
             If DataGridView1.RowCount > 0 Then
                 btnSaveInDB.Enabled = True
@@ -128,14 +127,14 @@ Public Class UIAddMultiClients
                 ' The message and close come only after every row is saved. If a row fails, the
                 ' rows before it stay in the database.
                 MessageBox.Show("Record has been saved.", "Success", MessageBoxButtons.OK)
-                con._cn.Close()
                 btnSaveInDB.Enabled = False
                 Me.Close()
             End If
         Catch ex As Exception
             cmd.Parameters.Clear()
-            If con._cn IsNot Nothing Then con._cn.Close()
             MessageBox.Show(ex.Message, "Something went wrong.", MessageBoxButtons.OK)
+        Finally
+            If con._cn IsNot Nothing Then con._cn.Close()
         End Try
     End Sub
 

@@ -84,7 +84,6 @@ Public Class UIAddMultiEmployees
             ExcelDataSet = New DataSet
             da.Fill(ExcelDataSet)
             DataGridView1.DataSource = ExcelDataSet.Tables(0)
-            MyConnection.Close()
             ' The placeholder row counts here, so a sheet with only headers still enables saving.
             If DataGridView1.RowCount > 0 Then
                 btnSaveInDB.Enabled = True
@@ -180,14 +179,14 @@ Public Class UIAddMultiEmployees
                     End With
                 Next
                 MessageBox.Show("Record has been saved.", "Success", MessageBoxButtons.OK)
-                con._cn.Close()
                 btnSaveInDB.Enabled = False
                 Me.Close()
             End If
         Catch ex As Exception
             cmd.Parameters.Clear()
-            If con._cn IsNot Nothing Then con._cn.Close()
             MessageBox.Show(ex.Message, "Something went wrong.", MessageBoxButtons.OK)
+        Finally
+            If con._cn IsNot Nothing Then con._cn.Close()
         End Try
     End Sub
 

@@ -254,7 +254,6 @@ Public Class pkgSetExpDrivers
             ExcelAdapter.Fill(ExcelDataSet)
 
             DataGridView1.DataSource = ExcelDataSet.Tables(0)
-            MyConnection.Close()
 
             If DataGridView1.RowCount > 0 Then
                 ' File selection is locked after a load, so the grid keeps showing the file being
@@ -325,6 +324,9 @@ Public Class pkgSetExpDrivers
                         .Connection = con._cn
                         .CommandType = CommandType.StoredProcedure
                         .CommandText = "addpkgdriver"
+                        ' Drops the parameters left by the previous row or an earlier save, or
+                        ' this row would add a second set with the same names.
+                        .Parameters.Clear()
                         .Parameters.AddWithValue("pvehiclenumber", vehiclenumber)
                         .Parameters.AddWithValue("pdrivername", drivername)
                         .Parameters.AddWithValue("plicensenumber", licensenumber)
@@ -332,16 +334,12 @@ Public Class pkgSetExpDrivers
                         .Parameters.AddWithValue("pContactNumber", ContactNumber)
                         cmd.ExecuteNonQuery()
                     End With
-                    ' Without this, the next row would add a second set of parameters with the
-                    ' same names.
-                    cmd.Parameters.Clear()
                 Next
                 MessageBox.Show("Record has been saved.", "Success", MessageBoxButtons.OK)
                 con._cn.Close()
                 Me.Close()
             End If
         Catch ex As Exception
-            cmd.Parameters.Clear()
             If con._cn IsNot Nothing Then con._cn.Close()
             MsgBox(ex.Message, MsgBoxStyle.Information, "Error Saving")
 
