@@ -148,9 +148,7 @@ Public Class UIFreightInvoiceList
         fill_Listview1()
         ' The fill clears the list, so no row is selected: delete stays off until a row is
         ' clicked again.
-        If lvInvoices.SelectedItems.Count = 0 Then
-            tsBtnDeleteInvoice.Enabled = False
-        End If
+        tsBtnDeleteInvoice.Enabled = False
     End Sub
     Private Sub tsAddBill_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tsAddBill.Click
         frmFreightInvoice.ShowDialog()

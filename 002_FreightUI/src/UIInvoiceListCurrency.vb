@@ -305,11 +305,9 @@ Public Class UIInvoiceListCurrency
                 ' The fill clears the list, so no row is selected: edit and delete stay disabled
                 ' until a row is clicked again. The print and payment buttons keep their previous
                 ' state.
-                If lvInvoices.SelectedItems.Count = 0 Then
-                    tsBtnDeleteInvoice.Enabled = False
-                    tsEditBill.Enabled = False
+                tsBtnDeleteInvoice.Enabled = False
+                tsEditBill.Enabled = False
 
-                End If
             End If
         Catch ex As Exception
 

@@ -259,11 +259,9 @@ Public Class UIInvoiceUKAdminFeeList
                 Exit Sub
             End If
             Call Fill_List_Currency()
-            If lvInvoices.SelectedItems.Count = 0 Then
-                ' The fill clears the list, so no row is selected: delete stays off until a row is
-                ' clicked again.
-                tsBtnDeleteInvoice.Enabled = False
-            End If
+            ' The fill clears the list, so no row is selected: delete stays off until a row is
+            ' clicked again.
+            tsBtnDeleteInvoice.Enabled = False
         Catch ex As Exception
 
         End Try

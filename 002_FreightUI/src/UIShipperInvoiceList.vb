@@ -334,10 +334,8 @@ Public Class UIShipperInvoiceList
             Fill_List_Currency()
             ' The fill clears the list, so no row is selected: there is nothing to act on until a
             ' row is clicked again.
-            If lvInvoices.SelectedItems.Count = 0 Then
-                tsBtnDeleteInvoice.Enabled = False
-                tsEditBill.Enabled = False
-            End If
+            tsBtnDeleteInvoice.Enabled = False
+            tsEditBill.Enabled = False
 
         Catch ex As Exception
 

@@ -15,7 +15,6 @@ Public Class UITransferAdminCommisionFee
     Dim creditFlag As Boolean = False
     Dim invoicetype As String = ""
     Dim paymentid As Integer
-    Dim frCurrency As String
     Dim AccountID As Integer
     Dim crNoteDrAccountID As Int16
     Dim crNoteDrAccountItemID As Int16 = 0
@@ -478,8 +477,7 @@ Public Class UITransferAdminCommisionFee
             ' bankCurrID is set only here. With a cash source it keeps the last bank's currency,
             ' or 0, and that value still picks the cap branch in btnAdd_Click.
             bankID = CType(Me.cboCashBank.SelectedItem, LansaVex.bank).bankid
-            frCurrency = CType(Me.cboCashBank.SelectedItem, LansaVex.bank).Currency.currencysymbol
-            Me.lblCurrency.Text = frCurrency
+            Me.lblCurrency.Text = CType(Me.cboCashBank.SelectedItem, LansaVex.bank).Currency.currencysymbol
             bankCurrID = CType(Me.cboCashBank.SelectedItem, LansaVex.bank).Currency.freightcurrencyid
             If DraccType = "Freight Local Assets" Then
                 Me.pnlLocalConvert.Visible = True

@@ -273,18 +273,15 @@ Public Class frmShipperInvoiceMCurrency
             Dim billno As String = txtMasterBillofLading.Text.Trim
             Dim ocarr As ArrayList = omaster.selectmasterbybilloflading(billno, "Import")
             If ocarr.Count = 0 Then
-                Me.Cursor = Cursors.Default
                 Me.btnAdd.Enabled = False
-                Exit Sub
             Else
                 btnAdd.Enabled = True
                 ' OmID keeps the last matching master. On no match it keeps its previous value.
                 For Each o As OceanMaster In ocarr
                     OmID = o.oceanmasterid
                 Next
-
-                Me.Cursor = Cursors.Default
             End If
+            Me.Cursor = Cursors.Default
         Catch ex As Exception
 
         End Try
@@ -304,17 +301,14 @@ Public Class frmShipperInvoiceMCurrency
             Dim contno As String = txtContainerNumber.Text.Trim
             Dim ocarr As ArrayList = omaster.selectmasterbycontainernumber(contno)
             If ocarr.Count = 0 Then
-                Me.Cursor = Cursors.Default
                 Me.btnAdd.Enabled = False
-                Exit Sub
             Else
                 btnAdd.Enabled = True
                 For Each o As OceanMaster In ocarr
                     OmID = o.oceanmasterid
                 Next
-
-                Me.Cursor = Cursors.Default
             End If
+            Me.Cursor = Cursors.Default
         Catch ex As Exception
 
         End Try

@@ -243,11 +243,10 @@ Public Class UIInvoiceListTransport
                 Return
             End If
             Fill_List_Currency()
-            If lvInvoices.SelectedItems.Count = 0 Then
-                ' With no row selected there is no row to act on, so these stay disabled.
-                Me.tsBtnDeleteInvoice.Enabled = False
-                tsEditBill.Enabled = False
-            End If
+            ' The fill clears the list, so no row is selected: there is no row to act on, so these
+            ' stay disabled.
+            Me.tsBtnDeleteInvoice.Enabled = False
+            tsEditBill.Enabled = False
         Catch ex As Exception
 
         End Try
