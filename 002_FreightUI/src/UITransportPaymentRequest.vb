@@ -236,8 +236,8 @@ Public Class UITransportPaymentRequest
             ohid = Nothing
             btnSave.Enabled = False
             oh = oh.selectHouseByHseLading(txtBL.Text)
-            ' An unknown BL gives a house without a master, and the line below throws.
-            If oh IsNot Nothing AndAlso oh.oceanmaster Is Nothing Then MsgBox("BL not found")
+            ' An unknown BL gives a house without a master: the search stops after the message.
+            If oh IsNot Nothing AndAlso oh.oceanmaster Is Nothing Then MsgBox("BL not found") : Exit Sub
             omid = oh.oceanmaster.oceanmasterid
             ohid = oh.norrarixid
             lblShipDetails.Text = oh.billoflading & " - " & oh.consignee.name

@@ -250,16 +250,13 @@ Public Class frmDocumentManagement
         CenterImage()
     End Sub
 
-    Private Sub PrintGraphic(ByVal sender As Object, ByVal ev As System.Drawing.Printing.PrintPageEventArgs)
+    Private Sub PrintGraphic(ByVal sender As Object, ByVal ev As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
         ' The image is stretched to the printable area, so its aspect ratio is not kept.
         ev.Graphics.DrawImage(PicDocument.Image, ev.Graphics.VisibleClipBounds)
         ev.HasMorePages = False
     End Sub
     Private Sub tsPrint_Click(sender As Object, e As EventArgs) Handles tsPrint.Click
         Try
-
-            RemoveHandler PrintDocument1.PrintPage, AddressOf PrintGraphic
-            AddHandler PrintDocument1.PrintPage, AddressOf PrintGraphic
 
             PrintDocument1.DocumentName = "Shipment Document"
 
@@ -401,8 +398,6 @@ Public Class frmDocumentManagement
                     ' updated.
                     If docBytes.Length > 0 Then
                         Dim ms As New MemoryStream(docBytes, True)
-                        ms.Write(docBytes, 0, docBytes.Length)
-                        ms.Position = 0
                         Using sourceImage As New Bitmap(ms)
                             DrawToScale(sourceImage)
                         End Using

@@ -65,7 +65,7 @@ Public Class UIWarehouseItemTransferRecord
         End If
     End Sub
 
-    Private Sub lvItems_Click(sender As Object, e As EventArgs) Handles lvItems.Click
+    Private Sub lvItems_Click(sender As Object, e As EventArgs)
         Try
             ' With no selection this throws and collectID keeps its previous value.
             Dim lvi As ListViewItem = lvItems.SelectedItems(0)
@@ -73,13 +73,6 @@ Public Class UIWarehouseItemTransferRecord
         Catch ex As Exception
 
         End Try
-    End Sub
-
-    Private Sub lvItems_KeyUp(sender As Object, e As KeyEventArgs) Handles lvItems.KeyUp
-        ' Arrow keys move the selection without raising Click, so collectID is refreshed here.
-        If e.KeyData = Keys.Up Or e.KeyData = Keys.Down Then
-            lvItems_Click(sender, e)
-        End If
     End Sub
 
     Private Sub deleteInfo()
