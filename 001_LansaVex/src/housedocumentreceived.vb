@@ -105,7 +105,7 @@ Imports MySql.Data.MySqlClient
                     .Connection = _cn
                     .CommandType = 4
                     .CommandText = "addhousedocumentreceivedRet"
-                    .Parameters.AddWithValue("pHouseDocument", HouseDocument)
+                    .Parameters.AddWithValue("pHouseDocument", HouseDocument.Housedocumenttypeid)
                     .Parameters.AddWithValue("pNorrarixid", Norrarix.norrarixid)
                     .Parameters.AddWithValue("pDateReceived", DateReceived)
                     rsd = .ExecuteReader
@@ -163,8 +163,8 @@ Imports MySql.Data.MySqlClient
     End Function
 
     ''' <summary>
-    ''' Updates the row whose DocumentReceivedID matches this object. Norrarix must be set because
-    ''' its ID is read.
+    ''' Updates the row whose DocumentReceivedID matches this object. HouseDocument and Norrarix
+    ''' must be set because their IDs are read.
     ''' </summary>
     Public Function edithousedocumentreceived() As Boolean
         Dim ti As TextInfo = New CultureInfo("en-US", False).TextInfo
@@ -176,7 +176,7 @@ Imports MySql.Data.MySqlClient
                     .CommandType = 4
                     .CommandText = "edithousedocumentreceived"
                     .Parameters.AddWithValue("pDocumentReceivedID", DocumentReceivedID)
-                    .Parameters.AddWithValue("pHouseDocument", HouseDocument)
+                    .Parameters.AddWithValue("pHouseDocument", HouseDocument.Housedocumenttypeid)
                     .Parameters.AddWithValue("pNorrarixid", Norrarix.norrarixid)
                     .Parameters.AddWithValue("pDateReceived", DateReceived)
                     .ExecuteNonQuery()
@@ -210,7 +210,7 @@ Imports MySql.Data.MySqlClient
                     rsd = .ExecuteReader
                     Dim arr As New ArrayList
                     While rsd.Read
-                        Dim housedocumentreceived As New housedocumentreceived(0, rsd("HouseDocument"))
+                        Dim housedocumentreceived As New housedocumentreceived(0, New Housedocumenttype(0, rsd("HouseDocument")))
                         arr.Add(housedocumentreceived)
                     End While
                     rsd.Close()
@@ -242,7 +242,7 @@ Imports MySql.Data.MySqlClient
                     rsd = .ExecuteReader
                     Dim arr As New ArrayList
                     While rsd.Read
-                        Dim housedocumentreceived As New housedocumentreceived(0, rsd("HouseDocument"))
+                        Dim housedocumentreceived As New housedocumentreceived(0, New Housedocumenttype(0, rsd("HouseDocument")))
                         arr.Add(housedocumentreceived)
                     End While
                     rsd.Close()
