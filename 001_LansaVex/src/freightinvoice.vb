@@ -333,7 +333,7 @@ Public Class freightinvoice
                     Dim ar As New ArrayList
                     Dim dr As MySqlDataReader = .ExecuteReader
                     While dr.Read
-                        Dim fr As New freightinvoice(dr("freightinvoiceId"), dr("freightinvoicechargedescription"), dr("freightfreightcharge"), dr("freightinvoicenorrarix.norrarixid"), IIf(dr("freightinvoiceclientid") Is DBNull.Value, " ", dr("freightinvoiceclientid")), IIf(dr("freightinvoicetax") Is DBNull.Value, " ", dr("freightinvoicetax")), dr("freightinvoicechargetype"), "")
+                        Dim fr As New freightinvoice(dr("freightinvoiceId"), dr("freightfreightcharge"), New norrarix(dr("freightinvoicenorrarix.norrarixid")), If(dr("freightinvoiceclientid") Is DBNull.Value, Nothing, New client(dr("freightinvoiceclientid"))), pnotes:=dr("freightinvoicechargedescription"), ptotaltax:=IIf(dr("freightinvoicetax") Is DBNull.Value, 0, dr("freightinvoicetax")), pinvoicetype:=dr("freightinvoicechargetype"))
                         ar.Add(fr)
                     End While
                     ' The reader is closed before returning, because the connection cannot run
@@ -584,7 +584,7 @@ Public Class freightinvoice
                     dr = .ExecuteReader
                     Dim ar As New ArrayList
                     While dr.Read
-                        Dim fr As New freightinvoice(dr("freightinvoiceId"), dr("chargedescription"), dr("amount"), dr("norrarix.norrarixid"), dr("clientid"), dr("tax"), dr("chargetype"))
+                        Dim fr As New freightinvoice(dr("freightinvoiceId"), dr("amount"), New norrarix(dr("norrarix.norrarixid")), New client(dr("clientid")), pnotes:=dr("chargedescription"), ptotaltax:=dr("tax"), pinvoicetype:=dr("chargetype"))
                         ar.Add(fr)
                     End While
                     dr.Close()
@@ -749,7 +749,7 @@ Public Class freightinvoice
                     Dim ar As New ArrayList
                     Dim dr As MySqlDataReader = .ExecuteReader
                     While dr.Read
-                        Dim frinvoice As New freightinvoice(dr("freightinvoiceId"), dr("amount"), New norrarix(dr("norrarixid")), New client(dr("clientid")), dr("tax"), dr("totalamount"))
+                        Dim frinvoice As New freightinvoice(dr("freightinvoiceId"), dr("amount"), New norrarix(dr("norrarixid")), New client(dr("clientid")), ptotaltax:=dr("tax"), pAmount:=dr("totalamount"))
                         ar.Add(frinvoice)
                     End While
                     dr.Close()
