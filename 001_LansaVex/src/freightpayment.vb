@@ -606,7 +606,7 @@ Public Class freightpayment
                     Dim sdr As MySqlDataReader = .ExecuteReader
                     Dim pay As New freightpayment
                     While sdr.Read()
-                        pay = New freightpayment(, , , , , sdr.Item("invoiceid"))
+                        pay = New freightpayment(, , , , , , , , New freightinvoice(sdr.Item("invoiceid")))
                     End While
                     sdr.Close()
                     Return pay
