@@ -168,7 +168,7 @@ Public Class internaldeliveryorder
                 With dbCommand
                     .Connection = _cn
                     .CommandType = CommandType.Text
-                    .CommandText = "select * from documentshouse where houseid = @houseid"
+                    .CommandText = "select * from internaldeliveryorder where norrarixID = @houseid"
                     .Parameters.AddWithValue("@houseid", phouseid)
                 End With
 
