@@ -329,7 +329,7 @@ Imports MySql.Data.MySqlClient
                     Dim ctrls As New ArrayList
                     Dim _dataReader As MySqlDataReader = .ExecuteReader()
                     While _dataReader.Read
-                        Dim ctrl As New inventory(_dataReader("inventoryID"), _dataReader("costPrice"), _dataReader("Qty"),
+                        Dim ctrl As New inventory(_dataReader("inventoryID"), _dataReader("costPrice"), _dataReader("Qty"),,,,,,,,,,,,
                                                   _dataReader("inventoryDate"))
                         ctrls.Add(ctrl)
                     End While
