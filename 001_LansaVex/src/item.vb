@@ -232,7 +232,7 @@ Public Class item
             Return False
         Finally
             With lcmd
-                .Connection.Close()
+                If .Connection IsNot Nothing Then .Connection.Close()
                 .Dispose()
             End With
 
@@ -269,11 +269,15 @@ Public Class item
             ' Invariant culture keeps the table's sorting and filtering the same on every machine.
             data.Locale = System.Globalization.CultureInfo.InvariantCulture
             adapter.Fill(data)
+            adapter.Dispose()
             Return data
         Catch myerror As MySqlException
 
             Return Nothing
 
+        Finally
+            If lcmd.Connection IsNot Nothing Then lcmd.Connection.Close()
+            lcmd.Dispose()
         End Try
 
     End Function
@@ -338,6 +342,9 @@ Public Class item
             End If
         Catch ex As Exception
             Exit Function
+        Finally
+            If lcmd.Connection IsNot Nothing Then lcmd.Connection.Close()
+            lcmd.Dispose()
         End Try
 
 
@@ -372,7 +379,7 @@ Public Class item
             Return False
         Finally
             With lcmd
-                .Connection.Close()
+                If .Connection IsNot Nothing Then .Connection.Close()
                 .Dispose()
             End With
 
@@ -534,7 +541,7 @@ Public Class item
             With lcmd
                 ' Parameters are cleared so nothing is left on the command when it is disposed.
                 .Parameters.Clear()
-                .Connection.Close()
+                If .Connection IsNot Nothing Then .Connection.Close()
                 .Dispose()
             End With
 
@@ -568,7 +575,7 @@ Public Class item
             Return False
         Finally
             With lcmd
-                .Connection.Close()
+                If .Connection IsNot Nothing Then .Connection.Close()
                 .Dispose()
             End With
         End Try
@@ -601,7 +608,7 @@ Public Class item
             Return False
         Finally
             With lcmd
-                .Connection.Close()
+                If .Connection IsNot Nothing Then .Connection.Close()
                 .Dispose()
             End With
         End Try
@@ -734,7 +741,7 @@ Public Class item
 
         Finally
             With lcmd
-                .Connection.Close()
+                If .Connection IsNot Nothing Then .Connection.Close()
                 .Dispose()
             End With
         End Try
