@@ -79,7 +79,7 @@ Public Class itemcategory
                     Dim or1 = ""
                     Dim sqlor As String = ""
                     Dim sqlAll As String = ""
-                    Dim SearchFields() As String = {"name"}
+                    Dim SearchFields() As String = {"itemcategoryname"}
                     '' Loop over the key words.
                     Dim WC As String
                     Dim SF As String
@@ -98,7 +98,7 @@ Public Class itemcategory
                         WN = WN + 1
                         or1 = ") or ("
                     Next WC
-                    sqlAll = "select * from itemcategorys where ((" + sqlAll + "))"
+                    sqlAll = "select * from itemcategories where ((" + sqlAll + "))"
                     .CommandText = sqlAll
                     .CommandType = CommandType.Text
 
