@@ -150,10 +150,14 @@ Public Class itemcollected
             ' user's culture.
             Dim DataSet = New DataTable With {.Locale = System.Globalization.CultureInfo.InvariantCulture}
             da.Fill(DataSet)
+            da.Dispose()
             Return DataSet
         Catch myerror As MySql.Data.MySqlClient.MySqlException
             Return Nothing
 
+        Finally
+            If command.Connection IsNot Nothing Then command.Connection.Close()
+            command.Dispose()
         End Try
 
     End Function
@@ -216,6 +220,9 @@ Public Class itemcollected
             End If
             Return False
         Catch ex As Exception
+        Finally
+            If command.Connection IsNot Nothing Then command.Connection.Close()
+            command.Dispose()
         End Try
     End Function
 
