@@ -879,8 +879,8 @@ Public Class itemrequest
                     Dim aItemRequest As itemrequest
 
                     While rd.Read
-                        aItemRequest = New itemrequest(rd!ItemRequestid, rd!ItemRequestbalance,
-                                                       rd!ItemRequestamount, rd!Supplier, rd!Suppliertype)
+                        aItemRequest = New itemrequest(rd!ItemRequestid, rd!ItemRequestamount,
+                                                       , rd!ItemRequestbalance, New location(0, rd!Supplier))
                         alItemRequest.Add(aItemRequest)
                     End While
                     rd.Close()
@@ -1179,7 +1179,7 @@ Public Class itemrequest
                     .Parameters("totaldisbursements").Direction = ParameterDirection.Output
 
                     .Parameters.Add("?agentprofit", MySqlDbType.Decimal)
-                    .Parameters("?clientprofit").Direction = ParameterDirection.Output
+                    .Parameters("?agentprofit").Direction = ParameterDirection.Output
 
                     .Parameters.Add("totalchargeItemRequestedBytalpaid", MySqlDbType.Decimal)
                     .Parameters("totalchargeItemRequestedBytalpaid").Direction = ParameterDirection.Output
