@@ -87,7 +87,7 @@ Imports MySql
                     Dim strwhere As String = ""
                     Dim strand As String = ""
                     Dim strcondition = ""
-                    Dim fld As String() = {"logactivitytype", "logactivityname"}
+                    Dim fld As String() = {"activitytype", "activity"}
                     ' Splits on single spaces only, so an empty search yields one empty word whose
                     ' pattern "%%" matches every row.
                     Dim criterias As String() = sql.Split(New Char() {" "c})
@@ -109,8 +109,8 @@ Imports MySql
                         strwhere = ") or ("
                     Next
                     ' Each word becomes an ORed group matching either field, e.g. "login user"
-                    ' gives ((logactivitytype like @pcr0 or logactivityname like @pcr0) or
-                    ' (logactivitytype like @pcr1 or logactivityname like @pcr1)).
+                    ' gives ((activitytype like @pcr0 or activity like @pcr0) or
+                    ' (activitytype like @pcr1 or activity like @pcr1)).
                     strcondition = "select * from log_activities where ((" & strcondition & "))"
                     .CommandText = strcondition
                     .CommandType = CommandType.Text
