@@ -846,9 +846,9 @@ Imports MySql.Data.MySqlClient
                     dr = .ExecuteReader()
                     Dim k As New ArrayList
                     While dr.Read
-                        k.Add(New logcompanyvehicle(dr.Item("vehicleid"), dr.Item("vehiclenumber"), New String(CChar(dr.Item("InsuranceTypeid")), CInt(dr.Item("InsuranceType"))),
+                        k.Add(New logcompanyvehicle(dr.Item("vehicleid"), dr.Item("vehiclenumber"), dr.Item("InsuranceType"),
                                   dr.Item("Chasis"), dr.Item("vehiclestatus"), Nothing,
-                                  New String(CChar(dr.Item("makeid")), CInt(dr.Item("make"))), "", dr.Item("VehicleCompanyNo"), dr.Item("RoadWorthinessNo"),
+                                  dr.Item("make"), "", dr.Item("VehicleCompanyNo"), dr.Item("RoadWorthinessNo"),
                                   pWeightGVW:=dr.Item("WeightGVW"),
                                   pVehLocation:=New destination(0, dr.Item("destinationName"), 0D, 0D)))
                     End While
@@ -1124,7 +1124,7 @@ Imports MySql.Data.MySqlClient
                     dr = .ExecuteReader()
                     Dim k As New ArrayList
                     While dr.Read
-                        k.Add(New logcompanyvehicle(dr.Item("destination")))
+                        k.Add(New logcompanyvehicle(pLocation:=New destination(0, dr.Item("destination"), 0D, 0D)))
                     End While
                     dr.Close()
                     Return k
@@ -1149,7 +1149,7 @@ Imports MySql.Data.MySqlClient
                     dr = .ExecuteReader()
                     Dim k As New ArrayList
                     While dr.Read
-                        k.Add(New logcompanyvehicle(dr.Item("destination")))
+                        k.Add(New logcompanyvehicle(pLocation:=New destination(0, dr.Item("destination"), 0D, 0D)))
                     End While
                     dr.Close()
                     Return k
