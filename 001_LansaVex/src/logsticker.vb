@@ -76,7 +76,7 @@ Public Class logsticker
                 With mycm
                     .Connection = _cn
                     ' Each word adds one condition per searched column. Example: "red box"
-                    ' builds select * from stickers where ((stickerName like @p0) or
+                    ' builds select * from logstickers where ((stickerName like @p0) or
                     ' (stickerName like @p1)), with @p0 = "%red%" and @p1 = "%box%".
                     For Each data As String In dataspleted
                         sqlr = sqlr & OR_
@@ -95,7 +95,7 @@ Public Class logsticker
                         OR_ = ") or ("
                     Next
 
-                    sqlr = "select * from stickers where ((" & sqlr & "))"
+                    sqlr = "select * from logstickers where ((" & sqlr & "))"
                     .CommandText = sqlr
                     .CommandType = CommandType.Text
                     myitems = New ArrayList()
