@@ -172,6 +172,7 @@ Imports System.Globalization
         _user = puser
         _masterinvoicenumber = pmasterinvoicenumber
         _masterinvoicedate = pmasterinvoicedate
+        _notes = pnotes
         _vendortype = pvendortype
         _vendor = pvendor
         _deposit = pdeposit
@@ -307,7 +308,7 @@ Imports System.Globalization
                     ' the caller gets Nothing instead of a partial list.
                     Do While mdr.Read
                         Dim MSEXPENSES As New masterexpenses(CInt(mdr("masterexpenseid")), CDec(mdr("masterinvoiceamount")), New OceanMaster(CInt(mdr("oceanmasterid")), , , , CStr(mdr("billoflading")), , , , , , , , , , , , , , , , , CStr(mdr("containernumber"))), _
-                                                             New User(CInt(mdr("masterexpenseuserid"))), CStr(mdr("masterinvoicenumber")), CDate(mdr("masterinvoicedate")), CStr(mdr("masterinvoicenotes")), CChar(mdr("masterinvoicestatus")), mdr("mastertotalamountpaid"), mdr("masteramountdue"))
+                                                             New User(CInt(mdr("masterexpenseuserid"))), CStr(mdr("masterinvoicenumber")), CDate(mdr("masterinvoicedate")), CStr(mdr("masterinvoicenotes")), CChar(mdr("masterinvoicestatus")), mdr("mastertotalamountpaid"), New containerdeposit(, CDec(mdr("masteramountdue"))))
                         masterexpenses1.Add(MSEXPENSES)
                     Loop
 
@@ -402,7 +403,7 @@ Imports System.Globalization
                     Do While mdr.Read
                         ' The sums come back NULL when a shipment has no expense rows, and each
                         ' one is replaced with 0 before conversion.
-                        Dim MSEXPENSES As New masterexpenses(0, CDec(IIf(mdr("totalexpenses") Is DBNull.Value, 0, mdr("totalexpenses"))), , , "", CDate(Nothing), "", , IIf(mdr("expensespaid") Is DBNull.Value, 0, mdr("expensespaid")), IIf(mdr("expensesdue") Is DBNull.Value, 0, mdr("expensesdue")))
+                        Dim MSEXPENSES As New masterexpenses(0, CDec(IIf(mdr("totalexpenses") Is DBNull.Value, 0, mdr("totalexpenses"))), , , "", CDate(Nothing), "", , IIf(mdr("expensespaid") Is DBNull.Value, 0, mdr("expensespaid")), New containerdeposit(, CDec(IIf(mdr("expensesdue") Is DBNull.Value, 0, mdr("expensesdue")))))
                         masterexpenses1.Add(MSEXPENSES)
                     Loop
 
@@ -439,7 +440,7 @@ Imports System.Globalization
                     Dim masterexpenses1 As New ArrayList
                     Do While mdr.Read
                         Dim MSEXPENSES As New masterexpenses(CInt(mdr("masterexpenseid")), CDec(mdr("masterinvoiceamount")), New OceanMaster(CInt(mdr("oceanmasterid")), , , , CStr(mdr("billoflading")), , , , , , , , , , , , , , , , , CStr(mdr("containernumber"))), _
-                                                             New User(CInt(mdr("masterexpenseuserid"))), CStr(mdr("masterinvoicenumber")), CDate(mdr("masterinvoicedate")), CStr(mdr("masterinvoicenotes")), CChar(mdr("masterinvoicestatus")), mdr("mastertotalamountpaid"), mdr("masteramountdue"))
+                                                             New User(CInt(mdr("masterexpenseuserid"))), CStr(mdr("masterinvoicenumber")), CDate(mdr("masterinvoicedate")), CStr(mdr("masterinvoicenotes")), CChar(mdr("masterinvoicestatus")), mdr("mastertotalamountpaid"), New containerdeposit(, CDec(mdr("masteramountdue"))))
                         masterexpenses1.Add(MSEXPENSES)
                     Loop
 
@@ -985,7 +986,7 @@ Imports System.Globalization
                     dr = .ExecuteReader
                     Do While dr.Read
                         Dim invoice As New masterexpenses(CInt(dr("masterexpenseid")), CDec(dr("masterinvoiceamount")), New OceanMaster(CInt(dr("oceanmasterid")), , , , CStr(dr("masterbilloflading"))), _
-                                                          New User(CInt(dr("userid"))), CStr(dr("masterinvoicenumber")), CDate(dr("masterinvoicedate")), CStr(dr("masterinvoicenotes")), CChar(dr("masterinvoicestatus")), dr("mastertotalamountpaid"), dr("masteramountdue"))
+                                                          New User(CInt(dr("userid"))), CStr(dr("masterinvoicenumber")), CDate(dr("masterinvoicedate")), CStr(dr("masterinvoicenotes")), CChar(dr("masterinvoicestatus")), dr("mastertotalamountpaid"), New containerdeposit(, CDec(dr("masteramountdue"))))
                         invoices.Add(invoice)
                     Loop
                     dr.Close()
@@ -1070,7 +1071,7 @@ Imports System.Globalization
                     Dim masterexpensess As New ArrayList
                     Do While dr.Read
                         Dim masterexpense As New masterexpenses(CInt(dr("masterexpenseid")), CDec(dr("masterinvoiceamount")), New OceanMaster(CInt(dr("oceanmasterid")), , , , CStr(dr("masterbilloflading"))), _
-                                                                  New User(CInt(dr("userid"))), CStr(dr("masterinvoicenumber")), CDate(dr("masterinvoicedate")), CStr(dr("masterinvoicenotes")), CChar(dr("masterinvoicestatus")), dr("mastertotalamountpaid"), dr("masteramountdue"))
+                                                                  New User(CInt(dr("userid"))), CStr(dr("masterinvoicenumber")), CDate(dr("masterinvoicedate")), CStr(dr("masterinvoicenotes")), CChar(dr("masterinvoicestatus")), dr("mastertotalamountpaid"), New containerdeposit(, CDec(dr("masteramountdue"))))
                         masterexpensess.Add(masterexpense)
                     Loop
                     dr.Close()
