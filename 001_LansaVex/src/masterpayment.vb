@@ -237,7 +237,7 @@ Imports System.Globalization
                     While dr.Read
                         ' The User carries only its id plus a fixed set of flags. The invoice
                         ' carries only its id and amount.
-                        Dim ipayment As New masterpayment(CInt(dr("paymentid")), CDec(dr("paymentamountdue")), CDec(dr("amountpaid")), CDec(dr("balance")), CDate(dr("datepaid")), New User(CInt(dr("paymentuserid")), "", "", "", "", Nothing, "", True, True, True, True, True, True, False, False, False, False, False, False, False, False, False, False, False, False, False, False, False, False, False, False, True, True, False, True, True, False, False, False, False, False, False, False, False, False, False, False, False), CStr(dr("paymentmode")), New String(CChar(IIf(dr("chequenumberid") Is DBNull.Value, "0", dr("chequenumberid"))), CInt(IIf(dr("number") Is DBNull.Value, "", dr("number")))), New masterexpenses(CInt(dr("invoiceid")), CDec(dr("invoiceamount")), Nothing, Nothing, "", Nothing, "", Nothing, Nothing, Nothing, "", "", 0, Nothing))
+                        Dim ipayment As New masterpayment(CInt(dr("paymentid")), CDec(dr("paymentamountdue")), CDec(dr("amountpaid")), CDec(dr("balance")), CDate(dr("datepaid")), New User(CInt(dr("paymentuserid")), "", "", "", "", Nothing, "", True, True, True, True, True, True, False, False, False, False, False, False, False, False, False, False, False, False, False, False, False, False, False, False, True, True, False, True, True, False, False, False, False, False, False, False, False, False, False, False, False), CStr(dr("paymentmode")), CStr(IIf(dr("number") Is DBNull.Value, "", dr("number"))), New masterexpenses(CInt(dr("invoiceid")), CDec(dr("invoiceamount")), Nothing, Nothing, "", Nothing, "", Nothing, Nothing, Nothing, "", "", 0, Nothing))
                         pl.Add(ipayment)
 
                     End While
@@ -308,7 +308,7 @@ Imports System.Globalization
                     ' Each row replaces the previous object, so only the last row read is
                     ' returned. With no rows, the blank object from above is returned.
                     Do While dr.Read
-                        c = New masterpayment(0, 0, 0, 0, Nothing, dr("invoiceid"), "", Nothing, Nothing)
+                        c = New masterpayment(0, 0, 0, 0, Nothing, Nothing, "", Nothing, New masterexpenses(CInt(dr("invoiceid")), 0, Nothing, Nothing, "", Nothing, "", Nothing, Nothing, Nothing, "", "", 0, Nothing))
 
                     Loop
                     dr.Close()
