@@ -109,7 +109,7 @@ Public Class memotype
                     Dim s1 As String = ""
                     Dim s As String = ""
                     Dim sqlCommand1 As String = ""
-                    Dim cols As String() = {"name"}
+                    Dim cols As String() = {"memotype"}
                     ' Doubled, leading or trailing spaces are dropped. A blank search keeps one
                     ' empty word, which becomes "%%" and matches every name, so it lists all rows.
                     Dim SQLWords As String() = If(sql.Trim() = "", {""}, sql.Split({" "c}, StringSplitOptions.RemoveEmptyEntries))
@@ -123,7 +123,7 @@ Public Class memotype
                             sqlCommand1 += s
                             ' Each word gets its own bracketed group of column tests, and the
                             ' groups are joined by OR. For "ab cd" the text is "select * from
-                            ' memotypes where ((name like @p0) or (name like @p1))" with @p0 =
+                            ' memotypes where ((memotype like @p0) or (memotype like @p1))" with @p0 =
                             ' "%ab%" and @p1 = "%cd%".
                             sqlCommand1 += col & " like @p" & paramIndex
                             .Parameters.AddWithValue("@p" & paramIndex, "%" & word & "%")
@@ -142,7 +142,7 @@ Public Class memotype
                     While dread.Read
                         ' Only the id and name are filled here. The texts and the approval flag
                         ' keep their constructor defaults, and User stays Nothing.
-                        Dim smemotype = New memotype(dread.Item("memotypeid"), dread.Item("name"))
+                        Dim smemotype = New memotype(dread.Item("memotypeid"), dread.Item("memotype"))
                         otypes.Add(smemotype)
                     End While
                     dread.Close()
