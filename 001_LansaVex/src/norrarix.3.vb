@@ -185,6 +185,7 @@ Partial Public Class norrarix
                 End With
             End If
         Catch ex As Exception
+            MsgBox(ex.Message, vbInformation, "Search House")
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
         End Try
@@ -192,8 +193,8 @@ Partial Public Class norrarix
     End Function
 
     ''' <summary>
-    ''' Despite the single result, this runs a substring LIKE on the ID. Any house whose ID contains
-    ''' the given digits matches.
+    ''' Matches the ID exactly, without wildcards, so a house whose ID merely contains the given
+    ''' digits does not match.
     ''' </summary>
     Function searchnorrarixByID(ByVal sql As String) As norrarix
         Dim cmd As New MySqlCommand
@@ -211,7 +212,7 @@ Partial Public Class norrarix
                     For Each crt In crit
                         strs = strs + parts
                         fparts = ""
-                        .Parameters.AddWithValue("@crit" & pidx, "%" + crt + "%")
+                        .Parameters.AddWithValue("@crit" & pidx, crt)
                         For Each fld In flds
                             strs = strs + fparts
                             strs = strs + fld + " like @crit" & pidx
@@ -229,9 +230,6 @@ Partial Public Class norrarix
                     Dim item As New norrarix(0, Nothing, "", Nothing, "", 0.0, 0.0, "", "", Nothing, Nothing, False, False, "", Nothing, Nothing, Nothing, Nothing, Nothing, True, Nothing, "", Nothing, 1, 0, 0, 0, 0, "", "", "", False, #1/1/0001#, #1/1/0001#, Nothing, "PREPAID", Nothing, Nothing, #1/1/0001#, "", "", "", Nothing, "", "", "", "", "", Nothing)
                     Dim drx As MySqlDataReader = .ExecuteReader()
 
-                    ' Each row overwrites item, so when several IDs match, the last row read is
-                    ' returned. There is no ORDER BY, so which row that is depends on the
-                    ' database.
                     While drx.Read
 
                         item = New norrarix(drx("norrarixid"), New client(drx("clientid"), drx("clientname"), "", "", "", "", "", "", "", "", 0.0, 1, "", Nothing, "", 0.0, False, "", "", Nothing, 0.0), "", New OceanMaster(drx("oceanmasterid"), Nothing, "", Nothing, drx("billoflading"), "", Nothing, Nothing, Nothing, Nothing, Nothing, 0.0, 0.0, Nothing, Nothing, "Expected", Nothing, Nothing, drx("containernumber"), Nothing, Nothing, "", "", Nothing, "", Nothing, Nothing, Nothing, "", "", "", Nothing, "", "", 0, 0, 0, False, 0, 0, False, 0, 0, Nothing, False, Nothing, "", 7), drx("HouseBillOfLading"), 0.0, 0.0, "", "", Nothing, Nothing, False, False, "", Nothing, Nothing, Nothing, Nothing, Nothing, True, Nothing, "", Nothing, 1, 0, 0, 0, 0, "", "", "", False, #1/1/0001#, #1/1/0001#, Nothing, "PREPAID", Nothing, Nothing, #1/1/0001#, "", "", "", Nothing, "", "", "", "", "", Nothing)
