@@ -149,7 +149,7 @@ Partial Public Class norrarix
                         ' "))" around it.
                         qr = ") or ("
                     Next
-                    cols = "select s.id AS id, s.norrarixId AS norrarixid, s.consignee AS consignee, s.oceanmaster AS oceanmaster, s.trackingstatus AS trackingstatus, s.dateofunstuffing AS dateofunstuffing, s.  from norrarix AS s, productcontainer_status AS p where s.id=p.norrarixid and ((" + cols + "))"
+                    cols = "select s.id AS id, s.norrarixId AS norrarixid, s.consignee AS consignee, s.oceanmaster AS oceanmaster, s.trackingstatus AS trackingstatus, s.dateofunstuffing AS dateofunstuffing from norrarix AS s, productcontainer_status AS p where s.id=p.norrarixid and ((" + cols + "))"
                     .CommandText = cols
                     .CommandType = CommandType.Text
                     Dim bls As New ArrayList
