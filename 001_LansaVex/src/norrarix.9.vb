@@ -64,7 +64,7 @@ Partial Public Class norrarix
                     Dim itemlist As New ArrayList
                     Dim item As norrarix
                     While rd.Read
-                        item = New norrarix(rd("norrarixid"), Nothing, "", CType(rd("description"), OceanMaster), "", 0D, 0D, "", "", Nothing, Nothing, False, CType(rd("category"), Boolean), "", Nothing, Nothing, Nothing, Nothing, Nothing, True, Nothing, "", Nothing, 1, 0, 0, 0, 0, "", "", "", False, Nothing, Nothing, Nothing, "PREPAID", Nothing, Nothing, Nothing, "", "", "", Nothing, "", "", "", "", "", Nothing)
+                        item = New norrarix(rd("norrarixid"), Nothing, "", Nothing, "", 0D, 0D, CStr(rd("description")), "", Nothing, Nothing, False, CType(rd("category"), Boolean), "", Nothing, Nothing, Nothing, Nothing, Nothing, True, Nothing, "", Nothing, 1, 0, 0, 0, 0, "", "", "", False, Nothing, Nothing, Nothing, "PREPAID", Nothing, Nothing, Nothing, "", "", "", Nothing, "", "", "", "", "", Nothing)
                         itemlist.Add(item)
                     End While
                     rd.Close()
