@@ -233,11 +233,15 @@ Imports System.Globalization
                     .Parameters("pinside").Direction = ParameterDirection.Output
                     Dim reader As MySqlDataReader
                     reader = .ExecuteReader(CommandBehavior.SingleRow)
+                    Dim trackAdded As norrarixtracking = Nothing
                     While reader.Read()
-                        Dim trackAdded As New norrarixtracking(reader("trackingid"), New norrarix(reader("norrarixid")), reader("eventname"), IIf(reader("eventstatus") Is DBNull.Value, "", reader("eventstatus")), reader("trackingdate"), IIf(reader("details") Is DBNull.Value, " ", reader("details")), IIf(reader("location") Is DBNull.Value, " ", reader("location")), .Parameters("pinside").Value)
-                        Return trackAdded
+                        trackAdded = New norrarixtracking(reader("trackingid"), New norrarix(reader("norrarixid")), reader("eventname"), IIf(reader("eventstatus") Is DBNull.Value, "", reader("eventstatus")), reader("trackingdate"), IIf(reader("details") Is DBNull.Value, " ", reader("details")), IIf(reader("location") Is DBNull.Value, " ", reader("location")), 1)
                     End While
                     reader.Close()
+                    If trackAdded IsNot Nothing Then
+                        trackAdded._inside = .Parameters("pinside").Value
+                    End If
+                    Return trackAdded
                 End With
             End If
         Catch ex As MySqlException
@@ -299,7 +303,7 @@ Imports System.Globalization
                     reader = .ExecuteReader
                     While reader.Read()
                         ' These rows carry no location, and inside takes the default 1.
-                        hwbtracking = New norrarixtracking(reader("trackingid"), New norrarix(reader("norrarixid")), reader("eventname"), IIf(reader("eventstatus") Is DBNull.Value, "", reader("eventstatus")), reader("trackingdate"), reader("details"))
+                        hwbtracking = New norrarixtracking(reader("trackingid"), New norrarix(reader("norrarixid")), reader("eventname"), IIf(reader("eventstatus") Is DBNull.Value, "", reader("eventstatus")), reader("trackingdate"), IIf(reader("details") Is DBNull.Value, " ", reader("details")))
                         al.Add(hwbtracking)
                     End While
                     reader.Close()
@@ -339,6 +343,7 @@ Imports System.Globalization
                 End With
             End If
         Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
@@ -368,6 +373,7 @@ Imports System.Globalization
                 End With
             End If
         Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
@@ -398,6 +404,7 @@ Imports System.Globalization
                 End With
             End If
         Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
@@ -428,6 +435,7 @@ Imports System.Globalization
                 End With
             End If
         Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
