@@ -1,9 +1,8 @@
 Imports MySql.Data.MySqlClient
 Imports System.Globalization
 ''' <summary>
-''' One shipped vehicle under a house bill. Every method reuses the single _cm command; only
-''' searchnorrarixvehicle and UpdateHouseVehiclesValues clear its parameters, and the others add
-''' to whatever it already holds.
+''' One shipped vehicle under a house bill. Every method reuses the single _cm command; each
+''' method that adds parameters clears them first.
 ''' </summary>
 Public Class norrarixvehicle
     Private _norrarixvehicleid As Integer
