@@ -75,7 +75,7 @@ Public Class Housedocumenttype
                     Dim s1 As String = ""
                     Dim s2 As String = ""
                     Dim ss As String = ""
-                    Dim fields() As String = New String() {"name"}
+                    Dim fields() As String = New String() {"documentname"}
                     ' Extra spaces are dropped. Only a blank search leaves one empty word, whose
                     ' pattern "%%" matches every non-null name.
                     Dim mySql() As String = If(sql.Trim() = "", {""}, sql.Split({" "c}, StringSplitOptions.RemoveEmptyEntries))
