@@ -86,7 +86,7 @@ Public Class jobVehicle
                 ' The parameters are cleared because _cm is reused. Otherwise the next call on
                 ' this instance would send this call's parameters as well as its own.
                 .Parameters.Clear()
-                .Connection.Close()
+                If .Connection IsNot Nothing Then .Connection.Close()
             End With
         End Try
         Return False
@@ -128,7 +128,7 @@ Public Class jobVehicle
         Finally
             With _cm
                 .Parameters.Clear()
-                .Connection.Close()
+                If .Connection IsNot Nothing Then .Connection.Close()
             End With
         End Try
         Return False

@@ -265,7 +265,7 @@ Imports MySql.Data.MySqlClient
             Return Nothing
         Finally
             With cmd
-                .Connection.Close()
+                If .Connection IsNot Nothing Then .Connection.Close()
                 .Dispose()
             End With
         End Try
@@ -298,7 +298,7 @@ Imports MySql.Data.MySqlClient
             Return False
         Finally
             With cmd
-                .Connection.Close()
+                If .Connection IsNot Nothing Then .Connection.Close()
                 .Dispose()
             End With
         End Try
@@ -326,7 +326,7 @@ Imports MySql.Data.MySqlClient
             Return False
         Finally
             With cmd
-                .Connection.Close()
+                If .Connection IsNot Nothing Then .Connection.Close()
                 .Dispose()
             End With
         End Try
@@ -358,7 +358,7 @@ Imports MySql.Data.MySqlClient
             Return False
         Finally
             With cmd
-                .Connection.Close()
+                If .Connection IsNot Nothing Then .Connection.Close()
                 .Dispose()
             End With
         End Try
@@ -425,7 +425,7 @@ Imports MySql.Data.MySqlClient
             Return Nothing
         Finally
             With cmd
-                .Connection.Close()
+                If .Connection IsNot Nothing Then .Connection.Close()
                 .Dispose()
             End With
         End Try
@@ -461,7 +461,7 @@ Imports MySql.Data.MySqlClient
             Return Nothing
         Finally
             With cmd
-                .Connection.Close()
+                If .Connection IsNot Nothing Then .Connection.Close()
                 .Dispose()
             End With
         End Try
@@ -501,7 +501,7 @@ Imports MySql.Data.MySqlClient
             Return Nothing
         Finally
             With cmd
-                .Connection.Close()
+                If .Connection IsNot Nothing Then .Connection.Close()
                 .Dispose()
             End With
         End Try
@@ -541,7 +541,7 @@ Imports MySql.Data.MySqlClient
             Return Nothing
         Finally
             With cmd
-                .Connection.Close()
+                If .Connection IsNot Nothing Then .Connection.Close()
                 .Dispose()
             End With
         End Try
@@ -581,7 +581,7 @@ Imports MySql.Data.MySqlClient
             Return Nothing
         Finally
             With cmd
-                .Connection.Close()
+                If .Connection IsNot Nothing Then .Connection.Close()
                 .Dispose()
             End With
         End Try
@@ -617,7 +617,7 @@ Imports MySql.Data.MySqlClient
             Return Nothing
         Finally
             With cmd
-                .Connection.Close()
+                If .Connection IsNot Nothing Then .Connection.Close()
                 .Dispose()
             End With
         End Try
@@ -657,7 +657,7 @@ Imports MySql.Data.MySqlClient
             Return Nothing
         Finally
             With cmd
-                .Connection.Close()
+                If .Connection IsNot Nothing Then .Connection.Close()
                 .Dispose()
             End With
         End Try
@@ -693,7 +693,7 @@ Imports MySql.Data.MySqlClient
             Return Nothing
         Finally
             With cmd
-                .Connection.Close()
+                If .Connection IsNot Nothing Then .Connection.Close()
                 .Dispose()
             End With
         End Try
@@ -728,7 +728,7 @@ Imports MySql.Data.MySqlClient
 
         Finally
             With cmd
-                .Connection.Close()
+                If .Connection IsNot Nothing Then .Connection.Close()
                 .Dispose()
             End With
         End Try
@@ -763,7 +763,7 @@ Imports MySql.Data.MySqlClient
 
         Finally
             With cmd
-                .Connection.Close()
+                If .Connection IsNot Nothing Then .Connection.Close()
                 .Dispose()
             End With
         End Try
@@ -800,7 +800,7 @@ Imports MySql.Data.MySqlClient
             Return Nothing
         Finally
             With cmd
-                .Connection.Close()
+                If .Connection IsNot Nothing Then .Connection.Close()
                 .Dispose()
             End With
         End Try
@@ -834,7 +834,7 @@ Imports MySql.Data.MySqlClient
             Return Nothing
         Finally
             With cmd
-                .Connection.Close()
+                If .Connection IsNot Nothing Then .Connection.Close()
                 .Dispose()
             End With
         End Try
@@ -865,7 +865,7 @@ Imports MySql.Data.MySqlClient
             Return Nothing
         Finally
             With cmd
-                .Connection.Close()
+                If .Connection IsNot Nothing Then .Connection.Close()
             End With
         End Try
     End Function
@@ -907,7 +907,7 @@ Imports MySql.Data.MySqlClient
             Return False
         Finally
             With cmd
-                .Connection.Close()
+                If .Connection IsNot Nothing Then .Connection.Close()
                 .Dispose()
             End With
         End Try
@@ -938,7 +938,7 @@ Imports MySql.Data.MySqlClient
             Return False
         Finally
             With cmd
-                .Connection.Close()
+                If .Connection IsNot Nothing Then .Connection.Close()
                 .Dispose()
             End With
         End Try
@@ -1086,7 +1086,7 @@ Imports MySql.Data.MySqlClient
             Return Nothing
         Finally
             With cmd
-                .Connection.Close()
+                If .Connection IsNot Nothing Then .Connection.Close()
             End With
         End Try
     End Function
@@ -1123,7 +1123,7 @@ Imports MySql.Data.MySqlClient
             Return Nothing
         Finally
             With cmd
-                .Connection.Close()
+                If .Connection IsNot Nothing Then .Connection.Close()
             End With
         End Try
     End Function
@@ -1158,7 +1158,7 @@ Imports MySql.Data.MySqlClient
         Finally
 
             With cmd
-                .Connection.Close()
+                If .Connection IsNot Nothing Then .Connection.Close()
                 .Dispose()
             End With
         End Try
@@ -1198,7 +1198,7 @@ Imports MySql.Data.MySqlClient
         Finally
 
             With cmd
-                .Connection.Close()
+                If .Connection IsNot Nothing Then .Connection.Close()
                 .Dispose()
             End With
         End Try
@@ -1232,7 +1232,7 @@ Imports MySql.Data.MySqlClient
         Finally
 
             With cmd
-                .Connection.Close()
+                If .Connection IsNot Nothing Then .Connection.Close()
                 .Dispose()
             End With
         End Try
@@ -1268,7 +1268,7 @@ Imports MySql.Data.MySqlClient
         Finally
 
             With cmd
-                .Connection.Close()
+                If .Connection IsNot Nothing Then .Connection.Close()
                 .Dispose()
             End With
         End Try
@@ -1303,7 +1303,7 @@ Imports MySql.Data.MySqlClient
 
         Finally
             With cmd
-                .Connection.Close()
+                If .Connection IsNot Nothing Then .Connection.Close()
                 .Dispose()
             End With
         End Try
@@ -1333,7 +1333,7 @@ Imports MySql.Data.MySqlClient
 
         Finally
             With cmd
-                .Connection.Close()
+                If .Connection IsNot Nothing Then .Connection.Close()
                 .Dispose()
             End With
         End Try
@@ -1367,7 +1367,7 @@ Imports MySql.Data.MySqlClient
 
         Finally
             With cmd
-                .Connection.Close()
+                If .Connection IsNot Nothing Then .Connection.Close()
                 .Dispose()
             End With
         End Try

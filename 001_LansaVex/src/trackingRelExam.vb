@@ -328,7 +328,7 @@ Public Class trackingRelExam
         Finally
             With cmd
                 .Parameters.Clear()
-                .Connection.Close()
+                If .Connection IsNot Nothing Then .Connection.Close()
                 .Dispose()
             End With
         End Try

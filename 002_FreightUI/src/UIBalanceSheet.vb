@@ -56,7 +56,7 @@ Public Class UIBalanceSheet
 
         Finally
             With cmd
-                .Connection.Close()
+                If .Connection IsNot Nothing Then .Connection.Close()
                 .Dispose()
             End With
         End Try
@@ -101,7 +101,7 @@ Public Class UIBalanceSheet
 
         Finally
             With cmd
-                .Connection.Close()
+                If .Connection IsNot Nothing Then .Connection.Close()
                 .Dispose()
             End With
         End Try
@@ -125,7 +125,7 @@ Public Class UIBalanceSheet
 
         Finally
             With cmd
-                .Connection.Close()
+                If .Connection IsNot Nothing Then .Connection.Close()
                 .Dispose()
             End With
         End Try
@@ -149,7 +149,7 @@ Public Class UIBalanceSheet
 
         Finally
             With cmd
-                .Connection.Close()
+                If .Connection IsNot Nothing Then .Connection.Close()
                 .Dispose()
             End With
         End Try
@@ -171,7 +171,7 @@ Public Class UIBalanceSheet
 
         Finally
             With cmd
-                .Connection.Close()
+                If .Connection IsNot Nothing Then .Connection.Close()
                 .Dispose()
             End With
         End Try
