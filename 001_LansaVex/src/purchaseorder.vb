@@ -2210,7 +2210,7 @@ Public Class purchaseorder
                     .Parameters.Add("totaldisbursements", MySqlDbType.Decimal)
                     .Parameters("totaldisbursements").Direction = ParameterDirection.Output
                     .Parameters.Add("?agentprofit", MySqlDbType.Decimal)
-                    .Parameters("?clientprofit").Direction = ParameterDirection.Output
+                    .Parameters("?agentprofit").Direction = ParameterDirection.Output
                     .Parameters.Add("totalchargebilltotalpaid", MySqlDbType.Decimal)
                     .Parameters("totalchargebilltotalpaid").Direction = ParameterDirection.Output
                     .Parameters.Add("totaldisbursementTax", MySqlDbType.Decimal)

@@ -445,7 +445,7 @@ Public Class terminalContainer
                     .Parameters("totaldisbursements").Direction = ParameterDirection.Output
 
                     .Parameters.Add("?agentprofit", MySqlDbType.Decimal)
-                    .Parameters("?clientprofit").Direction = ParameterDirection.Output
+                    .Parameters("?agentprofit").Direction = ParameterDirection.Output
 
                     .Parameters.Add("totallogBookbookingtotalpaid", MySqlDbType.Decimal)
                     .Parameters("totallogBookbookingtotalpaid").Direction = ParameterDirection.Output

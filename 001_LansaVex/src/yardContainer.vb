@@ -1062,7 +1062,7 @@ Public Class yardContainer
                     .Parameters.Add("totaldisbursements", MySqlDbType.Decimal)
                     .Parameters("totaldisbursements").Direction = ParameterDirection.Output
                     .Parameters.Add("?agentprofit", MySqlDbType.Decimal)
-                    .Parameters("?clientprofit").Direction = ParameterDirection.Output
+                    .Parameters("?agentprofit").Direction = ParameterDirection.Output
                     .Parameters.Add("totallogBookbookingtotalpaid", MySqlDbType.Decimal)
                     .Parameters("totallogBookbookingtotalpaid").Direction = ParameterDirection.Output
                     .Parameters.Add("totaldisbursementTax", MySqlDbType.Decimal)
