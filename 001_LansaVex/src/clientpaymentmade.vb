@@ -941,7 +941,7 @@ Imports MySql.Data.MySqlClient
                     ' survives.
                     Dim il As New clientpaymentmade(0)
                     While dr.Read
-                        il = New clientpaymentmade(0, , , , , dr.Item("invoiceid"))
+                        il = New clientpaymentmade(0, , , , , , , , New clientinvoice(dr.Item("invoiceid")))
                     End While
                     'close the database connection
                     dr.Close()

@@ -324,7 +324,7 @@ Public Class shipperpaymentmade
                     rd = .ExecuteReader
                     Dim shipperpayment As New shipperpaymentmade
                     While rd.Read
-                        shipperpayment = New shipperpaymentmade(0, Nothing, Nothing, Nothing, Nothing, rd("invoiceid"))
+                        shipperpayment = New shipperpaymentmade(0, Nothing, Nothing, Nothing, Nothing, Nothing, "", Nothing, New shipperinvoice(rd("invoiceid")))
                     End While
                     rd.Close()
                     Return shipperpayment
