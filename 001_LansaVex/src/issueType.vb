@@ -101,7 +101,7 @@ Public Class issuetype
                     Dim qryString As String = ""
 
                     Dim OrCause As String = ""
-                    Dim Orfld() As String = {"name"}
+                    Dim Orfld() As String = {"issuetype"}
                     Dim Fldtxt As String
                     Dim paramIndex As Integer = 0
 
@@ -136,8 +136,8 @@ Public Class issuetype
                     readissuetype = .ExecuteReader
                     Dim issuetype As issuetype
                     While readissuetype.Read
-                        ' Reads the table columns issuetypeid and name.
-                        issuetype = New issuetype(readissuetype("issuetypeid"), readissuetype("name"))
+                        ' Reads the table columns issuetypeid and issuetype.
+                        issuetype = New issuetype(readissuetype("issuetypeid"), readissuetype("issuetype"))
                         issuetyperrs.Add(issuetype)
 
                     End While
