@@ -52,6 +52,8 @@ Public Class JobTaskTests
         Dim tag As String = Unique("")
         Dim house As Integer = Job(tag, withTeam:=False)
         GetType(FreightUI.UIMemos).Assembly.GetType("FreightUI.ModMain").GetField("UserGroup").SetValue(Nothing, "Admin")
+        ' A job whose id holds this job's digits is not the one shown.
+        TestData.Insert("INSERT INTO norrarix (norrarixid, oceanmasterid, clientid, HouseBillOfLading) SELECT @p0, oceanmasterid, clientid, 'OTHER' FROM norrarix WHERE norrarixid = @p1", CInt(house & "1"), house)
         Using f As New FreightUI.UINorrarixTeamMembers(house)
             Quietly(Sub() f.Show())
             Assert.Equal("HBL" & tag, Ctl(Of Control)(f, "lblJobNumber").Text)
