@@ -72,10 +72,9 @@ Imports MailKit.Net.Smtp
                     Dim r As String = ""
                     Dim myfield = ""
                     Dim fields() = {"chargeunitmeasure"}
-                    ' The input is split on single spaces only. An empty input, or two spaces in a
-                    ' row, gives an empty word whose pattern "%%" matches every non-null name, so
-                    ' every row is returned.
-                    Dim words() As String = (sql.Split(New Char() {" "c}))
+                    ' Doubled, leading or trailing spaces are dropped. An empty input keeps one empty
+                    ' word whose pattern "%%" matches every non-null name, so every row is returned.
+                    Dim words() As String = (If(sql.Trim() = "", {""}, sql.Split({" "c}, StringSplitOptions.RemoveEmptyEntries)))
                     Dim n As Integer = 0
                     ' _cm is one command shared by every method of this instance, so parameters
                     ' from an earlier call are cleared before the @wN ones are added.
@@ -321,9 +320,9 @@ End Class
                     Dim r As String = ""
                     Dim myfield = ""
                     Dim fields() = {"Bank", "Number"}
-                    ' The split works as in the unit search. Empty or doubled-space input yields
-                    ' "%%" patterns that match every cheque with a non-null bank or number.
-                    Dim words() As String = (sql.Split(New Char() {" "c}))
+                    ' The split works as in the unit search. Empty input yields a "%%" pattern that
+                    ' matches every cheque with a non-null bank or number.
+                    Dim words() As String = (If(sql.Trim() = "", {""}, sql.Split({" "c}, StringSplitOptions.RemoveEmptyEntries)))
                     Dim n As Integer = 0
                     For Each word In words
                         myfield += field

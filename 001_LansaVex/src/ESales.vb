@@ -105,9 +105,9 @@ End Class
 
                     Dim j As String = ""
                     Dim k, swhere As String
-                    ' An empty input still yields one empty word, and doubled spaces yield extra
-                    ' empty words. Each of these becomes "%%", which matches every non-null name.
-                    Dim straString As String() = sql.Split(New Char() {" "c})
+                    ' An empty input still yields one empty word; extra spaces are dropped. The empty
+                    ' word becomes "%%", which matches every non-null name.
+                    Dim straString As String() = If(sql.Trim() = "", {""}, sql.Split({" "c}, StringSplitOptions.RemoveEmptyEntries))
                     Dim searchString As String = ""
                     ' Only these fixed column names are put into the SQL text; the typed words
                     ' travel only as parameters. Adding a column here ORs it inside each word's
@@ -316,7 +316,7 @@ End Class
 
                     Dim j As String = ""
                     Dim k, Swhere As String
-                    Dim straString As String() = sql.Split(New Char() {" "c})
+                    Dim straString As String() = If(sql.Trim() = "", {""}, sql.Split({" "c}, StringSplitOptions.RemoveEmptyEntries))
                     Dim searchString As String = ""
                     ' Salary is matched as text with LIKE, so "50" finds 500, 1500 and 50.25.
                     Dim myStr As String() = {"salary"}

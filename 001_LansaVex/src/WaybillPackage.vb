@@ -87,9 +87,9 @@ Public Class WaybillPackage
                     Dim comm2(), splitOr() As String
                     Dim wordIndex As Integer = 0
                     comm2 = New String() {("Waybill")}
-                    ' Splitting on single spaces means two adjacent spaces give an empty word,
-                    ' whose pattern %% matches every non-null Waybill.
-                    splitOr = sql.Split(New Char() {" "c})
+                    ' Extra spaces are dropped. Only an empty search gives an empty word, whose
+                    ' pattern %% matches every non-null Waybill.
+                    splitOr = If(sql.Trim() = "", {""}, sql.Split({" "c}, StringSplitOptions.RemoveEmptyEntries))
                     ' Clearing drops parameters left from earlier calls. wordIndex keeps each
                     ' placeholder name unique.
                     .Parameters.Clear()

@@ -79,9 +79,9 @@ Public Class cartype
                     Dim columns = New String() {"name"}
                     Dim i = 0
 
-                    ' Splitting on single spaces means two spaces in a row, or an empty search,
-                    ' give an empty keyword whose "%%" pattern matches every non-null name.
-                    For Each keyword As String In sql.Split(New Char() {" "c})
+                    ' Extra spaces are dropped. Only an empty search gives an empty keyword, whose
+                    ' "%%" pattern matches every non-null name.
+                    For Each keyword As String In If(sql.Trim() = "", {""}, sql.Split({" "c}, StringSplitOptions.RemoveEmptyEntries))
                         queries += buzz
                         m1 = ""
                         For Each col As String In columns

@@ -206,7 +206,7 @@ Public Class chequenumber
                     Dim columns = New String() {"Bank", "Number"}
                     Dim i = 0
 
-                    For Each keyword As String In sql.Split(New Char() {" "c})
+                    For Each keyword As String In If(sql.Trim() = "", {""}, sql.Split({" "c}, StringSplitOptions.RemoveEmptyEntries))
                         queries += buzz
                         m1 = ""
                         For Each col As String In columns

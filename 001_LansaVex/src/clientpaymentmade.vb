@@ -767,9 +767,9 @@ Imports MySql.Data.MySqlClient
                     Dim SearchFields As String() = New String() _
                     {"amountpaid", "paymentmode", "clientname"}
 
-                    ' The text is split on single spaces only. Two spaces in a row yield an empty
-                    ' word, whose pattern %% matches every non-null value in the three fields.
-                    Dim SearchValues As String() = sql.Split(New Char() {" "c})
+                    ' Extra spaces are dropped. Only an empty text yields an empty word, whose
+                    ' pattern %% matches every non-null value in the three fields.
+                    Dim SearchValues As String() = If(sql.Trim() = "", {""}, sql.Split({" "c}, StringSplitOptions.RemoveEmptyEntries))
 
                     Dim paramIndex As Integer = 0
                     For Each value As String In SearchValues

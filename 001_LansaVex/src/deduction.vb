@@ -60,7 +60,7 @@ Public Class deduction
                     Dim bitsOperator As String = ""
                     Dim wholeSql As String = ""
                     Dim searchfields() As String = {"name"}
-                    Dim words As String() = sql.Split(New Char() {" "c})
+                    Dim words As String() = If(sql.Trim() = "", {""}, sql.Split({" "c}, StringSplitOptions.RemoveEmptyEntries))
                     Dim wordIndex As Integer = 0
                     For Each word In words
                         wholeSql = wholeSql + OperatorText
@@ -72,8 +72,8 @@ Public Class deduction
                             wholeSql = wholeSql + searchfield & " like @word" & wordIndex
                             bitsOperator = " or "
                         Next
-                        ' Two spaces in a row produce an empty word, giving "%%", which matches
-                        ' every non-null name.
+                        ' An empty search keeps one empty word, giving "%%", which matches every
+                        ' non-null name.
                         .Parameters.AddWithValue("@word" & wordIndex, "%" + word + "%")
                         wordIndex += 1
                         OperatorText = ") or ("

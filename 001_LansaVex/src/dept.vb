@@ -74,7 +74,7 @@ Public Class dept
                     Dim bitsOperator As String = ""
                     Dim wholeSql As String = ""
                     Dim searchfields() As String = {"name"}
-                    Dim words As String() = sql.Split(New Char() {" "c})
+                    Dim words As String() = If(sql.Trim() = "", {""}, sql.Split({" "c}, StringSplitOptions.RemoveEmptyEntries))
                     Dim wordIndex As Integer = 0
                     For Each word In words
                         wholeSql = wholeSql + OperatorText

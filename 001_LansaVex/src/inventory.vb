@@ -301,9 +301,9 @@ Imports MySql.Data.MySqlClient
                     Dim status As String = ""
                     Dim sqlstr As String = ""
                     Dim sqland As String = ""
-                    ' Splitting on single spaces means an empty search, or two spaces in a
-                    ' row, yields an empty word. Its pattern "%%" matches every row.
-                    Dim sqls() As String = sql.Split(New Char() {" "c})
+                    ' Extra spaces are dropped. Only an empty search yields an empty word. Its
+                    ' pattern "%%" matches every row.
+                    Dim sqls() As String = If(sql.Trim() = "", {""}, sql.Split({" "c}, StringSplitOptions.RemoveEmptyEntries))
                     Dim clmns1() As String = {"costPrice", "Qty"}
                     Dim paramNo As Integer = 0
                     ' For "5 10" the clause becomes ((costPrice like @p0 or Qty like @p1) or

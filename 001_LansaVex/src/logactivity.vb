@@ -88,9 +88,9 @@ Imports MySql
                     Dim strand As String = ""
                     Dim strcondition = ""
                     Dim fld As String() = {"activitytype", "activity"}
-                    ' Splits on single spaces only, so an empty search yields one empty word whose
+                    ' Extra spaces are dropped. An empty search yields one empty word whose
                     ' pattern "%%" matches every row.
-                    Dim criterias As String() = sql.Split(New Char() {" "c})
+                    Dim criterias As String() = If(sql.Trim() = "", {""}, sql.Split({" "c}, StringSplitOptions.RemoveEmptyEntries))
                     Dim pindex As Integer = 0
                     ' The command object is reused across calls, so parameters from an earlier
                     ' search are cleared before new ones are added.

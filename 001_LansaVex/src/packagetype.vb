@@ -76,9 +76,9 @@ Public Class packagetype
                     ' the words themselves are passed as parameter values. For "box pallet" the
                     ' condition is ((packagetypename like @p0) or (packagetypename like @p1)),
                     ' with @p0 = "%box%" and @p1 = "%pallet%".
-                    Dim strs() As String = sql.Split(New Char() {" "c})
+                    Dim strs() As String = If(sql.Trim() = "", {""}, sql.Split({" "c}, StringSplitOptions.RemoveEmptyEntries))
 
-                    ' An empty search string, or a double space, produces an empty word whose
+                    ' Extra spaces are dropped. An empty search string produces an empty word whose
                     ' pattern "%%" matches every non-null name.
                     For Each newstr In strs
                         newstr1 &= str

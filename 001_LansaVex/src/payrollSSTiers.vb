@@ -174,9 +174,9 @@ Imports System.Net.Mail
                     Dim wherecondition As String = ""
                     Dim fieldscount As Integer = 0
                     Dim fields As String() = {"tierName", "payrollSSTierstype"}
-                    ' An empty string or a double space produces an empty word, which becomes "%%"
+                    ' Extra spaces are dropped. An empty string produces an empty word, which becomes "%%"
                     ' and matches every non-null value in those columns.
-                    Dim searchwords As String() = sql.Split(New Char() {" "c})
+                    Dim searchwords As String() = If(sql.Trim() = "", {""}, sql.Split({" "c}, StringSplitOptions.RemoveEmptyEntries))
                     Dim wordindex As Integer = 0
                     For Each word In searchwords
                         wherecondition += jk

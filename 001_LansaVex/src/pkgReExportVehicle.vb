@@ -220,7 +220,7 @@ Public Class pkgReExportVehicle
                     ' pkgDriverpackageid in pkgDrivers. "A B" gives ((pkgDriverpackageid like @p0)
                     ' or (pkgDriverpackageid like @p1)), with "%A%" and "%B%". An empty search
                     ' matches every non-null value.
-                    Dim strs() As String = sql.Split(New Char() {" "c})
+                    Dim strs() As String = If(sql.Trim() = "", {""}, sql.Split({" "c}, StringSplitOptions.RemoveEmptyEntries))
 
                     For Each newstr In strs
                         newstr1 &= str

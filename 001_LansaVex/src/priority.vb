@@ -77,7 +77,7 @@ Imports System.Net.Mail
                     Dim wherecondition As String = ""
                     Dim fieldscount As Integer = 0
                     Dim fields As String() = {"name"}
-                    Dim searchwords As String() = sql.Split(New Char() {" "c})
+                    Dim searchwords As String() = If(sql.Trim() = "", {""}, sql.Split({" "c}, StringSplitOptions.RemoveEmptyEntries))
                     Dim wordindex As Integer = 0
                     For Each word In searchwords
                         wherecondition += jk

@@ -85,7 +85,7 @@ Public Class taxtable
                     Dim comma2 As String = ""
                     Dim columnsarray = New String() {"taxTablename"}
                     Dim rec As String = sql
-                    Dim words As String() = rec.Split(New Char() {" "c})
+                    Dim words As String() = If(rec.Trim() = "", {""}, rec.Split({" "c}, StringSplitOptions.RemoveEmptyEntries))
                     Dim wordIndex As Integer = 0
                     ' The command is kept for the life of the instance, so parameters left over
                     ' from an earlier call must be removed before the numbered @word parameters
@@ -107,7 +107,7 @@ Public Class taxtable
                     ' Builds one OR group per word, so a row matches if its name contains any
                     ' word. For example, "vat zero" gives "select * from taxTables where
                     ' ((taxTablename like @word0) or (taxTablename like @word1))", with @word0 =
-                    ' "%vat%" and @word1 = "%zero%". An empty string, or two spaces in a row,
+                    ' "%vat%" and @word1 = "%zero%". Extra spaces are dropped; an empty string
                     ' produces an empty word and "%%", which matches every row.
                     comma2 = "select * from taxTables where ((" + comma2 + "))"
                     .CommandText = comma2

@@ -81,9 +81,9 @@ Public Class terminationreason
                     criteria2 = ""
                     toReturn = ""
                     Dim fields() As String = {"terminationreason"}
-                    ' An empty input or a double space yields an empty word. Its pattern "%%"
+                    ' Extra spaces are dropped. An empty input yields an empty word. Its pattern "%%"
                     ' matches every non-null reason.
-                    Dim searchArray = sql.Split(New Char() {" "c})
+                    Dim searchArray = If(sql.Trim() = "", {""}, sql.Split({" "c}, StringSplitOptions.RemoveEmptyEntries))
                     Dim index As Integer = 0
                     ' Clearing first keeps @search0, @search1 and so on from clashing with names
                     ' left by an earlier call.
