@@ -87,10 +87,10 @@ Imports MySql
                     Dim strwhere As String = ""
                     Dim strand As String = ""
                     Dim strcondition = ""
-                    Dim fld As String() = {"logactivitytype", "logactivityname"}
-                    ' Splits on single spaces only, so an empty search yields one empty word whose
+                    Dim fld As String() = {"activitytype", "activity"}
+                    ' Extra spaces are dropped. An empty search yields one empty word whose
                     ' pattern "%%" matches every row.
-                    Dim criterias As String() = sql.Split(New Char() {" "c})
+                    Dim criterias As String() = If(sql.Trim() = "", {""}, sql.Split({" "c}, StringSplitOptions.RemoveEmptyEntries))
                     Dim pindex As Integer = 0
                     ' The command object is reused across calls, so parameters from an earlier
                     ' search are cleared before new ones are added.
@@ -109,8 +109,8 @@ Imports MySql
                         strwhere = ") or ("
                     Next
                     ' Each word becomes an ORed group matching either field, e.g. "login user"
-                    ' gives ((logactivitytype like @pcr0 or logactivityname like @pcr0) or
-                    ' (logactivitytype like @pcr1 or logactivityname like @pcr1)).
+                    ' gives ((activitytype like @pcr0 or activity like @pcr0) or
+                    ' (activitytype like @pcr1 or activity like @pcr1)).
                     strcondition = "select * from log_activities where ((" & strcondition & "))"
                     .CommandText = strcondition
                     .CommandType = CommandType.Text
