@@ -308,7 +308,7 @@ Imports System.Globalization
                     ' Each row replaces the previous object, so only the last row read is
                     ' returned. With no rows, the blank object from above is returned.
                     Do While dr.Read
-                        c = New masterpayment(0, 0, 0, 0, Nothing, Nothing, "", Nothing, New masterexpenses(CInt(dr("invoiceid")), 0, Nothing, Nothing, "", Nothing, "", Nothing, Nothing, Nothing, "", "", 0, Nothing))
+                        c = New masterpayment(0, 0, 0, 0, Nothing, Nothing, "", Nothing, New masterexpenses(CInt(dr("invoiceid"))))
 
                     Loop
                     dr.Close()
