@@ -5,7 +5,7 @@ Partial Public Class package
     ''' <summary>
     ''' Loads packages not yet out of the warehouse through the selectpackageEXWHAll stored
     ''' procedure. Returns Nothing if connect() fails or any step throws, because the exception is
-    ''' caught and dropped. If no rows come back, the result is an empty list, so callers can tell a
+    ''' caught and shown. If no rows come back, the result is an empty list, so callers can tell a
     ''' failed load from an empty one.
     ''' </summary>
     Public Function selectpackageAllExWH() As ArrayList
@@ -19,7 +19,7 @@ Partial Public Class package
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "selectpackageEXWHAll"
                     ' Every column below is read by name. If the procedure stops returning any one
-                    ' of them, Item throws, the Catch swallows it and the method returns Nothing
+                    ' of them, Item throws, the Catch shows it and the method returns Nothing
                     ' instead of a partial list.
                     myreader = .ExecuteReader
                 End With
@@ -75,7 +75,7 @@ Partial Public Class package
                 Return mypkgarraylist
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         Finally
             ' The connection is closed on every exit, including success. That is why each method
             ' calls connect() before using _cn.
@@ -84,7 +84,7 @@ Partial Public Class package
             End If
             mycmd.Dispose()
         End Try
-        ' Reached only when connect() returned False or an exception was swallowed above.
+        ' Reached only when connect() returned False or an exception was caught and shown above.
         Return Nothing
     End Function
 
@@ -153,6 +153,7 @@ Partial Public Class package
                 Return mypkgarraylist
             End If
         Catch ex As Exception
+            MsgBox(ex.Message)
 
         Finally
             If mycmd.Connection IsNot Nothing Then
@@ -223,7 +224,7 @@ Partial Public Class package
                 Return mypkgarraylist
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         Finally
             If mycmd.Connection IsNot Nothing Then
                 mycmd.Connection.Close()
@@ -295,7 +296,7 @@ Partial Public Class package
                 Return mypkgarraylist
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         Finally
             If mycmd.Connection IsNot Nothing Then
                 mycmd.Connection.Close()
