@@ -158,6 +158,7 @@ Public Class reminder
             ' without a Return and yields False.
             Return (False)
         Finally
+            If mySqlComm.Connection IsNot Nothing Then mySqlComm.Connection.Close()
             mySqlComm.Dispose()
         End Try
     End Function
@@ -213,6 +214,7 @@ Public Class reminder
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
             Return (False)
         Finally
+            If mySqlComm.Connection IsNot Nothing Then mySqlComm.Connection.Close()
             mySqlComm.Dispose()
         End Try
         ' False converts to 0, so the result is 1 after a delete and 0 after any failure or a
@@ -249,6 +251,7 @@ Public Class reminder
             ' They must check for both.
             Return (Nothing)
         Finally
+            If myCommand.Connection IsNot Nothing Then myCommand.Connection.Close()
             myCommand.Dispose()
         End Try
         Return (Nothing)
@@ -282,6 +285,7 @@ Public Class reminder
         Catch ex As Exception
             Return (Nothing)
         Finally
+            If myCommand.Connection IsNot Nothing Then myCommand.Connection.Close()
             myCommand.Dispose()
         End Try
         Return (Nothing)
