@@ -417,7 +417,7 @@ Public Class outgoingpackage
                     Dim dt As New ArrayList
                     While rd.Read
                         Dim typee As New outgoingpackage(rd("outgoingpackageID"), rd("CargoReleaseNo"),
-                                                       New package(rd("Packageid"), rd("Packagename")), rd("Dispatched"))
+                                                       New package(rd("Packageid"), rd("Packagename")), , , , , rd("Dispatched"))
                         dt.Add(typee)
                     End While
                     rd.Close()
