@@ -84,8 +84,8 @@ Partial Public Class package
             End If
         Catch ex As Exception
         Finally
-            ' The shared connection is closed on every path, including the successful return. Each
-            ' later fetch therefore depends on connect() being called again.
+            ' The shared connection is closed on every path where it was assigned, including the
+            ' successful return. Each later fetch therefore depends on connect() being called again.
             If _cmd.Connection IsNot Nothing Then _cmd.Connection.Close()
             _cmd.Dispose()
         End Try
