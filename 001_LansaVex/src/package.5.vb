@@ -358,7 +358,7 @@ Partial Public Class package
         Catch ex As Exception
         Finally
             ' Runs on every exit: after a successful Return, after a swallowed exception, and when
-            ' connect() returned False. It closes _cn itself, because Connection was set to that
+            ' connect() returned False. It closes _cn itself when Connection was set to that
             ' object above.
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             ' Only the command is disposed. The connection is closed but not disposed, so _cn can
@@ -383,7 +383,7 @@ Partial Public Class package
         ' it.
         Dim cmd As New MySqlCommand
 
-        ' The empty Catch turns any failure into a Nothing result and discards the rows read so
+        ' The Catch shows any failure and turns it into a Nothing result, discarding the rows read so
         ' far. This includes a column missing from the procedure and a DBNull a constructor cannot
         ' accept.
         Try
@@ -396,7 +396,7 @@ Partial Public Class package
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     ' The column names read below must match this procedure's result set exactly.
-                    ' An unknown name throws, and the Catch hides the error behind a Nothing
+                    ' An unknown name throws, and the Catch shows the error and returns a Nothing
                     ' result.
                     .CommandText = "selectCCVRDelayItems"
 
@@ -697,6 +697,7 @@ Partial Public Class package
             End If
 
         Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
             ' Runs on every exit path and closes _cn itself, since the command holds that same
             ' object.
@@ -705,7 +706,7 @@ Partial Public Class package
             cmd.Dispose()
         End Try
 
-        ' Reached only when connect() returned False or an exception was swallowed.
+        ' Reached only when connect() returned False or an exception was caught and shown.
         Return Nothing
 
     End Function
@@ -720,7 +721,7 @@ Partial Public Class package
         ' Created before the Try so the Finally can reach it on every exit path.
         Dim cmd As New MySqlCommand
 
-        ' The empty Catch converts every failure into a Nothing result and drops any rows already
+        ' The Catch shows every failure and converts it into a Nothing result, dropping any rows already
         ' built. This loader reads more unchecked columns than the others, so it has more ways to
         ' fail.
         Try
@@ -734,7 +735,7 @@ Partial Public Class package
                     .CommandType = CommandType.StoredProcedure
                     ' Every column read below must exist in this procedure's result set under
                     ' exactly that spelling, including DelDemurageDatePaid. An unknown name
-                    ' throws, and the Catch hides the error.
+                    ' throws, and the Catch shows the error and returns Nothing.
                     .CommandText = "selectDemurrageShipment"
 
                     ' _cn is occupied by this reader until it is closed below.
@@ -1099,6 +1100,7 @@ Partial Public Class package
             End If
 
         Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
             ' Runs on every exit path and closes _cn itself, since the command holds that same
             ' object.
@@ -1108,7 +1110,7 @@ Partial Public Class package
             cmd.Dispose()
         End Try
 
-        ' Reached only when connect() returned False or an exception was caught and discarded.
+        ' Reached only when connect() returned False or an exception was caught and shown.
         Return Nothing
 
     End Function
