@@ -242,8 +242,8 @@ Partial Public Class package
 
     ''' <summary>
     ''' Typed as String but stored as Decimal: the setter runs CDec with the current culture and
-    ''' throws on text that does not parse, and the getter hands the Decimal back as text, so
-    ''' callers such as addpackage send the weight as a String.
+    ''' throws on text that does not parse, and the getter hands the Decimal back as text in the
+    ''' current culture.
     ''' </summary>
     Property weight() As String
         Get
@@ -593,7 +593,7 @@ Partial Public Class package
                     .Parameters.AddWithValue("ppackagetype", Me.packagetype)
                     .Parameters.AddWithValue("pplaceofdelivery", Me.placeofdelivery)
                     .Parameters.AddWithValue("pplaceofreceipt", ti.ToTitleCase(Me.placeofreceipt))
-                    .Parameters.AddWithValue("pweight", Me.weight)
+                    .Parameters.AddWithValue("pweight", Me._weight)
                     .Parameters.AddWithValue("pNoOfPkgs", Me.NoOfPkgs)
 
                     .Parameters.AddWithValue("pSerialNo", Me.SerialNumber)
