@@ -132,6 +132,7 @@ Public Class packagetype
                 End With
             End If
         Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
             If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
@@ -158,6 +159,7 @@ Public Class packagetype
                 End With
             End If
         Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
             If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
@@ -183,6 +185,7 @@ Public Class packagetype
                 End With
             End If
         Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
             If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
