@@ -176,7 +176,7 @@ Public Class payroll_loan
                     .Parameters.AddWithValue("ploanpaid", loanpaid)
                     .Parameters.AddWithValue("ploandate", loandate)
                     .Parameters.AddWithValue("pdatepaid", datepaid)
-                    .Parameters.AddWithValue("puser", user)
+                    .Parameters.AddWithValue("puser", user.userid)
                     .Parameters.AddWithValue("pnotes", notes)
                     .Parameters.AddWithValue("ppaymode", paymode)
                     .ExecuteNonQuery()
@@ -271,8 +271,8 @@ Public Class payroll_loan
                            myReader.Item("paymode"), myReader.Item("TotalPaid"), myReader.Item("LoanBalance"), myReader.Item("TransactionNo"))
                         list.Add(ploan)
                     End While
-                    ' The reader must be closed before the connection, and this happens only on
-                    ' the success path. After an exception only the command is disposed.
+                    ' The reader must be closed before the connection. After an exception the
+                    ' Finally block closes the connection, which closes the reader too.
                     myReader.Close()
                     .Connection.Close()
                     Return list
@@ -283,6 +283,7 @@ Public Class payroll_loan
         Catch ex As Exception
 
         Finally
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -332,6 +333,7 @@ Public Class payroll_loan
         Catch ex As Exception
 
         Finally
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -420,6 +422,7 @@ Public Class payroll_loan
         Catch ex As Exception
 
         Finally
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -464,6 +467,7 @@ Public Class payroll_loan
         Catch ex As Exception
 
         Finally
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -505,6 +509,7 @@ Public Class payroll_loan
         Catch ex As Exception
 
         Finally
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -543,6 +548,7 @@ Public Class payroll_loan
         Catch ex As Exception
 
         Finally
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -581,6 +587,7 @@ Public Class payroll_loan
         Catch ex As Exception
 
         Finally
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -621,6 +628,7 @@ Public Class payroll_loan
         Catch ex As Exception
             Return False
         Finally
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Function
@@ -661,11 +669,14 @@ Public Class payroll_loan
         Catch ex As MySqlException
             If ex.Number = 1451 Then
                 MsgBox("idf in use", MsgBoxStyle.Critical, "Cannot delete")
+            Else
+                MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
             End If
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
             Return 0
         Finally
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
 
