@@ -1,8 +1,8 @@
 Imports MySql.Data.MySqlClient
 ''' <summary>
 ''' One staff loan repayment. Each instance owns one command object that every database method
-''' reuses. Parameters added by one call stay on it for the next call on the same instance, and
-''' only searchclientpayment clears them.
+''' reuses. Parameters added by one call stay on it for the next call on the same instance unless
+''' that call clears them first.
 ''' </summary>
 <Serializable>
 Public Class payroll_loanpayment
@@ -236,7 +236,7 @@ Public Class payroll_loanpayment
                     Dim _summary As New ArrayList
                     While oReader.Read
                         id = oReader("loanpaymentid")
-                        Dim mybalance As employee = CType(oReader("loanbalance"), employee)
+                        Dim mybalance As New employee
                         Dim mypayment As New payroll_loanpayment(id, mybalance, oReader("amountpaid"), oReader("balance"), oReader("datepaid"))
                         _summary.Add(mypayment)
                     End While
