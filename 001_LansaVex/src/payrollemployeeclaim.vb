@@ -152,7 +152,7 @@ Public Class payrollemployeeclaim
                     .Parameters.AddWithValue("pclaimamount", claimamount)
                     .Parameters.AddWithValue("pclaimdate", claimdate)
                     .Parameters.AddWithValue("pdatepaid", datepaid)
-                    .Parameters.AddWithValue("puser", user)
+                    .Parameters.AddWithValue("puser", If(user Is Nothing, 0, user.userid))
                     .Parameters.AddWithValue("pnotes", notes)
                     .Parameters.AddWithValue("ppaymode", paymode)
                     .Parameters.AddWithValue("pdeductionid", mydeduction.deduction.deductionid)
@@ -236,6 +236,7 @@ Public Class payrollemployeeclaim
         Catch ex As Exception
 
         Finally
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -272,6 +273,7 @@ Public Class payrollemployeeclaim
         Catch ex As Exception
 
         Finally
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -308,6 +310,8 @@ Public Class payrollemployeeclaim
         Catch ex As Exception
 
         Finally
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
+            cmd.Dispose()
         End Try
         Return Nothing
     End Function
@@ -328,7 +332,7 @@ Public Class payrollemployeeclaim
                     .Parameters.AddWithValue("pclaimamount", claimamount)
                     .Parameters.AddWithValue("pclaimdate", claimdate)
                     .Parameters.AddWithValue("pdatepaid", datepaid)
-                    .Parameters.AddWithValue("puser", user)
+                    .Parameters.AddWithValue("puser", If(user Is Nothing, 0, user.userid))
                     .Parameters.AddWithValue("pnotes", notes)
                     .Parameters.AddWithValue("ppaymode", paymode)
                     .Parameters.AddWithValue("pbankid", bnkid)
@@ -342,6 +346,7 @@ Public Class payrollemployeeclaim
         Catch ex As Exception
             Return False
         Finally
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
 
@@ -378,6 +383,7 @@ Public Class payrollemployeeclaim
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
             Return 0
         Finally
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return 0
