@@ -218,6 +218,7 @@ Public Class payrollprocesssalary
         Me.basicsalary = pbasicsal
         Me.Deductions = pdeductions
         Me.Allowance = pallowance
+        Me.SalaryAdvance = pSalaryAdvance
         Me.DaysAbsent = pDaysAbsent
     End Sub
     ''' <summary>
@@ -396,6 +397,9 @@ Public Class payrollprocesssalary
             End If
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
+            cmd.Dispose()
         End Try
     End Function
     ''' <summary>
@@ -540,7 +544,7 @@ Public Class payrollprocesssalary
             If connect() = True Then
                 With cmd
                     .Connection = _cn
-                    .CommandText = "select employeeid from payrollsalaries where month(salarydate) <> month(@saldate) and year(salarydate) <> year(@saldate)"
+                    .CommandText = "select employeeid from payrollsalaries where month(salarydate) <> month(@saldate) or year(salarydate) <> year(@saldate)"
                     .Parameters.AddWithValue("@saldate", saldate)
                     .CommandType = CommandType.Text
 
