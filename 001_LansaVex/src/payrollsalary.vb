@@ -45,7 +45,7 @@ Imports System.Windows.Forms
         Get
             Call sssvalue1()
             If ssfno = "None" Then
-                Return basicsalary - (basicsalary * 1)
+                Return basicsalary - (basicsalary * 0)
             End If
             ' Salary less the social security deduction: a rate of 0.055 on 1000 leaves 945.
             Return basicsalary - (basicsalary * ssfpercent)
