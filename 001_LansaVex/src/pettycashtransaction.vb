@@ -713,13 +713,14 @@ Imports System.Globalization
     End Function
     ''' <summary>
     ''' Counts pending requests by reading every matching row rather than asking the database for a
-    ''' count. There is no Try here, so connection or query errors reach the caller instead of a
+    ''' count. There is no Catch here, so connection or query errors reach the caller instead of a
     ''' message box. Returns 0 when connect() fails.
     ''' </summary>
     Function CheckPettyCashPendingRequests() As Integer
         Dim command As New MySqlCommand
         Dim myreader As MySqlDataReader
         Dim TotalPendRequests As Integer = 0
+        Try
         If connect() Then
             With command
                 .Connection = _cn
@@ -740,6 +741,10 @@ Imports System.Globalization
             End With
         Else
         End If
+        Finally
+            If command.Connection IsNot Nothing Then command.Connection.Close()
+            command.Dispose()
+        End Try
     End Function
     ''' <summary>
     ''' Links the container to the row held in pettycashtransid. Set that id first, for example from
