@@ -438,7 +438,7 @@ Public Class pkgReExportDriver
                     Dim myarray As New ArrayList
                     sqlDr = .ExecuteReader
                     While sqlDr.Read
-                        Dim pkgDrv As New pkgReExportDriver(sqlDr("driverid"), , sqlDr("pkgDrivervehiclenumber"), sqlDr("pkgDriverdrivername"))
+                        Dim pkgDrv As New pkgReExportDriver(sqlDr("driverid"), sqlDr("pkgDrivervehiclenumber"), sqlDr("pkgDriverdrivername"))
                         myarray.Add(pkgDrv)
                     End While
                     sqlDr.Close()
@@ -476,9 +476,11 @@ Public Class pkgReExportDriver
         Catch er As MySqlException
             ' MySQL error 1451 means a foreign key blocks the delete because other rows still
             ' reference this driver. That case shows a "Cannot delete" box. Other MySQL errors
-            ' show no message, and both paths fall through to return "0".
+            ' show their message, and both paths fall through to return "0".
             If er.Number = 1451 Then
                 MsgBox(er.Message, MsgBoxStyle.Critical, "Cannot delete")
+            Else
+                MsgBox(er.Message, MsgBoxStyle.Exclamation, "")
             End If
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
