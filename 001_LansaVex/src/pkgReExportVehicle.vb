@@ -354,8 +354,8 @@ Public Class pkgReExportVehicle
                     Dim arData As New ArrayList
                     Dim dr As MySqlDataReader = .ExecuteReader
                     Do While dr.Read
-                        Dim emp As New pkgReExportDriver(CType(dr("driverid"), Integer), "", CType(dr("pkgDrivervehiclenumber"), String),
-                                                         CType(dr("pkgDriverdrivername"), String), Nothing, "", Nothing)
+                        Dim emp As New pkgReExportDriver(CType(dr("driverid"), Integer), CType(dr("pkgDrivervehiclenumber"), String),
+                                                         CType(dr("pkgDriverdrivername"), String), "", Nothing, "", Nothing)
                         arData.Add(emp)
                     Loop
                     dr.Close()
