@@ -1081,9 +1081,9 @@ Imports System.Globalization
                     While dr.Read()
                             est = New portcall(CInt(dr("paymentid")),
                                          Nothing,
-                                         CDate(dr("TonnageDeclared")),
+                                         CDate(dr("DateOfArrival")),
                                          Nothing,
-                                         dr("DateOfArrival"),
+                                         Nothing,
                                          Nothing,
                              dr("NatureOfCargo"),
                              False,
@@ -1123,7 +1123,7 @@ Imports System.Globalization
                     Dim dr As MySqlDataReader = .ExecuteReader()
                     Dim houseid As portcall = New portcall()
                     While dr.Read()
-                        houseid = New portcall(0, Nothing, Nothing, Nothing, Nothing, CType(dr("NorrarixID"), norrarix))
+                        houseid = New portcall(0, Nothing, Nothing, Nothing, Nothing, New norrarix(CInt(dr("NorrarixID"))))
                     End While
                     dr.Close()
                     Return houseid
