@@ -247,12 +247,12 @@ Public Class productItem
                     ' editProductItem(wht) overloads send it unchanged.
                     .Parameters.AddWithValue("pname", titlecase.ToTitleCase(chargename))
                     .Parameters.AddWithValue("ptype", type)
-                    .Parameters.AddWithValue("ptaxTable", taxTable)
+                    .Parameters.AddWithValue("ptaxTable", If(taxTable Is Nothing, Nothing, CObj(taxTable.taxTableID)))
                     .Parameters.AddWithValue("pchargerate", chargeRate)
                     .Parameters.AddWithValue("prateCurrencyid", RateCurrency.freightcurrencyid)
                     .Parameters.AddWithValue("pUnitMeasureId", Unitmeasure.chargeunitmeasureid)
-                    .Parameters.AddWithValue("prateCurrencyid", Account.accountId)
-                    .Parameters.AddWithValue("pUnitMeasureId", accountItem.AccountItemId)
+                    .Parameters.AddWithValue("pAccountId", Account.accountId)
+                    .Parameters.AddWithValue("paccountItemId", accountItem.AccountItemId)
                     .Parameters.AddWithValue("pChargetype", ChargeType)
                     .Parameters.AddWithValue("pQty", Inventory.Qty)
                     .Parameters.AddWithValue("pCostPrice", Inventory.CostPrice)
@@ -557,8 +557,7 @@ Public Class productItem
         Return Nothing
     End Function
     ''' <summary>
-    ''' Each item gets only id, name, type and the taxTable column, which is passed where a taxtable
-    ''' is expected.
+    ''' Each item gets only id, name, type and a taxtable built from the taxTable column.
     ''' </summary>
     Public Function selectProductItem() As ArrayList
         Dim ds As MySqlDataReader
@@ -573,7 +572,7 @@ Public Class productItem
                     ds = .ExecuteReader
                     Dim charges As New ArrayList
                     Do While ds.Read
-                        Dim a As New productItem(ds("ProductItemID"), ds("chargename"), ds("chargetype"), ds("taxTable"))
+                        Dim a As New productItem(ds("ProductItemID"), ds("chargename"), ds("chargetype"), New taxtable(ds("taxTable"), "", Nothing))
                         charges.Add(a)
                     Loop
                     ds.Close()
@@ -1385,7 +1384,7 @@ Public Class productItem
                     Dim charges As New ArrayList
                     Do While ds.Read
                         Dim a As New productItem(ds("ProductItemID"), ds("chargename"), ds("chargetype"),
-                                                 ds!taxTable)
+                                                 New taxtable(ds!taxTable, "", Nothing))
                         charges.Add(a)
                     Loop
                     ds.Close()
@@ -1417,7 +1416,7 @@ Public Class productItem
                     Dim charges As New ArrayList
                     Do While ds.Read
                         Dim a As New productItem(ds("ProductItemID"), ds("chargename"), ds("chargetype"),
-                                                 ds!taxTable)
+                                                 New taxtable(ds!taxTable, "", Nothing))
                         charges.Add(a)
                     Loop
                     ds.Close()
@@ -1485,7 +1484,7 @@ Public Class productItem
                     .Parameters.AddWithValue("pProductItemID", ProductItemid)
                     .Parameters.AddWithValue("ptype", type)
                     .Parameters.AddWithValue("pname", titlecase.ToTitleCase(chargename))
-                    .Parameters.AddWithValue("ptaxTable", taxTable)
+                    .Parameters.AddWithValue("ptaxTable", If(taxTable Is Nothing, Nothing, CObj(taxTable.taxTableID)))
                     .Parameters.AddWithValue("pchargerate", chargeRate)
                     .Parameters.AddWithValue("prateCurrencyid", RateCurrency.freightcurrencyid)
                     .Parameters.AddWithValue("pAccountId", Account.accountId)
@@ -1556,7 +1555,7 @@ Public Class productItem
                     .Parameters.AddWithValue("pProductItemID", ProductItemid)
                     .Parameters.AddWithValue("ptype", type)
                     .Parameters.AddWithValue("pname", titlecase.ToTitleCase(chargename))
-                    .Parameters.AddWithValue("ptaxTable", taxTable)
+                    .Parameters.AddWithValue("ptaxTable", If(taxTable Is Nothing, Nothing, CObj(taxTable.taxTableID)))
                     .Parameters.AddWithValue("poldname", oldname)
                     .Parameters.AddWithValue("pchargerate", chargeRate)
                     .Parameters.AddWithValue("prateCurrencyid", RateCurrency.freightcurrencyid)
