@@ -314,6 +314,7 @@ Imports MySql.Data.MySqlClient
             End Select
 
         Finally
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -1097,7 +1098,7 @@ Imports MySql.Data.MySqlClient
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "selectprojectbyprojectDescription"
                     .Parameters.AddWithValue("pprojectDescription", projectDescription)
-                    .Parameters.AddWithValue("pprojectStartDate", Dir())
+                    .Parameters.AddWithValue("pprojectStartDate", projectStartDate)
                     dr = .ExecuteReader()
                     Dim projectList As New ArrayList
                     While dr.Read
