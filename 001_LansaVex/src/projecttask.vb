@@ -238,9 +238,8 @@ Public Class projecttask
                         .Parameters.AddWithValue("pNorrarixId", Norrarix.norrarixid)
                         ' CommandBehavior.CloseConnection makes the connection close when this
                         ' reader is closed.
-                        Dim preader As MySql.Data.MySqlClient.MySqlDataReader
                         'execute select into reader
-                        preader = .ExecuteReader(CommandBehavior.CloseConnection)
+                        Using preader As MySql.Data.MySqlClient.MySqlDataReader = .ExecuteReader(CommandBehavior.CloseConnection)
                         Dim projecttasks As New ArrayList
 
                         'loop through records
@@ -266,6 +265,7 @@ Public Class projecttask
                         ' A successful query with no rows returns an empty list, not Nothing.
                         ' Nothing always means the connection or the read failed.
                         Return projecttasks
+                        End Using
                     End With
                 End Using
             End If
@@ -294,9 +294,8 @@ Public Class projecttask
                         .CommandType = CommandType.StoredProcedure
                         .CommandText = "selectprojecttaskByTaskID"
                         .Parameters.AddWithValue("pTaskId", TaskId)
-                        Dim preader As MySql.Data.MySqlClient.MySqlDataReader
                         'execute select into reader
-                        preader = .ExecuteReader(CommandBehavior.CloseConnection)
+                        Using preader As MySql.Data.MySqlClient.MySqlDataReader = .ExecuteReader(CommandBehavior.CloseConnection)
                         Dim norrarixTask As projecttask = Nothing
                         'loop through records
                         While preader.Read
@@ -310,6 +309,7 @@ Public Class projecttask
                         End While
                         ' Still Nothing here when the procedure returned no rows.
                         Return norrarixTask
+                        End Using
                     End With
                 End Using
             End If
@@ -349,7 +349,7 @@ Public Class projecttask
                         Dim norrarixTask As New projecttask(preader.Item("taskID"), Nothing,
                                preader.Item("taskname"),
                                IIf(preader.Item("taskStart") Is DBNull.Value, CDate("01/01/2000"), preader.Item("taskStart")),
-                               preader.Item("taskEnd"), 0,
+                               preader.Item("taskEnd"),
                                preader.Item("taskduration"))
 
                         projecttasks.Add(norrarixTask)
