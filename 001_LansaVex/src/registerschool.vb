@@ -851,7 +851,7 @@ Imports MySql.Data.MySqlClient
                     dr = .ExecuteReader
                     Dim mList = New ArrayList
                     While dr.Read
-                        Dim row = New registerschool(dr("registerschoolId"), dr("chargedescription"), dr("amount"), dr("project.projectid"), dr("clientid"), dr("tax"), dr("chargetype"))
+                        Dim row = New registerschool(dr("registerschoolId"), dr("amount"), New project(dr("project.projectid")))
                         mList.Add(row)
                     End While
                     dr.Close()
