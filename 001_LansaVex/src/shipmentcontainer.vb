@@ -642,7 +642,7 @@ Public Class shipmentcontainer
                     Dim dr As MySqlDataReader = .ExecuteReader
                     Dim sp As shipmentcontainer
                     Do While dr.Read
-                        sp = New shipmentcontainer(dr.Item("shipmentcontainerid"), dr.Item("shipmentcontainername"), dr.Item("shipmentcontainercontainerNumber"), dr.Item("shipmentcontainerpackageN"), dr.Item("shipmentcontainergrossWeight"), dr.Item("shipmentcontainercontainer"), dr.Item("shipmentcontainersealNumber"), dr.Item("containerStatus"), dr.Item("shipmentcontainertypeCode"))
+                        sp = New shipmentcontainer(dr.Item("shipmentcontainerid"), Nothing, dr.Item("shipmentcontainercontainerNumber"), dr.Item("shipmentcontainerpackageN"), dr.Item("shipmentcontainergrossWeight"), dr.Item("shipmentcontainercontainer"), dr.Item("shipmentcontainersealNumber"), dr.Item("containerStatus"), dr.Item("shipmentcontainertypeCode"))
                         ls.Add(sp)
                     Loop
                     dr.Close()
@@ -1071,7 +1071,7 @@ Public Class shipmentcontainer
                     Dim sp As shipmentcontainer
                     Dim dr = .ExecuteReader
                     Do While dr.Read
-                        sp = New shipmentcontainer(dr.Item("shipmentcontainerid"), dr.Item("shipmentcontainername"))
+                        sp = New shipmentcontainer(dr.Item("shipmentcontainerid"), Nothing)
                         ls.Add(sp)
                     Loop
                     dr.Close()
