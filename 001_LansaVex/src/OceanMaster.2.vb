@@ -43,6 +43,7 @@ Partial Public Class OceanMaster
                     Return False
             End Select
         Finally
+            If command.Connection IsNot Nothing Then command.Connection.Close()
             command.Dispose()
         End Try
         Return False
@@ -232,6 +233,7 @@ Partial Public Class OceanMaster
                     Return 0
             End Select
         Finally
+            If command.Connection IsNot Nothing Then command.Connection.Close()
             command.Dispose()
         End Try
         Return 0
@@ -264,6 +266,7 @@ Partial Public Class OceanMaster
                     Return 0
             End Select
         Finally
+            If command.Connection IsNot Nothing Then command.Connection.Close()
             command.Dispose()
         End Try
         Return 0

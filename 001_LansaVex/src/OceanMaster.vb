@@ -772,6 +772,7 @@ Partial Public Class OceanMaster
 
             End Select
         Finally
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -820,6 +821,7 @@ Partial Public Class OceanMaster
 
             End Select
         Finally
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return False
@@ -857,6 +859,7 @@ Partial Public Class OceanMaster
 
             End Select
         Finally
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return False
@@ -893,6 +896,7 @@ Partial Public Class OceanMaster
 
             End Select
         Finally
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return False
@@ -927,6 +931,7 @@ Partial Public Class OceanMaster
 
             End Select
         Finally
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return False
@@ -982,6 +987,7 @@ Partial Public Class OceanMaster
 
             End Select
         Finally
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return False

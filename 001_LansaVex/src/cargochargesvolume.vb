@@ -76,6 +76,7 @@ Imports MySql.Data.MySqlClient
             Return False
 
         Finally
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
         End Try
         Return False
@@ -112,6 +113,7 @@ Imports MySql.Data.MySqlClient
         Catch ex As Exception
 
         Finally
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
         End Try
         Return Nothing
@@ -142,6 +144,7 @@ Imports MySql.Data.MySqlClient
             MsgBox(ex.Message)
             Return False
         Finally
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
         End Try
     End Function
@@ -174,6 +177,7 @@ Imports MySql.Data.MySqlClient
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
             Return Nothing
         Finally
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
         End Try
         Return Nothing

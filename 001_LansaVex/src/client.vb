@@ -295,6 +295,7 @@ Public Class client
             MsgBox(ex.Message)
             Return False
         Finally
+            If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             mycommand.Dispose()
         End Try
     End Function
@@ -331,6 +332,7 @@ Public Class client
             MsgBox(ex.Message)
             Return False
         Finally
+            If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             mycommand.Dispose()
         End Try
     End Function
@@ -354,6 +356,7 @@ Public Class client
             MsgBox(ex.Message)
             Return False
         Finally
+            If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             mycommand.Dispose()
         End Try
     End Function
@@ -379,6 +382,7 @@ Public Class client
             MsgBox(ex.Message)
             Return False
         Finally
+            If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             mycommand.Dispose()
         End Try
     End Function
@@ -403,6 +407,7 @@ Public Class client
             MsgBox(ex.Message)
             Return False
         Finally
+            If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             mycommand.Dispose()
         End Try
     End Function
@@ -1436,6 +1441,7 @@ Public Class client
             MsgBox(ex.Message)
             Return False
         Finally
+            If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             mycommand.Dispose()
         End Try
     End Function
@@ -1472,6 +1478,7 @@ Public Class client
             MsgBox(ex.Message)
             Return False
         Finally
+            If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             mycommand.Dispose()
         End Try
     End Function
@@ -1698,6 +1705,7 @@ Public Class client
             MsgBox(ex.Message, vbExclamation, "")
             Return 0
         Finally
+            If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             mycommand.Dispose()
         End Try
     End Function
@@ -1729,6 +1737,7 @@ Public Class client
             MsgBox(ex.Message, vbExclamation, "")
             Return 0
         Finally
+            If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             mycommand.Dispose()
         End Try
     End Function

@@ -96,6 +96,7 @@ Public Class collector
             MsgBox(ex.Message)
             Return False
         Finally
+            If Sqlcomm.Connection IsNot Nothing Then Sqlcomm.Connection.Close()
             Sqlcomm.Dispose()
         End Try
         Return False
@@ -174,6 +175,7 @@ Public Class collector
         Catch ex As Exception
 
         Finally
+            If Sqlcomm.Connection IsNot Nothing Then Sqlcomm.Connection.Close()
             Sqlcomm.Dispose()
         End Try
         Return Nothing
@@ -202,6 +204,7 @@ Public Class collector
             MsgBox(ex.Message)
             Return False
         Finally
+            If Sqlcomm.Connection IsNot Nothing Then Sqlcomm.Connection.Close()
             Sqlcomm.Dispose()
         End Try
     End Function
@@ -233,6 +236,7 @@ Public Class collector
             MsgBox(ex.Message, vbExclamation, "")
             Return 0
         Finally
+            If Sqlcomm.Connection IsNot Nothing Then Sqlcomm.Connection.Close()
             Sqlcomm.Dispose()
         End Try
     End Function

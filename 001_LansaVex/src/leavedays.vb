@@ -144,6 +144,7 @@ Public Class leavedays
             MsgBox(ex.Message)
             Return Nothing
         Finally
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing

@@ -284,6 +284,7 @@ Imports System.Globalization
             End If
         Catch ex As Exception
         Finally
+            If MyCommand.Connection IsNot Nothing Then MyCommand.Connection.Close()
             MyCommand.Dispose()
         End Try
         Return Nothing
@@ -327,6 +328,7 @@ Imports System.Globalization
             End If
         Catch ex As Exception
         Finally
+            If MyCommand.Connection IsNot Nothing Then MyCommand.Connection.Close()
             MyCommand.Dispose()
         End Try
         Return Nothing
@@ -369,6 +371,7 @@ Imports System.Globalization
             End If
         Catch ex As Exception
         Finally
+            If MyCommand.Connection IsNot Nothing Then MyCommand.Connection.Close()
             MyCommand.Dispose()
         End Try
         Return Nothing
@@ -454,6 +457,7 @@ Imports System.Globalization
             End If
         Catch ex As Exception
         Finally
+            If MyCommand.Connection IsNot Nothing Then MyCommand.Connection.Close()
             MyCommand.Dispose()
         End Try
         Return Nothing
@@ -496,6 +500,7 @@ Imports System.Globalization
             End If
         Catch ex As Exception
         Finally
+            If MyCommand.Connection IsNot Nothing Then MyCommand.Connection.Close()
             MyCommand.Dispose()
         End Try
         Return Nothing
@@ -536,6 +541,7 @@ Imports System.Globalization
             End If
         Catch ex As Exception
         Finally
+            If MyCommand.Connection IsNot Nothing Then MyCommand.Connection.Close()
             MyCommand.Dispose()
         End Try
         Return Nothing
@@ -574,6 +580,7 @@ Imports System.Globalization
             End If
         Catch ex As Exception
         Finally
+            If MyCommand.Connection IsNot Nothing Then MyCommand.Connection.Close()
             MyCommand.Dispose()
         End Try
         Return Nothing
@@ -619,6 +626,7 @@ Imports System.Globalization
             ' Any exception gives False with no message, unlike the add methods, which show it.
             Return False
         Finally
+            If MyCommand.Connection IsNot Nothing Then MyCommand.Connection.Close()
             MyCommand.Dispose()
         End Try
     End Function
@@ -673,6 +681,7 @@ Imports System.Globalization
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
             Return 0
         Finally
+            If MyCommand.Connection IsNot Nothing Then MyCommand.Connection.Close()
             MyCommand.Dispose()
         End Try
         Return 0

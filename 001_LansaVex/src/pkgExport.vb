@@ -153,6 +153,7 @@ Public Class pkgExport
             MsgBox(ex.Message)
             Return False
         Finally
+            If er.Connection IsNot Nothing Then er.Connection.Close()
             er.Dispose()
         End Try
     End Function
@@ -255,6 +256,7 @@ Public Class pkgExport
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
+            If er.Connection IsNot Nothing Then er.Connection.Close()
             er.Dispose()
         End Try
         Return Nothing
@@ -442,6 +444,7 @@ Public Class pkgExport
             MsgBox(ex.Message)
             Return False
         Finally
+            If er.Connection IsNot Nothing Then er.Connection.Close()
             er.Dispose()
         End Try
     End Function
@@ -481,6 +484,7 @@ Public Class pkgExport
             MsgBox(ex.Message)
             Return Nothing
         Finally
+            If er.Connection IsNot Nothing Then er.Connection.Close()
             er.Dispose()
         End Try
     End Function
@@ -521,6 +525,7 @@ Public Class pkgExport
             MsgBox(ex.Message)
             Return Nothing
         Finally
+            If er.Connection IsNot Nothing Then er.Connection.Close()
             er.Dispose()
         End Try
     End Function
@@ -557,6 +562,7 @@ Public Class pkgExport
             MsgBox(ex.Message)
             Return Nothing
         Finally
+            If er.Connection IsNot Nothing Then er.Connection.Close()
             er.Dispose()
         End Try
     End Function
@@ -591,6 +597,7 @@ Public Class pkgExport
             MsgBox(ex.Message, vbExclamation, "")
             Return 0
         Finally
+            If er.Connection IsNot Nothing Then er.Connection.Close()
             er.Dispose()
         End Try
 
@@ -643,6 +650,7 @@ Public Class pkgExport
                     Return False
             End Select
         Finally
+            If er.Connection IsNot Nothing Then er.Connection.Close()
             er.Dispose()
         End Try
 
@@ -714,6 +722,7 @@ Public Class pkgExport
             MsgBox(ex.Message)
             Return False
         Finally
+            If er.Connection IsNot Nothing Then er.Connection.Close()
             er.Dispose()
         End Try
     End Function
@@ -744,6 +753,7 @@ Public Class pkgExport
             MsgBox(ex.Message, vbExclamation, "")
             Return 0
         Finally
+            If er.Connection IsNot Nothing Then er.Connection.Close()
             er.Dispose()
         End Try
 

@@ -153,6 +153,7 @@ Public Class pkgReExportDriver
             MsgBox(ex.Message)
             Return False
         Finally
+            If sqlCmd.Connection IsNot Nothing Then sqlCmd.Connection.Close()
             sqlCmd.Dispose()
         End Try
     End Function
@@ -179,6 +180,7 @@ Public Class pkgReExportDriver
             MsgBox(ex.Message)
             Return False
         Finally
+            If sqlCmd.Connection IsNot Nothing Then sqlCmd.Connection.Close()
             sqlCmd.Dispose()
         End Try
     End Function
@@ -207,6 +209,7 @@ Public Class pkgReExportDriver
             MsgBox(ex.Message)
             Return False
         Finally
+            If sqlCmd.Connection IsNot Nothing Then sqlCmd.Connection.Close()
             sqlCmd.Dispose()
         End Try
     End Function
@@ -328,6 +331,7 @@ Public Class pkgReExportDriver
             MsgBox(ex.Message)
             Return Nothing
         Finally
+            If sqlCmd.Connection IsNot Nothing Then sqlCmd.Connection.Close()
             sqlCmd.Dispose()
         End Try
         Return Nothing
@@ -354,6 +358,7 @@ Public Class pkgReExportDriver
             MsgBox(ex.Message)
             Return False
         Finally
+            If sqlCmd.Connection IsNot Nothing Then sqlCmd.Connection.Close()
             sqlCmd.Dispose()
         End Try
     End Function
@@ -387,6 +392,7 @@ Public Class pkgReExportDriver
             MsgBox(ex.Message)
             Return Nothing
         Finally
+            If sqlCmd.Connection IsNot Nothing Then sqlCmd.Connection.Close()
             sqlCmd.Dispose()
         End Try
         Return Nothing
@@ -418,6 +424,7 @@ Public Class pkgReExportDriver
             MsgBox(ex.Message)
             Return Nothing
         Finally
+            If sqlCmd.Connection IsNot Nothing Then sqlCmd.Connection.Close()
             sqlCmd.Dispose()
         End Try
         Return Nothing
@@ -450,6 +457,7 @@ Public Class pkgReExportDriver
             MsgBox(ex.Message)
             Return Nothing
         Finally
+            If sqlCmd.Connection IsNot Nothing Then sqlCmd.Connection.Close()
             sqlCmd.Dispose()
         End Try
         Return Nothing
@@ -486,6 +494,7 @@ Public Class pkgReExportDriver
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
             Return 0
         Finally
+            If sqlCmd.Connection IsNot Nothing Then sqlCmd.Connection.Close()
             sqlCmd.Dispose()
         End Try
         Return 0

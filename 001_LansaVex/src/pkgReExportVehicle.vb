@@ -93,6 +93,7 @@ Public Class pkgReExportVehicle
             MsgBox(ex.Message)
             Return False
         Finally
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
         End Try
     End Function
@@ -118,6 +119,7 @@ Public Class pkgReExportVehicle
             MsgBox(ex.Message)
             Return False
         Finally
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
         End Try
     End Function
@@ -145,6 +147,7 @@ Public Class pkgReExportVehicle
             MsgBox(ex.Message)
             Return False
         Finally
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
         End Try
     End Function
@@ -254,6 +257,7 @@ Public Class pkgReExportVehicle
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
         End Try
         ' Reached on error or when connect() fails.
@@ -277,6 +281,7 @@ Public Class pkgReExportVehicle
             MsgBox(ex.Message)
             Return False
         Finally
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
         End Try
     End Function
@@ -305,6 +310,7 @@ Public Class pkgReExportVehicle
             MsgBox(ex.Message)
 
         Finally
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
         End Try
     End Function
@@ -335,6 +341,7 @@ Public Class pkgReExportVehicle
             MsgBox(ex.Message)
 
         Finally
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
         End Try
     End Function
@@ -366,6 +373,7 @@ Public Class pkgReExportVehicle
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
         End Try
         Return Nothing
@@ -393,6 +401,7 @@ Public Class pkgReExportVehicle
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
             Return 0
         Finally
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
         End Try
         Return 0

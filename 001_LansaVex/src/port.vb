@@ -110,6 +110,7 @@ Public Class port
             MsgBox(ex.Message)
             Return False
         Finally
+            If _cmd.Connection IsNot Nothing Then _cmd.Connection.Close()
             _cmd.Dispose()
         End Try
         Return False
@@ -233,6 +234,7 @@ Public Class port
             End If
         Catch ex As Exception
         Finally
+            If _cmd.Connection IsNot Nothing Then _cmd.Connection.Close()
             _cmd.Dispose()
         End Try
         Return Nothing
@@ -262,6 +264,7 @@ Public Class port
             End If
         Catch ex As Exception
         Finally
+            If _cmd.Connection IsNot Nothing Then _cmd.Connection.Close()
             _cmd.Dispose()
         End Try
         Return Nothing
@@ -292,6 +295,7 @@ Public Class port
             MsgBox(ex.Message)
             Return False
         Finally
+            If _cmd.Connection IsNot Nothing Then _cmd.Connection.Close()
             _cmd.Dispose()
         End Try
         Return False
@@ -327,6 +331,7 @@ Public Class port
             MsgBox(ex.Message, 48, "")
             Return 0
         Finally
+            If _cmd.Connection IsNot Nothing Then _cmd.Connection.Close()
             _cmd.Dispose()
         End Try
         Return Nothing

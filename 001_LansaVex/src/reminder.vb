@@ -183,6 +183,7 @@ Public Class reminder
         Catch SqlError As Exception
             Return (False)
         Finally
+            If mySqlComm.Connection IsNot Nothing Then mySqlComm.Connection.Close()
             mySqlComm.Dispose()
         End Try
     End Function

@@ -265,6 +265,7 @@ Imports MySql.Data.MySqlClient
         Catch ex As Exception
 
         Finally
+            If scmd.Connection IsNot Nothing Then scmd.Connection.Close()
             scmd.Dispose()
         End Try
         ' Reached on any failure, with no message shown. Callers get Nothing rather than an empty
@@ -306,6 +307,7 @@ Imports MySql.Data.MySqlClient
             End If
         Catch ex As Exception
         Finally
+            If scmd.Connection IsNot Nothing Then scmd.Connection.Close()
             scmd.Dispose()
         End Try
         Return Nothing
@@ -346,6 +348,7 @@ Imports MySql.Data.MySqlClient
             End If
         Catch ex As Exception
         Finally
+            If scmd.Connection IsNot Nothing Then scmd.Connection.Close()
             scmd.Dispose()
         End Try
         Return Nothing
@@ -386,6 +389,7 @@ Imports MySql.Data.MySqlClient
             End If
         Catch ex As Exception
         Finally
+            If scmd.Connection IsNot Nothing Then scmd.Connection.Close()
             scmd.Dispose()
         End Try
         Return Nothing
@@ -421,6 +425,7 @@ Imports MySql.Data.MySqlClient
             MsgBox(ex.Message)
             Return False
         Finally
+            If scmd.Connection IsNot Nothing Then scmd.Connection.Close()
             scmd.Dispose()
         End Try
         Return False

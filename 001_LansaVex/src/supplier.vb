@@ -190,6 +190,7 @@ Public Class supplier
             MsgBox(ex.Message)
             Return False
         Finally
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
         End Try
     End Function
@@ -221,6 +222,7 @@ Public Class supplier
             MsgBox(ex.Message)
             Return False
         Finally
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
         End Try
     End Function
@@ -291,6 +293,7 @@ Public Class supplier
             ' failure or no connection, an empty list means no match.
             Return Nothing
         Finally
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
         End Try
         Return Nothing
@@ -460,6 +463,7 @@ Public Class supplier
         Catch ex As Exception
 
         Finally
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
         End Try
         Return Nothing
@@ -733,6 +737,7 @@ Public Class supplier
             MsgBox(ex.Message)
             Return False
         Finally
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
         End Try
     End Function
@@ -760,6 +765,7 @@ Public Class supplier
             MsgBox(ex.Message)
             Return Nothing
         Finally
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
         End Try
         Return Nothing
@@ -813,6 +819,7 @@ Public Class supplier
             MsgBox(ex.Message)
             Return Nothing
         Finally
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
         End Try
         Return Nothing
@@ -844,6 +851,7 @@ Public Class supplier
             MsgBox(ex.Message)
             Return Nothing
         Finally
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
         End Try
         Return Nothing
@@ -875,6 +883,7 @@ Public Class supplier
             MsgBox(ex.Message, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "")
             Return 0
         Finally
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
         End Try
     End Function
@@ -1084,6 +1093,7 @@ Public Class supplier
             MsgBox(ex.Message)
             Return Nothing
         Finally
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
         End Try
         Return Nothing
@@ -1115,6 +1125,7 @@ Public Class supplier
             MsgBox(ex.Message)
             Return Nothing
         Finally
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
         End Try
         Return Nothing

@@ -163,6 +163,7 @@ Public Class terminal
             End If
         Catch ex As Exception
         Finally
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
         End Try
         Return Nothing
@@ -192,6 +193,7 @@ Public Class terminal
             End If
         Catch ex As Exception
         Finally
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
         End Try
         Return Nothing
@@ -220,6 +222,7 @@ Public Class terminal
             End If
         Catch ex As Exception
         Finally
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
         End Try
         Return Nothing
@@ -248,6 +251,7 @@ Public Class terminal
         Catch ex As Exception
             Return False
         Finally
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
         End Try
     End Function
@@ -278,6 +282,7 @@ Public Class terminal
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
             Return False
         Finally
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
         End Try
         Return False

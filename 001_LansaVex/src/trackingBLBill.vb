@@ -494,6 +494,7 @@ Imports MySql.Data.MySqlClient
             End If
         Catch ex As Exception
         Finally
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
 
@@ -530,6 +531,7 @@ Imports MySql.Data.MySqlClient
         Catch ex As Exception
             Return False
         Finally
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Function
@@ -568,6 +570,7 @@ Imports MySql.Data.MySqlClient
         Catch ex As Exception
             Return False
         Finally
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Function
@@ -596,6 +599,7 @@ Imports MySql.Data.MySqlClient
         Catch ex As Exception
             Return False
         Finally
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Function
@@ -632,6 +636,7 @@ Imports MySql.Data.MySqlClient
         Catch ex As Exception
             Return False
         Finally
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Function
@@ -664,6 +669,7 @@ Imports MySql.Data.MySqlClient
         Catch ex As Exception
             Return False
         Finally
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Function
@@ -689,6 +695,7 @@ Imports MySql.Data.MySqlClient
         Catch ex As Exception
             Return False
         Finally
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Function
@@ -713,6 +720,7 @@ Imports MySql.Data.MySqlClient
         Catch ex As Exception
             Return False
         Finally
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Function
@@ -746,6 +754,7 @@ Imports MySql.Data.MySqlClient
         Catch ex As Exception
             Return False
         Finally
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Function
@@ -778,6 +787,7 @@ Imports MySql.Data.MySqlClient
             MsgBox(ex.Message, vbExclamation, "")
             Return 0
         Finally
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Function

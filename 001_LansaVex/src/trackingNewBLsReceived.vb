@@ -191,6 +191,7 @@ Public Class trackingNewBLsReceived
             End If
         Catch ex As Exception
         Finally
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
         End Try
         Return Nothing
@@ -222,6 +223,7 @@ Public Class trackingNewBLsReceived
             End If
         Catch ex As Exception
         Finally
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
         End Try
         Return Nothing
@@ -258,6 +260,7 @@ Public Class trackingNewBLsReceived
         Catch ex As Exception
             Return False
         Finally
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
         End Try
     End Function
@@ -292,6 +295,7 @@ Public Class trackingNewBLsReceived
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
             Return 0
         Finally
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
         End Try
         Return 0

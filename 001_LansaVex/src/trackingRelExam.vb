@@ -371,6 +371,7 @@ Public Class trackingRelExam
             End If
         Catch ex As Exception
         Finally
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Function
@@ -422,6 +423,7 @@ Public Class trackingRelExam
         Catch ex As Exception
             Return False
         Finally
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Function
@@ -446,6 +448,7 @@ Public Class trackingRelExam
         Catch ex As Exception
             Return False
         Finally
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Function
@@ -469,6 +472,7 @@ Public Class trackingRelExam
         Catch ex As Exception
             Return False
         Finally
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Function
@@ -501,6 +505,7 @@ Public Class trackingRelExam
             ' Saturday job.
             Return Nothing
         Finally
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Function
@@ -532,6 +537,7 @@ Public Class trackingRelExam
             ' Nothing here is 0, the same result as the foreign-key case above.
             Return Nothing
         Finally
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Function
@@ -563,6 +569,7 @@ Public Class trackingRelExam
         Catch ex As Exception
             Return False
         Finally
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Function
@@ -597,6 +604,7 @@ Public Class trackingRelExam
         Catch ex As Exception
             Return Nothing
         Finally
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Function

@@ -748,6 +748,7 @@ Public Class trackingconsolidation
         Catch ex As Exception
 
         Finally
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         ' Nothing comes back when connect() fails or any exception occurs, while a query with no
@@ -818,6 +819,7 @@ Public Class trackingconsolidation
         Catch ex As Exception
 
         Finally
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         ' Same contract as selecttrackingConsolidation: Nothing on a failed connect or any
@@ -881,6 +883,7 @@ Public Class trackingconsolidation
             ' Return and yields False, the Boolean default.
             Return False
         Finally
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Function
@@ -908,6 +911,7 @@ Public Class trackingconsolidation
         Catch ex As Exception
             Return False
         Finally
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Function
@@ -934,6 +938,7 @@ Public Class trackingconsolidation
         Catch ex As Exception
             Return False
         Finally
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Function
@@ -961,6 +966,7 @@ Public Class trackingconsolidation
         Catch ex As Exception
             Return False
         Finally
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Function
@@ -995,6 +1001,7 @@ Public Class trackingconsolidation
             Return Nothing
 
         Finally
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -1037,6 +1044,7 @@ Public Class trackingconsolidation
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
             Return 0
         Finally
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
 
         End Try

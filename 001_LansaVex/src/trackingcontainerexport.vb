@@ -437,6 +437,7 @@ Public Class trackingcontainerexport
         Catch ex As Exception
 
         Finally
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         ' Reached when connect() fails or any row throws, for example a NULL column that cannot
@@ -486,6 +487,7 @@ Public Class trackingcontainerexport
         Catch ex As Exception
 
         Finally
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         ' Same as selecttrackingContainerExport: Nothing means failure, an empty list means no
@@ -572,6 +574,7 @@ Public Class trackingcontainerexport
         Catch ex As Exception
             Return False
         Finally
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Function
@@ -598,6 +601,7 @@ Public Class trackingcontainerexport
         Catch ex As Exception
             Return False
         Finally
+            If e.Connection IsNot Nothing Then e.Connection.Close()
             e.Dispose()
         End Try
 
@@ -639,6 +643,7 @@ Public Class trackingcontainerexport
         Catch ex As Exception
             Return Nothing
         Finally
+            If e.Connection IsNot Nothing Then e.Connection.Close()
             e.Dispose()
         End Try
         Return Nothing
@@ -679,6 +684,7 @@ Public Class trackingcontainerexport
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
             Return 0
         Finally
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return 0

@@ -243,6 +243,7 @@ Imports System.Globalization
         Catch ex As Exception
 
         Finally
+            If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             mycommand.Dispose()
         End Try
 
@@ -325,6 +326,7 @@ Imports System.Globalization
         Catch ex As Exception
             RES = False
         Finally
+            If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             mycommand.Dispose()
         End Try
 
@@ -360,6 +362,7 @@ Imports System.Globalization
             MsgBox(er.Message, MsgBoxStyle.Exclamation, "")
             Return 0
         Finally
+            If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             mycommand.Dispose()
         End Try
         Return 0

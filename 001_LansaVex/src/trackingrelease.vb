@@ -474,6 +474,7 @@
             End If
         Catch ex As Exception
         Finally
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -534,6 +535,7 @@
 
             Return False
         Finally
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             
 
             cmd.Dispose()
@@ -565,6 +567,7 @@
 
             Return False
         Finally
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
 
 
             cmd.Dispose()
@@ -597,6 +600,7 @@
 
             Return False
         Finally
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
 
 
             cmd.Dispose()
@@ -635,6 +639,7 @@
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
             Return 0
         Finally
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return 0

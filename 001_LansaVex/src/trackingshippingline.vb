@@ -330,6 +330,7 @@ Public Class trackingshippingline
         Catch ex As Exception
             Return Nothing
         Finally
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Function
@@ -377,6 +378,7 @@ Public Class trackingshippingline
         Catch ex As Exception
             Return False
         Finally
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Function
@@ -412,6 +414,7 @@ Public Class trackingshippingline
         Catch ex As Exception
             Return Nothing
         Finally
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Function
@@ -437,6 +440,7 @@ Public Class trackingshippingline
         Catch ex As Exception
             Return False
         Finally
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Function
@@ -468,6 +472,7 @@ Public Class trackingshippingline
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
             Return 0
         Finally
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         ' A MySqlException with any number other than 1451 shows nothing and ends here with 0.

@@ -165,6 +165,7 @@ Public Class trackingtransportedcontainers
             End If
         Catch ex As Exception
         Finally
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
         End Try
         Return Nothing
@@ -201,6 +202,7 @@ Public Class trackingtransportedcontainers
         Catch ex As Exception
             Return False
         Finally
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
         End Try
     End Function
@@ -235,6 +237,7 @@ Public Class trackingtransportedcontainers
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
             Return 0
         Finally
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
         End Try
         Return 0

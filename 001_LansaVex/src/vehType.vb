@@ -57,6 +57,7 @@ Public Class vehType
             MsgBox(ex.Message)
             Return Nothing
         Finally
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing

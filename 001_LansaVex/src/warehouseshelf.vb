@@ -224,6 +224,7 @@ IFNULL(currencysymbol,'') AS currencysymbol, TaxtableID,ShelfTypeQty,Unitmeasure
         Catch ex As Exception
 
         Finally
+            If cmdnx.Connection IsNot Nothing Then cmdnx.Connection.Close()
             cmdnx.Dispose()
 
         End Try
@@ -263,6 +264,7 @@ IFNULL(currencysymbol,'') AS currencysymbol, TaxtableID,ShelfTypeQty,Unitmeasure
         Catch ex As Exception
 
         Finally
+            If cmdnx.Connection IsNot Nothing Then cmdnx.Connection.Close()
             cmdnx.Dispose()
         End Try
         Return Nothing
@@ -305,6 +307,7 @@ IFNULL(currencysymbol,'') AS currencysymbol, TaxtableID,ShelfTypeQty,Unitmeasure
         Catch ex As Exception
 
         Finally
+            If cmdnx.Connection IsNot Nothing Then cmdnx.Connection.Close()
             cmdnx.Dispose()
         End Try
         Return Nothing
@@ -348,6 +351,7 @@ IFNULL(currencysymbol,'') AS currencysymbol, TaxtableID,ShelfTypeQty,Unitmeasure
         Catch ex As Exception
 
         Finally
+            If cmdnx.Connection IsNot Nothing Then cmdnx.Connection.Close()
             cmdnx.Dispose()
         End Try
         Return Nothing
@@ -387,6 +391,7 @@ IFNULL(currencysymbol,'') AS currencysymbol, TaxtableID,ShelfTypeQty,Unitmeasure
         Catch ex As Exception
             Return False
         Finally
+            If cmdnx.Connection IsNot Nothing Then cmdnx.Connection.Close()
             cmdnx.Dispose()
         End Try
 
@@ -420,6 +425,7 @@ IFNULL(currencysymbol,'') AS currencysymbol, TaxtableID,ShelfTypeQty,Unitmeasure
             MsgBox(ex.Message, vbExclamation, "")
             Return False
         Finally
+            If cmdnx.Connection IsNot Nothing Then cmdnx.Connection.Close()
             cmdnx.Dispose()
         End Try
         Return False

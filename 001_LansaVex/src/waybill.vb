@@ -419,6 +419,7 @@ Public Class waybill
             End Select
             Return Nothing
         Finally
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
 
         End Try
@@ -581,6 +582,7 @@ Public Class waybill
             End Select
             Return Nothing
         Finally
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -646,6 +648,7 @@ Public Class waybill
             End Select
             Return Nothing
         Finally
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -715,6 +718,7 @@ Public Class waybill
             End Select
             Return Nothing
         Finally
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -783,6 +787,7 @@ Public Class waybill
             End Select
             Return Nothing
         Finally
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -850,6 +855,7 @@ Public Class waybill
             End Select
             Return Nothing
         Finally
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -918,6 +924,7 @@ Public Class waybill
             End Select
             Return Nothing
         Finally
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing

@@ -157,6 +157,7 @@ Public Class yard
             End If
         Catch ex As Exception
         Finally
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -190,6 +191,7 @@ Public Class yard
             End If
         Catch ex As Exception
         Finally
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -219,6 +221,7 @@ Public Class yard
             End If
         Catch ex As Exception
         Finally
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -246,6 +249,7 @@ Public Class yard
         Catch ex As Exception
             Return False
         Finally
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
 
@@ -276,6 +280,7 @@ Public Class yard
             MsgBox(ex.Message, vbExclamation + vbOKOnly, "")
             Return False
         Finally
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return 0
