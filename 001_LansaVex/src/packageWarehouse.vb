@@ -28,7 +28,7 @@ Partial Public Class package
                     .Parameters.AddWithValue("pplaceofdelivery", Me.placeofdelivery)
                     .Parameters.AddWithValue("pplaceofreceipt", ti.ToTitleCase(Me.placeofreceipt))
                     .Parameters.AddWithValue("ppackagestatus", Me.packagestatus)
-                    .Parameters.AddWithValue("pweight", Me.weight)
+                    .Parameters.AddWithValue("pweight", Me._weight)
                     .Parameters.AddWithValue("pNoOfPkgs", Me.NoOfPkgs)
                     .Parameters.AddWithValue("pSerialNo", Me.SerialNumber)
                     .Parameters.AddWithValue("pShelfID", If(Me.Shelf Is Nothing, 0, Me.Shelf.WarehouseshelfID))

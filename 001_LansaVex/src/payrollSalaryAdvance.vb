@@ -177,7 +177,7 @@ Imports System.Globalization
                     .Parameters.AddWithValue("pSalaryAdvancepaid", Me.SalaryAdvancepaid)
                     .Parameters.AddWithValue("pSalaryAdvancedate", Me.SalaryAdvanceDate)
                     .Parameters.AddWithValue("pdatepaid", Me.DatePaid)
-                    .Parameters.AddWithValue("puser", Me.user)
+                    .Parameters.AddWithValue("puser", Me.user.userid)
                     .Parameters.AddWithValue("pnotes", Me.Notes)
                     .Parameters.AddWithValue("ppaymode", Me.Paymode)
 
@@ -672,10 +672,12 @@ Imports System.Globalization
             End If
         Catch mysqlex As MySqlException
             ' MySQL error 1451 is the foreign-key failure raised when other rows still reference
-            ' this one. Any other MySqlException shows nothing, and the function returns 0 at the
+            ' this one. Any other MySqlException shows its message, and the function returns 0 at the
             ' end.
             If mysqlex.Number = 1451 Then
                 MsgBox("idf in use", MsgBoxStyle.Critical, "Cannot delete")
+            Else
+                MsgBox(mysqlex.Message, MsgBoxStyle.Exclamation, "")
             End If
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")

@@ -282,10 +282,7 @@ Public Class registerschooldetail
                     Dim lists As New ArrayList
                     Dim rd As MySqlDataReader = .ExecuteReader()
                     While rd.Read
-                        ' A null client id or tax becomes a single space string rather than
-                        ' DBNull. IIf evaluates both branches, which is harmless here because both
-                        ' are plain reads.
-                        Dim obj As New registerschool(rd("registerschooldetailid"), rd("registerschoolchargedescription"), rd("registerschoolamount"), rd("registerschoolproject.projectid"), IIf(rd("registerschoolclientid") Is DBNull.Value, " ", rd("registerschoolclientid")), IIf(rd("registerschooltax") Is DBNull.Value, " ", rd("registerschooltax")), rd("registerschoolchargetype"), "", #12:00:00 AM#, Nothing, "", Nothing, "", Nothing, "", "")
+                        Dim obj As New registerschool(rd("registerschooldetailid"), rd("registerschoolamount"), New project(rd("registerschoolproject.projectid")))
 
                         lists.Add(obj)
                     End While
@@ -392,7 +389,7 @@ Public Class registerschooldetail
                         ' Column names here come from the selectpackageregisterschool result set
                         ' and must match it exactly, including the qualified name
                         ' "project.projectid".
-                        Dim obj As New registerschool(rd("registerschooldetailid"), rd("chargedescription"), rd("chargeamount"), rd("project.projectid"), rd("clientid"), rd("chargetax"), rd("chargetype"), "", #12:00:00 AM#, Nothing, "", Nothing, "", Nothing, "", "")
+                        Dim obj As New registerschool(rd("registerschooldetailid"), rd("chargeamount"), New project(rd("project.projectid")))
 
                         lists.Add(obj)
                     End While

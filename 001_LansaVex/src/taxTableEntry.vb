@@ -140,9 +140,7 @@ Imports System.Globalization
                     ' The name is title-cased first. "value added tax" becomes "Value Added Tax",
                     ' and all-caps words stay as they are, so "VAT levy" becomes "VAT Levy".
                     .Parameters.AddWithValue("ptaxName", titlecase.ToTitleCase(taxName))
-                    ' This procedure receives the taxTable object itself, unlike the other
-                    ' methods, which pass taxTable.taxTableID.
-                    .Parameters.AddWithValue("ptaxTable", taxTable)
+                    .Parameters.AddWithValue("ptaxTable", If(taxTable Is Nothing, Nothing, CObj(taxTable.taxTableID)))
                     .Parameters.AddWithValue("ptaxValue", taxValue)
                     .Parameters.AddWithValue("pwht", wht)
                     .Parameters.AddWithValue("pAccountId", Account.accountId)
