@@ -115,7 +115,7 @@ Public Class WaybillPackage
                     Dim WaybillPackagelist As New ArrayList
                     Dim dr As MySqlDataReader = .ExecuteReader
                     While dr.Read
-                        Dim WaybillPackage As New WaybillPackage(CType(dr("WaybillPackageid"), Int32), CType(dr("Waybill"), waybill), CType(dr("WaybillPackagedescription"), outgoingitem))
+                        Dim WaybillPackage As New WaybillPackage(CType(dr("WaybillPackageid"), Int32), Nothing, Nothing)
                         WaybillPackagelist.Add(WaybillPackage)
                     End While
                     dr.Close()
@@ -144,7 +144,7 @@ Public Class WaybillPackage
                     Dim dr As MySqlDataReader = .ExecuteReader
                     Dim WaybillPackagelist As New ArrayList
                     While dr.Read
-                        Dim WaybillPackage As New WaybillPackage(CType(dr("WaybillPackageid"), Int32), CType(dr("Waybill"), waybill), CType(dr("WaybillPackagedescription"), outgoingitem))
+                        Dim WaybillPackage As New WaybillPackage(CType(dr("WaybillPackageid"), Int32), Nothing, Nothing)
                         WaybillPackagelist.Add(WaybillPackage)
                     End While
                     dr.Close()

@@ -103,10 +103,10 @@ Public Class employeepromotion
 
                     Do While rd.Read
                         Dim promotion As New employeepromotion(CInt(rd("PromotionId")),
-                                                   CType(rd("EmployeeId"), employee),
+                                                   New employee(CInt(rd("EmployeeId"))),
                                                    CDate(rd("DatePromoted")),
-                                                   CType(rd("NewPositionId"), employeeposition),
-                                                   CType(rd("OldPositionId"), employeeposition))
+                                                   New employeeposition(CInt(rd("NewPositionId"))),
+                                                   New employeeposition(CInt(rd("OldPositionId"))))
 
                         ar.Add(promotion)
                     Loop
