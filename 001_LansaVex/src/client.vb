@@ -1696,10 +1696,11 @@ Public Class client
             ' 1451 is MySQL's error for deleting a row that a foreign key still references. This
             ' catch must stay above the general Exception catch, because a MySqlException would
             ' otherwise be taken by that one. After the message the function falls through with no
-            ' Return and yields 0. Any other MySqlException also yields 0, with no message.
+            ' Return and yields 0. Any other MySqlException shows its message and also yields 0.
             If myerror.Number = 1451 Then
                 MsgBox("Client is linked to a consolidation", vbCritical, "Cannot delete")
-
+            Else
+                MsgBox(myerror.Message, vbExclamation, "")
             End If
         Catch ex As Exception
             MsgBox(ex.Message, vbExclamation, "")

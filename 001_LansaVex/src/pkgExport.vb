@@ -588,10 +588,12 @@ Public Class pkgExport
             End If
         Catch ex As MySql.Data.MySqlClient.MySqlException
             ' 1451 is MySQL's foreign-key refusal to delete a row that other rows still reference.
-            ' This Catch takes every MySqlException, so the generic Catch below never sees them.
-            ' All of them end with the function's default return of 0.
+            ' This Catch takes every MySqlException, so the generic Catch below never sees them;
+            ' one other than 1451 shows its message. All of them end with the default return of 0.
             If ex.Number = 1451 Then
                 MsgBox("pkgexport is linked to a consolidation", MsgBoxStyle.Critical, "Cannot delete")
+            Else
+                MsgBox(ex.Message, vbExclamation, "")
             End If
         Catch ex As Exception
             MsgBox(ex.Message, vbExclamation, "")
@@ -748,6 +750,8 @@ Public Class pkgExport
         Catch ex As MySql.Data.MySqlClient.MySqlException
             If ex.Number = 1451 Then
                 MsgBox("pkgexport is linked to a consolidation", MsgBoxStyle.Critical, "Cannot delete")
+            Else
+                MsgBox(ex.Message, vbExclamation, "")
             End If
         Catch ex As Exception
             MsgBox(ex.Message, vbExclamation, "")

@@ -629,9 +629,11 @@ Imports System.Globalization
             End If
         Catch ex As MySqlException
             ' MySQL error 1451 is the foreign-key error raised when deleting a row that another
-            ' table still references. Any other MySqlException is swallowed without a message.
+            ' table still references. Any other MySqlException shows its own message.
             If ex.Number = 1451 Then
                 MsgBox("Agent linked to a consolidation", MsgBoxStyle.Critical, "Cannot delete")
+            Else
+                MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
             End If
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")

@@ -516,9 +516,11 @@ Imports MySql.Data.MySqlClient
             ' This handler must stay before the general Exception one, because VB runs the first
             ' Catch that matches. MySQL error 1451 is the foreign-key refusal to delete a row
             ' still referenced elsewhere, shown here as a consolidation link. Every MySQL error,
-            ' 1451 or not, falls through to return 0, and errors other than 1451 show no message.
+            ' 1451 or not, falls through to return 0, and errors other than 1451 show their message.
             If myerror.Number = 1451 Then
                 MsgBox("Shipping Line linked to a consolidation", MsgBoxStyle.Critical, "Cannot delete")
+            Else
+                MsgBox(myerror.Message, MsgBoxStyle.Exclamation, "")
             End If
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")

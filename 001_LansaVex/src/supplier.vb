@@ -877,8 +877,8 @@ Public Class supplier
             End If
         Catch ex As MySqlException
             ' 1451 is MySQL's foreign key error for deleting a parent row that other rows still
-            ' reference; any other MySqlException number shows no message and still yields 0.
-            If ex.Number = 1451 Then MsgBox("Client is linked to a consolidation", MsgBoxStyle.Critical, "Cannot delete")
+            ' reference; any other MySqlException number shows its message and still yields 0.
+            If ex.Number = 1451 Then MsgBox("Client is linked to a consolidation", MsgBoxStyle.Critical, "Cannot delete") Else MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "")
             Return 0

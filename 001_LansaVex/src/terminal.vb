@@ -274,9 +274,11 @@ Public Class terminal
             End If
         Catch ex As MySqlException
             ' MySQL error 1451 means the row is still referenced by a foreign key, so the terminal
-            ' is in use. Other MySQL errors are dropped silently and return 0.
+            ' is in use. Other MySQL errors show their message and return 0.
             If ex.Number = 1451 Then
                 MsgBox("Terminal in use", MsgBoxStyle.Critical, "Cannot delete")
+            Else
+                MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
             End If
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")

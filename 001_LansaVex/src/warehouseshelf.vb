@@ -417,9 +417,11 @@ IFNULL(currencysymbol,'') AS currencysymbol, TaxtableID,ShelfTypeQty,Unitmeasure
             End If
         Catch ex As MySqlException
             ' MySQL error 1451 is a foreign-key violation: another row still references this
-            ' shelf. Other MySQL errors return 0 without a message.
+            ' shelf. Other MySQL errors show their message and return 0.
             If ex.Number = 1451 Then
                 MsgBox("warehouseshelf in use", vbCritical, "Cannot delete")
+            Else
+                MsgBox(ex.Message, vbExclamation, "")
             End If
         Catch ex As Exception
             MsgBox(ex.Message, vbExclamation, "")

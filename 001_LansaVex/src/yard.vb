@@ -274,8 +274,8 @@ Public Class yard
             End If
         Catch mx As MySql.Data.MySqlClient.MySqlException
             ' MySQL error 1451 is a foreign key refusal, meaning other rows still reference this
-            ' yard. Other database errors pass without a message.
-            If mx.Number = 1451 Then MsgBox("yard in use", vbCritical + vbOKOnly, "Cannot delete")
+            ' yard. Other database errors show their message.
+            If mx.Number = 1451 Then MsgBox("yard in use", vbCritical + vbOKOnly, "Cannot delete") Else MsgBox(mx.Message, vbExclamation + vbOKOnly, "")
         Catch ex As Exception
             MsgBox(ex.Message, vbExclamation + vbOKOnly, "")
             Return False
