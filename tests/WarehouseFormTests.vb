@@ -23,27 +23,36 @@ Public Class WarehouseFormTests
         Return TestData.Insert("INSERT INTO norrarix (oceanmasterid, clientid, HouseBillOfLading) VALUES (@p0, @p1, @p2)", master, clientId, bl)
     End Function
 
-    <Fact>
-    Public Sub AddPackage_ReceivesAPackageOnAHouseAndListsIt()
+    ' On a machine that writes decimals with a comma, the weight keeps its fraction.
+    <Theory>
+    <InlineData("en-US", "120")>
+    <InlineData("de-DE", "120,5")>
+    Public Sub AddPackage_ReceivesAPackageOnAHouseAndListsIt(culture As String, weight As String)
         TestDatabase.Use()
         Dim bl As String = Unique("HBL")
         Dim client As String = Unique("MELCOM ")
         House(bl, client)
-        Using f As New FreightUI.AddPackage(True)
-            Quietly(Sub() f.Show())
-            Ctl(Of Control)(f, "txtBL").Text = bl
-            Quietly(Sub() Click(f, "btnBLOK"))
-            PickItem(f, "cboHseBL", client)
-            Quietly(Sub() Click(f, "btnAddPackage"))
-            Ctl(Of Control)(f, "txtDescription").Text = "Television sets"
-            Ctl(Of Control)(f, "txtWeight").Text = "120"
-            Ctl(Of NumericUpDown)(f, "nudNoOfPkgs").Value = 3
-            Quietly(Sub() Click(f, "btnAddPackage"))
-            Assert.Equal("Save Successful", Ctl(Of Label)(f, "lblSaveResults").Text)
-            Dim row As ListViewItem = Assert.Single(Ctl(Of ListView)(f, "lvResults").Items.Cast(Of ListViewItem)())
-            Assert.Equal({"TELEVISION SETS", "120", "3", bl, client.ToUpper},
-                         {row.SubItems(2).Text, CDec(row.SubItems(7).Text).ToString("0"), row.SubItems(8).Text, row.SubItems(10).Text, row.SubItems(16).Text.ToUpper})
-        End Using
+        Dim machine As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo(culture)
+        Try
+            Using f As New FreightUI.AddPackage(True)
+                Quietly(Sub() f.Show())
+                Ctl(Of Control)(f, "txtBL").Text = bl
+                Quietly(Sub() Click(f, "btnBLOK"))
+                PickItem(f, "cboHseBL", client)
+                Quietly(Sub() Click(f, "btnAddPackage"))
+                Ctl(Of Control)(f, "txtDescription").Text = "Television sets"
+                Ctl(Of Control)(f, "txtWeight").Text = weight
+                Ctl(Of NumericUpDown)(f, "nudNoOfPkgs").Value = 3
+                Quietly(Sub() Click(f, "btnAddPackage"))
+                Assert.Equal("Save Successful", Ctl(Of Label)(f, "lblSaveResults").Text)
+                Dim row As ListViewItem = Assert.Single(Ctl(Of ListView)(f, "lvResults").Items.Cast(Of ListViewItem)())
+                Assert.Equal({"TELEVISION SETS", CDec(weight), "3", bl, client.ToUpper},
+                             {row.SubItems(2).Text, CDec(row.SubItems(7).Text), row.SubItems(8).Text, row.SubItems(10).Text, row.SubItems(16).Text.ToUpper})
+            End Using
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = machine
+        End Try
     End Sub
 
     <Fact>
