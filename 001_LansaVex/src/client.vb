@@ -295,6 +295,7 @@ Public Class client
             MsgBox(ex.Message)
             Return False
         Finally
+            If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             mycommand.Dispose()
         End Try
     End Function
@@ -331,6 +332,7 @@ Public Class client
             MsgBox(ex.Message)
             Return False
         Finally
+            If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             mycommand.Dispose()
         End Try
     End Function
@@ -354,6 +356,7 @@ Public Class client
             MsgBox(ex.Message)
             Return False
         Finally
+            If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             mycommand.Dispose()
         End Try
     End Function
@@ -379,6 +382,7 @@ Public Class client
             MsgBox(ex.Message)
             Return False
         Finally
+            If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             mycommand.Dispose()
         End Try
     End Function
@@ -403,6 +407,7 @@ Public Class client
             MsgBox(ex.Message)
             Return False
         Finally
+            If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             mycommand.Dispose()
         End Try
     End Function
@@ -1436,6 +1441,7 @@ Public Class client
             MsgBox(ex.Message)
             Return False
         Finally
+            If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             mycommand.Dispose()
         End Try
     End Function
@@ -1472,6 +1478,7 @@ Public Class client
             MsgBox(ex.Message)
             Return False
         Finally
+            If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             mycommand.Dispose()
         End Try
     End Function
@@ -1689,15 +1696,17 @@ Public Class client
             ' 1451 is MySQL's error for deleting a row that a foreign key still references. This
             ' catch must stay above the general Exception catch, because a MySqlException would
             ' otherwise be taken by that one. After the message the function falls through with no
-            ' Return and yields 0. Any other MySqlException also yields 0, with no message.
+            ' Return and yields 0. Any other MySqlException shows its message and also yields 0.
             If myerror.Number = 1451 Then
                 MsgBox("Client is linked to a consolidation", vbCritical, "Cannot delete")
-
+            Else
+                MsgBox(myerror.Message, vbExclamation, "")
             End If
         Catch ex As Exception
             MsgBox(ex.Message, vbExclamation, "")
             Return 0
         Finally
+            If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             mycommand.Dispose()
         End Try
     End Function
@@ -1729,6 +1738,7 @@ Public Class client
             MsgBox(ex.Message, vbExclamation, "")
             Return 0
         Finally
+            If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             mycommand.Dispose()
         End Try
     End Function

@@ -177,7 +177,7 @@ Imports System.Globalization
                     .Parameters.AddWithValue("pSalaryAdvancepaid", Me.SalaryAdvancepaid)
                     .Parameters.AddWithValue("pSalaryAdvancedate", Me.SalaryAdvanceDate)
                     .Parameters.AddWithValue("pdatepaid", Me.DatePaid)
-                    .Parameters.AddWithValue("puser", Me.user)
+                    .Parameters.AddWithValue("puser", Me.user.userid)
                     .Parameters.AddWithValue("pnotes", Me.Notes)
                     .Parameters.AddWithValue("ppaymode", Me.Paymode)
 
@@ -284,6 +284,7 @@ Imports System.Globalization
             End If
         Catch ex As Exception
         Finally
+            If MyCommand.Connection IsNot Nothing Then MyCommand.Connection.Close()
             MyCommand.Dispose()
         End Try
         Return Nothing
@@ -327,6 +328,7 @@ Imports System.Globalization
             End If
         Catch ex As Exception
         Finally
+            If MyCommand.Connection IsNot Nothing Then MyCommand.Connection.Close()
             MyCommand.Dispose()
         End Try
         Return Nothing
@@ -369,6 +371,7 @@ Imports System.Globalization
             End If
         Catch ex As Exception
         Finally
+            If MyCommand.Connection IsNot Nothing Then MyCommand.Connection.Close()
             MyCommand.Dispose()
         End Try
         Return Nothing
@@ -454,6 +457,7 @@ Imports System.Globalization
             End If
         Catch ex As Exception
         Finally
+            If MyCommand.Connection IsNot Nothing Then MyCommand.Connection.Close()
             MyCommand.Dispose()
         End Try
         Return Nothing
@@ -496,6 +500,7 @@ Imports System.Globalization
             End If
         Catch ex As Exception
         Finally
+            If MyCommand.Connection IsNot Nothing Then MyCommand.Connection.Close()
             MyCommand.Dispose()
         End Try
         Return Nothing
@@ -536,6 +541,7 @@ Imports System.Globalization
             End If
         Catch ex As Exception
         Finally
+            If MyCommand.Connection IsNot Nothing Then MyCommand.Connection.Close()
             MyCommand.Dispose()
         End Try
         Return Nothing
@@ -574,6 +580,7 @@ Imports System.Globalization
             End If
         Catch ex As Exception
         Finally
+            If MyCommand.Connection IsNot Nothing Then MyCommand.Connection.Close()
             MyCommand.Dispose()
         End Try
         Return Nothing
@@ -619,6 +626,7 @@ Imports System.Globalization
             ' Any exception gives False with no message, unlike the add methods, which show it.
             Return False
         Finally
+            If MyCommand.Connection IsNot Nothing Then MyCommand.Connection.Close()
             MyCommand.Dispose()
         End Try
     End Function
@@ -664,15 +672,18 @@ Imports System.Globalization
             End If
         Catch mysqlex As MySqlException
             ' MySQL error 1451 is the foreign-key failure raised when other rows still reference
-            ' this one. Any other MySqlException shows nothing, and the function returns 0 at the
+            ' this one. Any other MySqlException shows its message, and the function returns 0 at the
             ' end.
             If mysqlex.Number = 1451 Then
                 MsgBox("idf in use", MsgBoxStyle.Critical, "Cannot delete")
+            Else
+                MsgBox(mysqlex.Message, MsgBoxStyle.Exclamation, "")
             End If
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
             Return 0
         Finally
+            If MyCommand.Connection IsNot Nothing Then MyCommand.Connection.Close()
             MyCommand.Dispose()
         End Try
         Return 0

@@ -153,6 +153,7 @@ Public Class pkgExport
             MsgBox(ex.Message)
             Return False
         Finally
+            If er.Connection IsNot Nothing Then er.Connection.Close()
             er.Dispose()
         End Try
     End Function
@@ -255,6 +256,7 @@ Public Class pkgExport
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
+            If er.Connection IsNot Nothing Then er.Connection.Close()
             er.Dispose()
         End Try
         Return Nothing
@@ -442,6 +444,7 @@ Public Class pkgExport
             MsgBox(ex.Message)
             Return False
         Finally
+            If er.Connection IsNot Nothing Then er.Connection.Close()
             er.Dispose()
         End Try
     End Function
@@ -481,6 +484,7 @@ Public Class pkgExport
             MsgBox(ex.Message)
             Return Nothing
         Finally
+            If er.Connection IsNot Nothing Then er.Connection.Close()
             er.Dispose()
         End Try
     End Function
@@ -521,6 +525,7 @@ Public Class pkgExport
             MsgBox(ex.Message)
             Return Nothing
         Finally
+            If er.Connection IsNot Nothing Then er.Connection.Close()
             er.Dispose()
         End Try
     End Function
@@ -557,6 +562,7 @@ Public Class pkgExport
             MsgBox(ex.Message)
             Return Nothing
         Finally
+            If er.Connection IsNot Nothing Then er.Connection.Close()
             er.Dispose()
         End Try
     End Function
@@ -582,15 +588,18 @@ Public Class pkgExport
             End If
         Catch ex As MySql.Data.MySqlClient.MySqlException
             ' 1451 is MySQL's foreign-key refusal to delete a row that other rows still reference.
-            ' This Catch takes every MySqlException, so the generic Catch below never sees them.
-            ' All of them end with the function's default return of 0.
+            ' This Catch takes every MySqlException, so the generic Catch below never sees them;
+            ' one other than 1451 shows its message. All of them end with the default return of 0.
             If ex.Number = 1451 Then
                 MsgBox("pkgexport is linked to a consolidation", MsgBoxStyle.Critical, "Cannot delete")
+            Else
+                MsgBox(ex.Message, vbExclamation, "")
             End If
         Catch ex As Exception
             MsgBox(ex.Message, vbExclamation, "")
             Return 0
         Finally
+            If er.Connection IsNot Nothing Then er.Connection.Close()
             er.Dispose()
         End Try
 
@@ -643,6 +652,7 @@ Public Class pkgExport
                     Return False
             End Select
         Finally
+            If er.Connection IsNot Nothing Then er.Connection.Close()
             er.Dispose()
         End Try
 
@@ -714,6 +724,7 @@ Public Class pkgExport
             MsgBox(ex.Message)
             Return False
         Finally
+            If er.Connection IsNot Nothing Then er.Connection.Close()
             er.Dispose()
         End Try
     End Function
@@ -739,11 +750,14 @@ Public Class pkgExport
         Catch ex As MySql.Data.MySqlClient.MySqlException
             If ex.Number = 1451 Then
                 MsgBox("pkgexport is linked to a consolidation", MsgBoxStyle.Critical, "Cannot delete")
+            Else
+                MsgBox(ex.Message, vbExclamation, "")
             End If
         Catch ex As Exception
             MsgBox(ex.Message, vbExclamation, "")
             Return 0
         Finally
+            If er.Connection IsNot Nothing Then er.Connection.Close()
             er.Dispose()
         End Try
 

@@ -153,6 +153,7 @@ Public Class pkgReExportDriver
             MsgBox(ex.Message)
             Return False
         Finally
+            If sqlCmd.Connection IsNot Nothing Then sqlCmd.Connection.Close()
             sqlCmd.Dispose()
         End Try
     End Function
@@ -179,6 +180,7 @@ Public Class pkgReExportDriver
             MsgBox(ex.Message)
             Return False
         Finally
+            If sqlCmd.Connection IsNot Nothing Then sqlCmd.Connection.Close()
             sqlCmd.Dispose()
         End Try
     End Function
@@ -207,6 +209,7 @@ Public Class pkgReExportDriver
             MsgBox(ex.Message)
             Return False
         Finally
+            If sqlCmd.Connection IsNot Nothing Then sqlCmd.Connection.Close()
             sqlCmd.Dispose()
         End Try
     End Function
@@ -328,6 +331,7 @@ Public Class pkgReExportDriver
             MsgBox(ex.Message)
             Return Nothing
         Finally
+            If sqlCmd.Connection IsNot Nothing Then sqlCmd.Connection.Close()
             sqlCmd.Dispose()
         End Try
         Return Nothing
@@ -354,6 +358,7 @@ Public Class pkgReExportDriver
             MsgBox(ex.Message)
             Return False
         Finally
+            If sqlCmd.Connection IsNot Nothing Then sqlCmd.Connection.Close()
             sqlCmd.Dispose()
         End Try
     End Function
@@ -387,6 +392,7 @@ Public Class pkgReExportDriver
             MsgBox(ex.Message)
             Return Nothing
         Finally
+            If sqlCmd.Connection IsNot Nothing Then sqlCmd.Connection.Close()
             sqlCmd.Dispose()
         End Try
         Return Nothing
@@ -418,6 +424,7 @@ Public Class pkgReExportDriver
             MsgBox(ex.Message)
             Return Nothing
         Finally
+            If sqlCmd.Connection IsNot Nothing Then sqlCmd.Connection.Close()
             sqlCmd.Dispose()
         End Try
         Return Nothing
@@ -438,7 +445,7 @@ Public Class pkgReExportDriver
                     Dim myarray As New ArrayList
                     sqlDr = .ExecuteReader
                     While sqlDr.Read
-                        Dim pkgDrv As New pkgReExportDriver(sqlDr("driverid"), , sqlDr("pkgDrivervehiclenumber"), sqlDr("pkgDriverdrivername"))
+                        Dim pkgDrv As New pkgReExportDriver(sqlDr("driverid"), sqlDr("pkgDrivervehiclenumber"), sqlDr("pkgDriverdrivername"))
                         myarray.Add(pkgDrv)
                     End While
                     sqlDr.Close()
@@ -450,6 +457,7 @@ Public Class pkgReExportDriver
             MsgBox(ex.Message)
             Return Nothing
         Finally
+            If sqlCmd.Connection IsNot Nothing Then sqlCmd.Connection.Close()
             sqlCmd.Dispose()
         End Try
         Return Nothing
@@ -476,14 +484,17 @@ Public Class pkgReExportDriver
         Catch er As MySqlException
             ' MySQL error 1451 means a foreign key blocks the delete because other rows still
             ' reference this driver. That case shows a "Cannot delete" box. Other MySQL errors
-            ' show no message, and both paths fall through to return "0".
+            ' show their message, and both paths fall through to return "0".
             If er.Number = 1451 Then
                 MsgBox(er.Message, MsgBoxStyle.Critical, "Cannot delete")
+            Else
+                MsgBox(er.Message, MsgBoxStyle.Exclamation, "")
             End If
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
             Return 0
         Finally
+            If sqlCmd.Connection IsNot Nothing Then sqlCmd.Connection.Close()
             sqlCmd.Dispose()
         End Try
         Return 0

@@ -93,6 +93,7 @@ Public Class pkgReExportVehicle
             MsgBox(ex.Message)
             Return False
         Finally
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
         End Try
     End Function
@@ -118,6 +119,7 @@ Public Class pkgReExportVehicle
             MsgBox(ex.Message)
             Return False
         Finally
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
         End Try
     End Function
@@ -145,6 +147,7 @@ Public Class pkgReExportVehicle
             MsgBox(ex.Message)
             Return False
         Finally
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
         End Try
     End Function
@@ -254,6 +257,7 @@ Public Class pkgReExportVehicle
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
         End Try
         ' Reached on error or when connect() fails.
@@ -277,6 +281,7 @@ Public Class pkgReExportVehicle
             MsgBox(ex.Message)
             Return False
         Finally
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
         End Try
     End Function
@@ -305,6 +310,7 @@ Public Class pkgReExportVehicle
             MsgBox(ex.Message)
 
         Finally
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
         End Try
     End Function
@@ -335,6 +341,7 @@ Public Class pkgReExportVehicle
             MsgBox(ex.Message)
 
         Finally
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
         End Try
     End Function
@@ -354,8 +361,8 @@ Public Class pkgReExportVehicle
                     Dim arData As New ArrayList
                     Dim dr As MySqlDataReader = .ExecuteReader
                     Do While dr.Read
-                        Dim emp As New pkgReExportDriver(CType(dr("driverid"), Integer), "", CType(dr("pkgDrivervehiclenumber"), String),
-                                                         CType(dr("pkgDriverdrivername"), String), Nothing, "", Nothing)
+                        Dim emp As New pkgReExportDriver(CType(dr("driverid"), Integer), CType(dr("pkgDrivervehiclenumber"), String),
+                                                         CType(dr("pkgDriverdrivername"), String), "", Nothing, "", Nothing)
                         arData.Add(emp)
                     Loop
                     dr.Close()
@@ -366,6 +373,7 @@ Public Class pkgReExportVehicle
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
         End Try
         Return Nothing
@@ -393,6 +401,7 @@ Public Class pkgReExportVehicle
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
             Return 0
         Finally
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
         End Try
         Return 0

@@ -265,6 +265,7 @@ Imports MySql.Data.MySqlClient
         Catch ex As Exception
 
         Finally
+            If scmd.Connection IsNot Nothing Then scmd.Connection.Close()
             scmd.Dispose()
         End Try
         ' Reached on any failure, with no message shown. Callers get Nothing rather than an empty
@@ -306,6 +307,7 @@ Imports MySql.Data.MySqlClient
             End If
         Catch ex As Exception
         Finally
+            If scmd.Connection IsNot Nothing Then scmd.Connection.Close()
             scmd.Dispose()
         End Try
         Return Nothing
@@ -346,6 +348,7 @@ Imports MySql.Data.MySqlClient
             End If
         Catch ex As Exception
         Finally
+            If scmd.Connection IsNot Nothing Then scmd.Connection.Close()
             scmd.Dispose()
         End Try
         Return Nothing
@@ -386,6 +389,7 @@ Imports MySql.Data.MySqlClient
             End If
         Catch ex As Exception
         Finally
+            If scmd.Connection IsNot Nothing Then scmd.Connection.Close()
             scmd.Dispose()
         End Try
         Return Nothing
@@ -421,6 +425,7 @@ Imports MySql.Data.MySqlClient
             MsgBox(ex.Message)
             Return False
         Finally
+            If scmd.Connection IsNot Nothing Then scmd.Connection.Close()
             scmd.Dispose()
         End Try
         Return False
@@ -511,9 +516,11 @@ Imports MySql.Data.MySqlClient
             ' This handler must stay before the general Exception one, because VB runs the first
             ' Catch that matches. MySQL error 1451 is the foreign-key refusal to delete a row
             ' still referenced elsewhere, shown here as a consolidation link. Every MySQL error,
-            ' 1451 or not, falls through to return 0, and errors other than 1451 show no message.
+            ' 1451 or not, falls through to return 0, and errors other than 1451 show their message.
             If myerror.Number = 1451 Then
                 MsgBox("Shipping Line linked to a consolidation", MsgBoxStyle.Critical, "Cannot delete")
+            Else
+                MsgBox(myerror.Message, MsgBoxStyle.Exclamation, "")
             End If
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")

@@ -190,6 +190,7 @@ Public Class supplier
             MsgBox(ex.Message)
             Return False
         Finally
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
         End Try
     End Function
@@ -221,6 +222,7 @@ Public Class supplier
             MsgBox(ex.Message)
             Return False
         Finally
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
         End Try
     End Function
@@ -291,6 +293,7 @@ Public Class supplier
             ' failure or no connection, an empty list means no match.
             Return Nothing
         Finally
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
         End Try
         Return Nothing
@@ -460,6 +463,7 @@ Public Class supplier
         Catch ex As Exception
 
         Finally
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
         End Try
         Return Nothing
@@ -733,6 +737,7 @@ Public Class supplier
             MsgBox(ex.Message)
             Return False
         Finally
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
         End Try
     End Function
@@ -760,6 +765,7 @@ Public Class supplier
             MsgBox(ex.Message)
             Return Nothing
         Finally
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
         End Try
         Return Nothing
@@ -813,6 +819,7 @@ Public Class supplier
             MsgBox(ex.Message)
             Return Nothing
         Finally
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
         End Try
         Return Nothing
@@ -844,6 +851,7 @@ Public Class supplier
             MsgBox(ex.Message)
             Return Nothing
         Finally
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
         End Try
         Return Nothing
@@ -869,12 +877,13 @@ Public Class supplier
             End If
         Catch ex As MySqlException
             ' 1451 is MySQL's foreign key error for deleting a parent row that other rows still
-            ' reference; any other MySqlException number shows no message and still yields 0.
-            If ex.Number = 1451 Then MsgBox("Client is linked to a consolidation", MsgBoxStyle.Critical, "Cannot delete")
+            ' reference; any other MySqlException number shows its message and still yields 0.
+            If ex.Number = 1451 Then MsgBox("Client is linked to a consolidation", MsgBoxStyle.Critical, "Cannot delete") Else MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "")
             Return 0
         Finally
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
         End Try
     End Function
@@ -1084,6 +1093,7 @@ Public Class supplier
             MsgBox(ex.Message)
             Return Nothing
         Finally
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
         End Try
         Return Nothing
@@ -1115,6 +1125,7 @@ Public Class supplier
             MsgBox(ex.Message)
             Return Nothing
         Finally
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
         End Try
         Return Nothing

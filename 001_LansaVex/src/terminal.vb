@@ -163,6 +163,7 @@ Public Class terminal
             End If
         Catch ex As Exception
         Finally
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
         End Try
         Return Nothing
@@ -192,6 +193,7 @@ Public Class terminal
             End If
         Catch ex As Exception
         Finally
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
         End Try
         Return Nothing
@@ -220,6 +222,7 @@ Public Class terminal
             End If
         Catch ex As Exception
         Finally
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
         End Try
         Return Nothing
@@ -248,6 +251,7 @@ Public Class terminal
         Catch ex As Exception
             Return False
         Finally
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
         End Try
     End Function
@@ -270,14 +274,17 @@ Public Class terminal
             End If
         Catch ex As MySqlException
             ' MySQL error 1451 means the row is still referenced by a foreign key, so the terminal
-            ' is in use. Other MySQL errors are dropped silently and return 0.
+            ' is in use. Other MySQL errors show their message and return 0.
             If ex.Number = 1451 Then
                 MsgBox("Terminal in use", MsgBoxStyle.Critical, "Cannot delete")
+            Else
+                MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
             End If
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
             Return False
         Finally
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
         End Try
         Return False

@@ -224,6 +224,7 @@ IFNULL(currencysymbol,'') AS currencysymbol, TaxtableID,ShelfTypeQty,Unitmeasure
         Catch ex As Exception
 
         Finally
+            If cmdnx.Connection IsNot Nothing Then cmdnx.Connection.Close()
             cmdnx.Dispose()
 
         End Try
@@ -263,6 +264,7 @@ IFNULL(currencysymbol,'') AS currencysymbol, TaxtableID,ShelfTypeQty,Unitmeasure
         Catch ex As Exception
 
         Finally
+            If cmdnx.Connection IsNot Nothing Then cmdnx.Connection.Close()
             cmdnx.Dispose()
         End Try
         Return Nothing
@@ -305,6 +307,7 @@ IFNULL(currencysymbol,'') AS currencysymbol, TaxtableID,ShelfTypeQty,Unitmeasure
         Catch ex As Exception
 
         Finally
+            If cmdnx.Connection IsNot Nothing Then cmdnx.Connection.Close()
             cmdnx.Dispose()
         End Try
         Return Nothing
@@ -348,6 +351,7 @@ IFNULL(currencysymbol,'') AS currencysymbol, TaxtableID,ShelfTypeQty,Unitmeasure
         Catch ex As Exception
 
         Finally
+            If cmdnx.Connection IsNot Nothing Then cmdnx.Connection.Close()
             cmdnx.Dispose()
         End Try
         Return Nothing
@@ -387,6 +391,7 @@ IFNULL(currencysymbol,'') AS currencysymbol, TaxtableID,ShelfTypeQty,Unitmeasure
         Catch ex As Exception
             Return False
         Finally
+            If cmdnx.Connection IsNot Nothing Then cmdnx.Connection.Close()
             cmdnx.Dispose()
         End Try
 
@@ -412,14 +417,17 @@ IFNULL(currencysymbol,'') AS currencysymbol, TaxtableID,ShelfTypeQty,Unitmeasure
             End If
         Catch ex As MySqlException
             ' MySQL error 1451 is a foreign-key violation: another row still references this
-            ' shelf. Other MySQL errors return 0 without a message.
+            ' shelf. Other MySQL errors show their message and return 0.
             If ex.Number = 1451 Then
                 MsgBox("warehouseshelf in use", vbCritical, "Cannot delete")
+            Else
+                MsgBox(ex.Message, vbExclamation, "")
             End If
         Catch ex As Exception
             MsgBox(ex.Message, vbExclamation, "")
             Return False
         Finally
+            If cmdnx.Connection IsNot Nothing Then cmdnx.Connection.Close()
             cmdnx.Dispose()
         End Try
         Return False

@@ -157,6 +157,7 @@ Public Class yard
             End If
         Catch ex As Exception
         Finally
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -190,6 +191,7 @@ Public Class yard
             End If
         Catch ex As Exception
         Finally
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -219,6 +221,7 @@ Public Class yard
             End If
         Catch ex As Exception
         Finally
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return Nothing
@@ -246,6 +249,7 @@ Public Class yard
         Catch ex As Exception
             Return False
         Finally
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
 
@@ -270,12 +274,13 @@ Public Class yard
             End If
         Catch mx As MySql.Data.MySqlClient.MySqlException
             ' MySQL error 1451 is a foreign key refusal, meaning other rows still reference this
-            ' yard. Other database errors pass without a message.
-            If mx.Number = 1451 Then MsgBox("yard in use", vbCritical + vbOKOnly, "Cannot delete")
+            ' yard. Other database errors show their message.
+            If mx.Number = 1451 Then MsgBox("yard in use", vbCritical + vbOKOnly, "Cannot delete") Else MsgBox(mx.Message, vbExclamation + vbOKOnly, "")
         Catch ex As Exception
             MsgBox(ex.Message, vbExclamation + vbOKOnly, "")
             Return False
         Finally
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         Return 0
