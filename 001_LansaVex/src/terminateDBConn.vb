@@ -32,12 +32,14 @@ Public Class terminateDBConn
             ' The password is stored encrypted and is decrypted before it goes into the connection
             ' string.
             Dim Password As String = regAccess.Decrypt(xroot("Password").InnerText)
+            If _cn IsNot Nothing AndAlso _cn.State = ConnectionState.Open Then _cn.Close()
             _cn = New MySqlConnection
             With _cn
                 .ConnectionString = "Server=" & Host & ";Database=" & Database & ";Uid=" & Username & ";Pwd=" & Password & ";port=" & Port & ";"
                 If _cn.State = ConnectionState.Open Then _cn.Close()
 
             End With
+            Return True
 
         Catch e As Exception
             conn.CanConnect = False
