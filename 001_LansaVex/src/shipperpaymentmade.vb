@@ -461,10 +461,9 @@ Public Class shipperpaymentmade
                     rd = .ExecuteReader
                     Dim a As New ArrayList
                     While rd.Read
-                        ' Unlike the date-range overload, chequeid, number and notes are not
-                        ' checked for DBNull here. A null in any of them makes the conversion
-                        ' throw, the message is shown and Nothing is returned.
-                        Dim payment As New shipperpaymentmade(rd("shipperpaymentid"), rd("paymentamountdue"), rd("amountpaid"), rd("balance"), rd("datepaid"), New User(rd("paymentuserid")), rd("paymentmode"), New chequenumber(rd("chequeid"), rd("number")), New shipperinvoice(rd("invoiceid"), rd("invoiceamount"), New OceanMaster(rd("oceanmasterid"), Nothing, "", Nothing, rd("billoflading")), New shippingagent(rd("shipperid")), New User(rd("userid")), rd("invoicenumber"), rd("invoicedate"), rd("notes"), rd("invoicestatus"), rd("totalamountpaid"), rd("amountdue"), rd("invoicetype")))
+                        ' A null chequeid becomes "0". The procedure returns number and notes
+                        ' from NOT NULL columns, so they are read as they are.
+                        Dim payment As New shipperpaymentmade(rd("shipperpaymentid"), rd("paymentamountdue"), rd("amountpaid"), rd("balance"), rd("datepaid"), New User(rd("paymentuserid")), rd("paymentmode"), New chequenumber(IIf(rd("chequeid") Is System.DBNull.Value, "0", rd("chequeid")), rd("number")), New shipperinvoice(rd("invoiceid"), rd("invoiceamount"), New OceanMaster(rd("oceanmasterid"), Nothing, "", Nothing, rd("billoflading")), New shippingagent(rd("shipperid")), New User(rd("userid")), rd("invoicenumber"), rd("invoicedate"), rd("notes"), rd("invoicestatus"), rd("totalamountpaid"), rd("amountdue"), rd("invoicetype")))
                         a.Add(payment)
                     End While
                     rd.Close()
