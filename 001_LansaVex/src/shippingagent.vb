@@ -496,7 +496,7 @@ Imports System.Globalization
                     .Parameters.AddWithValue("pemail", email)
                     .Parameters.AddWithValue("pphone", phone)
                     .Parameters.AddWithValue("pfax", fax)
-                    .Parameters.AddWithValue("piatacode", iatacode)
+                    .Parameters.AddWithValue("piatacode", iatacode.ToUpper)
                     .Parameters.AddWithValue("pcountry", country)
                     .Parameters.AddWithValue("paddress", address)
                     .ExecuteNonQuery()
