@@ -263,18 +263,18 @@ Imports MySql.Data.MySqlClient
                 End With
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         Finally
             If scmd.Connection IsNot Nothing Then scmd.Connection.Close()
             scmd.Dispose()
         End Try
-        ' Reached on any failure, with no message shown. Callers get Nothing rather than an empty
+        ' Reached on any failure, after the message is shown. Callers get Nothing rather than an empty
         ' list and must check for it.
         Return Nothing
     End Function
     ''' <summary>
-    ''' Lists the given user's shipping lines through the stored procedure. Failure returns Nothing
-    ''' with no message.
+    ''' Lists the given user's shipping lines through the stored procedure. Failure shows the
+    ''' message and returns Nothing.
     ''' </summary>
     Public Function selectshippingline(ByVal vUserid As Integer) As ArrayList
         Dim scmd As New MySqlCommand
@@ -306,6 +306,7 @@ Imports MySql.Data.MySqlClient
                 End With
             End If
         Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
             If scmd.Connection IsNot Nothing Then scmd.Connection.Close()
             scmd.Dispose()
@@ -347,6 +348,7 @@ Imports MySql.Data.MySqlClient
                 End With
             End If
         Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
             If scmd.Connection IsNot Nothing Then scmd.Connection.Close()
             scmd.Dispose()
@@ -388,6 +390,7 @@ Imports MySql.Data.MySqlClient
                 End With
             End If
         Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
             If scmd.Connection IsNot Nothing Then scmd.Connection.Close()
             scmd.Dispose()
