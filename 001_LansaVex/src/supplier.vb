@@ -327,7 +327,8 @@ Public Class supplier
         Catch ex As Exception
 
         Finally
-
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
+            cm.Dispose()
         End Try
         Return Nothing
     End Function
@@ -430,7 +431,8 @@ Public Class supplier
         Catch ex As Exception
 
         Finally
-
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
+            cm.Dispose()
         End Try
         Return Nothing
     End Function
