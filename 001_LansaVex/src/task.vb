@@ -73,7 +73,7 @@
                     Dim or_Renamed As String = ""
                     Dim and_Renamed As String = ""
                     Dim mystr As String = ""
-                    Dim fields() As String = New String() {"name"}
+                    Dim fields() As String = New String() {"taskname"}
                     ' Splitting on single spaces means two spaces in a row yield an empty word,
                     ' whose "%%" pattern matches every non-null name.
                     Dim myNames() As String = sql.Split(New [Char]() {" "c})
@@ -93,8 +93,8 @@
                             or_Renamed = " or "
                         Next
                         ' Words are joined with OR, so a row matches if its name contains any one
-                        ' word; "fix login" gives "select * from tasks where ((name like @p0) or
-                        ' (name like @p1))" with @p0 = "%fix%" and @p1 = "%login%".
+                        ' word; "fix login" gives "select * from tasks where ((taskname like @p0) or
+                        ' (taskname like @p1))" with @p0 = "%fix%" and @p1 = "%login%".
                         and_Renamed = ") or ("
                     Next
                     mystr = "select * from tasks" & " where (" & "(" & mystr & "))"
@@ -107,7 +107,7 @@
                     While myreader.Read
                         ' Search results carry only taskid and name; TaskType stays at its default
                         ' of "".
-                        Dim p As New task(CType(myreader!taskid, Integer), CType(myreader!name, String))
+                        Dim p As New task(CType(myreader!taskid, Integer), CType(myreader!taskname, String))
                         tasks.Add(p)
                     End While
                     myreader.Close()
