@@ -11,8 +11,8 @@ Imports System.Globalization
 <Serializable()>
 Public Class tax
     ''' <summary>
-    ''' One command per instance, shared by every method of that instance. Only searchtax clears
-    ''' its parameters before use.
+    ''' One command per instance, shared by every method of that instance. Each method that adds
+    ''' parameters clears them first.
     ''' </summary>
     Private _cm As New MySqlCommand
     Private _taxid As Int32
