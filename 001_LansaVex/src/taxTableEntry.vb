@@ -145,7 +145,9 @@ Imports System.Globalization
                     .Parameters.AddWithValue("pwht", wht)
                     .Parameters.AddWithValue("pAccountId", Account.accountId)
                     .Parameters.AddWithValue("paccountItemId", accountItem.AccountItemId)
+                    .ExecuteNonQuery()
                 End With
+                Return True
             End If
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -192,7 +194,7 @@ Imports System.Globalization
                     dr = .ExecuteReader
                     Dim obj As taxTableEntry
                     Do While dr.Read()
-                        obj = New taxTableEntry(dr("taxID"), dr("taxName"), dr("taxTableEntrytype"), dr("taxTable"))
+                        obj = New taxTableEntry(dr("taxID"), dr("taxName"), New taxtable(dr("taxTableID"), "", Nothing), dr("taxValue"))
 
                         objects.Add(obj)
                     Loop
