@@ -139,7 +139,9 @@ Public Class taxtable
                 With _cm
                     .Connection = _cn
                     .CommandType = CommandType.Text
-                    .CommandText = "Select * from taxtables tt inner join freightcurrencies fc on (tt.CurrencyId = fc.freightcurrencyid)"
+                    .CommandText = "Select * from taxtables tt inner join freightcurrencies fc on (tt.CurrencyId = fc.freightcurrencyid) where tt.CurrencyId = @curId"
+                    .Parameters.Clear()
+                    .Parameters.AddWithValue("@curId", curId)
                     Dim dr As MySqlDataReader = .ExecuteReader
                     Dim ptlist As New ArrayList
                     Dim p As taxtable
