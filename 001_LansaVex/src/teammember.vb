@@ -439,13 +439,13 @@ Public Class teammember
                     Dim phnmbrs As New ArrayList
                     Dim dr As MySqlDataReader
                     dr = .ExecuteReader()
+                    While dr.Read()
+                        Dim p As teammember
+                        p = New teammember(dr.Item("teammemberid"), New employee(dr.Item("employeeid"), dr.Item("employeename")),
+                                       dr.Item("role"), New norrarix(dr.Item("norrarixid")), New User(dr.Item("userid")))
 
-                    Dim p As teammember
-                    p = New teammember(dr.Item("teammemberid"), New employee(dr.Item("employeeid"), dr.Item("employeename")),
-                                   dr.Item("role"), New norrarix(dr.Item("norrarixid")), New User(dr.Item("userid")))
-
-                    phnmbrs.Add(p)
-
+                        phnmbrs.Add(p)
+                    End While
                     dr.Close()
                     Return phnmbrs
 
