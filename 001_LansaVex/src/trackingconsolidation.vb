@@ -710,7 +710,7 @@ Public Class trackingconsolidation
                     Dim records As New ArrayList
                     Do While dr.Read
                         ' A NULL in any column read here makes CDate, CBool, CDec or CStr throw.
-                        ' The empty Catch then makes the whole call return Nothing, so one NULL
+                        ' The Catch shows the message and the call returns Nothing, so one NULL
                         ' loses every row. Only norrarixid, the three employee name columns and
                         ' CurrencySymbol fill the nested objects; their other arguments are
                         ' constants, and User is built entirely from constants.
@@ -746,7 +746,7 @@ Public Class trackingconsolidation
             End If
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
@@ -817,7 +817,7 @@ Public Class trackingconsolidation
             End If
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
