@@ -336,6 +336,7 @@
                 End With
             End If
         Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
