@@ -43,7 +43,7 @@ Public Class trackingtransportdelivery
         ATABorderDate = ATABorderDate_
         ATAFPODate = ATAFPODate_
         FinalDestination = FinalDestination_
-        Delivered = Delivered_
+        Delivered = If(Delivered_, CByte(1), CByte(0))
         Remarks = Remarks_
         DeliveryStatus = DeliveryStatus_
         DelActualStamp = DelActualStamp_
@@ -122,7 +122,7 @@ Public Class trackingtransportdelivery
                     While dr.Read
                         ' Arguments bind by position. EmptyReturnDate, Container, Driver and
                         ' DriverNumber are not read and keep their defaults.
-                        Dim s As New trackingtransportdelivery(dr("DeliveryTransId"), New norrarix(dr("HouseID")), dr("PreAlertDate"), dr("DocCompleteDate"), dr("LoadDate"), dr("TransitYardDate"), dr("DepartureDate"), dr("ATABorderDate"), dr("ATAFPODate"), dr("DateATABorderDate"), dr("Delivered"), dr("Remarks"), dr("DeliveryStatus"), dr("DelActualStamp"), New User(dr("DelUserID")), dr("DeliveryDate"), New employee(dr("EmployeeId")))
+                        Dim s As New trackingtransportdelivery(dr("DeliveryTransId"), New norrarix(dr("HouseID")), dr("PreAlertDate"), dr("DocCompleteDate"), dr("LoadDate"), dr("TransitYardDate"), dr("DepartureDate"), dr("ATABorderDate"), dr("ATAFPODate"), dr("FinalDestination"), dr("Delivered"), dr("Remarks"), dr("DeliveryStatus"), dr("DelActualStamp"), New User(dr("DelUserID")), dr("DeliveryDate"), New employee(dr("EmployeeId")))
                         lst.Add(s)
                     End While
                     dr.Close()
