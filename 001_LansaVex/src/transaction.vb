@@ -432,6 +432,7 @@ Public Class transaction
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "Selecttransaction"
+                    .Parameters.Clear()
 
                     _Rd = .ExecuteReader()
                     With _Rd
