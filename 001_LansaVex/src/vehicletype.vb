@@ -2,8 +2,8 @@ Imports MySql.Data.MySqlClient
 
 ''' <summary>
 ''' A vehicle type, also used to carry other income types. One MySqlCommand is kept per instance and
-''' reused by every method, so parameters added by one call stay on it for the next. Only
-''' searchvehicletype clears them.
+''' reused by every method. Each method that adds parameters clears the ones left by the
+''' previous call first.
 ''' </summary>
 <Serializable()> Public Class vehicletype
     Private _vehicletypeid As Integer
@@ -125,6 +125,7 @@ Imports MySql.Data.MySqlClient
                 End With
             End If
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.OkOnly)
         Finally
             If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
         End Try
@@ -148,9 +149,7 @@ Imports MySql.Data.MySqlClient
 
                     While _dr.Read
 
-                        ' Only the name is read, so every returned item has vehicletypeid 0.
-                        ' Editing or deleting one of them would target id 0.
-                        _selectvehicletype = New vehicletype(0, _dr.Item("vehicletype"))
+                        _selectvehicletype = New vehicletype(CInt(_dr.Item("vehicletypeid")), _dr.Item("vehicletype"))
 
                         _selectvehicletypes.Add(_selectvehicletype)
 
