@@ -245,6 +245,7 @@ Imports System.Globalization
             End If
 
         Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
             If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
@@ -280,6 +281,7 @@ Imports System.Globalization
             End If
 
         Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
             If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
