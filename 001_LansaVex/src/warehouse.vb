@@ -12,7 +12,7 @@ Public Class warehouse
     Private _Supervisor As employee
     ''' <summary>
     ''' One command object serves the write methods and the search on this instance. Parameters
-    ''' added by one call stay on it for the next call; only searchwarehouse clears them.
+    ''' added by one call stay on it until a later call that adds parameters clears them first.
     ''' </summary>
     Private _cm As New MySqlCommand
 
