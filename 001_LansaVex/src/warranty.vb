@@ -118,6 +118,7 @@ Public Class warranty
         Supplier = pSupplier
         Station = pStation
         Duration = pDuration
+        Qty = pQty
     End Sub
     ''' <summary>
     ''' Inventory and Product must be set before calling. A Nothing reference raises inside the Try,
