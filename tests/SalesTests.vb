@@ -101,6 +101,8 @@ Public Class SalesTests
         Dim t As String = Tag()
         Dim hse As Integer = House("INVCLIENT" & t, "HBL" & t)
         Dim b As New Books
+        Dim vat As Integer = TestData.Insert("INSERT INTO taxtables (TaxTableName, CurrencyId) VALUES (@p0, @p1)", "VAT " & b.Sym, b.Cur)
+        TestData.Insert("INSERT INTO taxtables (TaxTableName, CurrencyId) VALUES (@p0, @p1)", "VAT T" & t, TestData.Currency("T" & t))
         Using f As New FreightUI.frmClientInvoice
             f.Show()
             Settling()
@@ -109,6 +111,8 @@ Public Class SalesTests
             Raise(f, "lvCustomers_Click")
             Raise(f, "lvCustomers_DoubleClick")
             Pick(f, "cboCurrency", b.Sym)
+            ' Only the invoice currency's tax tables are offered.
+            Assert.Equal({vat}, CType(Ctl(Of ComboBox)(f, "cboTaxTable").DataSource, Collections.ArrayList).Cast(Of LansaVex.taxtable).Select(Function(x) x.taxTableID))
             Pick(f, "cboAccountsReceivable", "Accounts Receivable")
             Click(f, "btnAdd")
             Pick(f, "cboChargeDescription", b.Charge)
