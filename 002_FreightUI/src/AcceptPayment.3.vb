@@ -38,7 +38,7 @@ Partial Public Class AcceptPayment
             pnlClientname.Visible = True
             pnlHouseNotFound.Visible = False
 
-            txtAmountPaid.Enabled = False
+            txtAmountPaid.Enabled = True
             txtAmountPaid.Focus()
             HseFound = True
         End If
@@ -302,7 +302,7 @@ Partial Public Class AcceptPayment
                                                 .amountpaid = 0
 
                                             ElseIf TotDepAmount <= oldAmtDue Then
-                                                .amountpaid = oldAmtDue
+                                                .amountpaid = ClientPaymentAmount
                                             End If
                                             ClientPaymentAmount = 0
                                         ElseIf depAmount = oldAmtDue And (counter <> lvInvoiceList.CheckedItems.Count) Then
@@ -476,7 +476,8 @@ Partial Public Class AcceptPayment
 
                     Cursor.Current = Cursors.Default
                 Catch ex As Exception
-
+                    Cursor.Current = Cursors.Default
+                    MsgBox(ex.Message, MsgBoxStyle.Critical, "Payment")
                 End Try
             End If
 
