@@ -10,7 +10,7 @@ Partial Public Class AcceptPayment
             discount = discount.selecttotalinvoicediscounts(invid)
 
 
-            If creditFlag = True And CInt(lblPreviouscredit.Text) <> 0 Then
+            If creditFlag = True And CDec(lblPreviouscredit.Text) <> 0 Then
                 lblCredits.Text = lblPreviouscredit.Text
             Else
                 lblPreviouscredit.Text = lblCredits.Text
@@ -25,7 +25,7 @@ Partial Public Class AcceptPayment
             ' Credit no larger than the amount due is used up: credits drop to zero and the whole
             ' starting credit becomes the deposit payment.
             If (CDec(lblAmountDue.Text) >= CDec(lblCredits.Text)) And CDec(lblCredits.Text) <> 0 Then
-                lblAmountDue.Text = CDec(lblAmountDue.Text) + CDec(lblCredits.Text) - CDec(lblPreviouscredit.Text)
+                lblAmountDue.Text = CDec(lblAmountDue.Text) - CDec(lblCredits.Text)
                 lblCredits.Text = 0
                 depositpayment = CDec(lblPreviouscredit.Text) - CDec(lblCredits.Text)
             End If
@@ -162,11 +162,12 @@ Partial Public Class AcceptPayment
                 Exit Sub
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Deposit")
+            Exit Sub
         End Try
 
-        ' An exception anywhere in the deposit branch above is swallowed and execution falls
-        ' through to this invoice payment, so a failed deposit can still post a sale receipt.
+        ' An exception anywhere in the deposit branch above is reported and ends the save, so a
+        ' failed deposit never reaches this invoice payment.
         Try
 
             If InvoiceId <> 0 Or CDec(lblAmountDue.Text) <> 0 Then
@@ -263,7 +264,7 @@ Partial Public Class AcceptPayment
                 End If
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Payment")
         End Try
 
     End Sub
