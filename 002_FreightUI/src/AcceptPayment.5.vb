@@ -159,10 +159,10 @@ Partial Public Class AcceptPayment
                 If CDec(lblAmountPaid.Text) + CDec(IIf(txtAmountPaid.Text = "", 0, txtAmountPaid.Text)) >= CDec(lblInvoiceAmount.Text) - CDec(IIf(lblInvoiceDiscount.Text = "", 0, lblInvoiceDiscount.Text)) Then
                     lblAmountDue.Text = 0
                 ElseIf CDec(IIf(txtAmountPaid.Text = "", 0, txtAmountPaid.Text)) + CDec(lblAmountPaid.Text) < CDec(lblInvoiceAmount.Text) - CDec(IIf(lblInvoiceDiscount.Text = "", 0, lblInvoiceDiscount.Text)) Then
-                    ' Math.Round with no digit count rounds to whole units, half to even. Example:
+                    ' The due is shown unrounded, as in the KeyUp handler. Example:
                     ' invoice 1000, discount 100, credit 50, paid 400, typed 200.6 gives 249.4,
-                    ' shown as 249.
-                    lblAmountDue.Text = Math.Round(CDec(lblInvoiceAmount.Text) - CDec(lblInvoiceDiscount.Text) - CDec(lblPreviouscredit.Text) - (CDec(lblAmountPaid.Text) + CDec(IIf(txtAmountPaid.Text = "", 0, txtAmountPaid.Text))))
+                    ' shown as 249.4.
+                    lblAmountDue.Text = CDec(lblInvoiceAmount.Text) - CDec(IIf(lblInvoiceDiscount.Text = "", 0, lblInvoiceDiscount.Text)) - CDec(IIf(lblPreviouscredit.Text = "", 0, lblPreviouscredit.Text)) - (CDec(lblAmountPaid.Text) + CDec(IIf(txtAmountPaid.Text = "", 0, txtAmountPaid.Text)))
 
                 End If
             End If
@@ -272,7 +272,7 @@ Partial Public Class AcceptPayment
                 clid = hse.consignee.clientid
                 pnlClientname.Visible = True
                 pnlHouseNotFound.Visible = False
-                txtAmountPaid.Enabled = False
+                txtAmountPaid.Enabled = True
                 txtAmountPaid.Focus()
                 HseFound = True
             End If
