@@ -71,7 +71,7 @@ Partial Public Class AcceptPayment
                 clid = hse.consignee.clientid
                 Me.pnlClientname.Visible = True
                 Me.pnlHouseNotFound.Visible = False
-                Me.txtAmountPaid.Enabled = False
+                Me.txtAmountPaid.Enabled = True
                 Me.txtAmountPaid.Focus()
                 HseFound = True
             End If
@@ -165,6 +165,7 @@ Partial Public Class AcceptPayment
 
 
         Catch ex As Exception
+            MsgBox(ex.Message)
 
         Finally
 
@@ -239,6 +240,7 @@ Partial Public Class AcceptPayment
             calc_totals()
 
         Catch ex As Exception
+            MsgBox(ex.Message)
 
         Finally
 
@@ -303,9 +305,10 @@ Partial Public Class AcceptPayment
 
     Private Sub KryptonButton1_Click(sender As Object, e As EventArgs) Handles KryptonButton1.Click
 
-        ' If the source client's credit is less than the amount entered, the transfer is skipped
-        ' without a message.
-        If FromDepAmt < txtTransferAmount.Text Then
+        ' If the amount is not a number or the source client's credit is less than it, the
+        ' transfer is skipped without a message.
+        Dim transferAmount As Double
+        If Not Double.TryParse(txtTransferAmount.Text, transferAmount) OrElse Convert.ToDouble(FromDepAmt) < transferAmount Then
             Exit Sub
         End If
         'credit transfer
@@ -400,6 +403,7 @@ Partial Public Class AcceptPayment
                 fillMultiClient()
             End If
         Catch ex As Exception
+            MsgBox(ex.Message)
 
         End Try
 
