@@ -25,9 +25,9 @@ Partial Public Class AcceptPayment
                     If chkbxAccount.Checked Then
                         lnkWithholdingTax.Enabled = False
                         TotalInvoiceAmount += .invoiceamount
-                        ' Amount due is counted net of withholding tax. For example, amoundue
-                        ' 1,000 with wht 50 adds 950.
-                        TotalAmountDue += .amoundue - .wht
+                        ' Amount due already holds the figure net of withholding tax, so wht is
+                        ' not taken off again.
+                        TotalAmountDue += .amoundue
                         TotalAmountPaid += .totalamountpaid
                         TotalHouseCredits += ClHouseCredits(item.norrarix.norrarixid)
                         btnAdd.Text = "&Save Payment"
@@ -57,6 +57,7 @@ Partial Public Class AcceptPayment
             lblAmountPaid.Text = TotalAmountPaid.ToString("0,0.00", System.Globalization.CultureInfo.InvariantCulture)
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
 
         End Try
 
@@ -172,6 +173,7 @@ Partial Public Class AcceptPayment
         Try
             Await Me.GetLvInvoiceObjects()
         Catch ex As Exception
+            MessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
 
         End Try
 
