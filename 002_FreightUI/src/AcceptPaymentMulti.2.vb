@@ -182,7 +182,8 @@ Partial Public Class AcceptPaymentMulti
                     End If
                     Cursor.Current = Cursors.Default
                 Catch ex As Exception
-
+                    Cursor.Current = Cursors.Default
+                    MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Payment")
                 End Try
             End If
 
@@ -198,7 +199,7 @@ Partial Public Class AcceptPaymentMulti
         Try
             ' After these two blocks the two labels hold the same figure, unless creditFlag keeps
             ' an earlier nonzero credit.
-            If creditFlag = True And CInt(lblPreviouscredit.Text) <> 0 Then
+            If creditFlag = True And CDec(lblPreviouscredit.Text) <> 0 Then
                 lblCredits.Text = lblPreviouscredit.Text
             Else
                 lblPreviouscredit.Text = lblCredits.Text
@@ -213,7 +214,7 @@ Partial Public Class AcceptPaymentMulti
             ' lblCredits drops to 0 and depositpayment equals the earlier credit, e.g. 200 credit
             ' against 500 due gives 200.
             If CDec(lblAmountToReceive.Text) >= CDec(lblCredits.Text) And CDec(lblCredits.Text) <> 0 Then
-                If chkbxSelectInvoices.Checked = False Then lblAmountToReceive.Text = CDec(lblAmountToReceive.Text) + CDec(lblCredits.Text) - CDec(lblPreviouscredit.Text)
+                If chkbxSelectInvoices.Checked = False Then lblAmountToReceive.Text = CDec(lblAmountToReceive.Text) - CDec(lblCredits.Text)
                 lblCredits.Text = 0
                 depositpayment = CDec(lblPreviouscredit.Text) - CDec(lblCredits.Text)
             End If
@@ -286,7 +287,7 @@ Partial Public Class AcceptPaymentMulti
             tr.userdetail = New User(myuserid, "", "", "", "", Nothing, "", True, True, True, True, True, True, False, False, False, False, False, False, False, False, False, False, False, False, False, False, False, False, False, False, True, True, False, True, True, False, False, False, False, False, False, False, False, False, False, False, False)
             tr.cheque = New chequenumber(0, txtChequeNo.Text, "", Nothing, 0, 0, Nothing, Nothing, "", Nothing, 0, "", Nothing)
             tr.Notes = txtPayNotes.Text
-            ' A blank amount throws here, so nothing is posted and the catch below hides it.
+            ' A blank amount throws here, so nothing is posted and the catch below reports it.
             tr.amountpaid = CDec(txtAmountPaid.Text)
             tr.datepaid = dtpDatePaid.Value.Date
             ' Posts the whole receipt once, before any invoice rows. The returned id becomes
@@ -320,7 +321,8 @@ Partial Public Class AcceptPaymentMulti
             ' posted and this step is skipped.
             SaveSelectedInvoicesWHT(drCreditAcId)
         Catch ex As Exception
-
+            Cursor.Current = Cursors.Default
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Payment")
         End Try
     End Sub
     Private Sub SaveSelectedInvoicesWHT(trnsNo As Integer)
@@ -330,7 +332,7 @@ Partial Public Class AcceptPaymentMulti
         tr.userdetail = New User(myuserid, "", "", "", "", Nothing, "", True, True, True, True, True, True, False, False, False, False, False, False, False, False, False, False, False, False, False, False, False, False, False, False, True, True, False, True, True, False, False, False, False, False, False, False, False, False, False, False, False)
         tr.cheque = New chequenumber(0, txtChequeNo.Text, "", Nothing, 0, 0, Nothing, Nothing, "", Nothing, 0, "", Nothing)
         tr.Notes = txtPayNotes.Text
-        ' A blank tax amount throws. The caller's catch absorbs it after the receipt and invoice
+        ' A blank tax amount throws. The caller's catch reports it after the receipt and invoice
         ' rows are already saved.
         tr.amountpaid = CDec(txtWHTAmount.Text)
         tr.datepaid = dtpDatePaid.Value.Date
