@@ -64,7 +64,8 @@ Partial Public Class AcceptPaymentMulti
 
 
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Error")
+            Exit Sub
         End Try
 
 
@@ -153,7 +154,7 @@ Partial Public Class AcceptPaymentMulti
                 End If
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Error")
         End Try
     End Sub
     ''' <summary>
@@ -237,7 +238,7 @@ Partial Public Class AcceptPaymentMulti
                 End If
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Error")
         End Try
     End Sub
     Private Sub addChangeAsCredit()
