@@ -21,8 +21,8 @@ Partial Public Class AcceptPaymentMulti
             txtAmountPaid.Text = ""
             ErrorProvider1.SetError(txtAmountPaid, "")
 
-            ' With no row selected, SelectedItems(0) throws. The empty Catch then leaves the
-            ' fields cleared above and skips the rest.
+            ' With no row selected, SelectedItems(0) throws. The Catch then leaves the
+            ' fields cleared above, disables the payment panel and skips the rest.
             Try
                 Dim lv As ListViewItem = Me.lvInvoices.SelectedItems(0)
                 ' Column 3 feeds both the amount to receive and the amount due.
@@ -54,6 +54,8 @@ Partial Public Class AcceptPaymentMulti
                 managecredit()
                 If CDbl(lblAmountPaid.Text) > 0 Then
                     pnlAmountpaid.Visible = True
+                Else
+                    pnlAmountpaid.Visible = False
                 End If
                 pnlMain.Enabled = True
                 pnlAmountDue.Enabled = True
@@ -92,7 +94,8 @@ Partial Public Class AcceptPaymentMulti
                     ToolTip1.SetToolTip(Me.lvInvoices, chls & vbCrLf)
                 End If
             Catch ex As Exception
-
+                pnlMain.Enabled = False
+                btnAdd.Enabled = False
             End Try
 
         End If
@@ -451,8 +454,7 @@ Partial Public Class AcceptPaymentMulti
     Private Sub totalinvoicediscounts()
         Try
             Dim mydiscount As New clientdiscount
-            ' Reset first so a failed lookup leaves invoicediscount at 0, while the label keeps
-            ' its previous text.
+            ' Reset first so a failed lookup leaves invoicediscount and the label at 0.
             invoicediscount = 0
             mydiscount.invoice = New clientinvoice(InvoiceId)
             mydiscount = mydiscount.selecttotalinvoicediscounts()
@@ -460,7 +462,7 @@ Partial Public Class AcceptPaymentMulti
             invoicediscount = mydiscount.discountamount
             lblInvoiceDiscount.Text = CStr(invoicediscount)
         Catch ex As Exception
-
+            lblInvoiceDiscount.Text = CStr(invoicediscount)
         End Try
 
     End Sub
