@@ -137,7 +137,7 @@ Partial Public Class AcceptPaymentMulti
                     InvoiceId = .SubItems(7).Text
                     invid = .SubItems(7).Text
 
-                    lblInvoiceNo.Text = .SubItems(7).Text
+                    lblInvoiceNo.Text = .SubItems(0).Text
                     HouseID = .SubItems(8).Text
                     lblInvoiceAmount.Text = .SubItems(2).Text ' selects th total amount of the invoice both paid and unpaid
                 End With
@@ -170,7 +170,8 @@ Partial Public Class AcceptPaymentMulti
             End If
 
         Catch ex As Exception
-
+            Cursor.Current = Cursors.Default
+            MsgBox(ex.Message)
         End Try
 
 
@@ -591,7 +592,7 @@ Partial Public Class AcceptPaymentMulti
             lblCurBal.Text = TotalBalance.ToString("0,0.00", System.Globalization.CultureInfo.InvariantCulture)
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 End Class
