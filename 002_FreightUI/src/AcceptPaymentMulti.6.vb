@@ -69,11 +69,11 @@ Partial Public Class AcceptPaymentMulti
             ' machine's locale.
             lblDeposits.Text = TotalCredits.ToString("0,0.00", CultureInfo.InvariantCulture)
             lblCurBal.Text = TotalBalance.ToString("0,0.00", CultureInfo.InvariantCulture)
-            ' An exception before this point ends the fill without a message, leaving the deposit
+            ' An exception before this point ends the fill with a message, leaving the deposit
             ' and balance labels unchanged.
             Call calc_totals()
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
 
 
@@ -126,7 +126,8 @@ Partial Public Class AcceptPaymentMulti
 
     Private Sub KryptonButton1_Click(sender As Object, e As EventArgs) Handles KryptonButton1.Click
         ' No transfer when the giving client's credit is below the amount asked.
-        If Convert.ToDouble(FromDepAmt) < txtTransferAmount.Text Then
+        Dim transferAmount As Double
+        If Not Double.TryParse(txtTransferAmount.Text, transferAmount) OrElse Convert.ToDouble(FromDepAmt) < transferAmount Then
             Exit Sub
         End If
 
@@ -392,16 +393,16 @@ Partial Public Class AcceptPaymentMulti
             If e.Column.AspectName = "wht" Then
                 Dim newWHT As Decimal
                 If Decimal.TryParse(e.Control.Text, newWHT) Then
-                    ' This test uses the stored wht, before the new value is taken.
-                    If 0 > inv.amoundue - inv.wht Then
+                    ' This test adds back the stored wht and takes off the new value.
+                    If 0 > inv.amoundue + inv.wht - newWHT Then
                         e.Cancel = True
 
                         Exit Sub
                     End If
                     'handle changes
-                    inv.wht = newWHT
                     ' Example: due 500, entering wht 50 leaves due 450 and wht 50.
-                    inv.amoundue = inv.amoundue - newWHT
+                    inv.amoundue = inv.amoundue + inv.wht - newWHT
+                    inv.wht = newWHT
 
                     lvInvoiceList.RefreshObjects(lvInvoiceList.Objects)
                 End If
@@ -454,9 +455,9 @@ Partial Public Class AcceptPaymentMulti
                     If chkbxSelectInvoices.Checked = True Then
                         lnkWithholdingTax.Enabled = False
                         TotalInvoiceAmount += .invoiceamount
-                        ' Amount due is shown net of withholding tax, e.g. due 400 with wht 40
-                        ' counts as 360.
-                        TotalAmountDue += .amoundue - .wht
+                        ' Amount due already holds the figure net of withholding tax, so wht is
+                        ' not taken off again.
+                        TotalAmountDue += .amoundue
                         TotalAmountPaid += .totalamountpaid
                         TotalHouseCredits += ClHouseCredits(inv.norrarix.norrarixid)
                         btnAdd.Text = "&Save Payment"
