@@ -117,8 +117,8 @@ Partial Public Class AcceptPaymentMulti
 
     Private Async Sub lvInvoiceList_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lvInvoiceList.Click
 
-        ' Any failure while filling the details is swallowed and can leave the fields partly
-        ' updated.
+        ' Any failure while filling the details is reported to the user and can leave the
+        ' fields partly updated.
         Try
 
             If chkbxSelectInvoices.Checked = False Then
@@ -126,7 +126,7 @@ Partial Public Class AcceptPaymentMulti
             End If
 
         Catch ex As Exception
-
+            MessageBox.Show("Could not load the invoice details: " & ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
     End Sub
