@@ -101,6 +101,8 @@ Partial Public Class AcceptShiperPayment
                 lblCboClientName.Visible = True
                 Me.Width = 826
                 KryptonHeader1.Text = "Shipper Payments"
+                Me.Text = "Shipper Payments"
+                txtAmountPaid.Enabled = True
                 pnlshippername.Visible = False
 
                 pnlContainerNo.Visible = False
@@ -221,6 +223,7 @@ Partial Public Class AcceptShiperPayment
                 lvResults.Items.Add(lvitem)
             Next
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
