@@ -119,6 +119,9 @@ Partial Public Class AcceptShiperPayment
             If lblAmountPaid.Text = "" Then
                 lblAmountPaid.Text = 0
             End If
+            If lblOldAmountdue.Text = "" Then
+                lblOldAmountdue.Text = 0
+            End If
             ' In deposit mode the credit covers the due, so a zero amount is allowed. Otherwise
             ' zero passes only when there is a previous credit.
             If btnAdd.Text <> "Accept Deposit Payment" Then
@@ -139,10 +142,8 @@ Partial Public Class AcceptShiperPayment
                 Exit Sub
             End If
 
-            ' This is enabled before saving and stays enabled even if the save does not succeed.
-            If CType(IIf(txtAmountPaid.Text.Trim = "", 0, txtAmountPaid.Text), Decimal) > 0 Then
-                btnReceipt.Enabled = True
-            End If
+            ' The amount is noted here; the receipt button is enabled only once the save has cleared it.
+            Dim paidAmount As Decimal = CType(IIf(txtAmountPaid.Text.Trim = "", 0, txtAmountPaid.Text), Decimal)
             ' The test reduces to "amount due is above zero": 100 paid with 40 due gives 100 < 140
             ' and prompts, while 100 paid with 0 due gives 100 < 100 and goes straight on.
             If CType(IIf(txtAmountPaid.Text.Trim = "", 0, txtAmountPaid.Text), Decimal) < (CType(lblAmountDue.Text, Decimal) + CType(IIf(txtAmountPaid.Text.Trim = "", 0, txtAmountPaid.Text), Decimal)) Then
@@ -156,6 +157,9 @@ Partial Public Class AcceptShiperPayment
             End If
 skip:
             saveinfo()
+            If paidAmount > 0 And txtAmountPaid.Text = "" Then
+                btnReceipt.Enabled = True
+            End If
             txtCurrencyAmount.Text = ""
             ' The form closes only outside deposit mode, once the invoice list is empty.
             If lvInvoices.Items.Count = 0 And chkboxDeposit.Checked = False Then
@@ -169,10 +173,10 @@ skip:
 
     Private Sub managecredit()
         Try
-            ' This is converted to Int32, so a credit of 0.5 or less rounds to 0 and is treated as
-            ' none. lblPreviouscredit has to hold the credit from before deduction, because later
+            ' This is converted to Decimal, so a fractional credit is still treated as a credit.
+            ' lblPreviouscredit has to hold the credit from before deduction, because later
             ' steps zero lblCredits.
-            If creditFlag = True And CType(lblPreviouscredit.Text, Int32) <> 0 Then
+            If creditFlag = True And CType(lblPreviouscredit.Text, Decimal) <> 0 Then
                 lblCredits.Text = lblPreviouscredit.Text
             Else
                 lblPreviouscredit.Text = lblCredits.Text
@@ -242,7 +246,7 @@ skip:
         End If
         Try
             ' Exit Sub below is reached only if nothing throws. An exception in this branch is
-            ' swallowed, and execution carries on into the invoice or credit path.
+            ' reported, and the method then exits.
             If chkboxDeposit.Checked = True Then
                 'save,recipt on manager under deposit
                 If txtMasterBillofLading.Text.Length = 0 Then
@@ -292,7 +296,8 @@ skip:
                 Exit Sub
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Deposit")
+            Exit Sub
         End Try
         Try
             ' A zero invoice id together with a zero due routes the payment to a new shipper
@@ -351,8 +356,8 @@ skip:
                 End If
             Else
 
-                ' Only this branch turns the net payment into a credit. The cheque bank id is not
-                ' read here and keeps its earlier value.
+                ' Only this branch turns the net payment into a credit. The cheque bank id is
+                ' read here for cheque payments.
                 If MsgBox("No invoice raised. Do you want to accept this " & vbNewLine & " payment and generate a credit for this shippingagent?", MsgBoxStyle.Information + MsgBoxStyle.YesNo, "Check Amount") = vbNo Then Exit Sub
 
                 Dim ashippingagentcreditpayment As New shippercreditpayment(0, 0, Nothing, Nothing, Nothing, "", Nothing, Nothing, "")
@@ -377,6 +382,9 @@ skip:
                 Dim acheque As New chequenumber(0, txtChequeNumber.Text, txtBank.Text, Nothing, 0, 0, Nothing, Nothing, "", Nothing, 0, "", Nothing)
                 ashippingagentcreditpayment.cheque = acheque
                 ashippingagentcreditpayment.myshippingagent = ashippingagent
+                If cboPayMode.Text = "Cheque" Then
+                    _intoBankIdCheque = CType(cboBankInto.SelectedItem, bank).bankid
+                End If
                 If ashippingagentcreditpayment.addshippercreditpayment(_intoBankIdCheque, _intoBankIDCash) = True Then
                     cleaner()
                 End If
