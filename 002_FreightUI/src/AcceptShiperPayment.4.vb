@@ -57,7 +57,7 @@ Partial Public Class AcceptShiperPayment
                     lblAmountPaid.Text = .SubItems(4).Text
                     txtNotes.Text = .SubItems(9).Text
                     lblInvoiceID.Text = .SubItems(7).Text
-                    lblInvoiceNo.Text = .SubItems(7).Text
+                    lblInvoiceNo.Text = .SubItems(0).Text
                     masterID = .SubItems(8).Text
                     lblInvoiceAmount.Text = .SubItems(2).Text
                 End With
@@ -85,6 +85,7 @@ Partial Public Class AcceptShiperPayment
                 loadInvoiceCurrency()
             End If
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Payment")
 
         End Try
        
@@ -108,7 +109,7 @@ Partial Public Class AcceptShiperPayment
                 lblAmountPaid.Text = .SubItems(4).Text
                 txtNotes.Text = .SubItems(9).Text
                 lblInvoiceID.Text = .SubItems(7).Text
-                lblInvoiceNo.Text = .SubItems(7).Text
+                lblInvoiceNo.Text = .SubItems(0).Text
                 masterID = .SubItems(8).Text
                 lblInvoiceAmount.Text = .SubItems(2).Text
             End With
