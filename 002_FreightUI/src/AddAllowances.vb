@@ -32,6 +32,7 @@ Public Class AddAllowances
             ' This clears both status labels once after 2000 ms.
             worker.Start()
         Catch ex As Exception
+            lblSaveResults.Text = "Save Unsuccessful: " & ex.Message
 
         End Try
     End Sub
@@ -98,6 +99,7 @@ Public Class AddAllowances
             lvResults.Enabled = True
             worker.Start()
         Catch ex As Exception
+            lblSaveResults.Text = "Update Unsuccessful: " & ex.Message
 
         End Try
     End Sub
@@ -129,6 +131,8 @@ Public Class AddAllowances
 
     Private Sub cleaner()
         txtAllowance.Text = ""
+        txtTaxPercent.Text = ""
+        chkbxTaxable.Checked = False
     End Sub
 
     Private Sub btnAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAdd.Click
@@ -188,7 +192,7 @@ Public Class AddAllowances
     Private Sub lvResults_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lvResults.Click
         ' The all-staff switch acts on the id in lblId, so it appears only once a row has been
         ' picked. btnAdd hides it again for a new entry.
-        KryptonCheckBox1.Visible = True
+        KryptonCheckBox1.Visible = lvResults.SelectedItems.Count > 0
         Try
             ' This throws when the click selects nothing. The catch leaves the fields and mode as
             ' they were.
@@ -287,6 +291,7 @@ Public Class AddAllowances
                 btnSet.Enabled = False
             End If
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Set")
 
         End Try
     End Sub
