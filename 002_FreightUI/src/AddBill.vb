@@ -207,7 +207,7 @@ Public Class AddBill
             mybill.BillInvoicenumber = txtInvoiceNumber.Text.Trim.ToUpper
             mybill.BillDate = dtpTransactionDate.Value.Date
 
-            mybill.Billdescription = cboChargeDescription.Text
+            mybill.Billdescription = txtChargeDescription.Text
             mybill.Billid = billId
             Dim myresults As ArrayList = mybill.editbill()
 
