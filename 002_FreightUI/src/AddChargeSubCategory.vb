@@ -33,6 +33,11 @@ Public Class AddChargeSubCategory
             chargecat.ChargeCategory = chargeSubCategory
             result = chargecat.addChargeSubCategory()
 
+            If result = False Then
+                lblsaveresults.Text = "Save Unsuccessful"
+                Exit Sub
+            End If
+
             lblsaveresults.Text = "Save Successful"
 
             worker.Start()
@@ -180,9 +185,11 @@ Public Class AddChargeSubCategory
                     MessageBox.Show(" All ChargeSubCategory Details Must Be Filled")
                 End If
                 saveInfo()
-                txtsearch.Enabled = True
-                lvResults.Enabled = True
-                btnDelete.Enabled = False
+                If btnAdd.Text = "&Add" Then
+                    txtsearch.Enabled = True
+                    lvResults.Enabled = True
+                    btnDelete.Enabled = False
+                End If
         End Select
     End Sub
 
