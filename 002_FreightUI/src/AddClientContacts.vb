@@ -72,7 +72,7 @@ Public Class AddClientContacts
                 btnSave.Text = "E&xit"
             End If
         Catch ex As Exception
-
+            MsgBox("Error Saving: " & ex.Message, MsgBoxStyle.Critical, "Error")
         End Try
     End Sub
 
@@ -103,7 +103,7 @@ Public Class AddClientContacts
                 btnSave.Text = "E&xit"
             End If
         Catch ex As Exception
-
+            MsgBox("Error Saving: " & ex.Message, MsgBoxStyle.Critical, "Error")
         End Try
     End Sub
 
