@@ -68,6 +68,7 @@ Public Class AddClientContactsMarketing
 
 
         Catch ex As Exception
+            MsgBox("Error Saving: " & ex.Message, MsgBoxStyle.Information, "Error")
         End Try
     End Sub
     Private Sub updateInfo()
@@ -96,6 +97,7 @@ Public Class AddClientContactsMarketing
 
 
         Catch ex As Exception
+            MsgBox("Error Saving: " & ex.Message, MsgBoxStyle.Information, "Error")
         End Try
     End Sub
 
