@@ -12,6 +12,7 @@ Public Class AddClients
     Private showDoc As Boolean
     Dim pattern As String = "^(GHA-[0-9]{8}-[0-9]{1}-[A-Z])|([P|C|G|Q|V]000[A-Z0-9]{8})$"
     Private random As Random = New Random()
+    Private startCountry As String = "GHANA"
 
     Public Sub New()
 
@@ -33,7 +34,7 @@ Public Class AddClients
     End Sub
 
     ''' <summary>
-    ''' The caption is "&amp;Add" at this point, so PerformClick only opens the panel for entry and
+    ''' The caption is "&amp;Add" at this point, so calling the click handler only opens the panel for entry and
     ''' switches to Save. Nothing is saved until the user clicks again.
     ''' </summary>
     Public Sub New(ByVal clName As String, Optional ByVal ct As String = "GHANA")
@@ -44,7 +45,8 @@ Public Class AddClients
 
         txtname.Text = clName
         cboCountry.Text = ct
-        btnAdd.PerformClick()
+        startCountry = ct
+        btnAdd_Click(btnAdd, EventArgs.Empty)
 
     End Sub
 
@@ -123,12 +125,14 @@ Public Class AddClients
 
 
             worker.Start()
-            lvClientList.Enabled = False
+            lvClientList.Enabled = True
+            txtSearcher.Enabled = True
+            btnExit.Text = "E&xit"
             btnLoadAll.Enabled = True
             btnDelete.Enabled = False
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -203,7 +207,7 @@ Public Class AddClients
             btnDelete.Enabled = False
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -493,6 +497,7 @@ Public Class AddClients
             Dim results As ArrayList
 
             lvContacts.Items.Clear()
+            btnContact.Text = "&Add Contact Person"
             contactPerson.myClient = cli
 
             results = contactPerson.selectcontactperson()
@@ -616,9 +621,9 @@ Public Class AddClients
     End Sub
 
     Private Sub AddClients_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        cboCountry.Text = "GHANA"
         Dim lcombo As New loadsticombos
         lcombo.loadcountries(cboCountry)
+        cboCountry.Text = startCountry
         ' The multi-client import link is shown only to these three exact role names.
         If UserGroup = "Frontdesk" Or UserGroup = "Boss" Or UserGroup = "Super User" Then
             lnkExcelClients.Visible = True
