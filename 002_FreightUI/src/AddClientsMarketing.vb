@@ -15,6 +15,7 @@ Public Class AddClientsMarketing
     Dim contNumber As String
     Dim contPosition As String
     Dim showDoc As Boolean
+    Private startCountry As String = "GHANA"
 
     Public Sub New()
         InitializeComponent()
@@ -27,14 +28,15 @@ Public Class AddClientsMarketing
     End Sub
 
     ''' <summary>
-    ''' Opens in add mode with name and country filled in, by clicking Add while its caption is
-    ''' still "&amp;Add".
+    ''' Opens in add mode with name and country filled in, by running the Add handling while its
+    ''' caption is still "&amp;Add".
     ''' </summary>
     Public Sub New(ByVal clName As String, Optional ByVal ct As String = "GHANA")
         InitializeComponent()
         txtname.Text = clName
         cboCountry.Text = ct
-        btnAdd.PerformClick()
+        startCountry = ct
+        btnAdd_Click(btnAdd, EventArgs.Empty)
     End Sub
 
 #Region "Methods"
@@ -115,11 +117,19 @@ Public Class AddClientsMarketing
 
             worker.Start()
 
-            lvClientList.Enabled = False
+            cleaner()
+
+            pnlMain.Enabled = False
+
+            btnAdd.Text = "&Add"
+            btnExit.Text = "E&xit"
+            txtSearcher.Enabled = True
+            lvClientList.Enabled = True
             btnLoadAll.Enabled = True
             btnDelete.Enabled = False
 
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
 
     End Sub
@@ -190,6 +200,7 @@ Public Class AddClientsMarketing
             btnDelete.Enabled = False
 
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -471,6 +482,7 @@ Public Class AddClientsMarketing
             Dim dr As New LansaVex.clientcontactperson
             Dim myClient As New LansaVex.client(clID)
             lvContacts.Items.Clear()
+            btnContact.Text = "&Add Contact Person"
             dr.myClient = myClient
             alst = dr.selectcontactpersonMarketing
 
@@ -595,9 +607,9 @@ Public Class AddClientsMarketing
     End Sub
 
     Private Sub AddClients_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        cboCountry.Text = "GHANA"
         Dim sti As New loadsticombos
         sti.loadcountries(cboCountry)
+        cboCountry.Text = startCountry
         ' The temporary-number check box is offered only to Marketing users.
         If ModMain.Marketing Then
             chkbxTempNo.Visible = True
