@@ -76,7 +76,7 @@ Public Class AddContacts
             End If
 
         Catch ex As Exception
-
+            MsgBox("Error Saving: " & ex.Message, vbCritical, "Error")
         End Try
 
     End Sub
@@ -108,7 +108,7 @@ Public Class AddContacts
             End If
 
         Catch ex As Exception
-
+            MsgBox("Error Saving: " & ex.Message, vbCritical, "Error")
         End Try
 
     End Sub
