@@ -66,7 +66,7 @@ Public Class AddContainertype
 
             worker.Start()
         Catch ex As Exception
-
+            lblResults.Text = "Load Unsuccessful"
         End Try
 
     End Sub
@@ -84,7 +84,12 @@ Public Class AddContainertype
             mycontainer.containertype = cboContainerType.Text
             mycontainer.containertypecode = txtTypeCode.Text
 
-            mycontainer.editcontainertype()
+            If Not CBool(mycontainer.editcontainertype()) Then
+                lblSaveResults.Text = "Update Unsuccessful"
+                worker.Start()
+                ' Leaves the panel open with the entered values so the user can retry.
+                Exit Sub
+            End If
 
             lvResults.Enabled = True
             lblSaveResults.Text = "Update Successful"
