@@ -69,7 +69,8 @@ Public Class AddContributions
             ' The labels clear after the worker interval, 2000 ms.
             worker.Start()
         Catch ex As Exception
-
+            lblSaveResults.Text = "Save Unsuccessful"
+            worker.Start()
         End Try
     End Sub
     Private Sub select_contribution_type()
@@ -148,8 +149,8 @@ Public Class AddContributions
                     cont_.Variation = "FIXED"
                 End If
 
-                cont_.Amount = txtEmployeeAmt.Text
-                cont_.Amount_By_Employer = txtEmployerAmt.Text
+                cont_.Amount = IIf(txtEmployeeAmt.Text = "", 0, txtEmployeeAmt.Text)
+                cont_.Amount_By_Employer = IIf(txtEmployerAmt.Text = "", 0, txtEmployerAmt.Text)
                 cont_.SSF = ssf
                 cont_.DrAccountItem = New accountItem(DrAccItemID, "", "", 0, New account(DrAccID, "", "", 0, Nothing, Nothing, "", "", 0, 0, Nothing, "", "", ""), "")
                 cont_.CrAccount = New account(CrAccID, "", "", 0, Nothing, Nothing, "", "", 0, 0, Nothing, "", "", "")
@@ -204,9 +205,13 @@ Public Class AddContributions
         txtDescription.Text = ""
         txtEmployeeAmt.Text = ""
         txtEmployerAmt.Text = ""
+        chkbxSSF.Checked = False
+        ssf = False
         loadCombo()
         ' Reset after loadCombo, so an ID set by a selection event during the reload is discarded.
         CrAccID = 0
+        DrAccID = 0
+        DrAccItemID = 0
     End Sub
     Private Sub btnAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAdd.Click
         ' The button caption holds the form mode. Each case must match the caption exactly,
@@ -304,6 +309,7 @@ Public Class AddContributions
             contID = CInt(item.SubItems(6).Text)
             txtDescription.Text = item.SubItems(2).Text
             If item.SubItems(7).Text Then
+                ssf = item.SubItems(7).Text
                 chkbxSSF.Checked = True
             End If
             If CBool(item.SubItems(7).Text) Then
