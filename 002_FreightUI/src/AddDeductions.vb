@@ -40,6 +40,8 @@ Public Class AddDeductions
             worker.Start()
 
         Catch ex As Exception
+            lblSaveResults.Text = "Save Unsuccessful"
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Save")
         End Try
     End Sub
 
@@ -67,6 +69,7 @@ Public Class AddDeductions
             worker.Start()
 
         Catch ex As Exception
+            lblResults.Text = ""
         End Try
     End Sub
 
@@ -100,6 +103,9 @@ Public Class AddDeductions
             worker.Start()
 
         Catch ex As Exception
+            lblSaveResults.Text = "Update Unsuccessful"
+            lvResults.Enabled = True
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Update")
         End Try
     End Sub
 
@@ -125,6 +131,8 @@ Public Class AddDeductions
             worker.Start()
 
         Catch ex As Exception
+            lblSaveResults.Text = "Delete Unsuccessful"
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Delete")
         End Try
 
     End Sub
@@ -155,6 +163,10 @@ Public Class AddDeductions
                 lvResults.Enabled = False
 
             Case "&Update"
+                If IsInvalidCharacter(txtDeduction.Text) Then
+                    MsgBox("Invalid Character Input", MsgBoxStyle.Information, "Invalid Character")
+                    Exit Sub
+                End If
                 Call updateInfo()
 
             Case "&Save"
