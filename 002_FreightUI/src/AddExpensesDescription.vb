@@ -56,7 +56,8 @@ Public Class AddExpensesDescription
                 worker.Start()
             End If
         Catch ex As Exception
-
+            lblSaveResults.Text = "Save Unsuccessful"
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 
@@ -131,7 +132,8 @@ Public Class AddExpensesDescription
                 worker.Start()
             End If
         Catch ex As Exception
-
+            lblSaveResults.Text = "Update Unsuccessful"
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 
@@ -148,9 +150,8 @@ Public Class AddExpensesDescription
         btnAdd.Text = "&Add"
         btnExit.Text = "E&xit"
         btnDelete.Enabled = False
-        ' The list is left empty after a delete until it is reloaded, for example through Load
-        ' All.
-        lvResults.Items.Clear()
+        ' The list is reloaded after a delete, so the remaining records stay listed.
+        select_expensesdescription()
     End Sub
 
     Private Sub cleaner()
