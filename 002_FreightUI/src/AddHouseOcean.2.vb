@@ -143,6 +143,8 @@ Partial Class AddHouseOcean
 
             Catch ex As Exception
 
+                lblMessage.Text = "Save Unsuccessful"
+                Worker.Start()
             End Try
         End If
 
