@@ -5,9 +5,13 @@ Partial Public Class AddHouseOcean
 
     Private Sub updateInfo()
         Try
-            ' Both labels must hold numbers. Otherwise CDec throws and the outer Catch drops the
-            ' whole update with no message. A "No" answer leaves the form in edit mode.
-            If CDec(lblCurrentTotalHseWt.Text) > CDec(lblConsolidatedGW.Text) Then
+            ' Both labels must hold numbers. Otherwise CDec throws and the outer Catch shows the
+            ' error without saving. A "No" answer leaves the form in edit mode.
+            Dim oldHseWt As Decimal = 0
+            For Each hseItem As ListViewItem In lvResults.Items
+                If hseItem.SubItems(9).Text = lblId.Text Then oldHseWt = CDec(hseItem.SubItems(6).Text)
+            Next
+            If CDec(lblCurrentTotalHseWt.Text) - oldHseWt + CDec(txtGrossWeight.Text.Trim()) > CDec(lblConsolidatedGW.Text) Then
                 If MsgBox("The total gross weight of houses is more than the consolidated gross weight." & vbNewLine &
                           "Do you want to save house details anyway?", MsgBoxStyle.YesNo + MsgBoxStyle.Question, "Deletion Confirmation") = vbNo Then Exit Sub
             End If
@@ -51,10 +55,16 @@ Partial Public Class AddHouseOcean
                     ' When the shipper text is non-empty, SelectedItem must be a shippingagent.
                     Dim shipperId As Integer = CType(cboShippers.SelectedItem, shippingagent).shippingagentid
                     Try
-                        ' A failure here is swallowed, so the house update still reports success.
-                        mynorrarix.edithouseshipper(houseId, shipperId)
+                        ' edithouseshipper catches its own errors and returns False, so a failure is
+                        ' reported as an unsuccessful update.
+                        If Not mynorrarix.edithouseshipper(houseId, shipperId) Then
+                            lblSaveResults.Text = "Update Unsuccessful"
+                            Exit Sub
+                        End If
                     Catch ex As Exception
-
+                        MsgBox(ex.Message, MsgBoxStyle.Exclamation)
+                        lblSaveResults.Text = "Update Unsuccessful"
+                        Exit Sub
                     End Try
                 End If
                 lblSaveResults.Text = "Update Successful"
@@ -81,7 +91,7 @@ Partial Public Class AddHouseOcean
             btnDelete.Enabled = False
 
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation)
         End Try
     End Sub
     Private Sub fill_Listview(ByVal value As String)
@@ -164,6 +174,12 @@ Partial Public Class AddHouseOcean
                         chkbxShowInManifest.Checked = True
                     Else
                         chkbxShowInManifest.Checked = False
+                    End If
+                    Dim tagHouse As norrarix = CType(.Tag, norrarix)
+                    If tagHouse.ConsignedTo Is Nothing OrElse tagHouse.ConsignedTo.clientid = 0 Then
+                        ConsignedToId = clID
+                    Else
+                        ConsignedToId = tagHouse.ConsignedTo.clientid
                     End If
                 End With
                 hsestatus()
@@ -307,6 +323,9 @@ Partial Public Class AddHouseOcean
                         If CInt(.SubItems(17).Text) <> CInt(.SubItems(14).Text) And CInt(.SubItems(17).Text) <> 0 Then
                             chkbxDifferentConsignee.Checked = True
                             cboConsignedTo.Text = .SubItems(18).Text
+                        Else
+                            chkbxDifferentConsignee.Checked = False
+                            cboConsignedTo.Text = ""
                         End If
                     End With
                     hsestatus()
