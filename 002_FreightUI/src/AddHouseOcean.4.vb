@@ -56,7 +56,9 @@ Partial Public Class AddHouseOcean
             If CInt(t.SubItems.Item(17).Text) <> CInt(t.SubItems.Item(14).Text) And CInt(t.SubItems.Item(17).Text) <> 0 Then
                 chkbxDifferentConsignee.Checked = True
                 cboConsignedTo.Text = t.SubItems.Item(18).Text
-
+            Else
+                chkbxDifferentConsignee.Checked = False
+                cboConsignedTo.Text = ""
             End If
 
             t = Nothing
@@ -272,6 +274,7 @@ Partial Public Class AddHouseOcean
 
                 End If
             Catch ex As Exception
+                lblSaveResults.Text = "Package Save Unsuccessful"
 
             End Try
         End If
@@ -326,6 +329,7 @@ Partial Public Class AddHouseOcean
 
             End If
         Catch ex As Exception
+            lblPackageEntry.Text = "Update Unsuccessfull"
 
         End Try
     End Sub
