@@ -109,7 +109,7 @@ Partial Public Class AddHouseOcean
         pnlMain.Enabled = True
         btnAdd.Text = "&Update"
         btnExit.Text = "&Cancel"
-        btnDelete.Enabled = False
+        btnDelete.Enabled = True
 
     End Sub
     Private Sub LoadHousePackages(ByVal value As Integer)
