@@ -32,7 +32,8 @@ Public Class AddItemCategory
                 btnExit.Text = "E&xit"
             End If
         Catch ex As Exception
-
+            lblSaveResults.Text = "Save Unsuccessful"
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Save Unsuccessful")
         End Try
 
     End Sub
@@ -101,10 +102,12 @@ Public Class AddItemCategory
         Dim itemcat As New LansaVex.itemcategory(0, "")
 
         itemcat.itemcategoryid = CInt(lblId.Text)
-        ' The message is set only when the result equals 1. On any other result the label is left
-        ' unchanged.
+        ' The success message is set only when the result equals 1. Any other result shows a
+        ' failure message.
         If itemcat.deleteitemcategory() = 1 Then
             lblSaveResults.Text = "Delete Successful"
+        Else
+            lblSaveResults.Text = "Delete Unsuccessful"
         End If
         lvResults.Enabled = True
         cleaner()
@@ -112,8 +115,8 @@ Public Class AddItemCategory
         btnAdd.Text = "&Add"
         btnExit.Text = "E&xit"
         btnDelete.Enabled = False
-        ' The list stays empty until the next button click or Load All reloads it.
-        lvResults.Items.Clear()
+        ' The list is reloaded after a delete, so the remaining categories stay listed.
+        select_itemcategory()
 
     End Sub
 
