@@ -68,14 +68,14 @@ Partial Public Class AddMasterOcean
             End Try
 
             ' Port of loading, ships agent and container type have no Try of their own. A missing
-            ' selection there falls to the outer Catch, which ends the routine with no message.
+            ' selection there falls to the outer Catch, which ends the routine with a message.
             pol = New LansaVex.port(cboPortOfLoading.SelectedItem.portid, "", "", "", "")
             loadingterm = New LansaVex.terminal(0, "", Nothing, "")
             If cboLoadTerminal.Text = "" Then
                 loadingterm = New LansaVex.terminal(1, "", Nothing, "")
 
             Else
-                loadingterm = New LansaVex.terminal(1, "", Nothing, "")
+                loadingterm = New LansaVex.terminal(cboLoadTerminal.SelectedItem.terminalid, "", Nothing, "")
             End If
 
             Try
@@ -242,6 +242,7 @@ Partial Public Class AddMasterOcean
             End If
         Catch ex As Exception
             Dim errcatch As Exception = ex
+            MsgBox(ex.Message)
         End Try
 
     End Sub
@@ -350,14 +351,13 @@ Partial Public Class AddMasterOcean
                 omd.JobType = "FREE HAND SHIPMENT"
 
             End If
-            ' Here LCL follows the Consolidation button rather than an LCL button, while FCL still
-            ' follows rbFCL.
+            ' LCL follows rbLCL and FCL follows rbFCL, so both can be False.
             If rbConsoClearing.Checked = True Then
                 omd.JobType = "CONSOLIDATION"
-                omd.LCL = True
+                omd.LCL = rbLCL.Checked
 
             Else
-                omd.LCL = False
+                omd.LCL = rbLCL.Checked
             End If
             If rbPickup.Checked = True Then
                 omd.JobType = "PICKUP"
@@ -428,6 +428,7 @@ Partial Public Class AddMasterOcean
             btnDelete.Enabled = False
         Catch ex As Exception
             Dim errcatch As Exception = ex
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -471,6 +472,7 @@ Partial Public Class AddMasterOcean
             End If
         Catch ex As Exception
             Dim msgex As Exception = ex
+            MsgBox(ex.Message)
         End Try
     End Sub
 
