@@ -82,7 +82,8 @@ Partial Public Class AddMasterOcean
             fill_Listview()
             MainForm1.tsFormStatus.Text = "Ready"
         Catch ex As Exception
-
+            MainForm1.tsFormStatus.Text = "Ready"
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -376,7 +377,9 @@ Partial Public Class AddMasterOcean
         cleaner()
         ' This mirrors txtSearch_TextChanged. A container search empties and disables the bill box
         ' and calls cleaner first.
+        RemoveHandler txtSearch.TextChanged, AddressOf txtSearch_TextChanged
         txtSearch.Text = ""
+        AddHandler txtSearch.TextChanged, AddressOf txtSearch_TextChanged
 
         txtSearch.Enabled = False
 
@@ -491,9 +494,10 @@ Partial Public Class AddMasterOcean
             Dim OCM As New OceanMaster(omid, Nothing, "", Nothing, "", "", Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, "Expected", Nothing, Nothing, "", Nothing, Nothing, "", "", Nothing, "", Nothing, Nothing, Nothing, "", "", "", Nothing, "", "", Nothing, Nothing, Nothing, False, Nothing, Nothing, False, Nothing, Nothing, Nothing, False, Nothing, "", 7)
             DeptID = CType(cboDept.SelectedItem, dept).deptid
             OCM.Dept = New dept(DeptID, "", Nothing)
-            OCM.EditBLDepartment(0)
+            ' EditBLDepartment catches a failed write itself and returns False.
+            If Not OCM.EditBLDepartment(0) Then MsgBox("The department change was not saved.", MsgBoxStyle.Exclamation)
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 
