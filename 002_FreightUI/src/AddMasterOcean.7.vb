@@ -51,6 +51,8 @@ Partial Public Class AddMasterOcean
                 txtStatus.Text = hStatus & " - " & ocm.trackingstatus
             End If
         Catch ex As Exception
+            txtStatus.Text = ""
+            MessageBox.Show(ex.Message)
 
         End Try
 
