@@ -60,7 +60,7 @@ Public Class AddNorraRixVehicles
                 .ChasisNumber = Me.txtChassisNo.Text.Trim.ToUpper
                 .YearOfManufacture = Me.txtYearofManufacture.Text
                 ' A blank capacity is stored as 0. Text such as "1500" becomes 1500D, while
-                ' non-numeric text makes CDec throw, which the surrounding Try absorbs.
+                ' non-numeric text makes CDec throw, which the surrounding Try reports.
                 .CylinderCapacity = CDec(IIf(txtcylindercapacity.Text.Trim = "", 0, txtcylindercapacity.Text.Trim))
                 .Condition = Me.txtCondition.Text.Trim
                 .VehicleType = Me.cbovehicletype.Text
@@ -78,10 +78,13 @@ Public Class AddNorraRixVehicles
                 btnAdd.Text = "&Edit"
                 btnExit.Text = "E&xit"
                 PanVehicleDetails.Enabled = False
+                LViewNorraRixVehicles.Enabled = True
+                SelectVehicleByHouse()
             Else
                 MsgBox("Data not saved")
             End If
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
 
 
@@ -239,7 +242,7 @@ Public Class AddNorraRixVehicles
             .norrarixvehicleid = CInt(Me.lblid.Text)
             .ChasisNumber = txtChassisNo.Text.Trim.ToUpper
             .YearOfManufacture = Me.txtYearofManufacture.Text
-            .CylinderCapacity = Me.txtcylindercapacity.Text
+            .CylinderCapacity = CDec(IIf(txtcylindercapacity.Text.Trim = "", 0, txtcylindercapacity.Text.Trim))
             .Condition = txtCondition.Text.ToUpper
             .VehicleType = Me.cbovehicletype.Text
             .VehicleName = cbovehiclename.Text
@@ -277,6 +280,7 @@ Public Class AddNorraRixVehicles
                 Case "&Update"
                     BtnDelete.Enabled = False
                     updateVehicle()
+                    If Me.lblSaveResults.Text = "Please vehicle detail is needed" Then Exit Select
                     Me.LViewNorraRixVehicles.Enabled = True
                     Cleaner()
                     btnExit.Enabled = True
@@ -284,12 +288,14 @@ Public Class AddNorraRixVehicles
                     PanVehicleDetails.Enabled = False
                     ' After an update the list is reloaded for the house, so the edited values
                     ' show.
+                    btnAdd.Text = "&Add"
                     SelectVehicleByHouse()
                     WorkTimer.Start()
                 Case "&Save"
                     SaveInfo()
             End Select
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -384,6 +390,7 @@ Public Class AddNorraRixVehicles
     Private Sub cbovehiclename_SelectedIndexChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbovehiclename.SelectedIndexChanged
         Dim loader As New loadsticombos
         Dim select1 As vehiclename = Me.cbovehiclename.SelectedItem
+        If select1 Is Nothing Then Exit Sub
         Dim id As Integer = select1.vehiclenameid
         loader.Loadvehiclemodel(Me.cbomodel, id)
     End Sub
