@@ -26,7 +26,7 @@ Public Class AddOrderType
         End If
     End Sub
     Private Sub saveInfo()
-        If txtorderType.Text = "" Then
+        If txtorderType.Text.Trim = "" Then
             lblSaveResults.Text = "Please enter car make"
             worker.Start()
             ErrorProvider1.SetError(txtorderType, "Please enter car make")
@@ -37,12 +37,14 @@ Public Class AddOrderType
         Dim carmake As New orderType(0, "")
         ' The name is stored upper-cased, so "express" is saved as "EXPRESS".
         carmake.orderType = txtorderType.Text.ToUpper
-        nameTrans = txtorderType.Text.ToUpper
         If carmake.addorderType = True Then
+            nameTrans = txtorderType.Text.ToUpper
             lblSaveResults.Text = "Save Successful"
             If closeForm Then
                 Me.Close()
             End If
+        Else
+            lblSaveResults.Text = "Save Unsuccessful"
         End If
         worker.Start()
         cleaner()
@@ -75,6 +77,13 @@ Public Class AddOrderType
         worker.Start()
     End Sub
     Private Sub updateInfo()
+        If txtorderType.Text.Trim = "" Then
+            lblSaveResults.Text = "Please enter car make"
+            worker.Start()
+            ErrorProvider1.SetError(txtorderType, "Please enter car make")
+            Exit Sub
+        End If
+        ErrorProvider1.SetError(txtorderType, "")
         Dim user As New orderType(0, "")
 
         ' The id comes from the hidden lblId, filled when a row is clicked.
@@ -212,7 +221,7 @@ Public Class AddOrderType
             select_ordertype()
 
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 
@@ -231,7 +240,7 @@ Public Class AddOrderType
         Try
             select_ordertype()
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
 
     End Sub
