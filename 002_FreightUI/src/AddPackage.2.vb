@@ -127,9 +127,9 @@ Partial Public Class AddPackage
 
             Dim myNorraRix As New LansaVex.norrarix(NorraRixId)
             Dim mypackagetype As LansaVex.packagetype
-            ' A blank type falls back to package type id 1. A typed name that is not in the list
-            ' leaves SelectedItem as Nothing, and the cast then throws.
-            If cboPackageType.Text = "" Then
+            ' A blank type, or a typed name that is not in the list (SelectedItem is Nothing),
+            ' falls back to package type id 1.
+            If cboPackageType.Text = "" OrElse cboPackageType.SelectedItem Is Nothing Then
                 mypackagetype = New LansaVex.packagetype(1, "")
             Else
                 mypackagetype = New LansaVex.packagetype(CType(cboPackageType.SelectedItem, LansaVex.packagetype).packagetypeid, "")
@@ -158,8 +158,8 @@ Partial Public Class AddPackage
             ' A blank location count saves as 1. CDec then CInt rounds half to even, so "2.5"
             ' gives 2 and "3.5" gives 4.
             mypkg.NoOfLocations = CInt(CDec(IIf(txtNoOfLocations.Text = "", 1, txtNoOfLocations.Text)))
-            ' txtValue must hold a number. Otherwise CDec throws, the empty Catch ends the save,
-            ' and lblSaveResults is left as it was.
+            ' txtValue must hold a number. Otherwise CDec throws, and the Catch ends the save
+            ' with a message.
             mypkg.PackageValue = CDec(txtValue.Text)
 
             Dim myPackages As New ArrayList
@@ -232,7 +232,8 @@ Partial Public Class AddPackage
             btnDeletePackage.Enabled = False
 
         Catch ex As Exception
-
+            lblSaveResults.Text = "Save Unsuccessful"
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Save Package")
         End Try
 
     End Sub
@@ -289,7 +290,8 @@ Partial Public Class AddPackage
 
             btnDeletePackage.Enabled = False
         Catch ex As Exception
-
+            lblSaveResults.Text = "Update Unsuccessfull"
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Update Package")
         End Try
 
 
