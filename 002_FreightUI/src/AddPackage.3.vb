@@ -228,8 +228,15 @@ Partial Public Class AddPackage
             txtConsignee.Text = i.SubItems(16).Text
             clientid = CType(i.Tag, package).client.clientid
             txtNoOfLocations.Text = i.SubItems(17).Text
-            txtPackagesLeft.Text = i.SubItems(18).Text
-            txtValue.Text = i.SubItems(20).Text
+            If i.SubItems.Count > 20 Then
+                txtPackagesLeft.Text = i.SubItems(18).Text
+                txtValue.Text = i.SubItems(20).Text
+            Else
+                ' Rows from fill_ListviewClientAllPKGs stop at sub-item 17; the package in Tag
+                ' holds both values.
+                txtPackagesLeft.Text = CType(i.Tag, package).NoOfPackagesLeft
+                txtValue.Text = CType(i.Tag, package).PackageValue
+            End If
             btnDeletePackage.Enabled = True
             btnAddPackage.Text = "&Edit"
             btnExit.Text = "&Cancel"
@@ -435,7 +442,11 @@ Partial Public Class AddPackage
                 Else
                     itm.name = dgvItems.CurrentRow.Cells("ItemName").Value
                 End If
-                itm.Description = dgvItems.CurrentRow.Cells("ItemDescription").Value
+                If dgvItems.CurrentRow.Cells("ItemDescription").Value Is DBNull.Value Then
+                    itm.Description = ""
+                Else
+                    itm.Description = dgvItems.CurrentRow.Cells("ItemDescription").Value
+                End If
                 itm.weight = dgvItems.CurrentRow.Cells("Weight").Value
                 itm.package = pkg
                 ' An empty ItemId becomes 0, marking a row with no stored id yet. Stored rows pass
@@ -451,6 +462,7 @@ Partial Public Class AddPackage
                     getDataPKGID()
                 End If
             Catch ex As Exception
+                MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Items")
             End Try
 
         End If
