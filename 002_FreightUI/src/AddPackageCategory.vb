@@ -2,7 +2,7 @@ Imports LansaVex
 Public Class AddPackageCategory
     
     Private Sub myerrors()
-        If txtpackageCategory.Text = "" Then
+        If txtpackageCategory.Text.Trim = "" Then
             ErrorProvider1.SetError(txtpackageCategory, "Please enter container type")
         Else
             ErrorProvider1.SetError(Me.txtpackageCategory, "")
@@ -11,7 +11,7 @@ Public Class AddPackageCategory
     
     Private Sub saveInfo()
         myerrors()
-        If txtpackageCategory.Text = "" Then
+        If txtpackageCategory.Text.Trim = "" Then
             lblSaveResults.Text = "Please Enter Container Type"
         Else
             Dim mypackageCategory As New LansaVex.packageCategory(0, "")
@@ -51,7 +51,7 @@ Public Class AddPackageCategory
     End Sub
     Private Sub updateInfo()
         myerrors()
-        If txtpackageCategory.Text = "" Then
+        If txtpackageCategory.Text.Trim = "" Then
             lblSaveResults.Text = "Please Enter Container Type"
         Else
             Dim mypackageCategory As New packageCategory(0, "")
@@ -94,6 +94,8 @@ Public Class AddPackageCategory
             ' reloads it.
             lvResults.Items.Clear()
         Catch ex As Exception
+            lblSaveResults.Text = "Delete Unsuccessful"
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Delete Error")
 
         End Try
     End Sub
@@ -203,6 +205,7 @@ Public Class AddPackageCategory
         Try
             Me.select_packageCategory()
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Load Error")
 
         End Try
     End Sub
