@@ -1,7 +1,7 @@
 Public Class AddPayGrade
 
     Private Sub myerrors()
-        If txtpaygrade.Text = "" Then
+        If txtpaygrade.Text.Trim = "" Then
             Me.ErrorProvider1.SetError(Me.txtpaygrade, "Please enter track event")
             Exit Sub
         Else
@@ -12,7 +12,7 @@ Public Class AddPayGrade
     Private Sub saveInfo()
         Try
             myerrors()
-            If Me.txtpaygrade.Text = "" Then
+            If Me.txtpaygrade.Text.Trim = "" Then
                 Me.lblSaveResults.Text = "Please enter track event"
                 Exit Sub
             End If
@@ -34,6 +34,7 @@ Public Class AddPayGrade
             End If
             worker.Start()
         Catch ex As Exception
+            MsgBox("Save Unsuccessful: " & ex.Message, vbCritical, "Save")
         End Try
     End Sub
 
@@ -70,7 +71,7 @@ Public Class AddPayGrade
     Private Sub updateInfo()
         Try
             myerrors()
-            If Me.txtpaygrade.Text = "" Then
+            If Me.txtpaygrade.Text.Trim = "" Then
                 Me.lblSaveResults.Text = "Please enter track event"
                 Exit Sub
             End If
@@ -92,6 +93,7 @@ Public Class AddPayGrade
             lvResults.Enabled = True
             worker.Start()
         Catch exp As Exception
+            MsgBox("Update Unsuccessful: " & exp.Message, vbCritical, "Update")
         End Try
     End Sub
 
@@ -116,6 +118,8 @@ Public Class AddPayGrade
             End If
             worker.Start()
         Catch ex As Exception
+            lblSaveResults.Text = "Delete Unsuccessful"
+            worker.Start()
         End Try
     End Sub
 
@@ -142,7 +146,12 @@ Public Class AddPayGrade
                 btnExit.Text = "&Cancel"
                 lvResults.Enabled = False
             Case "&Update"
-                updateInfo()
+                If IsInvalidCharacter(txtpaygrade.Text) Then
+                    MsgBox("Invalid Character Input", vbInformation, "Invalid Character")
+                    Exit Sub
+                Else
+                    updateInfo()
+                End If
             Case "&Save"
                 If IsInvalidCharacter(txtpaygrade.Text) Then
                     MsgBox("Invalid Character Input", vbInformation, "Invalid Character")
@@ -152,7 +161,7 @@ Public Class AddPayGrade
                 End If
         End Select
         ' The list is reloaded after every branch, including plain mode switches. Only an invalid
-        ' character on Save returns early and skips the reload.
+        ' character on Save or Update returns early and skips the reload.
         Call select_paygrade()
     End Sub
 
