@@ -223,6 +223,7 @@ Public Class AddPort
                 deleteInfo()
                 worker.Start()
             Catch ex As Exception
+                MessageBox.Show(ex.Message, "Delete Unsuccessful")
             End Try
         Else
             Exit Sub
