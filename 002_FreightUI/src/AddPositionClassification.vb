@@ -7,7 +7,7 @@ Public Class AddPositionClassification
     ''' Setting an empty message removes the error icon again once text is entered.
     ''' </summary>
     Private Sub myerrors()
-        If txtpositionclassification.Text = "" Then
+        If txtpositionclassification.Text.Trim = "" Then
             ErrorProvider1.SetError(Me.txtpositionclassification, "Please enter container type")
             Exit Sub
         End If
@@ -15,7 +15,7 @@ Public Class AddPositionClassification
     End Sub
     Private Sub saveInfo()
         myerrors()
-        If Me.txtpositionclassification.Text = "" Then
+        If Me.txtpositionclassification.Text.Trim = "" Then
             lblSaveResults.Text = "Please Enter Container Type"
             Exit Sub
         Else
@@ -61,7 +61,7 @@ Public Class AddPositionClassification
 
     Private Sub updateInfo()
         myerrors()
-        If Me.txtpositionclassification.Text = "" Then
+        If Me.txtpositionclassification.Text.Trim = "" Then
             lblSaveResults.Text = "Please Enter Container Type"
             Exit Sub
         Else
@@ -104,6 +104,8 @@ Public Class AddPositionClassification
             Me.lvResults.Items.Clear()
 
         Catch ex As Exception
+            Me.lblSaveResults.Text = "Delete Unsuccessful"
+            MsgBox("Delete Unsuccessful: " & ex.Message, MsgBoxStyle.Exclamation, "Delete")
 
         End Try
 
