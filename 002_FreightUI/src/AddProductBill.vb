@@ -314,7 +314,7 @@ Public Class AddProductBill
 
 
                 End With
-                Dim ss As ArrayList = abill.editbill()(oldQty)
+                Dim ss As ArrayList = abill.editbill(oldQty)
 
                 If ss.Count >= 1 Then
                     lblSaveResults.Text = "Update Successful"
@@ -344,6 +344,7 @@ Public Class AddProductBill
 
 
         reslt = abill.deletebill()
+        lvResults.Items.Clear()
 
         ' A result of 1 means the bill was deleted, and only then is the list reloaded.
         If reslt = 1 Then
@@ -363,7 +364,6 @@ Public Class AddProductBill
         btnAdd.Text = "&Add"
         btnExit.Text = "E&xit"
         btnDelete.Enabled = False
-        lvResults.Items.Clear()
 
 
     End Sub
