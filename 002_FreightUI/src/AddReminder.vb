@@ -185,7 +185,7 @@ Public Class AddReminder
             End If
             Worker.Start()
         Catch ex As Exception
-
+            MsgBox("Not saved: " & ex.Message, MsgBoxStyle.Exclamation, "Reminder")
         End Try
 
     End Sub
@@ -224,7 +224,7 @@ Public Class AddReminder
             End If
             Worker.Start()
         Catch ex As Exception
-
+            MsgBox("Not updated: " & ex.Message, MsgBoxStyle.Exclamation, "Reminder")
         End Try
 
     End Sub
@@ -277,8 +277,8 @@ Public Class AddReminder
     End Sub
 
     ''' <summary>
-    ''' Load runs after whichever constructor was used, so it overrides their settings: the Save
-    ''' caption, an enabled panel and hidden From/Reply controls always win here.
+    ''' Load runs after whichever constructor was used. For a new reminder (no reminder id) it sets
+    ''' the Save caption, an enabled panel and hidden From/Reply controls.
     ''' </summary>
     Private Sub AddReminder_Load(sender As Object, e As EventArgs) Handles Me.Load
         Dim AddUserID As Integer
@@ -296,13 +296,15 @@ Public Class AddReminder
                 lvUsers.Items(n).Checked = False
             End If
         Next
-        pnlMain.Enabled = True
-        btnAdd.Text = "&Save"
-        btnCancel.Text = "&Cancel"
-        lblFrom.Visible = False
-        lblRemBy.Visible = False
-        lnkReply.Visible = False
-        KryptonHeader1.Text = "New Reminder"
+        If remID = 0 Then
+            pnlMain.Enabled = True
+            btnAdd.Text = "&Save"
+            btnCancel.Text = "&Cancel"
+            lblFrom.Visible = False
+            lblRemBy.Visible = False
+            lnkReply.Visible = False
+            KryptonHeader1.Text = "New Reminder"
+        End If
     End Sub
 
     ''' <summary>
