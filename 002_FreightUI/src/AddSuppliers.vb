@@ -70,6 +70,7 @@ Public Class AddSuppliers
             btnLoadAll.Enabled = True
             btnDelete.Enabled = False
         Catch ex As Exception
+            MsgBox("Save Unsuccessfull: " & ex.Message, vbExclamation, "Save Error")
         End Try
     End Sub
     '// Update Existing Information
@@ -103,6 +104,7 @@ Public Class AddSuppliers
             worker.Start() : cleaner() : pnlMain.Enabled = False : btnAdd.Text = "&Add"
             btnExit.Text = "E&xit" : btnDelete.Enabled = False
         Catch ex As Exception
+            MsgBox("Update Unsuccessful: " & ex.Message, vbExclamation, "Update Error")
         End Try
     End Sub
     '/// Delete Information 
@@ -282,11 +284,12 @@ Public Class AddSuppliers
         Try
             ' Selecting a contact changes this caption to "&Edit Contact", so after any contact
             ' click this opens the edit dialog rather than the add dialog.
+            Dim supID As Integer = If(Val(lblId.Text) > 0, CInt(lblId.Text), clID)
             If btnContact.Text = "&Add Contact Person" Then
-                Dim ents As New AddContacts(clID)
+                Dim ents As New AddContacts(supID)
                 ents.ShowDialog()
             Else
-                Dim ct As New AddContacts(contactID, clID, contName, contPosition, contNumber, False)
+                Dim ct As New AddContacts(contactID, supID, contName, contPosition, contNumber, False)
                 ct.ShowDialog()
             End If
         Catch ex As Exception
@@ -348,6 +351,7 @@ Public Class AddSuppliers
             aRes = Await sp.LoadSuppliers()
             lvResults.SetObjects(aRes)
         Catch ex As Exception
+            MsgBox("Could not load suppliers: " & ex.Message, vbExclamation, "Load Error")
         End Try
     End Function
 
