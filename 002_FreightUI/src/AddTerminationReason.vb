@@ -1,7 +1,7 @@
 Public Class AddTerminationReason
 
     Private Sub myerrors()
-        If txtTerminationReason.Text = "" Then
+        If txtTerminationReason.Text.Trim = "" Then
             ErrorProvider1.SetError(txtTerminationReason, "Please enter  Termination Reason")
         Else
             ErrorProvider1.SetError(txtTerminationReason, "")
@@ -12,7 +12,7 @@ Public Class AddTerminationReason
 
         ' This sets or clears the error icon before the same empty check decides whether to save.
         myerrors()
-        If txtTerminationReason.Text = "" Then
+        If txtTerminationReason.Text.Trim = "" Then
             lblSaveResults.Text = "Please Enter  Termination Reason"
         Else
             Dim obj As New LansaVex.terminationreason(0, "")
@@ -64,7 +64,7 @@ Public Class AddTerminationReason
 
     Private Sub updateInfo()
         myerrors()
-        If txtTerminationReason.Text = "" Then
+        If txtTerminationReason.Text.Trim = "" Then
             lblSaveResults.Text = "Please Enter  Termination Reason"
         Else
             Dim obj As New LansaVex.terminationreason(0, "")
@@ -110,10 +110,10 @@ Public Class AddTerminationReason
             btnAdd.Text = "&Add"
             btnExit.Text = "E&xit"
             btnDelete.Enabled = False
-            lvResults.Items.Clear()
+            select_terminationreason()
 
         Catch ex As Exception
-
+            MsgBox("Delete Unsuccessful: " & ex.Message, MsgBoxStyle.Exclamation, "Delete")
         End Try
 
     End Sub
@@ -249,7 +249,7 @@ Public Class AddTerminationReason
             select_terminationreason()
 
         Catch ex As Exception
-
+            MsgBox("Could not load termination reasons: " & ex.Message, MsgBoxStyle.Exclamation, "Load")
         End Try
     End Sub
 
