@@ -2,7 +2,7 @@ Imports LansaVex
 Public Class AddTrackEvent
 
     Private Sub myerrors()
-        If txtTrackEvent.Text = "" Then
+        If txtTrackEvent.Text.Trim = "" Then
             ErrorProvider1.SetError(txtTrackEvent, "Please enter track event")
             Exit Sub
         Else
@@ -13,7 +13,7 @@ Public Class AddTrackEvent
     Private Sub saveInfo()
         Try
             myerrors()
-            If txtTrackEvent.Text = "" Then
+            If txtTrackEvent.Text.Trim = "" Then
                 lblSaveResults.Text = "Please enter track event"
                 Exit Sub
             End If
@@ -35,6 +35,8 @@ Public Class AddTrackEvent
             ' Starts the 2-second timer that clears both status labels.
             worker.Start()
         Catch ex As Exception
+            lblSaveResults.Text = "Save Unsuccessful: " & ex.Message
+            worker.Start()
         End Try
     End Sub
 
@@ -69,7 +71,7 @@ Public Class AddTrackEvent
     Private Sub updateInfo()
         Try
             myerrors()
-            If txtTrackEvent.Text = "" Then
+            If txtTrackEvent.Text.Trim = "" Then
                 lblSaveResults.Text = "Please enter track event"
 
                 Exit Sub
@@ -92,6 +94,9 @@ Public Class AddTrackEvent
             lvResults.Enabled = True
             worker.Start()
         Catch ex As Exception
+            lblSaveResults.Text = "Update Unsuccessful: " & ex.Message
+            lvResults.Enabled = True
+            worker.Start()
         End Try
     End Sub
 
@@ -116,6 +121,8 @@ Public Class AddTrackEvent
             End If
             worker.Start()
         Catch ex As Exception
+            lblSaveResults.Text = "Delete Unsuccessful: " & ex.Message
+            worker.Start()
         End Try
     End Sub
 
