@@ -2,8 +2,8 @@ Imports LansaVex
 Public Class AddVehicleMake
 
     Private Sub myerrors()
-        ' Only the exact empty string fails, so text made only of spaces passes.
-        If txtvehiclename.Text = "" Then
+        ' Empty text, or text made only of spaces, fails.
+        If txtvehiclename.Text.Trim = "" Then
             ErrorProvider1.SetError(txtvehiclename, "Please enter vehicle make")
         Else : ErrorProvider1.SetError(txtvehiclename, "")
         End If
@@ -11,7 +11,7 @@ Public Class AddVehicleMake
 
     Private Sub saveInfo()
         Call myerrors()
-        If txtvehiclename.Text = "" Then
+        If txtvehiclename.Text.Trim = "" Then
             lblSaveResults.Text = "Please enter vehicle make"
         Else
             Dim avehiclename As New vehiclename(0, "")
@@ -54,7 +54,7 @@ Public Class AddVehicleMake
 
     Private Sub updateInfo()
         Call myerrors()
-        If txtvehiclename.Text = "" Then
+        If txtvehiclename.Text.Trim = "" Then
             lblSaveResults.Text = "Please enter vehicle make"
         Else
             Dim uvehiclename As New vehiclename(0, "")
@@ -177,7 +177,7 @@ Public Class AddVehicleMake
             Try
                 Call deleteInfo()
             Catch ex As Exception
-
+                MsgBox("Delete Unsuccessful: " & ex.Message, MsgBoxStyle.Critical, "Delete")
             End Try
         End If
     End Sub
@@ -199,7 +199,7 @@ Public Class AddVehicleMake
         Try
             Call select_vehiclename()
         Catch ex As Exception
-
+            MsgBox("Could not load vehicle makes: " & ex.Message, MsgBoxStyle.Critical, "Load")
         End Try
     End Sub
 
