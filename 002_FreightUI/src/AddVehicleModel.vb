@@ -45,7 +45,7 @@ Public Class AddVehicleModel
     End Sub
     Private Sub updateInfo()
         myerrors()
-        If cboVehicleMake.Text = "" Or txtVehiclemodel.Text = "" Then
+        If cboVehicleMake.Text.Trim = "" Or txtVehiclemodel.Text.Trim = "" Then
             lblsaveresults.Text = "Select make and model"
             Exit Sub
         End If
@@ -153,8 +153,9 @@ Public Class AddVehicleModel
                 Call updateInfo()
                 Exit Sub
             Case "&Save"
-                If txtVehiclemodel.Text = " " Or cboVehicleMake.Text = " " Then
+                If txtVehiclemodel.Text.Trim() = "" Or cboVehicleMake.Text.Trim() = "" Then
                     MessageBox.Show(" All vehiclemodel Details Must Be Filled")
+                    Exit Sub
                 End If
                 Call saveInfo()
                 txtsearch.Enabled = True
