@@ -50,7 +50,8 @@ Public Class AddYard
                 ' The id is whatever the last clicked row put in the hidden label, or "0" if no
                 ' row was clicked.
                 .yardid = (lblId.Text)
-                ' Unlike saveInfo, the name is stored as typed, and yardCode is not set.
+                ' The name property upper-cases, as in saveInfo. yardCode is not set: edityard and
+                ' companyyards keep no yard code.
                 .name = txtname.Text
                 If chkbxShipyard.Checked Then
                     .ShipYard = True
@@ -254,6 +255,7 @@ Public Class AddYard
                     deleteInfo()
                     worker.Start()
                 Catch ex As Exception
+                    MessageBox.Show(ex.Message, "Delete Unsuccessful")
                 End Try
             End If
         End If
