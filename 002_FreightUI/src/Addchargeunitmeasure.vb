@@ -3,7 +3,7 @@ Imports LansaVex
 Public Class Addchargeunitmeasure
 #Region "My functions"
     Private Sub myerrors()
-        If txtchargeunitmeasure.Text = "" Then
+        If txtchargeunitmeasure.Text.Trim = "" Then
             ErrorProvider1.SetError(txtchargeunitmeasure, "Please enter container type")
 
         Else
@@ -15,7 +15,7 @@ Public Class Addchargeunitmeasure
 
     Private Sub saveInfo()
         myerrors()
-        If txtchargeunitmeasure.Text = "" Then
+        If txtchargeunitmeasure.Text.Trim = "" Then
             lblSaveResults.Text = "Please Enter Container Type"
             Exit Sub
         End If
@@ -66,7 +66,7 @@ Public Class Addchargeunitmeasure
     ''' </summary>
     Private Sub updateInfo()
         myerrors()
-        If txtchargeunitmeasure.Text = "" Then
+        If txtchargeunitmeasure.Text.Trim = "" Then
             lblSaveResults.Text = "Please Enter Container Type"
             Exit Sub
         End If
@@ -109,7 +109,8 @@ Public Class Addchargeunitmeasure
             ' fills it again.
             lvResults.Items.Clear()
         Catch ex As Exception
-
+            lblSaveResults.Text = "Delete Unsuccessful"
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Delete")
         End Try
     End Sub
     Private Sub cleaner()
