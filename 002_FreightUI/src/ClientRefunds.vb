@@ -38,6 +38,7 @@ Public Class ClientRefunds
         Try
             myerrors()
             If txtAmountPaid.Text = "" Then Exit Sub
+            If pnlCheque.Visible = True And txtChequeNo.Text = "" Then Exit Sub
 
             Dim newclientrefund As New clientrefundpayment(0, 0, Nothing, Nothing, Nothing, "", Nothing, Nothing, "")
             ' The client carries the credit left after this refund. Example: 500 - 200 leaves 300.
@@ -51,12 +52,12 @@ Public Class ClientRefunds
             newclientrefund.myclient = newclient
             If newclientrefund.addclientrefundpayment(CrAccountID, CrAccountItemID, CrAccountName, CraccType, checkBankID, CurrencyId) Then
                 Call cleaner()
-                ' This reloads all clients' credits, even when the list was filtered to one
-                ' client.
-                creditList()
+                ' With a client chosen only that client's credits are reloaded, as after a transfer.
+                If clid = 0 Then creditList() Else loadclientcredit()
                 pnlMain.Enabled = False
             End If
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Refund")
         End Try
     End Sub
     Private Sub myerrors()
@@ -97,6 +98,7 @@ Public Class ClientRefunds
                 save()
             End If
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Refund")
         End Try
     End Sub
 
@@ -131,9 +133,9 @@ Public Class ClientRefunds
                 lvCredits.Items.Add(item)
                 total = total + acredit.amountpaid
             Next
-            ' The "0,0.00" pattern keeps at least two integer digits. 1234.5 shows as 1,234.50,
-            ' but 5 shows as 05.00.
-            lblTotal.Text = total.ToString("0,0.00", System.Globalization.CultureInfo.InvariantCulture)
+            ' The "#,0.00" pattern groups thousands. 1234.5 shows as 1,234.50,
+            ' and 5 shows as 5.00.
+            lblTotal.Text = total.ToString("#,0.00", System.Globalization.CultureInfo.InvariantCulture)
         Catch ex As Exception
         End Try
     End Sub
@@ -159,7 +161,7 @@ Public Class ClientRefunds
                 lblTotCredits.Text = CDec(lblTotCredits.Text) + acredit.amountpaid
                 lvCredits.Items.Add(item)
             Next
-            lblTotCredits.Text = CDec(lblTotCredits.Text).ToString("0,0.00", System.Globalization.CultureInfo.InvariantCulture)
+            lblTotCredits.Text = CDec(lblTotCredits.Text).ToString("#,0.00", System.Globalization.CultureInfo.InvariantCulture)
         Catch ex As Exception
         End Try
     End Sub
@@ -230,6 +232,17 @@ Public Class ClientRefunds
                 txtTAmount.SelectAll()
                 Exit Sub
             End If
+            If CDec(IIf(txtTAmount.Text = "", 0, txtTAmount.Text)) < 0 Then
+                MsgBox("Cannot transfer a negative amount", MsgBoxStyle.Exclamation, "Credit")
+                txtTAmount.Focus()
+                txtTAmount.SelectAll()
+                Exit Sub
+            End If
+            If hsefrom = hseTo Then
+                MsgBox("Cannot transfer credit to the same entry", MsgBoxStyle.Exclamation, "Credit")
+                lvCredits.Focus()
+                Exit Sub
+            End If
             ' Both rows must belong to the same client. The amount check above compares against
             ' the From balance only.
             If Not clientFrom = clientTo Then
@@ -266,6 +279,7 @@ Public Class ClientRefunds
         txtTo.Text = ""
         lblFromAmt.Text = ""
         lblToAmt.Text = ""
+        creditfrom = 0 : creditTo = 0 : clientFrom = 0 : clientTo = 0 : hsefrom = 0 : hseTo = 0
         btnTransfer.Enabled = False
     End Sub
 
@@ -345,14 +359,22 @@ Public Class ClientRefunds
             ' empty.
             If AccountItemName.Length > 0 Then CrAccountName = AccountItemName Else CrAccountName = AccountName
         Catch ex As Exception
+            CrAccountID = 0
+            CrAccountItemID = 0
+            checkBankID = 0
+            CrAccountName = ""
+            btnAdd.Enabled = False
         End Try
     End Sub
 
     Private Sub cboCurrency_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboCurrency.SelectedIndexChanged
         Try
-            ' Only the transfer-from accounts are reloaded for the new currency here.
+            ' The transfer-from accounts and the chosen client's credits are reloaded for the new
+            ' currency here, and refund entry waits for a row to be clicked again.
             CurrencyId = CType(cboCurrency.SelectedItem, freightcurrency).freightcurrencyid
             Call loadTransferFrom()
+            pnlMain.Enabled = False
+            If clid <> 0 Then loadclientcredit()
         Catch ex As Exception
         End Try
     End Sub
