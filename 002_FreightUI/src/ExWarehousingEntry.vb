@@ -57,7 +57,7 @@ Public Class ExWarehousingEntry
             addCombos.loadpackagetypes(cboPackageType)
             addCombos.loadagents(cboLoadingForwarder)
         Catch ex As Exception
-
+            MsgBox(ex.Message.ToString, MsgBoxStyle.Information, "Load Combos")
         End Try
 
     End Sub
@@ -67,7 +67,7 @@ Public Class ExWarehousingEntry
     ''' this form closes, including after a successful save.
     ''' </summary>
     Private Sub NewEntry_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        NewBillofLading = txtBillLading.Text
+        NewBillofLading = txtBillLading.Text.ToUpper.Trim
     End Sub
 
     Private Sub NewEntry_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
@@ -170,13 +170,13 @@ Public Class ExWarehousingEntry
                     newmaster.shippingline = New shippingline(1)
 
                 Else
-                    newmaster.shippingline = newline
+                    newmaster.shippingline = If(TryCast(cboShippingLine.SelectedItem, shippingline), newline)
                 End If
                 If cboVessel.Text = "" Then
                     newmaster.mastervessel = New vessel(1)
 
                 Else
-                    newmaster.mastervessel = newvessel
+                    newmaster.mastervessel = If(TryCast(cboVessel.SelectedItem, vessel), newvessel)
                 End If
 
                 newmaster.House = newhouse
@@ -377,7 +377,7 @@ Public Class ExWarehousingEntry
             result = addpackage.selectExWHItems(dtpFrom.Value.Date, dtpTo.Value.Date)
             lvNewBL.SetObjects(result)
         Catch ex As Exception
-
+            MsgBox(ex.Message.ToString, MsgBoxStyle.Information, "Search")
         End Try
     End Sub
 
@@ -429,6 +429,10 @@ Public Class ExWarehousingEntry
         For Each newPackage In lvNewBL.SelectedObjects
             Try
 
+                ' Set first as well, so an error further down cannot leave the previous row's
+                ' consignee id in place.
+                clid = newPackage.client.clientid
+
                 NorrarixID_Common = newPackage.norrarix.norrarixid
 
                 txtBillLading.Text = newPackage.norrarix.oceanmaster.billoflading
@@ -455,6 +459,7 @@ Public Class ExWarehousingEntry
                 End If
 
             Catch ex As Exception
+                MsgBox(ex.Message.ToString, MsgBoxStyle.Information, "Load Entry")
                 Exit For
             End Try
 
