@@ -236,7 +236,7 @@ Partial Class FrmMailSettings
         Me.TextBoxIMAPInPort.Name = "TextBoxIMAPInPort"
         Me.TextBoxIMAPInPort.Size = New System.Drawing.Size(44, 22)
         Me.TextBoxIMAPInPort.TabIndex = 3
-        Me.TextBoxIMAPInPort.Text = "995"
+        Me.TextBoxIMAPInPort.Text = "993"
         '
         'LabelIn
         '
