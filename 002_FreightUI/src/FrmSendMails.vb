@@ -11,6 +11,7 @@ Public Class FrmSendMails
     Private CcMailCollection As New Net.Mail.MailAddressCollection
 
     Private MailSubject As String = ""
+    Private MailBody As String = ""
     Private DResult As DialogResult
     Private MMessage As Net.Mail.MailMessage
     Private AttDoc As Net.Mail.Attachment
@@ -214,6 +215,7 @@ Public Class FrmSendMails
 
             ' Each send gets a new message. SendMail fills it, and the Finally block drops it.
             MMessage = New Net.Mail.MailMessage()
+            MailBody = TextBoxMail.Text
             Is_Success = False
             With BWorker
                 ' The designer enables progress and cancellation, but neither is used here, so
@@ -244,12 +246,17 @@ Public Class FrmSendMails
             ' dropped afterwards, so it must be added again for the next mail.
             SetReadOnly(False)
 
+            If AttDoc IsNot Nothing Then AttDoc.Dispose()
             AttDoc = Nothing
             LabelDocName.Text = "Attachment Not Found."
             LinkLabelAdd.Enabled = True
             LinkLabelRemove.Visible = False
+            LinkLabelRemove.Enabled = True
 
+            If MMessage IsNot Nothing Then MMessage.Dispose()
             MMessage = Nothing
+            If SMTP_Client IsNot Nothing Then SMTP_Client.Dispose()
+            SMTP_Client = Nothing
 
             Me.Cursor = Cursors.Default
         End Try
@@ -285,7 +292,7 @@ Public Class FrmSendMails
                 End If
 
                 .BodyEncoding = System.Text.Encoding.UTF8
-                .Body = TextBoxMail.Text
+                .Body = MailBody
 
                 If (CcMailCollection.Count > 0) Then
                     For i As Integer = 0 To CcMailCollection.Count - 1
@@ -345,6 +352,7 @@ Public Class FrmSendMails
         LabelDocName.Text = "Attachment Not Found."
         LinkLabelAdd.Enabled = True
         LinkLabelRemove.Visible = False
+        If AttDoc IsNot Nothing Then AttDoc.Dispose()
         AttDoc = Nothing
     End Sub
 
@@ -380,7 +388,7 @@ Public Class FrmSendMails
             LinkLabelAdd.Enabled = False
             LinkLabelRemove.Visible = True
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "Mail", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
     ''' <summary>
