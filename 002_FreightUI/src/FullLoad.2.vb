@@ -14,7 +14,7 @@ Partial Public Class FullLoad
     End Sub
 
     ''' <summary>
-    ''' Sets only vtype. direction keeps its "Import" default.
+    ''' Sets vtype. A type of "Export" also sets direction, so the two fields stay in step.
     ''' </summary>
     Public Sub New(ByVal [type] As String)
 
@@ -23,6 +23,10 @@ Partial Public Class FullLoad
 
         ' Add any initialization after the InitializeComponent() call.
         vtype = [type]
+        If [type] = "Export" Then
+            chkbxImport.Checked = False
+            direction = [type]
+        End If
     End Sub
 
     ''' <summary>
