@@ -36,7 +36,7 @@ Partial Public Class FullLoad
                 If cboLoadTerminal.Text = "" Then
                     vv = New terminal(1, "", Nothing, "")
                 Else
-                    vv = New terminal(1, "", Nothing, "")
+                    vv = New terminal(If(TypeOf cboLoadTerminal.SelectedItem Is terminal, CType(cboLoadTerminal.SelectedItem, terminal).terminalid, 1), "", Nothing, "")
                 End If
 
                 Dim zw1 As port
@@ -290,12 +290,11 @@ Partial Public Class FullLoad
                 b.containernumber = txtContainerNo.Text.Trim
                 b.shippingline = y
                 b.portofloading = zw
-                ' Both branches set loading terminal id 1, so cboLoadTerminal does not change the
-                ' saved value.
+                ' A blank loading terminal, or text with no terminal behind it, is saved as id 1.
                 If cboLoadTerminal.Text = "" Then
                     b.loadingterminal = New terminal(1, "", Nothing, "")
                 Else
-                    b.loadingterminal = New terminal(1, "", Nothing, "")
+                    b.loadingterminal = New terminal(If(TypeOf cboLoadTerminal.SelectedItem Is terminal, CType(cboLoadTerminal.SelectedItem, terminal).terminalid, 1), "", Nothing, "")
                 End If
                 b.DeclarationNumber = txtDeclarationNo.Text
                 b.portofdischarge = zw1
