@@ -24,7 +24,7 @@ Partial Public Class FullLoad
         ' An empty search text is passed on as a single space, never as an empty string.
         If value = "" Then value = " "
 
-        ' Any exception ends the method silently. Rows already added stay, and the count label and
+        ' Any exception ends the method with a message. Rows already added stay, and the count label and
         ' form keep whatever they held at that point.
         Try
             arr = oceanmaster.searchoceanmaster(value, direction)
@@ -147,7 +147,7 @@ Partial Public Class FullLoad
                 btnAdd.Text = "&Add"
             End If
         Catch ex As Exception
-
+            If arr IsNot Nothing Then MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -257,7 +257,7 @@ Partial Public Class FullLoad
                     chkbxImport.Checked = False
                 End If
                 ' The text is converted to Decimal. A value outside the control's Minimum to
-                ' Maximum range throws ArgumentOutOfRangeException, which the catch swallows,
+                ' Maximum range throws ArgumentOutOfRangeException, which the catch reports,
                 ' leaving later fields unset.
                 nud20FT.Value = lstitem.SubItems.Item(35).Text
                 nud40FT.Value = lstitem.SubItems.Item(36).Text
@@ -307,7 +307,7 @@ Partial Public Class FullLoad
                 btnAdd.Text = "&Add"
             End If
         Catch ex As Exception
-
+            If _ar IsNot Nothing Then MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -431,6 +431,8 @@ Partial Public Class FullLoad
                 btnHouseAdd.Enabled = True
                 btnAdd.Enabled = True
                 btnAdd.Text = "&Edit"
+                fill_HouseListview()
+                fillPackage(ohid)
             Else
                 cleaner()
                 btnHouseAdd.Enabled = False
@@ -438,7 +440,7 @@ Partial Public Class FullLoad
                 btnAdd.Text = "&Add"
             End If
         Catch ex As Exception
-
+            If arr IsNot Nothing Then MessageBox.Show(ex.Message)
         End Try
     End Sub
 End Class
