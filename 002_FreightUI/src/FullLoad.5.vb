@@ -6,7 +6,8 @@ Partial Public Class FullLoad
     ''' <summary>
     ''' Rebuilds lvResults from _ar with one row per OceanMaster, then loads the edit fields if
     ''' exactly one row results. If _ar is Nothing or holds anything but OceanMaster, the loop
-    ''' throws into the empty Catch and the count label is not updated.
+    ''' throws into the Catch, which shows the error unless _ar is Nothing (the search has then
+    ''' shown it already), and the count label is not updated.
     ''' </summary>
     Private Sub fill_Listview2() ' active
         Dim i As Integer = 0
@@ -14,7 +15,7 @@ Partial Public Class FullLoad
 
         lvResults.Items.Clear()
 
-        ' Any exception here ends the method silently, such as a null nested object or a column
+        ' Any exception here ends the method with an error message, such as a null nested object or a column
         ' text that will not convert to a date or number. Rows and fields set before it stay as
         ' they are.
         Try
@@ -91,7 +92,7 @@ Partial Public Class FullLoad
                 txtVoyage.Text = aux.SubItems(1).Text
                 cboPortOfLoading.Text = aux.SubItems(2).Text
                 ' The column text is converted back to a Date implicitly, so it must parse under
-                ' the current culture. A failure lands in the empty Catch and leaves the remaining
+                ' the current culture. A failure lands in the Catch and leaves the remaining
                 ' fields unset.
                 dtpETA.Value = aux.SubItems(3).Text
                 txtBookNo.Text = aux.SubItems(4).Text
@@ -153,6 +154,7 @@ Partial Public Class FullLoad
                 btnAdd.Text = "&Add"
             End If
         Catch ex As Exception
+            If _ar IsNot Nothing Then MessageBox.Show(ex.Message)
         End Try
 
     End Sub
@@ -278,6 +280,7 @@ Partial Public Class FullLoad
                 btnAdd.Text = "&Add"
             End If
         Catch ex As Exception
+            If _ar IsNot Nothing Then MessageBox.Show(ex.Message)
         End Try
 
     End Sub
@@ -401,6 +404,7 @@ Partial Public Class FullLoad
                 btnAdd.Text = "&Add"
             End If
         Catch ex As Exception
+            If _ar IsNot Nothing Then MessageBox.Show(ex.Message)
         End Try
 
     End Sub
