@@ -93,6 +93,7 @@ Partial Public Class FullLoad
                 Worker.Start()
             End If
         Catch LoadEx As Exception
+            MsgBox(LoadEx.Message.ToString, MsgBoxStyle.Information, "Save house")
         End Try
     End Sub
 
@@ -201,7 +202,7 @@ Partial Public Class FullLoad
                     ' consignee's client id is used instead.
                     If CInt(item.SubItems(19).Text) = 0 Then
                         cboConsignedTo.Visible = False
-                        ConsignedToId = _clientID
+                        ConsignedToId = item.SubItems(20).Text
                     End If
 
                     ' The different-consignee box is ticked only when a consigned-to party exists
