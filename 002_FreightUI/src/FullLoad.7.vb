@@ -428,7 +428,7 @@ Partial Public Class FullLoad
             _portID = CType(cboPortOfLoading.SelectedItem, port).portid
 
         Catch ex As Exception
-
+            If cboPortOfLoading.SelectedItem Is Nothing Then _portID = 0
         End Try
         Try
             loadportterminal()
@@ -497,7 +497,7 @@ Partial Public Class FullLoad
         add.ShowDialog()
         add.Dispose()
         Try
-            cb.loadterminal(Me.cboDischargeTerminal, CType(cboPortOfLoading.SelectedItem, port).portid)
+            cb.loadterminal(Me.cboLoadTerminal, CType(cboPortOfLoading.SelectedItem, port).portid)
         Catch ex As Exception
 
         End Try
@@ -516,7 +516,7 @@ Partial Public Class FullLoad
             _shipLineID = CType(cboShippingLine.SelectedItem, shippingline).shippinglineid
 
         Catch ex As Exception
-
+            If cboShippingLine.SelectedItem Is Nothing Then _shipLineID = 0
         End Try
         ' Same rule as for ports: text with no matching shipping line opens the add dialog.
         ' Vessels are reloaded afterwards in either case.
