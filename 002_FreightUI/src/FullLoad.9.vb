@@ -35,11 +35,13 @@ Partial Public Class FullLoad
 
 
     ''' <summary>
-    ''' This handler is wired to two events, so it can run twice per pick. When the item is not a
-    ''' client, the cast throws, the empty catch swallows it and _clientID keeps its previous value.
+    ''' This handler is wired to two events, so it can run twice per pick. _clientID is reset to 0
+    ''' first; when the item is not a client, the cast throws, the empty catch swallows it and
+    ''' _clientID stays 0.
     ''' The add-consignee check below fires only while that value is still 0.
     ''' </summary>
     Private Sub cboConsignee_SelectionChangeCommitted(ByVal sender As Object, ByVal e As EventArgs) Handles cboConsignee.SelectionChangeCommitted, cboConsignee.SelectedIndexChanged
+        _clientID = 0
         Try
             If chkbxDifferentConsignee.Checked = True Then
                 _clientID = DirectCast(cboConsignee.SelectedItem, LansaVex.client).clientid
@@ -64,6 +66,10 @@ Partial Public Class FullLoad
     Private Sub btnAddPackages_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnAddPackages.Click
 
         ' Requires a consignee selected from the list, not only typed.
+        If Not TypeOf cboConsignee.SelectedItem Is LansaVex.client Then
+            MsgBox("Select consignee")
+            Exit Sub
+        End If
         _cons = New LansaVex.client(DirectCast(cboConsignee.SelectedItem, LansaVex.client).clientid, cboConsignee.Text, "", "", "", "", "", "", "", "", 0, 1, "", Nothing, "", 0, False, "", "", Nothing, 0)
 
         Dim addpackageui As New AddPackage(txtBillLading.Text, ohid, _cons, txtGrossWeight.Text)
@@ -127,15 +133,15 @@ Partial Public Class FullLoad
     ''' </summary>
     Private Sub txtJobNo_TextChanged(sender As Object, e As EventArgs) Handles txtJobNo.TextChanged
         cleaner()
-        txtSearch.Text = ""
-        txtSearch.Enabled = False
-        txtSearchContainerNo.Text = ""
 
         If txtJobNo.Text = "" Then
             btnSearch1.Enabled = False
             txtSearch.Enabled = True
             txtSearchContainerNo.Enabled = True
         Else
+            txtSearch.Text = ""
+            txtSearch.Enabled = False
+            txtSearchContainerNo.Text = ""
             btnSearch1.Enabled = True
         End If
     End Sub
@@ -171,6 +177,10 @@ Partial Public Class FullLoad
         shipContainerFrm.Show()
     End Sub
     Private Sub lnkMorePkgs_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles lnkMorePkgs.LinkClicked
+        If Not TypeOf cboConsignee.SelectedItem Is LansaVex.client Then
+            MsgBox("Select consignee")
+            Exit Sub
+        End If
         _cons = New LansaVex.client(DirectCast(cboConsignee.SelectedItem, LansaVex.client).clientid, cboConsignee.Text, "", "", "", "", "", "", "", "", 0, 1, "", Nothing, "", 0, False, "", "", Nothing, 0)
 
         Dim addpackageui As New AddPackage(txtBillLading.Text, ohid, _cons, txtGrossWeight.Text)
@@ -563,12 +573,12 @@ Partial Public Class FullLoad
         newshipmentvehicles.ShowDialog()
     End Sub
     Private Sub cboJobAttribute_SelectionChangeCommitted(ByVal sender As Object, ByVal e As EventArgs) Handles cboJobAttribute.SelectionChangeCommitted
-        ' Both branches store the job type text, so JobAttrib matches the job type whether or not
-        ' an attribute is picked.
-        If cboJobAttribute.Text = "" Then
+        ' An empty attribute falls back to the job type text; otherwise the picked attribute is
+        ' stored.
+        If cboJobAttribute.GetItemText(cboJobAttribute.SelectedItem) = "" Then
             JobAttrib = cboJobType.Text
         Else
-            JobAttrib = cboJobType.Text
+            JobAttrib = cboJobAttribute.GetItemText(cboJobAttribute.SelectedItem)
         End If
 
     End Sub
