@@ -259,6 +259,7 @@ Partial Public Class HouseTracking
                 pnlFCVRMain.Enabled = True
                 btnFCVRAdd.Text = "&Update"
                 btnFCVRCancel.Text = "&Cancel"
+                btnFCVRCancel.Enabled = True
                 lvHouseCargo.Enabled = False
             Case "&Update"
                 fcvrupdateinfo()
@@ -332,6 +333,7 @@ Partial Public Class HouseTracking
 
                 btnFCVRAdd.Text = "&Edit"
                 btnFCVRCancel.Enabled = False
+                pnlFCVRMain.Enabled = False
 
             End If
 
@@ -376,6 +378,7 @@ Partial Public Class HouseTracking
             fcvrcleaner()
 
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "FCVR")
 
         End Try
 
@@ -429,6 +432,7 @@ Partial Public Class HouseTracking
 
 
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "FCVR")
 
         End Try
 
@@ -483,6 +487,7 @@ Partial Public Class HouseTracking
                 pnlBOEMain.Enabled = True
                 btnBOEAdd.Text = "&Update"
                 btnBOECancel.Text = "&Cancel"
+                btnBOECancel.Enabled = True
                 lvHouseCargo.Enabled = False
             Case "&Update"
                 BOEupdateinfo()
@@ -595,6 +600,7 @@ Partial Public Class HouseTracking
             BOEcleaner()
 
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "BOE")
 
         End Try
 
@@ -602,6 +608,7 @@ Partial Public Class HouseTracking
 
     Private Sub BOEcleaner()
         txtBOE.Text = ""
+        txtDutyAmount.Text = "0"
         chkbxDutyPaid.Checked = False
         dtpEndorsed.Value = Now.Date
         dtpDutyPaid.Value = Now.Date
@@ -649,6 +656,7 @@ Partial Public Class HouseTracking
 
 
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "BOE")
 
         End Try
 
@@ -702,6 +710,7 @@ Partial Public Class HouseTracking
                 pnlComplianceMain.Enabled = True
                 btnComplianceAdd.Text = "&Update"
                 btnComplianceCancel.Text = "&Cancel"
+                btnComplianceCancel.Enabled = True
                 lvHouseCargo.Enabled = False
             Case "&Update"
                 complianceupdateinfo()
