@@ -48,6 +48,8 @@ Partial Public Class HouseTracking
             ' The timer is started after the result label is set.
             Worker.Start()
         Catch ex As Exception
+            lblcomplianceSaveResults.Text = "Not saved: " & ex.Message
+            Worker.Start()
         End Try
     End Sub
     Private Sub compliancecleaner()
@@ -106,6 +108,8 @@ Partial Public Class HouseTracking
             pnlcomplianceMain.Enabled = False
             lvHouseCargo.Enabled = True
         Catch ex As Exception
+            lblcomplianceSaveResults.Text = "Not updated: " & ex.Message
+            Worker.Start()
         End Try
     End Sub
 
@@ -126,6 +130,7 @@ Partial Public Class HouseTracking
                 pnlRelMain.Enabled = True
                 btnRelAdd.Text = "&Update"
                 btnRelCancel.Text = "&Cancel"
+                btnRelCancel.Enabled = True
                 lvHouseCargo.Enabled = False
             Case "&Update"
                 Relupdateinfo()
@@ -207,7 +212,10 @@ Partial Public Class HouseTracking
             End If
 
         Catch ex As Exception
-
+            lvRel.Items.Clear()
+            Relcleaner()
+            lblRelExamSaveInfo.Text = "Not loaded: " & ex.Message
+            Worker.Start()
         End Try
     End Sub
     Private Sub Relsaveinfo()
@@ -234,6 +242,8 @@ Partial Public Class HouseTracking
             End If
             Worker.Start()
         Catch ex As Exception
+            lblRelExamSaveInfo.Text = "Not saved: " & ex.Message
+            Worker.Start()
         End Try
     End Sub
 
@@ -275,6 +285,8 @@ Partial Public Class HouseTracking
             pnlRelMain.Enabled = False
             lvHouseCargo.Enabled = True
         Catch ex As Exception
+            lblRelExamSaveInfo.Text = "Not updated: " & ex.Message
+            Worker.Start()
         End Try
     End Sub
 
@@ -438,6 +450,7 @@ Partial Public Class HouseTracking
             ' when one record exists.
             Releasecleaner()
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Information, "Release")
         End Try
     End Sub
     Private Sub Releasecleaner()
