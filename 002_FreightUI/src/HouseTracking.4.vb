@@ -42,7 +42,7 @@ Partial Public Class HouseTracking
             lvHouseCargo.Enabled = True
 
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Information, "Release")
         End Try
     End Sub
     Private Sub dtpdatedelivered_CloseUp(sender As Object, e As EventArgs) Handles dtpDateDelivered.CloseUp
@@ -78,6 +78,7 @@ Partial Public Class HouseTracking
         lblBOESaveResults.Text = ""
         lblcomplianceSaveResults.Text = ""
         lblRelExamSaveInfo.Text = ""
+        lblReleaseSaveResults.Text = ""
         Worker.Stop()
     End Sub
 
@@ -106,6 +107,7 @@ Partial Public Class HouseTracking
             If lvBOE.Items.Count = 0 Then
                 txtBOE.Text = ""
                 chkbxDutyPaid.Checked = False
+                lvCompliance.Items.Clear()
             End If
             If lvBOE.Items.Count > 0 Then
                 btnComplianceAdd.Enabled = True
@@ -165,7 +167,7 @@ Partial Public Class HouseTracking
                 Exit Sub
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Information, "Reset Master Tracking")
         End Try
     End Sub
 
@@ -302,10 +304,11 @@ Partial Public Class HouseTracking
             omid = hse.oceanmaster.oceanmasterid
             ohid = hse.norrarixid
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Information, "Search")
+            Exit Sub
         End Try
-        ' This sits outside the Try, so it runs even when the lookup fails. In that case omid and
-        ' ohid keep their previous values, while hseBL already holds the new text.
+        ' This sits outside the Try and runs only after a successful lookup, so omid and ohid
+        ' match the new text in hseBL.
         loadItems()
     End Sub
     Private Sub chkbxAllEmployees_CheckedChanged(sender As Object, e As EventArgs) Handles chkbxAllEmployees.CheckedChanged
