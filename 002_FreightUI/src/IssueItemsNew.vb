@@ -12,6 +12,7 @@ Public Class IssueItemsNew
         loadEmployees()
         ld.loaddepts(cboDept)
         loadIssueNo()
+        If pendingReqNo <> "" Then txtRequestNo.Text = pendingReqNo
 
         If Admin = True Then
             lnkViewItems.Visible = True
@@ -27,8 +28,8 @@ Public Class IssueItemsNew
     End Sub
 
     ''' <summary>
-    ''' Setting the text here raises txtRequestNo_TextChanged at once, before Load fills the stores,
-    ''' locations, employees and departments.
+    ''' The request number is kept here and set in Load once the stores, locations, employees and
+    ''' departments are filled.
     ''' </summary>
     Public Sub New(ByVal reqNo As String)
 
@@ -36,8 +37,9 @@ Public Class IssueItemsNew
         InitializeComponent()
 
         ' Add any initialization after the InitializeComponent() call.
-        txtRequestNo.Text = reqNo
+        pendingReqNo = reqNo
     End Sub
+    Private pendingReqNo As String = ""
     Dim CurrentMarker As Integer = -1
 
     Private ld As New loadsticombos()
@@ -121,7 +123,8 @@ Public Class IssueItemsNew
             Dim po As PurchaseOrder = p.selectStockIssuesBySIVObj
             If Not po Is Nothing Then
 
-                cboEmployee.Text = po.Employee.employeeid
+                cboEmployee.Text = po.Employee.CompleteName
+                EmployeeID = po.Employee.employeeid
                 cboDept.Text = po.Department.name
                 StationID = po.Station.locationid
                 cboLocation.Text = po.Station.name
@@ -222,11 +225,13 @@ Public Class IssueItemsNew
     Private Sub dgvStockIssues_CellValueChanged(sender As Object, e As DataGridViewCellEventArgs) Handles dgvStockIssues.CellValueChanged
         Try
             ' Setting Qty back to 0 below raises this event again. The > 0 test ends that second
-            ' pass, so Amount and the totals are not recomputed for the zeroed row.
+            ' pass; Amount and the totals for the zeroed row are reset below.
             If dgvStockIssues.Rows(e.RowIndex).Cells("txtQty").Value > 0 Then
                 If dgvStockIssues.Rows(e.RowIndex).Cells("txtStock").Value < dgvStockIssues.Rows(e.RowIndex).Cells("txtQty").Value Then
                     MsgBox("Not enough Qty In Stock")
                     dgvStockIssues.Rows(e.RowIndex).Cells("txtQty").Value = 0
+                    dgvStockIssues.Rows(e.RowIndex).Cells("txtChargeAmount").Value = 0
+                    calc_total_amountOrder()
                 Else
                     ' Amount = Qty × Cost, e.g. 4 × 12.50 = 50.00.
                     dgvStockIssues.Rows(e.RowIndex).Cells("txtChargeAmount").Value = dgvStockIssues.Rows(e.RowIndex).Cells("txtQty").Value * dgvStockIssues.Rows(e.RowIndex).Cells("txtCostPrice").Value
@@ -338,7 +343,7 @@ Public Class IssueItemsNew
                 ' The header is saved first. A Billid of 0 or less stops the save before any line
                 ' is written, and the form is left as it was.
                 po_ = po.AddItemIssueDetail(storeID)
-                If po_.Billid > 0 Then
+                If po_ IsNot Nothing AndAlso po_.Billid > 0 Then
                     Dim p As New purchaseorderdetail
                     For i As Short = 0 To dgvStockIssues.RowCount - 1
                         With p
@@ -402,6 +407,7 @@ Public Class IssueItemsNew
             End If
 
         Catch v As Exception
+            MsgBox(v.Message)
 
         End Try
 
@@ -452,19 +458,20 @@ Public Class IssueItemsNew
 
     Private Sub btnDelete_Click(sender As Object, e As EventArgs) Handles btnRemove.Click
         Try
-            ' Column 6 is txtItemDetailID. The value comes from the current row, and an empty cell
+            ' Column 6 is txtItemDetailID. The value is read from each selected row, and an empty cell
             ' compares equal to 0, so rows added from stock can be removed.
             Dim s As Object = dgvStockIssues(6, dgvStockIssues.CurrentRow.Index).Value
             Dim row As DataGridViewRow
 
             For Each row In dgvStockIssues.SelectedRows
-                If s = 0 Then
+                If row.Cells(6).Value = 0 Then
                     dgvStockIssues.Rows.Remove(row)
                 Else
                     MsgBox("Item Already Issued")
                 End If
                 btnRemove.Enabled = False
             Next
+            calc_total_amountOrder()
         Catch z As Exception
 
         End Try
@@ -540,8 +547,8 @@ Public Class IssueItemsNew
 
     Private Sub cboLocation_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cboLocation.SelectedIndexChanged
         ' StationID follows the chosen location, then the shared enable rule runs.
-        StationID = DirectCast(cboLocation.SelectedItem, location).locationid
         Try
+            StationID = DirectCast(cboLocation.SelectedItem, location).locationid
             If txtRefNo.TextLength > 1 And dgvStockIssues.Rows.Count > 0 And StationID > 0 Or txtRefNo.TextLength > 1 And dgvStockIssues.Rows.Count > 0 And EmployeeID > 0 Or txtRefNo.TextLength > 1 And dgvStockIssues.Rows.Count > 0 And deptID > 0 Then
                 btnSupply.Enabled = True
 
