@@ -152,6 +152,7 @@ Partial Public Class LogBookEntry
             Dim b As New booking(0, New LogBook(lgid))
             Dim list As New ArrayList
             list = b.selectbookingbylogID
+            If list Is Nothing Then Exit Sub
             For Each b In list
                 Dim item1 As New ListViewItem(b.NumberBooked)
                 item1.SubItems.Add(b.numberReceived)
@@ -168,7 +169,7 @@ Partial Public Class LogBookEntry
                 End With
             End If
         Catch ex As Exception
-
+            System.Windows.Forms.MessageBox.Show(ex.Message, "Bookings", System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Error)
         End Try
     End Sub
     Sub loadAll(ByVal date1 As Date, ByVal date2 As Date)
