@@ -230,9 +230,10 @@ Partial Public Class LogBookEntry
     End Sub
 
     Sub SaveInfo()
-        ' Exit Sub inside myerrors only leaves myerrors. The save continues even when activity or
-        ' origin is empty, and only the error icons show.
+        ' Exit Sub inside myerrors only leaves myerrors, so the required fields are checked again
+        ' here and the save stops when activity or origin is empty.
         myerrors()
+        If Cboactivity.Text = "" Or CboOrigin.Text = "" Then Exit Sub
 
         If txtBilloflading.Text = "" Or clientID = 0 Then
             MsgBox("Please enter a reference number / Select Client")
@@ -281,7 +282,7 @@ Partial Public Class LogBookEntry
             ' The timer clears the result labels on its first tick and then stops itself.
             worker.Start()
         Catch ex As Exception
-
+            lblsaveresults.Text = "Save Unsuccessful" : worker.Start()
         End Try
 
     End Sub
@@ -292,6 +293,7 @@ Partial Public Class LogBookEntry
             Exit Sub
         Else
             myerrors()
+            If Cboactivity.Text = "" Or CboOrigin.Text = "" Then Exit Sub
             Try
                 ' Unlike SaveInfo, this passes the current yard name as well as yardID, and it
                 ' skips the transport-type confirmation.
@@ -322,7 +324,7 @@ Partial Public Class LogBookEntry
                 End If
                 worker.Start()
             Catch ex As Exception
-
+                lblsaveresults.Text = "Update Unsuccessful" : worker.Start()
             End Try
         End If
     End Sub
