@@ -21,14 +21,19 @@ Public Class LoginAdmin
     End Sub
 
     Private Sub btnFolder_Click(sender As System.Object, e As System.EventArgs) Handles btnFolder.Click
-        ' File.Delete ignores a missing file, but any exception, such as a missing folder, skips
-        ' the deletes after it.
-        Try
-            System.IO.File.Delete(AppDir & "\SFO\fren.mgf")
-            System.IO.File.Delete(AppDir & "\2084\msac_76.dll")
-            System.IO.File.Delete(AppDir & "\SFO\datasource.mgf")
-        Catch ex As Exception
-        End Try
+        ' File.Delete ignores a missing file; any other exception, such as a missing folder, is
+        ' collected and shown once all deletes have been tried.
+        Dim failed As String = ""
+        For Each f As String In New String() {AppDir & "\SFO\fren.mgf", AppDir & "\2084\msac_76.dll", AppDir & "\SFO\datasource.mgf"}
+            Try
+                System.IO.File.Delete(f)
+            Catch ex As Exception
+                failed &= vbCrLf & f & ": " & ex.Message
+            End Try
+        Next
+        If failed <> "" Then
+            MsgBox("Some files could not be deleted:" & failed, MsgBoxStyle.Exclamation)
+        End If
     End Sub
 
     Private Sub btnDatabase_Click(sender As System.Object, e As System.EventArgs) Handles btnDatabase.Click
