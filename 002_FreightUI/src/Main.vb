@@ -58,7 +58,7 @@ Module Main
             End Try
 
         Finally
-
+            If FStream IsNot Nothing Then FStream.Dispose()
         End Try
     End Sub
 
