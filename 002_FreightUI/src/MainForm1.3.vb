@@ -44,13 +44,18 @@ Partial Public Class MainForm1
 
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
+            If Not Me.Visible Then
+                Dim NewLogin As New LoginForm()
+                NewLogin.Show()
+            End If
         End Try
     End Sub
 
     Private Sub ToolStripMenuItem8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles krAppBtnPassword.Click
         Dim passwd As New ChangePassword
         passwd.ShowDialog()
+        passwd.Dispose()
     End Sub
 
 
@@ -58,18 +63,20 @@ Partial Public Class MainForm1
         Dim companies As New UICompanies
 
         companies.ShowDialog()
+        companies.Dispose()
     End Sub
 
 
     Private Sub mnuDatabaseDetails_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles krbtnDatabaseDetails.Click
         Dim sqlcon As New UIDataConnection
         sqlcon.ShowDialog()
+        sqlcon.Dispose()
     End Sub
 
     ''' <summary>
     ''' Items are matched by their exact displayed caption. Renaming an item in the designer, or
     ''' changing its case, silently stops it from opening anything, because there is no Case Else.
-    ''' Any exception from the opened screen is caught and discarded here.
+    ''' Any exception from the opened screen is caught here and its message is shown.
     ''' </summary>
     Private Sub ExplorerMenu_Click(ByVal sender As Object, ByVal e As Janus.Windows.ExplorerBar.ItemEventArgs) Handles ExplorerMenu.ItemClick
         Try
@@ -134,6 +141,7 @@ Partial Public Class MainForm1
                     frm.btnLocation.Visible = False
                     frm.Text = "Find an Employee Detail"
                     frm.ShowDialog()
+                    frm.Dispose()
                 Case "Customer"
                     Dim frm As New AddClients
                     frm.pnlCommands.Visible = False
@@ -150,6 +158,7 @@ Partial Public Class MainForm1
                     frm.cboCountry.Enabled = False
                     frm.Text = "Find a client's details"
                     frm.ShowDialog()
+                    frm.Dispose()
                 Case "Customer List"
                     Dim clients As New UIClientList
                     showForm(clients)
@@ -171,6 +180,7 @@ Partial Public Class MainForm1
                     frm.cboCountry.Enabled = False
                     frm.Text = "Find an agent's details"
                     frm.ShowDialog()
+                    frm.Dispose()
 
                 Case "Shipping Line"
                     Dim frm As New AddShippingLine
@@ -187,11 +197,12 @@ Partial Public Class MainForm1
                     frm.Text = "Find Shiping Line details"
 
                     frm.ShowDialog()
+                    frm.Dispose()
 
             End Select
             Exit Sub
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -201,9 +212,10 @@ Partial Public Class MainForm1
 
     Private Sub mnuUsers_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles krbtnUsers.Click
         Try
-            ' Any exception from the user screen is discarded without a message.
+            ' Any exception from the user screen is shown to the user as a message.
             AddUser.ShowDialog()
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -501,6 +513,7 @@ Partial Public Class MainForm1
     Private Sub mnuNewEstimate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles krbtnEstimate.Click
         Dim estimates As New UINewEstimate
         estimates.ShowDialog()
+        estimates.Dispose()
     End Sub
 
     ''' <summary>
@@ -628,6 +641,7 @@ Partial Public Class MainForm1
     Private Sub mnuAddBank_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles krbtnAddBank.Click
         Dim bnk As New AddBank
         bnk.ShowDialog()
+        bnk.Dispose()
     End Sub
 
     Private Sub mnuAllowanceTypes_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
