@@ -271,7 +271,7 @@ Partial Public Class MainForm1
         Try
             showForm(New UIInvoiceList)
         Catch ex As Exception
-
+            System.Windows.Forms.MessageBox.Show(ex.Message, "Invoice List", System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Error)
         End Try
     End Sub
 
@@ -347,6 +347,7 @@ Partial Public Class MainForm1
     Private Sub lnkNewReminder_LinkClicked(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lnkNewReminder.LinkClicked
         Dim reminder As New AddReminder
         reminder.ShowDialog()
+        reminder.Dispose()
     End Sub
 
     Private Sub lnkReminders_LinkClicked(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lnkReminders.LinkClicked
@@ -671,7 +672,7 @@ Partial Public Class MainForm1
         Try
             AddPackage.ShowDialog()
         Catch ex As Exception
-
+            System.Windows.Forms.MessageBox.Show(ex.Message, "Add Package", System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Error)
         End Try
     End Sub
 
@@ -703,6 +704,7 @@ Partial Public Class MainForm1
         ' Each click builds a new AddPort, so no field values carry over between openings.
         Dim prt As New AddPort
         prt.ShowDialog()
+        prt.Dispose()
 
     End Sub
 
@@ -710,7 +712,7 @@ Partial Public Class MainForm1
         Try
             AddTrackEvent.ShowDialog()
         Catch ex As Exception
-
+            System.Windows.Forms.MessageBox.Show(ex.Message, "Tracking Events", System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Error)
         End Try
     End Sub
 
