@@ -86,7 +86,7 @@ Partial Public Class MainForm1
         Try
             UIClientDiscounts.ShowDialog()
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "Discounts", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
@@ -210,6 +210,7 @@ Partial Public Class MainForm1
         ' rather than the shared default instance.
         Dim o As New UINewEstimate
         o.ShowDialog()
+        o.Dispose()
     End Sub
 
     Private Sub krbtnSaleList_Click(sender As Object, e As EventArgs) Handles krbtnTransportSalesList.Click, krbtnSaleList1.Click
@@ -447,6 +448,7 @@ Partial Public Class MainForm1
         ' be mirrored here.
         Dim obj As New frmotherexpenses("REF", "", "TEMA", "TEMA")
         obj.ShowDialog()
+        obj.Dispose()
     End Sub
 
     Private Sub krbtnDailySummary_Click(sender As Object, e As EventArgs) Handles krbtnDailySummary.Click
@@ -492,11 +494,13 @@ Partial Public Class MainForm1
         ' that may be opened later.
         Dim obj As New UINorrarixTeamMembers
         obj.ShowDialog()
+        obj.Dispose()
     End Sub
 
     Private Sub krbtnTask_Click(sender As Object, e As EventArgs) Handles krbtnJobTask.Click
         Dim obj As New UIProjectTask
         obj.ShowDialog()
+        obj.Dispose()
     End Sub
 
     ''' <summary>
