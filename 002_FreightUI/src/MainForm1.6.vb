@@ -85,6 +85,7 @@ Partial Public Class MainForm1
         ' closes.
         Dim dia As New UIAddHolidays
         dia.ShowDialog()
+        dia.Dispose()
     End Sub
 
     Private Sub krbtnInvoiceAge_Click(sender As Object, e As EventArgs) Handles krbtnInvoiceAge.Click
@@ -243,6 +244,7 @@ Partial Public Class MainForm1
     Private Sub krbtnChequePayments_Click(sender As Object, e As EventArgs) Handles krbtnChequePayments.Click
         Dim dia As New UIExpenseChequePayments
         dia.ShowDialog()
+        dia.Dispose()
     End Sub
 
     Private Sub krbtnOutGoingCheques_Click(sender As Object, e As EventArgs) Handles krbtnOutGoingCheques.Click
@@ -687,6 +689,7 @@ Partial Public Class MainForm1
     Private Sub krbtnEstimateQty_Click_1(sender As Object, e As EventArgs) Handles krbtnEstimateQty.Click
         Dim dia As New UIAddEstimateCurrencyOnly()
         dia.ShowDialog()
+        dia.Dispose()
     End Sub
 
     Private Sub krbtnQuotationQty_Click(sender As Object, e As EventArgs) Handles krbtnShipmentQuotation.Click
@@ -694,6 +697,7 @@ Partial Public Class MainForm1
         ' krbtnEstimateQty, each time as a new instance.
         Dim dia As New UIAddEstimateCurrencyOnly()
         dia.ShowDialog()
+        dia.Dispose()
     End Sub
 
     Private Sub krbtnAssignedJobs_Click(sender As Object, e As EventArgs) Handles krbtnAssignedJobs.Click
@@ -708,6 +712,7 @@ Partial Public Class MainForm1
     Private Sub btnTransportInvoice_Click(sender As Object, e As EventArgs) Handles btnTransportInvoice1.Click
         Dim dia As New UICreateTransportInvoice()
         dia.ShowDialog()
+        dia.Dispose()
     End Sub
 
 End Class
