@@ -47,9 +47,11 @@ Public Class ShipperRefunds
     End Sub
     Sub save()
         Try
-            ' Each missing field is marked, but only an empty amount ends the save here.
+            ' Each missing field is marked; an empty amount, or a cheque with no number, ends the
+            ' save here.
             Me.myerrors()
             If Me.txtAmountPaid.Text = "" Then Exit Sub
+            If Me.pnlCheque.Visible = True And Me.txtChequeNumber.Text = "" Then Exit Sub
             Dim Nexpense As New LansaVex.shipperrefundpayment(0, 0D, Date.MinValue, Nothing, Nothing, "", Nothing, Nothing)
             Dim NshippingAgent As New LansaVex.shippingagent(shipperID, "", "", "", "", "", "", "", "")
             Dim NOceanMaster As New LansaVex.OceanMaster(masterID, Date.MinValue, "", 0, "", "", Date.MinValue, Nothing, Nothing, Nothing, Nothing, 0D, 0D, Nothing, Nothing, "Expected", Nothing, Nothing, "", Nothing, Date.MinValue, "", "", Nothing, "", Nothing, Nothing, Date.MinValue, "", "", "", Nothing, "", "", 0, 0, 0, False, 0, 0, False, 0, 0, Nothing, False, Nothing, "", 7)
@@ -79,13 +81,19 @@ Public Class ShipperRefunds
             End If
             If Nexpense.addshippingagentrefundpayment(bankid, CDec(Me.txtAmountPaid.Text)) Then
                 cleaner()
-                Me.creditList()
+                Me.currentBalance()
+                If Me.cboShipper.SelectedItem Is Nothing Then
+                    Me.creditList()
+                Else
+                    Me.loadclientcredit()
+                End If
                 ' The panel stays locked until another credit row is picked, so the next refund
                 ' cannot reuse the previous row's ids.
                 Me.pnlMain.Enabled = False
             End If
 
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Refund")
         End Try
     End Sub
     Private Sub myerrors()
@@ -109,7 +117,7 @@ Public Class ShipperRefunds
     Private Sub cleaner()
         Me.txtAmountPaid.Text = ""
         Me.txtChequeNumber.Text = ""
-        Me.pnlCheque.Visible = False
+        Me.pnlCheque.Visible = (Me.cboPayMode.Text = "Cheque")
         Me.lblCredits.Text = 0
         Me.lblPreviouscredit.Text = 0
     End Sub
@@ -138,6 +146,7 @@ Public Class ShipperRefunds
                 save()
             End If
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Refund")
         End Try
     End Sub
     Private Sub txtAmountPaid_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtAmountPaid.TextChanged
@@ -259,6 +268,17 @@ Public Class ShipperRefunds
                 Me.txtTAmount.SelectAll()
                 Exit Sub
 
+            ElseIf CDec(IIf(txtTAmount.Text = "", 0, txtTAmount.Text)) < 0 Then
+                MsgBox("Cannot transfer a negative amount", MsgBoxStyle.Exclamation, "Credit")
+                Me.txtTAmount.Focus()
+                Me.txtTAmount.SelectAll()
+                Exit Sub
+
+            ElseIf hsefrom = hseTo Then
+                MsgBox("Cannot transfer credit to the same entry", MsgBoxStyle.Exclamation, "Credit")
+                Me.lvCredits.Focus()
+                Exit Sub
+
             ElseIf clientFrom <> clientTo Then
                 MsgBox("Cannot transfer credit to a different client", MsgBoxStyle.Exclamation, "Credit")
                 Me.lvCredits.Focus()
@@ -289,6 +309,7 @@ Public Class ShipperRefunds
         Me.txtTo.Text = ""
         Me.lblFromAmt.Text = ""
         Me.lblToAmt.Text = ""
+        creditfrom = 0 : creditTo = 0 : clientFrom = 0 : clientTo = 0 : hsefrom = 0 : hseTo = 0
         btnTransfer.Enabled = False
     End Sub
     Private Sub chkTransfer_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkTransfer.CheckedChanged
