@@ -204,11 +204,11 @@ Partial Public Class StartPage
             ' The cast throws if the list is ever bound to a model other than employeeLeave.
             Dim trains As employeeLeave = CType(e.Model, employeeLeave)
             ' Only rows on their last day (DaysLeft1 = 0) are marked, and not when the status is
-            ' exactly "EXCUSE TAKEN". Back and fore colours are both gray, so the cell shows as a
-            ' solid gray block.
+            ' exactly "EXCUSE TAKEN". The back colour is gray and the fore colour white, so the cell
+            ' shows as a gray highlight.
             If trains.DaysLeft1 = 0 And trains.Status <> "EXCUSE TAKEN" Then
                 CType(e.SubItem, System.Windows.Forms.ListViewItem.ListViewSubItem).BackColor = System.Drawing.Color.Gray
-                CType(e.SubItem, System.Windows.Forms.ListViewItem.ListViewSubItem).ForeColor = System.Drawing.Color.Gray
+                CType(e.SubItem, System.Windows.Forms.ListViewItem.ListViewSubItem).ForeColor = System.Drawing.Color.White
 
             End If
 
@@ -365,7 +365,7 @@ Partial Public Class StartPage
     ''' <summary>
     ''' Async Sub lets the form appear while the awaited loaders run on pool threads. Everything
     ''' before the first Await still runs on the UI thread and delays the first paint. An exception
-    ''' from a loader is rethrown at its Await and swallowed by the Catch below.
+    ''' from a loader is rethrown at its Await and reported by the Catch below.
     ''' </summary>
     Private Async Sub StartPage_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' The receivable and payable panels are only considered inside this check, so a user
@@ -505,7 +505,7 @@ Partial Public Class StartPage
             ' database label stays unset if either fails.
             Me.lblDatabase.Text = conn.mydatabase
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 End Class
