@@ -121,12 +121,14 @@ Partial Public Class StartPage
             Me.lvConsolidations.Items.Clear()
             consolidations = Await con.selectmasterExpected1
 
-            If consolidations.Count = 0 Or consolidations Is Nothing Then
+            If consolidations Is Nothing OrElse consolidations.Count = 0 Then
                 lblNo.Text = "None Entered or Expected"
                 Me.NoExpected = 0
                 Me.NoDischarged = 0
             Else
 
+                Me.NoExpected = 0
+                Me.NoDischarged = 0
                 For Each con1 As LansaVex.OceanMaster In consolidations
                     Dim item As New ListViewItem((con1.billoflading), 4)
 
