@@ -368,6 +368,7 @@ Partial Class StartPageCopy
                 btnTransferred.Enabled = False
             End If
         Catch ex As Exception
+            MsgBox("The transfer could not be recorded: " & ex.Message, MsgBoxStyle.Exclamation, "Transfer")
         End Try
     End Sub
 
@@ -400,7 +401,7 @@ Partial Class StartPageCopy
             ' disables btnDischarge.
             If Tracker.addomastertracking Then
                 loadconsolidations()
-                btnTransferred.Enabled = False
+                btnDischarge.Enabled = False
             End If
         Catch ex As Exception
         End Try
