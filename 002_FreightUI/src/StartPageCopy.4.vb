@@ -191,6 +191,7 @@ Partial Public Class StartPageCopy
             Call seen()
             Dim UImemo As New UIMemoRpt(memoID)
             UImemo.ShowDialog()
+            UImemo.Dispose()
             Call loadMemos()
         Catch ex As Exception
 
@@ -478,6 +479,9 @@ Partial Public Class StartPageCopy
             Dim followups As ArrayList
 
 
+            ' No row is selected after a reload, so editing stays off until lvFollowUps_Click
+            ' runs again.
+            lnkEditAppointments.Enabled = False
             ' The list is cleared before the query runs, so a failing query leaves it empty.
             lvFollowUps.Items.Clear()
             followups = followup.DueFollowUps
@@ -535,10 +539,6 @@ Partial Public Class StartPageCopy
 
                     lvFollowUps.Items.Add(li)
                 Next
-
-                ' No row is selected after a reload, so editing stays off until lvFollowUps_Click
-                ' runs again.
-                lnkEditAppointments.Enabled = False
             End If
         Catch ex As Exception
 
