@@ -124,6 +124,8 @@ Partial Public Class StartPageCopy
                 Exit Sub
             End If
 
+            NoExpected = 0
+            NoDischarged = 0
             For Each masterRow As OceanMaster In thesemasters
                 ' Every row uses image index 4 of the list's image list.
                 item = New ListViewItem(masterRow.billoflading, 4)
