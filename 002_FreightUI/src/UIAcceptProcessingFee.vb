@@ -267,27 +267,27 @@ Public Class UIAcceptProcessingFee
                 admincharge.PlacePaid = "ORIGIN"
             End If
 
-            ' Order matters here. Cash wins first. A typed cheque number or a chosen bank gives
-            ' CHEQUE. ORIGIN applies only when neither is present. If nothing matches, paymentmode
+            ' Order matters here. ORIGIN wins first. For destination, cash comes next, then a typed
+            ' cheque number or a chosen bank gives CHEQUE. If nothing matches, paymentmode
             ' keeps the value it was constructed with.
-            If accountItemName.ToLower = "Cash".ToLower Then
+            If rbOrigin.Checked Then
+                admincharge.paymentmode = "ORIGIN"
+            ElseIf accountItemName.ToLower = "Cash".ToLower Then
                 admincharge.paymentmode = "CASH"
             ElseIf txtChequeNo.TextLength > 0 Or bankID > 0 Then
                 admincharge.paymentmode = "CHEQUE"
-            ElseIf rbOrigin.Checked Then
-                admincharge.paymentmode = "ORIGIN"
             End If
             Dim cheque As New chequenumber(0, txtChequeNo.Text, cboCashBank.Text, Nothing, 0, txtAmountPaid.Text, Nothing, Nothing, "", Nothing, 0, "", Nothing)
             admincharge.cheque = cheque
             ' On success the date-range list is reloaded, which replaces any search results.
             ' pnlMain is then disabled until the next row click.
-            If admincharge.addFreightprocessingclientpayment(bankID, DrAccountID, DrAccountItemID, DraccType, accountItemName, currID) Then
+            If admincharge.addFreightprocessingclientpayment(If(rbOrigin.Checked, 0S, bankID), If(rbOrigin.Checked, 0S, DrAccountID), If(rbOrigin.Checked, 0S, DrAccountItemID), If(rbOrigin.Checked, "", DraccType), If(rbOrigin.Checked, "", accountItemName), currID) Then
                 loadFreightProcessingFeesNotPaid()
                 Cleaner()
                 pnlMain.Enabled = False
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message, vbExclamation, "Payment not recorded")
         End Try
     End Sub
 
