@@ -14,6 +14,10 @@ Public Class UIAccountCategorySetup
             c.accountCategoryName = txtAccountCategory.Text
             If c.addaccountcategory() Then
                 lblSaveResults.Text = "Save Successful"
+            Else
+                lblSaveResults.Text = "Save Unsuccessful"
+                worker.Start()
+                Exit Sub
             End If
             worker.Start()
             cleaner()
@@ -49,6 +53,13 @@ Public Class UIAccountCategorySetup
 
     Private Sub updateInfo()
         Dim c As New accountcategory(0, "")
+        If txtAccountCategory.Text = "" Then
+            lblSaveResults.Text = "Please enter category name"
+            worker.Start()
+            ErrorProvider1.SetError(txtAccountCategory, "Please enter category name")
+            Exit Sub
+        End If
+        ErrorProvider1.SetError(txtAccountCategory, "")
         ' lblId is hidden and holds the id of the last clicked row. It starts as "0".
         c.accountcategoryid = CInt(lblId.Text)
         c.accountCategoryName = txtAccountCategory.Text
