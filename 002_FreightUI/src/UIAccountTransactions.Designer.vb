@@ -500,7 +500,7 @@ Partial Class UIAccountTransactions
         ReportDataSource12.Name = "dsTitle"
         ReportDataSource12.Value = Me.DtTitleBindingSource
         ReportDataSource13.Name = "dtAccountsBF"
-        ReportDataSource13.Value = Me.dsReportsBindingSource
+        ReportDataSource13.Value = Me.DtAccountBFBindingSource
         Me.ReportViewer4.LocalReport.DataSources.Add(ReportDataSource9)
         Me.ReportViewer4.LocalReport.DataSources.Add(ReportDataSource10)
         Me.ReportViewer4.LocalReport.DataSources.Add(ReportDataSource11)
