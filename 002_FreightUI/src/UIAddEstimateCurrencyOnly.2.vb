@@ -55,7 +55,12 @@ Partial Public Class UIAddEstimateCurrencyOnly
                     Exit Sub
                 End If
 
-                addestimatedetails()
+                Try
+                    addestimatedetails()
+                Catch ex As Exception
+                    MsgBox(ex.Message, , "Charge Amount")
+                    Exit Sub
+                End Try
                 pnlCharges.Enabled = False
                 btnAdd.Text = "&Add"
                 lvResults.Enabled = True
@@ -182,7 +187,7 @@ Partial Public Class UIAddEstimateCurrencyOnly
                 ' worked out again on the merged amount. No drops the new line.
                 If MessageBox.Show(lvt.SubItems(0).Text & " Aready Exist" & vbCrLf & "Do you wish to add to it", "Item Exist", MessageBoxButtons.YesNo) = Windows.Forms.DialogResult.Yes Then
                     'update this item 
-                    lvt.SubItems(3).Text = CType(txtAmount.Text, Decimal) + CType(lvt.SubItems(4).Text, Decimal) + CType(lvt.SubItems(5).Text, Decimal)
+                    lvt.SubItems(3).Text = CType(txtAmount.Text, Decimal) + CType(lvt.SubItems(3).Text, Decimal)
                     calc_Levy(CType(lvt.SubItems(3).Text, Decimal))
                     calc_tax(CType(lvt.SubItems(3).Text, Decimal) + totLevy)
                     lvt.SubItems(2).Text = CType(txtQty.Text, Decimal) + CType(lvt.SubItems(2).Text, Decimal)
@@ -201,7 +206,7 @@ Partial Public Class UIAddEstimateCurrencyOnly
             calc_total_amounttax()
 
         Catch ex As Exception
-
+            Throw
         End Try
     End Sub
 
