@@ -106,19 +106,19 @@ Public Class Activity
     Private Sub fill_Listview(ByVal value As String)
         Dim count As Integer = 0
         Dim allvehicles As ArrayList
-        Dim modelvalue As New vehiclemodel(0, "", Nothing)
+        Dim modelvalue As New logactivity(0, "", "")
         lvResults.Items.Clear()
         If value = "" Then
             value = " "
         Else
             value = value
         End If
-        allvehicles = modelvalue.searchvehiclemodel(value)
-        For Each vehicle As vehiclemodel In allvehicles
-            Dim lvi As ListViewItem = New ListViewItem(vehicle.vehiclemodel.ToString())
-            lvi.SubItems.Add(vehicle.myvehiclename.vehiclename)
-            lvi.SubItems.Add(vehicle.vehiclemodelid.ToString)
-            lvi.Tag = vehicle
+        allvehicles = modelvalue.searchlogactivity(value)
+        For Each activityItem As logactivity In allvehicles
+            Dim lvi As ListViewItem = New ListViewItem(activityItem.logactivityname)
+            lvi.SubItems.Add(activityItem.logactivitytype)
+            lvi.SubItems.Add(CStr(activityItem.logactivityid))
+            lvi.Tag = activityItem
             lvResults.Items.Add(lvi)
             count = count + 1
         Next
@@ -162,9 +162,11 @@ Public Class Activity
                     MessageBox.Show(" All vehiclemodel Details Must Be Filled")
                 End If
                 saveInfo()
-                txtsearch.Enabled = True
-                lvResults.Enabled = True
-                btnDelete.Enabled = False
+                If btnAdd.Text = "&Add" Then
+                    txtsearch.Enabled = True
+                    lvResults.Enabled = True
+                    btnDelete.Enabled = False
+                End If
         End Select
     End Sub
 
