@@ -58,6 +58,8 @@ Public Class AddEditTracking
                 Me.lblSaveResults.Text = "Save Unsuccessful"
             Else
                 Me.lblSaveResults.Text = "Save Successful"
+                ' Kept so the closing handler can show the last saved event on the house screen.
+                trackingEvent = Me.cbotrackevents.Text
                 Me.Worker.Start()
                 fill_Listview()
                 cleaner()
@@ -160,9 +162,6 @@ Public Class AddEditTracking
                     MsgBox("Please select track event", , "Track Event")
                     Exit Sub
                 End If
-
-                ' Kept so the closing handler can show the last saved event on the house screen.
-                trackingEvent = Me.cbotrackevents.Text
 
                 saveInfo()
         End Select
