@@ -129,7 +129,7 @@ Public Class AddHouseDocumentType
         btnAdd.Text = "&Add"
         btnExit.Text = "E&xit"
         btnDelete.Enabled = False
-        lvResults.Items.Clear()
+        select_Housedocumenttype()
     End Sub
 
 #End Region
