@@ -147,8 +147,8 @@ Partial Public Class AddMasterOcean
             If lvResults.SelectedItems.Count = 0 Then Exit Sub
             Dim items = lvResults.SelectedItems(0)
             ' Columns 33, 35, 36 and 38 hold Boolean text such as "True" or "False". Any text that
-            ' can't convert throws into the Catch, which shows the error; the fields after it are
-            ' left as they were and the buttons stay in their previous mode.
+            ' can't convert throws into the Catch, which shows the error, empties the fields and
+            ' returns the buttons to browse mode.
             If items.SubItems(33).Text Then
                 chkbxAirFreight.Checked = True
             Else
@@ -223,11 +223,18 @@ Partial Public Class AddMasterOcean
             btnAdd.Text = "&Edit"
             btnAdd.ImageIndex = 6
             btnExit.Text = "&Cancel"
-            btnExit.ImageIndex = 8
+            btnExit.ImageIndex = 3
             btnHouseAdd.Enabled = True
 
         Catch ex As Exception
             MessageBox.Show(ex.Message)
+            cleaner()
+            btnAdd.Text = "&Add"
+            btnAdd.ImageIndex = 0
+            btnExit.Text = "E&xit"
+            btnExit.ImageIndex = 8
+            btnHouseAdd.Enabled = False
+            btnDelete.Enabled = False
         End Try
     End Sub
     Private Sub btnDelete_Click(sender As System.Object, e As System.EventArgs) Handles btnDelete.Click
@@ -245,7 +252,7 @@ Partial Public Class AddMasterOcean
             btnAdd.ImageIndex = 6
             txtBillLading.Focus()
             btnExit.Text = "&Cancel"
-            btnExit.ImageIndex = 8
+            btnExit.ImageIndex = 3
             lvResults.Enabled = False
             pnlSearch.Enabled = False
         Catch ex As Exception
@@ -331,11 +338,10 @@ Partial Public Class AddMasterOcean
 
     Private Sub cboPortOfLoading_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles cboPortOfLoading.SelectedIndexChanged
         Try
-            ' If the selected item isn't a port, the cast throws and _portID keeps its value from
-            ' the previous selection.
+            ' If the selected item isn't a port, the cast throws and _portID is reset to 0.
             _portID = CType(cboPortOfLoading.SelectedItem, port).portid
         Catch ex As Exception
-
+            _portID = 0
         End Try
         'loads terminal based on the selected port
         Try
@@ -628,6 +634,7 @@ Partial Public Class AddMasterOcean
         ErrorProvider1.SetError(txtContainerNo, "")
         ErrorProvider1.SetError(dtpSailingDate, "")
         ErrorProvider1.SetError(dtpETA, "")
+        ErrorProvider1.SetError(dtpRotationDate, "")
         ErrorProvider1.SetError(cboVessel, "")
         ErrorProvider1.SetError(cboContainerType, "")
         ErrorProvider1.SetError(cboLoadingForwarder, "")
