@@ -40,8 +40,8 @@ Module EmailSettingsModule
 
     ' Retrieve email settings from the database
     Public Function GetEmailSettings() As Dictionary(Of String, Object)
-        ' Stays empty when no row exists or the query fails, and callers treat Count = 0 as "no
-        ' settings".
+        ' Stays empty when no row exists or the query fails (after a message), and callers treat
+        ' Count = 0 as "no settings".
         Dim emailSettings As New Dictionary(Of String, Object)
 
         Try
@@ -60,18 +60,19 @@ Module EmailSettingsModule
                             emailSettings("imap_ssl") = Convert.ToBoolean(reader("imap_ssl"))
                             emailSettings("email_username") = reader("email_username").ToString()
                             emailSettings("email_password") = reader("email_password").ToString()
-                            ' If a later column fails to convert, such as a NULL port, the earlier
-                            ' keys stay filled, so callers can see Count > 0 with keys missing and
-                            ' fail on lookup.
+                            ' If a later column fails to convert, the Catch below clears the
+                            ' earlier keys, so callers never see Count > 0 with keys missing.
                             emailSettings("emailaddress") = reader("emailaddress").ToString()
                         End If
                     End Using
                 End Using
             End Using
         Catch ex As Exception
-            ' The error is swallowed here, so a database failure looks the same as having no saved
+            ' The error is shown here, so a database failure is not mistaken for having no saved
             ' settings.
             Console.WriteLine("Error retrieving settings: " & ex.Message)
+            MsgBox("Error retrieving settings: " & ex.Message, MsgBoxStyle.Exclamation, "Email Settings")
+            emailSettings.Clear()
         End Try
 
         Return emailSettings
@@ -100,9 +101,9 @@ Module EmailSettingsModule
 
             ' Create a message
             Dim email As New MimeKit.MimeMessage()
-            ' The login name also serves as the sender address, so it must be a full mailbox
-            ' address.
-            email.From.Add(New MimeKit.MailboxAddress("Your Name", emailUsername)) ' Sender email
+            ' The saved email address is the sender address; the login name is used only to
+            ' authenticate.
+            email.From.Add(New MimeKit.MailboxAddress(MainModule.mycompanyname, emailAddress)) ' Sender email
             email.To.Add(New MimeKit.MailboxAddress("", toEmail)) ' Recipient email
             email.Subject = subject ' Email subject
 
@@ -162,13 +163,13 @@ Module EmailSettingsModule
             Dim smtpSSL As Boolean = Convert.ToBoolean(emailSettings("smtp_ssl"))
             Dim emailUsername As String = emailSettings("email_username").ToString()
             Dim emailPassword As String = emailSettings("email_password").ToString()
-
+            Dim emailAddress As String = emailSettings("emailaddress").ToString()
 
             ' Create the message
             Dim email As New MimeKit.MimeMessage()
-            ' The company name is used as the display name, but the address is still the SMTP
-            ' login name.
-            email.From.Add(New MimeKit.MailboxAddress(MainModule.mycompanyname, emailUsername)) ' Set sender email
+            ' The company name is used as the display name, and the address is the saved email
+            ' address.
+            email.From.Add(New MimeKit.MailboxAddress(MainModule.mycompanyname, emailAddress)) ' Set sender email
             email.To.Add(New MimeKit.MailboxAddress("Consignee", recipientEmail)) ' Set recipient email
             email.Subject = "Arrival Notice Report" ' Email subject
 
@@ -197,7 +198,16 @@ Module EmailSettingsModule
             ' Send the email using the SMTP client
             Using smtpClient As New MailKit.Net.Smtp.SmtpClient()
                 ' Connect to the SMTP server
-                smtpClient.Connect(smtpServer, smtpPort, MailKit.Security.SecureSocketOptions.SslOnConnect)  ' Use SSL on connect for secure connection
+                ' The stored SSL flag selects TLS from the first byte on port 465 and STARTTLS on any
+                ' other port; False sends without any encryption.
+                Dim secureSocketOption As MailKit.Security.SecureSocketOptions
+                If smtpSSL Then
+                    secureSocketOption = If(smtpPort = 465, MailKit.Security.SecureSocketOptions.SslOnConnect, MailKit.Security.SecureSocketOptions.StartTls)
+                Else
+                    secureSocketOption = MailKit.Security.SecureSocketOptions.None
+                End If
+
+                smtpClient.Connect(smtpServer, smtpPort, secureSocketOption)
 
                 ' Authenticate with the SMTP server using the stored credentials
                 smtpClient.Authenticate(emailUsername, emailPassword)
