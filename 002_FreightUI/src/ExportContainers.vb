@@ -251,6 +251,7 @@ Public Class ExportContainers
             MySqlDataAdapter1.Fill(dsManagement.dtClearedByClient)
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
 
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
@@ -575,10 +576,10 @@ Public Class ExportContainers
     End Sub
 
     ''' <summary>
-    ''' Async Sub cannot be awaited by its caller. Control goes back to btnReport_Click at the
-    ''' Await, and the table is filled when FillAsync completes.
+    ''' The fill runs to completion before control goes back to btnReport_Click, so the table is
+    ''' filled before the reports are refreshed.
     ''' </summary>
-    Public Async Sub fillDTQuarter()
+    Public Sub fillDTQuarter()
 
         Dim cmd As New MySqlCommand
 
@@ -606,7 +607,7 @@ Public Class ExportContainers
 
             End If
             ''Fill the dataset with dataadapter
-            Await MySqlDataAdapter1.FillAsync(dsManagement.dtClearedByQuarter)
+            MySqlDataAdapter1.Fill(dsManagement.dtClearedByQuarter)
 
         Catch ex As Exception
 
@@ -621,7 +622,7 @@ Public Class ExportContainers
     End Sub
 
 
-    Public Async Sub fillDTTotalExport()
+    Public Sub fillDTTotalExport()
 
         Dim cmd As New MySqlCommand
 
@@ -651,7 +652,7 @@ Public Class ExportContainers
 
             End If
             ''Fill the dataset with dataadapter
-            Await MySqlDataAdapter1.FillAsync(dsManagement.dtClearedByClientTotal)
+            MySqlDataAdapter1.Fill(dsManagement.dtClearedByClientTotal)
 
         Catch ex As Exception
 
