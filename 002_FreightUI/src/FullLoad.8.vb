@@ -48,10 +48,13 @@ Partial Public Class FullLoad
 
         AddAgent.ShowDialog()
 
-        loadLoadingForwarder()
-
-
-        cboDestForwarder.Text = NewBillofLading
+        If sender Is btnDestinationForwarder Then
+            loadDestinationForwarder()
+            cboDestForwarder.Text = NewBillofLading
+        Else
+            loadLoadingForwarder()
+            cboLoadingForwarder.Text = NewBillofLading
+        End If
         NewBillofLading = ""
     End Sub
 
@@ -542,11 +545,6 @@ Partial Public Class FullLoad
     ''' Emptying the box unlocks both again and disables the search button.
     ''' </summary>
     Private Sub txtSearch_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtSearch.TextChanged
-        txtSearchContainerNo.Text = ""
-        txtSearchContainerNo.Enabled = False
-        txtJobNo.Text = ""
-
-
         If txtSearch.Text = "" Then
             btnSearch1.Enabled = False
             txtSearchContainerNo.Enabled = True
@@ -554,6 +552,9 @@ Partial Public Class FullLoad
 
 
         Else
+            txtSearchContainerNo.Text = ""
+            txtSearchContainerNo.Enabled = False
+            txtJobNo.Text = ""
             btnSearch1.Enabled = True
         End If
     End Sub
@@ -679,19 +680,20 @@ Partial Public Class FullLoad
     End Sub
 
     ''' <summary>
-    ''' This mirrors txtSearch_TextChanged for the container box, and also calls cleaner().
+    ''' This mirrors txtSearch_TextChanged for the container box, but clears the other boxes only
+    ''' while it has text, and also calls cleaner().
     ''' </summary>
     Private Sub txtSearchContainerNo_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtSearchContainerNo.TextChanged
         cleaner()
-        txtSearch.Text = ""
-        txtSearch.Enabled = False
-        txtJobNo.Text = ""
 
         If txtSearchContainerNo.Text = "" Then
             btnSearch1.Enabled = False
             txtSearch.Enabled = True
             txtJobNo.Enabled = True
         Else
+            txtSearch.Text = ""
+            txtSearch.Enabled = False
+            txtJobNo.Text = ""
             btnSearch1.Enabled = True
         End If
     End Sub
