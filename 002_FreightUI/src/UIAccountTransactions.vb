@@ -328,7 +328,7 @@ Public Class UIAccountTransactions
             loadMonthlytAccount()
             loadstatementAccountBF()
         Else
-            If chargeID >= 0 Then
+            If chargeID > 0 Then
                 myTitle = cboCharge.Text
                 loadstatementAccountCharges()
                 loadstatementAccountChargesBF()
