@@ -148,7 +148,7 @@ Public Class UIAccountingDashboard
             ReportViewer1.RefreshReport()
 
         Catch ex As Exception
-
+            If cmd.Connection IsNot Nothing Then MsgBox(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
@@ -182,7 +182,7 @@ Public Class UIAccountingDashboard
 
 
         Catch ex As Exception
-
+            If cmd.Connection IsNot Nothing Then MsgBox(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
@@ -216,7 +216,7 @@ Public Class UIAccountingDashboard
             ReportViewer3.RefreshReport()
 
         Catch ex As Exception
-
+            If cmd.Connection IsNot Nothing Then MsgBox(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
