@@ -306,6 +306,7 @@ Public Class UIAddEmployeeLoan
             Call loadcombos()
 
             Call AllEmployeeLoan()
+            If myLoanID <> 0 Then Call EmployeeLoanByLoanID()
         Catch ex As Exception
 
         End Try
@@ -315,9 +316,9 @@ Public Class UIAddEmployeeLoan
         Try
             Dim Loans As New payroll_loan(myLoanID, Nothing, Nothing, Nothing, Nothing, "", "", 0, 0, 0, 0)
             Dim ar As ArrayList = Loans.selectpayroll_loanByLoanID
+            Call cleaner_add()
             Call fillListview(ar)
             lvResults.Enabled = True
-            Call cleaner_add()
         Catch ex As Exception
         End Try
     End Sub
@@ -369,6 +370,9 @@ Public Class UIAddEmployeeLoan
                 Me.Close()
             Case Else
                 Call cleaner()
+                flagLoanCancel = False
+                Call loadCashTransferFrom()
+                lblCashTransfer.Text = "Transfer from (Cr):"
                 pnlMain.Enabled = False
                 btnAdd.Text = "&Add"
                 btnExit.Text = "E&xit"
@@ -402,9 +406,9 @@ Public Class UIAddEmployeeLoan
             Dim Loans As New payroll_loan(0, Nothing, Nothing, Nothing, Nothing, "", "", 0, 0, 0, 0)
             Loans.myemployee = New employee(empid, "", "", "", "", "", "", Nothing, Nothing, "", "", "", "", "", "", "", "", "", Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, "", "ON DUTY", Nothing, Nothing, "", Nothing, Nothing, "", Nothing, "", False, False, "", "", "", "", "", False, False)
             Dim ar As ArrayList = Loans.selectpayroll_loan
+            Call cleaner_add()
             Call fillListview(ar)
             lvResults.Enabled = True
-            Call cleaner_add()
         Catch ex As Exception
         End Try
     End Sub
@@ -451,7 +455,12 @@ Public Class UIAddEmployeeLoan
             Exit Sub
         End If
         loan.employee = demp
-        loan.deductionamount = CDec(txtDeductions.Text)
+        Try
+            loan.deductionamount = CDec(txtDeductions.Text)
+        Catch ex As Exception
+            MsgBox(ex.Message)
+            Exit Sub
+        End Try
         If loan.addMonthLoanDeduct() = True Then
             ' The controls are locked only after a successful save. SelectionChangeCommitted
             ' enables them again for the next employee.
