@@ -48,7 +48,11 @@ Public Class ExportTransportTests
             Pick(f, "cboActivityType", "EXPORT")
             Ctl(Of Control)(f, "txtActivity").Text = name
             Assert.Empty(Answering(Sub() Click(f, "btnAdd")))
-            Assert.Contains(Rows(f, "lvResults"), Function(i) i.Text = name.ToUpper AndAlso i.SubItems(1).Text = "EXPORT")
+            Dim added As ListViewItem = Rows(f, "lvResults").Single(Function(i) i.Text = name.ToUpper AndAlso i.SubItems(1).Text = "EXPORT")
+            ' The search lists activities, with the id that edit and delete use.
+            Ctl(Of Control)(f, "txtsearch").Text = name.Substring(14)
+            Click(f, "btnSearch")
+            Assert.Equal({name.ToUpper, added.SubItems(2).Text}, Rows(f, "lvResults").Select(Function(i) {i.Text, i.SubItems(2).Text}).Single())
         End Using
         Using f As New FreightUI.LogBookEntry
             Answering(Sub() f.Show())

@@ -137,6 +137,11 @@ Public Class MemoFormTests
             Assert.Empty(Answering(Sub() Click(f, "btnAdd")))
             Assert.Equal("Save successful", Ctl(Of Label)(f, "lblSaveResults").Text)
         End Using
+        ' My Reminders' Edit opens a saved reminder in Edit mode, not as a new one.
+        Using f As New FreightUI.AddReminder(1, "Renew the permit " & tag, Date.Today)
+            f.Show()
+            Assert.Equal("&Edit", Ctl(Of Control)(f, "btnAdd").Text)
+        End Using
         Try
             Using login As New FreightUI.LoginForm
                 login.Show()

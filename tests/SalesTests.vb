@@ -241,7 +241,7 @@ Public Class SalesTests
             Ctl(Of Control)(f, "txtTIN").Text = "TM123456789"
             Assert.Empty(Answering(Sub() Click(f, "btnAdd")))
             Assert.Equal("Save Successful", Ctl(Of Label)(f, "lblSaveResults").Text)
-            Click(f, "btnExit")
+            Assert.True(Ctl(Of Control)(f, "txtSearcher").Enabled)
             Ctl(Of Control)(f, "txtSearcher").Text = name.Substring(2)
             Dim list As ListView = Ctl(Of ListView)(f, "lvClientList")
             Assert.Equal({name}, list.Items.Cast(Of ListViewItem).Select(Function(i) i.Text))

@@ -114,7 +114,6 @@ Public Class ShipmentTests
             Ctl(Of Control)(f, "txtSearchContainerNo").Text = "CNT" & bl2
             Quietly(Sub() Click(f, "btnSearch1"))
             Assert.Equal(bl2, Assert.Single(Rows(f, "lvResults")).Text)
-            Ctl(Of Control)(f, "txtSearchContainerNo").Text = ""
             Ctl(Of Control)(f, "txtJobNo").Text = job
             Quietly(Sub() Click(f, "btnSearch1"))
             Assert.Equal(bl1, Assert.Single(Rows(f, "lvResults")).Text)
