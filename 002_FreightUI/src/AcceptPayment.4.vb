@@ -405,8 +405,8 @@ Partial Public Class AcceptPayment
             TotalBalance = TotalBalance + ClBalance(vClID)
             ' Invariant culture keeps the separator a comma on every machine: 1234.5 shows as
             ' "1,234.50".
-            lblDeposits.Text = TotalCredits.ToString("0,0.00", System.Globalization.CultureInfo.InvariantCulture)
-            lblCurBal.Text = TotalBalance.ToString("0,0.00", System.Globalization.CultureInfo.InvariantCulture)
+            lblDeposits.Text = TotalCredits.ToString("#,0.00", System.Globalization.CultureInfo.InvariantCulture)
+            lblCurBal.Text = TotalBalance.ToString("#,0.00", System.Globalization.CultureInfo.InvariantCulture)
             ' Called last because the totals are worked out from the invoices just added.
             calc_totals()
 

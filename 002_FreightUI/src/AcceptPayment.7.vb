@@ -157,10 +157,10 @@ Partial Public Class AcceptPayment
 
                 End With
             Next
-            ' "0,0.00" with invariant culture gives comma grouping and two decimals, e.g. 1234.5
-            ' shows as "1,234.50". Values under 10 get a leading zero, e.g. 5 shows as "05.00".
-            lblDeposits.Text = TotalCredits.ToString("0,0.00", CultureInfo.InvariantCulture)
-            lblCurBal.Text = TotalBalance.ToString("0,0.00", CultureInfo.InvariantCulture)
+            ' "#,0.00" with invariant culture gives comma grouping and two decimals, e.g. 1234.5
+            ' shows as "1,234.50" and 5 shows as "5.00".
+            lblDeposits.Text = TotalCredits.ToString("#,0.00", CultureInfo.InvariantCulture)
+            lblCurBal.Text = TotalBalance.ToString("#,0.00", CultureInfo.InvariantCulture)
             calc_totals()
 
 
@@ -234,8 +234,8 @@ Partial Public Class AcceptPayment
 
                 End With
             Next
-            lblDeposits.Text = TotalCredits.ToString("0,0.00", CultureInfo.InvariantCulture)
-            lblCurBal.Text = TotalBalance.ToString("0,0.00", CultureInfo.InvariantCulture)
+            lblDeposits.Text = TotalCredits.ToString("#,0.00", CultureInfo.InvariantCulture)
+            lblCurBal.Text = TotalBalance.ToString("#,0.00", CultureInfo.InvariantCulture)
 
             calc_totals()
 
@@ -338,11 +338,11 @@ Partial Public Class AcceptPayment
                 TotalDue += (clInvoice.amoundue * clInvoice.Currency.exchangerate)
                 totalDiscount += clInvoice.Discount
             Next
-            lblTotalDue.Text = localCur & " " & TotalDue.ToString("0,0.00", CultureInfo.InvariantCulture)
-            lblTotalDiscount.Text = totalDiscount.ToString("0,0.00", CultureInfo.InvariantCulture)
+            lblTotalDue.Text = localCur & " " & TotalDue.ToString("#,0.00", CultureInfo.InvariantCulture)
+            lblTotalDiscount.Text = totalDiscount.ToString("#,0.00", CultureInfo.InvariantCulture)
             ' Net due subtracts the credits that fillMultiClient summed across all checked
             ' clients.
-            lblTotalInvDue.Text = (TotalDue - TotalCredits).ToString("0,0.00", CultureInfo.InvariantCulture)
+            lblTotalInvDue.Text = (TotalDue - TotalCredits).ToString("#,0.00", CultureInfo.InvariantCulture)
 
         Catch ex As Exception
             ' Any failure while summing shows zero in all three totals.

@@ -47,14 +47,14 @@ Partial Public Class AcceptPayment
             Next
             ' Amount due subtracts payments and house credits, while lblTotalDue subtracts
             ' payments only. For example, 1,000 - 300 - 100 shows 600 here and 700 in lblTotalDue.
-            lblAmountDue.Text = (TotalInvoiceAmount - TotalAmountPaid - TotalHouseCredits).ToString("0,0.00", System.Globalization.CultureInfo.InvariantCulture)
-            ' "0,0.00" with the invariant culture always writes a dot decimal and comma grouping,
-            ' and keeps at least two integer digits, so 5 shows as "05.00".
-            lblCredits.Text = (TotalHouseCredits).ToString("0,0.00", System.Globalization.CultureInfo.InvariantCulture)
-            lblTotalDue.Text = (TotalInvoiceAmount - TotalAmountPaid).ToString("0,0.00", System.Globalization.CultureInfo.InvariantCulture)
-            lblOldAmountdue.Text = TotalAmountDue.ToString("0,0.00", System.Globalization.CultureInfo.InvariantCulture)
-            lblInvoiceAmount.Text = TotalInvoiceAmount.ToString("0,0.00", System.Globalization.CultureInfo.InvariantCulture)
-            lblAmountPaid.Text = TotalAmountPaid.ToString("0,0.00", System.Globalization.CultureInfo.InvariantCulture)
+            lblAmountDue.Text = (TotalInvoiceAmount - TotalAmountPaid - TotalHouseCredits).ToString("#,0.00", System.Globalization.CultureInfo.InvariantCulture)
+            ' "#,0.00" with the invariant culture always writes a dot decimal and comma grouping,
+            ' so 5 shows as "5.00".
+            lblCredits.Text = (TotalHouseCredits).ToString("#,0.00", System.Globalization.CultureInfo.InvariantCulture)
+            lblTotalDue.Text = (TotalInvoiceAmount - TotalAmountPaid).ToString("#,0.00", System.Globalization.CultureInfo.InvariantCulture)
+            lblOldAmountdue.Text = TotalAmountDue.ToString("#,0.00", System.Globalization.CultureInfo.InvariantCulture)
+            lblInvoiceAmount.Text = TotalInvoiceAmount.ToString("#,0.00", System.Globalization.CultureInfo.InvariantCulture)
+            lblAmountPaid.Text = TotalAmountPaid.ToString("#,0.00", System.Globalization.CultureInfo.InvariantCulture)
 
         Catch ex As Exception
             MessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
