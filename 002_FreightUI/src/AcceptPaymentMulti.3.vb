@@ -370,11 +370,10 @@ Partial Public Class AcceptPaymentMulti
             lvInvoiceList.AddObjects(arlist)
 
             TotalBalance += ClBalance(vClID)
-            ' Invariant culture keeps comma grouping and a dot decimal on any machine. "0,0.00"
-            ' always shows at least two integer digits: 1234.5 gives "1,234.50" and 5 gives
-            ' "05.00".
-            lblDeposits.Text = TotalCredits.ToString("0,0.00", System.Globalization.CultureInfo.InvariantCulture)
-            lblCurBal.Text = TotalBalance.ToString("0,0.00", System.Globalization.CultureInfo.InvariantCulture)
+            ' Invariant culture keeps comma grouping and a dot decimal on any machine. "#,0.00"
+            ' gives "1,234.50" for 1234.5 and "5.00" for 5.
+            lblDeposits.Text = TotalCredits.ToString("#,0.00", System.Globalization.CultureInfo.InvariantCulture)
+            lblCurBal.Text = TotalBalance.ToString("#,0.00", System.Globalization.CultureInfo.InvariantCulture)
 
         Catch ex As Exception
 

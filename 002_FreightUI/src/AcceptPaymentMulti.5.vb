@@ -586,10 +586,9 @@ Partial Public Class AcceptPaymentMulti
             Next
 
             ' The invariant culture keeps the comma grouping and the dot decimal fixed, e.g.
-            ' 1234.5 shows as 1,234.50. The "0,0" pattern keeps at least two integer digits, so
-            ' zero shows as 00.00.
-            lblDeposits.Text = TotalCredits.ToString("0,0.00", System.Globalization.CultureInfo.InvariantCulture)
-            lblCurBal.Text = TotalBalance.ToString("0,0.00", System.Globalization.CultureInfo.InvariantCulture)
+            ' 1234.5 shows as 1,234.50 and zero as 0.00.
+            lblDeposits.Text = TotalCredits.ToString("#,0.00", System.Globalization.CultureInfo.InvariantCulture)
+            lblCurBal.Text = TotalBalance.ToString("#,0.00", System.Globalization.CultureInfo.InvariantCulture)
 
         Catch ex As Exception
             MsgBox(ex.Message)

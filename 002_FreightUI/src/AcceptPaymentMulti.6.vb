@@ -67,8 +67,8 @@ Partial Public Class AcceptPaymentMulti
             Next
             ' Invariant culture keeps a comma group separator and a point decimal whatever the
             ' machine's locale.
-            lblDeposits.Text = TotalCredits.ToString("0,0.00", CultureInfo.InvariantCulture)
-            lblCurBal.Text = TotalBalance.ToString("0,0.00", CultureInfo.InvariantCulture)
+            lblDeposits.Text = TotalCredits.ToString("#,0.00", CultureInfo.InvariantCulture)
+            lblCurBal.Text = TotalBalance.ToString("#,0.00", CultureInfo.InvariantCulture)
             ' An exception before this point ends the fill with a message, leaving the deposit
             ' and balance labels unchanged.
             Call calc_totals()
@@ -486,17 +486,17 @@ Partial Public Class AcceptPaymentMulti
             cboCurrency.Text = invCurSymbol
             txtWHTAmount.Text = whtAmount
             txtPayNotes.Text = notes
-            lblCredits.Text = TotalHouseCredits.ToString("0,0.00", CultureInfo.InvariantCulture)
-            lblAmountdue.Text = TotalAmountDue.ToString("0,0.00", CultureInfo.InvariantCulture)
-            lblInvoiceAmount.Text = TotalInvoiceAmount.ToString("0,0.00", CultureInfo.InvariantCulture)
-            lblAmountPaid.Text = TotalAmountPaid.ToString("0,0.00", CultureInfo.InvariantCulture)
+            lblCredits.Text = TotalHouseCredits.ToString("#,0.00", CultureInfo.InvariantCulture)
+            lblAmountdue.Text = TotalAmountDue.ToString("#,0.00", CultureInfo.InvariantCulture)
+            lblInvoiceAmount.Text = TotalInvoiceAmount.ToString("#,0.00", CultureInfo.InvariantCulture)
+            lblAmountPaid.Text = TotalAmountPaid.ToString("#,0.00", CultureInfo.InvariantCulture)
             ' When paying selected invoices, the amount to receive is the sum of their entered
             ' paid amounts.
             If chkbxSelectInvoices.Checked = True Then
-                lblAmountToReceive.Text = TotalAmountPaid.ToString("0,0.00", CultureInfo.InvariantCulture)
+                lblAmountToReceive.Text = TotalAmountPaid.ToString("#,0.00", CultureInfo.InvariantCulture)
                 txtAmountPaid.Text = TotalAmountPaid
             Else
-                lblAmountToReceive.Text = (TotalInvoiceAmount - TotalAmountPaid - TotalHouseCredits).ToString("0,0.00", CultureInfo.InvariantCulture)
+                lblAmountToReceive.Text = (TotalInvoiceAmount - TotalAmountPaid - TotalHouseCredits).ToString("#,0.00", CultureInfo.InvariantCulture)
             End If
         Catch ex As Exception
 
