@@ -687,10 +687,10 @@ Public Class UIBankReconciliation
                 totalCrAmt += tran.CrAccountItem.AccountItemBalance
             Next
 
-            ' "0,0.00" keeps at least two integer digits with invariant separators, e.g. 1234.5
-            ' gives "1,234.50" and 5 gives "05.00".
-            lblDRSum.Text = Math.Round(totalDrAmt, 2).ToString("0,0.00", System.Globalization.CultureInfo.InvariantCulture)
-            lblCRSum.Text = Math.Round(totalCrAmt, 2).ToString("0,0.00", System.Globalization.CultureInfo.InvariantCulture)
+            ' "#,0.00" keeps invariant separators, e.g. 1234.5
+            ' gives "1,234.50" and 5 gives "5.00".
+            lblDRSum.Text = Math.Round(totalDrAmt, 2).ToString("#,0.00", System.Globalization.CultureInfo.InvariantCulture)
+            lblCRSum.Text = Math.Round(totalCrAmt, 2).ToString("#,0.00", System.Globalization.CultureInfo.InvariantCulture)
         Catch ex As Exception
 
         End Try
@@ -746,7 +746,7 @@ Public Class UIBankReconciliation
             ' The balance passes through a two-decimal invariant string before CDec, so the stored
             ' amount is rounded to cents, e.g. 1234.567 becomes "1,234.57" and then 1234.57. CDec
             ' parses that string under the current culture.
-            bankBalanceamt = CDec(BankBalance.SelectBankPeriodBalance(dtpfrom.Value.Date, dtpto.Value.Date).ToString("0,0.00", System.Globalization.CultureInfo.InvariantCulture))
+            bankBalanceamt = CDec(BankBalance.SelectBankPeriodBalance(dtpfrom.Value.Date, dtpto.Value.Date).ToString("#,0.00", System.Globalization.CultureInfo.InvariantCulture))
 
 
             If bankBalanceamt < 0 Then
@@ -764,7 +764,7 @@ Public Class UIBankReconciliation
     Private Sub BankBalance()
         Dim BankBalance As New bank(reconBankID)
         BankBalance = BankBalance.selectbankBalance
-        bankBalanceamt = CDec(BankBalance.AccountBalance.ToString("0,0.00", System.Globalization.CultureInfo.InvariantCulture))
+        bankBalanceamt = CDec(BankBalance.AccountBalance.ToString("#,0.00", System.Globalization.CultureInfo.InvariantCulture))
         lblBankBalance.Text = CStr(bankBalanceamt)
 
     End Sub
@@ -781,9 +781,9 @@ Public Class UIBankReconciliation
 
             'Called from MaskedTextBox1_TextChanged
             If difference < 0 Then
-                lblDifference.Text = "Transactions Balance will reduce by " & Math.Abs(difference).ToString("0,0.00", System.Globalization.CultureInfo.InvariantCulture)
+                lblDifference.Text = "Transactions Balance will reduce by " & Math.Abs(difference).ToString("#,0.00", System.Globalization.CultureInfo.InvariantCulture)
             ElseIf difference > 0 Then
-                lblDifference.Text = "Transactions Balance will increase by " & difference.ToString("0,0.00", System.Globalization.CultureInfo.InvariantCulture)
+                lblDifference.Text = "Transactions Balance will increase by " & difference.ToString("#,0.00", System.Globalization.CultureInfo.InvariantCulture)
             Else
                 lblDifference.Text = " No Difference"
             End If
