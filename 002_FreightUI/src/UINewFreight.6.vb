@@ -419,14 +419,14 @@ Partial Public Class UINewFreight
         ' Typing in one search box clears and disables the other, so at most one box ever holds
         ' text. Emptying this box re-enables the other and turns off the search button.
         Call cleaner()
-        txtSearchContainerNo.Text = ""
-        txtSearchContainerNo.Enabled = False
 
         If txtSearch.Text = "" Then
             btnSearch1.Enabled = False
             txtSearchContainerNo.Enabled = True
 
         Else
+            txtSearchContainerNo.Text = ""
+            txtSearchContainerNo.Enabled = False
             btnSearch1.Enabled = True
 
         End If
@@ -454,14 +454,14 @@ Partial Public Class UINewFreight
     Private Sub txtSearchContainerNo_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtSearchContainerNo.TextChanged
         Call cleaner()
         ' This mirrors txtSearch_TextChanged, so only one search box is ever in use.
-        txtSearch.Text = ""
-        txtSearch.Enabled = False
 
         If txtSearchContainerNo.Text = "" Then
             btnSearch1.Enabled = False
             txtSearch.Enabled = True
 
         Else
+            txtSearch.Text = ""
+            txtSearch.Enabled = False
             btnSearch1.Enabled = True
 
         End If
