@@ -219,7 +219,7 @@ Partial Public Class StartPage
             ' another click before the next action.
             If track.addomastertracking Then
                 loadconsolidations()
-                Me.btnTransferred.Enabled = False
+                Me.btnDischarge.Enabled = False
             End If
         Catch ex As Exception
 
