@@ -57,6 +57,7 @@ Public Class UIAddMDAPermitName
                 lblSaveResults.Text = "Save Unsuccessful"
             Else
                 lblSaveResults.Text = "Save Successful"
+                trackingEvent = cboMDAs.Text
                 Worker.Start()
                 fill_Listview()
                 cleaner()
@@ -168,14 +169,13 @@ Public Class UIAddMDAPermitName
                 lvResults.Enabled = False
             Case "&Update"
                 updateInfo()
-            ' Save requires an agency; its text is kept in trackingEvent, which FormClosing later
-            ' writes to the shipment screen.
+            ' Save requires an agency; once saved, its text is kept in trackingEvent, which
+            ' FormClosing later writes to the shipment screen.
             Case "&Save"
                 If cboMDAs.Text = "" Then
                     MsgBox("Please select track event", MsgBoxStyle.OkOnly, "Track Event")
                 Else
 
-                    trackingEvent = cboMDAs.Text
                     saveInfo()
                 End If
 
