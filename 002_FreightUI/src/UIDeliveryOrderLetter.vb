@@ -12,10 +12,9 @@ Public Class UIDeliveryOrderLetter
     Public Sub New(masterBL As String)
         InitializeComponent()
         txtHseBillofLading.Text = masterBL
-        ' This click only goes through because setting the text above raised TextChanged, which
-        ' enabled btnRefresh. A disabled button ignores PerformClick, so keep these two lines in
-        ' this order.
-        btnRefresh.PerformClick()
+        ' The form is not shown yet, so PerformClick would do nothing; the click handler is called
+        ' directly.
+        btnRefresh_Click(btnRefresh, EventArgs.Empty)
     End Sub
     'Declaration for delivery order
     Private Sub DeliveryNoteDetails()
