@@ -24,10 +24,9 @@ Public Class UIReExportRpt
         For Each x As LansaVex.pkgExport In cboExport.Items
             If x.exportid = v_expID Then cboExport.SelectedItem = x
         Next
-        ' PerformClick raises Click only while btnRefresh is enabled, and the designer starts it
-        ' disabled, so this loads data only if loadExports enabled it through
-        ' cboExport_SelectedIndexChanged.
-        btnRefresh.PerformClick()
+        ' The form is not shown yet, so PerformClick would do nothing; the click handler is called
+        ' directly.
+        btnRefresh_Click(btnRefresh, EventArgs.Empty)
 
     End Sub
     Private Sub btnRefresh_Click(sender As Object, e As EventArgs) Handles btnRefresh.Click
