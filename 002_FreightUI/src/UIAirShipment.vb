@@ -502,10 +502,10 @@ Public Class UIAirShipment
     End Sub
 
     ''' <summary>
-    ''' The Finally block runs only after the awaited FillAsync finishes, so the command's
-    ''' connection stays open until then.
+    ''' The fill runs to completion before control goes back to btnReport_Click, so the table is
+    ''' filled before the reports are refreshed.
     ''' </summary>
-    Async Sub fillDTQuarter()
+    Sub fillDTQuarter()
         Dim cmd As New MySqlCommand
         datefrom = dtpCFromDate.Value.Date
         dateto = dtpCToDate.Value.Date
@@ -528,7 +528,7 @@ Public Class UIAirShipment
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
             End If
-            Await MySqlDataAdapter1.FillAsync(dsManagement.dtAirByQuarter)
+            MySqlDataAdapter1.Fill(dsManagement.dtAirByQuarter)
         Catch ex As Exception
 
         Finally
@@ -543,7 +543,7 @@ Public Class UIAirShipment
     ''' Runs the same quarterly procedure into dtAirByQuarter as fillDTQuarter, clearing that table
     ''' first.
     ''' </summary>
-    Async Sub fillDTTotalExport()
+    Sub fillDTTotalExport()
         Dim cmd As New MySqlCommand
         datefrom = dtpCFromDate.Value.Date
         dateto = dtpCToDate.Value.Date
@@ -566,7 +566,7 @@ Public Class UIAirShipment
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
             End If
-            Await MySqlDataAdapter1.FillAsync(dsManagement.dtAirByQuarter)
+            MySqlDataAdapter1.Fill(dsManagement.dtAirByQuarter)
         Catch ex As Exception
 
         Finally
