@@ -511,10 +511,10 @@ Public Class UIConsolSummary
         End If
     End Sub
     ''' <summary>
-    ''' As an Async Sub, this returns to its caller at the Await. The rest, including closing the
-    ''' connection and disposing the command, runs when FillAsync completes.
+    ''' The fill runs to completion before control goes back to btnReport_Click, so the table is
+    ''' filled before the reports are refreshed.
     ''' </summary>
-    Async Sub fillDTQuarter()
+    Sub fillDTQuarter()
         Dim cmd As New MySqlCommand
         datefrom = Me.dtpCFromDate.Value.Date
         dateto = Me.dtpCToDate.Value.Date
@@ -532,7 +532,7 @@ Public Class UIConsolSummary
                 End With
                 Me.MySqlDataAdapter1.SelectCommand = cmd
             End If
-            Await MySqlDataAdapter1.FillAsync(Me.dsManagement.dtClearedByQuarter)
+            MySqlDataAdapter1.Fill(Me.dsManagement.dtClearedByQuarter)
         Catch ex As Exception
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
@@ -540,7 +540,7 @@ Public Class UIConsolSummary
         End Try
     End Sub
 
-    Async Sub fillDTByJobType()
+    Sub fillDTByJobType()
         Dim cmd As New MySqlCommand
         datefrom = Me.dtpCFromDate.Value.Date
         dateto = Me.dtpCToDate.Value.Date
@@ -558,7 +558,7 @@ Public Class UIConsolSummary
                 End With
                 Me.MySqlDataAdapter1.SelectCommand = cmd
             End If
-            Await MySqlDataAdapter1.FillAsync(Me.dsManagement.dtConsoJobType)
+            MySqlDataAdapter1.Fill(Me.dsManagement.dtConsoJobType)
         Catch ex As Exception
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
@@ -566,7 +566,7 @@ Public Class UIConsolSummary
         End Try
     End Sub
 
-    Async Sub fillDTTotalExport()
+    Sub fillDTTotalExport()
         Dim cmd As New MySqlCommand
         datefrom = Me.dtpCFromDate.Value.Date
         dateto = Me.dtpCToDate.Value.Date
@@ -584,7 +584,7 @@ Public Class UIConsolSummary
                 End With
                 Me.MySqlDataAdapter1.SelectCommand = cmd
             End If
-            Await MySqlDataAdapter1.FillAsync(Me.dsManagement.dtClearedByClientTotal)
+            MySqlDataAdapter1.Fill(Me.dsManagement.dtClearedByClientTotal)
         Catch ex As Exception
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
