@@ -24,8 +24,6 @@ Public Class UIContainersByClient
         Title()
         ClientDates()
 
-        ' fillDTAllClient and fillDTQuarter are Async Sub, so this handler cannot await them and
-        ' moves on to the next call without waiting for them.
         fillDT30()
         fillDT5()
         fillDTClientTotal()
@@ -549,7 +547,7 @@ Public Class UIContainersByClient
     ''' <summary>
     ''' Fills dtClearedByQuarter, which ReportViewer3 reads as "dtClearedQuarter".
     ''' </summary>
-    Public Async Sub fillDTQuarter()
+    Public Sub fillDTQuarter()
         Dim cmd As New MySqlCommand
         datefrom = Me.dtpCFromDate.Value.Date
         dateto = Me.dtpCToDate.Value.Date
@@ -567,7 +565,7 @@ Public Class UIContainersByClient
                 End With
                 Me.MySqlDataAdapter1.SelectCommand = cmd
             End If
-            Await Me.MySqlDataAdapter1.FillAsync(Me.dsManagement.dtClearedByQuarter)
+            Me.MySqlDataAdapter1.Fill(Me.dsManagement.dtClearedByQuarter)
 
         Catch ex As Exception
 
@@ -581,7 +579,7 @@ Public Class UIContainersByClient
     ''' <summary>
     ''' Fills dtClearedByClient, which ReportViewer1 reads as "dsContainerClient".
     ''' </summary>
-    Public Async Sub fillDTAllClient()
+    Public Sub fillDTAllClient()
         Dim cmd As New MySqlCommand
         datefrom = Me.dtpCFromDate.Value.Date
         dateto = Me.dtpCToDate.Value.Date
@@ -599,7 +597,7 @@ Public Class UIContainersByClient
                 End With
                 Me.MySqlDataAdapter1.SelectCommand = cmd
             End If
-            Await Me.MySqlDataAdapter1.FillAsync(Me.dsManagement.dtClearedByClient)
+            Me.MySqlDataAdapter1.Fill(Me.dsManagement.dtClearedByClient)
 
         Catch ex As Exception
 
