@@ -19,8 +19,8 @@ Public Class UIContainersByCCVRStaff
     ''' </summary>
     Dim qry As String = "DateCleared"
     ''' <summary>
-    ''' ClientDates and Title run synchronously and finish before the viewers refresh. The three
-    ''' staff fills are Async Sub, so this handler does not wait for their results.
+    ''' ClientDates, Title and the three staff fills run synchronously and finish before the
+    ''' viewers refresh.
     ''' </summary>
     Private Sub btnReport_Click(sender As Object, e As EventArgs) Handles btnReport.Click
         companydetails()
@@ -423,7 +423,7 @@ Public Class UIContainersByCCVRStaff
     ''' Fills dtOperationStaffYear for the "dtOperationStaff" source. These staff procedures take no
     ''' pQuery, so the cleared/received choice does not change their figures.
     ''' </summary>
-    Async Sub fillDTOpStaffTUEs()
+    Sub fillDTOpStaffTUEs()
         Dim cmd As New MySqlCommand
         datefrom = dtpCFromDate.Value.Date
         dateto = dtpCToDate.Value.Date
@@ -439,9 +439,7 @@ Public Class UIContainersByCCVRStaff
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
             End If
-            ' Control returns to the caller at this Await. The Finally block runs only after the
-            ' fill completes or fails.
-            Await MySqlDataAdapter1.FillAsync(DsDashBoard.dtOperationStaffYear)
+            MySqlDataAdapter1.Fill(DsDashBoard.dtOperationStaffYear)
         Catch ex As Exception
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
@@ -451,7 +449,7 @@ Public Class UIContainersByCCVRStaff
     ''' <summary>
     ''' Same pattern, for dtShiplineStaff, which feeds the "dtShipLineStaff" source.
     ''' </summary>
-    Async Sub fillDTShipLineStaffTUEs()
+    Sub fillDTShipLineStaffTUEs()
         Dim cmd As New MySqlCommand
         datefrom = dtpCFromDate.Value.Date
         dateto = dtpCToDate.Value.Date
@@ -467,7 +465,7 @@ Public Class UIContainersByCCVRStaff
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
             End If
-            Await MySqlDataAdapter1.FillAsync(DsDashBoard.dtShiplineStaff)
+            MySqlDataAdapter1.Fill(DsDashBoard.dtShiplineStaff)
         Catch ex As Exception
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
@@ -477,7 +475,7 @@ Public Class UIContainersByCCVRStaff
     ''' <summary>
     ''' Same pattern, for dtCCVRToCleared, which feeds the "dtCCVRToCleared" source.
     ''' </summary>
-    Async Sub fillDTCCVRToClearedAverages()
+    Sub fillDTCCVRToClearedAverages()
         Dim cmd As New MySqlCommand
         datefrom = dtpCFromDate.Value.Date
         dateto = dtpCToDate.Value.Date
@@ -493,7 +491,7 @@ Public Class UIContainersByCCVRStaff
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
             End If
-            Await MySqlDataAdapter1.FillAsync(DsDashBoard.dtCCVRToCleared)
+            MySqlDataAdapter1.Fill(DsDashBoard.dtCCVRToCleared)
         Catch ex As Exception
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
