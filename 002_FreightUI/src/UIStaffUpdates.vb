@@ -452,10 +452,10 @@ Public Class UIStaffUpdates
     End Sub
 
     ''' <summary>
-    ''' This is an Async Sub, so callers get control back at the Await and cannot wait for the fill
-    ''' to finish.
+    ''' The fill runs to completion before control goes back to btnReport_Click, so the table is
+    ''' filled before the reports are refreshed.
     ''' </summary>
-    Public Async Sub fillDTUpdates()
+    Public Sub fillDTUpdates()
         Dim cmd As New MySqlCommand
         datefrom = dtpCFromDate.Value.Date
         dateto = dtpCToDate.Value.Date
@@ -477,7 +477,7 @@ Public Class UIStaffUpdates
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
 
-                Await MySqlDataAdapter1.FillAsync(dsDashBoard.dtStaffPeriodicUpdates)
+                MySqlDataAdapter1.Fill(dsDashBoard.dtStaffPeriodicUpdates)
             End If
         Catch ex As Exception
             MessageBox.Show(ex.Message)
