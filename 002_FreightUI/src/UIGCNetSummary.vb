@@ -489,10 +489,10 @@ Public Class UIGCNetSummary
 
 
     ''' <summary>
-    ''' This is an Async Sub, so the caller resumes at the first Await. It cannot wait for this fill
-    ''' to finish or see any exception it raises.
+    ''' The fill runs to completion before control goes back to btnReport_Click, so the table is
+    ''' filled before the report is refreshed.
     ''' </summary>
-    Async Sub fillDTQuarter()
+    Sub fillDTQuarter()
         Dim sqlcomm As New MySqlCommand
         datefrom = Me.dtpCFromDate.Value.Date
         dateto = Me.dtpCToDate.Value.Date
@@ -510,7 +510,7 @@ Public Class UIGCNetSummary
                     .Parameters.AddWithValue("pdateto", dateto)
 
                     Me.MySqlDataAdapter1.SelectCommand = sqlcomm
-                    Await MySqlDataAdapter1.FillAsync(Me.dsManagement.dtGCNetQtr)
+                    MySqlDataAdapter1.Fill(Me.dsManagement.dtGCNetQtr)
                 End If
 
             End With
@@ -524,7 +524,7 @@ Public Class UIGCNetSummary
     End Sub
 
     ''' <summary>
-    ''' This is an Async Sub like fillDTQuarter. It fills dtClearedByClient, which feeds the
+    ''' This is an Async Sub. It fills dtClearedByClient, which feeds the
     ''' "dsContainerClient" source of ReportViewer1.
     ''' </summary>
     Async Sub fillDTAllClient()
