@@ -69,7 +69,7 @@ Partial Public Class AddHouseOcean
             ' Depends on lblId having been set from column 9 above.
             myshippers = mynorrarix.selecthouseshipper(CInt(lblId.Text))
 
-            If myshippers.Count = 0 Or myshippers Is Nothing Then
+            If myshippers Is Nothing OrElse myshippers.Count = 0 Then
                 Dim myloadySTI As New loadsticombos
                 myloadySTI.loadagents(cboShippers)
             Else
