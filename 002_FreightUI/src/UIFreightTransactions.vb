@@ -460,7 +460,7 @@ Public Class UIFreightTransactions
             lvBank.Items.Clear()
             bankArrayc = sbank.selectbank()
 
-            If bankArrayc.Count = 0 Or bankArrayc Is Nothing Then
+            If bankArrayc Is Nothing OrElse bankArrayc.Count = 0 Then
                 Exit Sub
             End If
 
