@@ -267,7 +267,7 @@ Partial Public Class UIResourceCenter
             lvAssignment.Items.Clear()
 
             Dim taskList As ArrayList = assignment.selectBLTasks()
-            If taskList.Count = 0 Or taskList Is Nothing Then
+            If taskList Is Nothing OrElse taskList.Count = 0 Then
                 Exit Sub
             End If
 
