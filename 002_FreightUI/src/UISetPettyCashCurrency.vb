@@ -27,7 +27,7 @@ Public Class UISetPettyCashCurrency
 
         Try
             lvPettyCash.Items.Clear()
-            If bks.Count = 0 Or bks Is Nothing Then Exit Sub
+            If bks Is Nothing OrElse bks.Count = 0 Then Exit Sub
             For Each bs As bank In bks
                 Dim cur = New ListViewItem(bs.AccountItem.AccountItemName)
                 ' Subitems 3 to 6 have no column header, so they stay hidden, but
