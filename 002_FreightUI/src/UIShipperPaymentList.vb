@@ -5,7 +5,7 @@ Public Class UIShipperPaymentList
         Dim shippingagentOld As New shipperpaymentmade(Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, "", Nothing, Nothing, Nothing, "", "")
         lvPaymentList.Items.Clear()
         Dim pyslst As ArrayList = shippingagentOld.selectPaymentList(fromdate, todate)
-        If pyslst.Count = 0 Or pyslst Is Nothing Then
+        If pyslst Is Nothing OrElse pyslst.Count = 0 Then
             tsLblNumber.Text = count & " Records Found"
             Exit Sub
         Else
