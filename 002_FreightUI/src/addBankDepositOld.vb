@@ -139,7 +139,7 @@ Public Class addBankDepositOld
             lvBank.Items.Clear()
             Dim li As ListViewItem
             Dim checkresult As ArrayList = ObjBankTransaction.selectbankbalance()
-            If checkresult.Count = 0 Or checkresult Is Nothing Then
+            If checkresult Is Nothing OrElse checkresult.Count = 0 Then
                 Exit Sub
             Else
                 For Each Banks In checkresult
