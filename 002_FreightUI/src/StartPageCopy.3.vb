@@ -30,7 +30,7 @@ Partial Class StartPageCopy
             ' Cleared before fetching, so a failing fetch leaves the list empty rather than stale.
             lvAssignment.Items.Clear()
             Dim alltasks = selectedtask.selectEmployeeTasks
-            If alltasks.Count = 0 Or alltasks Is Nothing Then Exit Sub
+            If alltasks Is Nothing OrElse alltasks.Count = 0 Then Exit Sub
             For Each teamtask As projecttaskTeam In alltasks
 
                 Dim jobitem As New ListViewItem(teamtask.projecttask.TaskName)
