@@ -485,7 +485,7 @@ Partial Public Class StartPageCopy
             ' The list is cleared before the query runs, so a failing query leaves it empty.
             lvFollowUps.Items.Clear()
             followups = followup.DueFollowUps
-            If followups.Count = 0 Or followups Is Nothing Then
+            If followups Is Nothing OrElse followups.Count = 0 Then
             Else
                 ' The loop reuses followup, so after the loop it no longer refers to the query
                 ' object.
