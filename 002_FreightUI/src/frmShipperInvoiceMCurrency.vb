@@ -124,7 +124,7 @@ Public Class frmShipperInvoiceMCurrency
         Dim eDet As New estimatedetail(0, 0, 0, 0, Nothing, Nothing, 1, "", 0, Nothing)
         _arr = eDet.selectestimatedetail(lblClientId.Text, lblOceanhseId.Text, 1)
 
-        If _arr Is Nothing Or _arr.Count = 0 Then
+        If _arr Is Nothing OrElse _arr.Count = 0 Then
             lnkEstimates.Visible = False
             Exit Sub
         Else
