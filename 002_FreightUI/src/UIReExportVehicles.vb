@@ -127,7 +127,7 @@ Public Class UIReExportVehicles
             ' The list is cleared before fetching, so a failed fetch leaves it empty.
             lvDrivers.Items.Clear()
             objListExportVehicle = objDriver.selectExportVehicle()
-            If objListExportVehicle Is Nothing Or objListExportVehicle.Count = 0 Then
+            If objListExportVehicle Is Nothing OrElse objListExportVehicle.Count = 0 Then
                 Exit Sub
             Else
                 For Each objDriver In objListExportVehicle
