@@ -241,7 +241,7 @@ Public Class UIAddReExportDrivers
             lvDrivers.Items.Clear()
             Dim _exp As New pkgExport(expID, Nothing, 0, "", Nothing, Nothing, "", Nothing)
             Dim declarations As ArrayList = _exp.selectpkgexportDrivers
-            If declarations Is Nothing Or declarations.Count = 0 Then
+            If declarations Is Nothing OrElse declarations.Count = 0 Then
                 Exit Sub
             End If
 
