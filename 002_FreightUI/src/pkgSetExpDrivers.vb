@@ -81,7 +81,7 @@ Public Class pkgSetExpDrivers
             i = New pkgReExportDriver(0, "", "", "", Nothing, "", Nothing)
             Me.lvDrivers.Items.Clear()
             mylist = i.selectpkgDrivers
-            If mylist Is Nothing Or mylist.Count = 0 Then Exit Sub
+            If mylist Is Nothing OrElse mylist.Count = 0 Then Exit Sub
 
             Dim y As pkgReExportDriver
             For Each y In mylist
