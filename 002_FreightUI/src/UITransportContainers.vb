@@ -141,7 +141,7 @@ Public Class UITransportContainers
             _ar = lcont.selectClientTransportshipmentcontainer(Me.ClientID)
 
             ' An empty result leaves the list cleared and the select-all box hidden.
-            If _ar.Count < 1 Or _ar Is Nothing Then Exit Sub
+            If _ar Is Nothing OrElse _ar.Count < 1 Then Exit Sub
 
             chkbxSelectAll.Visible = True
 
@@ -162,7 +162,7 @@ Public Class UITransportContainers
 
             _ar = lcont.selectTransportShipmentcontainer(Me.OmID, Me.logID)
 
-            If _ar.Count < 1 Or _ar Is Nothing Then Exit Sub
+            If _ar Is Nothing OrElse _ar.Count < 1 Then Exit Sub
 
             chkbxSelectAll.Visible = True
 
