@@ -36,7 +36,7 @@ Public Class UIBookingList
         lvResults.Items.Clear()
         Try
             Result = c.selectBookedContainers
-            If Result.Count < 1 Or Result Is Nothing Then
+            If Result Is Nothing OrElse Result.Count < 1 Then
                 Exit Sub
             End If
             Dim mycontainer As LansaVex.shipmentcontainer
