@@ -115,8 +115,8 @@ Public Class AddChargeSubCategory
         btnAdd.Text = "&Add"
         btnExit.Text = "E&xit"
         btnDelete.Enabled = False
-        ' The list is emptied after a delete, so it shows nothing until it is filled again.
-        lvResults.Items.Clear()
+        ' The list is reloaded after a delete, so the remaining records stay listed.
+        fill_Listview(txtsearch.Text)
     End Sub
 
 
