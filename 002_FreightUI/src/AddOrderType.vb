@@ -117,8 +117,8 @@ Public Class AddOrderType
         btnAdd.Text = "&Add"
         btnExit.Text = "E&xit"
         btnDelete.Enabled = False
-        ' The list is emptied, not reloaded. Load All or the next button click refills it.
-        lvResults.Items.Clear()
+        ' The list is reloaded after a delete, so the remaining order types stay listed.
+        select_ordertype()
 
     End Sub
     Private Sub cleaner()
