@@ -90,9 +90,8 @@ Public Class AddPackageCategory
             btnAdd.Text = "&Add"
             btnExit.Text = "E&xit"
             btnDelete.Enabled = False
-            ' The list stays empty after a delete until Load All or the next Add button click
-            ' reloads it.
-            lvResults.Items.Clear()
+            ' The list is reloaded after a delete, so the remaining categories stay listed.
+            Me.select_packageCategory()
         Catch ex As Exception
             lblSaveResults.Text = "Delete Unsuccessful"
             MsgBox(ex.Message, MsgBoxStyle.Critical, "Delete Error")
