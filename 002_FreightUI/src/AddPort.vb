@@ -116,8 +116,9 @@ Public Class AddPort
         btnAdd.Text = "&Add"
         btnExit.Text = "E&xit"
         btnDelete.Enabled = False
-        ' The list is emptied after a delete, so a new search is needed to see the ports again.
-        lvResults.Items.Clear()
+        ' The list is reloaded with the current search after a delete, so the remaining ports stay
+        ' listed.
+        fill_Listview(txtSearcher.Text)
     End Sub
     Private Sub cleaner()
         txtname.Text = ""
