@@ -99,9 +99,8 @@ Public Class AddPositionClassification
             btnAdd.Text = "&Add"
             btnExit.Text = "E&xit"
             btnDelete.Enabled = False
-            ' The list is emptied rather than reloaded, so remaining records show again only after
-            ' Add or Load All.
-            Me.lvResults.Items.Clear()
+            ' The list is reloaded after a delete, so the remaining records stay listed.
+            Me.select_positionclassification()
 
         Catch ex As Exception
             Me.lblSaveResults.Text = "Delete Unsuccessful"
