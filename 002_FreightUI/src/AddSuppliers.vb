@@ -108,7 +108,7 @@ Public Class AddSuppliers
         End Try
     End Sub
     '/// Delete Information 
-    Private Sub deleteInfo()
+    Private Async Sub deleteInfo()
         Dim supplier As New LansaVex.supplier
         supplier.supplierid = CInt(lblId.Text)
         Dim res = supplier.deletesupplier()
@@ -122,7 +122,7 @@ Public Class AddSuppliers
         cleaner()
         pnlMain.Enabled = False : btnAdd.Text = "&Add"
         btnExit.Text = "E&xit" : btnDelete.Enabled = False
-        lvResults.Items.Clear()
+        Await LoadSuppliers()
     End Sub
     ''' <summary>
     ''' Resets phone, fax and email to "x", the same starting text the designer gives them. The
@@ -186,6 +186,7 @@ Public Class AddSuppliers
             spp.supplierid = CInt(supid)
             Dim aRes As ArrayList
             lvContacts.Items.Clear()
+            btnContact.Text = "&Add Contact Person"
             aRes = New LansaVex.contactperson().selectSuplliercontactperson(spp)
             ' The sub-item order (name, position, number, ShowInDoc, contactpersonid) is what
             ' lvContacts_Click reads by index. Only three columns are shown, so the last two are
