@@ -91,8 +91,8 @@ Public Class AddVehicleMake
         btnAdd.Text = "&Add"
         btnExit.Text = "E&xit"
         btnDelete.Enabled = False
-        ' The list stays empty until Load All or another button click reloads it.
-        lvResults.Items.Clear()
+        ' The list is reloaded after a delete, so the remaining makes stay listed.
+        Call select_vehiclename()
     End Sub
 
     Private Sub cleaner()
