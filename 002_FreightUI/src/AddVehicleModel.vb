@@ -87,8 +87,9 @@ Public Class AddVehicleModel
         btnAdd.Text = "&Add"
         btnExit.Text = "E&xit"
         btnDelete.Enabled = False
-        ' Clears the list so a row for the deleted record cannot be clicked again.
-        lvResults.Items.Clear()
+        ' Reloads the list with the current search, so the deleted row is gone and the rest stay
+        ' listed.
+        Call fill_Listview(txtsearch.Text)
     End Sub
     Private Sub fill_Listview(ByVal value As String)
         Dim i As Integer = 0
