@@ -135,8 +135,8 @@ Public Class AddYard
             btnAdd.Text = "&Add"
             btnExit.Text = "E&xit"
             btnDelete.Enabled = False
-            ' After a delete the list is emptied, not reloaded.
-            lvResults.Items.Clear()
+            ' After a delete the list is reloaded with the current search.
+            fill_Listview(txtSearcher.Text)
         End With
     End Sub
     '=================================================================================================
