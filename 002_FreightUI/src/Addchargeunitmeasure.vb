@@ -105,9 +105,8 @@ Public Class Addchargeunitmeasure
             btnAdd.Text = "&Add"
             btnExit.Text = "E&xit"
             btnDelete.Enabled = False
-            ' The list is left empty rather than reloaded; Load All or the next Add/Save click
-            ' fills it again.
-            lvResults.Items.Clear()
+            ' The list is reloaded after a delete, so the remaining units stay listed.
+            select_chargeunitmeasure()
         Catch ex As Exception
             lblSaveResults.Text = "Delete Unsuccessful"
             MsgBox(ex.Message, MsgBoxStyle.Critical, "Delete")
