@@ -93,8 +93,8 @@ Public Class UIAccountCategorySetup
         btnAdd.Text = "&Add"
         btnExit.Text = "E&xit"
         btnDelete.Enabled = False
-        ' The list is cleared here and not reloaded. Load All refills it.
-        lvResults.Items.Clear()
+        ' The list is reloaded after a delete, so the remaining categories stay listed.
+        select_accountcategory()
     End Sub
 
     Private Sub cleaner()
