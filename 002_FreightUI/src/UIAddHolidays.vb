@@ -156,7 +156,6 @@ Public Class UIAddHolidays
         btnAdd.Text = "&Add"
         btnExit.Text = "E&xit"
         btnDelete.Enabled = False
-        lvResults.Items.Clear()
 
 
     End Sub
