@@ -101,8 +101,8 @@ Public Class UIAddProducts
         btnAdd.Text = "&Add"
         btnExit.Text = "E&xit"
         btnDelete.Enabled = False
-        ' The list stays empty until it is reloaded, for example through Load All.
-        lvResults.Items.Clear()
+        ' The list is reloaded after a delete, so the remaining products stay listed.
+        select_product()
     End Sub
 
     Private Sub cleaner()
