@@ -103,8 +103,8 @@ Public Class UIChargeCategory
         Me.btnAdd.Text = "&Add"
         Me.btnExit.Text = "E&xit"
         btnDelete.Enabled = False
-        ' The list stays empty until Load All or another button action reloads it.
-        lvResults.Items.Clear()
+        ' The list is reloaded after a delete, so the remaining categories stay listed.
+        select_ChargeCategory()
 
     End Sub
 
