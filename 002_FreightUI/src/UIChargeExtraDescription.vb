@@ -117,7 +117,7 @@ Public Class UIChargeExtraDescription
 
             Me.btnExit.Text = "E&xit"
             btnDelete.Enabled = False
-            lvResults.Items.Clear()
+            select_ChargeExtraDescription()
         Catch ex As Exception
 
         End Try
