@@ -122,7 +122,6 @@ Public Class UIDestination
         btnExit.Text = "E&xit"
         btnDelete.Enabled = False
 
-        lvResults.Items.Clear()
     End Sub
     Private Sub cleaner()
         txtDestinationName.Text = ""
