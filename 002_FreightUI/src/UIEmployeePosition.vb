@@ -145,9 +145,8 @@ Public Class UIEmployeePosition
         Me.btnAdd.Text = "&Add"
         Me.btnExit.Text = "E&xit"
         Me.btnDelete.Enabled = False
-        ' After a delete the list stays empty until Load All or the next Add-button press reloads
-        ' it.
-        Me.lvResults.Items.Clear()
+        ' The list is reloaded after a delete, so the remaining positions stay listed.
+        Call select_EmployeePosition()
     End Sub
     Private Sub cleaner()
         Me.txtEmployeePosition.Text = ""
