@@ -125,8 +125,8 @@ Public Class UIEmployeeStaffType
         btnAdd.Text = "&Add"
         btnExit.Text = "E&xit"
         btnDelete.Enabled = False
-        ' The list is left empty after a delete until Load All or another Add click reloads it.
-        lvResults.Items.Clear()
+        ' The list is reloaded after a delete, so the remaining staff types stay listed.
+        select_employeeStaffType()
     End Sub
 
     Private Sub cleaner()
