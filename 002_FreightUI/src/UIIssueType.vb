@@ -90,8 +90,8 @@ Public Class UIIssueType
         btnAdd.Text = "&Add"
         btnExit.Text = "E&xit"
         btnDelete.Enabled = False
-        ' The list stays empty after a delete until it is reloaded.
-        lvResults.Items.Clear()
+        ' The list is reloaded after a delete, so the remaining issue types stay listed.
+        select_issuetype()
 
     End Sub
     Private Sub cleaner()
