@@ -87,8 +87,8 @@ Public Class UIProductUnit
 
     End Sub
     ''' <summary>
-    ''' The link is identified by its product alone. The list is cleared afterwards and stays empty
-    ''' until it is reloaded.
+    ''' The link is identified by its product alone. The list is reloaded afterwards, so the
+    ''' remaining links stay listed.
     ''' </summary>
     Private Sub deleteInfo()
 
@@ -106,7 +106,7 @@ Public Class UIProductUnit
         btnAdd.Text = "&Add"
         btnExit.Text = "E&xit"
         btnDelete.Enabled = False
-        lvResults.Items.Clear()
+        fill_Listview()
 
     End Sub
     Private Sub fill_Listview()
