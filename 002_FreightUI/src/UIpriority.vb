@@ -115,9 +115,8 @@ Public Class UIPriority
         btnAdd.Text = "&Add"
         btnExit.Text = "E&xit"
         btnDelete.Enabled = False
-        ' The list is emptied rather than reloaded; Load All or the next button press fills it
-        ' again.
-        lvResults.Items.Clear()
+        ' The list is reloaded after a delete, so the remaining priorities stay listed.
+        select_priority()
 
 
     End Sub
