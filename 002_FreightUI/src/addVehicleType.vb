@@ -123,8 +123,8 @@ Public Class addVehicleType
         btnAdd.Text = "&Add"
         btnExit.Text = "E&xit"
         btnDelete.Enabled = False
-        ' The list stays empty until Load All or the Add button reloads it.
-        lvResults.Items.Clear()
+        ' The list is reloaded after a delete, so the remaining vehicle types stay listed.
+        select_vehicletype()
 
     End Sub
 
