@@ -90,8 +90,8 @@ Public Class addcartype
         btnAdd.Text = "&Add"
         btnExit.Text = "E&xit"
         btnDelete.Enabled = False
-        ' The list is emptied, not reloaded. Load All fills it again.
-        lvResults.Items.Clear()
+        ' The list is reloaded after a delete, so the remaining car types stay listed.
+        select_cartype()
     End Sub
     Private Sub cleaner()
         ' lblId is not reset and keeps the last selected id.
