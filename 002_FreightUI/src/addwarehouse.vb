@@ -98,8 +98,8 @@ Public Class addwarehouse
         btnAdd.Text = "&Add"
         btnExit.Text = "E&xit"
         btnDelete.Enabled = False
-        ' The list is emptied rather than reloaded; Load All fills it again.
-        lvResults.Items.Clear()
+        ' The list is reloaded after a delete, so the remaining warehouses stay listed.
+        select_Warehouse()
     End Sub
     Private Sub cleaner()
         txtWarehouse.Text = ""
