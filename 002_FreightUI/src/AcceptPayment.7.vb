@@ -71,7 +71,7 @@ Partial Public Class AcceptPayment
                 clid = hse.consignee.clientid
                 Me.pnlClientname.Visible = True
                 Me.pnlHouseNotFound.Visible = False
-                Me.txtAmountPaid.Enabled = False
+                Me.txtAmountPaid.Enabled = True
                 Me.txtAmountPaid.Focus()
                 HseFound = True
             End If
@@ -157,14 +157,15 @@ Partial Public Class AcceptPayment
 
                 End With
             Next
-            ' "0,0.00" with invariant culture gives comma grouping and two decimals, e.g. 1234.5
-            ' shows as "1,234.50". Values under 10 get a leading zero, e.g. 5 shows as "05.00".
-            lblDeposits.Text = TotalCredits.ToString("0,0.00", CultureInfo.InvariantCulture)
-            lblCurBal.Text = TotalBalance.ToString("0,0.00", CultureInfo.InvariantCulture)
+            ' "#,0.00" with invariant culture gives comma grouping and two decimals, e.g. 1234.5
+            ' shows as "1,234.50" and 5 shows as "5.00".
+            lblDeposits.Text = TotalCredits.ToString("#,0.00", CultureInfo.InvariantCulture)
+            lblCurBal.Text = TotalBalance.ToString("#,0.00", CultureInfo.InvariantCulture)
             calc_totals()
 
 
         Catch ex As Exception
+            MsgBox(ex.Message)
 
         Finally
 
@@ -233,12 +234,13 @@ Partial Public Class AcceptPayment
 
                 End With
             Next
-            lblDeposits.Text = TotalCredits.ToString("0,0.00", CultureInfo.InvariantCulture)
-            lblCurBal.Text = TotalBalance.ToString("0,0.00", CultureInfo.InvariantCulture)
+            lblDeposits.Text = TotalCredits.ToString("#,0.00", CultureInfo.InvariantCulture)
+            lblCurBal.Text = TotalBalance.ToString("#,0.00", CultureInfo.InvariantCulture)
 
             calc_totals()
 
         Catch ex As Exception
+            MsgBox(ex.Message)
 
         Finally
 
@@ -303,9 +305,10 @@ Partial Public Class AcceptPayment
 
     Private Sub KryptonButton1_Click(sender As Object, e As EventArgs) Handles KryptonButton1.Click
 
-        ' If the source client's credit is less than the amount entered, the transfer is skipped
-        ' without a message.
-        If FromDepAmt < txtTransferAmount.Text Then
+        ' If the amount is not a number or the source client's credit is less than it, the
+        ' transfer is skipped without a message.
+        Dim transferAmount As Double
+        If Not Double.TryParse(txtTransferAmount.Text, transferAmount) OrElse Convert.ToDouble(FromDepAmt) < transferAmount Then
             Exit Sub
         End If
         'credit transfer
@@ -335,11 +338,11 @@ Partial Public Class AcceptPayment
                 TotalDue += (clInvoice.amoundue * clInvoice.Currency.exchangerate)
                 totalDiscount += clInvoice.Discount
             Next
-            lblTotalDue.Text = localCur & " " & TotalDue.ToString("0,0.00", CultureInfo.InvariantCulture)
-            lblTotalDiscount.Text = totalDiscount.ToString("0,0.00", CultureInfo.InvariantCulture)
+            lblTotalDue.Text = localCur & " " & TotalDue.ToString("#,0.00", CultureInfo.InvariantCulture)
+            lblTotalDiscount.Text = totalDiscount.ToString("#,0.00", CultureInfo.InvariantCulture)
             ' Net due subtracts the credits that fillMultiClient summed across all checked
             ' clients.
-            lblTotalInvDue.Text = (TotalDue - TotalCredits).ToString("0,0.00", CultureInfo.InvariantCulture)
+            lblTotalInvDue.Text = (TotalDue - TotalCredits).ToString("#,0.00", CultureInfo.InvariantCulture)
 
         Catch ex As Exception
             ' Any failure while summing shows zero in all three totals.
@@ -400,6 +403,7 @@ Partial Public Class AcceptPayment
                 fillMultiClient()
             End If
         Catch ex As Exception
+            MsgBox(ex.Message)
 
         End Try
 

@@ -25,9 +25,9 @@ Partial Public Class AcceptPayment
                     If chkbxAccount.Checked Then
                         lnkWithholdingTax.Enabled = False
                         TotalInvoiceAmount += .invoiceamount
-                        ' Amount due is counted net of withholding tax. For example, amoundue
-                        ' 1,000 with wht 50 adds 950.
-                        TotalAmountDue += .amoundue - .wht
+                        ' Amount due already holds the figure net of withholding tax, so wht is
+                        ' not taken off again.
+                        TotalAmountDue += .amoundue
                         TotalAmountPaid += .totalamountpaid
                         TotalHouseCredits += ClHouseCredits(item.norrarix.norrarixid)
                         btnAdd.Text = "&Save Payment"
@@ -47,16 +47,17 @@ Partial Public Class AcceptPayment
             Next
             ' Amount due subtracts payments and house credits, while lblTotalDue subtracts
             ' payments only. For example, 1,000 - 300 - 100 shows 600 here and 700 in lblTotalDue.
-            lblAmountDue.Text = (TotalInvoiceAmount - TotalAmountPaid - TotalHouseCredits).ToString("0,0.00", System.Globalization.CultureInfo.InvariantCulture)
-            ' "0,0.00" with the invariant culture always writes a dot decimal and comma grouping,
-            ' and keeps at least two integer digits, so 5 shows as "05.00".
-            lblCredits.Text = (TotalHouseCredits).ToString("0,0.00", System.Globalization.CultureInfo.InvariantCulture)
-            lblTotalDue.Text = (TotalInvoiceAmount - TotalAmountPaid).ToString("0,0.00", System.Globalization.CultureInfo.InvariantCulture)
-            lblOldAmountdue.Text = TotalAmountDue.ToString("0,0.00", System.Globalization.CultureInfo.InvariantCulture)
-            lblInvoiceAmount.Text = TotalInvoiceAmount.ToString("0,0.00", System.Globalization.CultureInfo.InvariantCulture)
-            lblAmountPaid.Text = TotalAmountPaid.ToString("0,0.00", System.Globalization.CultureInfo.InvariantCulture)
+            lblAmountDue.Text = (TotalInvoiceAmount - TotalAmountPaid - TotalHouseCredits).ToString("#,0.00", System.Globalization.CultureInfo.InvariantCulture)
+            ' "#,0.00" with the invariant culture always writes a dot decimal and comma grouping,
+            ' so 5 shows as "5.00".
+            lblCredits.Text = (TotalHouseCredits).ToString("#,0.00", System.Globalization.CultureInfo.InvariantCulture)
+            lblTotalDue.Text = (TotalInvoiceAmount - TotalAmountPaid).ToString("#,0.00", System.Globalization.CultureInfo.InvariantCulture)
+            lblOldAmountdue.Text = TotalAmountDue.ToString("#,0.00", System.Globalization.CultureInfo.InvariantCulture)
+            lblInvoiceAmount.Text = TotalInvoiceAmount.ToString("#,0.00", System.Globalization.CultureInfo.InvariantCulture)
+            lblAmountPaid.Text = TotalAmountPaid.ToString("#,0.00", System.Globalization.CultureInfo.InvariantCulture)
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
 
         End Try
 
@@ -172,6 +173,7 @@ Partial Public Class AcceptPayment
         Try
             Await Me.GetLvInvoiceObjects()
         Catch ex As Exception
+            MessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
 
         End Try
 

@@ -33,6 +33,11 @@ Public Class AddChargeSubCategory
             chargecat.ChargeCategory = chargeSubCategory
             result = chargecat.addChargeSubCategory()
 
+            If result = False Then
+                lblsaveresults.Text = "Save Unsuccessful"
+                Exit Sub
+            End If
+
             lblsaveresults.Text = "Save Successful"
 
             worker.Start()
@@ -110,8 +115,8 @@ Public Class AddChargeSubCategory
         btnAdd.Text = "&Add"
         btnExit.Text = "E&xit"
         btnDelete.Enabled = False
-        ' The list is emptied after a delete, so it shows nothing until it is filled again.
-        lvResults.Items.Clear()
+        ' The list is reloaded after a delete, so the remaining records stay listed.
+        fill_Listview(txtsearch.Text)
     End Sub
 
 
@@ -180,9 +185,11 @@ Public Class AddChargeSubCategory
                     MessageBox.Show(" All ChargeSubCategory Details Must Be Filled")
                 End If
                 saveInfo()
-                txtsearch.Enabled = True
-                lvResults.Enabled = True
-                btnDelete.Enabled = False
+                If btnAdd.Text = "&Add" Then
+                    txtsearch.Enabled = True
+                    lvResults.Enabled = True
+                    btnDelete.Enabled = False
+                End If
         End Select
     End Sub
 

@@ -45,7 +45,7 @@ Public Class AddVehicleModel
     End Sub
     Private Sub updateInfo()
         myerrors()
-        If cboVehicleMake.Text = "" Or txtVehiclemodel.Text = "" Then
+        If cboVehicleMake.Text.Trim = "" Or txtVehiclemodel.Text.Trim = "" Then
             lblsaveresults.Text = "Select make and model"
             Exit Sub
         End If
@@ -87,8 +87,9 @@ Public Class AddVehicleModel
         btnAdd.Text = "&Add"
         btnExit.Text = "E&xit"
         btnDelete.Enabled = False
-        ' Clears the list so a row for the deleted record cannot be clicked again.
-        lvResults.Items.Clear()
+        ' Reloads the list with the current search, so the deleted row is gone and the rest stay
+        ' listed.
+        Call fill_Listview(txtsearch.Text)
     End Sub
     Private Sub fill_Listview(ByVal value As String)
         Dim i As Integer = 0
@@ -153,8 +154,9 @@ Public Class AddVehicleModel
                 Call updateInfo()
                 Exit Sub
             Case "&Save"
-                If txtVehiclemodel.Text = " " Or cboVehicleMake.Text = " " Then
+                If txtVehiclemodel.Text.Trim() = "" Or cboVehicleMake.Text.Trim() = "" Then
                     MessageBox.Show(" All vehiclemodel Details Must Be Filled")
+                    Exit Sub
                 End If
                 Call saveInfo()
                 txtsearch.Enabled = True

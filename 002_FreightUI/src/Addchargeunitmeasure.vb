@@ -3,7 +3,7 @@ Imports LansaVex
 Public Class Addchargeunitmeasure
 #Region "My functions"
     Private Sub myerrors()
-        If txtchargeunitmeasure.Text = "" Then
+        If txtchargeunitmeasure.Text.Trim = "" Then
             ErrorProvider1.SetError(txtchargeunitmeasure, "Please enter container type")
 
         Else
@@ -15,7 +15,7 @@ Public Class Addchargeunitmeasure
 
     Private Sub saveInfo()
         myerrors()
-        If txtchargeunitmeasure.Text = "" Then
+        If txtchargeunitmeasure.Text.Trim = "" Then
             lblSaveResults.Text = "Please Enter Container Type"
             Exit Sub
         End If
@@ -66,7 +66,7 @@ Public Class Addchargeunitmeasure
     ''' </summary>
     Private Sub updateInfo()
         myerrors()
-        If txtchargeunitmeasure.Text = "" Then
+        If txtchargeunitmeasure.Text.Trim = "" Then
             lblSaveResults.Text = "Please Enter Container Type"
             Exit Sub
         End If
@@ -105,11 +105,11 @@ Public Class Addchargeunitmeasure
             btnAdd.Text = "&Add"
             btnExit.Text = "E&xit"
             btnDelete.Enabled = False
-            ' The list is left empty rather than reloaded; Load All or the next Add/Save click
-            ' fills it again.
-            lvResults.Items.Clear()
+            ' The list is reloaded after a delete, so the remaining units stay listed.
+            select_chargeunitmeasure()
         Catch ex As Exception
-
+            lblSaveResults.Text = "Delete Unsuccessful"
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Delete")
         End Try
     End Sub
     Private Sub cleaner()

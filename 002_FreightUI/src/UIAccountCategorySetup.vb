@@ -14,6 +14,10 @@ Public Class UIAccountCategorySetup
             c.accountCategoryName = txtAccountCategory.Text
             If c.addaccountcategory() Then
                 lblSaveResults.Text = "Save Successful"
+            Else
+                lblSaveResults.Text = "Save Unsuccessful"
+                worker.Start()
+                Exit Sub
             End If
             worker.Start()
             cleaner()
@@ -49,6 +53,13 @@ Public Class UIAccountCategorySetup
 
     Private Sub updateInfo()
         Dim c As New accountcategory(0, "")
+        If txtAccountCategory.Text = "" Then
+            lblSaveResults.Text = "Please enter category name"
+            worker.Start()
+            ErrorProvider1.SetError(txtAccountCategory, "Please enter category name")
+            Exit Sub
+        End If
+        ErrorProvider1.SetError(txtAccountCategory, "")
         ' lblId is hidden and holds the id of the last clicked row. It starts as "0".
         c.accountcategoryid = CInt(lblId.Text)
         c.accountCategoryName = txtAccountCategory.Text
@@ -82,8 +93,8 @@ Public Class UIAccountCategorySetup
         btnAdd.Text = "&Add"
         btnExit.Text = "E&xit"
         btnDelete.Enabled = False
-        ' The list is cleared here and not reloaded. Load All refills it.
-        lvResults.Items.Clear()
+        ' The list is reloaded after a delete, so the remaining categories stay listed.
+        select_accountcategory()
     End Sub
 
     Private Sub cleaner()
