@@ -746,7 +746,7 @@ Public Class UIBankReconciliation
             ' The balance passes through a two-decimal invariant string before CDec, so the stored
             ' amount is rounded to cents, e.g. 1234.567 becomes "1,234.57" and then 1234.57. CDec
             ' parses that string under the current culture.
-            bankBalanceamt = CDec(BankBalance.SelectBankPeriodBalance(dtpfrom.Value.Date, dtpto.Value.Date).ToString("#,0.00", System.Globalization.CultureInfo.InvariantCulture))
+            bankBalanceamt = CDec(BankBalance.SelectBankPeriodBalance(dtpfrom.Value.Date, dtpto.Value.Date).ToString("0,0.00", System.Globalization.CultureInfo.InvariantCulture))
 
 
             If bankBalanceamt < 0 Then
@@ -764,7 +764,7 @@ Public Class UIBankReconciliation
     Private Sub BankBalance()
         Dim BankBalance As New bank(reconBankID)
         BankBalance = BankBalance.selectbankBalance
-        bankBalanceamt = CDec(BankBalance.AccountBalance.ToString("#,0.00", System.Globalization.CultureInfo.InvariantCulture))
+        bankBalanceamt = CDec(BankBalance.AccountBalance.ToString("0,0.00", System.Globalization.CultureInfo.InvariantCulture))
         lblBankBalance.Text = CStr(bankBalanceamt)
 
     End Sub
