@@ -33,12 +33,13 @@ Partial Public Class UIAddEstimateCurrencyOnly
                 ' The margin is parsed from the label text, so the label must hold a plain number.
                 .FreightMargin = CDec(lblFreightMargin.Text)
                 .QtyInvoice = True
-                ' All existing detail lines of this estimate are deleted before the header is
+                ' All existing detail lines of this estimate are deleted once the header is
                 ' saved, and every row of lvResults is then written back. The list is the only
                 ' source of the lines that are kept. If editestimate returns False, the old lines
-                ' are already gone, none are re-added, and the form still closes.
-                Me.DeleteEstimateDetails()
+                ' are kept, none are re-added, and the form still closes.
+                Me.CheckResultRows()
                 If (.editestimate(curID, CurrencyRate, whtax, BankChargeRate) = True) Then
+                    Me.DeleteEstimateDetails()
                     ' For i As Short stops working past 32767 rows, because CShort overflows and
                     ' the catch below stops the save. With an empty list the loop runs 0 To -1, so
                     ' no lines are written.
@@ -107,6 +108,21 @@ Partial Public Class UIAddEstimateCurrencyOnly
         k.deleteEstimatedetailsCurrency()
     End Sub
 
+    ''' <summary>
+    ''' Converts every numeric column of lvResults that the save reads, so a bad value throws
+    ''' before any stored line is touched.
+    ''' </summary>
+    Private Sub CheckResultRows()
+        For Each row As ListViewItem In lvResults.Items
+            For Each c As Integer In New Integer() {1, 2, 3, 4, 5}
+                Dim d As Decimal = CDec(row.SubItems(c).Text)
+            Next
+            For Each c As Integer In New Integer() {9, 11, 12}
+                Dim n As Integer = CInt(row.SubItems(c).Text)
+            Next
+        Next
+    End Sub
+
     Private Sub lvResults_KeyUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles lvResults.KeyUp
         If e.KeyCode = Keys.Delete Then
             btnDelete_Click(sender, e)
@@ -141,13 +157,12 @@ Partial Public Class UIAddEstimateCurrencyOnly
                                       "", Nothing, CType(cboHseBL.SelectedItem, norrarix).billoflading, Nothing, Nothing, "", "", Nothing, Nothing, Nothing, Nothing, "",
                                       Nothing, Nothing, Nothing, Nothing, Nothing, True, Nothing, "", Nothing, 1, 0, 0, 0, 0, "", "", "", Nothing, Nothing, Nothing,
                                       Nothing, "PREPAID", Nothing, Nothing, Nothing, "", "", "", Nothing, "", "", "", "", "", Nothing)
-            ' _hseID and _clID are set before addestimate. They keep their values even when it
-            ' returns Nothing.
-            _hseID = hse.norrarixid
             Dim myhouse As New norrarix(0, Nothing, "", Nothing, "", Nothing, Nothing, "", "", Nothing, Nothing, Nothing, Nothing, "",
                                           Nothing, Nothing, Nothing, Nothing, Nothing, True, Nothing, "", Nothing, 1, 0, 0, 0, 0, "", "", "", Nothing, Nothing, Nothing,
                                           Nothing, "PREPAID", Nothing, Nothing, Nothing, "", "", "", Nothing, "", "", "", "", "", Nothing)
             myhouse = myhouse.selectHouseByHseLading(hse.billoflading)
+            ' selectHouseByHseLading has already shown its own error when it returns Nothing.
+            If myhouse Is Nothing Then Exit Sub
             Dim mymaster As New OceanMaster(0, Nothing, "", 0, "", "", Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, "Expected",
                                             Nothing, Nothing, "", Nothing, Nothing, "", "", Nothing, "", Nothing, Nothing, Nothing, "", "", "", Nothing, "", "",
                                             0, 0, 0, Nothing, 0, 0, Nothing, 0, 0, Nothing, Nothing, Nothing, "", 7)
@@ -157,11 +172,13 @@ Partial Public Class UIAddEstimateCurrencyOnly
             myestimate.client = myclient
             myestimate.norrarix = hse
             myestimate.user = auser
-            _clID = myclient.clientid
             myestimate = myestimate.addestimate()
             ' On failure the combo stays enabled and Add stays disabled, so another house bill can
             ' be picked.
             If myestimate Is Nothing Then Exit Sub
+            ' _hseID and _clID are set only once the estimate exists.
+            _hseID = hse.norrarixid
+            _clID = myclient.clientid
             estimateID = myestimate.estimateid
             Me.Text = "Client Billing - [ " & hse.consignee.name & " ]"
             cboHseBL.Enabled = False
@@ -170,7 +187,7 @@ Partial Public Class UIAddEstimateCurrencyOnly
             btnExit.Text = "&Cancel estimate"
             LoadPortCallDischarge()
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Information, "Creating estimate...")
         End Try
     End Sub
 
