@@ -6,7 +6,7 @@ Partial Public Class UIAddEstimateCurrencyOnly
     ''' <summary>
     ''' Builds the estimate from _clID, clName, _hseID and HBL, which the list click sets.
     ''' flagSelect and the add button change only when addestimate returns an estimate. Any
-    ''' exception is swallowed and leaves the form as it was.
+    ''' exception is shown to the user and leaves the form as it was.
     ''' </summary>
     Private Sub selectClient()
         Try
@@ -23,6 +23,8 @@ Partial Public Class UIAddEstimateCurrencyOnly
             ' The ocean master is looked up through the house bill of lading, not through the
             ' house id.
             reshse = reshse.selectHouseByHseLading(hse.billoflading)
+            ' selectHouseByHseLading has already shown its own error when it returns Nothing.
+            If reshse Is Nothing Then Exit Sub
             Dim pasMaster As OceanMaster = New OceanMaster
             pasMaster = reshse.oceanmaster
             omid = pasMaster.oceanmasterid
@@ -52,7 +54,7 @@ Partial Public Class UIAddEstimateCurrencyOnly
             End If
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -166,8 +168,12 @@ Partial Public Class UIAddEstimateCurrencyOnly
     Private Sub lnkBankChargeRate_LinkClicked(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lnkBankChargeRate.LinkClicked
         AddTax.ShowDialog()
         ' If the box is already checked, setting it again raises no CheckedChanged event, so
-        ' selectBankChargeRate is not called.
-        chkbxAddBankCharges.Checked = True
+        ' selectBankChargeRate is called directly.
+        If chkbxAddBankCharges.Checked = True Then
+            selectBankChargeRate()
+        Else
+            chkbxAddBankCharges.Checked = True
+        End If
     End Sub
     Private Sub cboChargeDescription_KeyUp(ByVal sender As Object, ByVal e As KeyEventArgs) Handles cboChargeDescription.KeyUp
         If e.KeyCode = Keys.Enter Then
