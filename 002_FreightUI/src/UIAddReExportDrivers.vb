@@ -51,6 +51,10 @@ Public Class UIAddReExportDrivers
             Dim index As Integer
             Do
                 For Each driv As ListViewItem In lvAvailableDrivers.CheckedItems
+                    If isAssignedDriver(lvAvailableDrivers.CheckedItems(index).SubItems(0).Text) Then
+                        index += 1
+                        Continue For
+                    End If
                     Dim pkg As pkgExport = pkgExp
                     pkg.exportid = expID
                     ' Sub-items are read by position, with 0 as the driver ID and 3 as the
@@ -58,12 +62,11 @@ Public Class UIAddReExportDrivers
                     pkg.pkgDrivers = New pkgReExportDriver(lvAvailableDrivers.CheckedItems(index).SubItems(0).Text, lvAvailableDrivers.CheckedItems(index).SubItems(1).Text, lvAvailableDrivers.CheckedItems(index).SubItems(2).Text, "", Nothing, "", Nothing)
                     If chkbxDivideEqually.Checked Then
                         pkg.quantity = txtQuantity.Text
-                        ' The equal share is replaced by the remainder only when what is left
-                        ' after one share equals aMod.
+                        ' The last ticked driver takes the equal share plus the remainder aMod.
                         qtyLeft = CInt(lblExpQty.Text) - CInt(txtQuantity.Text)
 
-                        If qtyLeft = aMod Then
-                            pkg.quantity = aMod
+                        If index = lvAvailableDrivers.CheckedItems.Count - 1 Then
+                            pkg.quantity = CInt(txtQuantity.Text) + aMod
                         End If
 
                     Else
@@ -91,10 +94,20 @@ Public Class UIAddReExportDrivers
             Loop Until index = lvAvailableDrivers.CheckedItems.Count
 
         Catch ex As Exception
-
+            lblMessage.Text = "Save Unsuccessful: " & ex.Message
+            worker.Start()
         End Try
 
     End Sub
+
+    Private Function isAssignedDriver(ByVal driverId As String) As Boolean
+        For Each item As ListViewItem In lvDrivers.Items
+            If item.SubItems.Count > 4 AndAlso item.SubItems(4).Text = driverId Then
+                Return True
+            End If
+        Next
+        Return False
+    End Function
 
     Private Sub saveInfo()
         Try
@@ -349,6 +362,7 @@ Public Class UIAddReExportDrivers
                 Me.Close()
             Case Else
                 cleaner()
+                driverQty = 0
                 pnlMain.Enabled = False
                 btnAdd.Text = "&Add"
                 btnExit.Text = "E&xit"
@@ -503,10 +517,11 @@ Public Class UIAddReExportDrivers
     End Sub
 
     Private Sub lvAvailableDrivers_CellEditFinishing(ByVal sender As System.Object, ByVal e As BrightIdeasSoftware.CellEditEventArgs) Handles lvAvailableDrivers.CellEditFinishing
-        If e.Column.AspectName = "Quantity" Then
+        If e.Column.AspectName = "Qty" Then
 
             If CStr(e.NewValue.ToString()) = String.Empty Then
                 e.Cancel = True
+                Exit Sub
             End If
 
 
@@ -515,7 +530,11 @@ Public Class UIAddReExportDrivers
         ' 100, a ticked total of 80 and an entry of 30, the result is 110, so the row is reset to
         ' 0 and unticked.
         calcListTotalQtySelected()
-        If e.NewValue + CInt(lblQtySelected.Text) > CInt(lblExpQty.Text) Then
+        Dim oldQty As Decimal = 0
+        If e.ListViewItem.Checked Then
+            oldQty = CDec(e.ListViewItem.SubItems(3).Text)
+        End If
+        If e.NewValue + CInt(lblQtySelected.Text) - oldQty > CInt(lblExpQty.Text) Then
 
             e.NewValue = 0
             e.ListViewItem.Checked = False
