@@ -48,10 +48,10 @@ Public Class UIAdminFeeReceipt
                 End With
                 ' The adapter is shared, so each method sets its own select command before Fill.
                 MySqlDataAdapter1.SelectCommand = mycom
-
+                MySqlDataAdapter1.Fill(Me.dsFreight.dtCurrency)
             End If
-            MySqlDataAdapter1.Fill(Me.dsFreight.dtCurrency)
         Catch ex As Exception
+            MessageBox.Show(ex.Message, "Receipt", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             ' Fill leaves an already open connection open, so it is closed here even when Fill
             ' throws.
@@ -73,10 +73,10 @@ Public Class UIAdminFeeReceipt
                     .Parameters.AddWithValue("ppaymentid", Me.paymentid)
                 End With
                 MySqlDataAdapter1.SelectCommand = mycom
-
+                MySqlDataAdapter1.Fill(Me.dsFreight.dtFreightReceipt)
             End If
-            MySqlDataAdapter1.Fill(Me.dsFreight.dtFreightReceipt)
         Catch ex As Exception
+            MessageBox.Show(ex.Message, "Receipt", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             If mycom.Connection IsNot Nothing Then
                 mycom.Connection.Close()
@@ -95,9 +95,10 @@ Public Class UIAdminFeeReceipt
 
                 End With
                 MySqlDataAdapter1.SelectCommand = mycom
+                MySqlDataAdapter1.Fill(Me.dsFreight.dtCompanyDetails)
             End If
-            MySqlDataAdapter1.Fill(Me.dsFreight.dtCompanyDetails)
         Catch ex As Exception
+            MessageBox.Show(ex.Message, "Receipt", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             If mycom.Connection IsNot Nothing Then
                 mycom.Connection.Close()
