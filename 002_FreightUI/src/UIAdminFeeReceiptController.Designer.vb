@@ -61,9 +61,9 @@ Partial Class UIAdminFeeReceipt
         '
         Me.ReportViewer1.Dock = System.Windows.Forms.DockStyle.Fill
         ReportDataSource1.Name = "dsFreight_dtCompanyDetails"
-        ReportDataSource1.Value = Me.dsFreightBindingSource
+        ReportDataSource1.Value = Me.dtCompanyDetailsBindingSource
         ReportDataSource2.Name = "dsFreight_dtFreightReceipt"
-        ReportDataSource2.Value = Me.dsFreightBindingSource
+        ReportDataSource2.Value = Me.dtFreightReceiptBindingSource
         ReportDataSource3.Name = "dsFreight_dtCurrency"
         ReportDataSource3.Value = Me.dtCurrencyBindingSource
         Me.ReportViewer1.LocalReport.DataSources.Add(ReportDataSource1)
