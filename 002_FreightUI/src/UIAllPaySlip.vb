@@ -26,9 +26,10 @@ Public Class UIAllPaySlip
                 ' Every load shares this adapter, so each one sets its own select command before
                 ' filling.
                 MySqlDataAdapter1.SelectCommand = mycmd
+                MySqlDataAdapter1.Fill(Me.dsPayRollStuff.dtAllProcessedSalaries)
             End If
-            MySqlDataAdapter1.Fill(Me.dsPayRollStuff.dtAllProcessedSalaries)
         Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
             ' Closed in Finally so the connection is released even when Fill throws.
             If mycmd.Connection IsNot Nothing Then mycmd.Connection.Close()
