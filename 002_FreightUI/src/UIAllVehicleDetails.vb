@@ -27,11 +27,12 @@ Public Class UIAllVehicleDetails
                 ' StaffList later points this same command and adapter at another view, so the
                 ' calls run one after the other.
                 MySqlDataAdapter1.SelectCommand = _cm
+                MySqlDataAdapter1.Fill(dsContainers.dtVehicledetails)
             End If
 
 
-            MySqlDataAdapter1.Fill(dsContainers.dtVehicledetails)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
             _cm.Dispose()
@@ -48,11 +49,12 @@ Public Class UIAllVehicleDetails
                     .CommandType = CommandType.Text
                 End With
                 MySqlDataAdapter1.SelectCommand = _cm
+                MySqlDataAdapter1.Fill(dsContainers.dtVehicledetailsStaff)
             End If
 
 
-            MySqlDataAdapter1.Fill(dsContainers.dtVehicledetailsStaff)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
             _cm.Dispose()
