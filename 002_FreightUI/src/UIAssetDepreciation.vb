@@ -130,8 +130,8 @@ Public Class UIAssetDepreciation
                 dep.asset = New fixedasset(assetID, "", "", Nothing, Nothing, 0, 0, Nothing, 0, 0, 0, Nothing, Nothing, Nothing, Nothing, "", "", "", Nothing, 0, 0, 0, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, False, Nothing)
 
                 ' The currency ID comes from Curr; only the rate is read from the screen. An empty
-                ' or non-numeric rate makes CDec throw, the Catch swallows it, and nothing is
-                ' recorded or shown.
+                ' or non-numeric rate makes CDec throw, the Catch shows it, and nothing is
+                ' recorded.
                 If dep.Depreciate(auser.userid, dtpdepDate.Value.Date, New freightcurrency(Curr.freightcurrencyid, "", CDec(txtBillCurRate.Text), "", Nothing, Nothing, "", "")) Then
                     lblResults.Text = "Depreciated"
                     ' This reload replaces "Depreciated" with the record count.
@@ -142,7 +142,7 @@ Public Class UIAssetDepreciation
             End If
 
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Depreciation")
         End Try
     End Sub
 
@@ -152,7 +152,7 @@ Public Class UIAssetDepreciation
     End Sub
 
     Private Sub cboFixedAssetType_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cboFixedAssetType.SelectedIndexChanged
-        ' Rounds to a whole number with halves to even, so 0.125 gives 12.
-        depPercent = Math.Round(CType(cboFixedAssetType.SelectedItem, assettype).DeprPercent * 100, 0)
+        ' Rounds to a whole percent with halves to even, so 0.125 gives 0.12.
+        depPercent = Math.Round(CType(cboFixedAssetType.SelectedItem, assettype).DeprPercent * 100, 0) / 100
     End Sub
 End Class
