@@ -43,6 +43,7 @@ Public Class UIAssetTypes
             worker.Start()
             Exit Sub
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Save Unsuccessful")
         End Try
     End Sub
 
@@ -60,10 +61,9 @@ Public Class UIAssetTypes
 
                 Dim lvitem As New System.Windows.Forms.ListViewItem(row.Name.ToString, 173)
 
-                ' This converts the fraction back to a whole percent. Math.Round defaults to
-                ' round-half-to-even, so 0.125 shows as 12. An edit reloads txtAmt from this
-                ' rounded text, so an update writes back 0.12.
-                lvitem.SubItems.Add(Math.Round(row.DeprPercent * 100, 0))
+                ' This converts the fraction back to a percent without rounding, so 0.125 shows
+                ' as 12.5. An edit reloads txtAmt from this text, so an update writes back 0.125.
+                lvitem.SubItems.Add((row.DeprPercent * 100).ToString("0.####"))
                 ' This third sub-item has no column, so it stays hidden. lvResults_Click reads it
                 ' into lblId as the record id.
                 lvitem.SubItems.Add(row.assettypeid.ToString)
@@ -114,6 +114,7 @@ Public Class UIAssetTypes
             worker.Start()
             Exit Sub
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Update Unsuccessful")
         End Try
     End Sub
 
