@@ -107,10 +107,10 @@ Public Class UIAuditTrail
                     .CommandType = CommandType.StoredProcedure
                 End With
                 MySqlDataAdapter1.SelectCommand = myCommand
+                MySqlDataAdapter1.Fill(dsDashboard.dtAuditTrail)
             End If
-            MySqlDataAdapter1.Fill(dsDashboard.dtAuditTrail)
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Audit Trail")
         Finally
             ' Closes the connection even when Fill throws.
             If myCommand.Connection IsNot Nothing Then
@@ -138,8 +138,8 @@ Public Class UIAuditTrail
         Dim toDate As Object = Convert.ToDateTime(dtpTo.Text)
         If fromDate > toDate Then
             MsgBox("From Date Must be Less Than To Date", MsgBoxStyle.Information, "Date Selection")
-            ' A bad range resets From to today and skips the load.
-            dtpFrom.Value = Now.Date
+            ' A bad range resets From to To and skips the load.
+            dtpFrom.Value = dtpTo.Value
         Else
             AuditDetails(Cbotrailtype.Text, fromDate, toDate)
         End If
