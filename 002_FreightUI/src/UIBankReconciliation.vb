@@ -245,7 +245,7 @@ Public Class UIBankReconciliation
                 MsgBox("Error Updating")
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Transaction Update")
         End Try
 
     End Sub
@@ -283,9 +283,13 @@ Public Class UIBankReconciliation
 
     Private Sub CboCrTransaction_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CboCrTransaction.SelectedIndexChanged
 
-        ' Choosing the same account on both sides returns focus and leaves the previous credit ids
-        ' and the buttons unchanged, so one account can't be both debit and credit.
+        ' Choosing the same account on both sides returns focus, clears the previous credit ids
+        ' and disables entry, so one account can't be both debit and credit.
         If CboCrTransaction.Text = CboDrTransaction.Text Then 'tHIS WILL NOT ALLOW FOR WRONG BALANCE
+            CrAccountID = 0
+            CrAccountItemID = 0
+            btnLedgerTransaction.Enabled = False
+            txtTransactionAmt.Enabled = False
             CboCrTransaction.Focus()
             Exit Sub
         End If
@@ -596,7 +600,7 @@ Public Class UIBankReconciliation
             'Select first date in the next 2 months
             mth = Now.Month + 2
             If mth > 12 Then
-                mth = 1
+                mth -= 12
                 yr = Now.Year + 1
             Else
                 yr = Now.Year
@@ -614,7 +618,7 @@ Public Class UIBankReconciliation
             'Select first date in the next 3 months
             mth = Now.Month + 3
             If mth > 12 Then
-                mth = 1
+                mth -= 12
                 yr = Now.Year + 1
             Else
                 yr = Now.Year
@@ -743,10 +747,10 @@ Public Class UIBankReconciliation
 
             BankBalance = New bank(reconBankID)
 
-            ' The balance passes through a two-decimal invariant string before CDec, so the stored
-            ' amount is rounded to cents, e.g. 1234.567 becomes "1,234.57" and then 1234.57. CDec
-            ' parses that string under the current culture.
-            bankBalanceamt = CDec(BankBalance.SelectBankPeriodBalance(dtpfrom.Value.Date, dtpto.Value.Date).ToString("0,0.00", System.Globalization.CultureInfo.InvariantCulture))
+            ' The balance passes through a two-decimal invariant string before parsing, so the stored
+            ' amount is rounded to cents, e.g. 1234.567 becomes "1,234.57" and then 1234.57. The
+            ' string is parsed back under the same invariant culture.
+            bankBalanceamt = Decimal.Parse(BankBalance.SelectBankPeriodBalance(dtpfrom.Value.Date, dtpto.Value.Date).ToString("0,0.00", System.Globalization.CultureInfo.InvariantCulture), System.Globalization.NumberStyles.Number, System.Globalization.CultureInfo.InvariantCulture)
 
 
             If bankBalanceamt < 0 Then
@@ -834,7 +838,7 @@ Public Class UIBankReconciliation
             With transSave
                 .User = New User(myuserid)
                 ' A row with no date is posted with a fixed placeholder date rather than failing.
-                If dgvOrderDetails("dtpTransDate", i).Value Is DBNull.Value Then
+                If dgvOrderDetails("dtpTransDate", i).Value Is DBNull.Value OrElse dgvOrderDetails("dtpTransDate", i).Value Is Nothing Then
                     .transDate = "2001-01-01"
                 Else
 
@@ -886,27 +890,29 @@ Public Class UIBankReconciliation
 
     Private Sub dgvReconciliationStatement_CellValueChanged(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvReconciliationStatement.CellValueChanged
         Try
-            ' Both subtotals are reset on every cell change before the edited row's amount is
+            ' Both subtotals are reset on every cell change before every row's amount is
             ' added.
             SubTotalAdd = 0
             SubTotalLess = 0
             ' cboAdjust offers only "Add" and "Less". A row with neither value, or with no amount,
             ' adds nothing to either subtotal.
-            If dgvReconciliationStatement("cboAdjust", e.RowIndex).Value = "Add" And Not dgvReconciliationStatement.Rows(e.RowIndex).Cells("txtAmount").Value Is Nothing Then
-                SubTotalAdd += CDec(dgvReconciliationStatement.Rows(e.RowIndex).Cells("txtAmount").Value)
-            ElseIf dgvReconciliationStatement.Rows(e.RowIndex).Cells("cboAdjust").Value = "Less" And Not dgvReconciliationStatement.Rows(e.RowIndex).Cells("txtAmount").Value Is Nothing Then
+            For Each row As DataGridViewRow In dgvReconciliationStatement.Rows
+                If row.Cells("cboAdjust").Value = "Add" And Not row.Cells("txtAmount").Value Is Nothing Then
+                    SubTotalAdd += CDec(row.Cells("txtAmount").Value)
+                ElseIf row.Cells("cboAdjust").Value = "Less" And Not row.Cells("txtAmount").Value Is Nothing Then
 
-                SubTotalLess += CDec(dgvReconciliationStatement.Rows(e.RowIndex).Cells("txtAmount").Value)
-            End If
+                    SubTotalLess += CDec(row.Cells("txtAmount").Value)
+                End If
+            Next
 
 
             ' Balance per bank statement is the reconcile amount plus Add minus Less, e.g. 1,200 +
             ' 150 - 50 = 1,300. The label text is read back through CDbl here, so its format from
             ' calc_total_CheckedList matters.
             lblBalancePerBankStatement.Text = CDbl(lblReconcileAmount.Text) + CDbl(SubTotalAdd) - CDbl(SubTotalLess)
-            ' This is a text comparison, so the statement counts as reconciled only when both
-            ' strings match character for character.
-            If lblBalancePerBankStatement.Text = txtBankBalance.Text Then
+            ' The amounts are compared as numbers rounded to two places, with an empty box taken
+            ' as 0.
+            If Math.Round(CDec(lblBalancePerBankStatement.Text), 2) = Math.Round(CDec(If(txtBankBalance.Text = "", 0, txtBankBalance.Text)), 2) Then
                 lblReconStatus.Text = "Reconciled"
             Else
                 lblReconStatus.Text = "Not Reconciled"
@@ -938,7 +944,7 @@ Public Class UIBankReconciliation
                 End If
 
                 'adjustment type
-                If dgvReconciliationStatement("cboAdjust", i).Value Is DBNull.Value Then
+                If dgvReconciliationStatement("cboAdjust", i).Value Is DBNull.Value OrElse dgvReconciliationStatement("cboAdjust", i).Value Is Nothing Then
                     ' An empty adjustment defaults to "Add", and empty details or amount default
                     ' to "" and 0.
                     .Adjustment = "Add"
