@@ -23,6 +23,7 @@ Public Class UIBankStatement
     Private Sub companydetails()
         Dim dtcomp As New MySqlCommand
         Try
+            dsReports.dtCompanyDetails.Clear()
             If mycon.connect = True Then
 
                 With dtcomp
@@ -32,13 +33,10 @@ Public Class UIBankStatement
 
                 End With
                 MySqlDataAdapter1.SelectCommand = dtcomp
+                MySqlDataAdapter1.Fill(dsReports.dtCompanyDetails)
             End If
-
-
-            dsReports.dtCompanyDetails.Clear()
-            MySqlDataAdapter1.Fill(dsReports.dtCompanyDetails)
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "Company details", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             ' The connection is closed after every fill, and each query calls mycon.connect again
             ' first.
@@ -84,12 +82,11 @@ Public Class UIBankStatement
                     .Parameters.AddWithValue("pbankid", bnkid)
                 End With
                 MySqlDataAdapter1.SelectCommand = dt
+                MySqlDataAdapter1.Fill(dsReports.dtBankAccount)
             End If
 
-            MySqlDataAdapter1.Fill(dsReports.dtBankAccount)
-
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "Bank statement", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             If dt.Connection IsNot Nothing Then
                 dt.Connection.Close()
