@@ -60,11 +60,11 @@ Public Class UIBankTransactions
                     Me.MySqlDataAdapter1.SelectCommand = mycmd
                 End With
 
+                Me.MySqlDataAdapter1.Fill(Me.dsReports.dtBankTransactions)
             End If
 
-            Me.MySqlDataAdapter1.Fill(Me.dsReports.dtBankTransactions)
-
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             ' Closing the shared connection after each fill means the next loader must reconnect
             ' through mycon.connect.
@@ -321,11 +321,11 @@ Public Class UIBankTransactions
                     Me.MySqlDataAdapter1.SelectCommand = mycmd
                 End With
 
+                Me.MySqlDataAdapter1.Fill(Me.dsReports.dtBankCurrency)
             End If
 
-            Me.MySqlDataAdapter1.Fill(Me.dsReports.dtBankCurrency)
-
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             If mycmd.Connection IsNot Nothing Then mycmd.Connection.Close()
             mycmd.Dispose()
