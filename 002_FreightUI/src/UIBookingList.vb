@@ -58,7 +58,7 @@ Public Class UIBookingList
             Next
             worker.Start()
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Error")
         End Try
     End Sub
 
@@ -139,7 +139,9 @@ Public Class UIBookingList
             pnlmain.Enabled = False
             Me.fill_Listview()
         Catch ex As Exception
-
+            lblsaveresults.Text = "Save Unsuccessful"
+            worker.Start()
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Error")
         End Try
     End Sub
 
