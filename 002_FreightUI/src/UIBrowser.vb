@@ -93,7 +93,7 @@ Public Class UIBrowser
     Private Sub WebBrowser1_ProgressChanged(sender As Object, e As System.Windows.Forms.WebBrowserProgressChangedEventArgs) Handles WebBrowser1.ProgressChanged
         ' Maximum is set before Value because a Value above the old Maximum would throw.
         ProgressBar.Maximum = e.MaximumProgress
-        ProgressBar.Value = e.CurrentProgress
+        ProgressBar.Value = Math.Max(ProgressBar.Minimum, e.CurrentProgress)
     End Sub
 
     Private Sub tsbtnBack_Click(sender As System.Object, e As System.EventArgs) Handles tsbtnBack.Click
