@@ -39,7 +39,7 @@ Public Class UICam
 				' The resolution combo lists videoCapabilities in the same order, so the selected
 				' index picks the matching capability. This is skipped when the list is empty and
 				' only "Not supported" is shown.
-				If (videoCapabilities IsNot Nothing) And (     (videoCapabilities.Length) <> 0     )   Then videoDevice.VideoResolution = videoCapabilities(videoResolutionsCombo.SelectedIndex)
+				If (videoCapabilities IsNot Nothing) AndAlso (     (videoCapabilities.Length) <> 0     )   Then videoDevice.VideoResolution = videoCapabilities(videoResolutionsCombo.SelectedIndex)
 				VideoSourcePlayer.VideoSource = videoDevice
 				VideoSourcePlayer.Start()
 
@@ -108,7 +108,9 @@ Public Class UICam
 		Try
 			shakeItOff()
 			Dim tmp1 As Object = Me.VideoSourcePlayer.GetCurrentVideoFrame()
+			Dim oldImage As Image = Me.PictureBox1.Image
 			Me.PictureBox1.Image = CType(tmp1, Image)
+			If oldImage IsNot Nothing Then oldImage.Dispose()
 		Catch
 		End Try
 	End Sub
@@ -131,9 +133,9 @@ Public Class UICam
 	Private Sub shakeItOff()
 		shakeCount = 0
 		shakeOffset = 4
-		myLeft = Me.PictureBox1.Location.X
-		xLeft = Me.PictureBox1.Left - shakeOffset
-		xRight = Me.PictureBox1.Left + shakeOffset
+		If Not Me.Timer1.Enabled Then myLeft = Me.PictureBox1.Location.X
+		xLeft = myLeft - shakeOffset
+		xRight = myLeft + shakeOffset
 		Me.Timer1.Interval = 10
 		Me.PictureBox1.Left = xRight
 		Me.Timer1.Start()
