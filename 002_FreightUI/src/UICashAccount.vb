@@ -42,9 +42,10 @@ Public Class UICashAccount
                 Me.MySqlDataAdapter1.SelectCommand = cmd
             End If
             Me.dsFreight.dtCompanyDetails.Clear()
-            Me.MySqlDataAdapter1.Fill(Me.dsFreight.dtCompanyDetails)
+            If cmd.Connection IsNot Nothing Then Me.MySqlDataAdapter1.Fill(Me.dsFreight.dtCompanyDetails)
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
 
         Finally
             ' Closing here ends the form's shared connection after every step.
@@ -69,8 +70,8 @@ Public Class UICashAccount
                     .Parameters.AddWithValue("pdateto", dtpto.Value.Date)
                 End With
                 Me.MySqlDataAdapter1.SelectCommand = cmd
+                Me.MySqlDataAdapter1.Fill(Me.DAccounting.dtCashAccount)
             End If
-            Me.MySqlDataAdapter1.Fill(Me.DAccounting.dtCashAccount)
 
         Catch ex As Exception
 
