@@ -63,6 +63,8 @@ Public Class UIClearingDelays
                 If norrarix.EditDelayReason Then
                     cboCCVRDelayReason.Text = ""
                     txtDelayUpdate.Text = ""
+                Else
+                    MsgBox("The delay reason could not be saved.", MsgBoxStyle.Exclamation)
                 End If
                 ' The reason lists and this tab's list reload whether or not the save succeeded.
                 ' norrarixID stays set, so a second Update saves to the same shipment again.
@@ -82,6 +84,8 @@ Public Class UIClearingDelays
                 If norrarix.EditDelayReason Then
                     cboDutyDelayReason.Text = ""
                     txtDutyDelayReasonUpdate.Text = ""
+                Else
+                    MsgBox("The duty delay reason could not be saved.", MsgBoxStyle.Exclamation)
                 End If
                 loadReasons()
                 loadDutyPendingShipment()
