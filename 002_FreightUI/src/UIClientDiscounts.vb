@@ -99,9 +99,10 @@ Public Class UIClientDiscounts
             lvDiscounts.Items.Clear()
             For Each dsc As clientdiscount In empcollection
                 ' A zero-amount row ends the loop with a message. Rows added before it stay, and
-                ' lblInvoiceDiscount is not updated.
+                ' lblInvoiceDiscount shows their sum.
                 If dsc.discountamount = 0 Then
                     lblMessage.Text = "No discounts given"
+                    lblInvoiceDiscount.Text = invDiscount
                     Exit Sub
                 End If
                 Dim lvitem As New ListViewItem(dsc.discountdatepaid)
@@ -407,6 +408,8 @@ Public Class UIClientDiscounts
             lblTotalInvoiceDue.Text = ""
             lblClientNo.Text = CType(cboClient.SelectedItem, client).clientnumber
             ClientId = CType(cboClient.SelectedItem, client).clientid
+            lblInvoiceID.Text = "0"
+            invid = 0
 
             loadinvoices()
             fillListview()
