@@ -45,6 +45,8 @@ Public Class UIClientEmailAudit
                 pnlmain.Enabled = True
                 btnAdd.Text = "&Save"
                 btnExit.Text = "&Cancel"
+                cboClient.SelectedIndex = -1
+                cboIssueType.SelectedIndex = -1
                 clientID = 0
                 issueTypeID = 0
                 priorityID = 0
@@ -59,6 +61,9 @@ Public Class UIClientEmailAudit
     End Sub
     Private Sub updateInfo()
         myerrors()
+        If txtDetails.Text = "" Then
+            Exit Sub
+        End If
         ' MailAuditID carries issueID to pick the record being edited. The other fields are
         ' overwritten below.
         Dim aissue As New clientemailaudit(0, Date.MinValue, "", Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Date.MinValue, False, "")
@@ -175,7 +180,7 @@ Public Class UIClientEmailAudit
     End Sub
     Private Sub loadProjects()
         Try
-            ' A failure loading clients is swallowed and leaves the list empty. The other loaders
+            ' A failure loading clients is reported to the user and leaves the list empty. The other loaders
             ' let exceptions escape from Load.
             Dim action As loadsticombos = New loadsticombos
             action.loadclientNames(cboClient)
