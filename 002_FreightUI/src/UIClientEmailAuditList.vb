@@ -198,6 +198,9 @@ Public Class UIClientEmailAuditList
 
             Cursor.Current = Cursors.Default
         Catch ex As System.Exception
+            Cursor.Current = Cursors.Default
+            lvAudits.ClearObjects()
+            lblCount.Text = ex.Message
 
         End Try
     End Sub
@@ -257,6 +260,8 @@ Public Class UIClientEmailAuditList
 
             Cursor.Current = Cursors.Default
         Catch ex As System.Exception
+            Cursor.Current = Cursors.Default
+            MessageBox.Show(ex.Message)
 
         End Try
     End Sub
@@ -296,7 +301,7 @@ Public Class UIClientEmailAuditList
         Try
             ' tsEdit starts disabled and is enabled only after a row click, so the fields passed
             ' here come from a selected audit.
-            Dim aform As New UIClientEmailAudit(ClName, prty, issType, Now.Date, txtdetails.Text, issueID, Ref)
+            Dim aform As New UIClientEmailAudit(ClName, prty, issType, issDate, txtdetails.Text, issueID, Ref)
             aform.ShowDialog()
         Catch ex As System.Exception
 
@@ -311,6 +316,7 @@ Public Class UIClientEmailAuditList
             If aissue.ResolveIssue = True Then
                 tsClose.Enabled = False
                 tsEdit.Enabled = False
+                fill_ListviewAll()
             End If
         Catch ex As System.Exception
 
