@@ -170,7 +170,7 @@ Partial Class UIClientEmailAuditRpt
             Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         ReportDataSource1.Name = "dtCompany"
-        ReportDataSource1.Value = Me.dsFreightBindingSource
+        ReportDataSource1.Value = Me.DtCompanyDetailsBindingSource
         ReportDataSource2.Name = "dtEmailAudit"
         ReportDataSource2.Value = Me.DtEmailAuditBindingSource
         Me.ReportViewer1.LocalReport.DataSources.Add(ReportDataSource1)
