@@ -50,6 +50,7 @@ Public Class UIClientEmailAuditRpt
             DsFreight.dtCompanyDetails.Clear()
             MySqlDataAdapter1.Fill(DsFreight.dtCompanyDetails)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             If com.Connection IsNot Nothing Then com.Connection.Close()
             com.Dispose()
@@ -95,7 +96,7 @@ Public Class UIClientEmailAuditRpt
             End If
             MySqlDataAdapter1.Fill(DsReports.dtEmailAudit)
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             If com.Connection IsNot Nothing Then com.Connection.Close()
             com.Dispose()
@@ -120,6 +121,7 @@ Public Class UIClientEmailAuditRpt
             End If
             MySqlDataAdapter1.Fill(DsReports.dtEmailAudit)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             If com.Connection IsNot Nothing Then com.Connection.Close()
             com.Dispose()
