@@ -38,7 +38,7 @@ Public Class UIClientInfo
     End Sub
 
     Private Sub loadCustomerNewBLs()
-        ' On any failure the BL list keeps its previous rows.
+        ' A failed query returns Nothing, which empties the BL list.
         Try
             ' The client here carries ClientId from the last client-row click, which is 0 before
             ' any click.
@@ -95,9 +95,12 @@ Public Class UIClientInfo
 
         Dim beneficiary As New clientpaymentmade(0, 0D, 0D, 0D, Date.MinValue, Nothing, "", Nothing, Nothing, 0D, "", "", 0D, "", Nothing, "", Nothing, New client(ClientId, "", "", "", "", "", "", "", "", "", 0D, 1, "", New User(ModMain.myuserid, "", "", "", "", Nothing, "", True, True, True, True, True, True, False, False, False, False, False, False, False, False, False, False, False, False, False, False, False, False, False, False, True, True, False, True, True, False, False, False, False, False, False, False, False, False, False, False, False), "", 0D, False, "", "", Date.MinValue, 0D), "")
         Dim olditemsb As ArrayList
+        Dim requestedId As Integer = ClientId
 
         olditemsb = Await beneficiary.SelectTransactionsByClientAsync()
-        lvTransactions.SetObjects(olditemsb)
+        If requestedId = ClientId Then
+            lvTransactions.SetObjects(olditemsb)
+        End If
 
     End Function
 
@@ -113,15 +116,17 @@ Public Class UIClientInfo
             For Each dto In lvClientList.SelectedObjects
                 With dto
                     ClientId = .clientid
+                    NorrarixID = 0
+                    blNum = Nothing
+                    clientName = Nothing
                     lblAccountNo.Text = .clientnumber
                     lblEmail.Text = .email
                     lblName.Text = .name
                     lblPhone.Text = .phone
 
                     Call loadCustomerNewBLs()
-                    ' Called without Await, so the transactions list fills whenever its query
-                    ' completes.
-                    Call LoadTransactionsAsync()
+                    ' Awaited; a result is shown only if its client is still the selected one.
+                    Await LoadTransactionsAsync()
 
                 End With
 
