@@ -37,7 +37,7 @@ Public Class UIClientItemRenewalsAlerts
                 Next
             End If
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "Renewal Alerts", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
     End Sub
@@ -63,7 +63,7 @@ Public Class UIClientItemRenewalsAlerts
             Dim myitemrenewal As New UIClientRenewalIems(remID)
             myitemrenewal.ShowDialog()
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "Renewal Alerts", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 End Class
