@@ -156,7 +156,7 @@ Partial Class UIClientListLastDateCleared
         ReportDataSource1.Name = "dtClients"
         ReportDataSource1.Value = Me.dtClients1BindingSource
         ReportDataSource2.Name = "dtCompany"
-        ReportDataSource2.Value = Me.dsFreightBindingSource
+        ReportDataSource2.Value = Me.DtCompanyDetailsBindingSource
         Me.ReportViewer1.LocalReport.DataSources.Add(ReportDataSource1)
         Me.ReportViewer1.LocalReport.DataSources.Add(ReportDataSource2)
         Me.ReportViewer1.LocalReport.ReportEmbeddedResource = "FreightUI.rptClientListClearedDate.rdlc"
