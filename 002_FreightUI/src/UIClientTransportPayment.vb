@@ -238,6 +238,10 @@ Public Class UIClientTransportPayment
         If MsgBox("Is the date correct? ", vbInformation + vbYesNo, "Check Date") = vbNo Then Exit Sub
         ' A positive amount needs a debit account. DrAccountID and the related fields come only
         ' from cboCashTransfer_SelectedIndexChanged.
+        If txtAmountPaid.Text <> "" And Not IsNumeric(txtAmountPaid.Text) Then
+            MsgBox("Please enter a valid amount", vbInformation, "Amount")
+            Exit Sub
+        End If
         If CDec(IIf(txtAmountPaid.Text = "", 0, txtAmountPaid.Text)) > 0 And cboCashTransfer.Text = "" Then
             MsgBox("Please select account to transfer payment to", vbInformation, "Dr. Account")
             Exit Sub
@@ -282,7 +286,7 @@ Public Class UIClientTransportPayment
                 End If
                 ' An entry above the invoice's due is refused outside deposit mode. For example,
                 ' due 500 and entry 600 sets the field error and nothing is saved.
-                If chkboxDeposit.Checked = False And CDec(IIf(txtAmountPaid.Text = "", 0, txtAmountPaid.Text)) > CDec(lblOldAmountdue.Text) Then
+                If chkboxDeposit.Checked = False And CDec(IIf(txtAmountPaid.Text = "", 0, txtAmountPaid.Text)) > CDec(IIf(lblOldAmountdue.Text = "", 0, lblOldAmountdue.Text)) Then
                     ErrorProvider1.SetError(txtAmountPaid, "Enter exact amount or less due for cheques or ezwitch")
                     Exit Sub
                 End If
@@ -374,6 +378,7 @@ Public Class UIClientTransportPayment
             End If
 
         Catch ex As Exception
+            MsgBox(ex.Message, vbExclamation, "Payment")
         End Try
 
     End Sub
@@ -446,7 +451,7 @@ Public Class UIClientTransportPayment
                     lblAmountPaid.Text = .SubItems(4).Text
                     txtNotes.Text = .SubItems(9).Text
                     lblInvoiceID.Text = .SubItems(7).Text
-                    lblInvoiceNo.Text = .SubItems(7).Text
+                    lblInvoiceNo.Text = .SubItems(0).Text
 
                     invid = CInt(.SubItems(7).Text)
                     lgID = CInt(.SubItems(8).Text)
@@ -500,7 +505,7 @@ Public Class UIClientTransportPayment
                 lblAmountPaid.Text = .SubItems(4).Text
                 txtNotes.Text = .SubItems(9).Text
                 lblInvoiceID.Text = .SubItems(7).Text
-                lblInvoiceNo.Text = .SubItems(7).Text
+                lblInvoiceNo.Text = .SubItems(0).Text
 
                 invid = CInt(.SubItems(7).Text)
                 lgID = CInt(.SubItems(8).Text)
@@ -784,7 +789,7 @@ Public Class UIClientTransportPayment
     ''' </summary>
     Private Sub ApplyMultiWithholdingTax()
         If invid = 0 Then Exit Sub
-        If txtWHTAmount.Text Is System.String.Empty Then
+        If Not IsNumeric(txtWHTAmount.Text) Then
             MsgBox("Please enter WHT Amount")
             Exit Sub
         End If
@@ -805,7 +810,7 @@ Public Class UIClientTransportPayment
         DrAccountItemID_WHT = DirectCast(cboWitholdingTaxAccount.SelectedItem, accountItem).AccountItemId
         DraccountItemName_WHT = DirectCast(cboWitholdingTaxAccount.SelectedItem, accountItem).AccountItemName
         DrAccountName_WHT = DirectCast(cboWitholdingTaxAccount.SelectedItem, accountItem).Account.accountName
-        If Not DraccountItemName_WHT Is "" Then DrAccountName_WHT = DraccountItemName_WHT
+        If DraccountItemName_WHT <> "" Then DrAccountName_WHT = DraccountItemName_WHT
     End Sub
 
     Private Sub lnkWithholdingTax_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles lnkWithholdingTax.LinkClicked
@@ -825,7 +830,7 @@ Public Class UIClientTransportPayment
                 CrAccountItemID = DirectCast(cboCreditAccount.SelectedItem, accountItem).AccountItemId
                 CraccountItemName = DirectCast(cboCreditAccount.SelectedItem, accountItem).AccountItemName
                 CrAccountName = DirectCast(cboCreditAccount.SelectedItem, accountItem).Account.accountName
-                If Not CraccountItemName Is "" Then CrAccountName = CraccountItemName
+                If CraccountItemName <> "" Then CrAccountName = CraccountItemName
             End If
         Catch ex As Exception
         End Try
