@@ -109,11 +109,10 @@ Partial Public Class UICommodityInvoice
                 Dim itemx As ListViewItem = Me.lvProjects.Items(0)
                 Me.prjID = itemx.SubItems(8).Text
                 Me.prjStatus = itemx.SubItems(4).Text
-                ' invStarted makes sure CreateInvoice runs once per form, however often the list
-                ' is refilled.
+                ' invStarted, set by CreateInvoice once the header exists, makes sure CreateInvoice
+                ' runs once per form, however often the list is refilled.
                 If invStarted = False Then
                     CreateInvoice()
-                    invStarted = True
                 End If
 
             ElseIf lvProjects.Items.Count > 0 Then
@@ -166,7 +165,6 @@ Partial Public Class UICommodityInvoice
                 If invStarted = False Then
 
                     CreateInvoice()
-                    invStarted = True
 
                 End If
 
@@ -194,6 +192,8 @@ Partial Public Class UICommodityInvoice
             Dim invdets As ArrayList = loadinvdets.selectclientinvoicedetail
             For Each d As commodityinvoicedetail In invdets
                 Dim iv As New ListViewItem(d.mycharge.chargename)
+                iv.SubItems.Add(d.mycharge.chargeRate)
+                iv.SubItems.Add(d.Qty)
                 iv.SubItems.Add(d.chargeamount)
                 iv.SubItems.Add(d.chargetax)
                 With d
@@ -202,6 +202,8 @@ Partial Public Class UICommodityInvoice
                 iv.SubItems.Add(clID)
                 iv.SubItems.Add(prjID)
                 iv.SubItems.Add(d.mycharge.chargeid)
+                iv.SubItems.Add(d.mycharge.type)
+                iv.SubItems.Add(d.mycharge.taxTable.taxTableID)
                 lvResults.Items.Add(iv)
 
             Next
@@ -218,7 +220,7 @@ Partial Public Class UICommodityInvoice
 
         Me._InvoiceArr = loadinvdets.selectclientinvoicedetail
 
-        If (Me._InvoiceArr IsNot Nothing) Or Me._InvoiceArr.Count < 0 Then
+        If (Me._InvoiceArr IsNot Nothing) AndAlso Me._InvoiceArr.Count > 0 Then
             LoadPreviousInvoiceDetails()
         End If
     End Sub
@@ -263,7 +265,7 @@ Partial Public Class UICommodityInvoice
 
 
             Dim jobNo As String = txtProjectNo.Text.Trim
-            selProject = selProject.selectprojectClientByJobNumber(txtProjectNo.Text)
+            selProject = selProject.selectprojectClientByJobNumber(jobNo)
             ' PictureBox1 is shown only when the job number matches a project.
             If selProject Is Nothing Then
                 Me.Cursor = Cursors.Default
@@ -322,8 +324,14 @@ Partial Public Class UICommodityInvoice
 
                 Me.lvResults.Enabled = False
             Case "&Update"
+                If Not IsNumeric(txtAmount.Text) Then
+                    MsgBox("Please enter charge amount", , "Charge Amount")
+                    Exit Sub
+                End If
                 updatedetail()
                 btnAdd.Text = "&Add"
+                btnDelete.Text = "&Delete"
+                Me.lvResults.Enabled = True
 
                 Me.txtAmount.Text = ""
                 Me.pnlCharges.Enabled = False
