@@ -23,10 +23,13 @@ Partial Public Class UICommodityInvoice
             txtChargeRate.Text = rcharge.chargeRate
             taxTableID = DirectCast(Me.cboChargeDescription.SelectedItem, charge).taxTable.taxTableID
 
-            ' The quantity panel is shown for products but never hidden again here.
+            ' The quantity panel is shown only for products.
             If rcharge.ChargeType = "Product" Then
                 pnlQty.Visible = True
                 lblStock.Text = rcharge.Inventory.Qty
+            Else
+                pnlQty.Visible = False
+                lblStock.Text = ""
             End If
             ncode = New taxtable(taxTableID, "", Nothing).selecttaxTableNameById
             ' A blank tax table name is shown as "NO TAX".
@@ -182,6 +185,7 @@ Partial Public Class UICommodityInvoice
                                         grpbxProject.Enabled = False
                                         btnFinalOK.Enabled = False
                                     End If
+                                    Exit Sub
                                 End If
                             End With
                         Next
@@ -215,7 +219,7 @@ Partial Public Class UICommodityInvoice
                 Me.Close()
 
             Catch ex As Exception
-
+                MsgBox(ex.Message, vbOKOnly + vbExclamation, "Invoice Not Saved")
             End Try
 
         Else
@@ -287,6 +291,7 @@ Partial Public Class UICommodityInvoice
                 txtInvoiceNumber.Text = cinv.invoicenumber
                 Me.Text = "Client Billing - [ " & prj.customer.name & " ]"
                 btnAdd.Enabled = True
+                invStarted = True
                 ' From here, Exit acts as cancelling the invoice that was just created.
                 btnExit.Text = "&Cancel Invoice"
             End If
@@ -438,7 +443,6 @@ Partial Public Class UICommodityInvoice
 
         Else
             CreateInvoice()
-            invStarted = True
         End If
     End Sub
 
