@@ -48,9 +48,8 @@ Partial Public Class UICommodityInvoice
 
             If Not invStarted Then
                 CreateInvoice()
-                ' The flag is set only after CreateInvoice returns, so a throw leaves it False and
-                ' the next double-click or Enter tries again.
-                invStarted = True
+                ' CreateInvoice sets invStarted only once the header exists, so answering No or a
+                ' failure lets the next double-click or Enter try again.
             End If
         Catch ex As Exception
 
@@ -67,7 +66,6 @@ Partial Public Class UICommodityInvoice
         If e.KeyCode = Keys.Enter Then
             If Not invStarted Then
                 CreateInvoice()
-                invStarted = True
             End If
         End If
     End Sub
