@@ -41,13 +41,13 @@ Public Class UICompanies
     End Sub
 
     ''' <summary>
-    ''' Any exception is dropped and the form stays open.
+    ''' Any exception is shown and the form stays open.
     ''' </summary>
     Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
         Try
             ' The settings file is rewritten first, then the chosen company is read and shown in
             ' the main window.
-            Call SaveXmlconn()
+            If Not SaveXmlconn() Then Return
             Dim mCompany As New company
             mCompany = mCompany.SelectCompany
             MainForm1.Text = mCompany.name & " - Obbevel Freight Office"
@@ -59,6 +59,7 @@ Public Class UICompanies
             Me.Close()
             StartPage.Activate()
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Information, "Select Company")
         End Try
     End Sub
 
@@ -95,6 +96,7 @@ Public Class UICompanies
     ''' </summary>
     Private Function SaveXmlconn() As Boolean
         Dim mconn As New conn()
+        Dim writer As XmlWriter = Nothing
 
         Try
             Dim settings As XmlWriterSettings
@@ -103,7 +105,6 @@ Public Class UICompanies
             settings.Indent = True
             settings.NewLineOnAttributes = True
 
-            Dim writer As XmlWriter
             writer = XmlWriter.Create(AppDir & "\SFO\datasource.mgf", settings)
 
             writer.WriteStartDocument()
@@ -133,6 +134,8 @@ Public Class UICompanies
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information, "Saving XML Settings")
             Return False
+        Finally
+            If writer IsNot Nothing Then writer.Close()
         End Try
     End Function
 
