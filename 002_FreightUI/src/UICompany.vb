@@ -1,8 +1,7 @@
 Public Class UICompany
     Private Sub updateInfo()
-        ' Only name, address, city and phone are required. Spaces alone pass this check, and name,
-        ' address and city are then saved empty after Trim.
-        If txtname.Text = "" Or txtAddress.Text = "" Or txtCity.Text = "" Or txtPhone.Text = "" Then
+        ' Only name, address, city and phone are required. Spaces alone do not pass this check.
+        If txtname.Text.Trim = "" Or txtAddress.Text.Trim = "" Or txtCity.Text.Trim = "" Or txtPhone.Text.Trim = "" Then
 
 
             MsgBox("Please enter company detail")
@@ -33,6 +32,7 @@ Public Class UICompany
             c.GPSCode = txtGPSCode.Text
             If c.editcompany() = True Then
                 lblSaveResults.Text = "Update Successful"
+                companyDefault = cboCompanyDefault.Text
             Else
                 lblSaveResults.Text = "Update Unsuccessful"
             End If
@@ -48,7 +48,7 @@ Public Class UICompany
             btnDelete.Enabled = False
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
     Private Sub fill_Listview()
@@ -58,6 +58,7 @@ Public Class UICompany
             Dim c2 As New LansaVex.company
             lvResults.Items.Clear()
             c = c2.SelectCompany
+            If c Is Nothing Then Exit Sub
             ' The order of these adds fixes the subitem indexes read below: 7 is the id, 8 the
             ' slogan, 9 the default, and 10 to 16 the tax and GPS fields.
             Dim v As New ListViewItem(c.name.ToString)
@@ -97,12 +98,15 @@ Public Class UICompany
             txtVATRegNo.Text = lvi.SubItems(14).Text
             txtTierNo.Text = lvi.SubItems(15).Text
             txtGPSCode.Text = lvi.SubItems(16).Text
-            ' A Nothing logo throws here, and the Catch then skips the button setup that follows.
-            If c.logo.Length > 0 Then
+            ' A company without a logo skips this block.
+            If TypeOf c.logo Is Byte() AndAlso c.logo.Length > 0 Then
                 Dim ms As New IO.MemoryStream(c.logo, True)
                 ms.Write(c.logo, 0, c.logo.Length)
+                ms.Position = 0
                 With PicStudent
-                    .Image = Image.FromStream(ms)
+                    Using img As Image = Image.FromStream(ms)
+                        .Image = New Bitmap(img)
+                    End Using
                     .SizeMode = PictureBoxSizeMode.CenterImage
                 End With
                 ms.Close()
@@ -114,7 +118,7 @@ Public Class UICompany
             btnExit.Text = "&Cancel"
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
     Private Sub deleteInfo()
@@ -136,7 +140,9 @@ Public Class UICompany
         txtAddress.Text = ""
         txtCity.Text = ""
         cboCountry.Text = ""
-        txtAddress.Text = ""
+        txtPhone.Text = ""
+        txtFax.Text = ""
+        txtEmail.Text = ""
 
 
     End Sub
@@ -152,8 +158,6 @@ Public Class UICompany
                 lvResults.Enabled = False
             Case "&Update"
                 updateInfo()
-                ' This runs whether or not updateInfo saved or passed validation.
-                companyDefault = cboCompanyDefault.Text
         End Select
 
     End Sub
@@ -170,8 +174,8 @@ Public Class UICompany
             Case "E&xit"
                 Me.Close()
             Case Else
-                ' Only name, address, city and country are cleared. The other fields keep their
-                ' edited values after Cancel.
+                ' Name, address, city, country, phone, fax and email are cleared. The other
+                ' fields keep their edited values after Cancel.
                 cleaner()
                 pnlMain.Enabled = False
                 btnAdd.Text = "&Edit"
@@ -267,7 +271,9 @@ Public Class UICompany
                 If .ShowDialog = Windows.Forms.DialogResult.OK Then
 
                     With PicStudent
-                        .Image = Image.FromFile(opf.FileName)
+                        Using img As Image = Image.FromFile(opf.FileName)
+                            .Image = New Bitmap(img)
+                        End Using
                         .SizeMode = PictureBoxSizeMode.StretchImage
                         ' The image is scaled to fit inside 235x119 with its aspect ratio kept.
                         ' For example, 1000x500 gives the smaller ratio 0.235, so the result is
