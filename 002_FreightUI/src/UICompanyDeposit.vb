@@ -74,6 +74,7 @@ Public Class UICompanyDeposit
         Me.cboVendor.Text = vndr
         Me.txtBillofLading.Text = BL
         Me.txtAmountPaid.Text = depAmt
+        Me.txtChequeNo.Text = chqNum
         Me.dtpDatePaid.Value = dpDate
         ' Shows the payment account the deposit was recorded under, for reference only.
         Me.lblOldPaymode.Text = "Old Account: " & payMode
@@ -192,6 +193,9 @@ Public Class UICompanyDeposit
         End Try
         'now find the house bl
         Try
+            ' ohid and clientid are cleared first so that a save never uses an earlier house.
+            ohid = 0
+            clientid = 0
             ' The house lookup is skipped for empty text.
             If Me.txtBillofLading.Text.Length > 0 Then
                 Dim oceanHSelected As norrarix
@@ -206,8 +210,7 @@ Public Class UICompanyDeposit
                     ' the typed text, so both lookups run a second time.
                     Me.txtBillofLading.Text = oceanHSelected.billoflading
                     Me.txtClientName.Text = oceanHSelected.consignee.name & " [" & oceanHSelected.consignee.clientnumber & " ]"
-                    ' ohid and clientid are not cleared when a later lookup finds nothing, so a
-                    ' save uses the last house that was found.
+                    ' ohid and clientid hold the house that was found.
                     ohid = oceanHSelected.norrarixid
                     clientid = oceanHSelected.consignee.clientid
                     Me.txtClientName.Visible = True
@@ -219,9 +222,14 @@ Public Class UICompanyDeposit
         End Try
     End Sub
     Private Sub btnAdd_Click(sender As System.Object, e As System.EventArgs) Handles btnAdd.Click
-        transAmount = CDec(Me.txtAmountPaid.Text)
+        Try
+            transAmount = CDec(Me.txtAmountPaid.Text)
+        Catch ex As Exception
+            MsgBox("Please enter a valid amount", MsgBoxStyle.Information, "Amount")
+            Exit Sub
+        End Try
         ' Both checks are skipped when the consignee paid, because then no credit account or bank
-        ' is picked. bankCurID is only set once a bank is loaded or selected.
+        ' is picked. bankCurID is set once a bank is loaded or selected, or the cash account is chosen.
         If CurrencyId <> bankCurID And chkbxPaidByConsignee.Checked = False Then
             MsgBox("Bank Currency different from transaction Currency", MsgBoxStyle.Information, "Currency")
         Else
@@ -279,7 +287,7 @@ Public Class UICompanyDeposit
                     ' account is cash.
                     Dim newChequeNumber As New chequenumber(0, Me.txtChequeNo.Text, Me.cboCashBank.Text, Nothing, Nothing, Nothing, Nothing, Nothing, "", Nothing, 0, "", Nothing)
                     dprsDeposit.cheque = newChequeNumber
-                    ' An empty or non-numeric duration makes CInt throw. The Catch swallows it,
+                    ' An empty or non-numeric duration makes CInt throw. The Catch reports it,
                     ' and nothing is saved.
                     If dprsDeposit.addcompanyDeposit(CrAccountID, CrAccountItemID, AccountName, CraccType, checkBankID, CInt(Me.txtDuration.Text), vConsignee, Me.DrAccountID, Me.DrAccountItemID, Me.DraccType, Me.DrAccountName) = True Then
                         ' Clearing the amount disables btnAdd through its TextChanged handler.
@@ -295,7 +303,7 @@ Public Class UICompanyDeposit
                 End If
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Deposit")
         End Try
     End Sub
     Private Sub updateDeposit()
@@ -342,7 +350,7 @@ Public Class UICompanyDeposit
                 End If
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Deposit")
         End Try
     End Sub
     Private Sub cboVendor_SelectedIndexChanged(sender As Object, e As System.EventArgs) Handles cboVendor.SelectedIndexChanged
@@ -420,6 +428,7 @@ Public Class UICompanyDeposit
                 pnlCashInHand.Visible = False
             ElseIf AccountItemName.ToLower = "Cash".ToLower Then
                 Call cashBalance()
+                bankCurID = CurrencyId
                 Me.pnlCashInHand.Visible = True
                 pnlCheque.Visible = False
             Else
