@@ -197,6 +197,7 @@ Public Class UICompanyExpenses
             btnExit.Text = "E&xit"
             btnDelete.Enabled = False
         Catch ex As Exception
+            MsgBox(ex.Message, vbOK + vbInformation, "Updating Expenses")
 
         End Try
 
@@ -433,6 +434,7 @@ Public Class UICompanyExpenses
                 deleteInfo()
                 worker.Start()
             Catch well As Exception
+                MsgBox(well.Message, vbOK + vbInformation, "Deleting Expenses")
 
             End Try
         End If
