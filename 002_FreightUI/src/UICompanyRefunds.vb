@@ -115,7 +115,7 @@ Public Class UICompanyRefunds
                 If rbShippingLine.Checked Then
 
                     ' If text was typed but no item is selected, SelectedItem is Nothing. The
-                    ' exception lands in the empty Catch and nothing is saved.
+                    ' exception lands in the Catch, which reports it, and nothing is saved.
                     avendor = New shippingline(DirectCast(cboVendor.SelectedItem, shippingline).shippinglineid, "", "", "", "", "", "", "", "", "", Nothing, 12, Decimal.Zero)
                     vtype = "s"
 
@@ -144,7 +144,7 @@ Public Class UICompanyRefunds
             End If
 
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Deposit Amt")
         End Try
 
 
@@ -295,14 +295,14 @@ Public Class UICompanyRefunds
                     loadcombos.loadCheckingbanks(Me.cboCashBank, currencyId, DrAccountID, DrAccountItemID)
                     ' SelectionChangeCommitted fires only on a user pick, so the first loaded bank
                     ' is taken as the default here.
-                    checkBankID = DirectCast(Me.cboCashBank.SelectedItem, bank).bankid
+                    If Me.cboCashBank.SelectedItem IsNot Nothing Then checkBankID = DirectCast(Me.cboCashBank.SelectedItem, bank).bankid Else checkBankID = 0
                     cboCashBank.Enabled = True
                     pnlCheque.Visible = True
                     pnlCashInHand.Visible = False
 
                 ElseIf AccountItemName.ToUpper = "Savings Account".ToUpper Then
                     loadcombos.loadSavingsbanks(Me.cboCashBank, currencyId)
-                    checkBankID = DirectCast(Me.cboCashBank.SelectedItem, bank).bankid
+                    If Me.cboCashBank.SelectedItem IsNot Nothing Then checkBankID = DirectCast(Me.cboCashBank.SelectedItem, bank).bankid Else checkBankID = 0
                     cboCashBank.Enabled = True
                     pnlCheque.Visible = True
                     pnlCashInHand.Visible = False
