@@ -81,12 +81,13 @@ Public Class UICompanyShippingRefunds
         Try
             Dim expenses As New masterexpenses(0, 0D, Nothing, Nothing, "", Date.MinValue, "", Nothing, Nothing, Nothing, "", "", 0D, Nothing)
             Dim ates As ArrayList = expenses.selectmasterexpenses4Refund(txtBillofLading.Text)
-            If ates.Count > 0 Then
+            If ates IsNot Nothing AndAlso ates.Count > 0 Then
                 lblFound.Visible = True
                 lblFound.Text = "FOUND IN DATABASE"
                 pnlMain.Enabled = True
-                ' The vendor and masterid are only filled when a vendor type is checked. Otherwise
-                ' masterid keeps its previous value.
+                masterid = DirectCast(ates(ates.Count - 1), masterexpenses).oceanmaster.oceanmasterid
+                ' masterid is taken from the last expense. The vendor is only filled when a vendor
+                ' type is checked.
                 If rbShippingLine.Checked = True Then
                     For Each aexpense As masterexpenses In ates
                         ' Only expenses of the checked vendor type set the combo text, but every
@@ -196,7 +197,7 @@ Public Class UICompanyShippingRefunds
                 Exit Sub
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Refund Amount")
         End Try
     End Sub
 
@@ -257,7 +258,7 @@ Public Class UICompanyShippingRefunds
                 Exit Sub
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Refund Amount")
         End Try
     End Sub
 
