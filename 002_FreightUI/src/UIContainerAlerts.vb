@@ -120,11 +120,12 @@ Public Class UIContainerAlerts
         Try
 
             ' bookID comes from the preceding Click; it is 0 if no row has been clicked yet.
-            Dim bo As New UIShippingLineBooking(bookID, "Alert")
-            bo.ShowDialog()
+            Using bo As New UIShippingLineBooking(bookID, "Alert")
+                bo.ShowDialog()
+            End Using
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 End Class
