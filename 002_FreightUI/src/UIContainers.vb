@@ -139,8 +139,8 @@ Public Class UIContainers
                 Dim Scont As New shipmentcontainer
                 Dim pkg As New package(0, Nothing, Nothing, txtDescription.Text, cboPackageType.Text, "", Convert.ToInt32(nudNoOfPkgs.Value))
 
-                ' This cast relies on a container type being selected. The empty-text check above
-                ' makes that true before saving.
+                ' This cast relies on a container type being selected. Typed text that matches no
+                ' item leaves SelectedItem empty, and the Catch reports "Save Unsuccessful".
                 Dim [ctype] As New containertype(CType(cboContainerType.SelectedItem, containertype).containertypeid, "", "", "")
 
                 Dim master As New OceanMaster(masterid)
@@ -173,6 +173,8 @@ Public Class UIContainers
                     ' When the bill has exactly one container after a save, the form stays in
                     ' Edit/Cancel mode instead of going back to Add/Exit.
                     If lvContainers.Items.Count = 1 Then
+                        lvContainers.Items(0).Selected = True
+                        Call lvContainers_Click(lvContainers, EventArgs.Empty)
                         btnAdd.Text = "&Edit"
                         btnAdd.ImageIndex = 6
                         btnExit.Text = "&Cancel"
@@ -188,7 +190,8 @@ Public Class UIContainers
                     Worker.Start()
                 End If
             Catch ex As Exception
-
+                lblSaveResults.Text = "Save Unsuccessful"
+                Worker.Start()
             End Try
         End If
     End Sub
@@ -210,7 +213,7 @@ Public Class UIContainers
             Scont.grossWeight = IIf(txtGrossWeight.Text = "", 0, txtGrossWeight.Text)
             Scont.volume = IIf(txtVolume.Text.Trim = "", 0, txtVolume.Text.Trim)
             Scont.containerStatus = cboStatus.Text
-            Scont.containerNumber = txtContainerNo.Text.Trim
+            Scont.containerNumber = txtContainerNo.Text.ToUpper.Trim
             Scont.sealNumber = txtSealNumber.Text.ToUpper.Trim
 
             Scont.containerType = cboContainerType.Text
@@ -241,7 +244,8 @@ Public Class UIContainers
             btnExit.ImageIndex = 8
             btnDelete.Enabled = False
         Catch ex As Exception
-
+            lblSaveResults.Text = "Update Unsuccessful"
+            Worker.Start()
         End Try
     End Sub
 
@@ -379,9 +383,10 @@ Public Class UIContainers
     End Sub
 
     Private Sub UIContainers_Activated(sender As Object, e As EventArgs) Handles Me.Activated
-        ' This runs every time the form regains focus, including when the import dialog closes, so
-        ' imported containers show up. The refresh also calls cleaner and resets btnAdd to "&Add".
-        Call fill_Listview()
+        ' When no add or edit is in progress, this runs every time the form regains focus, including
+        ' when the import dialog closes, so imported containers show up. The refresh also calls
+        ' cleaner and resets btnAdd to "&Add".
+        If Not pnlMain.Enabled Then Call fill_Listview()
 
     End Sub
 
