@@ -14,6 +14,7 @@ Public Class UIContainersAtTerminal
         Try
             ' Emptied first so a reload replaces the earlier rows instead of adding to them.
             Me.dsFreight.dtBLJobSummaryTerminal.Clear()
+            _cm = New MySqlCommand
             If mycon.connect() Then
                 With _cm
                     .Connection = mycon._cn
@@ -21,10 +22,10 @@ Public Class UIContainersAtTerminal
                     .CommandType = CommandType.StoredProcedure
                 End With
                 MySqlDataAdapter1.SelectCommand = _cm
+                Me.MySqlDataAdapter1.Fill(dsFreight.dtBLJobSummaryTerminal)
             End If
-
-            Me.MySqlDataAdapter1.Fill(dsFreight.dtBLJobSummaryTerminal)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             _cm.Parameters.Clear()
             ' Closed after every load, so no connection stays open between refreshes.
