@@ -1,4 +1,5 @@
 Imports LansaVex
+Imports System.Globalization
 Public Class UIAddHolidays
 
 #Region "       Value Holders"
@@ -261,11 +262,18 @@ Public Class UIAddHolidays
             Dim loan As String
 
             ' The current year is added only so the picker can show a full date. For example,
-            ' Month 3 and Day 7 give "3 - 7 - " followed by the current year.
-            loan = (s.Month & " - " & s.Day & " - " & Now.Year)
+            ' Month 3 and Day 7 give "3 - 7 - " followed by the current year. For 29 February
+            ' the next leap year is used instead.
+            Dim yr As Integer = Now.Year
+            If s.Month = 2 AndAlso s.Day = 29 Then
+                While Not Date.IsLeapYear(yr)
+                    yr += 1
+                End While
+            End If
+            loan = (s.Month & " - " & s.Day & " - " & yr)
 
             txtName.Text = s.Name
-            dtpDay.Value = CDate(loan)
+            dtpDay.Value = Date.ParseExact(loan, "M - d - yyyy", CultureInfo.InvariantCulture)
 
             hd = Nothing
 
