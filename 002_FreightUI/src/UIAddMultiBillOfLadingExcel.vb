@@ -73,7 +73,7 @@ Public Class UIAddMultiBillOfLadingExcel
                 btnSaveContainers.Enabled = True
             End If
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "Something went wrong.", MessageBoxButtons.OK)
         Finally
             If MyConnection IsNot Nothing Then MyConnection.Close()
         End Try
@@ -107,7 +107,8 @@ Public Class UIAddMultiBillOfLadingExcel
                         LOADINGPORT = CStr(DataGridView1.Item("LOADINGPORT", i).Value)
                         PORTCOUNTRY = CStr(DataGridView1.Item("PORTCOUNTRY", i).Value)
                     Catch ex As Exception
-
+                        MessageBox.Show("Row " & (i + 1).ToString() & " was not saved: " & ex.Message, "Something went wrong.", MessageBoxButtons.OK)
+                        Continue For
                     End Try
                     With cmd
                         .Connection = con._cn
