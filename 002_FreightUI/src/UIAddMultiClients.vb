@@ -53,6 +53,7 @@ Public Class UIAddMultiClients
                 btnSaveContainers.Enabled = True
             End If
         Catch ex As Exception
+            MessageBox.Show(ex.Message, "Something went wrong.", MessageBoxButtons.OK)
         Finally
             If MyConnection IsNot Nothing Then MyConnection.Close()
         End Try
@@ -89,17 +90,17 @@ Public Class UIAddMultiClients
                 For i = 0 To DataGridView1.RowCount - 2
                     ' Column names must match the header cells in the first row of Sheet1 exactly,
                     ' because the grid columns are taken from that row.
-                    CLIENTNAME = DataGridView1("CLIENTNAME", i).Value
-                    CLIENTADDRESS = DataGridView1("CLIENTADDRESS", i).Value
-                    CLIENTCITY = DataGridView1("CLIENTCITY", i).Value
-                    CLIENTCOUNTRY = DataGridView1("CLIENTCOUNTRY", i).Value
-                    CLIENTPOSTCODE = DataGridView1("CLIENTPOSTCODE", i).Value
-                    CLIENTPHONE = DataGridView1("CLIENTPHONE", i).Value
-                    CLIENTFAX = DataGridView1("CLIENTFAX", i).Value
-                    CLIENTEMAIL = DataGridView1("CLIENTEMAIL", i).Value
-                    CONTACTNAME = DataGridView1("CONTACTNAME", i).Value
-                    CONTACTPOSITION = DataGridView1("CONTACTPOSITION", i).Value
-                    CONTACTNUMBER = DataGridView1("CONTACTNUMBER", i).Value
+                    CLIENTNAME = Convert.ToString(DataGridView1("CLIENTNAME", i).Value)
+                    CLIENTADDRESS = Convert.ToString(DataGridView1("CLIENTADDRESS", i).Value)
+                    CLIENTCITY = Convert.ToString(DataGridView1("CLIENTCITY", i).Value)
+                    CLIENTCOUNTRY = Convert.ToString(DataGridView1("CLIENTCOUNTRY", i).Value)
+                    CLIENTPOSTCODE = Convert.ToString(DataGridView1("CLIENTPOSTCODE", i).Value)
+                    CLIENTPHONE = Convert.ToString(DataGridView1("CLIENTPHONE", i).Value)
+                    CLIENTFAX = Convert.ToString(DataGridView1("CLIENTFAX", i).Value)
+                    CLIENTEMAIL = Convert.ToString(DataGridView1("CLIENTEMAIL", i).Value)
+                    CONTACTNAME = Convert.ToString(DataGridView1("CONTACTNAME", i).Value)
+                    CONTACTPOSITION = Convert.ToString(DataGridView1("CONTACTPOSITION", i).Value)
+                    CONTACTNUMBER = Convert.ToString(DataGridView1("CONTACTNUMBER", i).Value)
                     With cmd
                         .Connection = con._cn 'Inserts the data into the database
                         .CommandType = CommandType.StoredProcedure
