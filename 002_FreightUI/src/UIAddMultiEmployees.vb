@@ -93,7 +93,7 @@ Public Class UIAddMultiEmployees
             End If
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "Something went wrong.", MessageBoxButtons.OK)
         Finally
             If MyConnection IsNot Nothing Then MyConnection.Close()
         End Try
@@ -112,32 +112,32 @@ Public Class UIAddMultiEmployees
                     ' Each name must match a header in the first row of Sheet1. A missing column
                     ' stops the import, and so does a cell that cannot convert to the field's
                     ' type. Rows already executed stay saved.
-                    IDNUMBER = DataGridView1("IDNUMBER", i).Value
-                    SURNAME = DataGridView1("SURNAME", i).Value
-                    FIRSTNAME = DataGridView1("FIRSTNAME", i).Value
-                    OTHERNAMES = DataGridView1("OTHERNAMES", i).Value
+                    IDNUMBER = Convert.ToString(DataGridView1("IDNUMBER", i).Value)
+                    SURNAME = Convert.ToString(DataGridView1("SURNAME", i).Value)
+                    FIRSTNAME = Convert.ToString(DataGridView1("FIRSTNAME", i).Value)
+                    OTHERNAMES = Convert.ToString(DataGridView1("OTHERNAMES", i).Value)
                     DATEOFEMPLOYMENT = DataGridView1("DATEOFEMPLOYMENT", i).Value
-                    POSITION = DataGridView1("POSITION", i).Value
-                    DEPARTMENT = DataGridView1("DEPARTMENT", i).Value
-                    QUALIFICATION = DataGridView1("QUALIFICATION", i).Value
-                    EMPLOYEMENTSTATUS = DataGridView1("EMPLOYEMENTSTATUS", i).Value
+                    POSITION = Convert.ToString(DataGridView1("POSITION", i).Value)
+                    DEPARTMENT = Convert.ToString(DataGridView1("DEPARTMENT", i).Value)
+                    QUALIFICATION = Convert.ToString(DataGridView1("QUALIFICATION", i).Value)
+                    EMPLOYEMENTSTATUS = Convert.ToString(DataGridView1("EMPLOYEMENTSTATUS", i).Value)
                     DATEOFBIRTH = DataGridView1("DATEOFBIRTH", i).Value
-                    NATIONALITY = DataGridView1("NATIONALITY", i).Value
-                    BANKACCOUNTS = DataGridView1("BANKACCOUNTS", i).Value
-                    BANKNAME = DataGridView1("BANKNAME", i).Value
-                    SSFNUMBER = DataGridView1("SSFNUMBER", i).Value
-                    MARITALSTATUS = DataGridView1("MARITALSTATUS", i).Value
-                    EMPLOYEETEL = DataGridView1("EMPLOYEETEL", i).Value
-                    NEXTOFKIN = DataGridView1("NEXTOFKIN", i).Value
+                    NATIONALITY = Convert.ToString(DataGridView1("NATIONALITY", i).Value)
+                    BANKACCOUNTS = Convert.ToString(DataGridView1("BANKACCOUNTS", i).Value)
+                    BANKNAME = Convert.ToString(DataGridView1("BANKNAME", i).Value)
+                    SSFNUMBER = Convert.ToString(DataGridView1("SSFNUMBER", i).Value)
+                    MARITALSTATUS = Convert.ToString(DataGridView1("MARITALSTATUS", i).Value)
+                    EMPLOYEETEL = Convert.ToString(DataGridView1("EMPLOYEETEL", i).Value)
+                    NEXTOFKIN = Convert.ToString(DataGridView1("NEXTOFKIN", i).Value)
                     ' The sheet's TELNUMBER column is the next-of-kin phone. The employee's own
                     ' number comes from EMPLOYEETEL.
-                    NextOfKinPhone = DataGridView1("TELNUMBER", i).Value
-                    EMAILADDRESS = DataGridView1("EMAILADDRESS", i).Value
-                    ADDRESS = DataGridView1("ADDRESS", i).Value
-                    CITY = DataGridView1("CITY", i).Value
-                    EMPLOYEELOCATION = DataGridView1("LOCATION", i).Value
-                    GENDER = DataGridView1("GENDER", i).Value
-                    EMPLOYMENTCLASSIFICATION = DataGridView1("EMPLOYMENTCLASSIFICATION", i).Value
+                    NextOfKinPhone = Convert.ToString(DataGridView1("TELNUMBER", i).Value)
+                    EMAILADDRESS = Convert.ToString(DataGridView1("EMAILADDRESS", i).Value)
+                    ADDRESS = Convert.ToString(DataGridView1("ADDRESS", i).Value)
+                    CITY = Convert.ToString(DataGridView1("CITY", i).Value)
+                    EMPLOYEELOCATION = Convert.ToString(DataGridView1("LOCATION", i).Value)
+                    GENDER = Convert.ToString(DataGridView1("GENDER", i).Value)
+                    EMPLOYMENTCLASSIFICATION = Convert.ToString(DataGridView1("EMPLOYMENTCLASSIFICATION", i).Value)
                     With cmd
                         .Connection = con._cn
                         .CommandType = CommandType.StoredProcedure
