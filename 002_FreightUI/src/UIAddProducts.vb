@@ -36,6 +36,10 @@ Public Class UIAddProducts
                 lblSaveResults.Text = "Save Successful"
                 If closeForm Then Close()
                 select_product()
+            Else
+                lblSaveResults.Text = "Save Unsuccessful"
+                worker.Start()
+                Return
             End If
             worker.Start()
             cleaner()
@@ -71,6 +75,13 @@ Public Class UIAddProducts
 
     Private Sub updateInfo()
         Dim editprod As New productold(0, "", "")
+        If txtProduct.Text = "" Then
+            lblSaveResults.Text = "Please enter product"
+            worker.Start()
+            ErrorProvider1.SetError(txtProduct, "Please enter product")
+            Return
+        End If
+        ErrorProvider1.SetError(txtProduct, "")
         ' lblId holds the id of the row last clicked, as text.
         editprod.productid = CInt(lblId.Text)
         editprod.name = txtProduct.Text
