@@ -65,10 +65,10 @@ Public Class UIAirShipment
                     .Parameters.AddWithValue("pQuery", qry)
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                ' Errors are caught and ignored, so a failed load leaves the table empty after the
+                ' Clear and the report shows no rows.
+                MySqlDataAdapter1.Fill(dsManagement.dtClearedByClientTotal30)
             End If
-            ' Errors are caught and ignored, so a failed load leaves the table empty after the
-            ' Clear and the report shows no rows.
-            MySqlDataAdapter1.Fill(dsManagement.dtClearedByClientTotal30)
         Catch ex As Exception
 
         Finally
@@ -104,8 +104,8 @@ Public Class UIAirShipment
                     .Parameters.AddWithValue("pQuery", qry)
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(dsManagement.dtClearedByDept)
             End If
-            MySqlDataAdapter1.Fill(dsManagement.dtClearedByDept)
         Catch ex As Exception
 
         Finally
@@ -140,8 +140,8 @@ Public Class UIAirShipment
                     .Parameters.AddWithValue("pQuery", qry)
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(dsManagement.dtAirByMonth)
             End If
-            MySqlDataAdapter1.Fill(dsManagement.dtAirByMonth)
         Catch ex As Exception
 
         Finally
@@ -156,7 +156,7 @@ Public Class UIAirShipment
         dateto = dtpCToDate.Value.Date
 
 
-        dsManagement.dtClearedByClient.Clear()
+        dsManagement.dtClearedByClient5.Clear()
         Try
 
 
@@ -172,8 +172,8 @@ Public Class UIAirShipment
                     .Parameters.AddWithValue("pQuery", qry)
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(dsManagement.dtClearedByClient5)
             End If
-            MySqlDataAdapter1.Fill(dsManagement.dtClearedByClient5)
         Catch ex As Exception
 
         Finally
@@ -209,8 +209,8 @@ Public Class UIAirShipment
                     .Parameters.AddWithValue("pQuery", qry)
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(dsManagement.dtAirByClient)
             End If
-            MySqlDataAdapter1.Fill(dsManagement.dtAirByClient)
         Catch ex As Exception
 
         Finally
@@ -244,8 +244,8 @@ Public Class UIAirShipment
                     .Parameters.AddWithValue("pQuery", qry)
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(dsManagement.dtVesselClient)
             End If
-            MySqlDataAdapter1.Fill(dsManagement.dtVesselClient)
         Catch ex As Exception
 
         Finally
@@ -420,10 +420,9 @@ Public Class UIAirShipment
                     .CommandType = CommandType.Text
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
-
+                dsFreight.dtCompanyDetails.Clear()
+                MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
             End If
-            dsFreight.dtCompanyDetails.Clear()
-            MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
 
         Catch ex As Exception
 
@@ -527,8 +526,8 @@ Public Class UIAirShipment
                     .Parameters.AddWithValue("pQuery", qry)
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(dsManagement.dtAirByQuarter)
             End If
-            MySqlDataAdapter1.Fill(dsManagement.dtAirByQuarter)
         Catch ex As Exception
 
         Finally
@@ -565,8 +564,8 @@ Public Class UIAirShipment
                     .Parameters.AddWithValue("pQuery", qry)
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(dsManagement.dtAirByQuarter)
             End If
-            MySqlDataAdapter1.Fill(dsManagement.dtAirByQuarter)
         Catch ex As Exception
 
         Finally
