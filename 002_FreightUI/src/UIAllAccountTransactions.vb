@@ -85,8 +85,8 @@ Public Class UIAllAccountTransactions
                 ' MySqlDataAdapter1 is shared by every loader on both tabs. Each one swaps in its
                 ' own SelectCommand just before filling, so two loaders must never run at once.
                 MySqlDataAdapter1.SelectCommand = mycomm
+                MySqlDataAdapter1.Fill(dsReports.dtBankTransactions)
             End If
-            MySqlDataAdapter1.Fill(dsReports.dtBankTransactions)
         Catch ex As Exception
 
         Finally
@@ -114,7 +114,7 @@ Public Class UIAllAccountTransactions
                 End With
                 MySqlDataAdapter1.SelectCommand = mycomm
             End If
-            MySqlDataAdapter1.FillAsync(dsReports.dtDetailedTransactions)
+            MySqlDataAdapter1.Fill(dsReports.dtDetailedTransactions)
         Catch ex As Exception
 
         Finally
@@ -257,6 +257,7 @@ Public Class UIAllAccountTransactions
                 End With
                 MySqlDataAdapter1.SelectCommand = mycomm
             End If
+            dsReports.dtCompanyDetails.Clear()
             MySqlDataAdapter1.Fill(dsReports.dtCompanyDetails)
         Catch ex As Exception
 
@@ -404,7 +405,7 @@ dsReports.Tables("dtTitle").Columns(0)
     Private Sub btnClientReport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClientReport.Click
         myTitle = ""
         Me.companydetails()
-        Me.Dates()
+        Me.DatesClient()
         ' The item-level id takes precedence when both are set. If neither id is above 0, no
         ' loader runs and dtBankTransactions keeps the last run's rows.
         If AccItemIDClient > 0 Then
@@ -422,6 +423,20 @@ dsReports.Tables("dtTitle").Columns(0)
         End If
         TitlesClient()
         ReportViewer2.RefreshReport()
+    End Sub
+    ''' <summary>
+    ''' Writes the client tab's from/to row that the client report reads as dsInvoice_dtDates.
+    ''' </summary>
+    Private Sub DatesClient()
+        Try
+            dsInvoice.dtDates.Clear()
+            Dim row As DataRow = dsInvoice.Tables("dtDates").NewRow
+            row.Item("datefrom") = dtpClientfrom.Value.Date
+            row.Item("dateto") = dtpClientto.Value.Date
+            dsInvoice.dtDates.Rows.Add(row)
+        Catch ex As Exception
+
+        End Try
     End Sub
     Private Sub cboClientDate_SelectionChangeCommitted(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboClientDate.SelectionChangeCommitted
         If cboClientDate.Text = "Today" Then
