@@ -41,7 +41,7 @@ Public Class UIArrivalNotice
             cboHseBL.ValueMember = "norrarixid"
             Cursor = Cursors.Default
         Catch ex As Exception
-
+            Cursor = Cursors.Default
         End Try
     End Sub
 
@@ -63,6 +63,7 @@ Public Class UIArrivalNotice
                         myhouse = myhousez
                         mycontainer = myhouse.oceanmaster.containernumber
                         myhseid = myhousez.norrarixid
+                        hseBL = myhousez.billoflading
                     Next
                     cboHseBL.DisplayMember = "housecombo"
                     cboHseBL.ValueMember = "norrarixid"
@@ -72,6 +73,7 @@ Public Class UIArrivalNotice
                     myinvoice1.norrarix = myhouse
                     myclientid = myClient1.clientid
                     ShowReport()
+                    ReportViewer2.RefreshReport()
                 End If
             End If
 
@@ -95,10 +97,10 @@ Public Class UIArrivalNotice
                 ' MySqlDataAdapter1 is shared by all three fills, so each one sets its own
                 ' SelectCommand right before its Fill.
                 MySqlDataAdapter1.SelectCommand = sqlcmd
+                MySqlDataAdapter1.Fill(DsSolutionReport.dtDeliveryNote)
             End If
-            MySqlDataAdapter1.Fill(DsSolutionReport.dtDeliveryNote)
         Catch ex As Exception
-
+            MessageBox.Show("Error loading arrival notice: " & ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             If sqlcmd.Connection IsNot Nothing Then sqlcmd.Connection.Close()
             sqlcmd.Dispose()
@@ -175,7 +177,11 @@ Public Class UIArrivalNotice
             If hseBL.Length > 3 Then
                 ShowReport()
             Else
-                hseBL = cboHseBL.Text
+                If TypeOf cboHseBL.SelectedItem Is norrarix Then
+                    hseBL = CType(cboHseBL.SelectedItem, norrarix).billoflading
+                Else
+                    hseBL = cboHseBL.Text
+                End If
                 ShowReport()
             End If
             hseBL = ""
@@ -208,11 +214,15 @@ Public Class UIArrivalNotice
     Private Function GenerateReport() As Byte()
         Try
             ' hseBL is cleared after every render, so a later render without a new selection falls
-            ' back to cboHseBL.Text, which then holds the combo's display text.
+            ' back to the selected item's B/L, or to cboHseBL.Text when nothing is selected.
             If hseBL.Length > 3 Then
                 ShowReport()
             Else
-                hseBL = cboHseBL.Text
+                If TypeOf cboHseBL.SelectedItem Is norrarix Then
+                    hseBL = CType(cboHseBL.SelectedItem, norrarix).billoflading
+                Else
+                    hseBL = cboHseBL.Text
+                End If
                 ShowReport()
             End If
 
