@@ -92,8 +92,8 @@ Public Class UIBLEntrySummary
     Sub fillDT()
         'dtBLJobSummaryInitial
         Try
-            ' The table is cleared before connecting. If anything fails, the exception is
-            ' swallowed, the table stays empty, and RefreshReport below still runs.
+            ' The table is cleared before connecting. If anything fails, the error is shown,
+            ' the table stays empty, and RefreshReport below still runs.
             Me.dsFreight.dtBLJobSummaryInitial.Clear()
             If mycon.connect = True Then
                 With _cm
@@ -110,11 +110,11 @@ Public Class UIBLEntrySummary
 
                 End With
                 Me.MySqlDataAdapter1.SelectCommand = _cm
+                Me.MySqlDataAdapter1.Fill(Me.dsFreight.dtBLJobSummaryInitial)
             End If
 
-            Me.MySqlDataAdapter1.Fill(Me.dsFreight.dtBLJobSummaryInitial)
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             ' _cm is one command shared by every fill method, so its parameters are cleared here;
             ' otherwise the next call would add a second pdatefrom, pdateto and pClientID to the
