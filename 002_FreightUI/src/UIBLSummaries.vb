@@ -120,13 +120,12 @@ Public Class UIBLSummaries
 
                 End With
                 MySqlDataAdapter1.SelectCommand = _cm
-
+                MySqlDataAdapter1.Fill(dsFreight.dtBLJobSummary)
             End If
 
-            MySqlDataAdapter1.Fill(dsFreight.dtBLJobSummary)
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             ' Parameters are cleared so the next fill on the shared command does not send leftover
             ' parameters.
