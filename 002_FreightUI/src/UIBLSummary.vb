@@ -15,6 +15,8 @@ Public Class UIBLSummary
         InitializeComponent()
         bol = bl
         txtBL.Text = bl
+        Dim mobl As New LansaVex.norrarix
+        ohid = mobl.selecthouseid(bol)
         report()
     End Sub
 
@@ -32,11 +34,12 @@ Public Class UIBLSummary
                 End With
 
                 MySqlDataAdapter1.SelectCommand = _cm
+                Me.dsFreight.dtCompanyDetails.Clear()
+                MySqlDataAdapter1.Fill(Me.dsFreight.dtCompanyDetails)
             End If
 
-            Me.dsFreight.dtCompanyDetails.Clear()
-            MySqlDataAdapter1.Fill(Me.dsFreight.dtCompanyDetails)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
             _cm.Dispose()
@@ -56,10 +59,11 @@ Public Class UIBLSummary
                 End With
 
                 MySqlDataAdapter1.SelectCommand = _cm
+                MySqlDataAdapter1.Fill(Me.dsFreight.dtBLJobSummary)
             End If
 
-            MySqlDataAdapter1.Fill(Me.dsFreight.dtBLJobSummary)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             ' _cm is shared by every fill, so its parameters are cleared here or the next query
             ' would inherit them.
@@ -80,10 +84,11 @@ Public Class UIBLSummary
                     .Parameters.AddWithValue("pnorrarixid", ohid)
                 End With
                 MySqlDataAdapter1.SelectCommand = _cm
+                MySqlDataAdapter1.Fill(Me.DsTracking.BLTracking)
             End If
 
-            MySqlDataAdapter1.Fill(Me.DsTracking.BLTracking)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             _cm.Parameters.Clear()
             If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
@@ -102,10 +107,11 @@ Public Class UIBLSummary
                 End With
 
                 MySqlDataAdapter1.SelectCommand = _cm
+                MySqlDataAdapter1.Fill(Me.dsFreight.dtBLInvoice)
             End If
 
-            MySqlDataAdapter1.Fill(Me.dsFreight.dtBLInvoice)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             _cm.Parameters.Clear()
             If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
