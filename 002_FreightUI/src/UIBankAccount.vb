@@ -53,9 +53,10 @@ Public Class UIBankAccount
                     .Parameters.AddWithValue("pbankid", bnkid)
                 End With
                 MySqlDataAdapter1.SelectCommand = sqlcmd
+                Me.MySqlDataAdapter1.Fill(Me.dsReports.dtBankAccount)
             End If
-            Me.MySqlDataAdapter1.Fill(Me.dsReports.dtBankAccount)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             If sqlcmd.Connection IsNot Nothing Then sqlcmd.Connection.Close()
             sqlcmd.Dispose()
@@ -103,6 +104,7 @@ Public Class UIBankAccount
                 End With
             End If
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             If sqlcmd.Connection IsNot Nothing Then sqlcmd.Connection.Close()
             sqlcmd.Dispose()
