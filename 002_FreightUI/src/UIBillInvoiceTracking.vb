@@ -56,6 +56,7 @@ Public Class UIBillInvoiceTracking
     Private Sub companydetails()
         Dim cm As New MySqlCommand
         Try
+            dsFreight.dtCompanyDetails.Clear()
             If mycon.connect Then
                 With cm
                     .Connection = mycon._cn
@@ -63,10 +64,10 @@ Public Class UIBillInvoiceTracking
                     .CommandType = CommandType.Text
                 End With
                 MySqlDataAdapter1.SelectCommand = cm
+                MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
             End If
-            dsFreight.dtCompanyDetails.Clear()
-            MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             If cm.Connection IsNot Nothing Then cm.Connection.Close()
             cm.Dispose()
@@ -556,11 +557,10 @@ Public Class UIBillInvoiceTracking
         rvwrInitial.RefreshReport()
     End Sub
     ''' <summary>
-    ''' report() does not wait for this Async Sub. Control returns to report() at the Await, so
-    ''' fillInvoiceDT starts before this fill has finished. rvwrInitial is refreshed only once the
-    ''' fill completes.
+    ''' This fill runs to completion before report() moves on to fillInvoiceDT. rvwrInitial is
+    ''' refreshed only once the fill completes.
     ''' </summary>
-    Async Sub fillDT()
+    Sub fillDT()
         Try
             dsTracking.dtInvoiceTracking.Clear()
             If mycon.connect Then
@@ -576,7 +576,7 @@ Public Class UIBillInvoiceTracking
                 End With
                 MySqlDataAdapter1.SelectCommand = _cm
             End If
-            Await MySqlDataAdapter1.FillAsync(dsTracking.dtInvoiceTracking)
+            MySqlDataAdapter1.Fill(dsTracking.dtInvoiceTracking)
         Catch ex As Exception
         Finally
             _cm.Parameters.Clear()
