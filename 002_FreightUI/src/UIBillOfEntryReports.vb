@@ -215,11 +215,11 @@ Public Class UIBillOfEntryReports
                     .Parameters.AddWithValue("pdateto", dtpto.Value.Date)
                 End With
                 Me.MySqlDataAdapter1.SelectCommand = _cm
-
+                Me.MySqlDataAdapter1.Fill(dsTracking.dtBOELevel1)
             End If
-            Me.MySqlDataAdapter1.Fill(dsTracking.dtBOELevel1)
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
 
             _cm.Parameters.Clear()
@@ -269,11 +269,11 @@ Public Class UIBillOfEntryReports
                 End With
 
                 Me.MySqlDataAdapter1.SelectCommand = _cm
+                Me.MySqlDataAdapter1.Fill(dsNorrarix.dtConsoReportsSum)
             End If
 
-            Me.MySqlDataAdapter1.Fill(dsNorrarix.dtConsoReportsSum)
-
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
 
             _cm.Parameters.Clear()
