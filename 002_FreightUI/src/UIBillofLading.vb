@@ -34,7 +34,7 @@ Public Class UIBillofLading
     ''' data.
     ''' </summary>
     Private Sub report()
-        fillHouseDT(myhseid, mbl)
+        fillHouseDT(myhseid, mycontainer)
         fillMasterDT(myclientid, mbl)
         companydetails()
         ReportViewer1.RefreshReport()
@@ -57,9 +57,10 @@ Public Class UIBillofLading
                 ' and each call replaces its SelectCommand, so these calls must run one after
                 ' another.
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(dsOtherExpenses.dthouseBOL)
             End If
-            MySqlDataAdapter1.Fill(dsOtherExpenses.dthouseBOL)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
@@ -68,7 +69,7 @@ Public Class UIBillofLading
     Sub fillfreightAt(_clientid As Integer, _cont As String)
         Dim cmd As New MySqlCommand
         Try
-            dsOtherExpenses.dthouseBOL.Clear()
+            dsOtherExpenses.dtFreightPayableAt.Clear()
             If mycon.connect Then
                 With cmd
                     .Connection = mycon._cn
@@ -150,6 +151,7 @@ Public Class UIBillofLading
             cboHseBL.ValueMember = "norrarixid"
             Me.Cursor = Cursors.Default
         Catch ex As Exception
+            Me.Cursor = Cursors.Default
         End Try
     End Sub
     Private Sub selectBillLadingContainer()
@@ -252,6 +254,7 @@ Public Class UIBillofLading
                 ' the report stay unchanged.
                 If hselist.Count = 1 Then
                     Cursor.Current = Cursors.WaitCursor
+                    cboHseBL.Items.Clear()
                     For Each myhse As norrarix In hselist
                         cboHseBL.Items.Add(myhse)
                         ' The text shows the bill and the consignee, for example "BL123  ( Name
