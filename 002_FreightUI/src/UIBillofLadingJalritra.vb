@@ -268,6 +268,8 @@ Public Class UIBillofLadingJalritra
             Me.Cursor = Cursors.Default
         Catch ex As Exception
 
+        Finally
+            Me.Cursor = Cursors.Default
         End Try
 
 
@@ -342,6 +344,7 @@ Public Class UIBillofLadingJalritra
 
                     Dim myh As LansaVex.norrarix
 
+                    Me.cboHseBL.Items.Clear()
                     For Each myh In preport
                         Me.cboHseBL.Items.Add(myh)
                         ' With a single match this loop runs once, and the box shows "bill  (
