@@ -55,9 +55,10 @@ Public Class UIBillofLadingLogo
                     .Parameters.AddWithValue("pcontainernumber", _cont)
                 End With
                 Me.MySqlDataAdapter1.SelectCommand = mycmd
+                Me.MySqlDataAdapter1.Fill(Me.dsOtherExpenses.dthouseBOL)
             End If
-            Me.MySqlDataAdapter1.Fill(Me.dsOtherExpenses.dthouseBOL)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             If mycmd.Connection IsNot Nothing Then mycmd.Connection.Close()
             mycmd.Dispose()
@@ -152,7 +153,7 @@ Public Class UIBillofLadingLogo
     Private Sub companydetails()
         Dim mycmd As New MySql.Data.MySqlClient.MySqlCommand
         Try
-
+            Me.dsFreight.dtCompanyDetails.Clear()
             If Me.mycon.connect Then
                 With mycmd
                     .Connection = Me.mycon._cn
@@ -197,6 +198,7 @@ Public Class UIBillofLadingLogo
             Me.cboHseBL.ValueMember = "norrarixid"
             Me.Cursor = Cursors.Default
         Catch ex As Exception
+            Me.Cursor = Cursors.Default
         End Try
     End Sub
 
@@ -223,6 +225,7 @@ Public Class UIBillofLadingLogo
             Me.cboHseBL.ValueMember = "norrarixid"
             Me.Cursor = Cursors.Default
         Catch ex As Exception
+            Me.Cursor = Cursors.Default
         End Try
     End Sub
 
@@ -266,6 +269,7 @@ Public Class UIBillofLadingLogo
                 If myhselist.Count = 1 Then
 
                     Cursor.Current = Cursors.WaitCursor
+                    Me.cboHseBL.Items.Clear()
                     For Each x As norrarix In myhselist
 
                         Me.cboHseBL.Items.Add(x)
