@@ -73,12 +73,12 @@ Public Class UIBookingContainersRpt
                 ' MySqlDataAdapter1 is shared by every load, so each method sets SelectCommand
                 ' before its own Fill.
                 MySqlDataAdapter1.SelectCommand = ComSelect
+                ' The table is not cleared first, so a second call would append rows. This runs only
+                ' from Load.
+                MySqlDataAdapter1.Fill(DsContainers.dtBookingContainers)
             End If
-            ' The table is not cleared first, so a second call would append rows. This runs only
-            ' from Load.
-            MySqlDataAdapter1.Fill(DsContainers.dtBookingContainers)
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             If ComSelect.Connection IsNot Nothing Then ComSelect.Connection.Close()
             ComSelect.Dispose()
@@ -216,7 +216,11 @@ Public Class UIBookingContainersRpt
         ' whatever bookings are marked at that moment. Bookings are marked first, the report is
         ' loaded and refreshed, and only then are they unmarked.
         InOut = True
-        SetPrintList()
+        If Not SetPrintList() Then
+            InOut = False
+            SetPrintList()
+            Return
+        End If
         companyDetails()
         loadContainerPrintList()
         ReportViewer2.RefreshReport()
@@ -237,11 +241,11 @@ Public Class UIBookingContainersRpt
                     .CommandType = CommandType.StoredProcedure
                 End With
                 MySqlDataAdapter1.SelectCommand = ComSelect
+                MySqlDataAdapter1.Fill(DsContainers.dtContainersForPermit)
             End If
-            MySqlDataAdapter1.Fill(DsContainers.dtContainersForPermit)
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             If ComSelect.Connection IsNot Nothing Then ComSelect.Connection.Close()
             ComSelect.Dispose()
