@@ -26,11 +26,12 @@ Public Class UICashFlowStatement
                     .CommandType = CommandType.Text
                 End With
                 ' The form's single adapter is shared by every loader. Its SelectCommand is
-                ' replaced before each Fill, so Fill runs whichever command was set last.
+                ' replaced before each Fill, and Fill runs only after connect succeeds.
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(Me.DsReports.dtCompanyDetails)
             End If
-            MySqlDataAdapter1.Fill(Me.DsReports.dtCompanyDetails)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             ' This closes the shared connection, and the next loader reopens it through
             ' mycon.connect.
@@ -52,8 +53,8 @@ Public Class UICashFlowStatement
                     .CommandType = CommandType.StoredProcedure
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(Me.DsReports.dtBalanceSheetAssets)
             End If
-            MySqlDataAdapter1.Fill(Me.DsReports.dtBalanceSheetAssets)
         Catch ex As Exception
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
@@ -76,8 +77,8 @@ Public Class UICashFlowStatement
                     .Parameters.AddWithValue("pdate2", dtpto.Value.Date)
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(Me.DsReports.dtBalanceSheetAssets)
             End If
-            MySqlDataAdapter1.Fill(Me.DsReports.dtBalanceSheetAssets)
         Catch ex As Exception
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
@@ -97,8 +98,8 @@ Public Class UICashFlowStatement
                     .CommandType = CommandType.StoredProcedure
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(Me.DsReports.dtBalanceSheetLiability)
             End If
-            MySqlDataAdapter1.Fill(Me.DsReports.dtBalanceSheetLiability)
         Catch ex As Exception
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
@@ -120,8 +121,8 @@ Public Class UICashFlowStatement
                     .Parameters.AddWithValue("pdate2", dtpto.Value.Date)
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(Me.DsReports.dtBalanceSheetLiability)
             End If
-            MySqlDataAdapter1.Fill(Me.DsReports.dtBalanceSheetLiability)
         Catch ex As Exception
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
@@ -163,8 +164,8 @@ Public Class UICashFlowStatement
                     .CommandType = CommandType.StoredProcedure
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(Me.DsReports.dtAccountingPeriod)
             End If
-            MySqlDataAdapter1.Fill(Me.DsReports.dtAccountingPeriod)
         Catch ex As Exception
 
         Finally
@@ -175,8 +176,8 @@ Public Class UICashFlowStatement
 
     ''' <summary>
     ''' company and Dates run first so the report headers have their tables, and the viewers refresh
-    ''' only after every table is filled. Errors in any step are swallowed, and the steps after it
-    ''' do not run.
+    ''' only after every table is filled. Each loader shows its own error, and the steps after it
+    ''' still run.
     ''' </summary>
     Private Sub ReportDate()
         Try
@@ -209,9 +210,10 @@ Public Class UICashFlowStatement
                     .Parameters.AddWithValue("pDateTo", dtpto.Value.Date)
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(Me.DsReports.dtBalanceSheetProfit)
             End If
-            MySqlDataAdapter1.Fill(Me.DsReports.dtBalanceSheetProfit)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
@@ -234,9 +236,10 @@ Public Class UICashFlowStatement
                     .Parameters.AddWithValue("pDateTo", dtpto.Value.Date)
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(Me.DsReports.dtCashFlowReceivables)
             End If
-            MySqlDataAdapter1.Fill(Me.DsReports.dtCashFlowReceivables)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
@@ -259,8 +262,8 @@ Public Class UICashFlowStatement
                     .Parameters.AddWithValue("pDateTo", dtpto.Value.Date)
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(Me.DsReports.dtCashFlowInventory)
             End If
-            MySqlDataAdapter1.Fill(Me.DsReports.dtCashFlowInventory)
         Catch ex As Exception
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
@@ -284,9 +287,10 @@ Public Class UICashFlowStatement
                     .Parameters.AddWithValue("pDateTo", dtpto.Value.Date)
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(Me.DsReports.dtCashFlowNonCash)
             End If
-            MySqlDataAdapter1.Fill(Me.DsReports.dtCashFlowNonCash)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
@@ -309,9 +313,10 @@ Public Class UICashFlowStatement
                     .Parameters.AddWithValue("pDateTo", dtpto.Value.Date)
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(Me.DsReports.dtCashFlowPayables)
             End If
-            MySqlDataAdapter1.Fill(Me.DsReports.dtCashFlowPayables)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
@@ -483,9 +488,10 @@ Public Class UICashFlowStatement
                     .Parameters.AddWithValue("pdateto", dtpto.Value.Date)
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(Me.DsReports.dtBankTransactions)
             End If
-            MySqlDataAdapter1.Fill(Me.DsReports.dtBankTransactions)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
