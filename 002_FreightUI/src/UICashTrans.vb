@@ -32,10 +32,10 @@ Public Class UICashTrans
                 End With
 
                 MySqlDataAdapter1.SelectCommand = mycommand
+                Me.MySqlDataAdapter1.Fill(Me.dsReports.dtBankTransactions)
             End If
-            Me.MySqlDataAdapter1.Fill(Me.dsReports.dtBankTransactions)
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             mycommand.Dispose()
@@ -59,9 +59,9 @@ Public Class UICashTrans
                 MySqlDataAdapter1.SelectCommand = mycommand
             End If
             Me.dsReports.dtCompanyDetails.Clear()
-            Me.MySqlDataAdapter1.Fill(Me.dsReports.dtCompanyDetails)
+            If mycommand.Connection IsNot Nothing Then Me.MySqlDataAdapter1.Fill(Me.dsReports.dtCompanyDetails)
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             mycommand.Dispose()
