@@ -75,9 +75,10 @@ Public Class UICashTransactions
                 ' The one adapter is shared by every loader, so each sets its own SelectCommand
                 ' just before Fill.
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(dsReports.dtBankTransactions)
             End If
-            MySqlDataAdapter1.Fill(dsReports.dtBankTransactions)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             ' Each loader closes the connection when done and reconnects through mycon.connect on
             ' the next load.
