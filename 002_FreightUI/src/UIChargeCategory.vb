@@ -17,6 +17,10 @@ Public Class UIChargeCategory
         If category.addChargeCategory() = True Then
             lblSaveResults.Text = "Save Successful"
 
+        Else
+            lblSaveResults.Text = "Save Unsuccessful"
+            worker.Start()
+            Exit Sub
         End If
 
         worker.Start()
@@ -64,6 +68,14 @@ Public Class UIChargeCategory
     End Sub
 
     Private Sub updateInfo()
+        If txtChargeCategory.Text = "" Then
+            lblSaveResults.Text = "Please enter category name"
+            worker.Start()
+            ErrorProvider1.SetError(txtChargeCategory, "Please enter category")
+            Exit Sub
+        End If
+        ErrorProvider1.SetError(txtChargeCategory, "")
+
         Dim category As New ChargeCategory(0, "")
         ' lblId holds the id of the last clicked row and starts as "0".
         category.ChargeCategoryid = CInt(lblId.Text())
