@@ -3,7 +3,7 @@ Public Class UIChargeExtraDescription
 
     Private Sub myerrors()
         'validate data
-        If Me.txtChargeExtraDescription.Text = "" Then
+        If Me.txtChargeExtraDescription.Text.Trim = "" Then
             ErrorProvider1.SetError(Me.txtChargeExtraDescription, "Please enter Extra Description")
 
         Else
@@ -16,7 +16,7 @@ Public Class UIChargeExtraDescription
 
     Private Sub saveInfo()
         myerrors()
-        If Me.txtChargeExtraDescription.Text = "" Then
+        If Me.txtChargeExtraDescription.Text.Trim = "" Then
             Me.lblSaveResults.Text = "Please Enter Extra Description"
             Exit Sub
         End If
@@ -71,7 +71,7 @@ Public Class UIChargeExtraDescription
 
     Private Sub updateInfo()
         myerrors()
-        If Me.txtChargeExtraDescription.Text = "" Then
+        If Me.txtChargeExtraDescription.Text.Trim = "" Then
             Me.lblSaveResults.Text = "Please Enter Extra Description"
             Exit Sub
         End If
