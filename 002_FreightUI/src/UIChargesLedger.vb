@@ -57,6 +57,7 @@ Public Class UIChargesLedger
             End If
             MySqlDataAdapter1.Fill(dsReports.dtChargesLedger)
         Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
             ' Connection is only set once connect succeeded, hence the Nothing check.
             If mycmd.Connection IsNot Nothing Then mycmd.Connection.Close()
@@ -95,6 +96,7 @@ Public Class UIChargesLedger
                 End With
                 MySqlDataAdapter1.SelectCommand = mycmd
             End If
+            dsFreight.dtCurrency.Clear()
             MySqlDataAdapter1.Fill(dsFreight.dtCurrency)
         Catch ex As Exception
         Finally
