@@ -27,10 +27,12 @@ Public Class UIClientBillsByPeriod
         ' This call is required by the designer.
         InitializeComponent()
 
-        ' Only the date part is kept, but report() overwrites both fields from the pickers on
-        ' every refresh.
+        ' Only the date part is kept; the pickers are set too, since report() overwrites both
+        ' fields from the pickers on every refresh.
         datefrom = fromdate.Date
         dateto = todate.Date
+        dtpfrom.Value = datefrom
+        dtpto.Value = dateto
         ' Add any initialization after the InitializeComponent() call.
 
     End Sub
@@ -212,6 +214,7 @@ Public Class UIClientBillsByPeriod
             End If
             MySqlDataAdapter1.Fill(dsInvoice.dtOpenInvoices)
         Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
             If sqlcomm.Connection IsNot Nothing Then sqlcomm.Connection.Close()
             sqlcomm.Dispose()
@@ -234,6 +237,7 @@ Public Class UIClientBillsByPeriod
             End If
             MySqlDataAdapter1.Fill(dsInvoice.dtOpenInvoicesDetails)
         Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
             If sqlcomm.Connection IsNot Nothing Then sqlcomm.Connection.Close()
             sqlcomm.Dispose()
@@ -251,6 +255,7 @@ Public Class UIClientBillsByPeriod
                 End With
                 MySqlDataAdapter1.SelectCommand = sqlcomm
             End If
+            dsFreight.dtCurrency.Clear()
             MySqlDataAdapter1.Fill(dsFreight.dtCurrency)
         Catch ex As Exception
         Finally
