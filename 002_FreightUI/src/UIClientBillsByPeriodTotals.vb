@@ -194,8 +194,8 @@ Public Class UIClientBillsByPeriodTotals
                 ' The one adapter is shared by every fill, so each fill sets its own SelectCommand
                 ' just before Fill.
                 MySqlDataAdapter1.SelectCommand = MySqlSelectCom
+                MySqlDataAdapter1.Fill(DsReports.ClientBills)
             End If
-            MySqlDataAdapter1.Fill(DsReports.ClientBills)
         Catch ex As Exception
 
         Finally
@@ -284,6 +284,7 @@ Public Class UIClientBillsByPeriodTotals
         ' in both report headers.
         Dates()
         fillDT()
+        fillDTDetails()
         ReportViewer1.RefreshReport()
         ReportViewer2.RefreshReport()
     End Sub
