@@ -62,6 +62,7 @@ Public Class UIClientDebitNote
 
             MySqlDataAdapter1.Fill(dsFreight.dtCurrency)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
 
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
@@ -196,6 +197,7 @@ Public Class UIClientDebitNote
 
             MySqlDataAdapter1.Fill(dsInvoiceDetail.dtClientDebitNote)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
 
         Finally
 
