@@ -202,6 +202,7 @@ Public Class UIClientInvoicesByPeriod
             End If
             MySqlDataAdapter1.Fill(dsInvoice.dtOpenInvoices)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
 
         Finally
             ' Each loader closes the shared connection, and the next one reopens it through
@@ -228,6 +229,7 @@ Public Class UIClientInvoicesByPeriod
             End If
             MySqlDataAdapter1.Fill(dsInvoice.dtOpenInvoicesDetails)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
 
         Finally
             If command.Connection IsNot Nothing Then command.Connection.Close()
