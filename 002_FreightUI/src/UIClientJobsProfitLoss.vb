@@ -102,9 +102,10 @@ Public Class UIClientJobsProfitLoss
                 ' MySqlDataAdapter1 is shared by every loader, and each one swaps in its own
                 ' SelectCommand, so these loads must run one after another.
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(Me.DsSolutionReport.dtClientJobsProfitLoss)
             End If
-            MySqlDataAdapter1.Fill(Me.DsSolutionReport.dtClientJobsProfitLoss)
         Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
