@@ -91,11 +91,12 @@ Public Class UIClientListLastDateCleared
                 ' The one adapter is shared by every loader here, so each must set its own
                 ' SelectCommand before filling.
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(DsReports.dtClients1)
             End If
-            MySqlDataAdapter1.Fill(DsReports.dtClients1)
 
         Catch ex As Exception
             'failed to load data
+            MsgBox(ex.Message)
 
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
