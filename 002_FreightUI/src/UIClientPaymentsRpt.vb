@@ -56,12 +56,11 @@ Public Class UIClientPaymentsRpt
                 ' One adapter serves every loader, and each loader replaces its SelectCommand
                 ' before calling Fill.
                 MySqlDataAdapter1.SelectCommand = mysqlcmd
+                MySqlDataAdapter1.Fill(dsReports.dtClientPayments)
             End If
 
-            MySqlDataAdapter1.Fill(dsReports.dtClientPayments)
-
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         Finally
             If mysqlcmd.Connection IsNot Nothing Then mysqlcmd.Connection.Close()
             mysqlcmd.Dispose()
