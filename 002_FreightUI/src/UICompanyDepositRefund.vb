@@ -25,8 +25,8 @@ Public Class UICompanyDepositRefund
                 ' One adapter serves every loader, so each one sets its own SelectCommand just
                 ' before it fills.
                 Me.MySqlDataAdapter1.SelectCommand = mycomm
+                Me.MySqlDataAdapter1.Fill(Me.dsReports.dtCompanyShipLineDeposits)
             End If
-            Me.MySqlDataAdapter1.Fill(Me.dsReports.dtCompanyShipLineDeposits)
         Catch ex As Exception
 
         Finally
@@ -81,11 +81,11 @@ Public Class UICompanyDepositRefund
                     .CommandType = CommandType.Text
                 End With
                 Me.MySqlDataAdapter1.SelectCommand = mycomm
+                Me.dsFreight.dtCompanyDetails.Clear()
+                Me.MySqlDataAdapter1.Fill(Me.dsFreight.dtCompanyDetails)
             End If
-            Me.dsFreight.dtCompanyDetails.Clear()
-            Me.MySqlDataAdapter1.Fill(Me.dsFreight.dtCompanyDetails)
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             If mycomm.Connection IsNot Nothing Then mycomm.Connection.Close()
             mycomm.Dispose()
