@@ -63,11 +63,11 @@ Public Class UICompanyExpensesReport
 
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                dsReports.dtCompanyDetails.Clear()
+                MySqlDataAdapter1.Fill(dsReports.dtCompanyDetails)
             End If
-            dsReports.dtCompanyDetails.Clear()
-            MySqlDataAdapter1.Fill(dsReports.dtCompanyDetails)
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
@@ -229,9 +229,23 @@ Public Class UICompanyExpensesReport
     Private Sub btnClientReport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClientReport.Click
         myTitle = ""
         companydetails()
-        Dates()
+        DatesClient()
         TitlesClient()
         ReportViewer2.RefreshReport()
+    End Sub
+    ''' <summary>
+    ''' Writes the client tab's from/to row that the client report reads as dsInvoice_dtDates.
+    ''' </summary>
+    Private Sub DatesClient()
+        Try
+            dsInvoice.dtDates.Clear()
+            Dim row As DataRow = dsInvoice.Tables("dtDates").NewRow
+            row.Item("datefrom") = dtpClientfrom.Value.Date
+            row.Item("dateto") = dtpClientto.Value.Date
+            dsInvoice.dtDates.Rows.Add(row)
+        Catch ex As Exception
+
+        End Try
     End Sub
     Private Sub cboClientDate_SelectionChangeCommitted(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboClientDate.SelectionChangeCommitted
         Dim thismonth As Integer
