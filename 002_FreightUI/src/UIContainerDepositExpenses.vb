@@ -22,10 +22,10 @@ Public Class UIContainerDepositExpenses
                 ' Every load reuses MySqlDataAdapter1 and replaces its SelectCommand, so the loads
                 ' must run one at a time.
                 MySqlDataAdapter1.SelectCommand = mycom
+                MySqlDataAdapter1.Fill(dsFreight.dtContainerDeposit)
             End If
-            MySqlDataAdapter1.Fill(dsFreight.dtContainerDeposit)
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             ' Closes the connection after every load; the next load reconnects through
             ' mycon.connect.
@@ -34,7 +34,7 @@ Public Class UIContainerDepositExpenses
         End Try
     End Sub
     ''' <summary>
-    ''' Clears dtCompanyDetails before filling. currency, below, does not clear dtCurrency.
+    ''' Clears dtCompanyDetails before filling, as currency, below, clears dtCurrency.
     ''' </summary>
     private sub companydetails()
         Dim mycom As New MySqlCommand
@@ -59,6 +59,7 @@ Public Class UIContainerDepositExpenses
     end sub
     Public Sub currency()
         Dim mycom As New MySqlCommand
+        dsFreight.dtCurrency.Clear()
         Try
             If mycon.connect Then
                 With mycom
@@ -90,8 +91,8 @@ Public Class UIContainerDepositExpenses
                     .Parameters.AddWithValue("pcontainernumber", Me.txtContainerNumber.Text)
                 End With
                 MySqlDataAdapter1.SelectCommand = mycom
+                MySqlDataAdapter1.Fill(dsFreight.dtContainerDepositExp)
             End If
-            MySqlDataAdapter1.Fill(dsFreight.dtContainerDepositExp)
         Catch ex As Exception
 
         Finally
