@@ -86,10 +86,10 @@ Public Class UIContainerExpenses
                 ' One adapter is shared by all queries, and its SelectCommand is replaced before
                 ' each Fill.
                 MySqlDataAdapter1.SelectCommand = mycmd
+                MySqlDataAdapter1.Fill(Me.dsInvoice.dtExpensesSummary)
             End If
-            MySqlDataAdapter1.Fill(Me.dsInvoice.dtExpensesSummary)
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             ' The shared connection is closed after every query, so each query reconnects through
             ' mycon.connect.
@@ -160,11 +160,11 @@ Public Class UIContainerExpenses
                     .CommandType = CommandType.Text
                 End With
                 MySqlDataAdapter1.SelectCommand = mycmd
+                Me.dsFreight.dtCompanyDetails.Clear()
+                MySqlDataAdapter1.Fill(Me.dsFreight.dtCompanyDetails)
             End If
-            Me.dsFreight.dtCompanyDetails.Clear()
-            MySqlDataAdapter1.Fill(Me.dsFreight.dtCompanyDetails)
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             If mycmd.Connection IsNot Nothing Then mycmd.Connection.Close()
             mycmd.Dispose()
