@@ -49,10 +49,10 @@ Public Class UIContainerExpensesDetails
                 End With
 
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(dsReports.dtBankTransactions)
             End If
-            MySqlDataAdapter1.Fill(dsReports.dtBankTransactions)
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             ' The connection is closed in Finally so it is released even when Fill throws.
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
@@ -99,6 +99,7 @@ Public Class UIContainerExpensesDetails
                 MySqlDataAdapter1.SelectCommand = cmd
 
             End If
+            dsFreight.dtCurrency.Clear()
             MySqlDataAdapter1.Fill(dsFreight.dtCurrency)
         Catch ex As Exception
 
@@ -129,11 +130,10 @@ Public Class UIContainerExpensesDetails
                 End With
 
                 MySqlDataAdapter1.SelectCommand = cmd
-
+                MySqlDataAdapter1.Fill(dsInvoice.dtContainerExpenseDetails)
             End If
-            MySqlDataAdapter1.Fill(dsInvoice.dtContainerExpenseDetails)
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
@@ -158,11 +158,10 @@ Public Class UIContainerExpensesDetails
 
 
                 MySqlDataAdapter1.SelectCommand = cmd
-
+                MySqlDataAdapter1.Fill(dsInvoice.dtContainerInvoice)
             End If
-            MySqlDataAdapter1.Fill(dsInvoice.dtContainerInvoice)
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
@@ -242,13 +241,14 @@ Public Class UIContainerExpensesDetails
         ' This must run before the two loads below, because they query by hseID and not by the
         ' entered text.
         getHouseID()
-        ' A value of zero or less means no house matched the text. Bank transactions are cleared
-        ' so the second report does not keep the previous bill's rows.
+        ' A value of zero or less means no house matched the text. Bank transactions and the
+        ' manifest are cleared so the second report does not keep the previous bill's rows.
         If hseID > 0 Then
             loadBLstatementAccount()
             loadBLDetails()
         Else
             dsReports.dtBankTransactions.Clear()
+            dsFreight.dtManifest.Clear()
 
 
         End If
@@ -263,7 +263,7 @@ Public Class UIContainerExpensesDetails
 
     Private Sub btnSelectBL_Click(sender As Object, e As EventArgs) Handles btnSelectBL.Click
         UICurrentShipment.ShowDialog()
-        txtContainer.Text = NewBillofLading
+        If NewBillofLading <> "" Then txtContainer.Text = NewBillofLading
 
     End Sub
 
