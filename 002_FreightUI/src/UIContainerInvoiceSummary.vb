@@ -36,8 +36,9 @@ Public Class UIContainerInvoiceSummary
                     .CommandType = CommandType.Text
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd                                                           'command selected
+                dsFreight.dtCurrency.Clear()
+                MySqlDataAdapter1.Fill(dsFreight.dtCurrency)
             End If
-            MySqlDataAdapter1.Fill(dsFreight.dtCurrency)
         Catch ex As Exception
 
         Finally
@@ -62,9 +63,9 @@ Public Class UIContainerInvoiceSummary
                     .CommandType = CommandType.Text
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                dsFreight.dtCompanyDetails.Clear()
+                MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
             End If
-            dsFreight.dtCompanyDetails.Clear()
-            MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
         Catch ex As Exception
 
         Finally
@@ -91,8 +92,8 @@ Public Class UIContainerInvoiceSummary
                 ' The adapter is shared, so each method sets its own select command before
                 ' filling.
                 MySqlDataAdapter1.SelectCommand = cmd                                                           'command selected
+                MySqlDataAdapter1.Fill(dsInvoice.dtContainerInvoiceSummary)
             End If
-            MySqlDataAdapter1.Fill(dsInvoice.dtContainerInvoiceSummary)
         Catch ex As Exception
 
         Finally
