@@ -57,9 +57,10 @@ Public Class UIContainersByCCVRStaff
                 ' Every fill method shares MySqlDataAdapter1 and replaces its SelectCommand, so
                 ' the adapter carries whichever command was set last.
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(dsManagement.dtClearedByClientTotal30)
             End If
-            MySqlDataAdapter1.Fill(dsManagement.dtClearedByClientTotal30)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             ' Connection is only assigned when connect returned True, so this check skips the
             ' close when no connection was attached.
@@ -438,9 +439,10 @@ Public Class UIContainersByCCVRStaff
                     .Parameters.AddWithValue("pDateto", dateto)
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(DsDashBoard.dtOperationStaffYear)
             End If
-            MySqlDataAdapter1.Fill(DsDashBoard.dtOperationStaffYear)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
@@ -464,9 +466,10 @@ Public Class UIContainersByCCVRStaff
                     .Parameters.AddWithValue("pDateto", dateto)
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(DsDashBoard.dtShiplineStaff)
             End If
-            MySqlDataAdapter1.Fill(DsDashBoard.dtShiplineStaff)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
@@ -490,9 +493,10 @@ Public Class UIContainersByCCVRStaff
                     .Parameters.AddWithValue("pDateto", dateto)
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(DsDashBoard.dtCCVRToCleared)
             End If
-            MySqlDataAdapter1.Fill(DsDashBoard.dtCCVRToCleared)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
