@@ -66,8 +66,8 @@ Public Class UIContainersByClient
                 ' The single shared adapter gets a new SelectCommand for each fill. The fills
                 ' therefore depend on running one after another on the same adapter.
                 Me.MySqlDataAdapter1.SelectCommand = cmd
+                Me.MySqlDataAdapter1.Fill(Me.dsManagement.dtClearedByClientTotal30)
             End If
-            Me.MySqlDataAdapter1.Fill(Me.dsManagement.dtClearedByClientTotal30)
 
         Catch ex As Exception
 
