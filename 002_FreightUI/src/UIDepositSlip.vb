@@ -59,6 +59,7 @@ Public Class UIDepositSlip
                     .CommandType = CommandType.Text
                     MySqlDataAdapter1.SelectCommand = cmd
                 End If
+                dsFreight.dtCurrency.Clear()
                 MySqlDataAdapter1.Fill(dsFreight.dtCurrency)
             End With
         Catch ex As Exception
