@@ -41,6 +41,7 @@ Public Class UIExpenses
                 ' The one adapter serves both queries, so each call puts its own command in
                 ' SelectCommand before filling.
                 Me.MySqlDataAdapter1.SelectCommand = cmd
+                DsFreight.dtCurrency.Clear()
                 Me.MySqlDataAdapter1.Fill(DsFreight.dtCurrency)
             End If
 
