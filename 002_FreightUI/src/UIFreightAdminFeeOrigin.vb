@@ -45,6 +45,7 @@ Public Class UIFreightAdminFeeOrigin
                     .CommandType = CommandType.Text
                 End With
                 MySqlDataAdapter1.SelectCommand = MycmTemp
+                DsFreight.dtCurrency.Clear()
                 MySqlDataAdapter1.Fill(DsFreight.dtCurrency)
             End If
         Catch ex As Exception
