@@ -68,6 +68,7 @@ Public Class UIFreightUKAdminInvoice
                 ' The shared adapter gets a new SelectCommand in each fill method, so the command
                 ' must be assigned before every Fill.
                 MySqlDataAdapter1.SelectCommand = cmd
+                Me.dsFreight.dtCurrency.Clear()
                 MySqlDataAdapter1.Fill(Me.dsFreight.dtCurrency) 'fill dataset
             End If
         Catch ex As Exception
