@@ -61,6 +61,7 @@ Public Class UIInvoicePayment
                     .CommandType = CommandType.Text
                 End With
                 MySqlDataAdapter1.SelectCommand = myCmd
+                Me.dsFreight.dtCurrency.Clear()
                 MySqlDataAdapter1.Fill(Me.dsFreight.dtCurrency)
             End If
         Catch ex As Exception
