@@ -440,9 +440,9 @@ resetting:
     End Sub
 
     Private Sub cboFixedAssetType_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cboFixedAssetType.SelectedIndexChanged
-        ' Asset types store the rate as a fraction, so it is shown as a whole percent. Math.Round
-        ' rounds halves to even: 0.125 gives 12.5, which shows as 12, and saving then stores 0.12.
-        txtDeprPercent.Text = Math.Round(CType(cboFixedAssetType.SelectedItem, assettype).DeprPercent * 100, 0)
+        ' Asset types store the rate as a fraction, so it is shown as a percent without rounding:
+        ' 0.125 shows as 12.5, and saving then stores 0.125.
+        txtDeprPercent.Text = (CType(cboFixedAssetType.SelectedItem, assettype).DeprPercent * 100).ToString("0.####")
     End Sub
 
     Private Sub btnVendor_Click(sender As Object, e As EventArgs) Handles btnVendor.Click
