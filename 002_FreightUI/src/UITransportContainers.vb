@@ -335,8 +335,7 @@ Public Class UITransportContainers
             lcont.grossWeight = IIf(txtGrossWeight.Text = "", 0, txtGrossWeight.Text)
             lcont.volume = IIf(txtVolume.Text.Trim = "", 0, txtVolume.Text.Trim)
             lcont.containerStatus = cboStatus1.Text
-            ' Here the container number is trimmed but not upper-cased.
-            lcont.containerNumber = txtContainerNo.Text.Trim
+            lcont.containerNumber = txtContainerNo.Text.ToUpper.Trim
             lcont.sealNumber = txtSealNumber.Text.ToUpper.Trim
             lcont.containerType = Me.conType
             lcont.shipmentcontainerid = containerID
