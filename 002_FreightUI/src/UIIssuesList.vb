@@ -176,7 +176,7 @@ Public Class UIIssuesList
             ' Sub-item 8 holds "Open" while the issue is unclosed, so only open issues reach the
             ' edit dialog.
             If clBy.ToUpper = "Open".ToUpper Then
-                Dim uiss As New UIIssues(prjName, prty, issType, Now.Date, txtdetails.Text, issueID, persnl)
+                Dim uiss As New UIIssues(prjName, prty, issType, issDate, txtdetails.Text, issueID, persnl)
                 uiss.ShowDialog()
             Else
                 MsgBox("Closed", MsgBoxStyle.OkOnly, "Issue Closed")
