@@ -614,7 +614,7 @@ Public Class UIAccountTransactions
         myTitle = ""
 
         companydetails()
-        Dates()
+        DatesClient()
         ' The item id is tested before the account id, the same precedence as btnReport_Click.
         If AccItemIDClient > 0 Then
 
@@ -633,6 +633,20 @@ Public Class UIAccountTransactions
 
         TitlesClient()
         ReportViewer2.RefreshReport()
+    End Sub
+    ''' <summary>
+    ''' Writes the client tab's from/to row that the client report reads as dsInvoice_dtDates.
+    ''' </summary>
+    Private Sub DatesClient()
+        Try
+            dsInvoice.dtDates.Clear()
+            Dim row As DataRow = dsInvoice.Tables("dtDates").NewRow
+            row.Item("datefrom") = dtpClientfrom.Value.Date
+            row.Item("dateto") = dtpClientto.Value.Date
+            dsInvoice.dtDates.Rows.Add(row)
+        Catch ex As Exception
+
+        End Try
     End Sub
 
     ''' <summary>
