@@ -70,9 +70,9 @@ Partial Class UICashTrans
         ReportDataSource1.Name = "dsReports_dtBankTransactions"
         ReportDataSource1.Value = Me.dtBankTransactionsBindingSource
         ReportDataSource2.Name = "dsReports_dtDates"
-        ReportDataSource2.Value = Me.dsReportsBindingSource
+        ReportDataSource2.Value = Me.dsReports.dtDates
         ReportDataSource3.Name = "dsReports_dtCompanyDetails"
-        ReportDataSource3.Value = Me.dsReportsBindingSource
+        ReportDataSource3.Value = Me.dsReports.dtCompanyDetails
         ReportDataSource4.Name = "dsTitle"
         ReportDataSource4.Value = Me.dsReportsBindingSource
         ReportDataSource5.Name = "dtAccountsBF"
