@@ -214,7 +214,7 @@ Partial Class UIInvoiceCurrencyTransportBulk
         ReportDataSource6.Name = "dsInvoiceDetail_dtCurRate"
         ReportDataSource6.Value = Me.dtCurRateBindingSource
         ReportDataSource7.Name = "dsTaxes"
-        ReportDataSource7.Value = Me.DtTaxes1BindingSource
+        ReportDataSource7.Value = Me.DtTaxes1BindingSource1
         ReportDataSource8.Name = "dsContainers"
         ReportDataSource8.Value = Me.DtContainersBindingSource
         ReportDataSource9.Name = "dsInvoicedetail_dtcurate"
