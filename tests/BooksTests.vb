@@ -404,6 +404,11 @@ Public Class BooksTests
             grid.Rows.Clear()
             Quietly(Sub() Click(f, "btnReport"))
             Assert.Equal({"Less", "Outstanding cheque", "20.00"}, {CStr(grid.Rows(0).Cells(0).Value), CStr(grid.Rows(0).Cells(1).Value), CDec(grid.Rows(0).Cells(2).Value).ToString("0.00")})
+            ' The balance per bank statement sums every row, not just the one edited: 480 - 30 - 5.
+            grid.Rows.Add(New Object() {"Less", "Outstanding cheque", 5D, 0})
+            Ctl(Of Control)(f, "txtBankBalance").Text = "445"
+            grid.Rows(0).Cells(2).Value = 30D
+            Assert.Equal({445D, "Reconciled"}, {CDec(Ctl(Of Label)(f, "lblBalancePerBankStatement").Text), CObj(Ctl(Of Label)(f, "lblReconStatus").Text)})
         End Using
     End Sub
 
@@ -416,9 +421,15 @@ Public Class BooksTests
             Quietly(Sub() f.Show())
             Click(f, "btnAdd")
             Ctl(Of Control)(f, "txtassettype").Text = type
-            Ctl(Of Control)(f, "txtAmt").Text = "20"
+            Ctl(Of Control)(f, "txtAmt").Text = "12.5"
             Quietly(Sub() Click(f, "btnAdd"))
-            Assert.Contains(Ctl(Of ListView)(f, "lvResults").Items.Cast(Of ListViewItem), Function(i) i.Text = type AndAlso i.SubItems(1).Text = "20")
+            ' Its 12.5 % rate is listed as it is, so an edit saved unchanged keeps it (not rounded to 12).
+            Dim row As ListViewItem = Ctl(Of ListView)(f, "lvResults").Items.Cast(Of ListViewItem).Single(Function(i) i.Text = type AndAlso i.SubItems(1).Text = "12.5")
+            row.Selected = True
+            Raise(Ctl(Of ListView)(f, "lvResults"), "OnClick")
+            Click(f, "btnAdd")
+            Quietly(Sub() Click(f, "btnAdd"))
+            Assert.Equal(0.125D, CDec(Scalar("SELECT DepreciationRate FROM fixedassettypes WHERE assettypename = @p0", type)))
         End Using
         Dim truck As String = Unique("TOYOTA HILUX ")
         Using f As New FreightUI.UINewAssets
@@ -436,6 +447,7 @@ Public Class BooksTests
             Ctl(Of Control)(f, "txtChequeNumber").Text = "500600"
             Quietly(Sub() Click(f, "btnAdd"))
             Assert.Equal("Save Successful", Ctl(Of Label)(f, "lblSaveResults").Text)
+            Assert.Equal(0.125D, CDec(Scalar("SELECT DepreciationPercent FROM fixedassets WHERE Description = @p0", truck)))
         End Using
         Using f As New FreightUI.UIFixedAssets
             Quietly(Sub() f.Show())
@@ -443,9 +455,9 @@ Public Class BooksTests
             list.CheckedObjects = Rows(Of fixedasset)(f, "lvFixedAssets").Where(Function(a) a.Description = truck).ToList()
             Assert.Equal({"Items Depreciation: Depreciate Selected Items to Today??"}, Answering(Sub() Part(Of ToolStripButton)(f, "tbDepreciate").PerformClick(), yes:=True))
             Part(Of ToolStripButton)(f, "tsRefresh").PerformClick()
-            Assert.Equal(9600D, Rows(Of fixedasset)(f, "lvFixedAssets").Single(Function(a) a.Description = truck).netBookValue)
+            Assert.Equal(10500D, Rows(Of fixedasset)(f, "lvFixedAssets").Single(Function(a) a.Description = truck).netBookValue)
         End Using
-        Assert.Equal({12000D, -12000D, 2400D, -2400D}, {b.Net("Motor Vehicles"), b.BankBalance(), b.Net("Depreciation Expense"), b.Net("Accumulated Depreciation")})
+        Assert.Equal({12000D, -12000D, 1500D, -1500D}, {b.Net("Motor Vehicles"), b.BankBalance(), b.Net("Depreciation Expense"), b.Net("Accumulated Depreciation")})
         ' Discarded, it leaves the list of assets in use and the books: what was left of its value is written off.
         Using f As New FreightUI.UIFixedAssets
             Quietly(Sub() f.Show())

@@ -470,6 +470,7 @@ Public Class SalesTests
         Dim t As String = Tag()
         Dim b As New Books
         Dim inv As Integer = Invoice(House("DISCOUNTED" & t, "DSBL" & t), b, 1000D)
+        Invoice(House("SECONDCLIENT" & t, "DSBS" & t), b, 400D)
         Using f As New FreightUI.UIClientDiscounts
             Answering(Sub() f.Show())
             Pick(f, "cboCurrency", b.Sym)
@@ -483,8 +484,14 @@ Public Class SalesTests
             Assert.Empty(Answering(Sub() Click(f, "btnAdd")))
             Dim open = CType(CType(Ctl(Of Control)(f, "lvInvoiceDetails"), Object).Objects, IEnumerable).Cast(Of clientinvoice)
             Assert.Equal(900D, open.Single(Function(i) i.clientinvoiceid = inv).amoundue)
+            ' An invoice picked before the client is changed gets no discount under the new client.
+            ClickRow(f, "lvInvoiceDetails", "lvInvoiceDetails_Click", Function(o) CType(o, clientinvoice).clientinvoiceid = inv)
+            Pick(f, "cboClient", "SECONDCLIENT" & t)
+            Ctl(Of Control)(f, "txtAmountPaid").Text = "50"
+            Answering(Sub() Click(f, "btnAdd"))
         End Using
-        Assert.Equal({900D, 100D}, {b.Net("Accounts Receivable"), b.Net("Discount Allowed")})
+        Assert.Equal(0L, CLng(Scalar("SELECT COUNT(*) FROM clientdiscounts d JOIN clientinvoices i ON i.clientinvoiceid = d.invoiceid WHERE d.invoiceid = @p0 AND d.clientid <> i.clientid", inv)))
+        Assert.Equal({1300D, 100D}, {b.Net("Accounts Receivable"), b.Net("Discount Allowed")})
     End Sub
 
     <Fact>

@@ -204,7 +204,15 @@ Public Class ShipmentEntryTests
             Answering(Sub() GetType(LinkLabel).GetMethod("OnLinkClicked", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(Ctl(Of LinkLabel)(f, "lnkSyncNumbers"), {New LinkLabelLinkClickedEventArgs(Nothing)}))
             Settling()
             Assert.Equal("2", Ctl(Of Label)(f, "lblNoOfUnits").Text)
+            ' An edited container number typed in lower case is stored upper-cased, as a save stores it.
+            Dim lv As ListView = Ctl(Of ListView)(f, "lvContainers")
+            lv.Items(1).Selected = True
+            Raise(lv, "OnClick")
+            Click(f, "btnAdd")
+            Ctl(Of Control)(f, "txtContainerNo").Text = "tcnu" & bl
+            Assert.Empty(Answering(Sub() Click(f, "btnAdd")))
         End Using
+        Assert.Equal(1, Scalar("SELECT COUNT(*) FROM shipmentcontainers WHERE oceanmasterid = @p0 AND BINARY containerNumber = @p1", master, "TCNU" & bl))
     End Sub
     <Fact>
     Public Sub UIResourceCenter_FindsABLByItsNumberAndShowsItsConsignees()

@@ -342,6 +342,14 @@ Public Class ShipmentJobsTests
             GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(lv, {EventArgs.Empty})
             Quietly(Sub() Click(f, "btnDelete"))
             Assert.Equal({haulage}, lv.Items.Cast(Of ListViewItem).Select(Function(i) i.Text).ToArray())
+            ' A line added with an empty quantity stops the final save without losing the stored line.
+            Dim kept As Object = Scalar("SELECT estimatedetailid FROM estimatedetails WHERE estimateid = @p0", est)
+            Click(f, "btnAdd")
+            Ctl(Of Control)(f, "txtQty").Text = ""
+            Quietly(Sub() Click(f, "btnAdd"))
+            Assert.Equal(2, lv.Items.Count)
+            Assert.Single(Answering(Sub() Click(f, "btnFinalOK")))
+            Assert.Equal(kept, Scalar("SELECT estimatedetailid FROM estimatedetails WHERE estimateid = @p0", est))
         End Using
         Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM estimatedetails WHERE estimateid = @p0", est)))
     End Sub

@@ -439,6 +439,9 @@ Public Class ShipmentTests
             Quietly(Sub() Click(f, "btnNote"))
             Dim row As DataRow = Assert.Single(Table(f, "DsSolutionReport", "dtDeliveryNote").Rows.Cast(Of DataRow))
             Assert.Equal({bl, client}, {CStr(row("housebilloflading")), CStr(row("clientname"))})
+            ' A second preview still sends the picked house's B/L, not the combo's display text.
+            Quietly(Sub() Click(f, "btnNote"))
+            Assert.Equal(bl, CStr(Assert.Single(Table(f, "DsSolutionReport", "dtDeliveryNote").Rows.Cast(Of DataRow))("housebilloflading")))
         End Using
     End Sub
 
@@ -526,17 +529,32 @@ Public Class ShipmentTests
             Quietly(Sub() f.Show())
             Quietly(Sub() Click(f, "btnAdd"))
             PickItem(f, "cboClient", client)
+            Ctl(Of DateTimePicker)(f, "dtdate").Value = Today.AddDays(-3)
             Ctl(Of Control)(f, "txtDetails").Text = "Arrival notice sent"
             Quietly(Sub() Click(f, "btnAdd"))
         End Using
         Using f As New FreightUI.UIClientEmailAuditList
             Quietly(Sub() f.Show())
+            Ctl(Of DateTimePicker)(f, "dtpfrom").Value = Today.AddDays(-3)
             Quietly(Sub() Click(f, "btnAllReports"))
             Dim lv As BrightIdeasSoftware.ObjectListView = Ctl(Of BrightIdeasSoftware.ObjectListView)(f, "lvAudits")
             lv.SelectedObject = lv.Objects.Cast(Of LansaVex.clientemailaudit).Single(Function(a) a.Client.name = client)
             GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(lv, {EventArgs.Empty})
             Settling()
             Assert.Equal("ARRIVAL NOTICE SENT", Assert.Single(Ctl(Of BrightIdeasSoftware.ObjectListView)(f, "lvIssueHistory").Objects.Cast(Of LansaVex.clientemailaudit)).Details)
+            ' Editing the audit from the list and updating it keeps the audit's own date (clientemailaudits.AuditDate), not today's.
+            Dim t As New Timer With {.Interval = 100}
+            AddHandler t.Tick, Sub()
+                                   For Each d As FreightUI.UIClientEmailAudit In Application.OpenForms.OfType(Of FreightUI.UIClientEmailAudit)().ToList()
+                                       Click(d, "btnAdd")
+                                       Click(d, "btnExit")
+                                   Next
+                               End Sub
+            t.Start()
+            Quietly(Sub() Part(Of ToolStripItem)(f, "tsEdit").PerformClick())
+            t.Dispose()
+            Quietly(Sub() Click(f, "btnAllReports"))
+            Assert.Equal(Today.AddDays(-3), lv.Objects.Cast(Of LansaVex.clientemailaudit).Single(Function(a) a.Client.name = client).MailAuditDate)
         End Using
     End Sub
 
