@@ -15,7 +15,6 @@ Public Class UIAddReExportDrivers
     ''' counted twice while it is being edited.
     ''' </summary>
     Dim driverQty As Integer
-    Dim qtyLeft As Integer
     Dim TotalNumberOfDrivers As Integer
 
 
@@ -63,8 +62,6 @@ Public Class UIAddReExportDrivers
                     If chkbxDivideEqually.Checked Then
                         pkg.quantity = txtQuantity.Text
                         ' The last ticked driver takes the equal share plus the remainder aMod.
-                        qtyLeft = CInt(lblExpQty.Text) - CInt(txtQuantity.Text)
-
                         If index = lvAvailableDrivers.CheckedItems.Count - 1 Then
                             pkg.quantity = CInt(txtQuantity.Text) + aMod
                         End If

@@ -177,11 +177,7 @@ Public Class UIArrivalNotice
             If hseBL.Length > 3 Then
                 ShowReport()
             Else
-                If TypeOf cboHseBL.SelectedItem Is norrarix Then
-                    hseBL = CType(cboHseBL.SelectedItem, norrarix).billoflading
-                Else
-                    hseBL = cboHseBL.Text
-                End If
+                hseBL = SelectedHouseBL()
                 ShowReport()
             End If
             hseBL = ""
@@ -211,6 +207,14 @@ Public Class UIArrivalNotice
 
     End Sub
 
+    ''' <summary>
+    ''' The picked house's bill of lading, or the combo's text when no house is picked.
+    ''' </summary>
+    Private Function SelectedHouseBL() As String
+        If TypeOf cboHseBL.SelectedItem Is norrarix Then Return CType(cboHseBL.SelectedItem, norrarix).billoflading
+        Return cboHseBL.Text
+    End Function
+
     Private Function GenerateReport() As Byte()
         Try
             ' hseBL is cleared after every render, so a later render without a new selection falls
@@ -218,11 +222,7 @@ Public Class UIArrivalNotice
             If hseBL.Length > 3 Then
                 ShowReport()
             Else
-                If TypeOf cboHseBL.SelectedItem Is norrarix Then
-                    hseBL = CType(cboHseBL.SelectedItem, norrarix).billoflading
-                Else
-                    hseBL = cboHseBL.Text
-                End If
+                hseBL = SelectedHouseBL()
                 ShowReport()
             End If
 

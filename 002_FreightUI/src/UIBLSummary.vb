@@ -13,11 +13,9 @@ Public Class UIBLSummary
 
     Public Sub New(ByVal bl As String)
         InitializeComponent()
-        bol = bl
         txtBL.Text = bl
-        Dim mobl As New LansaVex.norrarix
-        ohid = mobl.selecthouseid(bol)
-        report()
+        ' OK reads the bill from txtBL, looks up its house id and runs the report.
+        btnOK_Click(btnOK, EventArgs.Empty)
     End Sub
 
     Private Sub UIBLSummary_Load(sender As Object, e As EventArgs) Handles MyBase.Load
