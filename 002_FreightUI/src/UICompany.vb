@@ -101,8 +101,6 @@ Public Class UICompany
             ' A company without a logo skips this block.
             If TypeOf c.logo Is Byte() AndAlso c.logo.Length > 0 Then
                 Dim ms As New IO.MemoryStream(c.logo, True)
-                ms.Write(c.logo, 0, c.logo.Length)
-                ms.Position = 0
                 With PicStudent
                     Using img As Image = Image.FromStream(ms)
                         .Image = New Bitmap(img)
