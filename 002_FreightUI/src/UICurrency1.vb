@@ -113,13 +113,20 @@ Public Class UICurrency1
             lvResults.Enabled = True
             btnDelete.Enabled = False
         Catch ex As Exception
-
+            lblSaveResults.Text = "Save Unsuccessfull: " & ex.Message
+            Worker.Start()
         End Try
     End Sub
 
     Private Sub updateInfo()
         If txtCurrencyName.Text = "" Or txtExchangeRate.Text = "" Or txtSymbol.Text = "" Then
             lblSaveResults.Text = "Value required"
+            Worker.Start()
+            Exit Sub
+        End If
+
+        If Not IsNumeric(txtExchangeRate.Text) Then
+            lblSaveResults.Text = "Invalid exchange rate"
             Worker.Start()
             Exit Sub
         End If
@@ -190,7 +197,8 @@ Public Class UICurrency1
         btnAdd.Text = "&Add"
         btnExit.Text = "E&xit"
         btnDelete.Enabled = False
-        lvResults.Items.Clear()
+        Call fill_Listview()
+        Worker.Start()
     End Sub
 
     Private Sub cleaner()
