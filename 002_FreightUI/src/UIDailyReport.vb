@@ -136,12 +136,12 @@ Public Class UIDailyReport
         dtpRemDate.Value = Now.Date
 
 
-        ' Clearing this box raises TextChanged, which rewrites txtRefund from the amount given.
-        ' txtRefund must be cleared after this line so the balance ends blank.
+        ' Clearing these boxes raises TextChanged, which rewrites txtRefund from the amounts.
+        ' txtRefund must be cleared after them so the balance ends blank.
         txtAmountSpent.Text = ""
 
-        txtRefund.Text = ""
         txtAmtGiven.Text = ""
+        txtRefund.Text = ""
     End Sub
     Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
         Select Case btnCancel.Text
@@ -199,7 +199,7 @@ Public Class UIDailyReport
         End If
     End Sub
 
-    Private Sub txtAmountSpent_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtAmountSpent.TextChanged
+    Private Sub txtAmountSpent_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtAmountSpent.TextChanged, txtAmtGiven.TextChanged
         Try
             ' Balance is amount given minus amount spent, with a blank box counted as 0. Given 500
             ' and spent 320 gives 180, owed to the company. Given 200 and spent 350 gives -150,
