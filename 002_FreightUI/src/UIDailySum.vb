@@ -143,7 +143,7 @@ Public Class UIDailySum
     Sub currency()
         Dim cmd As New MySqlCommand
         Try
-
+            dsFreight.dtCurrency.Clear()
             If mycon.connect Then
                 With cmd
                     .Connection = mycon._cn
