@@ -6,6 +6,7 @@ Public Class UIDashBoard
     Dim mycon As New conn
     Dim datefrom, dateto As Date
     Dim lb As New loadsticombos
+    Dim pendingFills As Integer
     ''' <summary>
     ''' Departments must be loaded before report() runs, because fillDTStaffUpdates reads the
     ''' selected dept from cboDepartment.
@@ -21,6 +22,7 @@ Public Class UIDashBoard
     ''' the queries start, not the order they finish.
     ''' </summary>
     Private Sub report()
+        pendingFills = 10
         fillDTStaffUpdates()
         fillDTCCVR()
         fillDTCCVRStatus()
@@ -31,7 +33,11 @@ Public Class UIDashBoard
         fillDAirportStaffYear()
         fillDTShortages()
         fillDTImportClients()
-        ReportViewer3.RefreshReport()
+    End Sub
+
+    Private Sub fillDone()
+        pendingFills -= 1
+        If pendingFills = 0 Then ReportViewer3.RefreshReport()
     End Sub
 
     ''' <summary>
@@ -60,17 +66,18 @@ Public Class UIDashBoard
                     .CommandType = CommandType.StoredProcedure
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                ' Any error here is shown in a message and the table stays as
+                ' cleared above.
+                Await MySqlDataAdapter1.FillAsync(Me.dsDashBoard.dtCCVRToCleared)
             End If
-
-            ' The catch block is empty, so any error here shows no message and the table stays as
-            ' cleared above.
-            Await MySqlDataAdapter1.FillAsync(Me.dsDashBoard.dtCCVRToCleared)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             ' This closes the connection taken from mycon after every fill, so each fill calls
             ' mycon.connect itself rather than relying on an earlier fill's connection.
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
+            fillDone()
         End Try
     End Sub
 
@@ -85,14 +92,15 @@ Public Class UIDashBoard
                     .CommandType = CommandType.StoredProcedure
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                Await MySqlDataAdapter1.FillAsync(Me.dsDashBoard.dtShortages)
             End If
 
-            Await MySqlDataAdapter1.FillAsync(Me.dsDashBoard.dtShortages)
-
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
+            fillDone()
         End Try
     End Sub
 
@@ -107,12 +115,14 @@ Public Class UIDashBoard
                     .CommandType = CommandType.StoredProcedure
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                Await MySqlDataAdapter1.FillAsync(Me.dsDashBoard.dtImportClients)
             End If
-            Await MySqlDataAdapter1.FillAsync(Me.dsDashBoard.dtImportClients)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
+            fillDone()
         End Try
     End Sub
 
@@ -130,12 +140,14 @@ Public Class UIDashBoard
                     .Parameters.AddWithValue("pdeptID", CType(Me.cboDepartment.SelectedItem, dept).deptid)
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                Await MySqlDataAdapter1.FillAsync(Me.dsDashBoard.dtStaffUpdates)
             End If
-            Await MySqlDataAdapter1.FillAsync(Me.dsDashBoard.dtStaffUpdates)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
+            fillDone()
         End Try
     End Sub
 
@@ -150,13 +162,15 @@ Public Class UIDashBoard
                     .CommandType = CommandType.StoredProcedure
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                Await MySqlDataAdapter1.FillAsync(Me.dsDashBoard.dtOperationStaff)
             End If
-            Await MySqlDataAdapter1.FillAsync(Me.dsDashBoard.dtOperationStaff)
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
+            fillDone()
         End Try
     End Sub
 
@@ -171,12 +185,14 @@ Public Class UIDashBoard
                     .CommandType = CommandType.StoredProcedure
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                Await MySqlDataAdapter1.FillAsync(Me.dsDashBoard.dtOperationStaffYear)
             End If
-            Await MySqlDataAdapter1.FillAsync(Me.dsDashBoard.dtOperationStaffYear)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
+            fillDone()
         End Try
     End Sub
 
@@ -191,13 +207,15 @@ Public Class UIDashBoard
                     .CommandType = CommandType.StoredProcedure
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                Await MySqlDataAdapter1.FillAsync(Me.dsDashBoard.dtShiplineStaff)
             End If
-            Await MySqlDataAdapter1.FillAsync(Me.dsDashBoard.dtShiplineStaff)
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
+            fillDone()
         End Try
     End Sub
 
@@ -214,12 +232,14 @@ Public Class UIDashBoard
                     .CommandType = CommandType.StoredProcedure
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                Await MySqlDataAdapter1.FillAsync(DsManagement.dtAirByStaff)
             End If
-            Await MySqlDataAdapter1.FillAsync(DsManagement.dtAirByStaff)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
+            fillDone()
         End Try
     End Sub
 
@@ -235,12 +255,14 @@ Public Class UIDashBoard
                     .CommandType = CommandType.StoredProcedure
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                Await MySqlDataAdapter1.FillAsync(Me.dsDashBoard.dtCCVR)
             End If
-            Await MySqlDataAdapter1.FillAsync(Me.dsDashBoard.dtCCVR)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
+            fillDone()
         End Try
     End Sub
 
@@ -260,12 +282,14 @@ Public Class UIDashBoard
                     .CommandType = CommandType.StoredProcedure
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                Await MySqlDataAdapter1.FillAsync(Me.dsDashBoard.dtSafeCCVR)
             End If
-            Await MySqlDataAdapter1.FillAsync(Me.dsDashBoard.dtSafeCCVR)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
+            fillDone()
         End Try
     End Sub
 #End Region
