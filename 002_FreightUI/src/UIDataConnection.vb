@@ -39,6 +39,7 @@ Public Class UIDataConnection
 
     Private Function SaveXmlconn() As Boolean
         Dim dc As New LansaVex.conn
+        Dim writer As XmlWriter = Nothing
         Try
             Dim settings As XmlWriterSettings = New XmlWriterSettings()
             Dim uniencoding As UnicodeEncoding = New UnicodeEncoding()
@@ -46,7 +47,7 @@ Public Class UIDataConnection
             settings.NewLineOnAttributes = True
             ' Create replaces any existing file at this path. If the SFO folder is missing, it
             ' throws, and the Catch below reports that and returns False.
-            Dim writer As XmlWriter = XmlWriter.Create(ModMain.AppDir & "\SFO\datasource.mgf", settings)
+            writer = XmlWriter.Create(ModMain.AppDir & "\SFO\datasource.mgf", settings)
             writer.WriteStartDocument()
             writer.WriteStartElement("Datasource")
             writer.WriteStartElement("Host", "")
@@ -125,6 +126,7 @@ Public Class UIDataConnection
             Return True
         Catch ex As Exception
             ' The message is shown here so callers need only check the return value.
+            If writer IsNot Nothing Then writer.Close()
             MsgBox(ex.Message, MsgBoxStyle.Information, "Saving XML Settings")
             Return False
         End Try
