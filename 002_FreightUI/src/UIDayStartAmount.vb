@@ -65,7 +65,12 @@ Public Class UIDayStartAmount
     Private Sub btnSet_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSet.Click
         ' Stored before the user confirms, so it is set even after No or Cancel. An empty amount
         ' counts as 0.
-        ModMain.transAmount = CDec(IIf(txtAmount.Text = "", 0, txtAmount.Text))
+        Try
+            ModMain.transAmount = CDec(IIf(txtAmount.Text = "", 0, txtAmount.Text))
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Information, "Error")
+            Exit Sub
+        End Try
         ' Only Yes continues. No and Cancel both leave without saving.
         If MsgBox("Is the date correct? No pettycash transactions can be made for previous days!", _
                MsgBoxStyle.Question + MsgBoxStyle.YesNoCancel, "Balance Date") = MsgBoxResult.Yes Then
@@ -95,7 +100,7 @@ Public Class UIDayStartAmount
                     End If
                 End If
             Catch ex As Exception
-
+                Exit Sub
             End Try
 
             ' Placeholder with zero amount and no date. It is what reaches insert or update when
@@ -137,7 +142,7 @@ Public Class UIDayStartAmount
                         Else
                             adaystartamount.balanceBF = CDec(lblCurrentBalance.Text)
                         End If
-                    ElseIf cboPayMode.Text = "" And txtAmount.Text = "" Then
+                    ElseIf cboPayMode.Text = "" Then
                         Dim aClient As LansaVex.client = New LansaVex.client(0, "", "", "", "", "", "", "", "", "", 0, 1, "", Nothing, "", 0, False, "", "", #12:00:00 AM#, 0)
                         adaystartamount = New LansaVex.daystartamount(0, dtpDate.Value.Date, Nothing, cboPayMode.Text, "", "", Nothing, 0, 0, 0, Nothing)
                         adaystartamount.myclient = aClient
@@ -228,18 +233,21 @@ Public Class UIDayStartAmount
         Dim daystart As LansaVex.daystartamount = New LansaVex.daystartamount(0, Nothing, Nothing, "", "", "", Nothing, 0, 0, 0, Nothing)
         dayclosed = daystart.PettyCashDayClose(dtpDate.Value.Date)
         voidDay = daystart.PettyCashVoidDays(dtpDate.Value.Date)
-        ' A closed or voided day locks the pay mode and amount until another open day is picked.
+        ' A closed or voided day locks the pay mode, amount and Set button until another open day is picked.
         If dayclosed = True Or voidDay = True Then
             MsgBox("Cannot set balance for this date, date closed", MsgBoxStyle.Information, "Day Closed")
             cboPayMode.Text = ""
             cboPayMode.Enabled = False
             txtAmount.Enabled = False
+            btnSet.Enabled = False
         Else
             cboPayMode.Enabled = True
             txtAmount.Enabled = True
+            btnSet.Enabled = True
             If dtpDate.Value.Date > Now.Date Then
                 MsgBox("day cannot be beyond today", MsgBoxStyle.Information, "")
                 dtpDate.Value = Now
+                dtpDate_CloseUp(sender, e)
             Else
                 ' currentBalance must run before balanceBF. When a brought-forward row exists,
                 ' balanceBF overwrites lblCurrentBalance with its credit, so that value wins.
