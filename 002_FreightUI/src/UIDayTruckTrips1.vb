@@ -233,8 +233,8 @@ Public Class UIDayTruckTrips1
     End Sub
 
     ''' <summary>
-    ''' Reloads dtTruckTrip for the daily pickers' range. Any error is swallowed, so the table stays
-    ''' cleared and the report shows no rows instead of a message.
+    ''' Reloads dtTruckTrip for the daily pickers' range. Any error is shown to the user, and the
+    ''' table stays cleared.
     ''' </summary>
     Sub fillDT()
         Dim cmd As New MySqlCommand
@@ -252,9 +252,10 @@ Public Class UIDayTruckTrips1
                     .Parameters.AddWithValue("pdate1", dtpto.Value.Date)
                 End With
                 Me.MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(dsTracking.dtTruckTrip)
             End If
-            MySqlDataAdapter1.Fill(dsTracking.dtTruckTrip)
         Catch ex As Exception
+            MessageBox.Show(ex.Message, "Truck Trips", MessageBoxButtons.OK, MessageBoxIcon.Error)
 
         Finally
             ' Closes the connection handed out by mycon after every fill, so each load must go
@@ -284,9 +285,10 @@ Public Class UIDayTruckTrips1
                     .Parameters.AddWithValue("pdate1", dtpMonthDateTo.Value.Date)
                 End With
                 Me.MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(dsTracking.dtTruckMonthTrip)
             End If
-            MySqlDataAdapter1.Fill(dsTracking.dtTruckMonthTrip)
         Catch ex As Exception
+            MessageBox.Show(ex.Message, "Truck Trips", MessageBoxButtons.OK, MessageBoxIcon.Error)
 
         Finally
             cmd.Parameters.Clear()
