@@ -25,9 +25,10 @@ Public Class UIDebtorsNew
                 ' The one adapter is shared by all fill methods, so each must set SelectCommand
                 ' right before its own Fill.
                 MySqlDataAdapter1.SelectCommand = cmd
+                Me.MySqlDataAdapter1.Fill(Me.dsReports.dtCurrency)
             End If
-            Me.MySqlDataAdapter1.Fill(Me.dsReports.dtCurrency)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             ' The shared connection is closed after every query, so each fill method must get it
             ' again through mycon.connect.
@@ -51,9 +52,10 @@ Public Class UIDebtorsNew
                     .CommandType = CommandType.StoredProcedure
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                Me.MySqlDataAdapter1.Fill(Me.dsReports.dtDebtors)
             End If
-            Me.MySqlDataAdapter1.Fill(Me.dsReports.dtDebtors)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
@@ -80,9 +82,10 @@ Public Class UIDebtorsNew
                     .CommandType = CommandType.StoredProcedure
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                Me.MySqlDataAdapter1.Fill(Me.dsReports.dtDebtors)
             End If
-            Me.MySqlDataAdapter1.Fill(Me.dsReports.dtDebtors)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
@@ -99,10 +102,11 @@ Public Class UIDebtorsNew
                     .CommandType = CommandType.Text
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                Me.dsReports.dtCompanyDetails.Clear()
+                Me.MySqlDataAdapter1.Fill(Me.dsReports.dtCompanyDetails)
             End If
-            Me.dsReports.dtCompanyDetails.Clear()
-            Me.MySqlDataAdapter1.Fill(Me.dsReports.dtCompanyDetails)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
