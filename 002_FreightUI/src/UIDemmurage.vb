@@ -50,15 +50,15 @@ Public Class UIDemmurage
                 .Type = cboType.Text
                 .user = New User(myuserid, "", "", "", "", Nothing, "", True, True, True, True, True, True, False, False, False, False, False, False, False, False, False, False, False, False, False, False, False, False, False, False, True, True, False, True, True, False, False, False, False, False, False, False, False, False, False, False, False)
                 ' The masked texts are converted implicitly to the numeric properties. If a
-                ' conversion throws, the empty Catch ends the save with no message.
+                ' conversion throws, the Catch ends the save and shows the error.
                 .AmountPaid = txtDemurrageCost.Text
                 .AmountPaidByCompany = txtAmountPaidByCompany.Text
                 .AmountPaidByConsignee = txtAmountPaidByConsignee.Text
                 .DatePaid = dtpContactDate.Value
                 .DemurrageRemarks = txtRemarks.Text
 
-                ' This is 0 after cleaner. Otherwise it holds the detail row last loaded, either
-                ' by a click or by the single-row auto-select in fillDemurrageDetails.
+                ' This is 0 after cleaner or a shipment click. Otherwise it holds the detail row
+                ' last loaded, by a click or by the single-row auto-select in fillDemurrageDetails.
                 .DemurrageID = demurrageID
                 If (.adddemurrageinfo(txtDemurrageFreeDays.Text)) Then
                     lblSaveResults.Text = "Save Successful"
@@ -75,7 +75,7 @@ Public Class UIDemmurage
                 worker.Start()
             End With
         Catch ex As Exception
-
+            MsgBox("Not Saved: " & ex.Message)
         End Try
     End Sub
 
@@ -474,6 +474,7 @@ Public Class UIDemmurage
             ' Reasons are reloaded before the details, so fillDemurrageDetails can set
             ' cboDelayReason against a fresh list.
             loadDemurrageReasons()
+            demurrageID = 0
             fillDemurrageDetails()
 
             Return "OK"
