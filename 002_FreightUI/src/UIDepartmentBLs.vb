@@ -245,11 +245,13 @@ Public Class UIDepartmentBLs
             If MsgBox("BLs will be removed from assigned Department", MsgBoxStyle.OkCancel + MsgBoxStyle.Information, "Reset Confirmation") = MsgBoxResult.Ok Then
                 ' One OceanMaster instance is reused, and only its id and Dept are replaced for
                 ' each ticked BL.
+                Dim notReset As Integer = 0
                 For Each item As norrarix In lvEmployees.CheckedObjects
                     o.oceanmasterid = item.oceanmaster.oceanmasterid
                     o.Dept = New dept(0, "", Nothing)
-                    o.EditBLDepartment(0)
+                    If Not o.EditBLDepartment(0) Then notReset += 1
                 Next
+                If notReset > 0 Then MsgBox(notReset & " of the ticked BLs could not be reset.")
             End If
 
 
@@ -263,9 +265,10 @@ Public Class UIDepartmentBLs
             LoadDeptStaff()
             cboStaff.Text = myUserCompleteName
             ' If the current user is not in the loaded department list, SelectedItem is Nothing
-            ' and this throws. EmpID then keeps its previous value.
+            ' and this throws. EmpID is then cleared to 0.
             EmpID = CType(cboStaff.SelectedItem, employee).employeeid
         Catch ex As Exception
+            EmpID = 0
 
         End Try
     End Sub
