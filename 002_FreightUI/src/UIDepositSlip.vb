@@ -58,12 +58,12 @@ Public Class UIDepositSlip
                     .CommandText = "select currencyname from currency"
                     .CommandType = CommandType.Text
                     MySqlDataAdapter1.SelectCommand = cmd
+                    dsFreight.dtCurrency.Clear()
+                    MySqlDataAdapter1.Fill(dsFreight.dtCurrency)
                 End If
-                dsFreight.dtCurrency.Clear()
-                MySqlDataAdapter1.Fill(dsFreight.dtCurrency)
             End With
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "Deposit Slip", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             ' The connection is closed after each query, so each method reconnects through
             ' connect.
@@ -84,11 +84,11 @@ Public Class UIDepositSlip
                     ' Uses the typed house bill, not the one passed to the constructor.
                     .Parameters.AddWithValue("phouseBL", txtHouseBL.Text)
                     MySqlDataAdapter1.SelectCommand = cmd
+                    MySqlDataAdapter1.Fill(dsFreight.dtDepositSlip)
                 End If
-                MySqlDataAdapter1.Fill(dsFreight.dtDepositSlip)
             End With
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "Deposit Slip", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
@@ -104,12 +104,12 @@ Public Class UIDepositSlip
                     .CommandText = "select * from companydetails"
                     .CommandType = CommandType.Text
                     MySqlDataAdapter1.SelectCommand = cmd
+                    dsFreight.dtCompanyDetails.Clear()
+                    MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
                 End If
-                dsFreight.dtCompanyDetails.Clear()
-                MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
             End With
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "Deposit Slip", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
