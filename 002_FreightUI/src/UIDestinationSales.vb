@@ -29,9 +29,10 @@ Public Class UIDestinationSales
                 End With
 
                 Me.MySqlDataAdapter1.SelectCommand = mycmd
+                Me.MySqlDataAdapter1.Fill(DsReports.dtTransportSales)
             End If
-            Me.MySqlDataAdapter1.Fill(DsReports.dtTransportSales)
         Catch ex As Exception
+            MessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             ' Runs even when Fill throws, so the connection is closed every time.
             If mycmd.Connection IsNot Nothing Then
