@@ -32,7 +32,7 @@ Public Class UIEmpBank
                 worker.Start()
             End With
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Save")
         End Try
     End Sub
     Private Sub select_empbank()
@@ -84,16 +84,16 @@ Public Class UIEmpBank
                     btnAdd.Text = "&Add"
                     btnExit.Text = "E&xit"
                     btnDelete.Enabled = False
+                    lvResults.Enabled = True
                 Else
                     ' On failure the panel stays enabled and the caption stays Update, so the user
                     ' can retry.
                     lblSaveResults.Text = "Update Unsuccessful"
                 End If
-                lvResults.Enabled = True
                 worker.Start()
             End With
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Update")
         End Try
     End Sub
     Private Sub deleteInfo()
