@@ -136,7 +136,9 @@ Partial Public Class UIEmployee
             If FileDlg.ShowDialog() = DialogResult.OK Then
                 With PicStudent
                     ' Image.FromFile keeps the file open for as long as the image lives.
+                    Dim oldImage As Image = .Image
                     .Image = Image.FromFile(FileDlg.FileName)
+                    If oldImage IsNot Nothing Then oldImage.Dispose()
                     .SizeMode = PictureBoxSizeMode.StretchImage
                 End With
                 lblfileName.Text = Path.GetFileName(FileDlg.FileName)
@@ -148,15 +150,16 @@ Partial Public Class UIEmployee
             PicStudent.Image.Save(ms, Drawing.Imaging.ImageFormat.Jpeg)
             FileSize = ms.Length
 
-            ' GetBuffer returns the stream's whole internal buffer, which can be longer than
-            ' FileSize; only the first FileSize bytes are the encoded JPEG.
-            arrImage = ms.GetBuffer()
+            ' ToArray copies only the encoded JPEG, which is FileSize bytes long.
+            arrImage = ms.ToArray()
             ms.Close()
             ' Above 43600 bytes both the preview and arrImage are cleared, so no photo is kept
             ' for the record.
             If FileSize > 43600 Then
                 MsgBox("File too big, should be below 40Kb", MsgBoxStyle.Information, "Image Size")
+                Dim tooBigImage As Image = PicStudent.Image
                 PicStudent.Image = Nothing
+                tooBigImage.Dispose()
                 arrImage = Nothing
             End If
         Catch ex As Exception
@@ -216,6 +219,8 @@ Partial Public Class UIEmployee
         X.Show()
     End Sub
 
+    Private _committedStaffStatus As String = ""
+
     ''' <summary>
     ''' Wired to both events, so one user pick can run this twice. Only ACTIVE and INACTIVE may
     ''' be chosen here; any other status is managed on the Leave form.
@@ -226,10 +231,11 @@ Partial Public Class UIEmployee
         newn = cboStaffStatus.Text
         If cboStaffStatus.Text <> "INACTIVE" And cboStaffStatus.Text <> "ACTIVE" Then
             MsgBox("Please change status on Leave form")
-            cboStaffStatus.Text = newn
+            cboStaffStatus.Text = _committedStaffStatus
         ElseIf cboStaffStatus.Text = "INACTIVE" Or cboStaffStatus.Text = "RESIGNED" Then
             pnlTermination.Visible = True
         End If
+        _committedStaffStatus = cboStaffStatus.Text
     End Sub
 
     Private Sub lvAllEmployees_KeyUp(sender As Object, e As KeyEventArgs) Handles lvAllEmployees.KeyUp
@@ -265,7 +271,7 @@ Partial Public Class UIEmployee
         For Each x As employee In lvAllEmployees.SelectedObjects
             With x
                 ' A related object left as Nothing (Location, Dept, Paygrade, PayrollSalary,
-                ' StaffType and so on) throws here; the Click handler's Catch hides it and the
+                ' StaffType and so on) throws here; the Click handler's Catch reports it and the
                 ' fields stay partly filled.
                 empID = .employeeid
                 txtname.Text = .Name
@@ -292,6 +298,7 @@ Partial Public Class UIEmployee
                 txtNextOfKin.Text = .NextOfKin
                 txtNextOfKinPhone.Text = .NextOfKinPhone
                 txtStaffNo.Text = .StaffNo
+                _committedStaffStatus = .Status
                 cboStaffStatus.Text = .Status
                 cboStaffType.Text = .StaffType.employeeStaffType
                 ' Setting cboPayGrade.Text can raise SelectedIndexChanged, which sets
@@ -327,12 +334,14 @@ Partial Public Class UIEmployee
         Try
             Await GetLVEmployeeObjects()
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Employee")
         End Try
     End Sub
 
 
     Private Sub btnAddPAyGrade_Click(sender As Object, e As EventArgs) Handles btnAddPAyGrade.Click
         Dim X As New AddPayGrade
+        X.ShowDialog()
         cb.loadPayGrade(cboPayGrade)
     End Sub
 
