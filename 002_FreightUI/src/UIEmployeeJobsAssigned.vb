@@ -37,8 +37,8 @@ Public Class UIEmployeeJobsAssigned
     End Sub
 
     ''' <summary>
-    ''' The amount boxes are reset to "0" so CDec succeeds on the next save. The delivery place,
-    ''' release date and gate-out remarks are not reset here.
+    ''' The amount boxes are reset to "0" so CDec succeeds on the next save. The delivery place and
+    ''' release date are not reset here.
     ''' </summary>
     Private Sub Releasecleaner()
         chkbxDelivered.Checked = False
@@ -58,6 +58,7 @@ Public Class UIEmployeeJobsAssigned
 
         chkbxReleasePreventive.Checked = False
         txtReleasePreventiveRemarks.Text = ""
+        txtGateOutRemarks.Text = ""
 
         txtDemmurageDeliveryCharges.Text = 0
         txtDemurrageDeliveryPaidByCompany.Text = 0
@@ -104,6 +105,7 @@ Public Class UIEmployeeJobsAssigned
                             chkbxGatedOut.Checked = False
                         End If
                         dtpGateOut.Value = .GatedOutDate
+                        txtGateOutRemarks.Text = .GatedOutRemarks
 
                         If dtpGateOut.Value.Date = "01-01-2001" And dtpDelDateReleased.Value.Date > "01-01-2001" Then
                             chkbxGatedOut.Checked = True
@@ -140,6 +142,7 @@ Public Class UIEmployeeJobsAssigned
 
                         txtDemurrageDeliveryPaidByCompany.Text = rel.DelDemurragePaidByCompany
                         txtDemurrageDeliveryPaidByConsignee.Text = rel.DelDemurragePaidByConsignee
+                        dtpDateDemurrageDeliveryPaid.Value = .DelDemurragePaidDate
 
                     End With
                 Next
@@ -269,7 +272,7 @@ Public Class UIEmployeeJobsAssigned
 
                 .DelDemurragePaidDate = dtpDateDemurrageDeliveryPaid.Value.Date
                 ' The three amounts go through CDec. An empty or non-numeric box throws here, the
-                ' catch ends the save without a message, and nothing is written.
+                ' catch ends the save with a message, and nothing is written.
                 .DelDemurragePaidByConsignee = CDec(txtDemurrageDeliveryPaidByConsignee.Text)
                 .DelDemurragePaidByCompany = CDec(txtDemurrageDeliveryPaidByCompany.Text)
                 .DelDemurrageAmount = CDec(txtDemmurageDeliveryCharges.Text)
@@ -281,8 +284,8 @@ Public Class UIEmployeeJobsAssigned
             ' fields are reloaded for the same BL.
             If rels.edittrackingrelease Then
                 Releasecleaner()
-                SaveShortages()
                 lblReleaseSaveResults.Text = "Update successful"
+                SaveShortages()
                 loadShipmentExamination()
                 fillRelease()
 
@@ -293,7 +296,7 @@ Public Class UIEmployeeJobsAssigned
             ' succeeded or not.
             worker.Start()
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
 
     End Sub
@@ -302,7 +305,7 @@ Public Class UIEmployeeJobsAssigned
         Try
             Dim pkgs = New LansaVex.package(0, Nothing, Nothing, "", "", "", 0, "", "", 0D, "", Date.MinValue, "", Nothing, Nothing, Nothing, Nothing, Nothing, 0, "", Nothing, Nothing, Nothing, Nothing, Date.MinValue, Nothing, 0, 0, 0, 0, 0D, 0D, 0D, 0D, 0, 0, 0, Nothing, "", 0)
             ' One package object is reused for every row. Each pass overwrites the ID, shortage
-            ' and remarks before editShortage, and the result is not checked.
+            ' and remarks before editShortage, and a failure is shown on the result label.
             For Each shortg1 As LansaVex.package In lvPackages.Objects
                 With pkgs
 
@@ -312,12 +315,13 @@ Public Class UIEmployeeJobsAssigned
                     .PackageRemarks = shortg1.PackageRemarks
                     .MyUser = New LansaVex.User(myuserid, "", "", "", "", Nothing, "", True, True, True, True, True, True, False, False, False, False, False, False, False, False, False, False, False, False, False, False, False, False, False, False, True, True, False, True, True, False, False, False, False, False, False, False, False, False, False, False, False)
 
-                    If .editShortage Then
+                    If Not .editShortage Then
+                        lblReleaseSaveResults.Text = "Shortages not updated"
                     End If
                 End With
             Next
         Catch ex As Exception
-
+            lblReleaseSaveResults.Text = "Shortages not updated"
         End Try
 
     End Sub
