@@ -3,7 +3,7 @@ Imports LansaVex
 
 ''' <summary>
 ''' Seven-page leave report form. All queries go through mycon and one shared adapter and run on the
-''' UI thread; failures are caught and dropped.
+''' UI thread; failures are caught, and most are dropped.
 ''' </summary>
 Public Class UIEmployeeLeaveTimeTableRpt
     Dim mycon As New conn
@@ -53,18 +53,17 @@ Public Class UIEmployeeLeaveTimeTableRpt
         dateLeaveEnd = dateLeave.AddDays(5)
     End Sub
     Private Sub NextWeekDate()
-        ' Adds today's weekday number, so a Wednesday (3) gives the Saturday three days later and
-        ' a Sunday gives today.
-        dateNextLeave = Date.Today.AddDays(Date.Today.DayOfWeek)
-        ' Reads dateLeave, so ThisWeekDate must run first; before that dateLeave is Date.MinValue.
-        ' The end lands on the Saturday of the current Sunday-started week.
-        dateNextLeaveEnd = dateLeave.AddDays(6)
+        ' Days to the next Monday, never zero, as in the "Next week" going-on-leave choice: on a
+        ' Monday it is forced to 7. The range then runs Monday to Sunday.
+        dateNextLeave = Date.Today.AddDays(If(Date.Today.DayOfWeek = DayOfWeek.Monday, 7, (7 - Date.Today.DayOfWeek + 1) Mod 7))
+        ' The end is the Sunday after that Monday.
+        dateNextLeaveEnd = dateNextLeave.AddDays(6)
     End Sub
     Private Sub loadTimeTable()
         Dim comm As New MySqlCommand
-        ' Every loader shares the designer's adapter and swaps its SelectCommand. If connect
-        ' returns False, Fill still runs with whatever the adapter already holds. Any exception is
-        ' dropped by the empty Catch, leaving the table as cleared above.
+        ' Every loader shares the designer's adapter and swaps its SelectCommand. Fill only runs
+        ' once connect has set this command; a failed connect (connect shows its own box) or any
+        ' exception is reported and leaves the table as cleared above.
         Dim myda As MySqlDataAdapter = MySqlDataAdapter1
         Try
             ' Fill adds to existing rows, so the table is cleared first to keep an earlier
@@ -82,11 +81,11 @@ Public Class UIEmployeeLeaveTimeTableRpt
                     .Parameters.AddWithValue("pDateTo", dtpDateTo.Value.Date)
                     'EXECUTE SELECT COMMAND
                     myda.SelectCommand = comm
+                    myda.Fill(dsHr.dtLeaveTimeTable)
                 End If
-
-                myda.Fill(dsHr.dtLeaveTimeTable)
             End With
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             comm.Dispose()
         End Try
