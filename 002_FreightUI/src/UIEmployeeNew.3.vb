@@ -87,7 +87,7 @@ Partial Public Class UIEmployeeNew
             ' Nothing.
             Dim employee = New employee(empID, "", "", "", "", "", "", Nothing, Nothing, "", "", "", "", "", "", "", "", "", Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, "", "ON DUTY", Nothing, Nothing, "", Nothing, Nothing, "", Nothing, "", False, False, "", "", "", "", "", False, False)
             ' With no bank selected, SelectedItem is Nothing and this line throws. The catch below
-            ' then ends the update without setting any message.
+            ' then ends the update and reports it as unsuccessful.
             Dim bank = New empbank(DirectCast(cboBank1.SelectedItem, empbank).empbankid, "", 0)
             ' An empty branch box sends branch id 1. Text typed in without a selected item fails
             ' at the DirectCast instead.
@@ -121,7 +121,8 @@ Partial Public Class UIEmployeeNew
 
 
         Catch ex As Exception
-
+            lblSaveResults.Text = "Update Unsuccessful"
+            worker.Start()
         End Try
     End Sub
     Private Sub fill_Listview(value As String)
@@ -208,7 +209,7 @@ Partial Public Class UIEmployeeNew
         txtIDType.Text = "X"
         txtEmployeeSSNo.Text = ""
         txtEmployeeTIN.Text = ""
-        dtpDOB.Value = Now.Date.AddDays(-18)
+        dtpDOB.Value = Now.Date.AddYears(-18)
         dtpDOE.Value = Now.Date
         txtCertificates.Text = ""
         txtStaffNo.Text = ""
@@ -296,7 +297,7 @@ Partial Public Class UIEmployeeNew
                 Else
                     .ExamBody = dgvAcademic.Item("txtExaminingAuthority", row).Value
                 End If
-                If dgvAcademic.Item("FromDate", row).Value Is DBNull.Value Then
+                If dgvAcademic.Item("FromDate", row).Value Is DBNull.Value OrElse dgvAcademic.Item("FromDate", row).Value Is Nothing Then
                     ' An empty date cell is sent as 1 January 2001.
                     .FromDate = "01-01-2001"
                 Else
@@ -304,7 +305,7 @@ Partial Public Class UIEmployeeNew
                 End If
 
 
-                If dgvAcademic.Item("txtDateAttended", row).Value Is DBNull.Value Then
+                If dgvAcademic.Item("txtDateAttended", row).Value Is DBNull.Value OrElse dgvAcademic.Item("txtDateAttended", row).Value Is Nothing Then
                     .Examsdate = "01-01-2001"
                 Else
                     .Examsdate = dgvAcademic.Item("txtDateAttended", row).Value
@@ -352,7 +353,7 @@ Partial Public Class UIEmployeeNew
                     .Higherschool = dgvProffesion.Item("txtNameOfInstitution", row).Value
                 End If
 
-                If dgvProffesion.Item("txtDate", row).Value Is DBNull.Value Then
+                If dgvProffesion.Item("txtDate", row).Value Is DBNull.Value OrElse dgvProffesion.Item("txtDate", row).Value Is Nothing Then
                     .Todate = "01-01-2001"
                 Else
                     .Todate = dgvProffesion.Item("txtDate", row).Value
