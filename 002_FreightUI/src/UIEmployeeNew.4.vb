@@ -39,19 +39,22 @@ Partial Public Class UIEmployeeNew
             If fdlg.ShowDialog = System.Windows.Forms.DialogResult.OK Then
                 With PicEmployee
                     ' Bitmap.FromFile keeps the file locked until the image is disposed.
+                    Dim oldImage As System.Drawing.Image = .Image
                     .Image = _
                         System.Drawing.Bitmap.FromFile(fdlg.FileName)
+                    If oldImage IsNot Nothing Then oldImage.Dispose()
                     .SizeMode = PictureBoxSizeMode.StretchImage
                 End With
                 lblfileName.Text = Path.GetFileName(fdlg.FileName)
-            End If
-            If FileSize > 43600 Then
-                MsgBox("File too big, should be below 40Kb", MsgBoxStyle.Information, "Image Size")
-                Me.PicEmployee.Image = Nothing
-                Me.arrImage = Nothing
+                FileSize = New FileInfo(fdlg.FileName).Length
+                If FileSize > 43600 Then
+                    MsgBox("File too big, should be below 40Kb", MsgBoxStyle.Information, "Image Size")
+                    Me.PicEmployee.Image = Nothing
+                    Me.arrImage = Nothing
+                End If
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Image")
         End Try
     End Sub
 
@@ -222,7 +225,13 @@ Partial Public Class UIEmployeeNew
 
     Private Sub UICam_ImageUpdated(sender As Object, e As LansaVex.ValueUpdatedEventArgs)
         Try
-            PicEmployee.Image = e.Img
+            If Me.InvokeRequired Then
+                Me.Invoke(New Action(Sub() UICam_ImageUpdated(sender, e)))
+                Return
+            End If
+            ' A copy: the camera form keeps and later disposes its own frame, and a file load here
+            ' disposes the image it replaces.
+            PicEmployee.Image = New Bitmap(e.Img)
             ' Cleared so bytes held for an earlier image are not taken for the camera image.
             Me.arrImage = Nothing
         Catch ex As Exception
@@ -258,9 +267,8 @@ Partial Public Class UIEmployeeNew
                 picSignature.Image = Nothing
                 SigPic = Nothing
             Else
-                ' GetBuffer returns the stream's internal array, which can be longer than
-                ' FileSize, with unused bytes past the image data.
-                SigPic = ms.GetBuffer()
+                ' ToArray copies only the bytes written, FileSize in all.
+                SigPic = ms.ToArray()
             End If
             ms.Close()
 
@@ -309,11 +317,13 @@ Partial Public Class UIEmployeeNew
             Dim D As Object
             Dim highEduEvent As HigherEducationValueUpdatedEventArgs
             ' Column index 4 holds the stored record id, so moving that column changes what is
-            ' read. The id comes from the current row only.
+            ' read. The id is read again for each selected row.
             D = Me.dgvProffesion.Item(4, dgvProffesion.CurrentRow.Index).Value
             ' Only empID and the id are filled; the other arguments are empty values.
             highEduEvent = New HigherEducationValueUpdatedEventArgs("", Date.MinValue, Date.MinValue, "", "", "", empID, D, "")
             For Each row In Me.dgvProffesion.SelectedRows
+                D = row.Cells(4).Value
+                highEduEvent = New HigherEducationValueUpdatedEventArgs("", Date.MinValue, Date.MinValue, "", "", "", empID, D, "")
                 ' Zero marks a row not yet saved, so it is only removed from the grid; otherwise
                 ' the stored record is deleted first.
                 If D = 0 Then
@@ -332,11 +342,13 @@ Partial Public Class UIEmployeeNew
         Try
             Dim row As DataGridViewRow
             Dim EXMIDD As Object
-            ' Column index 4 holds the stored exam id, read from the current row; zero marks a row
+            ' Column txtExamID holds the stored exam id, read again for each selected row; zero marks a row
             ' not yet saved.
-            EXMIDD = Me.dgvAcademic.Item(4, dgvAcademic.CurrentRow.Index).Value
+            EXMIDD = Me.dgvAcademic.Item("txtExamID", dgvAcademic.CurrentRow.Index).Value
             Dim academicQualEvent As New ExamsEducationValueUpdatedEventArgs("", Date.MinValue, "", "", "", "", empID, EXMIDD, Date.MinValue)
             For Each row In Me.dgvAcademic.SelectedRows
+                EXMIDD = row.Cells("txtExamID").Value
+                academicQualEvent = New ExamsEducationValueUpdatedEventArgs("", Date.MinValue, "", "", "", "", empID, EXMIDD, Date.MinValue)
                 If EXMIDD = 0 Then
                     Me.dgvAcademic.Rows.Remove(row)
                 Else
@@ -404,8 +416,7 @@ Partial Public Class UIEmployeeNew
                 Dim confirmSaveDialog As DialogResult = MessageBox.Show("This will save a new job history. Do you want to proceed?", "Confirm Save", MessageBoxButtons.YesNo, MessageBoxIcon.Information)
                 If confirmSaveDialog = DialogResult.Yes Then
                     ' Call the method to save
-                    SaveUpdateJobHistory()
-                    MsgBox("New job history saved successfully.")
+                    If SaveUpdateJobHistory() Then MsgBox("New job history saved successfully.")
                 Else
                     MsgBox("Operation canceled.")
                 End If
@@ -414,8 +425,7 @@ Partial Public Class UIEmployeeNew
                 Dim confirmUpdateDialog As DialogResult = MessageBox.Show("This will update the selected job history. Do you want to proceed?", "Confirm Update", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
                 If confirmUpdateDialog = DialogResult.Yes Then
                     ' Call the method to update
-                    SaveUpdateJobHistory()
-                    MsgBox("Job history updated successfully.")
+                    If SaveUpdateJobHistory() Then MsgBox("Job history updated successfully.")
                 Else
                     MsgBox("Operation canceled.")
                 End If
@@ -452,8 +462,9 @@ Partial Public Class UIEmployeeNew
             trackEmployTypeId = Nothing
             trackClassId = Nothing
             LoadPositions(empID)
-
+            Return True
         End If
+        Return False
     End Function
 
     Private Sub cboTrackEmploymentType_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cboTrackEmploymentType.SelectedIndexChanged
