@@ -108,7 +108,7 @@ Partial Public Class UIEmployeeNew
                         ms.Write(bytes, 0, bytes.Length)
 
                         With Me.PicEmployee
-                            .Image = Image.FromStream(ms)
+                            .Image = New Bitmap(Image.FromStream(ms))
                         End With
                         ms.Close()
                     End If
@@ -162,7 +162,7 @@ Partial Public Class UIEmployeeNew
         Try
             Await GetLVEmployeeObjects()
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "Employee", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
     Private Async Function GetLvHistoryObjects() As Task(Of String)
