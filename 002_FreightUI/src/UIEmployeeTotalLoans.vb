@@ -23,10 +23,11 @@ ReportViewer1.RefreshReport()
 
                 MySqlDataAdapter1.SelectCommand = xcm
 
+                ' Errors here are caught and shown to the user, so an empty or partial report is not silent.
+                MySqlDataAdapter1.Fill(dsPayRollStuff.dtEmployeeTotalLoan)
             End If
-            ' Errors here are caught and ignored, so the report may show no rows or only some.
-            MySqlDataAdapter1.Fill(dsPayRollStuff.dtEmployeeTotalLoan)
         Catch ex As Exception
+            MsgBox("Unable to load employee loan balances: " & ex.Message, MsgBoxStyle.Exclamation)
 
         Finally
             If xcm.Connection IsNot Nothing Then
