@@ -119,6 +119,7 @@ Partial Public Class UIExpenseChequePayments
             End If
             DeleteContainerFlag = True
         Catch ex As Exception
+            DeleteContainerFlag = True
         End Try
     End Sub
 
