@@ -13,7 +13,7 @@ Partial Public Class UIExpenseChequePayments
     Private Sub saveInfo()
         Dim tcu2d As String = ""
         Dim customerid As Integer = 0
-        ' Any exception below ends the save with no message, leaving the form as it was at that
+        ' Any exception below ends the save with a message, leaving the form as it was at that
         ' point.
         Try
 
@@ -170,7 +170,7 @@ Partial Public Class UIExpenseChequePayments
             pnlCarNumbers.Visible = False
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "Save")
 
         End Try
 
@@ -199,7 +199,11 @@ Partial Public Class UIExpenseChequePayments
 
             ' An edit runs as a fresh save followed by deleteInfo. deleteInfo passes oldamount,
             ' which was captured when Edit was pressed.
+            Dim oldTransNo = transNo
+            lblSaveResults.Text = ""
             saveInfo()
+            If lblSaveResults.Text <> "Save Successful" Then Exit Sub
+            transNo = oldTransNo
             deleteInfo()
             fill_Listview()
             worker.Start()
@@ -210,7 +214,7 @@ Partial Public Class UIExpenseChequePayments
             btnDelete.Enabled = False
             txtHouseBL.Text = ""
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "Update")
             Exit Sub
         End Try
 
@@ -449,7 +453,7 @@ Partial Public Class UIExpenseChequePayments
             End Select
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "Expense")
         End Try
     End Sub
 
