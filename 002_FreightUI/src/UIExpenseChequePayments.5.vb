@@ -139,6 +139,8 @@ Partial Public Class UIExpenseChequePayments
 
             If txtBLNo.TextLength > 0 Then
                 DeleteContainerFlag = False
+                omid = 0
+                lvContainers.Items.Clear()
                 Dim hse As New norrarix
                 hse = hse.selectHouseByHseLading(txtBLNo.Text)
                 ' Containers are listed only when the found house gives a master id greater than
@@ -264,7 +266,9 @@ Partial Public Class UIExpenseChequePayments
     End Sub
 
     Private Sub cboYard_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cboYard.SelectedIndexChanged
-        yardID = DirectCast(cboYard.SelectedItem, yard).yardid
+        If cboYard.SelectedItem IsNot Nothing Then
+            yardID = DirectCast(cboYard.SelectedItem, yard).yardid
+        End If
     End Sub
 
     Private Sub cboYardDestination_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cboYardDestination.SelectedIndexChanged
@@ -447,7 +451,7 @@ Partial Public Class UIExpenseChequePayments
                 ' customer account. Otherwise the panel hides and the house BL is cleared.
                 ' Clearing it runs txtHouseBL_TextChanged, which does nothing below four
                 ' characters, so ids already set stay.
-                If chkbxBillable.Checked And DirectCast(cboExpDescription.SelectedItem, charge).Account.accountName.ToLower.Contains("transport") = False Then
+                If chkbxBillable.Checked AndAlso DirectCast(cboExpDescription.SelectedItem, charge).Account.accountName.ToLower.Contains("transport") = False Then
                     pnlCustomerAccount.Visible = True
                 Else
                     pnlCustomerAccount.Visible = False
