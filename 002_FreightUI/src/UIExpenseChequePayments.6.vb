@@ -149,7 +149,7 @@ Partial Public Class UIExpenseChequePayments
 
 
                 Catch ex As Exception
-
+                    System.Windows.Forms.MessageBox.Show(ex.Message, "Expense", System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Warning)
                 End Try
 
             Next
