@@ -50,6 +50,7 @@ Partial Public Class UIExpenseChequePaymentsMultiExpenses
     Dim cn As String = ""
     Dim transid As Integer = 0
     Dim oldamtNoted As Boolean = False
+    Private expenseSaved As Boolean = False
 
     Dim cust As String = ""
     Dim clientid As Integer = 0
@@ -101,6 +102,7 @@ Partial Public Class UIExpenseChequePaymentsMultiExpenses
     Private Sub saveInfo()
 
         Dim vehiclenumber As String = ""
+        expenseSaved = False
         Dim driverno As Integer = 0
         Try
 
@@ -148,8 +150,8 @@ Partial Public Class UIExpenseChequePaymentsMultiExpenses
             appExpense.account = "cr"
             appExpense.myexpensedescription = myexpensedescription
             appExpense.recipient = employeestaff
-            ' A non-numeric amount makes CDec throw. The Catch below absorbs it, so nothing is
-            ' posted and no message appears.
+            ' A non-numeric amount makes CDec throw. The Catch below reports it, and nothing is
+            ' posted.
             appExpense.expenseamount = CDec(txtAmount.Text)
             ' Only the date part is kept, so the expense matches the whole-day range used by
             ' fill_Listview.
@@ -197,6 +199,7 @@ Partial Public Class UIExpenseChequePaymentsMultiExpenses
             ' A positive transid is the only success signal. The cash balance and any bill payment
             ' follow only then.
             If transid > 0 Then
+                expenseSaved = True
                 lblSaveResults.Text = "Save Successful"
                 cashBalance()
                 If rbPayBill.Checked Then
@@ -214,6 +217,7 @@ Partial Public Class UIExpenseChequePaymentsMultiExpenses
             txtHouseBL.Text = ""
             pnlCarNumbers.Visible = False
         Catch ex As Exception
+            MessageBox.Show(ex.Message, "Save Unsuccessful")
         End Try
     End Sub
 
@@ -227,7 +231,7 @@ Partial Public Class UIExpenseChequePaymentsMultiExpenses
         Dim employeedriver As employee = Nothing
         Try
             myerrors()
-            ' The same check is repeated in saveInfo; an early exit there does not stop the
+            ' The same check is repeated in saveInfo; an early exit there also skips the
             ' deleteInfo call below.
             If txtAmount.Text = "" Or cboExpDescription.Text = "" Or cboExpDescription.Text = "" Then
                 MessageBox.Show("Please enter value", "Value Required")
@@ -238,7 +242,10 @@ Partial Public Class UIExpenseChequePaymentsMultiExpenses
                 Exit Sub
             End If
 
+            Dim oldTransNo As Integer = transNo
             saveInfo()
+            If Not expenseSaved Then Exit Sub
+            transNo = oldTransNo
             deleteInfo()
             fill_Listview()
             worker.Start()
@@ -249,7 +256,7 @@ Partial Public Class UIExpenseChequePaymentsMultiExpenses
             btnDelete.Enabled = False
             txtHouseBL.Text = ""
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "Update Unsuccessful")
         End Try
     End Sub
     Private Sub fill_Listview()
