@@ -20,7 +20,7 @@ Partial Public Class UIExpenseChequePaymentsMultiExpenses
                     Dim myHouse As New norrarix
                     myHouse = myHouse.selectHouseByHseLading(txtHouseBL.Text)
                     ' Enter searches with any non-empty text. It sets ohid and clientid from the
-                    ' house without looking at chkbxGeneralExpense, and leaves omid and myomid as
+                    ' house, or to 0 when chkbxGeneralExpense is ticked, and leaves omid and myomid as
                     ' they were.
                     If myHouse.oceanmaster Is Nothing Then
                         Me.pnlHouseNotFound.Visible = True
@@ -28,8 +28,13 @@ Partial Public Class UIExpenseChequePaymentsMultiExpenses
                         Me.pnlClientname.Visible = False
                     Else
                         Me.txtClientName.Text = myHouse.consignee.name & " [" & myHouse.consignee.clientnumber & " ]"
-                        Me.clientid = myHouse.consignee.clientid
-                        Me.ohid = myHouse.norrarixid
+                        If Me.chkbxGeneralExpense.Checked = True Then
+                            Me.clientid = 0
+                            Me.ohid = 0
+                        Else
+                            Me.clientid = myHouse.consignee.clientid
+                            Me.ohid = myHouse.norrarixid
+                        End If
                         Me.shipline = myHouse.oceanmaster.shippingline.name
                         Me.pnlClientname.Visible = True
                         Me.pnlHouseNotFound.Visible = False
@@ -162,10 +167,10 @@ Partial Public Class UIExpenseChequePaymentsMultiExpenses
 
     Private Sub cboTransClient_TextChanged(sender As Object, e As EventArgs) Handles cboTransClient.TextChanged
         ' Clearing the client resets transCustID to 0 and refills cboDestination through
-        ' loadAllclients.
+        ' loadDestinationSale.
         If Me.cboTransClient.Text = "" Then
             Dim myCont As New loadsticombos
-            myCont.loadAllclients(Me.cboDestination)
+            myCont.loadDestinationSale(Me.cboDestination)
             Me.cboDestination.Text = ""
             transCustID = 0
         End If
@@ -202,12 +207,16 @@ Partial Public Class UIExpenseChequePaymentsMultiExpenses
         Try
             ' Looks up the house on every keystroke once more than four characters are typed, so
             ' partial numbers are searched as well. When nothing is found, ohid, clientid and omid
-            ' keep their previous values.
+            ' are reset to 0.
             If txtHouseBL.Text.Length > 4 Then
 
                 Dim myHouse As New norrarix
                 myHouse = myHouse.selectHouseByHseLading(Me.txtHouseBL.Text)
                 If myHouse.oceanmaster Is Nothing Then
+                    Me.ohid = 0
+                    Me.clientid = 0
+                    myomid = 0
+                    omid = 0
                     Me.pnlHouseNotFound.Visible = True
                     Me.txtHouseBL.Focus()
                     Me.pnlClientname.Visible = False
@@ -282,9 +291,10 @@ Partial Public Class UIExpenseChequePaymentsMultiExpenses
                 DeleteContainerFlag = False
 
                 Dim myhouse As New norrarix
+                omid = 0
                 myhouse = myhouse.selectHouseByHseLading(Me.txtBLNo.Text)
                 ' When no house matches, oceanmaster is Nothing and this line throws. The Catch
-                ' then leaves omid unchanged and cboTransClient untouched.
+                ' then leaves omid at 0 and cboTransClient untouched.
                 omid = myhouse.oceanmaster.oceanmasterid
                 If myhouse.consignee.name.Length > 0 Then
                     Me.cboTransClient.Text = myhouse.consignee.name & " [ " & myhouse.consignee.clientnumber & " ]"
