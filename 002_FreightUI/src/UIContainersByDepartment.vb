@@ -90,10 +90,11 @@ Public Class UIContainersByDepartment
                 End With
 
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(dsManagement.dtClearedByDept)
             End If
-            MySqlDataAdapter1.Fill(dsManagement.dtClearedByDept)
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
@@ -127,10 +128,11 @@ Public Class UIContainersByDepartment
                 End With
 
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(dsManagement.dtClearedByDept)
             End If
-            MySqlDataAdapter1.Fill(dsManagement.dtClearedByDept)
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
