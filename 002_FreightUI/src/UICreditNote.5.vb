@@ -142,6 +142,8 @@ Partial Public Class UICreditNote
     Private Function loadclientcredits(cltid As Integer, hseID As Integer) As DataTable
         Dim cmd As New MySqlCommand
         Try
+            Me.dsInvoice.dtcredits.Clear()
+
             If mycon.connect Then
                 With cmd
                     .Connection = mycon._cn
@@ -506,9 +508,8 @@ Partial Public Class UICreditNote
     Private Sub cboAccountsReceivable_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cboAccountsReceivable.SelectedIndexChanged
         Try
             ' Both IDs are zeroed first, so a failed cast below leaves them at 0 instead of at a
-            ' stale account. Because the debit account is also zeroed, the deposit account has to
-            ' be chosen again after the receivable.
-            DrAccountID = 0
+            ' stale account.
+            CrAccountID = 0
             CrAccountItemID = 0
 
             CraccType = CType(cboAccountsReceivable.SelectedItem, accountItem).Account.accountType
