@@ -29,6 +29,7 @@ Public Class UICreditors
                 Me.MySqlDataAdapter1.SelectCommand = cmm
 
             End If
+            Me.dsFreight.dtCurrency.Clear()
             Me.MySqlDataAdapter1.Fill(Me.dsFreight.dtCurrency)
         Catch ex As Exception
 
