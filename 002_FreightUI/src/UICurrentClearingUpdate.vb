@@ -167,7 +167,7 @@ Public Class UICurrentClearingUpdate
                         .CommandText = "SelectClearingDutyUpdatedImport"
                     ElseIf Consolidation = False And Import = False And Export = True Then
                         .CommandText = "SelectClearingDutyUpdatedExport"
-                    ElseIf Consolidation = True And Import = True And Export = True Then
+                    Else
                         .CommandText = "SelectClearingDutyUpdated"
                     End If
 
@@ -208,7 +208,7 @@ Public Class UICurrentClearingUpdate
                         .CommandText = "SelectClearingComplianceUpdatedImport"
                     ElseIf Consolidation = False And Import = False And Export = True Then
                         .CommandText = "SelectClearingComplianceUpdatedExport"
-                    ElseIf Consolidation = True And Import = True And Export = True Then
+                    Else
                         .CommandText = "SelectClearingComplianceUpdated"
                     End If
 
