@@ -81,9 +81,10 @@ Public Class UICustomerStatement
                     .Parameters.AddWithValue("pclientid", clid)
                 End With
                 MySqlDataAdapter1.SelectCommand = myCmd
+                MySqlDataAdapter1.Fill(Me.dsInvoice.dtCustomerStatement)
             End If
-            MySqlDataAdapter1.Fill(Me.dsInvoice.dtCustomerStatement)
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Statement")
         Finally
             If myCmd.Connection IsNot Nothing Then myCmd.Connection.Close()
             myCmd.Dispose()
@@ -120,9 +121,10 @@ Public Class UICustomerStatement
                     .Parameters.AddWithValue("@clientid", clid)
                 End With
                 MySqlDataAdapter1.SelectCommand = myCmd
+                MySqlDataAdapter1.Fill(Me.dsInvoice.dtClient)
             End If
-            MySqlDataAdapter1.Fill(Me.dsInvoice.dtClient)
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Client")
         Finally
             If myCmd.Connection IsNot Nothing Then myCmd.Connection.Close()
             myCmd.Dispose()
