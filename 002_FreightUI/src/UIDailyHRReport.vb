@@ -59,9 +59,10 @@ Public Class UIDailyHRReport
                     .Parameters.AddWithValue("pDate", dtpDate.Value.Date)
                 End With
                 MySqlDataAdapter1.SelectCommand = oCommand
+                MySqlDataAdapter1.Fill(dsHr.dtEmployeesOnLeave)
             End If
-            MySqlDataAdapter1.Fill(dsHr.dtEmployeesOnLeave)
         Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
             If oCommand.Connection IsNot Nothing Then oCommand.Connection.Close()
             oCommand.Dispose()
@@ -83,9 +84,10 @@ Public Class UIDailyHRReport
                     .Parameters.AddWithValue("pDate2", dtpToDate.Value.Date)
                 End With
                 MySqlDataAdapter1.SelectCommand = oCommand
+                MySqlDataAdapter1.Fill(dsHr.dtEmployeesOnLeave1)
             End If
-            MySqlDataAdapter1.Fill(dsHr.dtEmployeesOnLeave1)
         Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
             If oCommand.Connection IsNot Nothing Then oCommand.Connection.Close()
             oCommand.Dispose()
@@ -108,9 +110,10 @@ Public Class UIDailyHRReport
                     .CommandType = CommandType.Text
                 End With
                 MySqlDataAdapter1.SelectCommand = oCommand
+                MySqlDataAdapter1.Fill(DsPayRollStuff.dtGeneralManager)
             End If
-            MySqlDataAdapter1.Fill(DsPayRollStuff.dtGeneralManager)
         Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
             If oCommand.Connection IsNot Nothing Then oCommand.Connection.Close()
             oCommand.Dispose()
