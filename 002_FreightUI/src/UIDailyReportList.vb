@@ -29,6 +29,7 @@ Public Class UIDailyReportList
         Try
             ' All Staff overrides any colleague picked in cboUser.
             If chkbxAllStaff.Checked = True Then
+                Essentials()
                 SelectedAllDailyreport()
             Else
                 ' If a colleague was picked, that colleague's reports load. Otherwise the
