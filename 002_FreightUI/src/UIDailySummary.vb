@@ -54,8 +54,8 @@ Public Class UIDailySummary
                 ' MySqlDataAdapter1 is shared by every loader, and each one swaps in its own
                 ' SelectCommand before filling.
                 MySqlDataAdapter1.SelectCommand = mycmd
+                MySqlDataAdapter1.Fill(dsOtherExpenses.dtDailySummary)
             End If
-            MySqlDataAdapter1.Fill(dsOtherExpenses.dtDailySummary)
 
         Catch ex As Exception
 
@@ -77,8 +77,8 @@ Public Class UIDailySummary
                     .Parameters.AddWithValue("pdate", dtpfrom.Value.Date)
                 End With
                 MySqlDataAdapter1.SelectCommand = mycmd
+                MySqlDataAdapter1.Fill(dsOtherExpenses.dtDailySummaryEmpAcc)
             End If
-            MySqlDataAdapter1.Fill(dsOtherExpenses.dtDailySummaryEmpAcc)
 
         Catch ex As Exception
 
@@ -100,8 +100,8 @@ Public Class UIDailySummary
                     .Parameters.AddWithValue("pdate", dtpfrom.Value.Date)
                 End With
                 MySqlDataAdapter1.SelectCommand = mycmd
+                MySqlDataAdapter1.Fill(dsOtherExpenses.dtCustomerAccountDetail)
             End If
-            MySqlDataAdapter1.Fill(dsOtherExpenses.dtCustomerAccountDetail)
 
         Catch ex As Exception
 
@@ -148,6 +148,9 @@ Public Class UIDailySummary
             ' This is the only loader that shows its error; the others fail silently and leave
             ' their table as it is.
             MsgBox(ex.Message)
+        Finally
+            If mycmd.Connection IsNot Nothing Then mycmd.Connection.Close()
+            mycmd.Dispose()
         End Try
 
     End Sub
@@ -164,8 +167,8 @@ Public Class UIDailySummary
                     .CommandType = CommandType.Text
                 End With
                 MySqlDataAdapter1.SelectCommand = mycmd
+                MySqlDataAdapter1.Fill(dsFreight.dtCurrency)
             End If
-            MySqlDataAdapter1.Fill(dsFreight.dtCurrency)
         Catch ex As Exception
 
         Finally
@@ -206,9 +209,9 @@ Public Class UIDailySummary
                     .CommandType = CommandType.Text
                 End With
                 MySqlDataAdapter1.SelectCommand = mycmd
+                dsFreight.dtCompanyDetails.Clear()
+                MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
             End If
-            dsFreight.dtCompanyDetails.Clear()
-            MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
 
 
         Catch ex As Exception
