@@ -68,8 +68,9 @@ Public Class UIDebitNote_
                 MySqlDataAdapter1.SelectCommand = mycom
 
             End If
-            ' Any exception here is caught and dropped, so a failed query leaves dtDiscount as it
-            ' was and the report still renders.
+            ' Any exception here is caught and dropped, so a failed query leaves dtDiscount empty
+            ' or incomplete and the report still renders.
+            DAccounting.dtDiscount.Clear()
             MySqlDataAdapter1.Fill(DAccounting.dtDiscount)
         Catch ex As Exception
 
@@ -113,6 +114,7 @@ Public Class UIDebitNote_
                 MySqlDataAdapter1.SelectCommand = mycom
 
             End If
+            dsInvoice.dtcredits.Clear()
             MySqlDataAdapter1.Fill(dsInvoice.dtcredits)
         Catch ex As Exception
 
@@ -235,6 +237,7 @@ Public Class UIDebitNote_
                 MySqlDataAdapter2.SelectCommand = mycom
 
             End If
+            dsFreight.dtInvoiceDetails.Clear()
             MySqlDataAdapter2.Fill(dsFreight.dtInvoiceDetails)
         Catch ex As Exception
 
