@@ -16,6 +16,7 @@ Public Class UIDebtors
     End Sub
     Sub currency()
         Dim cmd As New MySqlCommand
+        Me.dsReports.dtCurrency.Clear()
         Try
             If (mycon.connect) Then
                 With cmd
