@@ -48,10 +48,10 @@ Public Class UIDeliveryNote
                     .Parameters.AddWithValue("phouseid", hseid)
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(dsFreight.dtDeliveryNote)
             End If
-            MySqlDataAdapter1.Fill(dsFreight.dtDeliveryNote)
         Catch ex As Exception
-
+            MsgBox(ex.Message, vbExclamation, "Delivery Note")
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
@@ -104,9 +104,9 @@ Public Class UIDeliveryNote
                     .CommandType = CommandType.Text
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                dsFreight.dtCompanyDetails.Clear()
+                MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
             End If
-            dsFreight.dtCompanyDetails.Clear()
-            MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
         Catch ex As Exception
 
         Finally
@@ -173,7 +173,7 @@ Public Class UIDeliveryNote
             Me.cboHseBL.ValueMember = "norrarixid"
             Me.Cursor = Cursors.Default
         Catch ex As Exception
-
+            Me.Cursor = Cursors.Default
         End Try
     End Sub
 
