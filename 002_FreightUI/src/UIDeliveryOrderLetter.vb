@@ -33,9 +33,10 @@ Public Class UIDeliveryOrderLetter
                 ' MySqlDataAdapter1 is shared by every loader here. Each call replaces its
                 ' SelectCommand before filling.
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(dsFreight.dtDeliveryNote)
             End If
-            MySqlDataAdapter1.Fill(dsFreight.dtDeliveryNote)
         Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
@@ -229,10 +230,10 @@ Public Class UIDeliveryOrderLetter
             recipient = selectDelOrderRecipient()
             ' A name typed before any recipient is stored gets saved. Otherwise the stored
             ' recipient replaces whatever was typed. If selectDelOrderRecipient returns Nothing,
-            ' this line throws, and the catch skips the report reload below.
-            If recipient.recipientName = "" And txtCollectorName.TextLength > 0 Then
+            ' it is treated as no stored recipient.
+            If (recipient Is Nothing OrElse recipient.recipientName = "") And txtCollectorName.TextLength > 0 Then
                 SaveRecipientDetails()
-            Else
+            ElseIf recipient IsNot Nothing Then
                 txtCollectorName.Text = recipient.recipientName
                 txtIDNumber.Text = recipient.IDNumber
                 txtIDType.Text = recipient.IDType
