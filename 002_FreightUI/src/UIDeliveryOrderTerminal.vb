@@ -17,8 +17,8 @@ Public Class UIDeliveryOrderTerminal
                 .Parameters.AddWithValue("phouseid", hseid)
             End With
             MySqlDataAdapter1.SelectCommand = cmd
+            MySqlDataAdapter1.Fill(dsFreight.dtDeliveryOrderTerminal)
         End If
-        MySqlDataAdapter1.Fill(dsFreight.dtDeliveryOrderTerminal)
 
     Catch ex As Exception
 
@@ -59,8 +59,8 @@ Public Class UIDeliveryOrderTerminal
                 .CommandType = CommandType.Text
             End With
             MySqlDataAdapter1.SelectCommand = cmd
+            MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
         End If
-        MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
     Catch ex As Exception
     Finally
         If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
@@ -127,6 +127,7 @@ Public Class UIDeliveryOrderTerminal
             Me.cboHseBL.ValueMember = "norrarixid"
             Me.Cursor = Cursors.Default
         Catch ex As Exception
+            Me.Cursor = Cursors.Default
 
         End Try
 
