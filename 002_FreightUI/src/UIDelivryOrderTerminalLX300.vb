@@ -21,10 +21,10 @@ Public Class UIDelivryOrderTerminalLX300
                 End With
                 ' The one adapter is shared, so each load swaps in its own select command.
                 Me.MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(Me.dsFreight.dtDeliveryOrderTerminal)
             End If
-            MySqlDataAdapter1.Fill(Me.dsFreight.dtDeliveryOrderTerminal)
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             cmd.Parameters.Clear()
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
@@ -118,7 +118,7 @@ Public Class UIDelivryOrderTerminalLX300
             Me.cboHseBL.valuemember = "norrarixid"
             Cursor = Cursors.Default
         Catch ex As Exception
-
+            Cursor = Cursors.Default
         End Try
 
     End Sub
@@ -163,6 +163,7 @@ Public Class UIDelivryOrderTerminalLX300
                 End With
             End If
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
