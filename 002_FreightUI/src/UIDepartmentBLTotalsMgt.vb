@@ -227,8 +227,8 @@ Public Class UIDepartmentBLTotalsMgt
     ''' <summary>
     ''' This is the pattern every fill method follows. Clear the target table, bind a stored
     ''' procedure with the range and department, then fill. The parameter names must match the
-    ''' procedure's own parameter names. Errors are swallowed, so a failed load shows up only as an
-    ''' empty table in the report.
+    ''' procedure's own parameter names. Errors are shown in a message box, and the failed table
+    ''' stays empty in the report.
     ''' </summary>
     Public Sub fillDT()
         Dim cmd As New MySqlCommand
@@ -254,10 +254,11 @@ Public Class UIDepartmentBLTotalsMgt
                 ' The adapter is shared by all fills. Its command is swapped in here and disposed
                 ' in Finally after the fill.
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(dsTracking.dtBOELevel)
             End If
-            MySqlDataAdapter1.Fill(dsTracking.dtBOELevel)
 
         Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
             ' The connection is closed after each fill, so every fill opens a new one through
             ' connect.
@@ -282,10 +283,11 @@ Public Class UIDepartmentBLTotalsMgt
                     .Parameters.AddWithValue("pDeptID", DeptID)
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(dsTracking.dtBOELevel1)
             End If
-            MySqlDataAdapter1.Fill(dsTracking.dtBOELevel1)
 
         Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
@@ -308,10 +310,11 @@ Public Class UIDepartmentBLTotalsMgt
                     .Parameters.AddWithValue("pDeptID", DeptID)
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(DsManagement.dtClearedByClient)
             End If
-            MySqlDataAdapter1.Fill(DsManagement.dtClearedByClient)
 
         Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
@@ -334,10 +337,11 @@ Public Class UIDepartmentBLTotalsMgt
                     .Parameters.AddWithValue("pDeptID", DeptID)
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(DsManagement.dtClearedByNewClient)
             End If
-            MySqlDataAdapter1.Fill(DsManagement.dtClearedByNewClient)
 
         Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
@@ -360,10 +364,11 @@ Public Class UIDepartmentBLTotalsMgt
                     .Parameters.AddWithValue("pDeptID", DeptID)
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(DsManagement.dtDeptExistingBusinessClients)
             End If
-            MySqlDataAdapter1.Fill(DsManagement.dtDeptExistingBusinessClients)
 
         Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
@@ -386,10 +391,11 @@ Public Class UIDepartmentBLTotalsMgt
                     .Parameters.AddWithValue("pDeptID", DeptID)
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(DsManagement.dtDeptByMonthOldClient)
             End If
-            MySqlDataAdapter1.Fill(DsManagement.dtDeptByMonthOldClient)
 
         Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
@@ -412,10 +418,11 @@ Public Class UIDepartmentBLTotalsMgt
                     .Parameters.AddWithValue("pDeptID", DeptID)
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(DsManagement.dtDeptByQuarterNewClient)
             End If
-            MySqlDataAdapter1.Fill(DsManagement.dtDeptByQuarterNewClient)
 
         Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
@@ -438,10 +445,11 @@ Public Class UIDepartmentBLTotalsMgt
                     .Parameters.AddWithValue("pDeptID", DeptID)
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(DsManagement.dtDeptByQuarterTotal)
             End If
-            MySqlDataAdapter1.Fill(DsManagement.dtDeptByQuarterTotal)
 
         Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
@@ -464,10 +472,11 @@ Public Class UIDepartmentBLTotalsMgt
                     .Parameters.AddWithValue("pDeptID", DeptID)
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(DsManagement.dtDeptByAllTotal)
             End If
-            MySqlDataAdapter1.Fill(DsManagement.dtDeptByAllTotal)
 
         Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
@@ -490,10 +499,11 @@ Public Class UIDepartmentBLTotalsMgt
                     .Parameters.AddWithValue("pDeptID", DeptID)
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(DsManagement.dtDeptByMonthTotal1)
             End If
-            MySqlDataAdapter1.Fill(DsManagement.dtDeptByMonthTotal1)
 
         Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
@@ -516,10 +526,11 @@ Public Class UIDepartmentBLTotalsMgt
                     .Parameters.AddWithValue("pDeptID", DeptID)
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(DsManagement.dtDeptByQuarterOldClient)
             End If
-            MySqlDataAdapter1.Fill(DsManagement.dtDeptByQuarterOldClient)
 
         Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
@@ -543,10 +554,11 @@ Public Class UIDepartmentBLTotalsMgt
                     .Parameters.AddWithValue("pDeptID", DeptID)
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(DsManagement.dtDeptByMonthNewClient)
             End If
-            MySqlDataAdapter1.Fill(DsManagement.dtDeptByMonthNewClient)
 
         Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
