@@ -256,12 +256,13 @@ Public Class UIDepartmentInitiatedBLs
                     ' The one adapter is shared by every fill, so its SelectCommand has to be set
                     ' again before each Fill call.
                     MySqlDataAdapter1.SelectCommand = thiscmd
+                    ' Fill leaves an already opened connection open. The Finally block below is what
+                    ' closes it once this table is loaded.
+                    MySqlDataAdapter1.Fill(Me.dsTracking.dtBOELevel)
                 End If
-                ' Fill leaves an already opened connection open. The Finally block below is what
-                ' closes it once this table is loaded.
-                MySqlDataAdapter1.Fill(Me.dsTracking.dtBOELevel)
             End With
         Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
             If thiscmd.Connection IsNot Nothing Then thiscmd.Connection.Close()
             thiscmd.Dispose()
@@ -288,10 +289,11 @@ Public Class UIDepartmentInitiatedBLs
                         .Parameters.AddWithValue("pDeptID", DeptID)
                     End With
                     MySqlDataAdapter1.SelectCommand = thiscmd
+                    MySqlDataAdapter1.Fill(Me.dsTracking.dtBOELevel1)
                 End If
-                MySqlDataAdapter1.Fill(Me.dsTracking.dtBOELevel1)
             End With
         Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
             If thiscmd.Connection IsNot Nothing Then thiscmd.Connection.Close()
             thiscmd.Dispose()
@@ -318,10 +320,11 @@ Public Class UIDepartmentInitiatedBLs
                         .Parameters.AddWithValue("pDeptID", DeptID)
                     End With
                     MySqlDataAdapter1.SelectCommand = thiscmd
+                    MySqlDataAdapter1.Fill(Me.DsManagement.dtClearedByClient)
                 End If
-                MySqlDataAdapter1.Fill(Me.DsManagement.dtClearedByClient)
             End With
         Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
             If thiscmd.Connection IsNot Nothing Then thiscmd.Connection.Close()
             thiscmd.Dispose()
@@ -348,10 +351,11 @@ Public Class UIDepartmentInitiatedBLs
                         .Parameters.AddWithValue("pDeptID", DeptID)
                     End With
                     MySqlDataAdapter1.SelectCommand = thiscmd
+                    MySqlDataAdapter1.Fill(Me.DsManagement.dtClearedByNewClient)
                 End If
-                MySqlDataAdapter1.Fill(Me.DsManagement.dtClearedByNewClient)
             End With
         Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
             If thiscmd.Connection IsNot Nothing Then thiscmd.Connection.Close()
             thiscmd.Dispose()
@@ -379,10 +383,11 @@ Public Class UIDepartmentInitiatedBLs
                         .Parameters.AddWithValue("pDeptID", DeptID)
                     End With
                     MySqlDataAdapter1.SelectCommand = thiscmd
+                    MySqlDataAdapter1.Fill(Me.DsManagement.dtDeptExistingBusinessClients)
                 End If
-                MySqlDataAdapter1.Fill(Me.DsManagement.dtDeptExistingBusinessClients)
             End With
         Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
             If thiscmd.Connection IsNot Nothing Then thiscmd.Connection.Close()
             thiscmd.Dispose()
@@ -409,10 +414,11 @@ Public Class UIDepartmentInitiatedBLs
                         .Parameters.AddWithValue("pDeptID", DeptID)
                     End With
                     MySqlDataAdapter1.SelectCommand = thiscmd
+                    MySqlDataAdapter1.Fill(Me.DsManagement.dtDeptByMonthOldClient)
                 End If
-                MySqlDataAdapter1.Fill(Me.DsManagement.dtDeptByMonthOldClient)
             End With
         Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
             If thiscmd.Connection IsNot Nothing Then thiscmd.Connection.Close()
             thiscmd.Dispose()
@@ -439,10 +445,11 @@ Public Class UIDepartmentInitiatedBLs
                         .Parameters.AddWithValue("pDeptID", DeptID)
                     End With
                     MySqlDataAdapter1.SelectCommand = thiscmd
+                    MySqlDataAdapter1.Fill(Me.DsManagement.dtDeptByQuarterNewClient)
                 End If
-                MySqlDataAdapter1.Fill(Me.DsManagement.dtDeptByQuarterNewClient)
             End With
         Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
             If thiscmd.Connection IsNot Nothing Then thiscmd.Connection.Close()
             thiscmd.Dispose()
@@ -469,10 +476,11 @@ Public Class UIDepartmentInitiatedBLs
                         .Parameters.AddWithValue("pDeptID", DeptID)
                     End With
                     MySqlDataAdapter1.SelectCommand = thiscmd
+                    MySqlDataAdapter1.Fill(Me.DsManagement.dtDeptByQuarterTotal)
                 End If
-                MySqlDataAdapter1.Fill(Me.DsManagement.dtDeptByQuarterTotal)
             End With
         Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
             If thiscmd.Connection IsNot Nothing Then thiscmd.Connection.Close()
             thiscmd.Dispose()
@@ -499,10 +507,11 @@ Public Class UIDepartmentInitiatedBLs
                         .Parameters.AddWithValue("pDeptID", DeptID)
                     End With
                     MySqlDataAdapter1.SelectCommand = thiscmd
+                    MySqlDataAdapter1.Fill(Me.DsManagement.dtDeptByMonthTotal1)
                 End If
-                MySqlDataAdapter1.Fill(Me.DsManagement.dtDeptByMonthTotal1)
             End With
         Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
             If thiscmd.Connection IsNot Nothing Then thiscmd.Connection.Close()
             thiscmd.Dispose()
@@ -530,10 +539,11 @@ Public Class UIDepartmentInitiatedBLs
                         .Parameters.AddWithValue("pDeptID", DeptID)
                     End With
                     MySqlDataAdapter1.SelectCommand = thiscmd
+                    MySqlDataAdapter1.Fill(Me.DsManagement.dtDeptByQuarterOldClient)
                 End If
-                MySqlDataAdapter1.Fill(Me.DsManagement.dtDeptByQuarterOldClient)
             End With
         Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
             If thiscmd.Connection IsNot Nothing Then thiscmd.Connection.Close()
             thiscmd.Dispose()
@@ -560,10 +570,11 @@ Public Class UIDepartmentInitiatedBLs
                         .Parameters.AddWithValue("pDeptID", DeptID)
                     End With
                     MySqlDataAdapter1.SelectCommand = thiscmd
+                    MySqlDataAdapter1.Fill(Me.DsManagement.dtDeptByMonthNewClient)
                 End If
-                MySqlDataAdapter1.Fill(Me.DsManagement.dtDeptByMonthNewClient)
             End With
         Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
             If thiscmd.Connection IsNot Nothing Then thiscmd.Connection.Close()
             thiscmd.Dispose()
