@@ -29,11 +29,11 @@ Public Class UIDocInventory
                     .Parameters.AddWithValue("pFileNo", txtBoxFileNo.Text)
                 End With
                 Me.MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(Me.DsFreight.dtFreightDoc)
             End If
-            MySqlDataAdapter1.Fill(Me.DsFreight.dtFreightDoc)
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
@@ -107,11 +107,11 @@ Public Class UIDocInventory
                     .Parameters.AddWithValue("pFileNo", txtBoxFileNo.Text)
                 End With
                 Me.MySqlDataAdapter1.SelectCommand = cmd
+                MySqlDataAdapter1.Fill(Me.DsFreight.dtFreightDoc)
             End If
-            MySqlDataAdapter1.Fill(Me.DsFreight.dtFreightDoc)
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
