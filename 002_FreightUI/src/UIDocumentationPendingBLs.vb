@@ -45,17 +45,17 @@ Public Class UIDocumentationPendingBLs
                         End With
 
                         MySqlDataAdapter1.SelectCommand = _cm
+                        ' Fill appends rather than replaces, so each pass adds that client's rows and
+                        ' the report shows all checked clients together.
+                        MySqlDataAdapter1.Fill(dsTracking.dtBOELevel)
                     End If
-                    ' Fill appends rather than replaces, so each pass adds that client's rows and
-                    ' the report shows all checked clients together.
-                    MySqlDataAdapter1.Fill(dsTracking.dtBOELevel)
                     ' Cleared on every pass so the next AddWithValue does not add a second
                     ' pClientID to the same command.
                     _cm.Parameters.Clear()
                 Next
 
             Catch ex As Exception
-
+                MessageBox.Show(ex.Message)
             Finally
                 _cm.Parameters.Clear()
                 If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
@@ -77,11 +77,11 @@ Public Class UIDocumentationPendingBLs
                     End With
 
                     MySqlDataAdapter1.SelectCommand = _cm
+                    MySqlDataAdapter1.Fill(dsTracking.dtBOELevel)
                 End If
-                MySqlDataAdapter1.Fill(dsTracking.dtBOELevel)
 
             Catch ex As Exception
-
+                MessageBox.Show(ex.Message)
             Finally
                 _cm.Parameters.Clear()
                 If _cm.Connection IsNot Nothing Then _cm.Connection.Close()
