@@ -147,8 +147,8 @@ Public Class UIDocumentsReleased
                     .Parameters.AddWithValue("pdateto", dtpto.Value.Date)
                 End With
                 MySqlDataAdapter1.SelectCommand = comm
+                MySqlDataAdapter1.Fill(DsFreight.dtFreightPayments1)
             End If
-            MySqlDataAdapter1.Fill(DsFreight.dtFreightPayments1)
         Catch ex As Exception
 
         Finally
