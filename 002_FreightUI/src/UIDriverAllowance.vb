@@ -18,8 +18,8 @@ Public Class UIDriverAllowance
     End Sub
 
     ''' <summary>
-    ''' Stores only the date part of each argument. Load runs report(), which sets both fields again
-    ''' from the pickers.
+    ''' Stores only the date part of each argument and puts it in the pickers, since Load runs
+    ''' report(), which sets both fields again from the pickers.
     ''' </summary>
     Public Sub New(fromdate As Date, todate As Date)
 
@@ -27,6 +27,8 @@ Public Class UIDriverAllowance
         InitializeComponent()
         datefrom = fromdate.Date
         dateto = todate.Date
+        Me.dtpfrom.Value = fromdate.Date
+        Me.dtpto.Value = todate.Date
 
     End Sub
 
@@ -197,10 +199,11 @@ Public Class UIDriverAllowance
                 ' All fills share MySqlDataAdapter1 and each replaces its SelectCommand, so they
                 ' must run one after another, never overlapping.
                 MySqlDataAdapter1.SelectCommand = sqlcmd
+                Me.MySqlDataAdapter1.Fill(Me.dsNorrarix.dtDriverAllowance)
             End If
-            Me.MySqlDataAdapter1.Fill(Me.dsNorrarix.dtDriverAllowance)
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             If sqlcmd.Connection IsNot Nothing Then sqlcmd.Connection.Close()
             sqlcmd.Dispose()
@@ -220,10 +223,11 @@ Public Class UIDriverAllowance
                     .Parameters.AddWithValue("pdateto", dateto)
                 End With
                 MySqlDataAdapter1.SelectCommand = sqlcmd
+                Me.MySqlDataAdapter1.Fill(Me.dsNorrarix.dtDriverAllowanceRequests)
             End If
-            Me.MySqlDataAdapter1.Fill(Me.dsNorrarix.dtDriverAllowanceRequests)
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             If sqlcmd.Connection IsNot Nothing Then sqlcmd.Connection.Close()
             sqlcmd.Dispose()
@@ -243,10 +247,11 @@ Public Class UIDriverAllowance
                     .Parameters.AddWithValue("pdateto", dateto)
                 End With
                 MySqlDataAdapter1.SelectCommand = sqlcmd
+                Me.MySqlDataAdapter1.Fill(Me.dsReports.dtInterchangeSummary)
             End If
-            Me.MySqlDataAdapter1.Fill(Me.dsReports.dtInterchangeSummary)
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             If sqlcmd.Connection IsNot Nothing Then sqlcmd.Connection.Close()
             sqlcmd.Dispose()
@@ -309,8 +314,9 @@ Public Class UIDriverAllowance
                 MySqlDataAdapter1.SelectCommand = sqlcmd
             End If
             Me.dsFreight.dtCompanyDetails.Clear()
-            Me.MySqlDataAdapter1.Fill(Me.dsFreight.dtCompanyDetails)
+            If sqlcmd.Connection IsNot Nothing Then Me.MySqlDataAdapter1.Fill(Me.dsFreight.dtCompanyDetails)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             If sqlcmd.Connection IsNot Nothing Then sqlcmd.Connection.Close()
             sqlcmd.Dispose()
