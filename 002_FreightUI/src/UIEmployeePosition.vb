@@ -54,6 +54,7 @@ Public Class UIEmployeePosition
             ' after saving.
             If closeForm = True Then
                 Me.Close()
+                Exit Sub
             End If
         End If
         Me.worker.Start()
@@ -180,7 +181,8 @@ Public Class UIEmployeePosition
                 Call saveInfo()
         End Select
         ' This runs after every branch, including the plain mode switches, so the list is reloaded
-        ' even when nothing was saved.
+        ' even when nothing was saved, unless the save closed the form.
+        If Me.IsDisposed OrElse Not Me.Visible Then Exit Sub
         Call select_EmployeePosition()
 
     End Sub
