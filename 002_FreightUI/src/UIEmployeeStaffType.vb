@@ -41,7 +41,12 @@ Public Class UIEmployeeStaffType
             Me.lblSaveResults.Text = "Save Successful"
             If closeForm = True Then
                 Me.Close()
+                Exit Sub
             End If
+        Else
+            Me.lblSaveResults.Text = "Save Unsuccessful"
+            worker.Start()
+            Exit Sub
         End If
         worker.Start()
         cleaner()
@@ -81,6 +86,13 @@ Public Class UIEmployeeStaffType
     End Sub
 
     Private Sub updateInfo()
+        If Me.txtEmployeeStaffType.Text = "" Then
+            Me.lblSaveResults.Text = "Please enter staff type"
+            worker.Start()
+            ErrorProvider1.SetError(Me.txtEmployeeStaffType, "Please enter staff type")
+            Exit Sub
+        End If
+        ErrorProvider1.SetError(Me.txtEmployeeStaffType, "")
 
         Dim emp As New employeeStaffType(0, "")
 
