@@ -25,9 +25,9 @@ Public Class UIEmplyeeLoanAccount
                     .CommandType = CommandType.Text
                 End With
                 MySqlDataAdapter1.SelectCommand = mysql
+                dsFreight.dtCompanyDetails.Clear()
+                MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
             End If
-            dsFreight.dtCompanyDetails.Clear()
-            MySqlDataAdapter1.Fill(dsFreight.dtCompanyDetails)
         Catch ex As Exception
 
         Finally
@@ -47,8 +47,9 @@ Public Class UIEmplyeeLoanAccount
                     .CommandType = CommandType.Text
                 End With
                 MySqlDataAdapter1.SelectCommand = mysql
+                dsFreight.dtCurrency.Clear()
+                MySqlDataAdapter1.Fill(dsFreight.dtCurrency)
             End If
-            MySqlDataAdapter1.Fill(dsFreight.dtCurrency)
         Catch ex As Exception
 
         Finally
@@ -73,10 +74,10 @@ Public Class UIEmplyeeLoanAccount
                     .Parameters.AddWithValue("pemployeeid", clid)
                 End With
                 MySqlDataAdapter1.SelectCommand = mysql
+                MySqlDataAdapter1.Fill(dsPayRollStuff.dtEmployeeStatementLoans)
             End If
-            MySqlDataAdapter1.Fill(dsPayRollStuff.dtEmployeeStatementLoans)
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Loan statement")
         Finally
             If mysql.Connection IsNot Nothing Then mysql.Connection.Close()
             mysql.Dispose()
@@ -96,8 +97,8 @@ Public Class UIEmplyeeLoanAccount
                     .Parameters.AddWithValue("pemployeeid", clid)
                 End With
                 MySqlDataAdapter1.SelectCommand = mysql
+                MySqlDataAdapter1.Fill(dsPayRollStuff.dtEmployeeStatementLoansPayments)
             End If
-            MySqlDataAdapter1.Fill(dsPayRollStuff.dtEmployeeStatementLoansPayments)
         Catch ex As Exception
 
         Finally
@@ -161,7 +162,7 @@ Public Class UIEmplyeeLoanAccount
                 End With
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Employee balance")
         Finally
             If mysql.Connection IsNot Nothing Then mysql.Connection.Close()
             mysql.Dispose()
@@ -171,6 +172,7 @@ Public Class UIEmplyeeLoanAccount
         Try
 
             Dim idt As DataColumn = dsInvoice.Tables("dtDates").Columns(0)
+            dsInvoice.dtDates.Clear()
             Dim dscon As DataRow = dsInvoice.Tables("dtDates").NewRow()
             ' The dates are stored as text through ToString, so their format follows the current
             ' culture.
