@@ -197,10 +197,10 @@ Public Class UIEstimate
                     .Parameters.AddWithValue("pestimateid", _Estimateid)
                 End With
                 MySqlDataAdapter1.SelectCommand = scomm
+                MySqlDataAdapter1.Fill(Me.dsOtherExpenses.dtEstimate)
             End If
-            MySqlDataAdapter1.Fill(Me.dsOtherExpenses.dtEstimate)
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         Finally
             If scomm.Connection IsNot Nothing Then scomm.Connection.Close()
             scomm.Dispose()
@@ -225,10 +225,10 @@ Public Class UIEstimate
                     .Parameters.AddWithValue("@houseid", _hseID)
                 End With
                 MySqlDataAdapter1.SelectCommand = cmdcredits
+                MySqlDataAdapter1.Fill(Me.dsInvoice.dtcredits)
             End If
-            MySqlDataAdapter1.Fill(Me.dsInvoice.dtcredits)
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         Finally
             cmdcredits.Dispose()
         End Try
@@ -249,11 +249,11 @@ Public Class UIEstimate
                     .CommandType = CommandType.Text
                 End With
                 MySqlDataAdapter1.SelectCommand = cmdcompany
+                Me.dsFreight.dtCompanyDetails.Clear()
+                MySqlDataAdapter1.Fill(Me.dsFreight.dtCompanyDetails)
             End If
-            Me.dsFreight.dtCompanyDetails.Clear()
-            MySqlDataAdapter1.Fill(Me.dsFreight.dtCompanyDetails)
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         Finally
             If cmdcompany.Connection IsNot Nothing Then cmdcompany.Connection.Close()
             cmdcompany.Dispose()
