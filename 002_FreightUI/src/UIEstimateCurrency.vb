@@ -55,11 +55,12 @@ Public Class UIEstimateCurrency
                     .Parameters.AddWithValue("pEstimateID", _invoiceid)
                 End With
                 MySqlDataAdapter1.SelectCommand = mc
+                ' If the query throws, the Catch shows the error and the report shows this
+                ' table with no rows.
+                MySqlDataAdapter1.Fill(DsFreight.dtPackageItems)
             End If
-            ' If the query throws, the empty Catch swallows the error and the report shows this
-            ' table with no rows.
-            MySqlDataAdapter1.Fill(DsFreight.dtPackageItems)
         Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
             mc.Parameters.Clear()
             ' Each loader closes the connection when it finishes, so the next loader connects
@@ -81,9 +82,10 @@ Public Class UIEstimateCurrency
                     .Parameters.AddWithValue("pestimateid1", _invoiceid)
                 End With
                 MySqlDataAdapter1.SelectCommand = mc
+                MySqlDataAdapter1.Fill(DsInvoice.dtInvoiceCurrency)
             End If
-            MySqlDataAdapter1.Fill(DsInvoice.dtInvoiceCurrency)
         Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
             If mc.Connection IsNot Nothing Then mc.Connection.Close()
             mc.Dispose()
@@ -102,9 +104,10 @@ Public Class UIEstimateCurrency
                     .Parameters.AddWithValue("pestimateID", pinvoiceid)
                 End With
                 MySqlDataAdapter1.SelectCommand = mc
+                MySqlDataAdapter1.Fill(DsInvoice.dtTaxes1)
             End If
-            MySqlDataAdapter1.Fill(DsInvoice.dtTaxes1)
         Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
             mc.Parameters.Clear()
             If mc.Connection IsNot Nothing Then mc.Connection.Close()
@@ -124,9 +127,10 @@ Public Class UIEstimateCurrency
                     .Parameters.AddWithValue("pestimateID", pinvoiceid)
                 End With
                 MySqlDataAdapter1.SelectCommand = mc
+                MySqlDataAdapter1.Fill(DsInvoice.dtLevies)
             End If
-            MySqlDataAdapter1.Fill(DsInvoice.dtLevies)
         Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
             mc.Parameters.Clear()
             If mc.Connection IsNot Nothing Then mc.Connection.Close()
@@ -145,9 +149,10 @@ Public Class UIEstimateCurrency
                     .Parameters.AddWithValue("pestimateid", pinvoiceid)
                 End With
                 MySqlDataAdapter1.SelectCommand = mc
+                MySqlDataAdapter1.Fill(DsInvoiceDetail.dtInvoiceDetailsCurrency)
             End If
-            MySqlDataAdapter1.Fill(DsInvoiceDetail.dtInvoiceDetailsCurrency)
         Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
             mc.Parameters.Clear()
             If mc.Connection IsNot Nothing Then mc.Connection.Close()
@@ -168,10 +173,11 @@ Public Class UIEstimateCurrency
                     .CommandType = CommandType.Text
                 End With
                 MySqlDataAdapter1.SelectCommand = mc
+                DsFreight.dtCompanyDetails.Clear()
+                MySqlDataAdapter1.Fill(DsFreight.dtCompanyDetails)
             End If
-            DsFreight.dtCompanyDetails.Clear()
-            MySqlDataAdapter1.Fill(DsFreight.dtCompanyDetails)
         Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
             If mc.Connection IsNot Nothing Then mc.Connection.Close()
             mc.Dispose()
@@ -192,9 +198,10 @@ Public Class UIEstimateCurrency
                     .Parameters.AddWithValue("@houseid", _HseID)
                 End With
                 MySqlDataAdapter1.SelectCommand = mc
+                MySqlDataAdapter1.Fill(DsInvoice.dtcredits)
             End If
-            MySqlDataAdapter1.Fill(DsInvoice.dtcredits)
         Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
 
             mc.Dispose()
@@ -240,10 +247,10 @@ Public Class UIEstimateCurrency
                     .Parameters.AddWithValue("pestimateid", _invoiceid)
                 End With
                 MySqlDataAdapter1.SelectCommand = mc
+                MySqlDataAdapter1.Fill(DsReports.dtContainers)
             End If
-            MySqlDataAdapter1.Fill(DsReports.dtContainers)
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         Finally
             If mc.Connection IsNot Nothing Then mc.Connection.Close()
             mc.Dispose()
@@ -270,10 +277,10 @@ Public Class UIEstimateCurrency
                     .Parameters.AddWithValue("pEstimateid", _invoiceid)
                 End With
                 MySqlDataAdapter1.SelectCommand = mc
+                MySqlDataAdapter1.Fill(DsFreight.dtCurrency)
             End If
-            MySqlDataAdapter1.Fill(DsFreight.dtCurrency)
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         Finally
             If mc.Connection IsNot Nothing Then mc.Connection.Close()
             mc.Dispose()
