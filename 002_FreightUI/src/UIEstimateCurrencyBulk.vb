@@ -28,7 +28,7 @@ Public Class UIEstimateCurrencyBulk
     End Sub
     ''' <summary>
     ''' Runs on first load and again on each viewer refresh. companydetails, loadclientcredits and
-    ''' fillDT do not clear their tables first, so on a refresh their new rows are added to the rows
+    ''' fillDT clear their tables first, so on a refresh their new rows replace the rows
     ''' already loaded.
     ''' </summary>
     Sub showreport()
@@ -113,7 +113,7 @@ Public Class UIEstimateCurrencyBulk
     Public Sub fillDT(ByVal _invoiceid As Integer)
         Dim cmd As New MySql.Data.MySqlClient.MySqlCommand
         Try
-
+            Me.DsInvoice.dtInvoiceCurrency.Clear()
             If mycon.connect Then
                 With cmd
                     .Connection = mycon._cn
@@ -207,6 +207,7 @@ Public Class UIEstimateCurrencyBulk
     Private Sub loadclientcredits()
         Dim cmd As New MySql.Data.MySqlClient.MySqlCommand
         Try
+            DsInvoice.dtcredits.Clear()
             If mycon.connect Then
                 With cmd
                     .Connection = mycon._cn
