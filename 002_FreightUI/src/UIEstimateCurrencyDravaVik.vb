@@ -141,11 +141,11 @@ Public Class UIEstimateCurrencyDravaVik
                     .Parameters.AddWithValue("pestimateid1", _invoiceid)
                 End With
                 Me.MySqlDataAdapter1.SelectCommand = cmd
+                Me.MySqlDataAdapter1.Fill(Me.DsInvoice.dtInvoiceCurrency)
             End If
 
-            Me.MySqlDataAdapter1.Fill(Me.DsInvoice.dtInvoiceCurrency)
-
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
 
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
