@@ -143,11 +143,10 @@ Public Class UIEstimateCurrencyQuotation
                     .Parameters.AddWithValue("pestimateid1", _invoiceid)
                 End With
                 MySqlDataAdapter1.SelectCommand = cmd
-
+                MySqlDataAdapter1.Fill(DsInvoice.dtInvoiceCurrency)
             End If
-            MySqlDataAdapter1.Fill(DsInvoice.dtInvoiceCurrency)
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
