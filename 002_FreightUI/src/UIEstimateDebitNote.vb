@@ -144,11 +144,10 @@ Public Class UIEstimateDebitNote
                     .Parameters.AddWithValue("pestimateid", _Estimateid)
                 End With
                 MySqlDataAdapter1.SelectCommand = mycmd
-
+                MySqlDataAdapter1.Fill(Me.dsOtherExpenses.dtEstimate)
             End If
-            MySqlDataAdapter1.Fill(Me.dsOtherExpenses.dtEstimate)
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             If mycmd.Connection IsNot Nothing Then mycmd.Connection.Close()
             mycmd.Dispose()
@@ -169,8 +168,8 @@ Public Class UIEstimateDebitNote
                         .Parameters.AddWithValue("@houseid", _hseID)
                     End With
                     MySqlDataAdapter1.SelectCommand = mycmd
+                    MySqlDataAdapter1.Fill(Me.dsInvoice.dtcredits)
                 End If
-                MySqlDataAdapter1.Fill(Me.dsInvoice.dtcredits)
             Catch ex As Exception
 
             End Try
