@@ -256,7 +256,7 @@ Public Class UIExWarehousing
 
                 declarationitem.Package = pkg
                 ' Each row is saved separately. If one row throws, the rows before it stay saved,
-                ' the rest are skipped, and no message is shown.
+                ' the rest are skipped, no message is shown, and the grid is reloaded.
                 declarationitem.adddeclarationitem()
 
             Next I
@@ -267,6 +267,7 @@ Public Class UIExWarehousing
             MsgBox("Inserted!")
             LoadDutyItems1()
         Catch ex As Exception
+            LoadDutyItems1()
         End Try
 
     End Sub
