@@ -1,9 +1,9 @@
 Imports MySql.Data.MySqlClient
 Partial Public Class package
     ''' <summary>
-    ''' Returns Nothing if connect() is False or if any read or cast throws, because the Catch
-    ''' swallows the exception. An empty result set gives an empty list instead, so callers must
-    ''' treat Nothing and an empty list differently.
+    ''' Returns Nothing if connect() is False, or after showing the error if any read or cast
+    ''' throws. An empty result set gives an empty list instead, so callers must treat Nothing and
+    ''' an empty list differently.
     ''' </summary>
     Public Function selectTransportItems() As ArrayList
         Dim rd As MySqlDataReader
@@ -83,7 +83,7 @@ Partial Public Class package
 
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         Finally
             ' This runs after the Return in the Try has produced its value, so the list is
             ' complete before the connection closes. Each call closes the connection that
