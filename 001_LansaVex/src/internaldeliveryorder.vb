@@ -220,6 +220,7 @@ Public Class internaldeliveryorder
                 End With
             End If
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
             Return 0
         Finally
             If dbCommand.Connection IsNot Nothing Then dbCommand.Connection.Close()
@@ -278,7 +279,7 @@ Public Class internaldeliveryorder
                 End With
             End If
         Catch ex As Exception
-            ' Unlike add and edit, delete shows the error to the user before returning 0.
+            ' Like add and unlike edit, delete shows the error to the user before returning 0.
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
             Return 0
         Finally
