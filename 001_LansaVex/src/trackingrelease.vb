@@ -461,7 +461,7 @@
                                                            (rdr.Item("CustomPreventive")), (rdr.Item("PreventiveDate")), (rdr.Item("PreventiveRemarks")), _
                                                            (rdr.Item("GatedOut")), (rdr.Item("GatedOutDate")), (rdr.Item("CompanyDelivery")), _
                                                            (rdr.Item("ReadyForBilling")), False, (rdr.Item("ReceivedBy")), _
-                                                            (rdr.Item("WaybillNo")), (rdr.Item("DeliveryRemarks")), (rdr.Item("Warehouse")), Nothing, Nothing, "",
+                                                            (rdr.Item("WaybillNo")), (rdr.Item("DeliveryRemarks")), (rdr.Item("Warehouse")), Nothing, Nothing, rdr.Item("GatedOutRemarks"),
                                                            rdr.Item("DeliveryStamp"), rdr.Item("DemurrageAmount"), rdr.Item("DemurragePaidByConsignee"), rdr.Item("DemurragePaidByCompany"), rdr.Item("DemurageDatePaid"))
                         _list.Add(transrelease)
                     Loop
