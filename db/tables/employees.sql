@@ -25,7 +25,7 @@ CREATE TABLE employees (
   employeeDOE DATE NULL,
   StaffTypeID INT NOT NULL DEFAULT 0,
   paygradeid INT NOT NULL DEFAULT 0,
-  TerminationDate DATE NULL,
+  TerminationDate DATE NULL DEFAULT '2001-01-01',
   TerminationReasonID INT NOT NULL DEFAULT 0,
   ClassificationID INT NOT NULL DEFAULT 0,
   Certificate VARCHAR(150) NOT NULL DEFAULT '',
