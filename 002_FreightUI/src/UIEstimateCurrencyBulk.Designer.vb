@@ -213,7 +213,7 @@ Partial Class UIEstimateCurrencyBulk
         ReportDataSource4.Name = "dsInvoice_dtcredits"
         ReportDataSource4.Value = Me.DtcreditsBindingSource
         ReportDataSource5.Name = "dsInvoiceDetail_dtCurRate"
-        ReportDataSource5.Value = Me.dsInvoiceDetailBindingSource
+        ReportDataSource5.Value = Me.DtCurRateBindingSource
         ReportDataSource6.Name = "dsTaxes"
         ReportDataSource6.Value = Me.DtTaxes1BindingSource
         ReportDataSource7.Name = "dsContainers"

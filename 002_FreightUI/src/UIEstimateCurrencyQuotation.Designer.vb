@@ -356,7 +356,7 @@ Partial Class UIEstimateCurrencyQuotation
         ReportDataSource15.Name = "dsInvoice_dtcredits"
         ReportDataSource15.Value = Me.DtcreditsBindingSource
         ReportDataSource16.Name = "dsInvoiceDetail_dtCurRate"
-        ReportDataSource16.Value = Me.dsInvoiceDetailBindingSource
+        ReportDataSource16.Value = Me.DtCurRateBindingSource
         ReportDataSource17.Name = "dsTaxes"
         ReportDataSource17.Value = Me.DtTaxes1BindingSource
         ReportDataSource18.Name = "dsContainers"
