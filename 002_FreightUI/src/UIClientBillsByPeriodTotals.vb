@@ -237,6 +237,7 @@ Public Class UIClientBillsByPeriodTotals
                 End With
                 MySqlDataAdapter1.SelectCommand = MySqlSelectCom
             End If
+            dsFreight.dtCurrency.Clear()
             MySqlDataAdapter1.Fill(dsFreight.dtCurrency)
         Catch ex As Exception
 

@@ -250,6 +250,7 @@ Public Class UIClientInvoicesByPeriod
                 End With
                 MySqlDataAdapter1.SelectCommand = command
             End If
+            dsFreight.dtCurrency.Clear()
             MySqlDataAdapter1.Fill(dsFreight.dtCurrency)
 
         Catch ex As Exception

@@ -14,6 +14,7 @@ Public Class UIDebtorsNew
     End Sub
     Public Sub currency()
         Dim cmd As New MySqlCommand
+        Me.dsReports.dtCurrency.Clear()
 
         Try
             If mycon.connect = True Then

@@ -177,6 +177,7 @@ Public Class UIPettCashTransactionsCredits
 
         Dim myCom As New MySqlCommand
         Try
+            dsFreight.dtCurrency.Clear()
             If mycon.connect = True Then
                 With myCom
 

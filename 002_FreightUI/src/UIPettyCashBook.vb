@@ -137,7 +137,7 @@ Public Class UIPettyCashBook
         Dim myCom As New MySqlCommand
 
         Try
-
+            Me.dsFreight.dtCurrency.Clear()
             If mycon.connect = True Then
                 With myCom
                     .Connection = mycon._cn
