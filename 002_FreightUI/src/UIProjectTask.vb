@@ -1007,6 +1007,7 @@ Public Class UIProjectTask
             cboHseBL.ValueMember = "norrarixid"
             Me.Cursor = Cursors.Default
         Catch ex As Exception
+            Me.Cursor = Cursors.Default
         End Try
 
     End Sub

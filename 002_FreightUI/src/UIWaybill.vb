@@ -400,7 +400,7 @@ Public Class UIWaybill
             cboConsignee.ValueMember = "norrarixid"
             Me.Cursor = Cursors.Default
         Catch ex As Exception
-
+            Me.Cursor = Cursors.Default
         End Try
     End Sub
     Private Sub btnRefresh_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRefresh.Click
