@@ -298,7 +298,7 @@ Public Class UIBillofLading
 
     ''' <summary>
     ''' Runs when the user prints from the viewer and logs a "HOUSE BL PRINTED" event for myhseid.
-    ''' Errors are swallowed and e.Cancel is never set, so a failed log never stops the print.
+    ''' Errors are shown and e.Cancel is never set, so a failed log never stops the print.
     ''' </summary>
     Private Sub ReportViewer1_Print(sender As Object, e As ReportPrintEventArgs) Handles ReportViewer1.Print
         Dim cmd As New MySqlCommand
@@ -318,6 +318,7 @@ Public Class UIBillofLading
                 End With
             End If
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()

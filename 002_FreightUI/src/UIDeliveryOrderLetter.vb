@@ -188,6 +188,7 @@ Public Class UIDeliveryOrderLetter
                 End With
             End If
         Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()

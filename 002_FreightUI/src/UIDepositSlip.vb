@@ -198,7 +198,7 @@ Public Class UIDepositSlip
                 End If
             End With
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "Deposit Slip", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()

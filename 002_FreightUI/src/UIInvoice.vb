@@ -452,6 +452,7 @@ Public Class UIInvoice
                 End With
             End If
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()

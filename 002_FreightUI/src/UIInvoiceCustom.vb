@@ -426,7 +426,7 @@ Public Class UIInvoiceCustom
     End Sub
     ''' <summary>
     ''' Writes an "INVOICE PRINTED" audit event keyed by house id, not invoice id, with empty name
-    ''' and ID fields. Errors are swallowed and e.Cancel is never set, so printing goes ahead even
+    ''' and ID fields. Errors are shown and e.Cancel is never set, so printing goes ahead even
     ''' if the audit write fails.
     ''' </summary>
     Private Sub rptvInvoice_Print(sender As Object, e As Microsoft.Reporting.WinForms.ReportPrintEventArgs) Handles rptvInvoice.Print
@@ -447,7 +447,7 @@ Public Class UIInvoiceCustom
                 End With
             End If
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()

@@ -379,6 +379,7 @@ Public Class UIInvoiceLX300
                     cmd.ExecuteNonQuery()
                 End If
             Catch ex As Exception
+                MsgBox(ex.Message)
             Finally
                 If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
                 cmd.Dispose()

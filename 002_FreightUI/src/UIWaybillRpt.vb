@@ -109,7 +109,7 @@ Public Class UIWaybillRpt
 
 
     ''' <summary>
-    ''' The logging error is caught and e.Cancel is never set, so printing goes ahead even when the
+    ''' The logging error is shown and e.Cancel is never set, so printing goes ahead even when the
     ''' log write fails.
     ''' </summary>
     Private Sub ReportViewer1_Print(sender As Object, e As Microsoft.Reporting.WinForms.ReportPrintEventArgs) Handles ReportViewer1.Print
@@ -130,6 +130,7 @@ Public Class UIWaybillRpt
                 End With
             End If
         Catch ex As Exception
+            MessageBox.Show(ex.Message, "Waybill Report", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             If mycommand.Connection IsNot Nothing Then mycommand.Connection.Close()
             mycommand.Dispose()
