@@ -13,7 +13,7 @@ Partial Public Class AddMasterOcean
         ' DeptID was just set to 0, so the department passed on always carries ID 0.
         ocm0.Dept = New dept(DeptID, "", Nothing)
 
-        ocm0.EditBLDepartment(0)
+        If Not ocm0.EditBLDepartment(0) Then MsgBox("The department could not be reset.", MsgBoxStyle.Exclamation)
     End Sub
 
     Private Sub chkbxEstimate_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkbxEstimate.CheckedChanged
