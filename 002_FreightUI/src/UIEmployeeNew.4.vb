@@ -107,6 +107,8 @@ Partial Public Class UIEmployeeNew
         UIAddMultiEmployees.Show()
     End Sub
 
+    Private _committedStaffStatus As String = ""
+
     ''' <summary>
     ''' Wired to both events, so it also runs when the selection is set from code, not only when the
     ''' user picks.
@@ -117,10 +119,11 @@ Partial Public Class UIEmployeeNew
         ' Any status other than ACTIVE or INACTIVE is managed on the Leave form, not here.
         If CType(cboStaffStatus, ComboBox).Text <> "INACTIVE" And CType(cboStaffStatus, ComboBox).Text <> "ACTIVE" Then
             MsgBox("Please change status on Leave form")
-            CType(cboStaffStatus, ComboBox).Text = d
+            CType(cboStaffStatus, ComboBox).Text = _committedStaffStatus
         ElseIf CType(cboStaffStatus, ComboBox).Text = "INACTIVE" Or CType(cboStaffStatus, ComboBox).Text = "RESIGNED" Then
             pnlTermination.Visible = True
         End If
+        _committedStaffStatus = CType(cboStaffStatus, ComboBox).Text
     End Sub
 
     ''' <summary>

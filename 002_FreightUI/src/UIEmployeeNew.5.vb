@@ -47,6 +47,7 @@ Partial Public Class UIEmployeeNew
                 txtNextOfKinPhone.Text = .NextOfKinPhone
 
                 txtStaffNo.Text = .StaffNo
+                _committedStaffStatus = .Status
                 cboStaffStatus.Text = .Status
                 cboStaffType.Text = .StaffType.employeeStaffType
                 paygradeID = .Paygrade.paygradeid
