@@ -289,7 +289,7 @@ Public Class UICompany
             Dim StreamWrite As New IO.MemoryStream
             resizedImage.Save(StreamWrite, System.Drawing.Imaging.ImageFormat.Jpeg)
             FileSize = StreamWrite.Length
-            arrImage = StreamWrite.GetBuffer
+            arrImage = StreamWrite.ToArray
             StreamWrite.Close()
 
             ' The limit is 35000 + 8600 = 43600 bytes of re-encoded JPEG, not the source file

@@ -196,9 +196,8 @@ Public Class UILoadExcelWarePackages
             End Using
 
             FileSize = CUInt(Imagems1.Length)
-            ' GetBuffer returns the whole internal buffer, which can be longer than the image.
-            ' FileSize keeps the real byte count.
-            arrImage = Imagems1.GetBuffer
+            ' ToArray copies only the encoded image, which is FileSize bytes long.
+            arrImage = Imagems1.ToArray
             Imagems1.Dispose()
 
             Dim package As New package(packageID, Nothing, Nothing, "", "", "", 0, "", "", 0D, "", Date.MinValue, "", Nothing, Nothing, Nothing, Nothing, Nothing, 0, "", Nothing, Nothing, arrImage, Nothing, Date.MinValue, Nothing, 0, 0, 0, 0, 0D, 0D, 0D, 0D, 0, 0, 0, Nothing, "", 0)
