@@ -343,8 +343,8 @@ Partial Public Class UIShipmentMonitoring
             ' Shortages are saved only after the release edit succeeds. fillRelease then reloads
             ' the form from the saved row.
             If relhouse.edittrackingrelease = True Then
-                Call SaveShortages()
                 Me.lblReleaseSaveResults.Text = "Update successful"
+                Call SaveShortages()
                 Call loadDeliveryPendingShipment()
                 Call fillRelease()
             Else

@@ -69,8 +69,8 @@ Partial Public Class UIShipmentMonitoring
                     .norrarix = New norrarix(Me.NorrarixID_Delivery)
                     .PackageRemarks = obj.PackageRemarks
                     .MyUser = New User(ModMain.myuserid)
-                    If .editShortage Then
-
+                    If Not .editShortage Then
+                        Me.lblReleaseSaveResults.Text = "Shortages not updated"
                     End If
                 End With
             Next
