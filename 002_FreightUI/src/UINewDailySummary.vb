@@ -130,6 +130,9 @@ Public Class UINewDailySummary
             End If
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            If cm.Connection IsNot Nothing Then cm.Connection.Close()
+            cm.Dispose()
         End Try
 
     End Sub
