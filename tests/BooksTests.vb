@@ -295,8 +295,15 @@ Public Class BooksTests
             Ctl(Of Control)(f, "txtChequeNo").Text = cheque
             Assert.Equal({"Confirm Amount: Is the Amount, Cheque No and Bank correct?"}, Answering(Sub() Click(f, "btnAdd"), yes:=True))
             Assert.Contains(Rows(Of companyexpenses)(f, "lvAccountsCur"), Function(x) x.expenseamount = 75D AndAlso x.cheque.Number = cheque)
+            ' Edited to 80, the payment of 75 is replaced, not kept beside the new one.
+            ClickRow(f, "lvAccountsCur", Function(x) CType(x, companyexpenses).cheque.Number = cheque)
+            Click(f, "btnAdd")
+            Ctl(Of Control)(f, "txtAmount").Text = "80"
+            PickItem(f, "cboRecipient", b.Staff)
+            Assert.Empty(Answering(Sub() Click(f, "btnAdd")))
+            Assert.Equal({80D}, Rows(Of companyexpenses)(f, "lvAccountsCur").Where(Function(x) x.cheque.Number = cheque).Select(Function(x) x.expenseamount))
         End Using
-        Assert.Equal(-75D, b.BankBalance())
+        Assert.Equal(-80D, b.BankBalance())
         Using f As New FreightUI.UIOutGoingCheques
             Quietly(Sub() f.Show())
             Quietly(Sub() Click(f, "btnRefresh"))

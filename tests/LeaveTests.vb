@@ -61,6 +61,22 @@ Public Class LeaveTests
         End Using
     End Sub
 
+    ' Going on leave next week, on the leave reports: next week runs from the coming Monday to the Sunday after it, so a
+    ' leave authorized to start on that Sunday is listed (whatever today's weekday).
+    <Fact>
+    Public Sub LeaveReports_ListTheLeaveStartingOnNextWeeksSundayAsGoingOnLeave()
+        TestDatabase.Use()
+        Dim name As String = "L" & DateTime.Now.Ticks Mod 100000
+        Dim emp As Integer = TestData.Insert("INSERT INTO employees (employeename, employeelastname) VALUES (@p0, 'ASANTE')", name)
+        Dim sunday As Date = Date.Today.AddDays(13 - (Date.Today.DayOfWeek + 6) Mod 7)
+        TestData.Insert("INSERT INTO employeeleaves (employeeid, ExcuseType, NoOfDays, LeaveDate, Status) VALUES (@p0, 'CASUAL LEAVE', 1, @p1, 'AUTHORIZED')", emp, sunday)
+        Using f As New FreightUI.UIEmployeeLeaveTimeTableRpt
+            f.Show()
+            Dim ds As DataSet = CType(f.GetType().GetProperty("dsHr", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(f), DataSet)
+            Assert.Contains(ds.Tables("dtEmployeesGoingOnLeave").Rows.Cast(Of DataRow), Function(r) CStr(r("employeename")) = name)
+        End Using
+    End Sub
+
     ' The allowance of a new leave of another employee is looked up, then the last leave listed is clicked and
     ' authorized: its days are kept, and listed on the Leave TimeTable, under its own employee, type and dates.
     <Fact>

@@ -336,6 +336,27 @@ Public Class SalesTests
         End Using
     End Sub
 
+    ' Apply Credit Note, as Invoice List opens it for a stored invoice: the revenue account picked before the receivable
+    ' stays the note's debit account.
+    <Fact>
+    Public Sub UICreditNote_KeepsTheRevenueAccountPickedBeforeTheReceivable()
+        TestDatabase.Use()
+        Dim t As String = Tag()
+        Dim hse As Integer = House("CREDITED" & t, "CNB" & t)
+        Dim b As New Books
+        Dim inv As Integer = Invoice(hse, b, 600D)
+        Using f As New FreightUI.UICreditNote(hse, "CNB" & t, inv, "CREDITED" & t, Today, CStr(Scalar("SELECT invoicenumber FROM clientinvoices WHERE clientinvoiceid = @p0", inv)),
+                                              CInt(Scalar("SELECT clientid FROM norrarix WHERE norrarixid = @p0", hse)), b.Sym)
+            Answering(Sub() f.Show())
+            Dim income As ComboBox = Ctl(Of ComboBox)(f, "cboDepositAccount")
+            income.SelectedItem = income.Items.Cast(Of accountItem).First(Function(a) a.AccountItemId = b.Item("Clearing Income"))
+            Pick(f, "cboAccountsReceivable", "Accounts Receivable")
+            Ctl(Of Control)(f, "txtAmount").Text = "100"
+            Answering(Sub() Click(f, "btnFinalOK"), yes:=True)
+        End Using
+        Assert.Equal(b.Account("Clearing Income") & " " & b.Account("Accounts Receivable"), CStr(Scalar("SELECT CONCAT(DrAccountID, ' ', CrAccountID) FROM creditnotes WHERE invoiceid = @p0 AND amount = 100", inv)))
+    End Sub
+
     ' Receives an amount against the invoice on Receive Payments as a user does: the client ticked, the invoice
     ' clicked, paid into cash from the receivable.
     Private Shared Sub Receive(b As Books, client As String, invoice As Integer, amount As String)
@@ -549,8 +570,8 @@ Public Class SalesTests
     Public Sub DemurrageInfo_ListsAnOverdueBLAndKeepsItsDemurrage()
         TestDatabase.Use()
         Dim t As String = Tag()
-        Dim hse As Integer = House("DELAYED" & t, "XBL" & t)
-        Scalar("UPDATE oceanmasters m JOIN norrarix n ON n.oceanmasterid = m.oceanmasterid SET m.ETA = DATE_SUB(CURDATE(), INTERVAL 20 DAY) WHERE n.norrarixid = @p0", hse)
+        Dim hse As Integer = House("DELAYED" & t, "XBL" & t), other As Integer = House("LATER" & t, "YBL" & t)
+        Scalar("UPDATE oceanmasters m JOIN norrarix n ON n.oceanmasterid = m.oceanmasterid SET m.ETA = DATE_SUB(CURDATE(), INTERVAL 20 DAY) WHERE n.norrarixid IN (@p0, @p1)", hse, other)
         Using f As New FreightUI.UIDemmurage
             Answering(Sub() f.Show())
             ClickRow(f, "lvExaminationPending", "lvExaminationPending_Click", Function(o) CType(o, package).norrarix.norrarixid = hse)
@@ -562,7 +583,16 @@ Public Class SalesTests
             Assert.Equal("Save Successful", Ctl(Of Label)(f, "lblSaveResults").Text)
             Dim info = CType(CType(Ctl(Of Control)(f, "lvDemurrageDetails"), Object).Objects, IEnumerable).Cast(Of demurrageinfo).Single()
             Assert.Equal({500D, 500D}, {info.AmountPaid, info.AmountPaidByConsignee})
+            ' A payment of another BL, saved after this one's payment row was clicked, is that BL's own.
+            ClickRow(f, "lvDemurrageDetails", "lvDemurrageDetails_Click", Function(o) CType(o, demurrageinfo).DemurrageID = info.DemurrageID)
+            ClickRow(f, "lvExaminationPending", "lvExaminationPending_Click", Function(o) CType(o, package).norrarix.norrarixid = other)
+            Ctl(Of Control)(f, "cboDelayReason").Text = "LATE DOCUMENTS"
+            Ctl(Of Control)(f, "txtDemurrageCost").Text = "300"
+            Ctl(Of Control)(f, "txtAmountPaidByCompany").Text = "300"
+            Ctl(Of Control)(f, "txtAmountPaidByConsignee").Text = "0"
+            Assert.Empty(Answering(Sub() Click(f, "btnAdd")))
         End Using
+        Assert.Equal({"500.00 500.00", "300.00 0.00"}, {hse, other}.Select(Function(h) CStr(Scalar("SELECT IFNULL(GROUP_CONCAT(AmountPaid, ' ', AmountPaidByConsignee), 'none') FROM demurrageinfos WHERE Norrarixid = @p0", h))))
     End Sub
 
     ' The BLs an ObjectListView of the form lists, by house BL.

@@ -143,6 +143,21 @@ Public Class ShipmentJobsTests
             Assert.Equal({"True", remark}, {CStr(e.Approved), e.Remarks})
         End Using
     End Sub
+    <Fact>
+    Public Sub UIEstimateCurrencyBulk_ARefreshOfTheViewerKeepsTheEstimateAndItsCreditsOnce()
+        TestDatabase.Use()
+        Dim client As Integer = TestData.Insert("INSERT INTO clients (clientname) VALUES (@p0)", Unique("NESTLE "))
+        Dim house As Integer = TestData.Insert("INSERT INTO norrarix (clientid, HouseBillOfLading) VALUES (@p0, @p1)", client, Unique("HB"))
+        Dim id As Integer = TestData.Insert("INSERT INTO estimates (clientid, houseid, estimateamount) VALUES (@p0, @p1, 640)", client, house)
+        TestData.Insert("INSERT INTO clientcredits (clientid, houseid, credit) VALUES (@p0, @p1, 150)", client, house)
+        Using f As New FreightUI.UIEstimateCurrencyBulk(id, client, house)
+            Quietly(Sub() f.Show())
+            Dim ds As DataSet = CType(f.GetType().GetProperty("DsInvoice", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(f), DataSet)
+            Dim viewer As Control = Ctl(Of Control)(f, "ReportViewer1")
+            Quietly(Sub() viewer.Controls.OfType(Of ToolStrip)().Single().Items.Cast(Of ToolStripItem)().Single(Function(i) i.Text = "Refresh").PerformClick())
+            Assert.Equal({1, 1}, {ds.Tables("dtInvoiceCurrency").Rows.Count, ds.Tables("dtcredits").Rows.Count})
+        End Using
+    End Sub
     ' Clicks the row of an ObjectListView whose object pick tells, as a user clicks it.
     Private Shared Sub ClickRow(f As Form, list As String, pick As Func(Of Object, Boolean))
         Dim lv As Object = Ctl(Of Control)(f, list)

@@ -115,4 +115,38 @@ Public Class ShipmentTrackingTests
             Assert.Equal({"AWAITING INVOICE", "SHIPPER TO RESEND"}, {row().norrarix.DelayReason, row().norrarix.DelayReasonUpdate})
         End Using
     End Sub
+
+    <Fact>
+    Public Sub UIEmployeeJobsAssigned_SavingAPickedBLKeepsItsDemurragePaidDateAndGateOutRemarks()
+        TestDatabase.Use()
+        Dim emp As Object = GetType(FreightUI.UIEmployeeJobsAssigned).Assembly.GetType("FreightUI.ModMain").GetField("myEmployeeID").GetValue(Nothing)
+        Dim paid As Date = Today.AddDays(-20), bl As String = Unique("JBA")
+        Dim house As Func(Of String, String, Integer) = Function(suffix, remarks)
+                                                            Dim master As Integer = TestData.Insert("INSERT INTO oceanmasters (BillOfLading, ETA) VALUES (@p0, CURDATE())", bl & suffix)
+                                                            Dim id As Integer = TestData.Insert("INSERT INTO norrarix (oceanmasterid, HouseBillOfLading, trackingstatus, employeeid) VALUES (@p0, @p1, 'Delivery', @p2)", master, bl & suffix, emp)
+                                                            TestData.Insert("INSERT INTO trackingrelease (norrarixid, GatedOutRemarks, DemurageDatePaid) VALUES (@p0, @p1, @p2)", id, remarks, paid)
+                                                            Return id
+                                                        End Function
+        Dim a As Integer = house("A", "Seal intact at gate"), b As Integer = house("B", "Truck 7 late")
+        Using f As New FreightUI.UIEmployeeJobsAssigned
+            Answering(Sub() f.Show())
+            Settling()
+            Dim lv = Ctl(Of BrightIdeasSoftware.ObjectListView)(f, "lvDeliveryPending")
+            For Each h As Integer In {b, a}
+                For Each r As BrightIdeasSoftware.OLVListItem In lv.Items
+                    r.Selected = CType(r.RowObject, LansaVex.package).norrarix.norrarixid = h
+                Next
+                GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(lv, {EventArgs.Empty})
+                Settling()
+            Next
+            Assert.Empty(Answering(Sub() Click(f, "btnReleaseAdd")))
+            Assert.Equal("Update successful", Ctl(Of Label)(f, "lblReleaseSaveResults").Text)
+        End Using
+        Using c As New MySql.Data.MySqlClient.MySqlConnection("Server=127.0.0.1;Port=3306;Database=" & TestDatabase.Name & ";User Id=freight;Password=freight")
+            c.Open()
+            Using cmd As New MySql.Data.MySqlClient.MySqlCommand("SELECT CONCAT(IFNULL(DATE(DemurageDatePaid), '-'), ' ', GatedOutRemarks) FROM trackingrelease WHERE norrarixid = " & a, c)
+                Assert.Equal(paid.ToString("yyyy-MM-dd") & " Seal intact at gate", CStr(cmd.ExecuteScalar()))
+            End Using
+        End Using
+    End Sub
 End Class
