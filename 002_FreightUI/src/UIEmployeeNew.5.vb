@@ -47,6 +47,7 @@ Partial Public Class UIEmployeeNew
                 txtNextOfKinPhone.Text = .NextOfKinPhone
 
                 txtStaffNo.Text = .StaffNo
+                _committedStaffStatus = .Status
                 cboStaffStatus.Text = .Status
                 cboStaffType.Text = .StaffType.employeeStaffType
                 paygradeID = .Paygrade.paygradeid
@@ -108,7 +109,7 @@ Partial Public Class UIEmployeeNew
                         ms.Write(bytes, 0, bytes.Length)
 
                         With Me.PicEmployee
-                            .Image = Image.FromStream(ms)
+                            .Image = New Bitmap(Image.FromStream(ms))
                         End With
                         ms.Close()
                     End If
@@ -162,7 +163,7 @@ Partial Public Class UIEmployeeNew
         Try
             Await GetLVEmployeeObjects()
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "Employee", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
     Private Async Function GetLvHistoryObjects() As Task(Of String)
