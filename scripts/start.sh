@@ -4,7 +4,7 @@
 set -euo pipefail
 top=$(cd "$(dirname "$0")/.." && pwd)
 bash "$top/scripts/setup.sh"
-exe="$top/002_FreightUI/src/bin/Debug/net48/FreightUI.exe"
-dotnet build "$top/002_FreightUI/src/FreightUI.vbproj" -nologo -v q
+exe="$top/FreightUI/bin/Debug/net48/FreightUI.exe"
+dotnet build "$top/FreightUI/FreightUI.vbproj" -nologo -v q
 cd "$(dirname "$exe")"
 MONO_IOMAP=all exec mono FreightUI.exe "$@"

@@ -6,8 +6,8 @@ top=$(cd "$(dirname "$0")/.." && pwd)
 bash "$top/scripts/setup.sh" || exit 1
 testdb=${FREIGHT_TEST_DB:-freightTest}
 bash "$top/db/load.sh" "$testdb" >/dev/null || exit 1
-dotnet build "$top/001_LansaVex/src/LansaVex.vbproj" -nologo -v q || exit 1
-dotnet build "$top/002_FreightUI/src/FreightUI.vbproj" -nologo -v q || exit 1
+dotnet build "$top/LansaVex/LansaVex.vbproj" -nologo -v q || exit 1
+dotnet build "$top/FreightUI/FreightUI.vbproj" -nologo -v q || exit 1
 out=$(mktemp)
 MONO_IOMAP=all FREIGHT_TEST_DB=$testdb timeout 1800 xvfb-run -a -s "-screen 0 1280x1024x24" \
   dotnet test "$top/tests/Tests.vbproj" -nologo 2>&1 | tee "$out"
