@@ -1,4 +1,4 @@
-' Row-change delegates of DAccounting that no piece declares (the generated list in DAccounting.55.Designer.vb stops after dtClientInvoiceList).
+' Row-change delegates of DAccounting for the tables after dtClientInvoiceList.
 Partial Public Class DAccounting
     Inherits Global.System.Data.DataSet
     

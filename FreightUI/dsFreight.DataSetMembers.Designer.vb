@@ -1,7 +1,7 @@
 Option Strict Off
 Option Explicit On
 
-' Members of dsFreight that no piece declares: table properties, InitClass, SchemaChanged, GetTypedDataSetSchema.
+' Members of dsFreight: table properties, InitClass, SchemaChanged, GetTypedDataSetSchema.
 Partial Public Class dsFreight
     Inherits Global.System.Data.DataSet
     

@@ -1,7 +1,7 @@
 Option Strict Off
 Option Explicit On
 
-' Row-change delegates and event argument classes (and members) of dsFreight that no piece declares.
+' Row-change delegates and event argument classes (and members) of dsFreight.
 Partial Public Class dsFreight
     Inherits Global.System.Data.DataSet
     

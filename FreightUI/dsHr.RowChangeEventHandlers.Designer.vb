@@ -1,7 +1,7 @@
 Option Strict Off
 Option Explicit On
 
-' Row-change delegates of dsHr that no piece declares.
+' Row-change delegates of dsHr.
 Partial Public Class dsHr
     Inherits Global.System.Data.DataSet
     

@@ -1,7 +1,7 @@
 Option Strict Off
 Option Explicit On
 
-' Row-change delegates of dsInvoice that no piece declares.
+' Row-change delegates of dsInvoice.
 Partial Public Class dsInvoice
     Inherits Global.System.Data.DataSet
     

@@ -1,7 +1,7 @@
 Option Strict Off
 Option Explicit On
 
-' Row-change delegates of dsLogistics that no piece declares.
+' Row-change delegates of dsLogistics.
 Partial Public Class dsLogistics
     Inherits Global.System.Data.DataSet
     

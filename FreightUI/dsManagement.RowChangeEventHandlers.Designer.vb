@@ -1,7 +1,7 @@
 Option Strict Off
 Option Explicit On
 
-' Row-change delegates of dsManagement that no piece declares.
+' Row-change delegates of dsManagement.
 Partial Public Class dsManagement
     Inherits Global.System.Data.DataSet
     

@@ -1,7 +1,7 @@
 Option Strict Off
 Option Explicit On
 
-' Row-change delegates and event argument classes (and members) of dsNorrarix that no piece declares.
+' Row-change delegates and event argument classes (and members) of dsNorrarix.
 Partial Public Class dsNorrarix
     Inherits Global.System.Data.DataSet
     

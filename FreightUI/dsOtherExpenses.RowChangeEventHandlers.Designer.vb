@@ -1,7 +1,7 @@
 Option Strict Off
 Option Explicit On
 
-' Row-change delegates of dsOtherExpenses that no piece declares.
+' Row-change delegates of dsOtherExpenses.
 Partial Public Class dsOtherExpenses
     Inherits Global.System.Data.DataSet
     

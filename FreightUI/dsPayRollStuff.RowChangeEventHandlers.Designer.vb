@@ -1,7 +1,7 @@
 Option Strict Off
 Option Explicit On
 
-' Row-change delegates and event argument classes of dsPayRollStuff that no piece declares.
+' Row-change delegates and event argument classes of dsPayRollStuff.
 Partial Public Class dsPayRollStuff
     Inherits Global.System.Data.DataSet
     

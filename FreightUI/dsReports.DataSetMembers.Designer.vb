@@ -1,7 +1,7 @@
 Option Strict Off
 Option Explicit On
 
-' Members of dsReports that no piece declares: table properties, SchemaChanged, GetTypedDataSetSchema.
+' Members of dsReports: table properties, SchemaChanged, GetTypedDataSetSchema.
 Partial Public Class dsReports
     Inherits Global.System.Data.DataSet
     

@@ -1,7 +1,7 @@
 Option Strict Off
 Option Explicit On
 
-' Row-change delegates of dsReports that no piece declares.
+' Row-change delegates of dsReports.
 Partial Public Class dsReports
     Inherits Global.System.Data.DataSet
     

@@ -1,7 +1,7 @@
 Option Strict Off
 Option Explicit On
 
-' Members of dsReports.dtPackageCollectionDataTable that no piece declares: the constructors and the first ten column properties.
+' Members of dsReports.dtPackageCollectionDataTable: the constructors and the first ten column properties.
 Partial Public Class dsReports
     Inherits Global.System.Data.DataSet
     

@@ -1,7 +1,7 @@
 Option Strict Off
 Option Explicit On
 
-' Row-change delegates of dsTracking that no piece declares.
+' Row-change delegates of dsTracking.
 Partial Public Class dsTracking
     Inherits Global.System.Data.DataSet
     
