@@ -1,4 +1,4 @@
-' EXPORT tab leftovers: a container sent to the terminal shows on the Terminal screen, the Shipment Report's shipped list
+' EXPORT tab: a container sent to the terminal shows on the Terminal screen, the Shipment Report's shipped list
 ' keeps to the client picked, and yard containers put on an export permit show on the permit and the Shipyard list.
 Public Class TerminalPermitTests
 

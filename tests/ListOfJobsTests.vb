@@ -1,5 +1,5 @@
-' Start page leftovers and the SHIPPING REPORTS tab's reports used as a user uses them.
-Public Class StartPageLeftoverTests
+' The start page's list of jobs and the SHIPPING REPORTS tab's reports used as a user uses them.
+Public Class ListOfJobsTests
 
     Private Shared Function Client(prefix As String) As Integer
         Return TestData.Insert("INSERT INTO clients (clientname) VALUES (@p0)", prefix & Guid.NewGuid().ToString("N").Substring(0, 10))

@@ -1,5 +1,5 @@
-' Faults of the ACCOUNTING OPERATIONS and ACCOUNTING REPORTS screens that only showed when the screens were used.
-Public Class AccountingSweepTests
+' The ACCOUNTING OPERATIONS and ACCOUNTING REPORTS screens used as a user uses them.
+Public Class AccountingScreenTests
 
     Private Shared Function Unique(prefix As String) As String
         Return prefix & ((DateTime.Now.Ticks \ 10000) Mod 10000000).ToString("D7")

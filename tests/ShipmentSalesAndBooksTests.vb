@@ -1,7 +1,7 @@
-' Leftovers of the shipment, sales and books areas: a dialog's bottom strip under Mono, port call discharges, deleting a
+' The shipment, sales and books areas: a dialog's bottom strip under Mono, port call discharges, deleting a
 ' marketing campaign, the consolidation tracking pages and the reset of the cash in hand.
 Imports MySql.Data.MySqlClient
-Public Class LeftoverJobsTests
+Public Class ShipmentSalesAndBooksTests
 
     Private Shared Function Unique(prefix As String) As String
         Return prefix & ((DateTime.Now.Ticks \ 10000) Mod 10000000).ToString("D7")

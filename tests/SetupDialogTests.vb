@@ -1,7 +1,7 @@
 ' Setup screens of the MAINTENANCE and PAYROLL tabs as the ribbon and their screens open them (as dialogs): Exit
 ' closes them and gives the main window back (they disposed themselves while closing, and the
 ' program hung).
-Public Class SetupSweepTests
+Public Class SetupDialogTests
 
     <Theory>
     <InlineData("AddYard")>

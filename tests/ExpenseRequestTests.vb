@@ -1,6 +1,5 @@
-' Faults found by using the SHIPMENT tab's screens and the start page's commands: each test takes the path
-' a user takes to the fault.
-Public Class ShipmentSweepTests
+' The SHIPMENT tab's screens and the start page's commands, each taken as a user takes them.
+Public Class ExpenseRequestTests
 
     Private Shared Function Unique(prefix As String) As String
         Return prefix & ((DateTime.Now.Ticks \ 10000) Mod 10000000).ToString("D7")

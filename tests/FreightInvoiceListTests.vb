@@ -1,5 +1,5 @@
-' FREIGHT, EXPORT, TRANSPORT and STORE tabs: faults that showed only when each screen's buttons were used.
-Public Class FreightStoreSweepTests
+' FREIGHT, EXPORT, TRANSPORT and STORE tabs: invoice lists used through each screen's buttons.
+Public Class FreightInvoiceListTests
 
     Private Shared Function Unique(prefix As String) As String
         Return prefix & (DateTime.Now.Ticks \ 10000) Mod 10000000

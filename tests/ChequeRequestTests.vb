@@ -1,9 +1,9 @@
-' The books' side paths left: an expense request paid by cheque from a bank (of the checking or the savings account
+' The books' side path of an expense request paid by cheque from a bank (of the checking or the savings account
 ' item) is PAID and in the books once; its reversal takes the cheque out again. Keeps to its own currency so that the
 ' figures it reads are its own.
 Imports LansaVex
 Imports MySql.Data.MySqlClient
-Public Class BooksLeftoverTests
+Public Class ChequeRequestTests
 
     Private Shared Function Unique(prefix As String) As String
         Return prefix & ((DateTime.Now.Ticks \ 10000) Mod 10000000).ToString("D7")

@@ -1,8 +1,8 @@
 Imports System.Reflection
-' Store, task and start page jobs left after the main ones: Inventory's metrics, a purchase order
+' Store, task and start page jobs: Inventory's metrics, a purchase order
 ' line's date, a task given to a staff member picked from all employees, an expected BL discharged
 ' and transferred from the start page.
-Public Class StoreTaskLeftoverTests
+Public Class StoreAndTaskTests
     Implements IDisposable
 
     Private ReadOnly saved As Dictionary(Of FieldInfo, Object) = GetType(FreightUI.UIMemos).Assembly.GetType("FreightUI.ModMain").GetFields(BindingFlags.Public Or BindingFlags.Static).

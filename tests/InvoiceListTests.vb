@@ -1,7 +1,7 @@
 Imports System.Reflection
 Imports MySql.Data.MySqlClient
-' Sales leftovers: the Invoice List's Apply WHT.
-Public Class SalesLeftoverTests
+' Sales: the Invoice List's Apply WHT.
+Public Class InvoiceListTests
 
     Private Shared Function Scalar(sql As String, ParamArray values() As Object) As Object
         Using c As New MySqlConnection("Server=127.0.0.1;Port=3306;Database=" & TestDatabase.Name & ";User Id=freight;Password=freight")

@@ -1,6 +1,6 @@
-' Warehouse side paths left after the main jobs: the waybill print (LX 300) of a house lists the
+' Warehouse: the waybill print (LX 300) of a house lists the
 ' packages released out of the warehouse for it.
-Public Class WarehouseLeftoverTests
+Public Class WarehouseWaybillTests
 
     Private Shared Function Unique(prefix As String) As String
         Return prefix & (DateTime.Now.Ticks \ 10000) Mod 10000000

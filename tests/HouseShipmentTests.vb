@@ -1,7 +1,7 @@
 ' Shipment screens, their side paths: a house's vehicles, the loading port's terminals, a house's MDA permit
 ' deleted, Document Management's search by BL, Info's invoice lines in the invoice's currency, the vehicles' values
 ' kept with a house's bill of entry, the containers of an expense request paid by cheque.
-Public Class ShipmentLeftoverTests
+Public Class HouseShipmentTests
 
     Private Shared Function Unique(prefix As String) As String
         Return prefix & ((DateTime.Now.Ticks \ 10000) Mod 10000000).ToString("D7")
