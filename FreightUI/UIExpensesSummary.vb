@@ -191,8 +191,7 @@ Public Class UIExpensesSummary
     End Sub
     Dim approved As Short = 0
     Private Sub dtpfrom_KeyUp(sender As Object, e As KeyEventArgs) Handles dtpfrom.KeyUp
-        ' 13 is the Enter key.
-        If e.KeyCode = 13 Then
+        If e.KeyCode = Keys.Enter Then
             btnRefresh.PerformClick()
         End If
     End Sub
@@ -244,7 +243,7 @@ Public Class UIExpensesSummary
                 ' rows filled just above are replaced by the stored approval state.
                 report()
             Catch ex As Exception
-                MsgBox(ex.Message, 64, "Approval")
+                MsgBox(ex.Message, MsgBoxStyle.Information, "Approval")
             Finally
                 If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
                 cmd.Dispose()

@@ -21,9 +21,7 @@ Partial Public Class UIExportContainerDetails
             ' Only BookID comes from the form. Every other constructor argument is an empty
             ' default, and the object is built before the user confirms.
             Dim bk As New booking(BookID, Nothing, 0D, 0D, Nothing, Date.MinValue, Date.MinValue, Nothing, Nothing, Nothing, "", Nothing, "", "", Nothing, Nothing, Date.MinValue, Date.MinValue, Date.MinValue, Date.MinValue)
-            ' 36 is vbYesNo (4) plus vbQuestion (32), which shows Yes/No buttons with a question
-            ' icon.
-            If MsgBox("Delete Booking?", 36, "Status") = vbYes Then
+            If MsgBox("Delete Booking?", vbQuestion + vbYesNo, "Status") = vbYes Then
                 bk.deletebooking()
             End If
         Catch ex As Exception
@@ -36,7 +34,7 @@ Partial Public Class UIExportContainerDetails
     End Sub
 
     Private Sub DeleteShipmentToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles DeleteShipmentToolStripMenuItem.Click
-        If MsgBox("Are you sure you want to delete this log", 36) = vbYes Then
+        If MsgBox("Are you sure you want to delete this log", vbQuestion + vbYesNo) = vbYes Then
             Dim slog As New LogBook(LogID, Nothing, Nothing, Date.MinValue, Nothing, Date.MinValue, Nothing, Nothing, Nothing, "", "", Nothing, True, "", 0D, "", False, Nothing, 0D, 0D, 0D, "", 1, Nothing)
             ' The pending list is reloaded only when DeleteLog reports success.
             If slog.DeleteLog = True Then
@@ -46,7 +44,7 @@ Partial Public Class UIExportContainerDetails
     End Sub
 
     Private Sub DeleteContainerToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles DeleteContainerToolStripMenuItem.Click
-        If MsgBox("Are you sure you want to delete this Container", 36) = vbYes Then
+        If MsgBox("Are you sure you want to delete this Container", vbQuestion + vbYesNo) = vbYes Then
             deleteInfoContainer()
         End If
     End Sub

@@ -52,7 +52,7 @@ Partial Public Class UIResourceCenter
     End Sub
 
     Private Sub txtMasterSearch_KeyUp(sender As Object, e As KeyEventArgs) Handles txtMasterSearch.KeyUp
-        If e.KeyCode = 13 Then
+        If e.KeyCode = Keys.Enter Then
         End If
     End Sub
 

@@ -168,8 +168,7 @@ Public Class addcartype
         End Try
     End Sub
     Private Sub btnDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDelete.Click
-        ' 36 is the style value for YesNo (4) plus Question (32).
-        Dim response As Integer = MsgBox("Are you sure you want to delete the selected record", 36, _
+        Dim response As Integer = MsgBox("Are you sure you want to delete the selected record", MsgBoxStyle.YesNo + MsgBoxStyle.Question, _
                                          "Deleteion Confirmation")
         If response = MsgBoxResult.Yes Then
             deleteInfo()

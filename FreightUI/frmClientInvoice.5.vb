@@ -229,13 +229,12 @@ Partial Public Class frmClientInvoice
 
     Private Sub lvResults_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles lvResults.KeyUp
 
-        ' Key codes 46, 38 and 40 are Keys.Delete, Keys.Up and Keys.Down. The arrow keys re-run
-        ' the click handler so the edit fields follow the highlighted row.
-        If e.KeyCode = 46 Then
+        ' The arrow keys re-run the click handler so the edit fields follow the highlighted row.
+        If e.KeyCode = Keys.Delete Then
             btnDelete_Click(sender, e)
         End If
 
-        If e.KeyCode = 38 Or e.KeyCode = 40 Then
+        If e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down Then
 
             lvResults_Click(sender, e)
 

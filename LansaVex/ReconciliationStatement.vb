@@ -33,8 +33,7 @@ Public Class ReconciliationStatement
                 If connect() Then
                     With cmd
                         .Connection = _cn
-                        ' 4 is CommandType.StoredProcedure.
-                        .CommandType = 4
+                        .CommandType = CommandType.StoredProcedure
                         .CommandText = "addReconciliationStatement"
                         .Parameters.AddWithValue("pDetails", Me.Details)
                         .Parameters.AddWithValue("pAdjustment", Me.Adjustment)
@@ -96,8 +95,7 @@ Public Class ReconciliationStatement
                     ' ((f1 like @word0 or … f4 like @word0) or (f1 like @word1 or …)).
                     strSrch = "select * from collectors where ((" + strSrch + "))"
                     .CommandText = strSrch
-                    ' 1 is CommandType.Text, needed because the statement is built here.
-                    .CommandType = 1
+                    .CommandType = CommandType.Text
                     Dim collectors As New ArrayList
 
                     Dim reader = .ExecuteReader
@@ -130,7 +128,7 @@ Public Class ReconciliationStatement
                 If connect() Then
                     With cmd
                         .Connection = _cn
-                        .CommandType = 4
+                        .CommandType = CommandType.StoredProcedure
                         .CommandText = "SelectBankReconciliationStatement"
                         .Parameters.AddWithValue("pdate1", datefrom)
                         .Parameters.AddWithValue("pdate2", dateto)
@@ -170,7 +168,7 @@ Public Class ReconciliationStatement
                 If connect() Then
                     With cmd
                         .Connection = _cn
-                        .CommandType = 4
+                        .CommandType = CommandType.StoredProcedure
                         .CommandText = "selectReconciliationTimingItems"
                         ' Items are filtered by this object's Adjustment.
                         .Parameters.AddWithValue("pAdjustment", Me.Adjustment)
@@ -204,7 +202,7 @@ Public Class ReconciliationStatement
                 If connect() Then
                     With cmd
                         .Connection = _cn
-                        .CommandType = 4
+                        .CommandType = CommandType.StoredProcedure
                         .CommandText = "editReconciliationStatement"
                         .Parameters.AddWithValue("pReconId", Me.ReconId)
                         .Parameters.AddWithValue("pDetails", Me.Details)
@@ -233,7 +231,7 @@ Public Class ReconciliationStatement
                 If connect() Then
                     With cmd
                         .Connection = _cn
-                        .CommandType = 4
+                        .CommandType = CommandType.StoredProcedure
                         .CommandText = "deletecollector"
                         .Parameters.AddWithValue("pReconId", Me.ReconId)
                         .ExecuteNonQuery()

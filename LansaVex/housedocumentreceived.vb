@@ -68,9 +68,7 @@ Imports MySql.Data.MySqlClient
             If connect() = True Then
                 With cmd
                     .Connection = _cn
-                    ' 4 is CommandType.StoredProcedure, so CommandText names a procedure rather
-                    ' than SQL text.
-                    .CommandType = 4
+                    .CommandType = CommandType.StoredProcedure
                     .CommandText = "addHouseDocumentReceived"
                     .Parameters.AddWithValue("pDocumentID", HouseDocument.Housedocumenttypeid)
                     ' Assign is passed through unchanged; its effect is decided by the procedure.
@@ -103,7 +101,7 @@ Imports MySql.Data.MySqlClient
             If connect() = True Then
                 With cmd
                     .Connection = _cn
-                    .CommandType = 4
+                    .CommandType = CommandType.StoredProcedure
                     .CommandText = "addhousedocumentreceivedRet"
                     .Parameters.AddWithValue("pHouseDocument", HouseDocument.Housedocumenttypeid)
                     .Parameters.AddWithValue("pNorrarixid", Norrarix.norrarixid)
@@ -138,8 +136,7 @@ Imports MySql.Data.MySqlClient
             If connect() = True Then
                 With cmd
                     .Connection = _cn
-                    ' 1 is CommandType.Text: this is a literal query, not a procedure.
-                    .CommandType = 1
+                    .CommandType = CommandType.Text
                     .CommandText = "select * from housedocumenttypes order by documentname asc"
                     rsd = .ExecuteReader
                     Dim arr As New ArrayList
@@ -173,7 +170,7 @@ Imports MySql.Data.MySqlClient
             If connect() = True Then
                 With cmd
                     .Connection = _cn
-                    .CommandType = 4
+                    .CommandType = CommandType.StoredProcedure
                     .CommandText = "edithousedocumentreceived"
                     .Parameters.AddWithValue("pDocumentReceivedID", DocumentReceivedID)
                     .Parameters.AddWithValue("pHouseDocument", HouseDocument.Housedocumenttypeid)
@@ -205,7 +202,7 @@ Imports MySql.Data.MySqlClient
             If connect() = True Then
                 With cmd
                     .Connection = _cn
-                    .CommandType = 4
+                    .CommandType = CommandType.StoredProcedure
                     .CommandText = "selectHouseDocuments"
                     rsd = .ExecuteReader
                     Dim arr As New ArrayList
@@ -236,7 +233,7 @@ Imports MySql.Data.MySqlClient
             If connect() = True Then
                 With cmd
                     .Connection = _cn
-                    .CommandType = 4
+                    .CommandType = CommandType.StoredProcedure
                     .CommandText = "selectHouseDocumentsByGroup"
                     .Parameters.AddWithValue("pGroupName", grpNm)
                     rsd = .ExecuteReader
@@ -269,7 +266,7 @@ Imports MySql.Data.MySqlClient
             If connect() = True Then
                 With cmd
                     .Connection = _cn
-                    .CommandType = 4
+                    .CommandType = CommandType.StoredProcedure
                     .CommandText = "selecthousedocumentreceived"
                     .Parameters.AddWithValue("pNorrarixid", Norrarix.norrarixid)
                     rsd = .ExecuteReader
@@ -309,7 +306,7 @@ Imports MySql.Data.MySqlClient
             If connect() = True Then
                 With cmd
                     .Connection = _cn
-                    .CommandType = 4
+                    .CommandType = CommandType.StoredProcedure
                     .CommandText = "selectDocumentByHouseID"
                     .Parameters.AddWithValue("pClientHouseDocumentID", vHseDocID)
                     .Parameters.AddWithValue("pHouseID", vHouseID)

@@ -48,7 +48,7 @@ Public Class Housedocumenttype
             If connect() = True Then
                 With cmd
                     .Connection = _cn
-                    .CommandType = 4
+                    .CommandType = CommandType.StoredProcedure
                     .CommandText = "addHousedocumenttype"
                     .Parameters.AddWithValue("pname", name)
                     .ExecuteNonQuery()
@@ -97,7 +97,7 @@ Public Class Housedocumenttype
                     Next si
                     ss = "select * from Housedocumenttypes where ((" + ss + "))"
                     .CommandText = ss
-                    .CommandType = 1
+                    .CommandType = CommandType.Text
                     Dim arr As New ArrayList
                     Dim rsd As MySqlDataReader = .ExecuteReader
                     While rsd.Read
@@ -125,7 +125,7 @@ Public Class Housedocumenttype
             If connect() = True Then
                 With cmd
                     .Connection = _cn
-                    .CommandType = 1
+                    .CommandType = CommandType.Text
                     .CommandText = "select * from housedocumenttypes order by documentname asc"
                     rsd = .ExecuteReader
                     Dim arr As New ArrayList
@@ -156,7 +156,7 @@ Public Class Housedocumenttype
             If connect() = True Then
                 With cmd
                     .Connection = _cn
-                    .CommandType = 4
+                    .CommandType = CommandType.StoredProcedure
                     .CommandText = "editHousedocumenttype"
                     .Parameters.AddWithValue("pHousedocumenttypeid", Housedocumenttypeid)
                     .Parameters.AddWithValue("pname", name)
@@ -185,7 +185,7 @@ Public Class Housedocumenttype
             If connect() = True Then
                 With cmd
                     .Connection = _cn
-                    .CommandType = 4
+                    .CommandType = CommandType.StoredProcedure
                     .CommandText = "deleteHousedocumenttype"
                     .Parameters.AddWithValue("pHousedocumenttypeid", Housedocumenttypeid)
                     .ExecuteNonQuery()

@@ -324,11 +324,10 @@ Public Class port
                 ' which is 0 for an Integer. Other MySqlException numbers also return 0, with no
                 ' message.
                 Case 1451
-                    MsgBox("Port in use", 16, "Cannot delete")
+                    MsgBox("Port in use", MsgBoxStyle.Critical, "Cannot delete")
             End Select
         Catch ex As Exception
-            ' 48 selects the exclamation icon; the 16 above selects the critical icon.
-            MsgBox(ex.Message, 48, "")
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "")
             Return 0
         Finally
             If _cmd.Connection IsNot Nothing Then _cmd.Connection.Close()
