@@ -104,7 +104,7 @@ Public Class AddItems
             Dim item As New item
             Dim pkg As New package(pkgid)
             item.Description = txtDescription.Text.ToUpper
-            item.itemcategory = CStr(cboCategories.Text)
+            item.itemcategory = cboCategories.Text
             item.package = pkg
             item.Quantity = CInt(nudQuantity.Value)
             item.name = cboItems.Text.ToUpper
@@ -172,7 +172,7 @@ Public Class AddItems
         ' that row.
         item.Itemid = itmid
         item.Description = txtDescription.Text.ToUpper
-        item.itemcategory = CStr(cboCategories.Text)
+        item.itemcategory = cboCategories.Text
         item.package = pkg
         item.Quantity = CInt(nudQuantity.Value)
         If item.edititem = True Then

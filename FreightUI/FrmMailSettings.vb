@@ -24,7 +24,7 @@ Public Class FrmMailSettings
         If TextBoxSMTPMailServer.Text.Trim.Length = 0 Or TextBoxEMailAddress.Text.Trim.Length = 0 Or TextBoxUserID.Text.Trim.Length = 0 Or TextBoxPassword.Text.Length = 0 Then
             MessageBox.Show("Please Fill Setting Data Correctly.", "Mail Setting", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             Exit Sub
-        ElseIf IsValidEMailAddress(TextBoxEMailAddress.Text.ToString.Trim) = False Then
+        ElseIf IsValidEMailAddress(TextBoxEMailAddress.Text.Trim) = False Then
 
             MessageBox.Show("Please Fill Correct Mail Address.", "Mail Setting", MessageBoxButtons.OK, MessageBoxIcon.Error)
             TextBoxEMailAddress.SelectAll()

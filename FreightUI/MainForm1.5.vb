@@ -197,7 +197,7 @@ Partial Public Class MainForm1
         ' Opened modeless with an owner. It floats above the main window, minimizes and closes
         ' with it, and leaves the ribbon usable while it is open.
         Dim obj As New frmClientInvoiceMCurrency()
-        obj.Owner = CType(Me, Form)
+        obj.Owner = Me
         obj.Show()
     End Sub
 

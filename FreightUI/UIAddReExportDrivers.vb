@@ -516,7 +516,7 @@ Public Class UIAddReExportDrivers
     Private Sub lvAvailableDrivers_CellEditFinishing(ByVal sender As System.Object, ByVal e As BrightIdeasSoftware.CellEditEventArgs) Handles lvAvailableDrivers.CellEditFinishing
         If e.Column.AspectName = "Qty" Then
 
-            If CStr(e.NewValue.ToString()) = String.Empty Then
+            If e.NewValue.ToString() = String.Empty Then
                 e.Cancel = True
                 Exit Sub
             End If

@@ -292,7 +292,7 @@ Public Class UIArrivalNotice
     End Sub
 
     Private Sub KryptonButton1_Click(sender As Object, e As EventArgs) Handles KryptonButton1.Click
-        If IsValidEMailAddress(lblClientEmail.Text.ToString.Trim) = False Then
+        If IsValidEMailAddress(lblClientEmail.Text.Trim) = False Then
             MessageBox.Show("Please Fill Correct eMail Address.",
                                 "Mail Setting", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Exit Sub

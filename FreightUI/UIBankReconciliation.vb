@@ -226,7 +226,7 @@ Public Class UIBankReconciliation
         Try
             Dim emptrans As New transaction(0)
 
-            emptrans.transAmount = CStr(txtTransactionAmt.Text)
+            emptrans.transAmount = txtTransactionAmt.Text
             emptrans.transDate = dtpTransactionDate.Value.Date
             emptrans.transDescription = txtTransactionDetails.Text
 

@@ -296,12 +296,12 @@ Public Class UIClientTransportPayment
                 ' example, invoice 1000, paid before 200, entry 300 gives a remainder of 500. Then
                 ' 300 < 800 asks for confirmation, and a remainder of 0 (exact payment) saves
                 ' without asking.
-                If CDec(IIf(txtAmountPaid.Text.Trim = "", 0, txtAmountPaid.Text)) > CDec(CDec(lblAmountDue.Text) + CDec(IIf(txtAmountPaid.Text.Trim = "", 0, txtAmountPaid.Text))) Then
+                If CDec(IIf(txtAmountPaid.Text.Trim = "", 0, txtAmountPaid.Text)) > CDec(lblAmountDue.Text) + CDec(IIf(txtAmountPaid.Text.Trim = "", 0, txtAmountPaid.Text)) Then
 
                     MsgBox("Cannot accept amount more than amount due", vbInformation + vbYesNo, "Over Payment")
                     Exit Sub
 
-                ElseIf CDec(IIf(txtAmountPaid.Text.Trim = "", 0, txtAmountPaid.Text)) < CDec(CDec(lblAmountDue.Text) + CDec(IIf(txtAmountPaid.Text.Trim = "", 0, txtAmountPaid.Text))) Then
+                ElseIf CDec(IIf(txtAmountPaid.Text.Trim = "", 0, txtAmountPaid.Text)) < CDec(lblAmountDue.Text) + CDec(IIf(txtAmountPaid.Text.Trim = "", 0, txtAmountPaid.Text)) Then
                     If MsgBox("Please check amount entered, continue?", vbInformation + vbYesNo, "Check Amount") = vbNo Then Exit Sub
                     saveinfo()
                 Else

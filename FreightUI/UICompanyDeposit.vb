@@ -272,7 +272,7 @@ Public Class UICompanyDeposit
                     dprsDeposit.vendor = vendor
                     dprsDeposit.amountpaid = CDec(Me.txtAmountPaid.Text)
                     dprsDeposit.userdetail = auser
-                    dprsDeposit.datepaid = CDate(dtpDatePaid.Value.Date)
+                    dprsDeposit.datepaid = dtpDatePaid.Value.Date
                     dprsDeposit.vendortype = Vendortype
                     dprsDeposit.Norrarix = New norrarix(ohid, Nothing, "", Nothing, "", 0, 0, "", "", Nothing, Nothing, False, False, "", Nothing, Nothing, Nothing, Nothing, Nothing, True, Nothing, "", Nothing, 1, 0, 0, 0, 0, "", "", "", False, Nothing, Nothing, Nothing, "PREPAID", Nothing, Nothing, Nothing, "", "", "", Nothing, "", "", "", "", "", Nothing)
                     dprsDeposit.Recpnt = New employee(recpntID, "", "", "", "", "", "", Nothing, Nothing, "", "", "", "", "", "", "", "", "", Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, "", "ON DUTY", Nothing, Nothing, "", Nothing, Nothing, "", Nothing, "", False, False, "", "", "", "", "", False, False)
@@ -326,7 +326,7 @@ Public Class UICompanyDeposit
                     dprsDeposit.vendor = vendor
                     dprsDeposit.amountpaid = CDec(Me.txtAmountPaid.Text)
                     dprsDeposit.userdetail = auser
-                    dprsDeposit.datepaid = CDate(dtpDatePaid.Value.Date)
+                    dprsDeposit.datepaid = dtpDatePaid.Value.Date
                     dprsDeposit.vendortype = Vendortype
                     If Me.txtBillofLading.Text = "" Then
                         dprsDeposit.BillofLading = "None"

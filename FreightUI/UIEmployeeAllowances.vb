@@ -24,9 +24,9 @@ Public Class UIEmployeeAllowances
                 iCount = iCount + 1
             Next
             If iCount = 1 Then
-                lblResults.Text = CInt(1) & " Record Found"
+                lblResults.Text = 1 & " Record Found"
             Else
-                lblResults.Text = CInt(iCount) & " Records Found"
+                lblResults.Text = iCount & " Records Found"
             End If
         Catch ex As Exception
             MsgBox(ex.Message)

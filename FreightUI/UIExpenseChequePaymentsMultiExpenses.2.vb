@@ -194,7 +194,7 @@ Partial Public Class UIExpenseChequePaymentsMultiExpenses
             ' CDec also throws here when the rate box is empty or not a number.
             appExpense.Currency = New freightcurrency(CurrencyId, "", CDec(txtBillCurRate.Text))
             ' CShort(origID) throws when origID is above 32767, which ends the save in the Catch.
-            transid = appExpense.addChequeExpense(ohid, vehiclenumber, employeedriver, destID, vendorid, vendortype, yardID, cntNumber, DrAccountID, DrAccountItemID, CShort(origID), CrAccountID, CrAccountItemID, CrAccountName, txtChequeNo.Text, CInt(bankid), portCallID)
+            transid = appExpense.addChequeExpense(ohid, vehiclenumber, employeedriver, destID, vendorid, vendortype, yardID, cntNumber, DrAccountID, DrAccountItemID, CShort(origID), CrAccountID, CrAccountItemID, CrAccountName, txtChequeNo.Text, bankid, portCallID)
 
             ' A positive transid is the only success signal. The cash balance and any bill payment
             ' follow only then.

@@ -66,9 +66,9 @@ Public Class UIHrReminderTypes
             ' Picks singular or plural, e.g. 1 gives "1 Record Found" and 3 gives "3 Records
             ' Found".
             If iCount = 1 Then
-                lblResults.Text = CInt(1) & " Record Found"
+                lblResults.Text = 1 & " Record Found"
             Else
-                lblResults.Text = CInt(iCount) & " Records Found"
+                lblResults.Text = iCount & " Records Found"
             End If
             worker.Start()
         Catch ex As Exception

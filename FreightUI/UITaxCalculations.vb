@@ -374,7 +374,7 @@ Public Class UITaxCalculations
         Try
             ' If the new start date is after the end date, the end date is moved to match, so the
             ' range never runs backwards.
-            If CDate(dtpto.Value) < CDate(dtpfrom.Value) Then
+            If dtpto.Value < dtpfrom.Value Then
                 dtpto.Value = dtpfrom.Value
             End If
 
@@ -388,7 +388,7 @@ Public Class UITaxCalculations
 
 
             ' If the new end date is before the start date, the start date is moved back to match.
-            If CDate(dtpto.Value) < CDate(dtpfrom.Value) Then
+            If dtpto.Value < dtpfrom.Value Then
                 dtpfrom.Value = dtpto.Value
             End If
 

@@ -57,12 +57,12 @@ Public Class UITransportCompanyExpenses
             ' save goes ahead.
             myerrors()
 
-            If CStr(txtAmount.Text) = "" Or CStr(cboExpDescription.Text) = "" Or CStr(cboCashTransfer.Text) = "" Then
+            If txtAmount.Text = "" Or cboExpDescription.Text = "" Or cboCashTransfer.Text = "" Then
                 MessageBox.Show("Please enter value", "Value Required")
                 Exit Sub
             End If
 
-            If pnlYard.Visible = True And CStr(txtBLYard.Text) = "" Then
+            If pnlYard.Visible = True And txtBLYard.Text = "" Then
                 lblSaveResults.Text = "Please enter job Reference No."
                 Exit Sub
             End If
@@ -131,7 +131,7 @@ Public Class UITransportCompanyExpenses
         Dim blnreturn As Boolean
         Try
             myerrors()
-            If CStr(txtAmount.Text) = "" Then
+            If txtAmount.Text = "" Then
                 MessageBox.Show("Please enter amount", "Value Required")
                 Exit Sub
             End If
@@ -419,19 +419,19 @@ Public Class UITransportCompanyExpenses
     Private Sub myerrors()
         'Checks and reports any errors.
 
-        If CStr(txtAmount.Text) = "" Then
+        If txtAmount.Text = "" Then
             ErrorProvider1.SetError(txtAmount, "Please enter amount")
         Else
             ErrorProvider1.SetError(txtAmount, "")
         End If
 
-        If CStr(cboExpDescription.Text) = "" Then
+        If cboExpDescription.Text = "" Then
             ErrorProvider1.SetError(cboExpDescription, "Please select expense")
         Else
             ErrorProvider1.SetError(cboExpDescription, "")
         End If
 
-        If CStr(cboRecipient.Text) = "" Then
+        If cboRecipient.Text = "" Then
             ErrorProvider1.SetError(cboRecipient, "Please select recipient")
         Else
             ErrorProvider1.SetError(cboRecipient, "")

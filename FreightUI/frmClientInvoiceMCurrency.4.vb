@@ -75,7 +75,7 @@ Partial Public Class frmClientInvoiceMCurrency
             ' The amount is only recalculated when a quantity is present. For example, qty 3 at
             ' rate 250.50 gives 751.50. Non-numeric text throws and is swallowed, which leaves the
             ' old amount.
-            If CInt(txtQty.Text.Length) > 0 Then
+            If txtQty.Text.Length > 0 Then
                 txtAmount.Text = CDec(txtQty.Text) * CDec(txtChargeRate.Text)
             End If
 
@@ -236,18 +236,17 @@ Partial Public Class frmClientInvoiceMCurrency
                 End If
 
 
-                DraccType = CType(CType(cboAccountsReceivable.SelectedItem(), accountItem),
-                          accountItem).Account.accountType
+                DraccType = CType(cboAccountsReceivable.SelectedItem(), accountItem).Account.accountType
                 DrAccountID =
-                    CType(CType(cboAccountsReceivable.SelectedItem(), accountItem), accountItem).Account.accountId
+                    CType(cboAccountsReceivable.SelectedItem(), accountItem).Account.accountId
                 DrAccountItemID =
-                    CType(CType(cboAccountsReceivable.SelectedItem(), accountItem), accountItem).AccountItemId
+                    CType(cboAccountsReceivable.SelectedItem(), accountItem).AccountItemId
                 DrAccountItemName =
-                    CType(CType(cboAccountsReceivable.SelectedItem(), accountItem), accountItem).AccountItemName
+                    CType(cboAccountsReceivable.SelectedItem(), accountItem).AccountItemName
 
 
                 DrAccountName =
-                    CType(CType(cboAccountsReceivable.SelectedItem(), accountItem), accountItem).Account.accountName
+                    CType(cboAccountsReceivable.SelectedItem(), accountItem).Account.accountName
 
                 ' If the account item has no name of its own, the account name is used in its
                 ' place.

@@ -27,7 +27,7 @@ Partial Public Class frmotherexpenses
             Dim pcte As New pettycashtransaction(0)
             pcte.pettycashtransid = transid
             pcte.oldamount = oldamount
-            pcte.expensedate = CDate(dtpDate.Value.Date)
+            pcte.expensedate = dtpDate.Value.Date
             pcte.recipient = de
             pcte.myexpensedescription = New charge
             ' A return of 0 is treated as a failed delete and anything else as success.
@@ -104,7 +104,7 @@ Partial Public Class frmotherexpenses
 
 
         bp.billamountdue = CDec(lblOldAmountDue.Text)
-        bp.datepaid = CDate(dtpDate.Value.Date)
+        bp.datepaid = dtpDate.Value.Date
         bp.mybill = B
         bp.paymentmode = "Petty Cash"
         bankid = 0
@@ -327,7 +327,7 @@ Partial Public Class frmotherexpenses
         End If
         ' Today's date is taken from the picker before selectLastDay can move it, so todayDate
         ' stays the date the form opened with.
-        todayDate = CDate(dtpDate.Value.Date)
+        todayDate = dtpDate.Value.Date
         Try
 
             loadcurrencies()

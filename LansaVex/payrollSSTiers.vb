@@ -243,7 +243,7 @@ Imports System.Net.Mail
                     Do While lreader.Read
                         Dim emp As New payrollSSTiers(CInt(lreader("tierID")), lreader("tierName"),
                                                New LansaVex.contribution_type(CInt(lreader("contributionID")),
-                                                   "", "", CBool(False), "", CDec(0), CDec(0), CBool(False), Nothing, Nothing, False), CDec(lreader("tierPercent")),
+                                                   "", "", False, "", CDec(0), CDec(0), False, Nothing, Nothing, False), CDec(lreader("tierPercent")),
                         New LansaVex.account(CInt(lreader("accountID")), lreader("AccountName"), "", CDec(0),
                                                New accountcategory(0, lreader("AccountCategoryName")), Nothing, "", "", CDec(0), CDec(0), Date.MinValue, "", "", ""),
                         New LansaVex.accountItem(CInt(lreader("accountItemID")), lreader("accountItemName"), "", CDec(0),
@@ -283,7 +283,7 @@ Imports System.Net.Mail
                     Do While lreader.Read
                         Dim emp As New payrollSSTiers(CInt(lreader("tierID")), lreader("tierName"),
                                                New LansaVex.contribution_type(CInt(lreader("contributionID")),
-                                                   "", "", CBool(False), "", CDec(0), CDec(0), CBool(False), Nothing, Nothing, False), CDec(lreader("tierPercent")),
+                                                   "", "", False, "", CDec(0), CDec(0), False, Nothing, Nothing, False), CDec(lreader("tierPercent")),
                         New LansaVex.account(CInt(lreader("accountID")), "", "", CDec(0), Nothing, Nothing, "", "", CDec(0), CDec(0), Date.MinValue, "", "", ""),
                         New LansaVex.accountItem(CInt(lreader("accountItemID")), "", "", CDec(0), Nothing, ""),
                         lreader("Tier"))
