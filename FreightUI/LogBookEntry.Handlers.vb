@@ -1,6 +1,6 @@
 Imports LansaVex
 
-' Handlers of the log book's controls that no piece of the class held.
+' Handlers of the log book's controls.
 Partial Public Class LogBookEntry
 
     Private Sub loadCustomers()

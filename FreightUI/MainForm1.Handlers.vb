@@ -1,8 +1,9 @@
 Imports LansaVex
 
 ''' <summary>
-''' The main window's own Load and FormClosing, and the app menu and ribbon buttons that no other
-''' piece of MainForm1 handles.
+''' The main window's own Load and FormClosing, the app menu's Exit and Start Page, and the ribbon
+''' buttons for invoices, payments, company details, shipping lines, terminals, package types and
+''' item categories.
 ''' </summary>
 Partial Public Class MainForm1
 

@@ -1,7 +1,7 @@
 Imports LansaVex
 
-' Loaders and handlers that the pieces of UIAddEstimateCurrencyOnly call and that no
-' piece held, written from their callers.
+' Form load, the currency, charge, port-call and bank charge rate loaders, the house bill of
+' lading search, the recent jobs list and the exit button of UIAddEstimateCurrencyOnly.
 Partial Public Class UIAddEstimateCurrencyOnly
 
     Private Sub UIAddEstimateCurrencyOnly_Load(sender As Object, e As EventArgs) Handles MyBase.Load

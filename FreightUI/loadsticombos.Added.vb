@@ -1,7 +1,7 @@
 Imports LansaVex
 Imports Stimulsoft.Controls
 
-' Loaders that the forms call and that no piece of loadsticombos held, written from their callers.
+' The fillCombo and fillColumn helpers, GetWeekNumber, and loaders for accounts, vessels, terminals, warehouses, export vehicles and port calls.
 Partial Public Class loadsticombos
 
     ''' <summary>

@@ -2,9 +2,8 @@ Imports LansaVex
 Imports Stimulsoft.Controls
 
 ''' <summary>
-''' Loaders that only the forms AcceptShiperPayment, AddHouseOcean, Activity, AddNorraRixVehicles,
-''' AddPackage, frmClientInvoice and frmClientInvoiceMCurrency call, in the style of the other
-''' loaders of this class.
+''' Loaders for shippers, banks by currency, vehicle types, warehouses and activity types, and the
+''' client list selectClients.
 ''' </summary>
 Partial Public Class loadsticombos
 

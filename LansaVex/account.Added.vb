@@ -1,6 +1,6 @@
 Imports MySql.Data.MySqlClient
 
-' Account lists that FreightUI's forms call and that no piece of account held.
+' Account lists that FreightUI's forms call.
 Partial Public Class account
 
     ''' <summary>

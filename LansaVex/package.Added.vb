@@ -1,7 +1,7 @@
 Imports MySql.Data.MySqlClient
 
-' Package lists that FreightUI's forms call and that no piece of package held, written from their
-' callers.
+' Package lists: jobs awaiting an estimate, duty delays, client BL items, deliveries by employee,
+' and demurrage shipments filtered by ETA, bill of lading or client.
 Partial Public Class package
 
     ''' <summary>
