@@ -117,10 +117,10 @@ Public Class AddHouseDocumentType
 #Region "Deletion"
 
     Private Sub deleteInfo()
-        Dim szd As New Housedocumenttype(0, "")
-        szd.Housedocumenttypeid = CInt(lblId.Text)
+        Dim docType As New Housedocumenttype(0, "")
+        docType.Housedocumenttypeid = CInt(lblId.Text)
         ' The success message appears only when the delete call returns 1.
-        If szd.deleteHousedocumenttype() = 1 Then
+        If docType.deleteHousedocumenttype() = 1 Then
             lblSaveResults.Text = "Delete Successful"
         End If
         lvResults.Enabled = True

@@ -39,8 +39,8 @@ Public Class AddItems
     End Sub
     Private Sub loadCategories()
 
-        Dim loadango As New loadsticombos
-        loadango.loaditemcategories(cboCategories)
+        Dim cb As New loadsticombos
+        cb.loaditemcategories(cboCategories)
 
     End Sub
     Private Sub AddItems_Load(sender As Object, e As EventArgs) Handles MyBase.Load

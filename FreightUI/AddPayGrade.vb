@@ -16,12 +16,12 @@ Public Class AddPayGrade
                 Me.lblSaveResults.Text = "Please enter track event"
                 Exit Sub
             End If
-            Dim paIEnt As New LansaVex.paygrade(0, "", 0D)
+            Dim pay As New LansaVex.paygrade(0, "", 0D)
             ' Names are stored uppercased, which matches the uppercased compare in
             ' btnDelete_Click.
-            paIEnt.PayGrade = txtpaygrade.Text.ToUpper()
-            paIEnt.salary = txtSalary.Text
-            If paIEnt.addpaygrade() Then
+            pay.PayGrade = txtpaygrade.Text.ToUpper()
+            pay.salary = txtSalary.Text
+            If pay.addpaygrade() Then
                 lblSaveResults.Text = "Save Successful"
                 cleaner()
                 pnlMain.Enabled = False
@@ -75,11 +75,11 @@ Public Class AddPayGrade
                 Me.lblSaveResults.Text = "Please enter track event"
                 Exit Sub
             End If
-            Dim paIEnt As New LansaVex.paygrade(0, "", 0D)
-            paIEnt.paygradeid = lblId.Text
-            paIEnt.PayGrade = txtpaygrade.Text.ToUpper()
-            paIEnt.salary = txtSalary.Text
-            If paIEnt.editpaygrade() Then
+            Dim pay As New LansaVex.paygrade(0, "", 0D)
+            pay.paygradeid = lblId.Text
+            pay.PayGrade = txtpaygrade.Text.ToUpper()
+            pay.salary = txtSalary.Text
+            If pay.editpaygrade() Then
                 lblSaveResults.Text = "Update Successful"
                 cleaner()
                 pnlMain.Enabled = False
@@ -99,12 +99,12 @@ Public Class AddPayGrade
 
     Private Sub deleteInfo()
         Try
-            Dim ee As New LansaVex.paygrade(0, "", 0D)
+            Dim pay As New LansaVex.paygrade(0, "", 0D)
             ' lblId starts at "0" and only takes a real id when a row is clicked.
-            ee.paygradeid = CInt(lblId.Text)
+            pay.paygradeid = CInt(lblId.Text)
             ' Only a return of exactly 1 counts as a successful delete. Any other value leaves the
             ' form in its current mode.
-            If ee.deletepaygrade() = 1 Then
+            If pay.deletepaygrade() = 1 Then
                 lblSaveResults.Text = "Delete Successful"
                 select_paygrade()
                 cleaner()

@@ -199,9 +199,9 @@ Public Class AddProductBill
             tottax = 0
             Dim ataxTableEntry As New taxTableEntry
             ataxTableEntry.taxTable = New taxtable(taxtableID)
-            Dim leer As ArrayList = ataxTableEntry.selecttaxTableEntry
+            Dim entries As ArrayList = ataxTableEntry.selecttaxTableEntry
 
-            For Each ln As taxTableEntry In leer
+            For Each ln As taxTableEntry In entries
                 Dim acharg As New charge(CType(cboChargeDescription.SelectedItem, charge).chargeid, "", "", 0, 0, Nothing, 0, New taxtable(CType(cboChargeDescription.SelectedItem, charge).taxTable.taxTableID))
 
                 ' A charge with no tax table contributes zero for every entry, so tottax ends at
@@ -227,9 +227,9 @@ Public Class AddProductBill
 
             Dim ataxTableEntry As New taxTableEntry
             ataxTableEntry.taxTable = New taxtable(taxtableID)
-            Dim leer As ArrayList = ataxTableEntry.selecttaxTableEntry
+            Dim entries As ArrayList = ataxTableEntry.selecttaxTableEntry
 
-            For Each ln As taxTableEntry In leer
+            For Each ln As taxTableEntry In entries
 
                 Dim acharg As New charge(CType(cboChargeDescription.SelectedItem, charge).chargeid, "", "", 0, 0, Nothing, 0, New taxtable(CType(cboChargeDescription.SelectedItem, charge).taxTable.taxTableID))
 

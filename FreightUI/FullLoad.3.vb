@@ -30,7 +30,7 @@ Partial Public Class FullLoad
                 Dim y = New shippingline(CType(cboShippingLine.SelectedItem, shippingline).shippinglineid, "", "", "", "", "", "", "", "", "", Nothing, 12)
 
 
-                Dim zw = New port(CType(cboPortOfLoading.SelectedItem, port).portid, "", "", "", "")
+                Dim loadPort = New port(CType(cboPortOfLoading.SelectedItem, port).portid, "", "", "", "")
                 Dim vv = New terminal()
 
                 If cboLoadTerminal.Text = "" Then
@@ -39,23 +39,23 @@ Partial Public Class FullLoad
                     vv = New terminal(If(TypeOf cboLoadTerminal.SelectedItem Is terminal, CType(cboLoadTerminal.SelectedItem, terminal).terminalid, 1), "", Nothing, "")
                 End If
 
-                Dim zw1 As port
+                Dim dischargePort As port
                 ' A missing discharge port stops the save with a prompt before anything is
                 ' written.
                 Try
-                    zw1 = New port(CType(cboPortOfDischarge.SelectedItem, port).portid, "", "", "", "")
+                    dischargePort = New port(CType(cboPortOfDischarge.SelectedItem, port).portid, "", "", "", "")
                 Catch ex As Exception
                     MsgBox("Select port")
                     Exit Sub
                 End Try
 
-                Dim k5 As vessel
+                Dim ship As vessel
                 ' On save a missing vessel falls back to id 1 instead of stopping. updateInfo
                 ' stops with a prompt here.
                 Try
-                    k5 = New vessel(CType(cboVessel.SelectedItem, vessel).vesselid, "", Nothing, "", "", "", "", "")
+                    ship = New vessel(CType(cboVessel.SelectedItem, vessel).vesselid, "", Nothing, "", "", "", "", "")
                 Catch ex As Exception
-                    k5 = New vessel(1, "", Nothing, "", "", "", "", "")
+                    ship = New vessel(1, "", Nothing, "", "", "", "", "")
                 End Try
 
 
@@ -64,9 +64,9 @@ Partial Public Class FullLoad
 
                 ' On save the destination ship's agent is always id 1, whatever cboDestShipsAgent
                 ' shows. updateInfo does the same.
-                Dim z1 = New shippingagent(1, "", "", "", "", "", "", "", "")
+                Dim destShipsAgent = New shippingagent(1, "", "", "", "", "", "", "", "")
                 ' updateInfo passes the same positional flag list to User.
-                Dim zx = New User(myuserid, "", "", "", "", Nothing, "", True, True, True, True, True, True, False, False, False, False, False, False, False, False, False, False, False, False, False, False, False, False, False, False, True, True, False, True, True, False, False, False, False, False, False, False, False, False, False, False, False)
+                Dim currentUser = New User(myuserid, "", "", "", "", Nothing, "", True, True, True, True, True, True, False, False, False, False, False, False, False, False, False, False, False, False, False, False, False, False, False, False, True, True, False, True, True, False, False, False, False, False, False, False, False, False, False, False, False)
 
                 Dim cty = New containertype(CType(cboContainerType.SelectedItem, containertype).containertypeid, "", "", "")
                 If chkbxImport.Checked Then
@@ -89,15 +89,15 @@ Partial Public Class FullLoad
                 b.stamp = dtpDateReceived1.Value.Date
                 b.containernumber = txtContainerNo.Text.Trim
                 b.shippingline = y
-                b.portofloading = zw
+                b.portofloading = loadPort
                 b.loadingterminal = vv
-                b.portofdischarge = zw1
-                b.mastervessel = k5
+                b.portofdischarge = dischargePort
+                b.mastervessel = ship
                 b.voyage = txtVoyage.Text.ToUpper.Trim
                 b.forwardingagent = w
                 b.destinationagent = z
-                b.destshipsagent = z1
-                b.user = zx
+                b.destshipsagent = destShipsAgent
+                b.user = currentUser
                 b.sealnumber = txtSealNumber.Text.ToUpper.Trim
                 b.mycontainertype = cty
                 b.CEPSRotation = txtCepsRotation.Text.ToUpper.Trim
@@ -111,25 +111,25 @@ Partial Public Class FullLoad
                     b.Airfreight = False
                 End If
 
-                Dim zw2 As New terminal()
+                Dim dischargeTerminal As New terminal()
                 ' A blank discharge terminal is saved as terminal id 1.
                 If cboDischargeTerminal.Text = "" Then
-                    zw2 = New terminal(1, "", Nothing, "")
+                    dischargeTerminal = New terminal(1, "", Nothing, "")
                 Else
-                    zw2 = New terminal(CType(cboDischargeTerminal.SelectedItem, terminal).terminalid, "", Nothing, "")
+                    dischargeTerminal = New terminal(CType(cboDischargeTerminal.SelectedItem, terminal).terminalid, "", Nothing, "")
                 End If
 
-                b.dischargeterminal = zw2
+                b.dischargeterminal = dischargeTerminal
 
                 ' The port(0) is always replaced below. A blank transit port is saved as id 1.
-                Dim zw5 = New port(0, "", "", "", "")
+                Dim transitPort = New port(0, "", "", "", "")
                 If cboTransitPort.Text = "" Then
-                    zw5 = New port(1, "", "", "", "")
+                    transitPort = New port(1, "", "", "", "")
                 Else
-                    zw5 = New port(CType(cboTransitPort.SelectedItem, port).portid, "", "", "", "")
+                    transitPort = New port(CType(cboTransitPort.SelectedItem, port).portid, "", "", "", "")
                 End If
 
-                b.portoftransit = zw5
+                b.portoftransit = transitPort
 
 
                 b.BoxFileNo = txtBoxFileNo.Text
@@ -245,17 +245,17 @@ Partial Public Class FullLoad
                 Dim b = New OceanMaster()
                 Dim y = New shippingline(CType(cboShippingLine.SelectedItem, shippingline).shippinglineid, "", "", "", "", "", "", "", "", "", Nothing, 12)
 
-                Dim zw = New port(CType(cboPortOfLoading.SelectedItem, port).portid, "", "", "", "")
-                Dim zw1 As port
+                Dim loadPort = New port(CType(cboPortOfLoading.SelectedItem, port).portid, "", "", "", "")
+                Dim dischargePort As port
                 Try
-                    zw1 = New port(CType(cboPortOfDischarge.SelectedItem, port).portid, "", "", "", "")
+                    dischargePort = New port(CType(cboPortOfDischarge.SelectedItem, port).portid, "", "", "", "")
                 Catch ex As Exception
                     MsgBox("Select port")
                     Exit Sub
                 End Try
-                Dim k5 As vessel
+                Dim ship As vessel
                 Try
-                    k5 = New vessel(CType(cboVessel.SelectedItem, vessel).vesselid, "", Nothing, "", "", "", "", "")
+                    ship = New vessel(CType(cboVessel.SelectedItem, vessel).vesselid, "", Nothing, "", "", "", "", "")
                 Catch ex As Exception
                     MsgBox("Select vessel")
                     Exit Sub
@@ -264,8 +264,8 @@ Partial Public Class FullLoad
                 Dim w = New shippingagent(CType(cboLoadingForwarder.SelectedItem, shippingagent).shippingagentid, "", "", "", "", "", "", "", "")
                 Dim z = New shippingagent(CType(cboDestForwarder.SelectedItem, shippingagent).shippingagentid, "", "", "", "", "", "", "", "")
                 ' As on save, the destination ship's agent is id 1 (its combo sits in the hidden panel).
-                Dim z1 = New shippingagent(1, "", "", "", "", "", "", "", "")
-                Dim zx = New User(myuserid, "", "", "", "", Nothing, "", True, True, True, True, True, True, _
+                Dim destShipsAgent = New shippingagent(1, "", "", "", "", "", "", "", "")
+                Dim currentUser = New User(myuserid, "", "", "", "", Nothing, "", True, True, True, True, True, True, _
                                   False, False, False, False, False, False, False, False, False, False, False, False, False, False, False, False, False, False, True, True, False, True, True, False, False, False, False, False, False, False, False, False, False, False, False)
 
 
@@ -289,7 +289,7 @@ Partial Public Class FullLoad
                 b.stamp = dtpDateReceived1.Value.Date
                 b.containernumber = txtContainerNo.Text.Trim
                 b.shippingline = y
-                b.portofloading = zw
+                b.portofloading = loadPort
                 ' A blank loading terminal, or text with no terminal behind it, is saved as id 1.
                 If cboLoadTerminal.Text = "" Then
                     b.loadingterminal = New terminal(1, "", Nothing, "")
@@ -297,13 +297,13 @@ Partial Public Class FullLoad
                     b.loadingterminal = New terminal(If(TypeOf cboLoadTerminal.SelectedItem Is terminal, CType(cboLoadTerminal.SelectedItem, terminal).terminalid, 1), "", Nothing, "")
                 End If
                 b.DeclarationNumber = txtDeclarationNo.Text
-                b.portofdischarge = zw1
-                b.mastervessel = k5
+                b.portofdischarge = dischargePort
+                b.mastervessel = ship
                 b.voyage = txtVoyage.Text.Trim.ToUpper
                 b.forwardingagent = w
                 b.destinationagent = z
-                b.destshipsagent = z1
-                b.user = zx
+                b.destshipsagent = destShipsAgent
+                b.user = currentUser
                 ' Seal number and CEPS rotation are trimmed but not upper-cased here, unlike
                 ' saveInfo.
                 b.sealnumber = txtSealNumber.Text.Trim
@@ -313,23 +313,23 @@ Partial Public Class FullLoad
                 b.BoxFileNo = txtBoxFileNo.Text
                 b.JobType = JType
 
-                Dim zw2 As New terminal()
+                Dim dischargeTerminal As New terminal()
                 If cboDischargeTerminal.Text = "" Then
-                    zw2 = New terminal(1, "", Nothing, "")
+                    dischargeTerminal = New terminal(1, "", Nothing, "")
                 Else
-                    zw2 = New terminal(CType(cboDischargeTerminal.SelectedItem, terminal).terminalid, "", Nothing, "")
+                    dischargeTerminal = New terminal(CType(cboDischargeTerminal.SelectedItem, terminal).terminalid, "", Nothing, "")
                 End If
 
-                b.dischargeterminal = zw2
+                b.dischargeterminal = dischargeTerminal
 
-                Dim zw5 = New port(0, "", "", "", "")
+                Dim transitPort = New port(0, "", "", "", "")
                 If cboTransitPort.Text = "" Then
-                    zw5 = New port(1, "", "", "", "")
+                    transitPort = New port(1, "", "", "", "")
                 Else
-                    zw5 = New port(CType(cboTransitPort.SelectedItem, port).portid, "", "", "", "")
+                    transitPort = New port(CType(cboTransitPort.SelectedItem, port).portid, "", "", "", "")
                 End If
 
-                b.portoftransit = zw5
+                b.portoftransit = transitPort
                 b.ContainerMix = txtContainerMix.Text
                 b.CARLCL = Convert.ToInt32(nudCars.Value)
                 b.Dept = New dept(DeptID, "", Nothing)

@@ -235,7 +235,7 @@ Partial Public Class HouseTracking
 
             ' The four flags come from the checkboxes and say which dates count. All four dates
             ' are always sent from the pickers, even for unchecked steps.
-            If eRelExam.addRelExam(shipRelease, termRelease, examStartDate, examEndDate) Then
+            If eRelExam.addRelExam(shipRelease, termRelease, examStart, examEnd) Then
                 lblRelExamSaveInfo.Text = "Save successful"
             Else
                 lblRelExamSaveInfo.Text = "Not saved"
@@ -275,7 +275,7 @@ Partial Public Class HouseTracking
                 .examEndDate = dtpExamEndDate.Value
             End With
 
-            If eRelExam.editRelExam(shipRelease, termRelease, examStartDate, examEndDate, False) Then
+            If eRelExam.editRelExam(shipRelease, termRelease, examStart, examEnd, False) Then
                 lblRelExamSaveInfo.Text = "Update successful"
             Else
                 lblRelExamSaveInfo.Text = "Not updated"
@@ -340,20 +340,20 @@ Partial Public Class HouseTracking
     Private Sub chkbxExamStart_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles chkbxExamStart.CheckedChanged
         If chkbxExamStart.Checked = True Then
             dtpExamStartDate.Enabled = True
-            examStartDate = True
+            examStart = True
         Else
             dtpExamStartDate.Enabled = False
-            examStartDate = False
+            examStart = False
         End If
     End Sub
 
     Private Sub chkbxEndDate_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles chkbxEndDate.CheckedChanged
         If chkbxEndDate.Checked = True Then
             dtpExamEndDate.Enabled = True
-            examEndDate = True
+            examEnd = True
         Else
             dtpExamEndDate.Enabled = False
-            examEndDate = False
+            examEnd = False
 
         End If
     End Sub

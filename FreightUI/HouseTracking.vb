@@ -47,8 +47,8 @@ Partial Public Class HouseTracking
     ''' recorded.
     ''' </summary>
     Private termRelease As Boolean
-    Private examEndDate As Boolean
-    Private examStartDate As Boolean
+    Private examEnd As Boolean
+    Private examStart As Boolean
 
     ''' <summary>
     ''' This starts at 0 until code assigns it, so 0 must not be taken as a chosen employee.

@@ -134,8 +134,8 @@ Partial Public Class MainForm1
     ''' so the two entry points never share screen state.
     ''' </summary>
     Private Sub mnuProcesPayment_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Dim Getails As New UIProcessPayments
-        Getails.ShowDialog()
+        Dim frmview As New UIProcessPayments
+        frmview.ShowDialog()
     End Sub
 
     Private Sub mnuBankPayments_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)

@@ -25,8 +25,8 @@ Public Class ShipperRefunds
         Me.pnlCheque.Visible = True
     End Sub
     Private Sub loadbanks()
-        Dim stiTose As New loadsticombos
-        stiTose.loadbanks(Me.cboBankInto)
+        Dim cb As New loadsticombos
+        cb.loadbanks(Me.cboBankInto)
     End Sub
     Private Sub currentBalance()
         'Current balance section
@@ -42,8 +42,8 @@ Public Class ShipperRefunds
         'End of current balance
     End Sub
     Sub loadclients()
-        Dim stiTose As New loadsticombos
-        stiTose.loadShippers4Refund(Me.cboShipper)
+        Dim cb As New loadsticombos
+        cb.loadShippers4Refund(Me.cboShipper)
     End Sub
     Sub save()
         Try

@@ -202,11 +202,11 @@ Partial Public Class StartPage
         ' Formatting is limited to OlvColumn14. Any other column keeps the list's default look.
         If e.ColumnIndex = Me.OlvColumn14.Index Then
             ' The cast throws if the list is ever bound to a model other than employeeLeave.
-            Dim trains As employeeLeave = CType(e.Model, employeeLeave)
+            Dim empLeave As employeeLeave = CType(e.Model, employeeLeave)
             ' Only rows on their last day (DaysLeft1 = 0) are marked, and not when the status is
             ' exactly "EXCUSE TAKEN". The back colour is gray and the fore colour white, so the cell
             ' shows as a gray highlight.
-            If trains.DaysLeft1 = 0 And trains.Status <> "EXCUSE TAKEN" Then
+            If empLeave.DaysLeft1 = 0 And empLeave.Status <> "EXCUSE TAKEN" Then
                 CType(e.SubItem, System.Windows.Forms.ListViewItem.ListViewSubItem).BackColor = System.Drawing.Color.Gray
                 CType(e.SubItem, System.Windows.Forms.ListViewItem.ListViewSubItem).ForeColor = System.Drawing.Color.White
 

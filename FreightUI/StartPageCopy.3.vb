@@ -246,10 +246,10 @@ Partial Class StartPageCopy
             If party.Count = 0 Then
                 ToolTip2.SetToolTip(lvConsolidations, "No consignee entered")
             Else
-                For Each syi As norrarix In party
+                For Each house As norrarix In party
                     ' Each house adds its own line, for example a blank line, then "ACME  Notify:
                     ' BANK", then a trailing line break.
-                    I = I & vbCrLf & syi.consignee.name & "  Notify: " & syi.notify
+                    I = I & vbCrLf & house.consignee.name & "  Notify: " & house.notify
                 Next
                 ToolTip2.SetToolTip(lvConsolidations, I & vbCrLf)
 

@@ -107,7 +107,7 @@ Public Class UIAccountingDashboard
     Private Sub lvTotalYearlyRevenue_FormatCell(sender As Object, e As BrightIdeasSoftware.FormatCellEventArgs) Handles lvTotalYearlyRevenue.FormatCell
 
         If e.ColumnIndex = Me.OlvColumn3.Index Then
-            Dim cht As charge = CType(CType(e, BrightIdeasSoftware.FormatRowEventArgs).Model, charge)
+            Dim cht As charge = CType(e.Model, charge)
             e.SubItem.ForeColor = Color.DarkBlue
         End If
     End Sub

@@ -219,9 +219,9 @@ Public Class UIClientJobsProfitLoss
     End Sub
 
     Private Function checkDate() As Boolean
-        Dim dayz As New daystartamount(Decimal.Zero, Date.MinValue, Date.MinValue, "", "", "", Nothing, 0, Decimal.Zero, Decimal.Zero, Nothing)
+        Dim dayStart As New daystartamount(Decimal.Zero, Date.MinValue, Date.MinValue, "", "", "", Nothing, 0, Decimal.Zero, Decimal.Zero, Nothing)
         Dim check As Integer = 0
-        check = dayz.checkPettyCashDay(Me.dtpfrom.Value.Date)
+        check = dayStart.checkPettyCashDay(Me.dtpfrom.Value.Date)
 
         ' True only when checkPettyCashDay reports a positive count for the start date.
         If check > 0 Then

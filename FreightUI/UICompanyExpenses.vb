@@ -433,8 +433,8 @@ Public Class UICompanyExpenses
 
                 deleteInfo()
                 worker.Start()
-            Catch well As Exception
-                MsgBox(well.Message, vbOK + vbInformation, "Deleting Expenses")
+            Catch ex As Exception
+                MsgBox(ex.Message, vbOK + vbInformation, "Deleting Expenses")
 
             End Try
         End If

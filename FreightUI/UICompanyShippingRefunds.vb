@@ -80,16 +80,16 @@ Public Class UICompanyShippingRefunds
     Private Sub txtBillofLading_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtBillofLading.TextChanged
         Try
             Dim expenses As New masterexpenses(0, 0D, Nothing, Nothing, "", Date.MinValue, "", Nothing, Nothing, Nothing, "", "", 0D, Nothing)
-            Dim ates As ArrayList = expenses.selectmasterexpenses4Refund(txtBillofLading.Text)
-            If ates IsNot Nothing AndAlso ates.Count > 0 Then
+            Dim expenseList As ArrayList = expenses.selectmasterexpenses4Refund(txtBillofLading.Text)
+            If expenseList IsNot Nothing AndAlso expenseList.Count > 0 Then
                 lblFound.Visible = True
                 lblFound.Text = "FOUND IN DATABASE"
                 pnlMain.Enabled = True
-                masterid = DirectCast(ates(ates.Count - 1), masterexpenses).oceanmaster.oceanmasterid
+                masterid = DirectCast(expenseList(expenseList.Count - 1), masterexpenses).oceanmaster.oceanmasterid
                 ' masterid is taken from the last expense. The vendor is only filled when a vendor
                 ' type is checked.
                 If rbShippingLine.Checked = True Then
-                    For Each aexpense As masterexpenses In ates
+                    For Each aexpense As masterexpenses In expenseList
                         ' Only expenses of the checked vendor type set the combo text, but every
                         ' expense sets masterid, so the last one in the list wins.
                         If aexpense.vendortype = "s" Then
@@ -103,7 +103,7 @@ Public Class UICompanyShippingRefunds
                         masterid = aexpense.oceanmaster.oceanmasterid
                     Next
                 ElseIf rbAgent.Checked = True Then
-                    For Each aexpense As masterexpenses In ates
+                    For Each aexpense As masterexpenses In expenseList
                         If aexpense.vendortype = "a" Then
                             rbAgent.Checked = True
                             Dim shipagt As New shippingagent(0, "", "", "", "", "", "", "", "")

@@ -249,8 +249,8 @@ Public Class UIConsolSummary
                 Me.dtpCToDate.Value = lastDay
 
             ElseIf cboClientDate.Text = "Yesterday" Then
-                Dim dateInterval As TimeSpan = New TimeSpan(1)
-                firstDay = (Now.Date).Subtract(dateInterval)
+                Dim oneTick As TimeSpan = New TimeSpan(1)
+                firstDay = (Now.Date).Subtract(oneTick)
 
                 Me.dtpCFromDate.Value = firstDay
                 Me.dtpCToDate.Value = firstDay

@@ -208,8 +208,8 @@ Public Class UIContainerExpenses
                 btnRefresh.PerformClick()
 
             ElseIf cboDate.Text = "Yesterday" Then
-                Dim dayCount As New TimeSpan(1)
-                fdate = Now.Date.Subtract(dayCount)
+                Dim oneTick As New TimeSpan(1)
+                fdate = Now.Date.Subtract(oneTick)
                 dtpFrom.Value = fdate
                 dtpTo.Value = fdate
                 btnRefresh.PerformClick()

@@ -80,20 +80,20 @@ Partial Public Class UICreditNote
 
         Dim total_charge_aount As Decimal = 0
         Dim total_tax As Decimal = 0
-        Dim tultl As Decimal = 0
+        Dim total_levy As Decimal = 0
 
         Dim rowcount As Integer = 1
         For Each printitem As CreditNoteDetail In lvInvoiceList.Objects
             total_charge_aount += printitem.chargeamount
-            tultl += printitem.ChargeLevy
+            total_levy += printitem.ChargeLevy
             total_tax += printitem.chargetax
         Next
 
         ' Each line's chargeamount is treated as tax-inclusive, so net is the total minus tax and
         ' levy, e.g. 116.15 - 15.00 - 1.15 = 100.00.
-        Me.txtInvoiceamount.Text = (total_charge_aount - total_tax - tultl)
+        Me.txtInvoiceamount.Text = (total_charge_aount - total_tax - total_levy)
         Me.txtInvoiceTax.Text = total_tax
-        Me.txtLevy.Text = tultl
+        Me.txtLevy.Text = total_levy
         Me.txtTotalInvoiceAmount.Text = total_charge_aount
 
     End Sub
@@ -299,7 +299,7 @@ Partial Public Class UICreditNote
             End If
             Me.taxtableName()
 
-            Dim caart As New masterexpensesdetail(Nothing, Nothing, New masterexpenses(Nothing, Nothing, New OceanMaster(omid), Nothing, "", Nothing, "", Nothing, Nothing, Nothing, "", "", Nothing, Nothing),
+            Dim expDetail As New masterexpensesdetail(Nothing, Nothing, New masterexpenses(Nothing, Nothing, New OceanMaster(omid), Nothing, "", Nothing, "", Nothing, Nothing, Nothing, "", "", Nothing, Nothing),
                                                   New charge(CInt(lblChargeId.Text)), Nothing, "", Nothing)
 
             ' Withholding applies only to charge type "c". For other types chkbxWHT1 and

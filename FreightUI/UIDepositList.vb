@@ -176,13 +176,13 @@ Public Class UIDepositList
                 dtpTo.Value = endmonth
                 btnRefresh.PerformClick()
             ElseIf cboDate.Text = "Yesterday" Then
-                Dim elvyntimespan As New TimeSpan(1)
+                Dim oneTick As New TimeSpan(1)
                 Dim yesterdate As New Date
 
                 ' TimeSpan(1) is one tick, not one day. Midnight today minus one tick gives
                 ' 23:59:59.9999999 on the previous day, and fill_Listview1 drops the time through
                 ' .Date.
-                yesterdate = vb.DateAndTime.Now.Date.Subtract(elvyntimespan)
+                yesterdate = vb.DateAndTime.Now.Date.Subtract(oneTick)
                 dtpFrom.Value = yesterdate
                 dtpTo.Value = yesterdate
                 btnRefresh.PerformClick()

@@ -19,11 +19,11 @@ Public Class UIDestination
             Exit Sub
         End If
         ' New records pass ID 0. The ID is set only for updates and deletes.
-        Dim traction As New LansaVex.destination(0, "", 0, 0)
-        traction.destinationName = txtDestinationName.Text
-        traction.destinationRate = txt20FtRate.Text
-        traction.destination40Rate = txt40FtRate.Text
-        If traction.adddestination() = True Then
+        Dim dest As New LansaVex.destination(0, "", 0, 0)
+        dest.destinationName = txtDestinationName.Text
+        dest.destinationRate = txt20FtRate.Text
+        dest.destination40Rate = txt40FtRate.Text
+        If dest.adddestination() = True Then
             lblSaveResults.Text = "Save Successful"
         Else
             lblSaveResults.Text = "Save Unsuccessful"
@@ -45,12 +45,12 @@ Public Class UIDestination
             MessageBox.Show("Please enter value", "Value Required")
             Exit Sub
         End If
-        Dim traction As New LansaVex.destination(0, "", 0, 0)
-        traction.destinationID = CInt(lblId.Text)
-        traction.destinationName = txtDestinationName.Text
-        traction.destinationRate = txt20FtRate.Text
-        traction.destination40Rate = txt40FtRate.Text
-        If traction.editdestination() = True Then
+        Dim dest As New LansaVex.destination(0, "", 0, 0)
+        dest.destinationID = CInt(lblId.Text)
+        dest.destinationName = txtDestinationName.Text
+        dest.destinationRate = txt20FtRate.Text
+        dest.destination40Rate = txt40FtRate.Text
+        If dest.editdestination() = True Then
             lblSaveResults.Text = "Update Successful"
         Else
             lblSaveResults.Text = "Update Unsuccessful"
@@ -75,17 +75,17 @@ Public Class UIDestination
     Private Sub fill_Listview()
         Try
             Dim cnt As Integer = 0
-            Dim vms As LansaVex.destination
+            Dim dest As LansaVex.destination
             lvResults.Items.Clear()
             ' When the query returns Nothing, the list stays empty and the count label is left as
             ' it was.
             If _ar Is Nothing = False Then
-                For Each vms In _ar
-                    Dim lst As New ListViewItem(vms.destinationName.ToString)
-                    lst.SubItems.Add(vms.destinationRate)
-                    lst.SubItems.Add(vms.destination40Rate)
-                    lst.SubItems.Add(vms.destinationID)
-                    lst.Tag = vms
+                For Each dest In _ar
+                    Dim lst As New ListViewItem(dest.destinationName.ToString)
+                    lst.SubItems.Add(dest.destinationRate)
+                    lst.SubItems.Add(dest.destination40Rate)
+                    lst.SubItems.Add(dest.destinationID)
+                    lst.Tag = dest
                     lvResults.Items.Add(lst)
                     cnt += 1
                 Next
@@ -103,10 +103,10 @@ Public Class UIDestination
         End Try
     End Sub
     Private Sub deleteInfo()
-        Dim traction As New LansaVex.destination(0, "", 0, 0)
-        traction.destinationID = CInt(lblId.Text)
+        Dim dest As New LansaVex.destination(0, "", 0, 0)
+        dest.destinationID = CInt(lblId.Text)
         ' A return of zero means no row was deleted.
-        If traction.deletedestination() = 0 Then
+        If dest.deletedestination() = 0 Then
             lblSaveResults.Text = "Delete Unsuccessful"
         Else
             lblSaveResults.Text = "Delete Successful"

@@ -75,8 +75,8 @@ Public Class UIDriverAllowance
                 ' TimeSpan(1) is one 100-nanosecond tick, not one day, so Fromdate becomes
                 ' yesterday at 23:59:59.9999999. report() and Dates() read the pickers through
                 ' .Date, so the range still comes out as yesterday only.
-                Dim EndDate As New TimeSpan(1)
-                Fromdate = Now.Date.Subtract(EndDate)
+                Dim oneTick As New TimeSpan(1)
+                Fromdate = Now.Date.Subtract(oneTick)
                 Me.dtpfrom.Value = Fromdate
                 Me.dtpto.Value = Fromdate
                 Me.btnRefresh.PerformClick()

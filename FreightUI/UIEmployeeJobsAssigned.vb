@@ -306,13 +306,13 @@ Public Class UIEmployeeJobsAssigned
             Dim pkgs = New LansaVex.package(0, Nothing, Nothing, "", "", "", 0, "", "", 0D, "", Date.MinValue, "", Nothing, Nothing, Nothing, Nothing, Nothing, 0, "", Nothing, Nothing, Nothing, Nothing, Date.MinValue, Nothing, 0, 0, 0, 0, 0D, 0D, 0D, 0D, 0, 0, 0, Nothing, "", 0)
             ' One package object is reused for every row. Each pass overwrites the ID, shortage
             ' and remarks before editShortage, and a failure is shown on the result label.
-            For Each shortg1 As LansaVex.package In lvPackages.Objects
+            For Each row As LansaVex.package In lvPackages.Objects
                 With pkgs
 
-                    .packageid = shortg1.packageid
-                    .Shortages = shortg1.Shortages
+                    .packageid = row.packageid
+                    .Shortages = row.Shortages
                     .norrarix = New LansaVex.norrarix(NorrarixID_Delivery, Nothing, "", Nothing, "", 0D, 0D, "", "", Nothing, Date.MinValue, False, False, "", Nothing, Nothing, Nothing, Nothing, Nothing, True, Nothing, "", Nothing, 1, 0, 0, 0, 0, "", "", "", False, Date.MinValue, Date.MinValue, Nothing, "PREPAID", Nothing, Nothing, Date.MinValue, "", "", "", Nothing, "", "", "", "", "", Nothing)
-                    .PackageRemarks = shortg1.PackageRemarks
+                    .PackageRemarks = row.PackageRemarks
                     .MyUser = New LansaVex.User(myuserid, "", "", "", "", Nothing, "", True, True, True, True, True, True, False, False, False, False, False, False, False, False, False, False, False, False, False, False, False, False, False, False, True, True, False, True, True, False, False, False, False, False, False, False, False, False, False, False, False)
 
                     If Not .editShortage Then

@@ -344,15 +344,15 @@ Partial Public Class UIEmployeeNew
     Private Sub tsDeleteExams_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsDeleteExams.Click
         Try
             Dim row As DataGridViewRow
-            Dim EXMIDD As Object
+            Dim examID As Object
             ' Column txtExamID holds the stored exam id, read again for each selected row; zero marks a row
             ' not yet saved.
-            EXMIDD = Me.dgvAcademic.Item("txtExamID", dgvAcademic.CurrentRow.Index).Value
-            Dim academicQualEvent As New ExamsEducationValueUpdatedEventArgs("", Date.MinValue, "", "", "", "", empID, EXMIDD, Date.MinValue)
+            examID = Me.dgvAcademic.Item("txtExamID", dgvAcademic.CurrentRow.Index).Value
+            Dim academicQualEvent As New ExamsEducationValueUpdatedEventArgs("", Date.MinValue, "", "", "", "", empID, examID, Date.MinValue)
             For Each row In Me.dgvAcademic.SelectedRows
-                EXMIDD = row.Cells("txtExamID").Value
-                academicQualEvent = New ExamsEducationValueUpdatedEventArgs("", Date.MinValue, "", "", "", "", empID, EXMIDD, Date.MinValue)
-                If EXMIDD = 0 Then
+                examID = row.Cells("txtExamID").Value
+                academicQualEvent = New ExamsEducationValueUpdatedEventArgs("", Date.MinValue, "", "", "", "", empID, examID, Date.MinValue)
+                If examID = 0 Then
                     Me.dgvAcademic.Rows.Remove(row)
                 Else
                     academicQualEvent.DeleteAcademicQualification()

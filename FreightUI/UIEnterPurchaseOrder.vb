@@ -643,14 +643,14 @@ Public Class UIEnterPurchaseOrder
     End Sub
 
     Private Sub btnRemove_Click(sender As Object, e As EventArgs) Handles btnRemoveItem.Click
-        Dim leer As Object
+        Dim detailID As Object
         Try
             ' Column 10 is txtOrderDetailID. A value of 0 marks a line that has never been saved.
             ' The ID is read from the current row and used as the test for every selected row.
-            leer = dgvOrderDetails.Item(10, dgvOrderDetails.CurrentRow.Index).Value
+            detailID = dgvOrderDetails.Item(10, dgvOrderDetails.CurrentRow.Index).Value
 
             For Each dgr As DataGridViewRow In dgvOrderDetails.SelectedRows
-                If leer = 0 Then
+                If detailID = 0 Then
                     dgvOrderDetails.Rows.Remove(dgr)
                 Else
                     MsgBox("Item Already Saved")

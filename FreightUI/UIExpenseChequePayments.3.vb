@@ -11,7 +11,7 @@ Partial Public Class UIExpenseChequePayments
 
 #Region "Save Info"
     Private Sub saveInfo()
-        Dim tcu2d As String = ""
+        Dim truckNumber As String = ""
         Dim customerid As Integer = 0
         ' Any exception below ends the save with a message, leaving the form as it was at that
         ' point.
@@ -109,12 +109,12 @@ Partial Public Class UIExpenseChequePayments
                     myerrors()
                     Exit Sub
                 Else
-                    ' tcu2d keeps the uppercased truck number for addChequeExpense. It stays ""
+                    ' truckNumber keeps the uppercased truck number for addChequeExpense. It stays ""
                     ' when the truck panel is hidden.
                     Dim myvehi As New logcompanyvehicle
                     author = New employee(driverID, cboDriver.Text)
-                    tcu2d = CboCarNumber.Text.ToUpper
-                    myvehi.VehicleReg = tcu2d
+                    truckNumber = CboCarNumber.Text.ToUpper
+                    myvehi.VehicleReg = truckNumber
                     myvehi.description = "Truck"
                     ' Only a ticked company-truck box marks the vehicle as internal.
                     If chkbxCompanytruck.Checked = True Then myvehi.InternalVehicle = True Else myvehi.InternalVehicle = False
@@ -143,7 +143,7 @@ Partial Public Class UIExpenseChequePayments
             ' The rate text must parse as Decimal. If it does not, the cast throws and nothing is
             ' saved.
             mycustomer.Currency = New freightcurrency(CurrencyId, "", CType(txtBillCurRate.Text, Decimal))
-            transid = mycustomer.addChequeExpense(ohid, tcu2d, author, destID, vendorid, vendortype, yardID, cntNumber, DrAccountID, DrAccountItemID, origID, CrAccountID, CrAccountItemID, CrAccountName, txtChequeNo.Text, bankid, portCallID)
+            transid = mycustomer.addChequeExpense(ohid, truckNumber, author, destID, vendorid, vendortype, yardID, cntNumber, DrAccountID, DrAccountItemID, origID, CrAccountID, CrAccountItemID, CrAccountName, txtChequeNo.Text, bankid, portCallID)
             ' addChequeExpense returns the new id. Zero or less means the save failed.
             If transid > 0 Then
                 lblSaveResults.Text = "Save Successful"
@@ -179,7 +179,7 @@ Partial Public Class UIExpenseChequePayments
 #End Region
 #Region "UpdateInfo"
     Private Sub updateInfo()
-        Dim tcu2d As String = ""
+        Dim truckNumber As String = ""
         Dim customerid As Integer = 0
         Dim authr As employee = Nothing
 

@@ -62,8 +62,8 @@ Partial Public Class UIExportContainerDetails
 
         Try
             NorrarixID = 0
-            Dim norrarix As New package(0, Nothing, Nothing, "", "", "", 0, "", "", 0D, "", Date.MinValue, "", Nothing, Nothing, Nothing, Nothing, Nothing, 0, "", Nothing, Nothing, Nothing, Nothing, Date.MinValue, Nothing, 0, 0, 0, 0, 0D, 0D, 0D, 0D, 0, 0, 0, Nothing, "", 0)
-            shippedlist = norrarix.selectExportShipsideContainersByDate(dt1, dt2)
+            Dim pkg As New package(0, Nothing, Nothing, "", "", "", 0, "", "", 0D, "", Date.MinValue, "", Nothing, Nothing, Nothing, Nothing, Nothing, 0, "", Nothing, Nothing, Nothing, Nothing, Date.MinValue, Nothing, 0, 0, 0, 0, 0D, 0D, 0D, 0D, 0, 0, 0, Nothing, "", 0)
+            shippedlist = pkg.selectExportShipsideContainersByDate(dt1, dt2)
             lvShipped.SetObjects(shippedlist)
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -146,13 +146,13 @@ Partial Public Class UIExportContainerDetails
         ' Awaiting the delay yields to the UI thread, and the code after it resumes there.
         Await Threading.Tasks.Task.Delay(10)
 
-        Dim clnt As exportpaymentmade
+        Dim paymentMade As exportpaymentmade
         Try
             ' With several rows selected, payID ends as the last one's id. With none selected, it
             ' keeps its previous value.
-            For Each clnt In lvPaymentsMade.SelectedObjects
-                With clnt
-                    payID = clnt.Paymentid
+            For Each paymentMade In lvPaymentsMade.SelectedObjects
+                With paymentMade
+                    payID = paymentMade.Paymentid
                 End With
             Next
         Catch ex As Exception
@@ -170,8 +170,8 @@ Partial Public Class UIExportContainerDetails
         lvPermits.Items.Clear()
         Try
             NorrarixID = 0
-            Dim norrarix As New package(0, Nothing, Nothing, "", "", "", 0, "", "", 0D, "", Date.MinValue, "", Nothing, Nothing, Nothing, Nothing, Nothing, 0, "", Nothing, Nothing, Nothing, Nothing, Date.MinValue, Nothing, 0, 0, 0, 0, 0D, 0D, 0D, 0D, 0, 0, 0, Nothing, "", 0)
-            Dim shipments = Await norrarix.selectExportTerminalContainers()
+            Dim pkg As New package(0, Nothing, Nothing, "", "", "", 0, "", "", 0D, "", Date.MinValue, "", Nothing, Nothing, Nothing, Nothing, Nothing, 0, "", Nothing, Nothing, Nothing, Nothing, Date.MinValue, Nothing, 0, 0, 0, 0, 0D, 0D, 0D, 0D, 0, 0, 0, Nothing, "", 0)
+            Dim shipments = Await pkg.selectExportTerminalContainers()
             lvTerminal.SetObjects(shipments)
 
         Catch ex As Exception
@@ -181,23 +181,23 @@ Partial Public Class UIExportContainerDetails
 
     Private Async Function GetLvPendingPendingObjects() As Task(Of String)
         Await Threading.Tasks.Task.Delay(10)
-        Dim clnt As package
+        Dim pkg As package
         ' As with payments, the last selected row wins, and an empty selection leaves every field
         ' unchanged.
-        For Each clnt In lvPending.SelectedObjects
-            With clnt
-                NorrarixID = clnt.norrarix.norrarixid
-                LogID = clnt.norrarix.oceanmaster.ShipmentContainer.LogBook.LogID
-                yardID = clnt.norrarix.oceanmaster.ShipmentContainer.YardContainer.Yard.yardid
-                containerID = clnt.norrarix.oceanmaster.ShipmentContainer.shipmentcontainerid
-                MasterBLID = clnt.norrarix.oceanmaster.oceanmasterid
-                OceanMasterBL = clnt.norrarix.oceanmaster.billoflading
-                ClientID = clnt.norrarix.consignee.clientid
-                clientname = clnt.norrarix.consignee.name
-                cboPendingStatus.Text = clnt.norrarix.oceanmaster.ShipmentContainer.containerStatus
+        For Each pkg In lvPending.SelectedObjects
+            With pkg
+                NorrarixID = pkg.norrarix.norrarixid
+                LogID = pkg.norrarix.oceanmaster.ShipmentContainer.LogBook.LogID
+                yardID = pkg.norrarix.oceanmaster.ShipmentContainer.YardContainer.Yard.yardid
+                containerID = pkg.norrarix.oceanmaster.ShipmentContainer.shipmentcontainerid
+                MasterBLID = pkg.norrarix.oceanmaster.oceanmasterid
+                OceanMasterBL = pkg.norrarix.oceanmaster.billoflading
+                ClientID = pkg.norrarix.consignee.clientid
+                clientname = pkg.norrarix.consignee.name
+                cboPendingStatus.Text = pkg.norrarix.oceanmaster.ShipmentContainer.containerStatus
                 ' oldStatus keeps the loaded status apart from the combo text, which the user can
                 ' edit.
-                oldStatus = clnt.norrarix.oceanmaster.ShipmentContainer.containerStatus
+                oldStatus = pkg.norrarix.oceanmaster.ShipmentContainer.containerStatus
             End With
         Next
         ' This runs even when no row is selected.

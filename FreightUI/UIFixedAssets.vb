@@ -176,8 +176,8 @@ Public Class UIFixedAssets
     Private Sub tbEdit_Click(sender As Object, e As EventArgs) Handles tbEdit.Click
         Try
 
-            Dim Ecof As New UINewAssets(Me.fAS)
-            Ecof.ShowDialog()
+            Dim assetForm As New UINewAssets(Me.fAS)
+            assetForm.ShowDialog()
 
         Catch ex As Exception
 

@@ -28,8 +28,8 @@ Public Class UIIssuesList
             ' Boss, Accounting, MD and GM see every issue. Everyone else sees only issues opened
             ' by someone in their own department.
             If UserGroup = "Boss" Or MD = True Or GM = True Or UserGroup = "Accounting" Then
-                IIsssues = From pkg As Issue In allIssues Select pkg
-            Else IIsssues = From pkg As Issue In allIssues Where pkg.OpenedBy.Dept.deptid = myDeptId Select pkg
+                IIsssues = From anIssue As Issue In allIssues Select anIssue
+            Else IIsssues = From anIssue As Issue In allIssues Where anIssue.OpenedBy.Dept.deptid = myDeptId Select anIssue
             End If
 
             For Each BkIss As Issue In IIsssues

@@ -111,8 +111,8 @@ Public Class UIIssuesListRpt
 
   Private Sub cboStatus_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cboProject.SelectedIndexChanged
         ' Items in cboProject must be norrarix objects for this cast to succeed.
-        Dim buor As norrarix = CType(cboProject.SelectedItem, norrarix)
-        norrarixID = buor.norrarixid
+        Dim selectedProject As norrarix = CType(cboProject.SelectedItem, norrarix)
+        norrarixID = selectedProject.norrarixid
     report()
   End Sub
 

@@ -216,16 +216,16 @@ Public Class UILeaveCarriedForward
         Dim helperdept As New dept
         Await Threading.Tasks.Task.Delay(10)
 
-        For Each Carrieddy As LeaveDaysCarriedForward In lvResults.SelectedObjects
+        For Each carriedForward As LeaveDaysCarriedForward In lvResults.SelectedObjects
 
-            With Carrieddy
+            With carriedForward
                 txtNoOfDays.Text = .Days
                 dtpLeaveEndDate.Value = .EndDate
                 ' The combo text is set from code here, so employeeID is copied straight from the
                 ' row rather than left to SelectionChangeCommitted.
-                employeeID = Carrieddy.Employee.employeeid
+                employeeID = carriedForward.Employee.employeeid
                 CarriedId = .LeaveDaysCarriedForwardid
-                cboEmployees.Text = Carrieddy.Employee.CompleteName
+                cboEmployees.Text = carriedForward.Employee.CompleteName
 
             End With
             btnAdd.Text = "&Edit"

@@ -256,8 +256,8 @@ Public Class UINewRequisition
                 End Try
                 ' Values go in designer column order: product item id, qty, qty in words, works
                 ' order no, detail id.
-                For Each together As itemrequestdetail In arrList
-                    With together
+                For Each detail As itemrequestdetail In arrList
+                    With detail
                         Me.dgvOrderDetails.Rows.Add(.mycharge.ProductItemid, .Qty, .QtyInWords, .WorksOrderNo, .itemrequestdetailid)
                     End With
                 Next
@@ -292,8 +292,8 @@ Public Class UINewRequisition
                 Catch ex As Exception
 
                 End Try
-                For Each together As itemrequestdetail In arrList
-                    With together
+                For Each detail As itemrequestdetail In arrList
+                    With detail
                         ' The detail id is written as 0, so every copied line counts as new. It is
                         ' inserted on save and can be removed before then.
                         Me.dgvOrderDetails.Rows.Add(.mycharge.ProductItemid, .Qty, .QtyInWords, .WorksOrderNo, 0)

@@ -12,21 +12,21 @@ Partial Public Class UIResourceCenter
     Private Sub fillClientBLs()
         If dbArray IsNot Nothing Then
             If cboDirection.Text = "Import" Then
-                Dim searchResults = From pkg As OceanMaster In dbArray
-                            Where pkg.direction = "Import"
-                            Select pkg
+                Dim searchResults = From master As OceanMaster In dbArray
+                            Where master.direction = "Import"
+                            Select master
 
                 lvBLList.SetObjects(searchResults)
             ElseIf cboDirection.Text = "Export" Then
-                Dim searchResults = From pkg As OceanMaster In dbArray
-                Where pkg.direction = "Export"
-                Select pkg
+                Dim searchResults = From master As OceanMaster In dbArray
+                Where master.direction = "Export"
+                Select master
 
                 lvBLList.SetObjects(searchResults)
             Else
-                Dim searchResults = From pkg As OceanMaster In dbArray
-                            Where pkg.direction = "Export" Or pkg.direction = "Import"
-                            Select pkg
+                Dim searchResults = From master As OceanMaster In dbArray
+                            Where master.direction = "Export" Or master.direction = "Import"
+                            Select master
 
                 lvBLList.SetObjects(searchResults)
             End If

@@ -20,8 +20,8 @@ Public Class UISSFSNIT
     End Sub
 
     Private Sub loadTiers()
-        Dim Calssi As New loadsticombos
-        Calssi.loadTierPercent(CboTierAccount)
+        Dim loader As New loadsticombos
+        loader.loadTierPercent(CboTierAccount)
     End Sub
     Public Sub SSFPercent()
 

@@ -110,8 +110,8 @@ Partial Public Class UIShipmentMonitoring
         Await Threading.Tasks.Task.Delay(10)
 
         ' As with the pending list, the last selected release row sets the controls.
-        For Each pk As LansaVex.trackingrelease In lvRelease1.SelectedObjects
-            With pk
+        For Each release As LansaVex.trackingrelease In lvRelease1.SelectedObjects
+            With release
                 Me.dtpDelDateReleased.Value = .releasedate
                 If .Preventive = True Then
                     Me.chkbxReleasePreventive.Checked = True
@@ -127,37 +127,37 @@ Partial Public Class UIShipmentMonitoring
                     Me.chkbxGatedOut.Checked = False
                 End If
 
-                Me.dtpGateOut.Value = pk.GatedOutDate
+                Me.dtpGateOut.Value = release.GatedOutDate
 
-                If pk.Warehouse = True Then
+                If release.Warehouse = True Then
                     Me.chkbxWarehouse.Checked = True
                 Else
                     Me.chkbxWarehouse.Checked = False
                 End If
 
-                If pk.CompanyDelivery = True Then
+                If release.CompanyDelivery = True Then
                     Me.chkbxCompanyDelivery.Checked = True
                 Else
                     Me.chkbxCompanyDelivery.Checked = False
                 End If
 
-                If pk.ReadyForBilling = True Then
+                If release.ReadyForBilling = True Then
                     Me.chkbxDeliveryReadyForBilling.Checked = True
                 Else
                     Me.chkbxDeliveryReadyForBilling.Checked = False
                 End If
 
-                Me.txtDeliveryReceivedBy.Text = pk.ReceivedBy
-                Me.txtDeliveryWaybillNo.Text = pk.WaybillNo
+                Me.txtDeliveryReceivedBy.Text = release.ReceivedBy
+                Me.txtDeliveryWaybillNo.Text = release.WaybillNo
 
 
-                If pk.Billed = True Then
+                If release.Billed = True Then
                     Me.chkbxDeliveryBilled.Checked = True
                 Else
                     Me.chkbxDeliveryBilled.Checked = False
                 End If
 
-                Me.txtDeliveryRemarks.Text = pk.DeliveryRemarks
+                Me.txtDeliveryRemarks.Text = release.DeliveryRemarks
             End With
 
         Next

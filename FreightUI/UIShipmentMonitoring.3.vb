@@ -144,9 +144,9 @@ Partial Public Class UIShipmentMonitoring
             Exit Sub
         End If
         Dim mystisubs As New loadsticombos
-        Dim mynewBLriving As New trackingNewBLsReceived
+        Dim newBLReceived As New trackingNewBLsReceived
         Try
-            With mynewBLriving
+            With newBLReceived
                 .BLRemarks = Me.txtNewBLRemarks.Text
                 .BLStatus = Me.cboNewBLStatus.Text
                 .DateFinalDocumentsReceived = Me.dtpDateFinalDocumentReceived.Value.Date

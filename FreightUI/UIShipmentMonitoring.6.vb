@@ -135,10 +135,10 @@ Partial Public Class UIShipmentMonitoring
             Dim relhouse As New trackingrelease
             ' Only NorrarixID_Delivery and cboDeliveryPlace.Text come from the form. Every other
             ' argument is a fixed value.
-            Dim rulepou As New norrarix(NorrarixID_Delivery, Nothing, "", Nothing, "", Nothing, Nothing, "", "", Nothing, Nothing, False, False, "", Nothing, Nothing, Nothing, Nothing, Nothing, True, Nothing, "", Nothing, 1, 0, 0, 0, 0, "", "", "", False, Date.MinValue, Date.MinValue, Nothing, "Terms", Nothing, Nothing, Nothing, cboDeliveryPlace.Text, "", "", Nothing, "", "", "", "", "", Nothing)
+            Dim house As New norrarix(NorrarixID_Delivery, Nothing, "", Nothing, "", Nothing, Nothing, "", "", Nothing, Nothing, False, False, "", Nothing, Nothing, Nothing, Nothing, Nothing, True, Nothing, "", Nothing, 1, 0, 0, 0, 0, "", "", "", False, Date.MinValue, Date.MinValue, Nothing, "Terms", Nothing, Nothing, Nothing, cboDeliveryPlace.Text, "", "", Nothing, "", "", "", "", "", Nothing)
             With relhouse
                 .releasedate = dtpDelDateReleased.Value.Date
-                .releaseitem = rulepou
+                .releaseitem = house
                 If chkbxDelivered.Checked = True Then
                     .datedelivered = dtpDateDelivered.Value.Date
                     .delivered = True
@@ -269,10 +269,10 @@ Partial Public Class UIShipmentMonitoring
             Dim relhouse As New trackingrelease
             ' Only NorrarixID_Delivery and cboDeliveryPlace.Text come from the form. Every other
             ' argument is a fixed value.
-            Dim rulepou As New norrarix(NorrarixID_Delivery, Nothing, "", Nothing, "", Nothing, Nothing, "", "", Nothing, Nothing, False, False, "", Nothing, Nothing, Nothing, Nothing, Nothing, True, Nothing, "", Nothing, 1, 0, 0, 0, 0, "", "", "", False, Date.MinValue, Date.MinValue, Nothing, "Terms", Nothing, Nothing, Nothing, cboDeliveryPlace.Text, "", "", Nothing, "", "", "", "", "", Nothing)
+            Dim house As New norrarix(NorrarixID_Delivery, Nothing, "", Nothing, "", Nothing, Nothing, "", "", Nothing, Nothing, False, False, "", Nothing, Nothing, Nothing, Nothing, Nothing, True, Nothing, "", Nothing, 1, 0, 0, 0, 0, "", "", "", False, Date.MinValue, Date.MinValue, Nothing, "Terms", Nothing, Nothing, Nothing, cboDeliveryPlace.Text, "", "", Nothing, "", "", "", "", "", Nothing)
             With relhouse
                 .releasedate = dtpDelDateReleased.Value.Date
-                .releaseitem = rulepou
+                .releaseitem = house
                 If chkbxDelivered.Checked = True Then
                     .datedelivered = dtpDateDelivered.Value.Date
                     .delivered = True

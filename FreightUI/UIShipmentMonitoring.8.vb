@@ -8,12 +8,12 @@ Partial Public Class UIShipmentMonitoring
         Try
 
             If e.Column.AspectName = "norrarix.boe.datedutypaid" Then
-                Dim kla As New package(0)
-                kla = e.Model
+                Dim pkg As New package(0)
+                pkg = e.Model
                 ' Rows whose duty-paid date is the 01-01-2001 placeholder get white text, so the
                 ' placeholder does not read like a real payment date. Any exception here is
                 ' swallowed and the cell keeps its default formatting.
-                If kla.norrarix.boe.datedutypaid.Date = CDate("01-01-2001") Then
+                If pkg.norrarix.boe.datedutypaid.Date = CDate("01-01-2001") Then
                     e.SubItem.ForeColor = Color.White
                 End If
             End If
@@ -258,9 +258,9 @@ Partial Public Class UIShipmentMonitoring
         Try
             Dim lm As New trackingshippingline
             ' Only the house ID comes from the form. The rest are fixed default arguments.
-            Dim nioce As New norrarix(NorrarixID_ShippingLine, Nothing, "", Nothing, "", Nothing, Nothing, "", "", Nothing, Nothing, False, False, "", Nothing, Nothing, Nothing, Nothing, Nothing, True, Nothing, "", Nothing, 1, 0, 0, 0, 0, "", "", "", False, Nothing, Nothing, Nothing, "PREPAID", Nothing, Nothing, Nothing, "", "", "", Nothing, "", "", "", "", "", Nothing)
+            Dim house As New norrarix(NorrarixID_ShippingLine, Nothing, "", Nothing, "", Nothing, Nothing, "", "", Nothing, Nothing, False, False, "", Nothing, Nothing, Nothing, Nothing, Nothing, True, Nothing, "", Nothing, 1, 0, 0, 0, 0, "", "", "", False, Nothing, Nothing, Nothing, "PREPAID", Nothing, Nothing, Nothing, "", "", "", Nothing, "", "", "", "", "", Nothing)
             With lm
-                .myitem = nioce
+                .myitem = house
                 .DemurrageCurrency = New freightcurrency(DemurrageCurID, "", Nothing, "", Nothing, Nothing, "", "")
                 ' CDec throws on an empty or non-numeric box, and the catch ends the save without
                 ' a message.
@@ -348,9 +348,9 @@ Partial Public Class UIShipmentMonitoring
                 Exit Sub
             End If
             Dim lm As New trackingshippingline
-            Dim nioce As New norrarix(NorrarixID_ShippingLine, Nothing, "", Nothing, "", Nothing, Nothing, "", "", Nothing, Nothing, False, False, "", Nothing, Nothing, Nothing, Nothing, Nothing, True, Nothing, "", Nothing, 1, 0, 0, 0, 0, "", "", "", False, Nothing, Nothing, Nothing, "PREPAID", Nothing, Nothing, Nothing, "", "", "", Nothing, "", "", "", "", "", Nothing)
+            Dim house As New norrarix(NorrarixID_ShippingLine, Nothing, "", Nothing, "", Nothing, Nothing, "", "", Nothing, Nothing, False, False, "", Nothing, Nothing, Nothing, Nothing, Nothing, True, Nothing, "", Nothing, 1, 0, 0, 0, 0, "", "", "", False, Nothing, Nothing, Nothing, "PREPAID", Nothing, Nothing, Nothing, "", "", "", Nothing, "", "", "", "", "", Nothing)
             With lm
-                .myitem = nioce
+                .myitem = house
                 .DemurrageCurrency = New freightcurrency(DemurrageCurID, "", Nothing, "", Nothing, Nothing, "", "")
                 .DemurrageAmount = CDec(txtDemmurageCharges.Text)
                 .ShippinglineCharges = IIf(txtShippingLineCharges.Text = "", 0, txtShippingLineCharges.Text)

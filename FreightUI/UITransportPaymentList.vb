@@ -139,28 +139,28 @@ Public Class UITransportPaymentList
                 Me.dtpTo.Value = lastDayofMonth
                 btnRefresh.PerformClick()
             ElseIf cboDate.Text = "This year" Then
-                Dim mondayBeforeWednesday As Date = New Date(Now.Year, 1, 1)
+                Dim StartDate As Date = New Date(Now.Year, 1, 1)
                 Dim EndDate As Date = New Date(Now.Year, 12, 31)
-                Me.dtpFrom.Value = mondayBeforeWednesday
+                Me.dtpFrom.Value = StartDate
                 Me.dtpTo.Value = EndDate
                 btnRefresh.PerformClick()
             ElseIf cboDate.Text = "Last year" Then
-                Dim mondayBeforeWednesday As Date = New Date(Now.Year - 1, 1, 1)
+                Dim StartDate As Date = New Date(Now.Year - 1, 1, 1)
                 Dim EndDate As Date = New Date(Now.Year - 1, 12, 31)
-                Me.dtpFrom.Value = mondayBeforeWednesday
+                Me.dtpFrom.Value = StartDate
                 Me.dtpTo.Value = EndDate
                 btnRefresh.PerformClick()
             ElseIf cboDate.Text = "This year to date" Then
-                Dim mondayBeforeWednesday As Date = New Date(Now.Year, 1, 1)
-                Dim ayer As Date = Date.Today
-                Me.dtpFrom.Value = mondayBeforeWednesday
-                Me.dtpTo.Value = ayer
+                Dim StartDate As Date = New Date(Now.Year, 1, 1)
+                Dim EndDate As Date = Date.Today
+                Me.dtpFrom.Value = StartDate
+                Me.dtpTo.Value = EndDate
                 btnRefresh.PerformClick()
             ElseIf cboDate.Text = "Last year to date" Then
-                Dim mondayBeforeWednesday As Date = New Date(Now.Year - 1, 1, 1)
-                Dim ayer As Date = Date.Today.AddYears(-1)
-                Me.dtpFrom.Value = mondayBeforeWednesday
-                Me.dtpTo.Value = ayer
+                Dim StartDate As Date = New Date(Now.Year - 1, 1, 1)
+                Dim EndDate As Date = Date.Today.AddYears(-1)
+                Me.dtpFrom.Value = StartDate
+                Me.dtpTo.Value = EndDate
                 btnRefresh.PerformClick()
 
             End If

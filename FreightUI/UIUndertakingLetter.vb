@@ -26,9 +26,9 @@ Public Class UIUndertakingLetter
         ' This runs before selectUndertakingReference. The first item of that result becomes the
         ' reference shown.
         udr.UpdateUndertakingReference()
-        Dim udrre = udr.selectUndertakingReference
+        Dim references = udr.selectUndertakingReference
 
-        txtReference.Text = udrre.Item(0)
+        txtReference.Text = references.Item(0)
 
         Dim lsti As New loadsticombos
         lsti.loademployees(cboEmployees)

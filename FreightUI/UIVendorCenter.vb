@@ -25,8 +25,8 @@ Public Class UIVendorCenter
         Dim ClientTrans As New bill
         Dim x = ClientTrans.selectVendorBalances()
         ' The search text is matched literally as a substring of the vendor name.
-        Dim v = From pkg As bill In x Where InStr(pkg.shippingagent.name, txtSearchClient.Text) > 0
-        Dim c = From pkg As bill In v
+        Dim v = From vendorBill As bill In x Where InStr(vendorBill.shippingagent.name, txtSearchClient.Text) > 0
+        Dim c = From vendorBill As bill In v
         lvVendorList.SetObjects(c)
     End Sub
     Private Sub LoadTransactions()
@@ -66,8 +66,8 @@ Public Class UIVendorCenter
             Await Threading.Tasks.Task.Delay(10)
             ' With several rows selected, the last vendor sets the labels, vendorName and
             ' transactions.
-            For Each pkg As bill In lvVendorList.SelectedObjects
-                With pkg
+            For Each vendorBill As bill In lvVendorList.SelectedObjects
+                With vendorBill
                     vendorId = .shippingagent.shippingagentid
                     lblEmail.Text = .shippingagent.email
                     lblName.Text = .shippingagent.name

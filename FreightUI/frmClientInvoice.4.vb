@@ -193,7 +193,7 @@ ByVal e As System.EventArgs) Handles cboChargeDescription.SelectionChangeCommitt
             taxtableName()
 
             'to get charge id, commission, description, amuont and charge type
-            Dim mox As New masterexpensesdetail(0, 0, New masterexpenses(0, 0, New OceanMaster(omid, Nothing, "", 0, "", "", Nothing, Nothing, Nothing, Nothing, Nothing, 0, 0, Nothing, Nothing, "Expected", Nothing, Nothing, "", Nothing, Nothing, "", "", Nothing, "", Nothing, Nothing, Nothing, "", "", "", Nothing, "", "", 0, 0, 0, False, 0, 0, False, 0, 0, Nothing, False, Nothing, "", 7), Nothing, "", Nothing, "", Nothing, Nothing, Nothing, "", "", 0, Nothing), New charge(CInt(lblChargeId.Text), "", "", Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, "", "", Nothing, Nothing, Nothing, "", False, Nothing), Nothing, "", Nothing)
+            Dim expDetail As New masterexpensesdetail(0, 0, New masterexpenses(0, 0, New OceanMaster(omid, Nothing, "", 0, "", "", Nothing, Nothing, Nothing, Nothing, Nothing, 0, 0, Nothing, Nothing, "Expected", Nothing, Nothing, "", Nothing, Nothing, "", "", Nothing, "", Nothing, Nothing, Nothing, "", "", "", Nothing, "", "", 0, 0, 0, False, 0, 0, False, 0, 0, Nothing, False, Nothing, "", 7), Nothing, "", Nothing, "", Nothing, Nothing, Nothing, "", "", 0, Nothing), New charge(CInt(lblChargeId.Text), "", "", Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, "", "", Nothing, Nothing, Nothing, "", False, Nothing), Nothing, "", Nothing)
             ' Other charge types clear the checkbox and whtaxPercent.
             If chargetype = "c" Then
                 wht = ccharge.selectwhtPercent()

@@ -475,7 +475,7 @@ Partial Public Class frmotherexpenses
                     myerrors()
                     Exit Sub
                 End If
-                Dim cvab As New logcompanyvehicle
+                Dim vehicle As New logcompanyvehicle
                 Try
                     driverID = CType(cboDriver.SelectedItem, employee).employeeid
                 Catch ex As Exception
@@ -483,12 +483,12 @@ Partial Public Class frmotherexpenses
                 End Try
                 drvemp = New employee(driverID, cboDriver.Text)
                 carnumber = CboCarNumber.Text.ToUpper
-                cvab.VehicleReg = carnumber
-                cvab.description = "Truck"
-                cvab.employeeUser = drvemp
-                cvab.InternalVehicle = chkbxCompanytruck.Checked
-                cvab.addcarnumber(cboDriver.Text)
-                cvab.add_destination(cboDestination.Text)
+                vehicle.VehicleReg = carnumber
+                vehicle.description = "Truck"
+                vehicle.employeeUser = drvemp
+                vehicle.InternalVehicle = chkbxCompanytruck.Checked
+                vehicle.addcarnumber(cboDriver.Text)
+                vehicle.add_destination(cboDestination.Text)
                 exp.TransCustomer = New client(transCustID)
                 exp.BillofLading = IIf(txtBLNo.Text = "", "NOT ENTERED", txtBLNo.Text.ToUpper)
             Else
@@ -577,7 +577,7 @@ Partial Public Class frmotherexpenses
                 ElseIf lvContainers.CheckedItems.Count = 0 Then
                     If MsgBox("No Container Selected. Do you want to select a container?", vbQuestion + vbYesNo, "Container Expense") = vbYes Then Exit Sub
                 End If
-                Dim cvab As New logcompanyvehicle
+                Dim vehicle As New logcompanyvehicle
                 Try
                     driverID = CType(cboDriver.SelectedItem, employee).employeeid
                 Catch ex As Exception
@@ -585,11 +585,11 @@ Partial Public Class frmotherexpenses
                 End Try
                 drvemp = New employee(driverID, cboDriver.Text)
                 carnumber = CboCarNumber.Text.ToUpper
-                cvab.VehicleReg = carnumber
-                cvab.description = "Truck"
-                cvab.InternalVehicle = chkbxCompanytruck.Checked
-                cvab.addcarnumber(cboDriver.Text)
-                cvab.add_destination(cboDestination.Text)
+                vehicle.VehicleReg = carnumber
+                vehicle.description = "Truck"
+                vehicle.InternalVehicle = chkbxCompanytruck.Checked
+                vehicle.addcarnumber(cboDriver.Text)
+                vehicle.add_destination(cboDestination.Text)
             Else
                 drvemp = New employee(0)
             End If

@@ -106,7 +106,7 @@ Partial Public Class frmotherexpensesMulti
                     myerrors()
                     Exit Sub
                 End If
-                Dim cvab As New logcompanyvehicle
+                Dim vehicle As New logcompanyvehicle
                 Dim tc As client
                 ' A driver typed rather than picked from the list makes the cast fail. driverID
                 ' then becomes 0, and the typed name still goes into the employee below.
@@ -118,16 +118,16 @@ Partial Public Class frmotherexpensesMulti
                 drvemp = New employee(driverID, cboDriver.Text)
                 ' The registration is upper-cased so the same plate is always stored in one form.
                 carnumber = CboCarNumber.Text.ToUpper
-                cvab.VehicleReg = carnumber
-                cvab.description = "Truck"
-                cvab.employeeUser = drvemp
+                vehicle.VehicleReg = carnumber
+                vehicle.description = "Truck"
+                vehicle.employeeUser = drvemp
                 If chkbxCompanytruck.Checked = True Then
-                    cvab.InternalVehicle = True
+                    vehicle.InternalVehicle = True
                 Else
-                    cvab.InternalVehicle = False
+                    vehicle.InternalVehicle = False
                 End If
-                cvab.addcarnumber(cboDriver.Text)
-                cvab.add_destination(cboDestination.Text)
+                vehicle.addcarnumber(cboDriver.Text)
+                vehicle.add_destination(cboDestination.Text)
                 tc = New client(transCustID)
 
                 exp.TransCustomer = tc
@@ -237,7 +237,7 @@ Partial Public Class frmotherexpensesMulti
                     If MsgBox("No Container Selected. Do you want to select a container?", vbQuestion + vbYesNo, "Container Expense") = vbYes Then Exit Sub
                 End If
 
-                Dim cvab As New logcompanyvehicle
+                Dim vehicle As New logcompanyvehicle
                 Try
                     driverID = CType(cboDriver.SelectedItem, employee).employeeid
                 Catch ex As Exception
@@ -245,11 +245,11 @@ Partial Public Class frmotherexpensesMulti
                 End Try
                 drvemp = New employee(driverID, cboDriver.Text)
                 carnumber = CboCarNumber.Text.ToUpper
-                cvab.VehicleReg = carnumber
-                cvab.description = "Truck"
-                cvab.InternalVehicle = chkbxCompanytruck.Checked
-                cvab.addcarnumber(cboDriver.Text)
-                cvab.add_destination(cboDestination.Text)
+                vehicle.VehicleReg = carnumber
+                vehicle.description = "Truck"
+                vehicle.InternalVehicle = chkbxCompanytruck.Checked
+                vehicle.addcarnumber(cboDriver.Text)
+                vehicle.add_destination(cboDestination.Text)
             Else
                 drvemp = New employee(0)
             End If

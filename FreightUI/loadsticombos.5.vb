@@ -13,10 +13,10 @@ Partial Public Class loadsticombos
             ' The list is cleared before the query runs, so a failed or empty query leaves it
             ' empty rather than holding old entries.
             cbo.Items.Clear()
-            Dim vegetables As ArrayList = data.selectEmployeesNotOnPayRoll()
+            Dim employees As ArrayList = data.selectEmployeesNotOnPayRoll()
 
-            For Each veggie As employee In vegetables
-                cbo.Items.Add(veggie)
+            For Each emp As employee In employees
+                cbo.Items.Add(emp)
             Next
             cbo.DisplayMember = "CompleteName"
             cbo.ValueMember = "employeeid"
@@ -30,10 +30,10 @@ Partial Public Class loadsticombos
         Try
             Dim data As New warehouse
             cbo.Items.Clear()
-            Dim vegetables As ArrayList = data.selectWaiverShippingLines()
+            Dim warehouses As ArrayList = data.selectWaiverShippingLines()
 
-            For Each veggie As warehouse In vegetables
-                cbo.Items.Add(veggie)
+            For Each wh As warehouse In warehouses
+                cbo.Items.Add(wh)
             Next
             cbo.DisplayMember = "name"
             cbo.ValueMember = "warehouseidid"
@@ -125,10 +125,10 @@ Partial Public Class loadsticombos
         Try
             Dim data As New employee
             cbo.Items.Clear()
-            Dim greens As ArrayList = data.selectDriver()
+            Dim drivers As ArrayList = data.selectDriver()
 
-            For Each green As employee In greens
-                cbo.Items.Add(green)
+            For Each driver As employee In drivers
+                cbo.Items.Add(driver)
             Next
             cbo.DisplayMember = "Name"
             ' The value member is the name itself, so the selected value is the driver's name
@@ -151,8 +151,8 @@ Partial Public Class loadsticombos
             ' directly rather than added item by item.
             cbo.DataSource = Nothing
             cbo.Items.Clear()
-            Dim greens As ArrayList = data.selectDriverLicense(nm)
-            cbo.DataSource = greens
+            Dim licenses As ArrayList = data.selectDriverLicense(nm)
+            cbo.DataSource = licenses
             cbo.DisplayMember = "address"
             cbo.ValueMember = "licensenumber"
         Catch ex As Exception
@@ -165,10 +165,10 @@ Partial Public Class loadsticombos
             Dim data As New logcompanyvehicle
             cbo.DataSource = Nothing
             cbo.Items.Clear()
-            Dim vegetables As ArrayList = data.selectcarnumber()
+            Dim vehicles As ArrayList = data.selectcarnumber()
 
-            For Each veggie As logcompanyvehicle In vegetables
-                cbo.Items.Add(veggie)
+            For Each vehicle As logcompanyvehicle In vehicles
+                cbo.Items.Add(vehicle)
             Next
             cbo.DisplayMember = "VehicleReg"
             cbo.ValueMember = "VehicleID"
@@ -185,10 +185,10 @@ Partial Public Class loadsticombos
             ' set, so the binding is dropped first.
             cbo.DataSource = Nothing
             cbo.Items.Clear()
-            Dim vegetables As List(Of EstimateRemarks) = data.SelectEstimateRemarks
+            Dim remarks As List(Of EstimateRemarks) = data.SelectEstimateRemarks
 
-            For Each veggie As EstimateRemarks In vegetables
-                cbo.Items.Add(veggie)
+            For Each remark As EstimateRemarks In remarks
+                cbo.Items.Add(remark)
             Next
             cbo.DisplayMember = "Remarks"
             cbo.ValueMember = "Remarks"
@@ -204,10 +204,10 @@ Partial Public Class loadsticombos
             cbo.Items.Clear()
             ' The list comes from a shared method, so no EstimateReasonsForNonApproval instance is
             ' created.
-            Dim vegetables As List(Of EstimateReasonsForNonApproval) = EstimateReasonsForNonApproval.SelectEstimateReasonsForNonApproval
+            Dim reasons As List(Of EstimateReasonsForNonApproval) = EstimateReasonsForNonApproval.SelectEstimateReasonsForNonApproval
 
-            For Each veggie As EstimateReasonsForNonApproval In vegetables
-                cbo.Items.Add(veggie)
+            For Each reason As EstimateReasonsForNonApproval In reasons
+                cbo.Items.Add(reason)
             Next
             cbo.DisplayMember = "Reason"
             cbo.ValueMember = "Reason"
@@ -224,13 +224,13 @@ Partial Public Class loadsticombos
     Sub loadCarNumbers(ByVal cbo As System.Windows.Forms.DataGridViewComboBoxColumn) '--populate vehicle plate No.
         Try
             Dim data As New logcompanyvehicle
-            Dim vegetables As ArrayList = data.selectcarnumber()
-            If vegetables Is Nothing Then Exit Sub
+            Dim vehicles As ArrayList = data.selectcarnumber()
+            If vehicles Is Nothing Then Exit Sub
             cbo.DataSource = Nothing
             cbo.Items.Clear()
 
-            For Each veggie As logcompanyvehicle In vegetables
-                cbo.Items.Add(veggie)
+            For Each vehicle As logcompanyvehicle In vehicles
+                cbo.Items.Add(vehicle)
             Next
             cbo.DisplayMember = "VehicleReg"
             cbo.ValueMember = "VehicleID"
@@ -245,10 +245,10 @@ Partial Public Class loadsticombos
             Dim data As New outsidetruck
             cbo.DataSource = Nothing
             cbo.Items.Clear()
-            Dim vegetables As ArrayList = data.selectoutsidetruck()
+            Dim trucks As ArrayList = data.selectoutsidetruck()
 
-            For Each veggie As outsidetruck In vegetables
-                cbo.Items.Add(veggie)
+            For Each truck As outsidetruck In trucks
+                cbo.Items.Add(truck)
             Next
             cbo.DisplayMember = "registrationNo"
             cbo.ValueMember = "outsidetruckID"
@@ -263,13 +263,13 @@ Partial Public Class loadsticombos
     Sub loadOutSideCarNumbers(ByVal cbo As System.Windows.Forms.DataGridViewComboBoxColumn) '--populate vehicle plate No.
         Try
             Dim data As New outsidetruck
-            Dim vegetables As ArrayList = data.selectoutsidetruck()
-            If vegetables Is Nothing Then Exit Sub
+            Dim trucks As ArrayList = data.selectoutsidetruck()
+            If trucks Is Nothing Then Exit Sub
             cbo.DataSource = Nothing
             cbo.Items.Clear()
 
-            For Each veggie As outsidetruck In vegetables
-                cbo.Items.Add(veggie)
+            For Each truck As outsidetruck In trucks
+                cbo.Items.Add(truck)
             Next
             cbo.DisplayMember = "registrationNo"
             cbo.ValueMember = "outsidetruckID"
@@ -283,8 +283,8 @@ Partial Public Class loadsticombos
             Dim data As New clientinvoiceterm
             cbo.DataSource = Nothing
             cbo.Items.Clear()
-            Dim vegetables As ArrayList = data.selectTerms()
-            cbo.DataSource = vegetables
+            Dim terms As ArrayList = data.selectTerms()
+            cbo.DataSource = terms
             cbo.DisplayMember = "TermName"
             cbo.ValueMember = "clientinvoicetermid"
 
@@ -298,10 +298,10 @@ Partial Public Class loadsticombos
             Dim data As New logcompanyvehicle
             cbo.DataSource = Nothing
             cbo.Items.Clear()
-            Dim vegetables As ArrayList = data.SelectDBVehicles()
+            Dim vehicles As ArrayList = data.SelectDBVehicles()
 
-            For Each veggie As logcompanyvehicle In vegetables
-                cbo.Items.Add(veggie)
+            For Each vehicle As logcompanyvehicle In vehicles
+                cbo.Items.Add(vehicle)
             Next
             ' No ValueMember is set, so entries show VehicleReg but no vehicle ID is mapped as the
             ' value.
@@ -320,8 +320,8 @@ Partial Public Class loadsticombos
             Dim data As New logcompanyvehicle(, , , , , , , , , , New employee(empID))
             cbo.DataSource = Nothing
             cbo.Items.Clear()
-            Dim vegetables As ArrayList = data.SelectEmployeeVehicle()
-            cbo.DataSource = vegetables
+            Dim vehicles As ArrayList = data.SelectEmployeeVehicle()
+            cbo.DataSource = vehicles
             cbo.DisplayMember = "VehicleReg"
 
         Catch ex As Exception
@@ -336,10 +336,10 @@ Partial Public Class loadsticombos
         Try
             Dim data As New warehouse
             cbo.Items.Clear()
-            Dim vegetables As ArrayList = data.selectwarehousenumber()
+            Dim warehouses As ArrayList = data.selectwarehousenumber()
 
-            For Each veggie As warehouse In vegetables
-                cbo.Items.Add(veggie)
+            For Each wh As warehouse In warehouses
+                cbo.Items.Add(wh)
             Next
             cbo.DisplayMember = "name"
 
@@ -355,8 +355,8 @@ Partial Public Class loadsticombos
             Dim data As New destination
             cbo.DataSource = Nothing
             cbo.Items.Clear()
-            Dim vegetables As ArrayList = data.selectpackageDestination()
-            cbo.DataSource = vegetables
+            Dim destinations As ArrayList = data.selectpackageDestination()
+            cbo.DataSource = destinations
             cbo.DisplayMember = "destinationName"
         Catch ex As Exception
 
@@ -368,8 +368,8 @@ Partial Public Class loadsticombos
             Dim data As New destination
             cbo.DataSource = Nothing
             cbo.Items.Clear()
-            Dim vegetables As ArrayList = data.selectpackageDestination()
-            cbo.DataSource = vegetables
+            Dim destinations As ArrayList = data.selectpackageDestination()
+            cbo.DataSource = destinations
             cbo.DisplayMember = "destinationName"
         Catch ex As Exception
 
@@ -386,9 +386,9 @@ Partial Public Class loadsticombos
             cbo.DataSource = Nothing
             cbo.Items.Clear()
             If cbo.Text <> "" Then cbo.Text = "" ' as Windows empties the edit box with the list (Mono keeps the old text with no item behind it)
-            Dim vegetables As ArrayList = data.selectclient()
-            For Each veggie As client In vegetables
-                cbo.Items.Add(veggie)
+            Dim clients As ArrayList = data.selectclient()
+            For Each cl As client In clients
+                cbo.Items.Add(cl)
             Next
             cbo.DisplayMember = "clientcombo"
             cbo.ValueMember = "clientid"

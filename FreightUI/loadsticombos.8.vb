@@ -139,10 +139,10 @@ Partial Public Class loadsticombos
     Public Sub loadfreightSetupCurrencies(ByVal cbo As StiComboBox)
 
         Try
-            Dim tft As New freightsetup(Nothing, Nothing, Nothing, Nothing, Nothing, Nothing)
+            Dim setup As New freightsetup(Nothing, Nothing, Nothing, Nothing, Nothing, Nothing)
             ' Items are cleared only when some exist and no list is bound.
             If cbo.Items.Count > 0 AndAlso cbo.DataSource Is Nothing Then cbo.Items.Clear()
-            Dim li As ArrayList = tft.selectFreightSetup
+            Dim li As ArrayList = setup.selectFreightSetup
             ' An empty result leaves any earlier DataSource bound, so the list keeps its old
             ' entries.
             If li.Count > 0 Then
@@ -383,8 +383,8 @@ Partial Public Class loadsticombos
             Dim vehiname As New vehiclename(0, "")
             ' A single space is passed as the search text.
             Dim a As ArrayList = vehiname.searchvehiclename(" ")
-            For Each material As vehiclename In a
-                cbo.Items.Add(material)
+            For Each vehName As vehiclename In a
+                cbo.Items.Add(vehName)
             Next
             cbo.ValueMember = "vehiclenameid"
             cbo.DisplayMember = "Vehiclename"
@@ -402,8 +402,8 @@ Partial Public Class loadsticombos
             ' depend on the id the caller supplies.
             Dim vehiname As New vehiclemodel(0, "", New vehiclename(id, ""))
             Dim a As ArrayList = vehiname.selectvehiclemodel
-            For Each material As vehiclemodel In a
-                cbo.Items.Add(material)
+            For Each vehModel As vehiclemodel In a
+                cbo.Items.Add(vehModel)
             Next
             cbo.ValueMember = "vehiclemodelid"
             cbo.DisplayMember = "Vehiclemodel"

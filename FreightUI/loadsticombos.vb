@@ -359,7 +359,6 @@ Partial Public Class loadsticombos
         Try
             Dim selcteditem As New NorraRix(0, Nothing, "", Nothing, "", 0, 0, "", "", Nothing, Date.MinValue, False, False, "", Nothing, Nothing, Nothing, Nothing, Nothing, True, Nothing, "", Nothing, 1, 0, 0, 0, 0, "", "", "", False, Date.MinValue, Date.MinValue, Nothing, "PREPAID", Nothing, Nothing, Date.MinValue, "", "", "", Nothing, "", "", "", "", "", Nothing)
             Dim taskitems As ArrayList
-            Dim usst As ArrayList = Nothing
             cbo.Items.Clear()
             taskitems = selcteditem.selectEmployeeShipment(empID)
             ' Elements are cast to NorraRix, and the value stored is norrarixID for the

@@ -1102,7 +1102,7 @@ FROM users u INNER JOIN vwemployee em ON (u.employeeid = em.employeeid) where ((
     End Function
 
     Function LoginUser(ByVal vusername As String) As User
-        Dim uelib As User = Nothing
+        Dim foundUser As User = Nothing
         Dim connstring As String = GetConnectionString()
         Try
 
@@ -1115,7 +1115,7 @@ FROM users u INNER JOIN vwemployee em ON (u.employeeid = em.employeeid) where ((
 
                     Using myDatareader As MySqlDataReader = cmd.ExecuteReader
                         While myDatareader.Read
-                            uelib = New User(myDatareader("userid"), myDatareader("fullname"), myDatareader("username"), myDatareader("password"), myDatareader("usergroup"),
+                            foundUser = New User(myDatareader("userid"), myDatareader("fullname"), myDatareader("username"), myDatareader("password"), myDatareader("usergroup"),
                                              New employee(myDatareader("employeeID"), myDatareader("employeeName"), "", "", myDatareader("employeeemail"), "", "",
                                                           New dept(myDatareader("DeptID"), myDatareader("DeptName"), Nothing), Nothing,
                                                           "", myDatareader("employeeLastName"), myDatareader("employeeMiddleName"), "", "", "", "", "", "",
@@ -1129,7 +1129,7 @@ FROM users u INNER JOIN vwemployee em ON (u.employeeid = em.employeeid) where ((
                 End Using
             End Using
 
-            Return uelib
+            Return foundUser
 
         Catch ex As Exception
             MsgBox(ex.Message, vbInformation, "Something went wrong")

@@ -97,12 +97,12 @@ Imports MySql.Data.MySqlClient
                     .CommandText = "select"
                     Dim dr As MySqlDataReader = .ExecuteReader
                     Dim vols As New ArrayList
-                    Dim tetscase As cargochargesvolume
+                    Dim volBand As cargochargesvolume
                     While dr.Read
                         ' A NULL in any of these columns makes the conversion throw, so the whole
                         ' call yields Nothing.
-                        tetscase = New cargochargesvolume(CInt(dr("volid")), CDec(dr("vol1")), CDec(dr("vol2")), CDec(dr("amount")))
-                        vols.Add(tetscase)
+                        volBand = New cargochargesvolume(CInt(dr("volid")), CDec(dr("vol1")), CDec(dr("vol2")), CDec(dr("amount")))
+                        vols.Add(volBand)
                     End While
                     ' The reader holds the connection, so it is closed first.
                     dr.Close()

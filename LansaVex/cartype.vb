@@ -73,8 +73,8 @@ Public Class cartype
 
                 With cmd
                     .Connection = _cn
-                    Dim buzz = ""
-                    Dim m1 = ""
+                    Dim wordSep = ""
+                    Dim columnSep = ""
                     Dim queries = ""
                     Dim columns = New String() {"name"}
                     Dim i = 0
@@ -82,17 +82,17 @@ Public Class cartype
                     ' Extra spaces are dropped. Only an empty search gives an empty keyword, whose
                     ' "%%" pattern matches every non-null name.
                     For Each keyword As String In If(sql.Trim() = "", {""}, sql.Split({" "c}, StringSplitOptions.RemoveEmptyEntries))
-                        queries += buzz
-                        m1 = ""
+                        queries += wordSep
+                        columnSep = ""
                         For Each col As String In columns
-                            queries += m1 + col + " like @k" & i
-                            m1 = " or "
+                            queries += columnSep + col + " like @k" & i
+                            columnSep = " or "
                         Next col
                         ' Keywords go in as parameters, not into the SQL text, but a % or _ inside
                         ' a keyword still acts as a LIKE wildcard.
                         .Parameters.AddWithValue("@k" & i, "%" + keyword + "%")
                         i += 1
-                        buzz = ") or ("
+                        wordSep = ") or ("
                     Next keyword
                     ' For "small van" this builds where ((name like @k0) or (name like @k1)) with
                     ' @k0 = "%small%" and @k1 = "%van%", so a row matching any keyword is

@@ -200,22 +200,22 @@ Public Class chequenumber
                 With cmd
 
                     .Connection = _cn
-                    Dim buzz = ""
-                    Dim m1 = ""
+                    Dim wordSep = ""
+                    Dim columnSep = ""
                     Dim queries = ""
                     Dim columns = New String() {"Bank", "Number"}
                     Dim i = 0
 
                     For Each keyword As String In If(sql.Trim() = "", {""}, sql.Split({" "c}, StringSplitOptions.RemoveEmptyEntries))
-                        queries += buzz
-                        m1 = ""
+                        queries += wordSep
+                        columnSep = ""
                         For Each col As String In columns
-                            queries += m1 + col + " like @k" & i
-                            m1 = " or "
+                            queries += columnSep + col + " like @k" & i
+                            columnSep = " or "
                         Next col
                         .Parameters.AddWithValue("@k" & i, "%" + keyword + "%")
                         i += 1
-                        buzz = ") or ("
+                        wordSep = ") or ("
                     Next keyword
                     ' The comma join is an inner join, so cheques whose norrarixid has no ocean
                     ' house row are never found. For "ABC 12" the filter reads ((Bank like @k0 or

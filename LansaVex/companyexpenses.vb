@@ -575,14 +575,14 @@ Public Class companyexpenses
 
                     rd = .ExecuteReader
                     Dim mycol1 As New ArrayList
-                    Dim cmpnyx1 As companyexpenses
+                    Dim anExpense As companyexpenses
                     While rd.Read
                         ' Arguments are positional, so TransNo lands in the fifth slot. On these
                         ' rows transtype therefore holds the transaction number that editexpense()
                         ' and deletecompanyexpenses send as the trans number. A NULL oceanmasterid
                         ' becomes 0. customer, TransCustomer and Container stay Nothing, and
                         ' CarNum stays empty while ExpenseDriver carries the car number.
-                        cmpnyx1 = New companyexpenses(rd.Item("expensestransid"),
+                        anExpense = New companyexpenses(rd.Item("expensestransid"),
                                                       New charge(rd.Item("chargeid"), rd.Item("chargename"), rd.Item("chargeType"), 0, Nothing, Nothing,
                                                                  Nothing, Nothing, Nothing, Nothing, New account(rd.Item("accountID"), rd.Item("accountName"))),
                                                       rd.Item("expenseamount"),
@@ -596,7 +596,7 @@ Public Class companyexpenses
                                                       New chequenumber(Nothing, rd.Item("Number")), rd.Item("DescribeExpense"), rd.Item("VourcherNo"), New freightcurrency(rd.Item("CurrencyId"), , , rd.Item("currencySymbol")),
                                                       New OceanMaster(IIf(rd.Item("oceanmasterid") Is DBNull.Value, 0, rd.Item("oceanmasterid"))), Nothing, New expensedriver(Nothing, Nothing, rd.Item("Carnumber"), Nothing, rd.Item("Driver")),
                                                           New accountItem(0, rd.Item("CrAccountItemName"), rd.Item("CrAccountType"), 0, New account(0, rd.Item("CrAccountName"), rd.Item("CrAccountType"), 0, Nothing, Nothing, , , 0)))
-                        mycol1.Add(cmpnyx1)
+                        mycol1.Add(anExpense)
                     End While
                     rd.Close()
                     selectexpenseList = mycol1
@@ -626,12 +626,12 @@ Public Class companyexpenses
                     .Parameters.AddWithValue("pHouseId", vHouseId)
                     rd = .ExecuteReader
                     Dim mycol1 As New ArrayList
-                    Dim cmpnyx1 As companyexpenses
+                    Dim anExpense As companyexpenses
                     While rd.Read
                         ' Same column-to-slot mapping as selectexpenseList, filtered by house id,
                         ' with the Containers column also passed into myoceanmaster. Keep the
                         ' three list readers' mappings aligned when the constructor changes.
-                        cmpnyx1 = New companyexpenses(rd.Item("expensestransid"),
+                        anExpense = New companyexpenses(rd.Item("expensestransid"),
                                                       New charge(rd.Item("chargeid"), rd.Item("chargename"), rd.Item("chargeType"), 0, Nothing, Nothing,
                                                                  Nothing, Nothing, Nothing, Nothing, New account(rd.Item("accountID"), rd.Item("accountName"))),
                                                       rd.Item("expenseamount"),
@@ -645,7 +645,7 @@ Public Class companyexpenses
                                                       New chequenumber(Nothing, rd.Item("Number")), rd.Item("DescribeExpense"), rd.Item("VourcherNo"), New freightcurrency(rd.Item("CurrencyId"), , , rd.Item("currencySymbol")),
                                                       New OceanMaster(IIf(rd.Item("oceanmasterid") Is DBNull.Value, 0, rd.Item("oceanmasterid")), , , , , , , , , , , , , , , , , , rd.Item("Containers")), Nothing, New expensedriver(Nothing, Nothing, rd.Item("Carnumber"), Nothing, rd.Item("Driver")),
                                                           New accountItem(0, rd.Item("CrAccountItemName"), rd.Item("CrAccountType"), 0, New account(0, rd.Item("CrAccountName"), rd.Item("CrAccountType"), 0, Nothing, Nothing, , , 0)))
-                        mycol1.Add(cmpnyx1)
+                        mycol1.Add(anExpense)
                     End While
                     rd.Close()
                     SelectBLExpensetransactions = mycol1
@@ -675,11 +675,11 @@ Public Class companyexpenses
                     .Parameters.AddWithValue("pClientId", vClientId)
                     rd = .ExecuteReader
                     Dim mycol1 As New ArrayList
-                    Dim cmpnyx1 As companyexpenses
+                    Dim anExpense As companyexpenses
                     While rd.Read
                         ' Same mapping as SelectBLExpensetransactions, filtered by client id
                         ' instead of house id.
-                        cmpnyx1 = New companyexpenses(rd.Item("expensestransid"),
+                        anExpense = New companyexpenses(rd.Item("expensestransid"),
                                                       New charge(rd.Item("chargeid"), rd.Item("chargename"), rd.Item("chargeType"), 0, Nothing, Nothing,
                                                                  Nothing, Nothing, Nothing, Nothing, New account(rd.Item("accountID"), rd.Item("accountName"))),
                                                       rd.Item("expenseamount"),
@@ -694,7 +694,7 @@ Public Class companyexpenses
                                                       New OceanMaster(IIf(rd.Item("oceanmasterid") Is DBNull.Value, 0, rd.Item("oceanmasterid")), , , , , , , , , , , , , , , , , , rd.Item("Containers")), Nothing, New expensedriver(Nothing, Nothing, rd.Item("Carnumber"), Nothing, rd.Item("Driver")),
                                                           New accountItem(0, rd.Item("CrAccountItemName"), rd.Item("CrAccountType"), 0, New account(0, rd.Item("CrAccountName"), rd.Item("CrAccountType"), 0, Nothing, Nothing, , , 0)))
 
-                        mycol1.Add(cmpnyx1)
+                        mycol1.Add(anExpense)
                     End While
                     rd.Close()
                     SelectClientExpensetransactions = mycol1
@@ -729,13 +729,13 @@ Public Class companyexpenses
                     .Parameters.AddWithValue("pContNo", contNo)
                     rd = .ExecuteReader
                     Dim mycol1 As New ArrayList
-                    Dim cmpnyx1 As companyexpenses
+                    Dim anExpense As companyexpenses
                     While rd.Read
                         ' These rows are lightly filled. transtype is 0, the recipient name comes
                         ' from employeename, and every slot after the recipient takes its default.
                         ' That leaves myoceanmaster, ExpenseDriver, customer and Currency Nothing
                         ' and DescribeExpense "".
-                        cmpnyx1 = New companyexpenses(rd.Item("expensestransid"),
+                        anExpense = New companyexpenses(rd.Item("expensestransid"),
                                                       New charge(rd.Item("chargeid"), , , Nothing, Nothing, Nothing, Nothing, , , , Nothing),
                                                       rd.Item("expenseamount"),
                                                       New User(rd.Item("expenseuserid"), , , , , Nothing, , True, True, True, True, True, True, False, False, False, False, False,
@@ -744,7 +744,7 @@ Public Class companyexpenses
                                                       , CDate(rd.Item("expensedate")),
                                                       New employee(rd.Item("employeeid"), rd.Item("employeename"), , , , , , , , ""),
                                                      , , , , , , , , , , ,)
-                        mycol1.Add(cmpnyx1)
+                        mycol1.Add(anExpense)
                     End While
                     rd.Close()
                     checkDoubleContainerPayment = mycol1

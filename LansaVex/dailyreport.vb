@@ -151,7 +151,7 @@ Public Class dailyreport
                     ' from an earlier call would clash with them.
                     .Parameters.Clear()
                     Dim subsql As String = ""
-                    Dim opernase As String = ""
+                    Dim columnSep As String = ""
                     Dim key As String = ""
                     Dim myfields() As String = {"dailyreport", "reportdate"}
                     ' Extra spaces are dropped; only an empty input produces an empty word. Its
@@ -161,11 +161,11 @@ Public Class dailyreport
                     Dim wordindex As Integer = 0
                     For Each myword As String In word
                         mysqlstr = mysqlstr & subsql
-                        opernase = ""
+                        columnSep = ""
                         For Each myfield As String In myfields
-                            mysqlstr = mysqlstr & opernase
+                            mysqlstr = mysqlstr & columnSep
                             mysqlstr = mysqlstr & myfield & " like @pword" & wordindex
-                            opernase = " or "
+                            columnSep = " or "
                         Next
                         ' The word reaches the query only as a parameter value, and one parameter
                         ' serves both fields.

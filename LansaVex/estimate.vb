@@ -231,9 +231,9 @@ Public Class estimate
 
                 With cmd
                     .Connection = _cn
-                    Dim strsql As String = ""
+                    Dim wordSep As String = ""
                     Dim f_or As String = ""
-                    Dim f_wrote As String = ""
+                    Dim sqlText As String = ""
                     ' Only these fixed field names go into the SQL text; the user's words reach
                     ' the server only as parameter values.
                     Dim fields() As String = {"estimate", "estimatenorrarix.norrarixid", "estimatefax"}
@@ -241,31 +241,31 @@ Public Class estimate
                     ' Extra spaces are dropped. Only an empty search string gives an empty word,
                     ' and "%%" then matches every row whose field is not null.
                     For Each wrd In If(sql.Trim() = "", {""}, sql.Split({" "c}, StringSplitOptions.RemoveEmptyEntries))
-                        ' On the first word strsql is still empty, so no ") or (" is put before
+                        ' On the first word wordSep is still empty, so no ") or (" is put before
                         ' the first group; from then on it joins the groups.
-                        f_wrote &= strsql
+                        sqlText &= wordSep
                         f_or = ""
                         For Each field In fields
-                            f_wrote &= f_or
+                            sqlText &= f_or
                             ' Each word gets its own group of LIKE tests over all three fields.
                             ' For "ab cd" the text becomes "select * from estimates where
                             ' ((estimate like @word0 or estimatenorrarix.norrarixid like
                             ' @word0 or estimatefax like @word0) or (estimate like @word1 or
                             ' ...))", so a row matches if any word matches any field.
-                            f_wrote &= field & " like @word" & wordIndex
+                            sqlText &= field & " like @word" & wordIndex
                             f_or = " or "
                         Next
                         ' The parameter name must use the same wordIndex as the clause just
                         ' written, so the index is advanced only after both.
                         .Parameters.AddWithValue("@word" & wordIndex, "%" & wrd & "%")
                         wordIndex += 1
-                        strsql = ") or ("
+                        wordSep = ") or ("
 
                     Next
                     ' The outer "((" and "))" close the first and last word groups that the ") or
                     ' (" joins leave open.
-                    f_wrote = "select * from estimates where ((" & f_wrote & "))"
-                    .CommandText = f_wrote
+                    sqlText = "select * from estimates where ((" & sqlText & "))"
+                    .CommandText = sqlText
                     .CommandType = CommandType.Text
 
                     Dim arlestimates As New ArrayList

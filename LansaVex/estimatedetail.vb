@@ -266,18 +266,18 @@ Imports System.Globalization
                     .Connection = _cn
                     Dim sep1 As String = ""
                     Dim sep2 As String = ""
-                    Dim sqldum As String = ""
+                    Dim query As String = ""
                     Dim fields() = {"estimatechargedescription", "estimatenorrarix.norrarixid", "estimatefax"}
                     ' Extra spaces are dropped, so only a blank search gives an empty word, and
                     ' its pattern "%%" matches any non-null value in the three fields.
                     Dim words() As String = If(sql.Trim() = "", {""}, sql.Split({" "c}, StringSplitOptions.RemoveEmptyEntries))
                     Dim wordIndex As Integer = 0
                     For Each aword As String In words
-                        sqldum += sep1
+                        query += sep1
                         sep2 = ""
                         For Each afield As String In fields
-                            sqldum += sep2
-                            sqldum = sqldum & afield & " like @word" & wordIndex
+                            query += sep2
+                            query = query & afield & " like @word" & wordIndex
                             sep2 = " or "
                         Next
                         ' Each word goes in as its own numbered parameter, wrapped in % so LIKE
@@ -293,8 +293,8 @@ Imports System.Globalization
                     ' ((estimatechargedescription like @word0 or estimatenorrarix.norrarixid
                     ' like @word0 or estimatefax like @word0) or (the same three fields like
                     ' @word1)). A row matches if any field contains any of the words.
-                    sqldum = "select * from estimates where ((" & sqldum & "))"
-                    .CommandText = sqldum
+                    query = "select * from estimates where ((" & query & "))"
+                    .CommandText = query
 
                     .CommandType = CommandType.Text
 

@@ -325,7 +325,7 @@ Public Class payment
                     .Parameters.Clear()
                     Dim and1 As String = ""
                     Dim _or As String = ""
-                    Dim wer As String = ""
+                    Dim sqlText As String = ""
                     Dim pno As Integer = 0
                     Dim sear As String() = {"paymentname"}
                     ' Extra spaces are dropped. Only a blank search gives an empty word, whose
@@ -333,12 +333,12 @@ Public Class payment
                     Dim s As String() = If(sql.Trim() = "", {""}, sql.Split({" "c}, StringSplitOptions.RemoveEmptyEntries))
                     For Each word In s
 
-                        wer = wer & and1
+                        sqlText = sqlText & and1
                         _or = ""
                         ' Adding a field to sear ORs it with the others for each word.
                         For Each field In sear
-                            wer = wer & _or
-                            wer = wer & field & " like @w" & pno
+                            sqlText = sqlText & _or
+                            sqlText = sqlText & field & " like @w" & pno
                             .Parameters.AddWithValue("@w" & pno, "%" & word & "%")
                             pno += 1
                             _or = " or "
@@ -349,8 +349,8 @@ Public Class payment
                         ' @w1 = %freight%.
                         and1 = ") or ("
                     Next
-                    wer = "select * from payments where ((" & wer & "))"
-                    .CommandText = wer
+                    sqlText = "select * from payments where ((" & sqlText & "))"
+                    .CommandText = sqlText
                     .CommandType = CommandType.Text
                     Dim searchedp As New ArrayList
                     Dim dbreader As MySqlDataReader = .ExecuteReader

@@ -61,8 +61,8 @@ Public Class freightpayment
     ''' </summary>
     Function addfreightpayment() As freightpayment
         Dim cmd As New MySqlCommand
-        Dim erp As New System.Globalization.CultureInfo("en-US", False)
-        Dim textinfo As TextInfo = erp.TextInfo
+        Dim culture As New System.Globalization.CultureInfo("en-US", False)
+        Dim textinfo As TextInfo = culture.TextInfo
         Try
             If connect() Then
                 With cmd
@@ -107,8 +107,8 @@ Public Class freightpayment
     ''' </summary>
     Function addfreightpayment(ByVal bankid As Short, DrAccID As Int32, DrAccItemID As Int32, DraccType As String, accName As String) As freightpayment
         Dim cmd As New MySqlCommand
-        Dim erp As New System.Globalization.CultureInfo("en-US", False)
-        Dim textinfo As TextInfo = erp.TextInfo
+        Dim culture As New System.Globalization.CultureInfo("en-US", False)
+        Dim textinfo As TextInfo = culture.TextInfo
         Try
             If connect() Then
                 With cmd
@@ -154,8 +154,8 @@ Public Class freightpayment
     ''' </summary>
     Function addfreightUKAdminFeePayment(ByVal Drbankid As Short, DrAccID As Int32, DrAccItemID As Int32, DraccType As String, DraccName As String, Crbankid As Short, CrAccID As Int32, CrAccItemID As Int32, CraccType As String, CraccName As String) As freightpayment
         Dim cmd As New MySqlCommand
-        Dim erp As New System.Globalization.CultureInfo("en-US", False)
-        Dim textinfo As TextInfo = erp.TextInfo
+        Dim culture As New System.Globalization.CultureInfo("en-US", False)
+        Dim textinfo As TextInfo = culture.TextInfo
         Try
             If connect() Then
                 With cmd
@@ -285,8 +285,8 @@ Public Class freightpayment
     Function addFreightExpensePayment(ByVal DrAccID As Int32, ByVal DrAccItemID As Int32, ByVal DraccType As String, ByVal DraccName As String, ByVal bankid As Short,
                                ByVal CrAccID As Int32, ByVal CrAccItemID As Int32, ByVal CraccType As String, ByVal CraccName As String) As Boolean
         Dim cmd As New MySqlCommand
-        Dim erp As New System.Globalization.CultureInfo("en-US", False)
-        Dim textinfo As TextInfo = erp.TextInfo
+        Dim culture As New System.Globalization.CultureInfo("en-US", False)
+        Dim textinfo As TextInfo = culture.TextInfo
         Try
             If connect() Then
                 With cmd
@@ -367,8 +367,8 @@ Public Class freightpayment
     ''' </summary>
     Function addLineFreightPayment(ByVal bankid As Short, ByVal CrAccID As Int32, ByVal CrAccItemID As Int32, ByVal CraccType As String, ByVal accName As String) As freightpayment
         Dim cmd As New MySqlCommand
-        Dim erp As New System.Globalization.CultureInfo("en-US", False)
-        Dim textinfo As TextInfo = erp.TextInfo
+        Dim culture As New System.Globalization.CultureInfo("en-US", False)
+        Dim textinfo As TextInfo = culture.TextInfo
         Try
             If connect() Then
                 With cmd

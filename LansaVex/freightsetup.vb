@@ -157,18 +157,18 @@ Imports MySql.Data.MySqlClient
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "selectFreightSetup"
                     _dr = .ExecuteReader
-                    Dim abc As New ArrayList
+                    Dim setups As New ArrayList
                     Dim fs As freightsetup
                     Do While _dr.Read
                         ' FreightDocCommissionAmount is not read here and stays 0.
                         fs = New freightsetup(_dr("FreightSetupID"), _dr("freightCommissionPercent"), _
                                    New freightcurrency(_dr("freightcurrencyid"), _dr("freightcurrency"), _dr("exchangerate"), _dr("currencysymbol")), _dr("freightDocCommission"),
                                   _dr("DefaultCurrency"))
-                        abc.Add(fs)
+                        setups.Add(fs)
                     Loop
                     ' The reader is closed before the connection is closed in Finally.
                     _dr.Close()
-                    Return abc
+                    Return setups
 
                 End With
             End If
@@ -191,7 +191,7 @@ Imports MySql.Data.MySqlClient
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "selectFreightProcessFeeSetup"
                     _dr = .ExecuteReader
-                    Dim abc As New ArrayList
+                    Dim setups As New ArrayList
                     Dim fs As freightsetup
                     Do While _dr.Read
                         ' Process-fee rows reuse this class: FeeID goes into FreightSetupID and
@@ -199,10 +199,10 @@ Imports MySql.Data.MySqlClient
                         ' currency stay 0.
                         fs = New freightsetup(_dr("FeeID"), , _
                                    New freightcurrency(_dr("freightcurrencyid"), _dr("freightcurrency"), _dr("exchangerate"), _dr("currencysymbol")), _dr("Fee"),)
-                        abc.Add(fs)
+                        setups.Add(fs)
                     Loop
                     _dr.Close()
-                    Return abc
+                    Return setups
 
                 End With
             End If

@@ -64,7 +64,7 @@ Public Class logsticker
         Dim myi As logsticker
         Dim mydr As MySqlDataReader
         Dim sqlr As String = ""
-        Dim ANDY As String = ""
+        Dim columnSep As String = ""
         Dim OR_ As String = ""
         Dim paramindex As Integer = 0
         Dim dataplus As String() = New String() {"stickerName"}
@@ -80,17 +80,17 @@ Public Class logsticker
                     ' (stickerName like @p1)), with @p0 = "%red%" and @p1 = "%box%".
                     For Each data As String In dataspleted
                         sqlr = sqlr & OR_
-                        ANDY = ""
+                        columnSep = ""
                         ' dataplus lists the searched columns. Adding a column here adds one
                         ' more parameter per word, and paramindex keeps the names unique.
                         For Each word In dataplus
-                            sqlr = sqlr & ANDY
+                            sqlr = sqlr & columnSep
                             sqlr = sqlr & word & " like @p" & paramindex
                             ' The words travel as parameters. Only column names and
                             ' placeholders are joined into the SQL text.
                             .Parameters.AddWithValue("@p" & paramindex, "%" & data & "%")
                             paramindex += 1
-                            ANDY = " or "
+                            columnSep = " or "
                         Next
                         OR_ = ") or ("
                     Next

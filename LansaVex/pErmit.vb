@@ -113,25 +113,25 @@ Public Class permit
                     .Connection = _cn
                     Dim and1 As String = ""
                     Dim _or As String = ""
-                    Dim wer As String = ""
+                    Dim sqlText As String = ""
                     Dim pno As Integer = 0
                     Dim sear As String() = {"name"}
                     Dim s As String() = If(sql.Trim() = "", {""}, sql.Split({" "c}, StringSplitOptions.RemoveEmptyEntries))
                     For Each word In s
 
-                        wer = wer & and1
+                        sqlText = sqlText & and1
                         _or = ""
                         For Each field In sear
-                            wer = wer & _or
-                            wer = wer & field & " like @w" & pno
+                            sqlText = sqlText & _or
+                            sqlText = sqlText & field & " like @w" & pno
                             .Parameters.AddWithValue("@w" & pno, "%" & word & "%")
                             pno += 1
                             _or = " or "
                         Next
                         and1 = ") or ("
                     Next
-                    wer = "select * from permits where ((" & wer & "))"
-                    .CommandText = wer
+                    sqlText = "select * from permits where ((" & sqlText & "))"
+                    .CommandText = sqlText
                     .CommandType = CommandType.Text
                     Dim searchedp As New ArrayList
                     Dim dbreader As MySqlDataReader = .ExecuteReader

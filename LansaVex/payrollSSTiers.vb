@@ -169,7 +169,7 @@ Imports System.Net.Mail
             If connect() = True Then
                 With lcommand
                     .Connection = _cn
-                    Dim jk As String = ""
+                    Dim wordSep As String = ""
                     Dim ops As String = ""
                     Dim wherecondition As String = ""
                     Dim fieldscount As Integer = 0
@@ -179,7 +179,7 @@ Imports System.Net.Mail
                     Dim searchwords As String() = If(sql.Trim() = "", {""}, sql.Split({" "c}, StringSplitOptions.RemoveEmptyEntries))
                     Dim wordindex As Integer = 0
                     For Each word In searchwords
-                        wherecondition += jk
+                        wherecondition += wordSep
                         ops = ""
                         fieldscount = 0
                         For Each field In fields
@@ -191,9 +191,9 @@ Imports System.Net.Mail
                         Next
                         .Parameters.AddWithValue("@word" + wordindex.ToString(), "%" + word + "%")
                         wordindex = wordindex + 1
-                        ' jk is empty for the first word, so the condition does not start with a
+                        ' wordSep is empty for the first word, so the condition does not start with a
                         ' joiner. Every later group is preceded by ") or (".
-                        jk = ") or ("
+                        wordSep = ") or ("
                     Next
                     ' The outer "((" and "))" wrap the whole condition and also open the first
                     ' word group and close the last one.

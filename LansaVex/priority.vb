@@ -72,7 +72,7 @@ Imports System.Net.Mail
             If connect() = True Then
                 With lcommand
                     .Connection = _cn
-                    Dim jk As String = ""
+                    Dim wordSep As String = ""
                     Dim ops As String = ""
                     Dim wherecondition As String = ""
                     Dim fieldscount As Integer = 0
@@ -80,7 +80,7 @@ Imports System.Net.Mail
                     Dim searchwords As String() = If(sql.Trim() = "", {""}, sql.Split({" "c}, StringSplitOptions.RemoveEmptyEntries))
                     Dim wordindex As Integer = 0
                     For Each word In searchwords
-                        wherecondition += jk
+                        wherecondition += wordSep
                         ops = ""
                         fieldscount = 0
                         For Each field In fields
@@ -90,7 +90,7 @@ Imports System.Net.Mail
                         Next
                         .Parameters.AddWithValue("@word" + wordindex.ToString(), "%" + word + "%")
                         wordindex = wordindex + 1
-                        jk = ") or ("
+                        wordSep = ") or ("
                     Next
                     wherecondition = "select * from prioritys where ((" + wherecondition + "))"
 

@@ -342,13 +342,13 @@ Imports MySql.Data.MySqlClient
                         ' CDate on a DBNull start or end date, or a DBNull priority, throws
                         ' InvalidCastException. The Catch then shows the message, and the whole
                         ' list is lost with Nothing returned.
-                        Dim atsm As New project(dr("projectId"),
+                        Dim proj As New project(dr("projectId"),
                                                         dr("projectTitle"),
                                                         dr("projectdescription"),
                                                         dr("jobNumber"),
                                                         dr("projectstatus"),
                                                         "", New client(dr("clientid"), dr("clientname"), "", "", "", "", "", "", dr("clientnumber"), "", 0, 1), Nothing, Nothing, CDate(dr("projectstartdate")), CDate(dr("projectenddate")), New orderType(dr("ordertypeid"), dr("ordertypename")), New productold(dr("productid"), dr("productname")), Nothing, dr("priority"))
-                        projectList.Add(atsm)
+                        projectList.Add(proj)
                     End While
                     dr.Close()
                     Return projectList
@@ -384,13 +384,13 @@ Imports MySql.Data.MySqlClient
                     dr = .ExecuteReader()
                     Dim projectList As New ArrayList
                     While dr.Read
-                        Dim atsm As New project(dr("projectId"),
+                        Dim proj As New project(dr("projectId"),
                                                         dr("projectTitle"),
                                                         dr("projectdescription"),
                                                         dr("jobNumber"),
                                                         dr("projectstatus"),
                                                         "", New client(dr("clientid"), dr("clientname"), "", "", "", "", "", "", dr("clientnumber"), "", 0, 1), Nothing, Nothing, CDate(dr("projectstartdate")), CDate(dr("projectenddate")), New orderType(dr("ordertypeid"), dr("ordertypename")), New productold(dr("productid"), dr("productname")), Nothing, dr("priority"))
-                        projectList.Add(atsm)
+                        projectList.Add(proj)
                     End While
                     dr.Close()
                     Return projectList
@@ -418,13 +418,13 @@ Imports MySql.Data.MySqlClient
                     dr = .ExecuteReader()
                     Dim projectList As New ArrayList
                     While dr.Read
-                        Dim atsm As New project(dr("projectId"),
+                        Dim proj As New project(dr("projectId"),
                                                         dr("projectTitle"),
                                                         dr("projectdescription"),
                                                         dr("jobNumber"),
                                                         dr("projectstatus"),
                                                         "", New client(dr("clientid"), dr("clientname"), "", "", "", "", "", "", dr("clientnumber"), "", 0, 1), Nothing, Nothing, CDate(dr("projectstartdate")), CDate(dr("projectenddate")), New orderType(dr("ordertypeid"), dr("ordertypename")), New productold(dr("productid"), dr("productname")), Nothing, dr("priority"))
-                        projectList.Add(atsm)
+                        projectList.Add(proj)
                     End While
                     dr.Close()
                     Return projectList
@@ -453,7 +453,7 @@ Imports MySql.Data.MySqlClient
                     dr = .ExecuteReader()
                     Dim projectList As New ArrayList
                     While dr.Read
-                        Dim atsm As New project(dr("projectId"),
+                        Dim proj As New project(dr("projectId"),
                                                 dr("projectTitle"),
                                                 dr("projectDescription"),
                                                 dr("jobNumber"),
@@ -463,7 +463,7 @@ Imports MySql.Data.MySqlClient
                                                   New User(dr("UserId"), dr("fullName"), dr("UserName"), "", "", Nothing, "", True, True, True, True, True, True, False, False, False, False, False, False, False, False, False, False, False, False, False, False, False, False, False, False, True, True, False, True, True, False, False, False, False, False, False, False, False, False, False, False, False),
                                                   dr("projectStamp"),
                                                   dr("projectStartDate"), dr("projectEndDate"))
-                        projectList.Add(atsm)
+                        projectList.Add(proj)
                     End While
                     dr.Close()
                     Return projectList
@@ -497,8 +497,8 @@ Imports MySql.Data.MySqlClient
                         ' Arguments are positional: the ETA column fills projectTitle, the
                         ' projectTitle column fills projectDescription, and every other field
                         ' keeps its constructor default.
-                        Dim atsm As New project(dr("projectId"), dr("ETA"), dr("projectTitle"))
-                        projectList.Add(atsm)
+                        Dim proj As New project(dr("projectId"), dr("ETA"), dr("projectTitle"))
+                        projectList.Add(proj)
                     End While
                     dr.Close()
                     Return projectList
@@ -575,7 +575,7 @@ Imports MySql.Data.MySqlClient
     Public Function selectlocationbyBOL(ByVal bol As String) As project
         Dim cmd As New MySqlCommand
         Dim dr As MySqlDataReader
-        Dim atsm As project
+        Dim proj As project
         Try
             If connect() Then
                 With cmd
@@ -587,8 +587,8 @@ Imports MySql.Data.MySqlClient
                     While dr.Read
                         ' Only projectid is taken from the first matching row; the location column
                         ' is not stored in the project.
-                        atsm = New project(dr("projectId"), , , , "New")
-                        Return atsm
+                        proj = New project(dr("projectId"), , , , "New")
+                        Return proj
                     End While
                     dr.Close()
                 End With
@@ -682,7 +682,7 @@ Imports MySql.Data.MySqlClient
                     dr = .ExecuteReader()
                     Dim projectList As New ArrayList
                     While dr.Read
-                        Dim atsm As New project(dr("projectId"),
+                        Dim proj As New project(dr("projectId"),
                                                        dr("projectTitle"),
                                                        dr("projectDescription"),
                                                         dr("jobNumber"),
@@ -692,7 +692,7 @@ Imports MySql.Data.MySqlClient
                                                       New User(dr("UserId"), dr("fullName"), dr("UserName"), "", "", Nothing, "", True, True, True, True, True, True, False, False, False, False, False, False, False, False, False, False, False, False, False, False, False, False, False, False, True, True, False, True, True, False, False, False, False, False, False, False, False, False, False, False, False),
                                                      dr("projectStamp"),
                                                      dr("projectStartDate"), dr("projectEndDate"))
-                        projectList.Add(atsm)
+                        projectList.Add(proj)
                     End While
                     dr.Close()
                     Return projectList
@@ -718,7 +718,7 @@ Imports MySql.Data.MySqlClient
                     dr = .ExecuteReader()
                     Dim projectList As New ArrayList
                     While dr.Read
-                        Dim atsm As New project(dr("projectId"),
+                        Dim proj As New project(dr("projectId"),
                                             dr("projectTitle"),
                                           dr("projectDescription"),
                                             dr("jobNumber"),
@@ -728,7 +728,7 @@ Imports MySql.Data.MySqlClient
                                               New User(dr("UserId"), dr("fullName"), dr("UserName"), "", "", Nothing, "", True, True, True, True, True, True, False, False, False, False, False, False, False, False, False, False, False, False, False, False, False, False, False, False, True, True, False, True, True, False, False, False, False, False, False, False, False, False, False, False, False),
                                              dr("projectStamp"),
                                              dr("projectStartDate"), dr("projectEndDate"))
-                        projectList.Add(atsm)
+                        projectList.Add(proj)
                     End While
                     dr.Close()
                     Return projectList
@@ -757,7 +757,7 @@ Imports MySql.Data.MySqlClient
                         ' The five skipped slots leave NextBillDate, LastInvoiceDate,
                         ' NoOfBillPeriod, RecurrentPeriod and Note at their defaults.
                         ' ProjectProgress is the twenty-first argument.
-                        Dim atsm As New project(dr("projectId"),
+                        Dim proj As New project(dr("projectId"),
                                             dr("projectTitle"),
                                             dr("projectdescription"),
                                             dr("jobNumber"),
@@ -774,7 +774,7 @@ Imports MySql.Data.MySqlClient
                                             dr("priority"),
                                             , , , , ,
                                             dr("ProjectProgress"))
-                        projectList.Add(atsm)
+                        projectList.Add(proj)
                     End While
                     dr.Close()
                     Return projectList
@@ -801,7 +801,7 @@ Imports MySql.Data.MySqlClient
                     dr = .ExecuteReader()
                     Dim projectList As New ArrayList
                     While dr.Read
-                        Dim atsm As New project(dr("projectId"),
+                        Dim proj As New project(dr("projectId"),
                                             dr("projectTitle"),
                                             dr("projectdescription"),
                                             dr("jobNumber"),
@@ -818,7 +818,7 @@ Imports MySql.Data.MySqlClient
                                             dr("priority"),
                                             , , , , ,
                                             dr("ProjectProgress"))
-                        projectList.Add(atsm)
+                        projectList.Add(proj)
                     End While
                     dr.Close()
                     Return projectList
@@ -844,7 +844,7 @@ Imports MySql.Data.MySqlClient
                     dr = .ExecuteReader()
                     Dim projectList As New ArrayList
                     While dr.Read
-                        Dim atsm As New project(dr("projectId"),
+                        Dim proj As New project(dr("projectId"),
                                             dr("projectTitle"),
                                             dr("projectdescription"),
                                             dr("jobNumber"),
@@ -861,7 +861,7 @@ Imports MySql.Data.MySqlClient
                                             dr("priority"),
                                             , , , , ,
                                             dr("ProjectProgress"))
-                        projectList.Add(atsm)
+                        projectList.Add(proj)
                     End While
                     dr.Close()
                     Return projectList
@@ -890,14 +890,14 @@ Imports MySql.Data.MySqlClient
                         ' Status is fixed to "New" rather than read from the row. Start and end
                         ' dates stay at Date.MinValue; only the bill dates and client fields are
                         ' filled.
-                        Dim atsm As New project(dr("projectId"),
+                        Dim proj As New project(dr("projectId"),
                                             dr("projectTitle"),
                                             dr("projectdescription"),
                                             dr("jobNumber"), "New",
                                            , New client(dr("clientid"), dr("clientname"), , , , , , , dr("clientnumber")), , , , , ,
                                             , , , dr("NextBillDate"), dr("LastInvoiceDate"))
 
-                        projectList.Add(atsm)
+                        projectList.Add(proj)
                     End While
                     dr.Close()
                     Return projectList
@@ -927,14 +927,14 @@ Imports MySql.Data.MySqlClient
                         ' each wrapping a project. In that project NoOfBillPeriod is always 1 and
                         ' RecurrentPeriod always "YEAR", whatever the database holds. Status is
                         ' always "New", and the start date is left at Date.MinValue.
-                        Dim atsm As New commodityinvoice(dr("invoiceID"), dr("invoiceamount"), New project(dr("projectId"),
+                        Dim inv As New commodityinvoice(dr("invoiceID"), dr("invoiceamount"), New project(dr("projectId"),
                                             dr("projectTitle"),
                                             dr("projectdescription"),
                                             dr("jobNumber"), "New",
                                            , New client(dr("clientid"), dr("clientname"), , , , , , , dr("clientnumber")), , , , dr("projectEndDate"), , , ,
                                             , dr("NextBillDate"), dr("LastInvoiceDate"), 1, "YEAR", dr("Notes")))
 
-                        projectList.Add(atsm)
+                        projectList.Add(inv)
                     End While
                     dr.Close()
                     Return projectList
@@ -1026,7 +1026,7 @@ Imports MySql.Data.MySqlClient
                     dr = .ExecuteReader()
                     Dim projectList As New ArrayList
                     While dr.Read
-                        Dim atsm As New project(dr("projectId"),
+                        Dim proj As New project(dr("projectId"),
                                             dr("projectTitle"),
                                             dr("projectdescription"),
                                             dr("jobNumber"),
@@ -1041,7 +1041,7 @@ Imports MySql.Data.MySqlClient
                                             New productold(dr("productid"), dr("productname")),
                                             Nothing,
                                             dr("priority"))
-                        projectList.Add(atsm)
+                        projectList.Add(proj)
                     End While
                     dr.Close()
                     Return projectList
@@ -1058,7 +1058,7 @@ Imports MySql.Data.MySqlClient
     Public Function selectShipmentType() As String
         Dim cmd As New MySqlCommand
         Dim dr As MySqlDataReader
-        Dim ath As String
+        Dim shipmentType As String
         Try
             If connect() Then
                 With cmd
@@ -1066,17 +1066,17 @@ Imports MySql.Data.MySqlClient
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "selectShipmentType"
                     .Parameters.AddWithValue("pprojectid", projectid)
-                    ath = ""
+                    shipmentType = ""
                     dr = .ExecuteReader
-                    ' Every row overwrites ath, so with several rows the last one wins. A DBNull
+                    ' Every row overwrites shipmentType, so with several rows the last one wins. A DBNull
                     ' status becomes "".
                     While dr.Read
-                        ath = IIf(dr("ContainerprojectStatus") Is DBNull.Value, "", dr("ContainerprojectStatus"))
+                        shipmentType = IIf(dr("ContainerprojectStatus") Is DBNull.Value, "", dr("ContainerprojectStatus"))
                     End While
                     dr.Close()
                     ' Returns "" when the procedure gives no rows, and Nothing only when connect()
                     ' fails or an error is caught.
-                    Return ath
+                    Return shipmentType
                 End With
             End If
         Catch myex As Exception
@@ -1104,8 +1104,8 @@ Imports MySql.Data.MySqlClient
                     While dr.Read
                         ' By position the ETA column fills projectTitle and the projectTitle
                         ' column fills projectDescription; nothing else is read.
-                        Dim atsm As New project(dr("projectId"), dr("ETA"), dr("projectTitle"))
-                        projectList.Add(atsm)
+                        Dim proj As New project(dr("projectId"), dr("ETA"), dr("projectTitle"))
+                        projectList.Add(proj)
                     End While
                     dr.Close()
                     Return projectList
@@ -1136,13 +1136,13 @@ Imports MySql.Data.MySqlClient
                     dr = .ExecuteReader()
                     Dim projectList As New ArrayList
                     While dr.Read
-                        Dim atsm As New project(dr("projectId"),
+                        Dim proj As New project(dr("projectId"),
                                             dr("projectTitle"),
                                             dr("projectdescription"),
                                             dr("jobNumber"),
                                             dr("projectstatus"),
                                             "", New client(dr("clientid"), dr("clientname"), "", "", "", "", "", "", dr("clientnumber"), "", 0, 1), Nothing, Nothing, CDate(dr("projectstartdate")), CDate(dr("projectenddate")), New orderType(dr("ordertypeid"), dr("ordertypename")), New productold(dr("productid"), dr("productname")), Nothing, dr("priority"))
-                        projectList.Add(atsm)
+                        projectList.Add(proj)
                     End While
                     dr.Close()
                     Return projectList
@@ -1171,13 +1171,13 @@ Imports MySql.Data.MySqlClient
                     While dr.Read
                         ' The six skipped slots put PurchaseOrder in the last position. A DBNull
                         ' purchase order throws when converted to String.
-                        Dim atsm As New project(dr("projectId"),
+                        Dim proj As New project(dr("projectId"),
                                             dr("projectTitle"),
                                             dr("projectdescription"),
                                             dr("jobNumber"),
                                             dr("projectstatus"),
                                             "", New client(dr("clientid"), dr("clientname"), "", "", "", "", "", "", dr("clientnumber"), "", 0, 1), Nothing, Nothing, CDate(dr("projectstartdate")), CDate(dr("projectenddate")), New orderType(dr("ordertypeid"), dr("ordertypename")), New productold(dr("productid"), dr("productname")), Nothing, dr("priority"), , , , , , , dr("PurchaseOrder"))
-                        projectList.Add(atsm)
+                        projectList.Add(proj)
                     End While
                     dr.Close()
                     Return projectList
@@ -1247,7 +1247,7 @@ Imports MySql.Data.MySqlClient
                     While dr.Read
                         ' Uses the same column set as selectprojectbyJobNumber1, but the procedure
                         ' is looked up by project id.
-                        Dim atsm As New project(dr("projectId"),
+                        Dim proj As New project(dr("projectId"),
                                             dr("projectTitle"),
                                             dr("projectdescription"),
                                             dr("jobNumber"),
@@ -1256,7 +1256,7 @@ Imports MySql.Data.MySqlClient
                         ' The reader is closed before returning the first row. With no rows the
                         ' loop is skipped and Nothing is returned.
                         dr.Close()
-                        Return atsm
+                        Return proj
                     End While
                 End With
             End If
@@ -1282,13 +1282,13 @@ Imports MySql.Data.MySqlClient
                     Dim projectList As New ArrayList
                     While dr.Read
                         ' CLid is passed as a string; the procedure receives it unchanged.
-                        Dim atsm As New project(dr("projectId"),
+                        Dim proj As New project(dr("projectId"),
                                            dr("projectTitle"),
                                             dr("projectdescription"),
                                             dr("jobNumber"),
                                             dr("projectstatus"),
                                             "", New client(dr("clientid"), dr("clientname"), "", "", "", "", "", "", dr("clientnumber"), "", 0, 1), Nothing, Nothing, CDate(dr("projectstartdate")), CDate(dr("projectenddate")), New orderType(dr("ordertypeid"), dr("ordertypename")), New productold(dr("productid"), dr("productname")), Nothing, dr("priority"), , , , , , , dr("PurchaseOrder"))
-                        projectList.Add(atsm)
+                        projectList.Add(proj)
                     End While
                     dr.Close()
                     Return projectList
@@ -1316,14 +1316,14 @@ Imports MySql.Data.MySqlClient
                     While dr.Read
                         ' Status is fixed to "New". The product goes into the thirteenth slot,
                         ' while order type, user and dates keep their defaults.
-                        Dim atsm As New project(dr("projectId"),
+                        Dim proj As New project(dr("projectId"),
                                             dr("projectTitle"),
                                             dr("projectdescription"),
                                             dr("jobNumber"),
                                             "New",
                                             , New client(dr("clientid"), dr("clientname"), , , , , , , dr("clientnumber")), , , , , ,
                                             New productold(dr("productid"), dr("productname")))
-                        projectList.Add(atsm)
+                        projectList.Add(proj)
                     End While
                     dr.Close()
                     Return projectList
@@ -1355,7 +1355,7 @@ Imports MySql.Data.MySqlClient
                     dr = .ExecuteReader()
                     Dim projectList As New ArrayList
                     While dr.Read
-                        Dim atsm As New project(dr("projectId"),
+                        Dim proj As New project(dr("projectId"),
                                             dr("projectTitle"),
                                             dr("projectdescription"),
                                             dr("jobNumber"),
@@ -1370,7 +1370,7 @@ Imports MySql.Data.MySqlClient
                                             New productold(dr("productid"), dr("productname")),
                                             Nothing,
                                             dr("priority"))
-                        projectList.Add(atsm)
+                        projectList.Add(proj)
                     End While
                     dr.Close()
                     Return projectList
@@ -1429,12 +1429,12 @@ Imports MySql.Data.MySqlClient
                         ' By position the eta column becomes projectTitle, projectTitle becomes
                         ' projectDescription, jobNumber is "", and the projectDescription column
                         ' lands in projectStatus.
-                        Dim atsm As New project(dr("projectId"),
+                        Dim proj As New project(dr("projectId"),
                                                 dr("eta"),
                                                 dr("projectTitle"),
                                                 "",
                                                 dr("projectDescription"))
-                        projectList.Add(atsm)
+                        projectList.Add(proj)
                     End While
                     dr.Close()
                     Return projectList
@@ -1462,12 +1462,12 @@ Imports MySql.Data.MySqlClient
                     dr = .ExecuteReader()
                     Dim projectList As New ArrayList
                     While dr.Read
-                        Dim atsm As New project(dr("projectId"),
+                        Dim proj As New project(dr("projectId"),
                                              dr("eta"),
                                              dr("projectTitle"),
                                              "",
                                              dr("projectDescription"))
-                        projectList.Add(atsm)
+                        projectList.Add(proj)
                     End While
                     dr.Close()
                     Return projectList

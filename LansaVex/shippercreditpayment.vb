@@ -177,14 +177,14 @@ Public Class shippercreditpayment
                     ' be assigned first.
                     .Parameters.AddWithValue("pshippingagentid", myshippingagent.shippingagentid)
                     dr = .ExecuteReader()
-                    Dim jy As New ArrayList
-                    Dim jb As shippercreditpayment
+                    Dim creditPayments As New ArrayList
+                    Dim creditPayment As shippercreditpayment
                     While dr.Read
 
                         ' Rows carry only ids, amount, date and pay mode. Agent and user text
                         ' fields are blank, and cheque and master are Nothing, so callers must not
                         ' read them from these results.
-                        jb = New shippercreditpayment(dr("creditpaymentid"), dr("creditamount"), dr("creditdatepaid"),
+                        creditPayment = New shippercreditpayment(dr("creditpaymentid"), dr("creditamount"), dr("creditdatepaid"),
                                  New shippingagent(dr("shippingagentid"), "", "", "", "", "", "", "", ""),
                                      New User(dr("credituserid"), "", "", "", "", Nothing, "", True, True, True, True, True, True,
                                               False, False, False, False, False, False, False, False, False, False, False, False, False, False, False, False, False, False,
@@ -192,11 +192,11 @@ Public Class shippercreditpayment
                                               False, False, False, False, False, False, False, False, False, False, False, False),
                                  IIf((dr("creditpaymode")) Is DBNull.Value, "", dr("creditpaymode")), Nothing, Nothing, "")
 
-                        jy.Add(jb)
+                        creditPayments.Add(creditPayment)
                     End While
 
                     dr.Close()
-                    Return jy
+                    Return creditPayments
 
                 End With
             End If
@@ -228,13 +228,13 @@ Public Class shippercreditpayment
                     .Parameters.AddWithValue("pdatefrom", datefrom)
                     .Parameters.AddWithValue("pdateto", dateto)
                     dr = .ExecuteReader()
-                    Dim jy As New ArrayList
-                    Dim jb As shippercreditpayment
+                    Dim creditPayments As New ArrayList
+                    Dim creditPayment As shippercreditpayment
                     While dr.Read
 
                         ' Unlike the per-agent list, these rows also fill the agent name and
                         ' address, the user's full name, and the master's id and bill of lading.
-                        jb = New shippercreditpayment(dr("creditpaymentid"), dr("creditamount"), dr("creditdatepaid"),
+                        creditPayment = New shippercreditpayment(dr("creditpaymentid"), dr("creditamount"), dr("creditdatepaid"),
                                  New shippingagent(dr("shippingagentid"), dr("shippingagentname"), dr("shippingagentaddress"), "", "", "", "", "", ""),
                                      New User(dr("credituserid"), dr("fullname"), "", "", "", Nothing, "", True, True, True, True, True, True,
                                               False, False, False, False, False, False, False, False, False, False, False, False, False, False, False, False, False, False,
@@ -242,11 +242,11 @@ Public Class shippercreditpayment
                                               False, False, False, False, False, False, False, False, False, False, False, False),
                                  IIf((dr("creditpaymode")) Is DBNull.Value, "", dr("creditpaymode")), Nothing, New OceanMaster(dr("oceanmasterid"), Nothing, "", Nothing, dr("billoflading"), "", Nothing, Nothing, Nothing, Nothing, Nothing, 0, 0, Nothing, Nothing, "Expected", Nothing, Nothing, "", Nothing, Nothing, "", "", Nothing, "", Nothing, Nothing, Nothing, "", "", "", Nothing, "", "", Nothing, Nothing, Nothing, False, Nothing, Nothing, False, Nothing, Nothing, Nothing, False, Nothing, "", 7), "")
 
-                        jy.Add(jb)
+                        creditPayments.Add(creditPayment)
                     End While
 
                     dr.Close()
-                    Return jy
+                    Return creditPayments
 
                 End With
             End If
@@ -276,22 +276,22 @@ Public Class shippercreditpayment
                     .CommandText = "selectshippingagentamountdue"
                     .Parameters.AddWithValue("pshippingagentid", myshippingagent.shippingagentid)
                     dr = .ExecuteReader()
-                    Dim jy As New ArrayList
-                    Dim jb As shippercreditpayment
+                    Dim creditPayments As New ArrayList
+                    Dim creditPayment As shippercreditpayment
                     While dr.Read
 
-                        jb = New shippercreditpayment(dr("shippercreditpaymentid"), dr("amountpaid"), dr("datepaid"),
+                        creditPayment = New shippercreditpayment(dr("shippercreditpaymentid"), dr("amountpaid"), dr("datepaid"),
                                      New shippingagent(dr("shippingagentid"), "", "", "", "", "", "", "", ""),
                                      New User(dr("userid"), "", "", "", "", Nothing, "", True, True, True, True, True, True,
                                               False, False, False, False, False, False, False, False, False, False, False, False, False, False, False, False, False, False,
                                               True, True, False, True, True,
                                               False, False, False, False, False, False, False, False, False, False, False, False),
                                  IIf((dr("paymentmode")) Is DBNull.Value, "", dr("paymentmode")), Nothing, Nothing, "")
-                        jy.Add(jb)
+                        creditPayments.Add(creditPayment)
                     End While
 
                     dr.Close()
-                    Return jy
+                    Return creditPayments
 
                 End With
             End If
@@ -402,17 +402,17 @@ Public Class shippercreditpayment
                     .Parameters.AddWithValue("@masterid", master.oceanmasterid)
                     .Parameters.AddWithValue("@shippingagentid", myshippingagent.shippingagentid)
                     dr = .ExecuteReader()
-                    Dim jy As New ArrayList
+                    Dim credits As New ArrayList
                     While dr.Read
                         ' A null credit is added as the boxed Integer 0, not as the column's own
                         ' type. Items should therefore be converted before use, not cast directly.
-                        jy.Add(IIf((dr("credit")) Is DBNull.Value, 0, dr("credit")))
+                        credits.Add(IIf((dr("credit")) Is DBNull.Value, 0, dr("credit")))
                     End While
                     dr.Close()
                     ' The connection is closed again in Finally. Closing an already closed
                     ' connection is allowed.
                     .Connection.Close()
-                    Return jy
+                    Return credits
                 End With
             End If
         Catch ex As Exception

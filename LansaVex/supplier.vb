@@ -375,12 +375,12 @@ Public Class supplier
     End Function
 
     ''' <summary>
-    ''' xx stays 0 when no row is found, so True means a row with a positive clientid exists; a
+    ''' foundId stays 0 when no row is found, so True means a row with a positive clientid exists; a
     ''' failed query also returns False, the same as "not listed".
     ''' </summary>
     Public Function SelectWHTClient() As Boolean
         Dim cm As New MySqlCommand
-        Dim xx As Integer
+        Dim foundId As Integer
         Dim mdr As MySqlDataReader
         Try
             If connect() Then
@@ -390,10 +390,10 @@ Public Class supplier
                     .CommandText = "select clientid from with_holdingtaxclients where clientid = " & supplierid
                     mdr = .ExecuteReader
                     While mdr.Read
-                        xx = mdr("ClientId")
+                        foundId = mdr("ClientId")
                     End While
                     mdr.Close()
-                    If xx > 0 Then
+                    If foundId > 0 Then
                         Return True
                     Else
                         Return False

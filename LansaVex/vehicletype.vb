@@ -68,8 +68,8 @@ Imports MySql.Data.MySqlClient
 
     Public Function searchvehicletype(ByVal sql As String) As ArrayList
         'Searches vehicle types for any of the given words
-        Dim mte As String
-        Dim lte As String
+        Dim wordSep As String
+        Dim columnSep As String
         Dim criteria As String
         Dim criteriaObj() As String
         Dim Y As MySqlDataReader
@@ -80,8 +80,8 @@ Imports MySql.Data.MySqlClient
                 With _cm
                     .Connection = _cn
 
-                    mte = ""
-                    lte = ""
+                    wordSep = ""
+                    columnSep = ""
                     criteria = ""
                     ' Each column name added here is joined with or inside every word's group.
                     Dim Listofobjects() As String = {"vehicletype"}
@@ -91,18 +91,18 @@ Imports MySql.Data.MySqlClient
                     ' every row.
                     criteriaObj = If(sql.Trim() = "", {""}, sql.Split({" "c}, StringSplitOptions.RemoveEmptyEntries))
                     For Each x In criteriaObj
-                        criteria = criteria & mte
-                        lte = ""
+                        criteria = criteria & wordSep
+                        columnSep = ""
                         For Each obj In Listofobjects
-                            criteria = criteria & lte
+                            criteria = criteria & columnSep
                             criteria = criteria & obj & " like @p" & paramIndex
                             ' Words go in as parameters, and only names from Listofobjects enter
                             ' the SQL text. A % or _ inside a word still acts as a LIKE wildcard.
                             .Parameters.AddWithValue("@p" & paramIndex, "%" & x & "%")
                             paramIndex += 1
-                            lte = " or "
+                            columnSep = " or "
                         Next
-                        mte = ") or ("
+                        wordSep = ") or ("
 
                     Next
                     ' For "small truck" this gives ((vehicletype like @p0) or (vehicletype like

@@ -395,16 +395,16 @@ Public Class warranty
 
                     .Parameters.AddWithValue("pInventoryid", pInventoryid)
                     mdr = .ExecuteReader
-                    Dim myifloor As inventory = Nothing
+                    Dim inv As inventory = Nothing
                     While mdr.Read
 
                         ' A NULL WarrantyID column becomes 0. IIf evaluates both branches, but
                         ' reading the column twice is harmless here.
-                        myifloor = New inventory(0, IIf(mdr("WarrantyID") Is DBNull.Value, 0, mdr("WarrantyID")), 0, Nothing, Nothing, Nothing, "", 1, False, Nothing, 0, Nothing, Nothing, Nothing, Nothing, 0, 0)
+                        inv = New inventory(0, IIf(mdr("WarrantyID") Is DBNull.Value, 0, mdr("WarrantyID")), 0, Nothing, Nothing, Nothing, "", 1, False, Nothing, 0, Nothing, Nothing, Nothing, Nothing, 0, 0)
 
                     End While
 
-                    Return myifloor
+                    Return inv
 
                 End With
             End If
