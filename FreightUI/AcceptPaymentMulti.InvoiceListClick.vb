@@ -11,8 +11,8 @@ Partial Public Class AcceptPaymentMulti
         ' Yields once so the caller's Await hands control back to the message loop before this
         ' work runs.
         Await System.Threading.Tasks.Task.Delay(10)
-        For Each invoEec As clientinvoice In lvInvoiceList.SelectedObjects
-            Dim invoice As clientinvoice = invoEec
+        For Each selInvoice As clientinvoice In lvInvoiceList.SelectedObjects
+            Dim invoice As clientinvoice = selInvoice
             If chkbxSelectInvoices.Checked = False Then
                 ' Due is shown net of the deposit credit while paid includes it, e.g. 1,000 due
                 ' with a 300 credit shows 700 due.

@@ -105,7 +105,7 @@ Public Class Activity
     End Sub
     Private Sub fill_Listview(ByVal value As String)
         Dim count As Integer = 0
-        Dim allvehicles As ArrayList
+        Dim allaty As ArrayList
         Dim modelvalue As New logactivity(0, "", "")
         lvResults.Items.Clear()
         If value = "" Then
@@ -113,8 +113,8 @@ Public Class Activity
         Else
             value = value
         End If
-        allvehicles = modelvalue.searchlogactivity(value)
-        For Each activityItem As logactivity In allvehicles
+        allaty = modelvalue.searchlogactivity(value)
+        For Each activityItem As logactivity In allaty
             Dim lvi As ListViewItem = New ListViewItem(activityItem.logactivityname)
             lvi.SubItems.Add(activityItem.logactivitytype)
             lvi.SubItems.Add(CStr(activityItem.logactivityid))

@@ -122,8 +122,8 @@ Public Class AddChargeSubCategory
 
     Private Sub fill_Listview(ByVal value As String)
         Dim i As Integer = 0
-        Dim carmodels As ArrayList
-        Dim carmodel As New ChargeSubCategory
+        Dim subCategories As ArrayList
+        Dim subCategory As New ChargeSubCategory
         lvResults.Items.Clear()
         If value = "" Then
             value = " "
@@ -132,14 +132,14 @@ Public Class AddChargeSubCategory
         End If
 
 
-        carmodels = carmodel.selectChargeSubCategory
+        subCategories = subCategory.selectChargeSubCategory
 
-        For Each carmodel In carmodels
+        For Each subCategory In subCategories
 
-            Dim item As New ListViewItem(carmodel.name.ToString)
-            item.SubItems.Add(CType(carmodel.ChargeCategory.ChargeCategoryid, String))
-            item.SubItems.Add(carmodel.ChargeSubCategoryId.ToString)
-            item.Tag = carmodel
+            Dim item As New ListViewItem(subCategory.name.ToString)
+            item.SubItems.Add(CType(subCategory.ChargeCategory.ChargeCategoryid, String))
+            item.SubItems.Add(subCategory.ChargeSubCategoryId.ToString)
+            item.Tag = subCategory
             lvResults.Items.Add(item)
             i += 1
         Next

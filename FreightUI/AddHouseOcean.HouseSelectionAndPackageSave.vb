@@ -181,10 +181,10 @@ Partial Public Class AddHouseOcean
             Dim tr As New norrarixtracking(0, New norrarix(CInt(lblId.Text)))
             tr = tr.selectpresenthousetracking()
             If tr Is Nothing Then
-                Dim mad As New norrarixtracking
-                mad = mad.selectpresentmastertracking(CInt(lblOceanMasterId.Text))
-                If mad Is Nothing Then Return
-                lblStatus.Text = mad.eventname
+                Dim masterTracking As New norrarixtracking
+                masterTracking = masterTracking.selectpresentmastertracking(CInt(lblOceanMasterId.Text))
+                If masterTracking Is Nothing Then Return
+                lblStatus.Text = masterTracking.eventname
             Else
                 lblStatus.Text = tr.eventname
             End If

@@ -34,10 +34,10 @@ Public Class AddOrderType
         End If
         ' Passing an empty string clears the error icon left by an earlier empty submit.
         ErrorProvider1.SetError(txtorderType, "")
-        Dim carmake As New orderType(0, "")
+        Dim ordType As New orderType(0, "")
         ' The name is stored upper-cased, so "express" is saved as "EXPRESS".
-        carmake.orderType = txtorderType.Text.ToUpper
-        If carmake.addorderType = True Then
+        ordType.orderType = txtorderType.Text.ToUpper
+        If ordType.addorderType = True Then
             nameTrans = txtorderType.Text.ToUpper
             lblSaveResults.Text = "Save Successful"
             If closeForm Then

@@ -34,10 +34,10 @@ Public Class AddPackageCategory
         Dim count As Integer = 0
         Dim mypackageCategory As New packageCategory(0, "")
         lvResults.Items.Clear()
-        Dim mycontainertypes As ArrayList = mypackageCategory.selectpackageCategories()
-        For Each eachcontainer As packageCategory In mycontainertypes
-            Dim item As New ListViewItem(eachcontainer.packageCategoryname.ToString, 173)
-            item.SubItems.Add(eachcontainer.packageCategoryid.ToString)
+        Dim mycategories As ArrayList = mypackageCategory.selectpackageCategories()
+        For Each eachcategory As packageCategory In mycategories
+            Dim item As New ListViewItem(eachcategory.packageCategoryname.ToString, 173)
+            item.SubItems.Add(eachcategory.packageCategoryid.ToString)
             lvResults.Items.Add(item)
             count += 1
         Next

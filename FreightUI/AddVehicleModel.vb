@@ -174,9 +174,9 @@ Public Class AddVehicleModel
     End Sub
 
     Private Sub btnDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDelete.Click
-        Dim deleteCharge As MsgBoxResult
-        deleteCharge = MsgBox("Are you sure you want to delete the selected record", MsgBoxStyle.YesNo + MsgBoxStyle.Question, "Deletion Confirmation")
-        If deleteCharge = MsgBoxResult.Yes Then
+        Dim deleteModel As MsgBoxResult
+        deleteModel = MsgBox("Are you sure you want to delete the selected record", MsgBoxStyle.YesNo + MsgBoxStyle.Question, "Deletion Confirmation")
+        If deleteModel = MsgBoxResult.Yes Then
             Call deleteInfo()
             worker.Start()
         End If

@@ -43,10 +43,10 @@ Public Class Addchargeunitmeasure
     Private Sub select_chargeunitmeasure()
         Dim i As Integer = 0
         Dim x As New chargeunitmeasure(0, "")
-        Dim myrescontainers As Collections.ArrayList
+        Dim measures As Collections.ArrayList
         lvResults.Items.Clear()
-        myrescontainers = x.selectchargeunitmeasures
-        For Each s As chargeunitmeasure In myrescontainers
+        measures = x.selectchargeunitmeasures
+        For Each s As chargeunitmeasure In measures
             Dim lvwi As New ListViewItem(s.chargeunitmeasurename.ToString, 173)
             lvwi.SubItems.Add(s.chargeunitmeasureid.ToString)
             lvResults.Items.Add(lvwi)

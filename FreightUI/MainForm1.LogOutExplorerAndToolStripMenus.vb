@@ -451,8 +451,8 @@ Partial Public Class MainForm1
     End Sub
 
     Private Sub PackageCollectionFormToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles krbtnPackageCollection.Click
-        Dim deposits As New UIPackageItemCollection
-        showForm(deposits)
+        Dim packageCollection As New UIPackageItemCollection
+        showForm(packageCollection)
     End Sub
 
     Private Sub tsPackageCollection_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)

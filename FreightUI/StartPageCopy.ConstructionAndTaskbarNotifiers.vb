@@ -159,8 +159,8 @@ Partial Public Class StartPageCopy
     Private Sub BLNotInvoiced()
         Try
 
-            Dim dir As New norrarix(0, Nothing, "", Nothing, "", 0D, 0D, "", "", Nothing, Date.MinValue, False, False, "", Nothing, Nothing, Nothing, Nothing, Nothing, True, Nothing, "", Nothing, 1, 0, 0, 0, 0, "", "", "", False, Date.MinValue, Date.MinValue, Nothing, "PREPAID", Nothing, Nothing, Date.MinValue, "", "", "", Nothing, "", "", "", "", "", Nothing)
-            Dim colBLs As ArrayList = dir.selectBLNotInvoiced
+            Dim house As New norrarix(0, Nothing, "", Nothing, "", 0D, 0D, "", "", Nothing, Date.MinValue, False, False, "", Nothing, Nothing, Nothing, Nothing, Nothing, True, Nothing, "", Nothing, 1, 0, 0, 0, 0, "", "", "", False, Date.MinValue, Date.MinValue, Nothing, "PREPAID", Nothing, Nothing, Date.MinValue, "", "", "", Nothing, "", "", "", "", "", Nothing)
+            Dim colBLs As ArrayList = house.selectBLNotInvoiced
             Dim singleBL As norrarix
             ' A null nested object on any row throws, and the empty Catch ends the loop, so no
             ' rows after it are built.

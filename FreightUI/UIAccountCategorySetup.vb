@@ -30,9 +30,9 @@ Public Class UIAccountCategorySetup
 
     Private Sub select_accountcategory()
         Dim tally As Integer = 0
-        Dim associate As New accountcategory(0, "")
+        Dim category As New accountcategory(0, "")
         lvResults.Items.Clear()
-        Dim listOfRecords As ArrayList = associate.selectaccountcategory()
+        Dim listOfRecords As ArrayList = category.selectaccountcategory()
         For Each b As accountcategory In listOfRecords
             Dim lvItm As ListViewItem
             ' The id goes in as the second subitem. lvResults_Click reads it back from

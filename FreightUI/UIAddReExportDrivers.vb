@@ -173,19 +173,19 @@ Public Class UIAddReExportDrivers
             Dim _exp As New pkgReExportDriver(0, "", "", "", Nothing, "", Nothing)
             lvDrivers.Items.Clear()
             Dim declarations As ArrayList = _exp.selectpkgDriver(CInt(expID))
-            For Each size As pkgReExportDriver In declarations
-                Dim lsvitem As New ListViewItem(size.drivername.ToString())
+            For Each driver As pkgReExportDriver In declarations
+                Dim lsvitem As New ListViewItem(driver.drivername.ToString())
                 With lsvitem.SubItems
-                    .Add(size.vehiclenumber)
-                    .Add(size.licensenumber)
-                    .Add(size.pkgExp.quantity)
+                    .Add(driver.vehiclenumber)
+                    .Add(driver.licensenumber)
+                    .Add(driver.pkgExp.quantity)
                     ' Fifth sub-item with no column: it holds the driver ID that lvDrivers_Click
                     ' reads back as SubItems(4).
-                    .Add(size.driverid)
+                    .Add(driver.driverid)
 
                 End With
                 lvDrivers.Items.Add(lsvitem)
-                count += size.pkgExp.quantity
+                count += driver.pkgExp.quantity
             Next
             lblTotalQuantity.Text = count.ToString
             ' Quantity left is the export quantity minus the saved total, for example 100 - 67 =
@@ -221,13 +221,13 @@ Public Class UIAddReExportDrivers
                 For index = 0 To lvAvailableDrivers.Items.Count - 1
 
 
-                    For Each size As pkgReExportDriver In declarations
+                    For Each driver As pkgReExportDriver In declarations
 
-                        If size.driverid = lvAvailableDrivers.Items(index).SubItems(0).Text Then
+                        If driver.driverid = lvAvailableDrivers.Items(index).SubItems(0).Text Then
                             ' Ticking a row raises ItemChecked, which rewrites nudNoDrivers and
                             ' lblQtySelected.
                             lvAvailableDrivers.Items(index).Checked = True
-                            lvAvailableDrivers.Items(index).SubItems(3).Text = size.pkgExp.quantity
+                            lvAvailableDrivers.Items(index).SubItems(3).Text = driver.pkgExp.quantity
                             drivCount += 1
 
                         End If
@@ -255,13 +255,13 @@ Public Class UIAddReExportDrivers
                 Exit Sub
             End If
 
-            For Each size As pkgExport In declarations
-                Dim lsvitem As New ListViewItem(size.pkgDrivers.drivername)
+            For Each export As pkgExport In declarations
+                Dim lsvitem As New ListViewItem(export.pkgDrivers.drivername)
                 With lsvitem.SubItems
-                    .Add(size.pkgDrivers.vehiclenumber)
-                    .Add(size.pkgDrivers.licensenumber)
-                    .Add(size.pkgDrivers.driverid)
-                    .Add(size.exportid)
+                    .Add(export.pkgDrivers.vehiclenumber)
+                    .Add(export.pkgDrivers.licensenumber)
+                    .Add(export.pkgDrivers.driverid)
+                    .Add(export.exportid)
                 End With
                 lvDrivers.Items.Add(lsvitem)
 

@@ -287,10 +287,10 @@ Public Class UIAirShipmentList
         Me.dsInvoice.dtDates.Clear()
         Try
             Dim t As DataColumn = Me.dsInvoice.Tables("dtDates").Columns(0)
-            Dim upInsertAirWaybill As DataRow = Me.dsInvoice.Tables("dtDates").NewRow()
-            upInsertAirWaybill("datefrom") = dtpCFromDate.Value.Date
-            upInsertAirWaybill("dateto") = dtpCToDate.Value.Date
-            Me.dsInvoice.dtDates.Rows.Add(upInsertAirWaybill)
+            Dim rowDates As DataRow = Me.dsInvoice.Tables("dtDates").NewRow()
+            rowDates("datefrom") = dtpCFromDate.Value.Date
+            rowDates("dateto") = dtpCToDate.Value.Date
+            Me.dsInvoice.dtDates.Rows.Add(rowDates)
         Catch ex As Exception
         Finally
         End Try

@@ -112,8 +112,8 @@ Public Class UIBookingContainersRpt
                 dtpFdatefrom.Value = start
                 dtpFdateto.Value = ending
             ElseIf cboFDates.Text = "Yesterday" Then
-                Dim AddOneDay As New TimeSpan(1)
-                start = Now.Date.Subtract(AddOneDay)
+                Dim oneTick As New TimeSpan(1)
+                start = Now.Date.Subtract(oneTick)
                 dtpFdatefrom.Value = start
                 dtpFdateto.Value = start
             ElseIf cboFDates.Text = "Last month" Then

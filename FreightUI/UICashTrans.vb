@@ -71,8 +71,8 @@ Public Class UICashTrans
     Sub Dates()
         Try
             dsReports.dtDates.Clear()
-            Dim datetoCol As DataColumn
-            datetoCol = Me.dsReports.Tables("dtDates").Columns(0)
+            Dim datefromCol As DataColumn
+            datefromCol = Me.dsReports.Tables("dtDates").Columns(0)
             Dim myrow As DataRow
             myrow = Me.dsReports.Tables("dtDates").NewRow()
             ' Stored as text in the current culture's date format, not as a date value.

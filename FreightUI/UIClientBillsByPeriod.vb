@@ -156,8 +156,8 @@ Public Class UIClientBillsByPeriod
             ' Cleared first so dtDates always holds exactly one row for the reports to read the
             ' range from.
             dsInvoice.dtDates.Clear()
-            Dim region As DataColumn
-            region = dsInvoice.Tables("dtDates").Columns(0)
+            Dim dateCol As DataColumn
+            dateCol = dsInvoice.Tables("dtDates").Columns(0)
             newrowr = dsInvoice.Tables("dtDates").NewRow
             newrowr("datefrom") = dtpfrom.Value.Date
             newrowr("dateto") = dtpto.Value.Date

@@ -95,9 +95,9 @@ Public Class UIClientDiscounts
             Dim discount As New clientdiscount(0, 0, Nothing, Nothing, Nothing, "", Nothing, Nothing)
             invDiscount = 0
             ' Reads the invoice id from the hidden label, which GetLvInvoice fills.
-            Dim empcollection As ArrayList = discount.selectinvoicediscount(CType(lblInvoiceID.Text, Integer))
+            Dim discounts As ArrayList = discount.selectinvoicediscount(CType(lblInvoiceID.Text, Integer))
             lvDiscounts.Items.Clear()
-            For Each dsc As clientdiscount In empcollection
+            For Each dsc As clientdiscount In discounts
                 ' A zero-amount row ends the loop with a message. Rows added before it stay, and
                 ' lblInvoiceDiscount shows their sum.
                 If dsc.discountamount = 0 Then
@@ -123,12 +123,12 @@ Public Class UIClientDiscounts
             Dim invoice As New clientinvoice(0, 0, Nothing, New client(ClientId, "", "", "", "", "", "", "", "", "", 0, 1, "", Nothing, "", 0, False, "", "", Nothing, 0), Nothing, "", Nothing, "", "", 0, 0, "", 0, 0, Nothing, Nothing, Nothing, Nothing, 0, Nothing, Nothing, 0, 0, Nothing, Nothing, 0, Nothing, "", 0, False, Nothing)
             Dim invoicepayment As New clientpaymentmade(0, 0, 0, 0, Nothing, Nothing, "", Nothing, Nothing, 0, "", "", 0, "", Nothing, "", Nothing, Nothing, "")
             invoicepayment.invoice = invoice
-            Dim empcollection As ArrayList = invoicepayment.selectclientpayment()
+            Dim payments As ArrayList = invoicepayment.selectclientpayment()
             lvResults.Items.Clear()
-            If empcollection Is Nothing Then
+            If payments Is Nothing Then
                 Exit Sub
             End If
-            For Each invpay As clientpaymentmade In empcollection
+            For Each invpay As clientpaymentmade In payments
 
                 ' An uninvoiced row stops filling. Rows already added stay in the list.
                 If invpay.invoice.invoiceamount = 0 Then
@@ -184,9 +184,9 @@ Public Class UIClientDiscounts
     Private Sub loaddeposits()
         Try
             Dim clientcreditpayment As New clientcreditpayment(0, 0, Nothing, New client(ClientId, "", "", "", "", "", "", "", "", "", 0, 1, "", Nothing, "", 0, False, "", "", Nothing, 0), Nothing, "", Nothing, Nothing, "")
-            Dim empcollection As ArrayList = clientcreditpayment.selectclientcreditpayment()
+            Dim creditPayments As ArrayList = clientcreditpayment.selectclientcreditpayment()
             lvCreditpayments.Items.Clear()
-            For Each clientcreditpayment In empcollection
+            For Each clientcreditpayment In creditPayments
                 Dim lvitem As New ListViewItem(clientcreditpayment.clientcreditpaymentid)
                 With lvitem.SubItems
                     .Add(clientcreditpayment.amountpaid)
@@ -319,8 +319,8 @@ Public Class UIClientDiscounts
             ' Reset before the query, so a failure shows 0 and not the previous total.
             lblTotalDue.Text = 0
             totalinvoice = 0
-            Dim empcollection As ArrayList = invoice.selectopenclientinvoice()
-            lvInvoiceDetails.SetObjects(empcollection)
+            Dim invoices As ArrayList = invoice.selectopenclientinvoice()
+            lvInvoiceDetails.SetObjects(invoices)
             For Each invoice In lvInvoiceDetails.Objects
                 totalinvoice += invoice.amoundue
             Next

@@ -42,9 +42,9 @@ Public Class UIClientInfo
         Try
             ' The client here carries ClientId from the last client-row click, which is 0 before
             ' any click.
-            Dim needs As New package(0, Nothing, New client(ClientId, "", "", "", "", "", "", "", "", "", 0D, 1, "", Nothing, "", 0D, False, "", "", Date.MinValue, 0D), "", "", "", 0, "", "", 0D, "", Date.MinValue, "", Nothing, Nothing, Nothing, Nothing, Nothing, 0, "", Nothing, Nothing, Nothing, Nothing, Date.MinValue, Nothing, 0, 0, 0, 0, 0D, 0D, 0D, 0D, 0, 0, 0, Nothing, "", 0)
+            Dim pkg As New package(0, Nothing, New client(ClientId, "", "", "", "", "", "", "", "", "", 0D, 1, "", Nothing, "", 0D, False, "", "", Date.MinValue, 0D), "", "", "", 0, "", "", 0D, "", Date.MinValue, "", Nothing, Nothing, Nothing, Nothing, Nothing, 0, "", Nothing, Nothing, Nothing, Nothing, Date.MinValue, Nothing, 0, 0, 0, 0, 0D, 0D, 0D, 0D, 0, 0, 0, Nothing, "", 0)
             Dim olditems As ArrayList
-            olditems = needs.selectClientBLItems
+            olditems = pkg.selectClientBLItems
             lvNewBL.SetObjects(olditems)
         Catch ex As Exception
 
@@ -93,11 +93,11 @@ Public Class UIClientInfo
 
     Private Async Function LoadTransactionsAsync() As Threading.Tasks.Task
 
-        Dim beneficiary As New clientpaymentmade(0, 0D, 0D, 0D, Date.MinValue, Nothing, "", Nothing, Nothing, 0D, "", "", 0D, "", Nothing, "", Nothing, New client(ClientId, "", "", "", "", "", "", "", "", "", 0D, 1, "", New User(ModMain.myuserid, "", "", "", "", Nothing, "", True, True, True, True, True, True, False, False, False, False, False, False, False, False, False, False, False, False, False, False, False, False, False, False, True, True, False, True, True, False, False, False, False, False, False, False, False, False, False, False, False), "", 0D, False, "", "", Date.MinValue, 0D), "")
+        Dim paymentMade As New clientpaymentmade(0, 0D, 0D, 0D, Date.MinValue, Nothing, "", Nothing, Nothing, 0D, "", "", 0D, "", Nothing, "", Nothing, New client(ClientId, "", "", "", "", "", "", "", "", "", 0D, 1, "", New User(ModMain.myuserid, "", "", "", "", Nothing, "", True, True, True, True, True, True, False, False, False, False, False, False, False, False, False, False, False, False, False, False, False, False, False, False, True, True, False, True, True, False, False, False, False, False, False, False, False, False, False, False, False), "", 0D, False, "", "", Date.MinValue, 0D), "")
         Dim olditemsb As ArrayList
         Dim requestedId As Integer = ClientId
 
-        olditemsb = Await beneficiary.SelectTransactionsByClientAsync()
+        olditemsb = Await paymentMade.SelectTransactionsByClientAsync()
         If requestedId = ClientId Then
             lvTransactions.SetObjects(olditemsb)
         End If

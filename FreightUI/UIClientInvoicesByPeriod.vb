@@ -68,8 +68,8 @@ Public Class UIClientInvoicesByPeriod
 
             ElseIf cboDate.Text = "Yesterday" Then
                 Dim yesterday As Date
-                Dim oneDayAgo As New TimeSpan(1)
-                yesterday = Now.Date.Subtract(oneDayAgo)
+                Dim oneTick As New TimeSpan(1)
+                yesterday = Now.Date.Subtract(oneTick)
 
                 dtpfrom.Value = yesterday
                 dtpto.Value = yesterday

@@ -232,8 +232,8 @@ Public Class UICompanyRefunds
 
 
     Private Sub lnkNewBL_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
-        Dim analert As New NewEntry
-        analert.ShowDialog()
+        Dim entryForm As New NewEntry
+        entryForm.ShowDialog()
     End Sub
 
 

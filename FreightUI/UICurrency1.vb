@@ -162,17 +162,17 @@ Public Class UICurrency1
             Dim currency As New LansaVex.freightcurrency(0, "", 0, "", Nothing, Nothing, "", "")
             lvResults.Items.Clear()
             Dim currencylist As ArrayList = currency.seelectfreightcurrency
-            For Each userslist As LansaVex.freightcurrency In currencylist
-                Dim Item As New ListViewItem(userslist.freightcurrency.ToString)
-                Item.SubItems.Add(userslist.exchangerate)
-                Item.SubItems.Add(userslist.currencysymbol)
-                Item.SubItems.Add(userslist.freightcurrencyuser.name)
-                Item.SubItems.Add(userslist.currencystamp)
+            For Each cur As LansaVex.freightcurrency In currencylist
+                Dim Item As New ListViewItem(cur.freightcurrency.ToString)
+                Item.SubItems.Add(cur.exchangerate)
+                Item.SubItems.Add(cur.currencysymbol)
+                Item.SubItems.Add(cur.freightcurrencyuser.name)
+                Item.SubItems.Add(cur.currencystamp)
                 ' The id is added as a sixth subitem, but the list has only five columns, so the
                 ' id is kept without being shown. lvResults_Click reads indexes 1, 2 and 5, so the
                 ' order of these Adds must stay as it is.
-                Item.SubItems.Add(userslist.freightcurrencyid)
-                Item.Tag = userslist
+                Item.SubItems.Add(cur.freightcurrencyid)
+                Item.Tag = cur
                 lvResults.Items.Add(Item)
                 i += 1
             Next

@@ -49,7 +49,7 @@ Public Class UIDailyReport
             Worker.Start()
         Else
             Try
-                Dim veh As New dailyreport(0, "", 0, 0, 0, Nothing, Nothing, Nothing)
+                Dim dayReport As New dailyreport(0, "", 0, 0, 0, Nothing, Nothing, Nothing)
                 Dim blankUser As New User(0, "", "", "", "", Nothing, "", True, True, True, True, True, True, False, False, _
                                     False, False, False, False, False, False, False, False, _
                                     False, False, False, False, False, False, False, False, _
@@ -57,7 +57,7 @@ Public Class UIDailyReport
                                     False, False, False, False, False, _
                                     False, False, False, False, False, False, False)
 
-                With veh
+                With dayReport
                     .dailyreport = txtReportDetails.Text.ToUpper
                     ' .Date drops the time so the report is stored by day.
                     .reportdate = dtpRemDate.Value.Date
@@ -68,7 +68,7 @@ Public Class UIDailyReport
                 End With
 
                 Dim results As ArrayList
-                results = veh.adddailyreport
+                results = dayReport.adddailyreport
                 If results.Count > 0 Then
                     ' If several rows come back, the last one fills the form and rptID.
                     For Each customer As dailyreport In results
@@ -95,14 +95,14 @@ Public Class UIDailyReport
     End Sub
     Private Sub UpdateInfo()
         Try
-            Dim veh As New dailyreport(0, "", 0, 0, 0, Nothing, Nothing, Nothing)
+            Dim dayReport As New dailyreport(0, "", 0, 0, 0, Nothing, Nothing, Nothing)
             Dim blankUser As New User(0, "", "", "", "", Nothing, "", True, True, True, True, True, True, False, False, _
                                     False, False, False, False, False, False, False, False, _
                                     False, False, False, False, False, False, False, False, _
                                     True, True, False, True, True, _
                                     False, False, False, False, False, _
                                     False, False, False, False, False, False, False)
-            With veh
+            With dayReport
                 .dailyreport = txtReportDetails.Text.ToUpper
                 .reportdate = dtpRemDate.Value.Date
                 .user = auser
@@ -113,7 +113,7 @@ Public Class UIDailyReport
             End With
 
 
-            If veh.editdailyreport Then
+            If dayReport.editdailyreport Then
                 lblSaveResults.Text = "Update successful"
                 ' Only the details and date are reset; the amount boxes keep the updated values.
                 txtReportDetails.Text = ""
@@ -168,19 +168,19 @@ Public Class UIDailyReport
             dtpRemDate.Value = Now.Date
         Else
 
-            Dim veh As New dailyreport(0, "", 0, 0, 0, Nothing, Nothing, Nothing)
+            Dim dayReport As New dailyreport(0, "", 0, 0, 0, Nothing, Nothing, Nothing)
             Dim blankUser As New User(0, "", "", "", "", Nothing, "", True, True, True, True, True, True, False, False, _
                                     False, False, False, False, False, False, False, False, _
                                     False, False, False, False, False, False, False, False, _
                                     True, True, False, True, True, _
                                     False, False, False, False, False, _
                                     False, False, False, False, False, False, False)
-            With veh
+            With dayReport
                 .reportdate = dtpRemDate.Value.Date
                 .user = auser
             End With
             Dim results As ArrayList
-            results = veh.selecttodayuserReport
+            results = dayReport.selecttodayuserReport
             ' When no report exists for the date, the fields and buttons keep their current state.
             If results.Count > 0 Then
                 For Each customer As dailyreport In results

@@ -133,9 +133,9 @@ Public Class UIDeliveryNote1
             End If
 
 
-            For Each mytrip As norrarix In hsearray
+            For Each hse As norrarix In hsearray
 
-                cboHseBL.Items.Add(mytrip)
+                cboHseBL.Items.Add(hse)
 
             Next
             ' The items are norrarix objects. The combo shows housecombo, and the handler below

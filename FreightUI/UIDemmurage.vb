@@ -171,10 +171,10 @@ Public Class UIDemmurage
 
     Private Sub loadCampaigns()
         Try
-            Dim marketingcampaigns As New package(0, Nothing, Nothing, "", "", "", 0, "", "", 0D, "", Date.MinValue, "", Nothing, Nothing, Nothing, Nothing, Nothing, 0, "", Nothing, Nothing, Nothing, Nothing, Date.MinValue, Nothing, 0, 0, 0, 0, 0D, 0D, 0D, 0D, 0, 0, 0, Nothing, "", 0)
-            Dim lstMarketingCampaigns As New ArrayList
-            lstMarketingCampaigns = marketingcampaigns.selectDemurrageShipment()
-            lvExaminationPending.SetObjects(lstMarketingCampaigns)
+            Dim demurragePkg As New package(0, Nothing, Nothing, "", "", "", 0, "", "", 0D, "", Date.MinValue, "", Nothing, Nothing, Nothing, Nothing, Nothing, 0, "", Nothing, Nothing, Nothing, Nothing, Date.MinValue, Nothing, 0, 0, 0, 0, 0D, 0D, 0D, 0D, 0, 0, 0, Nothing, "", 0)
+            Dim lstDemurrages As New ArrayList
+            lstDemurrages = demurragePkg.selectDemurrageShipment()
+            lvExaminationPending.SetObjects(lstDemurrages)
             lblNoOfCampaigns.Text = lvExaminationPending.Items.Count & " BLs"
         Catch ex As Exception
 
@@ -183,10 +183,10 @@ Public Class UIDemmurage
 
     Private Sub loadDemurragesByClientID()
         Try
-            Dim marketingcampaigns As New package(0, Nothing, Nothing, "", "", "", 0, "", "", 0D, "", Date.MinValue, "", Nothing, Nothing, Nothing, Nothing, Nothing, 0, "", Nothing, Nothing, Nothing, Nothing, Date.MinValue, Nothing, 0, 0, 0, 0, 0D, 0D, 0D, 0D, 0, 0, 0, Nothing, "", 0)
-            Dim lstMarketingCampaigns As New ArrayList
-            lstMarketingCampaigns = marketingcampaigns.selectDemurrageShipment(clID)
-            lvExaminationPending.SetObjects(lstMarketingCampaigns)
+            Dim demurragePkg As New package(0, Nothing, Nothing, "", "", "", 0, "", "", 0D, "", Date.MinValue, "", Nothing, Nothing, Nothing, Nothing, Nothing, 0, "", Nothing, Nothing, Nothing, Nothing, Date.MinValue, Nothing, 0, 0, 0, 0, 0D, 0D, 0D, 0D, 0, 0, 0, Nothing, "", 0)
+            Dim lstDemurrages As New ArrayList
+            lstDemurrages = demurragePkg.selectDemurrageShipment(clID)
+            lvExaminationPending.SetObjects(lstDemurrages)
             lblNoOfCampaigns.Text = lvExaminationPending.Items.Count & " BLs"
         Catch ex As Exception
 
@@ -214,10 +214,10 @@ Public Class UIDemmurage
             NoofDays = Date.DaysInMonth(dtpETAMonth.Value.Year, dtpETAMonth.Value.Month)
             LastDayOfEtAMonth = New Date(dtpETAMonth.Value.Year, dtpETAMonth.Value.Month, NoofDays)
 
-            Dim marketingcampaigns As New package(0, Nothing, Nothing, "", "", "", 0, "", "", 0D, "", Date.MinValue, "", Nothing, Nothing, Nothing, Nothing, Nothing, 0, "", Nothing, Nothing, Nothing, Nothing, Date.MinValue, Nothing, 0, 0, 0, 0, 0D, 0D, 0D, 0D, 0, 0, 0, Nothing, "", 0)
-            Dim lstMarketingCampaigns As ArrayList
-            lstMarketingCampaigns = marketingcampaigns.selectDemurrageShipmentByETAMonth(FirstDayOfETAmonth, LastDayOfEtAMonth)
-            lvExaminationPending.SetObjects(lstMarketingCampaigns)
+            Dim demurragePkg As New package(0, Nothing, Nothing, "", "", "", 0, "", "", 0D, "", Date.MinValue, "", Nothing, Nothing, Nothing, Nothing, Nothing, 0, "", Nothing, Nothing, Nothing, Nothing, Date.MinValue, Nothing, 0, 0, 0, 0, 0D, 0D, 0D, 0D, 0, 0, 0, Nothing, "", 0)
+            Dim lstDemurrages As ArrayList
+            lstDemurrages = demurragePkg.selectDemurrageShipmentByETAMonth(FirstDayOfETAmonth, LastDayOfEtAMonth)
+            lvExaminationPending.SetObjects(lstDemurrages)
             lblNoOfCampaigns.Text = lvExaminationPending.Items.Count & " BLs"
         Catch ex As Exception
 
@@ -225,17 +225,17 @@ Public Class UIDemmurage
     End Sub
 
     Private Sub LoadAllListsByHouseBL()
-        Dim marketingcampaigns As New package(0, Nothing, Nothing, "", "", "", 0, "", "", 0D, "", Date.MinValue, "", Nothing, Nothing, Nothing, Nothing, Nothing, 0, "", Nothing, Nothing, Nothing, Nothing, Date.MinValue, Nothing, 0, 0, 0, 0, 0D, 0D, 0D, 0D, 0, 0, 0, Nothing, "", 0)
-        Dim lstMarketingCampaigns As ArrayList
-        lstMarketingCampaigns = marketingcampaigns.selectDemurrageShipmentByBL(txtBL.Text)
-        lvExaminationPending.SetObjects(lstMarketingCampaigns)
+        Dim demurragePkg As New package(0, Nothing, Nothing, "", "", "", 0, "", "", 0D, "", Date.MinValue, "", Nothing, Nothing, Nothing, Nothing, Nothing, 0, "", Nothing, Nothing, Nothing, Nothing, Date.MinValue, Nothing, 0, 0, 0, 0, 0D, 0D, 0D, 0D, 0, 0, 0, Nothing, "", 0)
+        Dim lstDemurrages As ArrayList
+        lstDemurrages = demurragePkg.selectDemurrageShipmentByBL(txtBL.Text)
+        lvExaminationPending.SetObjects(lstDemurrages)
     End Sub
 
     Private Sub LoadDemurragesByHouseBL()
-        Dim marketingcampaigns As New package(0, Nothing, Nothing, "", "", "", 0, "", "", 0D, "", Date.MinValue, "", Nothing, Nothing, Nothing, Nothing, Nothing, 0, "", Nothing, Nothing, Nothing, Nothing, Date.MinValue, Nothing, 0, 0, 0, 0, 0D, 0D, 0D, 0D, 0, 0, 0, Nothing, "", 0)
-        Dim lstMarketingCampaigns As ArrayList
-        lstMarketingCampaigns = marketingcampaigns.selectDemurrageShipmentByBL(HouseBL)
-        lvExaminationPending.SetObjects(lstMarketingCampaigns)
+        Dim demurragePkg As New package(0, Nothing, Nothing, "", "", "", 0, "", "", 0D, "", Date.MinValue, "", Nothing, Nothing, Nothing, Nothing, Nothing, 0, "", Nothing, Nothing, Nothing, Nothing, Date.MinValue, Nothing, 0, 0, 0, 0, 0D, 0D, 0D, 0D, 0, 0, 0, Nothing, "", 0)
+        Dim lstDemurrages As ArrayList
+        lstDemurrages = demurragePkg.selectDemurrageShipmentByBL(HouseBL)
+        lvExaminationPending.SetObjects(lstDemurrages)
     End Sub
 
     Private Sub btnNewClient_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
@@ -365,10 +365,10 @@ Public Class UIDemmurage
         FirstDayOfEtaMonth = New Date(dtpETAMonth.Value.Year, dtpETAMonth.Value.Month, 1)
         NoOfDays = Date.DaysInMonth(dtpETAMonth.Value.Year, dtpETAMonth.Value.Month)
         LastDayOfEtAMonth = New Date(dtpETAMonth.Value.Year, dtpETAMonth.Value.Month, NoOfDays)
-        Dim marketingcampaigns As New package(0, Nothing, Nothing, "", "", "", 0, "", "", 0D, "", Date.MinValue, "", Nothing, Nothing, Nothing, Nothing, Nothing, 0, "", Nothing, Nothing, Nothing, Nothing, Date.MinValue, Nothing, 0, 0, 0, 0, 0D, 0D, 0D, 0D, 0, 0, 0, Nothing, "", 0)
-        Dim lstMarketingCampaigns As New ArrayList
-        lstMarketingCampaigns = marketingcampaigns.selectDemurrageShipment(FirstDayOfEtaMonth, LastDayOfEtAMonth)
-        lvExaminationPending.SetObjects(lstMarketingCampaigns)
+        Dim demurragePkg As New package(0, Nothing, Nothing, "", "", "", 0, "", "", 0D, "", Date.MinValue, "", Nothing, Nothing, Nothing, Nothing, Nothing, 0, "", Nothing, Nothing, Nothing, Nothing, Date.MinValue, Nothing, 0, 0, 0, 0, 0D, 0D, 0D, 0D, 0, 0, 0, Nothing, "", 0)
+        Dim lstDemurrages As New ArrayList
+        lstDemurrages = demurragePkg.selectDemurrageShipment(FirstDayOfEtaMonth, LastDayOfEtAMonth)
+        lvExaminationPending.SetObjects(lstDemurrages)
         lblNoOfCampaigns.Text = lvExaminationPending.Items.Count & " BLs"
     End Sub
 

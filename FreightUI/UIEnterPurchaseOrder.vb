@@ -249,7 +249,7 @@ Public Class UIEnterPurchaseOrder
             Dim k As New itemrequestdetail(0, 0, New itemrequest(RequestID, 0, 0, 0, Nothing, Nothing, Nothing, "", Nothing, "", Nothing, 0, Nothing, 0, 0, Nothing, Nothing, "", "", 0, Nothing, Nothing, "", Nothing, Nothing, "", Nothing, Nothing, Nothing, Nothing, Nothing), Nothing, 0, "", "", 0, 0, False, Nothing, Nothing, "", Nothing, "", "", Nothing, "", Nothing, Nothing, 0, 0, 0, 0)
 
 
-            Dim vprovisc = k.selectItemRequestDetails
+            Dim requestDetails = k.selectItemRequestDetails
             Dim state As Object = dgvOrderDetails.AllowUserToAddRows
             ' The add-row setting is switched on while rows are reloaded and restored to its
             ' previous value afterwards.
@@ -263,7 +263,7 @@ Public Class UIEnterPurchaseOrder
             Catch e As Exception
             End Try
 
-            For Each ex As itemrequestdetail In vprovisc
+            For Each ex As itemrequestdetail In requestDetails
                 With ex
                     ' Values must follow the column order: item, unit, qty, cost, amount,
                     ' needed-by, status, order ID, charge ID, unit ID, detail ID. Request lines
@@ -288,7 +288,7 @@ Public Class UIEnterPurchaseOrder
 
             Dim row As Boolean = True
             Dim k As New purchaseorderdetail(Nothing, Nothing, New purchaseorder(OrderID, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, "", Nothing, "", Nothing, Nothing, Nothing, 0, 0, Nothing, Nothing, "", "", 0, Nothing, Nothing, "", Nothing, Nothing, "", Nothing, 0, Nothing, Nothing, Nothing, Nothing), Nothing, Nothing, "", "", 0, 0, False, Nothing, Nothing, "", Nothing, "", "", Nothing, "", Nothing, Nothing, 0, 0, 0, 0, Nothing, "")
-            Dim vprovrr = k.selectOrderdetailByOrder
+            Dim orderDetails = k.selectOrderdetailByOrder
 
             Dim gf As New purchaseorderdetail(Nothing, Nothing, New purchaseorder(OrderID, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, "", Nothing, "", Nothing, Nothing, Nothing, 0, 0, Nothing, Nothing, "", "", 0, Nothing, Nothing, "", Nothing, Nothing, "", Nothing, 0, Nothing, Nothing, Nothing, Nothing), Nothing, Nothing, "", "", 0, 0, False, Nothing, Nothing, "", Nothing, "", "", Nothing, "", Nothing, Nothing, 0, 0, 0, 0, Nothing, "")
             Dim billdetaillist = gf.selectOrderdetailByOrder

@@ -209,12 +209,12 @@ Public Class UIEstimateCurrency
     End Sub
 
     Private Sub loadInvoiceCurrency()
-        Dim mystaff As New clientinvoice(_invoiceid, Nothing, Nothing, Nothing, Nothing, "", Nothing, "", "", Nothing, Nothing, "", Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, "", Nothing, False, Nothing)
+        Dim myinvoice As New clientinvoice(_invoiceid, Nothing, Nothing, Nothing, Nothing, "", Nothing, "", "", Nothing, Nothing, "", Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, "", Nothing, False, Nothing)
 
-        Dim myStaffList As ArrayList = mystaff.ClientinvoiceCurrency
-        If myStaffList.Count > 0 Then
-            curRate = CDec(myStaffList(2))
-        ElseIf myStaffList.Count = 0 Then
+        Dim curInfo As ArrayList = myinvoice.ClientinvoiceCurrency
+        If curInfo.Count > 0 Then
+            curRate = CDec(curInfo(2))
+        ElseIf curInfo.Count = 0 Then
             curRate = 1
         End If
 

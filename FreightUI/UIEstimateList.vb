@@ -479,8 +479,8 @@ Public Class UIEstimateList
 
         ' If several rows are selected, the values of the last one win. If none are selected, the
         ' fields and detail controls keep the previous estimate's values.
-        For Each ass As estimate In lvInvoiceList.SelectedObjects
-            With ass
+        For Each est As estimate In lvInvoiceList.SelectedObjects
+            With est
                 _estimateid = .estimateid
                 _client = .client.name
                 _clientid = .client.clientid

@@ -50,9 +50,9 @@ Public Class UIExWarehousing
             cboHseBL.DataSource = Nothing
             cboHseBL.Items.Clear()
             Dim hse As New norrarix
-            Dim dhl As String = Me.txtBOL.Text.Trim
+            Dim blNo As String = Me.txtBOL.Text.Trim
             Dim ar As ArrayList
-            ar = hse.selectClientDeclarationNumber(dhl)
+            ar = hse.selectClientDeclarationNumber(blNo)
             If ar.Count = 0 Then
 
             Else

@@ -60,7 +60,7 @@ Partial Public Class UIExpenseChequePayments
             ' A charge must be picked from the list. Typed text leaves SelectedItem as Nothing and
             ' the cast fails.
             myexpense.chargeid = CType(cboExpDescription.SelectedItem, charge).chargeid
-            Dim author As employee
+            Dim driver As employee
             ' A recipient is only linked for staff payments. Every other case stores an empty
             ' employee.
             If cboRecipient.Text = "" And rbStaff.Checked = True Then
@@ -112,13 +112,13 @@ Partial Public Class UIExpenseChequePayments
                     ' truckNumber keeps the uppercased truck number for addChequeExpense. It stays ""
                     ' when the truck panel is hidden.
                     Dim myvehi As New logcompanyvehicle
-                    author = New employee(driverID, cboDriver.Text)
+                    driver = New employee(driverID, cboDriver.Text)
                     truckNumber = CboCarNumber.Text.ToUpper
                     myvehi.VehicleReg = truckNumber
                     myvehi.description = "Truck"
                     ' Only a ticked company-truck box marks the vehicle as internal.
                     If chkbxCompanytruck.Checked = True Then myvehi.InternalVehicle = True Else myvehi.InternalVehicle = False
-                    myvehi.employeeUser = author
+                    myvehi.employeeUser = driver
                     myvehi.addcarnumber(cboDriver.Text)
                     myvehi.add_destination(cboDestination.Text)
                     Dim tcust As New client(transCustID)
@@ -129,7 +129,7 @@ Partial Public Class UIExpenseChequePayments
                 Dim custRec As New client
                 mycustomer.TransCustomer = custRec
 
-                author = New employee
+                driver = New employee
             End If
 
 
@@ -143,7 +143,7 @@ Partial Public Class UIExpenseChequePayments
             ' The rate text must parse as Decimal. If it does not, the cast throws and nothing is
             ' saved.
             mycustomer.Currency = New freightcurrency(CurrencyId, "", CType(txtBillCurRate.Text, Decimal))
-            transid = mycustomer.addChequeExpense(ohid, truckNumber, author, destID, vendorid, vendortype, yardID, cntNumber, DrAccountID, DrAccountItemID, origID, CrAccountID, CrAccountItemID, CrAccountName, txtChequeNo.Text, bankid, portCallID)
+            transid = mycustomer.addChequeExpense(ohid, truckNumber, driver, destID, vendorid, vendortype, yardID, cntNumber, DrAccountID, DrAccountItemID, origID, CrAccountID, CrAccountItemID, CrAccountName, txtChequeNo.Text, bankid, portCallID)
             ' addChequeExpense returns the new id. Zero or less means the save failed.
             If transid > 0 Then
                 lblSaveResults.Text = "Save Successful"

@@ -291,12 +291,12 @@ Partial Public Class UIExpenseChequePaymentsMultiExpenses
                 AccountItemName = (CType(cboCashTransfer.SelectedItem, accountItem).AccountItemName)
                 AccountName = CType(cboCashTransfer.SelectedItem, accountItem).Account.accountName
 
-                Dim car As New loadsticombos
+                Dim loader As New loadsticombos
                 ' The account name picks the payment route. Bank and checking accounts show the
                 ' cheque panel. Cash accounts show the cash-in-hand panel, which the Save checks
                 ' use to skip bank, cheque and currency validation.
                 If AccountItemName.ToUpper.Contains("CHECKING") Or (AccountName.ToUpper.Contains("BANK")) Or DraccType.ToLower.Contains("bank") Or AccountItemName.ToLower.Contains("bank") Then
-                    car.loadCheckingbanks(cboCashBank, CurrencyId, CrAccountID, CrAccountItemID)
+                    loader.loadCheckingbanks(cboCashBank, CurrencyId, CrAccountID, CrAccountItemID)
                     ' If no banks load for this currency and account, SelectedItem is Nothing and
                     ' this cast throws. The outer Catch then leaves the panels as they were.
                     checkBankID = CType(cboCashBank.SelectedItem, bank).bankid
@@ -306,7 +306,7 @@ Partial Public Class UIExpenseChequePaymentsMultiExpenses
                     pnlCheque.Visible = True
                     pnlCashInHand.Visible = False
                 ElseIf AccountItemName.ToUpper = "Savings Account".ToUpper Then
-                    car.loadSavingsbanks(cboCashBank, CurrencyId)
+                    loader.loadSavingsbanks(cboCashBank, CurrencyId)
                     checkBankID = CType(cboCashBank.SelectedItem, bank).bankid
                     bankCurID = CType(cboCashBank.SelectedItem, bank).Currency.freightcurrencyid
                     cboCashBank.Enabled = True

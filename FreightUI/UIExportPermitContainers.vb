@@ -113,17 +113,17 @@ Public Class UIExportPermitContainers
     ''' </summary>
     Private Sub saveInfo()
         Try
-            Dim logg As New exportpermit()
-            logg.permitNumber = txtPermitNo.Text
-            logg.contractNumber = txtContractNo.Text
+            Dim newPermit As New exportpermit()
+            newPermit.permitNumber = txtPermitNo.Text
+            newPermit.contractNumber = txtContractNo.Text
             ' An empty count is stored as 0. Any other text is passed on as typed.
-            logg.NoOfContainers = IIf(txtNoOfContainers.Text = "", 0, txtNoOfContainers.Text)
-            logg.permitDescription = txtDetails.Text
-            logg.PermitStatus = Me.cboStatus.Text
-            logg.permitDate = dtpDateBooked.Value.Date
-            logg.user = New User(myuserid)
-            logg.DeclarationNumber = txtDeclarationNo.Text
-            _ar = logg.addExportPermit()
+            newPermit.NoOfContainers = IIf(txtNoOfContainers.Text = "", 0, txtNoOfContainers.Text)
+            newPermit.permitDescription = txtDetails.Text
+            newPermit.PermitStatus = Me.cboStatus.Text
+            newPermit.permitDate = dtpDateBooked.Value.Date
+            newPermit.user = New User(myuserid)
+            newPermit.DeclarationNumber = txtDeclarationNo.Text
+            _ar = newPermit.addExportPermit()
             ' The add call reports success by returning at least one row.
             If _ar.Count > 0 Then
                 lblSaveResultsPermit.Text = "Save Successful"

@@ -274,8 +274,8 @@ Public Class UIGCNetSummary
                 Me.dtpCToDate.Value = Date2
             ElseIf Me.cboClientDate.Text = "Yesterday" Then
                 Dim ts As New TimeSpan(1)
-                Dim Two As Date = Now.Date
-                Date1 = Two.Subtract(ts)
+                Dim todayDate As Date = Now.Date
+                Date1 = todayDate.Subtract(ts)
                 Me.dtpCFromDate.Value = Date1
                 Me.dtpCToDate.Value = Date1
                 'last month

@@ -269,8 +269,8 @@ Public Class UIInterchangeWaybill
 
                 Dim From_Date As Date
 
-                Dim OneDayTimeSpan As New TimeSpan(1)
-                From_Date = Now.Date.Subtract(OneDayTimeSpan)
+                Dim oneTick As New TimeSpan(1)
+                From_Date = Now.Date.Subtract(oneTick)
 
                 dtpFrom.Value = From_Date
                 dtpTo.Value = From_Date

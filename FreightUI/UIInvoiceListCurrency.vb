@@ -426,7 +426,7 @@ Public Class UIInvoiceListCurrency
 
         Dim myal As New ArrayList
         For Each group As BrightIdeasSoftware.OLVGroup In e.Groups
-            Dim stockTotal1 As Decimal = 0
+            Dim invoiceTotal As Decimal = 0
 
             ' The TotalDue and TotalDiscount fields are reset for each group. After the loop they
             ' hold only the last group's totals.
@@ -435,17 +435,17 @@ Public Class UIInvoiceListCurrency
             For Each olvItem As BrightIdeasSoftware.OLVListItem In group.Items
 
                 Dim x As clientinvoice = DirectCast(olvItem.RowObject, clientinvoice)
-                stockTotal1 += x.invoiceamount
+                invoiceTotal += x.invoiceamount
                 TotalDue += x.TotalAmountDue
                 TotalDiscount += x.Discount
                 ' The symbol is taken from the last item in the group, so all rows in a group are
                 ' expected to share one currency.
                 cur = x.Currency.currencysymbol
             Next
-            Dim myinv As New clientinvoice(0, stockTotal1, Nothing, Nothing, Nothing, "", Date.MinValue, "", "", 0D, TotalDue, "", 0D, 0D, Nothing, Nothing, Nothing, Date.MinValue, 0D, New freightcurrency(0, "", 0D, cur, Nothing, Date.MinValue, "", ""), Nothing, TotalDiscount, 0D, Date.MinValue, Nothing, 0D, Nothing, "", 0, False, Nothing)
+            Dim myinv As New clientinvoice(0, invoiceTotal, Nothing, Nothing, Nothing, "", Date.MinValue, "", "", 0D, TotalDue, "", 0D, 0D, Nothing, Nothing, Nothing, Date.MinValue, 0D, New freightcurrency(0, "", 0D, cur, Nothing, Date.MinValue, "", ""), Nothing, TotalDiscount, 0D, Date.MinValue, Nothing, 0D, Nothing, "", 0, False, Nothing)
             myal.Add(myinv)
             ' {0} keeps the group's original header text in front of both totals.
-            group.Header = String.Format("(Total Invoice={0} {1:N} | Total Amount Due = {0} {2:N})", group.Header, stockTotal1, TotalDue)
+            group.Header = String.Format("(Total Invoice={0} {1:N} | Total Amount Due = {0} {2:N})", group.Header, invoiceTotal, TotalDue)
         Next
         Me.lvInvSummary.SetObjects(myal)
     End Sub

@@ -11,11 +11,11 @@ Partial Public Class UILeaveManagement
         ' The await resumes on the UI thread, so the form's controls can be set after it.
         Await Threading.Tasks.Task.Delay(10)
         Dim p As employeeLeave
-        Dim temppunch As employeeLeave
+        Dim tempLeave As employeeLeave
         ' With several rows selected, the fields and buttons end up reflecting the last one. With
         ' none selected, nothing changes and earlier values stay.
         For Each p In lvPermissions.SelectedObjects
-            temppunch = p
+            tempLeave = p
             PermissionEmployeeID = p.employee.employeeid
             PermissionEmployeeDeptID = p.employee.Dept.deptid
             PermissionID = p.EmployeeLeaveID
@@ -23,7 +23,7 @@ Partial Public Class UILeaveManagement
             cboPermissionsEmployees.Text = p.employee.CompleteName
             txtPermisionNote.Text = p.Notes
             cboPermissions.Text = p.ExcuseType
-            temppunch = Nothing
+            tempLeave = Nothing
 
             btnSavePermission.Text = "Update"
 
@@ -36,9 +36,9 @@ Partial Public Class UILeaveManagement
 
         Await Threading.Tasks.Task.Delay(1)
         Dim p As employeeLeave
-        Dim temppunch As employeeLeave
+        Dim tempLeave As employeeLeave
         For Each p In lvPending1.SelectedObjects
-            temppunch = p
+            tempLeave = p
             pendingLeaveID = p.EmployeeLeaveID
             pendingStatus = p.Status
             pLeaveDate = p.LeaveDate
@@ -51,7 +51,7 @@ Partial Public Class UILeaveManagement
             PendingLeaveHr = p.employee.AUser.Hr
             PendingLeaveDeptHead = p.employee.AUser.DeptHead
             PendingLeaveType = p.ExcuseType
-            temppunch = Nothing
+            tempLeave = Nothing
 
             ' If the lookup throws or finds nothing, mydeptHeading stays empty and the department-head
             ' check below matches no named department.

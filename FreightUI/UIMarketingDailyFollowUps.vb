@@ -14,8 +14,8 @@ Public Class UIMarketingDailyFollowUps
     End Sub
 
     Private Sub loadAllClients()
-        Dim ships As New loadsticombos
-        ships.loadAllclientsMarketing(cboClient)
+        Dim loader As New loadsticombos
+        loader.loadAllclientsMarketing(cboClient)
     End Sub
 
     Private Sub btnNewClient_Click(sender As Object, e As EventArgs) Handles btnNewClient.Click

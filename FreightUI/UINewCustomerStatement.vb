@@ -197,7 +197,7 @@ Public Class UINewCustomerStatement
             dtpto.Value = Now.Date
             btnReport.PerformClick()
         ElseIf cboDate.Text = "This month" Then
-            Dim zero As Integer = 1
+            Dim firstDay As Integer = 1
             ' DaysInMonth gives the last day. For February that is 28 or 29, depending on the
             ' year.
             Dim daysThisMonth = Date.DaysInMonth(Now.Year, Now.Month)
@@ -208,7 +208,7 @@ Public Class UINewCustomerStatement
             dtpto.Value = newdateto
             btnReport.PerformClick()
         ElseIf cboDate.Text = "This month to date" Then
-            Dim zero As Integer = 1
+            Dim firstDay As Integer = 1
             Dim daysThisMonth = Date.DaysInMonth(Now.Year, Now.Month)
 
             Dim newdatefrom As Date = New Date(Now.Year, Now.Month, 1)
@@ -227,7 +227,7 @@ Public Class UINewCustomerStatement
             dtpto.Value = newdate
             btnReport.PerformClick()
         ElseIf cboDate.Text = "Last month" Then
-            Dim zero As Integer = 1
+            Dim firstDay As Integer = 1
             ' In January this gives 0, which wraps to December of the previous year, so the range
             ' becomes 1 to 31 December.
             Dim lastMonth As Integer = Now.Month - 1

@@ -531,14 +531,14 @@ Partial Public Class UINewEstimate
         Try
             Cursor.Current = Cursors.WaitCursor
             estimate()
-            Dim atest As New estimate
-            atest.client = New client(ClientID, clName)
-            atest.norrarix = New norrarix(hseID)
-            atest.user = auser
-            atest = atest.addestimate
-            If Not atest Is Nothing Then
-                EstimateID = atest.estimateid
-                txtInvoiceNumber.Text = atest.estimateid
+            Dim newEst As New estimate
+            newEst.client = New client(ClientID, clName)
+            newEst.norrarix = New norrarix(hseID)
+            newEst.user = auser
+            newEst = newEst.addestimate
+            If Not newEst Is Nothing Then
+                EstimateID = newEst.estimateid
+                txtInvoiceNumber.Text = newEst.estimateid
                 Text = "Client Billing - [ " & clName & " ]"
                 cboHseBL.Enabled = False
                 loadclientcredits()

@@ -90,20 +90,20 @@ Partial Public Class UINewEstimate
                     Next
                     cboHseBL.DisplayMember = "housecombo"
                     cboHseBL.ValueMember = "norrarixid"
-                    Dim atest As New estimate
-                    Dim acity As New client(hse.consignee.clientid, hse.consignee.name, "", "", "", "", "", "", "", "")
-                    atest.client = acity
-                    atest.norrarix = hse
-                    atest.user = auser
+                    Dim anestimate As New estimate
+                    Dim aclient As New client(hse.consignee.clientid, hse.consignee.name, "", "", "", "", "", "", "", "")
+                    anestimate.client = aclient
+                    anestimate.norrarix = hse
+                    anestimate.user = auser
                     ' ClientID and hseID must be set before loadclientcredits, which reads both.
-                    ClientID = acity.clientid
+                    ClientID = aclient.clientid
                     estimate()
-                    atest = atest.addestimate
+                    anestimate = anestimate.addestimate
                     ' A Nothing result leaves the combo enabled, so a later key press can try
                     ' again.
-                    If Not atest Is Nothing Then
-                        EstimateID = atest.estimateid
-                        txtInvoiceNumber.Text = atest.estimateid
+                    If Not anestimate Is Nothing Then
+                        EstimateID = anestimate.estimateid
+                        txtInvoiceNumber.Text = anestimate.estimateid
                         Text = "Client Billing - [ " & hse.consignee.name & " ]"
                         ' Disabling the combo stops a second key-up from creating another estimate
                         ' for this form.

@@ -41,31 +41,31 @@ Partial Public Class UINewFreight
             Else
                 noHouse = False
             End If
-            For Each ltest As LansaVex.norrarix In ohList
+            For Each house As LansaVex.norrarix In ohList
                 ' The subitem order below fixes the indexes read further down: 1 is consignee, 8
                 ' is notes and 9 is norrarixid. Reordering these Add calls breaks those reads.
-                Dim lvi As New ListViewItem(ltest.billoflading.ToString)
+                Dim lvi As New ListViewItem(house.billoflading.ToString)
                 With lvi.SubItems
-                    .Add(ltest.consignee.name & " [ " & ltest.consignee.clientnumber & " ]")
-                    If ltest.agentNotify = False Then
-                        .Add(ltest.notify & " [ " & ltest.consignee.clientnumber & " ]")
+                    .Add(house.consignee.name & " [ " & house.consignee.clientnumber & " ]")
+                    If house.agentNotify = False Then
+                        .Add(house.notify & " [ " & house.consignee.clientnumber & " ]")
                     Else
-                        .Add(ltest.notify)
+                        .Add(house.notify)
                     End If
-                    .Add(ltest.trackingstatus)
-                    .Add(ltest.oceanmaster.mycontainertype.containertypename & " " & ltest.oceanmaster.mycontainertype.containertype)
-                    .Add(ltest.oceanmaster.containernumber)
-                    .Add(ltest.weight)
-                    .Add(ltest.volume)
-                    .Add(ltest.notes)
-                    .Add(ltest.norrarixid)
-                    .Add(ltest.oceanmaster.oceanmasterid)
-                    .Add(ltest.agentConsignee)
-                    .Add(ltest.agentNotify)
-                    .Add(ltest.container_status)
+                    .Add(house.trackingstatus)
+                    .Add(house.oceanmaster.mycontainertype.containertypename & " " & house.oceanmaster.mycontainertype.containertype)
+                    .Add(house.oceanmaster.containernumber)
+                    .Add(house.weight)
+                    .Add(house.volume)
+                    .Add(house.notes)
+                    .Add(house.norrarixid)
+                    .Add(house.oceanmaster.oceanmasterid)
+                    .Add(house.agentConsignee)
+                    .Add(house.agentNotify)
+                    .Add(house.container_status)
                 End With
 
-                oh2 = ltest.oceanmaster
+                oh2 = house.oceanmaster
                 lvHouse.Items.Add(lvi)
             Next
             If lvHouse.Items.Count = 1 Then
@@ -202,21 +202,21 @@ Partial Public Class UINewFreight
                 lblSaveResults.Text = "Package Save Unsuccessful"
             Else
                 Me.lvPackage.Items.Clear()
-                For Each ltest As LansaVex.package In myPackages
-                    Dim lvi As New ListViewItem(ltest.client.name)
+                For Each pack As LansaVex.package In myPackages
+                    Dim lvi As New ListViewItem(pack.client.name)
                     With lvi.SubItems
-                        .Add(ltest.packagetype.ToString)
-                        .Add(ltest.description)
-                        .Add(ltest.packagestatus)
-                        .Add(ltest.packageid)
-                        .Add(ltest.placeofdelivery)
-                        .Add(ltest.placeofreceipt)
-                        .Add(ltest.weight)
-                        .Add(ltest.NoOfPkgs)
-                        .Add(ltest.itemcategory)
+                        .Add(pack.packagetype.ToString)
+                        .Add(pack.description)
+                        .Add(pack.packagestatus)
+                        .Add(pack.packageid)
+                        .Add(pack.placeofdelivery)
+                        .Add(pack.placeofreceipt)
+                        .Add(pack.weight)
+                        .Add(pack.NoOfPkgs)
+                        .Add(pack.itemcategory)
 
                     End With
-                    lvi.Tag = ltest
+                    lvi.Tag = pack
                     lvPackage.Items.Add(lvi)
                 Next
                 lblSaveResults.Text = "Package Save Successful"
@@ -249,20 +249,20 @@ Partial Public Class UINewFreight
             packages = pkg.selectpackagebyhouseid(CInt(value))
             ' Column order must match savePackages: 1 type, 2 description, 4 packageid, 7 weight,
             ' 8 NoOfPkgs, 9 itemcategory.
-            For Each ltest As LansaVex.package In packages
-                Dim lvi As New ListViewItem(ltest.client.name)
+            For Each pack As LansaVex.package In packages
+                Dim lvi As New ListViewItem(pack.client.name)
                 With lvi.SubItems
-                    .Add(ltest.packagetype.ToString)
-                    .Add(ltest.description)
-                    .Add(ltest.packagestatus)
-                    .Add(ltest.packageid)
-                    .Add(ltest.placeofdelivery)
-                    .Add(ltest.placeofreceipt)
-                    .Add(ltest.weight)
-                    .Add(ltest.NoOfPkgs)
-                    .Add(ltest.itemcategory)
+                    .Add(pack.packagetype.ToString)
+                    .Add(pack.description)
+                    .Add(pack.packagestatus)
+                    .Add(pack.packageid)
+                    .Add(pack.placeofdelivery)
+                    .Add(pack.placeofreceipt)
+                    .Add(pack.weight)
+                    .Add(pack.NoOfPkgs)
+                    .Add(pack.itemcategory)
                 End With
-                lvi.Tag = ltest
+                lvi.Tag = pack
                 lvPackage.Items.Add(lvi)
             Next
             Worker.Start()

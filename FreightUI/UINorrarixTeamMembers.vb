@@ -187,29 +187,29 @@ Public Class UINorrarixTeamMembers
 
             lnInfo.norrarix = lnnorrarix
             Dim alInfo As ArrayList = lnInfo.selectTeamBynorrarixid(projID)
-            Dim lnPackage As teammember
+            Dim lnMember As teammember
 
             ' Subitem layout relied on by the row readers below: 1 role name, 2 team member id, 3
             ' norrarix id, 4 employee id, 5 company, 6 last name, 7 name. Only the first two are
             ' visible columns.
-            For Each lnPackage In alInfo
-                Dim lvItemNew As New System.Windows.Forms.ListViewItem(lnPackage.employee.CompleteName)
+            For Each lnMember In alInfo
+                Dim lvItemNew As New System.Windows.Forms.ListViewItem(lnMember.employee.CompleteName)
 
                 With lvItemNew.SubItems
-                    .Add(lnPackage.role.Rolename)
-                    .Add(lnPackage.TeamMemberid)
-                    .Add(lnPackage.norrarix.norrarixid)
-                    .Add(lnPackage.employee.employeeid)
-                    .Add(lnPackage.company)
+                    .Add(lnMember.role.Rolename)
+                    .Add(lnMember.TeamMemberid)
+                    .Add(lnMember.norrarix.norrarixid)
+                    .Add(lnMember.employee.employeeid)
+                    .Add(lnMember.company)
 
-                    .Add(lnPackage.employee.LastName)
-                    .Add(lnPackage.employee.Name)
+                    .Add(lnMember.employee.LastName)
+                    .Add(lnMember.employee.Name)
                 End With
 
-                lvItemNew.Tag = lnPackage
+                lvItemNew.Tag = lnMember
                 lvResults.Items.Add(lvItemNew)
                 icount += 1
-                lnnorrarix = lnPackage.norrarix
+                lnnorrarix = lnMember.norrarix
             Next
 
             If icount = 1 Then

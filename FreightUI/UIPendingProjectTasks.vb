@@ -16,8 +16,8 @@ Public Class UIPendingProjectTasks
     End Sub
     Private Sub loadCustomers()
         Try
-            Dim loadSticBobs As New loadsticombos
-            loadSticBobs.loadclients(cboCustomers)
+            Dim stiloader As New loadsticombos
+            stiloader.loadclients(cboCustomers)
 
         Catch ex As Exception
 

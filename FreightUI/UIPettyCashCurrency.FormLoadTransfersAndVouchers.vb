@@ -591,8 +591,8 @@ Partial Public Class UIPettyCashCurrency
         cb.LoadAirlines(Me.cboVendor, myuserid)
     End Sub
     Private Sub loadagents()
-        Dim terminal As New loadsticombos
-        terminal.loadagents(cboVendor)
+        Dim loader As New loadsticombos
+        loader.loadagents(cboVendor)
     End Sub
 
 

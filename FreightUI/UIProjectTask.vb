@@ -998,8 +998,8 @@ Public Class UIProjectTask
                 Return
             End If
             PictureBox1.Visible = True
-            For Each us As LansaVex.norrarix In plp
-                cboHseBL.Items.Add(us)
+            For Each house As LansaVex.norrarix In plp
+                cboHseBL.Items.Add(house)
             Next
             ' These are property names on norrarix, so renaming those properties breaks the
             ' display.

@@ -299,8 +299,8 @@ Public Class UIReconciliationStatement
         Try
             ' If the selection is empty or is not a bank, the exception is swallowed and
             ' reconBankID keeps its previous value.
-            Dim iconbank As bank = CType(cboReconcileBanks.SelectedItem, bank)
-            reconBankID = iconbank.bankid
+            Dim reconBank As bank = CType(cboReconcileBanks.SelectedItem, bank)
+            reconBankID = reconBank.bankid
         Catch ex As Exception
         End Try
     End Sub

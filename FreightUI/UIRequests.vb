@@ -139,33 +139,33 @@ Public Class UIRequests
     ''' is closed in Finally either way.
     ''' </summary>
     Private Function companydetails() As DataTable
-        Dim cmdPayslip As New MySqlCommand()
-        Dim dtPaySlip As New DataTable
+        Dim cmd As New MySqlCommand()
+        Dim dt As New DataTable
         Try
             If mycon.connect() Then
-                With cmdPayslip
+                With cmd
                     .Connection = mycon._cn
                     .CommandText = ("select * from companydetails")
                     .CommandType = System.Data.CommandType.Text
                 End With
-                Dim adapterPayment As New MySqlDataAdapter(cmdPayslip)
-                adapterPayment.Fill(dtPaySlip)
-                Return dtPaySlip
+                Dim adapter As New MySqlDataAdapter(cmd)
+                adapter.Fill(dt)
+                Return dt
             End If
         Catch ex As Exception
             Return Nothing
         Finally
-            If cmdPayslip.Connection IsNot Nothing Then cmdPayslip.Connection.Close()
-            cmdPayslip.Dispose()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
+            cmd.Dispose()
         End Try
         Return Nothing
     End Function
     Function currency() As DataTable
-        Dim cmdPayslip As New MySqlCommand()
-        Dim dtPaySlip As New DataTable
+        Dim cmd As New MySqlCommand()
+        Dim dt As New DataTable
         Try
             If mycon.connect() Then
-                With cmdPayslip
+                With cmd
                     .Connection = mycon._cn
                     ' The query is filtered by the RequestID field, so a request must be selected
                     ' before the report is built.
@@ -173,87 +173,87 @@ Public Class UIRequests
                     .CommandType = System.Data.CommandType.Text
                     .Parameters.AddWithValue("@RequestID", RequestID)
                 End With
-                Dim adapterPayment As New MySqlDataAdapter(cmdPayslip)
-                adapterPayment.Fill(dtPaySlip)
-                Return dtPaySlip
+                Dim adapter As New MySqlDataAdapter(cmd)
+                adapter.Fill(dt)
+                Return dt
             End If
         Catch ex As Exception
             Return Nothing
         Finally
-            If cmdPayslip.Connection IsNot Nothing Then cmdPayslip.Connection.Close()
-            cmdPayslip.Dispose()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
+            cmd.Dispose()
         End Try
         Return Nothing
     End Function
     Public Function fillDT() As DataTable
-        Dim cmdPayslip As New MySqlCommand()
-        Dim dtPaySlip As New DataTable
+        Dim cmd As New MySqlCommand()
+        Dim dt As New DataTable
         Try
             If mycon.connect() Then
-                With cmdPayslip
+                With cmd
                     .Connection = mycon._cn
                     .CommandText = ("selectPurchaseOrderByID")
                     .CommandType = CommandType.StoredProcedure
                     .Parameters.AddWithValue("pRequestID", RequestID)
 
                 End With
-                Dim adapterPayment As New MySqlDataAdapter(cmdPayslip)
-                adapterPayment.Fill(dtPaySlip)
-                Return dtPaySlip
+                Dim adapter As New MySqlDataAdapter(cmd)
+                adapter.Fill(dt)
+                Return dt
             End If
         Catch ex As Exception
             Return Nothing
         Finally
-            If cmdPayslip.Connection IsNot Nothing Then cmdPayslip.Connection.Close()
-            cmdPayslip.Dispose()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
+            cmd.Dispose()
         End Try
         Return Nothing
     End Function
 
     Public Function fillDTDetails() As DataTable
-        Dim cmdPayslip As New MySqlCommand()
-        Dim dtPaySlip As New DataTable
+        Dim cmd As New MySqlCommand()
+        Dim dt As New DataTable
         Try
             If mycon.connect() Then
-                With cmdPayslip
+                With cmd
                     .Connection = mycon._cn
                     .CommandText = ("selectPurchaseOrderDetailsByID")
                     .CommandType = CommandType.StoredProcedure
                     .Parameters.AddWithValue("pRequestID", RequestID)
                 End With
-                Dim adapterPayment As New MySqlDataAdapter(cmdPayslip)
-                adapterPayment.Fill(dtPaySlip)
-                Return dtPaySlip
+                Dim adapter As New MySqlDataAdapter(cmd)
+                adapter.Fill(dt)
+                Return dt
             End If
         Catch ex As Exception
             Return Nothing
         Finally
-            If cmdPayslip.Connection IsNot Nothing Then cmdPayslip.Connection.Close()
-            cmdPayslip.Dispose()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
+            cmd.Dispose()
         End Try
         Return Nothing
     End Function
     Public Function selectOrderTaxes() As DataTable
-        Dim cmdPayslip As New MySqlCommand()
-        Dim dtPaySlip As New DataTable
+        Dim cmd As New MySqlCommand()
+        Dim dt As New DataTable
         Try
             If mycon.connect() Then
-                With cmdPayslip
+                With cmd
                     .Connection = mycon._cn
                     .CommandText = ("selectOrderTaxes")
                     .CommandType = CommandType.StoredProcedure
                     .Parameters.AddWithValue("pRequestID", RequestID)
                 End With
-                Dim adapterPayment As New MySqlDataAdapter(cmdPayslip)
-                adapterPayment.Fill(dtPaySlip)
-                Return dtPaySlip
+                Dim adapter As New MySqlDataAdapter(cmd)
+                adapter.Fill(dt)
+                Return dt
             End If
         Catch ex As Exception
             Return Nothing
         Finally
-            cmdPayslip.Parameters.Clear()
-            If cmdPayslip.Connection IsNot Nothing Then cmdPayslip.Connection.Close()
-            cmdPayslip.Dispose()
+            cmd.Parameters.Clear()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
+            cmd.Dispose()
         End Try
         Return Nothing
     End Function
@@ -270,11 +270,11 @@ Public Class UIRequests
             ' that report section gets no data.
             Dim RDSCompany As New ReportDataSource("dsFreight_dtCompanyDetails", companydetails())
             Dim REDS2 As New ReportDataSource("dsFreight_dtCurrency", currency())
-            Dim RDSPaySlipDetails As New ReportDataSource("dtProjectReport_dtPurchaseOrders", fillDT())
-            Dim RDSPaySlip As New ReportDataSource("dsProject_dtOrderDetails", fillDTDetails())
+            Dim RDSOrders As New ReportDataSource("dtProjectReport_dtPurchaseOrders", fillDT())
+            Dim RDSOrderDetails As New ReportDataSource("dsProject_dtOrderDetails", fillDTDetails())
             Dim RDSTaxes As New ReportDataSource("dsTaxes", selectOrderTaxes())
-            rptview.LocalReport.DataSources.Add(RDSPaySlipDetails) 'passing datasource into report
-            rptview.LocalReport.DataSources.Add(RDSPaySlip) 'passing datasource into report
+            rptview.LocalReport.DataSources.Add(RDSOrders) 'passing datasource into report
+            rptview.LocalReport.DataSources.Add(RDSOrderDetails) 'passing datasource into report
             rptview.LocalReport.DataSources.Add(RDSCompany) 'passing datasource into report
             rptview.LocalReport.DataSources.Add(REDS2) 'passing datasource into report
             rptview.LocalReport.DataSources.Add(RDSTaxes) 'passing datasource into report

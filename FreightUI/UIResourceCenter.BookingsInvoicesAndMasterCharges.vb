@@ -226,8 +226,8 @@ Partial Public Class UIResourceCenter
 
             lvBLList.SetObjects(dbArray)
 
-            Dim method As New loadsticombos
-            method.loadAllclients(cboConsignee)
+            Dim cbLoad As New loadsticombos
+            cbLoad.loadAllclients(cboConsignee)
 
             MainForm1.tsFormStatus.Text = "Ready"
 
@@ -246,7 +246,7 @@ Partial Public Class UIResourceCenter
 
             lvBLList.SetObjects(dbArray)
 
-            Dim method As New loadsticombos
+            Dim cbLoad As New loadsticombos
 
             MainForm1.tsFormStatus.Text = "Ready"
             btnEditHouse.Enabled = False
@@ -403,17 +403,17 @@ Partial Public Class UIResourceCenter
     End Sub
     Private Sub loadmastercharges()
         Try
-            Dim bankimport As New masterexpenses(0, 0, Nothing, Nothing, "", Nothing, "", Nothing, Nothing, Nothing, "", "", 0, Nothing)
+            Dim masterExp As New masterexpenses(0, 0, Nothing, Nothing, "", Nothing, "", Nothing, Nothing, Nothing, "", "", 0, Nothing)
             lvMasterCharges.Items.Clear()
             Dim shp As New shippingline(0, "", "", "", "", "", "", "", "", "", Nothing, 12, Nothing)
             If rbShippingline.Checked Then
                 ' "s" selects shipping-line expenses and "a" selects agent expenses. The same code
                 ' decides the vendor cast below.
-                bankimport.vendortype = "s"
+                masterExp.vendortype = "s"
             Else
-                bankimport.vendortype = "a"
+                masterExp.vendortype = "a"
             End If
-            Dim arinvcs As ArrayList = bankimport.selectmasterexpensesList1(masterID)
+            Dim arinvcs As ArrayList = masterExp.selectmasterexpensesList1(masterID)
             For Each a As masterexpenses In arinvcs
 
                 Dim lvitm As New ListViewItem(a.masterinvoicenumber.ToString)

@@ -83,8 +83,8 @@ Partial Public Class UIResourceCenter
         Try
             ' With several rows selected, the labels end up showing the last one. With none
             ' selected, nothing changes and "OK" is still returned.
-            For Each lvUsers As OceanMaster In lvBLList.SelectedObjects
-                Dim mstrs As OceanMaster = lvUsers
+            For Each selMaster As OceanMaster In lvBLList.SelectedObjects
+                Dim mstrs As OceanMaster = selMaster
                 With mstrs
                     lblMasterBillofLading.Text = .billoflading
                     masterID = .oceanmasterid

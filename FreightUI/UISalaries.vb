@@ -34,15 +34,15 @@ Public Class UISalaries
         totIncomeTax = 0
         totSSF = 0
 
-        Dim aCust As payrollprocesssalary = New payrollprocesssalary(0, Nothing, 0, Nothing, 0, 0, 0, 0, Nothing, 0, 0, Nothing, 0, 0, Nothing, 0, 0, 0, 0)
+        Dim salProcess As payrollprocesssalary = New payrollprocesssalary(0, Nothing, 0, Nothing, 0, 0, 0, 0, Nothing, 0, 0, Nothing, 0, 0, Nothing, 0, 0, 0, 0)
         Dim SQ As ArrayList
 
         Try
 
             ' Only the date part is passed, so the picker's time of day does not affect which
             ' salaries are selected.
-            aCust.salarydate = Me.dtpFrom.Value.Date
-            SQ = aCust.selectsalary()
+            salProcess.salarydate = Me.dtpFrom.Value.Date
+            SQ = salProcess.selectsalary()
             lvProcessedSalaries.SetObjects(SQ)
 
         Catch ex As Exception

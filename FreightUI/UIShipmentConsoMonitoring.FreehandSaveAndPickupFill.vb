@@ -276,9 +276,9 @@ Partial Public Class UIShipmentConsoMonitoring
     End Sub
     Private Sub loadPickUpPendingShipment()
         Try
-            Dim newportcall As New package
+            Dim newpackage As New package
             ' If loading fails, the list keeps its previous contents.
-            Dim LoadPickupItems As ArrayList = newportcall.selectPickupItems
+            Dim LoadPickupItems As ArrayList = newpackage.selectPickupItems
             lvPickUpPending1.SetObjects(LoadPickupItems)
         Catch ex As Exception
 
@@ -297,9 +297,9 @@ Partial Public Class UIShipmentConsoMonitoring
     ''' </summary>
     Private Sub fillPickup()
         Try
-            Dim newportcall As New trackingconsolidation
+            Dim newtrackingconsolidation As New trackingconsolidation
             lvPickup.Items.Clear()
-            Dim LoadItems As ArrayList = newportcall.selecttrackingPickUp(NorrarixID_PickUp)
+            Dim LoadItems As ArrayList = newtrackingconsolidation.selecttrackingPickUp(NorrarixID_PickUp)
             lvPickup.SetObjects(LoadItems)
 
             ' The details are loaded only when exactly one row comes back. With zero or several

@@ -357,12 +357,12 @@ Partial Public Class UIShipmentReadyForBilling
 
             ' Awaiting hands control back to the message loop before SelectedObjects is read.
             Await Threading.Tasks.Task.Delay(10)
-            For Each thing As package In lvClearingBilling.SelectedObjects
-                Dim work As package = thing
-                NorrarixID_Bill = thing.norrarix.norrarixid
-                OceaanMasterBL = thing.norrarix.oceanmaster.billoflading
-                dateDelivered = thing.norrarix.rel.datedelivered
-                work = Nothing
+            For Each pkg As package In lvClearingBilling.SelectedObjects
+                Dim selPkg As package = pkg
+                NorrarixID_Bill = pkg.norrarix.norrarixid
+                OceaanMasterBL = pkg.norrarix.oceanmaster.billoflading
+                dateDelivered = pkg.norrarix.rel.datedelivered
+                selPkg = Nothing
             Next
             Call fillRelease()
 
@@ -379,16 +379,16 @@ Partial Public Class UIShipmentReadyForBilling
 
             ' With several rows selected, the last one read sets the fields.
             Await Threading.Tasks.Task.Delay(10)
-            For Each thing As package In lvClearingBillingFilesReceived.SelectedObjects
-                Dim work As package = thing
-                NorrarixID_Bill = thing.norrarix.norrarixid
-                OceaanMasterBL = thing.norrarix.oceanmaster.billoflading
-                clientID = thing.norrarix.consignee.clientid
-                clientName = thing.norrarix.consignee.name
-                masterID = thing.norrarix.oceanmaster.oceanmasterid
-                dateDelivered = thing.norrarix.rel.datedelivered
+            For Each pkg As package In lvClearingBillingFilesReceived.SelectedObjects
+                Dim selPkg As package = pkg
+                NorrarixID_Bill = pkg.norrarix.norrarixid
+                OceaanMasterBL = pkg.norrarix.oceanmaster.billoflading
+                clientID = pkg.norrarix.consignee.clientid
+                clientName = pkg.norrarix.consignee.name
+                masterID = pkg.norrarix.oceanmaster.oceanmasterid
+                dateDelivered = pkg.norrarix.rel.datedelivered
 
-                Dim norrarixBill As LansaVex.trackingBLBill = thing.norrarix.Bil
+                Dim norrarixBill As LansaVex.trackingBLBill = pkg.norrarix.Bil
 
                 ' These assignments fire the TextChanged handlers. txtTotalInvoiceAmount can set
                 ' the status to "BILL COMPLETED". txtTaxableAmount and txtOtherInvAmount recompute
@@ -401,7 +401,7 @@ Partial Public Class UIShipmentReadyForBilling
                 txtOtherInvAmount.Text = norrarixBill.OtherCharges
 
                 norrarixBill = Nothing
-                work = Nothing
+                selPkg = Nothing
             Next
             Call fillReleaseFilesReceived()
 

@@ -39,16 +39,16 @@ Partial Public Class UIShipmentReadyForBilling
         ' The lookup runs only once more than four characters are typed; shorter text leaves every
         ' list as it was.
         If txtBL.TextLength > 4 Then
-            Dim test = Await pck.selectItemsReadyForBillingByBL(txtBL.Text)
+            Dim readyItems = Await pck.selectItemsReadyForBillingByBL(txtBL.Text)
 
 
             ' Results fill only the list on the page now selected; lists on the other pages keep
             ' their earlier contents.
-            If KryptonNavigator1.SelectedPage Is krPageClearingJobs Then lvClearingBilling.SetObjects(test)
-            If KryptonNavigator1.SelectedPage Is krPagePayments Then lvPaymentShipmentList.SetObjects(test)
-            If KryptonNavigator1.SelectedPage Is krPageFilesReceived Then lvClearingBillingFilesReceived.SetObjects(test)
-            If KryptonNavigator1.SelectedPage Is krPageBilled Then lvClearingBillingBilled.SetObjects(test)
-            If KryptonNavigator1.SelectedPage Is krPageDispatched Then lvClearingBillingDispatched.SetObjects(test)
+            If KryptonNavigator1.SelectedPage Is krPageClearingJobs Then lvClearingBilling.SetObjects(readyItems)
+            If KryptonNavigator1.SelectedPage Is krPagePayments Then lvPaymentShipmentList.SetObjects(readyItems)
+            If KryptonNavigator1.SelectedPage Is krPageFilesReceived Then lvClearingBillingFilesReceived.SetObjects(readyItems)
+            If KryptonNavigator1.SelectedPage Is krPageBilled Then lvClearingBillingBilled.SetObjects(readyItems)
+            If KryptonNavigator1.SelectedPage Is krPageDispatched Then lvClearingBillingDispatched.SetObjects(readyItems)
 
         End If
 

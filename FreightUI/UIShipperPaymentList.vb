@@ -2,9 +2,9 @@ Imports LansaVex
 Public Class UIShipperPaymentList
     Private Sub fill_Listview1(ByVal fromdate As Date, ByVal todate As Date)
         Dim count As Integer = 0
-        Dim shippingagentOld As New shipperpaymentmade(Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, "", Nothing, Nothing, Nothing, "", "")
+        Dim paymentmade As New shipperpaymentmade(Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, "", Nothing, Nothing, Nothing, "", "")
         lvPaymentList.Items.Clear()
-        Dim pyslst As ArrayList = shippingagentOld.selectPaymentList(fromdate, todate)
+        Dim pyslst As ArrayList = paymentmade.selectPaymentList(fromdate, todate)
         If pyslst Is Nothing OrElse pyslst.Count = 0 Then
             tsLblNumber.Text = count & " Records Found"
             Exit Sub

@@ -231,8 +231,8 @@ Public Class UIShippingDisbursementLedger
             ' TimeSpan(1) is one tick, not one day. Now.Date minus one tick is the last instant of
             ' the previous day, and the loaders use .Value.Date, so both pickers resolve to
             ' yesterday's date.
-            Dim asp As New TimeSpan(1)
-            sdate = Now.Date.Subtract(asp)
+            Dim oneTick As New TimeSpan(1)
+            sdate = Now.Date.Subtract(oneTick)
             dtpfrom.Value = sdate
             dtpto.Value = sdate
             btnReport.PerformClick()

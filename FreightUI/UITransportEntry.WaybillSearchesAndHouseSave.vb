@@ -7,14 +7,14 @@ Partial Public Class UITransportEntry
         Dim x As Integer = 0
         ' Only selectmasterbysailingdate is used from this instance. The date range and direction
         ' go in as arguments.
-        Dim sale As New OceanMaster(0, Nothing, "", Nothing, "", "", Nothing, Nothing, Nothing, Nothing, Nothing, 0.0, 0.0, Nothing, Nothing, "Expected", Nothing, Nothing, "", Nothing, Nothing, "", "", Nothing, "", Nothing, Nothing, Nothing, "", "", "", Nothing, "", "", 0, 0, 0, False, 0, 0, False, 0, 0, Nothing, False, Nothing, "", 7)
+        Dim master As New OceanMaster(0, Nothing, "", Nothing, "", "", Nothing, Nothing, Nothing, Nothing, Nothing, 0.0, 0.0, Nothing, Nothing, "Expected", Nothing, Nothing, "", Nothing, Nothing, "", "", Nothing, "", Nothing, Nothing, Nothing, "", "", "", Nothing, "", "", 0, 0, 0, False, 0, 0, False, 0, 0, Nothing, False, Nothing, "", 7)
         lvResults.Items.Clear()
         ' Any exception, including a failed query, ends the fill silently. Rows already added stay
         ' listed and the form keeps what was assigned so far.
         Try
-            Dim mysales = sale.selectmasterbysailingdate(mdate1, mdate2, direction)
+            Dim masters = master.selectmasterbysailingdate(mdate1, mdate2, direction)
             Dim listitem As ListViewItem
-            For Each rp As OceanMaster In mysales
+            For Each rp As OceanMaster In masters
                 listitem = New ListViewItem(rp.billoflading.ToString)
                 ' Column order fixes the SubItems indexes read below: 2 port of loading, 5 units,
                 ' 6 sailing date, 9 container, 12 port of discharge, 18 master id, 19 container

@@ -11,12 +11,12 @@ Public Class UITransportPaymentList
     Private Sub fill_Listview1(ByVal fromdate As Date, ByVal todate As Date)
         Try
             Dim currentitem As Integer = 0
-            Dim interestItems As ArrayList
-            Dim selectcompliance As New LansaVex.clientpaymentmade(Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, "", Nothing, Nothing, Nothing, "", "", Nothing, "", Nothing, "", Nothing, Nothing, "")
-            interestItems = selectcompliance.selectPaymentListTransport(fromdate, todate)
+            Dim payItems As ArrayList
+            Dim paymade As New LansaVex.clientpaymentmade(Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, "", Nothing, Nothing, Nothing, "", "", Nothing, "", Nothing, "", Nothing, Nothing, "")
+            payItems = paymade.selectPaymentListTransport(fromdate, todate)
             ' SetObjects replaces all rows. If the query fails, selectPaymentListTransport shows
             ' the error and returns Nothing, so SetObjects clears the rows.
-            Me.lvPayList.SetObjects(interestItems)
+            Me.lvPayList.SetObjects(payItems)
         Catch ex As Exception
             Me.lvPayList.ClearObjects()
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Payment List")

@@ -36,10 +36,10 @@ Public Class addcartype
         result = mycartype.selectcartype
         ' selectcartype has already shown its error when it returns Nothing.
         If result Is Nothing Then Exit Sub
-        For Each satff As LansaVex.cartype In result
+        For Each acartype As LansaVex.cartype In result
             ' The single column header shows only the name. The id travels as a hidden sub-item.
-            Dim myItem As New ListViewItem(satff.name.ToString, 173)
-            myItem.SubItems.Add(satff.cartypeid.ToString)
+            Dim myItem As New ListViewItem(acartype.name.ToString, 173)
+            myItem.SubItems.Add(acartype.cartypeid.ToString)
             lvResults.Items.Add(myItem)
             totalRows += 1
         Next
@@ -59,11 +59,11 @@ Public Class addcartype
             Exit Sub
         End If
         ErrorProvider1.SetError(txtCarType, "")
-        Dim sataff_type As New LansaVex.cartype(0, "")
+        Dim edit_cartype As New LansaVex.cartype(0, "")
         Dim mycartypeid As Integer = CInt(lblId.Text)
-        sataff_type.cartypeid = mycartypeid
-        sataff_type.name = txtCarType.Text
-        If sataff_type.editcartype = True Then
+        edit_cartype.cartypeid = mycartypeid
+        edit_cartype.name = txtCarType.Text
+        If edit_cartype.editcartype = True Then
             lblSaveResults.Text = "Update Successful"
         Else
             lblSaveResults.Text = "Update Unsuccessful"

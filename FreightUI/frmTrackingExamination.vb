@@ -8,8 +8,8 @@ Public Class frmTrackingExamination
         Try
             ' bol, ohid and omid are set only by lvExam_Click. Both buttons start disabled, so a
             ' row is clicked before either opens.
-            Dim IpColls As New HouseTracking(bol, ohid, omid, "EXAM")
-            IpColls.Show(MainForm1)
+            Dim tracking As New HouseTracking(bol, ohid, omid, "EXAM")
+            tracking.Show(MainForm1)
 
         Catch ex As Exception
             MessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -19,8 +19,8 @@ Public Class frmTrackingExamination
 
     Private Sub tsRelease_Click(sender As Object, e As EventArgs) Handles tsDelivery.Click
         Try
-            Dim IpColls As New HouseTracking(bol, ohid, omid, "DEL")
-            IpColls.Show(MainForm1)
+            Dim tracking As New HouseTracking(bol, ohid, omid, "DEL")
+            tracking.Show(MainForm1)
 
         Catch ex As Exception
             MessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)

@@ -31,11 +31,11 @@ Partial Public Class loadsticombos
 
 
     Async Function loadcontainertypes1(ByVal cbo As StiComboBox) As Threading.Tasks.Task
-            Dim locationObj As New containertype
-            Dim locationList As List(Of containertype)
+            Dim containertypeObj As New containertype
+            Dim containertypeList As List(Of containertype)
 
-            locationList = Await locationObj.selectcontainertypeAsync
-            UpdateComboBox(cbo, locationList, "container", "containertypeid")
+            containertypeList = Await containertypeObj.selectcontainertypeAsync
+            UpdateComboBox(cbo, containertypeList, "container", "containertypeid")
 
     End Function
 

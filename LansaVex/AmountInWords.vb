@@ -121,8 +121,8 @@ Public Class AmountInWords
         'These hold the trillions, billions, millions, thousands values
         Dim divider(4) As Decimal
         Dim divWord(4) As String
-        Dim sray As Integer
-        Dim veryF As String = ""
+        Dim groupValue As Integer
+        Dim result As String = ""
 
         'Assign the divider values
         divWord(0) = "trillion"
@@ -144,17 +144,17 @@ Public Class AmountInWords
             If num >= divider(i) Then
                 ' Int truncates first, because CInt alone would round, and 1999 / 1000 would give
                 ' 2 thousands instead of 1.
-                sray = CInt(Int(num / divider(i)))
+                groupValue = CInt(Int(num / divider(i)))
 
-                If Len(veryF) > 0 Then veryF &= ", "
-                veryF &= Words_1_999(sray) & " " & divWord(i)
+                If Len(result) > 0 Then result &= ", "
+                result &= Words_1_999(groupValue) & " " & divWord(i)
 
                 ' Taking off the spelled group leaves the remainder for the next, smaller divider.
-                num -= (sray * divider(i))
+                num -= (groupValue * divider(i))
             End If
         Next
 
-        outcome = Trim(veryF)
+        outcome = Trim(result)
 
         Return outcome
     End Function
@@ -165,12 +165,12 @@ Public Class AmountInWords
     ''' cents".
     ''' </summary>
     Public Function Words_Money(ByVal num As Decimal, ByVal curr As String) As String
-        Dim mycents As Decimal, thousands As Integer
+        Dim dollars As Decimal, thousands As Integer
         Dim strDollar As String, strCents As String, Results As String = ""
 
         If curr = "GHc" Or curr = "GH¢" Then
-            mycents = Int(num)
-            strDollar = Words_1_all(mycents)
+            dollars = Int(num)
+            strDollar = Words_1_all(dollars)
             If Len(strDollar) = 0 Then strDollar = "zero"
             ' Only a whole part of exactly "one" takes the singular, so 21 still gives "twenty one
             ' dollars".
@@ -186,7 +186,7 @@ Public Class AmountInWords
 
             ' Putting a Decimal into an Integer rounds half to even, so a fraction beyond two
             ' places is rounded, and 0.505 becomes 50.
-            thousands = (num - mycents) * 100.0
+            thousands = (num - dollars) * 100.0
             strCents = Words_1_all(thousands)
 
             If Len(strCents) = 0 Then
@@ -214,8 +214,8 @@ Public Class AmountInWords
 
         ElseIf curr = "$" Then
 
-            mycents = Int(num)
-            strDollar = Words_1_all(mycents)
+            dollars = Int(num)
+            strDollar = Words_1_all(dollars)
             If Len(strDollar) = 0 Then strDollar = "zero"
             If strDollar = "one" Then
                 strDollar &= " dollar"
@@ -227,7 +227,7 @@ Public Class AmountInWords
                 End If
             End If
 
-            thousands = (num - mycents) * 100.0
+            thousands = (num - dollars) * 100.0
             strCents = Words_1_all(thousands)
 
             If Len(strCents) = 0 Then
@@ -254,8 +254,8 @@ Public Class AmountInWords
 
         ElseIf curr = "£" Then
 
-            mycents = Int(num)
-            strDollar = Words_1_all(mycents)
+            dollars = Int(num)
+            strDollar = Words_1_all(dollars)
             If Len(strDollar) = 0 Then strDollar = "zero"
             If strDollar = "one" Then
                 strDollar &= " pounds sterling"
@@ -267,7 +267,7 @@ Public Class AmountInWords
                 End If
             End If
 
-            thousands = (num - mycents) * 100.0
+            thousands = (num - dollars) * 100.0
             strCents = Words_1_all(thousands)
 
             If Len(strCents) = 0 Then
@@ -302,10 +302,10 @@ Public Class AmountInWords
     ''' Same split as above but with no unit words, so 12.50 gives "twelve and fifty".
     ''' </summary>
     Public Function Words_Money(ByVal num As Decimal) As String
-        Dim mycents As Decimal, thousands As Integer
+        Dim dollars As Decimal, thousands As Integer
         Dim strDollar As String, strCents As String, Results As String
-        mycents = Int(num)
-        strDollar = Words_1_all(mycents)
+        dollars = Int(num)
+        strDollar = Words_1_all(dollars)
         If Len(strDollar) = 0 Then
             strDollar = "zero"
         End If
@@ -320,7 +320,7 @@ Public Class AmountInWords
             End If
         End If
 
-        thousands = (num - mycents) * 100.0
+        thousands = (num - dollars) * 100.0
         strCents = Words_1_all(thousands)
 
         If Len(strCents) = 0 Then

@@ -75,8 +75,8 @@ Public Class ChargeSubCategory
             If connect() Then
                 With cmd
                     .Connection = _cn
-                    Dim bID As String
-                    bID = ""
+                    Dim wordSep As String
+                    wordSep = ""
                     Dim j As String
                     j = ""
                     Dim stCon As String
@@ -91,7 +91,7 @@ Public Class ChargeSubCategory
                     ' like @word0) or (ChargeSubCategoryname like @word1 or ChargeCategoryname
                     ' like @word1)).
                     For Each word As String In If(sql.Trim() = "", {""}, sql.Split({" "c}, StringSplitOptions.RemoveEmptyEntries))
-                        stCon += bID
+                        stCon += wordSep
                         j = ""
                         For Each item As String In searchList
                             stCon += j
@@ -103,7 +103,7 @@ Public Class ChargeSubCategory
                         ' row.
                         .Parameters.AddWithValue("@word" & n, "%" & word & "%")
                         n += 1
-                        bID = ") or ("
+                        wordSep = ") or ("
                     Next
 
                     ' The outer double brackets close the first and last word groups, which the

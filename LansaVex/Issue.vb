@@ -141,13 +141,13 @@ Public Class Issue
                         ' Resolve and Personal are not passed here, so every Issue in this list
                         ' has both False whatever the row holds. The job carries only its id,
                         ' house bill of lading and job description.
-                        Dim retrievenorrarix As New Issue(data("Issueid"), data("Issuedate"), data("IssueDetail"), New User(data("Userid"), data("fullname")),
+                        Dim retrieveissue As New Issue(data("Issueid"), data("Issuedate"), data("IssueDetail"), New User(data("Userid"), data("fullname")),
                                                            New issuetype(data("IssueTypeID"), data("IssueType")),
                                                            New norrarix(data("norrarixID"), Nothing, , Nothing, data("HouseBilloflading"), , , , , , , , , , , , , , , , , data("JobDescription")),
                                                            New priority(data("PriorityID"), data("PriorityName")),
                                                            New employee(data("OpendByID"), data("OpenedByName"), , , , , , , , data("OpenedByLName")),
                                                            New employee(data("ClosedByID"), data("ClosedByName"), , , , , , , , data("ClosedByLName")), data("ClosedDate"))
-                        norrarix.Add(retrievenorrarix)
+                        norrarix.Add(retrieveissue)
                     End While
                     data.Close()
                     Return norrarix
@@ -244,14 +244,14 @@ Public Class Issue
 
                         ' Only this query fills the opener's department and the job's client,
                         ' direction and job type. Resolve is skipped, so it stays False.
-                        Dim retrievenorrarix As New Issue(data("Issueid"), data("Issuedate"), data("IssueDetail"),
+                        Dim retrieveissue As New Issue(data("Issueid"), data("Issuedate"), data("IssueDetail"),
                                                             New User(data("Userid"), data("fullname")),
                                                            New issuetype(data("IssueTypeID"), data("IssueType")), New norrarix(data("norrarixID"), New client(Nothing, data("ClientName")), , New OceanMaster(, , , , , , , , , , , , , , , , , , , , , data("Direction"), , , , , , , , data("JobType")), data("Housebilloflading")),
                                                            New priority(data("PriorityID"), data("PriorityName")),
                                                            New employee(data("OpenedByID"), data("OpenedByName"), , , , , , New dept(data("deptid")), , , data("OpenedByLName")),
                                                            New employee(data("ClosedByID"), data("ClosedByName"), , , , , , , , data("ClosedByLName")),
                                                            data("ClosedDate"), , data("Personal"))
-                        norrarix.Add(retrievenorrarix)
+                        norrarix.Add(retrieveissue)
                     End While
                     data.Close()
                     Return norrarix
@@ -283,13 +283,13 @@ Public Class Issue
                     Dim norrarix As ArrayList = New ArrayList
                     While data.Read
 
-                        Dim retrievenorrarix As New Issue(data("Issueid"), data("Issuedate"), data("IssueDetail"),
+                        Dim retrieveissue As New Issue(data("Issueid"), data("Issuedate"), data("IssueDetail"),
                                                             New User(data("Userid"), data("fullname")),
                                                            New issuetype(data("IssueTypeID"), data("IssueType")), New norrarix(data("norrarixID"), New client(Nothing, data("ClientName")), , New OceanMaster(, , , , , , , , , , , , , , , , , , , , , data("Direction"), , , , , , , , data("JobType")), data("Housebilloflading")),
                                                            New priority(data("PriorityID"), data("PriorityName")),
                                                            New employee(data("OpenedByID"), data("OpenedByName"), , , , , , , , data("OpenedByLName")),
                                                            New employee(data("ClosedByID"), data("ClosedByName"), , , , , , , , data("ClosedByLName")), data("ClosedDate"), , data("Personal"))
-                        norrarix.Add(retrievenorrarix)
+                        norrarix.Add(retrieveissue)
                     End While
                     data.Close()
                     Return norrarix
@@ -321,12 +321,12 @@ Public Class Issue
                     Dim personal As ArrayList = New ArrayList
                     While data.Read
 
-                        Dim retrievenorrarix As New Issue(data("Issueid"), data("Issuedate"), data("IssueDetail"), New User(data("Userid"), data("fullname")),
+                        Dim retrieveissue As New Issue(data("Issueid"), data("Issuedate"), data("IssueDetail"), New User(data("Userid"), data("fullname")),
                                                            New issuetype(data("IssueTypeID"), data("IssueType")), New norrarix(data("norrarixID"), New client(Nothing, data("ClientName")), , Nothing, data("Housebilloflading")),
                                                            New priority(data("PriorityID"), data("PriorityName")),
                                                            New employee(data("OpenedByID"), data("OpenedByName"), , , , , , , , data("OpenedByLName")),
                                                            New employee(data("ClosedByID"), data("ClosedByName"), , , , , , , , data("ClosedByLName")), data("ClosedDate"), , data("Personal"))
-                        personal.Add(retrievenorrarix)
+                        personal.Add(retrieveissue)
                     End While
                     data.Close()
                     Return personal

@@ -23,7 +23,7 @@ Partial Public Class OceanMaster
                         Dim clause As String = ""
                         Dim orclause As String = ""
 
-                        Dim no As String = ""
+                        Dim sqlText As String = ""
                         Dim par As String() = {"BookingNumber", "BillOfLading"}
                         Dim pn As Integer = 0
                         ' Each word becomes its own bracketed group, and the groups are joined
@@ -32,14 +32,14 @@ Partial Public Class OceanMaster
                         ' (BookingNumber like @p1 or BillOfLading like @p1)".
                         For Each tx As String In If(sql.Trim() = "", {""}, sql.Split({" "c}, StringSplitOptions.RemoveEmptyEntries))
 
-                            no &= clause
+                            sqlText &= clause
                             orclause = ""
                             ' The word is wrapped as "%word%" and bound as a parameter, so it
                             ' matches anywhere in the column. An empty word, kept only for a blank
                             ' input, binds "%%", which matches every non-null value.
                             .Parameters.AddWithValue("@p" & pn, "%" & tx & "%")
                             For Each s As String In par
-                                no &= orclause & s & " like @p" & pn
+                                sqlText &= orclause & s & " like @p" & pn
                                 orclause = " or "
                             Next
                             pn += 1
@@ -47,9 +47,9 @@ Partial Public Class OceanMaster
                         Next
                         ' The outer brackets keep the whole OR chain under the direction filter,
                         ' so no word can match rows of the other direction.
-                        no = "select * from vwclientshipmentall where direction = @dir and ((" & no & "))"
+                        sqlText = "select * from vwclientshipmentall where direction = @dir and ((" & sqlText & "))"
                         .Parameters.AddWithValue("@dir", dir)
-                        .CommandText = no
+                        .CommandText = sqlText
                         .CommandType = CommandType.Text
                         Dim lst As New ArrayList
                         Dim _read As MySqlDataReader = .ExecuteReader
@@ -90,18 +90,18 @@ Partial Public Class OceanMaster
                         Dim clause As String = ""
                         Dim orclause As String = ""
 
-                        Dim no As String = ""
+                        Dim sqlText As String = ""
                         ' BookingNumber is qualified with oc so the condition names the
                         ' oceanmasters column in this multi-table query.
                         Dim par As String() = {"ETA", "oc.BookingNumber", "BillOfLading", "SailingDate", "voyage", "sealnumber", "VesselName", "ContainerNumber"}
                         Dim pn As Integer = 0
                         For Each tx As String In If(sql.Trim() = "", {""}, sql.Split({" "c}, StringSplitOptions.RemoveEmptyEntries))
 
-                            no &= clause
+                            sqlText &= clause
                             orclause = ""
                             .Parameters.AddWithValue("@p" & pn, "%" & tx & "%")
                             For Each s As String In par
-                                no &= orclause & s & " like @p" & pn
+                                sqlText &= orclause & s & " like @p" & pn
                                 orclause = " or "
                             Next
                             pn += 1
@@ -112,8 +112,8 @@ Partial Public Class OceanMaster
                         ' against dischargeport. The comma joins act as inner joins, so a shipment
                         ' with no matching line, vessel, terminal, agent, port or user row is left
                         ' out.
-                        no = "select *, shipsag.shippingagentid as destshipsagid, shipsag.shippingagentname as destshipsagname, pd.portname as dischargeport, pl.portname as loadingport, fa.shippingagentid as fagentid, fa.shippingagentname as fshippingagentname, fa.shippingagentaddress as fshippingagentaddress, fa.shippingagentcity as fshippingagentcity, fa.shippingagentphone as fshippingagentphone, sag.shippingagentid as dagentid, sag.shippingagentname as dshippingagentname from oceanmasters oc, shippinglines sh, vessels v, terminals t, shippingagents fa, shippingagents sag, shippingagents shipsag, ports pl, ports pd, users u where oc.shippinglineid = sh.shippinglineid and v.vesselid = oc.vesselid and t.terminalid = oc.loadingterminalid and fa.shippingagentid = oc.forwardingagentid and sag.shippingagentid = oc.destinationagentid and shipsag.shippingagentid = oc.destshipsagentid and pl.portid = oc.portofloadingid and pd.portid = oc.portofdischargeid and u.userid = oc.userid and ((" & no & "))"
-                        .CommandText = no
+                        sqlText = "select *, shipsag.shippingagentid as destshipsagid, shipsag.shippingagentname as destshipsagname, pd.portname as dischargeport, pl.portname as loadingport, fa.shippingagentid as fagentid, fa.shippingagentname as fshippingagentname, fa.shippingagentaddress as fshippingagentaddress, fa.shippingagentcity as fshippingagentcity, fa.shippingagentphone as fshippingagentphone, sag.shippingagentid as dagentid, sag.shippingagentname as dshippingagentname from oceanmasters oc, shippinglines sh, vessels v, terminals t, shippingagents fa, shippingagents sag, shippingagents shipsag, ports pl, ports pd, users u where oc.shippinglineid = sh.shippinglineid and v.vesselid = oc.vesselid and t.terminalid = oc.loadingterminalid and fa.shippingagentid = oc.forwardingagentid and sag.shippingagentid = oc.destinationagentid and shipsag.shippingagentid = oc.destshipsagentid and pl.portid = oc.portofloadingid and pd.portid = oc.portofdischargeid and u.userid = oc.userid and ((" & sqlText & "))"
+                        .CommandText = sqlText
                         .CommandType = CommandType.Text
                         Dim lst As New ArrayList
                         Dim _read As MySqlDataReader = .ExecuteReader
@@ -154,16 +154,16 @@ Partial Public Class OceanMaster
                     Dim clause As String = ""
                     Dim orclause As String = ""
 
-                    Dim no As String = ""
+                    Dim sqlText As String = ""
                     Dim par As String() = {"productdestshipsagentid"}
                     Dim pn As Integer = 0
                     For Each tx As String In If(sql.Trim() = "", {""}, sql.Split({" "c}, StringSplitOptions.RemoveEmptyEntries))
 
-                        no &= clause
+                        sqlText &= clause
                         orclause = ""
                         .Parameters.AddWithValue("@p" & pn, "%" & tx & "%")
                         For Each s As String In par
-                            no &= orclause & s & " like @p" & pn
+                            sqlText &= orclause & s & " like @p" & pn
                             orclause = " or "
                         Next
                         pn += 1
@@ -171,8 +171,8 @@ Partial Public Class OceanMaster
                     Next
                     ' A shipment appears once for every linked productdestshipsagentid row that
                     ' matches.
-                    no = "select s.id AS id, s.OceanMasterId AS oceanmasterid, s.eta AS eta, s.noofunits AS noofunits, s.bookingnumber AS bookingnumber, s.sailingdate AS sailingdate, s.shippingline as shippingline from oceanmaster AS s, productdestshipsagentid AS p where s.id=p.oceanmasterid and ((" & no & "))"
-                    .CommandText = no
+                    sqlText = "select s.id AS id, s.OceanMasterId AS oceanmasterid, s.eta AS eta, s.noofunits AS noofunits, s.bookingnumber AS bookingnumber, s.sailingdate AS sailingdate, s.shippingline as shippingline from oceanmaster AS s, productdestshipsagentid AS p where s.id=p.oceanmasterid and ((" & sqlText & "))"
+                    .CommandText = sqlText
                     .CommandType = CommandType.Text
                     Dim lst As New ArrayList
                     Dim _read As MySqlDataReader = .ExecuteReader

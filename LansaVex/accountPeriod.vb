@@ -89,7 +89,7 @@ Imports System.Globalization
     ''' the procedure raises no error. An error is shown in a message box and gives False.
     ''' </summary>
     Public Function addAccountPeriod() As Boolean
-        Dim things As TextInfo = New CultureInfo("en-US", False).TextInfo()
+        Dim txtInfo As TextInfo = New CultureInfo("en-US", False).TextInfo()
         Dim cmd As New MySqlCommand
         Try
             If connect() Then
@@ -119,7 +119,7 @@ Imports System.Globalization
     ''' those EditAccountPeriod declares.
     ''' </summary>
     Public Function editAccountPeriod() As Boolean
-        Dim things As TextInfo = New CultureInfo("en-US", False).TextInfo()
+        Dim txtInfo As TextInfo = New CultureInfo("en-US", False).TextInfo()
         Dim cmd As New MySqlCommand
         Try
             If connect() Then

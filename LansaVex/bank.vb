@@ -306,8 +306,8 @@ Public Class bank
                     Dim arl As New ArrayList
                     Dim rd1 As MySqlDataReader = .ExecuteReader
                     While rd1.Read
-                        Dim saler As New bank(rd1("bankid"), rd1("bankname"), "", 0, Nothing, rd1("pAccountNo"))
-                        arl.Add(saler)
+                        Dim bk As New bank(rd1("bankid"), rd1("bankname"), "", 0, Nothing, rd1("pAccountNo"))
+                        arl.Add(bk)
                     End While
                     rd1.Close()
                     Return arl

@@ -205,14 +205,14 @@ Public Class contactperson
                     query = "select * from shippingagents where ((" & query & "))"
                     .CommandText = query
                     .CommandType = CommandType.Text
-                    Dim dtsus As New ArrayList
+                    Dim contacts As New ArrayList
                     Dim rd = .ExecuteReader
                     While rd.Read
                         Dim mcontact As New contactperson(CInt(rd("contactpersonid")), CStr(rd("contactname")), CStr(rd("contactposition")), CStr(rd("contactNumber")), New shippingagent(rd("shippingagentid")))
-                        dtsus.Add(mcontact)
+                        contacts.Add(mcontact)
                     End While
                     rd.Close()
-                    Return dtsus
+                    Return contacts
                 End With
             End If
         Catch ex As Exception

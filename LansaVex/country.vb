@@ -153,8 +153,8 @@ Public Class country
                     rd = .ExecuteReader
                     Dim ar As New ArrayList
                     While rd.Read
-                        Dim sup As New country(rd("countryid"), rd("name"), rd("code"))
-                        ar.Add(sup)
+                        Dim ctry As New country(rd("countryid"), rd("name"), rd("code"))
+                        ar.Add(ctry)
                     End While
                     rd.Close()
                     Return ar

@@ -336,7 +336,7 @@ Public Class creditnote
     ''' </summary>
     Public Function addclientinvoice() As creditnote
         Dim cmd As MySqlCommand = New MySqlCommand
-        Dim usefulclass As TextInfo = New CultureInfo("en-US", False).TextInfo
+        Dim txtInfo As TextInfo = New CultureInfo("en-US", False).TextInfo
         Try
             If connect() Then
                 With cmd
@@ -385,7 +385,7 @@ Public Class creditnote
     ''' </summary>
     Public Function addclientinvoiceTransport() As clientinvoice
         Dim cmd As MySqlCommand = New MySqlCommand
-        Dim usefulclass As TextInfo = New CultureInfo("en-US", False).TextInfo
+        Dim txtInfo As TextInfo = New CultureInfo("en-US", False).TextInfo
         Try
             If connect() Then
                 With cmd

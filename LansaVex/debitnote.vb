@@ -196,8 +196,8 @@ Public Class debitnote
                     Dim mylist As New ArrayList
                     Dim dr1 As MySqlDataReader = .ExecuteReader
                     While dr1.Read()
-                        Dim mship As New debitnote(dr1("debitnoteId"), Nothing, dr1("debitnoteamount"), Nothing, Nothing, Nothing, 0, 0)
-                        mylist.Add(mship)
+                        Dim dnote As New debitnote(dr1("debitnoteId"), Nothing, dr1("debitnoteamount"), Nothing, Nothing, Nothing, 0, 0)
+                        mylist.Add(dnote)
                     End While
                     ' The reader is closed here, before Finally closes the connection.
                     dr1.Close()
@@ -230,8 +230,8 @@ Public Class debitnote
                         ' Only the ids, client name, amount and date come from the row. The
                         ' client, invoice and user are placeholders with default fields, and the
                         ' invoice has id 0.
-                        Dim mship As New debitnote(dr1("debitnoteId"), New client(dr1("clientid"), dr1("clientname"), "", "", "", "", "", "", "", "", 0, 1, "", Nothing, "", 0, False, "", "", Nothing, 0), dr1("debitnoteamount"), New clientinvoice(0, 0, Nothing, Nothing, Nothing, "", Nothing, "", "", 0, 0, "", 0, 0, Nothing, Nothing, Nothing, Nothing, 0, Nothing, Nothing, 0, 0, Nothing, Nothing, 0, Nothing, "", 0, False, Nothing), New User(dr1("userid"), "", "", "", "", Nothing, "", True, True, True, True, True, True, False, False, False, False, False, False, False, False, False, False, False, False, False, False, False, False, False, False, True, True, False, True, True, False, False, False, False, False, False, False, False, False, False, False, False), dr1("debitnotedate"), 0, 0)
-                        mylist.Add(mship)
+                        Dim dnote As New debitnote(dr1("debitnoteId"), New client(dr1("clientid"), dr1("clientname"), "", "", "", "", "", "", "", "", 0, 1, "", Nothing, "", 0, False, "", "", Nothing, 0), dr1("debitnoteamount"), New clientinvoice(0, 0, Nothing, Nothing, Nothing, "", Nothing, "", "", 0, 0, "", 0, 0, Nothing, Nothing, Nothing, Nothing, 0, Nothing, Nothing, 0, 0, Nothing, Nothing, 0, Nothing, "", 0, False, Nothing), New User(dr1("userid"), "", "", "", "", Nothing, "", True, True, True, True, True, True, False, False, False, False, False, False, False, False, False, False, False, False, False, False, False, False, False, False, True, True, False, True, True, False, False, False, False, False, False, False, False, False, False, False, False), dr1("debitnotedate"), 0, 0)
+                        mylist.Add(dnote)
                     End While
                     dr1.Close()
                     Return mylist
@@ -261,8 +261,8 @@ Public Class debitnote
                     While dr.Read
                         ' Null columns are replaced with 0 so that no DBNull reaches the
                         ' constructor.
-                        Dim mship As New debitnote(IIf(dr("houseinvoices") Is DBNull.Value, 0, dr("houseinvoices")), Nothing, IIf(dr("debitnoteamount") Is DBNull.Value, 0, dr("debitnoteamount")), Nothing, Nothing, Nothing, 0, 0)
-                        mylist.Add(mship)
+                        Dim dnote As New debitnote(IIf(dr("houseinvoices") Is DBNull.Value, 0, dr("houseinvoices")), Nothing, IIf(dr("debitnoteamount") Is DBNull.Value, 0, dr("debitnoteamount")), Nothing, Nothing, Nothing, 0, 0)
+                        mylist.Add(dnote)
                     End While
                     dr.Close()
                     Return mylist
@@ -292,8 +292,8 @@ Public Class debitnote
                     Dim mylist As New ArrayList
                     While dr.Read
                         ' The row's invoiceId is stored in debitnoteid.
-                        Dim mship As New debitnote(dr("invoiceId"), Nothing, dr("debitnoteamount"), Nothing, Nothing, Nothing, 0, 0)
-                        mylist.Add(mship)
+                        Dim dnote As New debitnote(dr("invoiceId"), Nothing, dr("debitnoteamount"), Nothing, Nothing, Nothing, 0, 0)
+                        mylist.Add(dnote)
                     End While
                     dr.Close()
                     Return mylist
@@ -326,8 +326,8 @@ Public Class debitnote
                     ' Each row adds an empty placeholder, so only the Count of the list carries
                     ' meaning.
                     While dr.Read
-                        Dim mship As New debitnote(0, Nothing, 0, Nothing, Nothing, Nothing, 0, 0)
-                        mylist.Add(mship)
+                        Dim dnote As New debitnote(0, Nothing, 0, Nothing, Nothing, Nothing, 0, 0)
+                        mylist.Add(dnote)
                     End While
                     dr.Close()
                     Return mylist
@@ -355,8 +355,8 @@ Public Class debitnote
                     dr = .ExecuteReader
                     Dim mylist As New ArrayList
                     While dr.Read
-                        Dim mship As New debitnote(dr("debitnoteId"), Nothing, dr("amount"), Nothing, Nothing, Nothing, 0, 0)
-                        mylist.Add(mship)
+                        Dim dnote As New debitnote(dr("debitnoteId"), Nothing, dr("amount"), Nothing, Nothing, Nothing, 0, 0)
+                        mylist.Add(dnote)
                     End While
                     dr.Close()
                     Return mylist
@@ -518,8 +518,8 @@ Public Class debitnote
                     Dim dr As MySqlDataReader = .ExecuteReader
                     While dr.Read
                         ' Only the id is read from each row; every other field keeps its default.
-                        Dim mhse As New debitnote(dr("debitnoteid"), Nothing, 0, Nothing, Nothing, Nothing, 0, 0)
-                        mylist.Add(mhse)
+                        Dim dnote As New debitnote(dr("debitnoteid"), Nothing, 0, Nothing, Nothing, Nothing, 0, 0)
+                        mylist.Add(dnote)
                     End While
                     dr.Close()
                     Return mylist
@@ -549,8 +549,8 @@ Public Class debitnote
                     Dim dr As MySqlDataReader = .ExecuteReader
                     While dr.Read
                         ' The row's amount is passed as the third constructor argument.
-                        Dim mhse As New debitnote(dr("debitnoteId"), Nothing, dr("amount"), Nothing, Nothing, Nothing, 0, 0)
-                        mylist.Add(mhse)
+                        Dim dnote As New debitnote(dr("debitnoteId"), Nothing, dr("amount"), Nothing, Nothing, Nothing, 0, 0)
+                        mylist.Add(dnote)
                     End While
                     dr.Close()
                     Return mylist

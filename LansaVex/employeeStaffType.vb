@@ -68,29 +68,29 @@ Public Class employeeStaffType
             If connect() Then
                 With cmd
                     .Connection = _cn
-                    Dim strstring As String = ""
-                    Dim strtr As String = ""
+                    Dim wordSep As String = ""
+                    Dim columnSep As String = ""
                     Dim strings As String = ""
                     Dim paramIndex As Integer = 0
                     Dim dbfields() As String = {"employeeStaffType"}
                     Dim as1() As String = If(sql.Trim() = "", {""}, sql.Split({" "c}, StringSplitOptions.RemoveEmptyEntries))
-                    For Each ils As String In as1
+                    For Each word As String In as1
                         ' Empty before the first word, then ") or (" to close one word's group and
                         ' open the next.
-                        strings &= strstring
-                        strtr = ""
+                        strings &= wordSep
+                        columnSep = ""
                         For Each t As String In dbfields
                             ' Joins fields within one word's group. With a single field it stays
                             ' empty.
-                            strings &= strtr
+                            strings &= columnSep
                             strings &= t & " like @p" & paramIndex
                             ' Each word is a parameter, never concatenated into the SQL.
                             ' paramIndex keeps names unique across words and fields.
-                            .Parameters.AddWithValue("@p" & paramIndex, "%" & ils & "%")
+                            .Parameters.AddWithValue("@p" & paramIndex, "%" & word & "%")
                             paramIndex += 1
-                            strtr = " or "
+                            columnSep = " or "
                         Next
-                        strstring = ") or ("
+                        wordSep = ") or ("
                     Next
                     ' The outer parentheses close the first "(" group and the last ")" group.
                     strings = "select * from employeeStaffTypes where ((" & strings & "))"

@@ -135,7 +135,7 @@ Imports System.Globalization
     ''' after showing the error. The quantity is not sent by this overload.
     ''' </summary>
     Public Function addestimatedetail() As Boolean
-        Dim mat As TextInfo = New CultureInfo("en-US", False).TextInfo
+        Dim txtInfo As TextInfo = New CultureInfo("en-US", False).TextInfo
         Dim cmd As New MySqlCommand
 
         Try
@@ -178,7 +178,7 @@ Imports System.Globalization
     ''' the house id and this line's estimatedetailid.
     ''' </summary>
     Public Function addestimatedetail(Qty As Decimal, hs As Integer) As Boolean
-        Dim mat As TextInfo = New CultureInfo("en-US", False).TextInfo
+        Dim txtInfo As TextInfo = New CultureInfo("en-US", False).TextInfo
         Dim cmd As New MySqlCommand
 
         Try
@@ -221,7 +221,7 @@ Imports System.Globalization
     ''' tax table are not passed to the procedure.
     ''' </summary>
     Public Function editestimatedetail() As Boolean
-        Dim mat As TextInfo = New CultureInfo("en-US", False).TextInfo
+        Dim txtInfo As TextInfo = New CultureInfo("en-US", False).TextInfo
         Dim cmd As New MySqlCommand
 
         Try

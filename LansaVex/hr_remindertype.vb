@@ -80,7 +80,7 @@ Public Class hr_remindertype
             If connect() Then
                 With cmd
                     .Connection = _cn
-                    Dim instruction As String = ""
+                    Dim wordSep As String = ""
                     Dim orstmt As String = ""
                     Dim myselect As String = ""
                     Dim key() As String = {"name"}
@@ -90,7 +90,7 @@ Public Class hr_remindertype
                     ' Extra spaces are dropped. Only a blank search leaves an empty word, which
                     ' becomes %% and matches every non-null name.
                     For Each word As String In If(sql.Trim() = "", {""}, sql.Split({" "c}, StringSplitOptions.RemoveEmptyEntries))
-                        myselect &= instruction
+                        myselect &= wordSep
 
                         orstmt = ""
 
@@ -102,7 +102,7 @@ Public Class hr_remindertype
                             orstmt = " or "
                         Next
 
-                        instruction = ") or ("
+                        wordSep = ") or ("
                     Next
 
                     myselect = "select * from hr_remindertypes where ((" & myselect & "))"

@@ -87,17 +87,17 @@ Imports MySql.Data.MySqlClient
                     .CommandType = CommandType.Text
                     .CommandText = "select * from payrollincometaxrates"
                     Dim reader As MySqlDataReader = .ExecuteReader
-                    Dim jobtypes As ArrayList = New ArrayList()
+                    Dim rates As ArrayList = New ArrayList()
                     Dim aincometaxrate As incometaxrate
 
                     While reader.Read
                         ' A NULL salaryupto is read as 0, so a band without a ceiling shows 0. A
                         ' NULL incomepercent throws and the method returns Nothing.
                         aincometaxrate = New incometaxrate(reader("incometaxid"), IIf(reader("salaryupto") Is DBNull.Value, 0.0, reader("salaryupto")), reader("incomepercent"))
-                        jobtypes.Add(aincometaxrate)
+                        rates.Add(aincometaxrate)
                     End While
                     reader.Close()
-                    Return jobtypes
+                    Return rates
                 End With
             End If
         Catch ex As Exception

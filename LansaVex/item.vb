@@ -396,7 +396,7 @@ Public Class item
                 With lcmd
                     .Connection = _cn
 
-                    Dim selectsql As String = "", orwheresql As String = "", wheresql As String = ""
+                    Dim wordSep As String = "", orwheresql As String = "", wheresql As String = ""
                     Dim searchstring As String
                     Dim searcharray() As String
                     Dim columnlist() As String = {"description", "Name"}
@@ -405,7 +405,7 @@ Public Class item
                     ' Its pattern "%%" matches every row whose column is not null.
                     searcharray = If(sql.Trim() = "", {""}, sql.Split({" "c}, StringSplitOptions.RemoveEmptyEntries))
                     For Each searchstring In searcharray
-                        wheresql += selectsql
+                        wheresql += wordSep
                         orwheresql = ""
                         For Each kolom In columnlist
                             wheresql += orwheresql
@@ -416,7 +416,7 @@ Public Class item
                         paramIndex += 1
                         ' Closes one word's group and opens the next; the outer "((" and "))"
                         ' added below complete the first and last groups.
-                        selectsql = ") or ("
+                        wordSep = ") or ("
                     Next
                     wheresql = "select * from items " & "where ((" & wheresql & "))"
 

@@ -185,7 +185,7 @@ Imports System.Globalization
     End Sub
     Function addmasterexpenses() As masterexpenses
         Dim lcomm As New MySqlCommand
-        Dim ofy As TextInfo = New CultureInfo("en-US", False).TextInfo
+        Dim tInfo As TextInfo = New CultureInfo("en-US", False).TextInfo
         Try
             If connect() Then
                 With lcomm

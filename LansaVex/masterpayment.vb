@@ -172,9 +172,9 @@ Imports System.Globalization
                     Dim plist() As String = {"amountpaid", "paymentmode", "mastername"}
                     ' Extra spaces are dropped, so only a blank search adds a "%%" pattern.
                     ' That pattern matches every row where the column is not NULL.
-                    Dim statement() As String = If(sql.Trim() = "", {""}, sql.Split({" "c}, StringSplitOptions.RemoveEmptyEntries))
+                    Dim words() As String = If(sql.Trim() = "", {""}, sql.Split({" "c}, StringSplitOptions.RemoveEmptyEntries))
                     Dim paramIndex As Integer = 0
-                    For Each x As String In statement
+                    For Each x As String In words
                         strFind += orEnder
                         orBegger = ""
                         For Each y As String In plist
@@ -199,9 +199,9 @@ Imports System.Globalization
                     Dim dr = .ExecuteReader
                     While dr.Read
                         ' Only the id is filled in. Callers must load the other fields separately.
-                        Dim imasterexpenses As New masterpayment(CInt(dr("masterpaymentid")), 0, 0, 0, Nothing, Nothing, "", Nothing, Nothing)
+                        Dim ipayment As New masterpayment(CInt(dr("masterpaymentid")), 0, 0, 0, Nothing, Nothing, "", Nothing, Nothing)
 
-                        pl.Add(imasterexpenses)
+                        pl.Add(ipayment)
                     End While
                     dr.Close()
                     Return pl

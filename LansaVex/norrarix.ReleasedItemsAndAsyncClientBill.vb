@@ -102,7 +102,7 @@ Partial Public Class norrarix
                                     ' A NULL weight or volume becomes 0. Other columns go through
                                     ' CInt or CStr, so a NULL there throws, and the whole list is
                                     ' dropped in the Catch.
-                                    Dim billclad As New norrarix(CInt(rd("norrarixid")),
+                                    Dim hse As New norrarix(CInt(rd("norrarixid")),
                                      New client(CInt(rd("clientid")),
                                                 CStr(rd("clientname")), "", "", "", "", "", "", "", "", 0, 1, "", Nothing, "", 0, False, "", "", Nothing, 0),
                                      CStr(rd("notify")),
@@ -115,7 +115,7 @@ Partial Public Class norrarix
                                         New User(CInt(rd("userid")), "", "", "", "", Nothing, "", True, True, True, True, True, True, False, False, False, False, False, False, False, False, False, False, False, False, False, False, False, False, False, False, True, True, False, True, True, False, False, False, False, False, False, False, False, False, False, False, False),
                                         Nothing, False, False, "", Nothing, Nothing, Nothing, Nothing, Nothing, True, Nothing, "", Nothing)
 
-                                    selectClientBill.Add(billclad)
+                                    selectClientBill.Add(hse)
 
                                 End While
                             End Using

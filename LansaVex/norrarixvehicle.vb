@@ -277,8 +277,8 @@ Public Class norrarixvehicle
                     While dr.Read
                         ' Only the first nine columns are read. Package, House and the money
                         ' fields keep their defaults.
-                        Dim model As New norrarixvehicle(dr("norrarixvehicleid"), New item(dr("Itemid")), dr("ChasisNumber"), dr("CylinderCapacity"), dr("Condition"), dr("VehicleType"), dr("VehicleName"), dr("YearOfManufacture"), dr("Model"))
-                        array.Add(model)
+                        Dim vehicle As New norrarixvehicle(dr("norrarixvehicleid"), New item(dr("Itemid")), dr("ChasisNumber"), dr("CylinderCapacity"), dr("Condition"), dr("VehicleType"), dr("VehicleName"), dr("YearOfManufacture"), dr("Model"))
+                        array.Add(vehicle)
                     End While
                     dr.Close()
                     Return array
@@ -312,8 +312,8 @@ Public Class norrarixvehicle
                     Dim array As New ArrayList
 
                     While dr.Read
-                        Dim model As New norrarixvehicle(dr("norrarixvehicleid"), New item(dr("Itemid")), dr("ChasisNumber"), dr("CylinderCapacity"), dr("Condition"), dr("VehicleType"), dr("VehicleName"), dr("YearOfManufacture"), dr("Model"))
-                        array.Add(model)
+                        Dim vehicle As New norrarixvehicle(dr("norrarixvehicleid"), New item(dr("Itemid")), dr("ChasisNumber"), dr("CylinderCapacity"), dr("Condition"), dr("VehicleType"), dr("VehicleName"), dr("YearOfManufacture"), dr("Model"))
+                        array.Add(vehicle)
 
                     End While
                     dr.Close()
@@ -348,8 +348,8 @@ Public Class norrarixvehicle
                     While dr.Read
                         ' DutyCurrency and CurrencyRate are not read from the row; they come back
                         ' as "" and 0.
-                        Dim model As New norrarixvehicle(dr("norrarixvehicleid"), New item(dr("Itemid")), dr("ChasisNumber"), dr("CylinderCapacity"), dr("Condition"), dr("VehicleType"), dr("VehicleName"), dr("YearOfManufacture"), dr("Model"), New package(dr("PackageID")), New norrarix(dr("HouseID")), dr("AssessedFOB"), dr("DutyAmount"), "", 0, dr("VehicleDescription"))
-                        array.Add(model)
+                        Dim vehicle As New norrarixvehicle(dr("norrarixvehicleid"), New item(dr("Itemid")), dr("ChasisNumber"), dr("CylinderCapacity"), dr("Condition"), dr("VehicleType"), dr("VehicleName"), dr("YearOfManufacture"), dr("Model"), New package(dr("PackageID")), New norrarix(dr("HouseID")), dr("AssessedFOB"), dr("DutyAmount"), "", 0, dr("VehicleDescription"))
+                        array.Add(vehicle)
                     End While
                     dr.Close()
                     Return array
@@ -451,8 +451,8 @@ Public Class norrarixvehicle
                     While dr.Read
                         ' Unlike the other readers, this one builds the item with its package and
                         ' category.
-                        Dim model As New norrarixvehicle(dr("norrarixvehicleid"), New item(dr("Itemid"), , , , New package(dr("PackageId")), , dr("ItemCategory")), dr("ChasisNumber"), dr("CylinderCapacity"), dr("Condition"), dr("VehicleType"), dr("VehicleName"), dr("YearOfManufacture"), dr("Model"))
-                        array.Add(model)
+                        Dim vehicle As New norrarixvehicle(dr("norrarixvehicleid"), New item(dr("Itemid"), , , , New package(dr("PackageId")), , dr("ItemCategory")), dr("ChasisNumber"), dr("CylinderCapacity"), dr("Condition"), dr("VehicleType"), dr("VehicleName"), dr("YearOfManufacture"), dr("Model"))
+                        array.Add(vehicle)
 
                     End While
                     dr.Close()

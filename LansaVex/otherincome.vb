@@ -212,7 +212,7 @@ Public Class otherincome
     ''' </summary>
     Public Function addOtherIncome() As Boolean
         Dim cmd As New MySqlCommand
-        Dim momoInfo As TextInfo = New CultureInfo("en-US", False).TextInfo
+        Dim txtInfo As TextInfo = New CultureInfo("en-US", False).TextInfo
         Try
             If connect() Then
                 With cmd
@@ -250,7 +250,7 @@ Public Class otherincome
     ''' </summary>
     Public Function addotherincomepayment1(bankid As Short, DrAccID As Integer, DrAccItemID As Integer, DraccType As String, DraccName As String) As Boolean
         Dim cmd As New MySqlCommand
-        Dim momoInfo As TextInfo = New CultureInfo("en-US", False).TextInfo
+        Dim txtInfo As TextInfo = New CultureInfo("en-US", False).TextInfo
         Try
             If connect() Then
                 With cmd
@@ -293,7 +293,7 @@ Public Class otherincome
     End Function
 
     Public Function changeInvoicecontainerNo1() As Boolean
-        Dim momoInfo As TextInfo = New CultureInfo("en-US", False).TextInfo
+        Dim txtInfo As TextInfo = New CultureInfo("en-US", False).TextInfo
         Dim cmd As New MySqlCommand
         Try
             If connect() Then

@@ -134,8 +134,8 @@ Imports System.Net.Mail
                     lreader = .ExecuteReader
                     Dim hold As New ArrayList
                     Do While lreader.Read
-                        Dim empx As New priority(CInt(lreader("priorityid")), lreader("priorityname"))
-                        hold.Add(empx)
+                        Dim priorityx As New priority(CInt(lreader("priorityid")), lreader("priorityname"))
+                        hold.Add(priorityx)
                     Loop
                     lreader.Close()
                     Return hold

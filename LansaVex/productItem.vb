@@ -466,16 +466,16 @@ Public Class productItem
                     Dim com As String = ""
 
 
-                    Dim fix() As String = {"chargename", "chargetype"}
+                    Dim fields() As String = {"chargename", "chargetype"}
                     ' Repeated spaces give no empty words. Only an empty input gives one empty
                     ' word, which becomes the pattern "%%" and matches every row whose field is
                     ' not NULL.
-                    Dim depart = If(sql.Trim() = "", {""}, sql.Split({" "c}, StringSplitOptions.RemoveEmptyEntries))
+                    Dim words = If(sql.Trim() = "", {""}, sql.Split({" "c}, StringSplitOptions.RemoveEmptyEntries))
                     Dim n As Integer = 0
-                    For Each enter_search In depart
+                    For Each enter_search In words
                         WHERE &= com
                         where1 = ""
-                        For Each fld In fix
+                        For Each fld In fields
                             WHERE &= where1
 
                             WHERE &= fld & " like @s" & n

@@ -376,7 +376,7 @@ Imports MySql.Data.MySqlClient
                     .Connection = _cn
                     Dim combiner As String = ""
                     Dim orCOmbiner As String = ""
-                    Dim Constant As String = ""
+                    Dim sqlText As String = ""
                     ' Each name here is inserted verbatim into the SQL and must be a column of
                     ' registerschools.
                     Dim fields = New String() {"registerschool", "jobNumber", "projecttitle"} 'edit this list of fields as needed
@@ -388,7 +388,7 @@ Imports MySql.Data.MySqlClient
                     ' @w0) or (registerschool like @w1 or jobNumber like @w1 or projecttitle like
                     ' @w1)), with @w0 = "%abc%" and @w1 = "%12%".
                     For Each myStr In If(sql.Trim() = "", {""}, sql.Split({" "c}, StringSplitOptions.RemoveEmptyEntries))
-                        Constant += combiner
+                        sqlText += combiner
                         orCOmbiner = ""
                         ' The search words only ever reach the SQL as parameters. Only the fixed
                         ' field names are placed in the text. Extra spaces are dropped, and only an
@@ -396,14 +396,14 @@ Imports MySql.Data.MySqlClient
                         ' a non-null field.
                         .Parameters.AddWithValue("@w" & wordIndex, "%" & myStr & "%")
                         For Each f As String In fields
-                            Constant += orCOmbiner & f & " like @w" & wordIndex
+                            sqlText += orCOmbiner & f & " like @w" & wordIndex
                             orCOmbiner = " or "
                         Next
                         combiner = ") or ("
                         wordIndex += 1
                     Next
-                    Constant = "select * from registerschools where ((" & Constant & "))"
-                    .CommandText = Constant
+                    sqlText = "select * from registerschools where ((" & sqlText & "))"
+                    .CommandText = sqlText
                     .CommandType = CommandType.Text
                     Dim mList = New ArrayList
                     Dim dr As MySqlDataReader = .ExecuteReader

@@ -226,7 +226,7 @@ Public Class reminder
 
     Public Async Function selectreminder(ByVal preminderid As Integer) As Task(Of ArrayList)
         Dim myCommand As New MySqlCommand
-        Dim myreminder As MySqlDataReader
+        Dim myReader As MySqlDataReader
         Try
             If connect() Then
                 With myCommand
@@ -235,14 +235,14 @@ Public Class reminder
                     .CommandText = "selectreminder"
                     ' The value is passed to the procedure under the name preminderStatusid.
                     .Parameters.AddWithValue("preminderStatusid", preminderid)
-                    myreminder = Await .ExecuteReaderAsync
+                    myReader = Await .ExecuteReaderAsync
                     Dim myArray As New ArrayList
                     Dim reminder As reminder
-                    While myreminder.Read
-                        reminder = New reminder(myreminder.Item("reminderid"), IIf(myreminder.Item("reminderDetails") Is System.DBNull.Value, "", myreminder.Item("reminderDetails")), myreminder.Item("reminderStatus"), myreminder.Item("reminderDate"), IIf(myreminder.Item("reminderStamp") Is System.DBNull.Value, CDate("01/01/0001"), myreminder.Item("reminderStamp")))
+                    While myReader.Read
+                        reminder = New reminder(myReader.Item("reminderid"), IIf(myReader.Item("reminderDetails") Is System.DBNull.Value, "", myReader.Item("reminderDetails")), myReader.Item("reminderStatus"), myReader.Item("reminderDate"), IIf(myReader.Item("reminderStamp") Is System.DBNull.Value, CDate("01/01/0001"), myReader.Item("reminderStamp")))
                         myArray.Add(reminder)
                     End While
-                    myreminder.Close()
+                    myReader.Close()
                     .Connection.Close()
                     Return (myArray)
                 End With
@@ -261,7 +261,7 @@ Public Class reminder
 
     Public Async Function selectUserreminder(ByVal preminderid As Integer) As Task(Of ArrayList)
         Dim myCommand As New MySqlCommand
-        Dim myreminder As MySqlDataReader
+        Dim myReader As MySqlDataReader
         Try
             If connect() Then
                 With myCommand
@@ -269,16 +269,16 @@ Public Class reminder
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "selectuserreminder"
                     .Parameters.AddWithValue("puserid", preminderid)
-                    myreminder = Await .ExecuteReaderAsync
+                    myReader = Await .ExecuteReaderAsync
                     Dim myArray As New ArrayList
                     Dim reminder As reminder
-                    While myreminder.Read
+                    While myReader.Read
                         ' Each row also carries its sender, built from senderid and sendername,
                         ' and the seen flag for this user.
-                        reminder = New reminder(myreminder.Item("reminderid"), IIf(myreminder.Item("reminderDetails") Is System.DBNull.Value, "", myreminder.Item("reminderDetails")), myreminder.Item("reminderStatus"), myreminder.Item("reminderDate"), IIf(myreminder.Item("reminderStamp") Is System.DBNull.Value, CDate("01/01/0001"), myreminder.Item("reminderStamp")), New User(myreminder.Item("senderid"), myreminder.Item("sendername")), myreminder.item("seen"))
+                        reminder = New reminder(myReader.Item("reminderid"), IIf(myReader.Item("reminderDetails") Is System.DBNull.Value, "", myReader.Item("reminderDetails")), myReader.Item("reminderStatus"), myReader.Item("reminderDate"), IIf(myReader.Item("reminderStamp") Is System.DBNull.Value, CDate("01/01/0001"), myReader.Item("reminderStamp")), New User(myReader.Item("senderid"), myReader.Item("sendername")), myReader.item("seen"))
                         myArray.Add(reminder)
                     End While
-                    myreminder.Close()
+                    myReader.Close()
                     .Connection.Close()
                     Return (myArray)
                 End With
@@ -295,7 +295,7 @@ Public Class reminder
 
     Public Async Function selectUserreminderCount(ByVal uid as integer) As Task(Of Integer)
         Dim myCommand As New MySqlCommand
-        Dim myreminder As MySqlDataReader
+        Dim myReader As MySqlDataReader
         Dim num as integer 
         Try
             If connect() Then
@@ -306,11 +306,11 @@ Public Class reminder
                     ' example, an employee linked to 3 reminders gets 3.
                     .CommandText = "select count(rem.reminderid) number from reminders rem, reminders_employees us where rem.reminderid = us.reminderid and employeeid = @employeeid"
                     .Parameters.AddWithValue("@employeeid", uid)
-                    myreminder = Await .ExecuteReaderAsync
-                    while myreminder.Read
-                        num = myreminder.Item("number")
+                    myReader = Await .ExecuteReaderAsync
+                    while myReader.Read
+                        num = myReader.Item("number")
                     End While
-                    myreminder.Close()
+                    myReader.Close()
                     Return (num)
                 End With
             End If
@@ -331,7 +331,7 @@ Public Class reminder
 
     Public Async Function selectNotSeenCount(ByVal uid as integer) As Task(Of Integer)
         Dim myCommand As New MySqlCommand
-        Dim myreminder As MySqlDataReader
+        Dim myReader As MySqlDataReader
         Dim num as integer 
         Try
             If connect() Then
@@ -340,11 +340,11 @@ Public Class reminder
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "selectNoOfRemindersNotSeen"
                     .Parameters.AddWithValue("pUserID", uid)
-                    myreminder = Await .ExecuteReaderAsync
-                    while myreminder.Read
-                        num = myreminder.Item("notseen")
+                    myReader = Await .ExecuteReaderAsync
+                    while myReader.Read
+                        num = myReader.Item("notseen")
                     End While
-                    myreminder.Close()
+                    myReader.Close()
                     Return (num)
                 End With
             End If

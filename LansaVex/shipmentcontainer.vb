@@ -302,15 +302,15 @@ Public Class shipmentcontainer
                     .Parameters.AddWithValue("pTransID", trnsid)
                     dr = .ExecuteReader
                     Dim ls As New ArrayList
-                    Dim expens As shipmentcontainer
+                    Dim container As shipmentcontainer
                     Do While dr.Read
                         ' Fills only id, number and TransContainerID. master, Package, LogBook and
                         ' Booking stay Nothing, so edit or add calls on these objects end in the
                         ' Catch. Each column read must be non-NULL, since DBNull does not convert
                         ' to Integer or String.
-                        expens = New shipmentcontainer(dr.Item("ContainerID"), Nothing, dr.Item("ContainerNumber"), "",
+                        container = New shipmentcontainer(dr.Item("ContainerID"), Nothing, dr.Item("ContainerNumber"), "",
                                                   decimal.Zero, Nothing, "", "", decimal.Zero, Nothing, Nothing, Nothing, False, dr.Item("transContainerID"), Nothing)
-                        ls.Add(expens)
+                        ls.Add(container)
                     Loop
                     Return ls
                 End With
@@ -338,11 +338,11 @@ Public Class shipmentcontainer
                     .Parameters.AddWithValue("pTransID", trnsid)
                     dr = .ExecuteReader
                     Dim ls As New ArrayList
-                    Dim expens As shipmentcontainer
+                    Dim container As shipmentcontainer
                     Do While dr.Read
-                        expens = New shipmentcontainer(dr.Item("ContainerID"), Nothing, dr.Item("ContainerNumber"), "",
+                        container = New shipmentcontainer(dr.Item("ContainerID"), Nothing, dr.Item("ContainerNumber"), "",
                                                   decimal.Zero, Nothing, "", "", decimal.Zero, Nothing, Nothing, Nothing, False, dr.Item("transContainerID"), Nothing)
-                        ls.Add(expens)
+                        ls.Add(container)
                     Loop
                     Return ls
                 End With
@@ -368,11 +368,11 @@ Public Class shipmentcontainer
                     .Parameters.AddWithValue("pTransID", trnsid)
                     dr = .ExecuteReader
                     Dim ls As New ArrayList
-                    Dim expens As shipmentcontainer
+                    Dim container As shipmentcontainer
                     Do While dr.Read
-                        expens = New shipmentcontainer(dr.Item("ContainerID"), Nothing, dr.Item("ContainerNumber"), "",
+                        container = New shipmentcontainer(dr.Item("ContainerID"), Nothing, dr.Item("ContainerNumber"), "",
                                                   decimal.Zero, Nothing, "", "", decimal.Zero, Nothing, Nothing, Nothing, False, dr.Item("transContainerID"), Nothing)
-                        ls.Add(expens)
+                        ls.Add(container)
                     Loop
                     Return ls
                 End With
@@ -398,11 +398,11 @@ Public Class shipmentcontainer
                     .Parameters.AddWithValue("pTransID", trnsid)
                     dr = .ExecuteReader
                     Dim ls As New ArrayList
-                    Dim expens As shipmentcontainer
+                    Dim container As shipmentcontainer
                     Do While dr.Read
-                        expens = New shipmentcontainer(dr.Item("ContainerID"), Nothing, dr.Item("ContainerNumber"), "",
+                        container = New shipmentcontainer(dr.Item("ContainerID"), Nothing, dr.Item("ContainerNumber"), "",
                                                   decimal.Zero, Nothing, "", "", decimal.Zero, Nothing, Nothing, Nothing, False, dr.Item("transContainerID"), Nothing)
-                        ls.Add(expens)
+                        ls.Add(container)
                     Loop
                     Return ls
                 End With
@@ -429,13 +429,13 @@ Public Class shipmentcontainer
                     .Parameters.AddWithValue("pMasterID", LogBook.LogID)
                     dr = .ExecuteReader
                     Dim ls As New ArrayList
-                    Dim expens As shipmentcontainer
+                    Dim container As shipmentcontainer
                     Do While dr.Read
                         ' Id and TransContainerID are 0, so these objects carry no row id for
                         ' edit, delete or permit calls.
-                        expens = New shipmentcontainer(0, Nothing, dr.Item("ContainerNumber"), "",
+                        container = New shipmentcontainer(0, Nothing, dr.Item("ContainerNumber"), "",
                                                   decimal.Zero, Nothing, dr.Item("sealNumber"), "", decimal.Zero, Nothing, New LogBook(dr.Item("LogId")), Nothing, False, 0, Nothing)
-                        ls.Add(expens)
+                        ls.Add(container)
                     Loop
                     Return ls
                 End With
@@ -672,15 +672,15 @@ Public Class shipmentcontainer
                     .Parameters.AddWithValue("pmasterid", mid)
                     dr = .ExecuteReader
                     Dim ls As New ArrayList
-                    Dim expens As shipmentcontainer
+                    Dim container As shipmentcontainer
                     Do While dr.Read
                         ' The 14th argument is ptransContainerID, filled here from
                         ' PettyCashTransID. ContainerPermit is always False in objects built by
                         ' these list functions, whatever the database holds.
-                        expens = New shipmentcontainer(dr.Item("containerid"), New OceanMaster(dr.Item("masterid")), dr.Item("containerNumber"), "",
+                        container = New shipmentcontainer(dr.Item("containerid"), New OceanMaster(dr.Item("masterid")), dr.Item("containerNumber"), "",
                                                   dr.Item("grossWeight"), dr.Item("containertype"), dr.Item("Sealnumber"), dr.Item("containerStatus"), dr.Item("volume"),
                                         New package(0, Nothing, Nothing, dr.Item("packageDescription"), dr.Item("PackageType"), "", dr.Item("PackageQty")), Nothing, Nothing, False, dr.Item("PettyCashTransID"))
-                        ls.Add(expens)
+                        ls.Add(container)
                     Loop
                     dr.Close()
                     Return ls
@@ -710,12 +710,12 @@ Public Class shipmentcontainer
                     .Parameters.AddWithValue("pHseId", HseId)
                     dr = .ExecuteReader
                     Dim ls As New ArrayList
-                    Dim expens As shipmentcontainer
+                    Dim container As shipmentcontainer
                     Do While dr.Read
-                        expens = New shipmentcontainer(dr.Item("containerid"), New OceanMaster(dr.Item("masterid")), dr.Item("containerNumber"), "",
+                        container = New shipmentcontainer(dr.Item("containerid"), New OceanMaster(dr.Item("masterid")), dr.Item("containerNumber"), "",
                                                   dr.Item("grossWeight"), dr.Item("containertype"), dr.Item("Sealnumber"), dr.Item("containerStatus"), dr.Item("volume"),
                                         New package(0, Nothing, Nothing, dr.Item("packageDescription"), dr.Item("PackageType"), "", dr.Item("PackageQty")), Nothing, Nothing, False, 0)
-                        ls.Add(expens)
+                        ls.Add(container)
                     Loop
                     dr.Close()
                     Return ls
@@ -746,12 +746,12 @@ Public Class shipmentcontainer
                     .Parameters.AddWithValue("pBookingLogID", lid)
                     dr = .ExecuteReader
                     Dim ls As New ArrayList
-                    Dim expens As shipmentcontainer
+                    Dim container As shipmentcontainer
                     Do While dr.Read
-                        expens = New shipmentcontainer(dr.Item("containerid"), New OceanMaster(dr.Item("masterid")), dr.Item("containerNumber"), "",
+                        container = New shipmentcontainer(dr.Item("containerid"), New OceanMaster(dr.Item("masterid")), dr.Item("containerNumber"), "",
                                                   dr.Item("grossWeight"), dr.Item("containertype"), dr.Item("Sealnumber"), dr.Item("containerStatus"), dr.Item("volume"),
                                         New package(0, Nothing, Nothing, dr.Item("packageDescription"), dr.Item("PackageType"), "", dr.Item("PackageQty")), New LogBook(dr.Item("LogID")), Nothing, False, 0)
-                        ls.Add(expens)
+                        ls.Add(container)
                     Loop
                     dr.Close()
                     Return ls
@@ -780,12 +780,12 @@ Public Class shipmentcontainer
                     .Parameters.AddWithValue("pClientID", mid)
                     dr = .ExecuteReader
                     Dim ls As New ArrayList
-                    Dim expens As shipmentcontainer
+                    Dim container As shipmentcontainer
                     Do While dr.Read
-                        expens = New shipmentcontainer(dr.Item("containerid"), New OceanMaster(dr.Item("masterid")), dr.Item("containerNumber"), "",
+                        container = New shipmentcontainer(dr.Item("containerid"), New OceanMaster(dr.Item("masterid")), dr.Item("containerNumber"), "",
                                                   dr.Item("grossWeight"), dr.Item("containertype"), dr.Item("Sealnumber"), dr.Item("containerStatus"), dr.Item("volume"),
                                         New package(0, Nothing, Nothing, dr.Item("packageDescription"), dr.Item("PackageType"), "", dr.Item("PackageQty")), New LogBook(dr.Item("LogID")), Nothing, False, 0)
-                        ls.Add(expens)
+                        ls.Add(container)
                     Loop
                     dr.Close()
                     Return ls
@@ -813,12 +813,12 @@ Public Class shipmentcontainer
                     .CommandText = "selectBookingContainers"
                     dr = .ExecuteReader
                     Dim ls As New ArrayList
-                    Dim expens As shipmentcontainer
+                    Dim container As shipmentcontainer
                     Do While dr.Read
-                        expens = New shipmentcontainer(dr.Item("containerid"), Nothing, dr.Item("containerNumber"), "",
+                        container = New shipmentcontainer(dr.Item("containerid"), Nothing, dr.Item("containerNumber"), "",
                                                   dr.Item("grossWeight"), dr.Item("containertype"), dr.Item("Sealnumber"), dr.Item("containerStatus"), dr.Item("volume"),
                                                        Nothing, New LogBook(dr.Item("logID"), Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, "", dr.Item("Billoflading"), Nothing, True, "", Nothing, "", False, New yard(dr.Item("YardID"), "", New shippingagent(0, dr.Item("shippingagentname"), "", "", "", "", "", "", "")), Nothing))
-                        ls.Add(expens)
+                        ls.Add(container)
                     Loop
                     dr.Close()
                     Return ls
@@ -842,14 +842,14 @@ Public Class shipmentcontainer
                     .CommandText = "selectBookedContainers"
                     dr = .ExecuteReader
                     Dim ls As New ArrayList
-                    Dim expens As shipmentcontainer
+                    Dim container As shipmentcontainer
                     Do While dr.Read
                         ' Same shape as selectBookingContainers, but DateBooked is also passed
                         ' into the LogBook.
-                        expens = New shipmentcontainer(dr.Item("containerid"), Nothing, dr.Item("containerNumber"), "",
+                        container = New shipmentcontainer(dr.Item("containerid"), Nothing, dr.Item("containerNumber"), "",
                                                   dr.Item("grossWeight"), dr.Item("containertype"), dr.Item("Sealnumber"), dr.Item("containerStatus"), dr.Item("volume"),
                                                        Nothing, New LogBook(dr.Item("logID"), Nothing, Nothing, dr.Item("DateBooked"), Nothing, Nothing, Nothing, Nothing, Nothing, "", dr.Item("Billoflading"), Nothing, True, "", Nothing, "", False, New yard(dr.Item("YardID"), "", New shippingagent(0, dr.Item("shippingagentname"), "", "", "", "", "", "", "")), Nothing))
-                        ls.Add(expens)
+                        ls.Add(container)
                     Loop
                     dr.Close()
                     Return ls
@@ -1100,14 +1100,14 @@ Public Class shipmentcontainer
                     .Parameters.AddWithValue("pLogID", LogBook.LogID)
                     dr = .ExecuteReader
                     Dim ls As New ArrayList
-                    Dim expens As shipmentcontainer
+                    Dim container As shipmentcontainer
                     Do While dr.Read
                         ' Fills only id, number, status and the LogBook's id and bill of lading.
                         ' TransContainerID stays 0, and the columns read must be non-NULL.
-                        expens = New shipmentcontainer(dr.Item("ContainerID"), Nothing, dr.Item("ContainerNumber"), "",
+                        container = New shipmentcontainer(dr.Item("ContainerID"), Nothing, dr.Item("ContainerNumber"), "",
                                                   decimal.Zero, Nothing, "", dr.Item("ContainerStatus"), decimal.Zero, Nothing,
                                                        New LogBook(dr.Item("LogID"), Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, "", dr.Item("Billoflading")))
-                        ls.Add(expens)
+                        ls.Add(container)
                     Loop
                     Return ls
                 End With

@@ -295,14 +295,14 @@ Imports System.Globalization
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "selectshippingagent"
                     r = .ExecuteReader()
-                    Dim cus As New ArrayList()
+                    Dim agents As New ArrayList()
                     Dim shippingagent As shippingagent
                     While r.Read
                         shippingagent = New shippingagent(CInt(r("shippingagentid")), CStr(r("shippingagentname")), CStr(r("shippingagentaddress")), CStr(r("shippingagentcity")), CStr(r("shippingagentemail")), CStr(r("shippingagentphone")), CStr(r("shippingagentfax")), CStr(r("iatacode")), CStr(r("shippingagentcountry")))
-                        cus.Add(shippingagent)
+                        agents.Add(shippingagent)
                     End While
                     r.Close()
-                    Return cus
+                    Return agents
                 End With
             End If
         Catch ex As Exception
@@ -327,14 +327,14 @@ Imports System.Globalization
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "selectshippingagent"
                     r = .ExecuteReader()
-                    Dim cus As New List(Of shippingagent)()
+                    Dim agents As New List(Of shippingagent)()
                     Dim shippingagent As shippingagent
                     While r.Read
                         shippingagent = New shippingagent(CInt(r("shippingagentid")), CStr(r("shippingagentname")), CStr(r("shippingagentaddress")), CStr(r("shippingagentcity")), CStr(r("shippingagentemail")), CStr(r("shippingagentphone")), CStr(r("shippingagentfax")), CStr(r("iatacode")), CStr(r("shippingagentcountry")))
-                        cus.Add(shippingagent)
+                        agents.Add(shippingagent)
                     End While
                     r.Close()
-                    Return cus
+                    Return agents
                 End With
             End If
         Catch ex As Exception
@@ -358,14 +358,14 @@ Imports System.Globalization
                     ' Only the command execution is awaited. The rows are then read with the
                     ' synchronous Read on the same shared connection the other methods use.
                     r = Await .ExecuteReaderAsync()
-                    Dim cus As New List(Of shippingagent)()
+                    Dim agents As New List(Of shippingagent)()
                     Dim shippingagent As shippingagent
                     While r.Read
                         shippingagent = New shippingagent(CInt(r("shippingagentid")), CStr(r("shippingagentname")), CStr(r("shippingagentaddress")), CStr(r("shippingagentcity")), CStr(r("shippingagentemail")), CStr(r("shippingagentphone")), CStr(r("shippingagentfax")), CStr(r("iatacode")), CStr(r("shippingagentcountry")))
-                        cus.Add(shippingagent)
+                        agents.Add(shippingagent)
                     End While
                     r.Close()
-                    Return cus
+                    Return agents
                 End With
             End If
         Catch ex As Exception
@@ -391,14 +391,14 @@ Imports System.Globalization
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "selectshippingagentVendor"
                     r = .ExecuteReader()
-                    Dim cus As New ArrayList()
+                    Dim agents As New ArrayList()
                     Dim shippingagent As shippingagent
                     While r.Read
                         shippingagent = New shippingagent(CInt(r("shippingagentid")), CStr(r("shippingagentname")), CStr(r("shippingagentaddress")), CStr(r("shippingagentcity")), CStr(r("shippingagentemail")), CStr(r("shippingagentphone")), CStr(r("shippingagentfax")), CStr(r("iatacode")), CStr(r("shippingagentcountry")))
-                        cus.Add(shippingagent)
+                        agents.Add(shippingagent)
                     End While
                     r.Close()
-                    Return cus
+                    Return agents
                 End With
             End If
         Catch ex As Exception
@@ -423,14 +423,14 @@ Imports System.Globalization
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "selectShippers"
                     r = .ExecuteReader()
-                    Dim cus As New ArrayList()
+                    Dim agents As New ArrayList()
                     Dim shippingagent As shippingagent
                     While r.Read
                         shippingagent = New shippingagent(CInt(r("shippingagentid")), CStr(r("shippingagentname")), CStr(r("shippingagentaddress")), CStr(r("shippingagentcity")), CStr(r("shippingagentemail")), CStr(r("shippingagentphone")), CStr(r("shippingagentfax")), CStr(r("iatacode")), CStr(r("shippingagentcountry")))
-                        cus.Add(shippingagent)
+                        agents.Add(shippingagent)
                     End While
                     r.Close()
-                    Return cus
+                    Return agents
                 End With
             End If
         Catch ex As Exception
@@ -456,14 +456,14 @@ Imports System.Globalization
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "selectVendorsAgency"
                     r = .ExecuteReader()
-                    Dim cus As New ArrayList()
+                    Dim agents As New ArrayList()
                     Dim shippingagent As shippingagent
                     While r.Read
                         shippingagent = New shippingagent(CInt(r("shippingagentid")), CStr(r("shippingagentname")), CStr(r("shippingagentaddress")), CStr(r("shippingagentcity")), CStr(r("shippingagentemail")), CStr(r("shippingagentphone")), CStr(r("shippingagentfax")), CStr(r("iatacode")), CStr(r("shippingagentcountry")))
-                        cus.Add(shippingagent)
+                        agents.Add(shippingagent)
                     End While
                     r.Close()
-                    Return cus
+                    Return agents
                 End With
             End If
         Catch ex As Exception
@@ -524,16 +524,16 @@ Imports System.Globalization
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "selectShippersforpayment"
                     r = .ExecuteReader()
-                    Dim cus As New ArrayList()
+                    Dim agents As New ArrayList()
                     Dim shippingagent As shippingagent
                     While r.Read
                         ' The payment list fills only id, name, address and phone; the other
                         ' fields stay empty.
                         shippingagent = New shippingagent(CInt(r("shippingagentid")), CStr(r("shippingagentname")), CStr(r("shippingagentaddress")), "", "", CStr(r("shippingagentphone")), "", "", "")
-                        cus.Add(shippingagent)
+                        agents.Add(shippingagent)
                     End While
                     r.Close()
-                    Return cus
+                    Return agents
                 End With
             End If
         Catch ex As Exception
@@ -590,16 +590,16 @@ Imports System.Globalization
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "selectvendors4payment"
                     r = .ExecuteReader()
-                    Dim cus As New ArrayList()
+                    Dim agents As New ArrayList()
                     Dim shippingagent As shippingagent
                     While r.Read
                         ' The id is read from the vendorid column, so shippingagentid holds the
                         ' vendorid value from this query.
                         shippingagent = New shippingagent(CInt(r("vendorid")), CStr(r("shippingagentname")), "", "", "", "", "", "", "")
-                        cus.Add(shippingagent)
+                        agents.Add(shippingagent)
                     End While
                     r.Close()
-                    Return cus
+                    Return agents
                 End With
             End If
         Catch ex As Exception

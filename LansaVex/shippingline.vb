@@ -239,7 +239,7 @@ Imports MySql.Data.MySqlClient
                     .CommandText = strFiters
 
                     .CommandType = CommandType.Text
-                    Dim myauditchildren As New ArrayList
+                    Dim myshippinglines As New ArrayList
                     Dim rd As MySqlDataReader = .ExecuteReader
                     Do While rd.Read
                         ' A null name, address, city, email, postcode or carrier code becomes a
@@ -253,12 +253,12 @@ Imports MySql.Data.MySqlClient
                                           rd("shippinglinephone"), IIf(rd("shippinglinepostcode") Is DBNull.Value, " ", rd("shippinglinepostcode")),
                                           IIf(rd("shippinglinecarriercode") Is DBNull.Value, " ", rd("shippinglinecarriercode")), rd("shippinglinecountry"))
 
-                        myauditchildren.Add(cl)
+                        myshippinglines.Add(cl)
 
                     Loop
                     rd.Close()
                     .Connection.Close()
-                    Return myauditchildren
+                    Return myshippinglines
 
                 End With
             End If

@@ -593,8 +593,8 @@ Public Class trackingRelExam
                         ' The empty slots put trackingStatus in the seventh position, which is
                         ' prelNotes. Each entry therefore carries the status text in relNotes, and
                         ' its ExaminationStatus stays an empty string.
-                        Dim myvessel As New trackingRelExam(,,,,, Nothing, rdr("trackingStatus"))
-                        list.Add(myvessel)
+                        Dim relExam As New trackingRelExam(,,,,, Nothing, rdr("trackingStatus"))
+                        list.Add(relExam)
                     End While
                     rdr.Close()
                     .Connection.Close()

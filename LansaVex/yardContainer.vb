@@ -244,20 +244,20 @@ Public Class yardContainer
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "selectYardContainers"
 
-                    Dim posting As MySqlDataReader
-                    posting = .ExecuteReader
+                    Dim reader As MySqlDataReader
+                    reader = .ExecuteReader
                     Dim yardContainers As New ArrayList
-                    Do While posting.Read
+                    Do While reader.Read
                         ' A NULL LoadingBookingID becomes booking ID 0, so every item has a
                         ' Booking object even when the container is not booked. The other columns
                         ' read here are passed on unchecked. A DBNull in any of them fails the
                         ' conversion, and the whole call returns Nothing.
-                        Dim yardContainer As New yardContainer(posting.Item("yardContainerID"), 0, posting.Item("ActualDateOut"), New shipmentcontainer(posting.Item("containerID"), Nothing, posting.Item("ContainerNumber"), "", 0, Nothing, "", posting("Containerstatus"), 0, Nothing, Nothing, Nothing, False, 0), _
-                                                               New LogBook(posting.Item("logID"), Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing), Nothing, posting.Item("ExpectedDateOut"), posting.Item("DateIn"), New yard(posting.Item("YardID"), posting.Item("YardName"), New shippingagent(0, posting.Item("ShippingagentName"), "", "", "", "", "", "", ""), "", False), New client(posting.Item("ClientID"), posting.Item("ClientName")), posting.Item("yardCompanyDetails"), New booking((IIf(posting.Item("LoadingBookingID") Is System.DBNull.Value, 0, posting.Item("LoadingBookingID"))), Nothing, 0, 0, Nothing, Nothing, Nothing, Nothing, Nothing, New client(0, posting.Item("BookedClient")), posting.Item("BookingNumber")), Nothing)
+                        Dim yardContainer As New yardContainer(reader.Item("yardContainerID"), 0, reader.Item("ActualDateOut"), New shipmentcontainer(reader.Item("containerID"), Nothing, reader.Item("ContainerNumber"), "", 0, Nothing, "", reader("Containerstatus"), 0, Nothing, Nothing, Nothing, False, 0), _
+                                                               New LogBook(reader.Item("logID"), Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing), Nothing, reader.Item("ExpectedDateOut"), reader.Item("DateIn"), New yard(reader.Item("YardID"), reader.Item("YardName"), New shippingagent(0, reader.Item("ShippingagentName"), "", "", "", "", "", "", ""), "", False), New client(reader.Item("ClientID"), reader.Item("ClientName")), reader.Item("yardCompanyDetails"), New booking((IIf(reader.Item("LoadingBookingID") Is System.DBNull.Value, 0, reader.Item("LoadingBookingID"))), Nothing, 0, 0, Nothing, Nothing, Nothing, Nothing, Nothing, New client(0, reader.Item("BookedClient")), reader.Item("BookingNumber")), Nothing)
 
                         yardContainers.Add(yardContainer)
                     Loop
-                    posting.Close()
+                    reader.Close()
                     Return yardContainers
                 End With
             End If
@@ -282,19 +282,19 @@ Public Class yardContainer
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "selectShipYardContainers"
 
-                    Dim posting As MySqlDataReader
-                    posting = .ExecuteReader
+                    Dim reader As MySqlDataReader
+                    reader = .ExecuteReader
                     Dim yardContainers As New ArrayList
-                    Do While posting.Read
+                    Do While reader.Read
                         ' For ship-yard rows, yardContainerID holds the shipyardContainerID and
                         ' YardContainerDetails holds shipyardDetails. An item from these lists
                         ' therefore identifies a ship-yard record, not a container-yard record.
-                        Dim yardContainer As New yardContainer(posting.Item("shipyardContainerID"), 0, posting.Item("ActualDateOut"), New shipmentcontainer(posting.Item("containerID"), Nothing, posting.Item("ContainerNumber"), "", 0, Nothing, "", posting("Containerstatus"), 0, Nothing, Nothing, Nothing, False, 0), _
-                                                               New LogBook(posting.Item("logID"), Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing), Nothing, posting.Item("ExpectedDateOut"), posting.Item("DateIn"), New yard(posting.Item("YardID"), posting.Item("YardName"), New shippingagent(0, posting.Item("ShippingagentName"), "", "", "", "", "", "", ""), "", False), New client(posting.Item("ClientID"), posting.Item("ClientName")), posting.Item("shipyardDetails"), New booking((IIf(posting.Item("LoadingBookingID") Is System.DBNull.Value, 0, posting.Item("LoadingBookingID"))), Nothing, 0, 0, Nothing, Nothing, Nothing, Nothing, Nothing, New client(0, posting.Item("BookedClient")), posting.Item("BookingNumber")), New exportpermit(posting.Item("ExportPermitID"), Nothing, 0, Nothing, Nothing, posting.Item("DeclarationNo"), posting.Item("PermitNumber")))
+                        Dim yardContainer As New yardContainer(reader.Item("shipyardContainerID"), 0, reader.Item("ActualDateOut"), New shipmentcontainer(reader.Item("containerID"), Nothing, reader.Item("ContainerNumber"), "", 0, Nothing, "", reader("Containerstatus"), 0, Nothing, Nothing, Nothing, False, 0), _
+                                                               New LogBook(reader.Item("logID"), Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing), Nothing, reader.Item("ExpectedDateOut"), reader.Item("DateIn"), New yard(reader.Item("YardID"), reader.Item("YardName"), New shippingagent(0, reader.Item("ShippingagentName"), "", "", "", "", "", "", ""), "", False), New client(reader.Item("ClientID"), reader.Item("ClientName")), reader.Item("shipyardDetails"), New booking((IIf(reader.Item("LoadingBookingID") Is System.DBNull.Value, 0, reader.Item("LoadingBookingID"))), Nothing, 0, 0, Nothing, Nothing, Nothing, Nothing, Nothing, New client(0, reader.Item("BookedClient")), reader.Item("BookingNumber")), New exportpermit(reader.Item("ExportPermitID"), Nothing, 0, Nothing, Nothing, reader.Item("DeclarationNo"), reader.Item("PermitNumber")))
 
                         yardContainers.Add(yardContainer)
                     Loop
-                    posting.Close()
+                    reader.Close()
                     Return yardContainers
                 End With
             End If
@@ -319,16 +319,16 @@ Public Class yardContainer
                     .CommandText = "selectShipYardContainersbyNumber"
                     .Parameters.Clear()
                     .Parameters.AddWithValue("pNumber", num)
-                    Dim posting As MySqlDataReader
-                    posting = .ExecuteReader
+                    Dim reader As MySqlDataReader
+                    reader = .ExecuteReader
                     Dim yardContainers As New ArrayList
-                    Do While posting.Read
-                        Dim yardContainer As New yardContainer(posting.Item("shipyardContainerID"), 0, posting.Item("ActualDateOut"), New shipmentcontainer(posting.Item("containerID"), Nothing, posting.Item("ContainerNumber"), "", 0, Nothing, "", posting("Containerstatus"), 0, Nothing, Nothing, Nothing, False, 0), _
-                                                               New LogBook(posting.Item("logID"), Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing), Nothing, posting.Item("ExpectedDateOut"), posting.Item("DateIn"), New yard(posting.Item("YardID"), posting.Item("YardName"), New shippingagent(0, posting.Item("ShippingagentName"), "", "", "", "", "", "", ""), "", False), New client(posting.Item("ClientID"), posting.Item("ClientName")), posting.Item("shipyardDetails"), New booking((IIf(posting.Item("LoadingBookingID") Is System.DBNull.Value, 0, posting.Item("LoadingBookingID"))), Nothing, 0, 0, Nothing, Nothing, Nothing, Nothing, Nothing, New client(0, posting.Item("BookedClient")), posting.Item("BookingNumber")), New exportpermit(posting.Item("ExportPermitID"), Nothing, 0, Nothing, Nothing, posting.Item("DeclarationNo"), posting.Item("PermitNumber")))
+                    Do While reader.Read
+                        Dim yardContainer As New yardContainer(reader.Item("shipyardContainerID"), 0, reader.Item("ActualDateOut"), New shipmentcontainer(reader.Item("containerID"), Nothing, reader.Item("ContainerNumber"), "", 0, Nothing, "", reader("Containerstatus"), 0, Nothing, Nothing, Nothing, False, 0), _
+                                                               New LogBook(reader.Item("logID"), Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing), Nothing, reader.Item("ExpectedDateOut"), reader.Item("DateIn"), New yard(reader.Item("YardID"), reader.Item("YardName"), New shippingagent(0, reader.Item("ShippingagentName"), "", "", "", "", "", "", ""), "", False), New client(reader.Item("ClientID"), reader.Item("ClientName")), reader.Item("shipyardDetails"), New booking((IIf(reader.Item("LoadingBookingID") Is System.DBNull.Value, 0, reader.Item("LoadingBookingID"))), Nothing, 0, 0, Nothing, Nothing, Nothing, Nothing, Nothing, New client(0, reader.Item("BookedClient")), reader.Item("BookingNumber")), New exportpermit(reader.Item("ExportPermitID"), Nothing, 0, Nothing, Nothing, reader.Item("DeclarationNo"), reader.Item("PermitNumber")))
 
                         yardContainers.Add(yardContainer)
                     Loop
-                    posting.Close()
+                    reader.Close()
                     Return yardContainers
                 End With
             End If
@@ -354,16 +354,16 @@ Public Class yardContainer
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "selectDefaultingYardContainers"
 
-                    Dim posting As MySqlDataReader
-                    posting = .ExecuteReader
+                    Dim reader As MySqlDataReader
+                    reader = .ExecuteReader
                     Dim yardContainers As New ArrayList
-                    Do While posting.Read
-                        Dim yardContainer As New yardContainer(posting.Item("yardContainerID"), 0, posting.Item("ActualDateOut"), New shipmentcontainer(posting.Item("containerID"), Nothing, posting.Item("ContainerNumber"), "", 0, Nothing, "", posting("Containerstatus"), 0, Nothing, Nothing, Nothing, False, 0), _
-                                                               New LogBook(posting.Item("logID"), Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing), Nothing, posting.Item("ExpectedDateOut"), posting.Item("DateIn"), New yard(posting.Item("YardID"), posting.Item("YardName"), New shippingagent(0, posting.Item("ShippingagentName"), "", "", "", "", "", "", ""), "", False), New client(posting.Item("ClientID"), posting.Item("ClientName")), posting.Item("yardCompanyDetails"), Nothing, Nothing)
+                    Do While reader.Read
+                        Dim yardContainer As New yardContainer(reader.Item("yardContainerID"), 0, reader.Item("ActualDateOut"), New shipmentcontainer(reader.Item("containerID"), Nothing, reader.Item("ContainerNumber"), "", 0, Nothing, "", reader("Containerstatus"), 0, Nothing, Nothing, Nothing, False, 0), _
+                                                               New LogBook(reader.Item("logID"), Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing), Nothing, reader.Item("ExpectedDateOut"), reader.Item("DateIn"), New yard(reader.Item("YardID"), reader.Item("YardName"), New shippingagent(0, reader.Item("ShippingagentName"), "", "", "", "", "", "", ""), "", False), New client(reader.Item("ClientID"), reader.Item("ClientName")), reader.Item("yardCompanyDetails"), Nothing, Nothing)
 
                         yardContainers.Add(yardContainer)
                     Loop
-                    posting.Close()
+                    reader.Close()
                     Return yardContainers
                 End With
             End If
@@ -388,16 +388,16 @@ Public Class yardContainer
                     .CommandText = "selectYardContainersByClientID"
                     .Parameters.Clear()
                     .Parameters.AddWithValue("pClientID", myClient.clientid)
-                    Dim posting As MySqlDataReader
-                    posting = .ExecuteReader
+                    Dim reader As MySqlDataReader
+                    reader = .ExecuteReader
                     Dim yardContainers As New ArrayList
-                    Do While posting.Read
-                        Dim yardContainer As New yardContainer(posting.Item("yardContainerID"), 0, posting.Item("ActualDateOut"), New shipmentcontainer(posting.Item("containerID"), Nothing, posting.Item("ContainerNumber"), "", 0, Nothing, "", posting("Containerstatus"), 0, Nothing, Nothing, Nothing, False, 0), _
-                                                               New LogBook(posting.Item("logID"), Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing), Nothing, posting.Item("ExpectedDateOut"), posting.Item("DateIn"), New yard(posting.Item("YardID"), posting.Item("YardName"), New shippingagent(0, posting.Item("ShippingagentName"), "", "", "", "", "", "", ""), "", False), New client(posting.Item("ClientID"), posting.Item("ClientName")), posting.Item("yardCompanyDetails"), New booking((IIf(posting.Item("LoadingBookingID") Is System.DBNull.Value, 0, posting.Item("LoadingBookingID"))), Nothing, 0, 0, Nothing, Nothing, Nothing, Nothing, Nothing, New client(0, posting.Item("BookedClient")), posting.Item("BookingNumber")), Nothing)
+                    Do While reader.Read
+                        Dim yardContainer As New yardContainer(reader.Item("yardContainerID"), 0, reader.Item("ActualDateOut"), New shipmentcontainer(reader.Item("containerID"), Nothing, reader.Item("ContainerNumber"), "", 0, Nothing, "", reader("Containerstatus"), 0, Nothing, Nothing, Nothing, False, 0), _
+                                                               New LogBook(reader.Item("logID"), Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing), Nothing, reader.Item("ExpectedDateOut"), reader.Item("DateIn"), New yard(reader.Item("YardID"), reader.Item("YardName"), New shippingagent(0, reader.Item("ShippingagentName"), "", "", "", "", "", "", ""), "", False), New client(reader.Item("ClientID"), reader.Item("ClientName")), reader.Item("yardCompanyDetails"), New booking((IIf(reader.Item("LoadingBookingID") Is System.DBNull.Value, 0, reader.Item("LoadingBookingID"))), Nothing, 0, 0, Nothing, Nothing, Nothing, Nothing, Nothing, New client(0, reader.Item("BookedClient")), reader.Item("BookingNumber")), Nothing)
 
                         yardContainers.Add(yardContainer)
                     Loop
-                    posting.Close()
+                    reader.Close()
                     Return yardContainers
                 End With
             End If
@@ -420,18 +420,18 @@ Public Class yardContainer
                     .CommandText = "selectShipYardContainersByClientID"
                     .Parameters.Clear()
                     .Parameters.AddWithValue("pClientID", myClient.clientid)
-                    Dim posting As MySqlDataReader
-                    posting = .ExecuteReader
+                    Dim reader As MySqlDataReader
+                    reader = .ExecuteReader
                     Dim yardContainers As New ArrayList
-                    Do While posting.Read
+                    Do While reader.Read
                         ' Unlike the other ship-yard lists, the shipping agent name is left blank
                         ' here. Yard.ShippingAgent exists but holds no name.
-                        Dim yardContainer As New yardContainer(posting.Item("shipyardContainerID"), 0, posting.Item("ActualDateOut"), New shipmentcontainer(posting.Item("containerID"), Nothing, posting.Item("ContainerNumber"), "", 0, Nothing, "", posting("Containerstatus"), 0, Nothing, Nothing, Nothing, False, 0), _
-                                                               New LogBook(posting.Item("logID"), Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing), Nothing, posting.Item("ExpectedDateOut"), posting.Item("DateIn"), New yard(posting.Item("YardID"), posting.Item("YardName"), New shippingagent(0, "", "", "", "", "", "", "", ""), "", False), New client(posting.Item("ClientID"), posting.Item("ClientName")), posting.Item("shipyardDetails"), New booking((IIf(posting.Item("LoadingBookingID") Is System.DBNull.Value, 0, posting.Item("LoadingBookingID"))), Nothing, 0, 0, Nothing, Nothing, Nothing, Nothing, Nothing, New client(0, posting.Item("BookedClient")), posting.Item("BookingNumber")), New exportpermit(posting.Item("ExportPermitID"), Nothing, 0, Nothing, Nothing, posting.Item("DeclarationNo"), posting.Item("PermitNumber")))
+                        Dim yardContainer As New yardContainer(reader.Item("shipyardContainerID"), 0, reader.Item("ActualDateOut"), New shipmentcontainer(reader.Item("containerID"), Nothing, reader.Item("ContainerNumber"), "", 0, Nothing, "", reader("Containerstatus"), 0, Nothing, Nothing, Nothing, False, 0), _
+                                                               New LogBook(reader.Item("logID"), Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing), Nothing, reader.Item("ExpectedDateOut"), reader.Item("DateIn"), New yard(reader.Item("YardID"), reader.Item("YardName"), New shippingagent(0, "", "", "", "", "", "", "", ""), "", False), New client(reader.Item("ClientID"), reader.Item("ClientName")), reader.Item("shipyardDetails"), New booking((IIf(reader.Item("LoadingBookingID") Is System.DBNull.Value, 0, reader.Item("LoadingBookingID"))), Nothing, 0, 0, Nothing, Nothing, Nothing, Nothing, Nothing, New client(0, reader.Item("BookedClient")), reader.Item("BookingNumber")), New exportpermit(reader.Item("ExportPermitID"), Nothing, 0, Nothing, Nothing, reader.Item("DeclarationNo"), reader.Item("PermitNumber")))
 
                         yardContainers.Add(yardContainer)
                     Loop
-                    posting.Close()
+                    reader.Close()
                     Return yardContainers
                 End With
             End If
@@ -459,19 +459,19 @@ Public Class yardContainer
                     .CommandText = "selectContainersForBookingByClientID"
                     .Parameters.Clear()
                     .Parameters.AddWithValue("pClientID", myClient.clientid)
-                    Dim posting As MySqlDataReader
-                    posting = .ExecuteReader
+                    Dim reader As MySqlDataReader
+                    reader = .ExecuteReader
                     Dim yardContainers As New ArrayList
-                    Do While posting.Read
+                    Do While reader.Read
                         ' These rows carry no dates, so ActualDateOut, ExpectedDateOut and DateIn
                         ' are all DateTime.MinValue. The status comes from the cStatus column, not
                         ' Containerstatus.
-                        Dim yardContainer As New yardContainer(posting.Item("yardContainerID"), 0, Nothing, New shipmentcontainer(posting.Item("containerID"), Nothing, posting.Item("ContainerNumber"), "", 0, Nothing, "", posting("cStatus"), 0, Nothing, Nothing, Nothing, False, 0), _
-                                                               New LogBook(posting.Item("logID"), Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing), Nothing, Nothing, Nothing, New yard(posting.Item("YardID"), posting.Item("yName"), New shippingagent(0, posting.Item("YardType"), "", "", "", "", "", "", ""), "", False), New client(posting.Item("ClientID")), "")
+                        Dim yardContainer As New yardContainer(reader.Item("yardContainerID"), 0, Nothing, New shipmentcontainer(reader.Item("containerID"), Nothing, reader.Item("ContainerNumber"), "", 0, Nothing, "", reader("cStatus"), 0, Nothing, Nothing, Nothing, False, 0), _
+                                                               New LogBook(reader.Item("logID"), Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing), Nothing, Nothing, Nothing, New yard(reader.Item("YardID"), reader.Item("yName"), New shippingagent(0, reader.Item("YardType"), "", "", "", "", "", "", ""), "", False), New client(reader.Item("ClientID")), "")
 
                         yardContainers.Add(yardContainer)
                     Loop
-                    posting.Close()
+                    reader.Close()
                     Return yardContainers
                 End With
             End If
@@ -496,16 +496,16 @@ Public Class yardContainer
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "selectContainersForBooking"
 
-                    Dim posting As MySqlDataReader
-                    posting = .ExecuteReader
+                    Dim reader As MySqlDataReader
+                    reader = .ExecuteReader
                     Dim yardContainers As New ArrayList
-                    Do While posting.Read
-                        Dim yardContainer As New yardContainer(posting.Item("yardContainerID"), 0, Nothing, New shipmentcontainer(posting.Item("containerID"), Nothing, posting.Item("ContainerNumber"), "", 0, Nothing, "", posting("cStatus"), 0, Nothing, Nothing, Nothing, False, 0), _
-                                                               New LogBook(posting.Item("logID"), Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing), Nothing, Nothing, Nothing, New yard(posting.Item("YardID"), posting.Item("yName"), New shippingagent(0, posting.Item("YardType"), "", "", "", "", "", "", ""), "", False), New client(posting.Item("ClientID")), "")
+                    Do While reader.Read
+                        Dim yardContainer As New yardContainer(reader.Item("yardContainerID"), 0, Nothing, New shipmentcontainer(reader.Item("containerID"), Nothing, reader.Item("ContainerNumber"), "", 0, Nothing, "", reader("cStatus"), 0, Nothing, Nothing, Nothing, False, 0), _
+                                                               New LogBook(reader.Item("logID"), Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing), Nothing, Nothing, Nothing, New yard(reader.Item("YardID"), reader.Item("yName"), New shippingagent(0, reader.Item("YardType"), "", "", "", "", "", "", ""), "", False), New client(reader.Item("ClientID")), "")
 
                         yardContainers.Add(yardContainer)
                     Loop
-                    posting.Close()
+                    reader.Close()
                     Return yardContainers
                 End With
             End If
@@ -527,18 +527,18 @@ Public Class yardContainer
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "selectContainersForPermit"
 
-                    Dim posting As MySqlDataReader
-                    posting = .ExecuteReader
+                    Dim reader As MySqlDataReader
+                    reader = .ExecuteReader
                     Dim yardContainers As New ArrayList
-                    Do While posting.Read
+                    Do While reader.Read
                         ' Here LoadingBookingID is passed without a DBNull check. Every row the
                         ' procedure returns must carry a booking ID, or the call returns Nothing.
-                        Dim yardContainer As New yardContainer(posting("yardContainerID"), 0, Nothing, New shipmentcontainer(posting("containerID"), Nothing, posting("ContainerNumber"), "", 0, Nothing, "", posting("cStatus"), 0, Nothing, Nothing, Nothing, False, 0), _
-                                                               New LogBook(posting("logID"), Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing), Nothing, Nothing, Nothing, New yard(posting.Item("YardID"), posting.Item("yName"), New shippingagent(0, posting.Item("YardType"), "", "", "", "", "", "", ""), "", False), New client(posting.Item("ClientID")), "", New booking(posting("LoadingBookingID"), Nothing, 0, 0, Nothing, Nothing))
+                        Dim yardContainer As New yardContainer(reader("yardContainerID"), 0, Nothing, New shipmentcontainer(reader("containerID"), Nothing, reader("ContainerNumber"), "", 0, Nothing, "", reader("cStatus"), 0, Nothing, Nothing, Nothing, False, 0), _
+                                                               New LogBook(reader("logID"), Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing), Nothing, Nothing, Nothing, New yard(reader.Item("YardID"), reader.Item("yName"), New shippingagent(0, reader.Item("YardType"), "", "", "", "", "", "", ""), "", False), New client(reader.Item("ClientID")), "", New booking(reader("LoadingBookingID"), Nothing, 0, 0, Nothing, Nothing))
 
                         yardContainers.Add(yardContainer)
                     Loop
-                    posting.Close()
+                    reader.Close()
                     Return yardContainers
                 End With
             End If
@@ -564,15 +564,15 @@ Public Class yardContainer
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "selectContainersForShipYard"
 
-                    Dim posting As MySqlDataReader
-                    posting = .ExecuteReader
+                    Dim reader As MySqlDataReader
+                    reader = .ExecuteReader
                     Dim yardContainers As New ArrayList
-                    Do While posting.Read
-                        Dim yardContainer As New yardContainer(posting.Item("yardContainerID"), 0, Nothing, New shipmentcontainer(posting.Item("containerID"), Nothing, posting.Item("ContainerNumber"), "", 0, Nothing, "", posting("cStatus"), 0, Nothing, Nothing, Nothing, False, 0), _
-                                                               New LogBook(posting.Item("logID"), Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing), Nothing, Nothing, Nothing, New yard(posting.Item("YardID"), posting.Item("yName"), New shippingagent(0, posting.Item("YardType"), "", "", "", "", "", "", ""), "", False), New client(posting.Item("ClientID"), posting.Item("ClientName")), "", New booking(posting.Item("BookID"), Nothing, 0, 0, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, posting.Item("BookingNumber")), New exportpermit(posting.Item("ExportPermitID"), Nothing, 0, Nothing, Nothing, Nothing, posting.Item("PermitNumber")))
+                    Do While reader.Read
+                        Dim yardContainer As New yardContainer(reader.Item("yardContainerID"), 0, Nothing, New shipmentcontainer(reader.Item("containerID"), Nothing, reader.Item("ContainerNumber"), "", 0, Nothing, "", reader("cStatus"), 0, Nothing, Nothing, Nothing, False, 0), _
+                                                               New LogBook(reader.Item("logID"), Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing), Nothing, Nothing, Nothing, New yard(reader.Item("YardID"), reader.Item("yName"), New shippingagent(0, reader.Item("YardType"), "", "", "", "", "", "", ""), "", False), New client(reader.Item("ClientID"), reader.Item("ClientName")), "", New booking(reader.Item("BookID"), Nothing, 0, 0, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, reader.Item("BookingNumber")), New exportpermit(reader.Item("ExportPermitID"), Nothing, 0, Nothing, Nothing, Nothing, reader.Item("PermitNumber")))
                         yardContainers.Add(yardContainer)
                     Loop
-                    posting.Close()
+                    reader.Close()
                     Return yardContainers
                 End With
             End If
@@ -599,21 +599,21 @@ Public Class yardContainer
                     .CommandText = "selectYardContainersbyBookID"
                     .Parameters.Clear()
                     .Parameters.AddWithValue("pBookID", BkID)
-                    Dim posting As MySqlDataReader
-                    posting = .ExecuteReader
+                    Dim reader As MySqlDataReader
+                    reader = .ExecuteReader
                     Dim yardContainers As New ArrayList
-                    Do While posting.Read
+                    Do While reader.Read
                         ' Items from this list have yardContainerID 0 and a Yard with no
                         ' ShippingAgent. Methods that send yardContainerID or
                         ' Yard.ShippingAgent.name will send 0 or throw for these items. The
                         ' ContainerPermit column fills the shipmentcontainer argument that the
                         ' other lists set to False.
-                        Dim yardContainer As New yardContainer(0, 0, Nothing, New shipmentcontainer(posting.Item("containerID"), Nothing, posting.Item("ContainerNumber"), "", 0, Nothing, "", posting("cStatus"), 0, Nothing, Nothing, Nothing, posting("ContainerPermit"), 0), _
-                                                               New LogBook(posting.Item("logID"), Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing), Nothing, Nothing, Nothing, New yard(posting.Item("YardID"), posting.Item("YardName"), Nothing, "", False), New client(posting("ClientID")), "")
+                        Dim yardContainer As New yardContainer(0, 0, Nothing, New shipmentcontainer(reader.Item("containerID"), Nothing, reader.Item("ContainerNumber"), "", 0, Nothing, "", reader("cStatus"), 0, Nothing, Nothing, Nothing, reader("ContainerPermit"), 0), _
+                                                               New LogBook(reader.Item("logID"), Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing), Nothing, Nothing, Nothing, New yard(reader.Item("YardID"), reader.Item("YardName"), Nothing, "", False), New client(reader("ClientID")), "")
 
                         yardContainers.Add(yardContainer)
                     Loop
-                    posting.Close()
+                    reader.Close()
                     Return yardContainers
                 End With
             End If
@@ -637,16 +637,16 @@ Public Class yardContainer
                     .Parameters.Clear()
                     ' The permit ID travels in the parameter named pBookID.
                     .Parameters.AddWithValue("pBookID", BkID)
-                    Dim posting As MySqlDataReader
-                    posting = .ExecuteReader
+                    Dim reader As MySqlDataReader
+                    reader = .ExecuteReader
                     Dim yardContainers As New ArrayList
-                    Do While posting.Read
-                        Dim yardContainer As New yardContainer(0, 0, Nothing, New shipmentcontainer(posting.Item("containerID"), Nothing, posting.Item("ContainerNumber"), "", 0, Nothing, "", posting("cStatus"), 0, Nothing, Nothing, Nothing, posting("ContainerPermit"), 0), _
-                                                               New LogBook(posting.Item("logID"), Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing), Nothing, Nothing, Nothing, New yard(posting.Item("YardID"), posting.Item("YardName"), Nothing, "", False), New client(posting("ClientID")), "")
+                    Do While reader.Read
+                        Dim yardContainer As New yardContainer(0, 0, Nothing, New shipmentcontainer(reader.Item("containerID"), Nothing, reader.Item("ContainerNumber"), "", 0, Nothing, "", reader("cStatus"), 0, Nothing, Nothing, Nothing, reader("ContainerPermit"), 0), _
+                                                               New LogBook(reader.Item("logID"), Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing), Nothing, Nothing, Nothing, New yard(reader.Item("YardID"), reader.Item("YardName"), Nothing, "", False), New client(reader("ClientID")), "")
 
                         yardContainers.Add(yardContainer)
                     Loop
-                    posting.Close()
+                    reader.Close()
                     Return yardContainers
                 End With
             End If
@@ -668,16 +668,16 @@ Public Class yardContainer
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "selectYardContainersbyBookID"
-                    Dim posting As MySqlDataReader
-                    posting = .ExecuteReader
+                    Dim reader As MySqlDataReader
+                    reader = .ExecuteReader
                     Dim yardContainers As New ArrayList
-                    Do While posting.Read
-                        Dim yardContainer As New yardContainer(posting.Item("yardContainerID"), 0, posting.Item("ActualDateOut"), New shipmentcontainer(posting.Item("containerID"), Nothing, posting.Item("ContainerNumber"), "", 0, Nothing, "", posting("Containerstatus"), 0, Nothing, Nothing, Nothing, False, 0), _
-                                                               New LogBook(posting.Item("logID"), Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing), Nothing, posting.Item("ExpectedDateOut"), posting.Item("DateIn"), New yard(posting.Item("YardID"), posting.Item("YardName"), New shippingagent(0, posting.Item("ShippingagentName"), "", "", "", "", "", "", ""), "", False), New client(posting.Item("ClientID"), posting.Item("ClientName")), posting.Item("yardCompanyDetails"), Nothing, Nothing)
+                    Do While reader.Read
+                        Dim yardContainer As New yardContainer(reader.Item("yardContainerID"), 0, reader.Item("ActualDateOut"), New shipmentcontainer(reader.Item("containerID"), Nothing, reader.Item("ContainerNumber"), "", 0, Nothing, "", reader("Containerstatus"), 0, Nothing, Nothing, Nothing, False, 0), _
+                                                               New LogBook(reader.Item("logID"), Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing), Nothing, reader.Item("ExpectedDateOut"), reader.Item("DateIn"), New yard(reader.Item("YardID"), reader.Item("YardName"), New shippingagent(0, reader.Item("ShippingagentName"), "", "", "", "", "", "", ""), "", False), New client(reader.Item("ClientID"), reader.Item("ClientName")), reader.Item("yardCompanyDetails"), Nothing, Nothing)
 
                         yardContainers.Add(yardContainer)
                     Loop
-                    posting.Close()
+                    reader.Close()
                     Return yardContainers
                 End With
             End If
@@ -700,18 +700,18 @@ Public Class yardContainer
                     .CommandText = "selectYardContainersbyYardID"
                     .Parameters.Clear()
                     .Parameters.AddWithValue("pYardID", Yard.yardid)
-                    Dim posting As MySqlDataReader
-                    posting = .ExecuteReader
+                    Dim reader As MySqlDataReader
+                    reader = .ExecuteReader
                     Dim yardContainers As New ArrayList
-                    Do While posting.Read
+                    Do While reader.Read
                         ' LoadingBookingID is read without a DBNull check. Rows for unbooked
                         ' containers make the conversion fail, and the call returns Nothing.
-                        Dim yardContainer As New yardContainer(posting.Item("yardContainerID"), 0, posting.Item("ActualDateOut"), New shipmentcontainer(posting.Item("containerID"), Nothing, posting.Item("ContainerNumber"), "", 0, Nothing, "", posting("Containerstatus"), 0, Nothing, Nothing, Nothing, False, 0), _
-                                                               New LogBook(posting.Item("logID"), Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing), Nothing, posting.Item("ExpectedDateOut"), posting.Item("DateIn"), New yard(posting.Item("YardID"), posting.Item("YardName"), New shippingagent(0, posting.Item("ShippingagentName"), "", "", "", "", "", "", ""), "", False), New client(posting.Item("ClientID"), posting.Item("ClientName")), posting.Item("yardCompanyDetails"), New booking(posting.Item("LoadingBookingID"), Nothing, 0, 0, Nothing, Nothing, Nothing, Nothing, Nothing, New client(0, posting.Item("BookedClient")), posting.Item("BookingNumber")), Nothing)
+                        Dim yardContainer As New yardContainer(reader.Item("yardContainerID"), 0, reader.Item("ActualDateOut"), New shipmentcontainer(reader.Item("containerID"), Nothing, reader.Item("ContainerNumber"), "", 0, Nothing, "", reader("Containerstatus"), 0, Nothing, Nothing, Nothing, False, 0), _
+                                                               New LogBook(reader.Item("logID"), Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing), Nothing, reader.Item("ExpectedDateOut"), reader.Item("DateIn"), New yard(reader.Item("YardID"), reader.Item("YardName"), New shippingagent(0, reader.Item("ShippingagentName"), "", "", "", "", "", "", ""), "", False), New client(reader.Item("ClientID"), reader.Item("ClientName")), reader.Item("yardCompanyDetails"), New booking(reader.Item("LoadingBookingID"), Nothing, 0, 0, Nothing, Nothing, Nothing, Nothing, Nothing, New client(0, reader.Item("BookedClient")), reader.Item("BookingNumber")), Nothing)
 
                         yardContainers.Add(yardContainer)
                     Loop
-                    posting.Close()
+                    reader.Close()
                     Return yardContainers
                 End With
             End If
@@ -738,14 +738,14 @@ Public Class yardContainer
                     .CommandText = "selectunpaidbookings"
                     .Parameters.Clear()
                     .Parameters.AddWithValue("pcontainerid", Container.shipmentcontainerid)
-                    Dim posting As MySqlDataReader
-                    posting = .ExecuteReader
+                    Dim reader As MySqlDataReader
+                    reader = .ExecuteReader
                     Dim bookings As New ArrayList
-                    Do While posting.Read
-                        Dim mybooking As New booking(posting.Item("yardContainerID"), posting.Item("NumberBooked"), CDec(posting.Item("bookingtotalpaid")), CDec(posting.Item("ActualDateOut")), Nothing, Nothing)
+                    Do While reader.Read
+                        Dim mybooking As New booking(reader.Item("yardContainerID"), reader.Item("NumberBooked"), CDec(reader.Item("bookingtotalpaid")), CDec(reader.Item("ActualDateOut")), Nothing, Nothing)
                         bookings.Add(mybooking)
                     Loop
-                    posting.Close()
+                    reader.Close()
                     Return bookings
                 End With
             End If
@@ -767,14 +767,14 @@ Public Class yardContainer
                     .CommandText = "selectpaidunpaidbookings"
                     .Parameters.Clear()
                     .Parameters.AddWithValue("pcontainerid", Container.shipmentcontainerid)
-                    Dim posting As MySqlDataReader
-                    posting = .ExecuteReader
+                    Dim reader As MySqlDataReader
+                    reader = .ExecuteReader
                     Dim bookings As New ArrayList
-                    Do While posting.Read
-                        Dim mybooking As New booking(posting.Item("yardContainerID"), posting.Item("NumberBooked"), CDec(posting.Item("bookingtotalpaid")), CDec(posting.Item("ActualDateOut")), Nothing, Nothing)
+                    Do While reader.Read
+                        Dim mybooking As New booking(reader.Item("yardContainerID"), reader.Item("NumberBooked"), CDec(reader.Item("bookingtotalpaid")), CDec(reader.Item("ActualDateOut")), Nothing, Nothing)
                         bookings.Add(mybooking)
                     Loop
-                    posting.Close()
+                    reader.Close()
                     Return bookings
                 End With
             End If
@@ -803,14 +803,14 @@ Public Class yardContainer
                     .Parameters.Clear()
                     .Parameters.AddWithValue("pdatefrom", adate1)
                     .Parameters.AddWithValue("pdateto", adate2)
-                    Dim posting As MySqlDataReader
-                    posting = .ExecuteReader
+                    Dim reader As MySqlDataReader
+                    reader = .ExecuteReader
                     Dim myContainers As New ArrayList
-                    Do While posting.Read
-                        Dim myContainer As New booking(posting.Item("yardContainerID"), posting.Item("ActualDateOut"), CDec(posting.Item("NumberBooked")), CDec(posting.Item("container")), posting.Item("containertype"))
+                    Do While reader.Read
+                        Dim myContainer As New booking(reader.Item("yardContainerID"), reader.Item("ActualDateOut"), CDec(reader.Item("NumberBooked")), CDec(reader.Item("container")), reader.Item("containertype"))
                         myContainers.Add(myContainer)
                     Loop
-                    posting.Close()
+                    reader.Close()
                     Return myContainers
                 End With
             End If
@@ -1102,14 +1102,14 @@ Public Class yardContainer
                         .AddWithValue("pInvoiceDate", invDate)
                     End With
                     Dim bookings As New ArrayList
-                    Dim posting As MySqlDataReader
-                    posting = .ExecuteReader
-                    Do While posting.Read
+                    Dim reader As MySqlDataReader
+                    reader = .ExecuteReader
+                    Do While reader.Read
 
-                        Dim mybooking As New booking(posting.Item("yardContainerID"), posting.Item("ActualDateOut"), CDec(posting.Item("NumberBooked")), CDec(posting.Item("container")))
+                        Dim mybooking As New booking(reader.Item("yardContainerID"), reader.Item("ActualDateOut"), CDec(reader.Item("NumberBooked")), CDec(reader.Item("container")))
                         bookings.Add(mybooking)
                     Loop
-                    posting.Close()
+                    reader.Close()
                     
                     Return bookings
 
@@ -1143,14 +1143,14 @@ Public Class yardContainer
 
                     End With
                     Dim bookings As New ArrayList
-                    Dim posting As MySqlDataReader
-                    posting = .ExecuteReader
-                    Do While posting.Read
+                    Dim reader As MySqlDataReader
+                    reader = .ExecuteReader
+                    Do While reader.Read
 
-                        Dim mybooking As New booking(posting.Item("yardContainerID"), posting.Item("NumberBooked"), 0, posting.Item("ActualDateOut"))
+                        Dim mybooking As New booking(reader.Item("yardContainerID"), reader.Item("NumberBooked"), 0, reader.Item("ActualDateOut"))
                         bookings.Add(mybooking)
                     Loop
-                    posting.Close()
+                    reader.Close()
 
                     Return bookings
 
