@@ -49,7 +49,7 @@ Module Main
             Try
 
                 FStream = New FileStream(AppDir & "\2084\akm76.dll", FileMode.Open, FileAccess.Read)
-                FMatter = New BinaryFormatter
+                FMatter = New BinaryFormatter With {.Binder = New MailSettingsBinder}
                 ObjClass = FMatter.Deserialize(FStream)
                 FStream.Close()
                 FStream.Dispose()
@@ -61,6 +61,15 @@ Module Main
             If FStream IsNot Nothing Then FStream.Dispose()
         End Try
     End Sub
+
+    ' The settings file holds only a ClsMailSettings (text and true/false values); any other type in it is refused.
+    Private Class MailSettingsBinder
+        Inherits System.Runtime.Serialization.SerializationBinder
+        Public Overrides Function BindToType(assemblyName As String, typeName As String) As Type
+            If typeName = GetType(ClsMailSettings).FullName Then Return GetType(ClsMailSettings)
+            Throw New System.Runtime.Serialization.SerializationException(typeName)
+        End Function
+    End Class
 
 End Module
 

@@ -75,6 +75,36 @@ Public Class MailTests
         End Try
     End Sub
 
+    ' The mail settings file (Main.SetSerialize) reads back as mail settings; any other object in it is not built.
+    <Serializable>
+    Public Class NotMailSettings
+        Public Shared Built As Boolean
+        <Runtime.Serialization.OnDeserialized>
+        Private Sub Done(c As Runtime.Serialization.StreamingContext)
+            Built = True
+        End Sub
+    End Class
+
+    <Fact>
+    Public Sub Main_ReadsBackTheMailSettingsFileAndNoOtherObject()
+        Dim main As Type = GetType(FreightUI.FrmMailSettings).Assembly.GetType("FreightUI.Main")
+        Dim obj As FieldInfo = main.GetField("ObjClass")
+        Dim settings As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.CommonApplicationData), "2084", "akm76.dll")
+        Directory.CreateDirectory(Path.GetDirectoryName(settings))
+        obj.SetValue(Nothing, New FreightUI.ClsMailSettings With {.SMTPMailServer = "localhost", .UserID = "office", .SMTPSSLMode = True})
+        main.GetMethod("SetSerialize").Invoke(Nothing, Nothing)
+        obj.SetValue(Nothing, Nothing)
+        main.GetMethod("SetDeserialize").Invoke(Nothing, Nothing)
+        Dim back As FreightUI.ClsMailSettings = obj.GetValue(Nothing)
+        Assert.Equal({"localhost", "office", "True"}, {back.SMTPMailServer, back.UserID, back.SMTPSSLMode.ToString})
+        Using s As New FileStream(settings, FileMode.Create)
+            Call New Runtime.Serialization.Formatters.Binary.BinaryFormatter().Serialize(s, New NotMailSettings)
+        End Using
+        main.GetMethod("SetDeserialize").Invoke(Nothing, Nothing)
+        File.Delete(settings)
+        Assert.False(NotMailSettings.Built)
+    End Sub
+
     <Fact>
     Public Sub UISalaries_EmailsThePaySlipOfAProcessedSalaryAsAnAttachment()
         TestDatabase.Use()
