@@ -211,8 +211,8 @@ Module ModMain
     End Function
 
     ''' <summary>
-    ''' Sends one HTML message over implicit TLS on port 465 with the fixed server login. Any
-    ''' exception ends the call without notice, so callers get nothing to check.
+    ''' Sends one HTML message through the server, port, SSL mode and login saved on the Email
+    ''' Settings screen. Any exception ends the call without notice, so callers get nothing to check.
     ''' </summary>
     Public Sub SendMail(fromName As String, fromEmail As String, toName As String, toEmail As String, subject As String, msg As String)
         Try
@@ -231,8 +231,9 @@ Module ModMain
                 ' This callback is process-wide. It stays set after the call and applies to later
                 ' TLS connections that go through ServicePointManager.
                 System.Net.ServicePointManager.ServerCertificateValidationCallback = AddressOf ValidateCertificate
-                client.Connect("mail.freightmail.example", 465, True)
-                client.Authenticate("info@freightmail.example", "YOUR_SMTP_PASSWORD")
+                Main.SetMailSettings()
+                client.Connect(Main.Get_SMPTServer, CInt(Main.Get_PortOUT), Main.Get_SSLMode)
+                client.Authenticate(Main.Get_UserID, Main.Get_Password)
                 client.Send(message)
                 client.Disconnect(True)
             End Using

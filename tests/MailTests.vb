@@ -75,6 +75,31 @@ Public Class MailTests
         End Try
     End Sub
 
+    ' SendMail (leave requests to the head of department) logs in to the saved server with the saved login.
+    <Fact>
+    Public Sub SendMail_LogsInWithTheSavedSettings()
+        TestDatabase.Use()
+        ' A listener that answers as a server offering a login and keeps the login line it is sent.
+        Dim l As New TcpListener(IPAddress.Loopback, 0)
+        l.Start()
+        Dim auth As Threading.Tasks.Task(Of String) = Threading.Tasks.Task.Run(
+            Function()
+                Using c As TcpClient = l.AcceptTcpClient(), r As New StreamReader(c.GetStream()), w As New StreamWriter(c.GetStream()) With {.AutoFlush = True}
+                    w.Write("220 test" & vbCrLf) : r.ReadLine()
+                    w.Write("250-test" & vbCrLf & "250 AUTH PLAIN" & vbCrLf)
+                    Return r.ReadLine()
+                End Using
+            End Function)
+        Try
+            SaveSettings(CType(l.LocalEndpoint, IPEndPoint).Port)
+            GetType(FreightUI.FrmMailSettings).Assembly.GetType("FreightUI.ModMain").GetMethod("SendMail").Invoke(Nothing, {"AMA MENSAH", "ama@freight.test", "HOD", "hod@freight.test", "Annual leave", "I have applied for annual leave."})
+            Assert.True(auth.Wait(10000))
+            Assert.Equal("AUTH PLAIN " & Convert.ToBase64String(Text.Encoding.UTF8.GetBytes(vbNullChar & "office" & vbNullChar & "secret")), auth.Result)
+        Finally
+            l.Stop()
+        End Try
+    End Sub
+
     ' The mail settings file (Main.SetSerialize) reads back as mail settings; any other object in it is not built.
     <Serializable>
     Public Class NotMailSettings
