@@ -37,7 +37,7 @@ Partial Public Class UINewFreight
             dtpDateReceived.Value = lvi.SubItems(29).Text
             txtBoxFileNo.Text = lvi.SubItems(30).Text
             lvi = Nothing
-            btnDelete.Enabled = True
+            btnDelete.Enabled = False
             btnAdd.Text = "&Edit"
             btnAdd.ImageIndex = 6
             btnExit.Text = "&Cancel"

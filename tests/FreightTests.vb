@@ -110,6 +110,29 @@ Public Class FreightTests
         End Using
     End Sub
 
+    ' A result row clicked offers Delete only to the groups that the form lets delete.
+    <Fact>
+    Public Sub UINewFreight_OffersDeleteOnlyToTheAccountsGroups()
+        TestDatabase.Use()
+        Dim doc As String = FreightDocument(Unique("KIA GH "))
+        FreightDocument(Unique("HYUNDAI GH "))
+        Dim group As Reflection.FieldInfo = GetType(FreightUI.UINewFreight).Assembly.GetType("FreightUI.ModMain").GetField("UserGroup")
+        Dim was As Object = group.GetValue(Nothing)
+        Using f As New FreightUI.UINewFreight
+            Answering(Sub() f.Show())
+            Ctl(Of Control)(f, "txtSearch").Text = "FD"
+            For Each g As String In {"Frontdesk", "Accounts"}
+                group.SetValue(Nothing, g)
+                Click(f, "btnSearch1")
+                Dim lv As ListView = Ctl(Of ListView)(f, "lvResults")
+                lv.Items.Cast(Of ListViewItem)().Single(Function(i) i.Text = doc).Selected = True
+                Answering(Sub() Raise(lv, "OnClick", EventArgs.Empty))
+                Assert.Equal(g = "Accounts", Ctl(Of Control)(f, "btnDelete").Enabled)
+            Next
+        End Using
+        group.SetValue(Nothing, was)
+    End Sub
+
     <Fact>
     Public Sub frmFreightInvoice_InvoicesTheRecordedFreightAndListsIt()
         TestDatabase.Use()
