@@ -414,6 +414,7 @@ End Class
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "editchequenumberpaybill"
+                    .Parameters.AddWithValue("pchequenumberid", Me.chequenumberid)
                     .Parameters.AddWithValue("pNumber", Me.Number)
                     .Parameters.AddWithValue("pBank", Me.Bank)
                     .Parameters.AddWithValue("pOceanmasterid", Me.myoceanmaster.oceanmasterid)

@@ -205,6 +205,19 @@ Public Class BooksTests
         Assert.Equal(-500D, b.Net("Accounts Payable"))
     End Sub
 
+    ' Two cheques of one bill payment: the one edited changes, the other keeps its number.
+    <Fact>
+    Public Sub PayBillCheque_EditChangesThatChequeOnly()
+        TestDatabase.Use()
+        Dim n As String = Unique("Q")
+        Dim payment As Integer = CInt(Scalar("SELECT IFNULL(MAX(billpaymentid), 0) + 1 FROM chequenumbers"))
+        Dim first As Integer = TestData.Insert("INSERT INTO chequenumbers (Number, Bank, billpaymentid) VALUES (@p0, 'GCB', @p1)", n & "1", payment)
+        Dim other As Integer = TestData.Insert("INSERT INTO chequenumbers (Number, Bank, billpaymentid) VALUES (@p0, 'GCB', @p1)", n & "2", payment)
+        Dim cheque As New chequenumberpaybill(first, n & "9", "GCB", New OceanMaster, payment, 50D)
+        Assert.Empty(Answering(Sub() Assert.True(cheque.editchequenumber())))
+        Assert.Equal({n & "9", n & "2"}, {Scalar("SELECT Number FROM chequenumbers WHERE chequenumberid = @p0", first), Scalar("SELECT Number FROM chequenumbers WHERE chequenumberid = @p0", other)})
+    End Sub
+
     <Fact>
     Public Sub Expenses_RecordsAnExpensePaidFromTheBankAndListsIt()
         Login()
