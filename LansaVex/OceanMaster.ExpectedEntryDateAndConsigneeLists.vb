@@ -256,6 +256,8 @@ Partial Public Class OceanMaster
                     ' with no check that the client exists; an unknown id simply gives whatever
                     ' the procedure returns.
                     .Parameters.AddWithValue("pClientID", clid)
+                    .Parameters.AddWithValue("pdate1", datefrom)
+                    .Parameters.AddWithValue("pdate2", dateto)
 
 
                     rd = .ExecuteReader

@@ -182,6 +182,23 @@ Public Class ShipmentTests
         End Using
     End Sub
 
+    ' A consignee picked lists its BLs due in the period, not its older ones.
+    <Fact>
+    Public Sub UIResourceCenter_ListsAConsigneesBLsDueInThePeriod()
+        TestDatabase.Use()
+        Dim bl As String = Unique("CNS"), client As String = Unique("NESTLE ")
+        Dim master As Integer = TestData.Insert("INSERT INTO oceanmasters (BillOfLading, ETA) VALUES (@p0, CURDATE() - INTERVAL 40 DAY)", "OLD" & bl)
+        TestData.Insert("INSERT INTO norrarix (oceanmasterid, clientid, HouseBillOfLading) SELECT @p0, clientid, @p1 FROM norrarix WHERE norrarixid = @p2", master, "OLD" & bl, House(bl, client))
+        Using f As New FreightUI.UIResourceCenter
+            Quietly(Sub() f.Show())
+            Ctl(Of DateTimePicker)(f, "dtpFrom").Value = Today
+            Ctl(Of DateTimePicker)(f, "dtpTo").Value = Today
+            Quietly(Sub() Click(f, "btnRefresh"))
+            Quietly(Sub() Commit(f, "cboConsignee", client))
+            Assert.Equal({bl}, Rows(f, "lvBLList").Select(Function(r) r.SubItems(2).Text))
+        End Using
+    End Sub
+
     ' Adds a charge line on an estimate screen: pick the charge, type the amount, save the line.
     Private Shared Sub AddLine(f As Form, charge As String, amount As String)
         Quietly(Sub() Click(f, "btnAdd"))

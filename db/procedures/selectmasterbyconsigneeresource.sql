@@ -1,7 +1,7 @@
 DELIMITER //
-CREATE PROCEDURE selectmasterbyconsigneeresource(IN pClientID INT)
+CREATE PROCEDURE selectmasterbyconsigneeresource(IN pClientID INT, IN pdate1 DATE, IN pdate2 DATE)
 BEGIN
-  -- The masters holding a house of the client (Info), with the names of their ports, line, agents, terminals, vessel, container type and user.
+  -- The masters due (ETA) in the period that hold a house of the client (Info), with the names of their ports, line, agents, terminals, vessel, container type and user.
   SELECT m.oceanmasterid OceanMasterId, m.ETA, m.Voyage, m.NoOfUnits, m.BillOfLading, m.BookingNumber, IFNULL(m.SailingDate, m.ETA) SailingDate,
     m.PortOfLoadingId loadingportid, IFNULL(lp.portname, '') loadingport, IFNULL(lp.portcode, '') loadingportcode,
     m.PortOfDischargeId, IFNULL(dp.portname, '') dischargeport, IFNULL(dp.portcode, '') dischargeportcode,
@@ -34,7 +34,8 @@ BEGIN
     LEFT JOIN users u ON u.userid = m.UserId
     LEFT JOIN containertypes ct ON ct.containertypeid = m.ContainerTypeID
     LEFT JOIN payrolldepts pd ON pd.deptid = m.DeptID
-  WHERE EXISTS (SELECT 1 FROM norrarix n WHERE n.oceanmasterid = m.oceanmasterid AND n.clientid = pClientID)
+  WHERE m.ETA BETWEEN pdate1 AND pdate2
+    AND EXISTS (SELECT 1 FROM norrarix n WHERE n.oceanmasterid = m.oceanmasterid AND n.clientid = pClientID)
   ORDER BY m.ETA DESC, m.oceanmasterid;
 END //
 DELIMITER ;
