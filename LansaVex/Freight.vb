@@ -457,7 +457,7 @@ Public Class Freight
                 With cmd
                     .Connection = _cn
                     Dim And1 = "", or1 = "", Where1 = ""
-                    Dim clm() As String = {"freight", "freightfreightcurrency.freightcurrencyid", "freightfax"}
+                    Dim clm() As String = {"freight", "FreightCurrencyid", "FreightInstructions"}
                     Dim pno As Integer = 0
                     ' The search text is split on spaces, and extra spaces are dropped. Only a
                     ' blank search text keeps one empty word. It becomes the pattern "%%", which
@@ -483,9 +483,9 @@ Public Class Freight
                     Next
 
                     ' For the search text "ab cd" the final text is: select * from freights where
-                    ' ((freight like @p0 or freightfreightcurrency.freightcurrencyid like @p0 or
-                    ' freightfax like @p0) or (freight like @p1 or
-                    ' freightfreightcurrency.freightcurrencyid like @p1 or freightfax like @p1)).
+                    ' ((freight like @p0 or FreightCurrencyid like @p0 or FreightInstructions like
+                    ' @p0) or (freight like @p1 or FreightCurrencyid like @p1 or
+                    ' FreightInstructions like @p1)).
                     Where1 = "select * from freights where ((" & Where1 & "))"
 
 
@@ -496,7 +496,7 @@ Public Class Freight
                     While dr.Read
 
                         With dr
-                            Dim hc As New Freight(CInt(dr("freightId")), CDec(dr("freightchargedescription")), CType(dr("freightamount"), freightcurrency), CType(dr("freightfreightcurrency.freightcurrencyid"), NorraRix), CDec(IIf(dr("freightnorrarixid") Is DBNull.Value, " ", (dr("freightnorrarixid")))), CDec(IIf(dr("freighttax") Is DBNull.Value, " ", (dr("freighttax")))), CDec(dr("freightchargetype")))
+                            Dim hc As New Freight(CInt(dr("freightId")), CDec(dr("freight")), New freightcurrency(CInt(dr("FreightCurrencyid"))), New NorraRix(CInt(dr("houseID"))), CDec(IIf(dr("convertedfreight") Is DBNull.Value, 0, (dr("convertedfreight")))), CDec(IIf(dr("FreightCommission") Is DBNull.Value, 0, (dr("FreightCommission")))), CDec(dr("freightDocumentCommission")))
                             alist.Add(hc)
                         End With
 

@@ -237,6 +237,17 @@ Public Class FreightTests
         Assert.Equal({"330/600", "90/240"}, Shares(doc))
     End Sub
 
+    ' The freight search finds a freight by a word of its instructions, with its amount, currency and house.
+    <Fact>
+    Public Sub Freight_SearchFindsAFreightByAWordOfItsInstructions()
+        TestDatabase.Use()
+        Dim word As String = Unique("KUMASI")
+        Dim id As Integer = TestData.Insert("INSERT INTO freights (houseID, freight, FreightCurrencyid, FreightInstructions) VALUES (7, 1500, 3, @p0)", "Deliver to " & word)
+        Dim found As Freight = Nothing
+        Assert.Empty(Answering(Sub() found = Assert.Single(New Freight().searchfreight(word).Cast(Of Freight)())))
+        Assert.Equal({id, 1500D, 3, 7}, {found.freightid, found.freight, found.myfreightcurrency.freightcurrencyid, found.House.norrarixid})
+    End Sub
+
     <Fact>
     Public Sub UIFreightLinePayments_PaysTheLineOfAFreightAndTheLinePayListShowsIt()
         TestDatabase.Use()
