@@ -435,7 +435,7 @@ Public Class bid
                 With mycommand
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
-                    .CommandText = "SelectLiabilityItemRequests"
+                    .CommandText = "SelectCumDepreciatonItemRequests"
                     SQLDataReader = .ExecuteReader
                     Dim temp As bid
                     Dim SQLarraylist As New ArrayList
