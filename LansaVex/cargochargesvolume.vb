@@ -94,7 +94,7 @@ Imports MySql.Data.MySqlClient
                 With cm
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
-                    .CommandText = "select"
+                    .CommandText = "selectvol"
                     Dim dr As MySqlDataReader = .ExecuteReader
                     Dim vols As New ArrayList
                     Dim volBand As cargochargesvolume
