@@ -298,7 +298,7 @@ Public Class clientcontactperson
                         mainand = ") or ("
                     Next
 
-                    headerand = "select * from clients where ((" & headerand & "))"
+                    headerand = "select * from clientcontactpersons where ((" & headerand & "))"
 
                     .CommandText = headerand
                     .CommandType = CommandType.Text

@@ -198,6 +198,18 @@ Public Class ShipmentJobsTests
         End Using
         Assert.Equal(name & " LTD", CStr(Scalar("SELECT clientname FROM clients WHERE ClientId = @p0", id)))
     End Sub
+
+    <Fact>
+    Public Sub ClientContactPersonSearch_FindsAContactByName()
+        TestDatabase.Use()
+        Dim contact As String = Unique("ABENA")
+        Dim id As Integer = TestData.Insert("INSERT INTO clients (clientname) VALUES (@p0)", Unique("GOLDEN TREE "))
+        TestData.Insert("INSERT INTO clientcontactpersons (clientid, contactname, contactNumber) VALUES (@p0, @p1, '0244111222')", id, contact)
+        Dim found As ArrayList = Nothing
+        Quietly(Sub() found = New clientcontactperson().searchclient(contact))
+        Dim c As clientcontactperson = Assert.Single(found.Cast(Of clientcontactperson))
+        Assert.Equal({CObj(contact), "0244111222", id}, {c.contactname, c.contactNumber, c.myClient.clientid})
+    End Sub
     <Fact>
     Public Sub UIShipmentConsoMonitoring_MovesAGroupageHouseToTheShippingLineStage()
         TestDatabase.Use()
