@@ -575,6 +575,19 @@ Public Class ShipmentTests
         End Using
     End Sub
 
+    ' An audit closed by an employee reads back with that employee as its closer.
+    <Fact>
+    Public Sub ClientEmailAudit_ReadsBackWhoClosedIt()
+        TestDatabase.Use()
+        Dim clientId As Integer = TestData.Insert("INSERT INTO clients (clientname) VALUES (@p0)", Unique("TEMA OIL "))
+        Dim auditId As Integer = TestData.Insert("INSERT INTO clientemailaudits (Details, ClientID) VALUES ('RATES SENT', @p0)", clientId)
+        Dim closer As Integer = TestData.Insert("INSERT INTO employees (employeename, employeelastname) VALUES ('KOFI', 'MENSAH')")
+        Assert.True(New LansaVex.clientemailaudit(auditId, C_ClosedBy:=New LansaVex.employee(closer), C_ClosedDate:=Today).ResolveIssue())
+        Dim audit As LansaVex.clientemailaudit = Assert.Single(New LansaVex.clientemailaudit(C_Client:=New LansaVex.client(clientId)).SelectClientMailAudits().Cast(Of LansaVex.clientemailaudit))
+        Assert.Null(audit.OpenedBy)
+        Assert.Equal(closer, audit.ClosedBy.employeeid)
+    End Sub
+
     <Fact>
     Public Sub UILeaveManagement_SavesALeaveAndListsItPending()
         TestDatabase.Use()
