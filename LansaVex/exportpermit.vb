@@ -585,10 +585,11 @@ Public Class exportpermit
                     Do While dr.Read
 
                         g = New exportpermit(dr("exportPermitID"), _
-                                                       dr("ExportPermitbalance"), _
+                                           New logbook(0, Nothing, Nothing, Date.MinValue, Nothing, Date.MinValue, Nothing, Nothing, Nothing, "", "", Nothing, True, "", 0D, "", False, Nothing, 0D, 0D, 0D, "", 1, Nothing), _
                                               dr("NoOfContainers"), _
-                                              dr("vendor"), _
-                                              dr("vendortype"))
+                                 New User(0, "", "", "", "", Nothing, "", True, True, True, True, True, True, False, False, False, False, False, False, False, False, False, False, False, False, False, False, False, False, False, False, True, True, False, True, True, False, False, False, False, False, False, False, False, False, False, False, False), _
+                                              dr("PermitDate"), dr("DeclarationNo"), dr("permitNumber"), dr("contractNumber"), 0, _
+                                              dr("permitDescription"), dr("ExportPermitStatus"), dr("CompanyCode"))
 
                         arrayL.Add(g)
                     Loop

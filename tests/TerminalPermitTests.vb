@@ -78,4 +78,16 @@ Public Class TerminalPermitTests
             Assert.Equal({"SHPA" & tag}, ds.Tables("dtExportShipped").Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("ContainerNumber"))).ToArray())
         End Using
     End Sub
+
+    <Fact>
+    Public Sub ExportPermitList_ListsThePermitsDatedInTheRangeAsked()
+        TestDatabase.Use()
+        Dim tag As String = Unique()
+        TestData.Insert("INSERT INTO exportpermits (permitNumber, PermitDate, NoOfContainers) VALUES (@p0, CURDATE(), 2)", "EXP" & tag)
+        TestData.Insert("INSERT INTO exportpermits (permitNumber, PermitDate) VALUES (@p0, CURDATE() - INTERVAL 40 DAY)", "OLD" & tag)
+        Dim list As ArrayList = Nothing
+        Assert.Empty(Answering(Sub() list = New exportpermit().selectExportPermitList(Today.AddDays(-7), Today)))
+        Dim permit As exportpermit = list.Cast(Of exportpermit)().Single(Function(p) p.permitNumber.EndsWith(tag))
+        Assert.Equal({"EXP" & tag, Today.ToString("d"), "2"}, {permit.permitNumber, permit.permitDate.ToString("d"), CStr(permit.NoOfContainers)})
+    End Sub
 End Class
