@@ -180,7 +180,7 @@ Public Class demurrageinfo
                         reader("DemurrageID"), reader("ReasonForDelay"), reader("DemurrageStatus"), reader("AmountPaid"), New norrarix(reader("Norrarixid"), reader("NorrarixName"), reader("Norrarixaddress"),
                         reader("NorrarixCity"), "", reader("Norrarixemail"), reader("Norrarixphone"),
                         reader("Norrarixcountry")), reader("DatePaid"), New User(reader("userid"), "", reader("UserName"), "", "", New employee(reader("EmployeeID"), reader("Employeename"), "", "", "", "", "", New dept(reader("DeptID")), Nothing, "", reader("EmployeeLastname"), reader("EmployeeMiddlename"))),
-                        reader("AmountPaidByCompany"), reader("ReasonForDelayDetails"), reader("Type"), reader("DemurrageRemarks"), New freightcurrency(Nothing, reader("contactname"), reader("Contactposition"), reader("Contactnumber"))
+                        reader("AmountPaidByCompany"), reader("AmountPaidByConsignee"), reader("Type"), reader("DemurrageRemarks"), New freightcurrency(Nothing, reader("contactname"), reader("Contactposition"), reader("Contactnumber"))
                     )
 
                     data.Add(item)
@@ -217,7 +217,7 @@ Public Class demurrageinfo
                         reader("DemurrageID"), reader("ReasonForDelay"), reader("DemurrageStatus"), reader("AmountPaid"), New norrarix(reader("Norrarixid"), reader("NorrarixName"), reader("Norrarixaddress"),
                         reader("NorrarixCity"), "", reader("Norrarixemail"), reader("Norrarixphone"),
                         reader("Norrarixcountry")), reader("DatePaid"), New User(reader("userid"), "", reader("UserName"), "", "", New employee(reader("EmployeeID"), reader("Employeename"), "", "", "", "", "", New dept(reader("DeptID")), Nothing, "", reader("EmployeeLastname"), reader("EmployeeMiddlename"))),
-                        reader("AmountPaidByCompany"), reader("ReasonForDelayDetails"), reader("Type"), reader("DemurrageRemarks"), New freightcurrency(Nothing, reader("contactname"), reader("Contactposition"), reader("Contactnumber"))
+                        reader("AmountPaidByCompany"), reader("AmountPaidByConsignee"), reader("Type"), reader("DemurrageRemarks"), New freightcurrency(Nothing, reader("contactname"), reader("Contactposition"), reader("Contactnumber"))
                     )
 
                     data.Add(item)
@@ -257,7 +257,7 @@ Public Class demurrageinfo
                                 reader("DemurrageID"), reader("ReasonForDelay"), reader("DemurrageStatus"), reader("AmountPaid"), New norrarix(reader("Norrarixid"), reader("NorrarixName"), reader("Norrarixaddress"),
                         reader("NorrarixCity"), "", reader("Norrarixemail"), reader("Norrarixphone"),
                         reader("Norrarixcountry")), reader("DatePaid"), New User(reader("userid"), "", reader("UserName"), "", "", New employee(reader("EmployeeID"), reader("Employeename"), "", "", "", "", "", New dept(reader("DeptID")), Nothing, "", reader("EmployeeLastname"), reader("EmployeeMiddlename"))),
-                        reader("AmountPaidByCompany"), reader("ReasonForDelayDetails"), reader("Type"), reader("DemurrageRemarks"), New freightcurrency(Nothing, reader("contactname"), reader("Contactposition"), reader("Contactnumber"))
+                        reader("AmountPaidByCompany"), reader("AmountPaidByConsignee"), reader("Type"), reader("DemurrageRemarks"), New freightcurrency(Nothing, reader("contactname"), reader("Contactposition"), reader("Contactnumber"))
                     )
 
                     data.Add(item)
@@ -295,7 +295,7 @@ Public Class demurrageinfo
                                 reader("DemurrageID"), reader("ReasonForDelay"), reader("DemurrageStatus"), reader("AmountPaid"), New norrarix(reader("Norrarixid"), reader("NorrarixName"), reader("Norrarixaddress"),
                         reader("NorrarixCity"), "", reader("Norrarixemail"), reader("Norrarixphone"),
                         reader("Norrarixcountry")), reader("DatePaid"), New User(reader("userid"), "", reader("UserName"), "", "", New employee(reader("EmployeeID"), reader("Employeename"), "", "", "", "", "", New dept(reader("DeptID")), Nothing, "", reader("EmployeeLastname"), reader("EmployeeMiddlename"))),
-                        reader("AmountPaidByCompany"), reader("ReasonForDelayDetails"), reader("Type"), reader("DemurrageRemarks"), New freightcurrency(Nothing, reader("contactname"), reader("Contactposition"), reader("Contactnumber"))
+                        reader("AmountPaidByCompany"), reader("AmountPaidByConsignee"), reader("Type"), reader("DemurrageRemarks"), New freightcurrency(Nothing, reader("contactname"), reader("Contactposition"), reader("Contactnumber"))
                     )
 
                     data.Add(item)
@@ -371,7 +371,7 @@ Public Class demurrageinfo
                                 reader("DemurrageID"), reader("ReasonForDelay"), reader("DemurrageStatus"), reader("AmountPaid"), New norrarix(reader("Norrarixid"), reader("NorrarixName"), reader("Norrarixaddress"),
                         reader("NorrarixCity"), "", reader("Norrarixemail"), reader("Norrarixphone"),
                         reader("Norrarixcountry")), reader("DatePaid"), New User(reader("userid"), "", reader("UserName"), "", "", New employee(reader("EmployeeID"), reader("Employeename"), "", "", "", "", "", New dept(reader("DeptID")), Nothing, "", reader("EmployeeLastname"), reader("EmployeeMiddlename"))),
-                        reader("AmountPaidByCompany"), reader("ReasonForDelayDetails"), reader("Type"), reader("DemurrageRemarks"), New freightcurrency(Nothing, reader("contactname"), reader("Contactposition"), reader("Contactnumber"))
+                        reader("AmountPaidByCompany"), reader("AmountPaidByConsignee"), reader("Type"), reader("DemurrageRemarks"), New freightcurrency(Nothing, reader("contactname"), reader("Contactposition"), reader("Contactnumber"))
                     )
 
                     data.Add(item)
@@ -444,7 +444,7 @@ Public Class demurrageinfo
                                 reader("DemurrageID"), reader("ReasonForDelay"), reader("DemurrageStatus"), reader("AmountPaid"), New norrarix(reader("Norrarixid"), reader("NorrarixName"), reader("Norrarixaddress"),
                         reader("NorrarixCity"), "", reader("Norrarixemail"), reader("Norrarixphone"),
                         reader("Norrarixcountry")), reader("DatePaid"), New User(reader("userid"), "", reader("UserName"), "", "", New employee(reader("EmployeeID"), reader("Employeename"), "", "", "", "", "", New dept(reader("DeptID")), Nothing, "", reader("EmployeeLastname"), reader("EmployeeMiddlename"))),
-                        reader("AmountPaidByCompany"), reader("ReasonForDelayDetails"), reader("Type"), reader("DemurrageRemarks"), New freightcurrency(Nothing, reader("contactname"), reader("Contactposition"), reader("Contactnumber"))
+                        reader("AmountPaidByCompany"), reader("AmountPaidByConsignee"), reader("Type"), reader("DemurrageRemarks"), New freightcurrency(Nothing, reader("contactname"), reader("Contactposition"), reader("Contactnumber"))
                     )
 
                     data.Add(item)
