@@ -213,7 +213,7 @@ Public Class freightadminpayment
                     .Parameters.AddWithValue("pPlacePaid", PlacePaid)
                     .Parameters.AddWithValue("pFreightID", freight.freightid)
                     .Parameters.AddWithValue("puserid", userdetail.userid)
-                    .Parameters.AddWithValue("pfreightid", freight.freightid)
+                    .Parameters.AddWithValue("ppaymentmode", paymentmode)
                     .Parameters.AddWithValue("pchequeNumber", cheque.Number)
                     .Parameters.AddWithValue("pBank", cheque.Bank)
                     .Parameters.Add("payid", MySqlDbType.Int32)
