@@ -110,6 +110,29 @@ Public Class FreightTests
         End Using
     End Sub
 
+    ' A result row clicked offers Delete only to the groups that the form lets delete.
+    <Fact>
+    Public Sub UINewFreight_OffersDeleteOnlyToTheAccountsGroups()
+        TestDatabase.Use()
+        Dim doc As String = FreightDocument(Unique("KIA GH "))
+        FreightDocument(Unique("HYUNDAI GH "))
+        Dim group As Reflection.FieldInfo = GetType(FreightUI.UINewFreight).Assembly.GetType("FreightUI.ModMain").GetField("UserGroup")
+        Dim was As Object = group.GetValue(Nothing)
+        Using f As New FreightUI.UINewFreight
+            Answering(Sub() f.Show())
+            Ctl(Of Control)(f, "txtSearch").Text = "FD"
+            For Each g As String In {"Frontdesk", "Accounts"}
+                group.SetValue(Nothing, g)
+                Click(f, "btnSearch1")
+                Dim lv As ListView = Ctl(Of ListView)(f, "lvResults")
+                lv.Items.Cast(Of ListViewItem)().Single(Function(i) i.Text = doc).Selected = True
+                Answering(Sub() Raise(lv, "OnClick", EventArgs.Empty))
+                Assert.Equal(g = "Accounts", Ctl(Of Control)(f, "btnDelete").Enabled)
+            Next
+        End Using
+        group.SetValue(Nothing, was)
+    End Sub
+
     <Fact>
     Public Sub frmFreightInvoice_InvoicesTheRecordedFreightAndListsIt()
         TestDatabase.Use()
@@ -212,6 +235,17 @@ Public Class FreightTests
         TestData.Currency(cur)
         Freights(doc, cur)
         Assert.Equal({"330/600", "90/240"}, Shares(doc))
+    End Sub
+
+    ' The freight search finds a freight by a word of its instructions, with its amount, currency and house.
+    <Fact>
+    Public Sub Freight_SearchFindsAFreightByAWordOfItsInstructions()
+        TestDatabase.Use()
+        Dim word As String = Unique("KUMASI")
+        Dim id As Integer = TestData.Insert("INSERT INTO freights (houseID, freight, FreightCurrencyid, FreightInstructions) VALUES (7, 1500, 3, @p0)", "Deliver to " & word)
+        Dim found As Freight = Nothing
+        Assert.Empty(Answering(Sub() found = Assert.Single(New Freight().searchfreight(word).Cast(Of Freight)())))
+        Assert.Equal({id, 1500D, 3, 7}, {found.freightid, found.freight, found.myfreightcurrency.freightcurrencyid, found.House.norrarixid})
     End Sub
 
     <Fact>

@@ -75,6 +75,61 @@ Public Class MailTests
         End Try
     End Sub
 
+    ' SendMail (leave requests to the head of department) logs in to the saved server with the saved login.
+    <Fact>
+    Public Sub SendMail_LogsInWithTheSavedSettings()
+        TestDatabase.Use()
+        ' A listener that answers as a server offering a login and keeps the login line it is sent.
+        Dim l As New TcpListener(IPAddress.Loopback, 0)
+        l.Start()
+        Dim auth As Threading.Tasks.Task(Of String) = Threading.Tasks.Task.Run(
+            Function()
+                Using c As TcpClient = l.AcceptTcpClient(), r As New StreamReader(c.GetStream()), w As New StreamWriter(c.GetStream()) With {.AutoFlush = True}
+                    w.Write("220 test" & vbCrLf) : r.ReadLine()
+                    w.Write("250-test" & vbCrLf & "250 AUTH PLAIN" & vbCrLf)
+                    Return r.ReadLine()
+                End Using
+            End Function)
+        Try
+            SaveSettings(CType(l.LocalEndpoint, IPEndPoint).Port)
+            GetType(FreightUI.FrmMailSettings).Assembly.GetType("FreightUI.ModMain").GetMethod("SendMail").Invoke(Nothing, {"AMA MENSAH", "ama@freight.test", "HOD", "hod@freight.test", "Annual leave", "I have applied for annual leave."})
+            Assert.True(auth.Wait(10000))
+            Assert.Equal("AUTH PLAIN " & Convert.ToBase64String(Text.Encoding.UTF8.GetBytes(vbNullChar & "office" & vbNullChar & "secret")), auth.Result)
+        Finally
+            l.Stop()
+        End Try
+    End Sub
+
+    ' The mail settings file (Main.SetSerialize) reads back as mail settings; any other object in it is not built.
+    <Serializable>
+    Public Class NotMailSettings
+        Public Shared Built As Boolean
+        <Runtime.Serialization.OnDeserialized>
+        Private Sub Done(c As Runtime.Serialization.StreamingContext)
+            Built = True
+        End Sub
+    End Class
+
+    <Fact>
+    Public Sub Main_ReadsBackTheMailSettingsFileAndNoOtherObject()
+        Dim main As Type = GetType(FreightUI.FrmMailSettings).Assembly.GetType("FreightUI.Main")
+        Dim obj As FieldInfo = main.GetField("ObjClass")
+        Dim settings As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.CommonApplicationData), "2084", "akm76.dll")
+        Directory.CreateDirectory(Path.GetDirectoryName(settings))
+        obj.SetValue(Nothing, New FreightUI.ClsMailSettings With {.SMTPMailServer = "localhost", .UserID = "office", .SMTPSSLMode = True})
+        main.GetMethod("SetSerialize").Invoke(Nothing, Nothing)
+        obj.SetValue(Nothing, Nothing)
+        main.GetMethod("SetDeserialize").Invoke(Nothing, Nothing)
+        Dim back As FreightUI.ClsMailSettings = obj.GetValue(Nothing)
+        Assert.Equal({"localhost", "office", "True"}, {back.SMTPMailServer, back.UserID, back.SMTPSSLMode.ToString})
+        Using s As New FileStream(settings, FileMode.Create)
+            Call New Runtime.Serialization.Formatters.Binary.BinaryFormatter().Serialize(s, New NotMailSettings)
+        End Using
+        main.GetMethod("SetDeserialize").Invoke(Nothing, Nothing)
+        File.Delete(settings)
+        Assert.False(NotMailSettings.Built)
+    End Sub
+
     <Fact>
     Public Sub UISalaries_EmailsThePaySlipOfAProcessedSalaryAsAnAttachment()
         TestDatabase.Use()
