@@ -114,7 +114,7 @@ Public Class MailTests
     Public Sub Main_ReadsBackTheMailSettingsFileAndNoOtherObject()
         Dim main As Type = GetType(FreightUI.FrmMailSettings).Assembly.GetType("FreightUI.Main")
         Dim obj As FieldInfo = main.GetField("ObjClass")
-        Dim settings As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.CommonApplicationData), "2084", "akm76.dll")
+        Dim settings As String = Path.Combine(CStr(main.Assembly.GetType("FreightUI.ModMain").GetField("AppDir").GetValue(Nothing)), "2084", "akm76.dll")
         Directory.CreateDirectory(Path.GetDirectoryName(settings))
         obj.SetValue(Nothing, New FreightUI.ClsMailSettings With {.SMTPMailServer = "localhost", .UserID = "office", .SMTPSSLMode = True})
         main.GetMethod("SetSerialize").Invoke(Nothing, Nothing)
