@@ -231,6 +231,9 @@ Public Class UIGeneralLedger
         If AccountName.ToLower.Contains("transfer") Then
             btnDelete.Enabled = True
             btnEdit.Enabled = True
+        Else
+            btnDelete.Enabled = False
+            btnEdit.Enabled = False
         End If
     End Sub
 

@@ -552,6 +552,27 @@ Public Class BooksTests
         End Using
     End Sub
 
+    ' Only a transfer may be edited or deleted on the ledger: clicking a transfer and then another entry leaves both
+    ' buttons off again.
+    <Fact>
+    Public Sub Ledger_OffersEditAndDeleteOnlyWhileATransferIsClicked()
+        Login()
+        Dim b As New Books
+        Dim m As New Date(2200 + CInt(DateTime.Now.Ticks Mod 700), 4, 1)
+        Scalar("CALL Addtransaction(500, @p0, 'BANK TRANSFER', @p1, @p2, '', '', @p1, @p3, '', '', 1, @p4, 1)", m, b.Account("Current Assets"), b.Item("Checking Account"), b.Item("Cash"), b.Cur)
+        Scalar("CALL Addtransaction(800, @p0, 'CASH SALE', @p1, @p2, '', '', @p3, @p4, '', '', 1, @p5, 1)", m, b.Account("Current Assets"), b.Item("Cash"), b.Account("Sales"), b.Item("Sales"), b.Cur)
+        Using f As New FreightUI.UIGeneralLedger
+            Report(f, "", m, m.AddDays(1), Sub(g) Ctl(Of RadioButton)(g, "rbGeneralLedger").Checked = True)
+            Dim lv As ListView = Ctl(Of ListView)(f, "lvLedger")
+            For Each entry In {"BANK TRANSFER", "CASH SALE"}
+                lv.SelectedItems.Clear()
+                lv.Items.Cast(Of ListViewItem).First(Function(i) i.SubItems(2).Text.StartsWith(entry)).Selected = True
+                Raise(lv, "OnClick")
+                Assert.Equal({entry = "BANK TRANSFER", entry = "BANK TRANSFER"}, {Ctl(Of Control)(f, "btnEdit").Enabled, Ctl(Of Control)(f, "btnDelete").Enabled})
+            Next
+        End Using
+    End Sub
+
     <Fact>
     Public Sub Accounts_SavesAnAccountWhoseItemsABankIsKeptUnder()
         Login()
