@@ -259,9 +259,28 @@ Public Class UIClientTransportPayment
             Dim amtToPay As Decimal
             amtToPay = 0
 
-            Do While AmtPaid > 0
-
+            ' The open invoices are paid in list order, each up to its due, until the amount or the
+            ' list runs out. For example, 1000 against dues of 300 and 450 pays both in full.
+            Do While AmtPaid > 0 And i < lvInvoices.Items.Count
+                With lvInvoices.Items(i)
+                    amtToPay = Math.Min(AmtPaid, CDec(.SubItems(3).Text))
+                    newclientinvoice.clientinvoiceid = CInt(.SubItems(7).Text)
+                    newassetmade.invoice = newclientinvoice
+                    newassetmade.amountpaid = amtToPay
+                    newassetmade.amountdue = CDec(.SubItems(3).Text)
+                End With
+                newassetmade.userdetail = auser
+                newassetmade.cheque = New chequenumber(0, txtChequeNo.Text, "", Nothing, 0, 0, Nothing, Nothing, "", Nothing, 0, "", Nothing)
+                newassetmade.datepaid = dtpDatePaid.Value.Date
+                newassetmade.Notes = txtPayNotes.Text
+                If Not newassetmade.addclientTransportpayment(bankID, DrAccountID, DrAccountItemID, DraccType, accountItemName, CrAccountID, CrAccountItemID, CraccType, CrAccountName) Then Exit Do
+                AmtPaid = AmtPaid - amtToPay
+                i = i + 1
             Loop
+            loadinvoices()
+            LoadBalance()
+            cleaner()
+            pnlMain.Enabled = False
 
             Cursor.Current = Cursors.Default
         Else

@@ -440,6 +440,34 @@ Public Class ExportTransportTests
         End Using
     End Sub
 
+    ' A/c Payment (Clear all Invoices): the amount pays the client's open transport invoices in turn, each up to its due.
+    <Fact>
+    Public Sub UIClientTransportPayment_PaymentOnAccountPaysTheOpenInvoicesInTurn()
+        TestDatabase.Use()
+        Dim tag As String = Unique("")
+        Dim client As String = "KASAPREKO " & tag
+        Dim cl As Integer = TestData.Insert("INSERT INTO clients (clientname) VALUES (@p0)", client)
+        TestData.Insert("INSERT INTO currency (currencyname) SELECT 'GHS' FROM DUAL WHERE NOT EXISTS (SELECT 1 FROM currency)")
+        Dim local As Integer = Scalar("SELECT currencyid FROM currency LIMIT 1")
+        For Each a In {({"Accounts Receivable " & tag, 0}), ({"Cash " & tag, 1})}
+            Scalar("CALL addaccount(@p0, 'Assets', '', @p1, 0, @p2, '', '')", a(1), a(0), local)
+        Next
+        Dim invs As Integer() = {300, 450}.Select(Function(amt) TestData.Insert("INSERT INTO clientinvoices (clientid, invoicenumber, invoicedate, invoiceamount, InvoiceType) VALUES (@p0, @p1, CURDATE(), @p2, 'TRANSPORT')", cl, "TA" & amt & tag, amt)).ToArray()
+        Using f As New FreightUI.UIClientTransportPayment
+            Answering(Sub() f.Show())
+            Pick(f, "cboClient", client)
+            Raise(Ctl(Of ComboBox)(f, "cboClient"), "OnSelectionChangeCommitted", EventArgs.Empty)
+            Assert.Equal(2, Rows(f, "lvInvoices").Length)
+            Ctl(Of CheckBox)(f, "chkbxAccount").Checked = True
+            Pick(f, "cboCashTransfer", "Assets : Cash " & tag & " : Cash")
+            Pick(f, "cboCreditAccount", "Assets : Accounts Receivable " & tag)
+            Ctl(Of Control)(f, "txtAmountPaid").Text = "600"
+            Answering(Sub() Click(f, "btnAdd"), yes:=True)
+            Assert.Equal({"TA450" & tag}, Rows(f, "lvInvoices").Select(Function(i) i.Text).ToArray())
+        End Using
+        Assert.Equal({300, 300}, invs.Select(Function(i) Scalar("SELECT totalamountpaid FROM clientinvoices WHERE clientinvoiceid = @p0", i)).ToArray())
+    End Sub
+
     <Fact>
     Public Sub UIVehicleSales_ShowsATrucksSalesAndExpensesOfThePeriod()
         TestDatabase.Use()
