@@ -275,8 +275,7 @@ Public Class UICompanyRefundsRecord
                     For Each st As ListViewItem In lvDeposits.CheckedItems
                         With dRef
                             'refund deposit should be updated
-                            rDepositid = lvDeposits.CheckedItems.Item(cnt).SubItems(12).Text
-                            .approveRefund(rDepositid)
+                            .approveRefund(lvDeposits.CheckedItems.Item(cnt).SubItems(12).Text)
                         End With
                         cnt = cnt + 1
 

@@ -566,6 +566,28 @@ Public Class SalesTests
         End Using
     End Sub
 
+    ' Approving the checked deposits leaves the clicked one to the actions that follow: Delete removes the clicked deposit.
+    <Fact>
+    Public Sub CompanyRefundsRecord_ApprovingCheckedDepositsKeepsTheClickedOneForDelete()
+        TestDatabase.Use()
+        Dim t As String = Tag()
+        Dim line As Integer = TestData.Insert("INSERT INTO shippinglines (shippinglinename) VALUES (@p0)", "LINE" & t)
+        Dim ids As Integer() = {"ABL", "BBL"}.Select(Function(bl)
+                                                         House("CONSIGNEE" & bl & t, bl & t)
+                                                         Return TestData.Insert("INSERT INTO companydeposits (datepaid, amountpaid, vendortype, vendorid, billoflading, refundduedate) VALUES (CURDATE(), 900, 's', @p0, @p1, CURDATE())", line, bl & t)
+                                                     End Function).ToArray()
+        Using f As New FreightUI.UICompanyRefundsRecord
+            Answering(Sub() f.Show())
+            Row(f, "lvDeposits", 0, "ABL" & t).Selected = True
+            Raise(f, "lvdeposits_Click")
+            Row(f, "lvDeposits", 0, "BBL" & t).Checked = True
+            For Each handler As String In {"tsApprove_Click", "cmsDeleteInvoice_Click"}
+                Answering(Sub() f.GetType().GetMethod(handler, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(f, {f, EventArgs.Empty}), yes:=True)
+            Next
+        End Using
+        Assert.Equal({"deleted", "True"}, ids.Select(Function(id) CStr(If(Scalar("SELECT refundapproved FROM companydeposits WHERE depositpaymentid = @p0", id), "deleted"))).ToArray())
+    End Sub
+
     <Fact>
     Public Sub DemurrageInfo_ListsAnOverdueBLAndKeepsItsDemurrage()
         TestDatabase.Use()
