@@ -11,7 +11,7 @@ Public Class UIDepositSlip
     Dim clientid As Integer
     Dim houseBOL As String
     ''' <summary>
-    ''' Set only by the second constructor, so it stays 0 when the form is opened empty.
+    ''' Set by the second constructor, and again to the typed bill's house each time its slip is shown.
     ''' </summary>
     Dim hseid As Integer
 
@@ -85,6 +85,10 @@ Public Class UIDepositSlip
                     .Parameters.AddWithValue("phouseBL", txtHouseBL.Text)
                     MySqlDataAdapter1.SelectCommand = cmd
                     MySqlDataAdapter1.Fill(dsFreight.dtDepositSlip)
+                    ' A print is logged against the house of the bill shown, so its id is looked up.
+                    .CommandText = "select norrarixid from norrarix where HouseBillOfLading = @phouseBL"
+                    .CommandType = CommandType.Text
+                    hseid = CInt(If(.ExecuteScalar(), 0))
                 End If
             End With
         Catch ex As Exception

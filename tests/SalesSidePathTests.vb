@@ -188,6 +188,22 @@ Public Class SalesSidePathTests
         End Using
     End Sub
 
+    ' Opened empty, the slip of a typed house BL is shown and printed: the print is logged on that house.
+    <Fact>
+    Public Sub DepositSlip_OpenedEmptyLogsThePrintOnTheTypedHouse()
+        TestDatabase.Use()
+        Dim t As String = Tag()
+        Dim hse As Integer = House("PRINTER" & t, "PBL" & t)
+        Using f As New FreightUI.UIDepositSlip
+            Answering(Sub() f.Show())
+            Ctl(Of Control)(f, "txtHouseBL").Text = "PBL" & t
+            Assert.Empty(Answering(Sub() Click(f, "btnReport")))
+            Dim viewer As Control = Ctl(Of Control)(f, "ReportViewer1")
+            Assert.Empty(Answering(Sub() viewer.Controls.OfType(Of ToolStrip).Single().Items.Cast(Of ToolStripItem).Single(Function(i) i.Text = "Print").PerformClick()))
+        End Using
+        Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM norrarixtracking WHERE norrarixid = @p0 AND eventname = 'CLIENT DEPOSIT RECEIPT PRINTED'", hse)))
+    End Sub
+
     <Fact>
     Public Sub CurrencyInvoiceList_ListsThePeriodsInvoicesWithTheirCurrency()
         TestDatabase.Use()
