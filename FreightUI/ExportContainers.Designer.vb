@@ -439,7 +439,7 @@ Partial Class ExportContainers
         Me.ReportViewer1.LocalReport.DataSources.Add(ReportDataSource13)
         Me.ReportViewer1.LocalReport.DataSources.Add(ReportDataSource14)
         Me.ReportViewer1.LocalReport.DataSources.Add(ReportDataSource15)
-        Me.ReportViewer1.LocalReport.ReportEmbeddedResource = "FreightUI.rptMemo.rdlc"
+        Me.ReportViewer1.LocalReport.ReportEmbeddedResource = "FreightUI.rptImportClientSummary.rdlc"
         Me.ReportViewer1.Location = New System.Drawing.Point(0, 0)
         Me.ReportViewer1.Name = "ReportViewer1"
         Me.ReportViewer1.Size = New System.Drawing.Size(1008, 290)

@@ -30,7 +30,7 @@ Public Class ExportContainers
         Title()
         ClientDates()
         ' dtClearedByClient appears as "dtExportClient" in rptExportContainers and as
-        ' "dsContainerClient" in rptMemo, so this one fill feeds both tabs.
+        ' "dsContainerClient" in rptImportClientSummary, so this one fill feeds both tabs.
         fillDTClientTotal()
         ' dtClearedByClientTotal is bound as "dtTotalCleared" in both viewers.
         fillDTTotalExport()
