@@ -576,7 +576,7 @@ Public Class UIConsolSummary
             If mycon.connect Then
                 With cmd
                     .Connection = mycon._cn
-                    .CommandText = "mgtrptSelectConsolShipmentByQuarter"
+                    .CommandText = "mgtrptSelectConsolShipmentByClient"
                     .CommandType = CommandType.StoredProcedure
                     .Parameters.AddWithValue("pdatefrom", datefrom)
                     .Parameters.AddWithValue("pdateto", dateto)
