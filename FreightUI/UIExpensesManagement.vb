@@ -36,6 +36,7 @@ Public Class UIExpensesManagement
     Sub currency()
         Dim cmd As New MySqlCommand
         Try
+            dsFreight.dtCurrency.Clear()
             If mycon.connect Then
                 With cmd
                     .Connection = mycon._cn
@@ -57,6 +58,7 @@ Public Class UIExpensesManagement
     Public Sub fillDT()
         Dim cmd As New MySqlCommand
         Try
+            dsOtherExpenses.dtManageExpenses.Clear()
             If mycon.connect Then
                 With cmd
                     .Connection = mycon._cn
