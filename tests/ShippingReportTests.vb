@@ -122,6 +122,54 @@ Public Class ShippingReportTests
         End Using
     End Sub
 
+    ' The report's name as the viewer shows it above its data.
+    Private Shared Function Shown(viewer As Control) As String
+        Return viewer.Controls.OfType(Of Panel)().Single().Controls.OfType(Of Label)().First().Text
+    End Function
+
+    <Fact>
+    Public Sub ExportContainers_ClientSummaryShowsTheClientSummaryReport()
+        TestDatabase.Use()
+        Using f As New FreightUI.ExportContainers
+            Assert.Empty(Answering(Sub() f.Show()))
+            Assert.Empty(Answering(Sub() Click(f, "btnReport")))
+            Assert.Equal("rptImportClientSummary", Shown(Ctl(Of Control)(f, "ReportViewer1")))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ConsolSummary_ClientTotalsAreEachClientsConsolidations()
+        TestDatabase.Use()
+        Dim a As String = Unique("CONSO ")
+        Dim ca As Integer = TestData.Insert("INSERT INTO clients (clientname) VALUES (@p0)", a)
+        Dim first As String = BL(ca, 0, 1, 1), second As String = BL(ca, 0, 2, 0)
+        TestData.Insert("UPDATE oceanmasters SET JobType = 'CONSOLIDATION' WHERE BillOfLading IN (@p0, @p1)", first, second)
+        Using f As New FreightUI.UIConsolSummary
+            Assert.Empty(Answering(Sub() f.Show()))
+            Period(f, "2026-03-01", "2026-03-31")
+            Assert.Empty(Answering(Sub() Click(f, "btnReport")))
+            Dim total As DataRow = Assert.Single(Table(f, "dsManagement", "dtClearedByClientTotal").Rows.Cast(Of DataRow)(), Function(r) r("ClientName").ToString() = a)
+            Assert.Equal({"3", "1", "5"}, {CStr(total("T20FT")), CStr(total("F40FT")), CStr(total("TUEs"))})
+            Assert.Equal("rptImportClientSummary", Shown(Ctl(Of Control)(f, "ReportViewer1")))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ExpensesManagement_ShowsOnlyTheContainerLastAskedFor()
+        TestDatabase.Use()
+        TestData.Insert("INSERT INTO currency (currencyname) SELECT 'GHS' FROM DUAL WHERE NOT EXISTS (SELECT 1 FROM currency)")
+        Dim first As String = Unique("MSKU"), second As String = Unique("TGHU")
+        Using f As New FreightUI.UIExpensesManagement
+            Assert.Empty(Answering(Sub() f.Show()))
+            For Each container As String In {first, second}
+                Ctl(Of TextBox)(f, "txtContainer").Text = container
+                Assert.Empty(Answering(Sub() Click(f, "btnRefresh")))
+            Next
+            Assert.Equal({second}, Table(f, "dsOtherExpenses", "dtManageExpenses").Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("containernumber"))))
+            Assert.Equal(ValueOf("SELECT COUNT(*) FROM currency"), Table(f, "dsFreight", "dtCurrency").Rows.Count)
+        End Using
+    End Sub
+
     ' A number read from the program's tables (TestData.Insert gives the first value of the first result).
     Private Shared Function ValueOf(sql As String, ParamArray values() As Object) As Integer
         Return TestData.Insert(sql, values)
