@@ -30,6 +30,7 @@ Public Class AddItems
         nudQuantity.Value = qty
         lblCategory.Text = itemcat
         lblItemID.Text = CStr(itid)
+        itmid = itid
         pkgid = pkgid1
         ' This constructor opens the dialog in update mode with the editor already enabled.
         btnAdd.Text = "&Update"
@@ -168,13 +169,14 @@ Public Class AddItems
         myerrors()
         Dim item As New item
         Dim pkg As New package(pkgid)
-        ' itmid holds the id of the row last picked in lvItems_Click; updates and deletes act on
-        ' that row.
+        ' itmid holds the id of the item the dialog was opened on, or of the row last picked in
+        ' lvItems_Click; updates and deletes act on that row.
         item.Itemid = itmid
         item.Description = txtDescription.Text.ToUpper
         item.itemcategory = cboCategories.Text
         item.package = pkg
         item.Quantity = CInt(nudQuantity.Value)
+        item.name = cboItems.Text.ToUpper
         If item.edititem = True Then
             lblSaveResults.Text = "Update Successful"
             pnlMain.Enabled = False

@@ -76,6 +76,33 @@ Public Class WarehouseFormTests
         End Using
     End Sub
 
+    ' Opened on an item to update it (the update-mode constructor), Update edits that item.
+    <Fact>
+    Public Sub AddItems_OpenedOnAnItemUpdatesThatItem()
+        TestDatabase.Use()
+        Dim house As Integer = WarehouseFormTests.House(Unique("HBL"), Unique("JUMIA "))
+        Dim package As Integer = TestData.Insert("INSERT INTO packages (norrarixid, description) VALUES (@p0, 'CARTON')", house)
+        Dim category As String = Unique("ELECTRONICS ")
+        Quietly(Sub() Assert.True(New itemcategory(0, category).additemcategory()))
+        Dim item As Integer = TestData.Insert("INSERT INTO items (packageid, itemname, itemdescription, quantity, itemcategory) VALUES (@p0, 'LAPTOP', 'USED LAPTOPS', 4, @p1)", package, category)
+        Using f As New FreightUI.AddItems("LAPTOP", "USED LAPTOPS", 4, category, item, package)
+            Quietly(Sub() f.Show())
+            PickItem(f, "cboCategories", category)
+            Ctl(Of NumericUpDown)(f, "nudQuantity").Value = 6
+            Quietly(Sub() Click(f, "btnAdd"))
+            Assert.Equal("Update Successful", Ctl(Of Label)(f, "lblSaveResults").Text)
+            Dim row As ListViewItem = Assert.Single(Ctl(Of ListView)(f, "lvItems").Items.Cast(Of ListViewItem)())
+            Assert.Equal({category.ToUpper, "USED LAPTOPS", "6", CStr(item)}, {row.Text.ToUpper, row.SubItems(1).Text, row.SubItems(2).Text, row.SubItems(3).Text})
+        End Using
+        ' The item keeps its name.
+        Using c As New MySql.Data.MySqlClient.MySqlConnection("Server=127.0.0.1;Port=3306;Database=" & TestDatabase.Name & ";User Id=freight;Password=freight")
+            c.Open()
+            Using cmd As New MySql.Data.MySqlClient.MySqlCommand("SELECT itemname FROM items WHERE itemid = " & item, c)
+                Assert.Equal("LAPTOP", CStr(cmd.ExecuteScalar()))
+            End Using
+        End Using
+    End Sub
+
     <Fact>
     Public Sub LogBookEntry_LogsARoadTripOfAClientAndListsIt()
         TestDatabase.Use()
