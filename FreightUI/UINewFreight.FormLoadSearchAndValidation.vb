@@ -270,7 +270,7 @@ Partial Public Class UINewFreight
         Call loadVessel()
     End Sub
 
-    Private Sub btnLoadingPort_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLoadingPort.Click
+    Private Sub btnLoadingPort_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         AddPort.ShowDialog()
         Call loadLoadingPort()
     End Sub
@@ -538,7 +538,8 @@ Partial Public Class UINewFreight
     End Sub
 
     ''' <summary>
-    ''' btnLoadingPort_Click also handles this Click, so the dialog can open twice per press.
+    ''' The port button's only handler, so the dialog opens once per press; the new port is offered
+    ''' as port of discharge and of loading.
     ''' </summary>
     Private Sub btnLoadingPort_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLoadingPort.Click
         AddPort.ShowDialog()
@@ -548,10 +549,10 @@ Partial Public Class UINewFreight
     End Sub
 
     ''' <summary>
-    ''' This and AddMasterOcean_Load both handle MyBase.Load, so the combos and clients are loaded
-    ''' twice on opening.
+    ''' Repeats AddMasterOcean_Load, which alone handles MyBase.Load, so the combos and clients are
+    ''' loaded once on opening.
     ''' </summary>
-    Private Sub UINewFreight_Load_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub UINewFreight_Load_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Dim mycompany As New company(0, "", "", "", "", "", "", "", Nothing, "", "", "", "", "", "", "", "", "", "", "", "", "", False, False)
         Dim loc As New loadsticombos
         Call loadclragent()

@@ -110,6 +110,36 @@ Public Class FreightTests
         End Using
     End Sub
 
+    ' The port button opens Add Port once; the port added there is offered as port of loading and of discharge.
+    <Fact>
+    Public Sub UINewFreight_PortButtonOpensAddPortOnceAndOffersTheNewPort()
+        TestDatabase.Use()
+        Dim port As String = Unique("LOME ")
+        Dim opened As Integer = 0
+        Dim t As New Timer With {.Interval = 100}
+        AddHandler t.Tick, Sub()
+                               For Each d As Form In Application.OpenForms.Cast(Of Form).Where(Function(x) TypeOf x Is FreightUI.AddPort AndAlso x.Visible).ToList()
+                                   opened += 1
+                                   If opened = 1 Then TestData.Insert("INSERT INTO ports (portname) VALUES (@p0)", port)
+                                   d.Close()
+                               Next
+                           End Sub
+        Using f As New FreightUI.UINewFreight
+            Answering(Sub() f.Show())
+            Click(f, "btnAdd")
+            t.Start()
+            Try
+                Answering(Sub() Click(f, "btnLoadingPort"))
+            Finally
+                t.Stop()
+                t.Dispose()
+            End Try
+            Assert.Equal(1, opened)
+            Pick(f, "cboPortOfLoading", port)
+            Pick(f, "cboPortOfDischarge", port)
+        End Using
+    End Sub
+
     ' A result row clicked offers Delete only to the groups that the form lets delete.
     <Fact>
     Public Sub UINewFreight_OffersDeleteOnlyToTheAccountsGroups()
