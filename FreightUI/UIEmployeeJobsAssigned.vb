@@ -131,6 +131,11 @@ Public Class UIEmployeeJobsAssigned
                         Else
                             chkbxDeliveryReadyForBilling.Checked = False
                         End If
+                        If .Billed = True Then
+                            chkbxDeliveryBilled.Checked = True
+                        Else
+                            chkbxDeliveryBilled.Checked = False
+                        End If
 
                         txtDeliveryReceivedBy.Text = .ReceivedBy
                         txtDeliveryWaybillNo.Text = .WaybillNo

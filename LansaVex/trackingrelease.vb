@@ -453,14 +453,14 @@
                     Do While rdr.Read
                         ' The arguments are positional and follow the constructor's order, so
                         ' adding or moving a constructor parameter shifts every later value here.
-                        ' Billed is always False, User and Employee are Nothing, and the reason
+                        ' User and Employee are Nothing, and the reason
                         ' and closed date keep their defaults. The column names, including
                         ' DemurageDatePaid, must match the procedure's result set exactly.
                         transrelease = New trackingrelease(New norrarix(rdr.Item("norrarixid")), rdr.Item("delivered"), _
                                                            rdr.Item("releasedate"), rdr.Item("datedelivered"), _
                                                            (rdr.Item("CustomPreventive")), (rdr.Item("PreventiveDate")), (rdr.Item("PreventiveRemarks")), _
                                                            (rdr.Item("GatedOut")), (rdr.Item("GatedOutDate")), (rdr.Item("CompanyDelivery")), _
-                                                           (rdr.Item("ReadyForBilling")), False, (rdr.Item("ReceivedBy")), _
+                                                           (rdr.Item("ReadyForBilling")), (rdr.Item("Billed")), (rdr.Item("ReceivedBy")), _
                                                             (rdr.Item("WaybillNo")), (rdr.Item("DeliveryRemarks")), (rdr.Item("Warehouse")), Nothing, Nothing, rdr.Item("GatedOutRemarks"),
                                                            rdr.Item("DeliveryStamp"), rdr.Item("DemurrageAmount"), rdr.Item("DemurragePaidByConsignee"), rdr.Item("DemurragePaidByCompany"), rdr.Item("DemurageDatePaid"))
                         _list.Add(transrelease)

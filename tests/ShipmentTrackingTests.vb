@@ -149,4 +149,33 @@ Public Class ShipmentTrackingTests
             End Using
         End Using
     End Sub
+
+    ' Saving the release of a BL that is already billed keeps it billed.
+    <Fact>
+    Public Sub UIEmployeeJobsAssigned_SavingTheReleaseOfABilledBLKeepsItBilled()
+        TestDatabase.Use()
+        Dim emp As Object = GetType(FreightUI.UIEmployeeJobsAssigned).Assembly.GetType("FreightUI.ModMain").GetField("myEmployeeID").GetValue(Nothing)
+        Dim bl As String = Unique("JBB")
+        Dim master As Integer = TestData.Insert("INSERT INTO oceanmasters (BillOfLading, ETA) VALUES (@p0, CURDATE())", bl)
+        Dim house As Integer = TestData.Insert("INSERT INTO norrarix (oceanmasterid, HouseBillOfLading, trackingstatus, employeeid) VALUES (@p0, @p1, 'Delivery', @p2)", master, bl, emp)
+        TestData.Insert("INSERT INTO trackingrelease (norrarixid, ReadyForBilling, Billed) VALUES (@p0, 1, 1)", house)
+        Using f As New FreightUI.UIEmployeeJobsAssigned
+            Answering(Sub() f.Show())
+            Settling()
+            Dim lv = Ctl(Of BrightIdeasSoftware.ObjectListView)(f, "lvDeliveryPending")
+            For Each r As BrightIdeasSoftware.OLVListItem In lv.Items
+                r.Selected = CType(r.RowObject, LansaVex.package).norrarix.norrarixid = house
+            Next
+            GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(lv, {EventArgs.Empty})
+            Settling()
+            Assert.Empty(Answering(Sub() Click(f, "btnReleaseAdd")))
+            Assert.Equal("Update successful", Ctl(Of Label)(f, "lblReleaseSaveResults").Text)
+        End Using
+        Using c As New MySql.Data.MySqlClient.MySqlConnection("Server=127.0.0.1;Port=3306;Database=" & TestDatabase.Name & ";User Id=freight;Password=freight")
+            c.Open()
+            Using cmd As New MySql.Data.MySqlClient.MySqlCommand("SELECT Billed FROM trackingrelease WHERE norrarixid = " & house, c)
+                Assert.True(CBool(cmd.ExecuteScalar()))
+            End Using
+        End Using
+    End Sub
 End Class
