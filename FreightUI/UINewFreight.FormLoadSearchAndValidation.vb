@@ -549,10 +549,10 @@ Partial Public Class UINewFreight
     End Sub
 
     ''' <summary>
-    ''' Repeats AddMasterOcean_Load, which alone handles MyBase.Load, so the combos and clients are
-    ''' loaded once on opening.
+    ''' This and AddMasterOcean_Load both handle MyBase.Load, so the combos and clients are loaded
+    ''' twice on opening.
     ''' </summary>
-    Private Sub UINewFreight_Load_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub UINewFreight_Load_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim mycompany As New company(0, "", "", "", "", "", "", "", Nothing, "", "", "", "", "", "", "", "", "", "", "", "", "", False, False)
         Dim loc As New loadsticombos
         Call loadclragent()
