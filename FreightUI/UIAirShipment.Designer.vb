@@ -380,7 +380,7 @@ Partial Class UIAirShipment
         Me.ReportViewer1.LocalReport.DataSources.Add(ReportDataSource28)
         Me.ReportViewer1.LocalReport.DataSources.Add(ReportDataSource29)
         Me.ReportViewer1.LocalReport.DataSources.Add(ReportDataSource30)
-        Me.ReportViewer1.LocalReport.ReportEmbeddedResource = "FreightUI.rptMemo.rdlc"
+        Me.ReportViewer1.LocalReport.ReportEmbeddedResource = "FreightUI.rptImportClientSummary.rdlc"
         Me.ReportViewer1.Location = New System.Drawing.Point(0, 0)
         Me.ReportViewer1.Name = "ReportViewer1"
         Me.ReportViewer1.Size = New System.Drawing.Size(1008, 290)

@@ -220,7 +220,7 @@ Public Class UIAirShipment
 
     End Sub
     ''' <summary>
-    ''' Loads dtVesselClient, which is bound to the dtVesselClient dataset of rptMemo.
+    ''' Loads dtVesselClient, which is bound to the dtVesselClient dataset of rptImportClientSummary.
     ''' </summary>
     Sub fillDTClientVessel()
         Dim cmd As New MySqlCommand

@@ -450,7 +450,7 @@ Partial Class UIAirShipmentList
         Me.ReportViewer1.LocalReport.DataSources.Add(ReportDataSource10)
         Me.ReportViewer1.LocalReport.DataSources.Add(ReportDataSource11)
         Me.ReportViewer1.LocalReport.DataSources.Add(ReportDataSource12)
-        Me.ReportViewer1.LocalReport.ReportEmbeddedResource = "FreightUI.rptMemo.rdlc"
+        Me.ReportViewer1.LocalReport.ReportEmbeddedResource = "FreightUI.rptImportClientSummary.rdlc"
         Me.ReportViewer1.Location = New System.Drawing.Point(0, 0)
         Me.ReportViewer1.Name = "ReportViewer1"
         Me.ReportViewer1.Size = New System.Drawing.Size(1008, 290)

@@ -462,7 +462,7 @@ Partial Class UIStaffUpdates
         Me.ReportViewer1.LocalReport.DataSources.Add(ReportDataSource8)
         Me.ReportViewer1.LocalReport.DataSources.Add(ReportDataSource9)
         Me.ReportViewer1.LocalReport.DataSources.Add(ReportDataSource10)
-        Me.ReportViewer1.LocalReport.ReportEmbeddedResource = "FreightUI.rptMemo.rdlc"
+        Me.ReportViewer1.LocalReport.ReportEmbeddedResource = "FreightUI.rptImportClientSummary.rdlc"
         Me.ReportViewer1.Location = New System.Drawing.Point(0, 0)
         Me.ReportViewer1.Name = "ReportViewer1"
         Me.ReportViewer1.Size = New System.Drawing.Size(1008, 290)

@@ -135,6 +135,13 @@ Public Class ShippingReportTests
             Assert.Empty(Answering(Sub() Click(f, "btnReport")))
             Assert.Equal("rptImportClientSummary", Shown(Ctl(Of Control)(f, "ReportViewer1")))
         End Using
+        ' The air shipment and staff reports' client summary pages are handed the same data sources.
+        For Each other As Form In {New FreightUI.UIAirShipment, New FreightUI.UIAirShipmentList, New FreightUI.UIStaffUpdates}
+            Using other
+                Dim viewer As Object = Ctl(Of Control)(other, "ReportViewer1")
+                Assert.Equal("FreightUI.rptImportClientSummary.rdlc", viewer.LocalReport.ReportEmbeddedResource)
+            End Using
+        Next
     End Sub
 
     <Fact>
