@@ -270,7 +270,7 @@ Partial Public Class UINewFreight
         Call loadVessel()
     End Sub
 
-    Private Sub btnLoadingPort_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLoadingPort.Click
+    Private Sub btnLoadingPort_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         AddPort.ShowDialog()
         Call loadLoadingPort()
     End Sub
@@ -538,7 +538,8 @@ Partial Public Class UINewFreight
     End Sub
 
     ''' <summary>
-    ''' btnLoadingPort_Click also handles this Click, so the dialog can open twice per press.
+    ''' The port button's only handler, so the dialog opens once per press; the new port is offered
+    ''' as port of discharge and of loading.
     ''' </summary>
     Private Sub btnLoadingPort_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLoadingPort.Click
         AddPort.ShowDialog()
