@@ -45,13 +45,14 @@ Public Class UIProcessSalaryOld
             myarray = payrollprocesssalary2.selectEmployeeToProcess()
             If myarray IsNot Nothing Then
                 For Each selectemp As payrollprocesssalary In myarray
-                    ' Columns are 0 name, 1 StaffNo, 2 dept name. procByDept and btnProcess_Click
-                    ' depend on this order.
+                    ' Columns are 0 name, 1 StaffNo, 2 dept name. procByDept depends on this
+                    ' order; the Tag keeps the employee id that btnProcess_Click reads.
                     Dim lvitem As New ListViewItem(selectemp.employee.CompleteName)
                     With lvitem.SubItems
                         .Add(selectemp.employee.StaffNo)
                         .Add(selectemp.employee.Dept.name)
                     End With
+                    lvitem.Tag = selectemp.employee.employeeid
                     lvEmployees.Items.Add(lvitem)
                     count += 1
                 Next
@@ -415,9 +416,8 @@ Public Class UIProcessSalaryOld
                             With payrollprocesssalaries
                                 .salarydate = dtpSalaryDate.Value.Date
                                 .auser = auser
-                                ' The employee id comes from column 1, which emplist fills with
-                                ' StaffNo, so StaffNo must be numeric for CInt to succeed.
-                                .employee = New employee(CInt(lvEmployees.CheckedItems(count).SubItems(1).Text), "", "", "", "", "", "", Nothing, Nothing, "", _
+                                ' The employee id comes from the Tag that emplist sets.
+                                .employee = New employee(CInt(lvEmployees.CheckedItems(count).Tag), "", "", "", "", "", "", Nothing, Nothing, "", _
                                 "", "", "", "", "", "", "", "", Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, "", "ON DUTY", _
                                 Nothing, Nothing, "", Nothing, Nothing, "", Nothing, "", False, False, "", "", "", "", "", False, False)
                                 ' Columns in lvLoans are 0 amount to deduct, 3 employee id. The

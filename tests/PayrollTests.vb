@@ -27,4 +27,28 @@ Public Class PayrollTests
         Assert.Equal(2050D, listed.netpay)
     End Sub
 
+    ' The Process Salaries screen processes the checked employee by its own id, not its staff number, with its loan deduction.
+    <Fact>
+    Public Sub UIProcessSalaryOld_ProcessesTheCheckedEmployeeByItsIdWithItsLoanDeduction()
+        TestDatabase.Use()
+        Dim tag As String = "O" & DateTime.Now.Ticks Mod 100000
+        Dim emp As Integer = TestData.Insert("INSERT INTO employees (employeename, employeelastname, StaffNo) VALUES (@p0, 'BOATENG', @p1)", tag, "GH-" & tag)
+        TestData.Insert("INSERT INTO payrollbasicsalary (employeeid, basicsalary, incometax) VALUES (@p0, 2000, 0)", emp)
+        TestData.Insert("INSERT INTO payroll_loans (employeeid, loanamount, loandate) VALUES (@p0, 1200, CURDATE())", emp)
+        TestData.Insert("INSERT INTO payroll_loanmonthlydeductions (employeeid, MonthlyDeduct) VALUES (@p0, 200)", emp)
+        Using f As New FreightUI.UIProcessSalaryOld
+            f.Show()
+            Ctl(Of DateTimePicker)(f, "dtpSalaryDate").Value = New Date(2036, 1 + CInt(DateTime.Now.Ticks Mod 12), 28)
+            Click(f, "btnEmployees")
+            Ctl(Of ListView)(f, "lvEmployees").Items.Cast(Of ListViewItem).Single(Function(i) i.SubItems(1).Text = "GH-" & tag).Checked = True
+            PeopleSettingsTests.Confirming(Sub() Click(f, "btnProcess"))
+            Settling()
+        End Using
+        Using c As New MySql.Data.MySqlClient.MySqlConnection("Server=127.0.0.1;Port=3306;Database=" & TestDatabase.Name & ";User Id=freight;Password=freight")
+            c.Open()
+            ' 2000 less the month's loan deduction of 200.
+            Assert.Equal(1800D, CDec(New MySql.Data.MySqlClient.MySqlCommand("SELECT netpay FROM payrollpayments WHERE employeeid = " & emp, c).ExecuteScalar()))
+        End Using
+    End Sub
+
 End Class
