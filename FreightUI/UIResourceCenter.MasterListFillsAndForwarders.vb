@@ -17,6 +17,7 @@ Partial Public Class UIResourceCenter
             ' placeholder values.
             Dim obj As New OceanMaster(0, Date.MinValue, "", 0, "", "", Date.MinValue, Nothing, Nothing, Nothing, Nothing, 0D, 0D, Nothing, Nothing, "Expected", Nothing, Nothing, "", Nothing, Date.MinValue, "", "", Nothing, "", Nothing, Nothing, Date.MinValue, "", "", "", Nothing, "", "", 0, 0, 0, False, 0, 0, False, 0, 0, Nothing, False, Nothing, "", 7)
             lvMaster.Items.Clear()
+            list = obj.selectmasterbyConsigneeResource(dtpFrom.Value, dtpTo.Value, searchhseid)
             ' Subitem order decides which column each value lands in. The same order is repeated
             ' in all four fill methods, so a change to the columns has to be made in each of them.
             For Each obj In list

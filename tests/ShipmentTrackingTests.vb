@@ -178,4 +178,23 @@ Public Class ShipmentTrackingTests
             End Using
         End Using
     End Sub
+
+    ' The consignee fill lists the masters due in the period that hold a house of the consignee.
+    <Fact>
+    Public Sub UIResourceCenter_ConsigneeFillListsTheConsigneesMasters()
+        TestDatabase.Use()
+        Dim box As String = Unique("MSCU")
+        Dim client As Integer = TestData.Insert("INSERT INTO clients (clientname) VALUES (@p0)", Unique("CONSIGNEE "))
+        Dim master As Integer = TestData.Insert("INSERT INTO oceanmasters (BillOfLading, ETA, ContainerNumber) VALUES (@p0, CURDATE(), @p0)", box)
+        TestData.Insert("INSERT INTO norrarix (oceanmasterid, HouseBillOfLading, clientid) VALUES (@p0, @p1, @p2)", master, box, client)
+        Using f As New FreightUI.UIResourceCenter
+            Answering(Sub() f.Show())
+            Settling()
+            Ctl(Of DateTimePicker)(f, "dtpFrom").Value = Today
+            Ctl(Of DateTimePicker)(f, "dtpTo").Value = Today
+            f.GetType().GetField("searchhseid", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).SetValue(f, client)
+            Assert.Empty(Answering(Sub() f.GetType().GetMethod("fill_ListviewConsignee", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(f, Nothing)))
+            Assert.Equal({box}, Ctl(Of ListView)(f, "lvMaster").Items.Cast(Of ListViewItem).Select(Function(i) i.Text).ToArray())
+        End Using
+    End Sub
 End Class
