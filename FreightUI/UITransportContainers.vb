@@ -110,6 +110,7 @@ Public Class UITransportContainers
             Dim lv As ListViewItem = lvContainers.Items(0)
             txtContainerNo.Text = lv.Text
             cboContainerType.Text = lv.SubItems(1).Text
+            conType = lv.SubItems(1).Text
             txtSealNumber.Text = lv.SubItems(2).Text
             txtGrossWeight.Text = lv.SubItems(3).Text
             txtDescription.Text = lv.SubItems(7).Text
@@ -266,8 +267,8 @@ Public Class UITransportContainers
             ' New container numbers are stored upper-cased and trimmed.
             lcont.containerNumber = txtContainerNo.Text.ToUpper.Trim
             lcont.sealNumber = txtSealNumber.Text.ToUpper.Trim
-            ' conType is set only when the user commits a pick in cboContainerType. Setting the
-            ' combo's Text from code leaves it unchanged.
+            ' conType is set when the user commits a pick in cboContainerType or a listed container
+            ' is copied into the fields. Setting the combo's Text from code leaves it unchanged.
             lcont.containerType = Me.conType
             lcont.Package = lpack
 
@@ -501,6 +502,7 @@ Public Class UITransportContainers
                 Dim lv As ListViewItem = lvContainers.SelectedItems(0)
                 txtContainerNo.Text = lv.Text
                 cboContainerType.Text = lv.SubItems(1).Text
+                conType = lv.SubItems(1).Text
                 txtSealNumber.Text = lv.SubItems(2).Text
                 txtGrossWeight.Text = lv.SubItems(3).Text
                 txtDescription.Text = lv.SubItems(7).Text

@@ -490,4 +490,24 @@ Public Class ExportTransportTests
             Assert.Equal({"FUEL " & reg, "200"}, {CStr(summary("expensedescription")), CDec(summary("expenseamount")).ToString("0")})
         End Using
     End Sub
+
+    ' Editing a listed container's seal keeps its container type.
+    <Fact>
+    Public Sub UITransportContainers_UpdatingTheSealKeepsTheContainerType()
+        TestDatabase.Use()
+        Dim tag As String = Unique("")
+        Dim client As Integer = TestData.Insert("INSERT INTO clients (clientname) VALUES (@p0)", "PZ " & tag)
+        Dim log As Integer = TestData.Insert("INSERT INTO logbook (logDate, ClientID, Billoflading) VALUES (CURDATE(), @p0, @p1)", client, "BX" & tag)
+        Dim box As Integer = TestData.Insert("INSERT INTO shipmentcontainers (LogID, oceanmasterid, containerNumber, containertype, sealNumber) VALUES (@p0, 0, @p1, '40FT', 'NA')", log, "TCKU" & tag)
+        Using f As New FreightUI.UITransportContainers(0, "BX" & tag, client, log)
+            Answering(Sub() f.Show())
+            Click(f, "btnAdd")
+            Ctl(Of Control)(f, "txtSealNumber").Text = "SL" & tag
+            Assert.Empty(Answering(Sub() Click(f, "btnAdd")))
+        End Using
+        Using c As New MySql.Data.MySqlClient.MySqlConnection("Server=127.0.0.1;Port=3306;Database=" & TestDatabase.Name & ";User Id=freight;Password=freight")
+            c.Open()
+            Assert.Equal("40FT SL" & tag, CStr(New MySql.Data.MySqlClient.MySqlCommand("SELECT CONCAT(containertype, ' ', sealNumber) FROM shipmentcontainers WHERE shipmentcontainerid = " & box, c).ExecuteScalar()))
+        End Using
+    End Sub
 End Class
