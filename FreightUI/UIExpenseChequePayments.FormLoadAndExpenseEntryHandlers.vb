@@ -156,7 +156,7 @@ Partial Public Class UIExpenseChequePayments
                 Dim loader As New loadsticombos
                 ' The tests run in order and the first match wins. This one matches any item name
                 ' that contains "bank" or "account", in any case.
-                If AccountItemName.ToUpper.Contains("CHECKING") Or AccountName.ToUpper.Contains("BANK") Or DraccType.ToLower.Contains("bank") Or AccountItemName.ToLower.Contains("bank") Or AccountItemName.ToLower.Contains("account") Then
+                If AccountItemName.ToUpper.Contains("CHECKING") Or AccountName.ToUpper.Contains("BANK") Or CraccType.ToLower.Contains("bank") Or AccountItemName.ToLower.Contains("bank") Or AccountItemName.ToLower.Contains("account") Then
                     loader.loadCheckingbanks(cboCashBank, CurrencyId, CrAccountID, CrAccountItemID)
                     ' If the loader leaves no bank selected, this member access throws. The Catch
                     ' then ends the handler, and the panel changes after it are skipped.

@@ -295,7 +295,7 @@ Partial Public Class UIExpenseChequePaymentsMultiExpenses
                 ' The account name picks the payment route. Bank and checking accounts show the
                 ' cheque panel. Cash accounts show the cash-in-hand panel, which the Save checks
                 ' use to skip bank, cheque and currency validation.
-                If AccountItemName.ToUpper.Contains("CHECKING") Or (AccountName.ToUpper.Contains("BANK")) Or DraccType.ToLower.Contains("bank") Or AccountItemName.ToLower.Contains("bank") Then
+                If AccountItemName.ToUpper.Contains("CHECKING") Or (AccountName.ToUpper.Contains("BANK")) Or CraccType.ToLower.Contains("bank") Or AccountItemName.ToLower.Contains("bank") Then
                     loader.loadCheckingbanks(cboCashBank, CurrencyId, CrAccountID, CrAccountItemID)
                     ' If no banks load for this currency and account, SelectedItem is Nothing and
                     ' this cast throws. The outer Catch then leaves the panels as they were.
