@@ -259,10 +259,10 @@ Partial Public Class UIExpenseChequePayments
     End Sub
 
     ''' <summary>
-    ''' This is bound to two events, so one pick can run it twice. A SelectedItem of Nothing throws
+    ''' This is bound to SelectedIndexChanged alone, so one pick runs it once. A SelectedItem of Nothing throws
     ''' at the first DirectCast, and the Catch leaves every field as it was.
     ''' </summary>
-    Private Sub cboExpDescription_SelectionChangeCommitted(sender As Object, e As EventArgs) Handles cboExpDescription.SelectionChangeCommitted, cboExpDescription.SelectedIndexChanged
+    Private Sub cboExpDescription_SelectionChangeCommitted(sender As Object, e As EventArgs) Handles cboExpDescription.SelectedIndexChanged
         Try
             Dim exp As New charge(DirectCast(cboExpDescription.SelectedItem, charge).chargeid, "", DirectCast(cboExpDescription.SelectedItem, charge).type, 0, 0D, Nothing, 0D, Nothing, Nothing, New accountItem(DirectCast(cboExpDescription.SelectedItem, charge).accountItem.AccountItemId, "", "", 0D, Nothing, ""), New LansaVex.account(DirectCast(cboExpDescription.SelectedItem, charge).Account.accountId, "", "", 0D, Nothing, Nothing, "", "", 0D, 0D, Nothing, "", "", ""), "", "", Nothing, 0D, Nothing, "", False, Nothing)
             chrgID = exp.chargeid

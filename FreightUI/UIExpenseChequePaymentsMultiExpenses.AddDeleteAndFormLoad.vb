@@ -405,10 +405,10 @@ Partial Public Class UIExpenseChequePaymentsMultiExpenses
 
     End Sub
     ''' <summary>
-    ''' This handler also fires on SelectedIndexChanged, so it runs when the list is repopulated. A
+    ''' This handler fires on SelectedIndexChanged, once a pick, and also when the list is repopulated. A
     ''' Nothing SelectedItem makes the cast throw, and the Catch ignores it.
     ''' </summary>
-    Private Sub cboExpDescription_SelectionChangeCommitted(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboExpDescription.SelectionChangeCommitted, cboExpDescription.SelectedIndexChanged
+    Private Sub cboExpDescription_SelectionChangeCommitted(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboExpDescription.SelectedIndexChanged
         Try
             Dim c As New charge(CType(cboExpDescription.SelectedItem, charge).chargeid, "", CType(cboExpDescription.SelectedItem, charge).type, 0S, 0D, Nothing, 0D, Nothing, Nothing, New accountItem(CType(cboExpDescription.SelectedItem, charge).accountItem.AccountItemId, "", "", 0D, Nothing, ""), New account(CType(cboExpDescription.SelectedItem, charge).Account.accountId, "", "", 0D, Nothing, Nothing, "", "", 0D, 0D, Date.MinValue, "", "", ""), "", "", Nothing, 0D, Nothing, "", False, Nothing)
             chrgID = c.chargeid

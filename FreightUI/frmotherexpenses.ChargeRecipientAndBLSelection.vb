@@ -5,11 +5,11 @@ Partial Public Class frmotherexpenses
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Handles both the commit and the index-change events, so it also runs when the list is
+    ''' Handles the index-change event alone, so it runs once for a pick and also when the list is
     ''' changed from code. Any exception, including no selected item, is swallowed, and the fields
     ''' keep the previous charge's values.
     ''' </summary>
-    Private Sub cboExpDescription_SelectionChangeCommitted(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboExpDescription.SelectionChangeCommitted, cboExpDescription.SelectedIndexChanged
+    Private Sub cboExpDescription_SelectionChangeCommitted(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboExpDescription.SelectedIndexChanged
         Try
             txtHouseBL.Text = ""
             Dim charg As New charge(DirectCast(cboExpDescription.SelectedItem, charge).chargeid, "", DirectCast(cboExpDescription.SelectedItem, charge).type, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, New accountItem(DirectCast(cboExpDescription.SelectedItem, charge).accountItem.AccountItemId), New account(DirectCast(cboExpDescription.SelectedItem, charge).Account.accountId))

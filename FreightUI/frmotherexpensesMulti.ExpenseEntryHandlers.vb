@@ -74,11 +74,11 @@ Partial Public Class frmotherexpensesMulti
     End Sub
 
     ''' <summary>
-    ''' Wired to both SelectionChangeCommitted and SelectedIndexChanged, so one pick by the user
-    ''' runs this twice, and a change made in code runs it too. If SelectedItem is not a charge,
+    ''' Wired to SelectedIndexChanged alone, so one pick by the user runs this once, and a change
+    ''' made in code runs it too. If SelectedItem is not a charge,
     ''' reading its fields throws and the empty Catch leaves every variable as it was.
     ''' </summary>
-    Private Sub cboExpDescription_SelectionChangeCommitted(sender As Object, e As EventArgs) Handles cboExpDescription.SelectionChangeCommitted, cboExpDescription.SelectedIndexChanged
+    Private Sub cboExpDescription_SelectionChangeCommitted(sender As Object, e As EventArgs) Handles cboExpDescription.SelectedIndexChanged
         Try
             'Get the selected charge and set the variables here
 

@@ -377,6 +377,38 @@ Public Class BooksTests
         End Using
     End Sub
 
+    ' A container deposit charge picked by mouse (the index changes and the pick is committed) opens the deposit dialog
+    ' once on each expense screen that offers it.
+    <Fact>
+    Public Sub Expenses_AContainerDepositChargeOpensTheDepositDialogOncePerPick()
+        Login()
+        Dim b As New Books
+        Dim charge As String = Unique("Container Deposit ")
+        For Each cur In {b.Cur, 1}
+            TestData.Insert("INSERT INTO charges (chargename, freightcurrencyid, accountID, accountItemID) VALUES (@p0, @p1, @p2, @p3)", charge, cur, b.Account("Office Expenses"), b.Item("Office Expenses"))
+        Next
+        For Each make As Func(Of Form) In New Func(Of Form)() {Function() New FreightUI.frmotherexpenses, Function() New FreightUI.frmotherexpensesMulti, Function() New FreightUI.UIExpenseChequePayments, Function() New FreightUI.UIExpenseChequePaymentsMultiExpenses}
+            Using f As Form = make()
+                Answering(Sub() f.Show())
+                Dim dialogs As New HashSet(Of Form)
+                Dim t As New Timer With {.Interval = 100}
+                AddHandler t.Tick, Sub()
+                                       For Each d As Form In Application.OpenForms.OfType(Of FreightUI.UICompanyDeposit).ToList()
+                                           dialogs.Add(d)
+                                           d.Close()
+                                       Next
+                                   End Sub
+                t.Start()
+                Answering(Sub()
+                              PickItem(f, "cboExpDescription", charge)
+                              Raise(Ctl(Of ComboBox)(f, "cboExpDescription"), "OnSelectionChangeCommitted")
+                          End Sub)
+                t.Dispose()
+                Assert.True(dialogs.Count = 1, f.Name & " opened the deposit dialog " & dialogs.Count & " times")
+            End Using
+        Next
+    End Sub
+
     ' On Bank/Cash Balance & Transactions: picks the bank in the list, debit (into it) or credit (out of it), the account on
     ' the other side and, where that is a bank account, which bank; then updates with the amount.
     Private Shared Sub BankEntry(f As Form, bank As String, debit As Boolean, other As String, otherBank As String, amount As String)
