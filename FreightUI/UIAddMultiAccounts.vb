@@ -87,6 +87,7 @@ Public Class UIAddMultiAccounts
             End If
 
         Catch ex As Exception
+            MsgBox(ex.Message)
 
         Finally
             If MyConnection IsNot Nothing Then MyConnection.Close()
