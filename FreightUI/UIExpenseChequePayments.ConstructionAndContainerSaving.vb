@@ -130,7 +130,7 @@ Partial Public Class UIExpenseChequePayments
 
     ''' <summary>
     ''' Adds one expense-container link per ticked row, all under expense transid, reusing one
-    ''' companyexpenses object. Exceptions are swallowed, so a failed save shows nothing on screen.
+    ''' companyexpenses object. An exception is shown in a message box.
     ''' </summary>
     Private Sub saveContainers()
         Try
@@ -156,6 +156,7 @@ Partial Public Class UIExpenseChequePayments
                 Next
             Loop Until Ind = lvContainers.CheckedItems.Count
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
 
