@@ -92,13 +92,13 @@ Partial Public Class loadsticombos
             Case System.DayOfWeek.Saturday
                 dayOfWeek = -6
             Case System.DayOfWeek.Sunday
-                dayOfWeek = -7
+                dayOfWeek = 0
         End Select
 
         ' The offset makes the range end on the Saturday before this week's Sunday and start six
         ' days earlier. On a Wednesday the offset is -3, so endDate is today minus 4 (Saturday)
-        ' and stDate is today minus 10 (Sunday). On a Sunday the offset is -7, which puts endDate
-        ' eight days back.
+        ' and stDate is today minus 10 (Sunday). On a Sunday the offset is 0, so endDate is
+        ' yesterday (Saturday) and stDate is today minus 7 (Sunday).
         endDate = DateAdd(DateInterval.Day, -1 + dayOfWeek, Today)
         stDate = DateAdd(DateInterval.Day, -7 + dayOfWeek, Today)
     End Sub
