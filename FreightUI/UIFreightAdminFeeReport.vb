@@ -161,11 +161,12 @@ Public Class UIFreightAdminFeeReport
                     ' SelectCommand just before Fill. These calls must run one after another and
                     ' never overlap.
                     MySqlDataAdapter1.SelectCommand = sqlcmd
+                    MySqlDataAdapter1.Fill(DsFreight.dtFreightPayments1)
                 End If
             End With
-            MySqlDataAdapter1.Fill(DsFreight.dtFreightPayments1)
 
         Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
             ' Connection is only set when connect succeeded, so it can be Nothing here.
             If sqlcmd.Connection IsNot Nothing Then sqlcmd.Connection.Close()
