@@ -5,8 +5,8 @@ Imports LansaVex
 ''' </summary>
 Public Class UIInvoiceUKAdminFeeList
     ''' <summary>
-    ''' Set by lvInvoices_Click. A failed click leaves the previous row's values in place, so
-    ''' actions may run against an earlier selection.
+    ''' Set by lvInvoices_Click. A failed click leaves the previous row's values in place and
+    ''' turns Delete off, so delete cannot run against an earlier selection.
     ''' </summary>
     Dim _invoiceid As Integer = 0, _billoflading As String = "", _housebilloflading As String = "", _client As String = "",
         _clientid As Integer = 0, _ohseid As Integer = 0, _amountpaid As Decimal = 0, _invdate As Date, _invoice As String,
@@ -107,8 +107,8 @@ Public Class UIInvoiceUKAdminFeeList
                 tsBtnDeleteInvoice.Enabled = False
             End If
             tsPrintInvoice.Enabled = True
-            ' Throws when nothing is selected. The catch then leaves the fields from the last
-            ' selection.
+            ' Throws when nothing is selected. The catch then turns Delete off, as a refresh does,
+            ' since the fields still hold the last selection.
             Dim lvItem As ListViewItem = lvInvoices.SelectedItems(0)
             ' Text is converted implicitly, so it must parse as a number or date in the current
             ' culture.
@@ -121,7 +121,7 @@ Public Class UIInvoiceUKAdminFeeList
 
             lvItem = Nothing
         Catch ex As Exception
-
+            tsBtnDeleteInvoice.Enabled = False
         End Try
     End Sub
     Private Sub cboDate_SelectionChangeCommitted(sender As Object, e As System.EventArgs) Handles cboDate.SelectionChangeCommitted

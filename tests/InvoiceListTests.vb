@@ -66,4 +66,45 @@ Public Class InvoiceListTests
         Assert.Equal({50D, 950D}, {Net("Withholding Tax H" & t), Net("Receivable H" & t)})
         Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM with_holdingtaxclients WHERE clientId = @p0", cl)))
     End Sub
+
+    ' Admin fee invoice list: a row is clicked, the list is refreshed, then Up is pressed in the list at its top, which
+    ' selects no row; Delete (answered Yes) must not remove the invoice clicked before the refresh, but does once it is clicked.
+    <Fact>
+    Public Sub UKAdminFeeList_UpWithNoRowAfterARefreshDoesNotLetDeleteRemoveTheEarlierInvoice()
+        TestDatabase.Use()
+        Dim t As String = CStr((DateTime.Now.Ticks \ 10000) Mod 10000000)
+        Dim day As New Date(2020, 3, 10)
+        Dim inv As Integer = TestData.Insert("INSERT INTO freightinvoices (invoicenumber, invoicedate, invoiceamount, InvoiceType, FeeDate) VALUES (@p0, @p1, 100, 'ADMIN FEE', @p1)", "UKA" & t, day)
+        Dim group As FieldInfo = GetType(FreightUI.UIManageCurrency).Assembly.GetType("FreightUI.ModMain").GetField("UserGroup")
+        Dim was As Object = group.GetValue(Nothing)
+        group.SetValue(Nothing, "Accounting")
+        Try
+            Using f As New FreightUI.UIInvoiceUKAdminFeeList
+                Answering(Sub() f.Show())
+                Ctl(Of DateTimePicker)(f, "dtpFrom").Value = day
+                Ctl(Of DateTimePicker)(f, "dtpTo").Value = day
+                Answering(Sub() Click(f, "btnRefresh"))
+                Dim lv As ListView = Ctl(Of ListView)(f, "lvInvoices")
+                Dim raise = Sub(onEvent As String, args As EventArgs) lv.GetType().GetMethod(onEvent, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(lv, {args})
+                Dim key = Sub(k As Keys) Answering(Sub()
+                                                       raise("OnKeyDown", New KeyEventArgs(k))
+                                                       raise("OnKeyUp", New KeyEventArgs(k))
+                                                   End Sub, yes:=True)
+                lv.Items.Cast(Of ListViewItem).Single(Function(i) i.SubItems(2).Text = "UKA" & t).Selected = True
+                raise("OnClick", EventArgs.Empty)
+                Answering(Sub() Click(f, "btnRefresh"))
+                key(Keys.Up)
+                Assert.Empty(lv.SelectedItems)
+                key(Keys.Delete)
+                Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM freightinvoices WHERE freightinvoiceid = @p0", inv)))
+                ' Clicking the row itself still lets Delete remove it.
+                lv.Items.Cast(Of ListViewItem).Single(Function(i) i.SubItems(2).Text = "UKA" & t).Selected = True
+                raise("OnClick", EventArgs.Empty)
+                key(Keys.Delete)
+            End Using
+        Finally
+            group.SetValue(Nothing, was)
+        End Try
+        Assert.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM freightinvoices WHERE freightinvoiceid = @p0", inv)))
+    End Sub
 End Class
