@@ -189,7 +189,7 @@ Public Class UIWaybill
 
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
     ''' <summary>
