@@ -91,9 +91,7 @@ Partial Public Class OceanMaster
                         Dim orclause As String = ""
 
                         Dim sqlText As String = ""
-                        ' BookingNumber is qualified with oc so the condition names the
-                        ' oceanmasters column in this multi-table query.
-                        Dim par As String() = {"ETA", "oc.BookingNumber", "BillOfLading", "SailingDate", "voyage", "sealnumber", "VesselName", "ContainerNumber"}
+                        Dim par As String() = {"ETA", "BookingNumber", "BillOfLading", "SailingDate", "voyage", "sealnumber", "VesselName", "ContainerNumber"}
                         Dim pn As Integer = 0
                         For Each tx As String In If(sql.Trim() = "", {""}, sql.Split({" "c}, StringSplitOptions.RemoveEmptyEntries))
 
@@ -107,12 +105,8 @@ Partial Public Class OceanMaster
                             pn += 1
                             clause = ") or ("
                         Next
-                        ' Agents and ports are each joined more than once, so the aliases give
-                        ' each role its own column name for the reader, such as loadingport
-                        ' against dischargeport. The comma joins act as inner joins, so a shipment
-                        ' with no matching line, vessel, terminal, agent, port or user row is left
-                        ' out.
-                        sqlText = "select *, shipsag.shippingagentid as destshipsagid, shipsag.shippingagentname as destshipsagname, pd.portname as dischargeport, pl.portname as loadingport, fa.shippingagentid as fagentid, fa.shippingagentname as fshippingagentname, fa.shippingagentaddress as fshippingagentaddress, fa.shippingagentcity as fshippingagentcity, fa.shippingagentphone as fshippingagentphone, sag.shippingagentid as dagentid, sag.shippingagentname as dshippingagentname from oceanmasters oc, shippinglines sh, vessels v, terminals t, shippingagents fa, shippingagents sag, shippingagents shipsag, ports pl, ports pd, users u where oc.shippinglineid = sh.shippinglineid and v.vesselid = oc.vesselid and t.terminalid = oc.loadingterminalid and fa.shippingagentid = oc.forwardingagentid and sag.shippingagentid = oc.destinationagentid and shipsag.shippingagentid = oc.destshipsagentid and pl.portid = oc.portofloadingid and pd.portid = oc.portofdischargeid and u.userid = oc.userid and ((" & sqlText & "))"
+                        ' The view that the overload above reads, which names each column as the reader reads it.
+                        sqlText = "select * from vwclientshipmentall where ((" & sqlText & "))"
                         .CommandText = sqlText
                         .CommandType = CommandType.Text
                         Dim lst As New ArrayList

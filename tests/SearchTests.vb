@@ -14,4 +14,14 @@ Public Class SearchTests
         Assert.Equal({"DRUM" & n}, found("drum" & n))
     End Sub
 
+    <Fact>
+    Public Sub MasterSearch_OfAllDirectionsListsTheMasterHoldingTheWord()
+        TestDatabase.Use()
+        Dim bl As String = "MBL" & ((DateTime.Now.Ticks \ 10000) Mod 10000000).ToString()
+        TestData.Insert("INSERT INTO oceanmasters (BillOfLading, ETA, Direction) VALUES (@p0, CURDATE(), 'Export')", bl)
+        Dim found As ArrayList = Nothing
+        Assert.Empty(Answering(Sub() found = New OceanMaster().searchoceanmaster(bl.ToLower())))
+        Assert.Equal({bl}, found.Cast(Of OceanMaster)().Select(Function(m) m.billoflading).ToArray())
+    End Sub
+
 End Class
