@@ -1027,7 +1027,8 @@ Public Class account
     End Function
 
     ''' <summary>
-    ''' Calls the same procedure as the overload above, but sends no pcurrency parameter.
+    ''' The overload taking curr, for the default freight currency (Freight Setup), whose symbol the
+    ''' freight screens pass there. With no default set, the message is shown and Nothing is returned.
     ''' </summary>
     Public Function SelectFreightAssetsAccount() As ArrayList
         Dim dbcmd As New MySqlCommand
@@ -1038,6 +1039,7 @@ Public Class account
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
                     .CommandText = "SelectFreightAssetsAccount"
+                    .Parameters.AddWithValue("pcurrency", New freightcurrency().DefaultFreightSetUpCurrency.currencysymbol)
                     rdr = .ExecuteReader()
                     Dim slist As New ArrayList
                     While rdr.Read()

@@ -159,4 +159,17 @@ Public Class ShipmentSalesAndBooksTests
         Assert.Equal(0D, CDec(Scalar("SELECT IFNULL(SUM(Dr - Cr), 0) FROM vwtransactionlines WHERE accountItemId = @p0", item("Cash"))))
         Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM transactions WHERE EntryKey LIKE 'CASHRESET-%' AND CrAccountItemID = @p0 AND transAmount = 600", item("Cash"))))
     End Sub
+
+    ' With no currency given, the freight cash and bank accounts listed are those of the default freight currency.
+    <Fact>
+    Public Sub FreightAssetsAccounts_WithNoCurrencyGivenAreThoseOfTheDefaultFreightCurrency()
+        TestDatabase.Use()
+        Dim cur As Integer = TestData.Currency(Unique("F"))
+        TestData.Insert("UPDATE freightsetup SET DefaultCurrency = 0; INSERT INTO freightsetup (CurrencyID, DefaultCurrency) VALUES (@p0, 1)", cur)
+        Dim acc As Integer = TestData.Insert("INSERT INTO accounts (accountType, subaccountType, accountName, CurrencyID) VALUES ('Current Assets', 'Freight', @p0, @p1)", Unique("FREIGHT CASH "), cur)
+        TestData.Insert("INSERT INTO accountitems (accountid, accountItemName) VALUES (@p0, 'TILL')", acc)
+        Dim found As ArrayList = Nothing
+        Quietly(Sub() found = New LansaVex.account().SelectFreightAssetsAccount())
+        Assert.Equal({acc}, found.Cast(Of LansaVex.accountItem)().Select(Function(i) i.Account.accountId).ToArray())
+    End Sub
 End Class
