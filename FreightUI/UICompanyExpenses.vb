@@ -554,10 +554,10 @@ Public Class UICompanyExpenses
     End Sub
 
     ''' <summary>
-    ''' Runs on both index change and committed selection. It sets the debit side of the entry from
+    ''' Runs on the index change, once a pick. It sets the debit side of the entry from
     ''' the charge's account and decides whether the transport fields are shown.
     ''' </summary>
-    Private Sub cboExpDescription_SelectionChangeCommitted(sender As Object, e As EventArgs) Handles cboExpDescription.SelectedIndexChanged, cboExpDescription.SelectionChangeCommitted
+    Private Sub cboExpDescription_SelectionChangeCommitted(sender As Object, e As EventArgs) Handles cboExpDescription.SelectedIndexChanged
         Try
             myomid = 0
             customerAcc = CType(cboExpDescription.SelectedItem, charge).Account.accountName

@@ -461,7 +461,7 @@ Public Class UITransportCompanyExpenses
         loadStuffs.loadExpenseCharges(cboExpDescription, 1)
 
     End Sub
-    Private Sub cboExpDescription_SelectionChangeCommitted(sender As Object, e As EventArgs) Handles cboExpDescription.SelectionChangeCommitted, cboExpDescription.SelectedIndexChanged
+    Private Sub cboExpDescription_SelectionChangeCommitted(sender As Object, e As EventArgs) Handles cboExpDescription.SelectedIndexChanged
         Try
             myomid = 0
             customerAcc = CType(cboExpDescription.SelectedItem, LansaVex.charge).Account.accountName

@@ -446,9 +446,9 @@ Partial Public Class frmMasterExpenses
     End Sub
 
     ''' <summary>
-    ''' This handles both selection events, so it can run twice for one pick.
+    ''' This handles the index change, so it runs once for one pick.
     ''' </summary>
-    Private Sub cboChargeDescription_SelectionChangeCommitted(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboChargeDescription.SelectionChangeCommitted, cboChargeDescription.SelectedIndexChanged
+    Private Sub cboChargeDescription_SelectionChangeCommitted(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboChargeDescription.SelectedIndexChanged
         Try
             chrgID = CType(cboChargeDescription.SelectedItem, charge).chargeid
             If txtAmount.Enabled = False Then

@@ -378,7 +378,7 @@ Public Class BooksTests
     End Sub
 
     ' A container deposit charge picked by mouse (the index changes and the pick is committed) opens the deposit dialog
-    ' once on each expense screen that offers it.
+    ' once on each expense screen that offers it (some show one shared dialog, so each showing is counted).
     <Fact>
     Public Sub Expenses_AContainerDepositChargeOpensTheDepositDialogOncePerPick()
         Login()
@@ -387,24 +387,25 @@ Public Class BooksTests
         For Each cur In {b.Cur, 1}
             TestData.Insert("INSERT INTO charges (chargename, freightcurrencyid, accountID, accountItemID) VALUES (@p0, @p1, @p2, @p3)", charge, cur, b.Account("Office Expenses"), b.Item("Office Expenses"))
         Next
-        For Each make As Func(Of Form) In New Func(Of Form)() {Function() New FreightUI.frmotherexpenses, Function() New FreightUI.frmotherexpensesMulti, Function() New FreightUI.UIExpenseChequePayments, Function() New FreightUI.UIExpenseChequePaymentsMultiExpenses}
+        For Each make As Func(Of Form) In New Func(Of Form)() {Function() New FreightUI.frmotherexpenses, Function() New FreightUI.frmotherexpensesMulti, Function() New FreightUI.UIExpenseChequePayments, Function() New FreightUI.UIExpenseChequePaymentsMultiExpenses, Function() New FreightUI.UICompanyExpenses, Function() New FreightUI.UITransportCompanyExpenses, Function() New FreightUI.frmMasterExpenses}
             Using f As Form = make()
                 Answering(Sub() f.Show())
-                Dim dialogs As New HashSet(Of Form)
+                Dim dialogs As Integer = 0
                 Dim t As New Timer With {.Interval = 100}
                 AddHandler t.Tick, Sub()
                                        For Each d As Form In Application.OpenForms.OfType(Of FreightUI.UICompanyDeposit).ToList()
-                                           dialogs.Add(d)
+                                           If d.Visible Then dialogs += 1
                                            d.Close()
                                        Next
                                    End Sub
                 t.Start()
+                Dim combo As String = If(TypeOf f Is FreightUI.frmMasterExpenses, "cboChargeDescription", "cboExpDescription")
                 Answering(Sub()
-                              PickItem(f, "cboExpDescription", charge)
-                              Raise(Ctl(Of ComboBox)(f, "cboExpDescription"), "OnSelectionChangeCommitted")
+                              PickItem(f, combo, charge)
+                              Raise(Ctl(Of ComboBox)(f, combo), "OnSelectionChangeCommitted")
                           End Sub)
                 t.Dispose()
-                Assert.True(dialogs.Count = 1, f.Name & " opened the deposit dialog " & dialogs.Count & " times")
+                Assert.True(dialogs = 1, f.Name & " opened the deposit dialog " & dialogs & " times")
             End Using
         Next
     End Sub
