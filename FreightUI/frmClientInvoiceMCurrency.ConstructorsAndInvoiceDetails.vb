@@ -194,11 +194,12 @@ Partial Public Class frmClientInvoiceMCurrency
             If ItemExist(lvitem) = True Then
                 If MessageBox.Show(lvitem.SubItems(0).Text + " Aready Exist" & vbNewLine & "Do you wish to add to it", "Item Exist", MessageBoxButtons.YesNo) = Windows.Forms.DialogResult.Yes Then
                     With lvitem
-                        .SubItems(3).Text = CDec(txtAmount.Text) + CDec(lvitem.SubItems(4).Text) + CDec(lvitem.SubItems(5).Text)
+                        .SubItems(3).Text = CDec(txtAmount.Text) + CDec(.SubItems(3).Text)
                         calc_Levy(CDec(.SubItems(3).Text))
                         calc_tax(CDec(.SubItems(3).Text) + totLevy)
                         .SubItems(2).Text = CDec(txtQty.Text) + CDec(.SubItems(2).Text)
                         .SubItems(6).Text = CDec(.SubItems(3).Text) + CDec(tottax) + totLevy
+                        .SubItems(4).Text = totLevy
                         .SubItems(5).Text = tottax
                         .SubItems(9).Text = lblChargeId.Text
                         .SubItems(1).Text = txtChargeRate.Text

@@ -226,6 +226,38 @@ Public Class SalesTests
         Assert.Equal(1419753.07D, b.Net("Accounts Receivable"))
     End Sub
 
+    ' A charge added again and answered Yes adds to the line already listed: 600 (qty 3) and 100 (qty 1) make 700 (qty 4),
+    ' with its 2% levy taken again on 700.
+    <Fact>
+    Public Sub QtyInvoice_AddsAChargeAddedAgainToItsLine()
+        TestDatabase.Use()
+        Dim t As String = Tag()
+        House("QADCLIENT" & t, "QAD" & t)
+        Dim b As New Books
+        TestData.Insert("INSERT IGNORE INTO taxtables (TaxTableID, TaxTableName) VALUES (1, 'NO TAX')")
+        Dim levy As Integer = TestData.Insert("INSERT INTO taxtables (TaxTableName, CurrencyId) VALUES (@p0, @p1)", "LEVY " & b.Sym, b.Cur)
+        TestData.Insert("INSERT INTO taxTableEntrys (taxName, taxValue, taxTableID, Levy) VALUES ('NHIL', 0.02, @p0, 1)", levy)
+        Scalar("UPDATE charges SET taxable = 1, TaxtableID = @p0 WHERE chargename = @p1", levy, b.Charge)
+        Using f As New FreightUI.frmClientInvoiceMCurrency
+            f.Show()
+            Settling()
+            Click(f, "btnNewCustomers")
+            Row(f, "lvCustomers", 1, "QAD" & t).Selected = True
+            Raise(f, "lvCustomers_DoubleClick")
+            Pick(f, "cboCurrency", b.Sym)
+            For Each line In {({"200", "3"}), ({"100", "1"})}
+                Click(f, "btnAdd")
+                Pick(f, "cboChargeDescription", b.Charge)
+                Ctl(Of Control)(f, "txtChargeRate").Text = line(0)
+                Ctl(Of Control)(f, "txtQty").Text = line(1)
+                Answering(Sub() Click(f, "btnAdd"), yes:=True)
+            Next
+            Dim merged As ListViewItem = Assert.Single(Ctl(Of ListView)(f, "lvResults").Items.Cast(Of ListViewItem))
+            Assert.Equal({700D, 4D}, {CDec(merged.SubItems(3).Text), CDec(merged.SubItems(2).Text)})
+            Assert.Equal({700D, 14D}, {"txtInvoiceamount", "txtLevy"}.Select(Function(c) CDec(Ctl(Of Control)(f, c).Text)))
+        End Using
+    End Sub
+
     <Fact>
     Public Sub AddClients_SavesAClientFindsItBySearchAndEditsItsNumber()
         TestDatabase.Use()
