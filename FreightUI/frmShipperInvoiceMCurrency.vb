@@ -99,12 +99,15 @@ Public Class frmShipperInvoiceMCurrency
             Dim sh As ArrayList = shpinvdet.selectshippershipperinvoicedetail()
             For Each s As shipperinvoicedetail In sh
                 Dim lstItem As New ListViewItem(s.mycharge.chargename)
+                lstItem.SubItems.Add(s.mycharge.chargeRate)
+                lstItem.SubItems.Add(s.Qty)
                 lstItem.SubItems.Add(s.chargeamount)
                 lstItem.SubItems.Add(s.chargetax)
                 lstItem.SubItems.Add(s.totalCharge)
                 lstItem.SubItems.Add(lblClientId.Text)
                 lstItem.SubItems.Add(lblOceanhseId.Text)
                 lstItem.SubItems.Add(s.mycharge.chargeid)
+                lstItem.SubItems.Add(s.mycharge.type)
                 lvResults.Items.Add(lstItem)
             Next
             Call calc_total_amounttax()

@@ -61,6 +61,10 @@ Public Class shipperinvoicedetail
         End Set
     End Property
     ''' <summary>
+    ''' Quantity of the line, filled only by selectshippershipperinvoicedetail().
+    ''' </summary>
+    Public Property Qty As Integer
+    ''' <summary>
     ''' Every argument is optional, so the read methods can build partial objects from only the
     ''' columns they receive.
     ''' </summary>
@@ -265,8 +269,9 @@ Public Class shipperinvoicedetail
                     Dim myshipperinvoicedetail As shipperinvoicedetail
                     While reader.Read
                         ' The invoice is rebuilt from its id alone, and the charge carries only
-                        ' id, name, type and taxable.
-                        myshipperinvoicedetail = New shipperinvoicedetail(reader("shipperinvoicedetailid"), reader("chargeamount"), reader("chargetax"), reader("totalcharge"), New shipperinvoice(reader("invoiceid")), New charge(reader("chargeid"), reader("chargename"), reader("chargetype"), reader("taxable")))
+                        ' id, name, type, taxable and the line's rate; the line's quantity is in Qty.
+                        myshipperinvoicedetail = New shipperinvoicedetail(reader("shipperinvoicedetailid"), reader("chargeamount"), reader("chargetax"), reader("totalcharge"), New shipperinvoice(reader("invoiceid")), New charge(reader("chargeid"), reader("chargename"), reader("chargetype"), reader("taxable"), reader("ChargeRate")))
+                        myshipperinvoicedetail.Qty = reader("Qty")
                         listshipperinvoicedetail.Add(myshipperinvoicedetail)
                     End While
                     reader.Close()

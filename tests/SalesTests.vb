@@ -258,6 +258,24 @@ Public Class SalesTests
         End Using
     End Sub
 
+    ' Opened on a saved shipper invoice, its lines show as lines added on the screen do: the totals add their amounts
+    ' and taxes, and a line keeps its quantity and rate.
+    <Fact>
+    Public Sub ShipperInvoice_OpenedOnASavedInvoiceTotalsItsLines()
+        TestDatabase.Use()
+        Dim t As String = Tag()
+        Dim sa As Integer = TestData.Insert("INSERT INTO shippingagents (shippingagentname) VALUES (@p0)", "MAERSK " & t)
+        Dim charge As Integer = TestData.Insert("INSERT INTO charges (chargename, rate) VALUES (@p0, 150)", "BL FEE " & t)
+        Dim inv As Integer = TestData.Insert("INSERT INTO shipperinvoices (shipperid, invoicenumber) VALUES (@p0, @p1)", sa, "SHI" & t)
+        TestData.Insert("INSERT INTO shipperinvoicedetails (invoiceid, chargeid, chargetype, chargeamount, chargetax, ChargeRate, Qty) VALUES (@p0, @p1, 'c', 300, 45, 150, 2), (@p0, @p1, 'c', 150, 0, 150, 1)", inv, charge)
+        Using f As New FreightUI.frmShipperInvoiceMCurrency(0, "SBL" & t, inv, "MAERSK", Date.Today, "SHI" & t, 0)
+            Assert.Empty(Answering(Sub() f.Show()))
+            Assert.Equal({450D, 45D, 495D}, {"txtInvoiceamount", "txtInvoiceTax", "txtTotalInvoiceAmount"}.Select(Function(c) CDec(Ctl(Of Control)(f, c).Text)))
+            Dim first As ListViewItem = Ctl(Of ListView)(f, "lvResults").Items(0)
+            Assert.Equal({150D, 2D}, {CDec(first.SubItems(1).Text), CDec(first.SubItems(2).Text)})
+        End Using
+    End Sub
+
     <Fact>
     Public Sub AddClients_SavesAClientFindsItBySearchAndEditsItsNumber()
         TestDatabase.Use()
