@@ -609,7 +609,7 @@ Public Class frmShipperInvoiceMCurrency
                             .chargeamount = lvResults.Items(x).SubItems(3).Text
                             .chargetax = lvResults.Items(x).SubItems(4).Text
                             .mycharge = New charge(lvResults.Items(x).SubItems(8).Text, lvResults.Items(x).SubItems(0).Text, lvResults.Items(x).SubItems(9).Text, 0, lvResults.Items(x).SubItems(1).Text, Nothing, 0, Nothing, Nothing, Nothing, Nothing, "", "", Nothing, 0, Nothing, "", False, Nothing)
-                            .addshippershipperinvoicedetail(lvResults.Items(x).SubItems(2).Text)
+                            .addshippershipperinvoicedetail(If(lvResults.Items(x).SubItems(2).Text = "", 0, lvResults.Items(x).SubItems(2).Text))
                         End With
 
                     Next

@@ -276,6 +276,27 @@ Public Class SalesTests
         End Using
     End Sub
 
+    ' A line given its amount with the quantity left blank (as the screen allows) is saved with the invoice.
+    <Fact>
+    Public Sub ShipperInvoice_SavesALineWhoseQuantityIsLeftBlank()
+        TestDatabase.Use()
+        Dim t As String = Tag()
+        Dim sa As Integer = TestData.Insert("INSERT INTO shippingagents (shippingagentname) VALUES (@p0)", "HAPAG " & t)
+        TestData.Insert("INSERT INTO oceanmasters (ETA, BillOfLading, ForwardingAgentId) VALUES (CURDATE(), @p0, @p1)", "QBL" & t, sa)
+        TestData.Insert("INSERT INTO charges (chargename, rate) VALUES (@p0, 150)", "SEAL FEE " & t)
+        Using f As New FreightUI.frmShipperInvoiceMCurrency
+            Answering(Sub() f.Show())
+            Ctl(Of TextBox)(f, "txtMasterBillofLading").Text = "QBL" & t
+            Answering(Sub() Click(f, "btnOK"))
+            Click(f, "btnAdd")
+            Pick(f, "cboChargeDescription", "SEAL FEE " & t)
+            Ctl(Of TextBox)(f, "txtAmount").Text = "400"
+            Click(f, "btnAdd")
+            Assert.Empty(Answering(Sub() Click(f, "btnFinalOK")))
+        End Using
+        Assert.Equal("400.00 400.00", Scalar("SELECT CONCAT(i.invoiceamount, ' ', d.chargeamount) FROM shipperinvoices i INNER JOIN shipperinvoicedetails d ON d.invoiceid = i.shipperinvoiceid WHERE i.shipperid = @p0", sa))
+    End Sub
+
     <Fact>
     Public Sub AddClients_SavesAClientFindsItBySearchAndEditsItsNumber()
         TestDatabase.Use()
