@@ -129,15 +129,24 @@ Public Class UIWarehouseInvoice
         Dim arrList As ArrayList
         Try
             invcdet = New invoicedetail(, , , , New clientinvoice(lblInvoiceID.Text))
-            arrList = invcdet.selectclientinvoicedetail()
+            arrList = invcdet.selectclientinvoicedetailcurrency()
             For Each Ind As invoicedetail In arrList
                 Dim lst As New ListViewItem(Ind.mycharge.chargename)
+                lst.SubItems.Add(Ind.Rate)
+                lst.SubItems.Add(Ind.Qty)
                 lst.SubItems.Add(Ind.chargeamount)
                 lst.SubItems.Add(Ind.chargetax)
                 lst.SubItems.Add(Ind.totalCharge)
                 lst.SubItems.Add(clID)
                 lst.SubItems.Add(_hseID)
                 lst.SubItems.Add(Ind.mycharge.chargeid)
+                lst.SubItems.Add(Ind.mycharge.type)
+                lst.SubItems.Add(Ind.TaxTable.taxTableID)
+                lst.SubItems.Add(Ind.DetailDescription)
+                'outgoing item
+                lst.SubItems.Add(1)
+                lst.SubItems.Add(0)
+                lst.SubItems.Add(0)
                 lvResults.Items.Add(lst)
             Next
             calc_total_amounttax()

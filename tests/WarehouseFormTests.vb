@@ -199,4 +199,21 @@ Public Class WarehouseFormTests
         End Using
     End Sub
 
+    ' Opened on a saved invoice, its lines show as lines added on the screen do: the totals add their amounts and
+    ' taxes, and a line keeps its quantity.
+    <Fact>
+    Public Sub UIWarehouseInvoice_OpenedOnASavedInvoiceTotalsItsLines()
+        TestDatabase.Use()
+        Dim bl As String = Unique("WHI")
+        Dim house As Integer = WarehouseFormTests.House(bl, Unique("GHACEM "))
+        Dim charge As Integer = TestData.Insert("INSERT INTO charges (chargename, rate) VALUES (@p0, 50)", Unique("SHELF RENT "))
+        Dim inv As Integer = TestData.Insert("INSERT INTO clientinvoices (houseid, clientid, invoicenumber) SELECT norrarixid, clientid, @p1 FROM norrarix WHERE norrarixid = @p0", house, "INV" & bl)
+        TestData.Insert("INSERT INTO clientinvoicedetails (invoiceid, chargeid, chargetype, chargeamount, chargetax, ChargeRate, Qty, houseid) VALUES (@p0, @p1, 'c', 100, 15, 50, 2, @p2), (@p0, @p1, 'c', 50, 0, 50, 1, @p2)", inv, charge, house)
+        Using f As New FreightUI.UIWarehouseInvoice(house, bl, inv, "GHACEM", Date.Today, "INV" & bl, 0)
+            Answering(Sub() f.Show())
+            Assert.Equal({150D, 15D, 165D}, {"txtInvoiceamount", "txtInvoiceTax", "txtTotalInvoiceAmount"}.Select(Function(c) CDec(Ctl(Of Control)(f, c).Text)))
+            Assert.Equal(2D, CDec(Ctl(Of ListView)(f, "lvResults").Items(0).SubItems(2).Text))
+        End Using
+    End Sub
+
 End Class
