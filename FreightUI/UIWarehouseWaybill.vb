@@ -388,10 +388,10 @@ Public Class UIWarehouseWaybill
         End Try
     End Function
 
-    Private Async Sub lvPackages_Click_1(sender As Object, e As EventArgs) Handles lvPackages.Click
+    Private Async Sub lvPackages_Click_1(sender As Object, e As EventArgs) Handles RemovePAckageFromWaybillToolStripMenuItem.Click
         Try
-            ' Every click on the package list runs the removal for whatever rows are selected at
-            ' that moment.
+            ' The package list's Remove Package from Waybill menu runs the removal for whatever
+            ' rows are selected at that moment.
             Await GetLvPackagesDataSync()
         Catch ex As Exception
 

@@ -27,4 +27,26 @@ Public Class WarehouseWaybillTests
         End Using
     End Sub
 
+    ' Clicking a package in the list (to tick it or look at it) leaves its waybill link alone: only the list's
+    ' Remove Package from Waybill menu removes it.
+    <Fact>
+    Public Sub UIWarehouseWaybill_ClickingAPackageDoesNotRemoveItFromTheWaybill()
+        TestDatabase.Use()
+        Dim bl As String = Unique("WWB")
+        Dim client As Integer = TestData.Insert("INSERT INTO clients (clientname) VALUES (@p0)", Unique("DANGOTE "))
+        Dim houseId As Integer = TestData.Insert("INSERT INTO norrarix (clientid, HouseBillOfLading) VALUES (@p0, @p1)", client, bl)
+        Dim pkg As Integer = TestData.Insert("INSERT INTO packages (norrarixid, clientid, description, NoOfPkgs) VALUES (@p0, @p1, 'CEMENT BAGS', 4)", houseId, client)
+        TestData.Insert("INSERT INTO outgoingpackages (CargoReleaseNo, PackageID, OutgoingQty) VALUES (@p0, @p1, 4)", "CR" & bl, pkg)
+        Using f As New FreightUI.UIWarehouseWaybill
+            Answering(Sub() f.Show())
+            Dim lv As BrightIdeasSoftware.ObjectListView = Ctl(Of BrightIdeasSoftware.ObjectListView)(f, "lvPackages")
+            lv.SetObjects(New LansaVex.outgoingitem().SelectOutGoingPackageByWaybillID(houseId))
+            lv.Items(0).Selected = True
+            Assert.Empty(Answering(Sub()
+                                       lv.GetType().GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(lv, {EventArgs.Empty})
+                                       Application.DoEvents()
+                                   End Sub))
+        End Using
+    End Sub
+
 End Class
