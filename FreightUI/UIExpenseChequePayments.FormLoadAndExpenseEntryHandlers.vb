@@ -156,7 +156,7 @@ Partial Public Class UIExpenseChequePayments
                 Dim loader As New loadsticombos
                 ' The tests run in order and the first match wins. This one matches any item name
                 ' that contains "bank" or "account", in any case.
-                If AccountItemName.ToUpper.Contains("CHECKING") Or AccountName.ToUpper.Contains("BANK") Or DraccType.ToLower.Contains("bank") Or AccountItemName.ToLower.Contains("bank") Or AccountItemName.ToLower.Contains("account") Then
+                If AccountItemName.ToUpper.Contains("CHECKING") Or AccountName.ToUpper.Contains("BANK") Or CraccType.ToLower.Contains("bank") Or AccountItemName.ToLower.Contains("bank") Or AccountItemName.ToLower.Contains("account") Then
                     loader.loadCheckingbanks(cboCashBank, CurrencyId, CrAccountID, CrAccountItemID)
                     ' If the loader leaves no bank selected, this member access throws. The Catch
                     ' then ends the handler, and the panel changes after it are skipped.
@@ -259,10 +259,10 @@ Partial Public Class UIExpenseChequePayments
     End Sub
 
     ''' <summary>
-    ''' This is bound to two events, so one pick can run it twice. A SelectedItem of Nothing throws
+    ''' This is bound to SelectedIndexChanged alone, so one pick runs it once. A SelectedItem of Nothing throws
     ''' at the first DirectCast, and the Catch leaves every field as it was.
     ''' </summary>
-    Private Sub cboExpDescription_SelectionChangeCommitted(sender As Object, e As EventArgs) Handles cboExpDescription.SelectionChangeCommitted, cboExpDescription.SelectedIndexChanged
+    Private Sub cboExpDescription_SelectionChangeCommitted(sender As Object, e As EventArgs) Handles cboExpDescription.SelectedIndexChanged
         Try
             Dim exp As New charge(DirectCast(cboExpDescription.SelectedItem, charge).chargeid, "", DirectCast(cboExpDescription.SelectedItem, charge).type, 0, 0D, Nothing, 0D, Nothing, Nothing, New accountItem(DirectCast(cboExpDescription.SelectedItem, charge).accountItem.AccountItemId, "", "", 0D, Nothing, ""), New LansaVex.account(DirectCast(cboExpDescription.SelectedItem, charge).Account.accountId, "", "", 0D, Nothing, Nothing, "", "", 0D, 0D, Nothing, "", "", ""), "", "", Nothing, 0D, Nothing, "", False, Nothing)
             chrgID = exp.chargeid

@@ -99,12 +99,15 @@ Public Class frmShipperInvoiceMCurrency
             Dim sh As ArrayList = shpinvdet.selectshippershipperinvoicedetail()
             For Each s As shipperinvoicedetail In sh
                 Dim lstItem As New ListViewItem(s.mycharge.chargename)
+                lstItem.SubItems.Add(s.mycharge.chargeRate)
+                lstItem.SubItems.Add(s.Qty)
                 lstItem.SubItems.Add(s.chargeamount)
                 lstItem.SubItems.Add(s.chargetax)
                 lstItem.SubItems.Add(s.totalCharge)
                 lstItem.SubItems.Add(lblClientId.Text)
                 lstItem.SubItems.Add(lblOceanhseId.Text)
                 lstItem.SubItems.Add(s.mycharge.chargeid)
+                lstItem.SubItems.Add(s.mycharge.type)
                 lvResults.Items.Add(lstItem)
             Next
             Call calc_total_amounttax()
@@ -606,7 +609,7 @@ Public Class frmShipperInvoiceMCurrency
                             .chargeamount = lvResults.Items(x).SubItems(3).Text
                             .chargetax = lvResults.Items(x).SubItems(4).Text
                             .mycharge = New charge(lvResults.Items(x).SubItems(8).Text, lvResults.Items(x).SubItems(0).Text, lvResults.Items(x).SubItems(9).Text, 0, lvResults.Items(x).SubItems(1).Text, Nothing, 0, Nothing, Nothing, Nothing, Nothing, "", "", Nothing, 0, Nothing, "", False, Nothing)
-                            .addshippershipperinvoicedetail(lvResults.Items(x).SubItems(2).Text)
+                            .addshippershipperinvoicedetail(If(lvResults.Items(x).SubItems(2).Text = "", 0, lvResults.Items(x).SubItems(2).Text))
                         End With
 
                     Next

@@ -226,6 +226,77 @@ Public Class SalesTests
         Assert.Equal(1419753.07D, b.Net("Accounts Receivable"))
     End Sub
 
+    ' A charge added again and answered Yes adds to the line already listed: 600 (qty 3) and 100 (qty 1) make 700 (qty 4),
+    ' with its 2% levy taken again on 700.
+    <Fact>
+    Public Sub QtyInvoice_AddsAChargeAddedAgainToItsLine()
+        TestDatabase.Use()
+        Dim t As String = Tag()
+        House("QADCLIENT" & t, "QAD" & t)
+        Dim b As New Books
+        TestData.Insert("INSERT IGNORE INTO taxtables (TaxTableID, TaxTableName) VALUES (1, 'NO TAX')")
+        Dim levy As Integer = TestData.Insert("INSERT INTO taxtables (TaxTableName, CurrencyId) VALUES (@p0, @p1)", "LEVY " & b.Sym, b.Cur)
+        TestData.Insert("INSERT INTO taxTableEntrys (taxName, taxValue, taxTableID, Levy) VALUES ('NHIL', 0.02, @p0, 1)", levy)
+        Scalar("UPDATE charges SET taxable = 1, TaxtableID = @p0 WHERE chargename = @p1", levy, b.Charge)
+        Using f As New FreightUI.frmClientInvoiceMCurrency
+            f.Show()
+            Settling()
+            Click(f, "btnNewCustomers")
+            Row(f, "lvCustomers", 1, "QAD" & t).Selected = True
+            Raise(f, "lvCustomers_DoubleClick")
+            Pick(f, "cboCurrency", b.Sym)
+            For Each line In {({"200", "3"}), ({"100", "1"})}
+                Click(f, "btnAdd")
+                Pick(f, "cboChargeDescription", b.Charge)
+                Ctl(Of Control)(f, "txtChargeRate").Text = line(0)
+                Ctl(Of Control)(f, "txtQty").Text = line(1)
+                Answering(Sub() Click(f, "btnAdd"), yes:=True)
+            Next
+            Dim merged As ListViewItem = Assert.Single(Ctl(Of ListView)(f, "lvResults").Items.Cast(Of ListViewItem))
+            Assert.Equal({700D, 4D}, {CDec(merged.SubItems(3).Text), CDec(merged.SubItems(2).Text)})
+            Assert.Equal({700D, 14D}, {"txtInvoiceamount", "txtLevy"}.Select(Function(c) CDec(Ctl(Of Control)(f, c).Text)))
+        End Using
+    End Sub
+
+    ' Opened on a saved shipper invoice, its lines show as lines added on the screen do: the totals add their amounts
+    ' and taxes, and a line keeps its quantity and rate.
+    <Fact>
+    Public Sub ShipperInvoice_OpenedOnASavedInvoiceTotalsItsLines()
+        TestDatabase.Use()
+        Dim t As String = Tag()
+        Dim sa As Integer = TestData.Insert("INSERT INTO shippingagents (shippingagentname) VALUES (@p0)", "MAERSK " & t)
+        Dim charge As Integer = TestData.Insert("INSERT INTO charges (chargename, rate) VALUES (@p0, 150)", "BL FEE " & t)
+        Dim inv As Integer = TestData.Insert("INSERT INTO shipperinvoices (shipperid, invoicenumber) VALUES (@p0, @p1)", sa, "SHI" & t)
+        TestData.Insert("INSERT INTO shipperinvoicedetails (invoiceid, chargeid, chargetype, chargeamount, chargetax, ChargeRate, Qty) VALUES (@p0, @p1, 'c', 300, 45, 150, 2), (@p0, @p1, 'c', 150, 0, 150, 1)", inv, charge)
+        Using f As New FreightUI.frmShipperInvoiceMCurrency(0, "SBL" & t, inv, "MAERSK", Date.Today, "SHI" & t, 0)
+            Assert.Empty(Answering(Sub() f.Show()))
+            Assert.Equal({450D, 45D, 495D}, {"txtInvoiceamount", "txtInvoiceTax", "txtTotalInvoiceAmount"}.Select(Function(c) CDec(Ctl(Of Control)(f, c).Text)))
+            Dim first As ListViewItem = Ctl(Of ListView)(f, "lvResults").Items(0)
+            Assert.Equal({150D, 2D}, {CDec(first.SubItems(1).Text), CDec(first.SubItems(2).Text)})
+        End Using
+    End Sub
+
+    ' A line given its amount with the quantity left blank (as the screen allows) is saved with the invoice.
+    <Fact>
+    Public Sub ShipperInvoice_SavesALineWhoseQuantityIsLeftBlank()
+        TestDatabase.Use()
+        Dim t As String = Tag()
+        Dim sa As Integer = TestData.Insert("INSERT INTO shippingagents (shippingagentname) VALUES (@p0)", "HAPAG " & t)
+        TestData.Insert("INSERT INTO oceanmasters (ETA, BillOfLading, ForwardingAgentId) VALUES (CURDATE(), @p0, @p1)", "QBL" & t, sa)
+        TestData.Insert("INSERT INTO charges (chargename, rate) VALUES (@p0, 150)", "SEAL FEE " & t)
+        Using f As New FreightUI.frmShipperInvoiceMCurrency
+            Answering(Sub() f.Show())
+            Ctl(Of TextBox)(f, "txtMasterBillofLading").Text = "QBL" & t
+            Answering(Sub() Click(f, "btnOK"))
+            Click(f, "btnAdd")
+            Pick(f, "cboChargeDescription", "SEAL FEE " & t)
+            Ctl(Of TextBox)(f, "txtAmount").Text = "400"
+            Click(f, "btnAdd")
+            Assert.Empty(Answering(Sub() Click(f, "btnFinalOK")))
+        End Using
+        Assert.Equal("400.00 400.00", Scalar("SELECT CONCAT(i.invoiceamount, ' ', d.chargeamount) FROM shipperinvoices i INNER JOIN shipperinvoicedetails d ON d.invoiceid = i.shipperinvoiceid WHERE i.shipperid = @p0", sa))
+    End Sub
+
     <Fact>
     Public Sub AddClients_SavesAClientFindsItBySearchAndEditsItsNumber()
         TestDatabase.Use()
