@@ -259,6 +259,10 @@ Public Class UIClientTransportPayment
             Dim amtToPay As Decimal
             amtToPay = 0
 
+            newassetmade.userdetail = auser
+            newassetmade.cheque = New chequenumber(0, txtChequeNo.Text, "", Nothing, 0, 0, Nothing, Nothing, "", Nothing, 0, "", Nothing)
+            newassetmade.datepaid = dtpDatePaid.Value.Date
+            newassetmade.Notes = txtPayNotes.Text
             ' The open invoices are paid in list order, each up to its due, until the amount or the
             ' list runs out. For example, 1000 against dues of 300 and 450 pays both in full.
             Do While AmtPaid > 0 And i < lvInvoices.Items.Count
@@ -269,10 +273,6 @@ Public Class UIClientTransportPayment
                     newassetmade.amountpaid = amtToPay
                     newassetmade.amountdue = CDec(.SubItems(3).Text)
                 End With
-                newassetmade.userdetail = auser
-                newassetmade.cheque = New chequenumber(0, txtChequeNo.Text, "", Nothing, 0, 0, Nothing, Nothing, "", Nothing, 0, "", Nothing)
-                newassetmade.datepaid = dtpDatePaid.Value.Date
-                newassetmade.Notes = txtPayNotes.Text
                 If Not newassetmade.addclientTransportpayment(bankID, DrAccountID, DrAccountItemID, DraccType, accountItemName, CrAccountID, CrAccountItemID, CraccType, CrAccountName) Then Exit Do
                 AmtPaid = AmtPaid - amtToPay
                 i = i + 1
