@@ -89,7 +89,8 @@ Public Class commodityinvoicedetail
         _qty = pQty
     End Sub
     ''' <summary>
-    ''' Sends only charge, type, amount, tax and invoice id. Returns True after the procedure runs.
+    ''' Sends charge, type, amount, tax and invoice id, with house, levy and tax table 0 and no
+    ''' description. Returns True after the procedure runs.
     ''' Returns False after a message box if it raises an error.
     ''' </summary>
     Public Function addclientinvoicedetail() As Boolean
@@ -110,6 +111,10 @@ Public Class commodityinvoicedetail
                     .Parameters.AddWithValue("pchargeamount", chargeamount)
                     .Parameters.AddWithValue("pchargetax", chargetax)
                     .Parameters.AddWithValue("pinvoiceid", invoice.clientinvoiceid)
+                    .Parameters.AddWithValue("phouseid", 0)
+                    .Parameters.AddWithValue("pchargeLevy", 0)
+                    .Parameters.AddWithValue("pTaxTableID", 0)
+                    .Parameters.AddWithValue("pDetailDescription", "")
                     .ExecuteNonQuery()
                     command.Dispose()
                     Return True
@@ -148,6 +153,9 @@ Public Class commodityinvoicedetail
                     .Parameters.AddWithValue("pchargeamount", chargeamount)
                     .Parameters.AddWithValue("pchargetax", chargetax)
                     .Parameters.AddWithValue("pinvoiceid", invoice.clientinvoiceid)
+                    .Parameters.AddWithValue("pchargeLevy", 0)
+                    .Parameters.AddWithValue("pTaxTableID", 0)
+                    .Parameters.AddWithValue("pDetailDescription", "")
                     .ExecuteNonQuery()
                     command.Dispose()
                     Return True
@@ -164,8 +172,8 @@ Public Class commodityinvoicedetail
     End Function
     ''' <summary>
     ''' The Qty argument (Integer), not the Qty property (Int16), is sent as pQty. Unlike the other
-    ''' overloads, this one also sends the charge rate and the charge's tax table, so
-    ''' mycharge.taxTable must be set.
+    ''' overloads, this one calls addclientinvoicedetailCurrency with the charge rate and the
+    ''' charge's tax table, so mycharge.taxTable must be set.
     ''' </summary>
     Public Function addclientinvoicedetail(Qty As Integer, ClID As Integer) As Boolean
         Dim myculture As String = "en-US"
@@ -179,7 +187,7 @@ Public Class commodityinvoicedetail
                 With command
                     .Connection = _cn
                     .CommandType = CommandType.StoredProcedure
-                    .CommandText = "addclientinvoicedetail"
+                    .CommandText = "addclientinvoicedetailCurrency"
                     .Parameters.AddWithValue("pchargeid", mycharge.chargeid)
                     .Parameters.AddWithValue("pchargetype", mycharge.type)
                     .Parameters.AddWithValue("pclientid", ClID)
@@ -189,6 +197,9 @@ Public Class commodityinvoicedetail
                     .Parameters.AddWithValue("pChargeRate", mycharge.chargeRate)
                     .Parameters.AddWithValue("pTaxTableID", mycharge.taxTable.taxTableID)
                     .Parameters.AddWithValue("pQty", Qty)
+                    .Parameters.AddWithValue("phouseid", 0)
+                    .Parameters.AddWithValue("pchargeLevy", 0)
+                    .Parameters.AddWithValue("pDetailDescription", "")
                     .ExecuteNonQuery()
                     command.Dispose()
                     Return True

@@ -11,8 +11,8 @@ Public Class invoicedetail
     Private _chargeamount As Decimal                    'amount of charge
     Private _chargetax As Decimal                       'amount of charge tax
     ''' <summary>
-    ''' Levy amount, sent as pchargeLevy by every insert except addclientinvoicedetail(), the
-    ''' breakdown and the warehouse insert.
+    ''' Levy amount, sent as pchargeLevy by every insert except the breakdown and the warehouse
+    ''' insert.
     ''' </summary>
     Private _chargeLevy As Decimal
     Private _totalCharge As Decimal                     'total amount of charge
@@ -139,9 +139,9 @@ Public Class invoicedetail
     End Sub
     ''' <summary>
     ''' All add and edit methods need mycharge and invoice set, and mycharge.taxTable as well
-    ''' wherever pTaxTableID is sent. If one is missing, the error is raised while parameters are
+    ''' wherever its taxTableID is sent. If one is missing, the error is raised while parameters are
     ''' built, before ExecuteNonQuery, so the message shows, False is returned and nothing is
-    ''' written. This overload sends no house, levy or tax table.
+    ''' written. This overload sends house and tax table 0.
     ''' </summary>
     Public Function addclientinvoicedetail() As Boolean
         Dim textinfo1 As TextInfo = New CultureInfo("en-US", False).TextInfo
@@ -160,6 +160,9 @@ Public Class invoicedetail
                     .Parameters.AddWithValue("pchargeamount", chargeamount)
                     .Parameters.AddWithValue("pchargetax", chargetax)
                     .Parameters.AddWithValue("pinvoiceid", invoice.clientinvoiceid)
+                    .Parameters.AddWithValue("phouseid", 0)
+                    .Parameters.AddWithValue("pchargeLevy", ChargeLevy)
+                    .Parameters.AddWithValue("pTaxTableID", 0)
                     .ExecuteNonQuery()
                 End With
                 command1.Dispose()

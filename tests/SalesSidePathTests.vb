@@ -372,4 +372,32 @@ Public Class SalesSidePathTests
         End Using
         Assert.Equal(400D, CDec(Scalar("SELECT PaymentAmount FROM transportrequestpayments WHERE norrarixID = @p0", hse)))
     End Sub
+    ' Commodity invoice lines: each add overload sends the parameters its procedure takes, so each saves its line; the
+    ' one the Commodity Invoice screen calls keeps the rate and quantity.
+    <Fact>
+    Public Sub CommodityInvoiceLines_EachAddOverloadSavesItsLine()
+        TestDatabase.Use()
+        Dim b As New Books
+        Dim hse As Integer = House("COMMODITY" & Tag(), "KBL" & Tag())
+        Dim inv As Integer = b.Invoice(hse, 10D)
+        Dim ch As New LansaVex.charge(CInt(Scalar("SELECT chargeid FROM charges WHERE chargename = @p0", b.Charge)), b.Charge, "c", 0, 7.5D, Nothing, 0, New LansaVex.taxtable(0))
+        Dim d As New LansaVex.commodityinvoicedetail(0, 20D, 0, 0, New LansaVex.commodityinvoice(inv), ch, 0)
+        Dim saved As New List(Of Boolean)
+        Assert.Empty(Answering(Sub() saved.AddRange({d.addclientinvoicedetail(), d.addclientinvoicedetail1(hse), d.addclientinvoicedetail(3, Client(hse))})))
+        Assert.Equal({True, True, True}, saved)
+        Assert.Equal("0 1.00 0.00|" & hse & " 1.00 0.00|0 3.00 7.50", Scalar("SELECT GROUP_CONCAT(CONCAT_WS(' ', houseid, Qty, ChargeRate) ORDER BY invoicedetailid SEPARATOR '|') FROM clientinvoicedetails WHERE invoiceid = @p0 AND chargeamount = 20", inv))
+    End Sub
+
+    ' An invoice line added without a house (invoicedetail's plain add) is saved with its levy.
+    <Fact>
+    Public Sub InvoiceLine_AddedWithoutAHouseIsSaved()
+        TestDatabase.Use()
+        Dim b As New Books
+        Dim inv As Integer = b.Invoice(House("PLAINLINE" & Tag(), "LBL" & Tag()), 10D)
+        Dim d As New LansaVex.invoicedetail(0, 20D, 0, 0, New LansaVex.clientinvoice(inv), New LansaVex.charge(CInt(Scalar("SELECT chargeid FROM charges WHERE chargename = @p0", b.Charge)), b.Charge, "c"), 0, "HANDLING", 4D)
+        Dim saved As Boolean
+        Assert.Empty(Answering(Sub() saved = d.addclientinvoicedetail()))
+        Assert.True(saved)
+        Assert.Equal("HANDLING 20.00 4.00", Scalar("SELECT CONCAT_WS(' ', DetailDescription, chargeamount, chargeLevy) FROM clientinvoicedetails WHERE invoiceid = @p0 AND chargeamount = 20", inv))
+    End Sub
 End Class
