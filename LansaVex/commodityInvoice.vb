@@ -346,12 +346,11 @@ Public Class commodityinvoice
                     Dim reader As MySqlDataReader = .ExecuteReader
                     While reader.Read
                         ' invoiceAmount,projectid,InvoiceNumber,invoicedate,invoicestatus,CustomerID
-                        Dim client As New commodityinvoice(reader("clientinvoiceId"), reader("clientinvoicechargedescription"),
-                                            reader("clientinvoiceamount"),
-                                            reader("clientinvoiceproject.projectid"),
-                                            IIf(reader("clientinvoiceclientid") Is DBNull.Value, " ", reader("clientinvoiceclientid")),
-                                            IIf(reader("clientinvoicetax") Is DBNull.Value, " ", reader("clientinvoicetax")),
-                                             reader("clientinvoicechargetype"))
+                        Dim client As New commodityinvoice(reader("clientinvoiceId"), reader("clientinvoiceamount"),
+                                            New Project(reader("clientinvoiceproject.projectid"), , , , , ,
+                                            New LansaVex.client(IIf(reader("clientinvoiceclientid") Is DBNull.Value, 0, reader("clientinvoiceclientid")))), , , ,
+                                            reader("clientinvoicechargedescription"), , , , reader("clientinvoicechargetype"),
+                                            IIf(reader("clientinvoicetax") Is DBNull.Value, 0, reader("clientinvoicetax")))
                         clients.Add(client)
                     End While
                     reader.Close()

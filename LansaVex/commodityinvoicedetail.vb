@@ -342,12 +342,11 @@ Public Class commodityinvoicedetail
                     reader = .ExecuteReader
                     Do While (reader.Read)
                         Dim objclientinvoice As New commodityinvoice(reader("invoicedetailid"),
-                        reader("clientinvoicechargedescription"),
                         reader("clientinvoiceamount"),
-                        reader("clientinvoiceproject.projectid"),
-                        IIf(reader("clientinvoiceclientid") Is DBNull.Value, " ", reader("clientinvoiceclientid")),
-                        IIf(reader("clientinvoicetax") Is DBNull.Value, " ", reader("clientinvoicetax")),
-                        reader("clientinvoicechargetype"), "")
+                        New Project(reader("clientinvoiceproject.projectid"), , , , , ,
+                        New client(IIf(reader("clientinvoiceclientid") Is DBNull.Value, 0, reader("clientinvoiceclientid")))), , , ,
+                        reader("clientinvoicechargedescription"), , , , reader("clientinvoicechargetype"),
+                        IIf(reader("clientinvoicetax") Is DBNull.Value, 0, reader("clientinvoicetax")))
                         collection.Add(objclientinvoice)
                     Loop
                     reader.Close()

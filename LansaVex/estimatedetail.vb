@@ -303,15 +303,14 @@ Imports System.Globalization
                     'create  andinstance of estimate class
                     Dim rdr As MySqlDataReader = .ExecuteReader
                     While rdr.Read
-                        ' A null client id or tax becomes a single space instead of DBNull.
+                        ' A null client id or tax becomes 0 instead of DBNull.
                         Dim anestimate As New estimate( _
                             CInt(rdr("estimatedetailid")),
-                            CDec(rdr("estimatechargedescription")),
-                            rdr("estimateamount"),
-                            rdr("estimatenorrarix.norrarixid"),
-                            IIf(rdr("estimateclientid") Is DBNull.Value, " ", rdr("estimateclientid")),
-                             IIf(rdr("estimatetax") Is DBNull.Value, " ", rdr("estimatetax")),
-                              CStr(rdr("estimatechargetype")))
+                            CDec(rdr("estimateamount")),
+                            New norrarix(rdr("estimatenorrarix.norrarixid")),
+                            New client(IIf(rdr("estimateclientid") Is DBNull.Value, 0, rdr("estimateclientid"))), , ,
+                            CStr(rdr("estimatechargedescription")),
+                             IIf(rdr("estimatetax") Is DBNull.Value, 0, rdr("estimatetax")))
                         myArr.Add(anestimate)
                     End While
                     rdr.Close()

@@ -555,15 +555,13 @@ Public Class invoicedetail
 
                     Dim reader As MySqlDataReader = .ExecuteReader
 
-                    ' A null client id or tax comes back as a single space string rather than
-                    ' DBNull, so callers get text in those slots.
+                    ' A null client id or tax comes back as 0 rather than DBNull.
                     While reader.Read
                         cl = New clientinvoice(reader("invoicedetailid"),
-                                               reader("clientinvoicechargedescription"),
-                                               reader("clientinvoiceamount"), reader("clientinvoicenorrarix.norrarixid"),
-                                               IIf(reader("clientinvoiceclientid") Is DBNull.Value, " ", reader("clientinvoiceclientid")),
-                                               IIf(reader("clientinvoicetax") Is DBNull.Value, " ", reader("clientinvoicetax")),
-                                               reader("clientinvoicechargetype"))
+                                               reader("clientinvoiceamount"), New norrarix(reader("clientinvoicenorrarix.norrarixid")),
+                                               New client(IIf(reader("clientinvoiceclientid") Is DBNull.Value, 0, reader("clientinvoiceclientid"))), , , ,
+                                               reader("clientinvoicechargedescription"), , , , reader("clientinvoicechargetype"),
+                                               IIf(reader("clientinvoicetax") Is DBNull.Value, 0, reader("clientinvoicetax")))
                         pclientquery.Add(cl)
                     End While
                     reader.Close()
