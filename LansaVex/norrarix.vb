@@ -430,7 +430,7 @@ Partial Public Class norrarix
             ' Any exception, such as boe or fcvr not being set, is reported as 0 days instead of
             ' being raised.
             Try
-                Return DateDiff(DateInterval.Day, IIf(boe.datedutypaid = "01-01-2001", Now.Date, boe.datedutypaid), fcvr.datereceived)
+                Return DateDiff(DateInterval.Day, fcvr.datereceived, IIf(boe.datedutypaid = "01-01-2001", Now.Date, boe.datedutypaid))
             Catch ex As Exception
                 Return 0
             End Try

@@ -197,4 +197,21 @@ Public Class ShipmentTrackingTests
             Assert.Equal({box}, Ctl(Of ListView)(f, "lvMaster").Items.Cast(Of ListViewItem).Select(Function(i) i.Text).ToArray())
         End Using
     End Sub
+
+    <Fact>
+    Public Sub UIShipmentMonitoring_MarksABLWaitingForDutyMoreThanTwoDaysSinceItsCCVR()
+        TestDatabase.Use()
+        Dim bl As String = Unique("DTY")
+        Dim master As Integer = TestData.Insert("INSERT INTO oceanmasters (BillOfLading, ETA) VALUES (@p0, CURDATE())", bl)
+        Dim house As Integer = TestData.Insert("INSERT INTO norrarix (oceanmasterid, HouseBillOfLading, trackingstatus) VALUES (@p0, @p1, 'BOE')", master, bl)
+        TestData.Insert("INSERT INTO trackingfcvr (norrarixid, datereceived) VALUES (@p0, CURDATE() - INTERVAL 5 DAY)", house)
+        Using f As New FreightUI.UIShipmentMonitoring
+            Answering(Sub() f.Show())
+            Ctl(Of ComponentFactory.Krypton.Navigator.KryptonNavigator)(f, "krNavShipment").SelectedPage = Ctl(Of ComponentFactory.Krypton.Navigator.KryptonPage)(f, "krPageBOE")
+            Settling()
+            Dim row = Ctl(Of ListView)(f, "lvBOEStatus").Items.Cast(Of BrightIdeasSoftware.OLVListItem).Single(Function(r) CType(r.RowObject, LansaVex.package).norrarix.norrarixid = house)
+            ' Duty is unpaid 5 days after the CCVR came in, so the row is marked red.
+            Assert.Contains(row.SubItems.Cast(Of ListViewItem.ListViewSubItem), Function(c) c.BackColor = Drawing.Color.Red)
+        End Using
+    End Sub
 End Class
