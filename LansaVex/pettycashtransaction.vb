@@ -1076,10 +1076,7 @@ Imports System.Globalization
                     myreader = .ExecuteReader()
                     Dim myarray As New ArrayList
                     While myreader.Read()
-                        Dim newExpense As New pettycashtransaction(CInt(myreader("pettycashRequestid")), New charge(CInt(myreader("chargeid")), CStr(myreader("chargeName")), CStr(myreader("chargeType")), pAccount:=New account(CInt(myreader("accountID")), CStr(myreader("AccountName"))), paccountItem:=New accountItem(CInt(myreader("accountItemID")))),
-                                                                   CDec(myreader("expenseAmount")), New OceanMaster(CInt(IIf(myreader("oceanmasterid") Is System.DBNull.Value, 0, myreader("oceanmasterid"))), pbilloflading:=CStr(myreader("BillofLading"))),
-                                                                   New User(CInt(myreader("expenseuserid")), CStr(myreader("username"))), CStr(myreader("transtype")), CStr(myreader("account")), CDate(myreader("expensedate")), New employee(CInt(myreader("employeeid")), CStr(myreader("recipientname"))), New client(pclientid:=CInt(IIf(myreader("pettycashcustomerid") Is System.DBNull.Value, 0, myreader("pettycashcustomerid")))),
-                                                                   New client(pclientid:=CInt(myreader("TransCustID"))), CStr(myreader("TransBLNo")), CStr(myreader("Carnumber")), CStr(myreader("Description")), CStr(myreader("RequestStatus")), New shippingagent(CInt(myreader("DriverID"))), CStr(myreader("FlagInfo")), New shipmentcontainer(CInt(myreader("ContainerID")), , CStr(myreader("ContainerNumber"))), CStr(myreader("VoucherNo")), Nothing, CStr(myreader("Interchange")), 0, Nothing, Nothing, Nothing)
+                        Dim newExpense As New pettycashtransaction(pexpensedescription:=New charge(pname:=CStr(myreader("chargename"))))
                         myarray.Add(newExpense)
                     End While
                     myreader.Close()

@@ -35,4 +35,16 @@ Public Class ExpenseRequestTests
         rights.SetValue(Nothing, was)
         Assert.Equal({note & " 75.00"}, seen.ToArray())
     End Sub
+
+    <Fact>
+    Public Sub MultiExpenses_OpensWithOneChargeRowToFillIn()
+        TestDatabase.Use()
+        TestData.Insert("INSERT INTO charges (chargename) VALUES (@p0)", Unique("FUEL "))
+        Using f As New FreightUI.frmotherexpensesMulti
+            Dim shown As List(Of String) = Answering(Sub() f.Show())
+            Assert.DoesNotContain(shown, Function(m) m.StartsWith("Expense List"))
+            Assert.Single(Ctl(Of BrightIdeasSoftware.ObjectListView)(f, "lvMultiExpenses").Objects.Cast(Of LansaVex.pettycashtransaction))
+            Answering(Sub() f.Close())
+        End Using
+    End Sub
 End Class
