@@ -1238,7 +1238,6 @@ Public Class memo
                     .Parameters.AddWithValue("pMemoStatus", memostatus)
                     .Parameters.AddWithValue("pMemoTypeID", memotype.memotypeid)
                     .Parameters.AddWithValue("pVendorID", vendor.shippingagentid)
-                    .Parameters.AddWithValue("pNotes", Notes)
                     .Parameters.AddWithValue("pNoOfBillPeriod", project.NoOfBillPeriod)
                     .Parameters.AddWithValue("pProjectID", project.projectid)
                     .Parameters.AddWithValue("pDateto", dateto)
