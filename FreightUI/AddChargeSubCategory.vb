@@ -132,7 +132,7 @@ Public Class AddChargeSubCategory
         End If
 
 
-        subCategories = subCategory.selectChargeSubCategory
+        subCategories = subCategory.searchChargeSubCategory(value)
 
         For Each subCategory In subCategories
 

@@ -327,4 +327,18 @@ Partial Public Class SetupFormTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub AddChargeSubCategory_SearchListsOnlyTheMatchingSubCategories()
+        TestDatabase.Use()
+        Dim name As String = Unique("CUSTOMSENTRY")
+        TestData.Insert("INSERT INTO payrollChargeSubCategory (ChargeSubCategoryname, ChargeCategoryid) VALUES (@p0, 1), ('FUMIGATION', 1)", name)
+        Using f As New FreightUI.AddChargeSubCategory
+            Quietly(Sub() f.Show())
+            Ctl(Of TextBox)(f, "txtsearch").Text = name
+            ' The designer hides the search box and button, so the button's handler is run directly.
+            Quietly(Sub() f.GetType().GetMethod("btnSearch_Click", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(f, {f, EventArgs.Empty}))
+            Assert.Equal({name}, Listed(f))
+        End Using
+    End Sub
+
 End Class
