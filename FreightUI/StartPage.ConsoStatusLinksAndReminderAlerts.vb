@@ -158,8 +158,8 @@ Partial Public Class StartPage
 
     ''' <summary>
     ''' This handler is wired to btnTransferred, not btnDischarge, and records the "Transferred to
-    ''' freight station" event. The ETA check reads the currently selected row, but the master id
-    ''' comes from vmasterid, so the click handler must have run for that same row first.
+    ''' freight station" event. The ETA check and the master id both read the currently selected
+    ''' row, so the event goes to that row's master even when no click has run for it.
     ''' </summary>
     Private Sub btnDischarge_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnTransferred.Click
         Try
@@ -173,7 +173,7 @@ Partial Public Class StartPage
             Dim track As New norrarixtracking(0, Nothing, "", "")
             track.eventname = "Transferred"
             track.eventstatus = "Transferred to freight station"
-            track.norrarix = New norrarix(0, Nothing, "", New OceanMaster(vmasterid))
+            track.norrarix = New norrarix(0, Nothing, "", New OceanMaster(CType(Me.lvConsolidations.SelectedItems(0).SubItems(9).Text, Integer)))
 
             If track.addomastertracking Then
                 loadconsolidations()
@@ -214,7 +214,7 @@ Partial Public Class StartPage
             Dim track As New norrarixtracking(0, Nothing, "", "")
             track.eventname = "Discharged / Loaded"
             track.eventstatus = "Discharged / Loaded in port"
-            track.norrarix = New norrarix(0, Nothing, "", New OceanMaster(vmasterid))
+            track.norrarix = New norrarix(0, Nothing, "", New OceanMaster(CType(Me.lvConsolidations.SelectedItems(0).SubItems(9).Text, Integer)))
             ' On success the list is reloaded, so the selection-based fields must be refreshed by
             ' another click before the next action.
             If track.addomastertracking Then

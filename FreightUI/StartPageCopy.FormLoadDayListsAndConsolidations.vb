@@ -358,9 +358,9 @@ Partial Class StartPageCopy
             Dim Tracker As New norrarixtracking(Nothing, Nothing, "", "", Nothing, "", "", 1, Nothing, Nothing)
             Tracker.eventname = "Transferred"
             Tracker.eventstatus = "Transferred to freight station"
-            ' vmasterid comes from the last lvConsolidations_Click. Without a prior selection the
-            ' event is recorded against whatever id is still held.
-            Tracker.norrarix = New norrarix(Nothing, Nothing, "", New OceanMaster(vmasterid, Nothing, "", Nothing, "", "", Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, "Expected", Nothing, Nothing, "", Nothing, Nothing, "", "", Nothing, "", Nothing, Nothing, Nothing, "", "", "", Nothing, "", "", Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, "", 7), "", Nothing, Nothing, "", "", Nothing, Nothing, False, False, "", Nothing, Nothing, Nothing, Nothing, Nothing, True, Nothing, "", Nothing, 1, Nothing, Nothing, Nothing, Nothing, "", "", "", False, Nothing, Nothing, Nothing, "PREPAID", Nothing, Nothing, Nothing, "", "", "", Nothing, "", "", "", "", "", Nothing)
+            ' The master id is read from the selected row's column 9, the row whose ETA was
+            ' checked above.
+            Tracker.norrarix = New norrarix(Nothing, Nothing, "", New OceanMaster(CType(lvConsolidations.SelectedItems(0).SubItems(9).Text, Integer), Nothing, "", Nothing, "", "", Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, "Expected", Nothing, Nothing, "", Nothing, Nothing, "", "", Nothing, "", Nothing, Nothing, Nothing, "", "", "", Nothing, "", "", Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, "", 7), "", Nothing, Nothing, "", "", Nothing, Nothing, False, False, "", Nothing, Nothing, Nothing, Nothing, Nothing, True, Nothing, "", Nothing, 1, Nothing, Nothing, Nothing, Nothing, "", "", "", False, Nothing, Nothing, Nothing, "PREPAID", Nothing, Nothing, Nothing, "", "", "", Nothing, "", "", "", "", "", Nothing)
             ' The list is reloaded only when the tracking insert reports success. The button is
             ' disabled only after the reload.
             If Tracker.addomastertracking Then
@@ -396,7 +396,7 @@ Partial Class StartPageCopy
             Dim Tracker As New norrarixtracking(Nothing, Nothing, "", "", Nothing, "", "", 1, Nothing, Nothing)
             Tracker.eventname = "Discharged / Loaded"
             Tracker.eventstatus = "Discharged / Loaded in port"
-            Tracker.norrarix = New norrarix(Nothing, Nothing, "", New OceanMaster(vmasterid, Nothing, "", Nothing, "", "", Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, "Expected", Nothing, Nothing, "", Nothing, Nothing, "", "", Nothing, "", Nothing, Nothing, Nothing, "", "", "", Nothing, "", "", Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, "", 7), "", Nothing, Nothing, "", "", Nothing, Nothing, False, False, "", Nothing, Nothing, Nothing, Nothing, Nothing, True, Nothing, "", Nothing, 1, Nothing, Nothing, Nothing, Nothing, "", "", "", False, Nothing, Nothing, Nothing, "PREPAID", Nothing, Nothing, Nothing, "", "", "", Nothing, "", "", "", "", "", Nothing)
+            Tracker.norrarix = New norrarix(Nothing, Nothing, "", New OceanMaster(CType(lvConsolidations.SelectedItems(0).SubItems(9).Text, Integer), Nothing, "", Nothing, "", "", Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, "Expected", Nothing, Nothing, "", Nothing, Nothing, "", "", Nothing, "", Nothing, Nothing, Nothing, "", "", "", Nothing, "", "", Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, "", 7), "", Nothing, Nothing, "", "", Nothing, Nothing, False, False, "", Nothing, Nothing, Nothing, Nothing, Nothing, True, Nothing, "", Nothing, 1, Nothing, Nothing, Nothing, Nothing, "", "", "", False, Nothing, Nothing, Nothing, "PREPAID", Nothing, Nothing, Nothing, "", "", "", Nothing, "", "", "", "", "", Nothing)
             ' Success reloads the list, so column 6 then reads "Discharged / Loaded" and a reclick
             ' disables btnDischarge.
             If Tracker.addomastertracking Then

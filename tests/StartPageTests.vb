@@ -574,4 +574,25 @@ Public Class StartPageTests
         Assert.Equal(20D, CDec(Scalar("SELECT SUM(expenseamount) FROM expensestransactions WHERE DescribeExpense = @p0", "PURGE " & t)))
     End Sub
 
+    <Fact>
+    Public Sub StartPage_TransferRecordsTheSelectedMasterNotTheOneClickedBefore()
+        TestDatabase.Use()
+        Dim t As String = Tag()
+        Dim first As Integer = TestData.Insert("INSERT INTO oceanmasters (ETA, BillOfLading, Status) VALUES (CURDATE() - INTERVAL 1 DAY, @p0, 'Expected')", "TA" & t)
+        Dim second As Integer = TestData.Insert("INSERT INTO oceanmasters (ETA, BillOfLading, Status) VALUES (CURDATE() - INTERVAL 1 DAY, @p0, 'Expected')", "TB" & t)
+        Using f As New FreightUI.StartPage
+            Answering(Sub() f.Show())
+            Settling()
+            Dim rows = Ctl(Of ListView)(f, "lvConsolidations").Items.Cast(Of ListViewItem)
+            rows.Single(Function(i) i.Text = "TA" & t).Selected = True
+            Raise(f, "lvConsolidations_Click")
+            ' The selection moves to the second master as Home or End moves it, with no click.
+            rows.Single(Function(i) i.Text = "TA" & t).Selected = False
+            rows.Single(Function(i) i.Text = "TB" & t).Selected = True
+            Raise(f, "btnDischarge_Click")
+        End Using
+        Assert.Equal({0L, 1L}, {CLng(Scalar("SELECT COUNT(*) FROM oceanmastertracking WHERE oceanmasterid = @p0", first)),
+                               CLng(Scalar("SELECT COUNT(*) FROM oceanmastertracking WHERE oceanmasterid = @p0 AND eventname = 'Transferred'", second))})
+    End Sub
+
 End Class
