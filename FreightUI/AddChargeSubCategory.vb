@@ -223,8 +223,9 @@ Public Class AddChargeSubCategory
             Dim item As ListViewItem = lvResults.SelectedItems(0)
             txtChargeSubCategory.Text = item.Text
             ' The subitem positions come from fill_Listview: 1 is the category id and 2 is the
-            ' subcategory id. The two methods must keep the same order.
-            cboChargeCategory.Text = item.SubItems(1).Text
+            ' subcategory id. The two methods must keep the same order. The combo lists category
+            ' names, so its item is picked by the id.
+            cboChargeCategory.SelectedItem = cboChargeCategory.Items.Cast(Of ChargeCategory).FirstOrDefault(Function(c) c.ChargeCategoryid = CType(item.SubItems(1).Text, Integer))
             lblId.Text = item.SubItems(2).Text
 
             item = Nothing

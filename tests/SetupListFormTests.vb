@@ -341,4 +341,23 @@ Partial Public Class SetupFormTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub AddChargeSubCategory_EditKeepsTheRowsCategory()
+        TestDatabase.Use()
+        Dim name As String = Unique("OCEANFREIGHT")
+        Dim id As Integer = TestData.Insert("INSERT INTO payrollChargeSubCategory (ChargeSubCategoryname, ChargeCategoryid) VALUES (@p0, 2)", name)
+        Using f As New FreightUI.AddChargeSubCategory
+            Quietly(Sub() f.Show())
+            Ctl(Of TextBox)(f, "txtsearch").Text = name
+            Quietly(Sub() f.GetType().GetMethod("btnSearch_Click", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(f, {f, EventArgs.Empty}))
+            Ctl(Of ListView)(f, "lvResults").Items(0).Selected = True
+            Quietly(Sub() f.GetType().GetMethod("lvResults_click", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(f, {f, EventArgs.Empty}))
+            Click(f, "btnAdd")
+            Ctl(Of Control)(f, "txtChargeSubCategory").Text = name & "X"
+            Quietly(Sub() Click(f, "btnAdd"))
+            Assert.Equal("Update Successful", Ctl(Of Label)(f, "lblsaveresults").Text)
+        End Using
+        Assert.Equal(New Object() {name & "X", 2}, New LansaVex.ChargeSubCategory().searchChargeSubCategory(name & "X").Cast(Of LansaVex.ChargeSubCategory)().Select(Function(c) New Object() {c.name, c.ChargeCategory.ChargeCategoryid}).Single())
+    End Sub
+
 End Class
