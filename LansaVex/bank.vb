@@ -603,7 +603,7 @@ Public Class bank
         Return Nothing
     End Function
     ''' <summary>
-    ''' Currency is left Nothing in the results even though CurrId filters the query.
+    ''' Each bank carries its currency, as the checking banks do, since callers read it.
     ''' </summary>
     Function selectSavingsbank(ByVal CurrId) As ArrayList
         Dim cmd As New MySqlCommand
@@ -622,7 +622,7 @@ Public Class bank
                     While rd.Read
                         x = New bank(rd("bankid"), rd("bankname"), rd("accounttype"), rd("AccountBalance"),
                                      New accountItem(rd("accountItemId"), "", "", 0, Nothing, ""),
-                                     "", Nothing, "", "", False, "", "")
+                                     "", New freightcurrency(rd("CurrencyID"), "", rd("ExchangeRate"), rd("CurrencySymbol")), "", "", False, "", "")
                         arr.Add(x)
                     End While
                     rd.Close()

@@ -866,4 +866,28 @@ Public Class BooksTests
         End Using
     End Sub
 
+    ' Cheque payments of several expenses: an expense paid by cheque from a bank kept under the Current Assets account's
+    ' Savings Account item is saved (the bank carries its currency, so the payment's is not taken for another) and
+    ' lowers that bank.
+    <Fact>
+    Public Sub ChequePaymentsMulti_PaysAnExpenseByChequeFromASavingsBank()
+        Login()
+        Dim b As New Books
+        Dim savings As String = Unique("FIDELITY ")
+        Dim savingsId As Integer = TestData.Insert("INSERT INTO banks (bankname, AccountID, AccountItemID, CurrencyID) VALUES (@p0, @p1, @p2, @p3)", savings, b.Account("Current Assets"), b.Item("Savings Account"), b.Cur)
+        Using f As New FreightUI.UIExpenseChequePaymentsMultiExpenses
+            Quietly(Sub() f.Show())
+            Click(f, "btnAdd")
+            PickItem(f, "cboExpDescription", b.Charge)
+            Ctl(Of RadioButton)(f, "rbStaff").PerformClick()
+            PickItem(f, "cboRecipient", b.Staff)
+            Ctl(Of Control)(f, "txtAmount").Text = "75"
+            PickItem(f, "cboCashTransfer", "Assets : Current Assets : Savings Account")
+            PickItem(f, "cboCashBank", savings)
+            Ctl(Of Control)(f, "txtChequeNo").Text = Unique("3")
+            Assert.Equal({"Confirm Amount: Is the Amount, Cheque No and Bank correct?"}, Answering(Sub() Click(f, "btnAdd"), yes:=True))
+        End Using
+        Assert.Equal(-75D, b.BankBalance(savingsId))
+    End Sub
+
 End Class
