@@ -1,8 +1,8 @@
 Imports LansaVex
 
 ''' <summary>
-''' Register screen. The asset fields below hold the values of the last clicked row. Delete, Edit
-''' and the depreciation history all act on that row, not on the current selection or the checked
+''' Register screen. The asset fields below hold the values of the selected row (clicked or picked
+''' by keyboard). Delete, Edit and the depreciation history all act on that row, not on the checked
 ''' rows.
 ''' </summary>
 Public Class UIFixedAssets
@@ -135,7 +135,7 @@ Public Class UIFixedAssets
         UINewAssets.ShowDialog()
     End Sub
     ''' <summary>
-    ''' Deletes by the assetID field, which GetLvProjectObjects sets from the last clicked row. On
+    ''' Deletes by the assetID field, which GetLvProjectObjects sets from the selected row. On
     ''' failure the timer is not started, so "Not Deleted" stays until the next message.
     ''' </summary>
     Private Sub DeleteInfo()
@@ -145,6 +145,7 @@ Public Class UIFixedAssets
             del.assetID = assetID
 
             If del.DeleteFixedAsset = True Then
+                loadAssets()
                 lblResults.Text = "Deleted"
                 worker.Start()
             Else
@@ -169,8 +170,8 @@ Public Class UIFixedAssets
         End Try
     End Sub
     ''' <summary>
-    ''' The last clicked asset, set in GetLvProjectObjects. It stays Nothing until a row has been
-    ''' clicked.
+    ''' The selected asset, set in GetLvProjectObjects. It stays Nothing until a row has been
+    ''' selected.
     ''' </summary>
     Dim fAS As fixedasset
     Private Sub tbEdit_Click(sender As Object, e As EventArgs) Handles tbEdit.Click
@@ -222,7 +223,7 @@ Public Class UIFixedAssets
         loadAssets()
     End Sub
     Private Sub lvFixedAssets_ItemSelectionChanged(ByVal sender As Object, ByVal e As System.Windows.Forms.ListViewItemSelectionChangedEventArgs) Handles lvFixedAssets.ItemSelectionChanged
-        ' With nothing selected, every button keeps its previous state.
+        ' With nothing selected, Delete turns off and the other buttons keep their previous state.
         If Me.lvFixedAssets.SelectedObjects.Count > 1 Then
 
             tbDelete.Enabled = False
@@ -232,6 +233,8 @@ Public Class UIFixedAssets
             tbDiscardAsset.Enabled = True
 
         ElseIf Me.lvFixedAssets.SelectedObjects.Count = 1 Then
+            ' A row picked by keyboard raises no Click, so the row fields are filled here too.
+            olvFixedAssets_Click(sender, e)
             tbDelete.Enabled = True
             tbEdit.Enabled = True
             tbSellAssets.Enabled = True
@@ -240,6 +243,8 @@ Public Class UIFixedAssets
 
 
 
+        Else
+            tbDelete.Enabled = False
         End If
     End Sub
     Private Sub tsDiscardedItems_Click(sender As Object, e As EventArgs) Handles tsDiscardedItems.Click

@@ -890,4 +890,54 @@ Public Class BooksTests
         Assert.Equal(-75D, b.BankBalance(savingsId))
     End Sub
 
+    ' Assets register: one asset is clicked, then another is picked by keyboard (no click); Delete, answered Yes,
+    ' removes the asset picked, not the one clicked before.
+    <Fact>
+    Public Sub FixedAssets_DeleteRemovesTheAssetPickedByKeyboardNotTheOneClickedBefore()
+        Login()
+        Dim clicked As String = Unique("GENERATOR "), picked As String = Unique("FORKLIFT ")
+        Dim ids As Integer() = {clicked, picked}.Select(Function(d) TestData.Insert("INSERT INTO fixedassets (Description, DateAcquired) VALUES (@p0, CURDATE())", d)).ToArray()
+        Using f As New FreightUI.UIFixedAssets
+            Quietly(Sub() f.Show())
+            ClickRow(f, "lvFixedAssets", Function(a) CType(a, fixedasset).Description = clicked)
+            Dim list As Object = Ctl(Of Control)(f, "lvFixedAssets")
+            list.SelectedObject = Rows(Of fixedasset)(f, "lvFixedAssets").Single(Function(a) a.Description = picked)
+            Settling()
+            Assert.Equal({"Deletion Confirmation: Are you sure you want to delete the selected asset?"}, Answering(Sub() Part(Of ToolStripButton)(f, "tbDelete").PerformClick(), yes:=True))
+        End Using
+        Assert.Equal({1, 0}, ids.Select(Function(i) CInt(Scalar("SELECT COUNT(*) FROM fixedassets WHERE assetID = @p0", i))))
+    End Sub
+
+    ' Assets register: an asset is clicked, then the selection is cleared (a click on the list's empty part); Delete
+    ' turns off, so the asset clicked before cannot be removed as "the selected asset".
+    <Fact>
+    Public Sub FixedAssets_DeleteTurnsOffOnceNoAssetIsSelected()
+        Login()
+        Dim clicked As String = Unique("COMPRESSOR ")
+        TestData.Insert("INSERT INTO fixedassets (Description, DateAcquired) VALUES (@p0, CURDATE())", clicked)
+        Using f As New FreightUI.UIFixedAssets
+            Quietly(Sub() f.Show())
+            ClickRow(f, "lvFixedAssets", Function(a) CType(a, fixedasset).Description = clicked)
+            Assert.True(Part(Of ToolStripButton)(f, "tbDelete").Enabled)
+            Dim list As Object = Ctl(Of Control)(f, "lvFixedAssets")
+            list.SelectedObjects = New ArrayList()
+            Settling()
+            Assert.False(Part(Of ToolStripButton)(f, "tbDelete").Enabled)
+        End Using
+    End Sub
+
+    ' Assets register: an asset clicked and deleted (answered Yes) leaves the list, so it cannot be picked again.
+    <Fact>
+    Public Sub FixedAssets_ADeletedAssetLeavesTheList()
+        Login()
+        Dim asset As String = Unique("PHOTOCOPIER ")
+        TestData.Insert("INSERT INTO fixedassets (Description, DateAcquired) VALUES (@p0, CURDATE())", asset)
+        Using f As New FreightUI.UIFixedAssets
+            Quietly(Sub() f.Show())
+            ClickRow(f, "lvFixedAssets", Function(a) CType(a, fixedasset).Description = asset)
+            Answering(Sub() Part(Of ToolStripButton)(f, "tbDelete").PerformClick(), yes:=True)
+            Assert.DoesNotContain(Rows(Of fixedasset)(f, "lvFixedAssets"), Function(a) a.Description = asset)
+        End Using
+    End Sub
+
 End Class
