@@ -30,7 +30,14 @@ Partial Public Class UILeaveManagement
             myStatus = ""
             txtLeaveNotes.Text = ""
 
-            lblDays.Text = ld.WorkDays(Me.dtpLeaveDate.Value.Date, Me.dtpLeaveEndDate.Value.Date, 0, False, "PAID ANNUAL LEAVE", 0)
+            ' As in the end date's handler: the allowance is refreshed, and maternity and sick
+            ' leave are counted in calendar days.
+            maxAndAccrued()
+            If Me.cboExcuseType.Text = "MATERNITY LEAVE" Or Me.cboExcuseType.Text = "SICK LEAVE" Then
+                lblDays.Text = ld.WorkDaysMaternity(Me.dtpLeaveDate.Value.Date, Me.dtpLeaveEndDate.Value.Date, 0, False, "PAID ANNUAL LEAVE", 0)
+            Else
+                lblDays.Text = ld.WorkDays(Me.dtpLeaveDate.Value.Date, Me.dtpLeaveEndDate.Value.Date, 0, False, "PAID ANNUAL LEAVE", 0)
+            End If
             ' Requested days plus days already accrued may not exceed the allowance. For example,
             ' 5 + 18 against a maximum of 21 is rejected. A non-numeric label makes CInt throw,
             ' and the empty Catch then leaves lnkAddLeave as it was.
@@ -211,9 +218,12 @@ Partial Public Class UILeaveManagement
             StartDate = .SubItems(1).Text
             EndDate = .SubItems(2).Text
             dtpResumptionDate.Value = EndDate
-            ' Always counted with WorkDays, even for maternity or sick leave. Picking a resumption
-            ' date recounts these with WorkDaysMaternity.
-            DaysSpent = ld.WorkDays(Me.StartDate, Me.EndDate, 0, False, "PAID ANNUAL LEAVE", 0)
+            ' Maternity and sick leave are counted in calendar days, as when the list loads.
+            If OnLeaveType = "MATERNITY LEAVE" Or OnLeaveType = "SICK LEAVE" Then
+                DaysSpent = ld.WorkDaysMaternity(Me.StartDate, Me.EndDate, 0, False, "PAID ANNUAL LEAVE", 0)
+            Else
+                DaysSpent = ld.WorkDays(Me.StartDate, Me.EndDate, 0, False, "PAID ANNUAL LEAVE", 0)
+            End If
             Me.lblDaysSpent.Text = DaysSpent
         End With
     End Sub

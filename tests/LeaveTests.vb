@@ -160,4 +160,69 @@ Public Class LeaveTests
         Return TestData.Insert("INSERT INTO employees (employeename, employeelastname, ClassificationID) VALUES (@p0, 'OWUSU', @p1)", name, position)
     End Function
 
+    ' A sick leave's end date is set, then its start date is picked before that end: its days are counted in calendar
+    ' days, weekends included, as picking the end date counts them.
+    <Fact>
+    Public Sub UILeaveManagement_CountsASickLeavesCalendarDaysWhenItsStartIsPicked()
+        TestDatabase.Use()
+        Dim name As String = "L" & DateTime.Now.Ticks Mod 100000
+        SickClerk(name)
+        Dim hr As Reflection.FieldInfo = GetType(FreightUI.UILeaveManagement).Assembly.GetType("FreightUI.ModMain").GetField("Hr")
+        hr.SetValue(Nothing, True)
+        Try
+            Using f As New FreightUI.UILeaveManagement
+                Answering(Sub() f.Show())
+                PickEmployee(f, name)
+                Dim type As ComboBox = Ctl(Of ComboBox)(f, "cboExcuseType")
+                type.SelectedIndex = type.FindStringExact("SICK LEAVE")
+                Dim start As DateTimePicker = Ctl(Of DateTimePicker)(f, "dtpLeaveDate")
+                start.Value = New Date(2099, 6, 7)
+                Assert.Empty(Answering(Sub() Ctl(Of DateTimePicker)(f, "dtpLeaveEndDate").Value = New Date(2099, 6, 20)))
+                Assert.Equal("14", Ctl(Of Label)(f, "lblDays").Text)
+                ' Tuesday 9 to Saturday 20 June.
+                start.Value = New Date(2099, 6, 9)
+                Assert.Empty(Answering(Sub() GetType(DateTimePicker).GetMethod("OnCloseUp", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(start, {EventArgs.Empty})))
+                Assert.Equal("12", Ctl(Of Label)(f, "lblDays").Text)
+            End Using
+        Finally
+            hr.SetValue(Nothing, False)
+        End Try
+    End Sub
+
+    ' A sick leave under way, clicked in the list of staff on leave and marked Resumed on its end date: the days spent
+    ' are its calendar days, and so are the days kept.
+    <Fact>
+    Public Sub UILeaveManagement_KeepsTheCalendarDaysOfASickLeaveClickedOnLeaveAndResumed()
+        TestDatabase.Use()
+        Dim name As String = "L" & DateTime.Now.Ticks Mod 100000
+        Dim emp As Integer = SickClerk(name)
+        Dim leave As Integer = TestData.Insert("INSERT INTO employeeleaves (employeeid, ExcuseType, NoOfDays, LeaveDate, LeaveEnd, Status) VALUES (@p0, 'SICK LEAVE', 14, @p1, @p2, 'LEAVE TAKEN')", emp, New Date(2099, 6, 7), New Date(2099, 6, 20))
+        Dim hr As Reflection.FieldInfo = GetType(FreightUI.UILeaveManagement).Assembly.GetType("FreightUI.ModMain").GetField("Hr")
+        hr.SetValue(Nothing, True)
+        Try
+            Using f As New FreightUI.UILeaveManagement
+                Answering(Sub() f.Show())
+                Dim pages As Object = Ctl(Of Control)(f, "KryptonNavigator1")
+                pages.SelectedPage = Ctl(Of Control)(f, "krPageEmployeesOnLeave")
+                Application.DoEvents()
+                Dim onLeave As ListView = Ctl(Of ListView)(f, "lvOnLeave")
+                onLeave.Items.Cast(Of ListViewItem).Single(Function(i) i.SubItems(6).Text = CStr(leave)).Selected = True
+                GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(onLeave, {EventArgs.Empty})
+                Assert.Equal("14", Ctl(Of Label)(f, "lblDaysSpent").Text)
+                Answering(Sub() Click(f, "btnResumed"), yes:=True)
+            End Using
+        Finally
+            hr.SetValue(Nothing, False)
+        End Try
+        Dim resumed As employeeLeave = New employeeLeave(0, New employee(emp)).selectemployeeLeave().Cast(Of employeeLeave).Single()
+        Assert.Equal({"RESUMED", "14"}, {resumed.Status, CStr(CInt(resumed.noOfDays))})
+    End Sub
+
+    ' An employee OWUSU, name, of a new position class that Set Leave Days gives 30 SICK days.
+    Private Shared Function SickClerk(name As String) As Integer
+        Dim position As Integer = TestData.Insert("INSERT INTO employeepositionclassifications (positionclassificationname) VALUES (@p0)", name)
+        TestData.Insert("INSERT INTO employeeleaveentitlement (EndDuration, PositionClassificationID, NoOfDays, LeaveType) VALUES (5, @p0, 30, 'SICK')", position)
+        Return TestData.Insert("INSERT INTO employees (employeename, employeelastname, ClassificationID) VALUES (@p0, 'OWUSU', @p1)", name, position)
+    End Function
+
 End Class
