@@ -6,7 +6,7 @@ Public Class UICreateTransportInvoice
                                      True, True, False, True, True, _
                                      False, False, False, False, False, False, False, False, False, False, False, False)
     Dim tottax As Single = 0.0
-    Dim totLevy As Integer
+    Dim totLevy As Decimal
     Dim TotalInclusiveAmount As Integer
     Dim first_save As Boolean = True
     Dim chargetype As Char
@@ -464,7 +464,7 @@ Public Class UICreateTransportInvoice
 
             calc_Levy(CType(txtAmount.Text, Decimal))
             calc_tax(CType(txtAmount.Text, Decimal) + totLevy)
-            expAmount = Math.Round(TotalInclusiveAmount, 2)
+            expAmount = CType(txtAmount.Text, Decimal)
             ' The charge was changed during the edit, so the description is rewritten too.
             Itm.SubItems(0).Text = cboChargeDescription.Text
             Itm.SubItems(1).Text = txtQty.Text
@@ -684,10 +684,10 @@ Public Class UICreateTransportInvoice
             cboChargeDescription.Text = Itm.SubItems.Item(0).Text
             txtAmount.Text = Itm.SubItems.Item(3).Text
 
-            ChargeId = CType(Itm.SubItems.Item(8).Text, Integer)
-            lgID = CType(Itm.SubItems.Item(7).Text, Integer)
-            txtQty.Text = Itm.SubItems.Item(2).Text
-            txtChargeRate.Text = Itm.SubItems.Item(1).Text
+            ChargeId = CType(Itm.SubItems.Item(9).Text, Integer)
+            lgID = CType(Itm.SubItems.Item(8).Text, Integer)
+            txtQty.Text = Itm.SubItems.Item(1).Text
+            txtChargeRate.Text = Itm.SubItems.Item(2).Text
 
 
             Itm = Nothing

@@ -249,6 +249,90 @@ Public Class ExportTransportTests
         End Using
     End Sub
 
+    ' A new client's trip of 810 (2 x 405), invoiced on the shown Transport Invoice screen as far as its lines; gives the
+    ' trip's id.
+    Private Shared Function TripInvoiced(f As Form, tag As String) As Integer
+        Dim client As String = "COCOBOD " & tag
+        Dim cl As Integer = TestData.Insert("INSERT INTO clients (clientname) VALUES (@p0)", client)
+        Dim dest As Integer = TestData.Insert("INSERT INTO transportdestination (transportdestination) VALUES (@p0)", "KUMASI " & tag)
+        Dim trip As Integer = TestData.Insert("INSERT INTO logbook (logDate, ClientID, Billoflading, logDestLocationID, Qty, Rate, Amount) VALUES (CURDATE(), @p0, @p1, @p2, 2, 405, 810)", cl, "WL" & tag, dest)
+        Answering(Sub() f.Show())
+        Pick(f, "cboSearchClient", client)
+        Raise(Ctl(Of ComboBox)(f, "cboSearchClient"), "OnSelectionChangeCommitted", EventArgs.Empty)
+        Dim row As ListViewItem = Assert.Single(Rows(f, "lvLogs1"))
+        row.Selected = True
+        Raise(Ctl(Of ListView)(f, "lvLogs1"), "OnClick", EventArgs.Empty)
+        Answering(Sub() Raise(Ctl(Of LinkLabel)(f, "lnkCreateInvoice"), "OnLinkClicked", New LinkLabelLinkClickedEventArgs(Nothing)))
+        row.Checked = True
+        Return trip
+    End Function
+
+    ' A trip of 810 billed with a charge whose tax table holds a 2.5% levy: the line and the invoice carry the levy of
+    ' 20.25 with its cents, and the total is 830.25.
+    <Fact>
+    Public Sub UICreateTransportInvoice_KeepsTheCentsOfALevy()
+        TestDatabase.Use()
+        Dim tag As String = Unique("")
+        ' Charges without tax use tax table 1, so the levy table must be another one.
+        TestData.Insert("INSERT IGNORE INTO taxtables (TaxTableID, TaxTableName) VALUES (1, 'NO TAX')")
+        Dim levy As Integer = TestData.Insert("INSERT INTO taxtables (TaxTableName) VALUES (@p0)", "LEVY " & tag)
+        TestData.Insert("INSERT INTO taxTableEntrys (taxName, taxValue, taxTableID, Levy) VALUES ('NHIL', 0.025, @p0, 1)", levy)
+        TestData.Insert("INSERT INTO charges (chargename, chargetype, taxable, TaxtableID, Billable) VALUES (@p0, 'c', 1, @p1, 1)", "CARTAGE " & tag, levy)
+        Using f As New FreightUI.UICreateTransportInvoice
+            TripInvoiced(f, tag)
+            Click(f, "btnAdd")
+            Pick(f, "cboChargeDescription", "CARTAGE " & tag)
+            Click(f, "btnAdd")
+            Dim line As ListViewItem = Assert.Single(Rows(f, "lvResults"))
+            Assert.Equal({810D, 20.25D, 830.25D}, {CDec(line.SubItems(3).Text), CDec(line.SubItems(4).Text), CDec(line.SubItems(6).Text)})
+            Assert.Equal({20.25D, 830.25D}, {"txtLevy", "txtTotalInvoiceAmount"}.Select(Function(c) CDec(Ctl(Of Control)(f, c).Text)))
+        End Using
+    End Sub
+
+    ' A line clicked, edited to another charge and updated keeps its amount of 810 under the new charge.
+    <Fact>
+    Public Sub UICreateTransportInvoice_ALineEditedToAnotherChargeKeepsItsAmount()
+        TestDatabase.Use()
+        Dim tag As String = Unique("")
+        TestData.Insert("INSERT INTO charges (chargename, chargetype, Billable) VALUES (@p0, 'c', 1), (@p1, 'c', 1)", "HAULAGE " & tag, "LOADING " & tag)
+        Using f As New FreightUI.UICreateTransportInvoice
+            TripInvoiced(f, tag)
+            Click(f, "btnAdd")
+            Pick(f, "cboChargeDescription", "HAULAGE " & tag)
+            Click(f, "btnAdd")
+            Assert.Single(Rows(f, "lvResults")).Selected = True
+            Raise(Ctl(Of ListView)(f, "lvResults"), "OnClick", EventArgs.Empty)
+            Click(f, "btnAdd")
+            Pick(f, "cboChargeDescription", "LOADING " & tag)
+            Click(f, "btnAdd")
+            Dim line As ListViewItem = Assert.Single(Rows(f, "lvResults"))
+            Assert.Equal({"LOADING " & tag, "810", "810"}, {line.Text.Split("|"c)(0).Trim(), CDec(line.SubItems(3).Text).ToString("0"), CDec(line.SubItems(6).Text).ToString("0")})
+            Assert.Equal(810D, CDec(Ctl(Of Control)(f, "txtTotalInvoiceAmount").Text))
+        End Using
+    End Sub
+
+    ' A line picked with the Down key in the invoice's lines list, then the invoice saved: the invoice stays on its trip
+    ' and the line keeps its charge, quantity and rate.
+    <Fact>
+    Public Sub UICreateTransportInvoice_ALinePickedByArrowKeyLeavesTheInvoiceOnItsTrip()
+        TestDatabase.Use()
+        Dim tag As String = Unique("")
+        Dim charge As Integer = TestData.Insert("INSERT INTO charges (chargename, chargetype, Billable) VALUES (@p0, 'c', 1)", "HAULAGE " & tag)
+        Using f As New FreightUI.UICreateTransportInvoice
+            Dim trip As Integer = TripInvoiced(f, tag)
+            Click(f, "btnAdd")
+            Pick(f, "cboChargeDescription", "HAULAGE " & tag)
+            Click(f, "btnAdd")
+            Dim lv As ListView = Ctl(Of ListView)(f, "lvResults")
+            Assert.Single(Rows(f, "lvResults")).Selected = True
+            Raise(lv, "OnKeyUp", New KeyEventArgs(Keys.Down))
+            Click(f, "btnAdd")
+            Click(f, "btnAdd")
+            Assert.Empty(Answering(Sub() Click(f, "btnFinalOK")))
+            Assert.Equal(1, Scalar("SELECT COUNT(*) FROM clientinvoices i JOIN clientinvoicedetails d ON d.invoiceid = i.clientinvoiceid WHERE i.invoicenumber = @p0 AND i.logID = @p1 AND d.chargeid = @p2 AND d.Qty = 2 AND d.ChargeRate = 405 AND d.chargeamount = 810", Ctl(Of Control)(f, "txtInvoiceNumber").Text, trip, charge))
+        End Using
+    End Sub
+
     ' An export BL of a new client with one 40FT container (entered under Add Export AWB/BL) and a shipyard; gives the tag.
     Private Shared Function ExportBL(tag As String, client As String) As Integer
         Dim c As Integer = TestData.Insert("INSERT INTO clients (clientname) VALUES (@p0)", client)
