@@ -58,12 +58,12 @@ Public Class UIDemmurage
                 .DemurrageRemarks = txtRemarks.Text
 
                 ' This is 0 after cleaner or a shipment click. Otherwise it holds the detail row
-                ' last loaded, by a click or by the single-row auto-select in fillDemurrageDetails.
+                ' last clicked.
                 .DemurrageID = demurrageID
                 If (.adddemurrageinfo(txtDemurrageFreeDays.Text)) Then
                     lblSaveResults.Text = "Save Successful"
                     ' cleaner runs before fillDemurrageDetails. If the BL then has exactly one
-                    ' detail row, that row is reloaded into the form and demurrageID is set again.
+                    ' detail row, that row is reloaded into the form, but demurrageID stays 0.
                     cleaner()
                     loadDemurrageReasons()
                     fillDemurrageDetails()
@@ -267,13 +267,13 @@ Public Class UIDemmurage
                 lstdemurrageinfo = demurragedetails.SelectHousedemurrageinfo
                 lvDemurrageDetails.SetObjects(lstdemurrageinfo)
             End If
-            ' With exactly one payment row, it is selected and copied into the form, so editing
-            ' needs no extra click.
+            ' With exactly one payment row, it is selected and its values are copied into the
+            ' form. Its ID is taken only by a click on the row, so a save without that click adds
+            ' another payment, as the callers' demurrageID = 0 asks.
             If lvDemurrageDetails.Items.Count = 1 Then
                 lvDemurrageDetails.Items(0).Selected = True
                 For Each info As demurrageinfo In lvDemurrageDetails.SelectedObjects
                     With info
-                        demurrageID = .DemurrageID
                         dtpContactDate.Value = info.DatePaid
                         txtAmountPaidByConsignee.Text = info.AmountPaidByConsignee
                         txtDemurrageCost.Text = .AmountPaid

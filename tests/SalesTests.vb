@@ -688,6 +688,32 @@ Public Class SalesTests
         Assert.Equal({"500.00 500.00", "300.00 0.00"}, {hse, other}.Select(Function(h) CStr(Scalar("SELECT IFNULL(GROUP_CONCAT(AmountPaid, ' ', AmountPaidByConsignee), 'none') FROM demurrageinfos WHERE Norrarixid = @p0", h))))
     End Sub
 
+    ' Demurrage info: a BL with one payment, whose row the screen loads by itself, takes a second payment entered and
+    ' saved as a new row; the first payment is changed only once its row is clicked.
+    <Fact>
+    Public Sub DemurrageInfo_AddsASecondPaymentToABLWithOne()
+        TestDatabase.Use()
+        Dim t As String = Tag()
+        Dim hse As Integer = House("TWICE" & t, "TBL" & t)
+        Scalar("UPDATE oceanmasters m JOIN norrarix n ON n.oceanmasterid = m.oceanmasterid SET m.ETA = DATE_SUB(CURDATE(), INTERVAL 20 DAY) WHERE n.norrarixid = @p0", hse)
+        Dim first As Integer = TestData.Insert("INSERT INTO demurrageinfos (Norrarixid, AmountPaid, DatePaid, ReasonForDelay, AmountPaidByConsignee, Type) VALUES (@p0, 500, CURDATE(), 'LATE DOCUMENTS', 500, 'DEMURRAGE')", hse)
+        Using f As New FreightUI.UIDemmurage
+            Answering(Sub() f.Show())
+            ClickRow(f, "lvExaminationPending", "lvExaminationPending_Click", Function(o) CType(o, package).norrarix.norrarixid = hse)
+            Dim pay = Sub(amount As String)
+                          Ctl(Of Control)(f, "cboDelayReason").Text = "LATE DOCUMENTS"
+                          Ctl(Of Control)(f, "txtDemurrageCost").Text = amount
+                          Ctl(Of Control)(f, "txtAmountPaidByCompany").Text = "0"
+                          Ctl(Of Control)(f, "txtAmountPaidByConsignee").Text = amount
+                          Assert.Empty(Answering(Sub() Click(f, "btnAdd")))
+                      End Sub
+            pay("300")
+            ClickRow(f, "lvDemurrageDetails", "lvDemurrageDetails_Click", Function(o) CType(o, demurrageinfo).DemurrageID = first)
+            pay("550")
+        End Using
+        Assert.Equal("550.00 300.00", CStr(Scalar("SELECT GROUP_CONCAT(AmountPaid ORDER BY DemurrageID SEPARATOR ' ') FROM demurrageinfos WHERE Norrarixid = @p0", hse)))
+    End Sub
+
     ' The BLs an ObjectListView of the form lists, by house BL.
     Private Shared Function HouseBLs(f As Form, list As String) As IEnumerable(Of String)
         Return CType(CType(Ctl(Of Control)(f, list), Object).Objects, IEnumerable).Cast(Of package).Select(Function(p) p.norrarix.billoflading).ToList()
