@@ -49,6 +49,8 @@ Public Class UIDepositList
         Dim aPayment As New clientcreditpayment(0, 0, Nothing, Nothing, Nothing, "", Nothing, Nothing, "")
 
         lvPaymentList.Items.Clear()
+        ' The cleared list has no row selected, so Delete stays off until a row is clicked again.
+        tsDeleteDeposit.Enabled = False
 
         ' An empty search box lists by the date range. Any search text ignores the dates
         ' completely.
@@ -109,8 +111,8 @@ Public Class UIDepositList
         tsDeleteDeposit.Enabled = True
 
         Try
-            ' With no row selected this line throws and the catch keeps the fields from the
-            ' previous selection, although both buttons were already enabled above.
+            ' With no row selected this line throws. The catch then turns Delete off, since the
+            ' fields still hold the previous selection.
             Dim clistviewItem As ListViewItem = lvPaymentList.SelectedItems.Item(0)
             lblPaymentId.Text = clistviewItem.SubItems(0).Text
             ' Index 9 is the client id, 11 the cheque id, 12 the user id, 13 the house id and 14
@@ -128,7 +130,7 @@ Public Class UIDepositList
             _paymentmode = clistviewItem.SubItems(15).Text
 
         Catch ex As Exception
-
+            tsDeleteDeposit.Enabled = False
         End Try
 
     End Sub

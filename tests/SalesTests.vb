@@ -548,6 +548,35 @@ Public Class SalesTests
         Assert.Equal({300D, -300D}, {b.Net("Cash"), b.Net("Customer Deposits")})
     End Sub
 
+    ' Deposit list: a deposit is clicked, then the list is refreshed or the selection cleared (a click in the list's empty
+    ' space); Delete turns off, so the deposit is not deleted while no row is selected, and is once its row is clicked.
+    <Fact>
+    Public Sub DepositList_DeleteTurnsOffWhenNoRowIsSelected()
+        TestDatabase.Use()
+        Dim t As String = Tag()
+        Dim hse As Integer = House("DEPOSITED" & t, "DBL" & t)
+        Dim id As Integer = TestData.Insert("INSERT INTO clientcreditpayments (clientid, norrarixid, creditamount, creditpaymode) SELECT clientid, norrarixid, 250, 'CASH' FROM norrarix WHERE norrarixid = @p0", hse)
+        Using f As New FreightUI.UIDepositList
+            Answering(Sub() f.Show())
+            Dim lv As ListView = Ctl(Of ListView)(f, "lvPaymentList")
+            Dim delete As ToolStripItem = CType(Member(f, "tsDeleteDeposit"), ToolStripItem)
+            ' A user can press Delete only while it is enabled.
+            Dim pressAfter = Sub(unselect As Action)
+                                 Row(f, "lvPaymentList", 4, "DBL" & t).Selected = True
+                                 Application.DoEvents()
+                                 unselect()
+                                 Application.DoEvents()
+                                 If delete.Enabled Then Answering(Sub() delete.PerformClick(), yes:=True)
+                             End Sub
+            pressAfter(Sub() Click(f, "btnRefresh"))
+            pressAfter(Sub() lv.SelectedItems.Clear())
+            Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM clientcreditpayments WHERE creditpaymentid = @p0", id)))
+            pressAfter(Sub()
+                       End Sub)
+        End Using
+        Assert.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM clientcreditpayments WHERE creditpaymentid = @p0", id)))
+    End Sub
+
     ' Clicks the row of an ObjectListView that holds the object matching pick.
     Private Shared Sub ClickRow(f As Form, list As String, handler As String, pick As Func(Of Object, Boolean))
         Dim lv As Object = Ctl(Of Control)(f, list)
