@@ -51,6 +51,8 @@ Public Class UIEstimateList
             ' error the list keeps its previous contents.
             Dim p As ArrayList = proxy.selectestimateList(CDate(pdate1), CDate(pdate2), pClientId)
             Me.lvInvoiceList.SetObjects(p)
+            ' The new rows come unselected, so Delete stays off until a row is clicked again.
+            tsDeleteEstimate.Enabled = False
 
         Catch ex As Exception
 
@@ -109,8 +111,8 @@ Public Class UIEstimateList
             MsgBox("Search from minimum date to maximum date", MsgBoxStyle.Information, "Search")
         Else
             fill_Listview1(dtpFrom.Value.Date, dtpTo.Value.Date)
-            ' Only delete and edit are turned off on an empty list. Print and debit note stay in
-            ' whatever state the last row click left them.
+            ' Edit is turned off only on an empty list (delete is turned off by the fill). Print and
+            ' debit note stay in whatever state the last row click left them.
             If Me.lvInvoiceList.Items.Count = 0 Then
                 tsDeleteEstimate.Enabled = False
                 tsEditEstimate.Enabled = False
@@ -123,10 +125,11 @@ Public Class UIEstimateList
         Try
             ' This matches rows starting with the typed text, from the first row down. With no
             ' match, item is Nothing and the exception is swallowed, so the current selection
-            ' stays. A row selected this way does not load its values until it is clicked.
+            ' stays. A row selected this way loads its values as a click does.
             Dim item As ListViewItem = lvInvoiceList.FindItemWithText(TextBox1.Text, True, 0)
             item.Selected = True
             lvInvoiceList.EnsureVisible(item.Index)
+            lvInvoiceList_Click(sender, e)
         Catch ex As Exception
         End Try
     End Sub
@@ -159,10 +162,13 @@ Public Class UIEstimateList
 
     Private Sub tsDeleteEstimate_Click(sender As Object, e As EventArgs) Handles tsDeleteEstimate.Click
         Try
+            ' Under Mono, PerformClick (the Delete key's path) raises Click even while the button is
+            ' disabled, so the handler follows the button's enable rule itself.
+            If Not tsDeleteEstimate.Enabled Then Exit Sub
             If MessageBox.Show("Do you want to delete this estimate?", "Delete!", MessageBoxButtons.YesNo) = DialogResult.Yes Then
-                ' This deletes the estimate captured on the last row click, not necessarily the
-                ' row highlighted now. The refresh goes through btnRefresh, so the date check runs
-                ' again.
+                ' This deletes the estimate captured on the last row click, search or arrow key,
+                ' the row highlighted now. The refresh goes through btnRefresh, so the date check
+                ' runs again.
                 Dim estimate As New estimate(_estimateid)
                 estimate.deleteestimate()
                 btnRefresh.PerformClick()
@@ -466,11 +472,12 @@ Public Class UIEstimateList
     Dim EstNotes As String
     ''' <summary>
     ''' The await returns control to the click handler first, so the remaining lines run after the
-    ''' click has been handled. The action buttons are enabled even if no row ends up selected.
+    ''' click has been handled. Delete is enabled only when a row is selected; the other action
+    ''' buttons are enabled even if no row ends up selected.
     ''' </summary>
     Private Async Function GetLvEstimateObjects() As Task(Of String)
         Await Threading.Tasks.Task.Delay(10)
-        tsDeleteEstimate.Enabled = True
+        tsDeleteEstimate.Enabled = lvInvoiceList.SelectedObjects.Count > 0
         tsEditEstimate.Enabled = True
         tsPrintEstimate.Enabled = True
 

@@ -265,6 +265,43 @@ Public Class ShipmentTests
         End Using
     End Sub
 
+    ' Estimate list: the Delete key (answered Yes) removes the estimate highlighted now. After a refresh, or a click that
+    ' leaves no row selected, it removes none; a row found through the search box is the one it removes.
+    <Fact>
+    Public Sub UIEstimateList_DeleteRemovesOnlyTheHighlightedEstimate()
+        TestDatabase.Use()
+        Dim kept As String = Unique("KEPT "), found As String = Unique("FOUND ")
+        For Each client In {kept, found}
+            TestData.Insert("INSERT INTO estimates (clientid, estimateamount) VALUES (@p0, 100)", TestData.Insert("INSERT INTO clients (clientname) VALUES (@p0)", client))
+        Next
+        Using f As New FreightUI.UIEstimateList
+            Quietly(Sub() f.Show())
+            Quietly(Sub() Click(f, "btnRefresh"))
+            Dim lv As ListView = Ctl(Of ListView)(f, "lvInvoiceList")
+            Dim raise = Sub(c As Control, onEvent As String, args As EventArgs)
+                            c.GetType().GetMethod(onEvent, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(c, {args})
+                            Settling()
+                        End Sub
+            Dim row = Function(client As String) Rows(f, "lvInvoiceList").Single(Function(r) r.SubItems(3).Text.ToUpper = client)
+            Dim delete = Sub() Answering(Sub() lv.GetType().GetMethod("OnKeyUp", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(lv, {New KeyEventArgs(Keys.Delete)}), yes:=True)
+            row(kept).Selected = True
+            raise(lv, "OnClick", EventArgs.Empty)
+            Quietly(Sub() Click(f, "btnRefresh"))
+            delete()
+            row(kept).Selected = True
+            raise(lv, "OnClick", EventArgs.Empty)
+            row(kept).Selected = False
+            raise(lv, "OnClick", EventArgs.Empty)
+            delete()
+            Dim search As TextBox = Ctl(Of TextBox)(f, "TextBox1")
+            search.Text = found
+            raise(search, "OnKeyUp", New KeyEventArgs(Keys.D))
+            delete()
+            Quietly(Sub() Click(f, "btnRefresh"))
+            Assert.Equal({kept}, Rows(f, "lvInvoiceList").Select(Function(r) r.SubItems(3).Text.ToUpper).Where(Function(c) c = kept OrElse c = found))
+        End Using
+    End Sub
+
     <Fact>
     Public Sub UIAddEstimateCurrencyOnly_MakesAQuotationWithTwoLinesAndListsIt()
         TestDatabase.Use()
