@@ -68,6 +68,8 @@ Public Class UIFixedAssets
             assets = assetQuery.SelectFixedAssets
 
             lvFixedAssets.SetObjects(assets)
+            ' The new rows come unselected, so Delete stays off until a row is picked again.
+            tbDelete.Enabled = False
 
             itemCount = lvFixedAssets.GetItemCount
             ' Gives "1 Record Found", but "0 Records Found" and "5 Records Found".

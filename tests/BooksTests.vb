@@ -908,8 +908,8 @@ Public Class BooksTests
         Assert.Equal({1, 0}, ids.Select(Function(i) CInt(Scalar("SELECT COUNT(*) FROM fixedassets WHERE assetID = @p0", i))))
     End Sub
 
-    ' Assets register: an asset is clicked, then the selection is cleared (a click on the list's empty part); Delete
-    ' turns off, so the asset clicked before cannot be removed as "the selected asset".
+    ' Assets register: an asset is clicked, then the selection is cleared (a click on the list's empty part) or the
+    ' list refreshed; Delete turns off, so the asset clicked before cannot be removed as "the selected asset".
     <Fact>
     Public Sub FixedAssets_DeleteTurnsOffOnceNoAssetIsSelected()
         Login()
@@ -922,6 +922,9 @@ Public Class BooksTests
             Dim list As Object = Ctl(Of Control)(f, "lvFixedAssets")
             list.SelectedObjects = New ArrayList()
             Settling()
+            Assert.False(Part(Of ToolStripButton)(f, "tbDelete").Enabled)
+            ClickRow(f, "lvFixedAssets", Function(a) CType(a, fixedasset).Description = clicked)
+            Part(Of ToolStripButton)(f, "tsRefresh").PerformClick()
             Assert.False(Part(Of ToolStripButton)(f, "tbDelete").Enabled)
         End Using
     End Sub
