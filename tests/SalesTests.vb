@@ -548,6 +548,35 @@ Public Class SalesTests
         Assert.Equal({300D, -300D}, {b.Net("Cash"), b.Net("Customer Deposits")})
     End Sub
 
+    ' Deposit list: a deposit is clicked, then the list is refreshed or the selection cleared (a click in the list's empty
+    ' space); Delete turns off, so the deposit is not deleted while no row is selected, and is once its row is clicked.
+    <Fact>
+    Public Sub DepositList_DeleteTurnsOffWhenNoRowIsSelected()
+        TestDatabase.Use()
+        Dim t As String = Tag()
+        Dim hse As Integer = House("DEPOSITED" & t, "DBL" & t)
+        Dim id As Integer = TestData.Insert("INSERT INTO clientcreditpayments (clientid, norrarixid, creditamount, creditpaymode) SELECT clientid, norrarixid, 250, 'CASH' FROM norrarix WHERE norrarixid = @p0", hse)
+        Using f As New FreightUI.UIDepositList
+            Answering(Sub() f.Show())
+            Dim lv As ListView = Ctl(Of ListView)(f, "lvPaymentList")
+            Dim delete As ToolStripItem = CType(Member(f, "tsDeleteDeposit"), ToolStripItem)
+            ' A user can press Delete only while it is enabled.
+            Dim pressAfter = Sub(unselect As Action)
+                                 Row(f, "lvPaymentList", 4, "DBL" & t).Selected = True
+                                 Application.DoEvents()
+                                 unselect()
+                                 Application.DoEvents()
+                                 If delete.Enabled Then Answering(Sub() delete.PerformClick(), yes:=True)
+                             End Sub
+            pressAfter(Sub() Click(f, "btnRefresh"))
+            pressAfter(Sub() lv.SelectedItems.Clear())
+            Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM clientcreditpayments WHERE creditpaymentid = @p0", id)))
+            pressAfter(Sub()
+                       End Sub)
+        End Using
+        Assert.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM clientcreditpayments WHERE creditpaymentid = @p0", id)))
+    End Sub
+
     ' Clicks the row of an ObjectListView that holds the object matching pick.
     Private Shared Sub ClickRow(f As Form, list As String, handler As String, pick As Func(Of Object, Boolean))
         Dim lv As Object = Ctl(Of Control)(f, list)
@@ -686,6 +715,32 @@ Public Class SalesTests
             Assert.Empty(Answering(Sub() Click(f, "btnAdd")))
         End Using
         Assert.Equal({"500.00 500.00", "300.00 0.00"}, {hse, other}.Select(Function(h) CStr(Scalar("SELECT IFNULL(GROUP_CONCAT(AmountPaid, ' ', AmountPaidByConsignee), 'none') FROM demurrageinfos WHERE Norrarixid = @p0", h))))
+    End Sub
+
+    ' Demurrage info: a BL with one payment, whose row the screen loads by itself, takes a second payment entered and
+    ' saved as a new row; the first payment is changed only once its row is clicked.
+    <Fact>
+    Public Sub DemurrageInfo_AddsASecondPaymentToABLWithOne()
+        TestDatabase.Use()
+        Dim t As String = Tag()
+        Dim hse As Integer = House("TWICE" & t, "TBL" & t)
+        Scalar("UPDATE oceanmasters m JOIN norrarix n ON n.oceanmasterid = m.oceanmasterid SET m.ETA = DATE_SUB(CURDATE(), INTERVAL 20 DAY) WHERE n.norrarixid = @p0", hse)
+        Dim first As Integer = TestData.Insert("INSERT INTO demurrageinfos (Norrarixid, AmountPaid, DatePaid, ReasonForDelay, AmountPaidByConsignee, Type) VALUES (@p0, 500, CURDATE(), 'LATE DOCUMENTS', 500, 'DEMURRAGE')", hse)
+        Using f As New FreightUI.UIDemmurage
+            Answering(Sub() f.Show())
+            ClickRow(f, "lvExaminationPending", "lvExaminationPending_Click", Function(o) CType(o, package).norrarix.norrarixid = hse)
+            Dim pay = Sub(amount As String)
+                          Ctl(Of Control)(f, "cboDelayReason").Text = "LATE DOCUMENTS"
+                          Ctl(Of Control)(f, "txtDemurrageCost").Text = amount
+                          Ctl(Of Control)(f, "txtAmountPaidByCompany").Text = "0"
+                          Ctl(Of Control)(f, "txtAmountPaidByConsignee").Text = amount
+                          Assert.Empty(Answering(Sub() Click(f, "btnAdd")))
+                      End Sub
+            pay("300")
+            ClickRow(f, "lvDemurrageDetails", "lvDemurrageDetails_Click", Function(o) CType(o, demurrageinfo).DemurrageID = first)
+            pay("550")
+        End Using
+        Assert.Equal("550.00 300.00", CStr(Scalar("SELECT GROUP_CONCAT(AmountPaid ORDER BY DemurrageID SEPARATOR ' ') FROM demurrageinfos WHERE Norrarixid = @p0", hse)))
     End Sub
 
     ' The BLs an ObjectListView of the form lists, by house BL.
